@@ -46,8 +46,8 @@ Partial Public Class Actualizar_Proxecto
                     ' An existing but empty old table leaves the new table empty and copies no
                     ' text file.
                     If num_rexistros > 0 Then
-                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'
-                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'", erro_consulta)
+                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'
+                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'", erro_consulta)
                         If erro_consulta = "" Then
                             If Not ds Is Nothing Then
                                 num_rexistros = ds.Tables(0).Rows.Count
@@ -56,9 +56,9 @@ Partial Public Class Actualizar_Proxecto
                                 If num_rexistros > 0 Then
                                     Dim consulta_insert As String
                                     ' The form prefix is renamed in the control name. For example,
-                                    ' 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'
+                                    ' 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'
                                     ' becomes
-                                    ' 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'.
+                                    ' 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'.
                                     ' TAG and VALOR have single quotes doubled, so a'b is written
                                     ' as 'a''b'. A null TAG or VALOR becomes an empty string
                                     ' through Convert.ToString.
@@ -75,8 +75,8 @@ Partial Public Class Actualizar_Proxecto
                             End If
                         End If
 
-                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_No'
-                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_No'", erro_consulta)
+                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_No'
+                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_No'", erro_consulta)
                         If erro_consulta = "" Then
                             If Not ds Is Nothing Then
                                 num_rexistros = ds.Tables(0).Rows.Count
@@ -95,8 +95,8 @@ Partial Public Class Actualizar_Proxecto
                             End If
                         End If
 
-                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia'
-                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia'", erro_consulta)
+                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia'
+                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia'", erro_consulta)
                         If erro_consulta = "" Then
                             If Not ds Is Nothing Then
                                 num_rexistros = ds.Tables(0).Rows.Count
@@ -115,8 +115,8 @@ Partial Public Class Actualizar_Proxecto
                             End If
                         End If
 
-                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_texto'
-                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_texto'", erro_consulta)
+                        'Actualizamos o valor do control 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_texto'
+                        ds = obxAux.ejecuta_consulta("SELECT * FROM Form_Codigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'Form_Codigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_texto'", erro_consulta)
                         If erro_consulta = "" Then
                             If Not ds Is Nothing Then
                                 num_rexistros = ds.Tables(0).Rows.Count

@@ -124,8 +124,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Groupb189.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
       Me.Groupb189.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
       Me.Groupb189.Controls.Add(Me.Control_advertencia_P39_01)
-      Me.Groupb189.Controls.Add(Me.Quavirix_P39_01_Si)
-      Me.Groupb189.Controls.Add(Me.Quavirix_p39_01_No)
+      Me.Groupb189.Controls.Add(Me.Radio_P39_01_Si)
+      Me.Groupb189.Controls.Add(Me.Radio_p39_01_No)
       Me.Groupb189.Controls.Add(Me.Label196)
       Me.Groupb189.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.Groupb189.ForeColor = System.Drawing.Color.Black
@@ -148,34 +148,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Control_advertencia_P39_01.TabIndex = 76
       Me.Control_advertencia_P39_01.Visible = False
       '
-      'Quavirix_P39_01_Si
+      'Radio_P39_01_Si
       '
-      Me.Quavirix_P39_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P39_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P39_01_Si.Checked = True
-      Me.Quavirix_P39_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P39_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P39_01_Si.Location = New System.Drawing.Point(16, 60)
-      Me.Quavirix_P39_01_Si.Name = "Quavirix_P39_01_Si"
-      Me.Quavirix_P39_01_Si.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P39_01_Si.TabIndex = 74
-      Me.Quavirix_P39_01_Si.TabStop = True
-      Me.Quavirix_P39_01_Si.Tag = "1"
-      Me.Quavirix_P39_01_Si.Text = "Si"
+      Me.Radio_P39_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P39_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P39_01_Si.Checked = True
+      Me.Radio_P39_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P39_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P39_01_Si.Location = New System.Drawing.Point(16, 60)
+      Me.Radio_P39_01_Si.Name = "Radio_P39_01_Si"
+      Me.Radio_P39_01_Si.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P39_01_Si.TabIndex = 74
+      Me.Radio_P39_01_Si.TabStop = True
+      Me.Radio_P39_01_Si.Tag = "1"
+      Me.Radio_P39_01_Si.Text = "Si"
       '
-      'Quavirix_p39_01_No
+      'Radio_p39_01_No
       '
-      Me.Quavirix_p39_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_p39_01_No.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_p39_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_p39_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_p39_01_No.Location = New System.Drawing.Point(16, 76)
-      Me.Quavirix_p39_01_No.Name = "Quavirix_p39_01_No"
-      Me.Quavirix_p39_01_No.sAdvertencia = "Control_advertencia_P39_01"
-      Me.Quavirix_p39_01_No.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_p39_01_No.TabIndex = 75
-      Me.Quavirix_p39_01_No.Tag = "2"
-      Me.Quavirix_p39_01_No.Text = "No"
+      Me.Radio_p39_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_p39_01_No.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_p39_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_p39_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_p39_01_No.Location = New System.Drawing.Point(16, 76)
+      Me.Radio_p39_01_No.Name = "Radio_p39_01_No"
+      Me.Radio_p39_01_No.sAdvertencia = "Control_advertencia_P39_01"
+      Me.Radio_p39_01_No.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_p39_01_No.TabIndex = 75
+      Me.Radio_p39_01_No.Tag = "2"
+      Me.Radio_p39_01_No.Text = "No"
       '
       'Label196
       '
@@ -212,8 +212,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Groupb190.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
       Me.Groupb190.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
       Me.Groupb190.Controls.Add(Me.Control_advertencia_P39_02)
-      Me.Groupb190.Controls.Add(Me.Quavirix_P39_02_Si)
-      Me.Groupb190.Controls.Add(Me.Quavirix_P39_02_No)
+      Me.Groupb190.Controls.Add(Me.Radio_P39_02_Si)
+      Me.Groupb190.Controls.Add(Me.Radio_P39_02_No)
       Me.Groupb190.Controls.Add(Me.Label197)
       Me.Groupb190.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.Groupb190.Location = New System.Drawing.Point(-1, -8)
@@ -235,34 +235,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Control_advertencia_P39_02.TabIndex = 76
       Me.Control_advertencia_P39_02.Visible = False
       '
-      'Quavirix_P39_02_Si
+      'Radio_P39_02_Si
       '
-      Me.Quavirix_P39_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P39_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P39_02_Si.Checked = True
-      Me.Quavirix_P39_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P39_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P39_02_Si.Location = New System.Drawing.Point(16, 60)
-      Me.Quavirix_P39_02_Si.Name = "Quavirix_P39_02_Si"
-      Me.Quavirix_P39_02_Si.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P39_02_Si.TabIndex = 74
-      Me.Quavirix_P39_02_Si.TabStop = True
-      Me.Quavirix_P39_02_Si.Tag = "1"
-      Me.Quavirix_P39_02_Si.Text = "Si"
+      Me.Radio_P39_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P39_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P39_02_Si.Checked = True
+      Me.Radio_P39_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P39_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P39_02_Si.Location = New System.Drawing.Point(16, 60)
+      Me.Radio_P39_02_Si.Name = "Radio_P39_02_Si"
+      Me.Radio_P39_02_Si.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P39_02_Si.TabIndex = 74
+      Me.Radio_P39_02_Si.TabStop = True
+      Me.Radio_P39_02_Si.Tag = "1"
+      Me.Radio_P39_02_Si.Text = "Si"
       '
-      'Quavirix_P39_02_No
+      'Radio_P39_02_No
       '
-      Me.Quavirix_P39_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P39_02_No.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P39_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P39_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P39_02_No.Location = New System.Drawing.Point(16, 76)
-      Me.Quavirix_P39_02_No.Name = "Quavirix_P39_02_No"
-      Me.Quavirix_P39_02_No.sAdvertencia = "Control_advertencia_P39_02"
-      Me.Quavirix_P39_02_No.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P39_02_No.TabIndex = 75
-      Me.Quavirix_P39_02_No.Tag = "2"
-      Me.Quavirix_P39_02_No.Text = "No"
+      Me.Radio_P39_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P39_02_No.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P39_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P39_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P39_02_No.Location = New System.Drawing.Point(16, 76)
+      Me.Radio_P39_02_No.Name = "Radio_P39_02_No"
+      Me.Radio_P39_02_No.sAdvertencia = "Control_advertencia_P39_02"
+      Me.Radio_P39_02_No.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P39_02_No.TabIndex = 75
+      Me.Radio_P39_02_No.Tag = "2"
+      Me.Radio_P39_02_No.Text = "No"
       '
       'Label197
       '
@@ -373,8 +373,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Groupb198.Controls.Add(Me.Label204)
       Me.Groupb198.Controls.Add(Me.Label205)
       Me.Groupb198.Controls.Add(Me.Label206)
-      Me.Groupb198.Controls.Add(Me.Quavirix_P41_01_Si)
-      Me.Groupb198.Controls.Add(Me.Quavirix_P41_01_No)
+      Me.Groupb198.Controls.Add(Me.Radio_P41_01_Si)
+      Me.Groupb198.Controls.Add(Me.Radio_P41_01_No)
       Me.Groupb198.Controls.Add(Me.Label203)
       Me.Groupb198.Controls.Add(Me.Control_advertencia_P41_01)
       Me.Groupb198.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -444,34 +444,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Label206.TabIndex = 106
       Me.Label206.Text = "a)"
       '
-      'Quavirix_P41_01_Si
+      'Radio_P41_01_Si
       '
-      Me.Quavirix_P41_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P41_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P41_01_Si.Checked = True
-      Me.Quavirix_P41_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P41_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P41_01_Si.Location = New System.Drawing.Point(16, 116)
-      Me.Quavirix_P41_01_Si.Name = "Quavirix_P41_01_Si"
-      Me.Quavirix_P41_01_Si.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P41_01_Si.TabIndex = 74
-      Me.Quavirix_P41_01_Si.TabStop = True
-      Me.Quavirix_P41_01_Si.Tag = "1"
-      Me.Quavirix_P41_01_Si.Text = "Si"
+      Me.Radio_P41_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P41_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P41_01_Si.Checked = True
+      Me.Radio_P41_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P41_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P41_01_Si.Location = New System.Drawing.Point(16, 116)
+      Me.Radio_P41_01_Si.Name = "Radio_P41_01_Si"
+      Me.Radio_P41_01_Si.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P41_01_Si.TabIndex = 74
+      Me.Radio_P41_01_Si.TabStop = True
+      Me.Radio_P41_01_Si.Tag = "1"
+      Me.Radio_P41_01_Si.Text = "Si"
       '
-      'Quavirix_P41_01_No
+      'Radio_P41_01_No
       '
-      Me.Quavirix_P41_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P41_01_No.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P41_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P41_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P41_01_No.Location = New System.Drawing.Point(16, 132)
-      Me.Quavirix_P41_01_No.Name = "Quavirix_P41_01_No"
-      Me.Quavirix_P41_01_No.sAdvertencia = "Control_advertencia_P41_01"
-      Me.Quavirix_P41_01_No.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P41_01_No.TabIndex = 75
-      Me.Quavirix_P41_01_No.Tag = "2"
-      Me.Quavirix_P41_01_No.Text = "No"
+      Me.Radio_P41_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P41_01_No.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P41_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P41_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P41_01_No.Location = New System.Drawing.Point(16, 132)
+      Me.Radio_P41_01_No.Name = "Radio_P41_01_No"
+      Me.Radio_P41_01_No.sAdvertencia = "Control_advertencia_P41_01"
+      Me.Radio_P41_01_No.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P41_01_No.TabIndex = 75
+      Me.Radio_P41_01_No.Tag = "2"
+      Me.Radio_P41_01_No.Text = "No"
       '
       'Label203
       '
@@ -519,8 +519,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       '
       Me.Groupb194.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
       Me.Groupb194.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-      Me.Groupb194.Controls.Add(Me.Quavirix_P41_02_Si_01_Si)
-      Me.Groupb194.Controls.Add(Me.Quavirix_P41_02_Si_01_No)
+      Me.Groupb194.Controls.Add(Me.Radio_P41_02_Si_01_Si)
+      Me.Groupb194.Controls.Add(Me.Radio_P41_02_Si_01_No)
       Me.Groupb194.Controls.Add(Me.Label200)
       Me.Groupb194.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.Groupb194.ForeColor = System.Drawing.Color.Black
@@ -531,34 +531,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Groupb194.TabStop = False
       Me.Groupb194.Text = Nothing
       '
-      'Quavirix_P41_02_Si_01_Si
+      'Radio_P41_02_Si_01_Si
       '
-      Me.Quavirix_P41_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P41_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P41_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P41_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P41_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-      Me.Quavirix_P41_02_Si_01_Si.Name = "Quavirix_P41_02_Si_01_Si"
-      Me.Quavirix_P41_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P41_02_Si_01_Si.TabIndex = 74
-      Me.Quavirix_P41_02_Si_01_Si.Tag = "1"
-      Me.Quavirix_P41_02_Si_01_Si.Text = "Si"
+      Me.Radio_P41_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P41_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P41_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P41_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P41_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+      Me.Radio_P41_02_Si_01_Si.Name = "Radio_P41_02_Si_01_Si"
+      Me.Radio_P41_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P41_02_Si_01_Si.TabIndex = 74
+      Me.Radio_P41_02_Si_01_Si.Tag = "1"
+      Me.Radio_P41_02_Si_01_Si.Text = "Si"
       '
-      'Quavirix_P41_02_Si_01_No
+      'Radio_P41_02_Si_01_No
       '
-      Me.Quavirix_P41_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P41_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P41_02_Si_01_No.Checked = True
-      Me.Quavirix_P41_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P41_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P41_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-      Me.Quavirix_P41_02_Si_01_No.Name = "Quavirix_P41_02_Si_01_No"
-      Me.Quavirix_P41_02_Si_01_No.sAdvertencia = "Control_advertencia_P41_02"
-      Me.Quavirix_P41_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P41_02_Si_01_No.TabIndex = 75
-      Me.Quavirix_P41_02_Si_01_No.TabStop = True
-      Me.Quavirix_P41_02_Si_01_No.Tag = "2"
-      Me.Quavirix_P41_02_Si_01_No.Text = "No"
+      Me.Radio_P41_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P41_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P41_02_Si_01_No.Checked = True
+      Me.Radio_P41_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P41_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P41_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+      Me.Radio_P41_02_Si_01_No.Name = "Radio_P41_02_Si_01_No"
+      Me.Radio_P41_02_Si_01_No.sAdvertencia = "Control_advertencia_P41_02"
+      Me.Radio_P41_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P41_02_Si_01_No.TabIndex = 75
+      Me.Radio_P41_02_Si_01_No.TabStop = True
+      Me.Radio_P41_02_Si_01_No.Tag = "2"
+      Me.Radio_P41_02_Si_01_No.Text = "No"
       '
       'Label200
       '
@@ -574,8 +574,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       '
       Me.Groupb195.BackColor = System.Drawing.Color.White
       Me.Groupb195.BorderColor = System.Drawing.Color.Black
-      Me.Groupb195.Controls.Add(Me.Quavirix_P41_02_Si)
-      Me.Groupb195.Controls.Add(Me.Quavirix_P41_02_No)
+      Me.Groupb195.Controls.Add(Me.Radio_P41_02_Si)
+      Me.Groupb195.Controls.Add(Me.Radio_P41_02_No)
       Me.Groupb195.Controls.Add(Me.Label201)
       Me.Groupb195.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.Groupb195.Location = New System.Drawing.Point(8, 176)
@@ -585,34 +585,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
       Me.Groupb195.TabStop = False
       Me.Groupb195.Text = Nothing
       '
-      'Quavirix_P41_02_Si
+      'Radio_P41_02_Si
       '
-      Me.Quavirix_P41_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P41_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P41_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P41_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P41_02_Si.Location = New System.Drawing.Point(16, 46)
-      Me.Quavirix_P41_02_Si.Name = "Quavirix_P41_02_Si"
-      Me.Quavirix_P41_02_Si.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P41_02_Si.sPanel = "TPanel_P41_01"
-      Me.Quavirix_P41_02_Si.TabIndex = 74
-      Me.Quavirix_P41_02_Si.Tag = "1"
-      Me.Quavirix_P41_02_Si.Text = "Si"
+      Me.Radio_P41_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P41_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P41_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P41_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P41_02_Si.Location = New System.Drawing.Point(16, 46)
+      Me.Radio_P41_02_Si.Name = "Radio_P41_02_Si"
+      Me.Radio_P41_02_Si.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P41_02_Si.sPanel = "TPanel_P41_01"
+      Me.Radio_P41_02_Si.TabIndex = 74
+      Me.Radio_P41_02_Si.Tag = "1"
+      Me.Radio_P41_02_Si.Text = "Si"
       '
-      'Quavirix_P41_02_No
+      'Radio_P41_02_No
       '
-      Me.Quavirix_P41_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-      Me.Quavirix_P41_02_No.ButtonColor = System.Drawing.SystemColors.Control
-      Me.Quavirix_P41_02_No.Checked = True
-      Me.Quavirix_P41_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-      Me.Quavirix_P41_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-      Me.Quavirix_P41_02_No.Location = New System.Drawing.Point(16, 62)
-      Me.Quavirix_P41_02_No.Name = "Quavirix_P41_02_No"
-      Me.Quavirix_P41_02_No.Size = New System.Drawing.Size(305, 19)
-      Me.Quavirix_P41_02_No.TabIndex = 75
-      Me.Quavirix_P41_02_No.TabStop = True
-      Me.Quavirix_P41_02_No.Tag = "2"
-      Me.Quavirix_P41_02_No.Text = "No"
+      Me.Radio_P41_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+      Me.Radio_P41_02_No.ButtonColor = System.Drawing.SystemColors.Control
+      Me.Radio_P41_02_No.Checked = True
+      Me.Radio_P41_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+      Me.Radio_P41_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+      Me.Radio_P41_02_No.Location = New System.Drawing.Point(16, 62)
+      Me.Radio_P41_02_No.Name = "Radio_P41_02_No"
+      Me.Radio_P41_02_No.Size = New System.Drawing.Size(305, 19)
+      Me.Radio_P41_02_No.TabIndex = 75
+      Me.Radio_P41_02_No.TabStop = True
+      Me.Radio_P41_02_No.Tag = "2"
+      Me.Radio_P41_02_No.Text = "No"
       '
       'Label201
       '

@@ -40,10 +40,10 @@ Partial Class Control_cond_extraccion_hib_HS3
         Me.Groupb31 = New controles.Groupb
         Me.Control_advertencia_02 = New controles.control_advertencia
         Me.Label24 = New System.Windows.Forms.Label
-        Me.Quavirix_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_01_Si_01_No = New controles.control_radio_flat
-        Me.Quavirix_01_Si = New controles.control_radio_flat
-        Me.Quavirix_01_No = New controles.control_radio_flat
+        Me.Radio_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_01_Si = New controles.control_radio_flat
+        Me.Radio_01_No = New controles.control_radio_flat
         Me.Label25 = New System.Windows.Forms.Label
         Me.Lkl_06 = New System.Windows.Forms.LinkLabel
         Me.Lkl_04 = New System.Windows.Forms.LinkLabel
@@ -306,8 +306,8 @@ Partial Class Control_cond_extraccion_hib_HS3
         Me.Groupb30.BackColor = System.Drawing.Color.FromArgb(CType(226, Byte), CType(236, Byte), CType(242, Byte))
         Me.Groupb30.BorderColor = System.Drawing.Color.FromArgb(CType(92, Byte), CType(120, Byte), CType(143, Byte))
         Me.Groupb30.Controls.Add(Me.TPanel_P01_01_01)
-        Me.Groupb30.Controls.Add(Me.Quavirix_01_Si)
-        Me.Groupb30.Controls.Add(Me.Quavirix_01_No)
+        Me.Groupb30.Controls.Add(Me.Radio_01_Si)
+        Me.Groupb30.Controls.Add(Me.Radio_01_No)
         Me.Groupb30.Controls.Add(Me.Label25)
         Me.Groupb30.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb30.Location = New System.Drawing.Point(-1, -8)
@@ -343,8 +343,8 @@ Partial Class Control_cond_extraccion_hib_HS3
         Me.Groupb31.BorderColor = System.Drawing.Color.FromArgb(CType(92, Byte), CType(120, Byte), CType(143, Byte))
         Me.Groupb31.Controls.Add(Me.Control_advertencia_02)
         Me.Groupb31.Controls.Add(Me.Label24)
-        Me.Groupb31.Controls.Add(Me.Quavirix_01_Si_01_Si)
-        Me.Groupb31.Controls.Add(Me.Quavirix_01_Si_01_No)
+        Me.Groupb31.Controls.Add(Me.Radio_01_Si_01_Si)
+        Me.Groupb31.Controls.Add(Me.Radio_01_Si_01_No)
         Me.Groupb31.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb31.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb31.Name = "Groupb31"
@@ -374,63 +374,63 @@ Partial Class Control_cond_extraccion_hib_HS3
         Me.Label24.TabIndex = 73
         Me.Label24.Text = "¿La sección de cada ramal será, como mínimo, igual a la mitad de la del conducto colectivo al que vierte?"
         '
-        'Quavirix_01_Si_01_Si
+        'Radio_01_Si_01_Si
         '
-        Me.Quavirix_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
-        Me.Quavirix_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_Si_01_Si.Checked = True
-        Me.Quavirix_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_01_Si_01_Si.Name = "Quavirix_01_Si_01_Si"
-        Me.Quavirix_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_01_Si_01_Si.TabStop = True
-        Me.Quavirix_01_Si_01_Si.Tag = ""
-        Me.Quavirix_01_Si_01_Si.Text = "Si"
+        Me.Radio_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
+        Me.Radio_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_Si_01_Si.Checked = True
+        Me.Radio_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_01_Si_01_Si.Name = "Radio_01_Si_01_Si"
+        Me.Radio_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_01_Si_01_Si.TabIndex = 0
+        Me.Radio_01_Si_01_Si.TabStop = True
+        Me.Radio_01_Si_01_Si.Tag = ""
+        Me.Radio_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_01_Si_01_No
+        'Radio_01_Si_01_No
         '
-        Me.Quavirix_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
-        Me.Quavirix_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_Si_01_No.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_01_Si_01_No.Name = "Quavirix_01_Si_01_No"
-        Me.Quavirix_01_Si_01_No.sAdvertencia = "Control_advertencia_02"
-        Me.Quavirix_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_01_Si_01_No.Tag = ""
-        Me.Quavirix_01_Si_01_No.Text = "No"
+        Me.Radio_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
+        Me.Radio_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_Si_01_No.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_01_Si_01_No.Name = "Radio_01_Si_01_No"
+        Me.Radio_01_Si_01_No.sAdvertencia = "Control_advertencia_02"
+        Me.Radio_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_01_Si_01_No.TabIndex = 1
+        Me.Radio_01_Si_01_No.Tag = ""
+        Me.Radio_01_Si_01_No.Text = "No"
         '
-        'Quavirix_01_Si
+        'Radio_01_Si
         '
-        Me.Quavirix_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
-        Me.Quavirix_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_Si.Name = "Quavirix_01_Si"
-        Me.Quavirix_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_01_Si.sPanel = "TPanel_P01_01_01"
-        Me.Quavirix_01_Si.TabIndex = 0
-        Me.Quavirix_01_Si.Tag = ""
-        Me.Quavirix_01_Si.Text = "Si"
+        Me.Radio_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
+        Me.Radio_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_Si.Name = "Radio_01_Si"
+        Me.Radio_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_01_Si.sPanel = "TPanel_P01_01_01"
+        Me.Radio_01_Si.TabIndex = 0
+        Me.Radio_01_Si.Tag = ""
+        Me.Radio_01_Si.Text = "Si"
         '
-        'Quavirix_01_No
+        'Radio_01_No
         '
-        Me.Quavirix_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
-        Me.Quavirix_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_No.Checked = True
-        Me.Quavirix_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_No.Location = New System.Drawing.Point(16, 122)
-        Me.Quavirix_01_No.Name = "Quavirix_01_No"
-        Me.Quavirix_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_01_No.TabIndex = 1
-        Me.Quavirix_01_No.TabStop = True
-        Me.Quavirix_01_No.Tag = ""
-        Me.Quavirix_01_No.Text = "No"
+        Me.Radio_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(46, Byte), CType(94, Byte), CType(124, Byte))
+        Me.Radio_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_No.Checked = True
+        Me.Radio_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_No.Location = New System.Drawing.Point(16, 122)
+        Me.Radio_01_No.Name = "Radio_01_No"
+        Me.Radio_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_01_No.TabIndex = 1
+        Me.Radio_01_No.TabStop = True
+        Me.Radio_01_No.Tag = ""
+        Me.Radio_01_No.Text = "No"
         '
         'Label25
         '
@@ -575,10 +575,10 @@ Partial Class Control_cond_extraccion_hib_HS3
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents pnl_principal As System.Windows.Forms.Panel
     Friend WithEvents Control_advertencia_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_01_No As controles.control_radio_flat
     Friend WithEvents Control_ir_a_01 As controles.Control_ir_a
     Friend WithEvents Txt_04 As System.Windows.Forms.TextBox
     Friend WithEvents Txt_03 As System.Windows.Forms.TextBox

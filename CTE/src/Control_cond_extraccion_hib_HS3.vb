@@ -241,15 +241,15 @@ Public Class Control_cond_extraccion_hib_HS3
         Txt_03.Text = e.sClasesDeTiro
         Txt_04.Text = e.sSeccion_de_conds_extraccion_minima_DBHS3
         Txt_05.Text = e.sSeccion_de_conds_extraccion_minima_proyecto
-        If e.bQuavirix_01 Then
-            Quavirix_01_Si.Checked = True
+        If e.bRadio_01 Then
+            Radio_01_Si.Checked = True
         Else
-            Quavirix_01_No.Checked = True
+            Radio_01_No.Checked = True
         End If
-        If e.bQuavirix_01_01 Then
-            Quavirix_01_Si_01_Si.Checked = True
+        If e.bRadio_01_01 Then
+            Radio_01_Si_01_Si.Checked = True
         Else
-            Quavirix_01_Si_01_No.Checked = True
+            Radio_01_Si_01_No.Checked = True
         End If
         Comprobar_advertencia()
         ' Recomputes class and section from the current inputs, replacing the stored ones. This is
@@ -310,8 +310,8 @@ Public Class Control_cond_extraccion_hib_HS3
     ''' </summary>
     Private Function get_elemento_valeiro() As Estructuras.Tipo_cond_extraccion_hib_HS3
         Dim elemento As Estructuras.Tipo_cond_extraccion_hib_HS3
-        elemento.bQuavirix_01 = False
-        elemento.bQuavirix_01_01 = True
+        elemento.bRadio_01 = False
+        elemento.bRadio_01_01 = True
         elemento.dQvt = 0
         elemento.dSeccion_de_conds_extraccion_minima_DBHS3 = 0
         elemento.dSeccion_de_conds_extraccion_minima_proyecto = 0
@@ -547,45 +547,45 @@ Public Class Control_cond_extraccion_hib_HS3
         Txt_04.Text = e.sSeccion_de_conds_extraccion_minima_DBHS3
     End Sub
 
-    Private Sub Quavirix_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_Si.CheckedChanged
-        If Quavirix_01_Si.Checked Then
+    Private Sub Radio_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_Si.CheckedChanged
+        If Radio_01_Si.Checked Then
             TPanel_P01_01_01.mostrar_des()
             TPanel_P01_01_01.Visible = True
             ' The null and bounds checks let this run with no current element; in that case only
             ' the panel changes.
             If Not _elementos.vConds_extraccion_hib Is Nothing Then
-                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bQuavirix_01 = True
+                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bRadio_01 = True
             End If
             Comprobar_advertencia()
             If Not _cargando_datos Then Modificado = True
         End If
     End Sub
 
-    Private Sub Quavirix_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_No.CheckedChanged
-        If Quavirix_01_No.Checked Then
+    Private Sub Radio_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_No.CheckedChanged
+        If Radio_01_No.Checked Then
             TPanel_P01_01_01.ocultar_des()
             TPanel_P01_01_01.Visible = False
             If Not _elementos.vConds_extraccion_hib Is Nothing Then
-                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bQuavirix_01 = False
+                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bRadio_01 = False
             End If
             Comprobar_advertencia()
             If Not _cargando_datos Then Modificado = True
         End If
     End Sub
 
-    Private Sub Quavirix_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_Si_01_Si.CheckedChanged
-        If Quavirix_01_Si_01_Si.Checked Then
+    Private Sub Radio_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_Si_01_Si.CheckedChanged
+        If Radio_01_Si_01_Si.Checked Then
             If Not _elementos.vConds_extraccion_hib Is Nothing Then
-                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bQuavirix_01_01 = True
+                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bRadio_01_01 = True
             End If
             Comprobar_advertencia()
         End If
     End Sub
 
-    Private Sub Quavirix_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_Si_01_No.CheckedChanged
-        If Quavirix_01_Si_01_No.Checked Then
+    Private Sub Radio_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_Si_01_No.CheckedChanged
+        If Radio_01_Si_01_No.Checked Then
             If Not _elementos.vConds_extraccion_hib Is Nothing Then
-                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bQuavirix_01_01 = False
+                If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then _elementos.vConds_extraccion_hib(_posicion_control_actual).bRadio_01_01 = False
             End If
             Comprobar_advertencia()
         End If
@@ -599,7 +599,7 @@ Public Class Control_cond_extraccion_hib_HS3
     Private Sub Comprobar_advertencia()
         If Not _elementos.vConds_extraccion_hib Is Nothing Then
             If _posicion_control_actual > -1 And _posicion_control_actual < _elementos.vConds_extraccion_hib.Length Then
-                If Quavirix_01_Si_01_No.Checked Then
+                If Radio_01_Si_01_No.Checked Then
                     _controis(_posicion_control_actual).Mostrar_advertencia = True
                     Control_advertencia_02.Visible = True
                 Else

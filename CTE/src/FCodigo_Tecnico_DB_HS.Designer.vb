@@ -43,8 +43,8 @@ Partial Class FCodigo_Tecnico_DB_HS
         Me.Groupb165 = New controles.Groupb
         Me.Control_informacion_P01 = New controles.Control_informacion
         Me.Label337 = New System.Windows.Forms.Label
-        Me.Quavirix_P01_No = New controles.control_radio_flat
-        Me.Quavirix_P01_Si = New controles.control_radio_flat
+        Me.Radio_P01_No = New controles.control_radio_flat
+        Me.Radio_P01_Si = New controles.control_radio_flat
         Me.TransPanel1 = New controles.TransPanel(Me.components)
         Me.TransPanel2 = New controles.TransPanel(Me.components)
         Me.Panel_DB_HS_03 = New System.Windows.Forms.Panel
@@ -64,8 +64,8 @@ Partial Class FCodigo_Tecnico_DB_HS
         Me.TextControl_011 = New controles.TextControl_01
         Me.Gbx_tipo_justificacion = New controles.Groupb
         Me.Label12 = New System.Windows.Forms.Label
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat
-        Me.Quavirix_01_texto = New controles.control_radio_flat
+        Me.Radio_01_asistencia = New controles.control_radio_flat
+        Me.Radio_01_texto = New controles.control_radio_flat
         Me.Pnl_08_invisible = New System.Windows.Forms.Panel
         Me.TextControl_08_invisible = New controles.TextControl_01
         Me.Lbl_info_sig_ant = New System.Windows.Forms.Label
@@ -338,8 +338,8 @@ Partial Class FCodigo_Tecnico_DB_HS
         Me.Groupb165.BorderColor = System.Drawing.Color.Black
         Me.Groupb165.Controls.Add(Me.Control_informacion_P01)
         Me.Groupb165.Controls.Add(Me.Label337)
-        Me.Groupb165.Controls.Add(Me.Quavirix_P01_No)
-        Me.Groupb165.Controls.Add(Me.Quavirix_P01_Si)
+        Me.Groupb165.Controls.Add(Me.Radio_P01_No)
+        Me.Groupb165.Controls.Add(Me.Radio_P01_Si)
         Me.Groupb165.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb165.ForeColor = System.Drawing.Color.Black
         Me.Groupb165.Location = New System.Drawing.Point(4, 20)
@@ -370,31 +370,31 @@ Partial Class FCodigo_Tecnico_DB_HS
         Me.Label337.TabIndex = 46
         Me.Label337.Text = "¿Es de aplicación el DB-HS? (Ver información)"
         '
-        'Quavirix_P01_No
+        'Radio_P01_No
         '
-        Me.Quavirix_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_No.Checked = True
-        Me.Quavirix_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_No.Location = New System.Drawing.Point(8, 58)
-        Me.Quavirix_P01_No.Name = "Quavirix_P01_No"
-        Me.Quavirix_P01_No.Size = New System.Drawing.Size(281, 17)
-        Me.Quavirix_P01_No.TabIndex = 1
-        Me.Quavirix_P01_No.TabStop = True
-        Me.Quavirix_P01_No.Tag = "2"
-        Me.Quavirix_P01_No.Text = "No"
+        Me.Radio_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_No.Checked = True
+        Me.Radio_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_No.Location = New System.Drawing.Point(8, 58)
+        Me.Radio_P01_No.Name = "Radio_P01_No"
+        Me.Radio_P01_No.Size = New System.Drawing.Size(281, 17)
+        Me.Radio_P01_No.TabIndex = 1
+        Me.Radio_P01_No.TabStop = True
+        Me.Radio_P01_No.Tag = "2"
+        Me.Radio_P01_No.Text = "No"
         '
-        'Quavirix_P01_Si
+        'Radio_P01_Si
         '
-        Me.Quavirix_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_Si.Location = New System.Drawing.Point(8, 40)
-        Me.Quavirix_P01_Si.Name = "Quavirix_P01_Si"
-        Me.Quavirix_P01_Si.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P01_Si.TabIndex = 0
-        Me.Quavirix_P01_Si.Tag = "1"
-        Me.Quavirix_P01_Si.Text = "Si"
+        Me.Radio_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_Si.Location = New System.Drawing.Point(8, 40)
+        Me.Radio_P01_Si.Name = "Radio_P01_Si"
+        Me.Radio_P01_Si.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_Si.TabIndex = 0
+        Me.Radio_P01_Si.Tag = "1"
+        Me.Radio_P01_Si.Text = "Si"
         '
         'TransPanel1
         '
@@ -609,8 +609,8 @@ Partial Class FCodigo_Tecnico_DB_HS
         '
         Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Me.Gbx_tipo_justificacion.Controls.Add(Me.Label12)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
         Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 24)
         Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -628,31 +628,31 @@ Partial Class FCodigo_Tecnico_DB_HS
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "¿De que manera desea describir y justificar esta instalación?"
         '
-        'Quavirix_01_asistencia
+        'Radio_01_asistencia
         '
-        Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_asistencia.TabIndex = 3
-        Me.Quavirix_01_asistencia.Tag = "1"
-        Me.Quavirix_01_asistencia.Text = "Mediante asistencia del programa"
+        Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Me.Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_asistencia.TabIndex = 3
+        Me.Radio_01_asistencia.Tag = "1"
+        Me.Radio_01_asistencia.Text = "Mediante asistencia del programa"
         '
-        'Quavirix_01_texto
+        'Radio_01_texto
         '
-        Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Me.Quavirix_01_texto.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_texto.TabIndex = 2
-        Me.Quavirix_01_texto.Tag = "2"
-        Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_texto.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_01_texto.Name = "Radio_01_texto"
+        Me.Radio_01_texto.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_texto.TabIndex = 2
+        Me.Radio_01_texto.Tag = "2"
+        Me.Radio_01_texto.Text = "Mediante texto personalizado"
         '
         'Pnl_08_invisible
         '
@@ -764,16 +764,16 @@ Partial Class FCodigo_Tecnico_DB_HS
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Pnl_08_invisible As System.Windows.Forms.Panel
     Friend WithEvents TextControl_08_invisible As controles.TextControl_01
     Friend WithEvents Panel_DB_HS_01 As System.Windows.Forms.Panel
     Friend WithEvents Groupb164 As controles.Groupb
     Friend WithEvents Groupb165 As controles.Groupb
-    Friend WithEvents Quavirix_P01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P01_Si As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_01_01 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS_03 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_info_sig_ant As System.Windows.Forms.Label

@@ -410,18 +410,18 @@ Public Class FCodigo_Tecnico_DB_HS
             & "</titulo_rtf>"
 
         Try
-        If Quavirix_P01_Si.Checked = True Then
-            If Quavirix_01_asistencia.Checked = True Then
+        If Radio_P01_Si.Checked = True Then
+            If Radio_01_asistencia.Checked = True Then
                 Fichero = "plantilla_DB_SI"
                 purxativo_rtf += "<texto_rtf>" & _
                     leer_arquivo_resx("introduccion_01", CType(Me.idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas), "textos_xml_db_hs", True) _
                     & "</texto_rtf>"
-            ElseIf Quavirix_01_texto.Checked = True Then
+            ElseIf Radio_01_texto.Checked = True Then
                 Fichero = "plantilla"
             Else
                 Fichero = "plantilla_DB_SI"
             End If
-        ElseIf Quavirix_P01_No.Checked = True Then
+        ElseIf Radio_P01_No.Checked = True Then
             Fichero = "plantilla_DB_SI"
             purxativo_rtf += "<texto_rtf>" & _
                 funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("texto_DB_HS_01", False, MsgBoxStyle.Information, "")) _
@@ -454,7 +454,7 @@ Public Class FCodigo_Tecnico_DB_HS
 
         ' The free text must be inserted while the file still has the template name. The move
         ' below renames it to the form's own name.
-        If Quavirix_01_texto.Checked = True And Quavirix_P01_Si.Checked = True Then
+        If Radio_01_texto.Checked = True And Radio_P01_Si.Checked = True Then
             Dim camino As String = _ruta_proxecto + Directorio + IO.Path.DirectorySeparatorChar + Fichero
             Dim lista_campos(0) As String
             Dim lista_TXT_a_cargar(0) As controles.TextControl_01
@@ -478,7 +478,7 @@ Public Class FCodigo_Tecnico_DB_HS
 
         ' Section reports are merged only for guided answers. Free text and "No" produce a single
         ' file.
-        If Quavirix_P01_Si.Checked = True And Quavirix_01_asistencia.Checked = True Then
+        If Radio_P01_Si.Checked = True And Radio_01_asistencia.Checked = True Then
             XuntarRTF_DB_HS()
         End If
 
@@ -591,11 +591,11 @@ Public Class FCodigo_Tecnico_DB_HS
         modificado = False
     End Sub
 
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_Si.CheckedChanged
+    Private Sub Radio_P03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_Si.CheckedChanged
         Colocacion_Aplicacion_DB_HS()
     End Sub
 
-    Private Sub Quavirix_P03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_No.CheckedChanged
+    Private Sub Radio_P03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_No.CheckedChanged
         Colocacion_Aplicacion_DB_HS()
     End Sub
 
@@ -603,10 +603,10 @@ Public Class FCodigo_Tecnico_DB_HS
         ' Selecting one option also unchecks the other, and both handlers land here. The second
         ' call changes nothing because inserts and removals ignore panels already present or
         ' absent.
-        If Quavirix_P01_Si.Checked = True Then
+        If Radio_P01_Si.Checked = True Then
             Poner_Panel(Panel_DB_HS_01_01, Panel_DB_HS_01)
             Colocacion_Asistencia_programa()
-        ElseIf Quavirix_P01_No.Checked = True Then
+        ElseIf Radio_P01_No.Checked = True Then
             Quitar_Panel(Panel_DB_HS_01_01)
             ' Panel_DB_HS_03 is removed too, because it only belongs after Panel_DB_HS_01_01.
             Quitar_Panel(Panel_DB_HS_03)
@@ -615,19 +615,19 @@ Public Class FCodigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
 
     Private Sub Colocacion_Asistencia_programa()
-        If Quavirix_01_asistencia.Checked = True Then
+        If Radio_01_asistencia.Checked = True Then
             ' This only takes effect when Panel_DB_HS_01_01 is already in the list, that is, when
             ' Si is checked.
             Poner_Panel(Panel_DB_HS_03, Panel_DB_HS_01_01)
             TPanel.ocultar_des()
             TPanel.Visible = False
             RaiseEvent Evento_acceso_as_seccions(True)
-        ElseIf Quavirix_01_texto.Checked = True Then
+        ElseIf Radio_01_texto.Checked = True Then
             Quitar_Panel(Panel_DB_HS_03)
             TPanel.mostrar_des()
             TPanel.Visible = True
@@ -635,7 +635,7 @@ Public Class FCodigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
 

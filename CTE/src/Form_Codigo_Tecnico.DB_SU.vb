@@ -30,24 +30,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Lkl_P08_03 As System.Windows.Forms.LinkLabel
     Friend WithEvents Lkl_P08_02 As System.Windows.Forms.LinkLabel
     Friend WithEvents Lkl_P08_01 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Quavirix_P08_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P08_01 As controles.control_advertencia
     Friend WithEvents TPanel_P08_02 As controles.TransPanel
     Friend WithEvents CAdvertencia_P08_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P08_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_Si As controles.control_radio_flat
     ''' <summary>
     ''' The order of these field declarations does not set tab order or drawing order, so P08_04
     ''' coming before P08_03 here changes nothing on screen.
     ''' </summary>
     Friend WithEvents TPanel_P08_04 As controles.TransPanel
-    Friend WithEvents Quavirix_P08_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_04_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P08_04 As controles.control_advertencia
     Friend WithEvents TPanel_P08_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P08_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P08_03 As controles.control_advertencia
     Friend WithEvents CInformacion_P08_01 As controles.Control_informacion
     Friend WithEvents Panel_DB_SU_08 As System.Windows.Forms.Panel
@@ -57,12 +57,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Groupb6 As controles.Groupb
     Friend WithEvents Groupb8 As controles.Groupb
     Friend WithEvents Label38 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P09_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_No As controles.control_radio_flat
     Friend WithEvents Groupb7 As controles.Groupb
     Friend WithEvents Label37 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P09_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_02_No As controles.control_radio_flat
     Friend WithEvents Groupb14 As controles.Groupb
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents Label42 As System.Windows.Forms.Label
@@ -73,16 +73,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' The Si_Si and Si_No pairs carry their parent question's suffix plus an extra Si, for example
     ''' P09_02 becoming P09_02_Si_Si.
     ''' </summary>
-    Friend WithEvents Quavirix_P09_02_Si_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_02_Si_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_02_Si_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_02_Si_No As controles.control_radio_flat
     Friend WithEvents Groupb16 As controles.Groupb
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents LinkLabel11 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel12 As System.Windows.Forms.LinkLabel
     Friend WithEvents Label44 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P09_01_Si_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_01_Si_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si_No As controles.control_radio_flat
     Friend WithEvents TPanel_P09_02_01 As controles.TransPanel
     Friend WithEvents TPanel_P09_01_01 As controles.TransPanel
     Friend WithEvents CAdvertencia_P09_02 As controles.control_advertencia

@@ -3,25 +3,25 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Groupb_P52_04 As controles.Groupb
     Friend WithEvents Control_advertencia_P52_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P52_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label_P52_04 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P52_02_01 As controles.TransPanel
     Friend WithEvents Groupb_P52_05 As controles.Groupb
     Friend WithEvents Label_P52_05 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P52_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P52_03 As controles.TransPanel
     Friend WithEvents Groupb_P52_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P52_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_No As controles.control_radio_flat
     Friend WithEvents Label_P52_02 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_51 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P51_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P51_01 As controles.Groupb
     Friend WithEvents TPanel_P51_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P51_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P51_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P51_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P51_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P51_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P51_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P51_01 As controles.control_advertencia
@@ -31,12 +31,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Lbl_P50_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P50_01 As controles.Groupb
     Friend WithEvents Groupb_P50_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P50_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P50_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P50_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P50_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P50_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P50_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P50_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P50_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P50_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P50_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P50_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P50_02 As controles.TransPanel
     Friend WithEvents TPanel_P50_03 As controles.TransPanel
@@ -56,8 +56,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Control_interrogacion_P26_03 As controles.Control_interrogacion
     Friend WithEvents Control_interrogacion_P44_01 As controles.Control_interrogacion
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Pnl_08_invisible As Panel
     Friend WithEvents TextControl_08_invisible As controles.TextControl_01

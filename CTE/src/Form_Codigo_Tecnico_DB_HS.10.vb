@@ -160,8 +160,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P01_01_01 = New controles.TransPanel(Me.components)
         Me.Gbx_tipo_justificacion = New controles.Groupb
         Me.Label_P01_01_01 = New System.Windows.Forms.Label
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat
-        Me.Quavirix_01_texto = New controles.control_radio_flat
+        Me.Radio_01_asistencia = New controles.control_radio_flat
+        Me.Radio_01_texto = New controles.control_radio_flat
         Me.TextControl_011 = New controles.TextControl_01
         Me.Pnl_08_invisible = New System.Windows.Forms.Panel
         Me.TextControl_08_invisible = New controles.TextControl_01
@@ -204,8 +204,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Me.Gbx_tipo_justificacion.Controls.Add(Me.Label_P01_01_01)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
         Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 24)
         Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -225,35 +225,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P01_01_01.TabIndex = 0
         Me.Label_P01_01_01.Text = "¿De que manera desea describir y justificar el DB - HS?"
         '
-        'Quavirix_01_asistencia
+        'Radio_01_asistencia
         '
-        Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_asistencia.TabIndex = 3
+        Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Me.Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_asistencia.TabIndex = 3
         ' The two choices differ by Tag. The values are the strings "1" and "2" stored in an
         ' Object property, not numbers.
-        Me.Quavirix_01_asistencia.Tag = "1"
-        Me.Quavirix_01_asistencia.Text = "Mediante asistencia del programa"
+        Me.Radio_01_asistencia.Tag = "1"
+        Me.Radio_01_asistencia.Text = "Mediante asistencia del programa"
         '
-        'Quavirix_01_texto
+        'Radio_01_texto
         '
-        Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Me.Quavirix_01_texto.Size = New System.Drawing.Size(656, 20)
-        ' TabIndex 2 here and 3 on Quavirix_01_asistencia make Tab reach the lower "texto" option
+        Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_texto.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_01_texto.Name = "Radio_01_texto"
+        Me.Radio_01_texto.Size = New System.Drawing.Size(656, 20)
+        ' TabIndex 2 here and 3 on Radio_01_asistencia make Tab reach the lower "texto" option
         ' before the upper one.
-        Me.Quavirix_01_texto.TabIndex = 2
-        Me.Quavirix_01_texto.Tag = "2"
-        Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Me.Radio_01_texto.TabIndex = 2
+        Me.Radio_01_texto.Tag = "2"
+        Me.Radio_01_texto.Text = "Mediante texto personalizado"
         '
         'TextControl_011
         '

@@ -20,22 +20,22 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb20 As controles.Groupb
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P04_03_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P04_03_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_03_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_03_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_03_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_03_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P04_02_01 As controles.TransPanel
     Friend WithEvents TPanel_P04_03_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P04_02_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_03_No As controles.control_radio_flat
     Friend WithEvents Gbx_P04_01_03 As controles.Groupb
     Friend WithEvents Panel_DB_HS_04_04 As System.Windows.Forms.Panel
     Friend WithEvents Label16 As System.Windows.Forms.Label
@@ -56,9 +56,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb26 As controles.Groupb
     Friend WithEvents Control_advertencia_P04_04_03 As controles.control_advertencia
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P04_04_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_04_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_04_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_04_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_04_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_03_Si As controles.control_radio_flat
 End Class

@@ -15,14 +15,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Lbl_P50_01 = New System.Windows.Forms.Label()
         Me.Groupb_P50_01 = New controles.Groupb()
         Me.Groupb_P50_01_01 = New controles.Groupb()
-        Me.Quavirix_P50_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P50_01_No = New controles.control_radio_flat()
+        Me.Radio_P50_01_Si = New controles.control_radio_flat()
+        Me.Radio_P50_01_No = New controles.control_radio_flat()
         Me.Lbl_P50_02 = New System.Windows.Forms.Label()
         Me.TPanel_P50_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P50_01_02 = New controles.Groupb()
         Me.Control_advertencia_P50_01 = New controles.control_advertencia()
-        Me.Quavirix_P50_01_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P50_01_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P50_01_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P50_01_Si_01_No = New controles.control_radio_flat()
         Me.Label_P50_03 = New System.Windows.Forms.Label()
         Me.TPanel_P50_02 = New controles.TransPanel(Me.components)
         Me.TPanel_P50_03 = New controles.TransPanel(Me.components)
@@ -92,8 +92,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P50_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P50_01_01.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P50_01_01.Controls.Add(Me.Quavirix_P50_01_Si)
-        Me.Groupb_P50_01_01.Controls.Add(Me.Quavirix_P50_01_No)
+        Me.Groupb_P50_01_01.Controls.Add(Me.Radio_P50_01_Si)
+        Me.Groupb_P50_01_01.Controls.Add(Me.Radio_P50_01_No)
         Me.Groupb_P50_01_01.Controls.Add(Me.Lbl_P50_02)
         Me.Groupb_P50_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P50_01_01.Location = New System.Drawing.Point(4, 20)
@@ -103,37 +103,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P50_01_01.TabStop = False
         Me.Groupb_P50_01_01.Text = Nothing
         '
-        'Quavirix_P50_01_Si
+        'Radio_P50_01_Si
         '
-        Me.Quavirix_P50_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P50_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P50_01_Si.Name = "Quavirix_P50_01_Si"
-        Me.Quavirix_P50_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_01_Si.TabIndex = 0
+        Me.Radio_P50_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P50_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P50_01_Si.Name = "Radio_P50_01_Si"
+        Me.Radio_P50_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_01_Si.TabIndex = 0
         ' The Tag holds the answer code. "1" is used for "Si" and "2" for "No", on both questions
         ' in this panel.
-        Me.Quavirix_P50_01_Si.Tag = "1"
-        Me.Quavirix_P50_01_Si.Text = "Si"
+        Me.Radio_P50_01_Si.Tag = "1"
+        Me.Radio_P50_01_Si.Text = "Si"
         '
-        'Quavirix_P50_01_No
+        'Radio_P50_01_No
         '
-        Me.Quavirix_P50_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P50_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P50_01_No.ButtonColor = System.Drawing.SystemColors.Control
         ' "No" is the preselected answer, which keeps the follow-up panel and its warning hidden
         ' when the form opens.
-        Me.Quavirix_P50_01_No.Checked = True
-        Me.Quavirix_P50_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P50_01_No.Name = "Quavirix_P50_01_No"
-        Me.Quavirix_P50_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_01_No.TabIndex = 1
-        Me.Quavirix_P50_01_No.TabStop = True
-        Me.Quavirix_P50_01_No.Tag = "2"
-        Me.Quavirix_P50_01_No.Text = "No"
+        Me.Radio_P50_01_No.Checked = True
+        Me.Radio_P50_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P50_01_No.Name = "Radio_P50_01_No"
+        Me.Radio_P50_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_01_No.TabIndex = 1
+        Me.Radio_P50_01_No.TabStop = True
+        Me.Radio_P50_01_No.Tag = "2"
+        Me.Radio_P50_01_No.Text = "No"
         '
         'Lbl_P50_02
         '
@@ -170,8 +170,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P50_01_02.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Groupb_P50_01_02.BorderColor = System.Drawing.Color.FromArgb(92, 120, 143)
         Me.Groupb_P50_01_02.Controls.Add(Me.Control_advertencia_P50_01)
-        Me.Groupb_P50_01_02.Controls.Add(Me.Quavirix_P50_01_Si_01_Si)
-        Me.Groupb_P50_01_02.Controls.Add(Me.Quavirix_P50_01_Si_01_No)
+        Me.Groupb_P50_01_02.Controls.Add(Me.Radio_P50_01_Si_01_Si)
+        Me.Groupb_P50_01_02.Controls.Add(Me.Radio_P50_01_Si_01_No)
         Me.Groupb_P50_01_02.Controls.Add(Me.Label_P50_03)
         Me.Groupb_P50_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' The negative offset pushes the group's top edge and left border outside the panel. With
@@ -199,37 +199,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' link to this warning.
         Me.Control_advertencia_P50_01.Visible = False
         '
-        'Quavirix_P50_01_Si_01_Si
+        'Radio_P50_01_Si_01_Si
         '
-        Me.Quavirix_P50_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P50_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_01_Si_01_Si.Checked = True
-        Me.Quavirix_P50_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P50_01_Si_01_Si.Name = "Quavirix_P50_01_Si_01_Si"
-        Me.Quavirix_P50_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P50_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P50_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P50_01_Si_01_Si.Text = "Si"
+        Me.Radio_P50_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P50_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_01_Si_01_Si.Checked = True
+        Me.Radio_P50_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P50_01_Si_01_Si.Name = "Radio_P50_01_Si_01_Si"
+        Me.Radio_P50_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P50_01_Si_01_Si.TabStop = True
+        Me.Radio_P50_01_Si_01_Si.Tag = "1"
+        Me.Radio_P50_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P50_01_Si_01_No
+        'Radio_P50_01_Si_01_No
         '
-        Me.Quavirix_P50_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P50_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P50_01_Si_01_No.Name = "Quavirix_P50_01_Si_01_No"
+        Me.Radio_P50_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P50_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P50_01_Si_01_No.Name = "Radio_P50_01_Si_01_No"
         ' Points to the warning control by its Name string, not by reference, so this must stay
         ' equal to Control_advertencia_P50_01.Name. Renaming either one without the other breaks
         ' the link.
-        Me.Quavirix_P50_01_Si_01_No.sAdvertencia = "Control_advertencia_P50_01"
-        Me.Quavirix_P50_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P50_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P50_01_Si_01_No.Text = "No"
+        Me.Radio_P50_01_Si_01_No.sAdvertencia = "Control_advertencia_P50_01"
+        Me.Radio_P50_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_01_Si_01_No.TabIndex = 1
+        Me.Radio_P50_01_Si_01_No.Tag = "2"
+        Me.Radio_P50_01_Si_01_No.Text = "No"
         '
         'Label_P50_03
         '

@@ -1,9 +1,9 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P04_04_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_04_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_04_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_04_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents Groupb28 As controles.Groupb
     Friend WithEvents Groupb29 As controles.Groupb
@@ -54,17 +54,17 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P04_07_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P04_07_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_07_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_07_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_07_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P04_07_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P04_06_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_06_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_06_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_06_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_06_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_06_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_07_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_07_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_06_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_06_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_06_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_06_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_06_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_06_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_07_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_07_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P04_05_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P04_05_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_03_Si As controles.control_radio_flat
 End Class

@@ -6,8 +6,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Panel_DB_HS_03 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P03_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_02_indice_01 As System.Windows.Forms.Panel
     Friend WithEvents Control_muros As CTE.Control_muros
 
@@ -333,7 +333,7 @@ salta:
         Dim xmlS1 As String = ""
         ' Si yields the full section, No yields a single text under a different tag, and with
         ' neither checked the result is an empty string.
-        If Quavirix_P03_01_Si.Checked Then
+        If Radio_P03_01_Si.Checked Then
             xmlS1 &= "<texto_rtf>" & leer_arquivo_resx("db_hs_seccion_01_texto_01", idiomaToInt, "textos_xml_db_hs", True) & "</texto_rtf>"
             xmlS1 &= "<db_hs_s1_2_desenho>" & leer_arquivo_resx("db_hs_s1_2_desenho", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_s1_2_desenho>"
             xmlS1 &= "<db_hs_s1_3_dimensionado>" & leer_arquivo_resx("db_hs_s1_3_dimensionado", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_s1_3_dimensionado>"
@@ -354,7 +354,7 @@ salta:
 
             xmlS1 &= XML_S1_Apendice_A()
 
-        ElseIf Quavirix_P03_01_No.Checked Then
+        ElseIf Radio_P03_01_No.Checked Then
             xmlS1 &= "<db_hs_seccion_01_texto>" & leer_arquivo_resx("db_hs_seccion_01_texto_02", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_seccion_01_texto>"
         End If
 

@@ -1,11 +1,11 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P05_02_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P05_02_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P05_02_02 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS_05_03 As System.Windows.Forms.Panel
@@ -22,12 +22,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Control_informacion_P05_02_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P05_02_02 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P05_03_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P05_03_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_01_Si_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_01_Si_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P05_03_01 As controles.TransPanel
     Friend WithEvents TPanel_P05_03_01_01 As controles.TransPanel
     Friend WithEvents Panel_DB_HS_06_01 As System.Windows.Forms.Panel
@@ -37,8 +37,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb69 As controles.Groupb
     Friend WithEvents Label67 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P06_01_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_01_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_01_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_06_02 As System.Windows.Forms.Panel
     Friend WithEvents Label68 As System.Windows.Forms.Label
     Friend WithEvents Groupb70 As controles.Groupb
@@ -58,10 +58,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb78 As controles.Groupb
     Friend WithEvents TPanel_P06_03_01 As controles.TransPanel
     Friend WithEvents Groupb81 As controles.Groupb
-    Friend WithEvents Quavirix_P06_03_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_Si_01_Si As controles.control_radio_flat
     Friend WithEvents Label74 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_03_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb82 As controles.Groupb
     Friend WithEvents Label75 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_Si As controles.control_radio_flat
 End Class

@@ -1,32 +1,32 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P06_03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_03_02 As controles.TransPanel
     Friend WithEvents Groupb83 As controles.Groupb
-    Friend WithEvents Quavirix_P06_03_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_Si_02_Si As controles.control_radio_flat
     Friend WithEvents Label76 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_03_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_03_02_01 As controles.TransPanel
     Friend WithEvents Groupb84 As controles.Groupb
     Friend WithEvents Control_advertencia_P06_03_02 As controles.control_advertencia
     Friend WithEvents Label78 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_03_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_03_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_01_Si_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_03_01 As controles.control_advertencia
     Friend WithEvents Groupb80 As controles.Groupb
     Friend WithEvents Label73 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_03_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_03_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_03_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_02_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_02_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_02_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_02_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_02_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_02_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_02_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_02_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P06_02_02 As controles.control_advertencia
     Friend WithEvents Control_informacion_P06_02_03 As controles.Control_informacion

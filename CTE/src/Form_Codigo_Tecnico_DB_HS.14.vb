@@ -24,8 +24,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         usar_S1_3_3 = False
 
         xml = ""
-        If Quavirix_P03_01_Si.Checked Then
-            If Quavirix_P50_01_Si.Checked And Quavirix_P50_01_Si_01_Si.Checked Then
+        If Radio_P03_01_Si.Checked Then
+            If Radio_P50_01_Si.Checked And Radio_P50_01_Si_01_Si.Checked Then
                 usar_S1_3 = True
                 usar_S1_3_1 = True
                 ' Each block appends one element whose tag and resource key are the same name, so
@@ -35,7 +35,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                      leer_arquivo_resx("db_hs_3_1_01", idiomaToInt(), "textos_xml_db_hs", True) & _
                  "</db_hs_3_1_01>"
             End If
-            If Quavirix_P50_01_Si.Checked And Quavirix_P51_01_Si_01_Si.Checked Then
+            If Radio_P50_01_Si.Checked And Radio_P51_01_Si_01_Si.Checked Then
                 usar_S1_3 = True
                 usar_S1_3_1 = True
                 xml = xml & _
@@ -44,7 +44,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                "</db_hs_3_1_02>"
             End If
 
-            If Quavirix_P52_01_Si.Checked And Quavirix_P52_01_Si_02_Si.Checked And Quavirix_P52_01_Si_02_Si_01_Si.Checked Then
+            If Radio_P52_01_Si.Checked And Radio_P52_01_Si_02_Si.Checked And Radio_P52_01_Si_02_Si_01_Si.Checked Then
                 usar_S1_3 = True
                 usar_S1_3_2 = True
                 xml = xml & _
@@ -52,7 +52,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     leer_arquivo_resx("db_hs_3_2_01", idiomaToInt(), "textos_xml_db_hs", True) & _
                  "</db_hs_3_2_01>"
             End If
-            If Quavirix_P52_01_Si.Checked And Quavirix_P52_01_Si_01_Si.Checked Then
+            If Radio_P52_01_Si.Checked And Radio_P52_01_Si_01_Si.Checked Then
                 usar_S1_3 = True
                 usar_S1_3_2 = True
                 xml = xml & _
@@ -61,7 +61,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                  "</db_hs_3_2_02>"
             End If
 
-            If Quavirix_P53_01_Si.Checked And Quavirix_P53_01_Si_01_Si.Checked Then
+            If Radio_P53_01_Si.Checked And Radio_P53_01_Si_01_Si.Checked Then
                 usar_S1_3 = True
                 usar_S1_3_3 = True
                 xml = xml & _
@@ -69,7 +69,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                    leer_arquivo_resx("db_hs_3_3_01", idiomaToInt(), "textos_xml_db_hs", True) & _
                "</db_hs_3_3_01>"
             End If
-            If Quavirix_P53_01_Si.Checked And Quavirix_P53_01_Si_02_Si.Checked Then
+            If Radio_P53_01_Si.Checked And Radio_P53_01_Si_02_Si.Checked Then
                 usar_S1_3 = True
                 usar_S1_3_3 = True
                 xml = xml & _
@@ -125,7 +125,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         usar_S1_4_1_3 = False
 
         xml = ""
-        If Quavirix_P54_01_Si.Checked Then
+        If Radio_P54_01_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_1 = True
@@ -134,7 +134,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                    leer_arquivo_resx("db_hs_4_1_1_01", idiomaToInt(), "textos_xml_db_hs", True) & _
                "</db_hs_4_1_1_01>"
         End If
-        If Quavirix_P54_02_Si.Checked Then
+        If Radio_P54_02_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_1 = True
@@ -143,7 +143,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                    leer_arquivo_resx("db_hs_4_1_1_02", idiomaToInt(), "textos_xml_db_hs", True) & _
                "</db_hs_4_1_1_02>"
         End If
-        If Quavirix_P54_03_Si.Checked Then
+        If Radio_P54_03_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_1 = True
@@ -152,7 +152,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                    leer_arquivo_resx("db_hs_4_1_1_03", idiomaToInt(), "textos_xml_db_hs", True) & _
                "</db_hs_4_1_1_03>"
         End If
-        If Quavirix_P54_04_Si.Checked Then
+        If Radio_P54_04_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_1 = True
@@ -162,7 +162,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                "</db_hs_4_1_1_04>"
         End If
         ' No item here uses the key db_hs_4_1_2_01, so subsection 4.1.2 starts at its 02 text.
-        If Quavirix_P55_02_Si.Checked And Quavirix_P55_02_Si_01_Si.Checked Then
+        If Radio_P55_02_Si.Checked And Radio_P55_02_Si_01_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_2 = True
@@ -171,7 +171,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 leer_arquivo_resx("db_hs_4_1_2_02", idiomaToInt(), "textos_xml_db_hs", True) & _
                 "</db_hs_4_1_2_02>"
         End If
-        If Quavirix_P56_01_Si.Checked And Quavirix_P56_01_Si_01_Si.Checked Then
+        If Radio_P56_01_Si.Checked And Radio_P56_01_Si_01_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_2 = True
@@ -180,7 +180,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 leer_arquivo_resx("db_hs_4_1_2_03", idiomaToInt(), "textos_xml_db_hs", True) & _
                 "</db_hs_4_1_2_03>"
         End If
-        If Quavirix_P56_02_Si.Checked And Quavirix_P56_02_Si_01_Si.Checked Then
+        If Radio_P56_02_Si.Checked And Radio_P56_02_Si_01_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_2 = True
@@ -189,7 +189,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 leer_arquivo_resx("db_hs_4_1_2_04", idiomaToInt(), "textos_xml_db_hs", True) & _
                 "</db_hs_4_1_2_04>"
         End If
-        If Quavirix_P57_01_Si.Checked And Quavirix_P57_01_Si_01_Si.Checked And Quavirix_P57_01_Si_01_Si_01_Si.Checked Then
+        If Radio_P57_01_Si.Checked And Radio_P57_01_Si_01_Si.Checked And Radio_P57_01_Si_01_Si_01_Si.Checked Then
             usar_S1_4 = True
             usar_S1_4_1 = True
             usar_S1_4_1_3 = True
@@ -249,7 +249,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         usar_S1_5_3 = False
 
         xml = ""
-        If Quavirix_P74_01_Si.Checked Then
+        If Radio_P74_01_Si.Checked Then
             usar_S1_5 = True
             usar_S1_5_2 = True
             xml = xml & _
@@ -257,7 +257,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                   leer_arquivo_resx("db_hs_5_2_01", idiomaToInt(), "textos_xml_db_hs", True) & _
             "</db_hs_5_2_01>"
         End If
-        If Quavirix_P74_02_Si.Checked Then
+        If Radio_P74_02_Si.Checked Then
             usar_S1_5 = True
             usar_S1_5_2 = True
             xml = xml & _
@@ -265,7 +265,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                       leer_arquivo_resx("db_hs_5_2_03", idiomaToInt(), "textos_xml_db_hs", True) & _
                     "</db_hs_5_2_03>"
         End If
-        If Quavirix_P74_03_Si.Checked Then
+        If Radio_P74_03_Si.Checked Then
             usar_S1_5 = True
             usar_S1_5_2 = True
             xml = xml & _
@@ -273,7 +273,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                       leer_arquivo_resx("db_hs_5_2_02", idiomaToInt(), "textos_xml_db_hs", True) & _
                     "</db_hs_5_2_02>"
         End If
-        If Quavirix_P74_04_Si.Checked Then
+        If Radio_P74_04_Si.Checked Then
             usar_S1_5 = True
             usar_S1_5_3 = True
             xml = xml & _
@@ -309,7 +309,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         usar_S1_6 = False
 
         xml = ""
-        If Quavirix_P75_01_Si.Checked Then
+        If Radio_P75_01_Si.Checked Then
             usar_S1_6 = True
             xml = xml & _
                 "<db_hs_6_01>" & _
@@ -332,7 +332,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         usar_S1_Apendice_A = False
 
         xml = ""
-        If Quavirix_P76_01_Si.Checked Then
+        If Radio_P76_01_Si.Checked Then
             ' Only this text is converted with pasar_texto_a_texto_xml_rtf before wrapping. It
             ' still passes through the accent conversion applied to the whole document in
             ' xerar_rtf.
@@ -366,13 +366,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' P03 yes with assistance appends the generated section XML. P03 yes with free text only
         ' switches to template A, whose content comes from TextControl_011 below. P03 no writes a
         ' fixed text. If neither is checked, only the title is written.
-        If Quavirix_P03_01_Si.Checked Then
-            If Quavirix_01_asistencia.Checked Then
+        If Radio_P03_01_Si.Checked Then
+            If Radio_01_asistencia.Checked Then
                 xml_documento = xml_documento & Xerar_XML_S1()
-            ElseIf Quavirix_01_texto.Checked Then
+            ElseIf Radio_01_texto.Checked Then
                 Fichero = "plantilla_A_T2"
             End If
-        ElseIf Quavirix_P03_01_No.Checked Then
+        ElseIf Radio_P03_01_No.Checked Then
             xml_documento = xml_documento & _
                     "<texto_rtf>" & _
                         leer_arquivo_resx("db_hs_seccion_01_texto_02", idiomaToInt(), "textos_xml_db_hs", True) & _
@@ -404,7 +404,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         ' The two arrays are parallel: the mark name at index 0 is paired with the control at
         ' index 0. This runs on the generated file before it is renamed.
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Dim memoria_e_anexos As String
             Dim controis_a_usar_memoria_e_anexos(0) As String
             Dim controis_usar_memoria_e_anexos(0) As controles.TextControl_01
@@ -648,7 +648,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_Si.CheckedChanged
+    Private Sub Radio_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_01_Si.CheckedChanged
         Colocacion_seccion_DB_HS_1()
     End Sub
 

@@ -3,18 +3,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
 
     Friend WithEvents Control_advertencia_P06_04_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_04_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_04_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_04_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_04_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_Si_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_Si_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_Si_01_No_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_Si_01_No_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_05_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_04_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_04_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_04_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_04_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_Si_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_Si_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_Si_01_No_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_Si_01_No_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_05_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_06_06 As System.Windows.Forms.Panel
     Friend WithEvents Label80 As System.Windows.Forms.Label
     Friend WithEvents Groupb88 As controles.Groupb
@@ -39,19 +39,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label97 As System.Windows.Forms.Label
     Friend WithEvents Label98 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P06_06_01_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_06_01_Si_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_06_01_Si_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_06_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_06_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_06_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_06_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_06_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_06_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_06_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_06_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_06_01_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_06_01_Si_01_No_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_06_01_Si_01_No_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_No_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_06_01_Si_01_No_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P06_06_01 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P06_06_02 As controles.control_advertencia
 End Class

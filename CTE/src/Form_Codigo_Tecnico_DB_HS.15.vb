@@ -12,9 +12,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' </summary>
     Private Sub Colocacion_Asistencia_programa()
 
-        ' Guided mode. If neither Quavirix_01_asistencia nor Quavirix_01_texto is checked, the method
+        ' Guided mode. If neither Radio_01_asistencia nor Radio_01_texto is checked, the method
         ' changes nothing.
-        If Quavirix_01_asistencia.Checked = True Then
+        If Radio_01_asistencia.Checked = True Then
 
             'Inicio
 
@@ -73,9 +73,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             ' Runs after the 50–76 chain is in place and before the conditional panels below are
             ' placed or removed.
-            Sub_Quavirix_P50_01_Si()
+            Sub_Radio_P50_01_Si()
 
-            If Quavirix_P06_02_01_Si.Checked = True Then
+            If Radio_P06_02_01_Si.Checked = True Then
 
                 Poner_Panel(Panel_DB_HS_06_03, Panel_DB_HS_06_02)
 
@@ -85,7 +85,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             End If
 
-            If Quavirix_P06_04_01_Si.Checked = True Then
+            If Radio_P06_04_01_Si.Checked = True Then
 
                 Poner_Panel(Panel_DB_HS_06_05, Panel_DB_HS_06_04)
 
@@ -95,7 +95,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             End If
 
-            If Quavirix_P06_06_01_Si.Checked = True Then
+            If Radio_P06_06_01_Si.Checked = True Then
 
                 Poner_Panel(Panel_DB_HS_06_07, Panel_DB_HS_06_06)
 
@@ -105,7 +105,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             End If
 
-            If Quavirix_P06_10_01_Si.Checked = True Then
+            If Radio_P06_10_01_Si.Checked = True Then
 
                 Poner_Panel(Panel_DB_HS_06_11, Panel_DB_HS_06_10)
 
@@ -115,9 +115,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             End If
 
-            ' If neither Quavirix_P07_01_Si nor Quavirix_P07_01_No is checked, panels 08–49 and the 17_xx
+            ' If neither Radio_P07_01_Si nor Radio_P07_01_No is checked, panels 08–49 and the 17_xx
             ' and 22_xx/23_xx subpanels are left as they were.
-            If Quavirix_P07_01_Si.Checked = True Then
+            If Radio_P07_01_Si.Checked = True Then
 
                 TPanel_P07_01.mostrar_des()
                 TPanel_P07_01.Visible = True
@@ -157,7 +157,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                     ' Optional panels inside the wood chain follow the same rule as the 06_xx
                     ' ones: add after the parent on "yes", remove otherwise.
-                    If Quavirix_P25_02_Si.Checked = True Then
+                    If Radio_P25_02_Si.Checked = True Then
 
                         Poner_Panel(Panel_DB_HS_26, Panel_DB_HS_25)
 
@@ -167,7 +167,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                     End If
 
-                    If Quavirix_P27_01_Si.Checked = True Then
+                    If Radio_P27_01_Si.Checked = True Then
 
                         Poner_Panel(Panel_DB_HS_28, Panel_DB_HS_27)
 
@@ -177,7 +177,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                     End If
 
-                    If Quavirix_P29_02_Si.Checked = True Then
+                    If Radio_P29_02_Si.Checked = True Then
 
                         Poner_Panel(Panel_DB_HS_30, Panel_DB_HS_29)
                         Poner_Panel(Panel_DB_HS_31, Panel_DB_HS_30)
@@ -191,22 +191,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                     End If
 
-                    ' When Quavirix_P33_01_No is checked, the 01_01 hint stays as it was, but the same
+                    ' When Radio_P33_01_No is checked, the 01_01 hint stays as it was, but the same
                     ' 01_01_01 question still decides the warning and Panel_DB_HS_34. When neither
                     ' option is checked, the warning and panel 34 are not touched.
-                    If Quavirix_P33_01_Si.Checked = True Then
+                    If Radio_P33_01_Si.Checked = True Then
 
                         TPanel_P33_01_01.mostrar_des()
                         TPanel_P33_01_01.Visible = True
 
                         ' If neither sub-answer is checked, the 01_01_01 hint, the warning and
                         ' panel 34 keep their previous state.
-                        If Quavirix_P33_01_Si_01_Si.Checked = True Then
+                        If Radio_P33_01_Si_01_Si.Checked = True Then
 
                             TPanel_P33_01_01_01.mostrar_des()
                             TPanel_P33_01_01_01.Visible = True
 
-                            If Quavirix_P33_01_Si_01_Si_01_Si.Checked = True Then
+                            If Radio_P33_01_Si_01_Si_01_Si.Checked = True Then
 
                                 ' The warning shows exactly when panel 34 is removed, and hides
                                 ' when it is placed.
@@ -222,22 +222,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                             End If
 
-                        ElseIf Quavirix_P33_01_Si_01_No.Checked = True Then
+                        ElseIf Radio_P33_01_Si_01_No.Checked = True Then
 
                             'En obras
 
-                            Sub_Quavirix_P33_01_Si_01_No()
+                            Sub_Radio_P33_01_Si_01_No()
 
                         End If
 
-                    ElseIf Quavirix_P33_01_No.Checked = True Then
+                    ElseIf Radio_P33_01_No.Checked = True Then
 
                         'Han incluido otros
 
                         TPanel_P33_01_01_01.mostrar_des()
                         TPanel_P33_01_01_01.Visible = True
 
-                        If Quavirix_P33_01_Si_01_Si_01_Si.Checked = True Then
+                        If Radio_P33_01_Si_01_Si_01_Si.Checked = True Then
 
                             Control_advertencia_P33_01.Visible = False
 
@@ -315,10 +315,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     Poner_Panel(Panel_DB_HS_47, Panel_DB_HS_46)
 
                     ' 49 is anchored to 47, and panel 48 is then slotted after 47 only when
-                    ' Quavirix_P47_01_Si is checked.
+                    ' Radio_P47_01_Si is checked.
                     Poner_Panel(Panel_DB_HS_49, Panel_DB_HS_47)
 
-                    If Quavirix_P47_01_Si.Checked = True Then
+                    If Radio_P47_01_Si.Checked = True Then
 
                         TPanel_P47_01_01.mostrar_des()
                         TPanel_P47_01_01.Visible = True
@@ -513,7 +513,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                 ' The 20–23 block and its hints are shown only on a "yes" here; the Else removes
                 ' every panel of that block.
-                If Quavirix_P19_01_Si.Checked Then
+                If Radio_P19_01_Si.Checked Then
 
                     TPanel_P19_01_01.mostrar_des()
                     TPanel_P19_01_01.Visible = True
@@ -526,7 +526,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     Poner_Panel(Panel_DB_HS_22, Panel_DB_HS_21)
                     Poner_Panel(Panel_DB_HS_23, Panel_DB_HS_22)
 
-                    If Quavirix_P22_01_Si.Checked Then
+                    If Radio_P22_01_Si.Checked Then
 
                         TPanel_P22_01_01.mostrar_des()
                         TPanel_P22_01_01.Visible = True
@@ -571,7 +571,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     End If
 
                     ' Panel 23_01 requires both the "yes" answer and the checkbox.
-                    If Quavirix_P23_01_Si.Checked = True Then
+                    If Radio_P23_01_Si.Checked = True Then
 
                         TPanel_P23_01_01.mostrar_des()
                         TPanel_P23_01_01.Visible = True
@@ -610,7 +610,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                 End If
 
-            ElseIf Quavirix_P07_01_No.Checked = True Then '7 Reforma de estructura horizontal o vertial
+            ElseIf Radio_P07_01_No.Checked = True Then '7 Reforma de estructura horizontal o vertial
 
                 Quitar_Panel(Panel_DB_HS_26)
                 Quitar_Panel(Panel_DB_HS_27)
@@ -676,7 +676,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             Modificar_paneis_en_funcion_das_cubertas()
 
-        ElseIf Quavirix_01_texto.Checked = True Then
+        ElseIf Radio_01_texto.Checked = True Then
 
             TPanel_P01_01_01.mostrar_des()
             TPanel_P01_01_01.Visible = True
@@ -805,7 +805,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' No Handles clause, so this runs only if attached elsewhere with AddHandler.
     ''' </summary>
-    Private Sub Quavirix_P03_01_No_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P03_01_No.CheckedChanged
+    Private Sub Radio_P03_01_No_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_P03_01_No.CheckedChanged
 
         ' Rebuilds the first section rather than calling Colocacion_Asistencia_programa.
         Colocacion_seccion_DB_HS_1()

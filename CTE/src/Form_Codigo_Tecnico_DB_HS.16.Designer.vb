@@ -15,15 +15,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb117 As controles.Groupb
     Friend WithEvents Label108 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P06_07_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_07_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_07_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_07_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_07_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_07_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_07_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_07_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_07_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_07_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_07_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P06_07_01 As controles.Control_informacion
     Friend WithEvents TPanel_P06_06_01_01 As controles.TransPanel
     Friend WithEvents TPanel_P06_07_02 As controles.TransPanel
@@ -36,28 +36,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P06_08_Figura_2_9 As controles.TransPanel
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
     Friend WithEvents Groupb121 As controles.Groupb
-    Friend WithEvents Quavirix_P06_08_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si As controles.control_radio_flat
     Friend WithEvents Label110 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_08_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_08_01 As controles.TransPanel
     Friend WithEvents Groupb122 As controles.Groupb
     Friend WithEvents Control_informacion_P06_08_01 As controles.Control_informacion
     Friend WithEvents Label111 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_08_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_08_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_08_01_02 As controles.TransPanel
     Friend WithEvents Groupb124 As controles.Groupb
     Friend WithEvents Label117 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_08_01_Si_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_08_01_Si_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_08_01_02_01 As controles.TransPanel
     Friend WithEvents Groupb125 As controles.Groupb
     Friend WithEvents Control_advertencia_P06_08_02 As controles.control_advertencia
     Friend WithEvents Label122 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_08_01_Si_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si_01_Si_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_08_01_01 As controles.TransPanel
     Friend WithEvents Groupb123 As controles.Groupb
     Friend WithEvents Label112 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_08_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_08_01_Si_01_Si_01_Si As controles.control_radio_flat
 End Class

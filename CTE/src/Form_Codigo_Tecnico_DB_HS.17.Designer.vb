@@ -3,10 +3,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents TPanel_P06_10_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P06_10_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_10_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_10_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_10_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_10_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_10_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_10_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_10_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_10_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_06_11 As System.Windows.Forms.Panel
     Friend WithEvents Label123 As System.Windows.Forms.Label
     Friend WithEvents Groupb138 As controles.Groupb
@@ -28,19 +28,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P06_11_02_01 As controles.TransPanel
     Friend WithEvents TPanel_P06_11_04 As controles.TransPanel
     Friend WithEvents Control_advertencia_P06_11_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_11_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_11_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_11_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_11_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_11_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_11_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_02_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_11_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_11_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_11_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_11_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_11_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_11_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_11_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_11_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_06_12 As System.Windows.Forms.Panel
     Friend WithEvents Label136 As System.Windows.Forms.Label
     Friend WithEvents Groupb149 As controles.Groupb
@@ -48,16 +48,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb151 As controles.Groupb
     Friend WithEvents Groupb154 As controles.Groupb
     Friend WithEvents Control_advertencia_P06_12_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_12_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_Si_01_Si As controles.control_radio_flat
     Friend WithEvents Label139 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_12_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb155 As controles.Groupb
     Friend WithEvents Label140 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_12_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_12_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_No As controles.control_radio_flat
     Friend WithEvents Groupb152 As controles.Groupb
     Friend WithEvents Control_advertencia_P06_12_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_12_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_Si_02_Si As controles.control_radio_flat
     Friend WithEvents Label137 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_12_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_Si_02_No As controles.control_radio_flat
 End Class

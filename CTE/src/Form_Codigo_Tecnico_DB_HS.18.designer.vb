@@ -3,9 +3,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Groupb153 As controles.Groupb
     Friend WithEvents Control_advertencia_P06_12_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P06_12_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_Si_03_Si As controles.control_radio_flat
     Friend WithEvents Label138 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_12_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_12_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_12_01 As controles.TransPanel
     Friend WithEvents TPanel_P06_12_02 As controles.TransPanel
     Friend WithEvents TPanel_P06_12_03 As controles.TransPanel
@@ -19,18 +19,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P06_13_01 As controles.TransPanel
     Friend WithEvents Groupb160 As controles.Groupb
     Friend WithEvents Label142 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_13_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_13_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_13_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_13_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_13_01_01 As controles.TransPanel
     Friend WithEvents Groupb161 As controles.Groupb
     Friend WithEvents Control_advertencia_P06_13_01 As controles.control_advertencia
     Friend WithEvents Label143 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_13_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_13_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_13_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_13_01_Si_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb166 As controles.Groupb
     Friend WithEvents Label145 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_13_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_13_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_13_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_13_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_06_14 As System.Windows.Forms.Panel
     Friend WithEvents Label144 As System.Windows.Forms.Label
     Friend WithEvents Groupb163 As controles.Groupb
@@ -53,13 +53,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label161 As System.Windows.Forms.Label
     Friend WithEvents Label162 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P06_14_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_14_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_14_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_14_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_14_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_14_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_14_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_14_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_14_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_14_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_14_01_Si_01_No As controles.control_radio_flat
 End Class

@@ -187,7 +187,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Poner_Panel(Panel_DB_HS_60, Panel_DB_HS_59)
             Poner_Panel(Panel_DB_HS_61, Panel_DB_HS_60)
             Poner_Panel(Panel_DB_HS_62, Panel_DB_HS_61)
-            Sub_Quavirix_P62_01_Si()
+            Sub_Radio_P62_01_Si()
 
             ' Panel_DB_HS_64 is placed under Panel_DB_HS_63 if that panel is present, otherwise
             ' under Panel_DB_HS_62.
@@ -196,7 +196,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Else
                 Poner_Panel(Panel_DB_HS_64, Panel_DB_HS_62)
             End If
-            Sub_Quavirix_P64_01_Si()
+            Sub_Radio_P64_01_Si()
 
             ' Panel_DB_HS_66 follows Panel_DB_HS_65 if that panel is present, otherwise
             ' Panel_DB_HS_64.
@@ -351,11 +351,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     ''' <summary>
-    ''' Driven only by the Quavirix_P07_01_Si radio, not by a list. Panels 72 and 73 go under the last
+    ''' Driven only by the Radio_P07_01_Si radio, not by a list. Panels 72 and 73 go under the last
     ''' present panel among 71 down to 62, then 57.
     ''' </summary>
     Private Sub Modificar_paneis_en_funcion_das_cubertas()
-        If Quavirix_P07_01_Si.Checked Then
+        If Radio_P07_01_Si.Checked Then
             Dim Pa As Panel
             ' If none of the listed panels is present, Pa stays Panel_DB_HS_71.
             Pa = Panel_DB_HS_71

@@ -10,19 +10,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb175 As controles.Groupb
     Friend WithEvents Groupb176 As controles.Groupb
     Friend WithEvents Label150 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P07_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Groupb177 As controles.Groupb
     Friend WithEvents Label151 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P07_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb178 As controles.Groupb
     Friend WithEvents Label152 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P07_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_No As controles.control_radio_flat
     Friend WithEvents Groupb179 As controles.Groupb
-    Friend WithEvents Quavirix_P07_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label169 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_08 As System.Windows.Forms.Panel
     Friend WithEvents Label153 As System.Windows.Forms.Label
@@ -51,16 +51,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Control_advertencia_P08_03 As controles.control_advertencia
     Friend WithEvents TPanel_P08_03_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P08_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P08_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P08_03 As controles.Control_informacion
-    Friend WithEvents Quavirix_P08_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P08_02 As controles.Control_informacion
-    Friend WithEvents Quavirix_P08_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_03_No As controles.control_radio_flat
 End Class

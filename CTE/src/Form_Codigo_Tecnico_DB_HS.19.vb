@@ -21,8 +21,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Groupb_P04_inicial_01 = New controles.Groupb
         Groupb_P04_inicial_02 = New controles.Groupb
         Lbl_P04_inicial_02 = New System.Windows.Forms.Label
-        Quavirix_P04_inicial_01_No = New controles.control_radio_flat
-        Quavirix_P04_inicial_01_Si = New controles.control_radio_flat
+        Radio_P04_inicial_01_No = New controles.control_radio_flat
+        Radio_P04_inicial_01_Si = New controles.control_radio_flat
 
         ' Layout is suspended on the panel, both group boxes and the form while the controls are
         ' sized, placed and nested, so the layout passes are not repeated for each property set.
@@ -81,8 +81,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Groupb_P04_inicial_02.Controls.Add(Lbl_P04_inicial_02)
         ' Si and No share Groupb_P04_inicial_02 as their parent. Keep them together when editing
         ' the layout.
-        Groupb_P04_inicial_02.Controls.Add(Quavirix_P04_inicial_01_No)
-        Groupb_P04_inicial_02.Controls.Add(Quavirix_P04_inicial_01_Si)
+        Groupb_P04_inicial_02.Controls.Add(Radio_P04_inicial_01_No)
+        Groupb_P04_inicial_02.Controls.Add(Radio_P04_inicial_01_Si)
         Groupb_P04_inicial_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb_P04_inicial_02.ForeColor = Color.Black
         Groupb_P04_inicial_02.Location = New System.Drawing.Point(7, 20)
@@ -104,38 +104,38 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Lbl_P04_inicial_02.TabIndex = 46
         Lbl_P04_inicial_02.Text = "¿Existen muros en contacto con el terreno?"
         '
-        'Quavirix_P04_inicial_01_No
+        'Radio_P04_inicial_01_No
         '
-        Quavirix_P04_inicial_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P04_inicial_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P04_inicial_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P04_inicial_01_No.Location = New System.Drawing.Point(8, 74)
-        Quavirix_P04_inicial_01_No.Name = "Quavirix_P04_inicial_01_No"
-        Quavirix_P04_inicial_01_No.Size = New System.Drawing.Size(288, 17)
-        Quavirix_P04_inicial_01_No.TabIndex = 1
+        Radio_P04_inicial_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P04_inicial_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P04_inicial_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P04_inicial_01_No.Location = New System.Drawing.Point(8, 74)
+        Radio_P04_inicial_01_No.Name = "Radio_P04_inicial_01_No"
+        Radio_P04_inicial_01_No.Size = New System.Drawing.Size(288, 17)
+        Radio_P04_inicial_01_No.TabIndex = 1
         ' The two answers carry different Tag values, Si = "1" and No = "2", so code reading Tag
         ' can tell which answer a control stands for.
-        Quavirix_P04_inicial_01_No.Tag = "2"
-        Quavirix_P04_inicial_01_No.Text = "No"
+        Radio_P04_inicial_01_No.Tag = "2"
+        Radio_P04_inicial_01_No.Text = "No"
         '
-        'Quavirix_P04_inicial_01_Si
+        'Radio_P04_inicial_01_Si
         '
-        Quavirix_P04_inicial_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P04_inicial_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P04_inicial_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P04_inicial_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si is the starting answer. Its field already holds the new instance at this point, so if
         ' control_radio_flat raises CheckedChanged when Checked is set in code,
-        ' Quavirix_P04_inicial_01_Si_CheckedChanged runs during this setup, before the form is shown.
-        Quavirix_P04_inicial_01_Si.Checked = True
-        Quavirix_P04_inicial_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        ' Radio_P04_inicial_01_Si_CheckedChanged runs during this setup, before the form is shown.
+        Radio_P04_inicial_01_Si.Checked = True
+        Radio_P04_inicial_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         ' Si is drawn above No (y = 58 against y = 74), and TabIndex 0 against 1 keeps keyboard
         ' order the same as screen order.
-        Quavirix_P04_inicial_01_Si.Location = New System.Drawing.Point(8, 58)
-        Quavirix_P04_inicial_01_Si.Name = "Quavirix_P04_inicial_01_Si"
-        Quavirix_P04_inicial_01_Si.Size = New System.Drawing.Size(288, 17)
-        Quavirix_P04_inicial_01_Si.TabIndex = 0
-        Quavirix_P04_inicial_01_Si.TabStop = True
-        Quavirix_P04_inicial_01_Si.Tag = "1"
-        Quavirix_P04_inicial_01_Si.Text = "Si"
+        Radio_P04_inicial_01_Si.Location = New System.Drawing.Point(8, 58)
+        Radio_P04_inicial_01_Si.Name = "Radio_P04_inicial_01_Si"
+        Radio_P04_inicial_01_Si.Size = New System.Drawing.Size(288, 17)
+        Radio_P04_inicial_01_Si.TabIndex = 0
+        Radio_P04_inicial_01_Si.TabStop = True
+        Radio_P04_inicial_01_Si.Tag = "1"
+        Radio_P04_inicial_01_Si.Text = "Si"
         '
         'Form_Codigo_Tecnico_DB_HS
         '
@@ -154,9 +154,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' answer being selected does work; the opposite answer's handler carries out the reverse
     ''' action.
     ''' </summary>
-    Private Sub Quavirix_P04_inicial_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_inicial_01_Si.CheckedChanged
+    Private Sub Radio_P04_inicial_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_inicial_01_Si.CheckedChanged
 
-        If Quavirix_P04_inicial_01_Si.Checked = True Then
+        If Radio_P04_inicial_01_Si.Checked = True Then
 
             ' Panel_DB_HS_04 is put in place first and Modificar_paneis_en_funcion_dos_muros runs
             ' after it, so the second call sees the panel state that Poner_Panel leaves. Only
@@ -173,9 +173,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' Panel_DB_HS_04_08. A new section panel added to the page has to be added to this list as
     ''' well, or it stays on screen after the user answers No.
     ''' </summary>
-    Private Sub Quavirix_P04_inicial_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_inicial_01_No.CheckedChanged
+    Private Sub Radio_P04_inicial_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_inicial_01_No.CheckedChanged
 
-        If Quavirix_P04_inicial_01_No.Checked = True Then
+        If Radio_P04_inicial_01_No.Checked = True Then
 
             Quitar_Panel(Panel_DB_HS_04)
             Quitar_Panel(Panel_DB_HS_04_01)
@@ -202,38 +202,38 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' On this page a No answer shows the matching warning and a Si answer hides it. Nothing here
     ''' sets a warning's starting visibility, so that comes from wherever the control is created.
     ''' </summary>
-    Private Sub Quavirix_P04_01_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_01_Si.CheckedChanged
-        If Quavirix_P04_01_01_Si.Checked = True Then
+    Private Sub Radio_P04_01_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_01_Si.CheckedChanged
+        If Radio_P04_01_01_Si.Checked = True Then
             Control_advertencia_2_1_3_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_01_No.CheckedChanged
-        If Quavirix_P04_01_01_No.Checked = True Then
+    Private Sub Radio_P04_01_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_01_No.CheckedChanged
+        If Radio_P04_01_01_No.Checked = True Then
             Control_advertencia_2_1_3_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_02_Si.CheckedChanged
-        If Quavirix_P04_01_02_Si.Checked = True Then
+    Private Sub Radio_P04_01_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_02_Si.CheckedChanged
+        If Radio_P04_01_02_Si.Checked = True Then
             Control_advertencia_2_1_3_1_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_02_No.CheckedChanged
-        If Quavirix_P04_01_02_No.Checked = True Then
+    Private Sub Radio_P04_01_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_02_No.CheckedChanged
+        If Radio_P04_01_02_No.Checked = True Then
             Control_advertencia_2_1_3_1_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_03_Si.CheckedChanged
-        If Quavirix_P04_01_03_Si.Checked = True Then
+    Private Sub Radio_P04_01_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_03_Si.CheckedChanged
+        If Radio_P04_01_03_Si.Checked = True Then
             Control_advertencia_2_1_3_1_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_03_No.CheckedChanged
-        If Quavirix_P04_01_03_No.Checked = True Then
+    Private Sub Radio_P04_01_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_03_No.CheckedChanged
+        If Radio_P04_01_03_No.Checked = True Then
             Control_advertencia_2_1_3_1_02.Visible = True
         End If
     End Sub
@@ -243,9 +243,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' calls ocultar_des before setting Visible to False. Every TPanel on this page follows this
     ''' pairing, so keep both halves in step when changing one.
     ''' </summary>
-    Private Sub Quavirix_P04_02_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_01_Si.CheckedChanged
+    Private Sub Radio_P04_02_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_02_01_Si.CheckedChanged
 
-        If Quavirix_P04_02_01_Si.Checked = True Then
+        If Radio_P04_02_01_Si.Checked = True Then
             TPanel_P04_02_01.mostrar_des()
             Me.TPanel_P04_02_01.Visible = True
         End If
@@ -253,27 +253,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     ''' <summary>
-    ''' Hiding the nested panel does not reset Quavirix_P04_02_01_Si_01_Si or _No, and it does not change
+    ''' Hiding the nested panel does not reset Radio_P04_02_01_Si_01_Si or _No, and it does not change
     ''' Control_advertencia_P04_02_01. Whatever was answered inside keeps its state when Si is
     ''' chosen again.
     ''' </summary>
-    Private Sub Quavirix_P04_02_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_01_No.CheckedChanged
+    Private Sub Radio_P04_02_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_02_01_No.CheckedChanged
 
-        If Quavirix_P04_02_01_No.Checked = True Then
+        If Radio_P04_02_01_No.Checked = True Then
             TPanel_P04_02_01.ocultar_des()
             Me.TPanel_P04_02_01.Visible = False
         End If
 
     End Sub
 
-    Private Sub Quavirix_P04_02_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_01_Si_01_Si.CheckedChanged
-        If Quavirix_P04_02_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P04_02_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_02_01_Si_01_Si.CheckedChanged
+        If Radio_P04_02_01_Si_01_Si.Checked = True Then
             Control_advertencia_P04_02_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_02_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_01_Si_01_No.CheckedChanged
-        If Quavirix_P04_02_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P04_02_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_02_01_Si_01_No.CheckedChanged
+        If Radio_P04_02_01_Si_01_No.Checked = True Then
             Control_advertencia_P04_02_01.Visible = True
         End If
     End Sub
@@ -282,8 +282,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' Same pattern as P04_02_01: Si opens TPanel_P04_03_01 with its nested question, and the
     ''' nested answer controls Control_advertencia_P04_03_01.
     ''' </summary>
-    Private Sub Quavirix_P04_03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_03_01_Si.CheckedChanged
-        If Quavirix_P04_03_01_Si.Checked = True Then
+    Private Sub Radio_P04_03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_03_01_Si.CheckedChanged
+        If Radio_P04_03_01_Si.Checked = True Then
 
             TPanel_P04_03_01.mostrar_des()
             Me.TPanel_P04_03_01.Visible = True
@@ -291,21 +291,21 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_03_01_No.CheckedChanged
-        If Quavirix_P04_03_01_No.Checked = True Then
+    Private Sub Radio_P04_03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_03_01_No.CheckedChanged
+        If Radio_P04_03_01_No.Checked = True Then
             TPanel_P04_03_01.ocultar_des()
             Me.TPanel_P04_03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_03_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_03_01_Si_01_Si.CheckedChanged
-        If Quavirix_P04_03_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P04_03_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_03_01_Si_01_Si.CheckedChanged
+        If Radio_P04_03_01_Si_01_Si.Checked = True Then
             Control_advertencia_P04_03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_03_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_03_01_Si_01_No.CheckedChanged
-        If Quavirix_P04_03_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P04_03_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_03_01_Si_01_No.CheckedChanged
+        If Radio_P04_03_01_Si_01_No.Checked = True Then
             Control_advertencia_P04_03_01.Visible = True
         End If
     End Sub
@@ -314,26 +314,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
 #Region "2.1.5_encuentros_con_cimientos"
 
-    Private Sub Quavirix_P04_04_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_01_Si.CheckedChanged
-        If Quavirix_P04_04_01_Si.Checked = True Then
+    Private Sub Radio_P04_04_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_01_Si.CheckedChanged
+        If Radio_P04_04_01_Si.Checked = True Then
             Control_advertencia_P04_04_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_04_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_01_No.CheckedChanged
-        If Quavirix_P04_04_01_No.Checked = True Then
+    Private Sub Radio_P04_04_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_01_No.CheckedChanged
+        If Radio_P04_04_01_No.Checked = True Then
             Control_advertencia_P04_04_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P04_04_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_02_Si.CheckedChanged
-        If Quavirix_P04_04_02_Si.Checked = True Then
+    Private Sub Radio_P04_04_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_02_Si.CheckedChanged
+        If Radio_P04_04_02_Si.Checked = True Then
             Control_advertencia_P04_04_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_04_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_02_No.CheckedChanged
-        If Quavirix_P04_04_02_No.Checked = True Then
+    Private Sub Radio_P04_04_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_02_No.CheckedChanged
+        If Radio_P04_04_02_No.Checked = True Then
             Control_advertencia_P04_04_02.Visible = True
         End If
     End Sub
@@ -342,8 +342,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' The third foundation question is the only one in 2.1.5 with a nested panel; the first two
     ''' only toggle their own warning.
     ''' </summary>
-    Private Sub Quavirix_P04_04_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_03_Si.CheckedChanged
-        If Quavirix_P04_04_03_Si.Checked = True Then
+    Private Sub Radio_P04_04_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_03_Si.CheckedChanged
+        If Radio_P04_04_03_Si.Checked = True Then
 
             TPanel_P04_04_01.mostrar_des()
             Me.TPanel_P04_04_01.Visible = True
@@ -351,8 +351,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_04_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_03_No.CheckedChanged
-        If Quavirix_P04_04_03_No.Checked = True Then
+    Private Sub Radio_P04_04_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_03_No.CheckedChanged
+        If Radio_P04_04_03_No.Checked = True Then
 
             TPanel_P04_04_01.ocultar_des()
             Me.TPanel_P04_04_01.Visible = False
@@ -360,14 +360,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_04_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_03_Si_01_Si.CheckedChanged
-        If Quavirix_P04_04_03_Si_01_Si.Checked = True Then
+    Private Sub Radio_P04_04_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_03_Si_01_Si.CheckedChanged
+        If Radio_P04_04_03_Si_01_Si.Checked = True Then
             Control_advertencia_P04_04_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_04_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_04_03_Si_01_No.CheckedChanged
-        If Quavirix_P04_04_03_Si_01_No.Checked = True Then
+    Private Sub Radio_P04_04_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_04_03_Si_01_No.CheckedChanged
+        If Radio_P04_04_03_Si_01_No.Checked = True Then
             Control_advertencia_P04_04_03.Visible = True
         End If
     End Sub
@@ -380,9 +380,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' Only the first question of 2.1.9 opens a nested panel. P04_05_02 and P04_05_03 toggle their
     ''' warnings directly.
     ''' </summary>
-    Private Sub Quavirix_P04_05_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_01_Si.CheckedChanged
+    Private Sub Radio_P04_05_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_01_Si.CheckedChanged
 
-        If Quavirix_P04_05_01_Si.Checked = True Then
+        If Radio_P04_05_01_Si.Checked = True Then
 
             TPanel_P04_05_01.mostrar_des()
             Me.TPanel_P04_05_01.Visible = True
@@ -390,47 +390,47 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_05_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_01_No.CheckedChanged
+    Private Sub Radio_P04_05_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_01_No.CheckedChanged
 
-        If Quavirix_P04_05_01_No.Checked = True Then
+        If Radio_P04_05_01_No.Checked = True Then
             TPanel_P04_05_01.ocultar_des()
             Me.TPanel_P04_05_01.Visible = False
         End If
 
     End Sub
 
-    Private Sub Quavirix_P04_05_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_01_Si_01_Si.CheckedChanged
-        If Quavirix_P04_05_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P04_05_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_01_Si_01_Si.CheckedChanged
+        If Radio_P04_05_01_Si_01_Si.Checked = True Then
             Control_advertencia_P04_05_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_05_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_01_Si_01_No.CheckedChanged
-        If Quavirix_P04_05_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P04_05_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_01_Si_01_No.CheckedChanged
+        If Radio_P04_05_01_Si_01_No.Checked = True Then
             Control_advertencia_P04_05_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P04_05_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_02_Si.CheckedChanged
-        If Quavirix_P04_05_02_Si.Checked = True Then
+    Private Sub Radio_P04_05_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_02_Si.CheckedChanged
+        If Radio_P04_05_02_Si.Checked = True Then
             Control_advertencia_P04_05_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_05_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_02_No.CheckedChanged
-        If Quavirix_P04_05_02_No.Checked = True Then
+    Private Sub Radio_P04_05_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_02_No.CheckedChanged
+        If Radio_P04_05_02_No.Checked = True Then
             Control_advertencia_P04_05_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P04_05_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_03_Si.CheckedChanged
-        If Quavirix_P04_05_03_Si.Checked = True Then
+    Private Sub Radio_P04_05_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_03_Si.CheckedChanged
+        If Radio_P04_05_03_Si.Checked = True Then
             Control_advertencia_P04_05_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_05_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_05_03_No.CheckedChanged
-        If Quavirix_P04_05_03_No.Checked = True Then
+    Private Sub Radio_P04_05_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_05_03_No.CheckedChanged
+        If Radio_P04_05_03_No.Checked = True Then
             Control_advertencia_P04_05_03.Visible = True
         End If
     End Sub
@@ -440,14 +440,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 #Region "2.1.6_soleras"
 
 
-    Private Sub Quavirix_P04_06_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_06_01_Si.CheckedChanged
-        If Quavirix_P04_06_01_Si.Checked = True Then
+    Private Sub Radio_P04_06_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_06_01_Si.CheckedChanged
+        If Radio_P04_06_01_Si.Checked = True Then
             Control_advertencia_P04_06_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_06_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_06_01_No.CheckedChanged
-        If Quavirix_P04_06_01_No.Checked = True Then
+    Private Sub Radio_P04_06_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_06_01_No.CheckedChanged
+        If Radio_P04_06_01_No.Checked = True Then
             Control_advertencia_P04_06_01.Visible = True
         End If
     End Sub
@@ -456,9 +456,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' There is no P04_06_02 pair on this page. The nested panel for P04_06_03 is TPanel_P04_06_01,
     ''' and its warning is Control_advertencia_P04_06_03.
     ''' </summary>
-    Private Sub Quavirix_P04_06_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_06_03_Si.CheckedChanged
+    Private Sub Radio_P04_06_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_06_03_Si.CheckedChanged
 
-        If Quavirix_P04_06_03_Si.Checked = True Then
+        If Radio_P04_06_03_Si.Checked = True Then
 
             TPanel_P04_06_01.mostrar_des()
             Me.TPanel_P04_06_01.Visible = True
@@ -467,9 +467,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P04_06_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_06_03_No.CheckedChanged
+    Private Sub Radio_P04_06_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_06_03_No.CheckedChanged
 
-        If Quavirix_P04_06_03_No.Checked = True Then
+        If Radio_P04_06_03_No.Checked = True Then
 
             TPanel_P04_06_01.ocultar_des()
             Me.TPanel_P04_06_01.Visible = False
@@ -477,14 +477,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_06_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_06_03_Si_01_Si.CheckedChanged
-        If Quavirix_P04_06_03_Si_01_Si.Checked = True Then
+    Private Sub Radio_P04_06_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_06_03_Si_01_Si.CheckedChanged
+        If Radio_P04_06_03_Si_01_Si.Checked = True Then
             Control_advertencia_P04_06_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_06_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_06_03_Si_01_No.CheckedChanged
-        If Quavirix_P04_06_03_Si_01_No.Checked = True Then
+    Private Sub Radio_P04_06_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_06_03_Si_01_No.CheckedChanged
+        If Radio_P04_06_03_Si_01_No.Checked = True Then
             Control_advertencia_P04_06_03.Visible = True
         End If
     End Sub
@@ -497,9 +497,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' Si opens the nested waterproofing question. Its answer, not this one, controls
     ''' Control_advertencia_P04_07_01.
     ''' </summary>
-    Private Sub Quavirix_P04_07_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_07_01_Si.CheckedChanged
+    Private Sub Radio_P04_07_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_07_01_Si.CheckedChanged
 
-        If Quavirix_P04_07_01_Si.Checked = True Then
+        If Radio_P04_07_01_Si.Checked = True Then
 
             TPanel_P04_07_01.mostrar_des()
             Me.TPanel_P04_07_01.Visible = True
@@ -507,9 +507,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_07_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_07_01_No.CheckedChanged
+    Private Sub Radio_P04_07_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_07_01_No.CheckedChanged
 
-        If Quavirix_P04_07_01_No.Checked = True Then
+        If Radio_P04_07_01_No.Checked = True Then
 
             TPanel_P04_07_01.ocultar_des()
             Me.TPanel_P04_07_01.Visible = False
@@ -517,15 +517,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_07_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_07_01_Si_01_Si.CheckedChanged
-        If Quavirix_P04_07_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P04_07_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_07_01_Si_01_Si.CheckedChanged
+        If Radio_P04_07_01_Si_01_Si.Checked = True Then
             Control_advertencia_P04_07_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P04_07_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_07_01_Si_01_No.CheckedChanged
-        If Quavirix_P04_07_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P04_07_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_07_01_Si_01_No.CheckedChanged
+        If Radio_P04_07_01_Si_01_No.Checked = True Then
             Control_advertencia_P04_07_01.Visible = True
 
         End If
@@ -539,8 +539,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     ''' Si opens the nested drainage question. Its answer controls Control_advertencia_P04_08_01,
     ''' and hiding the panel leaves that warning as it was.
     ''' </summary>
-    Private Sub Quavirix_P04_08_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_08_01_Si.CheckedChanged
-        If Quavirix_P04_08_01_Si.Checked = True Then
+    Private Sub Radio_P04_08_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_08_01_Si.CheckedChanged
+        If Radio_P04_08_01_Si.Checked = True Then
 
             TPanel_P04_08_01.mostrar_des()
             Me.TPanel_P04_08_01.Visible = True
@@ -548,8 +548,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_08_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_08_01_No.CheckedChanged
-        If Quavirix_P04_08_01_No.Checked = True Then
+    Private Sub Radio_P04_08_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_08_01_No.CheckedChanged
+        If Radio_P04_08_01_No.Checked = True Then
 
             TPanel_P04_08_01.ocultar_des()
             Me.TPanel_P04_08_01.Visible = False
@@ -557,15 +557,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P04_08_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_08_01_Si_01_Si.CheckedChanged
-        If Quavirix_P04_08_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P04_08_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_08_01_Si_01_Si.CheckedChanged
+        If Radio_P04_08_01_Si_01_Si.Checked = True Then
             Control_advertencia_P04_08_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P04_08_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_08_01_Si_01_No.CheckedChanged
-        If Quavirix_P04_08_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P04_08_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_08_01_Si_01_No.CheckedChanged
+        If Radio_P04_08_01_Si_01_No.Checked = True Then
             Control_advertencia_P04_08_01.Visible = True
 
         End If

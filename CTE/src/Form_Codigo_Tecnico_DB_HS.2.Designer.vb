@@ -2,12 +2,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Groupb_P72_04_02 As controles.Groupb
-    Friend WithEvents Quavirix_P72_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P72_09 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P72_04_01 As controles.Groupb
-    Friend WithEvents Quavirix_P72_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_03_No As controles.control_radio_flat
     Friend WithEvents Label_P72_08 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_72 As System.Windows.Forms.Panel
     Friend WithEvents TPanel_P72_03_01 As controles.TransPanel
@@ -28,32 +28,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P71_03 As controles.Groupb
     Friend WithEvents TPanel_P71_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P71_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P71_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P71_03 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P71_01 As controles.control_advertencia
     Friend WithEvents TPanel_P71_01 As controles.TransPanel
     Friend WithEvents Groupb_P71_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P71_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_01_No As controles.control_radio_flat
     Friend WithEvents Label_P71_02 As System.Windows.Forms.Label
     Friend WithEvents Control_interrogacion_P71_02 As controles.Control_interrogacion
     Friend WithEvents Control_interrogacion_P71_01 As controles.Control_interrogacion
     Friend WithEvents TPanel_P71_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P71_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P71_02 As controles.control_advertencia
     Friend WithEvents TPanel_P71_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P71_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_02_No As controles.control_radio_flat
     Friend WithEvents Groupb_P71_04 As controles.Groupb
     Friend WithEvents Groupb_P71_04_02 As controles.Groupb
-    Friend WithEvents Quavirix_P71_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P71_09 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P71_04_01 As controles.Groupb
-    Friend WithEvents Quavirix_P71_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_03_No As controles.control_radio_flat
     Friend WithEvents Label_P71_08 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_71 As System.Windows.Forms.Panel
     Friend WithEvents TPanel_P71_03_01 As controles.TransPanel
@@ -67,8 +67,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P70_05_02 As controles.Groupb
     Friend WithEvents Label_P70_11 As System.Windows.Forms.Label
     Friend WithEvents Label_P70_10 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P70_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P70_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P70_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P70_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P70_07 As System.Windows.Forms.Label
     Friend WithEvents Label_P70_08 As System.Windows.Forms.Label
     Friend WithEvents Label_P70_09 As System.Windows.Forms.Label

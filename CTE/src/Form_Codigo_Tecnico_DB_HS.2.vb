@@ -13,14 +13,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' assigning Nothing detaches them. Friend lets any code in this assembly reach them, so
     ''' renaming one can affect code outside this form.
     ''' </summary>
-    Friend WithEvents Quavirix_P04_05_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_03_No As controles.control_radio_flat
 #End Region
 #End Region
 #Region "02 Hidratación"
 #Region "04_05_02"
     Friend WithEvents Control_advertencia_P04_05_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P04_05_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_05_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_02_No As controles.control_radio_flat
 #End Region
 #End Region
 #Region "01 ventilacion"
@@ -33,10 +33,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' of the Si answer of 04_05_01, so code that builds control names from this pattern depends on
     ''' it.
     ''' </summary>
-    Friend WithEvents Quavirix_P04_05_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_05_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_05_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_05_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_05_01_No As controles.control_radio_flat
 #End Region
 #End Region
 #End Region
@@ -59,12 +59,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label52 As System.Windows.Forms.Label
     Friend WithEvents Label53 As System.Windows.Forms.Label
     Friend WithEvents Label54 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P04_08_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_08_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_08_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_08_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb50 As controles.Groupb
     Friend WithEvents Label55 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P04_08_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_08_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_08_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_08_01_No As controles.control_radio_flat
     ''' <summary>
     ''' #Region blocks only fold source in the editor. A field declared under a region with a
     ''' different number behaves exactly like the others at run time.
@@ -79,8 +79,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb52 As controles.Groupb
     Friend WithEvents Groupb55 As controles.Groupb
     Friend WithEvents Label66 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P05_01_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P05_01_01 As controles.control_advertencia
 #End Region
 #Region "05_01_02"
@@ -106,7 +106,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P05_02_01_01 As controles.TransPanel
     Friend WithEvents TPanel_P05_02_01_02 As controles.TransPanel
     Friend WithEvents Ckb_P05_01_02 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P05_02_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_01_Si_01_Si As controles.control_radio_flat
 #End Region
 #End Region
 End Class

@@ -1,8 +1,8 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P08_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_09 As System.Windows.Forms.Panel
     Friend WithEvents Label170 As System.Windows.Forms.Label
     Friend WithEvents Groupb187 As controles.Groupb
@@ -12,12 +12,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb38 As controles.Groupb
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P09_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P09_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P09_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P09_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P09_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_10 As System.Windows.Forms.Panel
     Friend WithEvents Label171 As System.Windows.Forms.Label
     Friend WithEvents Groupb189 As controles.Groupb

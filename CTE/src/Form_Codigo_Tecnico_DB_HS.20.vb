@@ -24,8 +24,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P05_inicial_01 = New controles.Groupb
         Me.Groupb_P05_inicial_02 = New controles.Groupb
         Me.Lbl_P05_inicial_02 = New Label
-        Me.Quavirix_P05_inicial_01_No = New controles.control_radio_flat
-        Me.Quavirix_P05_inicial_01_Si = New controles.control_radio_flat
+        Me.Radio_P05_inicial_01_No = New controles.control_radio_flat
+        Me.Radio_P05_inicial_01_Si = New controles.control_radio_flat
 
         ' Layout is suspended on the panel, both group boxes and the form while children are added
         ' and sized, so each property set does not trigger a relayout.
@@ -84,8 +84,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P05_inicial_02.BackColor = Color.White
         Me.Groupb_P05_inicial_02.BorderColor = Color.Black
         Me.Groupb_P05_inicial_02.Controls.Add(Me.Lbl_P05_inicial_02)
-        Me.Groupb_P05_inicial_02.Controls.Add(Me.Quavirix_P05_inicial_01_No)
-        Me.Groupb_P05_inicial_02.Controls.Add(Me.Quavirix_P05_inicial_01_Si)
+        Me.Groupb_P05_inicial_02.Controls.Add(Me.Radio_P05_inicial_01_No)
+        Me.Groupb_P05_inicial_02.Controls.Add(Me.Radio_P05_inicial_01_Si)
         Me.Groupb_P05_inicial_02.Font = New Font("Tahoma", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P05_inicial_02.ForeColor = Color.Black
         Me.Groupb_P05_inicial_02.Location = New Point(7, 20)
@@ -111,35 +111,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Lbl_P05_inicial_02.Text = "¿Existen suelos en contacto con el terreno?"
 
         '
-        'Quavirix_P05_inicial_01_No
+        'Radio_P05_inicial_01_No
         '
-        Me.Quavirix_P05_inicial_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_inicial_01_No.ButtonColor = SystemColors.Control
-        Me.Quavirix_P05_inicial_01_No.FlatStyle = FlatStyle.Flat
-        Me.Quavirix_P05_inicial_01_No.Location = New Point(8, 74)
-        Me.Quavirix_P05_inicial_01_No.Name = "Quavirix_P05_inicial_01_No"
-        Me.Quavirix_P05_inicial_01_No.Size = New Size(288, 17)
+        Me.Radio_P05_inicial_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_inicial_01_No.ButtonColor = SystemColors.Control
+        Me.Radio_P05_inicial_01_No.FlatStyle = FlatStyle.Flat
+        Me.Radio_P05_inicial_01_No.Location = New Point(8, 74)
+        Me.Radio_P05_inicial_01_No.Name = "Radio_P05_inicial_01_No"
+        Me.Radio_P05_inicial_01_No.Size = New Size(288, 17)
         ' Si has TabIndex 0 and No has 1, so tabbing reaches Si first, matching its place above No
         ' (y 58 against 74).
-        Me.Quavirix_P05_inicial_01_No.TabIndex = 1
+        Me.Radio_P05_inicial_01_No.TabIndex = 1
         ' Si and No carry distinct Tag values, 1 and 2. The façade pair uses the same values.
-        Me.Quavirix_P05_inicial_01_No.Tag = "2"
-        Me.Quavirix_P05_inicial_01_No.Text = "No"
+        Me.Radio_P05_inicial_01_No.Tag = "2"
+        Me.Radio_P05_inicial_01_No.Text = "No"
 
         '
-        'Quavirix_P05_inicial_01_Si
+        'Radio_P05_inicial_01_Si
         '
-        Me.Quavirix_P05_inicial_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_inicial_01_Si.ButtonColor = SystemColors.Control
-        Me.Quavirix_P05_inicial_01_Si.Checked = True
-        Me.Quavirix_P05_inicial_01_Si.FlatStyle = FlatStyle.Flat
-        Me.Quavirix_P05_inicial_01_Si.Location = New Point(8, 58)
-        Me.Quavirix_P05_inicial_01_Si.Name = "Quavirix_P05_inicial_01_Si"
-        Me.Quavirix_P05_inicial_01_Si.Size = New Size(288, 17)
-        Me.Quavirix_P05_inicial_01_Si.TabIndex = 0
-        Me.Quavirix_P05_inicial_01_Si.TabStop = True
-        Me.Quavirix_P05_inicial_01_Si.Tag = "1"
-        Me.Quavirix_P05_inicial_01_Si.Text = "Si"
+        Me.Radio_P05_inicial_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_inicial_01_Si.ButtonColor = SystemColors.Control
+        Me.Radio_P05_inicial_01_Si.Checked = True
+        Me.Radio_P05_inicial_01_Si.FlatStyle = FlatStyle.Flat
+        Me.Radio_P05_inicial_01_Si.Location = New Point(8, 58)
+        Me.Radio_P05_inicial_01_Si.Name = "Radio_P05_inicial_01_Si"
+        Me.Radio_P05_inicial_01_Si.Size = New Size(288, 17)
+        Me.Radio_P05_inicial_01_Si.TabIndex = 0
+        Me.Radio_P05_inicial_01_Si.TabStop = True
+        Me.Radio_P05_inicial_01_Si.Tag = "1"
+        Me.Radio_P05_inicial_01_Si.Text = "Si"
 
         ' The panel becomes a direct child of the form. The Si handler uses it as the head of the
         ' floor panel chain.
@@ -154,11 +154,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P05_inicial_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_inicial_01_Si.CheckedChanged
+    Private Sub Radio_P05_inicial_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_inicial_01_Si.CheckedChanged
         ' CheckedChanged fires on the button being cleared as well as the one being set. The
         ' Checked guard means each change of answer runs only the handler of the newly chosen
         ' button.
-        If Me.Quavirix_P05_inicial_01_Si.Checked Then
+        If Me.Radio_P05_inicial_01_Si.Checked Then
             ' Each call's second argument is the panel placed just before it. The calls form a
             ' chain: inicial, 05, 05_01, 05_02, 05_03. Keep them in this order and insert new
             ' panels in sequence.
@@ -171,8 +171,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_inicial_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_inicial_01_No.CheckedChanged
-        If Me.Quavirix_P05_inicial_01_No.Checked Then
+    Private Sub Radio_P05_inicial_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_inicial_01_No.CheckedChanged
+        If Me.Radio_P05_inicial_01_No.Checked Then
             ' No removes every panel the Si handler adds, and also Panel_DB_HS_67 and
             ' Panel_DB_HS_68, which the Si handler does not add.
             Me.Quitar_Panel(Me.Panel_DB_HS_05)
@@ -185,14 +185,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_01_Si.CheckedChanged
+    Private Sub Radio_P05_01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_01_01_Si.CheckedChanged
         ' Si hides the warning and No shows it. Until either is chosen, the warning keeps whatever
         ' visibility it already has.
-        If Me.Quavirix_P05_01_01_Si.Checked Then Me.Control_advertencia_P05_01_01.Visible = False
+        If Me.Radio_P05_01_01_Si.Checked Then Me.Control_advertencia_P05_01_01.Visible = False
     End Sub
 
-    Private Sub Quavirix_P05_01_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_01_No.CheckedChanged
-        If Me.Quavirix_P05_01_01_No.Checked Then Me.Control_advertencia_P05_01_01.Visible = True
+    Private Sub Radio_P05_01_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_01_01_No.CheckedChanged
+        If Me.Radio_P05_01_01_No.Checked Then Me.Control_advertencia_P05_01_01.Visible = True
     End Sub
 
     Private Sub Cargar_idioma_Panel_DB_HS_05_02(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
@@ -206,8 +206,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P05_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_01_Si.CheckedChanged
-        If Me.Quavirix_P05_02_01_Si.Checked Then
+    Private Sub Radio_P05_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_01_Si.CheckedChanged
+        If Me.Radio_P05_02_01_Si.Checked Then
 
             ' mostrar_des is called before the panel is made visible. The hide handler uses the
             ' reverse order, with ocultar_des before Visible = False.
@@ -217,9 +217,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_02_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_01_No.CheckedChanged
+    Private Sub Radio_P05_02_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_01_No.CheckedChanged
 
-        If Me.Quavirix_P05_02_01_No.Checked Then
+        If Me.Radio_P05_02_01_No.Checked Then
 
             Me.TPanel_P05_02_01.ocultar_des()
             Me.TPanel_P05_02_01.Visible = False
@@ -249,26 +249,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_02_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P05_02_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_01_Si_01_Si.CheckedChanged
         ' Si hides the second-level warning and No shows it.
-        If Me.Quavirix_P05_02_01_Si_01_Si.Checked Then Me.Control_advertencia_P05_02_01.Visible = False
+        If Me.Radio_P05_02_01_Si_01_Si.Checked Then Me.Control_advertencia_P05_02_01.Visible = False
     End Sub
 
-    Private Sub Quavirix_P05_02_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P05_02_01_Si_01_No.Checked Then Me.Control_advertencia_P05_02_01.Visible = True
+    Private Sub Radio_P05_02_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_01_Si_01_No.CheckedChanged
+        If Me.Radio_P05_02_01_Si_01_No.Checked Then Me.Control_advertencia_P05_02_01.Visible = True
     End Sub
 
-    Private Sub Quavirix_P05_02_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_01_Si_02_Si.CheckedChanged
+    Private Sub Radio_P05_02_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_01_Si_02_Si.CheckedChanged
         ' Same show-and-hide rule for the second warning of this sub-question.
-        If Me.Quavirix_P05_02_01_Si_02_Si.Checked Then Me.Control_advertencia_P05_02_02.Visible = False
+        If Me.Radio_P05_02_01_Si_02_Si.Checked Then Me.Control_advertencia_P05_02_02.Visible = False
     End Sub
 
-    Private Sub Quavirix_P05_02_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_01_Si_02_No.CheckedChanged
-        If Me.Quavirix_P05_02_01_Si_02_No.Checked Then Me.Control_advertencia_P05_02_02.Visible = True
+    Private Sub Radio_P05_02_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_01_Si_02_No.CheckedChanged
+        If Me.Radio_P05_02_01_Si_02_No.Checked Then Me.Control_advertencia_P05_02_02.Visible = True
     End Sub
 
-    Private Sub Quavirix_P05_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_03_01_Si.CheckedChanged
-        If Me.Quavirix_P05_03_01_Si.Checked Then
+    Private Sub Radio_P05_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_03_01_Si.CheckedChanged
+        If Me.Radio_P05_03_01_Si.Checked Then
 
             ' The Si answer reveals the detail panel for 05_03, calling mostrar_des before making
             ' it visible.
@@ -278,9 +278,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_03_01_No.CheckedChanged
+    Private Sub Radio_P05_03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_03_01_No.CheckedChanged
 
-        If Me.Quavirix_P05_03_01_No.Checked Then
+        If Me.Radio_P05_03_01_No.Checked Then
 
             Me.TPanel_P05_03_01.ocultar_des()
             Me.TPanel_P05_03_01.Visible = False
@@ -288,8 +288,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_03_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_03_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P05_03_01_Si_01_Si.Checked Then
+    Private Sub Radio_P05_03_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_03_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P05_03_01_Si_01_Si.Checked Then
 
             ' This nested answer shows or hides TPanel_P05_03_01_01. That panel sits inside
             ' TPanel_P05_03_01, so it only appears once the outer panel is shown.
@@ -299,9 +299,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_03_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_03_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P05_03_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_03_01_Si_01_No.CheckedChanged
 
-        If Me.Quavirix_P05_03_01_Si_01_No.Checked Then
+        If Me.Radio_P05_03_01_Si_01_No.Checked Then
 
             Me.TPanel_P05_03_01_01.ocultar_des()
             Me.TPanel_P05_03_01_01.Visible = False
@@ -309,13 +309,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P05_03_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_03_01_Si_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P05_03_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_03_01_Si_01_Si_01_Si.CheckedChanged
         ' Si on the innermost question hides the warning and No shows it.
-        If Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Checked Then Me.Control_advertencia_P05_03_01.Visible = False
+        If Me.Radio_P05_03_01_Si_01_Si_01_Si.Checked Then Me.Control_advertencia_P05_03_01.Visible = False
     End Sub
 
-    Private Sub Quavirix_P05_03_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_03_01_Si_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P05_03_01_Si_01_Si_01_No.Checked Then Me.Control_advertencia_P05_03_01.Visible = True
+    Private Sub Radio_P05_03_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_03_01_Si_01_Si_01_No.CheckedChanged
+        If Me.Radio_P05_03_01_Si_01_Si_01_No.Checked Then Me.Control_advertencia_P05_03_01.Visible = True
     End Sub
 
 
@@ -332,8 +332,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P06_inicial_01 = New controles.Groupb
         Me.Groupb_P06_inicial_02 = New controles.Groupb
         Me.Lbl_P06_inicial_02 = New Label
-        Me.Quavirix_P06_inicial_01_No = New controles.control_radio_flat
-        Me.Quavirix_P06_inicial_01_Si = New controles.control_radio_flat
+        Me.Radio_P06_inicial_01_No = New controles.control_radio_flat
+        Me.Radio_P06_inicial_01_Si = New controles.control_radio_flat
 
         Me.Panel_DB_HS_06_inicial.SuspendLayout()
         Me.Groupb_P06_inicial_01.SuspendLayout()
@@ -389,8 +389,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P06_inicial_02.BackColor = Color.White
         Me.Groupb_P06_inicial_02.BorderColor = Color.Black
         Me.Groupb_P06_inicial_02.Controls.Add(Me.Lbl_P06_inicial_02)
-        Me.Groupb_P06_inicial_02.Controls.Add(Me.Quavirix_P06_inicial_01_No)
-        Me.Groupb_P06_inicial_02.Controls.Add(Me.Quavirix_P06_inicial_01_Si)
+        Me.Groupb_P06_inicial_02.Controls.Add(Me.Radio_P06_inicial_01_No)
+        Me.Groupb_P06_inicial_02.Controls.Add(Me.Radio_P06_inicial_01_Si)
         Me.Groupb_P06_inicial_02.Font = New Font("Tahoma", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P06_inicial_02.ForeColor = Color.Black
         Me.Groupb_P06_inicial_02.Location = New Point(7, 20)
@@ -413,34 +413,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Lbl_P06_inicial_02.Text = "¿Existen fachadas en contacto con el exterior?"
 
         '
-        'Quavirix_P06_inicial_01_No
+        'Radio_P06_inicial_01_No
         '
-        Me.Quavirix_P06_inicial_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_inicial_01_No.ButtonColor = SystemColors.Control
-        Me.Quavirix_P06_inicial_01_No.FlatStyle = FlatStyle.Flat
-        Me.Quavirix_P06_inicial_01_No.Location = New Point(8, 74)
-        Me.Quavirix_P06_inicial_01_No.Name = "Quavirix_P06_inicial_01_No"
-        Me.Quavirix_P06_inicial_01_No.Size = New Size(288, 17)
-        Me.Quavirix_P06_inicial_01_No.TabIndex = 1
-        Me.Quavirix_P06_inicial_01_No.Tag = "2"
-        Me.Quavirix_P06_inicial_01_No.Text = "No"
+        Me.Radio_P06_inicial_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_inicial_01_No.ButtonColor = SystemColors.Control
+        Me.Radio_P06_inicial_01_No.FlatStyle = FlatStyle.Flat
+        Me.Radio_P06_inicial_01_No.Location = New Point(8, 74)
+        Me.Radio_P06_inicial_01_No.Name = "Radio_P06_inicial_01_No"
+        Me.Radio_P06_inicial_01_No.Size = New Size(288, 17)
+        Me.Radio_P06_inicial_01_No.TabIndex = 1
+        Me.Radio_P06_inicial_01_No.Tag = "2"
+        Me.Radio_P06_inicial_01_No.Text = "No"
 
         '
-        'Quavirix_P06_inicial_01_Si
+        'Radio_P06_inicial_01_Si
         '
-        Me.Quavirix_P06_inicial_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_inicial_01_Si.ButtonColor = SystemColors.Control
+        Me.Radio_P06_inicial_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_inicial_01_Si.ButtonColor = SystemColors.Control
         ' Si starts checked, so Yes is the default answer. Because the field has a Handles clause,
         ' setting Checked here can run the Si handler before this panel is added to the form.
-        Me.Quavirix_P06_inicial_01_Si.Checked = True
-        Me.Quavirix_P06_inicial_01_Si.FlatStyle = FlatStyle.Flat
-        Me.Quavirix_P06_inicial_01_Si.Location = New Point(8, 58)
-        Me.Quavirix_P06_inicial_01_Si.Name = "Quavirix_P06_inicial_01_Si"
-        Me.Quavirix_P06_inicial_01_Si.Size = New Size(288, 17)
-        Me.Quavirix_P06_inicial_01_Si.TabIndex = 0
-        Me.Quavirix_P06_inicial_01_Si.TabStop = True
-        Me.Quavirix_P06_inicial_01_Si.Tag = "1"
-        Me.Quavirix_P06_inicial_01_Si.Text = "Si"
+        Me.Radio_P06_inicial_01_Si.Checked = True
+        Me.Radio_P06_inicial_01_Si.FlatStyle = FlatStyle.Flat
+        Me.Radio_P06_inicial_01_Si.Location = New Point(8, 58)
+        Me.Radio_P06_inicial_01_Si.Name = "Radio_P06_inicial_01_Si"
+        Me.Radio_P06_inicial_01_Si.Size = New Size(288, 17)
+        Me.Radio_P06_inicial_01_Si.TabIndex = 0
+        Me.Radio_P06_inicial_01_Si.TabStop = True
+        Me.Radio_P06_inicial_01_Si.Tag = "1"
+        Me.Radio_P06_inicial_01_Si.Text = "Si"
 
         Me.Controls.Add(Me.Panel_DB_HS_06_inicial)
 
@@ -453,8 +453,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P06_inicial_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_inicial_01_Si.CheckedChanged
-        If Me.Quavirix_P06_inicial_01_Si.Checked Then
+    Private Sub Radio_P06_inicial_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_inicial_01_Si.CheckedChanged
+        If Me.Radio_P06_inicial_01_Si.Checked Then
             ' Same chain as for floors, fifteen panels long: inicial, 06, then 06_01 through
             ' 06_14. Each call's second argument is the previous panel in the list.
             Me.Poner_Panel(Me.Panel_DB_HS_06, Me.Panel_DB_HS_06_inicial)
@@ -479,8 +479,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P06_inicial_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_inicial_01_No.CheckedChanged
-        If Me.Quavirix_P06_inicial_01_No.Checked Then
+    Private Sub Radio_P06_inicial_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_inicial_01_No.CheckedChanged
+        If Me.Radio_P06_inicial_01_No.Checked Then
             ' No removes 06 through 06_14 and also Panel_DB_HS_69, 70 and 71, which the Si handler
             ' does not add.
             Me.Quitar_Panel(Me.Panel_DB_HS_06)
@@ -506,13 +506,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P06_01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_01_01_Si.CheckedChanged
+    Private Sub Radio_P06_01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_01_01_Si.CheckedChanged
         ' Si hides the façade warning and No shows it.
-        If Me.Quavirix_P06_01_01_Si.Checked Then Me.Control_advertencia_P06_01_01.Visible = False
+        If Me.Radio_P06_01_01_Si.Checked Then Me.Control_advertencia_P06_01_01.Visible = False
     End Sub
 
-    Private Sub Quavirix_P06_01_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_01_01_No.CheckedChanged
-        If Me.Quavirix_P06_01_01_No.Checked Then Me.Control_advertencia_P06_01_01.Visible = True
+    Private Sub Radio_P06_01_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_01_01_No.CheckedChanged
+        If Me.Radio_P06_01_01_No.Checked Then Me.Control_advertencia_P06_01_01.Visible = True
     End Sub
 
 #End Region

@@ -21,19 +21,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb212 As controles.Groupb
     Friend WithEvents Label193 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P12_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P12_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_03_No As controles.control_radio_flat
     Friend WithEvents Ckb_P12_01 As System.Windows.Forms.CheckBox
     Friend WithEvents TPanel_P12_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P12_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P12_01_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P12_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_No As controles.control_radio_flat
     Friend WithEvents Ckb_P12_02 As System.Windows.Forms.CheckBox
     Friend WithEvents TPanel_P12_01_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P12_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_13 As System.Windows.Forms.Panel
     Friend WithEvents Label194 As System.Windows.Forms.Label
     Friend WithEvents Groupb213 As controles.Groupb
@@ -56,8 +56,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb220 As controles.Groupb
     Friend WithEvents Label201 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P14_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P14_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_15 As System.Windows.Forms.Panel
     Friend WithEvents Label200 As System.Windows.Forms.Label
     Friend WithEvents Groupb221 As controles.Groupb

@@ -33,8 +33,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' being unchecked falls through the If. So the work of undoing a Si answer lives entirely in
     ''' the matching No handler, and the two must be kept as mirror images.
     ''' </summary>
-    Private Sub Quavirix_P06_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_01_Si.CheckedChanged
-        If Quavirix_P06_02_01_Si.Checked Then
+    Private Sub Radio_P06_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_01_Si.CheckedChanged
+        If Radio_P06_02_01_Si.Checked Then
             ' In this file, mostrar_des is always paired with Visible = True, and ocultar_des with
             ' Visible = False. Changing one without the other leaves a panel in a state no handler
             ' here produces.
@@ -47,8 +47,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Poner_Panel(Panel_DB_HS_06_03, Panel_DB_HS_06_02)
         End If
     End Sub
-    Private Sub Quavirix_P06_02_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_01_No.CheckedChanged
-        If Quavirix_P06_02_01_No.Checked Then
+    Private Sub Radio_P06_02_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_01_No.CheckedChanged
+        If Radio_P06_02_01_No.Checked Then
             TPanel_P06_02_01.ocultar_des() : TPanel_P06_02_01.Visible = False
             TPanel_P06_02_02.ocultar_des() : TPanel_P06_02_02.Visible = False
 
@@ -56,20 +56,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P06_02_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P06_02_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_01_Si_01_Si.CheckedChanged
         ' A No answer shows Control_advertencia_P06_02_01, and only this Si answer hides it again.
         ' The parent question's No handler does not touch the warning, so it keeps its visibility
         ' while its panel is hidden.
-        If Quavirix_P06_02_01_Si_01_Si.Checked Then Control_advertencia_P06_02_01.Visible = False
+        If Radio_P06_02_01_Si_01_Si.Checked Then Control_advertencia_P06_02_01.Visible = False
     End Sub
-    Private Sub Quavirix_P06_02_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_02_01_Si_01_No.Checked Then Control_advertencia_P06_02_01.Visible = True
+    Private Sub Radio_P06_02_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_01_Si_01_No.CheckedChanged
+        If Radio_P06_02_01_Si_01_No.Checked Then Control_advertencia_P06_02_01.Visible = True
     End Sub
-    Private Sub Quavirix_P06_02_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_01_Si_02_Si.CheckedChanged
-        If Quavirix_P06_02_01_Si_02_Si.Checked Then Control_advertencia_P06_02_02.Visible = False
+    Private Sub Radio_P06_02_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_01_Si_02_Si.CheckedChanged
+        If Radio_P06_02_01_Si_02_Si.Checked Then Control_advertencia_P06_02_02.Visible = False
     End Sub
-    Private Sub Quavirix_P06_02_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_01_Si_02_No.CheckedChanged
-        If Quavirix_P06_02_01_Si_02_No.Checked Then Control_advertencia_P06_02_02.Visible = True
+    Private Sub Radio_P06_02_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_01_Si_02_No.CheckedChanged
+        If Radio_P06_02_01_Si_02_No.Checked Then Control_advertencia_P06_02_02.Visible = True
     End Sub
 
     '**********************************************************************************
@@ -98,57 +98,57 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P06_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_Si.CheckedChanged
+    Private Sub Radio_P06_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_Si.CheckedChanged
         ' In a single-line If, every statement after Then runs only when the condition holds,
         ' including the one after the colon. So each line here shows or hides a panel only on a Si
         ' answer. Moving the Visible assignment onto its own line would make it run on every
         ' change.
-        If Quavirix_P06_03_01_Si.Checked Then TPanel_P06_03_01.mostrar_des() : TPanel_P06_03_01.Visible = True
-        If Quavirix_P06_03_01_Si.Checked Then TPanel_P06_03_02.mostrar_des() : TPanel_P06_03_02.Visible = True
+        If Radio_P06_03_01_Si.Checked Then TPanel_P06_03_01.mostrar_des() : TPanel_P06_03_01.Visible = True
+        If Radio_P06_03_01_Si.Checked Then TPanel_P06_03_02.mostrar_des() : TPanel_P06_03_02.Visible = True
 
     End Sub
     ''' <summary>
     ''' The No answer hides both follow-up panels of question 01. TPanel_P06_03_02_01 keeps the
     ''' visibility set by its own nested answer.
     ''' </summary>
-    Private Sub Quavirix_P06_03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_No.CheckedChanged
-        If Quavirix_P06_03_01_No.Checked Then TPanel_P06_03_01.ocultar_des() : TPanel_P06_03_01.Visible = False
-        If Quavirix_P06_03_01_No.Checked Then TPanel_P06_03_02.ocultar_des() : TPanel_P06_03_02.Visible = False
+    Private Sub Radio_P06_03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_No.CheckedChanged
+        If Radio_P06_03_01_No.Checked Then TPanel_P06_03_01.ocultar_des() : TPanel_P06_03_01.Visible = False
+        If Radio_P06_03_01_No.Checked Then TPanel_P06_03_02.ocultar_des() : TPanel_P06_03_02.Visible = False
 
     End Sub
     ''' <summary>
     ''' Question 02 of this panel has no follow-up panel. Its answer only shows or hides
     ''' Control_advertencia_P06_03_03.
     ''' </summary>
-    Private Sub Quavirix_P06_03_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_02_Si.CheckedChanged
-        If Quavirix_P06_03_02_Si.Checked Then Control_advertencia_P06_03_03.Visible = False
+    Private Sub Radio_P06_03_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_02_Si.CheckedChanged
+        If Radio_P06_03_02_Si.Checked Then Control_advertencia_P06_03_03.Visible = False
     End Sub
-    Private Sub Quavirix_P06_03_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_02_No.CheckedChanged
-        If Quavirix_P06_03_02_No.Checked Then Control_advertencia_P06_03_03.Visible = True
+    Private Sub Radio_P06_03_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_02_No.CheckedChanged
+        If Radio_P06_03_02_No.Checked Then Control_advertencia_P06_03_03.Visible = True
     End Sub
 
-    Private Sub Quavirix_P06_03_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_03_01_Si_01_Si.Checked Then Control_advertencia_P06_03_01.Visible = False
+    Private Sub Radio_P06_03_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_Si_01_Si.CheckedChanged
+        If Radio_P06_03_01_Si_01_Si.Checked Then Control_advertencia_P06_03_01.Visible = False
     End Sub
-    Private Sub Quavirix_P06_03_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_03_01_Si_01_No.Checked Then Control_advertencia_P06_03_01.Visible = True
+    Private Sub Radio_P06_03_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_Si_01_No.CheckedChanged
+        If Radio_P06_03_01_Si_01_No.Checked Then Control_advertencia_P06_03_01.Visible = True
     End Sub
-    Private Sub Quavirix_P06_03_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_Si_02_Si.CheckedChanged
+    Private Sub Radio_P06_03_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_Si_02_Si.CheckedChanged
         ' The nested Si_02 answer opens a further panel, TPanel_P06_03_02_01. The answer inside
         ' that panel drives Control_advertencia_P06_03_02 below.
-        If Quavirix_P06_03_01_Si_02_Si.Checked Then TPanel_P06_03_02_01.mostrar_des() : TPanel_P06_03_02_01.Visible = True
+        If Radio_P06_03_01_Si_02_Si.Checked Then TPanel_P06_03_02_01.mostrar_des() : TPanel_P06_03_02_01.Visible = True
 
     End Sub
-    Private Sub Quavirix_P06_03_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_Si_02_No.CheckedChanged
-        If Quavirix_P06_03_01_Si_02_No.Checked Then TPanel_P06_03_02_01.ocultar_des() : TPanel_P06_03_02_01.Visible = False
+    Private Sub Radio_P06_03_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_Si_02_No.CheckedChanged
+        If Radio_P06_03_01_Si_02_No.Checked Then TPanel_P06_03_02_01.ocultar_des() : TPanel_P06_03_02_01.Visible = False
 
     End Sub
 
-    Private Sub Quavirix_P06_03_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_Si_02_Si_01_Si.CheckedChanged
-        If Quavirix_P06_03_01_Si_02_Si_01_Si.Checked Then Control_advertencia_P06_03_02.Visible = False
+    Private Sub Radio_P06_03_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_Si_02_Si_01_Si.CheckedChanged
+        If Radio_P06_03_01_Si_02_Si_01_Si.Checked Then Control_advertencia_P06_03_02.Visible = False
     End Sub
-    Private Sub Quavirix_P06_03_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_03_01_Si_02_Si_01_No.CheckedChanged
-        If Quavirix_P06_03_01_Si_02_Si_01_No.Checked Then Control_advertencia_P06_03_02.Visible = True
+    Private Sub Radio_P06_03_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_03_01_Si_02_Si_01_No.CheckedChanged
+        If Radio_P06_03_01_Si_02_Si_01_No.Checked Then Control_advertencia_P06_03_02.Visible = True
     End Sub
 
 
@@ -157,28 +157,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     '    Panel_DB_HS_06_04
     '
     '**********************************************************************************
-    Private Sub Quavirix_P06_04_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_04_01_Si.CheckedChanged
+    Private Sub Radio_P06_04_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_04_01_Si.CheckedChanged
         ' A Si answer shows the follow-up panel and adds Panel_DB_HS_06_05, passing
         ' Panel_DB_HS_06_04 as the second argument. The No handler below hides the panel and
         ' removes Panel_DB_HS_06_05.
-        If Quavirix_P06_04_01_Si.Checked Then
+        If Radio_P06_04_01_Si.Checked Then
             TPanel_P06_04_01.mostrar_des() : TPanel_P06_04_01.Visible = True
 
             Poner_Panel(Panel_DB_HS_06_05, Panel_DB_HS_06_04)
         End If
     End Sub
-    Private Sub Quavirix_P06_04_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_04_01_No.CheckedChanged
-        If Quavirix_P06_04_01_No.Checked Then
+    Private Sub Radio_P06_04_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_04_01_No.CheckedChanged
+        If Radio_P06_04_01_No.Checked Then
             TPanel_P06_04_01.ocultar_des() : TPanel_P06_04_01.Visible = False
 
             Quitar_Panel(Panel_DB_HS_06_05)
         End If
     End Sub
-    Private Sub Quavirix_P06_04_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_04_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_04_01_Si_01_Si.Checked Then Control_advertencia_P06_04_01.Visible = False
+    Private Sub Radio_P06_04_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_04_01_Si_01_Si.CheckedChanged
+        If Radio_P06_04_01_Si_01_Si.Checked Then Control_advertencia_P06_04_01.Visible = False
     End Sub
-    Private Sub Quavirix_P06_04_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_04_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_04_01_Si_01_No.Checked Then Control_advertencia_P06_04_01.Visible = True
+    Private Sub Radio_P06_04_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_04_01_Si_01_No.CheckedChanged
+        If Radio_P06_04_01_Si_01_No.Checked Then Control_advertencia_P06_04_01.Visible = True
     End Sub
 
     '**********************************************************************************
@@ -206,15 +206,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P06_05_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_Si.CheckedChanged
-        If Quavirix_P06_05_01_Si.Checked Then
+    Private Sub Radio_P06_05_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_Si.CheckedChanged
+        If Radio_P06_05_01_Si.Checked Then
 
             TPanel_P06_05_01.mostrar_des() : TPanel_P06_05_01.Visible = True
             ' Re-answering Si restores the follow-up panel only if the nested No answer is already
             ' checked. The No handler below hides TPanel_P06_05_01_01 together with its parent,
             ' while the nested answer keeps its value. Without this check, answering No then Si
             ' would leave the follow-up hidden even though its question still reads No.
-            If Quavirix_P06_05_01_Si_01_No.Checked Then
+            If Radio_P06_05_01_Si_01_No.Checked Then
                 TPanel_P06_05_01_01.mostrar_des() : TPanel_P06_05_01_01.Visible = True
             End If
         End If
@@ -223,8 +223,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The No answer also hides TPanel_P06_05_01_01, so that the Si handler above can rebuild it
     ''' from the nested answer.
     ''' </summary>
-    Private Sub Quavirix_P06_05_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_No.CheckedChanged
-        If Quavirix_P06_05_01_No.Checked Then
+    Private Sub Radio_P06_05_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_No.CheckedChanged
+        If Radio_P06_05_01_No.Checked Then
             TPanel_P06_05_01.ocultar_des() : TPanel_P06_05_01.Visible = False
             TPanel_P06_05_01_01.ocultar_des() : TPanel_P06_05_01_01.Visible = False
         End If
@@ -234,13 +234,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' At this level the No answer opens the follow-up panel and Si closes it, the reverse of the
     ''' other questions in this file.
     ''' </summary>
-    Private Sub Quavirix_P06_05_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_05_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_05_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_Si_01_Si.CheckedChanged
+        If Radio_P06_05_01_Si_01_Si.Checked Then
             TPanel_P06_05_01_01.ocultar_des() : TPanel_P06_05_01_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_05_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_05_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_05_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_Si_01_No.CheckedChanged
+        If Radio_P06_05_01_Si_01_No.Checked Then
             TPanel_P06_05_01_01.mostrar_des() : TPanel_P06_05_01_01.Visible = True
         End If
     End Sub
@@ -249,22 +249,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' On the third level, Si hides TPanel_P06_05_01_01_01 and No shows it. The answer inside that
     ''' panel then drives Control_advertencia_P06_05_01.
     ''' </summary>
-    Private Sub Quavirix_P06_05_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_Si_01_No_01_Si.CheckedChanged
-        If Quavirix_P06_05_01_Si_01_No_01_Si.Checked Then
+    Private Sub Radio_P06_05_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_Si_01_No_01_Si.CheckedChanged
+        If Radio_P06_05_01_Si_01_No_01_Si.Checked Then
             TPanel_P06_05_01_01_01.ocultar_des() : TPanel_P06_05_01_01_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_05_01_Si_01_No_01_NO_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_Si_01_No_01_No.CheckedChanged
-        If Quavirix_P06_05_01_Si_01_No_01_No.Checked Then
+    Private Sub Radio_P06_05_01_Si_01_No_01_NO_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_Si_01_No_01_No.CheckedChanged
+        If Radio_P06_05_01_Si_01_No_01_No.Checked Then
             TPanel_P06_05_01_01_01.mostrar_des() : TPanel_P06_05_01_01_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P06_05_01_Si_01_No_01_No_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_Si_01_No_01_No_01_Si.CheckedChanged
-        If Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Checked Then Control_advertencia_P06_05_01.Visible = False
+    Private Sub Radio_P06_05_01_Si_01_No_01_No_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_Si_01_No_01_No_01_Si.CheckedChanged
+        If Radio_P06_05_01_Si_01_No_01_No_01_Si.Checked Then Control_advertencia_P06_05_01.Visible = False
     End Sub
-    Private Sub Quavirix_P06_05_01_Si_01_No_01_No_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_05_01_Si_01_No_01_No_01_No.CheckedChanged
-        If Quavirix_P06_05_01_Si_01_No_01_No_01_No.Checked Then Control_advertencia_P06_05_01.Visible = True
+    Private Sub Radio_P06_05_01_Si_01_No_01_No_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_05_01_Si_01_No_01_No_01_No.CheckedChanged
+        If Radio_P06_05_01_Si_01_No_01_No_01_No.Checked Then Control_advertencia_P06_05_01.Visible = True
     End Sub
 
     '**********************************************************************************
@@ -288,18 +288,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P06_06_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si.CheckedChanged
-        If Quavirix_P06_06_01_Si.Checked Then
+    Private Sub Radio_P06_06_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si.CheckedChanged
+        If Radio_P06_06_01_Si.Checked Then
             TPanel_P06_06_01.mostrar_des() : TPanel_P06_06_01.Visible = True
             ' The nested answer survives a No on the parent, so on Si the two follow-up panels are
             ' rebuilt from it. A nested Si shows TPanel_P06_06_01_01 and a nested No shows
             ' TPanel_P06_06_01_02, so exactly one ends up visible. If neither nested button is
             ' checked, both keep their current visibility.
-            If Quavirix_P06_06_01_Si_01_Si.Checked Then
+            If Radio_P06_06_01_Si_01_Si.Checked Then
                 TPanel_P06_06_01_02.ocultar_des() : TPanel_P06_06_01_02.Visible = False
                 TPanel_P06_06_01_01.mostrar_des() : TPanel_P06_06_01_01.Visible = True
             End If
-            If Quavirix_P06_06_01_Si_01_No.Checked Then
+            If Radio_P06_06_01_Si_01_No.Checked Then
                 TPanel_P06_06_01_01.ocultar_des() : TPanel_P06_06_01_01.Visible = False
                 TPanel_P06_06_01_02.mostrar_des() : TPanel_P06_06_01_02.Visible = True
 
@@ -308,10 +308,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Poner_Panel(Panel_DB_HS_06_07, Panel_DB_HS_06_06)
         End If
     End Sub
-    Private Sub Quavirix_P06_06_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_No.CheckedChanged
+    Private Sub Radio_P06_06_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_No.CheckedChanged
         ' The No answer hides the question's panel and both follow-up panels, then removes
         ' Panel_DB_HS_06_07. This undoes everything the Si handler above does.
-        If Quavirix_P06_06_01_No.Checked Then
+        If Radio_P06_06_01_No.Checked Then
             TPanel_P06_06_01.ocultar_des() : TPanel_P06_06_01.Visible = False
             TPanel_P06_06_01_01.ocultar_des() : TPanel_P06_06_01_01.Visible = False
             TPanel_P06_06_01_02.ocultar_des() : TPanel_P06_06_01_02.Visible = False
@@ -320,8 +320,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P06_06_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_06_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_Si.CheckedChanged
+        If Radio_P06_06_01_Si_01_Si.Checked Then
             ' The panel for the other answer is hidden before this one is shown, so
             ' TPanel_P06_06_01_01 and TPanel_P06_06_01_02 are never visible together. The parent's
             ' Si handler and the nested No handler below follow the same order.
@@ -329,32 +329,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P06_06_01_01.mostrar_des() : TPanel_P06_06_01_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_06_01_Si_01_NO_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_06_01_Si_01_NO_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_No.CheckedChanged
+        If Radio_P06_06_01_Si_01_No.Checked Then
             TPanel_P06_06_01_01.ocultar_des() : TPanel_P06_06_01_01.Visible = False
             TPanel_P06_06_01_02.mostrar_des() : TPanel_P06_06_01_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P06_06_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_Si_01_Si.Checked Then Control_advertencia_P06_06_01.Visible = False
+    Private Sub Radio_P06_06_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_Si_01_Si.CheckedChanged
+        If Radio_P06_06_01_Si_01_Si_01_Si.Checked Then Control_advertencia_P06_06_01.Visible = False
     End Sub
-    Private Sub Quavirix_P06_06_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_Si_01_No.Checked Then Control_advertencia_P06_06_01.Visible = True
-    End Sub
-
-    Private Sub Quavirix_P06_06_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_No_01_Si.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_No_01_Si.Checked Then TPanel_P06_06_01_02_01.mostrar_des() : TPanel_P06_06_01_02_01.Visible = True
-    End Sub
-    Private Sub Quavirix_P06_06_01_Si_01_No_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_No_01_No.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_No_01_No.Checked Then TPanel_P06_06_01_02_01.ocultar_des() : TPanel_P06_06_01_02_01.Visible = False
+    Private Sub Radio_P06_06_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_Si_01_No.CheckedChanged
+        If Radio_P06_06_01_Si_01_Si_01_No.Checked Then Control_advertencia_P06_06_01.Visible = True
     End Sub
 
-    Private Sub Quavirix_P06_06_01_Si_01_No_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Checked Then Control_advertencia_P06_06_02.Visible = False
+    Private Sub Radio_P06_06_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_No_01_Si.CheckedChanged
+        If Radio_P06_06_01_Si_01_No_01_Si.Checked Then TPanel_P06_06_01_02_01.mostrar_des() : TPanel_P06_06_01_02_01.Visible = True
     End Sub
-    Private Sub Quavirix_P06_06_01_Si_01_No_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_06_01_Si_01_No_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_06_01_Si_01_No_01_Si_01_No.Checked Then Control_advertencia_P06_06_02.Visible = True
+    Private Sub Radio_P06_06_01_Si_01_No_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_No_01_No.CheckedChanged
+        If Radio_P06_06_01_Si_01_No_01_No.Checked Then TPanel_P06_06_01_02_01.ocultar_des() : TPanel_P06_06_01_02_01.Visible = False
+    End Sub
+
+    Private Sub Radio_P06_06_01_Si_01_No_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_No_01_Si_01_Si.CheckedChanged
+        If Radio_P06_06_01_Si_01_No_01_Si_01_Si.Checked Then Control_advertencia_P06_06_02.Visible = False
+    End Sub
+    Private Sub Radio_P06_06_01_Si_01_No_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_06_01_Si_01_No_01_Si_01_No.CheckedChanged
+        If Radio_P06_06_01_Si_01_No_01_Si_01_No.Checked Then Control_advertencia_P06_06_02.Visible = True
     End Sub
 
     '**********************************************************************************
@@ -379,40 +379,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Panel_DB_HS_06_07 holds two independent questions, 01 and 02, each with its own follow-up
     ''' panel and warning. Neither adds nor removes a later panel.
     ''' </summary>
-    Private Sub Quavirix_P06_07_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_01_Si.CheckedChanged
-        If Quavirix_P06_07_01_Si.Checked Then
+    Private Sub Radio_P06_07_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_01_Si.CheckedChanged
+        If Radio_P06_07_01_Si.Checked Then
             TPanel_P06_07_01.mostrar_des() : TPanel_P06_07_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_07_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_01_No.CheckedChanged
-        If Quavirix_P06_07_01_No.Checked Then
+    Private Sub Radio_P06_07_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_01_No.CheckedChanged
+        If Radio_P06_07_01_No.Checked Then
             TPanel_P06_07_01.ocultar_des() : TPanel_P06_07_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P06_07_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_02_Si.CheckedChanged
-        If Quavirix_P06_07_02_Si.Checked Then
+    Private Sub Radio_P06_07_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_02_Si.CheckedChanged
+        If Radio_P06_07_02_Si.Checked Then
             TPanel_P06_07_02.mostrar_des() : TPanel_P06_07_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_07_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_02_No.CheckedChanged
-        If Quavirix_P06_07_02_No.Checked Then
+    Private Sub Radio_P06_07_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_02_No.CheckedChanged
+        If Radio_P06_07_02_No.Checked Then
             TPanel_P06_07_02.ocultar_des() : TPanel_P06_07_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P06_07_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_07_01_Si_01_Si.Checked Then Control_advertencia_P06_07_01.Visible = False
+    Private Sub Radio_P06_07_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_01_Si_01_Si.CheckedChanged
+        If Radio_P06_07_01_Si_01_Si.Checked Then Control_advertencia_P06_07_01.Visible = False
     End Sub
-    Private Sub Quavirix_P06_07_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_07_01_Si_01_No.Checked Then Control_advertencia_P06_07_01.Visible = True
+    Private Sub Radio_P06_07_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_01_Si_01_No.CheckedChanged
+        If Radio_P06_07_01_Si_01_No.Checked Then Control_advertencia_P06_07_01.Visible = True
     End Sub
 
-    Private Sub Quavirix_P06_07_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_02_Si_01_Si.CheckedChanged
-        If Quavirix_P06_07_02_Si_01_Si.Checked Then Control_advertencia_P06_07_02.Visible = False
+    Private Sub Radio_P06_07_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_02_Si_01_Si.CheckedChanged
+        If Radio_P06_07_02_Si_01_Si.Checked Then Control_advertencia_P06_07_02.Visible = False
     End Sub
-    Private Sub Quavirix_P06_07_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_07_02_Si_01_No.CheckedChanged
-        If Quavirix_P06_07_02_Si_01_No.Checked Then Control_advertencia_P06_07_02.Visible = True
+    Private Sub Radio_P06_07_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_07_02_Si_01_No.CheckedChanged
+        If Radio_P06_07_02_Si_01_No.Checked Then Control_advertencia_P06_07_02.Visible = True
     End Sub
 
     '**********************************************************************************
@@ -435,15 +435,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P06_08_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si.CheckedChanged
-        If Quavirix_P06_08_01_Si.Checked Then
+    Private Sub Radio_P06_08_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si.CheckedChanged
+        If Radio_P06_08_01_Si.Checked Then
             TPanel_P06_08_01.mostrar_des() : TPanel_P06_08_01.Visible = True
 
             ' This is the same restoration as for Panel_DB_HS_06_05. The No handler hides both
             ' follow-up panels, so they are shown again here only while the nested Si answer is
             ' still checked. A nested No takes no branch, and the panels keep whatever visibility
             ' they had.
-            If Quavirix_P06_08_01_Si_01_Si.Checked Then
+            If Radio_P06_08_01_Si_01_Si.Checked Then
                 TPanel_P06_08_01_01.mostrar_des() : TPanel_P06_08_01_01.Visible = True
                 TPanel_P06_08_01_02.mostrar_des() : TPanel_P06_08_01_02.Visible = True
             End If
@@ -454,8 +454,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The No answer hides the question's panel and both follow-up panels. The Si handler above
     ''' shows the follow-ups again only while the nested Si answer is checked.
     ''' </summary>
-    Private Sub Quavirix_P06_08_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_No.CheckedChanged
-        If Quavirix_P06_08_01_No.Checked Then
+    Private Sub Radio_P06_08_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_No.CheckedChanged
+        If Radio_P06_08_01_No.Checked Then
             TPanel_P06_08_01.ocultar_des() : TPanel_P06_08_01.Visible = False
             TPanel_P06_08_01_01.ocultar_des() : TPanel_P06_08_01_01.Visible = False
             TPanel_P06_08_01_02.ocultar_des() : TPanel_P06_08_01_02.Visible = False
@@ -463,26 +463,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P06_08_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si.Checked Then
             TPanel_P06_08_01_01.mostrar_des() : TPanel_P06_08_01_01.Visible = True
             TPanel_P06_08_01_02.mostrar_des() : TPanel_P06_08_01_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_08_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_No.CheckedChanged
+        If Radio_P06_08_01_Si_01_No.Checked Then
             TPanel_P06_08_01_01.ocultar_des() : TPanel_P06_08_01_01.Visible = False
             TPanel_P06_08_01_02.ocultar_des() : TPanel_P06_08_01_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P06_08_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_01_Si.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_01_Si.Checked Then
             TPanel_P06_08_01_01_01.mostrar_des() : TPanel_P06_08_01_01_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_08_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_01_No.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_01_No.Checked Then
             TPanel_P06_08_01_01_01.ocultar_des() : TPanel_P06_08_01_01_01.Visible = False
         End If
     End Sub
@@ -492,34 +492,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Each drives its own warning: this one Control_advertencia_P06_08_02, the other
     ''' Control_advertencia_P06_08_01.
     ''' </summary>
-    Private Sub Quavirix_P06_08_01_Si_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_02_Si.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_02_Si.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_02_Si.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_02_Si.Checked Then
             TPanel_P06_08_01_02_01.mostrar_des() : TPanel_P06_08_01_02_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_08_01_Si_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_02_No.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_02_No.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_02_No.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_02_No.Checked Then
             TPanel_P06_08_01_02_01.ocultar_des() : TPanel_P06_08_01_02_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_01_Si_01_Si.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Checked Then
             Control_advertencia_P06_08_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_08_01_Si_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_01_Si_01_No.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_01_Si_01_No.Checked Then
             Control_advertencia_P06_08_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_02_Si_01_Si.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Checked Then
             Control_advertencia_P06_08_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_08_01_Si_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.CheckedChanged
-        If Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.Checked Then
+    Private Sub Radio_P06_08_01_Si_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_08_01_Si_01_Si_02_Si_01_No.CheckedChanged
+        If Radio_P06_08_01_Si_01_Si_02_Si_01_No.Checked Then
             Control_advertencia_P06_08_02.Visible = True
         End If
     End Sub
@@ -548,8 +548,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' A Si answer shows all three follow-up panels of this question at once.
     ''' </summary>
-    Private Sub Quavirix_P06_09_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_Si.CheckedChanged
-        If Quavirix_P06_09_01_Si.Checked Then
+    Private Sub Radio_P06_09_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_Si.CheckedChanged
+        If Radio_P06_09_01_Si.Checked Then
             TPanel_P06_09_01.mostrar_des() : TPanel_P06_09_01.Visible = True
             TPanel_P06_09_02.mostrar_des() : TPanel_P06_09_02.Visible = True
             TPanel_P06_09_03.mostrar_des() : TPanel_P06_09_03.Visible = True

@@ -13,45 +13,45 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label209 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_16 As System.Windows.Forms.Panel
     Friend WithEvents TPanel_P16_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P16_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P16_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P16_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P16_01 As controles.Control_informacion
     Friend WithEvents TPanel_P16_02_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P16_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P16_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P16_02 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P16_01 As controles.control_advertencia
     Friend WithEvents TPanel_P16_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P16_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P16_03_01 As controles.TransPanel
     Friend WithEvents Control_informacion_P16_03 As controles.Control_informacion
-    Friend WithEvents Quavirix_P16_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P16_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P13_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P13_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P13_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P07_01 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P07_02 As controles.control_advertencia
 End Class

@@ -28,8 +28,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' state of every later answer, so panels reappear as they were answered. The order of the
     ''' blocks matters because later anchors are chosen by checking paneles.
     ''' </summary>
-    Private Sub Quavirix_P07_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_Si.CheckedChanged
-        If Quavirix_P07_01_Si.Checked Then
+    Private Sub Radio_P07_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_Si.CheckedChanged
+        If Radio_P07_01_Si.Checked Then
 
             TPanel_P07_01.mostrar_des()
             TPanel_P07_01.Visible = True
@@ -60,7 +60,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Poner_Panel(Panel_DB_HS_24, Panel_DB_HS_19)
             Poner_Panel(Panel_DB_HS_25, Panel_DB_HS_24)
 
-            'Panel 25 : Quavirix_P25_02_Si
+            'Panel 25 : Radio_P25_02_Si
 
 
             If Ckb_P12_01.Checked Then
@@ -73,7 +73,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                 Poner_Panel(Panel_DB_HS_27, Panel_DB_HS_25)
 
-                'Panel 27 : Quavirix_P27_01_Si
+                'Panel 27 : Radio_P27_01_Si
 
                 Poner_Panel(Panel_DB_HS_29, Panel_DB_HS_27)
                 'POner doble cubierta
@@ -81,23 +81,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                 Poner_Panel(Panel_DB_HS_35, Panel_DB_HS_33)
 
-                'Panel 35 : Quavirix_P35_01_Si
+                'Panel 35 : Radio_P35_01_Si
                 Poner_Panel(Panel_DB_HS_36, Panel_DB_HS_35)
-                'Panel 36 : Quavirix_P36_01_Si
+                'Panel 36 : Radio_P36_01_Si
                 Poner_Panel(Panel_DB_HS_37, Panel_DB_HS_36)
 
                 ' Panel 26 sits between 25 and 27 only when question 25_02 is answered yes. It is
                 ' removed otherwise, so a stale 26 does not survive a rebuild.
-                If (Quavirix_P25_02_Si.Checked) Then
+                If (Radio_P25_02_Si.Checked) Then
                     Poner_Panel(Panel_DB_HS_26, Panel_DB_HS_25)
                 Else
                     Quitar_Panel(Panel_DB_HS_26)
                 End If
 
 
-                'Panel 26 : Quavirix_P26_01_Si
+                'Panel 26 : Radio_P26_01_Si
 
-                If (Quavirix_P27_01_Si.Checked) Then
+                If (Radio_P27_01_Si.Checked) Then
                     Poner_Panel(Panel_DB_HS_28, Panel_DB_HS_27)
                 Else
                     Quitar_Panel(Panel_DB_HS_28)
@@ -105,7 +105,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                 ' Panels 30, 31 and 32 are chained after 29 in that order. A no answer removes all
                 ' three together.
-                If (Quavirix_P29_02_Si.Checked) Then
+                If (Radio_P29_02_Si.Checked) Then
                     Poner_Panel(Panel_DB_HS_30, Panel_DB_HS_29)
 
                     Poner_Panel(Panel_DB_HS_31, Panel_DB_HS_30)
@@ -125,16 +125,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 ' If the question 33 answer is not yes, which includes neither option being
                 ' chosen, the inner question box 01_01_01 is shown directly. The 01_01 box is
                 ' skipped.
-                If ((Quavirix_P33_01_Si.Checked)) Then
+                If ((Radio_P33_01_Si.Checked)) Then
                     TPanel_P33_01_01.mostrar_des()
                     TPanel_P33_01_01.Visible = True
-                    If ((Quavirix_P33_01_Si_01_Si.Checked)) Then
+                    If ((Radio_P33_01_Si_01_Si.Checked)) Then
                         TPanel_P33_01_01_01.mostrar_des()
                         TPanel_P33_01_01_01.Visible = True
 
                         ' Panel 34 appears only when the innermost answer is yes. Any other state,
                         ' including no answer, shows the warning and removes 34.
-                        If ((Quavirix_P33_01_Si_01_Si_01_Si.Checked)) Then
+                        If ((Radio_P33_01_Si_01_Si_01_Si.Checked)) Then
                             Control_advertencia_P33_01.Visible = False
                             Poner_Panel(Panel_DB_HS_34, Panel_DB_HS_33)
 
@@ -143,11 +143,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                             Control_advertencia_P33_01.Visible = True
                             Quitar_Panel(Panel_DB_HS_34)
                         End If
-                    ElseIf ((Quavirix_P33_01_Si_01_No.Checked)) Then
+                    ElseIf ((Radio_P33_01_Si_01_No.Checked)) Then
                         ' This reuses the handler logic for the middle answer being no. If neither
                         ' middle option is checked, panel 34 and the warning are left as they
                         ' were.
-                        Sub_Quavirix_P33_01_Si_01_No()
+                        Sub_Radio_P33_01_Si_01_No()
                     End If
 
                 Else
@@ -156,7 +156,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     TPanel_P33_01_01_01.mostrar_des()
                     TPanel_P33_01_01_01.Visible = True
 
-                    If ((Quavirix_P33_01_Si_01_Si_01_Si.Checked)) Then
+                    If ((Radio_P33_01_Si_01_Si_01_Si.Checked)) Then
                         Control_advertencia_P33_01.Visible = False
                         Poner_Panel(Panel_DB_HS_34, Panel_DB_HS_33)
 
@@ -229,7 +229,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 ' inserted after 47, between 47 and 49.
                 Poner_Panel(Panel_DB_HS_49, Panel_DB_HS_47)
 
-                If (Quavirix_P47_01_Si.Checked) Then
+                If (Radio_P47_01_Si.Checked) Then
                     TPanel_P47_01_01.mostrar_des()
                     TPanel_P47_01_01.Visible = True
 
@@ -363,7 +363,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             ' Panels 20 to 23 exist only when question 19 is answered yes. Their sub-panels are
             ' handled inside this branch so they are never placed without their anchors.
-            If (Quavirix_P19_01_Si.Checked) Then
+            If (Radio_P19_01_Si.Checked) Then
                 TPanel_P19_01_01.mostrar_des()
                 TPanel_P19_01_01.Visible = True
 
@@ -378,7 +378,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                 Poner_Panel(Panel_DB_HS_23, Panel_DB_HS_22)
 
-                If (Quavirix_P22_01_Si.Checked) Then
+                If (Radio_P22_01_Si.Checked) Then
                     TPanel_P22_01_01.mostrar_des()
                     TPanel_P22_01_01.Visible = True
 
@@ -413,7 +413,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                 ' Panel 23_01 needs both question 23_01 answered yes and Ckb_P23_01 checked.
                 ' Either one missing removes it.
-                If (Quavirix_P23_01_Si.Checked) Then
+                If (Radio_P23_01_Si.Checked) Then
                     TPanel_P23_01_01.mostrar_des()
                     TPanel_P23_01_01.Visible = True
 
@@ -456,8 +456,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' sub-panels, whatever the other answers are. Panel 07 itself stays, and only its two
     ''' sub-question boxes are hidden.
     ''' </summary>
-    Private Sub Quavirix_P07_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_No.CheckedChanged
-        If Quavirix_P07_01_No.Checked Then
+    Private Sub Radio_P07_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_No.CheckedChanged
+        If Radio_P07_01_No.Checked Then
 
             TPanel_P07_01.ocultar_des()
             TPanel_P07_01.Visible = False
@@ -536,16 +536,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' one branch. Yes hides the warning and no shows it. With neither option chosen, the warning
     ''' keeps its last state.
     ''' </summary>
-    Private Sub Quavirix_P07_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_Si_01_Si.CheckedChanged
-        If Quavirix_P07_01_Si_01_Si.Checked Then
+    Private Sub Radio_P07_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_Si_01_Si.CheckedChanged
+        If Radio_P07_01_Si_01_Si.Checked Then
             Control_advertencia_P07_01.Visible = False
 
         End If
     End Sub
 
 
-    Private Sub Quavirix_P07_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_Si_01_No.CheckedChanged
-        If Quavirix_P07_01_Si_01_No.Checked Then
+    Private Sub Radio_P07_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_Si_01_No.CheckedChanged
+        If Radio_P07_01_Si_01_No.Checked Then
             Control_advertencia_P07_01.Visible = True
 
         End If
@@ -556,16 +556,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The sub-question box is shown or hidden together with its content. The matching no handler
     ''' undoes both steps.
     ''' </summary>
-    Private Sub Quavirix_P07_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_Si_02_Si.CheckedChanged
-        If Quavirix_P07_01_Si_02_Si.Checked Then
+    Private Sub Radio_P07_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_Si_02_Si.CheckedChanged
+        If Radio_P07_01_Si_02_Si.Checked Then
             TPanel_P07_02_01.mostrar_des()
             TPanel_P07_02_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P07_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_Si_02_No.CheckedChanged
-        If Quavirix_P07_01_Si_02_No.Checked Then
+    Private Sub Radio_P07_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_Si_02_No.CheckedChanged
+        If Radio_P07_01_Si_02_No.Checked Then
             TPanel_P07_02_01.ocultar_des()
             TPanel_P07_02_01.Visible = False
 
@@ -573,15 +573,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Quavirix_P07_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_Si_02_Si_01_Si.CheckedChanged
-        If Quavirix_P07_01_Si_02_Si_01_Si.Checked Then
+    Private Sub Radio_P07_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_Si_02_Si_01_Si.CheckedChanged
+        If Radio_P07_01_Si_02_Si_01_Si.Checked Then
             Control_advertencia_P07_02.Visible = False
         End If
     End Sub
 
 
-    Private Sub Quavirix_P07_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_Si_02_Si_01_No.CheckedChanged
-        If Quavirix_P07_01_Si_02_Si_01_No.Checked Then
+    Private Sub Radio_P07_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_Si_02_Si_01_No.CheckedChanged
+        If Radio_P07_01_Si_02_Si_01_No.Checked Then
             Control_advertencia_P07_02.Visible = True
         End If
     End Sub
@@ -612,8 +612,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' A yes answer to 08_01 shows both of its follow-up question boxes. The no handler hides both,
     ''' leaving their warnings as they were.
     ''' </summary>
-    Private Sub Quavirix_P08_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si.CheckedChanged
-        If Quavirix_P08_01_Si.Checked Then
+    Private Sub Radio_P08_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_Si.CheckedChanged
+        If Radio_P08_01_Si.Checked Then
             TPanel_P08_01_01.mostrar_des()
             TPanel_P08_01_01.Visible = True
             TPanel_P08_01_02.mostrar_des()
@@ -622,8 +622,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P08_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_No.CheckedChanged
-        If Quavirix_P08_01_No.Checked Then
+    Private Sub Radio_P08_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_No.CheckedChanged
+        If Radio_P08_01_No.Checked Then
             TPanel_P08_01_01.ocultar_des()
             TPanel_P08_01_01.Visible = False
             TPanel_P08_01_02.ocultar_des()
@@ -634,38 +634,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 
 
-    Private Sub Quavirix_P08_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si_01_Si.CheckedChanged
-        If Quavirix_P08_01_Si_01_Si.Checked Then
+    Private Sub Radio_P08_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_Si_01_Si.CheckedChanged
+        If Radio_P08_01_Si_01_Si.Checked Then
             Control_advertencia_P08_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P08_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si_01_No.CheckedChanged
-        If Quavirix_P08_01_Si_01_No.Checked Then
+    Private Sub Radio_P08_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_Si_01_No.CheckedChanged
+        If Radio_P08_01_Si_01_No.Checked Then
             Control_advertencia_P08_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P08_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si_02_Si.CheckedChanged
-        If Quavirix_P08_01_Si_02_Si.Checked Then
+    Private Sub Radio_P08_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_Si_02_Si.CheckedChanged
+        If Radio_P08_01_Si_02_Si.Checked Then
             Control_advertencia_P08_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P08_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si_02_No.CheckedChanged
-        If Quavirix_P08_01_Si_02_No.Checked Then
+    Private Sub Radio_P08_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_Si_02_No.CheckedChanged
+        If Radio_P08_01_Si_02_No.Checked Then
             Control_advertencia_P08_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P08_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_02_Si.CheckedChanged
-        If Quavirix_P08_02_Si.Checked Then
+    Private Sub Radio_P08_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_02_Si.CheckedChanged
+        If Radio_P08_02_Si.Checked Then
             Control_advertencia_P08_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P08_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_02_No.CheckedChanged
-        If Quavirix_P08_02_No.Checked Then
+    Private Sub Radio_P08_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_02_No.CheckedChanged
+        If Radio_P08_02_No.Checked Then
             Control_advertencia_P08_03.Visible = True
         End If
     End Sub
@@ -673,30 +673,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Question 08_03 has a single follow-up box, and its answer drives warning P08_04.
     ''' </summary>
-    Private Sub Quavirix_P08_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_03_Si.CheckedChanged
-        If Quavirix_P08_03_Si.Checked Then
+    Private Sub Radio_P08_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_03_Si.CheckedChanged
+        If Radio_P08_03_Si.Checked Then
             TPanel_P08_03_01.mostrar_des()
             TPanel_P08_03_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P08_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_03_No.CheckedChanged
-        If Quavirix_P08_03_No.Checked Then
+    Private Sub Radio_P08_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_03_No.CheckedChanged
+        If Radio_P08_03_No.Checked Then
             TPanel_P08_03_01.ocultar_des()
             TPanel_P08_03_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P08_03_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_03_Si_01_Si.CheckedChanged
-        If Quavirix_P08_03_Si_01_Si.Checked Then
+    Private Sub Radio_P08_03_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_03_Si_01_Si.CheckedChanged
+        If Radio_P08_03_Si_01_Si.Checked Then
             Control_advertencia_P08_04.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P08_03_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_03_Si_01_No.CheckedChanged
-        If Quavirix_P08_03_Si_01_No.Checked Then
+    Private Sub Radio_P08_03_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_03_Si_01_No.CheckedChanged
+        If Radio_P08_03_Si_01_No.Checked Then
             Control_advertencia_P08_04.Visible = True
         End If
     End Sub
@@ -722,30 +722,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P09_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_Si.CheckedChanged
-        If Quavirix_P09_01_Si.Checked Then
+    Private Sub Radio_P09_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_Si.CheckedChanged
+        If Radio_P09_01_Si.Checked Then
             TPanel_P09_01_01.mostrar_des()
             TPanel_P09_01_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P09_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_No.CheckedChanged
-        If Quavirix_P09_01_No.Checked Then
+    Private Sub Radio_P09_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_No.CheckedChanged
+        If Radio_P09_01_No.Checked Then
             TPanel_P09_01_01.ocultar_des()
             TPanel_P09_01_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P09_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_Si_01_Si.CheckedChanged
-        If Quavirix_P09_01_Si_01_Si.Checked Then
+    Private Sub Radio_P09_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_Si_01_Si.CheckedChanged
+        If Radio_P09_01_Si_01_Si.Checked Then
             Control_advertencia_P09_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P09_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_Si_01_No.CheckedChanged
-        If Quavirix_P09_01_Si_01_No.Checked Then
+    Private Sub Radio_P09_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_Si_01_No.CheckedChanged
+        If Radio_P09_01_Si_01_No.Checked Then
             Control_advertencia_P09_01.Visible = True
         End If
     End Sub
@@ -777,47 +777,47 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Each question in panel 10 toggles only its own follow-up box. These handlers change no
     ''' panels and no warnings.
     ''' </summary>
-    Private Sub Quavirix_P10_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_Si.CheckedChanged
-        If Quavirix_P10_01_Si.Checked Then
+    Private Sub Radio_P10_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_01_Si.CheckedChanged
+        If Radio_P10_01_Si.Checked Then
             TPanel_P10_01_01.mostrar_des()
             TPanel_P10_01_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P10_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_No.CheckedChanged
-        If Quavirix_P10_01_No.Checked Then
+    Private Sub Radio_P10_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_01_No.CheckedChanged
+        If Radio_P10_01_No.Checked Then
             TPanel_P10_01_01.ocultar_des()
             TPanel_P10_01_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P10_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_Si.CheckedChanged
-        If Quavirix_P10_02_Si.Checked Then
+    Private Sub Radio_P10_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_02_Si.CheckedChanged
+        If Radio_P10_02_Si.Checked Then
             TPanel_P10_02_01.mostrar_des()
             TPanel_P10_02_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P10_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_No.CheckedChanged
-        If Quavirix_P10_02_No.Checked Then
+    Private Sub Radio_P10_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_02_No.CheckedChanged
+        If Radio_P10_02_No.Checked Then
             TPanel_P10_02_01.ocultar_des()
             TPanel_P10_02_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P10_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_03_Si.CheckedChanged
-        If Quavirix_P10_03_Si.Checked Then
+    Private Sub Radio_P10_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_03_Si.CheckedChanged
+        If Radio_P10_03_Si.Checked Then
             TPanel_P10_03_01.mostrar_des()
             TPanel_P10_03_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P10_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_03_No.CheckedChanged
-        If Quavirix_P10_03_No.Checked Then
+    Private Sub Radio_P10_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_03_No.CheckedChanged
+        If Radio_P10_03_No.Checked Then
             TPanel_P10_03_01.ocultar_des()
             TPanel_P10_03_01.Visible = False
 

@@ -1,7 +1,7 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P17_06_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_06_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P17_07_01 As controles.TransPanel
     Friend WithEvents Groupb258 As controles.Groupb
     Friend WithEvents Txt_P17_07_01 As System.Windows.Forms.TextBox
@@ -17,13 +17,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb238 As controles.Groupb
     Friend WithEvents TPanel_P18_01 As controles.TransPanel
     Friend WithEvents Groupb242 As controles.Groupb
-    Friend WithEvents Quavirix_P18_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_No As controles.control_radio_flat
     Friend WithEvents Label214 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P18_01_01 As controles.TransPanel
     Friend WithEvents Groupb243 As controles.Groupb
-    Friend WithEvents Quavirix_P18_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P18_01 As controles.control_advertencia
     Friend WithEvents Label215 As System.Windows.Forms.Label
     Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
@@ -37,11 +37,11 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb248 As controles.Groupb
     Friend WithEvents Label217 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P19_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P19_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P19_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P19_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P19_01 As controles.control_advertencia
     Friend WithEvents TPanel_P19_01_02 As controles.TransPanel
     Friend WithEvents Groupb239 As controles.Groupb
@@ -53,8 +53,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label228 As System.Windows.Forms.Label
     Friend WithEvents Label229 As System.Windows.Forms.Label
     Friend WithEvents Label230 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P19_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label211 As System.Windows.Forms.Label
     Friend WithEvents Groupb240 As controles.Groupb
     Friend WithEvents Groupb241 As controles.Groupb
@@ -75,7 +75,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label220 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P20_01_01 As controles.TransPanel
     Friend WithEvents TPanel_P20_01_01_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P20_01_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P20_01_01_02 As controles.TransPanel
 End Class

@@ -14,9 +14,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Runs on both check and uncheck. It acts only when this button becomes checked, so the No
     ''' handler below owns the opposite state and the pair never fights over the warning.
     ''' </summary>
-    Private Sub Quavirix_P10_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P10_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_01_Si_01_Si.CheckedChanged
 
-        If Quavirix_P10_01_Si_01_Si.Checked = True Then
+        If Radio_P10_01_Si_01_Si.Checked = True Then
 
             Control_advertencia_P10_01.Visible = False
 
@@ -27,9 +27,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' No shows the warning; it stays visible until Yes is checked.
     ''' </summary>
-    Private Sub Quavirix_P10_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P10_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_01_Si_01_No.CheckedChanged
 
-        If Quavirix_P10_01_Si_01_No.Checked = True Then
+        If Radio_P10_01_Si_01_No.Checked = True Then
 
             Control_advertencia_P10_01.Visible = True
 
@@ -37,9 +37,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P10_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_Si_01_Si.CheckedChanged
+    Private Sub Radio_P10_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_02_Si_01_Si.CheckedChanged
 
-        If Quavirix_P10_02_Si_01_Si.Checked = True Then
+        If Radio_P10_02_Si_01_Si.Checked = True Then
 
             Control_advertencia_P10_02.Visible = False
 
@@ -47,9 +47,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P10_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_Si_01_No.CheckedChanged
+    Private Sub Radio_P10_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_02_Si_01_No.CheckedChanged
 
-        If Quavirix_P10_02_Si_01_No.Checked = True Then
+        If Radio_P10_02_Si_01_No.Checked = True Then
 
             Control_advertencia_P10_02.Visible = True
 
@@ -57,9 +57,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P10_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_03_Si_01_Si.CheckedChanged
+    Private Sub Radio_P10_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_03_Si_01_Si.CheckedChanged
 
-        If Quavirix_P10_03_Si_01_Si.Checked = True Then
+        If Radio_P10_03_Si_01_Si.Checked = True Then
 
             Control_advertencia_P10_03.Visible = False
 
@@ -67,9 +67,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P10_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_03_Si_01_No.CheckedChanged
+    Private Sub Radio_P10_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_03_Si_01_No.CheckedChanged
 
-        If Quavirix_P10_03_Si_01_No.Checked = True Then
+        If Radio_P10_03_Si_01_No.Checked = True Then
 
             Control_advertencia_P10_03.Visible = True
 
@@ -112,9 +112,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. Yes shows follow-up
     ''' panel P11_01_01; the matching No handler hides it.
     ''' </summary>
-    Private Sub Quavirix_P11_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si.CheckedChanged
+    Private Sub Radio_P11_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_01_Si.CheckedChanged
 
-        If Quavirix_P11_01_Si.Checked = True Then
+        If Radio_P11_01_Si.Checked = True Then
             TPanel_P11_01_01.mostrar_des()
             TPanel_P11_01_01.Visible = True
         End If
@@ -125,45 +125,45 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Hides the same panel the Yes handler shows, calling ocultar_des before clearing Visible,
     ''' mirroring the Yes order.
     ''' </summary>
-    Private Sub Quavirix_P11_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_No.CheckedChanged
+    Private Sub Radio_P11_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_01_No.CheckedChanged
 
-        If Quavirix_P11_01_No.Checked = True Then
+        If Radio_P11_01_No.Checked = True Then
             TPanel_P11_01_01.ocultar_des()
             TPanel_P11_01_01.Visible = False
         End If
 
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si.CheckedChanged
+    Private Sub Radio_P11_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si.CheckedChanged
 
-        If Quavirix_P11_02_Si.Checked = True Then
+        If Radio_P11_02_Si.Checked = True Then
             TPanel_P11_02_01.mostrar_des()
             TPanel_P11_02_01.Visible = True
         End If
 
     End Sub
 
-    Private Sub Quavirix_P11_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_No.CheckedChanged
+    Private Sub Radio_P11_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_No.CheckedChanged
 
-        If Quavirix_P11_02_No.Checked = True Then
+        If Radio_P11_02_No.Checked = True Then
             TPanel_P11_02_01.ocultar_des()
             TPanel_P11_02_01.Visible = False
         End If
 
     End Sub
 
-    Private Sub Quavirix_P11_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_Si.CheckedChanged
+    Private Sub Radio_P11_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_03_Si.CheckedChanged
 
-        If Quavirix_P11_03_Si.Checked = True Then
+        If Radio_P11_03_Si.Checked = True Then
             TPanel_P11_03_01.mostrar_des()
             TPanel_P11_03_01.Visible = True
         End If
 
     End Sub
 
-    Private Sub Quavirix_P11_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_No.CheckedChanged
+    Private Sub Radio_P11_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_03_No.CheckedChanged
 
-        If Quavirix_P11_03_No.Checked = True Then
+        If Radio_P11_03_No.Checked = True Then
             TPanel_P11_03_01.ocultar_des()
             TPanel_P11_03_01.Visible = False
         End If
@@ -178,9 +178,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. Yes hides warning
     ''' P11_01 and No shows it.
     ''' </summary>
-    Private Sub Quavirix_P11_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P11_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_01_Si_01_Si.CheckedChanged
 
-        If Quavirix_P11_01_Si_01_Si.Checked = True Then
+        If Radio_P11_01_Si_01_Si.Checked = True Then
 
             Control_advertencia_P11_01.Visible = False
 
@@ -188,9 +188,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P11_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_01_Si_01_No.CheckedChanged
 
-        If Quavirix_P11_01_Si_01_No.Checked = True Then
+        If Radio_P11_01_Si_01_No.Checked = True Then
 
             Control_advertencia_P11_01.Visible = True
 
@@ -199,9 +199,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_01_Si.CheckedChanged
+    Private Sub Radio_P11_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si_01_Si.CheckedChanged
 
-        If Quavirix_P11_02_Si_01_Si.Checked = True Then
+        If Radio_P11_02_Si_01_Si.Checked = True Then
 
             Control_advertencia_P11_02.Visible = False
 
@@ -209,9 +209,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_01_No.CheckedChanged
+    Private Sub Radio_P11_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si_01_No.CheckedChanged
 
-        If Quavirix_P11_02_Si_01_No.Checked = True Then
+        If Radio_P11_02_Si_01_No.Checked = True Then
 
             Control_advertencia_P11_02.Visible = True
 
@@ -219,9 +219,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_Si_01_Si.CheckedChanged
+    Private Sub Radio_P11_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_03_Si_01_Si.CheckedChanged
 
-        If Quavirix_P11_03_Si_01_Si.Checked = True Then
+        If Radio_P11_03_Si_01_Si.Checked = True Then
 
             Control_advertencia_P11_03.Visible = False
 
@@ -229,9 +229,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P11_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_03_Si_01_No.CheckedChanged
+    Private Sub Radio_P11_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_03_Si_01_No.CheckedChanged
 
-        If Quavirix_P11_03_Si_01_No.Checked = True Then
+        If Radio_P11_03_Si_01_No.Checked = True Then
 
             Control_advertencia_P11_03.Visible = True
 
@@ -314,7 +314,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             ' Optional sections 26, 28, 30 to 32 and 34 follow answers the user may have given
             ' earlier. Re-checking the box restores only those whose answer is yes and removes the
             ' others.
-            If Quavirix_P25_02_Si.Checked = True Then
+            If Radio_P25_02_Si.Checked = True Then
 
                 Poner_Panel(Panel_DB_HS_26, Panel_DB_HS_25)
 
@@ -324,7 +324,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             End If
 
-            If Quavirix_P27_01_Si.Checked = True Then
+            If Radio_P27_01_Si.Checked = True Then
 
                 Poner_Panel(Panel_DB_HS_28, Panel_DB_HS_27)
 
@@ -336,7 +336,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             ' Panels 30, 31 and 32 go in as a run, each anchored on the one before, and come out
             ' together.
-            If Quavirix_P29_02_Si.Checked = True Then
+            If Radio_P29_02_Si.Checked = True Then
 
                 Poner_Panel(Panel_DB_HS_30, Panel_DB_HS_29)
                 Poner_Panel(Panel_DB_HS_31, Panel_DB_HS_30)
@@ -353,13 +353,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             ' When P33_01 is yes, its follow-up shows and the nested answer decides what follows.
             ' In any other state, including no answer at all, P33_01_01_01 is still shown and only
             ' the innermost answer decides panel 34 and the warning.
-            If Quavirix_P33_01_Si.Checked = True Then
+            If Radio_P33_01_Si.Checked = True Then
 
 
                 TPanel_P33_01_01.mostrar_des()
                 TPanel_P33_01_01.Visible = True
 
-                If Quavirix_P33_01_Si_01_Si.Checked = True Then
+                If Radio_P33_01_Si_01_Si.Checked = True Then
 
 
                     TPanel_P33_01_01_01.mostrar_des()
@@ -367,7 +367,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                     ' Panel 34 is placed only together with hiding warning P33_01. Any other
                     ' innermost state removes it and shows the warning.
-                    If Quavirix_P33_01_Si_01_Si_01_Si.Checked = True Then
+                    If Radio_P33_01_Si_01_Si_01_Si.Checked = True Then
 
                         Control_advertencia_P33_01.Visible = False
                         Poner_Panel(Panel_DB_HS_34, Panel_DB_HS_33)
@@ -379,11 +379,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
                     End If
 
-                ElseIf Quavirix_P33_01_Si_01_No.Checked = True Then
+                ElseIf Radio_P33_01_Si_01_No.Checked = True Then
 
-                    ' Nested answer no is handed to Sub_Quavirix_P33_01_Si_01_No. When neither nested
+                    ' Nested answer no is handed to Sub_Radio_P33_01_Si_01_No. When neither nested
                     ' option is checked, nothing below P33_01_01 changes here.
-                    Sub_Quavirix_P33_01_Si_01_No()
+                    Sub_Radio_P33_01_Si_01_No()
 
 
                 End If
@@ -394,7 +394,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 TPanel_P33_01_01_01.mostrar_des()
                 TPanel_P33_01_01_01.Visible = True
 
-                If Quavirix_P33_01_Si_01_Si_01_Si.Checked = True Then
+                If Radio_P33_01_Si_01_Si_01_Si.Checked = True Then
 
                     Control_advertencia_P33_01.Visible = False
                     Poner_Panel(Panel_DB_HS_34, Panel_DB_HS_33)
@@ -519,7 +519,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             ' The four P47_01 follow-up panels and section 48 appear only when P47_01 is yes.
             ' Panel 48 is anchored on 47, which the line above has just placed.
-            If Quavirix_P47_01_Si.Checked = True Then
+            If Radio_P47_01_Si.Checked = True Then
 
                 TPanel_P47_01_01.mostrar_des()
                 TPanel_P47_01_01.Visible = True
@@ -571,9 +571,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Inverted from the usual pattern: Yes hides follow-up panel P12_01_01_01 and No shows it.
     ''' </summary>
-    Private Sub Quavirix_P12_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_Si.CheckedChanged
+    Private Sub Radio_P12_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_01_Si.CheckedChanged
 
-        If Quavirix_P12_01_Si.Checked = True Then
+        If Radio_P12_01_Si.Checked = True Then
 
             TPanel_P12_01_01_01.ocultar_des()
             TPanel_P12_01_01_01.Visible = False
@@ -586,9 +586,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Shows the follow-up only on No, the counterpart of the Yes handler above.
     ''' </summary>
-    Private Sub Quavirix_P12_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_No.CheckedChanged
+    Private Sub Radio_P12_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_01_No.CheckedChanged
 
-        If Quavirix_P12_01_No.Checked = True Then
+        If Radio_P12_01_No.Checked = True Then
 
             TPanel_P12_01_01_01.mostrar_des()
             TPanel_P12_01_01_01.Visible = True
@@ -601,9 +601,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 #Region "DB-HS 4.1.3"
 
-    Private Sub Quavirix_P12_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_02_Si.CheckedChanged
+    Private Sub Radio_P12_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_02_Si.CheckedChanged
 
-        If Quavirix_P12_02_Si.Checked = True Then
+        If Radio_P12_02_Si.Checked = True Then
 
             Control_advertencia_P12_02.Visible = False
 
@@ -612,9 +612,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P12_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_02_No.CheckedChanged
+    Private Sub Radio_P12_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_02_No.CheckedChanged
 
-        If Quavirix_P12_02_No.Checked = True Then
+        If Radio_P12_02_No.Checked = True Then
 
             Control_advertencia_P12_02.Visible = True
 
@@ -632,9 +632,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Warning P12_01 belongs to the nested question inside the P12_01 follow-up. It is shown only
     ''' when that nested answer is no.
     ''' </summary>
-    Private Sub Quavirix_P12_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P12_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_01_Si_01_Si.CheckedChanged
 
-        If Quavirix_P12_01_Si_01_Si.Checked = True Then
+        If Radio_P12_01_Si_01_Si.Checked = True Then
 
             Control_advertencia_P12_01.Visible = False
 
@@ -642,9 +642,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P12_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P12_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_01_Si_01_No.CheckedChanged
 
-        If Quavirix_P12_01_Si_01_No.Checked = True Then
+        If Radio_P12_01_Si_01_No.Checked = True Then
 
             Control_advertencia_P12_01.Visible = True
 
@@ -663,9 +663,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 #Region "DB-HS 5.2.2"
 
-    Private Sub Quavirix_P12_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_03_Si.CheckedChanged
+    Private Sub Radio_P12_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_03_Si.CheckedChanged
 
-        If Quavirix_P12_03_Si.Checked = True Then
+        If Radio_P12_03_Si.Checked = True Then
 
             Control_advertencia_P12_03.Visible = False
 
@@ -674,9 +674,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P12_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_03_No.CheckedChanged
+    Private Sub Radio_P12_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_03_No.CheckedChanged
 
-        If Quavirix_P12_03_No.Checked = True Then
+        If Radio_P12_03_No.Checked = True Then
 
             Control_advertencia_P12_03.Visible = True
 
@@ -714,9 +714,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 #Region "DB-HS 5.5"
 
-    Private Sub Quavirix_P13_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_Si.CheckedChanged
+    Private Sub Radio_P13_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_01_Si.CheckedChanged
 
-        If Quavirix_P13_01_Si.Checked = True Then
+        If Radio_P13_01_Si.Checked = True Then
 
             Control_advertencia_P13_01.Visible = False
 
@@ -724,9 +724,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P13_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_No.CheckedChanged
+    Private Sub Radio_P13_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_01_No.CheckedChanged
 
-        If Quavirix_P13_01_No.Checked = True Then
+        If Radio_P13_01_No.Checked = True Then
 
             Control_advertencia_P13_01.Visible = True
 
@@ -738,27 +738,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Yes shows follow-up panel P13_02_01, which holds the nested question whose No answer shows
     ''' warning P13_02.
     ''' </summary>
-    Private Sub Quavirix_P13_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si.CheckedChanged
+    Private Sub Radio_P13_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si.CheckedChanged
 
-        If Quavirix_P13_02_Si.Checked = True Then
+        If Radio_P13_02_Si.Checked = True Then
             TPanel_P13_02_01.mostrar_des()
             TPanel_P13_02_01.Visible = True
         End If
 
     End Sub
 
-    Private Sub Quavirix_P13_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_No.CheckedChanged
+    Private Sub Radio_P13_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_No.CheckedChanged
 
-        If Quavirix_P13_02_No.Checked = True Then
+        If Radio_P13_02_No.Checked = True Then
             TPanel_P13_02_01.ocultar_des()
             TPanel_P13_02_01.Visible = False
         End If
 
     End Sub
 
-    Private Sub Quavirix_P13_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si_01_Si.CheckedChanged
+    Private Sub Radio_P13_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si_01_Si.CheckedChanged
 
-        If Quavirix_P13_02_Si_01_Si.Checked = True Then
+        If Radio_P13_02_Si_01_Si.Checked = True Then
 
             Control_advertencia_P13_02.Visible = False
 
@@ -766,9 +766,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P13_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si_01_No.CheckedChanged
+    Private Sub Radio_P13_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si_01_No.CheckedChanged
 
-        If Quavirix_P13_02_Si_01_No.Checked = True Then
+        If Radio_P13_02_Si_01_No.Checked = True Then
 
             Control_advertencia_P13_02.Visible = True
 
@@ -782,9 +782,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 #Region "DB-HS 6"
 
-    Private Sub Quavirix_P14_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P14_01_Si.CheckedChanged
+    Private Sub Radio_P14_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P14_01_Si.CheckedChanged
 
-        If Quavirix_P14_01_Si.Checked = True Then
+        If Radio_P14_01_Si.Checked = True Then
 
             Control_advertencia_P14_01.Visible = False
 
@@ -793,9 +793,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P14_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P14_01_No.CheckedChanged
+    Private Sub Radio_P14_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P14_01_No.CheckedChanged
 
-        If Quavirix_P14_01_No.Checked = True Then
+        If Radio_P14_01_No.Checked = True Then
 
             Control_advertencia_P14_01.Visible = True
 
@@ -813,9 +813,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. As with P12_01, Yes
     ''' hides follow-up panel P15_01_01 and No shows it.
     ''' </summary>
-    Private Sub Quavirix_P15_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_Si.CheckedChanged
+    Private Sub Radio_P15_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P15_01_Si.CheckedChanged
 
-        If Quavirix_P15_01_Si.Checked = True Then
+        If Radio_P15_01_Si.Checked = True Then
 
             TPanel_P15_01_01.ocultar_des()
             TPanel_P15_01_01.Visible = False
@@ -824,9 +824,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P15_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_No.CheckedChanged
+    Private Sub Radio_P15_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P15_01_No.CheckedChanged
 
-        If Quavirix_P15_01_No.Checked = True Then
+        If Radio_P15_01_No.Checked = True Then
 
             TPanel_P15_01_01.mostrar_des()
             TPanel_P15_01_01.Visible = True
@@ -843,9 +843,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Has no Handles clause, so it runs only once attached with AddHandler. Yes hides warning
     ''' P15_01 and No shows it.
     ''' </summary>
-    Private Sub Quavirix_P15_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P15_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P15_01_Si_01_Si.CheckedChanged
 
-        If Quavirix_P15_01_Si_01_Si.Checked = True Then
+        If Radio_P15_01_Si_01_Si.Checked = True Then
 
             Control_advertencia_P15_01.Visible = False
 
@@ -854,9 +854,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P15_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P15_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P15_01_Si_01_No.CheckedChanged
 
-        If Quavirix_P15_01_Si_01_No.Checked = True Then
+        If Radio_P15_01_Si_01_No.Checked = True Then
 
             Control_advertencia_P15_01.Visible = True
 
@@ -897,9 +897,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 #Region "DB-HS 8.3.1"
 
-    Private Sub Quavirix_P16_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_01_Si.CheckedChanged
+    Private Sub Radio_P16_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_01_Si.CheckedChanged
 
-        If Quavirix_P16_01_Si.Checked = True Then
+        If Radio_P16_01_Si.Checked = True Then
 
             Control_advertencia_P16_01.Visible = False
 
@@ -907,9 +907,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P16_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_01_No.CheckedChanged
+    Private Sub Radio_P16_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_01_No.CheckedChanged
 
-        If Quavirix_P16_01_No.Checked = True Then
+        If Radio_P16_01_No.Checked = True Then
 
             Control_advertencia_P16_01.Visible = True
 
@@ -924,18 +924,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Yes shows follow-up panel P16_02_01; the nested answer inside it controls warning P16_02.
     ''' </summary>
-    Private Sub Quavirix_P16_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_Si.CheckedChanged
+    Private Sub Radio_P16_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_Si.CheckedChanged
 
-        If Quavirix_P16_02_Si.Checked = True Then
+        If Radio_P16_02_Si.Checked = True Then
             TPanel_P16_02_01.mostrar_des()
             TPanel_P16_02_01.Visible = True
         End If
 
     End Sub
 
-    Private Sub Quavirix_P16_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_No.CheckedChanged
+    Private Sub Radio_P16_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_No.CheckedChanged
 
-        If Quavirix_P16_02_No.Checked = True Then
+        If Radio_P16_02_No.Checked = True Then
             TPanel_P16_02_01.ocultar_des()
             TPanel_P16_02_01.Visible = False
         End If
@@ -947,17 +947,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Yes shows follow-up panel P16_03_01; the nested answer inside it controls warning P16_03.
     ''' </summary>
-    Private Sub Quavirix_P16_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_03_Si.CheckedChanged
+    Private Sub Radio_P16_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_03_Si.CheckedChanged
 
-        If Quavirix_P16_03_Si.Checked = True Then
+        If Radio_P16_03_Si.Checked = True Then
             TPanel_P16_03_01.mostrar_des()
             TPanel_P16_03_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P16_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_03_No.CheckedChanged
+    Private Sub Radio_P16_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_03_No.CheckedChanged
 
-        If Quavirix_P16_03_No.Checked = True Then
+        If Radio_P16_03_No.Checked = True Then
             TPanel_P16_03_01.ocultar_des()
             TPanel_P16_03_01.Visible = False
         End If
@@ -969,9 +969,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 #Region "Subíndices DB-HS 8.4"
 
-    Private Sub Quavirix_P16_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_Si_01_Si.CheckedChanged
+    Private Sub Radio_P16_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_Si_01_Si.CheckedChanged
 
-        If Quavirix_P16_02_Si_01_Si.Checked = True Then
+        If Radio_P16_02_Si_01_Si.Checked = True Then
 
             Control_advertencia_P16_02.Visible = False
 
@@ -980,9 +980,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P16_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_Si_01_No.CheckedChanged
+    Private Sub Radio_P16_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_Si_01_No.CheckedChanged
 
-        If Quavirix_P16_02_Si_01_No.Checked = True Then
+        If Radio_P16_02_Si_01_No.Checked = True Then
 
             Control_advertencia_P16_02.Visible = True
 
@@ -991,9 +991,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P16_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_03_Si_01_Si.CheckedChanged
+    Private Sub Radio_P16_03_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_03_Si_01_Si.CheckedChanged
 
-        If Quavirix_P16_03_Si_01_Si.Checked = True Then
+        If Radio_P16_03_Si_01_Si.Checked = True Then
 
             Control_advertencia_P16_03.Visible = False
 
@@ -1001,9 +1001,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P16_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_03_Si_01_No.CheckedChanged
+    Private Sub Radio_P16_03_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_03_Si_01_No.CheckedChanged
 
-        If Quavirix_P16_03_Si_01_No.Checked = True Then
+        If Radio_P16_03_Si_01_No.Checked = True Then
 
             Control_advertencia_P16_03.Visible = True
 

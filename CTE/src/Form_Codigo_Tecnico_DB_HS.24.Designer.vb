@@ -1,14 +1,14 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P20_01_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P20_01_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P20_01_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P20_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P20_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_21 As System.Windows.Forms.Panel
     Friend WithEvents Label212 As System.Windows.Forms.Label
     Friend WithEvents Groupb252 As controles.Groupb
@@ -38,11 +38,11 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label256 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P21_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P21_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P21_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P21_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P21_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_22 As System.Windows.Forms.Panel
     Friend WithEvents Label269 As System.Windows.Forms.Label
     Friend WithEvents Groupb276 As controles.Groupb
@@ -56,8 +56,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P22_01_01 As controles.TransPanel
     Friend WithEvents Ckb_P22_03 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P22_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P22_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_No As controles.control_radio_flat
     Friend WithEvents Ckb_P22_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel_DB_HS_22_01 As System.Windows.Forms.Panel
     Friend WithEvents Label270 As System.Windows.Forms.Label

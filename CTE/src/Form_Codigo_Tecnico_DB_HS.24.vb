@@ -9,75 +9,75 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' the check, so each handler acts only when its own button is checked. While neither Si nor No
     ''' is selected, the warning keeps whatever visibility it had.
     ''' </summary>
-    Private Sub Quavirix_P17_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_02_01_Si.CheckedChanged
-        If CType(Quavirix_P17_02_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_02_01_Si.CheckedChanged
+        If CType(Radio_P17_02_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_02_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_02_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_02_01_No.CheckedChanged
-        If CType(Quavirix_P17_02_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_02_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_02_01_No.CheckedChanged
+        If CType(Radio_P17_02_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_02_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P17_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_03_01_Si.CheckedChanged
-        If CType(Quavirix_P17_03_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_03_01_Si.CheckedChanged
+        If CType(Radio_P17_03_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_03_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_03_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_03_01_No.CheckedChanged
-        If CType(Quavirix_P17_03_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_03_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_03_01_No.CheckedChanged
+        If CType(Radio_P17_03_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_03_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P17_04_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_04_01_Si.CheckedChanged
-        If CType(Quavirix_P17_04_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_04_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_04_01_Si.CheckedChanged
+        If CType(Radio_P17_04_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_04_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_04_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_04_01_No.CheckedChanged
-        If CType(Quavirix_P17_04_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_04_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_04_01_No.CheckedChanged
+        If CType(Radio_P17_04_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_04_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P17_05_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_05_01_Si.CheckedChanged
-        If CType(Quavirix_P17_05_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_05_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_05_01_Si.CheckedChanged
+        If CType(Radio_P17_05_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_05_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_05_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_05_01_No.CheckedChanged
-        If CType(Quavirix_P17_05_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_05_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_05_01_No.CheckedChanged
+        If CType(Radio_P17_05_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_05_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P17_06_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_06_01_Si.CheckedChanged
-        If CType(Quavirix_P17_06_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_06_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_06_01_Si.CheckedChanged
+        If CType(Radio_P17_06_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_06_01.Visible = False
 
         End If
     End Sub
-    Private Sub Quavirix_P17_06_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P17_06_01_No.CheckedChanged
-        If CType(Quavirix_P17_06_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P17_06_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_06_01_No.CheckedChanged
+        If CType(Radio_P17_06_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.Control_advertencia_P17_06_01.Visible = True
 
@@ -90,8 +90,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' those kept answers, so this block must stay in step with the P22 and P23 handlers further
     ''' down.
     ''' </summary>
-    Private Sub Quavirix_P19_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P19_01_Si.CheckedChanged
-        If CType(Quavirix_P19_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P19_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P19_01_Si.CheckedChanged
+        If CType(Radio_P19_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             ' Each TPanel is shown with mostrar_des and then Visible = True, and hidden with
             ' ocultar_des and then Visible = False. The handlers always keep the two calls
@@ -107,7 +107,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Poner_Panel(Panel_DB_HS_21, Panel_DB_HS_20)
             Poner_Panel(Panel_DB_HS_22, Panel_DB_HS_21)
             Poner_Panel(Panel_DB_HS_23, Panel_DB_HS_22)
-            If CType(Quavirix_P22_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P22_01_Si, System.Windows.Forms.RadioButton).Checked Then
                 TPanel_P22_01_01.mostrar_des()
                 Me.TPanel_P22_01_01.Visible = True
 
@@ -150,7 +150,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             End If
 
 
-            If CType(Quavirix_P23_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P23_01_Si, System.Windows.Forms.RadioButton).Checked Then
                 TPanel_P23_01_01.mostrar_des()
                 Me.TPanel_P23_01_01.Visible = True
 
@@ -178,8 +178,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The sub-panels 22_01, 22_02 and 23_01 are removed explicitly along with their parents. The
     ''' checkbox and radio answers are not reset, so choosing Si again brings back the same layout.
     ''' </summary>
-    Private Sub Quavirix_P19_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P19_01_No.CheckedChanged
-        If CType(Quavirix_P19_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P19_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P19_01_No.CheckedChanged
+        If CType(Radio_P19_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P19_01_01.ocultar_des()
             Me.TPanel_P19_01_01.Visible = False
@@ -256,8 +256,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Besides its own follow-up, Si on P21_01 also shows TPanel_P26_03, which sits under a later
     ''' question. No hides it again.
     ''' </summary>
-    Private Sub Quavirix_P21_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P21_01_Si.CheckedChanged
-        If CType(Quavirix_P21_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P21_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P21_01_Si.CheckedChanged
+        If CType(Radio_P21_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             Me.TPanel_P21_01_01.mostrar_des()
             Me.TPanel_P21_01_01.Visible = True
@@ -267,8 +267,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P21_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P21_01_No.CheckedChanged
-        If CType(Quavirix_P21_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P21_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P21_01_No.CheckedChanged
+        If CType(Radio_P21_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             Me.TPanel_P21_01_01.ocultar_des()
             Me.TPanel_P21_01_01.Visible = False
@@ -291,8 +291,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' These are the same placement rules as the P22 block in the P19 Si handler. A change here
     ''' needs the same change there.
     ''' </summary>
-    Private Sub Quavirix_P22_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P22_01_Si.CheckedChanged
-        If CType(Quavirix_P22_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P22_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P22_01_Si.CheckedChanged
+        If CType(Radio_P22_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P22_01_01.mostrar_des()
             Me.TPanel_P22_01_01.Visible = True
@@ -326,8 +326,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P22_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P22_01_No.CheckedChanged
-        If CType(Quavirix_P22_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P22_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P22_01_No.CheckedChanged
+        If CType(Radio_P22_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P22_01_01.ocultar_des()
             Me.TPanel_P22_01_01.Visible = False
@@ -402,8 +402,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P23_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P23_01_Si.CheckedChanged
-        If CType(Quavirix_P23_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P23_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P23_01_Si.CheckedChanged
+        If CType(Radio_P23_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P23_01_01.mostrar_des()
             Me.TPanel_P23_01_01.Visible = True
@@ -412,8 +412,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P23_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P23_01_No.CheckedChanged
-        If CType(Quavirix_P23_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P23_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P23_01_No.CheckedChanged
+        If CType(Radio_P23_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P23_01_01.ocultar_des()
             Me.TPanel_P23_01_01.Visible = False
@@ -496,8 +496,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Si shows all three follow-ups of P24_01 together, and No hides all three.
     ''' </summary>
-    Private Sub Quavirix_P24_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P24_01_Si.CheckedChanged
-        If CType(Quavirix_P24_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P24_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P24_01_Si.CheckedChanged
+        If CType(Radio_P24_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P24_01_01.mostrar_des()
             Me.TPanel_P24_01_01.Visible = True
@@ -508,8 +508,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P24_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P24_01_NO.CheckedChanged
-        If CType(Quavirix_P24_01_NO, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P24_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P24_01_NO.CheckedChanged
+        If CType(Radio_P24_01_NO, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P24_01_01.ocultar_des()
             Me.TPanel_P24_01_01.Visible = False
@@ -521,8 +521,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P25_02_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P25_02_Si.CheckedChanged
-        If CType(Quavirix_P25_02_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P25_02_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P25_02_Si.CheckedChanged
+        If CType(Radio_P25_02_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P25_02_01.mostrar_des()
             Me.TPanel_P25_02_01.Visible = True
@@ -534,8 +534,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P25_02_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P25_02_No.CheckedChanged
-        If CType(Quavirix_P25_02_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P25_02_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P25_02_No.CheckedChanged
+        If CType(Radio_P25_02_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P25_02_01.ocultar_des()
             Me.TPanel_P25_02_01.Visible = False
@@ -547,8 +547,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P27_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P27_01_Si.CheckedChanged
-        If CType(Quavirix_P27_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P27_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P27_01_Si.CheckedChanged
+        If CType(Radio_P27_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P27_01_01.mostrar_des()
             Me.TPanel_P27_01_01.Visible = True
@@ -560,8 +560,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P27_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P27_01_No.CheckedChanged
-        If CType(Quavirix_P27_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P27_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P27_01_No.CheckedChanged
+        If CType(Radio_P27_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P27_01_01.ocultar_des()
             Me.TPanel_P27_01_01.Visible = False
@@ -606,8 +606,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Quavirix_P29_02_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P29_02_Si.CheckedChanged
-        If CType(Quavirix_P29_02_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P29_02_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P29_02_Si.CheckedChanged
+        If CType(Radio_P29_02_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P29_02_01.mostrar_des()
             Me.TPanel_P29_02_01.Visible = True
@@ -620,8 +620,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P29_02_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P29_02_No.CheckedChanged
-        If CType(Quavirix_P29_02_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P29_02_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P29_02_No.CheckedChanged
+        If CType(Radio_P29_02_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P29_02_01.ocultar_des()
             Me.TPanel_P29_02_01.Visible = False
@@ -640,8 +640,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_informacion_P38_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
-    Private Sub Quavirix_P32_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P32_01_Si.CheckedChanged
-        If CType(Quavirix_P32_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P32_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P32_01_Si.CheckedChanged
+        If CType(Radio_P32_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P32_01_01.mostrar_des()
             Me.TPanel_P32_01_01.Visible = True
@@ -650,8 +650,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P32_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P32_01_No.CheckedChanged
-        If CType(Quavirix_P32_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P32_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P32_01_No.CheckedChanged
+        If CType(Radio_P32_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P32_01_01.ocultar_des()
             Me.TPanel_P32_01_01.Visible = False
@@ -664,21 +664,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     ''' <summary>
     ''' Panel 34 and warning P33_01 follow the deepest answer. Under Si, they are set here only when
-    ''' Quavirix_P33_01_Si_01_Si is chosen. Panel 34 is then placed and the warning hidden only if
-    ''' Quavirix_P33_01_Si_01_Si_01_Si is checked; otherwise the warning shows and 34 is removed.
+    ''' Radio_P33_01_Si_01_Si is chosen. Panel 34 is then placed and the warning hidden only if
+    ''' Radio_P33_01_Si_01_Si_01_Si is checked; otherwise the warning shows and 34 is removed.
     ''' </summary>
-    Private Sub Quavirix_P33_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P33_01_Si.CheckedChanged
-        If CType(Quavirix_P33_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P33_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_Si.CheckedChanged
+        If CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P33_01_01.mostrar_des()
             Me.TPanel_P33_01_01.Visible = True
 
-            If CType(Quavirix_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
                 TPanel_P33_01_01_01.mostrar_des()
                 Me.TPanel_P33_01_01_01.Visible = True
 
-                If CType(Quavirix_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+                If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
                     Me.Control_advertencia_P33_01.Visible = False
 
@@ -694,11 +694,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 End If
 
 
-            ElseIf CType(Quavirix_P33_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
+            ElseIf CType(Radio_P33_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
 
                 ' When the nested answer is No, the nested question is hidden and panel 34 is
                 ' removed through the shared routine.
-                Sub_Quavirix_P33_01_Si_01_No()
+                Sub_Radio_P33_01_Si_01_No()
 
             End If
 
@@ -707,10 +707,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
     ''' <summary>
     ''' With No on P33_01, the nested question TPanel_P33_01_01_01 is still shown, and
-    ''' Quavirix_P33_01_Si_01_Si_01_Si alone decides panel 34 and the warning.
+    ''' Radio_P33_01_Si_01_Si_01_Si alone decides panel 34 and the warning.
     ''' </summary>
-    Private Sub Quavirix_P33_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P33_01_No.CheckedChanged
-        If CType(Quavirix_P33_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P33_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_No.CheckedChanged
+        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P33_01_01.ocultar_des()
             Me.TPanel_P33_01_01.Visible = False
@@ -718,7 +718,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P33_01_01_01.mostrar_des()
             Me.TPanel_P33_01_01_01.Visible = True
 
-            If CType(Quavirix_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
                 Me.Control_advertencia_P33_01.Visible = False
 
@@ -741,15 +741,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' that case. Only the newly checked side is handled here; losing the check is handled by the
     ''' No button's own handler.
     ''' </summary>
-    Private Sub Quavirix_P33_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P33_01_Si_01_Si.CheckedChanged
-        If CType(Quavirix_P33_01_No, System.Windows.Forms.RadioButton).Checked = False Then
+    Private Sub Radio_P33_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_Si_01_Si.CheckedChanged
+        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked = False Then
 
-            If CType(Quavirix_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
                 TPanel_P33_01_01_01.mostrar_des()
                 Me.TPanel_P33_01_01_01.Visible = True
 
-                If CType(Quavirix_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+                If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
                     Me.Control_advertencia_P33_01.Visible = False
 
@@ -768,17 +768,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P33_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P33_01_Si_01_No.CheckedChanged
-        Sub_Quavirix_P33_01_Si_01_No()
+    Private Sub Radio_P33_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_Si_01_No.CheckedChanged
+        Sub_Radio_P33_01_Si_01_No()
     End Sub
     ''' <summary>
     ''' This acts only under P33_01 Si. Under No, the nested question stays shown whatever this
     ''' answer is.
     ''' </summary>
-    Private Sub Sub_Quavirix_P33_01_Si_01_No()
-        If CType(Quavirix_P33_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Sub_Radio_P33_01_Si_01_No()
+        If CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
-            If CType(Quavirix_P33_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P33_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
 
                 TPanel_P33_01_01_01.ocultar_des()
                 Me.TPanel_P33_01_01_01.Visible = False
@@ -790,15 +790,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P33_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P33_01_Si_01_Si_01_Si.CheckedChanged
-        Sub_Quavirix_P33_01_Si_01_Si_01_Si()
+    Private Sub Radio_P33_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_Si_01_Si_01_Si.CheckedChanged
+        Sub_Radio_P33_01_Si_01_Si_01_Si()
     End Sub
-    Private Sub Sub_Quavirix_P33_01_Si_01_Si_01_Si()
+    Private Sub Sub_Radio_P33_01_Si_01_Si_01_Si()
         ' The deepest answer counts only while its question is in effect: either P33_01 is No, or
-        ' P33_01 is Si together with Quavirix_P33_01_Si_01_Si.
-        If CType(Quavirix_P33_01_No, System.Windows.Forms.RadioButton).Checked Or (CType(Quavirix_P33_01_Si, System.Windows.Forms.RadioButton).Checked And CType(Quavirix_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked) Then
+        ' P33_01 is Si together with Radio_P33_01_Si_01_Si.
+        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked Or (CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked And CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked) Then
 
-            If CType(Quavirix_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
                 Me.Control_advertencia_P33_01.Visible = False
 
@@ -808,15 +808,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P33_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P33_01_Si_01_Si_01_No.CheckedChanged
-        Sub_Quavirix_P33_01_Si_01_Si_01_No()
+    Private Sub Radio_P33_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_Si_01_Si_01_No.CheckedChanged
+        Sub_Radio_P33_01_Si_01_Si_01_No()
     End Sub
-    Private Sub Sub_Quavirix_P33_01_Si_01_Si_01_No()
+    Private Sub Sub_Radio_P33_01_Si_01_Si_01_No()
         ' This uses the same condition as the Si counterpart, and only the checked button of the
         ' pair acts, so each change updates panel 34 once.
-        If CType(Quavirix_P33_01_No, System.Windows.Forms.RadioButton).Checked Or (CType(Quavirix_P33_01_Si, System.Windows.Forms.RadioButton).Checked And CType(Quavirix_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked) Then
+        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked Or (CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked And CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked) Then
 
-            If CType(Quavirix_P33_01_Si_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
+            If CType(Radio_P33_01_Si_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
 
                 Me.Control_advertencia_P33_01.Visible = True
 
@@ -832,8 +832,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Dim Flujo_Entrada As System.IO.Stream = Idiomas.IdiomasUtilidades.get_Stream_Recurso_Incrustado(RTF_P35_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma))
         Control_informacion_P35_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
-    Private Sub Quavirix_P35_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P35_01_Si.CheckedChanged
-        If CType(Quavirix_P35_01_Si, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P35_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P35_01_Si.CheckedChanged
+        If CType(Radio_P35_01_Si, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P35_01_01.mostrar_des()
             Me.TPanel_P35_01_01.Visible = True
@@ -842,8 +842,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
         End If
     End Sub
-    Private Sub Quavirix_P35_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Quavirix_P35_01_No.CheckedChanged
-        If CType(Quavirix_P35_01_No, System.Windows.Forms.RadioButton).Checked Then
+    Private Sub Radio_P35_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P35_01_No.CheckedChanged
+        If CType(Radio_P35_01_No, System.Windows.Forms.RadioButton).Checked Then
 
             TPanel_P35_01_01.ocultar_des()
             Me.TPanel_P35_01_01.Visible = False

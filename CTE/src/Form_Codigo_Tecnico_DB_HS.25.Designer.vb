@@ -17,35 +17,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Label302 As System.Windows.Forms.Label
 
-    Friend WithEvents Quavirix_P2202_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2202_01_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2202_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2202_01_No As controles.control_radio_flat
 
     Friend WithEvents Control_informacion_P2201_01 As controles.Control_informacion
 
     Friend WithEvents Control_advertencia_P2201_03 As controles.control_advertencia
 
-    Friend WithEvents Quavirix_P2201_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_03_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2201_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_03_No As controles.control_radio_flat
 
     Friend WithEvents Control_advertencia_P2201_04 As controles.control_advertencia
 
-    Friend WithEvents Quavirix_P2201_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_04_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2201_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_04_No As controles.control_radio_flat
 
     Friend WithEvents Control_advertencia_P2201_02 As controles.control_advertencia
 
-    Friend WithEvents Quavirix_P2201_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_02_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2201_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_02_No As controles.control_radio_flat
 
     Friend WithEvents Control_advertencia_P2201_01 As controles.control_advertencia
 
-    Friend WithEvents Quavirix_P2201_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_01_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2201_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2201_01_No As controles.control_radio_flat
 
     Friend WithEvents Panel_DB_HS_23 As System.Windows.Forms.Panel
 
@@ -77,9 +77,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Label301 As System.Windows.Forms.Label
 
-    Friend WithEvents Quavirix_P23_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P23_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_No As controles.control_radio_flat
 
     Friend WithEvents Ckb_P23_04 As System.Windows.Forms.CheckBox
 
@@ -99,9 +99,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Label304 As System.Windows.Forms.Label
 
-    Friend WithEvents Quavirix_P2301_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_02_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2301_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_02_No As controles.control_radio_flat
 
     Friend WithEvents TPanel_P2301_02_01 As controles.TransPanel
 
@@ -111,9 +111,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Label306 As System.Windows.Forms.Label
 
-    Friend WithEvents Quavirix_P2301_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_02_Si_01_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2301_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_02_Si_01_No As controles.control_radio_flat
 
     Friend WithEvents TPanel_P2301_01_01 As controles.TransPanel
 
@@ -123,9 +123,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Label307 As System.Windows.Forms.Label
 
-    Friend WithEvents Quavirix_P2301_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_01_Si_01_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2301_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_01_Si_01_No As controles.control_radio_flat
 
     Friend WithEvents TPanel_P2301_01 As controles.TransPanel
 
@@ -133,9 +133,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Label308 As System.Windows.Forms.Label
 
-    Friend WithEvents Quavirix_P2301_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_01_Si As controles.control_radio_flat
 
-    Friend WithEvents Quavirix_P2301_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P2301_01_No As controles.control_radio_flat
 
     Friend WithEvents Panel_DB_HS_24 As System.Windows.Forms.Panel
 

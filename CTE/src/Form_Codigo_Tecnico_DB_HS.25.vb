@@ -19,9 +19,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The option being cleared falls through its If, so each answer change runs exactly one
     ''' branch.
     ''' </summary>
-    Private Sub Quavirix_P38_02_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P38_02_Si.CheckedChanged
-        If Quavirix_P38_02_Si.Checked = True Then
+    Private Sub Radio_P38_02_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P38_02_Si.CheckedChanged
+        If Radio_P38_02_Si.Checked = True Then
             '44 Conducto as
             TPanel_P38_02_01.mostrar_des()
             ' Each follow-up panel gets both the mostrar_des() call and Visible = True. The No
@@ -39,11 +39,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     ''' <summary>
     ''' Hides the same three panels the Si handler shows. TPanel_P38_02_03_01 is not touched here;
-    ''' its visibility follows only the Quavirix_P38_02_Si_03 pair.
+    ''' its visibility follows only the Radio_P38_02_Si_03 pair.
     ''' </summary>
-    Private Sub Quavirix_P38_02_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P38_02_No.CheckedChanged
-        If Quavirix_P38_02_No.Checked = True Then
+    Private Sub Radio_P38_02_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P38_02_No.CheckedChanged
+        If Radio_P38_02_No.Checked = True Then
             TPanel_P38_02_01.ocultar_des()
             TPanel_P38_02_01.Visible = False
 
@@ -57,20 +57,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Nested question inside TPanel_P38_02_03. This pair controls only TPanel_P38_02_03_01.
     ''' </summary>
-    Private Sub Quavirix_P38_02_Si_03_Si_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P38_02_Si_03_Si_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P38_02_Si_03_Si.CheckedChanged
-        If Quavirix_P38_02_Si_03_Si.Checked = True Then
+        Radio_P38_02_Si_03_Si.CheckedChanged
+        If Radio_P38_02_Si_03_Si.Checked = True Then
             '44 Conducto as 8
             TPanel_P38_02_03_01.mostrar_des()
             TPanel_P38_02_03_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P38_02_Si_03_No_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P38_02_Si_03_No_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P38_02_Si_03_No.CheckedChanged
-        If Quavirix_P38_02_Si_03_No.Checked = True Then
+        Radio_P38_02_Si_03_No.CheckedChanged
+        If Radio_P38_02_Si_03_No.Checked = True Then
             TPanel_P38_02_03_01.ocultar_des()
             TPanel_P38_02_03_01.Visible = False
         End If
@@ -80,9 +80,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The image panel TPanel_P39_01_imaxe is shown and hidden together with the question panel, so
     ''' the two never differ after an answer change.
     ''' </summary>
-    Private Sub Quavirix_P39_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P39_01_Si.CheckedChanged
-        If Quavirix_P39_01_Si.Checked = True Then
+    Private Sub Radio_P39_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P39_01_Si.CheckedChanged
+        If Radio_P39_01_Si.Checked = True Then
             '46 Sistema contraincendios
             TPanel_P39_01_01.mostrar_des()
             TPanel_P39_01_01.Visible = True
@@ -93,9 +93,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P39_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P39_01_No.CheckedChanged
-        If Quavirix_P39_01_No.Checked = True Then
+    Private Sub Radio_P39_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P39_01_No.CheckedChanged
+        If Radio_P39_01_No.Checked = True Then
             TPanel_P39_01_01.ocultar_des()
             TPanel_P39_01_01.Visible = False
 
@@ -104,9 +104,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P40_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P40_01_Si.CheckedChanged
-        If Quavirix_P40_01_Si.Checked = True Then
+    Private Sub Radio_P40_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P40_01_Si.CheckedChanged
+        If Radio_P40_01_Si.Checked = True Then
             '49 Abastecimiento
             TPanel_P40_01_01.mostrar_des()
             TPanel_P40_01_01.Visible = True
@@ -117,9 +117,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P40_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P40_01_No.CheckedChanged
-        If Quavirix_P40_01_No.Checked = True Then
+    Private Sub Radio_P40_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P40_01_No.CheckedChanged
+        If Radio_P40_01_No.Checked = True Then
             TPanel_P40_01_01.ocultar_des()
             TPanel_P40_01_01.Visible = False
 
@@ -132,19 +132,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Nested question inside TPanel_P40_01_02. Answering No to P40_01 does not reset
     ''' TPanel_P40_01_02_01; only this pair sets it.
     ''' </summary>
-    Private Sub Quavirix_P40_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P40_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P40_01_Si_02_Si.CheckedChanged
-        If Quavirix_P40_01_Si_02_Si.Checked = True Then
+        Radio_P40_01_Si_02_Si.CheckedChanged
+        If Radio_P40_01_Si_02_Si.Checked = True Then
             TPanel_P40_01_02_01.mostrar_des()
             TPanel_P40_01_02_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P40_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P40_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P40_01_Si_02_No.CheckedChanged
-        If Quavirix_P40_01_Si_02_No.Checked = True Then
+        Radio_P40_01_Si_02_No.CheckedChanged
+        If Radio_P40_01_Si_02_No.Checked = True Then
             TPanel_P40_01_02_01.ocultar_des()
             TPanel_P40_01_02_01.Visible = False
         End If
@@ -155,9 +155,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' On Si, the contador panel appears only when that box is ticked, even if the box changed
     ''' while the answer was No.
     ''' </summary>
-    Private Sub Quavirix_P41_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P41_01_Si.CheckedChanged
-        If Quavirix_P41_01_Si.Checked = True Then
+    Private Sub Radio_P41_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P41_01_Si.CheckedChanged
+        If Radio_P41_01_Si.Checked = True Then
             '30 Caudal nominal
             TPanel_P41_01_01.mostrar_des()
             TPanel_P41_01_01.Visible = True
@@ -177,9 +177,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Hides only TPanel_P41_01_01. TPanel_P41_01_02_01 keeps whatever state Ckb_P41_02 last gave
     ''' it.
     ''' </summary>
-    Private Sub Quavirix_P41_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P41_01_No.CheckedChanged
-        If Quavirix_P41_01_No.Checked = True Then
+    Private Sub Radio_P41_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P41_01_No.CheckedChanged
+        If Radio_P41_01_No.Checked = True Then
             TPanel_P41_01_01.ocultar_des()
             TPanel_P41_01_01.Visible = False
         End If
@@ -254,9 +254,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' P42 to P46 follow the plain Si/No pattern. Si shows all listed follow-up panels and No hides
     ''' exactly the same list, so both lists must change together.
     ''' </summary>
-    Private Sub Quavirix_P42_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P42_01_Si.CheckedChanged
-        If Quavirix_P42_01_Si.Checked = True Then
+    Private Sub Radio_P42_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P42_01_Si.CheckedChanged
+        If Radio_P42_01_Si.Checked = True Then
             '23 Prioridad cambio suministro  
             TPanel_P42_01_01.mostrar_des()
             TPanel_P42_01_01.Visible = True
@@ -269,9 +269,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P42_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P42_01_No.CheckedChanged
-        If Quavirix_P42_01_No.Checked = True Then
+    Private Sub Radio_P42_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P42_01_No.CheckedChanged
+        If Radio_P42_01_No.Checked = True Then
             TPanel_P42_01_01.ocultar_des()
             TPanel_P42_01_01.Visible = False
 
@@ -284,12 +284,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     ''' <summary>
-    ''' TPanel_P43_01_03_01 is controlled separately by the Quavirix_P43_01_Si_03 pair and is not part of
+    ''' TPanel_P43_01_03_01 is controlled separately by the Radio_P43_01_Si_03 pair and is not part of
     ''' either list here.
     ''' </summary>
-    Private Sub Quavirix_P43_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P43_01_Si.CheckedChanged
-        If Quavirix_P43_01_Si.Checked = True Then
+    Private Sub Radio_P43_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P43_01_Si.CheckedChanged
+        If Radio_P43_01_Si.Checked = True Then
             '24 Cambio de titular
             TPanel_P43_01_01.mostrar_des()
             TPanel_P43_01_01.Visible = True
@@ -302,9 +302,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P43_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P43_01_No.CheckedChanged
-        If Quavirix_P43_01_No.Checked = True Then
+    Private Sub Radio_P43_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P43_01_No.CheckedChanged
+        If Radio_P43_01_No.Checked = True Then
             TPanel_P43_01_01.ocultar_des()
             TPanel_P43_01_01.Visible = False
 
@@ -317,28 +317,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Quavirix_P43_01_Si_03_Si_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P43_01_Si_03_Si_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P43_01_Si_03_Si.CheckedChanged
-        If Quavirix_P43_01_Si_03_Si.Checked = True Then
+        Radio_P43_01_Si_03_Si.CheckedChanged
+        If Radio_P43_01_Si_03_Si.Checked = True Then
             '24 Cambio de titularidad
             TPanel_P43_01_03_01.mostrar_des()
             TPanel_P43_01_03_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P43_01_Si_03_No_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P43_01_Si_03_No_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P43_01_Si_03_No.CheckedChanged
-        If Quavirix_P43_01_Si_03_No.Checked = True Then
+        Radio_P43_01_Si_03_No.CheckedChanged
+        If Radio_P43_01_Si_03_No.Checked = True Then
             TPanel_P43_01_03_01.ocultar_des()
             TPanel_P43_01_03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P44_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P44_01_Si.CheckedChanged
-        If Quavirix_P44_01_Si.Checked = True Then
+    Private Sub Radio_P44_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P44_01_Si.CheckedChanged
+        If Radio_P44_01_Si.Checked = True Then
             '35 Cimentaciones
             TPanel_P44_01_01.mostrar_des()
             TPanel_P44_01_01.Visible = True
@@ -350,9 +350,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P44_01_03.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P44_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P44_01_No.CheckedChanged
-        If Quavirix_P44_01_No.Checked = True Then
+    Private Sub Radio_P44_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P44_01_No.CheckedChanged
+        If Radio_P44_01_No.Checked = True Then
             TPanel_P44_01_01.ocultar_des()
             TPanel_P44_01_01.Visible = False
 
@@ -363,9 +363,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P44_01_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P45_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P45_01_Si.CheckedChanged
-        If Quavirix_P45_01_Si.Checked = True Then
+    Private Sub Radio_P45_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P45_01_Si.CheckedChanged
+        If Radio_P45_01_Si.Checked = True Then
             '31 Caudal mínimo
             TPanel_P45_01_01.mostrar_des()
             TPanel_P45_01_01.Visible = True
@@ -374,9 +374,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P45_01_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P45_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P45_01_No.CheckedChanged
-        If Quavirix_P45_01_No.Checked = True Then
+    Private Sub Radio_P45_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P45_01_No.CheckedChanged
+        If Radio_P45_01_No.Checked = True Then
             TPanel_P45_01_01.ocultar_des()
             TPanel_P45_01_01.Visible = False
 
@@ -384,9 +384,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P45_01_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P46_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P46_01_Si.CheckedChanged
-        If Quavirix_P46_01_Si.Checked = True Then
+    Private Sub Radio_P46_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P46_01_Si.CheckedChanged
+        If Radio_P46_01_Si.Checked = True Then
             '33 Red de riego / Red contra incendios
             TPanel_P46_01_01.mostrar_des()
             TPanel_P46_01_01.Visible = True
@@ -395,9 +395,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P46_01_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P46_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P46_01_No.CheckedChanged
-        If Quavirix_P46_01_No.Checked = True Then
+    Private Sub Radio_P46_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P46_01_No.CheckedChanged
+        If Radio_P46_01_No.Checked = True Then
             TPanel_P46_01_01.ocultar_des()
             TPanel_P46_01_01.Visible = False
 
@@ -411,9 +411,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Panel_DB_HS_47 as the second argument. No removes Panel_DB_HS_48 again, so that section is
     ''' in the form only while this answer is Si.
     ''' </summary>
-    Private Sub Quavirix_P47_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P47_01_Si.CheckedChanged
-        If Quavirix_P47_01_Si.Checked = True Then
+    Private Sub Radio_P47_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P47_01_Si.CheckedChanged
+        If Radio_P47_01_Si.Checked = True Then
             '34 Red de saneamiento
             TPanel_P47_01_01.mostrar_des()
             TPanel_P47_01_01.Visible = True
@@ -429,9 +429,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P47_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P47_01_No.CheckedChanged
-        If Quavirix_P47_01_No.Checked = True Then
+    Private Sub Radio_P47_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P47_01_No.CheckedChanged
+        If Radio_P47_01_No.Checked = True Then
             TPanel_P47_01_01.ocultar_des()
             TPanel_P47_01_01.Visible = False
 
@@ -450,10 +450,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Nested question inside TPanel_P47_01_04. It controls only TPanel_P47_01_04_01, which the
     ''' P47_01 No handler leaves as it is.
     ''' </summary>
-    Private Sub Quavirix_P47_01_Si_04_Si_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P47_01_Si_04_Si_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P47_01_Si_04_Si.CheckedChanged
-        If Quavirix_P47_01_Si_04_Si.Checked = True Then
+        Radio_P47_01_Si_04_Si.CheckedChanged
+        If Radio_P47_01_Si_04_Si.Checked = True Then
             '34 Red de saneamiento 6
             TPanel_P47_01_04_01.mostrar_des()
             TPanel_P47_01_04_01.Visible = True
@@ -461,18 +461,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     End Sub
 
-    Private Sub Quavirix_P47_01_Si_04_No_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub Radio_P47_01_Si_04_No_CheckedChanged(ByVal sender As System.Object, _
                                                    ByVal e As System.EventArgs) Handles _
-        Quavirix_P47_01_Si_04_No.CheckedChanged
-        If Quavirix_P47_01_Si_04_No.Checked = True Then
+        Radio_P47_01_Si_04_No.CheckedChanged
+        If Radio_P47_01_Si_04_No.Checked = True Then
             TPanel_P47_01_04_01.ocultar_des()
             TPanel_P47_01_04_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P48_01_Si_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P48_01_Si.CheckedChanged
-        If Quavirix_P48_01_Si.Checked = True Then
+    Private Sub Radio_P48_01_Si_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P48_01_Si.CheckedChanged
+        If Radio_P48_01_Si.Checked = True Then
             '50 Instalaciones deportivas
             TPanel_P48_01_01.mostrar_des()
             TPanel_P48_01_01.Visible = True
@@ -483,9 +483,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P48_01_No_CheckedChanged(ByVal sender As System.Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P48_01_No.CheckedChanged
-        If Quavirix_P48_01_No.Checked = True Then
+    Private Sub Radio_P48_01_No_CheckedChanged(ByVal sender As System.Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P48_01_No.CheckedChanged
+        If Radio_P48_01_No.Checked = True Then
             TPanel_P48_01_01.ocultar_des()
             TPanel_P48_01_01.Visible = False
 
@@ -498,8 +498,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' No Checked guard: this runs whenever the option changes, including when it is being cleared.
     ''' A single change of choice can therefore call Colocacion_Asistencia_programa more than once.
     ''' </summary>
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, _
-                                                 ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, _
+                                                 ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
     ''' <summary>
@@ -507,14 +507,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' changes and no event is raised.
     ''' </summary>
     Private Sub Colocacion_seccion_DB_HS_1()
-        If Quavirix_P03_01_Si.Checked = True Then
+        If Radio_P03_01_Si.Checked = True Then
             ' Es_de_aplicacion is set before RaiseEvent in both branches, so handlers of
             ' Evento_HS_e_de_aplicacion read the new value.
             Es_de_aplicacion = True
             Poner_Panel(Panel_DB_HS_01_01, Panel_DB_HS_03)
             Colocacion_Asistencia_programa()
             RaiseEvent Evento_HS_e_de_aplicacion()
-        ElseIf Quavirix_P03_01_No.Checked = True Then
+        ElseIf Radio_P03_01_No.Checked = True Then
             ' Si puts back only Panel_DB_HS_01_01. The sections removed below are not restored by
             ' this method when the answer returns to Si.
             Es_de_aplicacion = False
@@ -634,34 +634,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     ''' <summary>
-    ''' No Checked guard, as with Quavirix_01_asistencia: runs on both checking and clearing this option.
+    ''' No Checked guard, as with Radio_01_asistencia: runs on both checking and clearing this option.
     ''' </summary>
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, _
-                                            ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, _
+                                            ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
     ''' <summary>
     ''' Both options call the same method, which reads the two Checked states itself. Whichever
     ''' option raised the event, the result follows the option that is checked at that moment.
     ''' </summary>
-    Private Sub Quavirix_P50_01_Si_CheckedChanged(ByVal sender As Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P50_01_Si.CheckedChanged
-        Sub_Quavirix_P50_01_Si()
+    Private Sub Radio_P50_01_Si_CheckedChanged(ByVal sender As Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P50_01_Si.CheckedChanged
+        Sub_Radio_P50_01_Si()
     End Sub
 
     ''' <summary>
     ''' Routed to the same method as the Si option, because the method handles both answers.
     ''' </summary>
-    Private Sub Quavirix_P50_01_No_CheckedChanged(ByVal sender As Object, _
-                                             ByVal e As System.EventArgs) Handles Quavirix_P50_01_No.CheckedChanged
-        Sub_Quavirix_P50_01_Si()
+    Private Sub Radio_P50_01_No_CheckedChanged(ByVal sender As Object, _
+                                             ByVal e As System.EventArgs) Handles Radio_P50_01_No.CheckedChanged
+        Sub_Radio_P50_01_Si()
     End Sub
     ''' <summary>
     ''' Shows or hides the four storage panels for P50_01 and adds or removes Panel_DB_HS_51. With
     ''' neither option checked, nothing changes.
     ''' </summary>
-    Private Sub Sub_Quavirix_P50_01_Si()
-        If Quavirix_P50_01_Si.Checked = True Then
+    Private Sub Sub_Radio_P50_01_Si()
+        If Radio_P50_01_Si.Checked = True Then
             '50 Instalaciones de almacenamiento de combustible
             TPanel_P50_01.mostrar_des()
             TPanel_P50_01.Visible = True
@@ -677,7 +677,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             ' Panel_DB_HS_51 is in the form only while P50_01 is Si. The No branch removes it, and
             ' the whole-section No also removes it.
             Poner_Panel(Panel_DB_HS_51, Panel_DB_HS_50)
-        ElseIf Quavirix_P50_01_No.Checked = True Then
+        ElseIf Radio_P50_01_No.Checked = True Then
             '50 Instalaciones de almacenamiento de combustible
             TPanel_P50_01.ocultar_des()
             TPanel_P50_01.Visible = False

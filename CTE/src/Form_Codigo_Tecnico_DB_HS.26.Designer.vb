@@ -9,16 +9,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb313 As controles.Groupb
     Friend WithEvents Label310 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P24_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P24_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si_02_NO As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_02_NO As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P24_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P24_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_NO As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_NO As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P24_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P24_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P24_01_03 As controles.TransPanel
     Friend WithEvents TPanel_P24_01_02 As controles.TransPanel
     Friend WithEvents TPanel_P24_01_01 As controles.TransPanel
@@ -36,21 +36,21 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label318 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P25_02_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P25_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P25_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P25_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P25_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P25_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P25_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P25_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P25_02_02 As controles.TransPanel
     Friend WithEvents Groupb325 As controles.Groupb
     Friend WithEvents Control_advertencia_P25_03 As controles.control_advertencia
     Friend WithEvents Label321 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P25_02_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_02_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_26 As System.Windows.Forms.Panel
     Friend WithEvents Label322 As System.Windows.Forms.Label
     Friend WithEvents Groupb326 As controles.Groupb

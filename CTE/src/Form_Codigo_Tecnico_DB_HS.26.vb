@@ -19,8 +19,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P51_01 = New controles.TransPanel(components)
         Me.Groupb_P51_01_02 = New controles.Groupb
         Me.Control_advertencia_P51_01 = New controles.control_advertencia
-        Me.Quavirix_P51_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P51_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P51_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P51_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P51_03 = New System.Windows.Forms.Label
         ' Layout is suspended on every container before its children and sizes are set, so the
         ' property assignments below don't trigger a relayout each time.
@@ -129,8 +129,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P51_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P51_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P51_01_02.Controls.Add(Me.Control_advertencia_P51_01)
-        Me.Groupb_P51_01_02.Controls.Add(Me.Quavirix_P51_01_Si_01_Si)
-        Me.Groupb_P51_01_02.Controls.Add(Me.Quavirix_P51_01_Si_01_No)
+        Me.Groupb_P51_01_02.Controls.Add(Me.Radio_P51_01_Si_01_Si)
+        Me.Groupb_P51_01_02.Controls.Add(Me.Radio_P51_01_Si_01_No)
         Me.Groupb_P51_01_02.Controls.Add(Me.Label_P51_03)
         Me.Groupb_P51_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' At (-1, -8) with size 380x100 inside a 379x91 panel, the group spans y -8..91, so its
@@ -160,41 +160,41 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' picks "No".
         Me.Control_advertencia_P51_01.Visible = False
         '
-        'Quavirix_P51_01_Si_01_Si
+        'Radio_P51_01_Si_01_Si
         '
-        Me.Quavirix_P51_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Exactly one of the pair is checked at start, so the question always has an answer even
         ' if the user never touches it.
-        Me.Quavirix_P51_01_Si_01_Si.Checked = True
-        Me.Quavirix_P51_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P51_01_Si_01_Si.Name = "Quavirix_P51_01_Si_01_Si"
-        Me.Quavirix_P51_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P51_01_Si_01_Si.TabStop = True
+        Me.Radio_P51_01_Si_01_Si.Checked = True
+        Me.Radio_P51_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P51_01_Si_01_Si.Name = "Radio_P51_01_Si_01_Si"
+        Me.Radio_P51_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P51_01_Si_01_Si.TabStop = True
         ' The Tag values "1" and "2" are the only thing telling the two answers apart apart from
         ' their text; keep them distinct.
-        Me.Quavirix_P51_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P51_01_Si_01_Si.Text = "Si"
+        Me.Radio_P51_01_Si_01_Si.Tag = "1"
+        Me.Radio_P51_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P51_01_Si_01_No
+        'Radio_P51_01_Si_01_No
         '
-        Me.Quavirix_P51_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P51_01_Si_01_No.Name = "Quavirix_P51_01_Si_01_No"
+        Me.Radio_P51_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P51_01_Si_01_No.Name = "Radio_P51_01_Si_01_No"
         ' sAdvertencia holds the warning control's Name as plain text, identical to the Name set
         ' on Control_advertencia_P51_01; renaming one without the other silently breaks the link
         ' between the "No" answer and its warning.
-        Me.Quavirix_P51_01_Si_01_No.sAdvertencia = "Control_advertencia_P51_01"
-        Me.Quavirix_P51_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P51_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P51_01_Si_01_No.Text = "No"
+        Me.Radio_P51_01_Si_01_No.sAdvertencia = "Control_advertencia_P51_01"
+        Me.Radio_P51_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_01_Si_01_No.TabIndex = 1
+        Me.Radio_P51_01_Si_01_No.Tag = "2"
+        Me.Radio_P51_01_Si_01_No.Text = "No"
         '
         'Label_P51_03
         '

@@ -3,19 +3,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents TPanel_P26_02 As controles.TransPanel
     Friend WithEvents TPanel_P26_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P26_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P26_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P26_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P26_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P26_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P26_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P26_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_27 As System.Windows.Forms.Panel
     Friend WithEvents Label320 As System.Windows.Forms.Label
     Friend WithEvents Groupb324 As controles.Groupb
@@ -33,8 +33,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb341 As controles.Groupb
     Friend WithEvents Control_advertencia_P28_01 As controles.control_advertencia
     Friend WithEvents Label340 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P28_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_No As controles.control_radio_flat
     Friend WithEvents Groupb337 As controles.Groupb
     Friend WithEvents Control_advertencia_P28_02 As controles.control_advertencia
     Friend WithEvents Label341 As System.Windows.Forms.Label
@@ -44,17 +44,17 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label345 As System.Windows.Forms.Label
     Friend WithEvents Label346 As System.Windows.Forms.Label
     Friend WithEvents Label347 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P28_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P28_01 As controles.TransPanel
     Friend WithEvents TPanel_P28_02 As controles.TransPanel
     Friend WithEvents TPanel_P27_01_02 As controles.TransPanel
     Friend WithEvents TPanel_P27_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P27_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P27_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P27_01 As controles.TransPanel
     Friend WithEvents Panel_DB_HS_29 As System.Windows.Forms.Panel
     Friend WithEvents Label329 As System.Windows.Forms.Label
@@ -70,10 +70,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Ckb_P29_01 As System.Windows.Forms.CheckBox
     Friend WithEvents Control_advertencia_P29_01 As controles.control_advertencia
     Friend WithEvents TPanel_P29_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P29_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P29_02 As controles.TransPanel
     Friend WithEvents Groupb347 As controles.Groupb
-    Friend WithEvents Quavirix_P29_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_No As controles.control_radio_flat
 End Class

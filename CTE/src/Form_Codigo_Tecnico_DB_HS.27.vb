@@ -1,11 +1,11 @@
 Partial Public Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Private Sub Quavirix_P52_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P52_01_Si.CheckedChanged
+    Private Sub Radio_P52_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P52_01_Si.CheckedChanged
         ' CheckedChanged fires on both radios of the pair when the answer flips. Acting only when
         ' this radio is checked stops the other radio's handler from also running its show or hide
         ' steps.
-        If Quavirix_P52_01_Si.Checked Then
+        If Radio_P52_01_Si.Checked Then
             TPanel_P52_01.mostrar_des()
             TPanel_P52_01.Visible = True
             TPanel_P52_02.mostrar_des()
@@ -15,8 +15,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P52_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P52_01_No.CheckedChanged
-        If Quavirix_P52_01_No.Checked Then
+    Private Sub Radio_P52_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P52_01_No.CheckedChanged
+        If Radio_P52_01_No.Checked Then
             ' Only TPanel_P52_01 to TPanel_P52_03 are hidden. TPanel_P52_02_01 is left in whatever
             ' state its own Si/No pair last set.
             TPanel_P52_01.ocultar_des()
@@ -29,17 +29,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Quavirix_P52_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P52_01_Si_02_Si.CheckedChanged
+    Private Sub Radio_P52_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P52_01_Si_02_Si.CheckedChanged
         ' The first answer is never read here, so this sub-panel is shown even if
-        ' Quavirix_P52_01_No is checked.
-        If Quavirix_P52_01_Si_02_Si.Checked Then
+        ' Radio_P52_01_No is checked.
+        If Radio_P52_01_Si_02_Si.Checked Then
             TPanel_P52_02_01.mostrar_des()
             TPanel_P52_02_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P52_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P52_01_Si_02_No.CheckedChanged
-        If Quavirix_P52_01_Si_02_No.Checked Then
+    Private Sub Radio_P52_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P52_01_Si_02_No.CheckedChanged
+        If Radio_P52_01_Si_02_No.Checked Then
             TPanel_P52_02_01.ocultar_des()
             TPanel_P52_02_01.Visible = False
         End If

@@ -4,8 +4,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label348 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P29_02_01 As controles.TransPanel
     Friend WithEvents Groupb348 As controles.Groupb
-    Friend WithEvents Quavirix_P29_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P29_02 As controles.control_advertencia
     Friend WithEvents Label349 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_30 As System.Windows.Forms.Panel
@@ -19,24 +19,24 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P30_02 As controles.TransPanel
     Friend WithEvents Groupb353 As controles.Groupb
     Friend WithEvents Label352 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P30_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P30_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P30_01 As controles.control_advertencia
     Friend WithEvents TPanel_P30_03 As controles.TransPanel
     Friend WithEvents Groupb354 As controles.Groupb
     Friend WithEvents Control_advertencia_P30_03 As controles.control_advertencia
     Friend WithEvents Label353 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P30_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P30_04 As controles.TransPanel
     Friend WithEvents Groupb355 As controles.Groupb
     Friend WithEvents Control_advertencia_P30_04 As controles.control_advertencia
     Friend WithEvents Label357 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P30_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_04_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_31 As System.Windows.Forms.Panel
     Friend WithEvents Label358 As System.Windows.Forms.Label
     Friend WithEvents Groupb356 As controles.Groupb
@@ -52,19 +52,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label362 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P31_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P31_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P31_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P31_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P31_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P31_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P31_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P31_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P31_03_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P31_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P31_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_32 As System.Windows.Forms.Panel
     Friend WithEvents Label363 As System.Windows.Forms.Label
     Friend WithEvents Groupb363 As controles.Groupb
@@ -73,8 +73,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P32_01 As controles.TransPanel
     Friend WithEvents Groupb366 As controles.Groupb
     Friend WithEvents Label364 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P32_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P32_01_01 As controles.TransPanel
     Friend WithEvents Groupb369 As controles.Groupb
     Friend WithEvents Control_advertencia_P32_01 As controles.control_advertencia

@@ -14,10 +14,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
 
-    Private Sub Quavirix_P53_01_Si_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P53_01_Si.CheckedChanged
+    Private Sub Radio_P53_01_Si_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_P53_01_Si.CheckedChanged
         ' CheckedChanged also fires when a button is cleared, so only the newly checked one acts;
         ' the three panels always change together.
-        If Quavirix_P53_01_Si.Checked Then
+        If Radio_P53_01_Si.Checked Then
             TPanel_P53_01.mostrar_des()
             TPanel_P53_01.Visible = True
             TPanel_P53_02.mostrar_des()
@@ -26,9 +26,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P53_03.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P53_01_No_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P53_01_No.CheckedChanged
+    Private Sub Radio_P53_01_No_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_P53_01_No.CheckedChanged
         ' Mirrors the Si handler, so a panel shown there must also be hidden here.
-        If Quavirix_P53_01_No.Checked Then
+        If Radio_P53_01_No.Checked Then
 
 
             TPanel_P53_01.ocultar_des()

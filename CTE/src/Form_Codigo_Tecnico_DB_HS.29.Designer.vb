@@ -1,18 +1,18 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P32_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P32_01_02 As controles.TransPanel
     Friend WithEvents Groupb370 As controles.Groupb
     Friend WithEvents TPanel_P32_01_02_01 As controles.TransPanel
     Friend WithEvents Groupb371 As controles.Groupb
     Friend WithEvents Control_advertencia_P32_02 As controles.control_advertencia
     Friend WithEvents Label368 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P32_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label369 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_33 As System.Windows.Forms.Panel
     Friend WithEvents Label365 As System.Windows.Forms.Label
@@ -21,18 +21,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb372 As controles.Groupb
     Friend WithEvents TPanel_P33_01_01_01 As controles.TransPanel
     Friend WithEvents Groupb373 As controles.Groupb
-    Friend WithEvents Quavirix_P33_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label370 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P33_01 As controles.TransPanel
     Friend WithEvents Groupb375 As controles.Groupb
     Friend WithEvents TPanel_P33_01_01 As controles.TransPanel
     Friend WithEvents Groupb376 As controles.Groupb
     Friend WithEvents Label371 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P33_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_No As controles.control_radio_flat
     Friend WithEvents Label372 As System.Windows.Forms.Label
     Friend WithEvents Label373 As System.Windows.Forms.Label
     Friend WithEvents Label375 As System.Windows.Forms.Label
@@ -53,16 +53,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb381 As controles.Groupb
     Friend WithEvents Control_advertencia_P34_01 As controles.control_advertencia
     Friend WithEvents Label382 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P34_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P34_02 As controles.TransPanel
     Friend WithEvents Groupb382 As controles.Groupb
     Friend WithEvents Control_advertencia_P34_02 As controles.control_advertencia
     Friend WithEvents Label383 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P34_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P33_01 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS_35 As System.Windows.Forms.Panel
     Friend WithEvents Label380 As System.Windows.Forms.Label

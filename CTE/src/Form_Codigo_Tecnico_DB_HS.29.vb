@@ -18,13 +18,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P54_01_03 = New controles.Groupb
         Me.Control_interrogacion_P54_01 = New controles.Control_interrogacion
         Me.Control_advertencia_P54_03 = New controles.control_advertencia
-        Me.Quavirix_P54_03_Si = New controles.control_radio_flat
-        Me.Quavirix_P54_03_No = New controles.control_radio_flat
+        Me.Radio_P54_03_Si = New controles.control_radio_flat
+        Me.Radio_P54_03_No = New controles.control_radio_flat
         Me.Label_P54_04 = New System.Windows.Forms.Label
         Me.Groupb_P54_01_01 = New controles.Groupb
         Me.Control_advertencia_P54_01 = New controles.control_advertencia
-        Me.Quavirix_P54_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P54_01_No = New controles.control_radio_flat
+        Me.Radio_P54_01_Si = New controles.control_radio_flat
+        Me.Radio_P54_01_No = New controles.control_radio_flat
         Me.Label_P54_02 = New System.Windows.Forms.Label
         Me.Groupb_P54_01_04 = New controles.Groupb
         Me.Label_P54_29 = New System.Windows.Forms.Label
@@ -49,8 +49,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P54_10 = New System.Windows.Forms.Label
         Me.Label_P54_09 = New System.Windows.Forms.Label
         Me.Label_P54_08 = New System.Windows.Forms.Label
-        Me.Quavirix_P54_04_Si = New controles.control_radio_flat
-        Me.Quavirix_P54_04_No = New controles.control_radio_flat
+        Me.Radio_P54_04_Si = New controles.control_radio_flat
+        Me.Radio_P54_04_No = New controles.control_radio_flat
         Me.Label_P54_07 = New System.Windows.Forms.Label
         Me.Label_P54_13 = New System.Windows.Forms.Label
         Me.Groupb_P54_01_02 = New controles.Groupb
@@ -62,8 +62,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P54_30 = New System.Windows.Forms.Label
         Me.Label_P54_006 = New System.Windows.Forms.Label
         Me.Label_P54_007 = New System.Windows.Forms.Label
-        Me.Quavirix_P54_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P54_02_No = New controles.control_radio_flat
+        Me.Radio_P54_02_Si = New controles.control_radio_flat
+        Me.Radio_P54_02_No = New controles.control_radio_flat
         Me.Label_P54_03 = New System.Windows.Forms.Label
         Me.Control_informacion_P54_01 = New controles.Control_informacion
         ' Layout is suspended on the panel and on each group box that gets children, so positions
@@ -153,8 +153,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P54_01_03.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P54_01_03.Controls.Add(Me.Control_interrogacion_P54_01)
         Me.Groupb_P54_01_03.Controls.Add(Me.Control_advertencia_P54_03)
-        Me.Groupb_P54_01_03.Controls.Add(Me.Quavirix_P54_03_Si)
-        Me.Groupb_P54_01_03.Controls.Add(Me.Quavirix_P54_03_No)
+        Me.Groupb_P54_01_03.Controls.Add(Me.Radio_P54_03_Si)
+        Me.Groupb_P54_01_03.Controls.Add(Me.Radio_P54_03_No)
         Me.Groupb_P54_01_03.Controls.Add(Me.Label_P54_04)
         Me.Groupb_P54_01_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Right column at x=417. Both columns are 380 wide, so the left spans 4–384 and the right
@@ -196,47 +196,47 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P54_03.Name = "Control_advertencia_P54_03"
         Me.Control_advertencia_P54_03.Size = New System.Drawing.Size(24, 22)
         Me.Control_advertencia_P54_03.TabIndex = 98
-        ' Hidden at start. Its only link to the answer is the sAdvertencia text on Quavirix_P54_03_No.
+        ' Hidden at start. Its only link to the answer is the sAdvertencia text on Radio_P54_03_No.
         Me.Control_advertencia_P54_03.Visible = False
         '
-        'Quavirix_P54_03_Si
+        'Radio_P54_03_Si
         '
-        Me.Quavirix_P54_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_03_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si starts checked and every warning starts hidden, so a newly built panel shows all
         ' answers as Si with no warning icon visible.
-        Me.Quavirix_P54_03_Si.Checked = True
-        Me.Quavirix_P54_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_03_Si.Checked = True
+        Me.Radio_P54_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         ' Child controls inherit Font from their container unless they set one. The group box font
         ' is bold, so each radio and label below sets a Regular font explicitly; removing it would
         ' turn the text bold.
-        Me.Quavirix_P54_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_03_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P54_03_Si.Name = "Quavirix_P54_03_Si"
-        Me.Quavirix_P54_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_03_Si.TabIndex = 0
-        Me.Quavirix_P54_03_Si.TabStop = True
+        Me.Radio_P54_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_03_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P54_03_Si.Name = "Radio_P54_03_Si"
+        Me.Radio_P54_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_03_Si.TabIndex = 0
+        Me.Radio_P54_03_Si.TabStop = True
         ' Every Si button carries Tag "1" and every No button Tag "2" across all four questions.
         ' Editing one pair alone would break that shared pattern.
-        Me.Quavirix_P54_03_Si.Tag = "1"
-        Me.Quavirix_P54_03_Si.Text = "Si"
+        Me.Radio_P54_03_Si.Tag = "1"
+        Me.Radio_P54_03_Si.Text = "Si"
         '
-        'Quavirix_P54_03_No
+        'Radio_P54_03_No
         '
-        Me.Quavirix_P54_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_03_No.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P54_03_No.Name = "Quavirix_P54_03_No"
+        Me.Radio_P54_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_03_No.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P54_03_No.Name = "Radio_P54_03_No"
         ' The warning icon is linked by a string equal to the Name given to
         ' Control_advertencia_P54_03, not by a reference, so the compiler never checks it;
         ' renaming that control means changing this text by hand.
-        Me.Quavirix_P54_03_No.sAdvertencia = "Control_advertencia_P54_03"
-        Me.Quavirix_P54_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_03_No.TabIndex = 1
-        Me.Quavirix_P54_03_No.Tag = "2"
-        Me.Quavirix_P54_03_No.Text = "No"
+        Me.Radio_P54_03_No.sAdvertencia = "Control_advertencia_P54_03"
+        Me.Radio_P54_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_03_No.TabIndex = 1
+        Me.Radio_P54_03_No.Tag = "2"
+        Me.Radio_P54_03_No.Text = "No"
         '
         'Label_P54_04
         '
@@ -253,8 +253,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P54_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P54_01_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P54_01_01.Controls.Add(Me.Control_advertencia_P54_01)
-        Me.Groupb_P54_01_01.Controls.Add(Me.Quavirix_P54_01_Si)
-        Me.Groupb_P54_01_01.Controls.Add(Me.Quavirix_P54_01_No)
+        Me.Groupb_P54_01_01.Controls.Add(Me.Radio_P54_01_Si)
+        Me.Groupb_P54_01_01.Controls.Add(Me.Radio_P54_01_No)
         Me.Groupb_P54_01_01.Controls.Add(Me.Label_P54_02)
         Me.Groupb_P54_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P54_01_01.Location = New System.Drawing.Point(4, 20)
@@ -276,40 +276,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' TabIndex order is kept per container, so reusing 98 in several group boxes causes no
         ' clash.
         Me.Control_advertencia_P54_01.TabIndex = 98
-        ' Hidden at start. It is tied to Quavirix_P54_01_No through sAdvertencia.
+        ' Hidden at start. It is tied to Radio_P54_01_No through sAdvertencia.
         Me.Control_advertencia_P54_01.Visible = False
         '
-        'Quavirix_P54_01_Si
+        'Radio_P54_01_Si
         '
-        Me.Quavirix_P54_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_01_Si.Checked = True
-        Me.Quavirix_P54_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P54_01_Si.Name = "Quavirix_P54_01_Si"
-        Me.Quavirix_P54_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_01_Si.Checked = True
+        Me.Radio_P54_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P54_01_Si.Name = "Radio_P54_01_Si"
+        Me.Radio_P54_01_Si.Size = New System.Drawing.Size(305, 19)
         ' Within each question box, Si is tab index 0 and No is 1, so tabbing reaches Si first.
-        Me.Quavirix_P54_01_Si.TabIndex = 0
-        Me.Quavirix_P54_01_Si.TabStop = True
-        Me.Quavirix_P54_01_Si.Tag = "1"
-        Me.Quavirix_P54_01_Si.Text = "Si"
+        Me.Radio_P54_01_Si.TabIndex = 0
+        Me.Radio_P54_01_Si.TabStop = True
+        Me.Radio_P54_01_Si.Tag = "1"
+        Me.Radio_P54_01_Si.Text = "Si"
         '
-        'Quavirix_P54_01_No
+        'Radio_P54_01_No
         '
-        Me.Quavirix_P54_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_01_No.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P54_01_No.Name = "Quavirix_P54_01_No"
+        Me.Radio_P54_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_01_No.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P54_01_No.Name = "Radio_P54_01_No"
         ' Same name link as in the other boxes; it must keep matching the Name of
         ' Control_advertencia_P54_01.
-        Me.Quavirix_P54_01_No.sAdvertencia = "Control_advertencia_P54_01"
-        Me.Quavirix_P54_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_01_No.TabIndex = 1
-        Me.Quavirix_P54_01_No.Tag = "2"
-        Me.Quavirix_P54_01_No.Text = "No"
+        Me.Radio_P54_01_No.sAdvertencia = "Control_advertencia_P54_01"
+        Me.Radio_P54_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_01_No.TabIndex = 1
+        Me.Radio_P54_01_No.Tag = "2"
+        Me.Radio_P54_01_No.Text = "No"
         '
         'Label_P54_02
         '
@@ -348,8 +348,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P54_01_04.Controls.Add(Me.Label_P54_10)
         Me.Groupb_P54_01_04.Controls.Add(Me.Label_P54_09)
         Me.Groupb_P54_01_04.Controls.Add(Me.Label_P54_08)
-        Me.Groupb_P54_01_04.Controls.Add(Me.Quavirix_P54_04_Si)
-        Me.Groupb_P54_01_04.Controls.Add(Me.Quavirix_P54_04_No)
+        Me.Groupb_P54_01_04.Controls.Add(Me.Radio_P54_04_Si)
+        Me.Groupb_P54_01_04.Controls.Add(Me.Radio_P54_04_No)
         Me.Groupb_P54_01_04.Controls.Add(Me.Label_P54_07)
         Me.Groupb_P54_01_04.Controls.Add(Me.Label_P54_13)
         Me.Groupb_P54_01_04.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -529,7 +529,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P54_04.Name = "Control_advertencia_P54_04"
         Me.Control_advertencia_P54_04.Size = New System.Drawing.Size(24, 22)
         Me.Control_advertencia_P54_04.TabIndex = 97
-        ' Hidden at start. It is tied to Quavirix_P54_04_No through sAdvertencia.
+        ' Hidden at start. It is tied to Radio_P54_04_No through sAdvertencia.
         Me.Control_advertencia_P54_04.Visible = False
         '
         'Label_P54_11
@@ -568,35 +568,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P54_08.TabIndex = 92
         Me.Label_P54_08.Text = "a)"
         '
-        'Quavirix_P54_04_Si
+        'Radio_P54_04_Si
         '
-        Me.Quavirix_P54_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_04_Si.Checked = True
-        Me.Quavirix_P54_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_04_Si.Location = New System.Drawing.Point(16, 260)
-        Me.Quavirix_P54_04_Si.Name = "Quavirix_P54_04_Si"
-        Me.Quavirix_P54_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_04_Si.TabIndex = 0
-        Me.Quavirix_P54_04_Si.TabStop = True
-        Me.Quavirix_P54_04_Si.Tag = "1"
-        Me.Quavirix_P54_04_Si.Text = "Si"
+        Me.Radio_P54_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_04_Si.Checked = True
+        Me.Radio_P54_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_04_Si.Location = New System.Drawing.Point(16, 260)
+        Me.Radio_P54_04_Si.Name = "Radio_P54_04_Si"
+        Me.Radio_P54_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_04_Si.TabIndex = 0
+        Me.Radio_P54_04_Si.TabStop = True
+        Me.Radio_P54_04_Si.Tag = "1"
+        Me.Radio_P54_04_Si.Text = "Si"
         '
-        'Quavirix_P54_04_No
+        'Radio_P54_04_No
         '
-        Me.Quavirix_P54_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_04_No.Location = New System.Drawing.Point(16, 276)
-        Me.Quavirix_P54_04_No.Name = "Quavirix_P54_04_No"
+        Me.Radio_P54_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_04_No.Location = New System.Drawing.Point(16, 276)
+        Me.Radio_P54_04_No.Name = "Radio_P54_04_No"
         ' Must keep matching the Name of Control_advertencia_P54_04.
-        Me.Quavirix_P54_04_No.sAdvertencia = "Control_advertencia_P54_04"
-        Me.Quavirix_P54_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_04_No.TabIndex = 1
-        Me.Quavirix_P54_04_No.Tag = "2"
-        Me.Quavirix_P54_04_No.Text = "No"
+        Me.Radio_P54_04_No.sAdvertencia = "Control_advertencia_P54_04"
+        Me.Radio_P54_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_04_No.TabIndex = 1
+        Me.Radio_P54_04_No.Tag = "2"
+        Me.Radio_P54_04_No.Text = "No"
         '
         'Label_P54_07
         '
@@ -633,8 +633,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P54_01_02.Controls.Add(Me.Label_P54_30)
         Me.Groupb_P54_01_02.Controls.Add(Me.Label_P54_006)
         Me.Groupb_P54_01_02.Controls.Add(Me.Label_P54_007)
-        Me.Groupb_P54_01_02.Controls.Add(Me.Quavirix_P54_02_Si)
-        Me.Groupb_P54_01_02.Controls.Add(Me.Quavirix_P54_02_No)
+        Me.Groupb_P54_01_02.Controls.Add(Me.Radio_P54_02_Si)
+        Me.Groupb_P54_01_02.Controls.Add(Me.Radio_P54_02_No)
         Me.Groupb_P54_01_02.Controls.Add(Me.Label_P54_03)
         Me.Groupb_P54_01_02.Controls.Add(Me.Control_informacion_P54_01)
         Me.Groupb_P54_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -655,7 +655,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P54_02.Name = "Control_advertencia_P54_02"
         Me.Control_advertencia_P54_02.Size = New System.Drawing.Size(24, 22)
         Me.Control_advertencia_P54_02.TabIndex = 97
-        ' Hidden at start. It is tied to Quavirix_P54_02_No through sAdvertencia.
+        ' Hidden at start. It is tied to Radio_P54_02_No through sAdvertencia.
         Me.Control_advertencia_P54_02.Visible = False
         '
         'PictureBox_P54_01
@@ -727,35 +727,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P54_007.Text = "La absorción al agua a largo plazo por inmersión total (% ó g/cm³)? (apartado 4.1" & _
             ".1.2)"
         '
-        'Quavirix_P54_02_Si
+        'Radio_P54_02_Si
         '
-        Me.Quavirix_P54_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_02_Si.Checked = True
-        Me.Quavirix_P54_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_02_Si.Location = New System.Drawing.Point(16, 260)
-        Me.Quavirix_P54_02_Si.Name = "Quavirix_P54_02_Si"
-        Me.Quavirix_P54_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_02_Si.TabIndex = 0
-        Me.Quavirix_P54_02_Si.TabStop = True
-        Me.Quavirix_P54_02_Si.Tag = "1"
-        Me.Quavirix_P54_02_Si.Text = "Si"
+        Me.Radio_P54_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_02_Si.Checked = True
+        Me.Radio_P54_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_02_Si.Location = New System.Drawing.Point(16, 260)
+        Me.Radio_P54_02_Si.Name = "Radio_P54_02_Si"
+        Me.Radio_P54_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_02_Si.TabIndex = 0
+        Me.Radio_P54_02_Si.TabStop = True
+        Me.Radio_P54_02_Si.Tag = "1"
+        Me.Radio_P54_02_Si.Text = "Si"
         '
-        'Quavirix_P54_02_No
+        'Radio_P54_02_No
         '
-        Me.Quavirix_P54_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P54_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P54_02_No.Location = New System.Drawing.Point(16, 276)
-        Me.Quavirix_P54_02_No.Name = "Quavirix_P54_02_No"
+        Me.Radio_P54_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P54_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P54_02_No.Location = New System.Drawing.Point(16, 276)
+        Me.Radio_P54_02_No.Name = "Radio_P54_02_No"
         ' Must keep matching the Name of Control_advertencia_P54_02.
-        Me.Quavirix_P54_02_No.sAdvertencia = "Control_advertencia_P54_02"
-        Me.Quavirix_P54_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_02_No.TabIndex = 1
-        Me.Quavirix_P54_02_No.Tag = "2"
-        Me.Quavirix_P54_02_No.Text = "No"
+        Me.Radio_P54_02_No.sAdvertencia = "Control_advertencia_P54_02"
+        Me.Radio_P54_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_02_No.TabIndex = 1
+        Me.Radio_P54_02_No.Tag = "2"
+        Me.Radio_P54_02_No.Text = "No"
         '
         'Label_P54_03
         '

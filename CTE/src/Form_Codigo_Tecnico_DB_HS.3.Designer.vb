@@ -2,20 +2,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Control_interrogacion_P70_01 As controles.Control_interrogacion
-    Friend WithEvents Quavirix_P70_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P70_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P70_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P70_03_No As controles.control_radio_flat
     Friend WithEvents Label_P70_06 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P70_03 As controles.Groupb
     Friend WithEvents TPanel_P70_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P70_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P70_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P70_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P70_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P70_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P70_03 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P70_01 As controles.control_advertencia
     Friend WithEvents TPanel_P70_01 As controles.TransPanel
     Friend WithEvents Groupb_P70_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P70_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P70_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P70_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P70_01_No As controles.control_radio_flat
     Friend WithEvents Label_P70_02 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_70 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P69_01 As System.Windows.Forms.Label
@@ -24,8 +24,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P69_03 As controles.Groupb
     Friend WithEvents TPanel_P69_01 As controles.TransPanel
     Friend WithEvents Groupb_P69_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P69_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P69_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_No As controles.control_radio_flat
     Friend WithEvents Label_P69_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P69_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P69_01_02 As controles.Groupb
@@ -37,8 +37,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P69_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P69_05 As System.Windows.Forms.Label
     Friend WithEvents Label_P69_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P69_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P69_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P69_01 As controles.control_advertencia
     Friend WithEvents Label_P69_03 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_69 As System.Windows.Forms.Panel
@@ -50,8 +50,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P68_03 As controles.Groupb
     Friend WithEvents TPanel_P68_01 As controles.TransPanel
     Friend WithEvents Groupb_P68_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P68_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P68_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P68_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P68_01_No As controles.control_radio_flat
     Friend WithEvents Label_P68_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P68_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P68_01_02 As controles.Groupb
@@ -69,8 +69,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P68_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P68_05 As System.Windows.Forms.Label
     Friend WithEvents Label_P68_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P68_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P68_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P68_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P68_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P68_01 As controles.control_advertencia
     Friend WithEvents Label_P68_03 As System.Windows.Forms.Label
     Friend WithEvents Label_P68_20 As System.Windows.Forms.Label

@@ -4,15 +4,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Control_interrogacion_P35_01 As controles.Control_interrogacion
     Friend WithEvents TPanel_P35_01_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P35_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P35_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P35_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P35_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P35_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P35_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P35_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb386 As controles.Groupb
     Friend WithEvents Label385 As System.Windows.Forms.Label
     Friend WithEvents Groupb389 As controles.Groupb
@@ -39,15 +39,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Ckb_P36_01 As System.Windows.Forms.CheckBox
     Friend WithEvents Control_advertencia_P36_02 As controles.control_advertencia
     Friend WithEvents TPanel_P36_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P36_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P36_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P36_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P36_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P36_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P36_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P36_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P36_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P36_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P36_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P36_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P36_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P36_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P36_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P36_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_37 As System.Windows.Forms.Panel
     Friend WithEvents Label392 As System.Windows.Forms.Label
     Friend WithEvents Groupb395 As controles.Groupb
@@ -58,12 +58,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb403 As controles.Groupb
     Friend WithEvents Label398 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P37_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P37_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P37_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P37_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P37_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P37_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P37_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P37_01 As controles.Control_informacion
     Friend WithEvents Panel_DB_HS_38 As System.Windows.Forms.Panel
     Friend WithEvents Label395 As System.Windows.Forms.Label
@@ -73,7 +73,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P38_01 As controles.TransPanel
     Friend WithEvents Groupb405 As controles.Groupb
     Friend WithEvents Label396 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P38_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P38_01 As controles.control_advertencia
 End Class

@@ -45,14 +45,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P55_02 = New controles.TransPanel(components)
         Me.Groupb_P55_01_04 = New controles.Groupb
         Me.Control_interrogacion_P55_02 = New controles.Control_interrogacion
-        Me.Quavirix_P55_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P55_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P55_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P55_02_Si_01_No = New controles.control_radio_flat
         Me.Label_P55_11 = New System.Windows.Forms.Label
         Me.Control_advertencia_P55_02 = New controles.control_advertencia
         Me.Control_informacion_P55_01 = New controles.Control_informacion
         Me.Groupb_P55_01_02 = New controles.Groupb
-        Me.Quavirix_P55_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P55_02_No = New controles.control_radio_flat
+        Me.Radio_P55_02_Si = New controles.control_radio_flat
+        Me.Radio_P55_02_No = New controles.control_radio_flat
         Me.Label_P55_03 = New System.Windows.Forms.Label
         ' Layout of each container is suspended, so that adding and sizing children does not
         ' trigger a layout pass for every property set.
@@ -136,8 +136,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P55_02.Name = "TPanel_P55_02"
         Me.TPanel_P55_02.Size = New System.Drawing.Size(379, 119)
         Me.TPanel_P55_02.TabIndex = 177
-        ' The follow-up question starts hidden to match the default answer, because Quavirix_P55_02_No
-        ' is the checked option. Quavirix_P55_02_Si names this panel through the string in its sPanel
+        ' The follow-up question starts hidden to match the default answer, because Radio_P55_02_No
+        ' is the checked option. Radio_P55_02_Si names this panel through the string in its sPanel
         ' property, so renaming one without the other breaks that link.
         Me.TPanel_P55_02.Visible = False
         '
@@ -146,8 +146,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P55_01_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P55_01_04.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P55_01_04.Controls.Add(Me.Control_interrogacion_P55_02)
-        Me.Groupb_P55_01_04.Controls.Add(Me.Quavirix_P55_02_Si_01_Si)
-        Me.Groupb_P55_01_04.Controls.Add(Me.Quavirix_P55_02_Si_01_No)
+        Me.Groupb_P55_01_04.Controls.Add(Me.Radio_P55_02_Si_01_Si)
+        Me.Groupb_P55_01_04.Controls.Add(Me.Radio_P55_02_Si_01_No)
         Me.Groupb_P55_01_04.Controls.Add(Me.Label_P55_11)
         Me.Groupb_P55_01_04.Controls.Add(Me.Control_advertencia_P55_02)
         Me.Groupb_P55_01_04.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -175,39 +175,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P55_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P55_02.TabIndex = 100
         '
-        'Quavirix_P55_02_Si_01_Si
+        'Radio_P55_02_Si_01_Si
         '
-        Me.Quavirix_P55_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P55_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P55_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si is the default, which keeps the warning icon hidden on first display.
-        Me.Quavirix_P55_02_Si_01_Si.Checked = True
-        Me.Quavirix_P55_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P55_02_Si_01_Si.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P55_02_Si_01_Si.Name = "Quavirix_P55_02_Si_01_Si"
-        Me.Quavirix_P55_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P55_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P55_02_Si_01_Si.TabStop = True
+        Me.Radio_P55_02_Si_01_Si.Checked = True
+        Me.Radio_P55_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P55_02_Si_01_Si.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P55_02_Si_01_Si.Name = "Radio_P55_02_Si_01_Si"
+        Me.Radio_P55_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P55_02_Si_01_Si.TabStop = True
         ' Both radio pairs use Tag "1" for Si and "2" for No. Keep the same convention if options
         ' are added.
-        Me.Quavirix_P55_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P55_02_Si_01_Si.Text = "Si"
+        Me.Radio_P55_02_Si_01_Si.Tag = "1"
+        Me.Radio_P55_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P55_02_Si_01_No
+        'Radio_P55_02_Si_01_No
         '
-        Me.Quavirix_P55_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P55_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P55_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P55_02_Si_01_No.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P55_02_Si_01_No.Name = "Quavirix_P55_02_Si_01_No"
+        Me.Radio_P55_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P55_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P55_02_Si_01_No.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P55_02_Si_01_No.Name = "Radio_P55_02_Si_01_No"
         ' Choosing No on the absorption question is tied to Control_advertencia_P55_02 by name,
         ' not by reference.
-        Me.Quavirix_P55_02_Si_01_No.sAdvertencia = "Control_advertencia_P55_02"
-        Me.Quavirix_P55_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P55_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P55_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P55_02_Si_01_No.Text = "No"
+        Me.Radio_P55_02_Si_01_No.sAdvertencia = "Control_advertencia_P55_02"
+        Me.Radio_P55_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_02_Si_01_No.TabIndex = 1
+        Me.Radio_P55_02_Si_01_No.Tag = "2"
+        Me.Radio_P55_02_Si_01_No.Text = "No"
         '
         'Label_P55_11
         '
@@ -233,7 +233,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P55_02.Name = "Control_advertencia_P55_02"
         Me.Control_advertencia_P55_02.Size = New System.Drawing.Size(24, 22)
         Me.Control_advertencia_P55_02.TabIndex = 97
-        ' Starts hidden because Quavirix_P55_02_Si_01_Si is checked by default. Quavirix_P55_02_Si_01_No
+        ' Starts hidden because Radio_P55_02_Si_01_Si is checked by default. Radio_P55_02_Si_01_No
         ' names this icon through the string in sAdvertencia, so both names must stay equal.
         Me.Control_advertencia_P55_02.Visible = False
         '
@@ -255,8 +255,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P55_01_02.BackColor = System.Drawing.Color.White
         Me.Groupb_P55_01_02.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P55_01_02.Controls.Add(Me.Quavirix_P55_02_Si)
-        Me.Groupb_P55_01_02.Controls.Add(Me.Quavirix_P55_02_No)
+        Me.Groupb_P55_01_02.Controls.Add(Me.Radio_P55_02_Si)
+        Me.Groupb_P55_01_02.Controls.Add(Me.Radio_P55_02_No)
         Me.Groupb_P55_01_02.Controls.Add(Me.Label_P55_03)
         Me.Groupb_P55_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P55_01_02.Location = New System.Drawing.Point(4, 20)
@@ -266,38 +266,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P55_01_02.TabStop = False
         Me.Groupb_P55_01_02.Text = Nothing
         '
-        'Quavirix_P55_02_Si
+        'Radio_P55_02_Si
         '
-        Me.Quavirix_P55_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P55_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P55_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P55_02_Si.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P55_02_Si.Name = "Quavirix_P55_02_Si"
-        Me.Quavirix_P55_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P55_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P55_02_Si.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P55_02_Si.Name = "Radio_P55_02_Si"
+        Me.Radio_P55_02_Si.Size = New System.Drawing.Size(305, 19)
         ' Choosing Si here is tied to TPanel_P55_02 by name. That panel holds the absorption
         ' question, which only applies when such walls exist.
-        Me.Quavirix_P55_02_Si.sPanel = "TPanel_P55_02"
-        Me.Quavirix_P55_02_Si.TabIndex = 0
-        Me.Quavirix_P55_02_Si.Tag = "1"
-        Me.Quavirix_P55_02_Si.Text = "Si"
+        Me.Radio_P55_02_Si.sPanel = "TPanel_P55_02"
+        Me.Radio_P55_02_Si.TabIndex = 0
+        Me.Radio_P55_02_Si.Tag = "1"
+        Me.Radio_P55_02_Si.Text = "Si"
         '
-        'Quavirix_P55_02_No
+        'Radio_P55_02_No
         '
-        Me.Quavirix_P55_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P55_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P55_02_No.ButtonColor = System.Drawing.SystemColors.Control
         ' No is the default so that the dependent panel's initial Visible = False matches the
         ' first question's answer.
-        Me.Quavirix_P55_02_No.Checked = True
-        Me.Quavirix_P55_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P55_02_No.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P55_02_No.Name = "Quavirix_P55_02_No"
-        Me.Quavirix_P55_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P55_02_No.TabIndex = 1
-        Me.Quavirix_P55_02_No.TabStop = True
-        Me.Quavirix_P55_02_No.Tag = "2"
-        Me.Quavirix_P55_02_No.Text = "No"
+        Me.Radio_P55_02_No.Checked = True
+        Me.Radio_P55_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P55_02_No.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P55_02_No.Name = "Radio_P55_02_No"
+        Me.Radio_P55_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_02_No.TabIndex = 1
+        Me.Radio_P55_02_No.TabStop = True
+        Me.Radio_P55_02_No.Tag = "2"
+        Me.Radio_P55_02_No.Text = "No"
         '
         'Label_P55_03
         '

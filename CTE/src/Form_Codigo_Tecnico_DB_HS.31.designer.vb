@@ -4,21 +4,21 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P38_02 As controles.TransPanel
     Friend WithEvents Groupb407 As controles.Groupb
     Friend WithEvents Label400 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P38_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P38_02_01 As controles.TransPanel
     Friend WithEvents Groupb408 As controles.Groupb
     Friend WithEvents Control_advertencia_P38_02 As controles.control_advertencia
     Friend WithEvents Label401 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P38_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P38_02_02 As controles.TransPanel
     Friend WithEvents Groupb406 As controles.Groupb
     Friend WithEvents Control_informacion_P38_01 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P38_03 As controles.control_advertencia
     Friend WithEvents Label399 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P38_02_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_02_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_39 As System.Windows.Forms.Panel
     Friend WithEvents Label402 As System.Windows.Forms.Label
     Friend WithEvents Groupb409 As controles.Groupb
@@ -28,22 +28,22 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb413 As controles.Groupb
     Friend WithEvents Control_advertencia_P39_01 As controles.control_advertencia
     Friend WithEvents Label404 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P39_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P39_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P39_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P39_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P39_01 As controles.TransPanel
     Friend WithEvents Groupb414 As controles.Groupb
     Friend WithEvents Label405 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P39_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P39_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P39_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P39_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P38_02_03 As controles.TransPanel
     Friend WithEvents Groupb416 As controles.Groupb
     Friend WithEvents TPanel_P38_02_03_01 As controles.TransPanel
     Friend WithEvents Groupb417 As controles.Groupb
     Friend WithEvents Label413 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P38_02_Si_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_02_Si_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_02_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_02_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si_03_No As controles.control_radio_flat
     Friend WithEvents Label414 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P38_02 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P38_04 As controles.control_advertencia
@@ -58,16 +58,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb420 As controles.Groupb
     Friend WithEvents Control_advertencia_P40_02 As controles.control_advertencia
     Friend WithEvents Label406 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P40_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P40_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P40_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P40_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label407 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P40_01_01 As controles.TransPanel
     Friend WithEvents Groupb421 As controles.Groupb
     Friend WithEvents Control_advertencia_P40_01 As controles.control_advertencia
     Friend WithEvents Label408 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P40_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P40_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P40_01 As controles.TransPanel
 End Class

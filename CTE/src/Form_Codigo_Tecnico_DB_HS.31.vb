@@ -6,7 +6,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Private Sub Inicio_Panel_DB_HS_57()
         ' Every control is created before any property is set. The Handles clauses are live as
         ' soon as the WithEvents fields are assigned, so a Checked = True further down can already
-        ' run Sub_Quavirix_P57_01_Si. That routine touches both TPanels and four of the answer buttons,
+        ' run Sub_Radio_P57_01_Si. That routine touches both TPanels and four of the answer buttons,
         ' so none of them may still be Nothing.
         Panel_DB_HS_57 = New System.Windows.Forms.Panel
         Lbl_P57_01 = New System.Windows.Forms.Label
@@ -15,18 +15,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         TPanel_P57_01_01 = New controles.TransPanel(components)
         Groupb_P57_01_03 = New controles.Groupb
         Control_interrogacion_P57_01 = New controles.Control_interrogacion
-        Quavirix_P57_01_Si_01_Si_01_Si = New controles.control_radio_flat
-        Quavirix_P57_01_Si_01_Si_01_No = New controles.control_radio_flat
+        Radio_P57_01_Si_01_Si_01_Si = New controles.control_radio_flat
+        Radio_P57_01_Si_01_Si_01_No = New controles.control_radio_flat
         Label_P57_10 = New System.Windows.Forms.Label
         Control_advertencia_P57_01 = New controles.control_advertencia
         Groupb_P57_01_01 = New controles.Groupb
         TPanel_P57_01 = New controles.TransPanel(components)
         Groupb_P57_01_02 = New controles.Groupb
         Label_P57_08 = New System.Windows.Forms.Label
-        Quavirix_P57_01_Si_01_Si = New controles.control_radio_flat
-        Quavirix_P57_01_Si_01_No = New controles.control_radio_flat
-        Quavirix_P57_01_Si = New controles.control_radio_flat
-        Quavirix_P57_01_No = New controles.control_radio_flat
+        Radio_P57_01_Si_01_Si = New controles.control_radio_flat
+        Radio_P57_01_Si_01_No = New controles.control_radio_flat
+        Radio_P57_01_Si = New controles.control_radio_flat
+        Radio_P57_01_No = New controles.control_radio_flat
         Label_P57_02 = New System.Windows.Forms.Label
         Panel_DB_HS_57.SuspendLayout()
         Groupb_P57_01.SuspendLayout()
@@ -110,7 +110,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P57_01_01.DATO8 = Nothing
         Me.TPanel_P57_01_01.DATO9 = Nothing
         ' Placed to the right of Groupb_P57_01_01, which spans x 4 to 384, rather than inside
-        ' TPanel_P57_01. Its visibility is therefore handled separately in Sub_Quavirix_P57_01_Si.
+        ' TPanel_P57_01. Its visibility is therefore handled separately in Sub_Radio_P57_01_Si.
         Me.TPanel_P57_01_01.Location = New System.Drawing.Point(418, 28)
         Me.TPanel_P57_01_01.Name = "TPanel_P57_01_01"
         Me.TPanel_P57_01_01.Size = New System.Drawing.Size(379, 149)
@@ -123,8 +123,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P57_01_03.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         ' Each answer pair sits in its own group box. This keeps the three Si/No pairs
         ' independent, so checking an answer in one pair does not clear another pair.
-        Me.Groupb_P57_01_03.Controls.Add(Me.Quavirix_P57_01_Si_01_Si_01_Si)
-        Me.Groupb_P57_01_03.Controls.Add(Me.Quavirix_P57_01_Si_01_Si_01_No)
+        Me.Groupb_P57_01_03.Controls.Add(Me.Radio_P57_01_Si_01_Si_01_Si)
+        Me.Groupb_P57_01_03.Controls.Add(Me.Radio_P57_01_Si_01_Si_01_No)
         Me.Groupb_P57_01_03.Controls.Add(Me.Label_P57_10)
         Me.Groupb_P57_01_03.Controls.Add(Me.Control_advertencia_P57_01)
         Me.Groupb_P57_01_03.Controls.Add(Me.Control_interrogacion_P57_01)
@@ -158,40 +158,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P57_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P57_01.TabIndex = 100
         '
-        'Quavirix_P57_01_Si_01_Si_01_Si
+        'Radio_P57_01_Si_01_Si_01_Si
         '
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' The non-hydrophilic question defaults to "Si", unlike the other two pairs, which default
         ' to "No".
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 118)
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.Name = "Quavirix_P57_01_Si_01_Si_01_Si"
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P57_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P57_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 118)
+        Me.Radio_P57_01_Si_01_Si_01_Si.Name = "Radio_P57_01_Si_01_Si_01_Si"
+        Me.Radio_P57_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P57_01_Si_01_Si_01_Si.TabStop = True
         ' Every "Si" button on this page carries Tag "1" and every "No" carries Tag "2". New
         ' answer pairs should keep the same values.
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P57_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P57_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P57_01_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P57_01_Si_01_Si_01_No
+        'Radio_P57_01_Si_01_Si_01_No
         '
-        Me.Quavirix_P57_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 134)
-        Me.Quavirix_P57_01_Si_01_Si_01_No.Name = "Quavirix_P57_01_Si_01_Si_01_No"
+        Me.Radio_P57_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 134)
+        Me.Radio_P57_01_Si_01_Si_01_No.Name = "Radio_P57_01_Si_01_Si_01_No"
         ' The warning control is linked by its Name string, not by reference. Renaming
         ' Control_advertencia_P57_01 without updating this text breaks the link silently.
-        Me.Quavirix_P57_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P57_01"
-        Me.Quavirix_P57_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P57_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P57_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P57_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P57_01"
+        Me.Radio_P57_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P57_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P57_01_Si_01_Si_01_No.Text = "No"
         '
         'Label_P57_10
         '
@@ -219,11 +219,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P57_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P57_01_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P57_01_01.Controls.Add(Me.TPanel_P57_01)
-        ' Quavirix_P57_01_Si and Quavirix_P57_01_No share this group with TPanel_P57_01. Since the panel is
+        ' Radio_P57_01_Si and Radio_P57_01_No share this group with TPanel_P57_01. Since the panel is
         ' not a group box, they remain one pair with the second-level buttons inside the panel
         ' kept apart.
-        Me.Groupb_P57_01_01.Controls.Add(Me.Quavirix_P57_01_Si)
-        Me.Groupb_P57_01_01.Controls.Add(Me.Quavirix_P57_01_No)
+        Me.Groupb_P57_01_01.Controls.Add(Me.Radio_P57_01_Si)
+        Me.Groupb_P57_01_01.Controls.Add(Me.Radio_P57_01_No)
         Me.Groupb_P57_01_01.Controls.Add(Me.Label_P57_02)
         Me.Groupb_P57_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P57_01_01.Location = New System.Drawing.Point(4, 20)
@@ -260,8 +260,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P57_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P57_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P57_01_02.Controls.Add(Me.Label_P57_08)
-        Me.Groupb_P57_01_02.Controls.Add(Me.Quavirix_P57_01_Si_01_Si)
-        Me.Groupb_P57_01_02.Controls.Add(Me.Quavirix_P57_01_Si_01_No)
+        Me.Groupb_P57_01_02.Controls.Add(Me.Radio_P57_01_Si_01_Si)
+        Me.Groupb_P57_01_02.Controls.Add(Me.Radio_P57_01_Si_01_No)
         Me.Groupb_P57_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Same clipping as Groupb_P57_01_03. The 360 x 86 group at (-1, -8) in the 358 x 77 panel
         ' loses its top 8 pixels, and its left and right border columns fall outside x 0 to 357.
@@ -281,63 +281,63 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P57_08.TabIndex = 73
         Me.Label_P57_08.Text = "¿El aislante térmico se dispone por el exterior de la hoja principal?"
         '
-        'Quavirix_P57_01_Si_01_Si
+        'Radio_P57_01_Si_01_Si
         '
-        Me.Quavirix_P57_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P57_01_Si_01_Si.Name = "Quavirix_P57_01_Si_01_Si"
-        Me.Quavirix_P57_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P57_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P57_01_Si_01_Si.Text = "Si"
+        Me.Radio_P57_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P57_01_Si_01_Si.Name = "Radio_P57_01_Si_01_Si"
+        Me.Radio_P57_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P57_01_Si_01_Si.Tag = "1"
+        Me.Radio_P57_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P57_01_Si_01_No
+        'Radio_P57_01_Si_01_No
         '
-        Me.Quavirix_P57_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_Si_01_No.Checked = True
-        Me.Quavirix_P57_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P57_01_Si_01_No.Name = "Quavirix_P57_01_Si_01_No"
-        Me.Quavirix_P57_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P57_01_Si_01_No.TabStop = True
-        Me.Quavirix_P57_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P57_01_Si_01_No.Text = "No"
+        Me.Radio_P57_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si_01_No.Checked = True
+        Me.Radio_P57_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P57_01_Si_01_No.Name = "Radio_P57_01_Si_01_No"
+        Me.Radio_P57_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si_01_No.TabIndex = 1
+        Me.Radio_P57_01_Si_01_No.TabStop = True
+        Me.Radio_P57_01_Si_01_No.Tag = "2"
+        Me.Radio_P57_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P57_01_Si
+        'Radio_P57_01_Si
         '
-        Me.Quavirix_P57_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P57_01_Si.Name = "Quavirix_P57_01_Si"
-        Me.Quavirix_P57_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si.TabIndex = 0
-        Me.Quavirix_P57_01_Si.Tag = "1"
-        Me.Quavirix_P57_01_Si.Text = "Si"
+        Me.Radio_P57_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P57_01_Si.Name = "Radio_P57_01_Si"
+        Me.Radio_P57_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si.TabIndex = 0
+        Me.Radio_P57_01_Si.Tag = "1"
+        Me.Radio_P57_01_Si.Text = "Si"
         '
-        'Quavirix_P57_01_No
+        'Radio_P57_01_No
         '
-        Me.Quavirix_P57_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_No.Checked = True
-        Me.Quavirix_P57_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_No.Checked = True
+        Me.Radio_P57_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Placed below TPanel_P57_01 rather than right after "Si", leaving room for the follow-up
         ' panel. Moving either control means rechecking that gap.
-        Me.Quavirix_P57_01_No.Location = New System.Drawing.Point(16, 134)
-        Me.Quavirix_P57_01_No.Name = "Quavirix_P57_01_No"
-        Me.Quavirix_P57_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_No.TabIndex = 1
-        Me.Quavirix_P57_01_No.TabStop = True
-        Me.Quavirix_P57_01_No.Tag = "2"
-        Me.Quavirix_P57_01_No.Text = "No"
+        Me.Radio_P57_01_No.Location = New System.Drawing.Point(16, 134)
+        Me.Radio_P57_01_No.Name = "Radio_P57_01_No"
+        Me.Radio_P57_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_No.TabIndex = 1
+        Me.Radio_P57_01_No.TabStop = True
+        Me.Radio_P57_01_No.Tag = "2"
+        Me.Radio_P57_01_No.Text = "No"
         '
         'Label_P57_02
         '
@@ -368,17 +368,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' one click raises it on both the button gaining the check and the one losing it. The shared
     ''' routine reads only the current Checked states, so running it twice gives the same result.
     ''' </summary>
-    Private Sub Quavirix_P57_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P57_01_Si.CheckedChanged
-        Sub_Quavirix_P57_01_Si()
+    Private Sub Radio_P57_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P57_01_Si.CheckedChanged
+        Sub_Radio_P57_01_Si()
     End Sub
-    Private Sub Quavirix_P57_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P57_01_No.CheckedChanged
-        Sub_Quavirix_P57_01_Si()
+    Private Sub Radio_P57_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P57_01_No.CheckedChanged
+        Sub_Radio_P57_01_Si()
     End Sub
-    Private Sub Quavirix_P57_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P57_01_Si_01_Si.CheckedChanged
-        Sub_Quavirix_P57_01_Si()
+    Private Sub Radio_P57_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P57_01_Si_01_Si.CheckedChanged
+        Sub_Radio_P57_01_Si()
     End Sub
-    Private Sub Quavirix_P57_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P57_01_Si_01_No.CheckedChanged
-        Sub_Quavirix_P57_01_Si()
+    Private Sub Radio_P57_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P57_01_Si_01_No.CheckedChanged
+        Sub_Radio_P57_01_Si()
     End Sub
 
 
@@ -388,8 +388,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' aislante térmico?". TPanel_P57_01_01 holds the non-hydrophilic question and shows only when
     ''' both answers are "Si".
     ''' </summary>
-    Private Sub Sub_Quavirix_P57_01_Si()
-        If Quavirix_P57_01_Si.Checked = True Then
+    Private Sub Sub_Radio_P57_01_Si()
+        If Radio_P57_01_Si.Checked = True Then
 
             ' Visible is set explicitly after each mostrar_des / ocultar_des call, so the final
             ' visibility does not depend on what those calls do.
@@ -398,15 +398,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             ' If neither button of the second pair is checked, neither branch runs and
             ' TPanel_P57_01_01 keeps its previous visibility.
-            If Quavirix_P57_01_Si_01_Si.Checked = True Then
+            If Radio_P57_01_Si_01_Si.Checked = True Then
                 TPanel_P57_01_01.mostrar_des()
                 TPanel_P57_01_01.Visible = True
-            ElseIf Quavirix_P57_01_Si_01_No.Checked = True Then
+            ElseIf Radio_P57_01_Si_01_No.Checked = True Then
                 TPanel_P57_01_01.ocultar_des()
                 TPanel_P57_01_01.Visible = False
             End If
 
-        ElseIf Quavirix_P57_01_No.Checked = True Then
+        ElseIf Radio_P57_01_No.Checked = True Then
             TPanel_P57_01.ocultar_des()
             TPanel_P57_01.Visible = False
 

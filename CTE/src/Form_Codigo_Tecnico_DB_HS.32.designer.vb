@@ -3,8 +3,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Groupb423 As controles.Groupb
     Friend WithEvents Label410 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P40_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P40_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_No As controles.control_radio_flat
     Friend WithEvents Label409 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_41 As System.Windows.Forms.Panel
     Friend WithEvents Label411 As System.Windows.Forms.Label
@@ -18,8 +18,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb430 As controles.Groupb
     Friend WithEvents Label419 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P41_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P41_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P41_01_01 As controles.TransPanel
     Friend WithEvents Ckb_P41_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P41_01 As System.Windows.Forms.CheckBox
@@ -36,23 +36,23 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label422 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P42_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P42_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P42_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P42_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P42_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P42_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P42_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P42_01_02 As controles.TransPanel
     Friend WithEvents Groupb432 As controles.Groupb
     Friend WithEvents Control_advertencia_P42_02 As controles.control_advertencia
     Friend WithEvents Label416 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P42_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P42_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P42_01_03 As controles.TransPanel
     Friend WithEvents Groupb433 As controles.Groupb
     Friend WithEvents Control_advertencia_P42_03 As controles.control_advertencia
     Friend WithEvents Label417 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P42_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P42_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_43 As System.Windows.Forms.Panel
     Friend WithEvents Label420 As System.Windows.Forms.Label
     Friend WithEvents Groupb436 As controles.Groupb

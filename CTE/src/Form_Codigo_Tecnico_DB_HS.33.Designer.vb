@@ -2,8 +2,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Control_advertencia_P43_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P43_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_44 As System.Windows.Forms.Panel
     Friend WithEvents Label427 As System.Windows.Forms.Label
     Friend WithEvents Groupb444 As controles.Groupb
@@ -13,25 +13,25 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb447 As controles.Groupb
     Friend WithEvents Control_advertencia_P44_03 As controles.control_advertencia
     Friend WithEvents Label429 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P44_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_01_Si_03_NO As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si_03_NO As controles.control_radio_flat
     Friend WithEvents TPanel_P44_01_02 As controles.TransPanel
     Friend WithEvents Groupb448 As controles.Groupb
     Friend WithEvents Control_advertencia_P44_02 As controles.control_advertencia
     Friend WithEvents Label430 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P44_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P44_01_01 As controles.TransPanel
     Friend WithEvents Groupb449 As controles.Groupb
     Friend WithEvents Control_advertencia_P44_01 As controles.control_advertencia
     Friend WithEvents Label431 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P44_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P44_01 As controles.TransPanel
     Friend WithEvents Groupb450 As controles.Groupb
     Friend WithEvents Label432 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P44_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_45 As System.Windows.Forms.Panel
     Friend WithEvents Label433 As System.Windows.Forms.Label
     Friend WithEvents Groupb451 As controles.Groupb
@@ -45,15 +45,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label437 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P45_01_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P45_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P45_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P45_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P45_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P45_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P45_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P45_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_46 As System.Windows.Forms.Panel
     Friend WithEvents Label434 As System.Windows.Forms.Label
     Friend WithEvents Groupb454 As controles.Groupb
@@ -63,14 +63,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb460 As controles.Groupb
     Friend WithEvents Control_advertencia_P46_02 As controles.control_advertencia
     Friend WithEvents Label438 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P46_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P46_01_01 As controles.TransPanel
     Friend WithEvents Groupb461 As controles.Groupb
     Friend WithEvents Control_advertencia_P46_01 As controles.control_advertencia
     Friend WithEvents Label439 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P46_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P46_01 As controles.TransPanel
     Friend WithEvents Groupb462 As controles.Groupb
     Friend WithEvents Label440 As System.Windows.Forms.Label

@@ -25,10 +25,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label_P64_14 = New System.Windows.Forms.Label
         Label_P64_15 = New System.Windows.Forms.Label
         Label_P64_13 = New System.Windows.Forms.Label
-        Quavirix_P64_01_Si_02_Si_01_Si = New controles.control_radio_flat
-        Quavirix_P64_01_Si_02_Si_01_No = New controles.control_radio_flat
-        Quavirix_P64_01_Si_02_Si = New controles.control_radio_flat
-        Quavirix_P64_01_Si_02_No = New controles.control_radio_flat
+        Radio_P64_01_Si_02_Si_01_Si = New controles.control_radio_flat
+        Radio_P64_01_Si_02_Si_01_No = New controles.control_radio_flat
+        Radio_P64_01_Si_02_Si = New controles.control_radio_flat
+        Radio_P64_01_Si_02_No = New controles.control_radio_flat
         Label_P64_12 = New System.Windows.Forms.Label
         TPanel_P64_01_01 = New controles.TransPanel(components)
         Groupb_P64_01_02 = New controles.Groupb
@@ -38,15 +38,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label_P64_05 = New System.Windows.Forms.Label
         Label_P64_06 = New System.Windows.Forms.Label
         Label_P64_04 = New System.Windows.Forms.Label
-        Quavirix_P64_01_Si_01_Si_01_Si = New controles.control_radio_flat
-        Quavirix_P64_01_Si_01_Si_01_No = New controles.control_radio_flat
-        Quavirix_P64_01_Si_01_Si = New controles.control_radio_flat
-        Quavirix_P64_01_Si_01_No = New controles.control_radio_flat
+        Radio_P64_01_Si_01_Si_01_Si = New controles.control_radio_flat
+        Radio_P64_01_Si_01_Si_01_No = New controles.control_radio_flat
+        Radio_P64_01_Si_01_Si = New controles.control_radio_flat
+        Radio_P64_01_Si_01_No = New controles.control_radio_flat
         Label_P64_03 = New System.Windows.Forms.Label
         TPanel_P64_01 = New controles.TransPanel(components)
         Groupb_P64_01_01 = New controles.Groupb
-        Quavirix_P64_01_Si = New controles.control_radio_flat
-        Quavirix_P64_01_No = New controles.control_radio_flat
+        Radio_P64_01_Si = New controles.control_radio_flat
+        Radio_P64_01_No = New controles.control_radio_flat
         Label_P64_02 = New System.Windows.Forms.Label
         ' Layout is suspended on each container and on the form before any size or position is
         ' set. Child placement then does not trigger a layout pass for each property.
@@ -168,8 +168,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb_P64_01_06.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb_P64_01_06.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb_P64_01_06.Controls.Add(TPanel_P64_01_02_01)
-        Groupb_P64_01_06.Controls.Add(Quavirix_P64_01_Si_02_Si)
-        Groupb_P64_01_06.Controls.Add(Quavirix_P64_01_Si_02_No)
+        Groupb_P64_01_06.Controls.Add(Radio_P64_01_Si_02_Si)
+        Groupb_P64_01_06.Controls.Add(Radio_P64_01_Si_02_No)
         Groupb_P64_01_06.Controls.Add(Label_P64_12)
         Groupb_P64_01_06.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' The group box sits at (-1, -8) inside its panel, so its top edge and caption strip fall
@@ -216,8 +216,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb_P64_01_07.Controls.Add(Label_P64_14)
         Groupb_P64_01_07.Controls.Add(Label_P64_15)
         Groupb_P64_01_07.Controls.Add(Label_P64_13)
-        Groupb_P64_01_07.Controls.Add(Quavirix_P64_01_Si_02_Si_01_Si)
-        Groupb_P64_01_07.Controls.Add(Quavirix_P64_01_Si_02_Si_01_No)
+        Groupb_P64_01_07.Controls.Add(Radio_P64_01_Si_02_Si_01_Si)
+        Groupb_P64_01_07.Controls.Add(Radio_P64_01_Si_02_Si_01_No)
         Groupb_P64_01_07.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Same offset trick: 360 wide from x = -1 ends at 359 against a panel 358 wide, and 106
         ' high from y = -8 ends at 98 against 97.
@@ -278,76 +278,76 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label_P64_13.Text = "¿En la ejecución de las Masillas asfálticas se cumplirán estas condiciones? (apar" & _
             "tado 5.1.1.5.4)"
         '
-        'Quavirix_P64_01_Si_02_Si_01_Si
+        'Radio_P64_01_Si_02_Si_01_Si
         '
-        Quavirix_P64_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' In the conditions questions Si is checked by default, so the No button carrying the
         ' sAdvertencia link is not selected on a fresh form. The matching warning icon also starts
         ' hidden.
-        Quavirix_P64_01_Si_02_Si_01_Si.Checked = True
-        Quavirix_P64_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 66)
-        Quavirix_P64_01_Si_02_Si_01_Si.Name = "Quavirix_P64_01_Si_02_Si_01_Si"
-        Quavirix_P64_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_02_Si_01_Si.TabIndex = 0
+        Radio_P64_01_Si_02_Si_01_Si.Checked = True
+        Radio_P64_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 66)
+        Radio_P64_01_Si_02_Si_01_Si.Name = "Radio_P64_01_Si_02_Si_01_Si"
+        Radio_P64_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_02_Si_01_Si.TabIndex = 0
         ' TabStop is set True on the button that starts checked in each pair. The unchecked
         ' partner leaves it at its default.
-        Quavirix_P64_01_Si_02_Si_01_Si.TabStop = True
+        Radio_P64_01_Si_02_Si_01_Si.TabStop = True
         ' Every Si button in this method has Tag "1" and every No button has Tag "2". Keep that
         ' pairing for any new answer pair.
-        Quavirix_P64_01_Si_02_Si_01_Si.Tag = "1"
-        Quavirix_P64_01_Si_02_Si_01_Si.Text = "Si"
+        Radio_P64_01_Si_02_Si_01_Si.Tag = "1"
+        Radio_P64_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P64_01_Si_02_Si_01_No
+        'Radio_P64_01_Si_02_Si_01_No
         '
-        Quavirix_P64_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P64_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 82)
-        Quavirix_P64_01_Si_02_Si_01_No.Name = "Quavirix_P64_01_Si_02_Si_01_No"
+        Radio_P64_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 82)
+        Radio_P64_01_Si_02_Si_01_No.Name = "Radio_P64_01_Si_02_Si_01_No"
         ' sAdvertencia holds the Name of the warning icon in this group box,
         ' Control_advertencia_P64_02, as a plain string. Renaming that control does not update
         ' this literal, so the two must be changed together.
-        Quavirix_P64_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P64_02"
-        Quavirix_P64_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_02_Si_01_No.TabIndex = 1
-        Quavirix_P64_01_Si_02_Si_01_No.Tag = "2"
-        Quavirix_P64_01_Si_02_Si_01_No.Text = "No"
+        Radio_P64_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P64_02"
+        Radio_P64_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_02_Si_01_No.TabIndex = 1
+        Radio_P64_01_Si_02_Si_01_No.Tag = "2"
+        Radio_P64_01_Si_02_Si_01_No.Text = "No"
         '
-        'Quavirix_P64_01_Si_02_Si
+        'Radio_P64_01_Si_02_Si
         '
-        Quavirix_P64_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P64_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_Si_02_Si.Location = New System.Drawing.Point(16, 30)
-        Quavirix_P64_01_Si_02_Si.Name = "Quavirix_P64_01_Si_02_Si"
-        Quavirix_P64_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_02_Si.TabIndex = 0
-        Quavirix_P64_01_Si_02_Si.Tag = "1"
-        Quavirix_P64_01_Si_02_Si.Text = "Si"
+        Radio_P64_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_02_Si.Location = New System.Drawing.Point(16, 30)
+        Radio_P64_01_Si_02_Si.Name = "Radio_P64_01_Si_02_Si"
+        Radio_P64_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_02_Si.TabIndex = 0
+        Radio_P64_01_Si_02_Si.Tag = "1"
+        Radio_P64_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P64_01_Si_02_No
+        'Radio_P64_01_Si_02_No
         '
-        Quavirix_P64_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
         ' The existence questions default to No, the opposite of the conditions questions. The
         ' nested conditions panel under Si also starts hidden.
-        Quavirix_P64_01_Si_02_No.Checked = True
-        Quavirix_P64_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_02_No.Checked = True
+        Radio_P64_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' No sits at y 152, below the bottom of TPanel_P64_01_02_01 (52 + 97 = 149), so at these
         ' positions the nested panel does not overlap it when shown.
-        Quavirix_P64_01_Si_02_No.Location = New System.Drawing.Point(16, 152)
-        Quavirix_P64_01_Si_02_No.Name = "Quavirix_P64_01_Si_02_No"
-        Quavirix_P64_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_02_No.TabIndex = 1
-        Quavirix_P64_01_Si_02_No.TabStop = True
-        Quavirix_P64_01_Si_02_No.Tag = "2"
-        Quavirix_P64_01_Si_02_No.Text = "No"
+        Radio_P64_01_Si_02_No.Location = New System.Drawing.Point(16, 152)
+        Radio_P64_01_Si_02_No.Name = "Radio_P64_01_Si_02_No"
+        Radio_P64_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_02_No.TabIndex = 1
+        Radio_P64_01_Si_02_No.TabStop = True
+        Radio_P64_01_Si_02_No.Tag = "2"
+        Radio_P64_01_Si_02_No.Text = "No"
         '
         'Label_P64_12
         '
@@ -384,8 +384,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb_P64_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb_P64_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb_P64_01_02.Controls.Add(TPanel_P64_01_01_01)
-        Groupb_P64_01_02.Controls.Add(Quavirix_P64_01_Si_01_Si)
-        Groupb_P64_01_02.Controls.Add(Quavirix_P64_01_Si_01_No)
+        Groupb_P64_01_02.Controls.Add(Radio_P64_01_Si_01_Si)
+        Groupb_P64_01_02.Controls.Add(Radio_P64_01_Si_01_No)
         Groupb_P64_01_02.Controls.Add(Label_P64_03)
         Groupb_P64_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb_P64_01_02.Location = New System.Drawing.Point(-1, -8)
@@ -424,8 +424,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb_P64_01_03.Controls.Add(Label_P64_05)
         Groupb_P64_01_03.Controls.Add(Label_P64_06)
         Groupb_P64_01_03.Controls.Add(Label_P64_04)
-        Groupb_P64_01_03.Controls.Add(Quavirix_P64_01_Si_01_Si_01_Si)
-        Groupb_P64_01_03.Controls.Add(Quavirix_P64_01_Si_01_Si_01_No)
+        Groupb_P64_01_03.Controls.Add(Radio_P64_01_Si_01_Si_01_Si)
+        Groupb_P64_01_03.Controls.Add(Radio_P64_01_Si_01_Si_01_No)
         Groupb_P64_01_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb_P64_01_03.Location = New System.Drawing.Point(-1, -8)
         Groupb_P64_01_03.Name = "Groupb_P64_01_03"
@@ -482,69 +482,69 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label_P64_04.Text = "¿En la ejecución de las Masillas a base de siliconas se cumplirán estas condicion" & _
             "es? (apartado 5.1.1.5.2)"
         '
-        'Quavirix_P64_01_Si_01_Si_01_Si
+        'Radio_P64_01_Si_01_Si_01_Si
         '
-        Quavirix_P64_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Same default as the masillas asfálticas conditions question: Si checked, with the
         ' warning icon hidden.
-        Quavirix_P64_01_Si_01_Si_01_Si.Checked = True
-        Quavirix_P64_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P64_01_Si_01_Si_01_Si.Name = "Quavirix_P64_01_Si_01_Si_01_Si"
-        Quavirix_P64_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_01_Si_01_Si.TabIndex = 0
-        Quavirix_P64_01_Si_01_Si_01_Si.TabStop = True
-        Quavirix_P64_01_Si_01_Si_01_Si.Tag = "1"
-        Quavirix_P64_01_Si_01_Si_01_Si.Text = "Si"
+        Radio_P64_01_Si_01_Si_01_Si.Checked = True
+        Radio_P64_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Radio_P64_01_Si_01_Si_01_Si.Name = "Radio_P64_01_Si_01_Si_01_Si"
+        Radio_P64_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_01_Si_01_Si.TabIndex = 0
+        Radio_P64_01_Si_01_Si_01_Si.TabStop = True
+        Radio_P64_01_Si_01_Si_01_Si.Tag = "1"
+        Radio_P64_01_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P64_01_Si_01_Si_01_No
+        'Radio_P64_01_Si_01_Si_01_No
         '
-        Quavirix_P64_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P64_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Quavirix_P64_01_Si_01_Si_01_No.Name = "Quavirix_P64_01_Si_01_Si_01_No"
+        Radio_P64_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Radio_P64_01_Si_01_Si_01_No.Name = "Radio_P64_01_Si_01_Si_01_No"
         ' This string must equal the Name of Control_advertencia_P64_01 in the same group box. A
         ' rename of the control is not carried into the literal.
-        Quavirix_P64_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P64_01"
-        Quavirix_P64_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_01_Si_01_No.TabIndex = 1
-        Quavirix_P64_01_Si_01_Si_01_No.Tag = "2"
-        Quavirix_P64_01_Si_01_Si_01_No.Text = "No"
+        Radio_P64_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P64_01"
+        Radio_P64_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_01_Si_01_No.TabIndex = 1
+        Radio_P64_01_Si_01_Si_01_No.Tag = "2"
+        Radio_P64_01_Si_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P64_01_Si_01_Si
+        'Radio_P64_01_Si_01_Si
         '
-        Quavirix_P64_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P64_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_Si_01_Si.Location = New System.Drawing.Point(16, 30)
-        Quavirix_P64_01_Si_01_Si.Name = "Quavirix_P64_01_Si_01_Si"
-        Quavirix_P64_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_01_Si.TabIndex = 0
-        Quavirix_P64_01_Si_01_Si.Tag = "1"
-        Quavirix_P64_01_Si_01_Si.Text = "Si"
+        Radio_P64_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_01_Si.Location = New System.Drawing.Point(16, 30)
+        Radio_P64_01_Si_01_Si.Name = "Radio_P64_01_Si_01_Si"
+        Radio_P64_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_01_Si.TabIndex = 0
+        Radio_P64_01_Si_01_Si.Tag = "1"
+        Radio_P64_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P64_01_Si_01_No
+        'Radio_P64_01_Si_01_No
         '
-        Quavirix_P64_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
         ' Defaults to No, matching the other existence questions in this method.
-        Quavirix_P64_01_Si_01_No.Checked = True
-        Quavirix_P64_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si_01_No.Checked = True
+        Radio_P64_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' No sits at y 176, below the bottom of TPanel_P64_01_01_01 (52 + 121 = 173), so the
         ' nested panel does not overlap it when shown.
-        Quavirix_P64_01_Si_01_No.Location = New System.Drawing.Point(16, 176)
-        Quavirix_P64_01_Si_01_No.Name = "Quavirix_P64_01_Si_01_No"
-        Quavirix_P64_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si_01_No.TabIndex = 1
-        Quavirix_P64_01_Si_01_No.TabStop = True
-        Quavirix_P64_01_Si_01_No.Tag = "2"
-        Quavirix_P64_01_Si_01_No.Text = "No"
+        Radio_P64_01_Si_01_No.Location = New System.Drawing.Point(16, 176)
+        Radio_P64_01_Si_01_No.Name = "Radio_P64_01_Si_01_No"
+        Radio_P64_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si_01_No.TabIndex = 1
+        Radio_P64_01_Si_01_No.TabStop = True
+        Radio_P64_01_Si_01_No.Tag = "2"
+        Radio_P64_01_Si_01_No.Text = "No"
         '
         'Label_P64_03
         '
@@ -579,8 +579,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Groupb_P64_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb_P64_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb_P64_01_01.Controls.Add(Quavirix_P64_01_Si)
-        Groupb_P64_01_01.Controls.Add(Quavirix_P64_01_No)
+        Groupb_P64_01_01.Controls.Add(Radio_P64_01_Si)
+        Groupb_P64_01_01.Controls.Add(Radio_P64_01_No)
         Groupb_P64_01_01.Controls.Add(Label_P64_02)
         Groupb_P64_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb_P64_01_01.Location = New System.Drawing.Point(-1, -8)
@@ -590,34 +590,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb_P64_01_01.TabStop = False
         Groupb_P64_01_01.Text = Nothing
         '
-        'Quavirix_P64_01_Si
+        'Radio_P64_01_Si
         '
-        Quavirix_P64_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P64_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P64_01_Si.Name = "Quavirix_P64_01_Si"
-        Quavirix_P64_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_Si.TabIndex = 0
-        Quavirix_P64_01_Si.Tag = "1"
-        Quavirix_P64_01_Si.Text = "Si"
+        Radio_P64_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P64_01_Si.Name = "Radio_P64_01_Si"
+        Radio_P64_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_Si.TabIndex = 0
+        Radio_P64_01_Si.Tag = "1"
+        Radio_P64_01_Si.Text = "Si"
         '
-        'Quavirix_P64_01_No
+        'Radio_P64_01_No
         '
-        Quavirix_P64_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P64_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P64_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P64_01_No.ButtonColor = System.Drawing.SystemColors.Control
         ' The top question defaults to No, and both follow-up panels start hidden.
-        Quavirix_P64_01_No.Checked = True
-        Quavirix_P64_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P64_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P64_01_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P64_01_No.Name = "Quavirix_P64_01_No"
-        Quavirix_P64_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P64_01_No.TabIndex = 1
-        Quavirix_P64_01_No.TabStop = True
-        Quavirix_P64_01_No.Tag = "2"
-        Quavirix_P64_01_No.Text = "No"
+        Radio_P64_01_No.Checked = True
+        Radio_P64_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P64_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P64_01_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P64_01_No.Name = "Radio_P64_01_No"
+        Radio_P64_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P64_01_No.TabIndex = 1
+        Radio_P64_01_No.TabStop = True
+        Radio_P64_01_No.Tag = "2"
+        Radio_P64_01_No.Text = "No"
         '
         'Label_P64_02
         '

@@ -1,8 +1,8 @@
 Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P46_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_47 As System.Windows.Forms.Panel
     Friend WithEvents Label441 As System.Windows.Forms.Label
     Friend WithEvents Groupb463 As controles.Groupb
@@ -23,25 +23,25 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P47_01_04 As controles.TransPanel
     Friend WithEvents TPanel_P47_01_04_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P47_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P47_01_Si_04_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_Si_04_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_Si_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_Si_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_04_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_04_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_04_No As controles.control_radio_flat
     Friend WithEvents TPanel_P47_01_03 As controles.TransPanel
     Friend WithEvents Control_advertencia_P47_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P47_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P47_01_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P47_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P47_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P47_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P47_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P47_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P47_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P47_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_48 As System.Windows.Forms.Panel
     Friend WithEvents Label448 As System.Windows.Forms.Label
     Friend WithEvents Groupb472 As controles.Groupb
@@ -60,10 +60,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb476 As controles.Groupb
     Friend WithEvents Label462 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P48_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P48_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_01_Si_1_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_Si_1_No As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P24_01 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P20_04 As controles.control_advertencia
     Friend WithEvents Ckb_P20_02 As System.Windows.Forms.CheckBox

@@ -4,18 +4,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P41_01_02_01 As controles.TransPanel
     Friend WithEvents Ckb_P41_02_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P41_02_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P43_01_Si_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents control_fachadas As Control_fachadas
     Friend WithEvents Control_solos As Control_solos
-    Friend WithEvents Quavirix_P35_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_02_No As controles.control_radio_flat
     Friend WithEvents Control_interrogacion_P06_09_01 As controles.Control_interrogacion
     Friend WithEvents Ctrl_imagen_P15_01 As controles.Ctrl_imagen
     Friend WithEvents Ctrl_imagen_P09_01 As controles.Ctrl_imagen

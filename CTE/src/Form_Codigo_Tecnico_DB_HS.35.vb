@@ -43,10 +43,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P65_14 = New System.Windows.Forms.Label
         Me.Label_P65_15 = New System.Windows.Forms.Label
         Me.Label_P65_13 = New System.Windows.Forms.Label
-        Me.Quavirix_P65_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P65_02_Si_01_No = New controles.control_radio_flat
-        Me.Quavirix_P65_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P65_02_No = New controles.control_radio_flat
+        Me.Radio_P65_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P65_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P65_02_Si = New controles.control_radio_flat
+        Me.Radio_P65_02_No = New controles.control_radio_flat
         Me.Label_P65_12 = New System.Windows.Forms.Label
         Me.TPanel_P65_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P65_01_02 = New controles.Groupb
@@ -60,10 +60,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P65_05 = New System.Windows.Forms.Label
         Me.Label_P65_06 = New System.Windows.Forms.Label
         Me.Label_P65_04 = New System.Windows.Forms.Label
-        Me.Quavirix_P65_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P65_01_Si_01_No = New controles.control_radio_flat
-        Me.Quavirix_P65_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P65_01_No = New controles.control_radio_flat
+        Me.Radio_P65_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P65_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P65_01_Si = New controles.control_radio_flat
+        Me.Radio_P65_01_No = New controles.control_radio_flat
         Me.Label_P65_03 = New System.Windows.Forms.Label
         ' Layout is suspended on every container before its properties and children are set. This
         ' means sizing and adding children does not lay out each parent again and again.
@@ -177,8 +177,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' The outer Si/No sit directly in Groupb_P65_01_06. The conditions' Si/No sit in
         ' Groupb_P65_01_07 inside the hidden panel, so each answer pair has its own parent
         ' container.
-        Me.Groupb_P65_01_06.Controls.Add(Me.Quavirix_P65_02_Si)
-        Me.Groupb_P65_01_06.Controls.Add(Me.Quavirix_P65_02_No)
+        Me.Groupb_P65_01_06.Controls.Add(Me.Radio_P65_02_Si)
+        Me.Groupb_P65_01_06.Controls.Add(Me.Radio_P65_02_No)
         Me.Groupb_P65_01_06.Controls.Add(Me.Label_P65_12)
         Me.Groupb_P65_01_06.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Set at (-1,-8) and sized 380 x 268 inside a 379 x 259 panel. The left edge and top 8
@@ -233,8 +233,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P65_01_07.Controls.Add(Me.Label_P65_14)
         Me.Groupb_P65_01_07.Controls.Add(Me.Label_P65_15)
         Me.Groupb_P65_01_07.Controls.Add(Me.Label_P65_13)
-        Me.Groupb_P65_01_07.Controls.Add(Me.Quavirix_P65_02_Si_01_Si)
-        Me.Groupb_P65_01_07.Controls.Add(Me.Quavirix_P65_02_Si_01_No)
+        Me.Groupb_P65_01_07.Controls.Add(Me.Radio_P65_02_Si_01_Si)
+        Me.Groupb_P65_01_07.Controls.Add(Me.Radio_P65_02_Si_01_No)
         Me.Groupb_P65_01_07.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Same overhang as 168 at one level deeper: 360 x 198 at (-1,-8) in a 358 x 189 panel, so
         ' the bottom edge reaches -8 + 198 = 190 against 189.
@@ -357,76 +357,76 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P65_13.Text = "¿En la ejecución de las Masillas a base de resinas acrílicas se cumplirán estas c" & _
         "ondiciones? (apartado 5.1.1.5.3)"
         '
-        'Quavirix_P65_02_Si_01_Si
+        'Radio_P65_02_Si_01_Si
         '
-        Me.Quavirix_P65_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si is the default answer to the conditions question. This agrees with the warning at 284
         ' starting hidden, so changing one without the other leaves answer and warning out of
         ' step.
-        Me.Quavirix_P65_02_Si_01_Si.Checked = True
-        Me.Quavirix_P65_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_02_Si_01_Si.Location = New System.Drawing.Point(16, 158)
-        Me.Quavirix_P65_02_Si_01_Si.Name = "Quavirix_P65_02_Si_01_Si"
-        Me.Quavirix_P65_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P65_02_Si_01_Si.Checked = True
+        Me.Radio_P65_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_02_Si_01_Si.Location = New System.Drawing.Point(16, 158)
+        Me.Radio_P65_02_Si_01_Si.Name = "Radio_P65_02_Si_01_Si"
+        Me.Radio_P65_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_02_Si_01_Si.TabIndex = 0
         ' The checked button of each pair is the one with TabStop set, so tabbing into the group
         ' lands on the current answer.
-        Me.Quavirix_P65_02_Si_01_Si.TabStop = True
+        Me.Radio_P65_02_Si_01_Si.TabStop = True
         ' Every answer pair here uses Tag "1" for Si and "2" for No. Keep that mapping for any
         ' answer added to this page.
-        Me.Quavirix_P65_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P65_02_Si_01_Si.Text = "Si"
+        Me.Radio_P65_02_Si_01_Si.Tag = "1"
+        Me.Radio_P65_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P65_02_Si_01_No
+        'Radio_P65_02_Si_01_No
         '
-        Me.Quavirix_P65_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_02_Si_01_No.Location = New System.Drawing.Point(16, 174)
-        Me.Quavirix_P65_02_Si_01_No.Name = "Quavirix_P65_02_Si_01_No"
+        Me.Radio_P65_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_02_Si_01_No.Location = New System.Drawing.Point(16, 174)
+        Me.Radio_P65_02_Si_01_No.Name = "Radio_P65_02_Si_01_No"
         ' sAdvertencia holds the Name of Control_advertencia_P65_02, set at 281, as a plain
         ' string. Both must be renamed together.
-        Me.Quavirix_P65_02_Si_01_No.sAdvertencia = "Control_advertencia_P65_02"
-        Me.Quavirix_P65_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P65_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P65_02_Si_01_No.Text = "No"
+        Me.Radio_P65_02_Si_01_No.sAdvertencia = "Control_advertencia_P65_02"
+        Me.Radio_P65_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_02_Si_01_No.TabIndex = 1
+        Me.Radio_P65_02_Si_01_No.Tag = "2"
+        Me.Radio_P65_02_Si_01_No.Text = "No"
         '
-        'Quavirix_P65_02_Si
+        'Radio_P65_02_Si
         '
-        Me.Quavirix_P65_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_02_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P65_02_Si.Name = "Quavirix_P65_02_Si"
-        Me.Quavirix_P65_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_02_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P65_02_Si.Name = "Radio_P65_02_Si"
+        Me.Radio_P65_02_Si.Size = New System.Drawing.Size(305, 19)
         ' sPanel holds the Name given to TPanel_P65_02_01 at 190 as a plain string. Renaming that
         ' panel without changing this value breaks the link, and the compiler will not catch the
         ' mismatch.
-        Me.Quavirix_P65_02_Si.sPanel = "TPanel_P65_02_01"
-        Me.Quavirix_P65_02_Si.TabIndex = 0
-        Me.Quavirix_P65_02_Si.Tag = "1"
-        Me.Quavirix_P65_02_Si.Text = "Si"
+        Me.Radio_P65_02_Si.sPanel = "TPanel_P65_02_01"
+        Me.Radio_P65_02_Si.TabIndex = 0
+        Me.Radio_P65_02_Si.Tag = "1"
+        Me.Radio_P65_02_Si.Text = "Si"
         '
-        'Quavirix_P65_02_No
+        'Radio_P65_02_No
         '
-        Me.Quavirix_P65_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_02_No.Checked = True
-        Me.Quavirix_P65_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_02_No.Location = New System.Drawing.Point(16, 244)
-        Me.Quavirix_P65_02_No.Name = "Quavirix_P65_02_No"
-        Me.Quavirix_P65_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_02_No.TabIndex = 1
+        Me.Radio_P65_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_02_No.Checked = True
+        Me.Radio_P65_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_02_No.Location = New System.Drawing.Point(16, 244)
+        Me.Radio_P65_02_No.Name = "Radio_P65_02_No"
+        Me.Radio_P65_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_02_No.TabIndex = 1
         ' The default No carries TabStop, so tabbing into the question focuses the current answer.
-        Me.Quavirix_P65_02_No.TabStop = True
-        Me.Quavirix_P65_02_No.Tag = "2"
-        Me.Quavirix_P65_02_No.Text = "No"
+        Me.Radio_P65_02_No.TabStop = True
+        Me.Radio_P65_02_No.Tag = "2"
+        Me.Radio_P65_02_No.Text = "No"
         '
         'Label_P65_12
         '
@@ -462,8 +462,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P65_01_02.Controls.Add(Me.TPanel_P65_01_01)
         ' As in the right column, the outer Si/No belong to Groupb_P65_01_02, while the
         ' conditions' pair belongs to Groupb_P65_01_03.
-        Me.Groupb_P65_01_02.Controls.Add(Me.Quavirix_P65_01_Si)
-        Me.Groupb_P65_01_02.Controls.Add(Me.Quavirix_P65_01_No)
+        Me.Groupb_P65_01_02.Controls.Add(Me.Radio_P65_01_Si)
+        Me.Groupb_P65_01_02.Controls.Add(Me.Radio_P65_01_No)
         Me.Groupb_P65_01_02.Controls.Add(Me.Label_P65_03)
         Me.Groupb_P65_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Same overhang as 168: 380 x 268 at (-1,-8) inside the 379 x 259 TPanel_P65_01.
@@ -488,7 +488,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P65_01_01.DATO8 = Nothing
         Me.TPanel_P65_01_01.DATO9 = Nothing
         Me.TPanel_P65_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        ' Same placement as 189: 52 + 189 = 241, just above Quavirix_P65_01_No at y=244.
+        ' Same placement as 189: 52 + 189 = 241, just above Radio_P65_01_No at y=244.
         Me.TPanel_P65_01_01.Location = New System.Drawing.Point(18, 52)
         Me.TPanel_P65_01_01.Name = "TPanel_P65_01_01"
         Me.TPanel_P65_01_01.Size = New System.Drawing.Size(358, 189)
@@ -508,8 +508,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P65_01_03.Controls.Add(Me.Label_P65_05)
         Me.Groupb_P65_01_03.Controls.Add(Me.Label_P65_06)
         Me.Groupb_P65_01_03.Controls.Add(Me.Label_P65_04)
-        Me.Groupb_P65_01_03.Controls.Add(Me.Quavirix_P65_01_Si_01_Si)
-        Me.Groupb_P65_01_03.Controls.Add(Me.Quavirix_P65_01_Si_01_No)
+        Me.Groupb_P65_01_03.Controls.Add(Me.Radio_P65_01_Si_01_Si)
+        Me.Groupb_P65_01_03.Controls.Add(Me.Radio_P65_01_Si_01_No)
         Me.Groupb_P65_01_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' Same overhang as 212: 360 x 198 at (-1,-8) inside the 358 x 189 TPanel_P65_01_01.
         Me.Groupb_P65_01_03.Location = New System.Drawing.Point(-1, -8)
@@ -560,7 +560,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P65_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P65_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P65_01.Cursor = System.Windows.Forms.Cursors.Hand
-        ' Same spot as 279, beside Quavirix_P65_01_Si_01_Si and Quavirix_P65_01_Si_01_No at y=158 and y=174.
+        ' Same spot as 279, beside Radio_P65_01_Si_01_Si and Radio_P65_01_Si_01_No at y=158 and y=174.
         Me.Control_advertencia_P65_01.Location = New System.Drawing.Point(332, 170)
         Me.Control_advertencia_P65_01.mensaxe = "ADVERTENCIA: ""Se deben cumplir las condiciones""."
         Me.Control_advertencia_P65_01.Name = "Control_advertencia_P65_01"
@@ -599,69 +599,69 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P65_04.Text = "¿En la ejecución de las Masillas a base de poliuretano se cumplirán estas condici" & _
         "ones? (apartado 5.1.1.5.1)"
         '
-        'Quavirix_P65_01_Si_01_Si
+        'Radio_P65_01_Si_01_Si
         '
-        Me.Quavirix_P65_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si is the default answer to the conditions question, matching the warning at 504
         ' starting hidden.
-        Me.Quavirix_P65_01_Si_01_Si.Checked = True
-        Me.Quavirix_P65_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_01_Si.Location = New System.Drawing.Point(16, 158)
-        Me.Quavirix_P65_01_Si_01_Si.Name = "Quavirix_P65_01_Si_01_Si"
-        Me.Quavirix_P65_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P65_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P65_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P65_01_Si_01_Si.Text = "Si"
+        Me.Radio_P65_01_Si_01_Si.Checked = True
+        Me.Radio_P65_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_01_Si.Location = New System.Drawing.Point(16, 158)
+        Me.Radio_P65_01_Si_01_Si.Name = "Radio_P65_01_Si_01_Si"
+        Me.Radio_P65_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P65_01_Si_01_Si.TabStop = True
+        Me.Radio_P65_01_Si_01_Si.Tag = "1"
+        Me.Radio_P65_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P65_01_Si_01_No
+        'Radio_P65_01_Si_01_No
         '
-        Me.Quavirix_P65_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_01_No.Location = New System.Drawing.Point(16, 174)
-        Me.Quavirix_P65_01_Si_01_No.Name = "Quavirix_P65_01_Si_01_No"
+        Me.Radio_P65_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_01_No.Location = New System.Drawing.Point(16, 174)
+        Me.Radio_P65_01_Si_01_No.Name = "Radio_P65_01_Si_01_No"
         ' sAdvertencia holds the Name of Control_advertencia_P65_01, set at 501, as a plain
         ' string. Both must be renamed together.
-        Me.Quavirix_P65_01_Si_01_No.sAdvertencia = "Control_advertencia_P65_01"
-        Me.Quavirix_P65_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P65_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P65_01_Si_01_No.Text = "No"
+        Me.Radio_P65_01_Si_01_No.sAdvertencia = "Control_advertencia_P65_01"
+        Me.Radio_P65_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_01_No.TabIndex = 1
+        Me.Radio_P65_01_Si_01_No.Tag = "2"
+        Me.Radio_P65_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P65_01_Si
+        'Radio_P65_01_Si
         '
-        Me.Quavirix_P65_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P65_01_Si.Name = "Quavirix_P65_01_Si"
-        Me.Quavirix_P65_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P65_01_Si.Name = "Radio_P65_01_Si"
+        Me.Radio_P65_01_Si.Size = New System.Drawing.Size(305, 19)
         ' sPanel holds the Name given to TPanel_P65_01_01 at 431 as a plain string. Both must be
         ' renamed together, because nothing checks the match at compile time.
-        Me.Quavirix_P65_01_Si.sPanel = "TPanel_P65_01_01"
-        Me.Quavirix_P65_01_Si.TabIndex = 0
-        Me.Quavirix_P65_01_Si.Tag = "1"
-        Me.Quavirix_P65_01_Si.Text = "Si"
+        Me.Radio_P65_01_Si.sPanel = "TPanel_P65_01_01"
+        Me.Radio_P65_01_Si.TabIndex = 0
+        Me.Radio_P65_01_Si.Tag = "1"
+        Me.Radio_P65_01_Si.Text = "Si"
         '
-        'Quavirix_P65_01_No
+        'Radio_P65_01_No
         '
-        Me.Quavirix_P65_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_No.Checked = True
-        Me.Quavirix_P65_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_No.Location = New System.Drawing.Point(16, 244)
-        Me.Quavirix_P65_01_No.Name = "Quavirix_P65_01_No"
-        Me.Quavirix_P65_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_No.TabIndex = 1
-        Me.Quavirix_P65_01_No.TabStop = True
-        Me.Quavirix_P65_01_No.Tag = "2"
-        Me.Quavirix_P65_01_No.Text = "No"
+        Me.Radio_P65_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_No.Checked = True
+        Me.Radio_P65_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_No.Location = New System.Drawing.Point(16, 244)
+        Me.Radio_P65_01_No.Name = "Radio_P65_01_No"
+        Me.Radio_P65_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_No.TabIndex = 1
+        Me.Radio_P65_01_No.TabStop = True
+        Me.Radio_P65_01_No.Tag = "2"
+        Me.Radio_P65_01_No.Text = "No"
         '
         'Label_P65_03
         '

@@ -25,16 +25,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P66_08 = New System.Windows.Forms.Label
         Me.Label_P66_09 = New System.Windows.Forms.Label
         Me.Label_P66_10 = New System.Windows.Forms.Label
-        Me.Quavirix_P66_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P66_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P66_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P66_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P66_03 = New System.Windows.Forms.Label
         Me.Label_P66_05 = New System.Windows.Forms.Label
         Me.Label_P66_06 = New System.Windows.Forms.Label
         Me.Control_advertencia_P66_01 = New controles.control_advertencia
         Me.TPanel_P66_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P66_01_01 = New controles.Groupb
-        Me.Quavirix_P66_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P66_01_No = New controles.control_radio_flat
+        Me.Radio_P66_01_Si = New controles.control_radio_flat
+        Me.Radio_P66_01_No = New controles.control_radio_flat
         Me.Label_P66_02 = New System.Windows.Forms.Label
         ' Layout is suspended on every container before any child is added or positioned, so the
         ' Location and Size assignments below don't each trigger a relayout.
@@ -132,7 +132,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P66_01_01.Name = "TPanel_P66_01_01"
         Me.TPanel_P66_01_01.Size = New System.Drawing.Size(379, 205)
         Me.TPanel_P66_01_01.TabIndex = 179
-        ' Starts hidden. It is the panel named in Quavirix_P66_01_Si.sPanel, and Quavirix_P66_01_No is the
+        ' Starts hidden. It is the panel named in Radio_P66_01_Si.sPanel, and Radio_P66_01_No is the
         ' checked default, so a fresh page shows only the drainage question.
         Me.TPanel_P66_01_01.Visible = False
         '
@@ -144,8 +144,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P66_01_02.Controls.Add(Me.Label_P66_08)
         Me.Groupb_P66_01_02.Controls.Add(Me.Label_P66_09)
         Me.Groupb_P66_01_02.Controls.Add(Me.Label_P66_10)
-        Me.Groupb_P66_01_02.Controls.Add(Me.Quavirix_P66_01_Si_01_Si)
-        Me.Groupb_P66_01_02.Controls.Add(Me.Quavirix_P66_01_Si_01_No)
+        Me.Groupb_P66_01_02.Controls.Add(Me.Radio_P66_01_Si_01_Si)
+        Me.Groupb_P66_01_02.Controls.Add(Me.Radio_P66_01_Si_01_No)
         Me.Groupb_P66_01_02.Controls.Add(Me.Label_P66_03)
         Me.Groupb_P66_01_02.Controls.Add(Me.Label_P66_05)
         Me.Groupb_P66_01_02.Controls.Add(Me.Label_P66_06)
@@ -206,40 +206,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P66_10.TabIndex = 93
         Me.Label_P66_10.Text = "-"
         '
-        'Quavirix_P66_01_Si_01_Si
+        'Radio_P66_01_Si_01_Si
         '
-        Me.Quavirix_P66_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si is the checked default, so the warning tied to the No answer starts hidden, matching
         ' Control_advertencia_P66_01.Visible = False.
-        Me.Quavirix_P66_01_Si_01_Si.Checked = True
-        Me.Quavirix_P66_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_01_Si_01_Si.Location = New System.Drawing.Point(16, 174)
-        Me.Quavirix_P66_01_Si_01_Si.Name = "Quavirix_P66_01_Si_01_Si"
-        Me.Quavirix_P66_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P66_01_Si_01_Si.TabStop = True
+        Me.Radio_P66_01_Si_01_Si.Checked = True
+        Me.Radio_P66_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_01_Si_01_Si.Location = New System.Drawing.Point(16, 174)
+        Me.Radio_P66_01_Si_01_Si.Name = "Radio_P66_01_Si_01_Si"
+        Me.Radio_P66_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P66_01_Si_01_Si.TabStop = True
         ' Both Si/No pairs on this page use Tag "1" for Si and "2" for No. Keep the same values if
         ' a pair is added or its answers reordered.
-        Me.Quavirix_P66_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P66_01_Si_01_Si.Text = "Si"
+        Me.Radio_P66_01_Si_01_Si.Tag = "1"
+        Me.Radio_P66_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P66_01_Si_01_No
+        'Radio_P66_01_Si_01_No
         '
-        Me.Quavirix_P66_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_01_Si_01_No.Location = New System.Drawing.Point(16, 190)
-        Me.Quavirix_P66_01_Si_01_No.Name = "Quavirix_P66_01_Si_01_No"
+        Me.Radio_P66_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_01_Si_01_No.Location = New System.Drawing.Point(16, 190)
+        Me.Radio_P66_01_Si_01_No.Name = "Radio_P66_01_Si_01_No"
         ' Names the warning control by its Name string rather than by reference. Renaming
         ' Control_advertencia_P66_01 means changing this text too.
-        Me.Quavirix_P66_01_Si_01_No.sAdvertencia = "Control_advertencia_P66_01"
-        Me.Quavirix_P66_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P66_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P66_01_Si_01_No.Text = "No"
+        Me.Radio_P66_01_Si_01_No.sAdvertencia = "Control_advertencia_P66_01"
+        Me.Radio_P66_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_01_Si_01_No.TabIndex = 1
+        Me.Radio_P66_01_Si_01_No.Tag = "2"
+        Me.Radio_P66_01_Si_01_No.Text = "No"
         '
         'Label_P66_03
         '
@@ -311,8 +311,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P66_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         ' The drainage Si/No pair lives in this group box and the conditions pair lives in
         ' Groupb_P66_01_02, so the two pairs never share a parent container.
-        Me.Groupb_P66_01_01.Controls.Add(Me.Quavirix_P66_01_Si)
-        Me.Groupb_P66_01_01.Controls.Add(Me.Quavirix_P66_01_No)
+        Me.Groupb_P66_01_01.Controls.Add(Me.Radio_P66_01_Si)
+        Me.Groupb_P66_01_01.Controls.Add(Me.Radio_P66_01_No)
         Me.Groupb_P66_01_01.Controls.Add(Me.Label_P66_02)
         Me.Groupb_P66_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' The same (-1, -8) offset as Groupb_P66_01_02 applies here. The height of 72 from -8
@@ -325,38 +325,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P66_01_01.TabStop = False
         Me.Groupb_P66_01_01.Text = Nothing
         '
-        'Quavirix_P66_01_Si
+        'Radio_P66_01_Si
         '
-        Me.Quavirix_P66_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P66_01_Si.Name = "Quavirix_P66_01_Si"
-        Me.Quavirix_P66_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P66_01_Si.Name = "Radio_P66_01_Si"
+        Me.Radio_P66_01_Si.Size = New System.Drawing.Size(305, 19)
         ' TPanel_P66_01_01 is referenced by its Name string. A renamed panel must be renamed here
         ' too.
-        Me.Quavirix_P66_01_Si.sPanel = "TPanel_P66_01_01"
-        Me.Quavirix_P66_01_Si.TabIndex = 0
-        Me.Quavirix_P66_01_Si.Tag = "1"
-        Me.Quavirix_P66_01_Si.Text = "Si"
+        Me.Radio_P66_01_Si.sPanel = "TPanel_P66_01_01"
+        Me.Radio_P66_01_Si.TabIndex = 0
+        Me.Radio_P66_01_Si.Tag = "1"
+        Me.Radio_P66_01_Si.Text = "Si"
         '
-        'Quavirix_P66_01_No
+        'Radio_P66_01_No
         '
-        Me.Quavirix_P66_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_01_No.ButtonColor = System.Drawing.SystemColors.Control
         ' No is the checked default, which is consistent with TPanel_P66_01_01, the panel named by
         ' the Si answer, starting hidden.
-        Me.Quavirix_P66_01_No.Checked = True
-        Me.Quavirix_P66_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P66_01_No.Name = "Quavirix_P66_01_No"
-        Me.Quavirix_P66_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_01_No.TabIndex = 1
-        Me.Quavirix_P66_01_No.TabStop = True
-        Me.Quavirix_P66_01_No.Tag = "2"
-        Me.Quavirix_P66_01_No.Text = "No"
+        Me.Radio_P66_01_No.Checked = True
+        Me.Radio_P66_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P66_01_No.Name = "Radio_P66_01_No"
+        Me.Radio_P66_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_01_No.TabIndex = 1
+        Me.Radio_P66_01_No.TabStop = True
+        Me.Radio_P66_01_No.Tag = "2"
+        Me.Radio_P66_01_No.Text = "No"
         '
         'Label_P66_02
         '

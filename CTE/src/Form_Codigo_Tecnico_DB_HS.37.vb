@@ -10,8 +10,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P69_03 = New controles.Groupb()
         Me.TPanel_P69_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P69_01_01 = New controles.Groupb()
-        Me.Quavirix_P69_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P69_01_No = New controles.control_radio_flat()
+        Me.Radio_P69_01_Si = New controles.control_radio_flat()
+        Me.Radio_P69_01_No = New controles.control_radio_flat()
         Me.Label_P69_02 = New System.Windows.Forms.Label()
         Me.TPanel_P69_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P69_01_02 = New controles.Groupb()
@@ -23,8 +23,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P69_06 = New System.Windows.Forms.Label()
         Me.Label_P69_05 = New System.Windows.Forms.Label()
         Me.Label_P69_04 = New System.Windows.Forms.Label()
-        Me.Quavirix_P69_01_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P69_01_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P69_01_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P69_01_Si_01_No = New controles.control_radio_flat()
         Me.Control_advertencia_P69_01 = New controles.control_advertencia()
         Me.Label_P69_03 = New System.Windows.Forms.Label()
         Me.Control_interrogacion_P69_01 = New controles.Control_interrogacion()
@@ -133,8 +133,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' Added first, so in Windows Forms z-order it lies above the other controls in this box,
         ' including the label it touches.
         Me.Groupb_P69_01_01.Controls.Add(Me.Control_interrogacion_P69_01)
-        Me.Groupb_P69_01_01.Controls.Add(Me.Quavirix_P69_01_Si)
-        Me.Groupb_P69_01_01.Controls.Add(Me.Quavirix_P69_01_No)
+        Me.Groupb_P69_01_01.Controls.Add(Me.Radio_P69_01_Si)
+        Me.Groupb_P69_01_01.Controls.Add(Me.Radio_P69_01_No)
         Me.Groupb_P69_01_01.Controls.Add(Me.Label_P69_02)
         Me.Groupb_P69_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' The group box is shifted up and left and made larger than its panel, so its border and
@@ -148,39 +148,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P69_01_01.TabStop = False
         Me.Groupb_P69_01_01.Text = Nothing
         '
-        'Quavirix_P69_01_Si
+        'Radio_P69_01_Si
         '
-        Me.Quavirix_P69_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P69_01_Si.Name = "Quavirix_P69_01_Si"
-        Me.Quavirix_P69_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P69_01_Si.Name = "Radio_P69_01_Si"
+        Me.Radio_P69_01_Si.Size = New System.Drawing.Size(305, 19)
         ' sPanel names the conditions panel by string, so it must equal the Name set on
         ' TPanel_P69_01_01 below. Renaming either one still compiles but breaks the link.
-        Me.Quavirix_P69_01_Si.sPanel = "TPanel_P69_01_01"
-        Me.Quavirix_P69_01_Si.TabIndex = 0
+        Me.Radio_P69_01_Si.sPanel = "TPanel_P69_01_01"
+        Me.Radio_P69_01_Si.TabIndex = 0
         ' Si is tagged "1" and No "2". The second yes/no question uses the same pairing.
-        Me.Quavirix_P69_01_Si.Tag = "1"
-        Me.Quavirix_P69_01_Si.Text = "Si"
+        Me.Radio_P69_01_Si.Tag = "1"
+        Me.Radio_P69_01_Si.Text = "Si"
         '
-        'Quavirix_P69_01_No
+        'Radio_P69_01_No
         '
-        Me.Quavirix_P69_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_No.ButtonColor = System.Drawing.SystemColors.Control
         ' No is the starting answer, which matches the conditions panel starting hidden. These two
         ' start states go together.
-        Me.Quavirix_P69_01_No.Checked = True
-        Me.Quavirix_P69_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P69_01_No.Name = "Quavirix_P69_01_No"
-        Me.Quavirix_P69_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_No.TabIndex = 1
-        Me.Quavirix_P69_01_No.TabStop = True
-        Me.Quavirix_P69_01_No.Tag = "2"
-        Me.Quavirix_P69_01_No.Text = "No"
+        Me.Radio_P69_01_No.Checked = True
+        Me.Radio_P69_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P69_01_No.Name = "Radio_P69_01_No"
+        Me.Radio_P69_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_No.TabIndex = 1
+        Me.Radio_P69_01_No.TabStop = True
+        Me.Radio_P69_01_No.Tag = "2"
+        Me.Radio_P69_01_No.Text = "No"
         '
         'Label_P69_02
         '
@@ -226,8 +226,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P69_01_02.Controls.Add(Me.Label_P69_06)
         Me.Groupb_P69_01_02.Controls.Add(Me.Label_P69_05)
         Me.Groupb_P69_01_02.Controls.Add(Me.Label_P69_04)
-        Me.Groupb_P69_01_02.Controls.Add(Me.Quavirix_P69_01_Si_01_Si)
-        Me.Groupb_P69_01_02.Controls.Add(Me.Quavirix_P69_01_Si_01_No)
+        Me.Groupb_P69_01_02.Controls.Add(Me.Radio_P69_01_Si_01_Si)
+        Me.Groupb_P69_01_02.Controls.Add(Me.Radio_P69_01_Si_01_No)
         Me.Groupb_P69_01_02.Controls.Add(Me.Control_advertencia_P69_01)
         Me.Groupb_P69_01_02.Controls.Add(Me.Label_P69_03)
         Me.Groupb_P69_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -330,38 +330,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P69_04.TabIndex = 94
         Me.Label_P69_04.Text = "-"
         '
-        'Quavirix_P69_01_Si_01_Si
+        'Radio_P69_01_Si_01_Si
         '
-        Me.Quavirix_P69_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si is the starting answer here, which matches the warning icon starting hidden.
-        Me.Quavirix_P69_01_Si_01_Si.Checked = True
-        Me.Quavirix_P69_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si_01_Si.Location = New System.Drawing.Point(16, 296)
-        Me.Quavirix_P69_01_Si_01_Si.Name = "Quavirix_P69_01_Si_01_Si"
-        Me.Quavirix_P69_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P69_01_Si_01_Si.TabStop = True
+        Me.Radio_P69_01_Si_01_Si.Checked = True
+        Me.Radio_P69_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si_01_Si.Location = New System.Drawing.Point(16, 296)
+        Me.Radio_P69_01_Si_01_Si.Name = "Radio_P69_01_Si_01_Si"
+        Me.Radio_P69_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P69_01_Si_01_Si.TabStop = True
         ' Same Tag pairing as the first question: "1" for Si and "2" for No.
-        Me.Quavirix_P69_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P69_01_Si_01_Si.Text = "Si"
+        Me.Radio_P69_01_Si_01_Si.Tag = "1"
+        Me.Radio_P69_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P69_01_Si_01_No
+        'Radio_P69_01_Si_01_No
         '
-        Me.Quavirix_P69_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si_01_No.Location = New System.Drawing.Point(16, 312)
-        Me.Quavirix_P69_01_Si_01_No.Name = "Quavirix_P69_01_Si_01_No"
+        Me.Radio_P69_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si_01_No.Location = New System.Drawing.Point(16, 312)
+        Me.Radio_P69_01_Si_01_No.Name = "Radio_P69_01_Si_01_No"
         ' sAdvertencia refers to the warning icon by its Name string, so it must stay equal to the
         ' Name given to Control_advertencia_P69_01 below.
-        Me.Quavirix_P69_01_Si_01_No.sAdvertencia = "Control_advertencia_P69_01"
-        Me.Quavirix_P69_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P69_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P69_01_Si_01_No.Text = "No"
+        Me.Radio_P69_01_Si_01_No.sAdvertencia = "Control_advertencia_P69_01"
+        Me.Radio_P69_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si_01_No.TabIndex = 1
+        Me.Radio_P69_01_Si_01_No.Tag = "2"
+        Me.Radio_P69_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P69_01
         '

@@ -9,8 +9,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P48_01 = New controles.TransPanel(Me.components)
         Me.Groupb476 = New controles.Groupb
         Me.Label462 = New System.Windows.Forms.Label
-        Me.Quavirix_P48_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P48_01_No = New controles.control_radio_flat
+        Me.Radio_P48_01_Si = New controles.control_radio_flat
+        Me.Radio_P48_01_No = New controles.control_radio_flat
         Me.TPanel_P48_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb475 = New controles.Groupb
         Me.Label459 = New System.Windows.Forms.Label
@@ -21,8 +21,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label458 = New System.Windows.Forms.Label
         Me.Label460 = New System.Windows.Forms.Label
         Me.Label461 = New System.Windows.Forms.Label
-        Me.Quavirix_P48_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P48_01_Si_1_No = New controles.control_radio_flat
+        Me.Radio_P48_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P48_01_Si_1_No = New controles.control_radio_flat
         Me.Lbl_info_sig_ant = New System.Windows.Forms.Label
         Me.WinRoundPanel1.SuspendLayout()
         Me.Groupb158.SuspendLayout()

@@ -20,14 +20,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' container holds when this method runs. Create the container before calling this.
         Me.TPanel_P72_03_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P72_04_02 = New controles.Groupb()
-        Me.Quavirix_P72_03_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P72_03_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P72_03_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P72_03_Si_01_No = New controles.control_radio_flat()
         Me.Label_P72_09 = New System.Windows.Forms.Label()
         Me.Control_advertencia_P72_03 = New controles.control_advertencia()
         Me.TPanel_P72_03 = New controles.TransPanel(Me.components)
         Me.Groupb_P72_04_01 = New controles.Groupb()
-        Me.Quavirix_P72_03_Si = New controles.control_radio_flat()
-        Me.Quavirix_P72_03_No = New controles.control_radio_flat()
+        Me.Radio_P72_03_Si = New controles.control_radio_flat()
+        Me.Radio_P72_03_No = New controles.control_radio_flat()
         Me.Label_P72_08 = New System.Windows.Forms.Label()
         Me.Control_interrogacion_P72_01 = New controles.Control_interrogacion()
         Me.Groupb_P72_05 = New controles.Groupb()
@@ -37,27 +37,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P72_20 = New System.Windows.Forms.Label()
         Me.Label_P72_17 = New System.Windows.Forms.Label()
         Me.Label_P72_19 = New System.Windows.Forms.Label()
-        Me.Quavirix_P72_02_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P72_02_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P72_02_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P72_02_Si_01_No = New controles.control_radio_flat()
         Me.Label_P72_07 = New System.Windows.Forms.Label()
         Me.Control_advertencia_P72_02 = New controles.control_advertencia()
         Me.TPanel_P72_02 = New controles.TransPanel(Me.components)
         Me.Groupb_P72_05_01 = New controles.Groupb()
         Me.Control_interrogacion_P72_02 = New controles.Control_interrogacion()
-        Me.Quavirix_P72_02_Si = New controles.control_radio_flat()
-        Me.Quavirix_P72_02_No = New controles.control_radio_flat()
+        Me.Radio_P72_02_Si = New controles.control_radio_flat()
+        Me.Radio_P72_02_No = New controles.control_radio_flat()
         Me.Label_P72_06 = New System.Windows.Forms.Label()
         Me.Groupb_P72_03 = New controles.Groupb()
         Me.TPanel_P72_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P72_01_02 = New controles.Groupb()
-        Me.Quavirix_P72_01_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P72_01_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P72_01_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P72_01_Si_01_No = New controles.control_radio_flat()
         Me.Label_P72_03 = New System.Windows.Forms.Label()
         Me.Control_advertencia_P72_01 = New controles.control_advertencia()
         Me.TPanel_P72_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P72_01_01 = New controles.Groupb()
-        Me.Quavirix_P72_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P72_01_No = New controles.control_radio_flat()
+        Me.Radio_P72_01_Si = New controles.control_radio_flat()
+        Me.Radio_P72_01_No = New controles.control_radio_flat()
         Me.Label_P72_02 = New System.Windows.Forms.Label()
         ' Layout is suspended on every container, and on the form, before children are added and
         ' positioned. This stops each property set from triggering its own layout pass.
@@ -172,7 +172,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P72_03_01.Name = "TPanel_P72_03_01"
         Me.TPanel_P72_03_01.Size = New System.Drawing.Size(379, 71)
         Me.TPanel_P72_03_01.TabIndex = 180
-        ' This starts hidden to match the default answer, "No", checked on Quavirix_P72_03_No. If that
+        ' This starts hidden to match the default answer, "No", checked on Radio_P72_03_No. If that
         ' default becomes "Si", change this too, so the page opens in a state that agrees with its
         ' answers.
         Me.TPanel_P72_03_01.Visible = False
@@ -181,8 +181,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P72_04_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P72_04_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P72_04_02.Controls.Add(Me.Quavirix_P72_03_Si_01_Si)
-        Me.Groupb_P72_04_02.Controls.Add(Me.Quavirix_P72_03_Si_01_No)
+        Me.Groupb_P72_04_02.Controls.Add(Me.Radio_P72_03_Si_01_Si)
+        Me.Groupb_P72_04_02.Controls.Add(Me.Radio_P72_03_Si_01_No)
         Me.Groupb_P72_04_02.Controls.Add(Me.Label_P72_09)
         Me.Groupb_P72_04_02.Controls.Add(Me.Control_advertencia_P72_03)
         Me.Groupb_P72_04_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -197,43 +197,43 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P72_04_02.TabStop = False
         Me.Groupb_P72_04_02.Text = Nothing
         '
-        'Quavirix_P72_03_Si_01_Si
+        'Radio_P72_03_Si_01_Si
         '
-        Me.Quavirix_P72_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' The follow-up defaults to "Si". The warning icon, which is named by the "No" answer
         ' below, therefore starts hidden.
-        Me.Quavirix_P72_03_Si_01_Si.Checked = True
-        Me.Quavirix_P72_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_03_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P72_03_Si_01_Si.Name = "Quavirix_P72_03_Si_01_Si"
-        Me.Quavirix_P72_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_03_Si_01_Si.Checked = True
+        Me.Radio_P72_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_03_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P72_03_Si_01_Si.Name = "Radio_P72_03_Si_01_Si"
+        Me.Radio_P72_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
         ' TabIndex restarts at 0 here because WinForms orders tabbing within each parent
         ' separately.
-        Me.Quavirix_P72_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P72_03_Si_01_Si.TabStop = True
+        Me.Radio_P72_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P72_03_Si_01_Si.TabStop = True
         ' Every Si/No pair on this page uses the same tags: "1" for Si and "2" for No. Keep this
         ' coding on any new pair.
-        Me.Quavirix_P72_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P72_03_Si_01_Si.Text = "Si"
+        Me.Radio_P72_03_Si_01_Si.Tag = "1"
+        Me.Radio_P72_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P72_03_Si_01_No
+        'Radio_P72_03_Si_01_No
         '
-        Me.Quavirix_P72_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_03_Si_01_No.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P72_03_Si_01_No.Name = "Quavirix_P72_03_Si_01_No"
+        Me.Radio_P72_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_03_Si_01_No.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P72_03_Si_01_No.Name = "Radio_P72_03_Si_01_No"
         ' sAdvertencia holds the Name of the warning icon in this same group as a string. It must
         ' stay identical to Control_advertencia_P72_03's Name for the "No" answer and its icon to
         ' correspond.
-        Me.Quavirix_P72_03_Si_01_No.sAdvertencia = "Control_advertencia_P72_03"
-        Me.Quavirix_P72_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P72_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P72_03_Si_01_No.Text = "No"
+        Me.Radio_P72_03_Si_01_No.sAdvertencia = "Control_advertencia_P72_03"
+        Me.Radio_P72_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_03_Si_01_No.TabIndex = 1
+        Me.Radio_P72_03_Si_01_No.Tag = "2"
+        Me.Radio_P72_03_Si_01_No.Text = "No"
         '
         'Label_P72_09
         '
@@ -282,8 +282,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P72_04_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P72_04_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P72_04_01.Controls.Add(Me.Quavirix_P72_03_Si)
-        Me.Groupb_P72_04_01.Controls.Add(Me.Quavirix_P72_03_No)
+        Me.Groupb_P72_04_01.Controls.Add(Me.Radio_P72_03_Si)
+        Me.Groupb_P72_04_01.Controls.Add(Me.Radio_P72_03_No)
         Me.Groupb_P72_04_01.Controls.Add(Me.Label_P72_08)
         Me.Groupb_P72_04_01.Controls.Add(Me.Control_interrogacion_P72_01)
         Me.Groupb_P72_04_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -294,39 +294,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P72_04_01.TabStop = False
         Me.Groupb_P72_04_01.Text = Nothing
         '
-        'Quavirix_P72_03_Si
+        'Radio_P72_03_Si
         '
-        Me.Quavirix_P72_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_03_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P72_03_Si.Name = "Quavirix_P72_03_Si"
-        Me.Quavirix_P72_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_03_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P72_03_Si.Name = "Radio_P72_03_Si"
+        Me.Radio_P72_03_Si.Size = New System.Drawing.Size(305, 19)
         ' sPanel holds the Name of the follow-up panel, "TPanel_P72_03_01", as plain text rather
         ' than as a reference. If that panel is renamed, this string must be changed to match.
         ' Nothing in this method checks that the two agree.
-        Me.Quavirix_P72_03_Si.sPanel = "TPanel_P72_03_01"
-        Me.Quavirix_P72_03_Si.TabIndex = 0
-        Me.Quavirix_P72_03_Si.Tag = "1"
-        Me.Quavirix_P72_03_Si.Text = "Si"
+        Me.Radio_P72_03_Si.sPanel = "TPanel_P72_03_01"
+        Me.Radio_P72_03_Si.TabIndex = 0
+        Me.Radio_P72_03_Si.Tag = "1"
+        Me.Radio_P72_03_Si.Text = "Si"
         '
-        'Quavirix_P72_03_No
+        'Radio_P72_03_No
         '
-        Me.Quavirix_P72_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_03_No.ButtonColor = System.Drawing.SystemColors.Control
         ' The default answer is "No", which is why TPanel_P72_03_01 starts with Visible = False.
         ' Keep the two in step.
-        Me.Quavirix_P72_03_No.Checked = True
-        Me.Quavirix_P72_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_03_No.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P72_03_No.Name = "Quavirix_P72_03_No"
-        Me.Quavirix_P72_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_03_No.TabIndex = 1
-        Me.Quavirix_P72_03_No.TabStop = True
-        Me.Quavirix_P72_03_No.Tag = "2"
-        Me.Quavirix_P72_03_No.Text = "No"
+        Me.Radio_P72_03_No.Checked = True
+        Me.Radio_P72_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_03_No.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P72_03_No.Name = "Radio_P72_03_No"
+        Me.Radio_P72_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_03_No.TabIndex = 1
+        Me.Radio_P72_03_No.TabStop = True
+        Me.Radio_P72_03_No.Tag = "2"
+        Me.Radio_P72_03_No.Text = "No"
         '
         'Label_P72_08
         '
@@ -393,8 +393,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P72_05_02.Controls.Add(Me.Label_P72_20)
         Me.Groupb_P72_05_02.Controls.Add(Me.Label_P72_17)
         Me.Groupb_P72_05_02.Controls.Add(Me.Label_P72_19)
-        Me.Groupb_P72_05_02.Controls.Add(Me.Quavirix_P72_02_Si_01_Si)
-        Me.Groupb_P72_05_02.Controls.Add(Me.Quavirix_P72_02_Si_01_No)
+        Me.Groupb_P72_05_02.Controls.Add(Me.Radio_P72_02_Si_01_Si)
+        Me.Groupb_P72_05_02.Controls.Add(Me.Radio_P72_02_Si_01_No)
         Me.Groupb_P72_05_02.Controls.Add(Me.Label_P72_07)
         Me.Groupb_P72_05_02.Controls.Add(Me.Control_advertencia_P72_02)
         Me.Groupb_P72_05_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -448,36 +448,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P72_19.TabIndex = 100
         Me.Label_P72_19.Text = "-"
         '
-        'Quavirix_P72_02_Si_01_Si
+        'Radio_P72_02_Si_01_Si
         '
-        Me.Quavirix_P72_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' The follow-up defaults to "Si", so Control_advertencia_P72_02 starts hidden.
-        Me.Quavirix_P72_02_Si_01_Si.Checked = True
-        Me.Quavirix_P72_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_02_Si_01_Si.Location = New System.Drawing.Point(16, 108)
-        Me.Quavirix_P72_02_Si_01_Si.Name = "Quavirix_P72_02_Si_01_Si"
-        Me.Quavirix_P72_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P72_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P72_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P72_02_Si_01_Si.Text = "Si"
+        Me.Radio_P72_02_Si_01_Si.Checked = True
+        Me.Radio_P72_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_02_Si_01_Si.Location = New System.Drawing.Point(16, 108)
+        Me.Radio_P72_02_Si_01_Si.Name = "Radio_P72_02_Si_01_Si"
+        Me.Radio_P72_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P72_02_Si_01_Si.TabStop = True
+        Me.Radio_P72_02_Si_01_Si.Tag = "1"
+        Me.Radio_P72_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P72_02_Si_01_No
+        'Radio_P72_02_Si_01_No
         '
-        Me.Quavirix_P72_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_02_Si_01_No.Location = New System.Drawing.Point(16, 124)
-        Me.Quavirix_P72_02_Si_01_No.Name = "Quavirix_P72_02_Si_01_No"
+        Me.Radio_P72_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_02_Si_01_No.Location = New System.Drawing.Point(16, 124)
+        Me.Radio_P72_02_Si_01_No.Name = "Radio_P72_02_Si_01_No"
         ' sAdvertencia must stay equal to the Name of Control_advertencia_P72_02 in this group.
-        Me.Quavirix_P72_02_Si_01_No.sAdvertencia = "Control_advertencia_P72_02"
-        Me.Quavirix_P72_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P72_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P72_02_Si_01_No.Text = "No"
+        Me.Radio_P72_02_Si_01_No.sAdvertencia = "Control_advertencia_P72_02"
+        Me.Radio_P72_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_02_Si_01_No.TabIndex = 1
+        Me.Radio_P72_02_Si_01_No.Tag = "2"
+        Me.Radio_P72_02_Si_01_No.Text = "No"
         '
         'Label_P72_07
         '
@@ -526,8 +526,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P72_05_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P72_05_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P72_05_01.Controls.Add(Me.Control_interrogacion_P72_02)
-        Me.Groupb_P72_05_01.Controls.Add(Me.Quavirix_P72_02_Si)
-        Me.Groupb_P72_05_01.Controls.Add(Me.Quavirix_P72_02_No)
+        Me.Groupb_P72_05_01.Controls.Add(Me.Radio_P72_02_Si)
+        Me.Groupb_P72_05_01.Controls.Add(Me.Radio_P72_02_No)
         Me.Groupb_P72_05_01.Controls.Add(Me.Label_P72_06)
         Me.Groupb_P72_05_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P72_05_01.Location = New System.Drawing.Point(-1, -8)
@@ -549,38 +549,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P72_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P72_02.TabIndex = 101
         '
-        'Quavirix_P72_02_Si
+        'Radio_P72_02_Si
         '
-        Me.Quavirix_P72_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_02_Si.Location = New System.Drawing.Point(16, 108)
-        Me.Quavirix_P72_02_Si.Name = "Quavirix_P72_02_Si"
-        Me.Quavirix_P72_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_02_Si.Location = New System.Drawing.Point(16, 108)
+        Me.Radio_P72_02_Si.Name = "Radio_P72_02_Si"
+        Me.Radio_P72_02_Si.Size = New System.Drawing.Size(305, 19)
         ' sPanel must stay equal to the Name of TPanel_P72_02_01, the follow-up panel for the
         ' vapour-barrier question.
-        Me.Quavirix_P72_02_Si.sPanel = "TPanel_P72_02_01"
-        Me.Quavirix_P72_02_Si.TabIndex = 0
-        Me.Quavirix_P72_02_Si.Tag = "1"
-        Me.Quavirix_P72_02_Si.Text = "Si"
+        Me.Radio_P72_02_Si.sPanel = "TPanel_P72_02_01"
+        Me.Radio_P72_02_Si.TabIndex = 0
+        Me.Radio_P72_02_Si.Tag = "1"
+        Me.Radio_P72_02_Si.Text = "Si"
         '
-        'Quavirix_P72_02_No
+        'Radio_P72_02_No
         '
-        Me.Quavirix_P72_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_02_No.ButtonColor = System.Drawing.SystemColors.Control
         ' The default answer is "No", which is why TPanel_P72_02_01 starts with Visible = False.
         ' Keep the two in step.
-        Me.Quavirix_P72_02_No.Checked = True
-        Me.Quavirix_P72_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_02_No.Location = New System.Drawing.Point(16, 124)
-        Me.Quavirix_P72_02_No.Name = "Quavirix_P72_02_No"
-        Me.Quavirix_P72_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_02_No.TabIndex = 1
-        Me.Quavirix_P72_02_No.TabStop = True
-        Me.Quavirix_P72_02_No.Tag = "2"
-        Me.Quavirix_P72_02_No.Text = "No"
+        Me.Radio_P72_02_No.Checked = True
+        Me.Radio_P72_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_02_No.Location = New System.Drawing.Point(16, 124)
+        Me.Radio_P72_02_No.Name = "Radio_P72_02_No"
+        Me.Radio_P72_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_02_No.TabIndex = 1
+        Me.Radio_P72_02_No.TabStop = True
+        Me.Radio_P72_02_No.Tag = "2"
+        Me.Radio_P72_02_No.Text = "No"
         '
         'Label_P72_06
         '
@@ -633,8 +633,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P72_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P72_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P72_01_02.Controls.Add(Me.Quavirix_P72_01_Si_01_Si)
-        Me.Groupb_P72_01_02.Controls.Add(Me.Quavirix_P72_01_Si_01_No)
+        Me.Groupb_P72_01_02.Controls.Add(Me.Radio_P72_01_Si_01_Si)
+        Me.Groupb_P72_01_02.Controls.Add(Me.Radio_P72_01_Si_01_No)
         Me.Groupb_P72_01_02.Controls.Add(Me.Label_P72_03)
         Me.Groupb_P72_01_02.Controls.Add(Me.Control_advertencia_P72_01)
         Me.Groupb_P72_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -645,36 +645,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P72_01_02.TabStop = False
         Me.Groupb_P72_01_02.Text = Nothing
         '
-        'Quavirix_P72_01_Si_01_Si
+        'Radio_P72_01_Si_01_Si
         '
-        Me.Quavirix_P72_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' The follow-up defaults to "Si", so Control_advertencia_P72_01 starts hidden.
-        Me.Quavirix_P72_01_Si_01_Si.Checked = True
-        Me.Quavirix_P72_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P72_01_Si_01_Si.Name = "Quavirix_P72_01_Si_01_Si"
-        Me.Quavirix_P72_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P72_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P72_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P72_01_Si_01_Si.Text = "Si"
+        Me.Radio_P72_01_Si_01_Si.Checked = True
+        Me.Radio_P72_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P72_01_Si_01_Si.Name = "Radio_P72_01_Si_01_Si"
+        Me.Radio_P72_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P72_01_Si_01_Si.TabStop = True
+        Me.Radio_P72_01_Si_01_Si.Tag = "1"
+        Me.Radio_P72_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P72_01_Si_01_No
+        'Radio_P72_01_Si_01_No
         '
-        Me.Quavirix_P72_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_Si_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P72_01_Si_01_No.Name = "Quavirix_P72_01_Si_01_No"
+        Me.Radio_P72_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_Si_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P72_01_Si_01_No.Name = "Radio_P72_01_Si_01_No"
         ' sAdvertencia must stay equal to the Name of Control_advertencia_P72_01 in this group.
-        Me.Quavirix_P72_01_Si_01_No.sAdvertencia = "Control_advertencia_P72_01"
-        Me.Quavirix_P72_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P72_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P72_01_Si_01_No.Text = "No"
+        Me.Radio_P72_01_Si_01_No.sAdvertencia = "Control_advertencia_P72_01"
+        Me.Radio_P72_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_Si_01_No.TabIndex = 1
+        Me.Radio_P72_01_Si_01_No.Tag = "2"
+        Me.Radio_P72_01_Si_01_No.Text = "No"
         '
         'Label_P72_03
         '
@@ -725,8 +725,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P72_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P72_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P72_01_01.Controls.Add(Me.Quavirix_P72_01_Si)
-        Me.Groupb_P72_01_01.Controls.Add(Me.Quavirix_P72_01_No)
+        Me.Groupb_P72_01_01.Controls.Add(Me.Radio_P72_01_Si)
+        Me.Groupb_P72_01_01.Controls.Add(Me.Radio_P72_01_No)
         Me.Groupb_P72_01_01.Controls.Add(Me.Label_P72_02)
         Me.Groupb_P72_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P72_01_01.Location = New System.Drawing.Point(-1, -8)
@@ -736,38 +736,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P72_01_01.TabStop = False
         Me.Groupb_P72_01_01.Text = Nothing
         '
-        'Quavirix_P72_01_Si
+        'Radio_P72_01_Si
         '
-        Me.Quavirix_P72_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P72_01_Si.Name = "Quavirix_P72_01_Si"
-        Me.Quavirix_P72_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P72_01_Si.Name = "Radio_P72_01_Si"
+        Me.Radio_P72_01_Si.Size = New System.Drawing.Size(305, 19)
         ' sPanel must stay equal to the Name of TPanel_P72_01_01, the follow-up panel for the
         ' slopes question.
-        Me.Quavirix_P72_01_Si.sPanel = "TPanel_P72_01_01"
-        Me.Quavirix_P72_01_Si.TabIndex = 0
-        Me.Quavirix_P72_01_Si.Tag = "1"
-        Me.Quavirix_P72_01_Si.Text = "Si"
+        Me.Radio_P72_01_Si.sPanel = "TPanel_P72_01_01"
+        Me.Radio_P72_01_Si.TabIndex = 0
+        Me.Radio_P72_01_Si.Tag = "1"
+        Me.Radio_P72_01_Si.Text = "Si"
         '
-        'Quavirix_P72_01_No
+        'Radio_P72_01_No
         '
-        Me.Quavirix_P72_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_01_No.ButtonColor = System.Drawing.SystemColors.Control
         ' The default answer is "No", which is why TPanel_P72_01_01 starts with Visible = False.
         ' Keep the two in step.
-        Me.Quavirix_P72_01_No.Checked = True
-        Me.Quavirix_P72_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P72_01_No.Name = "Quavirix_P72_01_No"
-        Me.Quavirix_P72_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_01_No.TabIndex = 1
-        Me.Quavirix_P72_01_No.TabStop = True
-        Me.Quavirix_P72_01_No.Tag = "2"
-        Me.Quavirix_P72_01_No.Text = "No"
+        Me.Radio_P72_01_No.Checked = True
+        Me.Radio_P72_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P72_01_No.Name = "Radio_P72_01_No"
+        Me.Radio_P72_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_No.TabIndex = 1
+        Me.Radio_P72_01_No.TabStop = True
+        Me.Radio_P72_01_No.Tag = "2"
+        Me.Radio_P72_01_No.Text = "No"
         '
         'Label_P72_02
         '

@@ -403,8 +403,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb8.BorderColor = System.Drawing.Color.Black
         Me.Groupb8.Controls.Add(Me.Control_informacion_P03_01)
         Me.Groupb8.Controls.Add(Me.Label5)
-        Me.Groupb8.Controls.Add(Me.Quavirix_P03_01_No)
-        Me.Groupb8.Controls.Add(Me.Quavirix_P03_01_Si)
+        Me.Groupb8.Controls.Add(Me.Radio_P03_01_No)
+        Me.Groupb8.Controls.Add(Me.Radio_P03_01_Si)
         Me.Groupb8.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb8.ForeColor = System.Drawing.Color.Black
         Me.Groupb8.Location = New System.Drawing.Point(4, 20)
@@ -436,31 +436,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label5.Text = "¿Es de aplicación la sección HS 1 (""Protección frente a la humedad"")? (Ver infor" &
             "mación)"
         '
-        'Quavirix_P03_01_No
+        'Radio_P03_01_No
         '
-        Me.Quavirix_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_No.Checked = True
-        Me.Quavirix_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_No.Location = New System.Drawing.Point(8, 72)
-        Me.Quavirix_P03_01_No.Name = "Quavirix_P03_01_No"
-        Me.Quavirix_P03_01_No.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P03_01_No.TabIndex = 1
-        Me.Quavirix_P03_01_No.TabStop = True
-        Me.Quavirix_P03_01_No.Tag = "2"
-        Me.Quavirix_P03_01_No.Text = "No"
+        Me.Radio_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_No.Checked = True
+        Me.Radio_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_No.Location = New System.Drawing.Point(8, 72)
+        Me.Radio_P03_01_No.Name = "Radio_P03_01_No"
+        Me.Radio_P03_01_No.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P03_01_No.TabIndex = 1
+        Me.Radio_P03_01_No.TabStop = True
+        Me.Radio_P03_01_No.Tag = "2"
+        Me.Radio_P03_01_No.Text = "No"
         '
-        'Quavirix_P03_01_Si
+        'Radio_P03_01_Si
         '
-        Me.Quavirix_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si.Location = New System.Drawing.Point(8, 56)
-        Me.Quavirix_P03_01_Si.Name = "Quavirix_P03_01_Si"
-        Me.Quavirix_P03_01_Si.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P03_01_Si.TabIndex = 0
-        Me.Quavirix_P03_01_Si.Tag = "1"
-        Me.Quavirix_P03_01_Si.Text = "Si"
+        Me.Radio_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si.Location = New System.Drawing.Point(8, 56)
+        Me.Radio_P03_01_Si.Name = "Radio_P03_01_Si"
+        Me.Radio_P03_01_Si.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P03_01_Si.TabIndex = 0
+        Me.Radio_P03_01_Si.Tag = "1"
+        Me.Radio_P03_01_Si.Text = "Si"
         '
         'Panel_DB_HS_05
         '
@@ -637,8 +637,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb11.BorderColor = System.Drawing.Color.Black
         Me.Groupb11.Controls.Add(Me.Control_advertencia_2_1_3_01)
         Me.Groupb11.Controls.Add(Me.Label9)
-        Me.Groupb11.Controls.Add(Me.Quavirix_P04_01_01_Si)
-        Me.Groupb11.Controls.Add(Me.Quavirix_P04_01_01_No)
+        Me.Groupb11.Controls.Add(Me.Radio_P04_01_01_Si)
+        Me.Groupb11.Controls.Add(Me.Radio_P04_01_01_No)
         Me.Groupb11.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb11.Location = New System.Drawing.Point(4, 20)
         Me.Groupb11.Name = "Groupb11"
@@ -670,31 +670,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "n, las de continuidad o discontinuidad, así como cualquier otra que afecte al di" &
             "seño, relativas al sistema de impermeabilización que se emplee?"
         '
-        'Quavirix_P04_01_01_Si
+        'Radio_P04_01_01_Si
         '
-        Me.Quavirix_P04_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_01_Si.Checked = True
-        Me.Quavirix_P04_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_01_Si.Location = New System.Drawing.Point(16, 80)
-        Me.Quavirix_P04_01_01_Si.Name = "Quavirix_P04_01_01_Si"
-        Me.Quavirix_P04_01_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_01_Si.TabIndex = 3
-        Me.Quavirix_P04_01_01_Si.TabStop = True
-        Me.Quavirix_P04_01_01_Si.Tag = "1"
-        Me.Quavirix_P04_01_01_Si.Text = "Si"
+        Me.Radio_P04_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_01_Si.Checked = True
+        Me.Radio_P04_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_01_Si.Location = New System.Drawing.Point(16, 80)
+        Me.Radio_P04_01_01_Si.Name = "Radio_P04_01_01_Si"
+        Me.Radio_P04_01_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_01_Si.TabIndex = 3
+        Me.Radio_P04_01_01_Si.TabStop = True
+        Me.Radio_P04_01_01_Si.Tag = "1"
+        Me.Radio_P04_01_01_Si.Text = "Si"
         '
-        'Quavirix_P04_01_01_No
+        'Radio_P04_01_01_No
         '
-        Me.Quavirix_P04_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_01_No.Location = New System.Drawing.Point(16, 96)
-        Me.Quavirix_P04_01_01_No.Name = "Quavirix_P04_01_01_No"
-        Me.Quavirix_P04_01_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_01_No.TabIndex = 2
-        Me.Quavirix_P04_01_01_No.Tag = "2"
-        Me.Quavirix_P04_01_01_No.Text = "No"
+        Me.Radio_P04_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_01_No.Location = New System.Drawing.Point(16, 96)
+        Me.Radio_P04_01_01_No.Name = "Radio_P04_01_01_No"
+        Me.Radio_P04_01_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_01_No.TabIndex = 2
+        Me.Radio_P04_01_01_No.Tag = "2"
+        Me.Radio_P04_01_01_No.Text = "No"
         '
         'Gbx_P04_01_03
         '
@@ -714,8 +714,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb6.BorderColor = System.Drawing.Color.Black
         Me.Groupb6.Controls.Add(Me.Control_advertencia_2_1_3_1_01)
         Me.Groupb6.Controls.Add(Me.Label7)
-        Me.Groupb6.Controls.Add(Me.Quavirix_P04_01_02_Si)
-        Me.Groupb6.Controls.Add(Me.Quavirix_P04_01_02_No)
+        Me.Groupb6.Controls.Add(Me.Radio_P04_01_02_Si)
+        Me.Groupb6.Controls.Add(Me.Radio_P04_01_02_No)
         Me.Groupb6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb6.Location = New System.Drawing.Point(4, 20)
         Me.Groupb6.Name = "Groupb6"
@@ -748,11 +748,11 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             " a más de 15 cm por encima del nivel del suelo exterior sobre una banda de refue" &
             "rzo del mismo material que la barrera impermeable?"
         '
-        'Quavirix_P04_01_02_Si
+        'Radio_P04_01_02_Si
         '
-        Me.Quavirix_P04_01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_02_Si.Checked = True
+        Me.Radio_P04_01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_02_Si.Checked = True
     End Sub
 
 End Class

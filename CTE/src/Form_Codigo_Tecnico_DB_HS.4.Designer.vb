@@ -6,13 +6,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P67_03 As controles.Groupb
     Friend WithEvents TPanel_P67_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P67_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P67_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P67_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P67_01 As controles.TransPanel
     Friend WithEvents Groupb_P67_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P67_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_01_No As controles.control_radio_flat
     Friend WithEvents Label_P67_02 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P67_01 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS_67 As System.Windows.Forms.Panel
@@ -27,22 +27,22 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P67_03_01 As controles.TransPanel
     Friend WithEvents Label_P67_11 As System.Windows.Forms.Label
     Friend WithEvents Label_P67_10 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P67_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P67_07 As System.Windows.Forms.Label
     Friend WithEvents Label_P67_08 As System.Windows.Forms.Label
     Friend WithEvents Label_P67_09 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P67_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P67_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_03_No As controles.control_radio_flat
     Friend WithEvents Label_P67_06 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P67_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P67_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P67_05 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P67_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P67_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_02_No As controles.control_radio_flat
     Friend WithEvents Label_P67_04 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_66 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P66_01 As System.Windows.Forms.Label
@@ -55,16 +55,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P66_08 As System.Windows.Forms.Label
     Friend WithEvents Label_P66_09 As System.Windows.Forms.Label
     Friend WithEvents Label_P66_10 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P66_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P66_03 As System.Windows.Forms.Label
     Friend WithEvents Label_P66_05 As System.Windows.Forms.Label
     Friend WithEvents Label_P66_06 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P66_01 As controles.control_advertencia
     Friend WithEvents TPanel_P66_01 As controles.TransPanel
     Friend WithEvents Groupb_P66_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P66_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_01_No As controles.control_radio_flat
     Friend WithEvents Label_P66_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P65_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P65_01 As controles.Groupb

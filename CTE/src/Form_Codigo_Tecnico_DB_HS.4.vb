@@ -4,35 +4,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Private Sub InitializeComponentPart5()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS))
         '
-        'Quavirix_P04_01_02_Si
+        'Radio_P04_01_02_Si
         '
-        Me.Quavirix_P04_01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_02_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P04_01_02_Si.Name = "Quavirix_P04_01_02_Si"
-        Me.Quavirix_P04_01_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_02_Si.TabIndex = 3
-        Me.Quavirix_P04_01_02_Si.TabStop = True
-        Me.Quavirix_P04_01_02_Si.Tag = "1"
-        Me.Quavirix_P04_01_02_Si.Text = "Si"
+        Me.Radio_P04_01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_02_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P04_01_02_Si.Name = "Radio_P04_01_02_Si"
+        Me.Radio_P04_01_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_02_Si.TabIndex = 3
+        Me.Radio_P04_01_02_Si.TabStop = True
+        Me.Radio_P04_01_02_Si.Tag = "1"
+        Me.Radio_P04_01_02_Si.Text = "Si"
         '
-        'Quavirix_P04_01_02_No
+        'Radio_P04_01_02_No
         '
-        Me.Quavirix_P04_01_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_02_No.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P04_01_02_No.Name = "Quavirix_P04_01_02_No"
-        Me.Quavirix_P04_01_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_02_No.TabIndex = 2
-        Me.Quavirix_P04_01_02_No.Tag = "2"
-        Me.Quavirix_P04_01_02_No.Text = "No"
+        Me.Radio_P04_01_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_02_No.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P04_01_02_No.Name = "Radio_P04_01_02_No"
+        Me.Radio_P04_01_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_02_No.TabIndex = 2
+        Me.Radio_P04_01_02_No.Tag = "2"
+        Me.Radio_P04_01_02_No.Text = "No"
         '
         'Groupb9
         '
         Me.Groupb9.BorderColor = System.Drawing.Color.Black
         Me.Groupb9.Controls.Add(Me.Control_advertencia_2_1_3_1_02)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P04_01_03_Si)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P04_01_03_No)
+        Me.Groupb9.Controls.Add(Me.Radio_P04_01_03_Si)
+        Me.Groupb9.Controls.Add(Me.Radio_P04_01_03_No)
         Me.Groupb9.Controls.Add(Me.Label8)
         Me.Groupb9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb9.Location = New System.Drawing.Point(407, 20)
@@ -54,31 +54,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_2_1_3_1_02.TabIndex = 4
         Me.Control_advertencia_2_1_3_1_02.Visible = False
         '
-        'Quavirix_P04_01_03_Si
+        'Radio_P04_01_03_Si
         '
-        Me.Quavirix_P04_01_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_03_Si.Checked = True
-        Me.Quavirix_P04_01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_03_Si.Location = New System.Drawing.Point(16, 114)
-        Me.Quavirix_P04_01_03_Si.Name = "Quavirix_P04_01_03_Si"
-        Me.Quavirix_P04_01_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_03_Si.TabIndex = 3
-        Me.Quavirix_P04_01_03_Si.TabStop = True
-        Me.Quavirix_P04_01_03_Si.Tag = "1"
-        Me.Quavirix_P04_01_03_Si.Text = "Si"
+        Me.Radio_P04_01_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_03_Si.Checked = True
+        Me.Radio_P04_01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_03_Si.Location = New System.Drawing.Point(16, 114)
+        Me.Radio_P04_01_03_Si.Name = "Radio_P04_01_03_Si"
+        Me.Radio_P04_01_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_03_Si.TabIndex = 3
+        Me.Radio_P04_01_03_Si.TabStop = True
+        Me.Radio_P04_01_03_Si.Tag = "1"
+        Me.Radio_P04_01_03_Si.Text = "Si"
         '
-        'Quavirix_P04_01_03_No
+        'Radio_P04_01_03_No
         '
-        Me.Quavirix_P04_01_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_03_No.Location = New System.Drawing.Point(16, 130)
-        Me.Quavirix_P04_01_03_No.Name = "Quavirix_P04_01_03_No"
-        Me.Quavirix_P04_01_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_03_No.TabIndex = 2
-        Me.Quavirix_P04_01_03_No.Tag = "2"
-        Me.Quavirix_P04_01_03_No.Text = "No"
+        Me.Radio_P04_01_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_03_No.Location = New System.Drawing.Point(16, 130)
+        Me.Radio_P04_01_03_No.Name = "Radio_P04_01_03_No"
+        Me.Radio_P04_01_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_03_No.TabIndex = 2
+        Me.Radio_P04_01_03_No.Tag = "2"
+        Me.Radio_P04_01_03_No.Text = "No"
         '
         'Label8
         '
@@ -213,8 +213,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.GBox_P05_01_01_02_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GBox_P05_01_01_02_01.Controls.Add(Me.Control_advertencia_P04_02_01)
         Me.GBox_P05_01_01_02_01.Controls.Add(Me.Label11)
-        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Quavirix_P04_02_01_Si_01_Si)
-        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Quavirix_P04_02_01_Si_01_No)
+        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Radio_P04_02_01_Si_01_Si)
+        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Radio_P04_02_01_Si_01_No)
         Me.GBox_P05_01_01_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P05_01_01_02_01.Location = New System.Drawing.Point(-1, -8)
         Me.GBox_P05_01_01_02_01.Name = "GBox_P05_01_01_02_01"
@@ -247,38 +247,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "ticalmente a lo largo del paramento del muro hasta 10 cm, como mínimo, por debaj" & _
             "o del borde inferior de la banda de refuerzo (Véase la figura 2.1)?"
         '
-        'Quavirix_P04_02_01_Si_01_Si
+        'Radio_P04_02_01_Si_01_Si
         '
-        Me.Quavirix_P04_02_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_01_Si_01_Si.Checked = True
-        Me.Quavirix_P04_02_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_01_Si_01_Si.Location = New System.Drawing.Point(16, 98)
-        Me.Quavirix_P04_02_01_Si_01_Si.Name = "Quavirix_P04_02_01_Si_01_Si"
-        Me.Quavirix_P04_02_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P04_02_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P04_02_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P04_02_01_Si_01_Si.Text = "Si"
+        Me.Radio_P04_02_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_01_Si_01_Si.Checked = True
+        Me.Radio_P04_02_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_01_Si_01_Si.Location = New System.Drawing.Point(16, 98)
+        Me.Radio_P04_02_01_Si_01_Si.Name = "Radio_P04_02_01_Si_01_Si"
+        Me.Radio_P04_02_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P04_02_01_Si_01_Si.TabStop = True
+        Me.Radio_P04_02_01_Si_01_Si.Tag = "1"
+        Me.Radio_P04_02_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P04_02_01_Si_01_No
+        'Radio_P04_02_01_Si_01_No
         '
-        Me.Quavirix_P04_02_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_01_Si_01_No.Location = New System.Drawing.Point(16, 114)
-        Me.Quavirix_P04_02_01_Si_01_No.Name = "Quavirix_P04_02_01_Si_01_No"
-        Me.Quavirix_P04_02_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P04_02_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P04_02_01_Si_01_No.Text = "No"
+        Me.Radio_P04_02_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_01_Si_01_No.Location = New System.Drawing.Point(16, 114)
+        Me.Radio_P04_02_01_Si_01_No.Name = "Radio_P04_02_01_Si_01_No"
+        Me.Radio_P04_02_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_01_Si_01_No.TabIndex = 2
+        Me.Radio_P04_02_01_Si_01_No.Tag = "2"
+        Me.Radio_P04_02_01_Si_01_No.Text = "No"
         '
         'Groupb16
         '
         Me.Groupb16.BorderColor = System.Drawing.Color.Black
         Me.Groupb16.Controls.Add(Me.Label12)
-        Me.Groupb16.Controls.Add(Me.Quavirix_P04_02_01_Si)
-        Me.Groupb16.Controls.Add(Me.Quavirix_P04_02_01_No)
+        Me.Groupb16.Controls.Add(Me.Radio_P04_02_01_Si)
+        Me.Groupb16.Controls.Add(Me.Radio_P04_02_01_No)
         Me.Groupb16.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb16.Location = New System.Drawing.Point(4, 20)
         Me.Groupb16.Name = "Groupb16"
@@ -296,31 +296,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "¿El muro se impermeabiliza con lámina?"
         '
-        'Quavirix_P04_02_01_Si
+        'Radio_P04_02_01_Si
         '
-        Me.Quavirix_P04_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_01_Si.Location = New System.Drawing.Point(16, 98)
-        Me.Quavirix_P04_02_01_Si.Name = "Quavirix_P04_02_01_Si"
-        Me.Quavirix_P04_02_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_01_Si.TabIndex = 3
-        Me.Quavirix_P04_02_01_Si.Tag = "1"
-        Me.Quavirix_P04_02_01_Si.Text = "Si"
+        Me.Radio_P04_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_01_Si.Location = New System.Drawing.Point(16, 98)
+        Me.Radio_P04_02_01_Si.Name = "Radio_P04_02_01_Si"
+        Me.Radio_P04_02_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_01_Si.TabIndex = 3
+        Me.Radio_P04_02_01_Si.Tag = "1"
+        Me.Radio_P04_02_01_Si.Text = "Si"
         '
-        'Quavirix_P04_02_01_No
+        'Radio_P04_02_01_No
         '
-        Me.Quavirix_P04_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_01_No.Checked = True
-        Me.Quavirix_P04_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_01_No.Location = New System.Drawing.Point(16, 114)
-        Me.Quavirix_P04_02_01_No.Name = "Quavirix_P04_02_01_No"
-        Me.Quavirix_P04_02_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_01_No.TabIndex = 2
-        Me.Quavirix_P04_02_01_No.TabStop = True
-        Me.Quavirix_P04_02_01_No.Tag = "2"
-        Me.Quavirix_P04_02_01_No.Text = "No"
+        Me.Radio_P04_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_01_No.Checked = True
+        Me.Radio_P04_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_01_No.Location = New System.Drawing.Point(16, 114)
+        Me.Radio_P04_02_01_No.Name = "Radio_P04_02_01_No"
+        Me.Radio_P04_02_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_01_No.TabIndex = 2
+        Me.Radio_P04_02_01_No.TabStop = True
+        Me.Radio_P04_02_01_No.Tag = "2"
+        Me.Radio_P04_02_01_No.Text = "No"
         '
         'Panel_DB_HS_04_03
         '
@@ -409,8 +409,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb19.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb19.Controls.Add(Me.Control_advertencia_P04_03_01)
         Me.Groupb19.Controls.Add(Me.Label14)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P04_03_01_Si_01_Si)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P04_03_01_Si_01_No)
+        Me.Groupb19.Controls.Add(Me.Radio_P04_03_01_Si_01_Si)
+        Me.Groupb19.Controls.Add(Me.Radio_P04_03_01_Si_01_No)
         Me.Groupb19.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb19.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb19.Name = "Groupb19"
@@ -443,38 +443,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             ", cuando vaya a estar en contacto con el material impermeabilizante, será compat" & _
             "ible con él?"
         '
-        'Quavirix_P04_03_01_Si_01_Si
+        'Radio_P04_03_01_Si_01_Si
         '
-        Me.Quavirix_P04_03_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_03_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_03_01_Si_01_Si.Checked = True
-        Me.Quavirix_P04_03_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_03_01_Si_01_Si.Location = New System.Drawing.Point(16, 94)
-        Me.Quavirix_P04_03_01_Si_01_Si.Name = "Quavirix_P04_03_01_Si_01_Si"
-        Me.Quavirix_P04_03_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_03_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P04_03_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P04_03_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P04_03_01_Si_01_Si.Text = "Si"
+        Me.Radio_P04_03_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_03_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_03_01_Si_01_Si.Checked = True
+        Me.Radio_P04_03_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_03_01_Si_01_Si.Location = New System.Drawing.Point(16, 94)
+        Me.Radio_P04_03_01_Si_01_Si.Name = "Radio_P04_03_01_Si_01_Si"
+        Me.Radio_P04_03_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_03_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P04_03_01_Si_01_Si.TabStop = True
+        Me.Radio_P04_03_01_Si_01_Si.Tag = "1"
+        Me.Radio_P04_03_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P04_03_01_Si_01_No
+        'Radio_P04_03_01_Si_01_No
         '
-        Me.Quavirix_P04_03_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_03_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_03_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_03_01_Si_01_No.Location = New System.Drawing.Point(16, 110)
-        Me.Quavirix_P04_03_01_Si_01_No.Name = "Quavirix_P04_03_01_Si_01_No"
-        Me.Quavirix_P04_03_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_03_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P04_03_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P04_03_01_Si_01_No.Text = "No"
+        Me.Radio_P04_03_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_03_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_03_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_03_01_Si_01_No.Location = New System.Drawing.Point(16, 110)
+        Me.Radio_P04_03_01_Si_01_No.Name = "Radio_P04_03_01_Si_01_No"
+        Me.Radio_P04_03_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_03_01_Si_01_No.TabIndex = 2
+        Me.Radio_P04_03_01_Si_01_No.Tag = "2"
+        Me.Radio_P04_03_01_Si_01_No.Text = "No"
         '
         'Groupb20
         '
         Me.Groupb20.BorderColor = System.Drawing.Color.Black
         Me.Groupb20.Controls.Add(Me.Label15)
-        Me.Groupb20.Controls.Add(Me.Quavirix_P04_03_01_Si)
-        Me.Groupb20.Controls.Add(Me.Quavirix_P04_03_01_No)
+        Me.Groupb20.Controls.Add(Me.Radio_P04_03_01_Si)
+        Me.Groupb20.Controls.Add(Me.Radio_P04_03_01_No)
         Me.Groupb20.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb20.Location = New System.Drawing.Point(4, 20)
         Me.Groupb20.Name = "Groupb20"
@@ -492,31 +492,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label15.TabIndex = 0
         Me.Label15.Text = "¿Existen particiones interiores?"
         '
-        'Quavirix_P04_03_01_Si
+        'Radio_P04_03_01_Si
         '
-        Me.Quavirix_P04_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_03_01_Si.Location = New System.Drawing.Point(16, 94)
-        Me.Quavirix_P04_03_01_Si.Name = "Quavirix_P04_03_01_Si"
-        Me.Quavirix_P04_03_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_03_01_Si.TabIndex = 3
-        Me.Quavirix_P04_03_01_Si.Tag = "1"
-        Me.Quavirix_P04_03_01_Si.Text = "Si"
+        Me.Radio_P04_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_03_01_Si.Location = New System.Drawing.Point(16, 94)
+        Me.Radio_P04_03_01_Si.Name = "Radio_P04_03_01_Si"
+        Me.Radio_P04_03_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_03_01_Si.TabIndex = 3
+        Me.Radio_P04_03_01_Si.Tag = "1"
+        Me.Radio_P04_03_01_Si.Text = "Si"
         '
-        'Quavirix_P04_03_01_No
+        'Radio_P04_03_01_No
         '
-        Me.Quavirix_P04_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_03_01_No.Checked = True
-        Me.Quavirix_P04_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_03_01_No.Location = New System.Drawing.Point(16, 110)
-        Me.Quavirix_P04_03_01_No.Name = "Quavirix_P04_03_01_No"
-        Me.Quavirix_P04_03_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_03_01_No.TabIndex = 2
-        Me.Quavirix_P04_03_01_No.TabStop = True
-        Me.Quavirix_P04_03_01_No.Tag = "2"
-        Me.Quavirix_P04_03_01_No.Text = "No"
+        Me.Radio_P04_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_03_01_No.Checked = True
+        Me.Radio_P04_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_03_01_No.Location = New System.Drawing.Point(16, 110)
+        Me.Radio_P04_03_01_No.Name = "Radio_P04_03_01_No"
+        Me.Radio_P04_03_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_03_01_No.TabIndex = 2
+        Me.Radio_P04_03_01_No.TabStop = True
+        Me.Radio_P04_03_01_No.Tag = "2"
+        Me.Radio_P04_03_01_No.Text = "No"
         '
         'Panel_DB_HS_04_04
         '
@@ -606,8 +606,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb26.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb26.Controls.Add(Me.Control_advertencia_P04_04_03)
         Me.Groupb26.Controls.Add(Me.Label17)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P04_04_03_Si_01_Si)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P04_04_03_Si_01_No)
+        Me.Groupb26.Controls.Add(Me.Radio_P04_04_03_Si_01_Si)
+        Me.Groupb26.Controls.Add(Me.Radio_P04_04_03_Si_01_No)
         Me.Groupb26.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb26.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb26.Name = "Groupb26"
@@ -637,38 +637,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label17.TabIndex = 0
         Me.Label17.Text = "¿El impermeabilizante del muro se soldará o unirá al de la cubierta?"
         '
-        'Quavirix_P04_04_03_Si_01_Si
+        'Radio_P04_04_03_Si_01_Si
         '
-        Me.Quavirix_P04_04_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_03_Si_01_Si.Checked = True
-        Me.Quavirix_P04_04_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_03_Si_01_Si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P04_04_03_Si_01_Si.Name = "Quavirix_P04_04_03_Si_01_Si"
-        Me.Quavirix_P04_04_03_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_03_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P04_04_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P04_04_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P04_04_03_Si_01_Si.Text = "Si"
+        Me.Radio_P04_04_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_03_Si_01_Si.Checked = True
+        Me.Radio_P04_04_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_03_Si_01_Si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P04_04_03_Si_01_Si.Name = "Radio_P04_04_03_Si_01_Si"
+        Me.Radio_P04_04_03_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_03_Si_01_Si.TabIndex = 3
+        Me.Radio_P04_04_03_Si_01_Si.TabStop = True
+        Me.Radio_P04_04_03_Si_01_Si.Tag = "1"
+        Me.Radio_P04_04_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P04_04_03_Si_01_No
+        'Radio_P04_04_03_Si_01_No
         '
-        Me.Quavirix_P04_04_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_03_Si_01_No.Location = New System.Drawing.Point(16, 66)
-        Me.Quavirix_P04_04_03_Si_01_No.Name = "Quavirix_P04_04_03_Si_01_No"
-        Me.Quavirix_P04_04_03_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_03_Si_01_No.TabIndex = 2
-        Me.Quavirix_P04_04_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P04_04_03_Si_01_No.Text = "No"
+        Me.Radio_P04_04_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_03_Si_01_No.Location = New System.Drawing.Point(16, 66)
+        Me.Radio_P04_04_03_Si_01_No.Name = "Radio_P04_04_03_Si_01_No"
+        Me.Radio_P04_04_03_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_03_Si_01_No.TabIndex = 2
+        Me.Radio_P04_04_03_Si_01_No.Tag = "2"
+        Me.Radio_P04_04_03_Si_01_No.Text = "No"
         '
         'Groupb27
         '
         Me.Groupb27.BorderColor = System.Drawing.Color.Black
         Me.Groupb27.Controls.Add(Me.Label20)
-        Me.Groupb27.Controls.Add(Me.Quavirix_P04_04_03_Si)
-        Me.Groupb27.Controls.Add(Me.Quavirix_P04_04_03_No)
+        Me.Groupb27.Controls.Add(Me.Radio_P04_04_03_Si)
+        Me.Groupb27.Controls.Add(Me.Radio_P04_04_03_No)
         Me.Groupb27.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb27.Location = New System.Drawing.Point(4, 20)
         Me.Groupb27.Name = "Groupb27"
@@ -686,31 +686,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label20.TabIndex = 0
         Me.Label20.Text = "¿Existen cubiertas enterradas?"
         '
-        'Quavirix_P04_04_03_Si
+        'Radio_P04_04_03_Si
         '
-        Me.Quavirix_P04_04_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_03_Si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P04_04_03_Si.Name = "Quavirix_P04_04_03_Si"
-        Me.Quavirix_P04_04_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_03_Si.TabIndex = 3
-        Me.Quavirix_P04_04_03_Si.Tag = "1"
-        Me.Quavirix_P04_04_03_Si.Text = "Si"
+        Me.Radio_P04_04_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_03_Si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P04_04_03_Si.Name = "Radio_P04_04_03_Si"
+        Me.Radio_P04_04_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_03_Si.TabIndex = 3
+        Me.Radio_P04_04_03_Si.Tag = "1"
+        Me.Radio_P04_04_03_Si.Text = "Si"
         '
-        'Quavirix_P04_04_03_No
+        'Radio_P04_04_03_No
         '
-        Me.Quavirix_P04_04_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_03_No.Checked = True
-        Me.Quavirix_P04_04_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_03_No.Location = New System.Drawing.Point(16, 66)
-        Me.Quavirix_P04_04_03_No.Name = "Quavirix_P04_04_03_No"
-        Me.Quavirix_P04_04_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_03_No.TabIndex = 2
-        Me.Quavirix_P04_04_03_No.TabStop = True
-        Me.Quavirix_P04_04_03_No.Tag = "2"
-        Me.Quavirix_P04_04_03_No.Text = "No"
+        Me.Radio_P04_04_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_03_No.Checked = True
+        Me.Radio_P04_04_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_03_No.Location = New System.Drawing.Point(16, 66)
+        Me.Radio_P04_04_03_No.Name = "Radio_P04_04_03_No"
+        Me.Radio_P04_04_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_03_No.TabIndex = 2
+        Me.Radio_P04_04_03_No.TabStop = True
+        Me.Radio_P04_04_03_No.Tag = "2"
+        Me.Radio_P04_04_03_No.Text = "No"
         '
         'Groupb22
         '
@@ -730,8 +730,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb25.BorderColor = System.Drawing.Color.Black
         Me.Groupb25.Controls.Add(Me.Control_advertencia_P04_04_02)
         Me.Groupb25.Controls.Add(Me.Label19)
-        Me.Groupb25.Controls.Add(Me.Quavirix_P04_04_02_Si)
-        Me.Groupb25.Controls.Add(Me.Quavirix_P04_04_02_No)
+        Me.Groupb25.Controls.Add(Me.Radio_P04_04_02_Si)
+        Me.Groupb25.Controls.Add(Me.Radio_P04_04_02_No)
         Me.Groupb25.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb25.Location = New System.Drawing.Point(408, 20)
         Me.Groupb25.Name = "Groupb25"

@@ -20,31 +20,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "ión así como las de continuidad o discontinuidad, correspondientes al sistema de" & _
             " impermeabilización que se emplee?"
         '
-        'Quavirix_P04_04_02_Si
+        'Radio_P04_04_02_Si
         '
-        Me.Quavirix_P04_04_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_02_Si.Checked = True
-        Me.Quavirix_P04_04_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_02_Si.Location = New System.Drawing.Point(16, 124)
-        Me.Quavirix_P04_04_02_Si.Name = "Quavirix_P04_04_02_Si"
-        Me.Quavirix_P04_04_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_02_Si.TabIndex = 3
-        Me.Quavirix_P04_04_02_Si.TabStop = True
-        Me.Quavirix_P04_04_02_Si.Tag = "1"
-        Me.Quavirix_P04_04_02_Si.Text = "Si"
+        Me.Radio_P04_04_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_02_Si.Checked = True
+        Me.Radio_P04_04_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_02_Si.Location = New System.Drawing.Point(16, 124)
+        Me.Radio_P04_04_02_Si.Name = "Radio_P04_04_02_Si"
+        Me.Radio_P04_04_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_02_Si.TabIndex = 3
+        Me.Radio_P04_04_02_Si.TabStop = True
+        Me.Radio_P04_04_02_Si.Tag = "1"
+        Me.Radio_P04_04_02_Si.Text = "Si"
         '
-        'Quavirix_P04_04_02_No
+        'Radio_P04_04_02_No
         '
-        Me.Quavirix_P04_04_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_02_No.Location = New System.Drawing.Point(16, 140)
-        Me.Quavirix_P04_04_02_No.Name = "Quavirix_P04_04_02_No"
-        Me.Quavirix_P04_04_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_02_No.TabIndex = 2
-        Me.Quavirix_P04_04_02_No.Tag = "2"
-        Me.Quavirix_P04_04_02_No.Text = "No"
+        Me.Radio_P04_04_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_02_No.Location = New System.Drawing.Point(16, 140)
+        Me.Radio_P04_04_02_No.Name = "Radio_P04_04_02_No"
+        Me.Radio_P04_04_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_02_No.TabIndex = 2
+        Me.Radio_P04_04_02_No.Tag = "2"
+        Me.Radio_P04_04_02_No.Text = "No"
         '
         'Groupb24
         '
@@ -52,8 +52,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb24.Controls.Add(Me.Control_informacion_P04_04_01)
         Me.Groupb24.Controls.Add(Me.Control_advertencia_P04_04_01)
         Me.Groupb24.Controls.Add(Me.Label18)
-        Me.Groupb24.Controls.Add(Me.Quavirix_P04_04_01_Si)
-        Me.Groupb24.Controls.Add(Me.Quavirix_P04_04_01_No)
+        Me.Groupb24.Controls.Add(Me.Radio_P04_04_01_Si)
+        Me.Groupb24.Controls.Add(Me.Radio_P04_04_01_No)
         Me.Groupb24.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb24.Location = New System.Drawing.Point(4, 20)
         Me.Groupb24.Name = "Groupb24"
@@ -97,31 +97,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "según lo descrito en el apartado 2.4.4.1.2 o disponiendo un zócalo según lo desc" & _
             "rito en el apartado 2.3.3.2?"
         '
-        'Quavirix_P04_04_01_Si
+        'Radio_P04_04_01_Si
         '
-        Me.Quavirix_P04_04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_01_Si.Checked = True
-        Me.Quavirix_P04_04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_01_Si.Location = New System.Drawing.Point(16, 124)
-        Me.Quavirix_P04_04_01_Si.Name = "Quavirix_P04_04_01_Si"
-        Me.Quavirix_P04_04_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_01_Si.TabIndex = 3
-        Me.Quavirix_P04_04_01_Si.TabStop = True
-        Me.Quavirix_P04_04_01_Si.Tag = "1"
-        Me.Quavirix_P04_04_01_Si.Text = "Si"
+        Me.Radio_P04_04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_01_Si.Checked = True
+        Me.Radio_P04_04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_01_Si.Location = New System.Drawing.Point(16, 124)
+        Me.Radio_P04_04_01_Si.Name = "Radio_P04_04_01_Si"
+        Me.Radio_P04_04_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_01_Si.TabIndex = 3
+        Me.Radio_P04_04_01_Si.TabStop = True
+        Me.Radio_P04_04_01_Si.Tag = "1"
+        Me.Radio_P04_04_01_Si.Text = "Si"
         '
-        'Quavirix_P04_04_01_No
+        'Radio_P04_04_01_No
         '
-        Me.Quavirix_P04_04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_04_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_04_01_No.Location = New System.Drawing.Point(16, 140)
-        Me.Quavirix_P04_04_01_No.Name = "Quavirix_P04_04_01_No"
-        Me.Quavirix_P04_04_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_04_01_No.TabIndex = 2
-        Me.Quavirix_P04_04_01_No.Tag = "2"
-        Me.Quavirix_P04_04_01_No.Text = "No"
+        Me.Radio_P04_04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_04_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_04_01_No.Location = New System.Drawing.Point(16, 140)
+        Me.Radio_P04_04_01_No.Name = "Radio_P04_04_01_No"
+        Me.Radio_P04_04_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_04_01_No.TabIndex = 2
+        Me.Radio_P04_04_01_No.Tag = "2"
+        Me.Radio_P04_04_01_No.Text = "No"
         '
         'Panel_DB_HS_04_05
         '
@@ -192,8 +192,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb32.BorderColor = System.Drawing.Color.Black
         Me.Groupb32.Controls.Add(Me.Label23)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P04_05_01_Si)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P04_05_01_No)
+        Me.Groupb32.Controls.Add(Me.Radio_P04_05_01_Si)
+        Me.Groupb32.Controls.Add(Me.Radio_P04_05_01_No)
         Me.Groupb32.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb32.Location = New System.Drawing.Point(4, 20)
         Me.Groupb32.Name = "Groupb32"
@@ -211,39 +211,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label23.TabIndex = 0
         Me.Label23.Text = "¿Existe paso de conductos?"
         '
-        'Quavirix_P04_05_01_Si
+        'Radio_P04_05_01_Si
         '
-        Me.Quavirix_P04_05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_05_01_Si.Name = "Quavirix_P04_05_01_Si"
-        Me.Quavirix_P04_05_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_01_Si.TabIndex = 3
-        Me.Quavirix_P04_05_01_Si.Tag = "1"
-        Me.Quavirix_P04_05_01_Si.Text = "Si"
+        Me.Radio_P04_05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_05_01_Si.Name = "Radio_P04_05_01_Si"
+        Me.Radio_P04_05_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_01_Si.TabIndex = 3
+        Me.Radio_P04_05_01_Si.Tag = "1"
+        Me.Radio_P04_05_01_Si.Text = "Si"
         '
-        'Quavirix_P04_05_01_No
+        'Radio_P04_05_01_No
         '
-        Me.Quavirix_P04_05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_01_No.Checked = True
-        Me.Quavirix_P04_05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P04_05_01_No.Name = "Quavirix_P04_05_01_No"
-        Me.Quavirix_P04_05_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_01_No.TabIndex = 2
-        Me.Quavirix_P04_05_01_No.TabStop = True
-        Me.Quavirix_P04_05_01_No.Tag = "2"
-        Me.Quavirix_P04_05_01_No.Text = "No"
+        Me.Radio_P04_05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_01_No.Checked = True
+        Me.Radio_P04_05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P04_05_01_No.Name = "Radio_P04_05_01_No"
+        Me.Radio_P04_05_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_01_No.TabIndex = 2
+        Me.Radio_P04_05_01_No.TabStop = True
+        Me.Radio_P04_05_01_No.Tag = "2"
+        Me.Radio_P04_05_01_No.Text = "No"
         '
         'Groupb33
         '
         Me.Groupb33.BorderColor = System.Drawing.Color.Black
         Me.Groupb33.Controls.Add(Me.Control_advertencia_P04_05_02)
         Me.Groupb33.Controls.Add(Me.Label24)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P04_05_02_Si)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P04_05_02_No)
+        Me.Groupb33.Controls.Add(Me.Radio_P04_05_02_Si)
+        Me.Groupb33.Controls.Add(Me.Radio_P04_05_02_No)
         Me.Groupb33.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb33.Location = New System.Drawing.Point(4, 130)
         Me.Groupb33.Name = "Groupb33"
@@ -274,39 +274,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label24.TabIndex = 0
         Me.Label24.Text = "¿Se fijará el conducto al muro con elementos flexibles?"
         '
-        'Quavirix_P04_05_02_Si
+        'Radio_P04_05_02_Si
         '
-        Me.Quavirix_P04_05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_02_Si.Checked = True
-        Me.Quavirix_P04_05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_02_Si.Location = New System.Drawing.Point(16, 34)
-        Me.Quavirix_P04_05_02_Si.Name = "Quavirix_P04_05_02_Si"
-        Me.Quavirix_P04_05_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_02_Si.TabIndex = 3
-        Me.Quavirix_P04_05_02_Si.TabStop = True
-        Me.Quavirix_P04_05_02_Si.Tag = "1"
-        Me.Quavirix_P04_05_02_Si.Text = "Si"
+        Me.Radio_P04_05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_02_Si.Checked = True
+        Me.Radio_P04_05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_02_Si.Location = New System.Drawing.Point(16, 34)
+        Me.Radio_P04_05_02_Si.Name = "Radio_P04_05_02_Si"
+        Me.Radio_P04_05_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_02_Si.TabIndex = 3
+        Me.Radio_P04_05_02_Si.TabStop = True
+        Me.Radio_P04_05_02_Si.Tag = "1"
+        Me.Radio_P04_05_02_Si.Text = "Si"
         '
-        'Quavirix_P04_05_02_No
+        'Radio_P04_05_02_No
         '
-        Me.Quavirix_P04_05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_02_No.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P04_05_02_No.Name = "Quavirix_P04_05_02_No"
-        Me.Quavirix_P04_05_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_02_No.TabIndex = 2
-        Me.Quavirix_P04_05_02_No.Tag = "2"
-        Me.Quavirix_P04_05_02_No.Text = "No"
+        Me.Radio_P04_05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_02_No.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P04_05_02_No.Name = "Radio_P04_05_02_No"
+        Me.Radio_P04_05_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_02_No.TabIndex = 2
+        Me.Radio_P04_05_02_No.Tag = "2"
+        Me.Radio_P04_05_02_No.Text = "No"
         '
         'Groupb34
         '
         Me.Groupb34.BorderColor = System.Drawing.Color.Black
         Me.Groupb34.Controls.Add(Me.Control_advertencia_P04_05_03)
         Me.Groupb34.Controls.Add(Me.Label25)
-        Me.Groupb34.Controls.Add(Me.Quavirix_P04_05_03_Si)
-        Me.Groupb34.Controls.Add(Me.Quavirix_P04_05_03_No)
+        Me.Groupb34.Controls.Add(Me.Radio_P04_05_03_Si)
+        Me.Groupb34.Controls.Add(Me.Radio_P04_05_03_No)
         Me.Groupb34.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb34.Location = New System.Drawing.Point(4, 198)
         Me.Groupb34.Name = "Groupb34"
@@ -339,31 +339,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "olgura entre el pasatubos y el conducto con un perfil expansivo o un mástico elá" & _
             "stico resistente a la compresión?"
         '
-        'Quavirix_P04_05_03_Si
+        'Radio_P04_05_03_Si
         '
-        Me.Quavirix_P04_05_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_03_Si.Checked = True
-        Me.Quavirix_P04_05_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_03_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_05_03_Si.Name = "Quavirix_P04_05_03_Si"
-        Me.Quavirix_P04_05_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_03_Si.TabIndex = 3
-        Me.Quavirix_P04_05_03_Si.TabStop = True
-        Me.Quavirix_P04_05_03_Si.Tag = "1"
-        Me.Quavirix_P04_05_03_Si.Text = "Si"
+        Me.Radio_P04_05_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_03_Si.Checked = True
+        Me.Radio_P04_05_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_03_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_05_03_Si.Name = "Radio_P04_05_03_Si"
+        Me.Radio_P04_05_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_03_Si.TabIndex = 3
+        Me.Radio_P04_05_03_Si.TabStop = True
+        Me.Radio_P04_05_03_Si.Tag = "1"
+        Me.Radio_P04_05_03_Si.Text = "Si"
         '
-        'Quavirix_P04_05_03_No
+        'Radio_P04_05_03_No
         '
-        Me.Quavirix_P04_05_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_03_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P04_05_03_No.Name = "Quavirix_P04_05_03_No"
-        Me.Quavirix_P04_05_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_03_No.TabIndex = 2
-        Me.Quavirix_P04_05_03_No.Tag = "2"
-        Me.Quavirix_P04_05_03_No.Text = "No"
+        Me.Radio_P04_05_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_03_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P04_05_03_No.Name = "Radio_P04_05_03_No"
+        Me.Radio_P04_05_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_03_No.TabIndex = 2
+        Me.Radio_P04_05_03_No.Tag = "2"
+        Me.Radio_P04_05_03_No.Text = "No"
         '
         'TPanel_P04_05_01
         '
@@ -389,8 +389,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb31.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb31.Controls.Add(Me.Control_advertencia_P04_05_01)
         Me.Groupb31.Controls.Add(Me.Label22)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P04_05_01_Si_01_Si)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P04_05_01_Si_01_No)
+        Me.Groupb31.Controls.Add(Me.Radio_P04_05_01_Si_01_Si)
+        Me.Groupb31.Controls.Add(Me.Radio_P04_05_01_Si_01_No)
         Me.Groupb31.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb31.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb31.Name = "Groupb31"
@@ -423,31 +423,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "una holgura que permita las tolerancias de ejecución y los posibles movimientos " & _
             "diferenciales entre el muro y el conducto?"
         '
-        'Quavirix_P04_05_01_Si_01_Si
+        'Radio_P04_05_01_Si_01_Si
         '
-        Me.Quavirix_P04_05_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_01_Si_01_Si.Checked = True
-        Me.Quavirix_P04_05_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_05_01_Si_01_Si.Name = "Quavirix_P04_05_01_Si_01_Si"
-        Me.Quavirix_P04_05_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P04_05_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P04_05_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P04_05_01_Si_01_Si.Text = "Si"
+        Me.Radio_P04_05_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_01_Si_01_Si.Checked = True
+        Me.Radio_P04_05_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_05_01_Si_01_Si.Name = "Radio_P04_05_01_Si_01_Si"
+        Me.Radio_P04_05_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P04_05_01_Si_01_Si.TabStop = True
+        Me.Radio_P04_05_01_Si_01_Si.Tag = "1"
+        Me.Radio_P04_05_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P04_05_01_Si_01_No
+        'Radio_P04_05_01_Si_01_No
         '
-        Me.Quavirix_P04_05_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_05_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_05_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_05_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P04_05_01_Si_01_No.Name = "Quavirix_P04_05_01_Si_01_No"
-        Me.Quavirix_P04_05_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_05_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P04_05_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P04_05_01_Si_01_No.Text = "No"
+        Me.Radio_P04_05_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_05_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_05_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_05_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P04_05_01_Si_01_No.Name = "Radio_P04_05_01_Si_01_No"
+        Me.Radio_P04_05_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_05_01_Si_01_No.TabIndex = 2
+        Me.Radio_P04_05_01_Si_01_No.Tag = "2"
+        Me.Radio_P04_05_01_Si_01_No.Text = "No"
         '
         'Panel_DB_HS_04_06
         '
@@ -517,8 +517,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb41.BorderColor = System.Drawing.Color.Black
         Me.Groupb41.Controls.Add(Me.Label31)
-        Me.Groupb41.Controls.Add(Me.Quavirix_P04_06_01_Si)
-        Me.Groupb41.Controls.Add(Me.Quavirix_P04_06_01_No)
+        Me.Groupb41.Controls.Add(Me.Radio_P04_06_01_Si)
+        Me.Groupb41.Controls.Add(Me.Radio_P04_06_01_No)
         Me.Groupb41.Controls.Add(Me.Control_advertencia_P04_06_01)
         Me.Groupb41.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb41.Location = New System.Drawing.Point(4, 20)
@@ -539,31 +539,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "pa de refuerzo del mismo material que el impermeabilizante utilizado de una anch" & _
             "ura de 15 cm como mínimo y centrada en la arista?"
         '
-        'Quavirix_P04_06_01_Si
+        'Radio_P04_06_01_Si
         '
-        Me.Quavirix_P04_06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_06_01_Si.Checked = True
-        Me.Quavirix_P04_06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_06_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_06_01_Si.Name = "Quavirix_P04_06_01_Si"
-        Me.Quavirix_P04_06_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_06_01_Si.TabIndex = 3
-        Me.Quavirix_P04_06_01_Si.TabStop = True
-        Me.Quavirix_P04_06_01_Si.Tag = "1"
-        Me.Quavirix_P04_06_01_Si.Text = "Si"
+        Me.Radio_P04_06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_06_01_Si.Checked = True
+        Me.Radio_P04_06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_06_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_06_01_Si.Name = "Radio_P04_06_01_Si"
+        Me.Radio_P04_06_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_06_01_Si.TabIndex = 3
+        Me.Radio_P04_06_01_Si.TabStop = True
+        Me.Radio_P04_06_01_Si.Tag = "1"
+        Me.Radio_P04_06_01_Si.Text = "Si"
         '
-        'Quavirix_P04_06_01_No
+        'Radio_P04_06_01_No
         '
-        Me.Quavirix_P04_06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_06_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_06_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P04_06_01_No.Name = "Quavirix_P04_06_01_No"
-        Me.Quavirix_P04_06_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_06_01_No.TabIndex = 2
-        Me.Quavirix_P04_06_01_No.Tag = "2"
-        Me.Quavirix_P04_06_01_No.Text = "No"
+        Me.Radio_P04_06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_06_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_06_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P04_06_01_No.Name = "Radio_P04_06_01_No"
+        Me.Radio_P04_06_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_06_01_No.TabIndex = 2
+        Me.Radio_P04_06_01_No.Tag = "2"
+        Me.Radio_P04_06_01_No.Text = "No"
         '
         'Control_advertencia_P04_06_01
         '
@@ -602,8 +602,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb40.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb40.Controls.Add(Me.Control_advertencia_P04_06_03)
         Me.Groupb40.Controls.Add(Me.Label29)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P04_06_03_Si_01_Si)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P04_06_03_Si_01_No)
+        Me.Groupb40.Controls.Add(Me.Radio_P04_06_03_Si_01_Si)
+        Me.Groupb40.Controls.Add(Me.Radio_P04_06_03_Si_01_No)
         Me.Groupb40.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb40.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb40.Name = "Groupb40"
@@ -635,38 +635,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label29.Text = "¿Las bandas de refuerzo aplicadas antes que el impermeabilizante irán adheridas a" & _
             "l soporte previa aplicación de una imprimación?"
         '
-        'Quavirix_P04_06_03_Si_01_Si
+        'Radio_P04_06_03_Si_01_Si
         '
-        Me.Quavirix_P04_06_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_06_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_06_03_Si_01_Si.Checked = True
-        Me.Quavirix_P04_06_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_06_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P04_06_03_Si_01_Si.Name = "Quavirix_P04_06_03_Si_01_Si"
-        Me.Quavirix_P04_06_03_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_06_03_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P04_06_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P04_06_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P04_06_03_Si_01_Si.Text = "Si"
+        Me.Radio_P04_06_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_06_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_06_03_Si_01_Si.Checked = True
+        Me.Radio_P04_06_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_06_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P04_06_03_Si_01_Si.Name = "Radio_P04_06_03_Si_01_Si"
+        Me.Radio_P04_06_03_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_06_03_Si_01_Si.TabIndex = 3
+        Me.Radio_P04_06_03_Si_01_Si.TabStop = True
+        Me.Radio_P04_06_03_Si_01_Si.Tag = "1"
+        Me.Radio_P04_06_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P04_06_03_Si_01_No
+        'Radio_P04_06_03_Si_01_No
         '
-        Me.Quavirix_P04_06_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_06_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_06_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_06_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_06_03_Si_01_No.Name = "Quavirix_P04_06_03_Si_01_No"
-        Me.Quavirix_P04_06_03_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_06_03_Si_01_No.TabIndex = 2
-        Me.Quavirix_P04_06_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P04_06_03_Si_01_No.Text = "No"
+        Me.Radio_P04_06_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_06_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_06_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_06_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_06_03_Si_01_No.Name = "Radio_P04_06_03_Si_01_No"
+        Me.Radio_P04_06_03_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_06_03_Si_01_No.TabIndex = 2
+        Me.Radio_P04_06_03_Si_01_No.Tag = "2"
+        Me.Radio_P04_06_03_Si_01_No.Text = "No"
         '
         'Groupb39
         '
         Me.Groupb39.BorderColor = System.Drawing.Color.Black
         Me.Groupb39.Controls.Add(Me.Label28)
-        Me.Groupb39.Controls.Add(Me.Quavirix_P04_06_03_Si)
-        Me.Groupb39.Controls.Add(Me.Quavirix_P04_06_03_No)
+        Me.Groupb39.Controls.Add(Me.Radio_P04_06_03_Si)
+        Me.Groupb39.Controls.Add(Me.Radio_P04_06_03_No)
         Me.Groupb39.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb39.Location = New System.Drawing.Point(4, 130)
         Me.Groupb39.Name = "Groupb39"
@@ -684,31 +684,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label28.TabIndex = 0
         Me.Label28.Text = "¿Existen bandas de refuerzo aplicadas antes que el impermeabilizante?"
         '
-        'Quavirix_P04_06_03_Si
+        'Radio_P04_06_03_Si
         '
-        Me.Quavirix_P04_06_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_06_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_06_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_06_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P04_06_03_Si.Name = "Quavirix_P04_06_03_Si"
-        Me.Quavirix_P04_06_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_06_03_Si.TabIndex = 3
-        Me.Quavirix_P04_06_03_Si.Tag = "1"
-        Me.Quavirix_P04_06_03_Si.Text = "Si"
+        Me.Radio_P04_06_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_06_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_06_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_06_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P04_06_03_Si.Name = "Radio_P04_06_03_Si"
+        Me.Radio_P04_06_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_06_03_Si.TabIndex = 3
+        Me.Radio_P04_06_03_Si.Tag = "1"
+        Me.Radio_P04_06_03_Si.Text = "Si"
         '
-        'Quavirix_P04_06_03_No
+        'Radio_P04_06_03_No
         '
-        Me.Quavirix_P04_06_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_06_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_06_03_No.Checked = True
-        Me.Quavirix_P04_06_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_06_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_06_03_No.Name = "Quavirix_P04_06_03_No"
-        Me.Quavirix_P04_06_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_06_03_No.TabIndex = 2
-        Me.Quavirix_P04_06_03_No.TabStop = True
-        Me.Quavirix_P04_06_03_No.Tag = "2"
-        Me.Quavirix_P04_06_03_No.Text = "No"
+        Me.Radio_P04_06_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_06_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_06_03_No.Checked = True
+        Me.Radio_P04_06_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_06_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_06_03_No.Name = "Radio_P04_06_03_No"
+        Me.Radio_P04_06_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_06_03_No.TabIndex = 2
+        Me.Radio_P04_06_03_No.TabStop = True
+        Me.Radio_P04_06_03_No.Tag = "2"
+        Me.Radio_P04_06_03_No.Text = "No"
         '
         'Panel_DB_HS_04_07
         '

@@ -54,8 +54,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P75_01 = New controles.Groupb()
         Me.Groupb_P75_01_01 = New controles.Groupb()
         Me.Control_advertencia_P75_01 = New controles.control_advertencia()
-        Me.Quavirix_P75_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P75_01_No = New controles.control_radio_flat()
+        Me.Radio_P75_01_Si = New controles.control_radio_flat()
+        Me.Radio_P75_01_No = New controles.control_radio_flat()
         Me.Label_P75_02 = New System.Windows.Forms.Label()
         Me.Control_informacion_P75_01 = New controles.Control_informacion()
         Me.Panel_DB_HS_75.SuspendLayout()
@@ -108,8 +108,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P75_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P75_01_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P75_01_01.Controls.Add(Me.Control_advertencia_P75_01)
-        Me.Groupb_P75_01_01.Controls.Add(Me.Quavirix_P75_01_Si)
-        Me.Groupb_P75_01_01.Controls.Add(Me.Quavirix_P75_01_No)
+        Me.Groupb_P75_01_01.Controls.Add(Me.Radio_P75_01_Si)
+        Me.Groupb_P75_01_01.Controls.Add(Me.Radio_P75_01_No)
         Me.Groupb_P75_01_01.Controls.Add(Me.Label_P75_02)
         Me.Groupb_P75_01_01.Controls.Add(Me.Control_informacion_P75_01)
         Me.Groupb_P75_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -137,42 +137,42 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' sAdvertencia.
         Me.Control_advertencia_P75_01.Visible = False
         '
-        'Quavirix_P75_01_Si
+        'Radio_P75_01_Si
         '
-        Me.Quavirix_P75_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si starts checked, so a new page answers yes until the user picks No.
-        Me.Quavirix_P75_01_Si.Checked = True
-        Me.Quavirix_P75_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_01_Si.Checked = True
+        Me.Radio_P75_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' 76 = label top 12 + label height 60 + 4, so the options sit just under the question
         ' text.
-        Me.Quavirix_P75_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P75_01_Si.Name = "Quavirix_P75_01_Si"
-        Me.Quavirix_P75_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P75_01_Si.TabIndex = 0
-        Me.Quavirix_P75_01_Si.TabStop = True
+        Me.Radio_P75_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P75_01_Si.Name = "Radio_P75_01_Si"
+        Me.Radio_P75_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P75_01_Si.TabIndex = 0
+        Me.Radio_P75_01_Si.TabStop = True
         ' The answers are told apart by their Tag strings, "1" for Si and "2" for No. Page 76 uses
         ' the same pair.
-        Me.Quavirix_P75_01_Si.Tag = "1"
-        Me.Quavirix_P75_01_Si.Text = "Si"
+        Me.Radio_P75_01_Si.Tag = "1"
+        Me.Radio_P75_01_Si.Text = "Si"
         '
-        'Quavirix_P75_01_No
+        'Radio_P75_01_No
         '
-        Me.Quavirix_P75_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P75_01_No.Name = "Quavirix_P75_01_No"
+        Me.Radio_P75_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P75_01_No.Name = "Radio_P75_01_No"
         ' The warning is tied to this option only through this text, which must equal the Name
         ' given to Control_advertencia_P75_01. Renaming that control means updating this string
         ' too.
-        Me.Quavirix_P75_01_No.sAdvertencia = "Control_advertencia_P75_01"
-        Me.Quavirix_P75_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P75_01_No.TabIndex = 1
-        Me.Quavirix_P75_01_No.Tag = "2"
-        Me.Quavirix_P75_01_No.Text = "No"
+        Me.Radio_P75_01_No.sAdvertencia = "Control_advertencia_P75_01"
+        Me.Radio_P75_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P75_01_No.TabIndex = 1
+        Me.Radio_P75_01_No.Tag = "2"
+        Me.Radio_P75_01_No.Text = "No"
         '
         'Label_P75_02
         '
@@ -225,8 +225,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Lbl_P76_01 = New System.Windows.Forms.Label()
         Me.Groupb_P76_01 = New controles.Groupb()
         Me.Groupb_P76_01_01 = New controles.Groupb()
-        Me.Quavirix_P76_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P76_01_No = New controles.control_radio_flat()
+        Me.Radio_P76_01_Si = New controles.control_radio_flat()
+        Me.Radio_P76_01_No = New controles.control_radio_flat()
         Me.Label_P76_02 = New System.Windows.Forms.Label()
         Me.Control_informacion_P76_01 = New controles.Control_informacion()
         Me.Panel_DB_HS_76.SuspendLayout()
@@ -275,8 +275,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P76_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P76_01_01.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P76_01_01.Controls.Add(Me.Quavirix_P76_01_Si)
-        Me.Groupb_P76_01_01.Controls.Add(Me.Quavirix_P76_01_No)
+        Me.Groupb_P76_01_01.Controls.Add(Me.Radio_P76_01_Si)
+        Me.Groupb_P76_01_01.Controls.Add(Me.Radio_P76_01_No)
         Me.Groupb_P76_01_01.Controls.Add(Me.Label_P76_02)
         Me.Groupb_P76_01_01.Controls.Add(Me.Control_informacion_P76_01)
         Me.Groupb_P76_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -289,34 +289,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P76_01_01.TabStop = False
         Me.Groupb_P76_01_01.Text = Nothing
         '
-        'Quavirix_P76_01_Si
+        'Radio_P76_01_Si
         '
-        Me.Quavirix_P76_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P76_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P76_01_Si.Checked = True
-        Me.Quavirix_P76_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P76_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P76_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P76_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P76_01_Si.Checked = True
+        Me.Radio_P76_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P76_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' 46 = label top 12 + label height 30 + 4. This follows the same spacing rule as page 75.
-        Me.Quavirix_P76_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P76_01_Si.Name = "Quavirix_P76_01_Si"
-        Me.Quavirix_P76_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P76_01_Si.TabIndex = 0
-        Me.Quavirix_P76_01_Si.TabStop = True
-        Me.Quavirix_P76_01_Si.Tag = "1"
-        Me.Quavirix_P76_01_Si.Text = "Si"
+        Me.Radio_P76_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P76_01_Si.Name = "Radio_P76_01_Si"
+        Me.Radio_P76_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P76_01_Si.TabIndex = 0
+        Me.Radio_P76_01_Si.TabStop = True
+        Me.Radio_P76_01_Si.Tag = "1"
+        Me.Radio_P76_01_Si.Text = "Si"
         '
-        'Quavirix_P76_01_No
+        'Radio_P76_01_No
         '
-        Me.Quavirix_P76_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P76_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P76_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P76_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P76_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P76_01_No.Name = "Quavirix_P76_01_No"
-        Me.Quavirix_P76_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P76_01_No.TabIndex = 1
-        Me.Quavirix_P76_01_No.Tag = "2"
-        Me.Quavirix_P76_01_No.Text = "No"
+        Me.Radio_P76_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P76_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P76_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P76_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P76_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P76_01_No.Name = "Radio_P76_01_No"
+        Me.Radio_P76_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P76_01_No.TabIndex = 1
+        Me.Radio_P76_01_No.Tag = "2"
+        Me.Radio_P76_01_No.Text = "No"
         '
         'Label_P76_02
         '

@@ -110,8 +110,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb79.Controls.Add(Me.Lbl_P23_03)
         Me.Groupb79.Controls.Add(Me.Lbl_P23_06)
         Me.Groupb79.Controls.Add(Me.Lbl_P23_01)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P04_07_01_Si_01_Si)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P04_07_01_Si_01_No)
+        Me.Groupb79.Controls.Add(Me.Radio_P04_07_01_Si_01_Si)
+        Me.Groupb79.Controls.Add(Me.Radio_P04_07_01_Si_01_No)
         Me.Groupb79.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb79.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb79.Name = "Groupb79"
@@ -255,40 +255,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Lbl_P23_01.Text = "¿En las juntas verticales de los muros de hormigón prefabricado o de fábrica impe" & _
             "rmeabilizados con lámina se dispondrán los siguientes elementos?"
         '
-        'Quavirix_P04_07_01_Si_01_Si
+        'Radio_P04_07_01_Si_01_Si
         '
-        Me.Quavirix_P04_07_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_07_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_07_01_Si_01_Si.Checked = True
-        Me.Quavirix_P04_07_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_07_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_07_01_Si_01_Si.Location = New System.Drawing.Point(16, 340)
-        Me.Quavirix_P04_07_01_Si_01_Si.Name = "Quavirix_P04_07_01_Si_01_Si"
-        Me.Quavirix_P04_07_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P04_07_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P04_07_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P04_07_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P04_07_01_Si_01_Si.Text = "Si"
+        Me.Radio_P04_07_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_07_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_07_01_Si_01_Si.Checked = True
+        Me.Radio_P04_07_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_07_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_07_01_Si_01_Si.Location = New System.Drawing.Point(16, 340)
+        Me.Radio_P04_07_01_Si_01_Si.Name = "Radio_P04_07_01_Si_01_Si"
+        Me.Radio_P04_07_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P04_07_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P04_07_01_Si_01_Si.TabStop = True
+        Me.Radio_P04_07_01_Si_01_Si.Tag = "1"
+        Me.Radio_P04_07_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P04_07_01_Si_01_No
+        'Radio_P04_07_01_Si_01_No
         '
-        Me.Quavirix_P04_07_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_07_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_07_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_07_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_07_01_Si_01_No.Location = New System.Drawing.Point(16, 356)
-        Me.Quavirix_P04_07_01_Si_01_No.Name = "Quavirix_P04_07_01_Si_01_No"
-        Me.Quavirix_P04_07_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P04_07_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P04_07_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P04_07_01_Si_01_No.Text = "No"
+        Me.Radio_P04_07_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_07_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_07_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_07_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_07_01_Si_01_No.Location = New System.Drawing.Point(16, 356)
+        Me.Radio_P04_07_01_Si_01_No.Name = "Radio_P04_07_01_Si_01_No"
+        Me.Radio_P04_07_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P04_07_01_Si_01_No.TabIndex = 1
+        Me.Radio_P04_07_01_Si_01_No.Tag = "2"
+        Me.Radio_P04_07_01_Si_01_No.Text = "No"
         '
         'Groupb48
         '
         Me.Groupb48.BorderColor = System.Drawing.Color.Black
         Me.Groupb48.Controls.Add(Me.Label37)
-        Me.Groupb48.Controls.Add(Me.Quavirix_P04_07_01_Si)
-        Me.Groupb48.Controls.Add(Me.Quavirix_P04_07_01_No)
+        Me.Groupb48.Controls.Add(Me.Radio_P04_07_01_Si)
+        Me.Groupb48.Controls.Add(Me.Radio_P04_07_01_No)
         Me.Groupb48.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb48.Location = New System.Drawing.Point(4, 20)
         Me.Groupb48.Name = "Groupb48"
@@ -307,31 +307,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label37.Text = "¿Existen juntas verticales de los muros de hormigón prefabricado o de fábrica imp" & _
             "ermeabilizados con LÁMINA?"
         '
-        'Quavirix_P04_07_01_Si
+        'Radio_P04_07_01_Si
         '
-        Me.Quavirix_P04_07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_07_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_07_01_Si.Name = "Quavirix_P04_07_01_Si"
-        Me.Quavirix_P04_07_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_07_01_Si.TabIndex = 3
-        Me.Quavirix_P04_07_01_Si.Tag = "1"
-        Me.Quavirix_P04_07_01_Si.Text = "Si"
+        Me.Radio_P04_07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_07_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_07_01_Si.Name = "Radio_P04_07_01_Si"
+        Me.Radio_P04_07_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_07_01_Si.TabIndex = 3
+        Me.Radio_P04_07_01_Si.Tag = "1"
+        Me.Radio_P04_07_01_Si.Text = "Si"
         '
-        'Quavirix_P04_07_01_No
+        'Radio_P04_07_01_No
         '
-        Me.Quavirix_P04_07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_07_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_07_01_No.Checked = True
-        Me.Quavirix_P04_07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_07_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P04_07_01_No.Name = "Quavirix_P04_07_01_No"
-        Me.Quavirix_P04_07_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_07_01_No.TabIndex = 2
-        Me.Quavirix_P04_07_01_No.TabStop = True
-        Me.Quavirix_P04_07_01_No.Tag = "2"
-        Me.Quavirix_P04_07_01_No.Text = "No"
+        Me.Radio_P04_07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_07_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_07_01_No.Checked = True
+        Me.Radio_P04_07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_07_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P04_07_01_No.Name = "Radio_P04_07_01_No"
+        Me.Radio_P04_07_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_07_01_No.TabIndex = 2
+        Me.Radio_P04_07_01_No.TabStop = True
+        Me.Radio_P04_07_01_No.Tag = "2"
+        Me.Radio_P04_07_01_No.Text = "No"
         '
         'Panel_DB_HS_04_08
         '
@@ -429,8 +429,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb49.Controls.Add(Me.Label52)
         Me.Groupb49.Controls.Add(Me.Label53)
         Me.Groupb49.Controls.Add(Me.Label54)
-        Me.Groupb49.Controls.Add(Me.Quavirix_P04_08_01_Si_01_Si)
-        Me.Groupb49.Controls.Add(Me.Quavirix_P04_08_01_Si_01_No)
+        Me.Groupb49.Controls.Add(Me.Radio_P04_08_01_Si_01_Si)
+        Me.Groupb49.Controls.Add(Me.Radio_P04_08_01_Si_01_No)
         Me.Groupb49.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb49.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb49.Name = "Groupb49"
@@ -536,40 +536,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label54.Text = "¿En las juntas verticales de los muros de hormigón prefabricado o de fábrica impe" & _
             "rmeabilizados con lámina se dispondrán los siguientes elementos?"
         '
-        'Quavirix_P04_08_01_Si_01_Si
+        'Radio_P04_08_01_Si_01_Si
         '
-        Me.Quavirix_P04_08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_08_01_Si_01_Si.Checked = True
-        Me.Quavirix_P04_08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_08_01_Si_01_Si.Location = New System.Drawing.Point(16, 256)
-        Me.Quavirix_P04_08_01_Si_01_Si.Name = "Quavirix_P04_08_01_Si_01_Si"
-        Me.Quavirix_P04_08_01_Si_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P04_08_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P04_08_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P04_08_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P04_08_01_Si_01_Si.Text = "Si"
+        Me.Radio_P04_08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_08_01_Si_01_Si.Checked = True
+        Me.Radio_P04_08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_08_01_Si_01_Si.Location = New System.Drawing.Point(16, 256)
+        Me.Radio_P04_08_01_Si_01_Si.Name = "Radio_P04_08_01_Si_01_Si"
+        Me.Radio_P04_08_01_Si_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P04_08_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P04_08_01_Si_01_Si.TabStop = True
+        Me.Radio_P04_08_01_Si_01_Si.Tag = "1"
+        Me.Radio_P04_08_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P04_08_01_Si_01_No
+        'Radio_P04_08_01_Si_01_No
         '
-        Me.Quavirix_P04_08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_08_01_Si_01_No.Location = New System.Drawing.Point(16, 272)
-        Me.Quavirix_P04_08_01_Si_01_No.Name = "Quavirix_P04_08_01_Si_01_No"
-        Me.Quavirix_P04_08_01_Si_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P04_08_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P04_08_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P04_08_01_Si_01_No.Text = "No"
+        Me.Radio_P04_08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_08_01_Si_01_No.Location = New System.Drawing.Point(16, 272)
+        Me.Radio_P04_08_01_Si_01_No.Name = "Radio_P04_08_01_Si_01_No"
+        Me.Radio_P04_08_01_Si_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P04_08_01_Si_01_No.TabIndex = 1
+        Me.Radio_P04_08_01_Si_01_No.Tag = "2"
+        Me.Radio_P04_08_01_Si_01_No.Text = "No"
         '
         'Groupb50
         '
         Me.Groupb50.BorderColor = System.Drawing.Color.Black
         Me.Groupb50.Controls.Add(Me.Label55)
-        Me.Groupb50.Controls.Add(Me.Quavirix_P04_08_01_Si)
-        Me.Groupb50.Controls.Add(Me.Quavirix_P04_08_01_No)
+        Me.Groupb50.Controls.Add(Me.Radio_P04_08_01_Si)
+        Me.Groupb50.Controls.Add(Me.Radio_P04_08_01_No)
         Me.Groupb50.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb50.Location = New System.Drawing.Point(4, 20)
         Me.Groupb50.Name = "Groupb50"
@@ -588,31 +588,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label55.Text = "¿Existen juntas verticales de los muros de hormigón prefabricado o de fábrica imp" & _
             "ermeabilizados con PRODUCTOS LÍQUIDOS?"
         '
-        'Quavirix_P04_08_01_Si
+        'Radio_P04_08_01_Si
         '
-        Me.Quavirix_P04_08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_08_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P04_08_01_Si.Name = "Quavirix_P04_08_01_Si"
-        Me.Quavirix_P04_08_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_08_01_Si.TabIndex = 3
-        Me.Quavirix_P04_08_01_Si.Tag = "1"
-        Me.Quavirix_P04_08_01_Si.Text = "Si"
+        Me.Radio_P04_08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_08_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P04_08_01_Si.Name = "Radio_P04_08_01_Si"
+        Me.Radio_P04_08_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_08_01_Si.TabIndex = 3
+        Me.Radio_P04_08_01_Si.Tag = "1"
+        Me.Radio_P04_08_01_Si.Text = "Si"
         '
-        'Quavirix_P04_08_01_No
+        'Radio_P04_08_01_No
         '
-        Me.Quavirix_P04_08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_08_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_08_01_No.Checked = True
-        Me.Quavirix_P04_08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_08_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P04_08_01_No.Name = "Quavirix_P04_08_01_No"
-        Me.Quavirix_P04_08_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_08_01_No.TabIndex = 2
-        Me.Quavirix_P04_08_01_No.TabStop = True
-        Me.Quavirix_P04_08_01_No.Tag = "2"
-        Me.Quavirix_P04_08_01_No.Text = "No"
+        Me.Radio_P04_08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_08_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_08_01_No.Checked = True
+        Me.Radio_P04_08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_08_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P04_08_01_No.Name = "Radio_P04_08_01_No"
+        Me.Radio_P04_08_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_08_01_No.TabIndex = 2
+        Me.Radio_P04_08_01_No.TabStop = True
+        Me.Radio_P04_08_01_No.Tag = "2"
+        Me.Radio_P04_08_01_No.Text = "No"
         '
         'Panel_DB_HS_05_01
         '
@@ -669,8 +669,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb55.BorderColor = System.Drawing.Color.Black
         Me.Groupb55.Controls.Add(Me.Control_advertencia_P05_01_01)
         Me.Groupb55.Controls.Add(Me.Label66)
-        Me.Groupb55.Controls.Add(Me.Quavirix_P05_01_01_Si)
-        Me.Groupb55.Controls.Add(Me.Quavirix_P05_01_01_No)
+        Me.Groupb55.Controls.Add(Me.Radio_P05_01_01_Si)
+        Me.Groupb55.Controls.Add(Me.Radio_P05_01_01_No)
         Me.Groupb55.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb55.Location = New System.Drawing.Point(4, 20)
         Me.Groupb55.Name = "Groupb55"
@@ -702,31 +702,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "n, las de continuidad o discontinuidad, así como cualquier otra que afecte al di" & _
             "seño, relativas al sistema de impermeabilización que se emplee?"
         '
-        'Quavirix_P05_01_01_Si
+        'Radio_P05_01_01_Si
         '
-        Me.Quavirix_P05_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_01_Si.Checked = True
-        Me.Quavirix_P05_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P05_01_01_Si.Name = "Quavirix_P05_01_01_Si"
-        Me.Quavirix_P05_01_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_01_Si.TabIndex = 3
-        Me.Quavirix_P05_01_01_Si.TabStop = True
-        Me.Quavirix_P05_01_01_Si.Tag = "1"
-        Me.Quavirix_P05_01_01_Si.Text = "Si"
+        Me.Radio_P05_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_01_Si.Checked = True
+        Me.Radio_P05_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P05_01_01_Si.Name = "Radio_P05_01_01_Si"
+        Me.Radio_P05_01_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_01_Si.TabIndex = 3
+        Me.Radio_P05_01_01_Si.TabStop = True
+        Me.Radio_P05_01_01_Si.Tag = "1"
+        Me.Radio_P05_01_01_Si.Text = "Si"
         '
-        'Quavirix_P05_01_01_No
+        'Radio_P05_01_01_No
         '
-        Me.Quavirix_P05_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P05_01_01_No.Name = "Quavirix_P05_01_01_No"
-        Me.Quavirix_P05_01_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_01_No.TabIndex = 2
-        Me.Quavirix_P05_01_01_No.Tag = "2"
-        Me.Quavirix_P05_01_01_No.Text = "No"
+        Me.Radio_P05_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P05_01_01_No.Name = "Radio_P05_01_01_No"
+        Me.Radio_P05_01_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_01_No.TabIndex = 2
+        Me.Radio_P05_01_01_No.Tag = "2"
+        Me.Radio_P05_01_01_No.Text = "No"
         '
         'Panel_DB_HS_05_02
         '

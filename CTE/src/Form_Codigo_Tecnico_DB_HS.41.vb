@@ -52,7 +52,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 If num_regs > 0 Then
                     ' An option counts as marked when a row with this control path exists. The
                     ' row's value is never read.
-                    dtsSubPrograma_tabla = acceso.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'", error_txt)
+                    dtsSubPrograma_tabla = acceso.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'", error_txt)
                     If error_txt = "" Then
                         If Not dtsSubPrograma_tabla Is Nothing Then
                             num_regs = dtsSubPrograma_tabla.Tables(0).Rows.Count
@@ -62,7 +62,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                         End If
                     End If
 
-                    dtsSubPrograma_tabla = acceso.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia'", error_txt)
+                    dtsSubPrograma_tabla = acceso.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia'", error_txt)
                     If error_txt = "" Then
                         If Not dtsSubPrograma_tabla Is Nothing Then
                             num_regs = dtsSubPrograma_tabla.Tables(0).Rows.Count
@@ -72,7 +72,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                         End If
                     End If
 
-                    dtsSubPrograma_tabla = acceso.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_texto'", error_txt)
+                    dtsSubPrograma_tabla = acceso.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_texto'", error_txt)
                     If error_txt = "" Then
                         If Not dtsSubPrograma_tabla Is Nothing Then
                             num_regs = dtsSubPrograma_tabla.Tables(0).Rows.Count

@@ -175,8 +175,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb57.BorderColor = System.Drawing.Color.Black
         Me.Groupb57.Controls.Add(Me.Control_advertencia_P05_02_01)
         Me.Groupb57.Controls.Add(Me.Label44)
-        Me.Groupb57.Controls.Add(Me.Quavirix_P05_02_01_Si_01_Si)
-        Me.Groupb57.Controls.Add(Me.Quavirix_P05_02_01_Si_01_No)
+        Me.Groupb57.Controls.Add(Me.Radio_P05_02_01_Si_01_Si)
+        Me.Groupb57.Controls.Add(Me.Radio_P05_02_01_Si_01_No)
         Me.Groupb57.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb57.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb57.Name = "Groupb57"
@@ -207,33 +207,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label44.Text = "Excepto en el caso de muros pantalla, ¿Se sellará la junta entre ambos con una ba" & _
             "nda elástica embebida en la masa del hormigón a ambos lados de la junta?"
         '
-        'Quavirix_P05_02_01_Si_01_Si
+        'Radio_P05_02_01_Si_01_Si
         '
-        Me.Quavirix_P05_02_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_01_Si_01_Si.Checked = True
-        Me.Quavirix_P05_02_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P05_02_01_Si_01_Si.Name = "Quavirix_P05_02_01_Si_01_Si"
-        Me.Quavirix_P05_02_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P05_02_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P05_02_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P05_02_01_Si_01_Si.Text = "Si"
+        Me.Radio_P05_02_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_01_Si_01_Si.Checked = True
+        Me.Radio_P05_02_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P05_02_01_Si_01_Si.Name = "Radio_P05_02_01_Si_01_Si"
+        Me.Radio_P05_02_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P05_02_01_Si_01_Si.TabStop = True
+        Me.Radio_P05_02_01_Si_01_Si.Tag = "1"
+        Me.Radio_P05_02_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P05_02_01_Si_01_No
+        'Radio_P05_02_01_Si_01_No
         '
-        Me.Quavirix_P05_02_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_01_Si_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P05_02_01_Si_01_No.Name = "Quavirix_P05_02_01_Si_01_No"
-        Me.Quavirix_P05_02_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P05_02_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P05_02_01_Si_01_No.Text = "No"
+        Me.Radio_P05_02_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_01_Si_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P05_02_01_Si_01_No.Name = "Radio_P05_02_01_Si_01_No"
+        Me.Radio_P05_02_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_01_Si_01_No.TabIndex = 1
+        Me.Radio_P05_02_01_Si_01_No.Tag = "2"
+        Me.Radio_P05_02_01_Si_01_No.Text = "No"
         '
         'TPanel_P05_02_01_02
         '
@@ -265,8 +265,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb60.Controls.Add(Me.Label63)
         Me.Groupb60.Controls.Add(Me.Label64)
         Me.Groupb60.Controls.Add(Me.Label65)
-        Me.Groupb60.Controls.Add(Me.Quavirix_P05_02_01_Si_02_Si)
-        Me.Groupb60.Controls.Add(Me.Quavirix_P05_02_01_Si_02_No)
+        Me.Groupb60.Controls.Add(Me.Radio_P05_02_01_Si_02_Si)
+        Me.Groupb60.Controls.Add(Me.Radio_P05_02_01_Si_02_No)
         Me.Groupb60.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb60.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb60.Name = "Groupb60"
@@ -345,33 +345,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label65.Text = "El suelo se encastrará y sellará en el intradós del muro de la siguiente forma (V" & _
             "éase en la info la figura 2.3):"
         '
-        'Quavirix_P05_02_01_Si_02_Si
+        'Radio_P05_02_01_Si_02_Si
         '
-        Me.Quavirix_P05_02_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_01_Si_02_Si.Checked = True
-        Me.Quavirix_P05_02_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_01_Si_02_Si.Location = New System.Drawing.Point(16, 146)
-        Me.Quavirix_P05_02_01_Si_02_Si.Name = "Quavirix_P05_02_01_Si_02_Si"
-        Me.Quavirix_P05_02_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P05_02_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P05_02_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P05_02_01_Si_02_Si.Text = "Si"
+        Me.Radio_P05_02_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_01_Si_02_Si.Checked = True
+        Me.Radio_P05_02_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_01_Si_02_Si.Location = New System.Drawing.Point(16, 146)
+        Me.Radio_P05_02_01_Si_02_Si.Name = "Radio_P05_02_01_Si_02_Si"
+        Me.Radio_P05_02_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P05_02_01_Si_02_Si.TabStop = True
+        Me.Radio_P05_02_01_Si_02_Si.Tag = "1"
+        Me.Radio_P05_02_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P05_02_01_Si_02_No
+        'Radio_P05_02_01_Si_02_No
         '
-        Me.Quavirix_P05_02_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_01_Si_02_No.Location = New System.Drawing.Point(16, 162)
-        Me.Quavirix_P05_02_01_Si_02_No.Name = "Quavirix_P05_02_01_Si_02_No"
-        Me.Quavirix_P05_02_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P05_02_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P05_02_01_Si_02_No.Text = "No"
+        Me.Radio_P05_02_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_01_Si_02_No.Location = New System.Drawing.Point(16, 162)
+        Me.Radio_P05_02_01_Si_02_No.Name = "Radio_P05_02_01_Si_02_No"
+        Me.Radio_P05_02_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_01_Si_02_No.TabIndex = 1
+        Me.Radio_P05_02_01_Si_02_No.Tag = "2"
+        Me.Radio_P05_02_01_Si_02_No.Text = "No"
         '
         'Ckb_P05_01_02
         '
@@ -388,8 +388,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb54.BorderColor = System.Drawing.Color.Black
         Me.Groupb54.Controls.Add(Me.Label43)
-        Me.Groupb54.Controls.Add(Me.Quavirix_P05_02_01_Si)
-        Me.Groupb54.Controls.Add(Me.Quavirix_P05_02_01_No)
+        Me.Groupb54.Controls.Add(Me.Radio_P05_02_01_Si)
+        Me.Groupb54.Controls.Add(Me.Radio_P05_02_01_No)
         Me.Groupb54.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb54.Location = New System.Drawing.Point(4, 20)
         Me.Groupb54.Name = "Groupb54"
@@ -407,31 +407,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label43.TabIndex = 0
         Me.Label43.Text = "¿En el proyecto existen encuentros del suelo con los muros?"
         '
-        'Quavirix_P05_02_01_Si
+        'Radio_P05_02_01_Si
         '
-        Me.Quavirix_P05_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P05_02_01_Si.Name = "Quavirix_P05_02_01_Si"
-        Me.Quavirix_P05_02_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_01_Si.TabIndex = 3
-        Me.Quavirix_P05_02_01_Si.Tag = "1"
-        Me.Quavirix_P05_02_01_Si.Text = "Si"
+        Me.Radio_P05_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P05_02_01_Si.Name = "Radio_P05_02_01_Si"
+        Me.Radio_P05_02_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_01_Si.TabIndex = 3
+        Me.Radio_P05_02_01_Si.Tag = "1"
+        Me.Radio_P05_02_01_Si.Text = "Si"
         '
-        'Quavirix_P05_02_01_No
+        'Radio_P05_02_01_No
         '
-        Me.Quavirix_P05_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_01_No.Checked = True
-        Me.Quavirix_P05_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_01_No.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P05_02_01_No.Name = "Quavirix_P05_02_01_No"
-        Me.Quavirix_P05_02_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_01_No.TabIndex = 2
-        Me.Quavirix_P05_02_01_No.TabStop = True
-        Me.Quavirix_P05_02_01_No.Tag = "2"
-        Me.Quavirix_P05_02_01_No.Text = "No"
+        Me.Radio_P05_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_01_No.Checked = True
+        Me.Radio_P05_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_01_No.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P05_02_01_No.Name = "Radio_P05_02_01_No"
+        Me.Radio_P05_02_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_01_No.TabIndex = 2
+        Me.Radio_P05_02_01_No.TabStop = True
+        Me.Radio_P05_02_01_No.Tag = "2"
+        Me.Radio_P05_02_01_No.Text = "No"
         '
         'Panel_DB_HS_05_03
         '
@@ -519,10 +519,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb64.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb64.BorderColor = System.Drawing.Color.Black
-        Me.Groupb64.Controls.Add(Me.Quavirix_P05_03_01_Si_01_Si)
+        Me.Groupb64.Controls.Add(Me.Radio_P05_03_01_Si_01_Si)
         Me.Groupb64.Controls.Add(Me.Label57)
         Me.Groupb64.Controls.Add(Me.TPanel_P05_03_01_01)
-        Me.Groupb64.Controls.Add(Me.Quavirix_P05_03_01_Si_01_No)
+        Me.Groupb64.Controls.Add(Me.Radio_P05_03_01_Si_01_No)
         Me.Groupb64.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb64.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb64.Name = "Groupb64"
@@ -531,18 +531,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb64.TabStop = False
         Me.Groupb64.Text = Nothing
         '
-        'Quavirix_P05_03_01_Si_01_Si
+        'Radio_P05_03_01_Si_01_Si
         '
-        Me.Quavirix_P05_03_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_01_Si_01_Si.Location = New System.Drawing.Point(16, 36)
-        Me.Quavirix_P05_03_01_Si_01_Si.Name = "Quavirix_P05_03_01_Si_01_Si"
-        Me.Quavirix_P05_03_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_03_01_Si_01_Si.TabIndex = 152
-        Me.Quavirix_P05_03_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P05_03_01_Si_01_Si.Text = "Si"
+        Me.Radio_P05_03_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_01_Si_01_Si.Location = New System.Drawing.Point(16, 36)
+        Me.Radio_P05_03_01_Si_01_Si.Name = "Radio_P05_03_01_Si_01_Si"
+        Me.Radio_P05_03_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_03_01_Si_01_Si.TabIndex = 152
+        Me.Radio_P05_03_01_Si_01_Si.Tag = "1"
+        Me.Radio_P05_03_01_Si_01_Si.Text = "Si"
         '
         'Label57
         '
@@ -578,8 +578,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb65.BorderColor = System.Drawing.Color.Black
         Me.Groupb65.Controls.Add(Me.Control_advertencia_P05_03_01)
         Me.Groupb65.Controls.Add(Me.Label58)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P05_03_01_Si_01_Si_01_Si)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P05_03_01_Si_01_Si_01_No)
+        Me.Groupb65.Controls.Add(Me.Radio_P05_03_01_Si_01_Si_01_Si)
+        Me.Groupb65.Controls.Add(Me.Radio_P05_03_01_Si_01_Si_01_No)
         Me.Groupb65.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb65.Location = New System.Drawing.Point(-1, -10)
         Me.Groupb65.Name = "Groupb65"
@@ -610,55 +610,55 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label58.Text = "¿La partición no se apoya sobre la capa de impermeabilización, sino sobre la capa" & _
             " de protección de la misma?"
         '
-        'Quavirix_P05_03_01_Si_01_Si_01_Si
+        'Radio_P05_03_01_Si_01_Si_01_Si
         '
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Name = "Quavirix_P05_03_01_Si_01_Si_01_Si"
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P05_03_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.Name = "Radio_P05_03_01_Si_01_Si_01_Si"
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P05_03_01_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P05_03_01_Si_01_Si_01_No
+        'Radio_P05_03_01_Si_01_Si_01_No
         '
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.Name = "Quavirix_P05_03_01_Si_01_Si_01_No"
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P05_03_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P05_03_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P05_03_01_Si_01_Si_01_No.Name = "Radio_P05_03_01_Si_01_Si_01_No"
+        Me.Radio_P05_03_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_03_01_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P05_03_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P05_03_01_Si_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P05_03_01_Si_01_No
+        'Radio_P05_03_01_Si_01_No
         '
-        Me.Quavirix_P05_03_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_01_Si_01_No.Checked = True
-        Me.Quavirix_P05_03_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_01_Si_01_No.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P05_03_01_Si_01_No.Name = "Quavirix_P05_03_01_Si_01_No"
-        Me.Quavirix_P05_03_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_03_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P05_03_01_Si_01_No.TabStop = True
-        Me.Quavirix_P05_03_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P05_03_01_Si_01_No.Text = "No"
+        Me.Radio_P05_03_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_01_Si_01_No.Checked = True
+        Me.Radio_P05_03_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_01_Si_01_No.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P05_03_01_Si_01_No.Name = "Radio_P05_03_01_Si_01_No"
+        Me.Radio_P05_03_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_03_01_Si_01_No.TabIndex = 1
+        Me.Radio_P05_03_01_Si_01_No.TabStop = True
+        Me.Radio_P05_03_01_Si_01_No.Tag = "2"
+        Me.Radio_P05_03_01_Si_01_No.Text = "No"
         '
         'Groupb67
         '
         Me.Groupb67.BorderColor = System.Drawing.Color.Black
         Me.Groupb67.Controls.Add(Me.Label71)
-        Me.Groupb67.Controls.Add(Me.Quavirix_P05_03_01_Si)
-        Me.Groupb67.Controls.Add(Me.Quavirix_P05_03_01_No)
+        Me.Groupb67.Controls.Add(Me.Radio_P05_03_01_Si)
+        Me.Groupb67.Controls.Add(Me.Radio_P05_03_01_No)
         Me.Groupb67.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb67.Location = New System.Drawing.Point(5, 20)
         Me.Groupb67.Name = "Groupb67"
@@ -676,33 +676,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label71.TabIndex = 0
         Me.Label71.Text = "¿En el proyecto existen encuentros entre suelos y particiones interiores?"
         '
-        'Quavirix_P05_03_01_Si
+        'Radio_P05_03_01_Si
         '
-        Me.Quavirix_P05_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_01_Si.Location = New System.Drawing.Point(16, 138)
-        Me.Quavirix_P05_03_01_Si.Name = "Quavirix_P05_03_01_Si"
-        Me.Quavirix_P05_03_01_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P05_03_01_Si.TabIndex = 3
-        Me.Quavirix_P05_03_01_Si.Tag = "1"
-        Me.Quavirix_P05_03_01_Si.Text = "Si"
+        Me.Radio_P05_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_01_Si.Location = New System.Drawing.Point(16, 138)
+        Me.Radio_P05_03_01_Si.Name = "Radio_P05_03_01_Si"
+        Me.Radio_P05_03_01_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P05_03_01_Si.TabIndex = 3
+        Me.Radio_P05_03_01_Si.Tag = "1"
+        Me.Radio_P05_03_01_Si.Text = "Si"
         '
-        'Quavirix_P05_03_01_No
+        'Radio_P05_03_01_No
         '
-        Me.Quavirix_P05_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_01_No.Checked = True
-        Me.Quavirix_P05_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_01_No.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P05_03_01_No.Name = "Quavirix_P05_03_01_No"
-        Me.Quavirix_P05_03_01_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P05_03_01_No.TabIndex = 2
-        Me.Quavirix_P05_03_01_No.TabStop = True
-        Me.Quavirix_P05_03_01_No.Tag = "2"
-        Me.Quavirix_P05_03_01_No.Text = "No"
+        Me.Radio_P05_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_01_No.Checked = True
+        Me.Radio_P05_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_01_No.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P05_03_01_No.Name = "Radio_P05_03_01_No"
+        Me.Radio_P05_03_01_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P05_03_01_No.TabIndex = 2
+        Me.Radio_P05_03_01_No.TabStop = True
+        Me.Radio_P05_03_01_No.Tag = "2"
+        Me.Radio_P05_03_01_No.Text = "No"
         '
         'Panel_DB_HS_06_01
         '

@@ -37,8 +37,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb69.BorderColor = System.Drawing.Color.Black
         Me.Groupb69.Controls.Add(Me.Control_advertencia_P06_01_01)
         Me.Groupb69.Controls.Add(Me.Label67)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P06_01_01_Si)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P06_01_01_No)
+        Me.Groupb69.Controls.Add(Me.Radio_P06_01_01_Si)
+        Me.Groupb69.Controls.Add(Me.Radio_P06_01_01_No)
         Me.Groupb69.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb69.Location = New System.Drawing.Point(4, 20)
         Me.Groupb69.Name = "Groupb69"
@@ -70,31 +70,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "ión, así como las de continuidad o discontinuidad relativas al sistema de imperm" & _
             "eabilización que se emplee?"
         '
-        'Quavirix_P06_01_01_Si
+        'Radio_P06_01_01_Si
         '
-        Me.Quavirix_P06_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_01_01_Si.Checked = True
-        Me.Quavirix_P06_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_01_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P06_01_01_Si.Name = "Quavirix_P06_01_01_Si"
-        Me.Quavirix_P06_01_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_01_01_Si.TabIndex = 3
-        Me.Quavirix_P06_01_01_Si.TabStop = True
-        Me.Quavirix_P06_01_01_Si.Tag = "1"
-        Me.Quavirix_P06_01_01_Si.Text = "Si"
+        Me.Radio_P06_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_01_01_Si.Checked = True
+        Me.Radio_P06_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_01_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P06_01_01_Si.Name = "Radio_P06_01_01_Si"
+        Me.Radio_P06_01_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_01_01_Si.TabIndex = 3
+        Me.Radio_P06_01_01_Si.TabStop = True
+        Me.Radio_P06_01_01_Si.Tag = "1"
+        Me.Radio_P06_01_01_Si.Text = "Si"
         '
-        'Quavirix_P06_01_01_No
+        'Radio_P06_01_01_No
         '
-        Me.Quavirix_P06_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_01_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P06_01_01_No.Name = "Quavirix_P06_01_01_No"
-        Me.Quavirix_P06_01_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_01_01_No.TabIndex = 2
-        Me.Quavirix_P06_01_01_No.Tag = "2"
-        Me.Quavirix_P06_01_01_No.Text = "No"
+        Me.Radio_P06_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_01_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P06_01_01_No.Name = "Radio_P06_01_01_No"
+        Me.Radio_P06_01_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_01_01_No.TabIndex = 2
+        Me.Radio_P06_01_01_No.Tag = "2"
+        Me.Radio_P06_01_01_No.Text = "No"
         '
         'Panel_DB_HS_06_02
         '
@@ -219,9 +219,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb74.BorderColor = System.Drawing.Color.Black
         Me.Groupb74.Controls.Add(Me.Control_informacion_P06_02_03)
         Me.Groupb74.Controls.Add(Me.Control_advertencia_P06_02_02)
-        Me.Groupb74.Controls.Add(Me.Quavirix_P06_02_01_Si_02_Si)
+        Me.Groupb74.Controls.Add(Me.Radio_P06_02_01_Si_02_Si)
         Me.Groupb74.Controls.Add(Me.Label70)
-        Me.Groupb74.Controls.Add(Me.Quavirix_P06_02_01_Si_02_No)
+        Me.Groupb74.Controls.Add(Me.Radio_P06_02_01_Si_02_No)
         Me.Groupb74.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb74.Location = New System.Drawing.Point(-1, -10)
         Me.Groupb74.Name = "Groupb74"
@@ -252,20 +252,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P06_02_02.TabIndex = 155
         Me.Control_advertencia_P06_02_02.Visible = False
         '
-        'Quavirix_P06_02_01_Si_02_Si
+        'Radio_P06_02_01_Si_02_Si
         '
-        Me.Quavirix_P06_02_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_01_Si_02_Si.Checked = True
-        Me.Quavirix_P06_02_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_01_Si_02_Si.Location = New System.Drawing.Point(16, 136)
-        Me.Quavirix_P06_02_01_Si_02_Si.Name = "Quavirix_P06_02_01_Si_02_Si"
-        Me.Quavirix_P06_02_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_02_01_Si_02_Si.TabIndex = 152
-        Me.Quavirix_P06_02_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P06_02_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P06_02_01_Si_02_Si.Text = "Si"
+        Me.Radio_P06_02_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_01_Si_02_Si.Checked = True
+        Me.Radio_P06_02_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_01_Si_02_Si.Location = New System.Drawing.Point(16, 136)
+        Me.Radio_P06_02_01_Si_02_Si.Name = "Radio_P06_02_01_Si_02_Si"
+        Me.Radio_P06_02_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_02_01_Si_02_Si.TabIndex = 152
+        Me.Radio_P06_02_01_Si_02_Si.TabStop = True
+        Me.Radio_P06_02_01_Si_02_Si.Tag = "1"
+        Me.Radio_P06_02_01_Si_02_Si.Text = "Si"
         '
         'Label70
         '
@@ -281,18 +281,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "tmosféricos. La profundidad del sellante debe ser mayor o igual que 1 cm y la re" & _
             "lación entre su espesor y su anchura debe estar comprendida entre 0,5 y 2?"
         '
-        'Quavirix_P06_02_01_Si_02_No
+        'Radio_P06_02_01_Si_02_No
         '
-        Me.Quavirix_P06_02_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_01_Si_02_No.Location = New System.Drawing.Point(16, 152)
-        Me.Quavirix_P06_02_01_Si_02_No.Name = "Quavirix_P06_02_01_Si_02_No"
-        Me.Quavirix_P06_02_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_02_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P06_02_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P06_02_01_Si_02_No.Text = "No"
+        Me.Radio_P06_02_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_01_Si_02_No.Location = New System.Drawing.Point(16, 152)
+        Me.Radio_P06_02_01_Si_02_No.Name = "Radio_P06_02_01_Si_02_No"
+        Me.Radio_P06_02_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_02_01_Si_02_No.TabIndex = 1
+        Me.Radio_P06_02_01_Si_02_No.Tag = "2"
+        Me.Radio_P06_02_01_Si_02_No.Text = "No"
         '
         'TPanel_P06_02_01
         '
@@ -319,9 +319,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb73.BorderColor = System.Drawing.Color.Black
         Me.Groupb73.Controls.Add(Me.Control_advertencia_P06_02_01)
         Me.Groupb73.Controls.Add(Me.Control_informacion_P06_02_02)
-        Me.Groupb73.Controls.Add(Me.Quavirix_P06_02_01_Si_01_Si)
+        Me.Groupb73.Controls.Add(Me.Radio_P06_02_01_Si_01_Si)
         Me.Groupb73.Controls.Add(Me.Label69)
-        Me.Groupb73.Controls.Add(Me.Quavirix_P06_02_01_Si_01_No)
+        Me.Groupb73.Controls.Add(Me.Radio_P06_02_01_Si_01_No)
         Me.Groupb73.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb73.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb73.Name = "Groupb73"
@@ -352,20 +352,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_informacion_P06_02_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P06_02_02.TabIndex = 153
         '
-        'Quavirix_P06_02_01_Si_01_Si
+        'Radio_P06_02_01_Si_01_Si
         '
-        Me.Quavirix_P06_02_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_02_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P06_02_01_Si_01_Si.Name = "Quavirix_P06_02_01_Si_01_Si"
-        Me.Quavirix_P06_02_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_02_01_Si_01_Si.TabIndex = 152
-        Me.Quavirix_P06_02_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_02_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_02_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_02_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_01_Si_01_Si.Checked = True
+        Me.Radio_P06_02_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P06_02_01_Si_01_Si.Name = "Radio_P06_02_01_Si_01_Si"
+        Me.Radio_P06_02_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_02_01_Si_01_Si.TabIndex = 152
+        Me.Radio_P06_02_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_02_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_02_01_Si_01_Si.Text = "Si"
         '
         'Label69
         '
@@ -380,25 +380,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "juntas de movimiento de fábricas sustentadas del DB-SE-F Seguridad estructural: " & _
             "Fábrica?"
         '
-        'Quavirix_P06_02_01_Si_01_No
+        'Radio_P06_02_01_Si_01_No
         '
-        Me.Quavirix_P06_02_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P06_02_01_Si_01_No.Name = "Quavirix_P06_02_01_Si_01_No"
-        Me.Quavirix_P06_02_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_02_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_02_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_02_01_Si_01_No.Text = "No"
+        Me.Radio_P06_02_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P06_02_01_Si_01_No.Name = "Radio_P06_02_01_Si_01_No"
+        Me.Radio_P06_02_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_02_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_02_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_02_01_Si_01_No.Text = "No"
         '
         'Groupb76
         '
         Me.Groupb76.BorderColor = System.Drawing.Color.Black
         Me.Groupb76.Controls.Add(Me.Label77)
-        Me.Groupb76.Controls.Add(Me.Quavirix_P06_02_01_Si)
-        Me.Groupb76.Controls.Add(Me.Quavirix_P06_02_01_No)
+        Me.Groupb76.Controls.Add(Me.Radio_P06_02_01_Si)
+        Me.Groupb76.Controls.Add(Me.Radio_P06_02_01_No)
         Me.Groupb76.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb76.Location = New System.Drawing.Point(4, 20)
         Me.Groupb76.Name = "Groupb76"
@@ -416,31 +416,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label77.TabIndex = 0
         Me.Label77.Text = "¿En el proyecto existen juntas de dilatación?"
         '
-        'Quavirix_P06_02_01_Si
+        'Radio_P06_02_01_Si
         '
-        Me.Quavirix_P06_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_01_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P06_02_01_Si.Name = "Quavirix_P06_02_01_Si"
-        Me.Quavirix_P06_02_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_02_01_Si.TabIndex = 3
-        Me.Quavirix_P06_02_01_Si.Tag = "1"
-        Me.Quavirix_P06_02_01_Si.Text = "Si"
+        Me.Radio_P06_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_01_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P06_02_01_Si.Name = "Radio_P06_02_01_Si"
+        Me.Radio_P06_02_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_02_01_Si.TabIndex = 3
+        Me.Radio_P06_02_01_Si.Tag = "1"
+        Me.Radio_P06_02_01_Si.Text = "Si"
         '
-        'Quavirix_P06_02_01_No
+        'Radio_P06_02_01_No
         '
-        Me.Quavirix_P06_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_01_No.Checked = True
-        Me.Quavirix_P06_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_01_No.Location = New System.Drawing.Point(16, 122)
-        Me.Quavirix_P06_02_01_No.Name = "Quavirix_P06_02_01_No"
-        Me.Quavirix_P06_02_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_02_01_No.TabIndex = 2
-        Me.Quavirix_P06_02_01_No.TabStop = True
-        Me.Quavirix_P06_02_01_No.Tag = "2"
-        Me.Quavirix_P06_02_01_No.Text = "No"
+        Me.Radio_P06_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_01_No.Checked = True
+        Me.Radio_P06_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_01_No.Location = New System.Drawing.Point(16, 122)
+        Me.Radio_P06_02_01_No.Name = "Radio_P06_02_01_No"
+        Me.Radio_P06_02_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_02_01_No.TabIndex = 2
+        Me.Radio_P06_02_01_No.TabStop = True
+        Me.Radio_P06_02_01_No.Tag = "2"
+        Me.Radio_P06_02_01_No.Text = "No"
         '
         'Panel_DB_HS_06_03
         '
@@ -511,8 +511,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb82.BorderColor = System.Drawing.Color.Black
         Me.Groupb82.Controls.Add(Me.Label75)
-        Me.Groupb82.Controls.Add(Me.Quavirix_P06_03_01_Si)
-        Me.Groupb82.Controls.Add(Me.Quavirix_P06_03_01_No)
+        Me.Groupb82.Controls.Add(Me.Radio_P06_03_01_Si)
+        Me.Groupb82.Controls.Add(Me.Radio_P06_03_01_No)
         Me.Groupb82.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb82.Location = New System.Drawing.Point(4, 20)
         Me.Groupb82.Name = "Groupb82"
@@ -530,39 +530,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label75.TabIndex = 0
         Me.Label75.Text = "¿Existen fachadas enfoscadas?"
         '
-        'Quavirix_P06_03_01_Si
+        'Radio_P06_03_01_Si
         '
-        Me.Quavirix_P06_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_Si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P06_03_01_Si.Name = "Quavirix_P06_03_01_Si"
-        Me.Quavirix_P06_03_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_03_01_Si.TabIndex = 3
-        Me.Quavirix_P06_03_01_Si.Tag = "1"
-        Me.Quavirix_P06_03_01_Si.Text = "Si"
+        Me.Radio_P06_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_Si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P06_03_01_Si.Name = "Radio_P06_03_01_Si"
+        Me.Radio_P06_03_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_03_01_Si.TabIndex = 3
+        Me.Radio_P06_03_01_Si.Tag = "1"
+        Me.Radio_P06_03_01_Si.Text = "Si"
         '
-        'Quavirix_P06_03_01_No
+        'Radio_P06_03_01_No
         '
-        Me.Quavirix_P06_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_No.Checked = True
-        Me.Quavirix_P06_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_No.Location = New System.Drawing.Point(16, 66)
-        Me.Quavirix_P06_03_01_No.Name = "Quavirix_P06_03_01_No"
-        Me.Quavirix_P06_03_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_03_01_No.TabIndex = 2
-        Me.Quavirix_P06_03_01_No.TabStop = True
-        Me.Quavirix_P06_03_01_No.Tag = "2"
-        Me.Quavirix_P06_03_01_No.Text = "No"
+        Me.Radio_P06_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_No.Checked = True
+        Me.Radio_P06_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_No.Location = New System.Drawing.Point(16, 66)
+        Me.Radio_P06_03_01_No.Name = "Radio_P06_03_01_No"
+        Me.Radio_P06_03_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_03_01_No.TabIndex = 2
+        Me.Radio_P06_03_01_No.TabStop = True
+        Me.Radio_P06_03_01_No.Tag = "2"
+        Me.Radio_P06_03_01_No.Text = "No"
         '
         'Groupb80
         '
         Me.Groupb80.BorderColor = System.Drawing.Color.Black
         Me.Groupb80.Controls.Add(Me.Control_advertencia_P06_03_03)
         Me.Groupb80.Controls.Add(Me.Label73)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P06_03_02_Si)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P06_03_02_No)
+        Me.Groupb80.Controls.Add(Me.Radio_P06_03_02_Si)
+        Me.Groupb80.Controls.Add(Me.Radio_P06_03_02_No)
         Me.Groupb80.Controls.Add(Me.Control_informacion_P06_03_02)
         Me.Groupb80.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb80.Location = New System.Drawing.Point(4, 104)
@@ -595,31 +595,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "ue la distancia entre juntas contiguas sea suficiente para evitar su agrietamien" & _
             "to?"
         '
-        'Quavirix_P06_03_02_Si
+        'Radio_P06_03_02_Si
         '
-        Me.Quavirix_P06_03_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_02_Si.Checked = True
-        Me.Quavirix_P06_03_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_02_Si.Location = New System.Drawing.Point(16, 64)
-        Me.Quavirix_P06_03_02_Si.Name = "Quavirix_P06_03_02_Si"
-        Me.Quavirix_P06_03_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_03_02_Si.TabIndex = 3
-        Me.Quavirix_P06_03_02_Si.TabStop = True
-        Me.Quavirix_P06_03_02_Si.Tag = "1"
-        Me.Quavirix_P06_03_02_Si.Text = "Si"
+        Me.Radio_P06_03_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_02_Si.Checked = True
+        Me.Radio_P06_03_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_02_Si.Location = New System.Drawing.Point(16, 64)
+        Me.Radio_P06_03_02_Si.Name = "Radio_P06_03_02_Si"
+        Me.Radio_P06_03_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_03_02_Si.TabIndex = 3
+        Me.Radio_P06_03_02_Si.TabStop = True
+        Me.Radio_P06_03_02_Si.Tag = "1"
+        Me.Radio_P06_03_02_Si.Text = "Si"
         '
-        'Quavirix_P06_03_02_No
+        'Radio_P06_03_02_No
         '
-        Me.Quavirix_P06_03_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_02_No.Location = New System.Drawing.Point(16, 80)
-        Me.Quavirix_P06_03_02_No.Name = "Quavirix_P06_03_02_No"
-        Me.Quavirix_P06_03_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_03_02_No.TabIndex = 2
-        Me.Quavirix_P06_03_02_No.Tag = "2"
-        Me.Quavirix_P06_03_02_No.Text = "No"
+        Me.Radio_P06_03_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_02_No.Location = New System.Drawing.Point(16, 80)
+        Me.Radio_P06_03_02_No.Name = "Radio_P06_03_02_No"
+        Me.Radio_P06_03_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_03_02_No.TabIndex = 2
+        Me.Radio_P06_03_02_No.Tag = "2"
+        Me.Radio_P06_03_02_No.Text = "No"
         '
         'Control_informacion_P06_03_02
         '
@@ -655,9 +655,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb83.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb83.BorderColor = System.Drawing.Color.Black
-        Me.Groupb83.Controls.Add(Me.Quavirix_P06_03_01_Si_02_Si)
+        Me.Groupb83.Controls.Add(Me.Radio_P06_03_01_Si_02_Si)
         Me.Groupb83.Controls.Add(Me.Label76)
-        Me.Groupb83.Controls.Add(Me.Quavirix_P06_03_01_Si_02_No)
+        Me.Groupb83.Controls.Add(Me.Radio_P06_03_01_Si_02_No)
         Me.Groupb83.Controls.Add(Me.TPanel_P06_03_02_01)
         Me.Groupb83.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb83.Location = New System.Drawing.Point(-1, -8)
@@ -667,18 +667,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb83.TabStop = False
         Me.Groupb83.Text = Nothing
         '
-        'Quavirix_P06_03_01_Si_02_Si
+        'Radio_P06_03_01_Si_02_Si
         '
-        Me.Quavirix_P06_03_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_01_Si_02_Si.Location = New System.Drawing.Point(16, 36)
-        Me.Quavirix_P06_03_01_Si_02_Si.Name = "Quavirix_P06_03_01_Si_02_Si"
-        Me.Quavirix_P06_03_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_01_Si_02_Si.TabIndex = 152
-        Me.Quavirix_P06_03_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P06_03_01_Si_02_Si.Text = "Si"
+        Me.Radio_P06_03_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_01_Si_02_Si.Location = New System.Drawing.Point(16, 36)
+        Me.Radio_P06_03_01_Si_02_Si.Name = "Radio_P06_03_01_Si_02_Si"
+        Me.Radio_P06_03_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_01_Si_02_Si.TabIndex = 152
+        Me.Radio_P06_03_01_Si_02_Si.Tag = "1"
+        Me.Radio_P06_03_01_Si_02_Si.Text = "Si"
         '
         'Label76
         '
@@ -689,20 +689,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label76.TabIndex = 73
         Me.Label76.Text = "¿Se utilizan chapas metálicas en las juntas de dilatación?"
         '
-        'Quavirix_P06_03_01_Si_02_No
+        'Radio_P06_03_01_Si_02_No
         '
-        Me.Quavirix_P06_03_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_Si_02_No.Checked = True
-        Me.Quavirix_P06_03_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_01_Si_02_No.Location = New System.Drawing.Point(16, 200)
-        Me.Quavirix_P06_03_01_Si_02_No.Name = "Quavirix_P06_03_01_Si_02_No"
-        Me.Quavirix_P06_03_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P06_03_01_Si_02_No.TabStop = True
-        Me.Quavirix_P06_03_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P06_03_01_Si_02_No.Text = "No"
+        Me.Radio_P06_03_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_Si_02_No.Checked = True
+        Me.Radio_P06_03_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_01_Si_02_No.Location = New System.Drawing.Point(16, 200)
+        Me.Radio_P06_03_01_Si_02_No.Name = "Radio_P06_03_01_Si_02_No"
+        Me.Radio_P06_03_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_01_Si_02_No.TabIndex = 1
+        Me.Radio_P06_03_01_Si_02_No.TabStop = True
+        Me.Radio_P06_03_01_Si_02_No.Tag = "2"
+        Me.Radio_P06_03_01_Si_02_No.Text = "No"
         '
         'TPanel_P06_03_02_01
         '
@@ -730,8 +730,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb84.Controls.Add(Me.Control_informacion_P06_03_03)
         Me.Groupb84.Controls.Add(Me.Control_advertencia_P06_03_02)
         Me.Groupb84.Controls.Add(Me.Label78)
-        Me.Groupb84.Controls.Add(Me.Quavirix_P06_03_01_Si_02_Si_01_Si)
-        Me.Groupb84.Controls.Add(Me.Quavirix_P06_03_01_Si_02_Si_01_No)
+        Me.Groupb84.Controls.Add(Me.Radio_P06_03_01_Si_02_Si_01_Si)
+        Me.Groupb84.Controls.Add(Me.Radio_P06_03_01_Si_02_Si_01_No)
         Me.Groupb84.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb84.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb84.Name = "Groupb84"

@@ -39,33 +39,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "a de muro de 5 cm como mínimo y cada chapa debe fijarse mecánicamente en dicha b" & _
             "anda y sellarse su extremo correspondiente (Véase la figura 2.6 en la info)?"
         '
-        'Quavirix_P06_03_01_Si_02_Si_01_Si
+        'Radio_P06_03_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.Name = "Quavirix_P06_03_01_Si_02_Si_01_Si"
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_03_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.Name = "Radio_P06_03_01_Si_02_Si_01_Si"
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P06_03_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P06_03_01_Si_02_Si_01_No
+        'Radio_P06_03_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 118)
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.Name = "Quavirix_P06_03_01_Si_02_Si_01_No"
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_03_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P06_03_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 118)
+        Me.Radio_P06_03_01_Si_02_Si_01_No.Name = "Radio_P06_03_01_Si_02_Si_01_No"
+        Me.Radio_P06_03_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P06_03_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P06_03_01_Si_02_Si_01_No.Text = "No"
         '
         'TPanel_P06_03_01
         '
@@ -93,9 +93,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb81.BorderColor = System.Drawing.Color.Black
         Me.Groupb81.Controls.Add(Me.Control_advertencia_P06_03_01)
         Me.Groupb81.Controls.Add(Me.Control_informacion_P06_03_01)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P06_03_01_Si_01_Si)
+        Me.Groupb81.Controls.Add(Me.Radio_P06_03_01_Si_01_Si)
         Me.Groupb81.Controls.Add(Me.Label74)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P06_03_01_Si_01_No)
+        Me.Groupb81.Controls.Add(Me.Radio_P06_03_01_Si_01_No)
         Me.Groupb81.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb81.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb81.Name = "Groupb81"
@@ -126,20 +126,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_informacion_P06_03_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P06_03_01.TabIndex = 153
         '
-        'Quavirix_P06_03_01_Si_01_Si
+        'Radio_P06_03_01_Si_01_Si
         '
-        Me.Quavirix_P06_03_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_03_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_01_Si_01_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P06_03_01_Si_01_Si.Name = "Quavirix_P06_03_01_Si_01_Si"
-        Me.Quavirix_P06_03_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_01_Si_01_Si.TabIndex = 152
-        Me.Quavirix_P06_03_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_03_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_03_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_03_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_Si_01_Si.Checked = True
+        Me.Radio_P06_03_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_01_Si_01_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P06_03_01_Si_01_Si.Name = "Radio_P06_03_01_Si_01_Si"
+        Me.Radio_P06_03_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_01_Si_01_Si.TabIndex = 152
+        Me.Radio_P06_03_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_03_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_03_01_Si_01_Si.Text = "Si"
         '
         'Label74
         '
@@ -151,18 +151,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label74.Text = "¿En las fachadas enfoscadas las juntas de dilatación se enrasarán con el parament" & _
             "o de la hoja principal sin enfoscar?"
         '
-        'Quavirix_P06_03_01_Si_01_No
+        'Radio_P06_03_01_Si_01_No
         '
-        Me.Quavirix_P06_03_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_01_Si_01_No.Location = New System.Drawing.Point(16, 64)
-        Me.Quavirix_P06_03_01_Si_01_No.Name = "Quavirix_P06_03_01_Si_01_No"
-        Me.Quavirix_P06_03_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_03_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_03_01_Si_01_No.Text = "No"
+        Me.Radio_P06_03_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_01_Si_01_No.Location = New System.Drawing.Point(16, 64)
+        Me.Radio_P06_03_01_Si_01_No.Name = "Radio_P06_03_01_Si_01_No"
+        Me.Radio_P06_03_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_03_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_03_01_Si_01_No.Text = "No"
         '
         'Panel_DB_HS_06_04
         '
@@ -265,9 +265,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb89.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb89.BorderColor = System.Drawing.Color.Black
         Me.Groupb89.Controls.Add(Me.Control_advertencia_P06_04_01)
-        Me.Groupb89.Controls.Add(Me.Quavirix_P06_04_01_Si_01_Si)
+        Me.Groupb89.Controls.Add(Me.Radio_P06_04_01_Si_01_Si)
         Me.Groupb89.Controls.Add(Me.Label81)
-        Me.Groupb89.Controls.Add(Me.Quavirix_P06_04_01_Si_01_No)
+        Me.Groupb89.Controls.Add(Me.Radio_P06_04_01_Si_01_No)
         Me.Groupb89.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb89.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb89.Name = "Groupb89"
@@ -288,20 +288,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P06_04_01.TabIndex = 155
         Me.Control_advertencia_P06_04_01.Visible = False
         '
-        'Quavirix_P06_04_01_Si_01_Si
+        'Radio_P06_04_01_Si_01_Si
         '
-        Me.Quavirix_P06_04_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_04_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_04_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P06_04_01_Si_01_Si.Name = "Quavirix_P06_04_01_Si_01_Si"
-        Me.Quavirix_P06_04_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_04_01_Si_01_Si.TabIndex = 152
-        Me.Quavirix_P06_04_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_04_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_04_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_04_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_01_Si_01_Si.Checked = True
+        Me.Radio_P06_04_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_04_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P06_04_01_Si_01_Si.Name = "Radio_P06_04_01_Si_01_Si"
+        Me.Radio_P06_04_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_04_01_Si_01_Si.TabIndex = 152
+        Me.Radio_P06_04_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_04_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_04_01_Si_01_Si.Text = "Si"
         '
         'Label81
         '
@@ -314,25 +314,25 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "s de 15cm por encima del nivel del suelo exterior para evitar el ascenso de agua" & _
             " por capilaridad o se adoptará otra solución que produzca el mismo efecto?"
         '
-        'Quavirix_P06_04_01_Si_01_No
+        'Radio_P06_04_01_Si_01_No
         '
-        Me.Quavirix_P06_04_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_04_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P06_04_01_Si_01_No.Name = "Quavirix_P06_04_01_Si_01_No"
-        Me.Quavirix_P06_04_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_04_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_04_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_04_01_Si_01_No.Text = "No"
+        Me.Radio_P06_04_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_04_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P06_04_01_Si_01_No.Name = "Radio_P06_04_01_Si_01_No"
+        Me.Radio_P06_04_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_04_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_04_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_04_01_Si_01_No.Text = "No"
         '
         'Groupb90
         '
         Me.Groupb90.BorderColor = System.Drawing.Color.Black
         Me.Groupb90.Controls.Add(Me.Label83)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P06_04_01_Si)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P06_04_01_No)
+        Me.Groupb90.Controls.Add(Me.Radio_P06_04_01_Si)
+        Me.Groupb90.Controls.Add(Me.Radio_P06_04_01_No)
         Me.Groupb90.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb90.Location = New System.Drawing.Point(4, 20)
         Me.Groupb90.Name = "Groupb90"
@@ -350,31 +350,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label83.TabIndex = 0
         Me.Label83.Text = "¿En el proyecto existe arranque de fachada desde la cimentación?"
         '
-        'Quavirix_P06_04_01_Si
+        'Radio_P06_04_01_Si
         '
-        Me.Quavirix_P06_04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P06_04_01_Si.Name = "Quavirix_P06_04_01_Si"
-        Me.Quavirix_P06_04_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_04_01_Si.TabIndex = 3
-        Me.Quavirix_P06_04_01_Si.Tag = "1"
-        Me.Quavirix_P06_04_01_Si.Text = "Si"
+        Me.Radio_P06_04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P06_04_01_Si.Name = "Radio_P06_04_01_Si"
+        Me.Radio_P06_04_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_04_01_Si.TabIndex = 3
+        Me.Radio_P06_04_01_Si.Tag = "1"
+        Me.Radio_P06_04_01_Si.Text = "Si"
         '
-        'Quavirix_P06_04_01_No
+        'Radio_P06_04_01_No
         '
-        Me.Quavirix_P06_04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_01_No.Checked = True
-        Me.Quavirix_P06_04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P06_04_01_No.Name = "Quavirix_P06_04_01_No"
-        Me.Quavirix_P06_04_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_04_01_No.TabIndex = 2
-        Me.Quavirix_P06_04_01_No.TabStop = True
-        Me.Quavirix_P06_04_01_No.Tag = "2"
-        Me.Quavirix_P06_04_01_No.Text = "No"
+        Me.Radio_P06_04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_01_No.Checked = True
+        Me.Radio_P06_04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P06_04_01_No.Name = "Radio_P06_04_01_No"
+        Me.Radio_P06_04_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_04_01_No.TabIndex = 2
+        Me.Radio_P06_04_01_No.TabStop = True
+        Me.Radio_P06_04_01_No.Tag = "2"
+        Me.Radio_P06_04_01_No.Text = "No"
         '
         'Panel_DB_HS_06_05
         '
@@ -464,8 +464,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb97.BorderColor = System.Drawing.Color.Black
         Me.Groupb97.Controls.Add(Me.Control_informacion_P06_05_02)
         Me.Groupb97.Controls.Add(Me.Label89)
-        Me.Groupb97.Controls.Add(Me.Quavirix_P06_05_01_Si_01_No_01_Si)
-        Me.Groupb97.Controls.Add(Me.Quavirix_P06_05_01_Si_01_No_01_No)
+        Me.Groupb97.Controls.Add(Me.Radio_P06_05_01_Si_01_No_01_Si)
+        Me.Groupb97.Controls.Add(Me.Radio_P06_05_01_Si_01_No_01_No)
         Me.Groupb97.Controls.Add(Me.TPanel_P06_05_01_01_01)
         Me.Groupb97.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb97.Location = New System.Drawing.Point(-1, -8)
@@ -499,33 +499,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "optará otra solución que produzca el mismo efecto (Véase la figura 2.7 en la inf" & _
             "o)?"
         '
-        'Quavirix_P06_05_01_Si_01_No_01_Si
+        'Radio_P06_05_01_Si_01_No_01_Si
         '
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.Checked = True
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.Name = "Quavirix_P06_05_01_Si_01_No_01_Si"
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.TabStop = True
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P06_05_01_Si_01_No_01_Si.Text = "Si"
+        Me.Radio_P06_05_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_Si_01_No_01_Si.Checked = True
+        Me.Radio_P06_05_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P06_05_01_Si_01_No_01_Si.Name = "Radio_P06_05_01_Si_01_No_01_Si"
+        Me.Radio_P06_05_01_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_Si_01_No_01_Si.TabIndex = 0
+        Me.Radio_P06_05_01_Si_01_No_01_Si.TabStop = True
+        Me.Radio_P06_05_01_Si_01_No_01_Si.Tag = "1"
+        Me.Radio_P06_05_01_Si_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P06_05_01_Si_01_No_01_No
+        'Radio_P06_05_01_Si_01_No_01_No
         '
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 136)
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.Name = "Quavirix_P06_05_01_Si_01_No_01_No"
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.Tag = "2"
-        Me.Quavirix_P06_05_01_Si_01_No_01_No.Text = "No"
+        Me.Radio_P06_05_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 136)
+        Me.Radio_P06_05_01_Si_01_No_01_No.Name = "Radio_P06_05_01_Si_01_No_01_No"
+        Me.Radio_P06_05_01_Si_01_No_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_Si_01_No_01_No.TabIndex = 1
+        Me.Radio_P06_05_01_Si_01_No_01_No.Tag = "2"
+        Me.Radio_P06_05_01_Si_01_No_01_No.Text = "No"
         '
         'TPanel_P06_05_01_01_01
         '
@@ -553,8 +553,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb98.Controls.Add(Me.Control_informacion_P06_05_03)
         Me.Groupb98.Controls.Add(Me.Control_advertencia_P06_05_01)
         Me.Groupb98.Controls.Add(Me.Label90)
-        Me.Groupb98.Controls.Add(Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si)
-        Me.Groupb98.Controls.Add(Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No)
+        Me.Groupb98.Controls.Add(Me.Radio_P06_05_01_Si_01_No_01_No_01_Si)
+        Me.Groupb98.Controls.Add(Me.Radio_P06_05_01_Si_01_No_01_No_01_No)
         Me.Groupb98.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb98.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb98.Name = "Groupb98"
@@ -598,41 +598,41 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "remate de la barrera impermeable en el exterior de la fachada se realizará según" & _
             " lo descrito en el apartado 2.4.4.1.2 (ver info) o disponiendo un sellado?"
         '
-        'Quavirix_P06_05_01_Si_01_No_01_No_01_Si
+        'Radio_P06_05_01_Si_01_No_01_No_01_Si
         '
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Checked = True
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Name = "Quavirix_P06_05_01_Si_01_No_01_No_01_Si"
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.TabStop = True
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_Si.Text = "Si"
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.Checked = True
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.Name = "Radio_P06_05_01_Si_01_No_01_No_01_Si"
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.TabIndex = 0
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.TabStop = True
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.Tag = "1"
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P06_05_01_Si_01_No_01_No_01_No
+        'Radio_P06_05_01_Si_01_No_01_No_01_No
         '
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.Name = "Quavirix_P06_05_01_Si_01_No_01_No_01_No"
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.Tag = "2"
-        Me.Quavirix_P06_05_01_Si_01_No_01_No_01_No.Text = "No"
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.Name = "Radio_P06_05_01_Si_01_No_01_No_01_No"
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.TabIndex = 1
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.Tag = "2"
+        Me.Radio_P06_05_01_Si_01_No_01_No_01_No.Text = "No"
         '
         'Groupb95
         '
         Me.Groupb95.BackColor = System.Drawing.Color.White
         Me.Groupb95.BorderColor = System.Drawing.Color.Black
-        Me.Groupb95.Controls.Add(Me.Quavirix_P06_05_01_Si)
+        Me.Groupb95.Controls.Add(Me.Radio_P06_05_01_Si)
         Me.Groupb95.Controls.Add(Me.Label86)
-        Me.Groupb95.Controls.Add(Me.Quavirix_P06_05_01_No)
+        Me.Groupb95.Controls.Add(Me.Radio_P06_05_01_No)
         Me.Groupb95.Controls.Add(Me.TPanel_P06_05_01)
         Me.Groupb95.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb95.Location = New System.Drawing.Point(4, 20)
@@ -642,18 +642,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb95.TabStop = False
         Me.Groupb95.Text = Nothing
         '
-        'Quavirix_P06_05_01_Si
+        'Radio_P06_05_01_Si
         '
-        Me.Quavirix_P06_05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P06_05_01_Si.Name = "Quavirix_P06_05_01_Si"
-        Me.Quavirix_P06_05_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_Si.TabIndex = 152
-        Me.Quavirix_P06_05_01_Si.Tag = "1"
-        Me.Quavirix_P06_05_01_Si.Text = "Si"
+        Me.Radio_P06_05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P06_05_01_Si.Name = "Radio_P06_05_01_Si"
+        Me.Radio_P06_05_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_Si.TabIndex = 152
+        Me.Radio_P06_05_01_Si.Tag = "1"
+        Me.Radio_P06_05_01_Si.Text = "Si"
         '
         'Label86
         '
@@ -665,20 +665,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label86.Text = "¿La fachada está constituida por un material poroso o tiene un revestimiento poros" & _
             "o? "
         '
-        'Quavirix_P06_05_01_No
+        'Radio_P06_05_01_No
         '
-        Me.Quavirix_P06_05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_No.Checked = True
-        Me.Quavirix_P06_05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_No.Location = New System.Drawing.Point(18, 278)
-        Me.Quavirix_P06_05_01_No.Name = "Quavirix_P06_05_01_No"
-        Me.Quavirix_P06_05_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_No.TabIndex = 1
-        Me.Quavirix_P06_05_01_No.TabStop = True
-        Me.Quavirix_P06_05_01_No.Tag = "2"
-        Me.Quavirix_P06_05_01_No.Text = "No"
+        Me.Radio_P06_05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_No.Checked = True
+        Me.Radio_P06_05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_No.Location = New System.Drawing.Point(18, 278)
+        Me.Radio_P06_05_01_No.Name = "Radio_P06_05_01_No"
+        Me.Radio_P06_05_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_No.TabIndex = 1
+        Me.Radio_P06_05_01_No.TabStop = True
+        Me.Radio_P06_05_01_No.Tag = "2"
+        Me.Radio_P06_05_01_No.Text = "No"
         '
         'TPanel_P06_05_01
         '
@@ -705,8 +705,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb96.BorderColor = System.Drawing.Color.Black
         Me.Groupb96.Controls.Add(Me.Control_informacion_P06_05_01)
         Me.Groupb96.Controls.Add(Me.Label88)
-        Me.Groupb96.Controls.Add(Me.Quavirix_P06_05_01_Si_01_Si)
-        Me.Groupb96.Controls.Add(Me.Quavirix_P06_05_01_Si_01_No)
+        Me.Groupb96.Controls.Add(Me.Radio_P06_05_01_Si_01_Si)
+        Me.Groupb96.Controls.Add(Me.Radio_P06_05_01_Si_01_No)
         Me.Groupb96.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb96.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb96.Name = "Groupb96"

@@ -5,25 +5,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Private Sub InitializeComponentPart12()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS))
         ' 
-        'Quavirix_P06_07_01_Si
+        'Radio_P06_07_01_Si
         '
-        Quavirix_P06_07_01_Si.TabIndex = 3
-        Quavirix_P06_07_01_Si.Tag = "1"
-        Quavirix_P06_07_01_Si.Text = "Si"
+        Radio_P06_07_01_Si.TabIndex = 3
+        Radio_P06_07_01_Si.Tag = "1"
+        Radio_P06_07_01_Si.Text = "Si"
         ' 
-        'Quavirix_P06_07_01_No
+        'Radio_P06_07_01_No
         '
-        Quavirix_P06_07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_07_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_07_01_No.Checked = True
-        Quavirix_P06_07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_07_01_No.Location = New System.Drawing.Point(16, 66)
-        Quavirix_P06_07_01_No.Name = "Quavirix_P06_07_01_No"
-        Quavirix_P06_07_01_No.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_07_01_No.TabIndex = 2
-        Quavirix_P06_07_01_No.TabStop = True
-        Quavirix_P06_07_01_No.Tag = "2"
-        Quavirix_P06_07_01_No.Text = "No"
+        Radio_P06_07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_07_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_07_01_No.Checked = True
+        Radio_P06_07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_07_01_No.Location = New System.Drawing.Point(16, 66)
+        Radio_P06_07_01_No.Name = "Radio_P06_07_01_No"
+        Radio_P06_07_01_No.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_07_01_No.TabIndex = 2
+        Radio_P06_07_01_No.TabStop = True
+        Radio_P06_07_01_No.Tag = "2"
+        Radio_P06_07_01_No.Text = "No"
         ' 
         'TPanel_P06_07_02
         '
@@ -49,8 +49,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb116.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb116.Controls.Add(Control_advertencia_P06_07_02)
         Groupb116.Controls.Add(Label107)
-        Groupb116.Controls.Add(Quavirix_P06_07_02_Si_01_Si)
-        Groupb116.Controls.Add(Quavirix_P06_07_02_Si_01_No)
+        Groupb116.Controls.Add(Radio_P06_07_02_Si_01_Si)
+        Groupb116.Controls.Add(Radio_P06_07_02_Si_01_No)
         Groupb116.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb116.Location = New System.Drawing.Point(-1, -8)
         Groupb116.Name = "Groupb116"
@@ -82,38 +82,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             " tendrá una pendiente hacia el exterior para evacuar el agua de 10º como mínimo " & _
             "y se dispondrá un goterón en el borde del mismo?"
         ' 
-        'Quavirix_P06_07_02_Si_01_Si
+        'Radio_P06_07_02_Si_01_Si
         '
-        Quavirix_P06_07_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_07_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_07_02_Si_01_Si.Checked = True
-        Quavirix_P06_07_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_07_02_Si_01_Si.Location = New System.Drawing.Point(16, 78)
-        Quavirix_P06_07_02_Si_01_Si.Name = "Quavirix_P06_07_02_Si_01_Si"
-        Quavirix_P06_07_02_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_07_02_Si_01_Si.TabIndex = 3
-        Quavirix_P06_07_02_Si_01_Si.TabStop = True
-        Quavirix_P06_07_02_Si_01_Si.Tag = "1"
-        Quavirix_P06_07_02_Si_01_Si.Text = "Si"
+        Radio_P06_07_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_07_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_07_02_Si_01_Si.Checked = True
+        Radio_P06_07_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_07_02_Si_01_Si.Location = New System.Drawing.Point(16, 78)
+        Radio_P06_07_02_Si_01_Si.Name = "Radio_P06_07_02_Si_01_Si"
+        Radio_P06_07_02_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_07_02_Si_01_Si.TabIndex = 3
+        Radio_P06_07_02_Si_01_Si.TabStop = True
+        Radio_P06_07_02_Si_01_Si.Tag = "1"
+        Radio_P06_07_02_Si_01_Si.Text = "Si"
         ' 
-        'Quavirix_P06_07_02_Si_01_No
+        'Radio_P06_07_02_Si_01_No
         '
-        Quavirix_P06_07_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_07_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_07_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_07_02_Si_01_No.Location = New System.Drawing.Point(16, 94)
-        Quavirix_P06_07_02_Si_01_No.Name = "Quavirix_P06_07_02_Si_01_No"
-        Quavirix_P06_07_02_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_07_02_Si_01_No.TabIndex = 2
-        Quavirix_P06_07_02_Si_01_No.Tag = "2"
-        Quavirix_P06_07_02_Si_01_No.Text = "No"
+        Radio_P06_07_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_07_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_07_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_07_02_Si_01_No.Location = New System.Drawing.Point(16, 94)
+        Radio_P06_07_02_Si_01_No.Name = "Radio_P06_07_02_Si_01_No"
+        Radio_P06_07_02_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_07_02_Si_01_No.TabIndex = 2
+        Radio_P06_07_02_Si_01_No.Tag = "2"
+        Radio_P06_07_02_Si_01_No.Text = "No"
         ' 
         'Groupb117
         '
         Groupb117.BorderColor = System.Drawing.Color.Black
         Groupb117.Controls.Add(Label108)
-        Groupb117.Controls.Add(Quavirix_P06_07_02_Si)
-        Groupb117.Controls.Add(Quavirix_P06_07_02_No)
+        Groupb117.Controls.Add(Radio_P06_07_02_Si)
+        Groupb117.Controls.Add(Radio_P06_07_02_No)
         Groupb117.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb117.Location = New System.Drawing.Point(4, 104)
         Groupb117.Name = "Groupb117"
@@ -131,31 +131,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label108.TabIndex = 0
         Label108.Text = "¿El forjado sobresale del plano exterior de la fachada?"
         ' 
-        'Quavirix_P06_07_02_Si
+        'Radio_P06_07_02_Si
         '
-        Quavirix_P06_07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_07_02_Si.Location = New System.Drawing.Point(16, 78)
-        Quavirix_P06_07_02_Si.Name = "Quavirix_P06_07_02_Si"
-        Quavirix_P06_07_02_Si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_07_02_Si.TabIndex = 3
-        Quavirix_P06_07_02_Si.Tag = "1"
-        Quavirix_P06_07_02_Si.Text = "Si"
+        Radio_P06_07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_07_02_Si.Location = New System.Drawing.Point(16, 78)
+        Radio_P06_07_02_Si.Name = "Radio_P06_07_02_Si"
+        Radio_P06_07_02_Si.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_07_02_Si.TabIndex = 3
+        Radio_P06_07_02_Si.Tag = "1"
+        Radio_P06_07_02_Si.Text = "Si"
         ' 
-        'Quavirix_P06_07_02_No
+        'Radio_P06_07_02_No
         '
-        Quavirix_P06_07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_07_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_07_02_No.Checked = True
-        Quavirix_P06_07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_07_02_No.Location = New System.Drawing.Point(16, 94)
-        Quavirix_P06_07_02_No.Name = "Quavirix_P06_07_02_No"
-        Quavirix_P06_07_02_No.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_07_02_No.TabIndex = 2
-        Quavirix_P06_07_02_No.TabStop = True
-        Quavirix_P06_07_02_No.Tag = "2"
-        Quavirix_P06_07_02_No.Text = "No"
+        Radio_P06_07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_07_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_07_02_No.Checked = True
+        Radio_P06_07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_07_02_No.Location = New System.Drawing.Point(16, 94)
+        Radio_P06_07_02_No.Name = "Radio_P06_07_02_No"
+        Radio_P06_07_02_No.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_07_02_No.TabIndex = 2
+        Radio_P06_07_02_No.TabStop = True
+        Radio_P06_07_02_No.Tag = "2"
+        Radio_P06_07_02_No.Text = "No"
         ' 
         'TPanel_P06_07_01
         '
@@ -181,8 +181,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb114.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb114.Controls.Add(Control_advertencia_P06_07_01)
         Groupb114.Controls.Add(Label100)
-        Groupb114.Controls.Add(Quavirix_P06_07_01_Si_01_Si)
-        Groupb114.Controls.Add(Quavirix_P06_07_01_Si_01_No)
+        Groupb114.Controls.Add(Radio_P06_07_01_Si_01_Si)
+        Groupb114.Controls.Add(Radio_P06_07_01_Si_01_No)
         Groupb114.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb114.Location = New System.Drawing.Point(-1, -8)
         Groupb114.Name = "Groupb114"
@@ -212,31 +212,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label100.TabIndex = 0
         Label100.Text = "¿El vuelo es menor que 1/3 del espesor de la hoja principal?"
         ' 
-        'Quavirix_P06_07_01_Si_01_Si
+        'Radio_P06_07_01_Si_01_Si
         '
-        Quavirix_P06_07_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_07_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_07_01_Si_01_Si.Checked = True
-        Quavirix_P06_07_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_07_01_Si_01_Si.Location = New System.Drawing.Point(16, 50)
-        Quavirix_P06_07_01_Si_01_Si.Name = "Quavirix_P06_07_01_Si_01_Si"
-        Quavirix_P06_07_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_07_01_Si_01_Si.TabIndex = 3
-        Quavirix_P06_07_01_Si_01_Si.TabStop = True
-        Quavirix_P06_07_01_Si_01_Si.Tag = "1"
-        Quavirix_P06_07_01_Si_01_Si.Text = "Si"
+        Radio_P06_07_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_07_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_07_01_Si_01_Si.Checked = True
+        Radio_P06_07_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_07_01_Si_01_Si.Location = New System.Drawing.Point(16, 50)
+        Radio_P06_07_01_Si_01_Si.Name = "Radio_P06_07_01_Si_01_Si"
+        Radio_P06_07_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_07_01_Si_01_Si.TabIndex = 3
+        Radio_P06_07_01_Si_01_Si.TabStop = True
+        Radio_P06_07_01_Si_01_Si.Tag = "1"
+        Radio_P06_07_01_Si_01_Si.Text = "Si"
         ' 
-        'Quavirix_P06_07_01_Si_01_No
+        'Radio_P06_07_01_Si_01_No
         '
-        Quavirix_P06_07_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_07_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_07_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_07_01_Si_01_No.Location = New System.Drawing.Point(16, 66)
-        Quavirix_P06_07_01_Si_01_No.Name = "Quavirix_P06_07_01_Si_01_No"
-        Quavirix_P06_07_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_07_01_Si_01_No.TabIndex = 2
-        Quavirix_P06_07_01_Si_01_No.Tag = "2"
-        Quavirix_P06_07_01_Si_01_No.Text = "No"
+        Radio_P06_07_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_07_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_07_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_07_01_Si_01_No.Location = New System.Drawing.Point(16, 66)
+        Radio_P06_07_01_Si_01_No.Name = "Radio_P06_07_01_Si_01_No"
+        Radio_P06_07_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_07_01_Si_01_No.TabIndex = 2
+        Radio_P06_07_01_Si_01_No.Tag = "2"
+        Radio_P06_07_01_Si_01_No.Text = "No"
         ' 
         'Panel_DB_HS_06_08
         '
@@ -327,8 +327,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb124.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb124.BorderColor = System.Drawing.Color.Black
         Groupb124.Controls.Add(Label117)
-        Groupb124.Controls.Add(Quavirix_P06_08_01_Si_01_Si_02_Si)
-        Groupb124.Controls.Add(Quavirix_P06_08_01_Si_01_Si_02_No)
+        Groupb124.Controls.Add(Radio_P06_08_01_Si_01_Si_02_Si)
+        Groupb124.Controls.Add(Radio_P06_08_01_Si_01_Si_02_No)
         Groupb124.Controls.Add(TPanel_P06_08_01_02_01)
         Groupb124.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb124.Location = New System.Drawing.Point(-1, -8)
@@ -348,33 +348,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label117.Text = "¿Se colocan piezas de menor espesor que la hoja principal por la parte exterior d" & _
             "e los pilares?"
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_02_Si
+        'Radio_P06_08_01_Si_01_Si_02_Si
         '
-        Quavirix_P06_08_01_Si_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_02_Si.Location = New System.Drawing.Point(16, 42)
-        Quavirix_P06_08_01_Si_01_Si_02_Si.Name = "Quavirix_P06_08_01_Si_01_Si_02_Si"
-        Quavirix_P06_08_01_Si_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_02_Si.TabIndex = 0
-        Quavirix_P06_08_01_Si_01_Si_02_Si.Tag = "1"
-        Quavirix_P06_08_01_Si_01_Si_02_Si.Text = "Si"
+        Radio_P06_08_01_Si_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_02_Si.Location = New System.Drawing.Point(16, 42)
+        Radio_P06_08_01_Si_01_Si_02_Si.Name = "Radio_P06_08_01_Si_01_Si_02_Si"
+        Radio_P06_08_01_Si_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_02_Si.TabIndex = 0
+        Radio_P06_08_01_Si_01_Si_02_Si.Tag = "1"
+        Radio_P06_08_01_Si_01_Si_02_Si.Text = "Si"
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_02_No
+        'Radio_P06_08_01_Si_01_Si_02_No
         '
-        Quavirix_P06_08_01_Si_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_02_No.Checked = True
-        Quavirix_P06_08_01_Si_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_02_No.Location = New System.Drawing.Point(16, 178)
-        Quavirix_P06_08_01_Si_01_Si_02_No.Name = "Quavirix_P06_08_01_Si_01_Si_02_No"
-        Quavirix_P06_08_01_Si_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_02_No.TabIndex = 1
-        Quavirix_P06_08_01_Si_01_Si_02_No.TabStop = True
-        Quavirix_P06_08_01_Si_01_Si_02_No.Tag = "2"
-        Quavirix_P06_08_01_Si_01_Si_02_No.Text = "No"
+        Radio_P06_08_01_Si_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_02_No.Checked = True
+        Radio_P06_08_01_Si_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_02_No.Location = New System.Drawing.Point(16, 178)
+        Radio_P06_08_01_Si_01_Si_02_No.Name = "Radio_P06_08_01_Si_01_Si_02_No"
+        Radio_P06_08_01_Si_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_02_No.TabIndex = 1
+        Radio_P06_08_01_Si_01_Si_02_No.TabStop = True
+        Radio_P06_08_01_Si_01_Si_02_No.Tag = "2"
+        Radio_P06_08_01_Si_01_Si_02_No.Text = "No"
         ' 
         'TPanel_P06_08_01_02_01
         '
@@ -401,8 +401,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb125.BorderColor = System.Drawing.Color.Black
         Groupb125.Controls.Add(Control_advertencia_P06_08_02)
         Groupb125.Controls.Add(Label122)
-        Groupb125.Controls.Add(Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si)
-        Groupb125.Controls.Add(Quavirix_P06_08_01_Si_01_Si_02_Si_01_No)
+        Groupb125.Controls.Add(Radio_P06_08_01_Si_01_Si_02_Si_01_Si)
+        Groupb125.Controls.Add(Radio_P06_08_01_Si_01_Si_02_Si_01_No)
         Groupb125.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb125.Location = New System.Drawing.Point(-1, -8)
         Groupb125.Name = "Groupb125"
@@ -435,33 +435,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "la estabilidad de estas piezas. ¿Se dispondrá una armadura o cualquier otra solu" & _
             "ción que produzca el mismo efecto.?  (Véase la figura 2.9)"
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si
+        'Radio_P06_08_01_Si_01_Si_02_Si_01_Si
         '
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Checked = True
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 86)
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Name = "Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si"
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.TabIndex = 0
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.TabStop = True
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Tag = "1"
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_Si.Text = "Si"
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Checked = True
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 86)
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Name = "Radio_P06_08_01_Si_01_Si_02_Si_01_Si"
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.TabIndex = 0
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.TabStop = True
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Tag = "1"
+        Radio_P06_08_01_Si_01_Si_02_Si_01_Si.Text = "Si"
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_02_Si_01_No
+        'Radio_P06_08_01_Si_01_Si_02_Si_01_No
         '
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 102)
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.Name = "Quavirix_P06_08_01_Si_01_Si_02_Si_01_No"
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.TabIndex = 1
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.Tag = "2"
-        Quavirix_P06_08_01_Si_01_Si_02_Si_01_No.Text = "No"
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 102)
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.Name = "Radio_P06_08_01_Si_01_Si_02_Si_01_No"
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.TabIndex = 1
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.Tag = "2"
+        Radio_P06_08_01_Si_01_Si_02_Si_01_No.Text = "No"
         ' 
         'TPanel_P06_08_01_01
         '
@@ -488,8 +488,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb123.BorderColor = System.Drawing.Color.Black
         Groupb123.Controls.Add(Label112)
         Groupb123.Controls.Add(Control_informacion_P06_08_02)
-        Groupb123.Controls.Add(Quavirix_P06_08_01_Si_01_Si_01_Si)
-        Groupb123.Controls.Add(Quavirix_P06_08_01_Si_01_Si_01_No)
+        Groupb123.Controls.Add(Radio_P06_08_01_Si_01_Si_01_Si)
+        Groupb123.Controls.Add(Radio_P06_08_01_Si_01_Si_01_No)
         Groupb123.Controls.Add(TPanel_P06_08_01_01_01)
         Groupb123.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb123.Location = New System.Drawing.Point(-1, -8)
@@ -519,33 +519,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_informacion_P06_08_02.Size = New System.Drawing.Size(26, 26)
         Control_informacion_P06_08_02.TabIndex = 171
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_01_Si
+        'Radio_P06_08_01_Si_01_Si_01_Si
         '
-        Quavirix_P06_08_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Quavirix_P06_08_01_Si_01_Si_01_Si.Name = "Quavirix_P06_08_01_Si_01_Si_01_Si"
-        Quavirix_P06_08_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_01_Si.TabIndex = 0
-        Quavirix_P06_08_01_Si_01_Si_01_Si.Tag = "1"
-        Quavirix_P06_08_01_Si_01_Si_01_Si.Text = "Si"
+        Radio_P06_08_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Radio_P06_08_01_Si_01_Si_01_Si.Name = "Radio_P06_08_01_Si_01_Si_01_Si"
+        Radio_P06_08_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_01_Si.TabIndex = 0
+        Radio_P06_08_01_Si_01_Si_01_Si.Tag = "1"
+        Radio_P06_08_01_Si_01_Si_01_Si.Text = "Si"
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_01_No
+        'Radio_P06_08_01_Si_01_Si_01_No
         '
-        Quavirix_P06_08_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_01_No.Checked = True
-        Quavirix_P06_08_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 160)
-        Quavirix_P06_08_01_Si_01_Si_01_No.Name = "Quavirix_P06_08_01_Si_01_Si_01_No"
-        Quavirix_P06_08_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_01_No.TabIndex = 1
-        Quavirix_P06_08_01_Si_01_Si_01_No.TabStop = True
-        Quavirix_P06_08_01_Si_01_Si_01_No.Tag = "2"
-        Quavirix_P06_08_01_Si_01_Si_01_No.Text = "No"
+        Radio_P06_08_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_01_No.Checked = True
+        Radio_P06_08_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 160)
+        Radio_P06_08_01_Si_01_Si_01_No.Name = "Radio_P06_08_01_Si_01_Si_01_No"
+        Radio_P06_08_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_01_No.TabIndex = 1
+        Radio_P06_08_01_Si_01_Si_01_No.TabStop = True
+        Radio_P06_08_01_Si_01_Si_01_No.Tag = "2"
+        Radio_P06_08_01_Si_01_Si_01_No.Text = "No"
         ' 
         'TPanel_P06_08_01_01_01
         '
@@ -572,8 +572,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb126.BorderColor = System.Drawing.Color.Black
         Groupb126.Controls.Add(Control_advertencia_P06_08_01)
         Groupb126.Controls.Add(Label113)
-        Groupb126.Controls.Add(Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si)
-        Groupb126.Controls.Add(Quavirix_P06_08_01_Si_01_Si_01_Si_01_No)
+        Groupb126.Controls.Add(Radio_P06_08_01_Si_01_Si_01_Si_01_Si)
+        Groupb126.Controls.Add(Radio_P06_08_01_Si_01_Si_01_Si_01_No)
         Groupb126.Font = New System.Drawing.Font("Tahoma", 11.25F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb126.Location = New System.Drawing.Point(-1, -10)
         Groupb126.Name = "Groupb126"
@@ -605,33 +605,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "a con revestimiento continuo, se reforzará éste con armaduras dispuestas a lo lar" & _
             "go del pilar de tal forma que lo sobrepasen 15 cm por ambos lados?"
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si
+        'Radio_P06_08_01_Si_01_Si_01_Si_01_Si
         '
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Checked = True
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Name = "Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si"
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.TabIndex = 0
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.TabStop = True
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Tag = "1"
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_Si.Text = "Si"
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Checked = True
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Name = "Radio_P06_08_01_Si_01_Si_01_Si_01_Si"
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.TabIndex = 0
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.TabStop = True
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Tag = "1"
+        Radio_P06_08_01_Si_01_Si_01_Si_01_Si.Text = "Si"
         ' 
-        'Quavirix_P06_08_01_Si_01_Si_01_Si_01_No
+        'Radio_P06_08_01_Si_01_Si_01_Si_01_No
         '
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 86)
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.Name = "Quavirix_P06_08_01_Si_01_Si_01_Si_01_No"
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.TabIndex = 1
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.Tag = "2"
-        Quavirix_P06_08_01_Si_01_Si_01_Si_01_No.Text = "No"
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 86)
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.Name = "Radio_P06_08_01_Si_01_Si_01_Si_01_No"
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.TabIndex = 1
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.Tag = "2"
+        Radio_P06_08_01_Si_01_Si_01_Si_01_No.Text = "No"
         ' 
         'TPanel_P06_08_Figura_2_9
         '
@@ -667,9 +667,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Groupb121.BackColor = System.Drawing.Color.White
         Groupb121.BorderColor = System.Drawing.Color.Black
-        Groupb121.Controls.Add(Quavirix_P06_08_01_Si)
+        Groupb121.Controls.Add(Radio_P06_08_01_Si)
         Groupb121.Controls.Add(Label110)
-        Groupb121.Controls.Add(Quavirix_P06_08_01_No)
+        Groupb121.Controls.Add(Radio_P06_08_01_No)
         Groupb121.Controls.Add(TPanel_P06_08_01)
         Groupb121.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb121.Location = New System.Drawing.Point(4, 20)
@@ -679,18 +679,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb121.TabStop = False
         Groupb121.Text = Nothing
         ' 
-        'Quavirix_P06_08_01_Si
+        'Radio_P06_08_01_Si
         '
-        Quavirix_P06_08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P06_08_01_Si.Name = "Quavirix_P06_08_01_Si"
-        Quavirix_P06_08_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_Si.TabIndex = 152
-        Quavirix_P06_08_01_Si.Tag = "1"
-        Quavirix_P06_08_01_Si.Text = "Si"
+        Radio_P06_08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_Si.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P06_08_01_Si.Name = "Radio_P06_08_01_Si"
+        Radio_P06_08_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_Si.TabIndex = 152
+        Radio_P06_08_01_Si.Tag = "1"
+        Radio_P06_08_01_Si.Text = "Si"
         ' 
         'Label110
         '
@@ -701,20 +701,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label110.TabIndex = 73
         Label110.Text = "¿En el proyecto existen encuentros de la fachada con pilares?"
         ' 
-        'Quavirix_P06_08_01_No
+        'Radio_P06_08_01_No
         '
-        Quavirix_P06_08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_08_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_08_01_No.Checked = True
-        Quavirix_P06_08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_08_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_08_01_No.Location = New System.Drawing.Point(16, 154)
-        Quavirix_P06_08_01_No.Name = "Quavirix_P06_08_01_No"
-        Quavirix_P06_08_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_08_01_No.TabIndex = 1
-        Quavirix_P06_08_01_No.TabStop = True
-        Quavirix_P06_08_01_No.Tag = "2"
-        Quavirix_P06_08_01_No.Text = "No"
+        Radio_P06_08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_08_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_08_01_No.Checked = True
+        Radio_P06_08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_08_01_No.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_08_01_No.Location = New System.Drawing.Point(16, 154)
+        Radio_P06_08_01_No.Name = "Radio_P06_08_01_No"
+        Radio_P06_08_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_08_01_No.TabIndex = 1
+        Radio_P06_08_01_No.TabStop = True
+        Radio_P06_08_01_No.Tag = "2"
+        Radio_P06_08_01_No.Text = "No"
         ' 
         'TPanel_P06_08_01
         '

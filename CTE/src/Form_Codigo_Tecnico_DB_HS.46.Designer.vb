@@ -22,8 +22,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb122.BorderColor = System.Drawing.Color.Black
         Me.Groupb122.Controls.Add(Me.Control_informacion_P06_08_01)
         Me.Groupb122.Controls.Add(Me.Label111)
-        Me.Groupb122.Controls.Add(Me.Quavirix_P06_08_01_Si_01_Si)
-        Me.Groupb122.Controls.Add(Me.Quavirix_P06_08_01_Si_01_No)
+        Me.Groupb122.Controls.Add(Me.Radio_P06_08_01_Si_01_Si)
+        Me.Groupb122.Controls.Add(Me.Radio_P06_08_01_Si_01_No)
         Me.Groupb122.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb122.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb122.Name = "Groupb122"
@@ -44,28 +44,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label111.Size = New System.Drawing.Size(316, 30)
         Me.Label111.TabIndex = 73
         Me.Label111.Text = "¿La hoja principal esté interrumpida por los pilares?"
-        Me.Quavirix_P06_08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_08_01_Si_01_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P06_08_01_Si_01_Si.Name = "Quavirix_P06_08_01_Si_01_Si"
-        Me.Quavirix_P06_08_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_08_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_08_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_08_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P06_08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_08_01_Si_01_No.Checked = True
-        Me.Quavirix_P06_08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_08_01_Si_01_No.Location = New System.Drawing.Point(16, 64)
-        Me.Quavirix_P06_08_01_Si_01_No.Name = "Quavirix_P06_08_01_Si_01_No"
-        Me.Quavirix_P06_08_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_08_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_08_01_Si_01_No.TabStop = True
-        Me.Quavirix_P06_08_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_08_01_Si_01_No.Text = "No"
+        Me.Radio_P06_08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_08_01_Si_01_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P06_08_01_Si_01_Si.Name = "Radio_P06_08_01_Si_01_Si"
+        Me.Radio_P06_08_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_08_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_08_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_08_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_08_01_Si_01_No.Checked = True
+        Me.Radio_P06_08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_08_01_Si_01_No.Location = New System.Drawing.Point(16, 64)
+        Me.Radio_P06_08_01_Si_01_No.Name = "Radio_P06_08_01_Si_01_No"
+        Me.Radio_P06_08_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_08_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_08_01_Si_01_No.TabStop = True
+        Me.Radio_P06_08_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_08_01_Si_01_No.Text = "No"
         Me.Panel_DB_HS_06_09.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_06_09.Controls.Add(Me.Label114)
         Me.Panel_DB_HS_06_09.Controls.Add(Me.Groupb127)
@@ -142,8 +142,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb133.Controls.Add(Me.Label130)
         Me.Groupb133.Controls.Add(Me.Label131)
         Me.Groupb133.Controls.Add(Me.Label132)
-        Me.Groupb133.Controls.Add(Me.Quavirix_P06_09_01_Si_03_Si)
-        Me.Groupb133.Controls.Add(Me.Quavirix_P06_09_01_Si_03_No)
+        Me.Groupb133.Controls.Add(Me.Radio_P06_09_01_Si_03_Si)
+        Me.Groupb133.Controls.Add(Me.Radio_P06_09_01_Si_03_No)
         Me.Groupb133.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb133.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb133.Name = "Groupb133"
@@ -200,28 +200,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label132.Size = New System.Drawing.Size(352, 32)
         Me.Label132.TabIndex = 73
         Me.Label132.Text = "¿Para la evacuación se dispondrá uno de los sistemas siguientes:?"
-        Me.Quavirix_P06_09_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_Si_03_Si.Checked = True
-        Me.Quavirix_P06_09_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_09_01_Si_03_Si.Location = New System.Drawing.Point(16, 186)
-        Me.Quavirix_P06_09_01_Si_03_Si.Name = "Quavirix_P06_09_01_Si_03_Si"
-        Me.Quavirix_P06_09_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_09_01_Si_03_Si.TabIndex = 0
-        Me.Quavirix_P06_09_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P06_09_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P06_09_01_Si_03_Si.Text = "Si"
-        Me.Quavirix_P06_09_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_09_01_Si_03_No.Location = New System.Drawing.Point(16, 202)
-        Me.Quavirix_P06_09_01_Si_03_No.Name = "Quavirix_P06_09_01_Si_03_No"
-        Me.Quavirix_P06_09_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_09_01_Si_03_No.TabIndex = 1
-        Me.Quavirix_P06_09_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P06_09_01_Si_03_No.Text = "No"
+        Me.Radio_P06_09_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_Si_03_Si.Checked = True
+        Me.Radio_P06_09_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_09_01_Si_03_Si.Location = New System.Drawing.Point(16, 186)
+        Me.Radio_P06_09_01_Si_03_Si.Name = "Radio_P06_09_01_Si_03_Si"
+        Me.Radio_P06_09_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_09_01_Si_03_Si.TabIndex = 0
+        Me.Radio_P06_09_01_Si_03_Si.TabStop = True
+        Me.Radio_P06_09_01_Si_03_Si.Tag = "1"
+        Me.Radio_P06_09_01_Si_03_Si.Text = "Si"
+        Me.Radio_P06_09_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_09_01_Si_03_No.Location = New System.Drawing.Point(16, 202)
+        Me.Radio_P06_09_01_Si_03_No.Name = "Radio_P06_09_01_Si_03_No"
+        Me.Radio_P06_09_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_09_01_Si_03_No.TabIndex = 1
+        Me.Radio_P06_09_01_Si_03_No.Tag = "2"
+        Me.Radio_P06_09_01_Si_03_No.Text = "No"
         Me.TPanel_P06_09_02.Alto_fijo = 217
         Me.TPanel_P06_09_02.Ancho_fijo = 378
         Me.TPanel_P06_09_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -242,9 +242,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb132.BorderColor = System.Drawing.Color.Black
         Me.Groupb132.Controls.Add(Me.Control_informacion_P06_09_01)
         Me.Groupb132.Controls.Add(Me.Control_advertencia_P06_09_02)
-        Me.Groupb132.Controls.Add(Me.Quavirix_P06_09_01_Si_02_Si)
+        Me.Groupb132.Controls.Add(Me.Radio_P06_09_01_Si_02_Si)
         Me.Groupb132.Controls.Add(Me.Label118)
-        Me.Groupb132.Controls.Add(Me.Quavirix_P06_09_01_Si_02_No)
+        Me.Groupb132.Controls.Add(Me.Radio_P06_09_01_Si_02_No)
         Me.Groupb132.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb132.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb132.Name = "Groupb132"
@@ -268,18 +268,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P06_09_02.Size = New System.Drawing.Size(25, 25)
         Me.Control_advertencia_P06_09_02.TabIndex = 155
         Me.Control_advertencia_P06_09_02.Visible = False
-        Me.Quavirix_P06_09_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_Si_02_Si.Checked = True
-        Me.Quavirix_P06_09_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_09_01_Si_02_Si.Location = New System.Drawing.Point(16, 186)
-        Me.Quavirix_P06_09_01_Si_02_Si.Name = "Quavirix_P06_09_01_Si_02_Si"
-        Me.Quavirix_P06_09_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_09_01_Si_02_Si.TabIndex = 152
-        Me.Quavirix_P06_09_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P06_09_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P06_09_01_Si_02_Si.Text = "Si"
+        Me.Radio_P06_09_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_Si_02_Si.Checked = True
+        Me.Radio_P06_09_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_09_01_Si_02_Si.Location = New System.Drawing.Point(16, 186)
+        Me.Radio_P06_09_01_Si_02_Si.Name = "Radio_P06_09_01_Si_02_Si"
+        Me.Radio_P06_09_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_09_01_Si_02_Si.TabIndex = 152
+        Me.Radio_P06_09_01_Si_02_Si.TabStop = True
+        Me.Radio_P06_09_01_Si_02_Si.Tag = "1"
+        Me.Radio_P06_09_01_Si_02_Si.Text = "Si"
         Me.Label118.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label118.Location = New System.Drawing.Point(8, 12)
         Me.Label118.Name = "Label118"
@@ -291,16 +291,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
                            " como mínimo a 10 cm del fondo y al menos 3 cm por encima del punto más alto de" & _
                            "l sistema de evacuación (Véase la figura 2.10 en la info) y cuando se disponga " & _
                            "una lámina, ésta se introducirá en la hoja interior en todo su espesor?"
-        Me.Quavirix_P06_09_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_09_01_Si_02_No.Location = New System.Drawing.Point(16, 202)
-        Me.Quavirix_P06_09_01_Si_02_No.Name = "Quavirix_P06_09_01_Si_02_No"
-        Me.Quavirix_P06_09_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_09_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P06_09_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P06_09_01_Si_02_No.Text = "No"
+        Me.Radio_P06_09_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_09_01_Si_02_No.Location = New System.Drawing.Point(16, 202)
+        Me.Radio_P06_09_01_Si_02_No.Name = "Radio_P06_09_01_Si_02_No"
+        Me.Radio_P06_09_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_09_01_Si_02_No.TabIndex = 1
+        Me.Radio_P06_09_01_Si_02_No.Tag = "2"
+        Me.Radio_P06_09_01_Si_02_No.Text = "No"
         Me.TPanel_P06_09_01.Alto_fijo = 91
         Me.TPanel_P06_09_01.Ancho_fijo = 378
         Me.TPanel_P06_09_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -320,9 +320,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb130.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb130.BorderColor = System.Drawing.Color.Black
         Me.Groupb130.Controls.Add(Me.Control_advertencia_P06_09_01)
-        Me.Groupb130.Controls.Add(Me.Quavirix_P06_09_01_Si_01_Si)
+        Me.Groupb130.Controls.Add(Me.Radio_P06_09_01_Si_01_Si)
         Me.Groupb130.Controls.Add(Me.Label115)
-        Me.Groupb130.Controls.Add(Me.Quavirix_P06_09_01_Si_01_No)
+        Me.Groupb130.Controls.Add(Me.Radio_P06_09_01_Si_01_No)
         Me.Groupb130.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb130.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb130.Name = "Groupb130"
@@ -339,18 +339,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P06_09_01.Size = New System.Drawing.Size(25, 25)
         Me.Control_advertencia_P06_09_01.TabIndex = 155
         Me.Control_advertencia_P06_09_01.Visible = False
-        Me.Quavirix_P06_09_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_09_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_09_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P06_09_01_Si_01_Si.Name = "Quavirix_P06_09_01_Si_01_Si"
-        Me.Quavirix_P06_09_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_09_01_Si_01_Si.TabIndex = 152
-        Me.Quavirix_P06_09_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_09_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_09_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_09_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_Si_01_Si.Checked = True
+        Me.Radio_P06_09_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_09_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P06_09_01_Si_01_Si.Name = "Radio_P06_09_01_Si_01_Si"
+        Me.Radio_P06_09_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_09_01_Si_01_Si.TabIndex = 152
+        Me.Radio_P06_09_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_09_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_09_01_Si_01_Si.Text = "Si"
         Me.Label115.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label115.Location = New System.Drawing.Point(8, 12)
         Me.Label115.Name = "Label115"
@@ -359,21 +359,21 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label115.Text = "¿En los puntos en los que la cámara quede interrumpida por un forjado o un dintel" & _
                            " se dispondrá un sistema de recogida y evacuación del agua filtrada o condensad" & _
                            "a en la misma?"
-        Me.Quavirix_P06_09_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_09_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P06_09_01_Si_01_No.Name = "Quavirix_P06_09_01_Si_01_No"
-        Me.Quavirix_P06_09_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_09_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_09_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_09_01_Si_01_No.Text = "No"
+        Me.Radio_P06_09_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_09_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P06_09_01_Si_01_No.Name = "Radio_P06_09_01_Si_01_No"
+        Me.Radio_P06_09_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_09_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_09_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_09_01_Si_01_No.Text = "No"
         Me.Groupb131.BorderColor = System.Drawing.Color.Black
         Me.Groupb131.Controls.Add(Me.Control_interrogacion_P06_09_01)
         Me.Groupb131.Controls.Add(Me.Label116)
-        Me.Groupb131.Controls.Add(Me.Quavirix_P06_09_01_Si)
-        Me.Groupb131.Controls.Add(Me.Quavirix_P06_09_01_No)
+        Me.Groupb131.Controls.Add(Me.Radio_P06_09_01_Si)
+        Me.Groupb131.Controls.Add(Me.Radio_P06_09_01_No)
         Me.Groupb131.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb131.Location = New System.Drawing.Point(4, 20)
         Me.Groupb131.Name = "Groupb131"
@@ -398,26 +398,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label116.TabIndex = 0
         Me.Label116.Text = "¿En el proyecto existen encuentros de la cámara de aire ventilada con los forjado" & _
                            "s y los dinteles?"
-        Me.Quavirix_P06_09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_Si.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P06_09_01_Si.Name = "Quavirix_P06_09_01_Si"
-        Me.Quavirix_P06_09_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_09_01_Si.TabIndex = 3
-        Me.Quavirix_P06_09_01_Si.Tag = "1"
-        Me.Quavirix_P06_09_01_Si.Text = "Si"
-        Me.Quavirix_P06_09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_09_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_09_01_No.Checked = True
-        Me.Quavirix_P06_09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_09_01_No.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P06_09_01_No.Name = "Quavirix_P06_09_01_No"
-        Me.Quavirix_P06_09_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_09_01_No.TabIndex = 2
-        Me.Quavirix_P06_09_01_No.TabStop = True
-        Me.Quavirix_P06_09_01_No.Tag = "2"
-        Me.Quavirix_P06_09_01_No.Text = "No"
+        Me.Radio_P06_09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_Si.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P06_09_01_Si.Name = "Radio_P06_09_01_Si"
+        Me.Radio_P06_09_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_09_01_Si.TabIndex = 3
+        Me.Radio_P06_09_01_Si.Tag = "1"
+        Me.Radio_P06_09_01_Si.Text = "Si"
+        Me.Radio_P06_09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_09_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_09_01_No.Checked = True
+        Me.Radio_P06_09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_09_01_No.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P06_09_01_No.Name = "Radio_P06_09_01_No"
+        Me.Radio_P06_09_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_09_01_No.TabIndex = 2
+        Me.Radio_P06_09_01_No.TabStop = True
+        Me.Radio_P06_09_01_No.Tag = "2"
+        Me.Radio_P06_09_01_No.Text = "No"
         Me.Panel_DB_HS_06_10.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_06_10.Controls.Add(Me.Label119)
         Me.Panel_DB_HS_06_10.Controls.Add(Me.Groupb134)
@@ -514,8 +514,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb137.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb137.BorderColor = System.Drawing.Color.Black
         Me.Groupb137.Controls.Add(Me.Label120)
-        Me.Groupb137.Controls.Add(Me.Quavirix_P06_10_01_Si_01_Si)
-        Me.Groupb137.Controls.Add(Me.Quavirix_P06_10_01_Si_01_No)
+        Me.Groupb137.Controls.Add(Me.Radio_P06_10_01_Si_01_Si)
+        Me.Groupb137.Controls.Add(Me.Radio_P06_10_01_Si_01_No)
         Me.Groupb137.Controls.Add(Me.TPanel_P06_10_01_01)
         Me.Groupb137.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb137.Location = New System.Drawing.Point(-1, -8)
@@ -531,28 +531,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label120.TabIndex = 73
         Me.Label120.Text = "¿Las carpinterías están retranqueadas respecto del paramento exterior de la fach" & _
                            "ada?"
-        Me.Quavirix_P06_10_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_10_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_10_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_10_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_10_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P06_10_01_Si_01_Si.Name = "Quavirix_P06_10_01_Si_01_Si"
-        Me.Quavirix_P06_10_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_10_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_10_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_10_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P06_10_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_10_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_10_01_Si_01_No.Checked = True
-        Me.Quavirix_P06_10_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_10_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_10_01_Si_01_No.Location = New System.Drawing.Point(16, 162)
-        Me.Quavirix_P06_10_01_Si_01_No.Name = "Quavirix_P06_10_01_Si_01_No"
-        Me.Quavirix_P06_10_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_10_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_10_01_Si_01_No.TabStop = True
-        Me.Quavirix_P06_10_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_10_01_Si_01_No.Text = "No"
+        Me.Radio_P06_10_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_10_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_10_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_10_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_10_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P06_10_01_Si_01_Si.Name = "Radio_P06_10_01_Si_01_Si"
+        Me.Radio_P06_10_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_10_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_10_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_10_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_10_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_10_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_10_01_Si_01_No.Checked = True
+        Me.Radio_P06_10_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_10_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_10_01_Si_01_No.Location = New System.Drawing.Point(16, 162)
+        Me.Radio_P06_10_01_Si_01_No.Name = "Radio_P06_10_01_Si_01_No"
+        Me.Radio_P06_10_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_10_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_10_01_Si_01_No.TabStop = True
+        Me.Radio_P06_10_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_10_01_Si_01_No.Text = "No"
         Me.TPanel_P06_10_01_01.Alto_fijo = 99
         Me.TPanel_P06_10_01_01.Ancho_fijo = 358
         Me.TPanel_P06_10_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))

@@ -13,8 +13,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb141.BorderColor = System.Drawing.Color.Black
         Groupb141.Controls.Add(Me.Control_advertencia_P06_10_01)
         Groupb141.Controls.Add(Me.Label121)
-        Groupb141.Controls.Add(Me.Quavirix_P06_10_01_Si_01_Si_01_Si)
-        Groupb141.Controls.Add(Me.Quavirix_P06_10_01_Si_01_Si_01_No)
+        Groupb141.Controls.Add(Me.Radio_P06_10_01_Si_01_Si_01_Si)
+        Groupb141.Controls.Add(Me.Radio_P06_10_01_Si_01_Si_01_No)
         Groupb141.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb141.Location = New System.Drawing.Point(-1, -8)
         Groupb141.Name = "Groupb141"
@@ -39,28 +39,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label121.Text = "¿Se dispondrá precerco y se colocará una barrera impermeable en las jambas entre " &
 "la hoja principal y el precerco, o en su caso el cerco, prolongada 10 cm hacia e" &
 "l interior del muro (Véase la figura 2.11)?"
-        Quavirix_P06_10_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_10_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_10_01_Si_01_Si_01_Si.Checked = True
-        Quavirix_P06_10_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_10_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_10_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
-        Quavirix_P06_10_01_Si_01_Si_01_Si.Name = "Quavirix_P06_10_01_Si_01_Si_01_Si"
-        Quavirix_P06_10_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_10_01_Si_01_Si_01_Si.TabIndex = 0
-        Quavirix_P06_10_01_Si_01_Si_01_Si.TabStop = True
-        Quavirix_P06_10_01_Si_01_Si_01_Si.Tag = "1"
-        Quavirix_P06_10_01_Si_01_Si_01_Si.Text = "Si"
-        Quavirix_P06_10_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_10_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_10_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_10_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_10_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 86)
-        Quavirix_P06_10_01_Si_01_Si_01_No.Name = "Quavirix_P06_10_01_Si_01_Si_01_No"
-        Quavirix_P06_10_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_10_01_Si_01_Si_01_No.TabIndex = 1
-        Quavirix_P06_10_01_Si_01_Si_01_No.Tag = "2"
-        Quavirix_P06_10_01_Si_01_Si_01_No.Text = "No"
+        Radio_P06_10_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_10_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_10_01_Si_01_Si_01_Si.Checked = True
+        Radio_P06_10_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_10_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_10_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
+        Radio_P06_10_01_Si_01_Si_01_Si.Name = "Radio_P06_10_01_Si_01_Si_01_Si"
+        Radio_P06_10_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_10_01_Si_01_Si_01_Si.TabIndex = 0
+        Radio_P06_10_01_Si_01_Si_01_Si.TabStop = True
+        Radio_P06_10_01_Si_01_Si_01_Si.Tag = "1"
+        Radio_P06_10_01_Si_01_Si_01_Si.Text = "Si"
+        Radio_P06_10_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_10_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_10_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_10_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_10_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 86)
+        Radio_P06_10_01_Si_01_Si_01_No.Name = "Radio_P06_10_01_Si_01_Si_01_No"
+        Radio_P06_10_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_10_01_Si_01_Si_01_No.TabIndex = 1
+        Radio_P06_10_01_Si_01_Si_01_No.Tag = "2"
+        Radio_P06_10_01_Si_01_Si_01_No.Text = "No"
         TPanel_P06_10_02.Alto_fijo = 151
         TPanel_P06_10_02.Ancho_fijo = 378
         TPanel_P06_10_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -80,9 +80,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb139.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb139.BorderColor = System.Drawing.Color.Black
         Groupb139.Controls.Add(Me.Control_advertencia_P06_10_02)
-        Groupb139.Controls.Add(Me.Quavirix_P06_10_01_Si_02_Si)
+        Groupb139.Controls.Add(Me.Radio_P06_10_01_Si_02_Si)
         Groupb139.Controls.Add(Me.Label127)
-        Groupb139.Controls.Add(Me.Quavirix_P06_10_01_Si_02_No)
+        Groupb139.Controls.Add(Me.Radio_P06_10_01_Si_02_No)
         Groupb139.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb139.Location = New System.Drawing.Point(-1, -8)
         Groupb139.Name = "Groupb139"
@@ -99,18 +99,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_advertencia_P06_10_02.Size = New System.Drawing.Size(25, 25)
         Control_advertencia_P06_10_02.TabIndex = 155
         Control_advertencia_P06_10_02.Visible = False
-        Quavirix_P06_10_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_10_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_10_01_Si_02_Si.Checked = True
-        Quavirix_P06_10_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_10_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_10_01_Si_02_Si.Location = New System.Drawing.Point(16, 120)
-        Quavirix_P06_10_01_Si_02_Si.Name = "Quavirix_P06_10_01_Si_02_Si"
-        Quavirix_P06_10_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_10_01_Si_02_Si.TabIndex = 152
-        Quavirix_P06_10_01_Si_02_Si.TabStop = True
-        Quavirix_P06_10_01_Si_02_Si.Tag = "1"
-        Quavirix_P06_10_01_Si_02_Si.Text = "Si"
+        Radio_P06_10_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_10_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_10_01_Si_02_Si.Checked = True
+        Radio_P06_10_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_10_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_10_01_Si_02_Si.Location = New System.Drawing.Point(16, 120)
+        Radio_P06_10_01_Si_02_Si.Name = "Radio_P06_10_01_Si_02_Si"
+        Radio_P06_10_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_10_01_Si_02_Si.TabIndex = 152
+        Radio_P06_10_01_Si_02_Si.TabStop = True
+        Radio_P06_10_01_Si_02_Si.Tag = "1"
+        Radio_P06_10_01_Si_02_Si.Text = "Si"
         Label127.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label127.Location = New System.Drawing.Point(8, 12)
         Label127.Name = "Label127"
@@ -121,20 +121,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 "mente inferior al mismo y se dispondrá un goterón en el dintel para evitar que e" &
 "l agua de lluvia discurra por la parte inferior del dintel hacia la carpintería o" &
 " se adoptarán soluciones que produzcan los mismos efectos?"
-        Quavirix_P06_10_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_10_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_10_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_10_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_10_01_Si_02_No.Location = New System.Drawing.Point(16, 136)
-        Quavirix_P06_10_01_Si_02_No.Name = "Quavirix_P06_10_01_Si_02_No"
-        Quavirix_P06_10_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_10_01_Si_02_No.TabIndex = 1
-        Quavirix_P06_10_01_Si_02_No.Tag = "2"
-        Quavirix_P06_10_01_Si_02_No.Text = "No"
+        Radio_P06_10_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_10_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_10_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_10_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_10_01_Si_02_No.Location = New System.Drawing.Point(16, 136)
+        Radio_P06_10_01_Si_02_No.Name = "Radio_P06_10_01_Si_02_No"
+        Radio_P06_10_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_10_01_Si_02_No.TabIndex = 1
+        Radio_P06_10_01_Si_02_No.Tag = "2"
+        Radio_P06_10_01_Si_02_No.Text = "No"
         Groupb140.BorderColor = System.Drawing.Color.Black
         Groupb140.Controls.Add(Me.Label133)
-        Groupb140.Controls.Add(Me.Quavirix_P06_10_01_Si)
-        Groupb140.Controls.Add(Me.Quavirix_P06_10_01_No)
+        Groupb140.Controls.Add(Me.Radio_P06_10_01_Si)
+        Groupb140.Controls.Add(Me.Radio_P06_10_01_No)
         Groupb140.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb140.Location = New System.Drawing.Point(4, 20)
         Groupb140.Name = "Groupb140"
@@ -148,26 +148,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label133.Size = New System.Drawing.Size(332, 30)
         Label133.TabIndex = 0
         Label133.Text = "¿En el proyecto existen encuentros de la fachada con la carpintería?"
-        Quavirix_P06_10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_10_01_Si.Location = New System.Drawing.Point(16, 74)
-        Quavirix_P06_10_01_Si.Name = "Quavirix_P06_10_01_Si"
-        Quavirix_P06_10_01_Si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_10_01_Si.TabIndex = 3
-        Quavirix_P06_10_01_Si.Tag = "1"
-        Quavirix_P06_10_01_Si.Text = "Si"
-        Quavirix_P06_10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_10_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_10_01_No.Checked = True
-        Quavirix_P06_10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_10_01_No.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P06_10_01_No.Name = "Quavirix_P06_10_01_No"
-        Quavirix_P06_10_01_No.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_10_01_No.TabIndex = 2
-        Quavirix_P06_10_01_No.TabStop = True
-        Quavirix_P06_10_01_No.Tag = "2"
-        Quavirix_P06_10_01_No.Text = "No"
+        Radio_P06_10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_10_01_Si.Location = New System.Drawing.Point(16, 74)
+        Radio_P06_10_01_Si.Name = "Radio_P06_10_01_Si"
+        Radio_P06_10_01_Si.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_10_01_Si.TabIndex = 3
+        Radio_P06_10_01_Si.Tag = "1"
+        Radio_P06_10_01_Si.Text = "Si"
+        Radio_P06_10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_10_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_10_01_No.Checked = True
+        Radio_P06_10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_10_01_No.Location = New System.Drawing.Point(16, 90)
+        Radio_P06_10_01_No.Name = "Radio_P06_10_01_No"
+        Radio_P06_10_01_No.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_10_01_No.TabIndex = 2
+        Radio_P06_10_01_No.TabStop = True
+        Radio_P06_10_01_No.Tag = "2"
+        Radio_P06_10_01_No.Text = "No"
         Panel_DB_HS_06_11.BackColor = System.Drawing.Color.White
         Panel_DB_HS_06_11.Controls.Add(Me.Label123)
         Panel_DB_HS_06_11.Controls.Add(Me.Groupb138)
@@ -237,9 +237,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb148.BorderColor = System.Drawing.Color.Black
         Groupb148.Controls.Add(Me.Control_informacion_P06_11_02)
         Groupb148.Controls.Add(Me.Control_advertencia_P06_11_03)
-        Groupb148.Controls.Add(Me.Quavirix_P06_11_03_Si)
+        Groupb148.Controls.Add(Me.Radio_P06_11_03_Si)
         Groupb148.Controls.Add(Me.Label135)
-        Groupb148.Controls.Add(Me.Quavirix_P06_11_03_No)
+        Groupb148.Controls.Add(Me.Radio_P06_11_03_No)
         Groupb148.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb148.Location = New System.Drawing.Point(-1, -8)
         Groupb148.Name = "Groupb148"
@@ -263,18 +263,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_advertencia_P06_11_03.Size = New System.Drawing.Size(25, 25)
         Control_advertencia_P06_11_03.TabIndex = 155
         Control_advertencia_P06_11_03.Visible = False
-        Quavirix_P06_11_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_03_Si.Checked = True
-        Quavirix_P06_11_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_03_Si.Location = New System.Drawing.Point(16, 74)
-        Quavirix_P06_11_03_Si.Name = "Quavirix_P06_11_03_Si"
-        Quavirix_P06_11_03_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_03_Si.TabIndex = 152
-        Quavirix_P06_11_03_Si.TabStop = True
-        Quavirix_P06_11_03_Si.Tag = "1"
-        Quavirix_P06_11_03_Si.Text = "Si"
+        Radio_P06_11_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_03_Si.Checked = True
+        Radio_P06_11_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_03_Si.Location = New System.Drawing.Point(16, 74)
+        Radio_P06_11_03_Si.Name = "Radio_P06_11_03_Si"
+        Radio_P06_11_03_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_03_Si.TabIndex = 152
+        Radio_P06_11_03_Si.TabStop = True
+        Radio_P06_11_03_Si.Tag = "1"
+        Radio_P06_11_03_Si.Text = "Si"
         Label135.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label135.Location = New System.Drawing.Point(8, 12)
         Label135.Name = "Label135"
@@ -283,16 +283,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label135.Text = "¿El vierteaguas dispondrá de un goterón en la cara inferior del saliente, separad" &
 "o del paramento exterior de la fachada al menos 2 cm, y su entrega lateral en la " &
 "jamba debe ser de 2 cm como mínimo? (Véase la figura 2.12 en la info)"
-        Quavirix_P06_11_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_03_No.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P06_11_03_No.Name = "Quavirix_P06_11_03_No"
-        Quavirix_P06_11_03_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_03_No.TabIndex = 1
-        Quavirix_P06_11_03_No.Tag = "2"
-        Quavirix_P06_11_03_No.Text = "No"
+        Radio_P06_11_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_03_No.Location = New System.Drawing.Point(16, 90)
+        Radio_P06_11_03_No.Name = "Radio_P06_11_03_No"
+        Radio_P06_11_03_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_03_No.TabIndex = 1
+        Radio_P06_11_03_No.Tag = "2"
+        Radio_P06_11_03_No.Text = "No"
         TPanel_P06_11_01.Alto_fijo = 161
         TPanel_P06_11_01.Ancho_fijo = 378
         TPanel_P06_11_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -312,9 +312,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb147.BorderColor = System.Drawing.Color.Black
         Groupb147.Controls.Add(Me.Control_informacion_P06_11_01)
         Groupb147.Controls.Add(Me.Control_advertencia_P06_11_01)
-        Groupb147.Controls.Add(Me.Quavirix_P06_11_01_Si)
+        Groupb147.Controls.Add(Me.Radio_P06_11_01_Si)
         Groupb147.Controls.Add(Me.Label134)
-        Groupb147.Controls.Add(Me.Quavirix_P06_11_01_No)
+        Groupb147.Controls.Add(Me.Radio_P06_11_01_No)
         Groupb147.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb147.Location = New System.Drawing.Point(-1, -8)
         Groupb147.Name = "Groupb147"
@@ -338,18 +338,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_advertencia_P06_11_01.Size = New System.Drawing.Size(25, 25)
         Control_advertencia_P06_11_01.TabIndex = 155
         Control_advertencia_P06_11_01.Visible = False
-        Quavirix_P06_11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_01_Si.Checked = True
-        Quavirix_P06_11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_01_Si.Location = New System.Drawing.Point(16, 130)
-        Quavirix_P06_11_01_Si.Name = "Quavirix_P06_11_01_Si"
-        Quavirix_P06_11_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_01_Si.TabIndex = 152
-        Quavirix_P06_11_01_Si.TabStop = True
-        Quavirix_P06_11_01_Si.Tag = "1"
-        Quavirix_P06_11_01_Si.Text = "Si"
+        Radio_P06_11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_01_Si.Checked = True
+        Radio_P06_11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_01_Si.Location = New System.Drawing.Point(16, 130)
+        Radio_P06_11_01_Si.Name = "Radio_P06_11_01_Si"
+        Radio_P06_11_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_01_Si.TabIndex = 152
+        Radio_P06_11_01_Si.TabStop = True
+        Radio_P06_11_01_Si.Tag = "1"
+        Radio_P06_11_01_Si.Text = "Si"
         Label134.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label134.Location = New System.Drawing.Point(8, 12)
         Label134.Name = "Label134"
@@ -360,16 +360,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 " que se prolongue por la parte trasera y por ambos lados del vierteaguas y que te" &
 "nga una pendiente hacia el exterior de 10º como mínimo? (Véase la figura 2.12 en " &
 "la info)"
-        Quavirix_P06_11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_01_No.Location = New System.Drawing.Point(16, 146)
-        Quavirix_P06_11_01_No.Name = "Quavirix_P06_11_01_No"
-        Quavirix_P06_11_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_01_No.TabIndex = 1
-        Quavirix_P06_11_01_No.Tag = "2"
-        Quavirix_P06_11_01_No.Text = "No"
+        Radio_P06_11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_01_No.Location = New System.Drawing.Point(16, 146)
+        Radio_P06_11_01_No.Name = "Radio_P06_11_01_No"
+        Radio_P06_11_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_01_No.TabIndex = 1
+        Radio_P06_11_01_No.Tag = "2"
+        Radio_P06_11_01_No.Text = "No"
         TPanel_P06_11_02.Alto_fijo = 161
         TPanel_P06_11_02.Ancho_fijo = 378
         TPanel_P06_11_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -388,8 +388,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb144.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb144.BorderColor = System.Drawing.Color.Black
         Groupb144.Controls.Add(Me.Label124)
-        Groupb144.Controls.Add(Me.Quavirix_P06_11_02_Si)
-        Groupb144.Controls.Add(Me.Quavirix_P06_11_02_No)
+        Groupb144.Controls.Add(Me.Radio_P06_11_02_Si)
+        Groupb144.Controls.Add(Me.Radio_P06_11_02_No)
         Groupb144.Controls.Add(Me.TPanel_P06_11_02_01)
         Groupb144.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb144.Location = New System.Drawing.Point(-1, -8)
@@ -404,28 +404,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label124.Size = New System.Drawing.Size(336, 18)
         Label124.TabIndex = 73
         Label124.Text = "¿Existen juntas de piezas con goterón?"
-        Quavirix_P06_11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_02_Si.Location = New System.Drawing.Point(16, 34)
-        Quavirix_P06_11_02_Si.Name = "Quavirix_P06_11_02_Si"
-        Quavirix_P06_11_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_02_Si.TabIndex = 0
-        Quavirix_P06_11_02_Si.Tag = "1"
-        Quavirix_P06_11_02_Si.Text = "Si"
-        Quavirix_P06_11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_02_No.Checked = True
-        Quavirix_P06_11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_02_No.Location = New System.Drawing.Point(16, 146)
-        Quavirix_P06_11_02_No.Name = "Quavirix_P06_11_02_No"
-        Quavirix_P06_11_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_02_No.TabIndex = 1
-        Quavirix_P06_11_02_No.TabStop = True
-        Quavirix_P06_11_02_No.Tag = "2"
-        Quavirix_P06_11_02_No.Text = "No"
+        Radio_P06_11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_02_Si.Location = New System.Drawing.Point(16, 34)
+        Radio_P06_11_02_Si.Name = "Radio_P06_11_02_Si"
+        Radio_P06_11_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_02_Si.TabIndex = 0
+        Radio_P06_11_02_Si.Tag = "1"
+        Radio_P06_11_02_Si.Text = "Si"
+        Radio_P06_11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_02_No.Checked = True
+        Radio_P06_11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_02_No.Location = New System.Drawing.Point(16, 146)
+        Radio_P06_11_02_No.Name = "Radio_P06_11_02_No"
+        Radio_P06_11_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_02_No.TabIndex = 1
+        Radio_P06_11_02_No.TabStop = True
+        Radio_P06_11_02_No.Tag = "2"
+        Radio_P06_11_02_No.Text = "No"
         TPanel_P06_11_02_01.Alto_fijo = 91
         TPanel_P06_11_02_01.Ancho_fijo = 358
         TPanel_P06_11_02_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -446,8 +446,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb145.BorderColor = System.Drawing.Color.Black
         Groupb145.Controls.Add(Me.Control_advertencia_P06_11_02)
         Groupb145.Controls.Add(Me.Label125)
-        Groupb145.Controls.Add(Me.Quavirix_P06_11_02_Si_01_Si)
-        Groupb145.Controls.Add(Me.Quavirix_P06_11_02_Si_01_No)
+        Groupb145.Controls.Add(Me.Radio_P06_11_02_Si_01_Si)
+        Groupb145.Controls.Add(Me.Radio_P06_11_02_Si_01_No)
         Groupb145.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb145.Location = New System.Drawing.Point(-1, -8)
         Groupb145.Name = "Groupb145"
@@ -471,28 +471,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label125.TabIndex = 73
         Label125.Text = "¿La junta de las piezas con goterón tendrá la forma del mismo para no crear a tra" &
 "vés de ella un puente hacia la fachada?"
-        Quavirix_P06_11_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_02_Si_01_Si.Checked = True
-        Quavirix_P06_11_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Quavirix_P06_11_02_Si_01_Si.Name = "Quavirix_P06_11_02_Si_01_Si"
-        Quavirix_P06_11_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_02_Si_01_Si.TabIndex = 0
-        Quavirix_P06_11_02_Si_01_Si.TabStop = True
-        Quavirix_P06_11_02_Si_01_Si.Tag = "1"
-        Quavirix_P06_11_02_Si_01_Si.Text = "Si"
-        Quavirix_P06_11_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P06_11_02_Si_01_No.Name = "Quavirix_P06_11_02_Si_01_No"
-        Quavirix_P06_11_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_02_Si_01_No.TabIndex = 1
-        Quavirix_P06_11_02_Si_01_No.Tag = "2"
-        Quavirix_P06_11_02_Si_01_No.Text = "No"
+        Radio_P06_11_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_02_Si_01_Si.Checked = True
+        Radio_P06_11_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Radio_P06_11_02_Si_01_Si.Name = "Radio_P06_11_02_Si_01_Si"
+        Radio_P06_11_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_02_Si_01_Si.TabIndex = 0
+        Radio_P06_11_02_Si_01_Si.TabStop = True
+        Radio_P06_11_02_Si_01_Si.Tag = "1"
+        Radio_P06_11_02_Si_01_Si.Text = "Si"
+        Radio_P06_11_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Radio_P06_11_02_Si_01_No.Name = "Radio_P06_11_02_Si_01_No"
+        Radio_P06_11_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_02_Si_01_No.TabIndex = 1
+        Radio_P06_11_02_Si_01_No.Tag = "2"
+        Radio_P06_11_02_Si_01_No.Text = "No"
         TPanel_P06_11_04.Alto_fijo = 105
         TPanel_P06_11_04.Ancho_fijo = 378
         TPanel_P06_11_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -511,9 +511,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb146.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb146.BorderColor = System.Drawing.Color.Black
         Groupb146.Controls.Add(Me.Control_advertencia_P06_11_04)
-        Groupb146.Controls.Add(Me.Quavirix_P06_11_04_Si)
+        Groupb146.Controls.Add(Me.Radio_P06_11_04_Si)
         Groupb146.Controls.Add(Me.Label126)
-        Groupb146.Controls.Add(Me.Quavirix_P06_11_04_No)
+        Groupb146.Controls.Add(Me.Radio_P06_11_04_No)
         Groupb146.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb146.Location = New System.Drawing.Point(-1, -8)
         Groupb146.Name = "Groupb146"
@@ -530,18 +530,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_advertencia_P06_11_04.Size = New System.Drawing.Size(25, 25)
         Control_advertencia_P06_11_04.TabIndex = 155
         Control_advertencia_P06_11_04.Visible = False
-        Quavirix_P06_11_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_04_Si.Checked = True
-        Quavirix_P06_11_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_04_Si.Location = New System.Drawing.Point(16, 74)
-        Quavirix_P06_11_04_Si.Name = "Quavirix_P06_11_04_Si"
-        Quavirix_P06_11_04_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_04_Si.TabIndex = 152
-        Quavirix_P06_11_04_Si.TabStop = True
-        Quavirix_P06_11_04_Si.Tag = "1"
-        Quavirix_P06_11_04_Si.Text = "Si"
+        Radio_P06_11_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_04_Si.Checked = True
+        Radio_P06_11_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_04_Si.Location = New System.Drawing.Point(16, 74)
+        Radio_P06_11_04_Si.Name = "Radio_P06_11_04_Si"
+        Radio_P06_11_04_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_04_Si.TabIndex = 152
+        Radio_P06_11_04_Si.TabStop = True
+        Radio_P06_11_04_Si.Tag = "1"
+        Radio_P06_11_04_Si.Text = "Si"
         Label126.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label126.Location = New System.Drawing.Point(8, 12)
         Label126.Name = "Label126"
@@ -550,16 +550,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label126.Text = "¿Se sellará la junta entre el cerco y el muro con un cordón que debe estar introd" &
 "ucido en un llagueado practicado en el muro de forma que quede encajado entre dos" &
 " bordes paralelos?"
-        Quavirix_P06_11_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_11_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_11_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
-        Quavirix_P06_11_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P06_11_04_No.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P06_11_04_No.Name = "Quavirix_P06_11_04_No"
-        Quavirix_P06_11_04_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P06_11_04_No.TabIndex = 1
-        Quavirix_P06_11_04_No.Tag = "2"
-        Quavirix_P06_11_04_No.Text = "No"
+        Radio_P06_11_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_11_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_11_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Standard
+        Radio_P06_11_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P06_11_04_No.Location = New System.Drawing.Point(16, 90)
+        Radio_P06_11_04_No.Name = "Radio_P06_11_04_No"
+        Radio_P06_11_04_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P06_11_04_No.TabIndex = 1
+        Radio_P06_11_04_No.Tag = "2"
+        Radio_P06_11_04_No.Text = "No"
         Panel_DB_HS_06_12.BackColor = System.Drawing.Color.White
         Panel_DB_HS_06_12.Controls.Add(Me.Label136)
         Panel_DB_HS_06_12.Controls.Add(Me.Groupb149)

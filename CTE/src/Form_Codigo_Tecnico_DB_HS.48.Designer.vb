@@ -69,9 +69,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb153.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb153.BorderColor = System.Drawing.Color.Black
         Me.Groupb153.Controls.Add(Me.Control_advertencia_P06_12_03)
-        Me.Groupb153.Controls.Add(Me.Quavirix_P06_12_01_Si_03_Si)
+        Me.Groupb153.Controls.Add(Me.Radio_P06_12_01_Si_03_Si)
         Me.Groupb153.Controls.Add(Me.Label138)
-        Me.Groupb153.Controls.Add(Me.Quavirix_P06_12_01_Si_03_No)
+        Me.Groupb153.Controls.Add(Me.Radio_P06_12_01_Si_03_No)
         Me.Groupb153.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb153.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb153.Name = "Groupb153"
@@ -88,18 +88,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P06_12_03.Size = New System.Drawing.Size(25, 25)
         Me.Control_advertencia_P06_12_03.TabIndex = 155
         Me.Control_advertencia_P06_12_03.Visible = False
-        Me.Quavirix_P06_12_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_Si_03_Si.Checked = True
-        Me.Quavirix_P06_12_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_12_01_Si_03_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P06_12_01_Si_03_Si.Name = "Quavirix_P06_12_01_Si_03_Si"
-        Me.Quavirix_P06_12_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_12_01_Si_03_Si.TabIndex = 152
-        Me.Quavirix_P06_12_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P06_12_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P06_12_01_Si_03_Si.Text = "Si"
+        Me.Radio_P06_12_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_Si_03_Si.Checked = True
+        Me.Radio_P06_12_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_12_01_Si_03_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P06_12_01_Si_03_Si.Name = "Radio_P06_12_01_Si_03_Si"
+        Me.Radio_P06_12_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_12_01_Si_03_Si.TabIndex = 152
+        Me.Radio_P06_12_01_Si_03_Si.TabStop = True
+        Me.Radio_P06_12_01_Si_03_Si.Tag = "1"
+        Me.Radio_P06_12_01_Si_03_Si.Text = "Si"
         Me.Label138.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label138.Location = New System.Drawing.Point(8, 12)
         Me.Label138.Name = "Label138"
@@ -108,16 +108,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label138.Text = "¿Se dispondrán juntas de dilatación cada dos piezas cuando sean de piedra o prefab" & _
             "ricadas y cada 2 m cuando sean cerámicas y las juntas entre las albardillas se re" & _
             "alizarán de tal manera que sean impermeables con un sellado adecuado?"
-        Me.Quavirix_P06_12_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_12_01_Si_03_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P06_12_01_Si_03_No.Name = "Quavirix_P06_12_01_Si_03_No"
-        Me.Quavirix_P06_12_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_12_01_Si_03_No.TabIndex = 1
-        Me.Quavirix_P06_12_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P06_12_01_Si_03_No.Text = "No"
+        Me.Radio_P06_12_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_12_01_Si_03_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P06_12_01_Si_03_No.Name = "Radio_P06_12_01_Si_03_No"
+        Me.Radio_P06_12_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_12_01_Si_03_No.TabIndex = 1
+        Me.Radio_P06_12_01_Si_03_No.Tag = "2"
+        Me.Radio_P06_12_01_Si_03_No.Text = "No"
         Me.TPanel_P06_12_02.Alto_fijo = CType(147, Short)
         Me.TPanel_P06_12_02.Ancho_fijo = CType(378, Short)
         Me.TPanel_P06_12_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -137,9 +137,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb152.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb152.BorderColor = System.Drawing.Color.Black
         Me.Groupb152.Controls.Add(Me.Control_advertencia_P06_12_02)
-        Me.Groupb152.Controls.Add(Me.Quavirix_P06_12_01_Si_02_Si)
+        Me.Groupb152.Controls.Add(Me.Radio_P06_12_01_Si_02_Si)
         Me.Groupb152.Controls.Add(Me.Label137)
-        Me.Groupb152.Controls.Add(Me.Quavirix_P06_12_01_Si_02_No)
+        Me.Groupb152.Controls.Add(Me.Radio_P06_12_01_Si_02_No)
         Me.Groupb152.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb152.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb152.Name = "Groupb152"
@@ -156,18 +156,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P06_12_02.Size = New System.Drawing.Size(25, 25)
         Me.Control_advertencia_P06_12_02.TabIndex = 155
         Me.Control_advertencia_P06_12_02.Visible = False
-        Me.Quavirix_P06_12_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_Si_02_Si.Checked = True
-        Me.Quavirix_P06_12_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_12_01_Si_02_Si.Location = New System.Drawing.Point(16, 116)
-        Me.Quavirix_P06_12_01_Si_02_Si.Name = "Quavirix_P06_12_01_Si_02_Si"
-        Me.Quavirix_P06_12_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_12_01_Si_02_Si.TabIndex = 152
-        Me.Quavirix_P06_12_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P06_12_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P06_12_01_Si_02_Si.Text = "Si"
+        Me.Radio_P06_12_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_Si_02_Si.Checked = True
+        Me.Radio_P06_12_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_12_01_Si_02_Si.Location = New System.Drawing.Point(16, 116)
+        Me.Radio_P06_12_01_Si_02_Si.Name = "Radio_P06_12_01_Si_02_Si"
+        Me.Radio_P06_12_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_12_01_Si_02_Si.TabIndex = 152
+        Me.Radio_P06_12_01_Si_02_Si.TabStop = True
+        Me.Radio_P06_12_01_Si_02_Si.Tag = "1"
+        Me.Radio_P06_12_01_Si_02_Si.Text = "Si"
         Me.Label137.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label137.Location = New System.Drawing.Point(8, 12)
         Me.Label137.Name = "Label137"
@@ -178,16 +178,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "parados de los paramentos correspondientes del antepecho al menos 2 cm y serán i" & _
             "mpermeables o se dispondrán sobre una barrera impermeable que tenga una pendient" & _
             "e hacia el exterior de 10º como mínimo?"
-        Me.Quavirix_P06_12_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_12_01_Si_02_No.Location = New System.Drawing.Point(16, 132)
-        Me.Quavirix_P06_12_01_Si_02_No.Name = "Quavirix_P06_12_01_Si_02_No"
-        Me.Quavirix_P06_12_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_12_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P06_12_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P06_12_01_Si_02_No.Text = "No"
+        Me.Radio_P06_12_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_12_01_Si_02_No.Location = New System.Drawing.Point(16, 132)
+        Me.Radio_P06_12_01_Si_02_No.Name = "Radio_P06_12_01_Si_02_No"
+        Me.Radio_P06_12_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_12_01_Si_02_No.TabIndex = 1
+        Me.Radio_P06_12_01_Si_02_No.Tag = "2"
+        Me.Radio_P06_12_01_Si_02_No.Text = "No"
         Me.TPanel_P06_12_01.Alto_fijo = CType(105, Short)
         Me.TPanel_P06_12_01.Ancho_fijo = CType(378, Short)
         Me.TPanel_P06_12_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -207,9 +207,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb154.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb154.BorderColor = System.Drawing.Color.Black
         Me.Groupb154.Controls.Add(Me.Control_advertencia_P06_12_01)
-        Me.Groupb154.Controls.Add(Me.Quavirix_P06_12_01_Si_01_Si)
+        Me.Groupb154.Controls.Add(Me.Radio_P06_12_01_Si_01_Si)
         Me.Groupb154.Controls.Add(Me.Label139)
-        Me.Groupb154.Controls.Add(Me.Quavirix_P06_12_01_Si_01_No)
+        Me.Groupb154.Controls.Add(Me.Radio_P06_12_01_Si_01_No)
         Me.Groupb154.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb154.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb154.Name = "Groupb154"
@@ -226,18 +226,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P06_12_01.Size = New System.Drawing.Size(25, 25)
         Me.Control_advertencia_P06_12_01.TabIndex = 155
         Me.Control_advertencia_P06_12_01.Visible = False
-        Me.Quavirix_P06_12_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_12_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_12_01_Si_01_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P06_12_01_Si_01_Si.Name = "Quavirix_P06_12_01_Si_01_Si"
-        Me.Quavirix_P06_12_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_12_01_Si_01_Si.TabIndex = 152
-        Me.Quavirix_P06_12_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_12_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_12_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_12_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_Si_01_Si.Checked = True
+        Me.Radio_P06_12_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_12_01_Si_01_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P06_12_01_Si_01_Si.Name = "Radio_P06_12_01_Si_01_Si"
+        Me.Radio_P06_12_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_12_01_Si_01_Si.TabIndex = 152
+        Me.Radio_P06_12_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_12_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_12_01_Si_01_Si.Text = "Si"
         Me.Label139.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label139.Location = New System.Drawing.Point(8, 12)
         Me.Label139.Name = "Label139"
@@ -246,20 +246,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label139.Text = "¿Los antepechos se rematarán con albardillas para evacuar el agua de lluvia que l" & _
             "legue a su parte superior y evitar que alcance la parte de la fachada inmediatam" & _
             "ente inferior al mismo o se adoptará otra solución que produzca el mismo efecto?"
-        Me.Quavirix_P06_12_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_12_01_Si_01_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P06_12_01_Si_01_No.Name = "Quavirix_P06_12_01_Si_01_No"
-        Me.Quavirix_P06_12_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_12_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_12_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_12_01_Si_01_No.Text = "No"
+        Me.Radio_P06_12_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_12_01_Si_01_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P06_12_01_Si_01_No.Name = "Radio_P06_12_01_Si_01_No"
+        Me.Radio_P06_12_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_12_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_12_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_12_01_Si_01_No.Text = "No"
         Me.Groupb155.BorderColor = System.Drawing.Color.Black
         Me.Groupb155.Controls.Add(Me.Label140)
-        Me.Groupb155.Controls.Add(Me.Quavirix_P06_12_01_Si)
-        Me.Groupb155.Controls.Add(Me.Quavirix_P06_12_01_No)
+        Me.Groupb155.Controls.Add(Me.Radio_P06_12_01_Si)
+        Me.Groupb155.Controls.Add(Me.Radio_P06_12_01_No)
         Me.Groupb155.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb155.Location = New System.Drawing.Point(4, 20)
         Me.Groupb155.Name = "Groupb155"
@@ -273,26 +273,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label140.Size = New System.Drawing.Size(332, 30)
         Me.Label140.TabIndex = 0
         Me.Label140.Text = "¿En el proyecto existen antepechos y remates superiores de las fachadas?"
-        Me.Quavirix_P06_12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P06_12_01_Si.Name = "Quavirix_P06_12_01_Si"
-        Me.Quavirix_P06_12_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_12_01_Si.TabIndex = 3
-        Me.Quavirix_P06_12_01_Si.Tag = "1"
-        Me.Quavirix_P06_12_01_Si.Text = "Si"
-        Me.Quavirix_P06_12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_12_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_12_01_No.Checked = True
-        Me.Quavirix_P06_12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_12_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P06_12_01_No.Name = "Quavirix_P06_12_01_No"
-        Me.Quavirix_P06_12_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_12_01_No.TabIndex = 2
-        Me.Quavirix_P06_12_01_No.TabStop = True
-        Me.Quavirix_P06_12_01_No.Tag = "2"
-        Me.Quavirix_P06_12_01_No.Text = "No"
+        Me.Radio_P06_12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P06_12_01_Si.Name = "Radio_P06_12_01_Si"
+        Me.Radio_P06_12_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_12_01_Si.TabIndex = 3
+        Me.Radio_P06_12_01_Si.Tag = "1"
+        Me.Radio_P06_12_01_Si.Text = "Si"
+        Me.Radio_P06_12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_12_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_12_01_No.Checked = True
+        Me.Radio_P06_12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_12_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P06_12_01_No.Name = "Radio_P06_12_01_No"
+        Me.Radio_P06_12_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_12_01_No.TabIndex = 2
+        Me.Radio_P06_12_01_No.TabStop = True
+        Me.Radio_P06_12_01_No.Tag = "2"
+        Me.Radio_P06_12_01_No.Text = "No"
         Me.Panel_DB_HS_06_13.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_06_13.Controls.Add(Me.Label141)
         Me.Panel_DB_HS_06_13.Controls.Add(Me.Groupb156)
@@ -360,8 +360,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb160.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb160.BorderColor = System.Drawing.Color.Black
         Me.Groupb160.Controls.Add(Me.Label142)
-        Me.Groupb160.Controls.Add(Me.Quavirix_P06_13_01_Si_01_Si)
-        Me.Groupb160.Controls.Add(Me.Quavirix_P06_13_01_Si_01_No)
+        Me.Groupb160.Controls.Add(Me.Radio_P06_13_01_Si_01_Si)
+        Me.Groupb160.Controls.Add(Me.Radio_P06_13_01_Si_01_No)
         Me.Groupb160.Controls.Add(Me.TPanel_P06_13_01_01)
         Me.Groupb160.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb160.Location = New System.Drawing.Point(-1, -8)
@@ -377,28 +377,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label142.TabIndex = 73
         Me.Label142.Text = "¿Los anclajes de elementos tales como barandillas o mástiles se realizan en un pla" &
             "no horizontal de la fachada?"
-        Me.Quavirix_P06_13_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_13_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_13_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_13_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_13_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P06_13_01_Si_01_Si.Name = "Quavirix_P06_13_01_Si_01_Si"
-        Me.Quavirix_P06_13_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_13_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_13_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_13_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P06_13_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_13_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_13_01_Si_01_No.Checked = True
-        Me.Quavirix_P06_13_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_13_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_13_01_Si_01_No.Location = New System.Drawing.Point(16, 162)
-        Me.Quavirix_P06_13_01_Si_01_No.Name = "Quavirix_P06_13_01_Si_01_No"
-        Me.Quavirix_P06_13_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_13_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_13_01_Si_01_No.TabStop = True
-        Me.Quavirix_P06_13_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_13_01_Si_01_No.Text = "No"
+        Me.Radio_P06_13_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_13_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_13_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_13_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_13_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P06_13_01_Si_01_Si.Name = "Radio_P06_13_01_Si_01_Si"
+        Me.Radio_P06_13_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_13_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_13_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_13_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_13_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_13_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_13_01_Si_01_No.Checked = True
+        Me.Radio_P06_13_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_13_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_13_01_Si_01_No.Location = New System.Drawing.Point(16, 162)
+        Me.Radio_P06_13_01_Si_01_No.Name = "Radio_P06_13_01_Si_01_No"
+        Me.Radio_P06_13_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_13_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_13_01_Si_01_No.TabStop = True
+        Me.Radio_P06_13_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_13_01_Si_01_No.Text = "No"
         Me.TPanel_P06_13_01_01.Alto_fijo = CType(99, Short)
         Me.TPanel_P06_13_01_01.Ancho_fijo = CType(358, Short)
         Me.TPanel_P06_13_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -419,8 +419,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb161.BorderColor = System.Drawing.Color.Black
         Me.Groupb161.Controls.Add(Me.Control_advertencia_P06_13_01)
         Me.Groupb161.Controls.Add(Me.Label143)
-        Me.Groupb161.Controls.Add(Me.Quavirix_P06_13_01_Si_01_Si_01_Si)
-        Me.Groupb161.Controls.Add(Me.Quavirix_P06_13_01_Si_01_Si_01_No)
+        Me.Groupb161.Controls.Add(Me.Radio_P06_13_01_Si_01_Si_01_Si)
+        Me.Groupb161.Controls.Add(Me.Radio_P06_13_01_Si_01_Si_01_No)
         Me.Groupb161.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb161.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb161.Name = "Groupb161"
@@ -445,32 +445,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label143.Text = "¿La junta entre el anclaje y la fachada se realizará de tal forma que se impida l" &
             "a entrada de agua a través de ella mediante el sellado, un elemento de goma, una" &
             " pieza metálica u otro elemento que produzca el mismo efecto?"
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Name = "Quavirix_P06_13_01_Si_01_Si_01_Si"
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.Name = "Quavirix_P06_13_01_Si_01_Si_01_No"
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_13_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.Name = "Radio_P06_13_01_Si_01_Si_01_Si"
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_13_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_13_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_13_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_13_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_13_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_13_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P06_13_01_Si_01_Si_01_No.Name = "Radio_P06_13_01_Si_01_Si_01_No"
+        Me.Radio_P06_13_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_13_01_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_13_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_13_01_Si_01_Si_01_No.Text = "No"
         Me.Groupb166.BorderColor = System.Drawing.Color.Black
         Me.Groupb166.Controls.Add(Me.Label145)
-        Me.Groupb166.Controls.Add(Me.Quavirix_P06_13_01_Si)
-        Me.Groupb166.Controls.Add(Me.Quavirix_P06_13_01_No)
+        Me.Groupb166.Controls.Add(Me.Radio_P06_13_01_Si)
+        Me.Groupb166.Controls.Add(Me.Radio_P06_13_01_No)
         Me.Groupb166.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb166.Location = New System.Drawing.Point(4, 20)
         Me.Groupb166.Name = "Groupb166"
@@ -484,26 +484,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label145.Size = New System.Drawing.Size(332, 132)
         Me.Label145.TabIndex = 0
         Me.Label145.Text = "¿En el proyecto existen anclajes a la fachada?"
-        Me.Quavirix_P06_13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_13_01_Si.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P06_13_01_Si.Name = "Quavirix_P06_13_01_Si"
-        Me.Quavirix_P06_13_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_13_01_Si.TabIndex = 3
-        Me.Quavirix_P06_13_01_Si.Tag = "1"
-        Me.Quavirix_P06_13_01_Si.Text = "Si"
-        Me.Quavirix_P06_13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_13_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_13_01_No.Checked = True
-        Me.Quavirix_P06_13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_13_01_No.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P06_13_01_No.Name = "Quavirix_P06_13_01_No"
-        Me.Quavirix_P06_13_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_13_01_No.TabIndex = 2
-        Me.Quavirix_P06_13_01_No.TabStop = True
-        Me.Quavirix_P06_13_01_No.Tag = "2"
-        Me.Quavirix_P06_13_01_No.Text = "No"
+        Me.Radio_P06_13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_13_01_Si.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P06_13_01_Si.Name = "Radio_P06_13_01_Si"
+        Me.Radio_P06_13_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_13_01_Si.TabIndex = 3
+        Me.Radio_P06_13_01_Si.Tag = "1"
+        Me.Radio_P06_13_01_Si.Text = "Si"
+        Me.Radio_P06_13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_13_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_13_01_No.Checked = True
+        Me.Radio_P06_13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_13_01_No.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P06_13_01_No.Name = "Radio_P06_13_01_No"
+        Me.Radio_P06_13_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_13_01_No.TabIndex = 2
+        Me.Radio_P06_13_01_No.TabStop = True
+        Me.Radio_P06_13_01_No.Tag = "2"
+        Me.Radio_P06_13_01_No.Text = "No"
         Me.Panel_DB_HS_06_14.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_06_14.Controls.Add(Me.Label144)
         Me.Panel_DB_HS_06_14.Controls.Add(Me.Groupb163)

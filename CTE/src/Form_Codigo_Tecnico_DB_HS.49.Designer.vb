@@ -7,8 +7,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart16()
 
-        Me.Groupb169.Controls.Add(Me.Quavirix_P06_14_01_Si_02_Si)
-        Me.Groupb169.Controls.Add(Me.Quavirix_P06_14_01_Si_02_No)
+        Me.Groupb169.Controls.Add(Me.Radio_P06_14_01_Si_02_Si)
+        Me.Groupb169.Controls.Add(Me.Radio_P06_14_01_Si_02_No)
         Me.Groupb169.Controls.Add(Me.TPanel_P06_14_02_01)
         Me.Groupb169.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb169.Location = New System.Drawing.Point(-1, -8)
@@ -27,33 +27,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label146.TabIndex = 73
         Me.Label146.Text = "¿Existen juntas de piezas con goterón?"
         '
-        'Quavirix_P06_14_01_Si_02_Si
+        'Radio_P06_14_01_Si_02_Si
         '
-        Me.Quavirix_P06_14_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_14_01_Si_02_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P06_14_01_Si_02_Si.Name = "Quavirix_P06_14_01_Si_02_Si"
-        Me.Quavirix_P06_14_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_14_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P06_14_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P06_14_01_Si_02_Si.Text = "Si"
+        Me.Radio_P06_14_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_14_01_Si_02_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P06_14_01_Si_02_Si.Name = "Radio_P06_14_01_Si_02_Si"
+        Me.Radio_P06_14_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_14_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P06_14_01_Si_02_Si.Tag = "1"
+        Me.Radio_P06_14_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P06_14_01_Si_02_No
+        'Radio_P06_14_01_Si_02_No
         '
-        Me.Quavirix_P06_14_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_Si_02_No.Checked = True
-        Me.Quavirix_P06_14_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_14_01_Si_02_No.Location = New System.Drawing.Point(16, 162)
-        Me.Quavirix_P06_14_01_Si_02_No.Name = "Quavirix_P06_14_01_Si_02_No"
-        Me.Quavirix_P06_14_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_14_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P06_14_01_Si_02_No.TabStop = True
-        Me.Quavirix_P06_14_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P06_14_01_Si_02_No.Text = "No"
+        Me.Radio_P06_14_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_Si_02_No.Checked = True
+        Me.Radio_P06_14_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_14_01_Si_02_No.Location = New System.Drawing.Point(16, 162)
+        Me.Radio_P06_14_01_Si_02_No.Name = "Radio_P06_14_01_Si_02_No"
+        Me.Radio_P06_14_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_14_01_Si_02_No.TabIndex = 1
+        Me.Radio_P06_14_01_Si_02_No.TabStop = True
+        Me.Radio_P06_14_01_Si_02_No.Tag = "2"
+        Me.Radio_P06_14_01_Si_02_No.Text = "No"
         '
         'TPanel_P06_14_02_01
         '
@@ -81,8 +81,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb170.BorderColor = System.Drawing.Color.Black
         Me.Groupb170.Controls.Add(Me.Control_advertencia_P06_14_02)
         Me.Groupb170.Controls.Add(Me.Label147)
-        Me.Groupb170.Controls.Add(Me.Quavirix_P06_14_01_Si_02_Si_01_Si)
-        Me.Groupb170.Controls.Add(Me.Quavirix_P06_14_01_Si_02_Si_01_No)
+        Me.Groupb170.Controls.Add(Me.Radio_P06_14_01_Si_02_Si_01_Si)
+        Me.Groupb170.Controls.Add(Me.Radio_P06_14_01_Si_02_Si_01_No)
         Me.Groupb170.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb170.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb170.Name = "Groupb170"
@@ -113,40 +113,40 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label147.Text = "¿La junta de las piezas con goterón tendrá la forma del mismo para no crear a tr" & _
             "avés de ella un puente hacia la fachada?"
         '
-        'Quavirix_P06_14_01_Si_02_Si_01_Si
+        'Radio_P06_14_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Name = "Quavirix_P06_14_01_Si_02_Si_01_Si"
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.Name = "Radio_P06_14_01_Si_02_Si_01_Si"
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P06_14_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P06_14_01_Si_02_Si_01_No
+        'Radio_P06_14_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.Name = "Quavirix_P06_14_01_Si_02_Si_01_No"
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_14_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P06_14_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_14_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P06_14_01_Si_02_Si_01_No.Name = "Radio_P06_14_01_Si_02_Si_01_No"
+        Me.Radio_P06_14_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_14_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P06_14_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P06_14_01_Si_02_Si_01_No.Text = "No"
         '
         'Groupb172
         '
         Me.Groupb172.BorderColor = System.Drawing.Color.Black
         Me.Groupb172.Controls.Add(Me.Label149)
-        Me.Groupb172.Controls.Add(Me.Quavirix_P06_14_01_Si)
-        Me.Groupb172.Controls.Add(Me.Quavirix_P06_14_01_No)
+        Me.Groupb172.Controls.Add(Me.Radio_P06_14_01_Si)
+        Me.Groupb172.Controls.Add(Me.Radio_P06_14_01_No)
         Me.Groupb172.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb172.Location = New System.Drawing.Point(4, 20)
         Me.Groupb172.Name = "Groupb172"
@@ -164,31 +164,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label149.TabIndex = 0
         Me.Label149.Text = "¿En el proyecto existen aleros o cornisas?"
         '
-        'Quavirix_P06_14_01_Si
+        'Radio_P06_14_01_Si
         '
-        Me.Quavirix_P06_14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P06_14_01_Si.Name = "Quavirix_P06_14_01_Si"
-        Me.Quavirix_P06_14_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_14_01_Si.TabIndex = 3
-        Me.Quavirix_P06_14_01_Si.Tag = "1"
-        Me.Quavirix_P06_14_01_Si.Text = "Si"
+        Me.Radio_P06_14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P06_14_01_Si.Name = "Radio_P06_14_01_Si"
+        Me.Radio_P06_14_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_14_01_Si.TabIndex = 3
+        Me.Radio_P06_14_01_Si.Tag = "1"
+        Me.Radio_P06_14_01_Si.Text = "Si"
         '
-        'Quavirix_P06_14_01_No
+        'Radio_P06_14_01_No
         '
-        Me.Quavirix_P06_14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_No.Checked = True
-        Me.Quavirix_P06_14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P06_14_01_No.Name = "Quavirix_P06_14_01_No"
-        Me.Quavirix_P06_14_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_14_01_No.TabIndex = 2
-        Me.Quavirix_P06_14_01_No.TabStop = True
-        Me.Quavirix_P06_14_01_No.Tag = "2"
-        Me.Quavirix_P06_14_01_No.Text = "No"
+        Me.Radio_P06_14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_No.Checked = True
+        Me.Radio_P06_14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P06_14_01_No.Name = "Radio_P06_14_01_No"
+        Me.Radio_P06_14_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_14_01_No.TabIndex = 2
+        Me.Radio_P06_14_01_No.TabStop = True
+        Me.Radio_P06_14_01_No.Tag = "2"
+        Me.Radio_P06_14_01_No.Text = "No"
         '
         'TPanel_P06_14_01
         '
@@ -222,8 +222,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb173.Controls.Add(Me.Label159)
         Me.Groupb173.Controls.Add(Me.Label160)
         Me.Groupb173.Controls.Add(Me.Label161)
-        Me.Groupb173.Controls.Add(Me.Quavirix_P06_14_01_Si_01_Si)
-        Me.Groupb173.Controls.Add(Me.Quavirix_P06_14_01_Si_01_No)
+        Me.Groupb173.Controls.Add(Me.Radio_P06_14_01_Si_01_Si)
+        Me.Groupb173.Controls.Add(Me.Radio_P06_14_01_Si_01_No)
         Me.Groupb173.Controls.Add(Me.Label162)
         Me.Groupb173.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb173.Location = New System.Drawing.Point(-1, -8)
@@ -327,33 +327,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label161.TabIndex = 74
         Me.Label161.Text = "a)"
         '
-        'Quavirix_P06_14_01_Si_01_Si
+        'Radio_P06_14_01_Si_01_Si
         '
-        Me.Quavirix_P06_14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_14_01_Si_01_Si.Location = New System.Drawing.Point(16, 316)
-        Me.Quavirix_P06_14_01_Si_01_Si.Name = "Quavirix_P06_14_01_Si_01_Si"
-        Me.Quavirix_P06_14_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_14_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_14_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_14_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_14_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_Si_01_Si.Checked = True
+        Me.Radio_P06_14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_14_01_Si_01_Si.Location = New System.Drawing.Point(16, 316)
+        Me.Radio_P06_14_01_Si_01_Si.Name = "Radio_P06_14_01_Si_01_Si"
+        Me.Radio_P06_14_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_14_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_14_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_14_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_14_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P06_14_01_Si_01_No
+        'Radio_P06_14_01_Si_01_No
         '
-        Me.Quavirix_P06_14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_14_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_14_01_Si_01_No.Location = New System.Drawing.Point(16, 332)
-        Me.Quavirix_P06_14_01_Si_01_No.Name = "Quavirix_P06_14_01_Si_01_No"
-        Me.Quavirix_P06_14_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_14_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_14_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_14_01_Si_01_No.Text = "No"
+        Me.Radio_P06_14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_14_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_14_01_Si_01_No.Location = New System.Drawing.Point(16, 332)
+        Me.Radio_P06_14_01_Si_01_No.Name = "Radio_P06_14_01_Si_01_No"
+        Me.Radio_P06_14_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_14_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_14_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_14_01_Si_01_No.Text = "No"
         '
         'Label162
         '
@@ -452,8 +452,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb176.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb176.BorderColor = System.Drawing.Color.Black
         Me.Groupb176.Controls.Add(Me.Label150)
-        Me.Groupb176.Controls.Add(Me.Quavirix_P07_01_Si_02_Si)
-        Me.Groupb176.Controls.Add(Me.Quavirix_P07_01_Si_02_No)
+        Me.Groupb176.Controls.Add(Me.Radio_P07_01_Si_02_Si)
+        Me.Groupb176.Controls.Add(Me.Radio_P07_01_Si_02_No)
         Me.Groupb176.Controls.Add(Me.TPanel_P07_02_01)
         Me.Groupb176.Controls.Add(Me.Control_informacion_P07_02)
         Me.Groupb176.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -474,33 +474,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label150.Text = "¿Según el cálculo descrito en la sección HE1 del DB ""Ahorro de energía"", se prev" & _
             "é que vayan a producirse condensaciones en algún elemento?"
         '
-        'Quavirix_P07_01_Si_02_Si
+        'Radio_P07_01_Si_02_Si
         '
-        Me.Quavirix_P07_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P07_01_Si_02_Si.Name = "Quavirix_P07_01_Si_02_Si"
-        Me.Quavirix_P07_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P07_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P07_01_Si_02_Si.Text = "Si"
+        Me.Radio_P07_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P07_01_Si_02_Si.Name = "Radio_P07_01_Si_02_Si"
+        Me.Radio_P07_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P07_01_Si_02_Si.Tag = "1"
+        Me.Radio_P07_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P07_01_Si_02_No
+        'Radio_P07_01_Si_02_No
         '
-        Me.Quavirix_P07_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si_02_No.Checked = True
-        Me.Quavirix_P07_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si_02_No.Location = New System.Drawing.Point(16, 204)
-        Me.Quavirix_P07_01_Si_02_No.Name = "Quavirix_P07_01_Si_02_No"
-        Me.Quavirix_P07_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P07_01_Si_02_No.TabStop = True
-        Me.Quavirix_P07_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P07_01_Si_02_No.Text = "No"
+        Me.Radio_P07_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si_02_No.Checked = True
+        Me.Radio_P07_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si_02_No.Location = New System.Drawing.Point(16, 204)
+        Me.Radio_P07_01_Si_02_No.Name = "Radio_P07_01_Si_02_No"
+        Me.Radio_P07_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si_02_No.TabIndex = 1
+        Me.Radio_P07_01_Si_02_No.TabStop = True
+        Me.Radio_P07_01_Si_02_No.Tag = "2"
+        Me.Radio_P07_01_Si_02_No.Text = "No"
         '
         'TPanel_P07_02_01
         '
@@ -528,8 +528,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb177.BorderColor = System.Drawing.Color.Black
         Me.Groupb177.Controls.Add(Me.Control_advertencia_P07_02)
         Me.Groupb177.Controls.Add(Me.Label151)
-        Me.Groupb177.Controls.Add(Me.Quavirix_P07_01_Si_02_Si_01_Si)
-        Me.Groupb177.Controls.Add(Me.Quavirix_P07_01_Si_02_Si_01_No)
+        Me.Groupb177.Controls.Add(Me.Radio_P07_01_Si_02_Si_01_Si)
+        Me.Groupb177.Controls.Add(Me.Radio_P07_01_Si_02_Si_01_No)
         Me.Groupb177.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb177.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb177.Name = "Groupb177"
@@ -562,33 +562,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         """Ahorro de energía"", se prevea que vayan a producirse condensaciones en dicho e" & _
         "lemento? (apartado 2.4.2.1.b)"
         '
-        'Quavirix_P07_01_Si_02_Si_01_Si
+        'Radio_P07_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.Name = "Quavirix_P07_01_Si_02_Si_01_Si"
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P07_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P07_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P07_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P07_01_Si_02_Si_01_Si.Name = "Radio_P07_01_Si_02_Si_01_Si"
+        Me.Radio_P07_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P07_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P07_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P07_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P07_01_Si_02_Si_01_No
+        'Radio_P07_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P07_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P07_01_Si_02_Si_01_No.Name = "Quavirix_P07_01_Si_02_Si_01_No"
-        Me.Quavirix_P07_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P07_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P07_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P07_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P07_01_Si_02_Si_01_No.Name = "Radio_P07_01_Si_02_Si_01_No"
+        Me.Radio_P07_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P07_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P07_01_Si_02_Si_01_No.Text = "No"
         '
         'Control_informacion_P07_02
         '
@@ -605,8 +605,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb178.BorderColor = System.Drawing.Color.Black
         Me.Groupb178.Controls.Add(Me.Label152)
-        Me.Groupb178.Controls.Add(Me.Quavirix_P07_01_Si)
-        Me.Groupb178.Controls.Add(Me.Quavirix_P07_01_No)
+        Me.Groupb178.Controls.Add(Me.Radio_P07_01_Si)
+        Me.Groupb178.Controls.Add(Me.Radio_P07_01_No)
         Me.Groupb178.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb178.Location = New System.Drawing.Point(4, 20)
         Me.Groupb178.Name = "Groupb178"
@@ -624,31 +624,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label152.TabIndex = 0
         Me.Label152.Text = "¿En el proyecto existen cubiertas?"
         '
-        'Quavirix_P07_01_Si
+        'Radio_P07_01_Si
         '
-        Me.Quavirix_P07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P07_01_Si.Name = "Quavirix_P07_01_Si"
-        Me.Quavirix_P07_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P07_01_Si.TabIndex = 3
-        Me.Quavirix_P07_01_Si.Tag = "1"
-        Me.Quavirix_P07_01_Si.Text = "Si"
+        Me.Radio_P07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P07_01_Si.Name = "Radio_P07_01_Si"
+        Me.Radio_P07_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P07_01_Si.TabIndex = 3
+        Me.Radio_P07_01_Si.Tag = "1"
+        Me.Radio_P07_01_Si.Text = "Si"
         '
-        'Quavirix_P07_01_No
+        'Radio_P07_01_No
         '
-        Me.Quavirix_P07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_No.Checked = True
-        Me.Quavirix_P07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_No.Location = New System.Drawing.Point(16, 108)
-        Me.Quavirix_P07_01_No.Name = "Quavirix_P07_01_No"
-        Me.Quavirix_P07_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P07_01_No.TabIndex = 2
-        Me.Quavirix_P07_01_No.TabStop = True
-        Me.Quavirix_P07_01_No.Tag = "2"
-        Me.Quavirix_P07_01_No.Text = "No"
+        Me.Radio_P07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_No.Checked = True
+        Me.Radio_P07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_No.Location = New System.Drawing.Point(16, 108)
+        Me.Radio_P07_01_No.Name = "Radio_P07_01_No"
+        Me.Radio_P07_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P07_01_No.TabIndex = 2
+        Me.Radio_P07_01_No.TabStop = True
+        Me.Radio_P07_01_No.Tag = "2"
+        Me.Radio_P07_01_No.Text = "No"
         '
         'TPanel_P07_01
         '
@@ -674,8 +674,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb179.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb179.BorderColor = System.Drawing.Color.Black
         Me.Groupb179.Controls.Add(Me.Control_advertencia_P07_01)
-        Me.Groupb179.Controls.Add(Me.Quavirix_P07_01_Si_01_Si)
-        Me.Groupb179.Controls.Add(Me.Quavirix_P07_01_Si_01_No)
+        Me.Groupb179.Controls.Add(Me.Radio_P07_01_Si_01_Si)
+        Me.Groupb179.Controls.Add(Me.Radio_P07_01_Si_01_No)
         Me.Groupb179.Controls.Add(Me.Label169)
         Me.Groupb179.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb179.Location = New System.Drawing.Point(-1, -8)
@@ -698,28 +698,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P07_01.TabIndex = 87
         Me.Control_advertencia_P07_01.Visible = False
         '
-        'Quavirix_P07_01_Si_01_Si
+        'Radio_P07_01_Si_01_Si
         '
-        Me.Quavirix_P07_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si_01_Si.Checked = True
-        Me.Quavirix_P07_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P07_01_Si_01_Si.Name = "Quavirix_P07_01_Si_01_Si"
-        Me.Quavirix_P07_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P07_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P07_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P07_01_Si_01_Si.Text = "Si"
+        Me.Radio_P07_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si_01_Si.Checked = True
+        Me.Radio_P07_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P07_01_Si_01_Si.Name = "Radio_P07_01_Si_01_Si"
+        Me.Radio_P07_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P07_01_Si_01_Si.TabStop = True
+        Me.Radio_P07_01_Si_01_Si.Tag = "1"
+        Me.Radio_P07_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P07_01_Si_01_No
+        'Radio_P07_01_Si_01_No
         '
-        Me.Quavirix_P07_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P07_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
     End Sub
 
 

@@ -17,20 +17,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P65_24 As System.Windows.Forms.Label
     Friend WithEvents Label_P65_21 As System.Windows.Forms.Label
     Friend WithEvents Label_P65_22 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P65_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P65_01 As controles.TransPanel
     Friend WithEvents TPanel_P65_01_01 As controles.TransPanel
     Friend WithEvents Label_P65_19 As System.Windows.Forms.Label
     Friend WithEvents Label_P65_20 As System.Windows.Forms.Label
     Friend WithEvents Label_P65_10 As System.Windows.Forms.Label
     Friend WithEvents Label_P65_11 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P65_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_65 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P64_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P64_01 As controles.Groupb
@@ -44,10 +44,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P64_14 As System.Windows.Forms.Label
     Friend WithEvents Label_P64_15 As System.Windows.Forms.Label
     Friend WithEvents Label_P64_13 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P64_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label_P64_12 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P64_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P64_01_02 As controles.Groupb
@@ -57,15 +57,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P64_05 As System.Windows.Forms.Label
     Friend WithEvents Label_P64_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P64_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P64_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_01_Si_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P64_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P64_01 As controles.TransPanel
     Friend WithEvents Groupb_P64_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P64_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P64_01_No As controles.control_radio_flat
     Friend WithEvents Label_P64_02 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_64 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P62_01 As System.Windows.Forms.Label

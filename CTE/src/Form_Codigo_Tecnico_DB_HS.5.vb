@@ -49,33 +49,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         " fachada en su parte superior. O bien se adoptará otra solución que produzca el " & _
         "mismo efecto (Véase la figura 2.7 en la info)?"
         '
-        'Quavirix_P06_05_01_Si_01_Si
+        'Radio_P06_05_01_Si_01_Si
         '
-        Me.Quavirix_P06_05_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_05_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_Si_01_Si.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P06_05_01_Si_01_Si.Name = "Quavirix_P06_05_01_Si_01_Si"
-        Me.Quavirix_P06_05_01_Si_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_05_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_05_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_05_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_05_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_Si_01_Si.Checked = True
+        Me.Radio_P06_05_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_Si_01_Si.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P06_05_01_Si_01_Si.Name = "Radio_P06_05_01_Si_01_Si"
+        Me.Radio_P06_05_01_Si_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_05_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_05_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_05_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P06_05_01_Si_01_No
+        'Radio_P06_05_01_Si_01_No
         '
-        Me.Quavirix_P06_05_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_05_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_05_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_05_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_05_01_Si_01_No.Location = New System.Drawing.Point(16, 180)
-        Me.Quavirix_P06_05_01_Si_01_No.Name = "Quavirix_P06_05_01_Si_01_No"
-        Me.Quavirix_P06_05_01_Si_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P06_05_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_05_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_05_01_Si_01_No.Text = "No"
+        Me.Radio_P06_05_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_05_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_05_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_05_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_05_01_Si_01_No.Location = New System.Drawing.Point(16, 180)
+        Me.Radio_P06_05_01_Si_01_No.Name = "Radio_P06_05_01_Si_01_No"
+        Me.Radio_P06_05_01_Si_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P06_05_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_05_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_05_01_Si_01_No.Text = "No"
         '
         'Panel_DB_HS_06_06
         '
@@ -179,8 +179,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb107.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb107.BorderColor = System.Drawing.Color.Black
         Me.Groupb107.Controls.Add(Me.Label91)
-        Me.Groupb107.Controls.Add(Me.Quavirix_P06_06_01_Si_01_No_01_Si)
-        Me.Groupb107.Controls.Add(Me.Quavirix_P06_06_01_Si_01_No_01_No)
+        Me.Groupb107.Controls.Add(Me.Radio_P06_06_01_Si_01_No_01_Si)
+        Me.Groupb107.Controls.Add(Me.Radio_P06_06_01_Si_01_No_01_No)
         Me.Groupb107.Controls.Add(Me.TPanel_P06_06_01_02_01)
         Me.Groupb107.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb107.Location = New System.Drawing.Point(-1, -8)
@@ -199,33 +199,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label91.TabIndex = 73
         Me.Label91.Text = "¿Se dispone una junta de solidarización?"
         '
-        'Quavirix_P06_06_01_Si_01_No_01_Si
+        'Radio_P06_06_01_Si_01_No_01_Si
         '
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 34)
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.Name = "Quavirix_P06_06_01_Si_01_No_01_Si"
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si.Text = "Si"
+        Me.Radio_P06_06_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 34)
+        Me.Radio_P06_06_01_Si_01_No_01_Si.Name = "Radio_P06_06_01_Si_01_No_01_Si"
+        Me.Radio_P06_06_01_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_No_01_Si.TabIndex = 0
+        Me.Radio_P06_06_01_Si_01_No_01_Si.Tag = "1"
+        Me.Radio_P06_06_01_Si_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P06_06_01_Si_01_No_01_No
+        'Radio_P06_06_01_Si_01_No_01_No
         '
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.Checked = True
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.Location = New System.Drawing.Point(22, 346)
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.Name = "Quavirix_P06_06_01_Si_01_No_01_No"
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.TabStop = True
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.Tag = "2"
-        Me.Quavirix_P06_06_01_Si_01_No_01_No.Text = "No"
+        Me.Radio_P06_06_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_No_01_No.Checked = True
+        Me.Radio_P06_06_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_No_01_No.Location = New System.Drawing.Point(22, 346)
+        Me.Radio_P06_06_01_Si_01_No_01_No.Name = "Radio_P06_06_01_Si_01_No_01_No"
+        Me.Radio_P06_06_01_Si_01_No_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_No_01_No.TabIndex = 1
+        Me.Radio_P06_06_01_Si_01_No_01_No.TabStop = True
+        Me.Radio_P06_06_01_Si_01_No_01_No.Tag = "2"
+        Me.Radio_P06_06_01_Si_01_No_01_No.Text = "No"
         '
         'TPanel_P06_06_01_02_01
         '
@@ -256,8 +256,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb110.Controls.Add(Me.Label96)
         Me.Groupb110.Controls.Add(Me.Label97)
         Me.Groupb110.Controls.Add(Me.Label98)
-        Me.Groupb110.Controls.Add(Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si)
-        Me.Groupb110.Controls.Add(Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No)
+        Me.Groupb110.Controls.Add(Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si)
+        Me.Groupb110.Controls.Add(Me.Radio_P06_06_01_Si_01_No_01_Si_01_No)
         Me.Groupb110.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb110.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb110.Name = "Groupb110"
@@ -329,41 +329,41 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label98.TabIndex = 73
         Me.Label98.Text = "¿La  junta de de solidarización, tendrá estas características?"
         '
-        'Quavirix_P06_06_01_Si_01_No_01_Si_01_Si
+        'Radio_P06_06_01_Si_01_No_01_Si_01_Si
         '
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Location = New System.Drawing.Point(16, 252)
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Name = "Quavirix_P06_06_01_Si_01_No_01_Si_01_Si"
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.Checked = True
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.Location = New System.Drawing.Point(16, 252)
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.Name = "Radio_P06_06_01_Si_01_No_01_Si_01_Si"
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P06_06_01_Si_01_No_01_Si_01_No
+        'Radio_P06_06_01_Si_01_No_01_Si_01_No
         '
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.Location = New System.Drawing.Point(16, 268)
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.Name = "Quavirix_P06_06_01_Si_01_No_01_Si_01_No"
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_06_01_Si_01_No_01_Si_01_No.Text = "No"
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.Location = New System.Drawing.Point(16, 268)
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.Name = "Radio_P06_06_01_Si_01_No_01_Si_01_No"
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_06_01_Si_01_No_01_Si_01_No.Text = "No"
         '
         'Groupb108
         '
         Me.Groupb108.BackColor = System.Drawing.Color.White
         Me.Groupb108.BorderColor = System.Drawing.Color.Black
-        Me.Groupb108.Controls.Add(Me.Quavirix_P06_06_01_Si)
+        Me.Groupb108.Controls.Add(Me.Radio_P06_06_01_Si)
         Me.Groupb108.Controls.Add(Me.Label92)
-        Me.Groupb108.Controls.Add(Me.Quavirix_P06_06_01_No)
+        Me.Groupb108.Controls.Add(Me.Radio_P06_06_01_No)
         Me.Groupb108.Controls.Add(Me.TPanel_P06_06_01)
         Me.Groupb108.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb108.Location = New System.Drawing.Point(4, 20)
@@ -373,18 +373,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb108.TabStop = False
         Me.Groupb108.Text = Nothing
         '
-        'Quavirix_P06_06_01_Si
+        'Radio_P06_06_01_Si
         '
-        Me.Quavirix_P06_06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P06_06_01_Si.Name = "Quavirix_P06_06_01_Si"
-        Me.Quavirix_P06_06_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si.TabIndex = 152
-        Me.Quavirix_P06_06_01_Si.Tag = "1"
-        Me.Quavirix_P06_06_01_Si.Text = "Si"
+        Me.Radio_P06_06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P06_06_01_Si.Name = "Radio_P06_06_01_Si"
+        Me.Radio_P06_06_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si.TabIndex = 152
+        Me.Radio_P06_06_01_Si.Tag = "1"
+        Me.Radio_P06_06_01_Si.Text = "Si"
         '
         'Label92
         '
@@ -395,20 +395,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label92.TabIndex = 73
         Me.Label92.Text = "¿En el proyecto existen encuentros de la fachada con forjados?"
         '
-        'Quavirix_P06_06_01_No
+        'Radio_P06_06_01_No
         '
-        Me.Quavirix_P06_06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_No.Checked = True
-        Me.Quavirix_P06_06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_No.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P06_06_01_No.Name = "Quavirix_P06_06_01_No"
-        Me.Quavirix_P06_06_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_No.TabIndex = 1
-        Me.Quavirix_P06_06_01_No.TabStop = True
-        Me.Quavirix_P06_06_01_No.Tag = "2"
-        Me.Quavirix_P06_06_01_No.Text = "No"
+        Me.Radio_P06_06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_No.Checked = True
+        Me.Radio_P06_06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_No.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P06_06_01_No.Name = "Radio_P06_06_01_No"
+        Me.Radio_P06_06_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_No.TabIndex = 1
+        Me.Radio_P06_06_01_No.TabStop = True
+        Me.Radio_P06_06_01_No.Tag = "2"
+        Me.Radio_P06_06_01_No.Text = "No"
         '
         'TPanel_P06_06_01
         '
@@ -435,8 +435,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb109.BorderColor = System.Drawing.Color.Black
         Me.Groupb109.Controls.Add(Me.Control_informacion_P06_06_01)
         Me.Groupb109.Controls.Add(Me.Label94)
-        Me.Groupb109.Controls.Add(Me.Quavirix_P06_06_01_Si_01_Si)
-        Me.Groupb109.Controls.Add(Me.Quavirix_P06_06_01_Si_01_No)
+        Me.Groupb109.Controls.Add(Me.Radio_P06_06_01_Si_01_Si)
+        Me.Groupb109.Controls.Add(Me.Radio_P06_06_01_Si_01_No)
         Me.Groupb109.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb109.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb109.Name = "Groupb109"
@@ -465,33 +465,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label94.Text = "¿La hoja principal esté interrumpida por los forjados y se tiene revestimiento ex" & _
         "terior continuo?"
         '
-        'Quavirix_P06_06_01_Si_01_Si
+        'Radio_P06_06_01_Si_01_Si
         '
-        Me.Quavirix_P06_06_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_06_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P06_06_01_Si_01_Si.Name = "Quavirix_P06_06_01_Si_01_Si"
-        Me.Quavirix_P06_06_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_06_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_06_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_06_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_06_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_Si.Checked = True
+        Me.Radio_P06_06_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P06_06_01_Si_01_Si.Name = "Radio_P06_06_01_Si_01_Si"
+        Me.Radio_P06_06_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_06_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_06_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_06_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P06_06_01_Si_01_No
+        'Radio_P06_06_01_Si_01_No
         '
-        Me.Quavirix_P06_06_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_No.Location = New System.Drawing.Point(16, 64)
-        Me.Quavirix_P06_06_01_Si_01_No.Name = "Quavirix_P06_06_01_Si_01_No"
-        Me.Quavirix_P06_06_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_06_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_06_01_Si_01_No.Text = "No"
+        Me.Radio_P06_06_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_No.Location = New System.Drawing.Point(16, 64)
+        Me.Radio_P06_06_01_Si_01_No.Name = "Radio_P06_06_01_Si_01_No"
+        Me.Radio_P06_06_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_06_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_06_01_Si_01_No.Text = "No"
         '
         'TPanel_P06_06_01_01
         '
@@ -522,8 +522,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb106.Controls.Add(Me.Label104)
         Me.Groupb106.Controls.Add(Me.Label105)
         Me.Groupb106.Controls.Add(Me.Label106)
-        Me.Groupb106.Controls.Add(Me.Quavirix_P06_06_01_Si_01_Si_01_Si)
-        Me.Groupb106.Controls.Add(Me.Quavirix_P06_06_01_Si_01_Si_01_No)
+        Me.Groupb106.Controls.Add(Me.Radio_P06_06_01_Si_01_Si_01_Si)
+        Me.Groupb106.Controls.Add(Me.Radio_P06_06_01_Si_01_Si_01_No)
         Me.Groupb106.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb106.Location = New System.Drawing.Point(-1, -10)
         Me.Groupb106.Name = "Groupb106"
@@ -595,33 +595,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label106.TabIndex = 73
         Me.Label106.Text = "¿Se adoptará alguna de las dos soluciones siguientes? (ver imagen)"
         '
-        'Quavirix_P06_06_01_Si_01_Si_01_Si
+        'Radio_P06_06_01_Si_01_Si_01_Si
         '
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 330)
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.Name = "Quavirix_P06_06_01_Si_01_Si_01_Si"
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P06_06_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 330)
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.Name = "Radio_P06_06_01_Si_01_Si_01_Si"
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P06_06_01_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P06_06_01_Si_01_Si_01_No
+        'Radio_P06_06_01_Si_01_Si_01_No
         '
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 346)
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.Name = "Quavirix_P06_06_01_Si_01_Si_01_No"
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P06_06_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P06_06_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_06_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_06_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_06_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_06_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 346)
+        Me.Radio_P06_06_01_Si_01_Si_01_No.Name = "Radio_P06_06_01_Si_01_Si_01_No"
+        Me.Radio_P06_06_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_06_01_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P06_06_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P06_06_01_Si_01_Si_01_No.Text = "No"
         '
         'Panel_DB_HS_06_07
         '
@@ -693,8 +693,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb115.BorderColor = System.Drawing.Color.Black
         Me.Groupb115.Controls.Add(Me.Control_informacion_P06_07_01)
         Me.Groupb115.Controls.Add(Me.Label101)
-        Me.Groupb115.Controls.Add(Me.Quavirix_P06_07_01_Si)
-        Me.Groupb115.Controls.Add(Me.Quavirix_P06_07_01_No)
+        Me.Groupb115.Controls.Add(Me.Radio_P06_07_01_Si)
+        Me.Groupb115.Controls.Add(Me.Radio_P06_07_01_No)
         Me.Groupb115.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb115.Location = New System.Drawing.Point(4, 20)
         Me.Groupb115.Name = "Groupb115"
@@ -723,14 +723,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label101.TabIndex = 0
         Me.Label101.Text = "¿El paramento exterior de la hoja principal sobresale del borde del forjado?"
         '
-        'Quavirix_P06_07_01_Si
+        'Radio_P06_07_01_Si
         '
-        Me.Quavirix_P06_07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_07_01_Si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P06_07_01_Si.Name = "Quavirix_P06_07_01_Si"
-        Me.Quavirix_P06_07_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_07_01_Si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P06_07_01_Si.Name = "Radio_P06_07_01_Si"
+        Me.Radio_P06_07_01_Si.Size = New System.Drawing.Size(308, 17)
     End Sub
 #End Region
 

@@ -5,13 +5,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Private Sub InitializeComponentPart17()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS))
         '
-        'Quavirix_P07_01_Si_01_No
+        'Radio_P07_01_Si_01_No
         '
-        Me.Quavirix_P07_01_Si_01_No.Name = "Quavirix_P07_01_Si_01_No"
-        Me.Quavirix_P07_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P07_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P07_01_Si_01_No.Text = "No"
+        Me.Radio_P07_01_Si_01_No.Name = "Radio_P07_01_Si_01_No"
+        Me.Radio_P07_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si_01_No.TabIndex = 1
+        Me.Radio_P07_01_Si_01_No.Tag = "2"
+        Me.Radio_P07_01_Si_01_No.Text = "No"
         '
         'Label169
         '
@@ -104,8 +104,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb182.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb182.BorderColor = System.Drawing.Color.Black
         Me.Groupb182.Controls.Add(Me.Control_advertencia_P08_04)
-        Me.Groupb182.Controls.Add(Me.Quavirix_P08_03_Si_01_Si)
-        Me.Groupb182.Controls.Add(Me.Quavirix_P08_03_Si_01_No)
+        Me.Groupb182.Controls.Add(Me.Radio_P08_03_Si_01_Si)
+        Me.Groupb182.Controls.Add(Me.Radio_P08_03_Si_01_No)
         Me.Groupb182.Controls.Add(Me.Label163)
         Me.Groupb182.Controls.Add(Me.Control_informacion_P08_03)
         Me.Groupb182.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -129,33 +129,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P08_04.TabIndex = 87
         Me.Control_advertencia_P08_04.Visible = False
         '
-        'Quavirix_P08_03_Si_01_Si
+        'Radio_P08_03_Si_01_Si
         '
-        Me.Quavirix_P08_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_03_Si_01_Si.Checked = True
-        Me.Quavirix_P08_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P08_03_Si_01_Si.Name = "Quavirix_P08_03_Si_01_Si"
-        Me.Quavirix_P08_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P08_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P08_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P08_03_Si_01_Si.Text = "Si"
+        Me.Radio_P08_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_03_Si_01_Si.Checked = True
+        Me.Radio_P08_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P08_03_Si_01_Si.Name = "Radio_P08_03_Si_01_Si"
+        Me.Radio_P08_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P08_03_Si_01_Si.TabStop = True
+        Me.Radio_P08_03_Si_01_Si.Tag = "1"
+        Me.Radio_P08_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P08_03_Si_01_No
+        'Radio_P08_03_Si_01_No
         '
-        Me.Quavirix_P08_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P08_03_Si_01_No.Name = "Quavirix_P08_03_Si_01_No"
-        Me.Quavirix_P08_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P08_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P08_03_Si_01_No.Text = "No"
+        Me.Radio_P08_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P08_03_Si_01_No.Name = "Radio_P08_03_Si_01_No"
+        Me.Radio_P08_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_03_Si_01_No.TabIndex = 1
+        Me.Radio_P08_03_Si_01_No.Tag = "2"
+        Me.Radio_P08_03_Si_01_No.Text = "No"
         '
         'Label163
         '
@@ -200,8 +200,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb186.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb186.BorderColor = System.Drawing.Color.Black
         Me.Groupb186.Controls.Add(Me.Control_advertencia_P08_03)
-        Me.Groupb186.Controls.Add(Me.Quavirix_P08_02_Si)
-        Me.Groupb186.Controls.Add(Me.Quavirix_P08_02_No)
+        Me.Groupb186.Controls.Add(Me.Radio_P08_02_Si)
+        Me.Groupb186.Controls.Add(Me.Radio_P08_02_No)
         Me.Groupb186.Controls.Add(Me.Label168)
         Me.Groupb186.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb186.Location = New System.Drawing.Point(-1, -8)
@@ -224,33 +224,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P08_03.TabIndex = 87
         Me.Control_advertencia_P08_03.Visible = False
         '
-        'Quavirix_P08_02_Si
+        'Radio_P08_02_Si
         '
-        Me.Quavirix_P08_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_Si.Checked = True
-        Me.Quavirix_P08_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_Si.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P08_02_Si.Name = "Quavirix_P08_02_Si"
-        Me.Quavirix_P08_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_Si.TabIndex = 0
-        Me.Quavirix_P08_02_Si.TabStop = True
-        Me.Quavirix_P08_02_Si.Tag = "1"
-        Me.Quavirix_P08_02_Si.Text = "Si"
+        Me.Radio_P08_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_Si.Checked = True
+        Me.Radio_P08_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_Si.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P08_02_Si.Name = "Radio_P08_02_Si"
+        Me.Radio_P08_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_Si.TabIndex = 0
+        Me.Radio_P08_02_Si.TabStop = True
+        Me.Radio_P08_02_Si.Tag = "1"
+        Me.Radio_P08_02_Si.Text = "Si"
         '
-        'Quavirix_P08_02_No
+        'Radio_P08_02_No
         '
-        Me.Quavirix_P08_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_No.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P08_02_No.Name = "Quavirix_P08_02_No"
-        Me.Quavirix_P08_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_No.TabIndex = 1
-        Me.Quavirix_P08_02_No.Tag = "2"
-        Me.Quavirix_P08_02_No.Text = "No"
+        Me.Radio_P08_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_No.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P08_02_No.Name = "Radio_P08_02_No"
+        Me.Radio_P08_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_No.TabIndex = 1
+        Me.Radio_P08_02_No.Tag = "2"
+        Me.Radio_P08_02_No.Text = "No"
         '
         'Label168
         '
@@ -286,8 +286,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb185.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb185.BorderColor = System.Drawing.Color.Black
         Me.Groupb185.Controls.Add(Me.Control_advertencia_P08_02)
-        Me.Groupb185.Controls.Add(Me.Quavirix_P08_01_Si_02_Si)
-        Me.Groupb185.Controls.Add(Me.Quavirix_P08_01_Si_02_No)
+        Me.Groupb185.Controls.Add(Me.Radio_P08_01_Si_02_Si)
+        Me.Groupb185.Controls.Add(Me.Radio_P08_01_Si_02_No)
         Me.Groupb185.Controls.Add(Me.Label167)
         Me.Groupb185.Controls.Add(Me.Control_informacion_P08_02)
         Me.Groupb185.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -311,33 +311,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P08_02.TabIndex = 87
         Me.Control_advertencia_P08_02.Visible = False
         '
-        'Quavirix_P08_01_Si_02_Si
+        'Radio_P08_01_Si_02_Si
         '
-        Me.Quavirix_P08_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_02_Si.Checked = True
-        Me.Quavirix_P08_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P08_01_Si_02_Si.Name = "Quavirix_P08_01_Si_02_Si"
-        Me.Quavirix_P08_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P08_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si_02_Si.Text = "Si"
+        Me.Radio_P08_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_02_Si.Checked = True
+        Me.Radio_P08_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P08_01_Si_02_Si.Name = "Radio_P08_01_Si_02_Si"
+        Me.Radio_P08_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P08_01_Si_02_Si.TabStop = True
+        Me.Radio_P08_01_Si_02_Si.Tag = "1"
+        Me.Radio_P08_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P08_01_Si_02_No
+        'Radio_P08_01_Si_02_No
         '
-        Me.Quavirix_P08_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P08_01_Si_02_No.Name = "Quavirix_P08_01_Si_02_No"
-        Me.Quavirix_P08_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P08_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P08_01_Si_02_No.Text = "No"
+        Me.Radio_P08_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P08_01_Si_02_No.Name = "Radio_P08_01_Si_02_No"
+        Me.Radio_P08_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_02_No.TabIndex = 1
+        Me.Radio_P08_01_Si_02_No.Tag = "2"
+        Me.Radio_P08_01_Si_02_No.Text = "No"
         '
         'Label167
         '
@@ -381,8 +381,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb183.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb183.BorderColor = System.Drawing.Color.Black
-        Me.Groupb183.Controls.Add(Me.Quavirix_P08_01_Si)
-        Me.Groupb183.Controls.Add(Me.Quavirix_P08_01_No)
+        Me.Groupb183.Controls.Add(Me.Radio_P08_01_Si)
+        Me.Groupb183.Controls.Add(Me.Radio_P08_01_No)
         Me.Groupb183.Controls.Add(Me.Label164)
         Me.Groupb183.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb183.Location = New System.Drawing.Point(-1, -8)
@@ -392,33 +392,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb183.TabStop = False
         Me.Groupb183.Text = Nothing
         '
-        'Quavirix_P08_01_Si
+        'Radio_P08_01_Si
         '
-        Me.Quavirix_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P08_01_Si.Name = "Quavirix_P08_01_Si"
-        Me.Quavirix_P08_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si.Text = "Si"
+        Me.Radio_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P08_01_Si.Name = "Radio_P08_01_Si"
+        Me.Radio_P08_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si.TabIndex = 0
+        Me.Radio_P08_01_Si.Tag = "1"
+        Me.Radio_P08_01_Si.Text = "Si"
         '
-        'Quavirix_P08_01_No
+        'Radio_P08_01_No
         '
-        Me.Quavirix_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_No.Checked = True
-        Me.Quavirix_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_No.Location = New System.Drawing.Point(16, 144)
-        Me.Quavirix_P08_01_No.Name = "Quavirix_P08_01_No"
-        Me.Quavirix_P08_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_No.TabIndex = 1
-        Me.Quavirix_P08_01_No.TabStop = True
-        Me.Quavirix_P08_01_No.Tag = "2"
-        Me.Quavirix_P08_01_No.Text = "No"
+        Me.Radio_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_No.Checked = True
+        Me.Radio_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_No.Location = New System.Drawing.Point(16, 144)
+        Me.Radio_P08_01_No.Name = "Radio_P08_01_No"
+        Me.Radio_P08_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_No.TabIndex = 1
+        Me.Radio_P08_01_No.TabStop = True
+        Me.Radio_P08_01_No.Tag = "2"
+        Me.Radio_P08_01_No.Text = "No"
         '
         'Label164
         '
@@ -453,8 +453,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb181.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb181.BorderColor = System.Drawing.Color.Black
         Me.Groupb181.Controls.Add(Me.Label155)
-        Me.Groupb181.Controls.Add(Me.Quavirix_P08_03_Si)
-        Me.Groupb181.Controls.Add(Me.Quavirix_P08_03_No)
+        Me.Groupb181.Controls.Add(Me.Radio_P08_03_Si)
+        Me.Groupb181.Controls.Add(Me.Radio_P08_03_No)
         Me.Groupb181.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb181.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb181.Name = "Groupb181"
@@ -474,33 +474,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "encia entre la impermeabilización y el elemento que sirve de soporte en sistemas" & _
             " no adheridos?"
         '
-        'Quavirix_P08_03_Si
+        'Radio_P08_03_Si
         '
-        Me.Quavirix_P08_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P08_03_Si.Name = "Quavirix_P08_03_Si"
-        Me.Quavirix_P08_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_03_Si.TabIndex = 0
-        Me.Quavirix_P08_03_Si.Tag = "1"
-        Me.Quavirix_P08_03_Si.Text = "Si"
+        Me.Radio_P08_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P08_03_Si.Name = "Radio_P08_03_Si"
+        Me.Radio_P08_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_03_Si.TabIndex = 0
+        Me.Radio_P08_03_Si.Tag = "1"
+        Me.Radio_P08_03_Si.Text = "Si"
         '
-        'Quavirix_P08_03_No
+        'Radio_P08_03_No
         '
-        Me.Quavirix_P08_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_03_No.Checked = True
-        Me.Quavirix_P08_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P08_03_No.Name = "Quavirix_P08_03_No"
-        Me.Quavirix_P08_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_03_No.TabIndex = 1
-        Me.Quavirix_P08_03_No.TabStop = True
-        Me.Quavirix_P08_03_No.Tag = "2"
-        Me.Quavirix_P08_03_No.Text = "No"
+        Me.Radio_P08_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_03_No.Checked = True
+        Me.Radio_P08_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P08_03_No.Name = "Radio_P08_03_No"
+        Me.Radio_P08_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_03_No.TabIndex = 1
+        Me.Radio_P08_03_No.TabStop = True
+        Me.Radio_P08_03_No.Tag = "2"
+        Me.Radio_P08_03_No.Text = "No"
         '
         'TPanel_P08_01_01
         '
@@ -526,8 +526,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb184.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb184.BorderColor = System.Drawing.Color.Black
         Me.Groupb184.Controls.Add(Me.Control_advertencia_P08_01)
-        Me.Groupb184.Controls.Add(Me.Quavirix_P08_01_Si_01_Si)
-        Me.Groupb184.Controls.Add(Me.Quavirix_P08_01_Si_01_No)
+        Me.Groupb184.Controls.Add(Me.Radio_P08_01_Si_01_Si)
+        Me.Groupb184.Controls.Add(Me.Radio_P08_01_Si_01_No)
         Me.Groupb184.Controls.Add(Me.Label165)
         Me.Groupb184.Controls.Add(Me.Control_informacion_P08_01)
         Me.Groupb184.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -551,33 +551,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P08_01.TabIndex = 87
         Me.Control_advertencia_P08_01.Visible = False
         '
-        'Quavirix_P08_01_Si_01_Si
+        'Radio_P08_01_Si_01_Si
         '
-        Me.Quavirix_P08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_01_Si.Checked = True
-        Me.Quavirix_P08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P08_01_Si_01_Si.Name = "Quavirix_P08_01_Si_01_Si"
-        Me.Quavirix_P08_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P08_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si_01_Si.Text = "Si"
+        Me.Radio_P08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_01_Si.Checked = True
+        Me.Radio_P08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P08_01_Si_01_Si.Name = "Radio_P08_01_Si_01_Si"
+        Me.Radio_P08_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P08_01_Si_01_Si.TabStop = True
+        Me.Radio_P08_01_Si_01_Si.Tag = "1"
+        Me.Radio_P08_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P08_01_Si_01_No
+        'Radio_P08_01_Si_01_No
         '
-        Me.Quavirix_P08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P08_01_Si_01_No.Name = "Quavirix_P08_01_Si_01_No"
-        Me.Quavirix_P08_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P08_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P08_01_Si_01_No.Text = "No"
+        Me.Radio_P08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P08_01_Si_01_No.Name = "Radio_P08_01_Si_01_No"
+        Me.Radio_P08_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_01_No.TabIndex = 1
+        Me.Radio_P08_01_Si_01_No.Tag = "2"
+        Me.Radio_P08_01_Si_01_No.Text = "No"
         '
         'Label165
         '
@@ -686,8 +686,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb192.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb192.BorderColor = System.Drawing.Color.Black
         Me.Groupb192.Controls.Add(Me.TPanel_P09_01_01)
-        Me.Groupb192.Controls.Add(Me.Quavirix_P09_01_Si)
-        Me.Groupb192.Controls.Add(Me.Quavirix_P09_01_No)
+        Me.Groupb192.Controls.Add(Me.Radio_P09_01_Si)
+        Me.Groupb192.Controls.Add(Me.Radio_P09_01_No)
         Me.Groupb192.Controls.Add(Me.Label175)
         Me.Groupb192.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb192.Location = New System.Drawing.Point(-1, -8)
@@ -724,8 +724,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb38.Controls.Add(Me.Control_informacion_P09_01)
         Me.Groupb38.Controls.Add(Me.Control_advertencia_P09_01)
         Me.Groupb38.Controls.Add(Me.Label27)
-        Me.Groupb38.Controls.Add(Me.Quavirix_P09_01_Si_01_Si)
-        Me.Groupb38.Controls.Add(Me.Quavirix_P09_01_Si_01_No)
+        Me.Groupb38.Controls.Add(Me.Radio_P09_01_Si_01_Si)
+        Me.Groupb38.Controls.Add(Me.Radio_P09_01_Si_01_No)
         Me.Groupb38.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb38.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb38.Name = "Groupb38"

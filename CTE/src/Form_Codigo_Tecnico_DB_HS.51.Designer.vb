@@ -38,61 +38,61 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Label27.TabIndex = 73
         Label27.Text = "¿La cubierta dispondrá de una capa de impermeabilización? (apartado 2.4.2.1.f)"
         '
-        'Quavirix_P09_01_Si_01_Si
+        'Radio_P09_01_Si_01_Si
         '
-        Quavirix_P09_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P09_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P09_01_Si_01_Si.Checked = True
-        Quavirix_P09_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P09_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P09_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P09_01_Si_01_Si.Name = "Quavirix_P09_01_Si_01_Si"
-        Quavirix_P09_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P09_01_Si_01_Si.TabIndex = 0
-        Quavirix_P09_01_Si_01_Si.TabStop = True
-        Quavirix_P09_01_Si_01_Si.Tag = "1"
-        Quavirix_P09_01_Si_01_Si.Text = "Si"
+        Radio_P09_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P09_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P09_01_Si_01_Si.Checked = True
+        Radio_P09_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P09_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P09_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P09_01_Si_01_Si.Name = "Radio_P09_01_Si_01_Si"
+        Radio_P09_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P09_01_Si_01_Si.TabIndex = 0
+        Radio_P09_01_Si_01_Si.TabStop = True
+        Radio_P09_01_Si_01_Si.Tag = "1"
+        Radio_P09_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P09_01_Si_01_No
+        'Radio_P09_01_Si_01_No
         '
-        Quavirix_P09_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P09_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P09_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P09_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P09_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P09_01_Si_01_No.Name = "Quavirix_P09_01_Si_01_No"
-        Quavirix_P09_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P09_01_Si_01_No.TabIndex = 1
-        Quavirix_P09_01_Si_01_No.Tag = "2"
-        Quavirix_P09_01_Si_01_No.Text = "No"
+        Radio_P09_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P09_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P09_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P09_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P09_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P09_01_Si_01_No.Name = "Radio_P09_01_Si_01_No"
+        Radio_P09_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P09_01_Si_01_No.TabIndex = 1
+        Radio_P09_01_Si_01_No.Tag = "2"
+        Radio_P09_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P09_01_Si
+        'Radio_P09_01_Si
         '
-        Quavirix_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P09_01_Si.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P09_01_Si.Name = "Quavirix_P09_01_Si"
-        Quavirix_P09_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P09_01_Si.TabIndex = 0
-        Quavirix_P09_01_Si.Tag = "1"
-        Quavirix_P09_01_Si.Text = "Si"
+        Radio_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P09_01_Si.Location = New System.Drawing.Point(16, 62)
+        Radio_P09_01_Si.Name = "Radio_P09_01_Si"
+        Radio_P09_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P09_01_Si.TabIndex = 0
+        Radio_P09_01_Si.Tag = "1"
+        Radio_P09_01_Si.Text = "Si"
         '
-        'Quavirix_P09_01_No
+        'Radio_P09_01_No
         '
-        Quavirix_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P09_01_No.Checked = True
-        Quavirix_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P09_01_No.Location = New System.Drawing.Point(16, 164)
-        Quavirix_P09_01_No.Name = "Quavirix_P09_01_No"
-        Quavirix_P09_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P09_01_No.TabIndex = 1
-        Quavirix_P09_01_No.TabStop = True
-        Quavirix_P09_01_No.Tag = "2"
-        Quavirix_P09_01_No.Text = "No"
+        Radio_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P09_01_No.Checked = True
+        Radio_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P09_01_No.Location = New System.Drawing.Point(16, 164)
+        Radio_P09_01_No.Name = "Radio_P09_01_No"
+        Radio_P09_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P09_01_No.TabIndex = 1
+        Radio_P09_01_No.TabStop = True
+        Radio_P09_01_No.Tag = "2"
+        Radio_P09_01_No.Text = "No"
         '
         'Label175
         '
@@ -181,8 +181,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Groupb191.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb191.BorderColor = System.Drawing.Color.Black
-        Groupb191.Controls.Add(Quavirix_P10_03_Si)
-        Groupb191.Controls.Add(Quavirix_P10_03_No)
+        Groupb191.Controls.Add(Radio_P10_03_Si)
+        Groupb191.Controls.Add(Radio_P10_03_No)
         Groupb191.Controls.Add(Label172)
         Groupb191.Controls.Add(Control_informacion_P10_05)
         Groupb191.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -193,33 +193,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb191.TabStop = False
         Groupb191.Text = Nothing
         '
-        'Quavirix_P10_03_Si
+        'Radio_P10_03_Si
         '
-        Quavirix_P10_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_03_Si.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P10_03_Si.Name = "Quavirix_P10_03_Si"
-        Quavirix_P10_03_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_03_Si.TabIndex = 0
-        Quavirix_P10_03_Si.Tag = "1"
-        Quavirix_P10_03_Si.Text = "Si"
+        Radio_P10_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_03_Si.Location = New System.Drawing.Point(16, 90)
+        Radio_P10_03_Si.Name = "Radio_P10_03_Si"
+        Radio_P10_03_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_03_Si.TabIndex = 0
+        Radio_P10_03_Si.Tag = "1"
+        Radio_P10_03_Si.Text = "Si"
         '
-        'Quavirix_P10_03_No
+        'Radio_P10_03_No
         '
-        Quavirix_P10_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_03_No.Checked = True
-        Quavirix_P10_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_03_No.Location = New System.Drawing.Point(16, 106)
-        Quavirix_P10_03_No.Name = "Quavirix_P10_03_No"
-        Quavirix_P10_03_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_03_No.TabIndex = 1
-        Quavirix_P10_03_No.TabStop = True
-        Quavirix_P10_03_No.Tag = "2"
-        Quavirix_P10_03_No.Text = "No"
+        Radio_P10_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_03_No.Checked = True
+        Radio_P10_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_03_No.Location = New System.Drawing.Point(16, 106)
+        Radio_P10_03_No.Name = "Radio_P10_03_No"
+        Radio_P10_03_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_03_No.TabIndex = 1
+        Radio_P10_03_No.TabStop = True
+        Radio_P10_03_No.Tag = "2"
+        Radio_P10_03_No.Text = "No"
         '
         'Label172
         '
@@ -267,8 +267,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb196.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb196.BorderColor = System.Drawing.Color.Black
         Groupb196.Controls.Add(Control_advertencia_P10_03)
-        Groupb196.Controls.Add(Quavirix_P10_03_Si_01_Si)
-        Groupb196.Controls.Add(Quavirix_P10_03_Si_01_No)
+        Groupb196.Controls.Add(Radio_P10_03_Si_01_Si)
+        Groupb196.Controls.Add(Radio_P10_03_Si_01_No)
         Groupb196.Controls.Add(Label180)
         Groupb196.Controls.Add(Control_informacion_P10_06)
         Groupb196.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -292,33 +292,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_advertencia_P10_03.TabIndex = 87
         Control_advertencia_P10_03.Visible = False
         '
-        'Quavirix_P10_03_Si_01_Si
+        'Radio_P10_03_Si_01_Si
         '
-        Quavirix_P10_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_03_Si_01_Si.Checked = True
-        Quavirix_P10_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_03_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P10_03_Si_01_Si.Name = "Quavirix_P10_03_Si_01_Si"
-        Quavirix_P10_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_03_Si_01_Si.TabIndex = 0
-        Quavirix_P10_03_Si_01_Si.TabStop = True
-        Quavirix_P10_03_Si_01_Si.Tag = "1"
-        Quavirix_P10_03_Si_01_Si.Text = "Si"
+        Radio_P10_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_03_Si_01_Si.Checked = True
+        Radio_P10_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_03_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Radio_P10_03_Si_01_Si.Name = "Radio_P10_03_Si_01_Si"
+        Radio_P10_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_03_Si_01_Si.TabIndex = 0
+        Radio_P10_03_Si_01_Si.TabStop = True
+        Radio_P10_03_Si_01_Si.Tag = "1"
+        Radio_P10_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P10_03_Si_01_No
+        'Radio_P10_03_Si_01_No
         '
-        Quavirix_P10_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_03_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Quavirix_P10_03_Si_01_No.Name = "Quavirix_P10_03_Si_01_No"
-        Quavirix_P10_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_03_Si_01_No.TabIndex = 1
-        Quavirix_P10_03_Si_01_No.Tag = "2"
-        Quavirix_P10_03_Si_01_No.Text = "No"
+        Radio_P10_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_03_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Radio_P10_03_Si_01_No.Name = "Radio_P10_03_Si_01_No"
+        Radio_P10_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_03_Si_01_No.TabIndex = 1
+        Radio_P10_03_Si_01_No.Tag = "2"
+        Radio_P10_03_Si_01_No.Text = "No"
         '
         'Label180
         '
@@ -364,8 +364,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Groupb193.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb193.BorderColor = System.Drawing.Color.Black
-        Groupb193.Controls.Add(Quavirix_P10_02_Si)
-        Groupb193.Controls.Add(Quavirix_P10_02_No)
+        Groupb193.Controls.Add(Radio_P10_02_Si)
+        Groupb193.Controls.Add(Radio_P10_02_No)
         Groupb193.Controls.Add(Label173)
         Groupb193.Controls.Add(Control_informacion_P10_03)
         Groupb193.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -376,33 +376,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb193.TabStop = False
         Groupb193.Text = Nothing
         '
-        'Quavirix_P10_02_Si
+        'Radio_P10_02_Si
         '
-        Quavirix_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_02_Si.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P10_02_Si.Name = "Quavirix_P10_02_Si"
-        Quavirix_P10_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_02_Si.TabIndex = 0
-        Quavirix_P10_02_Si.Tag = "1"
-        Quavirix_P10_02_Si.Text = "Si"
+        Radio_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_02_Si.Location = New System.Drawing.Point(16, 62)
+        Radio_P10_02_Si.Name = "Radio_P10_02_Si"
+        Radio_P10_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_02_Si.TabIndex = 0
+        Radio_P10_02_Si.Tag = "1"
+        Radio_P10_02_Si.Text = "Si"
         '
-        'Quavirix_P10_02_No
+        'Radio_P10_02_No
         '
-        Quavirix_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_02_No.Checked = True
-        Quavirix_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_02_No.Location = New System.Drawing.Point(16, 78)
-        Quavirix_P10_02_No.Name = "Quavirix_P10_02_No"
-        Quavirix_P10_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_02_No.TabIndex = 1
-        Quavirix_P10_02_No.TabStop = True
-        Quavirix_P10_02_No.Tag = "2"
-        Quavirix_P10_02_No.Text = "No"
+        Radio_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_02_No.Checked = True
+        Radio_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_02_No.Location = New System.Drawing.Point(16, 78)
+        Radio_P10_02_No.Name = "Radio_P10_02_No"
+        Radio_P10_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_02_No.TabIndex = 1
+        Radio_P10_02_No.TabStop = True
+        Radio_P10_02_No.Tag = "2"
+        Radio_P10_02_No.Text = "No"
         '
         'Label173
         '
@@ -448,8 +448,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb194.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb194.BorderColor = System.Drawing.Color.Black
         Groupb194.Controls.Add(Control_advertencia_P10_02)
-        Groupb194.Controls.Add(Quavirix_P10_02_Si_01_Si)
-        Groupb194.Controls.Add(Quavirix_P10_02_Si_01_No)
+        Groupb194.Controls.Add(Radio_P10_02_Si_01_Si)
+        Groupb194.Controls.Add(Radio_P10_02_Si_01_No)
         Groupb194.Controls.Add(Label178)
         Groupb194.Controls.Add(Control_informacion_P10_04)
         Groupb194.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -473,33 +473,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_advertencia_P10_02.TabIndex = 87
         Control_advertencia_P10_02.Visible = False
         '
-        'Quavirix_P10_02_Si_01_Si
+        'Radio_P10_02_Si_01_Si
         '
-        Quavirix_P10_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_02_Si_01_Si.Checked = True
-        Quavirix_P10_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_02_Si_01_Si.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P10_02_Si_01_Si.Name = "Quavirix_P10_02_Si_01_Si"
-        Quavirix_P10_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_02_Si_01_Si.TabIndex = 0
-        Quavirix_P10_02_Si_01_Si.TabStop = True
-        Quavirix_P10_02_Si_01_Si.Tag = "1"
-        Quavirix_P10_02_Si_01_Si.Text = "Si"
+        Radio_P10_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_02_Si_01_Si.Checked = True
+        Radio_P10_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_02_Si_01_Si.Location = New System.Drawing.Point(16, 62)
+        Radio_P10_02_Si_01_Si.Name = "Radio_P10_02_Si_01_Si"
+        Radio_P10_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_02_Si_01_Si.TabIndex = 0
+        Radio_P10_02_Si_01_Si.TabStop = True
+        Radio_P10_02_Si_01_Si.Tag = "1"
+        Radio_P10_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P10_02_Si_01_No
+        'Radio_P10_02_Si_01_No
         '
-        Quavirix_P10_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_02_Si_01_No.Location = New System.Drawing.Point(16, 78)
-        Quavirix_P10_02_Si_01_No.Name = "Quavirix_P10_02_Si_01_No"
-        Quavirix_P10_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_02_Si_01_No.TabIndex = 1
-        Quavirix_P10_02_Si_01_No.Tag = "2"
-        Quavirix_P10_02_Si_01_No.Text = "No"
+        Radio_P10_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_02_Si_01_No.Location = New System.Drawing.Point(16, 78)
+        Radio_P10_02_Si_01_No.Name = "Radio_P10_02_Si_01_No"
+        Radio_P10_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_02_Si_01_No.TabIndex = 1
+        Radio_P10_02_Si_01_No.Tag = "2"
+        Radio_P10_02_Si_01_No.Text = "No"
         '
         'Label178
         '
@@ -543,8 +543,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Groupb195.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb195.BorderColor = System.Drawing.Color.Black
-        Groupb195.Controls.Add(Quavirix_P10_01_Si)
-        Groupb195.Controls.Add(Quavirix_P10_01_No)
+        Groupb195.Controls.Add(Radio_P10_01_Si)
+        Groupb195.Controls.Add(Radio_P10_01_No)
         Groupb195.Controls.Add(Label179)
         Groupb195.Controls.Add(Control_informacion_P10_01)
         Groupb195.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -555,33 +555,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb195.TabStop = False
         Groupb195.Text = Nothing
         '
-        'Quavirix_P10_01_Si
+        'Radio_P10_01_Si
         '
-        Quavirix_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_01_Si.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P10_01_Si.Name = "Quavirix_P10_01_Si"
-        Quavirix_P10_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_01_Si.TabIndex = 0
-        Quavirix_P10_01_Si.Tag = "1"
-        Quavirix_P10_01_Si.Text = "Si"
+        Radio_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_01_Si.Location = New System.Drawing.Point(16, 62)
+        Radio_P10_01_Si.Name = "Radio_P10_01_Si"
+        Radio_P10_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_01_Si.TabIndex = 0
+        Radio_P10_01_Si.Tag = "1"
+        Radio_P10_01_Si.Text = "Si"
         '
-        'Quavirix_P10_01_No
+        'Radio_P10_01_No
         '
-        Quavirix_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_01_No.Checked = True
-        Quavirix_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_01_No.Location = New System.Drawing.Point(16, 78)
-        Quavirix_P10_01_No.Name = "Quavirix_P10_01_No"
-        Quavirix_P10_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_01_No.TabIndex = 1
-        Quavirix_P10_01_No.TabStop = True
-        Quavirix_P10_01_No.Tag = "2"
-        Quavirix_P10_01_No.Text = "No"
+        Radio_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_01_No.Checked = True
+        Radio_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_01_No.Location = New System.Drawing.Point(16, 78)
+        Radio_P10_01_No.Name = "Radio_P10_01_No"
+        Radio_P10_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_01_No.TabIndex = 1
+        Radio_P10_01_No.TabStop = True
+        Radio_P10_01_No.Tag = "2"
+        Radio_P10_01_No.Text = "No"
         '
         'Label179
         '
@@ -627,8 +627,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Groupb197.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb197.BorderColor = System.Drawing.Color.Black
         Groupb197.Controls.Add(Control_advertencia_P10_01)
-        Groupb197.Controls.Add(Quavirix_P10_01_Si_01_Si)
-        Groupb197.Controls.Add(Quavirix_P10_01_Si_01_No)
+        Groupb197.Controls.Add(Radio_P10_01_Si_01_Si)
+        Groupb197.Controls.Add(Radio_P10_01_Si_01_No)
         Groupb197.Controls.Add(Label181)
         Groupb197.Controls.Add(Control_informacion_P10_02)
         Groupb197.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -652,33 +652,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_advertencia_P10_01.TabIndex = 87
         Control_advertencia_P10_01.Visible = False
         '
-        'Quavirix_P10_01_Si_01_Si
+        'Radio_P10_01_Si_01_Si
         '
-        Quavirix_P10_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_01_Si_01_Si.Checked = True
-        Quavirix_P10_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_01_Si_01_Si.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P10_01_Si_01_Si.Name = "Quavirix_P10_01_Si_01_Si"
-        Quavirix_P10_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_01_Si_01_Si.TabIndex = 0
-        Quavirix_P10_01_Si_01_Si.TabStop = True
-        Quavirix_P10_01_Si_01_Si.Tag = "1"
-        Quavirix_P10_01_Si_01_Si.Text = "Si"
+        Radio_P10_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_01_Si_01_Si.Checked = True
+        Radio_P10_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_01_Si_01_Si.Location = New System.Drawing.Point(16, 62)
+        Radio_P10_01_Si_01_Si.Name = "Radio_P10_01_Si_01_Si"
+        Radio_P10_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_01_Si_01_Si.TabIndex = 0
+        Radio_P10_01_Si_01_Si.TabStop = True
+        Radio_P10_01_Si_01_Si.Tag = "1"
+        Radio_P10_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P10_01_Si_01_No
+        'Radio_P10_01_Si_01_No
         '
-        Quavirix_P10_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P10_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P10_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P10_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P10_01_Si_01_No.Location = New System.Drawing.Point(16, 78)
-        Quavirix_P10_01_Si_01_No.Name = "Quavirix_P10_01_Si_01_No"
-        Quavirix_P10_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P10_01_Si_01_No.TabIndex = 1
-        Quavirix_P10_01_Si_01_No.Tag = "2"
-        Quavirix_P10_01_Si_01_No.Text = "No"
+        Radio_P10_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P10_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P10_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P10_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P10_01_Si_01_No.Location = New System.Drawing.Point(16, 78)
+        Radio_P10_01_Si_01_No.Name = "Radio_P10_01_Si_01_No"
+        Radio_P10_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P10_01_Si_01_No.TabIndex = 1
+        Radio_P10_01_Si_01_No.Tag = "2"
+        Radio_P10_01_Si_01_No.Text = "No"
         '
         'Label181
         '

@@ -54,8 +54,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb200.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb200.BorderColor = System.Drawing.Color.Black
-        Me.Groupb200.Controls.Add(Me.Quavirix_P11_03_Si)
-        Me.Groupb200.Controls.Add(Me.Quavirix_P11_03_No)
+        Me.Groupb200.Controls.Add(Me.Radio_P11_03_Si)
+        Me.Groupb200.Controls.Add(Me.Radio_P11_03_No)
         Me.Groupb200.Controls.Add(Me.Label183)
         Me.Groupb200.Controls.Add(Me.Control_informacion_P11_05)
         Me.Groupb200.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -66,33 +66,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb200.TabStop = False
         Me.Groupb200.Text = Nothing
         '
-        'Quavirix_P11_03_Si
+        'Radio_P11_03_Si
         '
-        Me.Quavirix_P11_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P11_03_Si.Name = "Quavirix_P11_03_Si"
-        Me.Quavirix_P11_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_03_Si.TabIndex = 0
-        Me.Quavirix_P11_03_Si.Tag = "1"
-        Me.Quavirix_P11_03_Si.Text = "Si"
+        Me.Radio_P11_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P11_03_Si.Name = "Radio_P11_03_Si"
+        Me.Radio_P11_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_03_Si.TabIndex = 0
+        Me.Radio_P11_03_Si.Tag = "1"
+        Me.Radio_P11_03_Si.Text = "Si"
         '
-        'Quavirix_P11_03_No
+        'Radio_P11_03_No
         '
-        Me.Quavirix_P11_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_03_No.Checked = True
-        Me.Quavirix_P11_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_03_No.Name = "Quavirix_P11_03_No"
-        Me.Quavirix_P11_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_03_No.TabIndex = 1
-        Me.Quavirix_P11_03_No.TabStop = True
-        Me.Quavirix_P11_03_No.Tag = "2"
-        Me.Quavirix_P11_03_No.Text = "No"
+        Me.Radio_P11_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_03_No.Checked = True
+        Me.Radio_P11_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_03_No.Name = "Radio_P11_03_No"
+        Me.Radio_P11_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_03_No.TabIndex = 1
+        Me.Radio_P11_03_No.TabStop = True
+        Me.Radio_P11_03_No.Tag = "2"
+        Me.Radio_P11_03_No.Text = "No"
         '
         'Label183
         '
@@ -138,8 +138,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb201.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb201.BorderColor = System.Drawing.Color.Black
         Me.Groupb201.Controls.Add(Me.Control_advertencia_P11_03)
-        Me.Groupb201.Controls.Add(Me.Quavirix_P11_03_Si_01_Si)
-        Me.Groupb201.Controls.Add(Me.Quavirix_P11_03_Si_01_No)
+        Me.Groupb201.Controls.Add(Me.Radio_P11_03_Si_01_Si)
+        Me.Groupb201.Controls.Add(Me.Radio_P11_03_Si_01_No)
         Me.Groupb201.Controls.Add(Me.Label184)
         Me.Groupb201.Controls.Add(Me.Control_informacion_P11_06)
         Me.Groupb201.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -163,33 +163,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P11_03.TabIndex = 87
         Me.Control_advertencia_P11_03.Visible = False
         '
-        'Quavirix_P11_03_Si_01_Si
+        'Radio_P11_03_Si_01_Si
         '
-        Me.Quavirix_P11_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_03_Si_01_Si.Checked = True
-        Me.Quavirix_P11_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P11_03_Si_01_Si.Name = "Quavirix_P11_03_Si_01_Si"
-        Me.Quavirix_P11_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P11_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P11_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P11_03_Si_01_Si.Text = "Si"
+        Me.Radio_P11_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_03_Si_01_Si.Checked = True
+        Me.Radio_P11_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P11_03_Si_01_Si.Name = "Radio_P11_03_Si_01_Si"
+        Me.Radio_P11_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P11_03_Si_01_Si.TabStop = True
+        Me.Radio_P11_03_Si_01_Si.Tag = "1"
+        Me.Radio_P11_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P11_03_Si_01_No
+        'Radio_P11_03_Si_01_No
         '
-        Me.Quavirix_P11_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_03_Si_01_No.Name = "Quavirix_P11_03_Si_01_No"
-        Me.Quavirix_P11_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P11_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P11_03_Si_01_No.Text = "No"
+        Me.Radio_P11_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_03_Si_01_No.Name = "Radio_P11_03_Si_01_No"
+        Me.Radio_P11_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_03_Si_01_No.TabIndex = 1
+        Me.Radio_P11_03_Si_01_No.Tag = "2"
+        Me.Radio_P11_03_Si_01_No.Text = "No"
         '
         'Label184
         '
@@ -234,8 +234,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb202.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb202.BorderColor = System.Drawing.Color.Black
-        Me.Groupb202.Controls.Add(Me.Quavirix_P11_02_Si)
-        Me.Groupb202.Controls.Add(Me.Quavirix_P11_02_No)
+        Me.Groupb202.Controls.Add(Me.Radio_P11_02_Si)
+        Me.Groupb202.Controls.Add(Me.Radio_P11_02_No)
         Me.Groupb202.Controls.Add(Me.Label185)
         Me.Groupb202.Controls.Add(Me.Control_informacion_P11_03)
         Me.Groupb202.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -246,33 +246,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb202.TabStop = False
         Me.Groupb202.Text = Nothing
         '
-        'Quavirix_P11_02_Si
+        'Radio_P11_02_Si
         '
-        Me.Quavirix_P11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P11_02_Si.Name = "Quavirix_P11_02_Si"
-        Me.Quavirix_P11_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_02_Si.TabIndex = 0
-        Me.Quavirix_P11_02_Si.Tag = "1"
-        Me.Quavirix_P11_02_Si.Text = "Si"
+        Me.Radio_P11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P11_02_Si.Name = "Radio_P11_02_Si"
+        Me.Radio_P11_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_02_Si.TabIndex = 0
+        Me.Radio_P11_02_Si.Tag = "1"
+        Me.Radio_P11_02_Si.Text = "Si"
         '
-        'Quavirix_P11_02_No
+        'Radio_P11_02_No
         '
-        Me.Quavirix_P11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_02_No.Checked = True
-        Me.Quavirix_P11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_02_No.Name = "Quavirix_P11_02_No"
-        Me.Quavirix_P11_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_02_No.TabIndex = 1
-        Me.Quavirix_P11_02_No.TabStop = True
-        Me.Quavirix_P11_02_No.Tag = "2"
-        Me.Quavirix_P11_02_No.Text = "No"
+        Me.Radio_P11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_02_No.Checked = True
+        Me.Radio_P11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_02_No.Name = "Radio_P11_02_No"
+        Me.Radio_P11_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_02_No.TabIndex = 1
+        Me.Radio_P11_02_No.TabStop = True
+        Me.Radio_P11_02_No.Tag = "2"
+        Me.Radio_P11_02_No.Text = "No"
         '
         'Label185
         '
@@ -318,8 +318,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb203.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb203.BorderColor = System.Drawing.Color.Black
         Me.Groupb203.Controls.Add(Me.Control_advertencia_P11_02)
-        Me.Groupb203.Controls.Add(Me.Quavirix_P11_02_Si_01_Si)
-        Me.Groupb203.Controls.Add(Me.Quavirix_P11_02_Si_01_No)
+        Me.Groupb203.Controls.Add(Me.Radio_P11_02_Si_01_Si)
+        Me.Groupb203.Controls.Add(Me.Radio_P11_02_Si_01_No)
         Me.Groupb203.Controls.Add(Me.Label186)
         Me.Groupb203.Controls.Add(Me.Control_informacion_P11_04)
         Me.Groupb203.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -343,33 +343,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P11_02.TabIndex = 87
         Me.Control_advertencia_P11_02.Visible = False
         '
-        'Quavirix_P11_02_Si_01_Si
+        'Radio_P11_02_Si_01_Si
         '
-        Me.Quavirix_P11_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_02_Si_01_Si.Checked = True
-        Me.Quavirix_P11_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P11_02_Si_01_Si.Name = "Quavirix_P11_02_Si_01_Si"
-        Me.Quavirix_P11_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P11_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P11_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P11_02_Si_01_Si.Text = "Si"
+        Me.Radio_P11_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_02_Si_01_Si.Checked = True
+        Me.Radio_P11_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P11_02_Si_01_Si.Name = "Radio_P11_02_Si_01_Si"
+        Me.Radio_P11_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P11_02_Si_01_Si.TabStop = True
+        Me.Radio_P11_02_Si_01_Si.Tag = "1"
+        Me.Radio_P11_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P11_02_Si_01_No
+        'Radio_P11_02_Si_01_No
         '
-        Me.Quavirix_P11_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_02_Si_01_No.Name = "Quavirix_P11_02_Si_01_No"
-        Me.Quavirix_P11_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P11_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P11_02_Si_01_No.Text = "No"
+        Me.Radio_P11_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_02_Si_01_No.Name = "Radio_P11_02_Si_01_No"
+        Me.Radio_P11_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_02_Si_01_No.TabIndex = 1
+        Me.Radio_P11_02_Si_01_No.Tag = "2"
+        Me.Radio_P11_02_Si_01_No.Text = "No"
         '
         'Label186
         '
@@ -413,8 +413,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb204.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb204.BorderColor = System.Drawing.Color.Black
-        Me.Groupb204.Controls.Add(Me.Quavirix_P11_01_Si)
-        Me.Groupb204.Controls.Add(Me.Quavirix_P11_01_No)
+        Me.Groupb204.Controls.Add(Me.Radio_P11_01_Si)
+        Me.Groupb204.Controls.Add(Me.Radio_P11_01_No)
         Me.Groupb204.Controls.Add(Me.Label187)
         Me.Groupb204.Controls.Add(Me.Control_informacion_P11_01)
         Me.Groupb204.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -425,33 +425,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb204.TabStop = False
         Me.Groupb204.Text = Nothing
         '
-        'Quavirix_P11_01_Si
+        'Radio_P11_01_Si
         '
-        Me.Quavirix_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_01_Si.Name = "Quavirix_P11_01_Si"
-        Me.Quavirix_P11_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_Si.TabIndex = 0
-        Me.Quavirix_P11_01_Si.Tag = "1"
-        Me.Quavirix_P11_01_Si.Text = "Si"
+        Me.Radio_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_01_Si.Name = "Radio_P11_01_Si"
+        Me.Radio_P11_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_Si.TabIndex = 0
+        Me.Radio_P11_01_Si.Tag = "1"
+        Me.Radio_P11_01_Si.Text = "Si"
         '
-        'Quavirix_P11_01_No
+        'Radio_P11_01_No
         '
-        Me.Quavirix_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_No.Checked = True
-        Me.Quavirix_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P11_01_No.Name = "Quavirix_P11_01_No"
-        Me.Quavirix_P11_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_No.TabIndex = 1
-        Me.Quavirix_P11_01_No.TabStop = True
-        Me.Quavirix_P11_01_No.Tag = "2"
-        Me.Quavirix_P11_01_No.Text = "No"
+        Me.Radio_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_No.Checked = True
+        Me.Radio_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P11_01_No.Name = "Radio_P11_01_No"
+        Me.Radio_P11_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_No.TabIndex = 1
+        Me.Radio_P11_01_No.TabStop = True
+        Me.Radio_P11_01_No.Tag = "2"
+        Me.Radio_P11_01_No.Text = "No"
         '
         'Label187
         '
@@ -497,8 +497,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb205.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb205.BorderColor = System.Drawing.Color.Black
         Me.Groupb205.Controls.Add(Me.Control_advertencia_P11_01)
-        Me.Groupb205.Controls.Add(Me.Quavirix_P11_01_Si_01_Si)
-        Me.Groupb205.Controls.Add(Me.Quavirix_P11_01_Si_01_No)
+        Me.Groupb205.Controls.Add(Me.Radio_P11_01_Si_01_Si)
+        Me.Groupb205.Controls.Add(Me.Radio_P11_01_Si_01_No)
         Me.Groupb205.Controls.Add(Me.Label188)
         Me.Groupb205.Controls.Add(Me.Control_informacion_P11_02)
         Me.Groupb205.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -522,33 +522,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P11_01.TabIndex = 87
         Me.Control_advertencia_P11_01.Visible = False
         '
-        'Quavirix_P11_01_Si_01_Si
+        'Radio_P11_01_Si_01_Si
         '
-        Me.Quavirix_P11_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si_01_Si.Checked = True
-        Me.Quavirix_P11_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_01_Si_01_Si.Name = "Quavirix_P11_01_Si_01_Si"
-        Me.Quavirix_P11_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P11_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P11_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P11_01_Si_01_Si.Text = "Si"
+        Me.Radio_P11_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si_01_Si.Checked = True
+        Me.Radio_P11_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_01_Si_01_Si.Name = "Radio_P11_01_Si_01_Si"
+        Me.Radio_P11_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P11_01_Si_01_Si.TabStop = True
+        Me.Radio_P11_01_Si_01_Si.Tag = "1"
+        Me.Radio_P11_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P11_01_Si_01_No
+        'Radio_P11_01_Si_01_No
         '
-        Me.Quavirix_P11_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P11_01_Si_01_No.Name = "Quavirix_P11_01_Si_01_No"
-        Me.Quavirix_P11_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P11_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P11_01_Si_01_No.Text = "No"
+        Me.Radio_P11_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P11_01_Si_01_No.Name = "Radio_P11_01_Si_01_No"
+        Me.Radio_P11_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_Si_01_No.TabIndex = 1
+        Me.Radio_P11_01_Si_01_No.Tag = "2"
+        Me.Radio_P11_01_Si_01_No.Text = "No"
         '
         'Label188
         '
@@ -702,8 +702,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb210.BorderColor = System.Drawing.Color.Black
         Me.Groupb210.Controls.Add(Me.TPanel_P12_01_01_01)
         Me.Groupb210.Controls.Add(Me.Label192)
-        Me.Groupb210.Controls.Add(Me.Quavirix_P12_01_Si)
-        Me.Groupb210.Controls.Add(Me.Quavirix_P12_01_No)
+        Me.Groupb210.Controls.Add(Me.Radio_P12_01_Si)
+        Me.Groupb210.Controls.Add(Me.Radio_P12_01_No)
         Me.Groupb210.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb210.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb210.Name = "Groupb210"

@@ -7,8 +7,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb212.Controls.Add(Me.Control_informacion_P12_01)
         Me.Groupb212.Controls.Add(Me.Control_advertencia_P12_01)
         Me.Groupb212.Controls.Add(Me.Label193)
-        Me.Groupb212.Controls.Add(Me.Quavirix_P12_01_Si_01_Si)
-        Me.Groupb212.Controls.Add(Me.Quavirix_P12_01_Si_01_No)
+        Me.Groupb212.Controls.Add(Me.Radio_P12_01_Si_01_Si)
+        Me.Groupb212.Controls.Add(Me.Radio_P12_01_Si_01_No)
         Me.Groupb212.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb212.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb212.Name = "Groupb212"
@@ -48,33 +48,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label193.TabIndex = 73
         Me.Label193.Text = "¿La cubierta dispondrá de una capa de protección?"
         '
-        'Quavirix_P12_01_Si_01_Si
+        'Radio_P12_01_Si_01_Si
         '
-        Me.Quavirix_P12_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si_01_Si.Checked = True
-        Me.Quavirix_P12_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P12_01_Si_01_Si.Name = "Quavirix_P12_01_Si_01_Si"
-        Me.Quavirix_P12_01_Si_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P12_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P12_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P12_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P12_01_Si_01_Si.Text = "Si"
+        Me.Radio_P12_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si_01_Si.Checked = True
+        Me.Radio_P12_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P12_01_Si_01_Si.Name = "Radio_P12_01_Si_01_Si"
+        Me.Radio_P12_01_Si_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P12_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P12_01_Si_01_Si.TabStop = True
+        Me.Radio_P12_01_Si_01_Si.Tag = "1"
+        Me.Radio_P12_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P12_01_Si_01_No
+        'Radio_P12_01_Si_01_No
         '
-        Me.Quavirix_P12_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si_01_No.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P12_01_Si_01_No.Name = "Quavirix_P12_01_Si_01_No"
-        Me.Quavirix_P12_01_Si_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P12_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P12_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P12_01_Si_01_No.Text = "No"
+        Me.Radio_P12_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si_01_No.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P12_01_Si_01_No.Name = "Radio_P12_01_Si_01_No"
+        Me.Radio_P12_01_Si_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P12_01_Si_01_No.TabIndex = 1
+        Me.Radio_P12_01_Si_01_No.Tag = "2"
+        Me.Radio_P12_01_Si_01_No.Text = "No"
         '
         'Label192
         '
@@ -85,33 +85,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label192.TabIndex = 73
         Me.Label192.Text = "¿La capa de impermeabilización es autoprotegida?"
         '
-        'Quavirix_P12_01_Si
+        'Radio_P12_01_Si
         '
-        Me.Quavirix_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si.Checked = True
-        Me.Quavirix_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P12_01_Si.Name = "Quavirix_P12_01_Si"
-        Me.Quavirix_P12_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P12_01_Si.TabIndex = 0
-        Me.Quavirix_P12_01_Si.TabStop = True
-        Me.Quavirix_P12_01_Si.Tag = "1"
-        Me.Quavirix_P12_01_Si.Text = "Si"
+        Me.Radio_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si.Checked = True
+        Me.Radio_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P12_01_Si.Name = "Radio_P12_01_Si"
+        Me.Radio_P12_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P12_01_Si.TabIndex = 0
+        Me.Radio_P12_01_Si.TabStop = True
+        Me.Radio_P12_01_Si.Tag = "1"
+        Me.Radio_P12_01_Si.Text = "Si"
         '
-        'Quavirix_P12_01_No
+        'Radio_P12_01_No
         '
-        Me.Quavirix_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_No.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P12_01_No.Name = "Quavirix_P12_01_No"
-        Me.Quavirix_P12_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P12_01_No.TabIndex = 1
-        Me.Quavirix_P12_01_No.Tag = "2"
-        Me.Quavirix_P12_01_No.Text = "No"
+        Me.Radio_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_No.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P12_01_No.Name = "Radio_P12_01_No"
+        Me.Radio_P12_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P12_01_No.TabIndex = 1
+        Me.Radio_P12_01_No.Tag = "2"
+        Me.Radio_P12_01_No.Text = "No"
         '
         'TPanel_P12_01_02
         '
@@ -139,8 +139,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb211.BorderColor = System.Drawing.Color.Black
         Me.Groupb211.Controls.Add(Me.Control_informacion_P12_02)
         Me.Groupb211.Controls.Add(Me.Control_advertencia_P12_02)
-        Me.Groupb211.Controls.Add(Me.Quavirix_P12_02_Si)
-        Me.Groupb211.Controls.Add(Me.Quavirix_P12_02_No)
+        Me.Groupb211.Controls.Add(Me.Radio_P12_02_Si)
+        Me.Groupb211.Controls.Add(Me.Radio_P12_02_No)
         Me.Groupb211.Controls.Add(Me.Label197)
         Me.Groupb211.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb211.Location = New System.Drawing.Point(-1, -8)
@@ -172,33 +172,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P12_02.TabIndex = 87
         Me.Control_advertencia_P12_02.Visible = False
         '
-        'Quavirix_P12_02_Si
+        'Radio_P12_02_Si
         '
-        Me.Quavirix_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_Si.Checked = True
-        Me.Quavirix_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P12_02_Si.Name = "Quavirix_P12_02_Si"
-        Me.Quavirix_P12_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_Si.TabIndex = 0
-        Me.Quavirix_P12_02_Si.TabStop = True
-        Me.Quavirix_P12_02_Si.Tag = "1"
-        Me.Quavirix_P12_02_Si.Text = "Si"
+        Me.Radio_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_Si.Checked = True
+        Me.Radio_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P12_02_Si.Name = "Radio_P12_02_Si"
+        Me.Radio_P12_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_Si.TabIndex = 0
+        Me.Radio_P12_02_Si.TabStop = True
+        Me.Radio_P12_02_Si.Tag = "1"
+        Me.Radio_P12_02_Si.Text = "Si"
         '
-        'Quavirix_P12_02_No
+        'Radio_P12_02_No
         '
-        Me.Quavirix_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_No.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P12_02_No.Name = "Quavirix_P12_02_No"
-        Me.Quavirix_P12_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_No.TabIndex = 1
-        Me.Quavirix_P12_02_No.Tag = "2"
-        Me.Quavirix_P12_02_No.Text = "No"
+        Me.Radio_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_No.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P12_02_No.Name = "Radio_P12_02_No"
+        Me.Radio_P12_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_No.TabIndex = 1
+        Me.Radio_P12_02_No.Tag = "2"
+        Me.Radio_P12_02_No.Text = "No"
         '
         'Label197
         '
@@ -243,8 +243,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb209.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb209.BorderColor = System.Drawing.Color.Black
         Me.Groupb209.Controls.Add(Me.Control_advertencia_P12_03)
-        Me.Groupb209.Controls.Add(Me.Quavirix_P12_03_Si)
-        Me.Groupb209.Controls.Add(Me.Quavirix_P12_03_No)
+        Me.Groupb209.Controls.Add(Me.Radio_P12_03_Si)
+        Me.Groupb209.Controls.Add(Me.Radio_P12_03_No)
         Me.Groupb209.Controls.Add(Me.Label191)
         Me.Groupb209.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb209.Location = New System.Drawing.Point(-1, -8)
@@ -267,33 +267,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P12_03.TabIndex = 87
         Me.Control_advertencia_P12_03.Visible = False
         '
-        'Quavirix_P12_03_Si
+        'Radio_P12_03_Si
         '
-        Me.Quavirix_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_Si.Checked = True
-        Me.Quavirix_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P12_03_Si.Name = "Quavirix_P12_03_Si"
-        Me.Quavirix_P12_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_Si.TabIndex = 0
-        Me.Quavirix_P12_03_Si.TabStop = True
-        Me.Quavirix_P12_03_Si.Tag = "1"
-        Me.Quavirix_P12_03_Si.Text = "Si"
+        Me.Radio_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_Si.Checked = True
+        Me.Radio_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P12_03_Si.Name = "Radio_P12_03_Si"
+        Me.Radio_P12_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_Si.TabIndex = 0
+        Me.Radio_P12_03_Si.TabStop = True
+        Me.Radio_P12_03_Si.Tag = "1"
+        Me.Radio_P12_03_Si.Text = "Si"
         '
-        'Quavirix_P12_03_No
+        'Radio_P12_03_No
         '
-        Me.Quavirix_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P12_03_No.Name = "Quavirix_P12_03_No"
-        Me.Quavirix_P12_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_No.TabIndex = 1
-        Me.Quavirix_P12_03_No.Tag = "2"
-        Me.Quavirix_P12_03_No.Text = "No"
+        Me.Radio_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P12_03_No.Name = "Radio_P12_03_No"
+        Me.Radio_P12_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_No.TabIndex = 1
+        Me.Radio_P12_03_No.Tag = "2"
+        Me.Radio_P12_03_No.Text = "No"
         '
         'Label191
         '
@@ -392,8 +392,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb215.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb215.BorderColor = System.Drawing.Color.Black
-        Me.Groupb215.Controls.Add(Me.Quavirix_P13_02_Si)
-        Me.Groupb215.Controls.Add(Me.Quavirix_P13_02_No)
+        Me.Groupb215.Controls.Add(Me.Radio_P13_02_Si)
+        Me.Groupb215.Controls.Add(Me.Radio_P13_02_No)
         Me.Groupb215.Controls.Add(Me.Label195)
         Me.Groupb215.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb215.Location = New System.Drawing.Point(-1, -8)
@@ -403,33 +403,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb215.TabStop = False
         Me.Groupb215.Text = Nothing
         '
-        'Quavirix_P13_02_Si
+        'Radio_P13_02_Si
         '
-        Me.Quavirix_P13_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P13_02_Si.Name = "Quavirix_P13_02_Si"
-        Me.Quavirix_P13_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si.TabIndex = 0
-        Me.Quavirix_P13_02_Si.Tag = "1"
-        Me.Quavirix_P13_02_Si.Text = "Si"
+        Me.Radio_P13_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P13_02_Si.Name = "Radio_P13_02_Si"
+        Me.Radio_P13_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si.TabIndex = 0
+        Me.Radio_P13_02_Si.Tag = "1"
+        Me.Radio_P13_02_Si.Text = "Si"
         '
-        'Quavirix_P13_02_No
+        'Radio_P13_02_No
         '
-        Me.Quavirix_P13_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_No.Checked = True
-        Me.Quavirix_P13_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P13_02_No.Name = "Quavirix_P13_02_No"
-        Me.Quavirix_P13_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_No.TabIndex = 1
-        Me.Quavirix_P13_02_No.TabStop = True
-        Me.Quavirix_P13_02_No.Tag = "2"
-        Me.Quavirix_P13_02_No.Text = "No"
+        Me.Radio_P13_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_No.Checked = True
+        Me.Radio_P13_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P13_02_No.Name = "Radio_P13_02_No"
+        Me.Radio_P13_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_No.TabIndex = 1
+        Me.Radio_P13_02_No.TabStop = True
+        Me.Radio_P13_02_No.Tag = "2"
+        Me.Radio_P13_02_No.Text = "No"
         '
         'Label195
         '
@@ -464,8 +464,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb217.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb217.BorderColor = System.Drawing.Color.Black
         Me.Groupb217.Controls.Add(Me.Control_advertencia_P13_01)
-        Me.Groupb217.Controls.Add(Me.Quavirix_P13_01_Si)
-        Me.Groupb217.Controls.Add(Me.Quavirix_P13_01_No)
+        Me.Groupb217.Controls.Add(Me.Radio_P13_01_Si)
+        Me.Groupb217.Controls.Add(Me.Radio_P13_01_No)
         Me.Groupb217.Controls.Add(Me.Label198)
         Me.Groupb217.Controls.Add(Me.Control_informacion_P13_01)
         Me.Groupb217.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -489,33 +489,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P13_01.TabIndex = 175
         Me.Control_advertencia_P13_01.Visible = False
         '
-        'Quavirix_P13_01_Si
+        'Radio_P13_01_Si
         '
-        Me.Quavirix_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si.Checked = True
-        Me.Quavirix_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P13_01_Si.Name = "Quavirix_P13_01_Si"
-        Me.Quavirix_P13_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Si.TabIndex = 0
-        Me.Quavirix_P13_01_Si.TabStop = True
-        Me.Quavirix_P13_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si.Text = "Si"
+        Me.Radio_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si.Checked = True
+        Me.Radio_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P13_01_Si.Name = "Radio_P13_01_Si"
+        Me.Radio_P13_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Si.TabIndex = 0
+        Me.Radio_P13_01_Si.TabStop = True
+        Me.Radio_P13_01_Si.Tag = "1"
+        Me.Radio_P13_01_Si.Text = "Si"
         '
-        'Quavirix_P13_01_No
+        'Radio_P13_01_No
         '
-        Me.Quavirix_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P13_01_No.Name = "Quavirix_P13_01_No"
-        Me.Quavirix_P13_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_No.TabIndex = 1
-        Me.Quavirix_P13_01_No.Tag = "2"
-        Me.Quavirix_P13_01_No.Text = "No"
+        Me.Radio_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P13_01_No.Name = "Radio_P13_01_No"
+        Me.Radio_P13_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_No.TabIndex = 1
+        Me.Radio_P13_01_No.Tag = "2"
+        Me.Radio_P13_01_No.Text = "No"
         '
         'Label198
         '
@@ -562,8 +562,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb218.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb218.BorderColor = System.Drawing.Color.Black
         Me.Groupb218.Controls.Add(Me.Control_advertencia_P13_02)
-        Me.Groupb218.Controls.Add(Me.Quavirix_P13_02_Si_01_Si)
-        Me.Groupb218.Controls.Add(Me.Quavirix_P13_02_Si_01_No)
+        Me.Groupb218.Controls.Add(Me.Radio_P13_02_Si_01_Si)
+        Me.Groupb218.Controls.Add(Me.Radio_P13_02_Si_01_No)
         Me.Groupb218.Controls.Add(Me.Label199)
         Me.Groupb218.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb218.Location = New System.Drawing.Point(-1, -8)
@@ -586,33 +586,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P13_02.TabIndex = 87
         Me.Control_advertencia_P13_02.Visible = False
         '
-        'Quavirix_P13_02_Si_01_Si
+        'Radio_P13_02_Si_01_Si
         '
-        Me.Quavirix_P13_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_01_Si.Checked = True
-        Me.Quavirix_P13_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P13_02_Si_01_Si.Name = "Quavirix_P13_02_Si_01_Si"
-        Me.Quavirix_P13_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P13_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P13_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P13_02_Si_01_Si.Text = "Si"
+        Me.Radio_P13_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_01_Si.Checked = True
+        Me.Radio_P13_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P13_02_Si_01_Si.Name = "Radio_P13_02_Si_01_Si"
+        Me.Radio_P13_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P13_02_Si_01_Si.TabStop = True
+        Me.Radio_P13_02_Si_01_Si.Tag = "1"
+        Me.Radio_P13_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P13_02_Si_01_No
+        'Radio_P13_02_Si_01_No
         '
-        Me.Quavirix_P13_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P13_02_Si_01_No.Name = "Quavirix_P13_02_Si_01_No"
-        Me.Quavirix_P13_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P13_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P13_02_Si_01_No.Text = "No"
+        Me.Radio_P13_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P13_02_Si_01_No.Name = "Radio_P13_02_Si_01_No"
+        Me.Radio_P13_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_01_No.TabIndex = 1
+        Me.Radio_P13_02_Si_01_No.Tag = "2"
+        Me.Radio_P13_02_Si_01_No.Text = "No"
         '
         'Label199
         '

@@ -19,8 +19,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb220.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb220.BorderColor = System.Drawing.Color.Black
         Me.Groupb220.Controls.Add(Me.Control_advertencia_P14_01)
-        Me.Groupb220.Controls.Add(Me.Quavirix_P14_01_Si)
-        Me.Groupb220.Controls.Add(Me.Quavirix_P14_01_No)
+        Me.Groupb220.Controls.Add(Me.Radio_P14_01_Si)
+        Me.Groupb220.Controls.Add(Me.Radio_P14_01_No)
         Me.Groupb220.Controls.Add(Me.Label201)
         Me.Groupb220.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb220.Location = New System.Drawing.Point(-1, -8)
@@ -43,33 +43,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P14_01.TabIndex = 88
         Me.Control_advertencia_P14_01.Visible = False
         '
-        'Quavirix_P14_01_Si
+        'Radio_P14_01_Si
         '
-        Me.Quavirix_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P14_01_Si.Name = "Quavirix_P14_01_Si"
-        Me.Quavirix_P14_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si.Checked = True
+        Me.Radio_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P14_01_Si.Name = "Radio_P14_01_Si"
+        Me.Radio_P14_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si.TabStop = True
+        Me.Radio_P14_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si.Text = "Si"
         '
-        'Quavirix_P14_01_No
+        'Radio_P14_01_No
         '
-        Me.Quavirix_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P14_01_No.Name = "Quavirix_P14_01_No"
-        Me.Quavirix_P14_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_No.Tag = "2"
-        Me.Quavirix_P14_01_No.Text = "No"
+        Me.Radio_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P14_01_No.Name = "Radio_P14_01_No"
+        Me.Radio_P14_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_No.TabIndex = 1
+        Me.Radio_P14_01_No.Tag = "2"
+        Me.Radio_P14_01_No.Text = "No"
         '
         'Label201
         '
@@ -182,8 +182,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb223.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb223.BorderColor = System.Drawing.Color.Black
         Me.Groupb223.Controls.Add(Me.TPanel_P15_01_01)
-        Me.Groupb223.Controls.Add(Me.Quavirix_P15_01_Si)
-        Me.Groupb223.Controls.Add(Me.Quavirix_P15_01_No)
+        Me.Groupb223.Controls.Add(Me.Radio_P15_01_Si)
+        Me.Groupb223.Controls.Add(Me.Radio_P15_01_No)
         Me.Groupb223.Controls.Add(Me.Label203)
         Me.Groupb223.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb223.Location = New System.Drawing.Point(-1, -8)
@@ -219,8 +219,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb224.BorderColor = System.Drawing.Color.Black
         Me.Groupb224.Controls.Add(Me.Control_advertencia_P15_01)
         Me.Groupb224.Controls.Add(Me.Label202)
-        Me.Groupb224.Controls.Add(Me.Quavirix_P15_01_Si_01_Si)
-        Me.Groupb224.Controls.Add(Me.Quavirix_P15_01_Si_01_No)
+        Me.Groupb224.Controls.Add(Me.Radio_P15_01_Si_01_Si)
+        Me.Groupb224.Controls.Add(Me.Radio_P15_01_Si_01_No)
         Me.Groupb224.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb224.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb224.Name = "Groupb224"
@@ -253,61 +253,61 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "los elementos de evacuación de agua mayor que la obtenida en la tabla 2.10 en fun" & _
             "ción del tipo de tejado? (Apartado 2.4.3.1.4)"
         '
-        'Quavirix_P15_01_Si_01_Si
+        'Radio_P15_01_Si_01_Si
         '
-        Me.Quavirix_P15_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si_01_Si.Checked = True
-        Me.Quavirix_P15_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P15_01_Si_01_Si.Name = "Quavirix_P15_01_Si_01_Si"
-        Me.Quavirix_P15_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P15_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P15_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si_01_Si.Text = "Si"
+        Me.Radio_P15_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si_01_Si.Checked = True
+        Me.Radio_P15_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P15_01_Si_01_Si.Name = "Radio_P15_01_Si_01_Si"
+        Me.Radio_P15_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P15_01_Si_01_Si.TabStop = True
+        Me.Radio_P15_01_Si_01_Si.Tag = "1"
+        Me.Radio_P15_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P15_01_Si_01_No
+        'Radio_P15_01_Si_01_No
         '
-        Me.Quavirix_P15_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P15_01_Si_01_No.Name = "Quavirix_P15_01_Si_01_No"
-        Me.Quavirix_P15_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P15_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P15_01_Si_01_No.Text = "No"
+        Me.Radio_P15_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P15_01_Si_01_No.Name = "Radio_P15_01_Si_01_No"
+        Me.Radio_P15_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_Si_01_No.TabIndex = 1
+        Me.Radio_P15_01_Si_01_No.Tag = "2"
+        Me.Radio_P15_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P15_01_Si
+        'Radio_P15_01_Si
         '
-        Me.Quavirix_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si.Checked = True
-        Me.Quavirix_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P15_01_Si.Name = "Quavirix_P15_01_Si"
-        Me.Quavirix_P15_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_01_Si.TabIndex = 0
-        Me.Quavirix_P15_01_Si.TabStop = True
-        Me.Quavirix_P15_01_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si.Text = "Si"
+        Me.Radio_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si.Checked = True
+        Me.Radio_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P15_01_Si.Name = "Radio_P15_01_Si"
+        Me.Radio_P15_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_Si.TabIndex = 0
+        Me.Radio_P15_01_Si.TabStop = True
+        Me.Radio_P15_01_Si.Tag = "1"
+        Me.Radio_P15_01_Si.Text = "Si"
         '
-        'Quavirix_P15_01_No
+        'Radio_P15_01_No
         '
-        Me.Quavirix_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_No.Location = New System.Drawing.Point(16, 64)
-        Me.Quavirix_P15_01_No.Name = "Quavirix_P15_01_No"
-        Me.Quavirix_P15_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_01_No.TabIndex = 1
-        Me.Quavirix_P15_01_No.Tag = "2"
-        Me.Quavirix_P15_01_No.Text = "No"
+        Me.Radio_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_No.Location = New System.Drawing.Point(16, 64)
+        Me.Radio_P15_01_No.Name = "Radio_P15_01_No"
+        Me.Radio_P15_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_No.TabIndex = 1
+        Me.Radio_P15_01_No.Tag = "2"
+        Me.Radio_P15_01_No.Text = "No"
         '
         'Label203
         '
@@ -406,8 +406,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb234.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb234.BorderColor = System.Drawing.Color.Black
-        Me.Groupb234.Controls.Add(Me.Quavirix_P16_03_Si)
-        Me.Groupb234.Controls.Add(Me.Quavirix_P16_03_No)
+        Me.Groupb234.Controls.Add(Me.Radio_P16_03_Si)
+        Me.Groupb234.Controls.Add(Me.Radio_P16_03_No)
         Me.Groupb234.Controls.Add(Me.Label208)
         Me.Groupb234.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb234.Location = New System.Drawing.Point(-1, -8)
@@ -417,33 +417,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb234.TabStop = False
         Me.Groupb234.Text = Nothing
         '
-        'Quavirix_P16_03_Si
+        'Radio_P16_03_Si
         '
-        Me.Quavirix_P16_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P16_03_Si.Name = "Quavirix_P16_03_Si"
-        Me.Quavirix_P16_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_Si.TabIndex = 0
-        Me.Quavirix_P16_03_Si.Tag = "1"
-        Me.Quavirix_P16_03_Si.Text = "Si"
+        Me.Radio_P16_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P16_03_Si.Name = "Radio_P16_03_Si"
+        Me.Radio_P16_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_Si.TabIndex = 0
+        Me.Radio_P16_03_Si.Tag = "1"
+        Me.Radio_P16_03_Si.Text = "Si"
         '
-        'Quavirix_P16_03_No
+        'Radio_P16_03_No
         '
-        Me.Quavirix_P16_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_No.Checked = True
-        Me.Quavirix_P16_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_03_No.Name = "Quavirix_P16_03_No"
-        Me.Quavirix_P16_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_No.TabIndex = 1
-        Me.Quavirix_P16_03_No.TabStop = True
-        Me.Quavirix_P16_03_No.Tag = "2"
-        Me.Quavirix_P16_03_No.Text = "No"
+        Me.Radio_P16_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_No.Checked = True
+        Me.Radio_P16_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_03_No.Name = "Radio_P16_03_No"
+        Me.Radio_P16_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_No.TabIndex = 1
+        Me.Radio_P16_03_No.TabStop = True
+        Me.Radio_P16_03_No.Tag = "2"
+        Me.Radio_P16_03_No.Text = "No"
         '
         'Label208
         '
@@ -478,8 +478,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb235.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb235.BorderColor = System.Drawing.Color.Black
         Me.Groupb235.Controls.Add(Me.Control_informacion_P16_03)
-        Me.Groupb235.Controls.Add(Me.Quavirix_P16_03_Si_01_Si)
-        Me.Groupb235.Controls.Add(Me.Quavirix_P16_03_Si_01_No)
+        Me.Groupb235.Controls.Add(Me.Radio_P16_03_Si_01_Si)
+        Me.Groupb235.Controls.Add(Me.Radio_P16_03_Si_01_No)
         Me.Groupb235.Controls.Add(Me.Control_advertencia_P16_03)
         Me.Groupb235.Controls.Add(Me.Label209)
         Me.Groupb235.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -500,33 +500,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_informacion_P16_03.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P16_03.TabIndex = 175
         '
-        'Quavirix_P16_03_Si_01_Si
+        'Radio_P16_03_Si_01_Si
         '
-        Me.Quavirix_P16_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_Si_01_Si.Checked = True
-        Me.Quavirix_P16_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P16_03_Si_01_Si.Name = "Quavirix_P16_03_Si_01_Si"
-        Me.Quavirix_P16_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P16_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P16_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P16_03_Si_01_Si.Text = "Si"
+        Me.Radio_P16_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_Si_01_Si.Checked = True
+        Me.Radio_P16_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P16_03_Si_01_Si.Name = "Radio_P16_03_Si_01_Si"
+        Me.Radio_P16_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P16_03_Si_01_Si.TabStop = True
+        Me.Radio_P16_03_Si_01_Si.Tag = "1"
+        Me.Radio_P16_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P16_03_Si_01_No
+        'Radio_P16_03_Si_01_No
         '
-        Me.Quavirix_P16_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_03_Si_01_No.Name = "Quavirix_P16_03_Si_01_No"
-        Me.Quavirix_P16_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P16_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P16_03_Si_01_No.Text = "No"
+        Me.Radio_P16_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_03_Si_01_No.Name = "Radio_P16_03_Si_01_No"
+        Me.Radio_P16_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_Si_01_No.TabIndex = 1
+        Me.Radio_P16_03_Si_01_No.Tag = "2"
+        Me.Radio_P16_03_Si_01_No.Text = "No"
         '
         'Control_advertencia_P16_03
         '
@@ -573,8 +573,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb231.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb231.BorderColor = System.Drawing.Color.Black
-        Me.Groupb231.Controls.Add(Me.Quavirix_P16_02_Si)
-        Me.Groupb231.Controls.Add(Me.Quavirix_P16_02_No)
+        Me.Groupb231.Controls.Add(Me.Radio_P16_02_Si)
+        Me.Groupb231.Controls.Add(Me.Radio_P16_02_No)
         Me.Groupb231.Controls.Add(Me.Label205)
         Me.Groupb231.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb231.Location = New System.Drawing.Point(-1, -8)
@@ -584,33 +584,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb231.TabStop = False
         Me.Groupb231.Text = Nothing
         '
-        'Quavirix_P16_02_Si
+        'Radio_P16_02_Si
         '
-        Me.Quavirix_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_02_Si.Name = "Quavirix_P16_02_Si"
-        Me.Quavirix_P16_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_Si.TabIndex = 0
-        Me.Quavirix_P16_02_Si.Tag = "1"
-        Me.Quavirix_P16_02_Si.Text = "Si"
+        Me.Radio_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_02_Si.Name = "Radio_P16_02_Si"
+        Me.Radio_P16_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_Si.TabIndex = 0
+        Me.Radio_P16_02_Si.Tag = "1"
+        Me.Radio_P16_02_Si.Text = "Si"
         '
-        'Quavirix_P16_02_No
+        'Radio_P16_02_No
         '
-        Me.Quavirix_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_No.Checked = True
-        Me.Quavirix_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P16_02_No.Name = "Quavirix_P16_02_No"
-        Me.Quavirix_P16_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_No.TabIndex = 1
-        Me.Quavirix_P16_02_No.TabStop = True
-        Me.Quavirix_P16_02_No.Tag = "2"
-        Me.Quavirix_P16_02_No.Text = "No"
+        Me.Radio_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_No.Checked = True
+        Me.Radio_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P16_02_No.Name = "Radio_P16_02_No"
+        Me.Radio_P16_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_No.TabIndex = 1
+        Me.Radio_P16_02_No.TabStop = True
+        Me.Radio_P16_02_No.Tag = "2"
+        Me.Radio_P16_02_No.Text = "No"
         '
         'Label205
         '
@@ -644,8 +644,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb232.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb232.BorderColor = System.Drawing.Color.Black
         Me.Groupb232.Controls.Add(Me.Control_advertencia_P16_01)
-        Me.Groupb232.Controls.Add(Me.Quavirix_P16_01_Si)
-        Me.Groupb232.Controls.Add(Me.Quavirix_P16_01_No)
+        Me.Groupb232.Controls.Add(Me.Radio_P16_01_Si)
+        Me.Groupb232.Controls.Add(Me.Radio_P16_01_No)
         Me.Groupb232.Controls.Add(Me.Label206)
         Me.Groupb232.Controls.Add(Me.Control_informacion_P16_01)
         Me.Groupb232.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -669,33 +669,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P16_01.TabIndex = 175
         Me.Control_advertencia_P16_01.Visible = False
         '
-        'Quavirix_P16_01_Si
+        'Radio_P16_01_Si
         '
-        Me.Quavirix_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_Si.Checked = True
-        Me.Quavirix_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_01_Si.Name = "Quavirix_P16_01_Si"
-        Me.Quavirix_P16_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_01_Si.TabIndex = 0
-        Me.Quavirix_P16_01_Si.TabStop = True
-        Me.Quavirix_P16_01_Si.Tag = "1"
-        Me.Quavirix_P16_01_Si.Text = "Si"
+        Me.Radio_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_Si.Checked = True
+        Me.Radio_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_01_Si.Name = "Radio_P16_01_Si"
+        Me.Radio_P16_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_01_Si.TabIndex = 0
+        Me.Radio_P16_01_Si.TabStop = True
+        Me.Radio_P16_01_Si.Tag = "1"
+        Me.Radio_P16_01_Si.Text = "Si"
         '
-        'Quavirix_P16_01_No
+        'Radio_P16_01_No
         '
-        Me.Quavirix_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P16_01_No.Name = "Quavirix_P16_01_No"
-        Me.Quavirix_P16_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_01_No.TabIndex = 1
-        Me.Quavirix_P16_01_No.Tag = "2"
-        Me.Quavirix_P16_01_No.Text = "No"
+        Me.Radio_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P16_01_No.Name = "Radio_P16_01_No"
+        Me.Radio_P16_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_01_No.TabIndex = 1
+        Me.Radio_P16_01_No.Tag = "2"
+        Me.Radio_P16_01_No.Text = "No"
         '
         'Label206
         '

@@ -5,8 +5,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart22()
         Me.Groupb233.Controls.Add(Me.Control_advertencia_P16_02)
-        Me.Groupb233.Controls.Add(Me.Quavirix_P16_02_Si_01_Si)
-        Me.Groupb233.Controls.Add(Me.Quavirix_P16_02_Si_01_No)
+        Me.Groupb233.Controls.Add(Me.Radio_P16_02_Si_01_Si)
+        Me.Groupb233.Controls.Add(Me.Radio_P16_02_Si_01_No)
         Me.Groupb233.Controls.Add(Me.Label207)
         Me.Groupb233.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb233.Location = New System.Drawing.Point(-1, -8)
@@ -39,33 +39,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P16_02.TabIndex = 87
         Me.Control_advertencia_P16_02.Visible = False
         '
-        'Quavirix_P16_02_Si_01_Si
+        'Radio_P16_02_Si_01_Si
         '
-        Me.Quavirix_P16_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si_01_Si.Checked = True
-        Me.Quavirix_P16_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_02_Si_01_Si.Name = "Quavirix_P16_02_Si_01_Si"
-        Me.Quavirix_P16_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P16_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P16_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P16_02_Si_01_Si.Text = "Si"
+        Me.Radio_P16_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si_01_Si.Checked = True
+        Me.Radio_P16_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_02_Si_01_Si.Name = "Radio_P16_02_Si_01_Si"
+        Me.Radio_P16_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P16_02_Si_01_Si.TabStop = True
+        Me.Radio_P16_02_Si_01_Si.Tag = "1"
+        Me.Radio_P16_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P16_02_Si_01_No
+        'Radio_P16_02_Si_01_No
         '
-        Me.Quavirix_P16_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P16_02_Si_01_No.Name = "Quavirix_P16_02_Si_01_No"
-        Me.Quavirix_P16_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P16_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P16_02_Si_01_No.Text = "No"
+        Me.Radio_P16_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P16_02_Si_01_No.Name = "Radio_P16_02_Si_01_No"
+        Me.Radio_P16_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_Si_01_No.TabIndex = 1
+        Me.Radio_P16_02_Si_01_No.Tag = "2"
+        Me.Radio_P16_02_Si_01_No.Text = "No"
         '
         'Label207
         '
@@ -367,8 +367,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb259.Controls.Add(Me.Label290)
         Me.Groupb259.Controls.Add(Me.Label291)
         Me.Groupb259.Controls.Add(Me.Label292)
-        Me.Groupb259.Controls.Add(Me.Quavirix_P17_02_01_Si)
-        Me.Groupb259.Controls.Add(Me.Quavirix_P17_02_01_No)
+        Me.Groupb259.Controls.Add(Me.Radio_P17_02_01_Si)
+        Me.Groupb259.Controls.Add(Me.Radio_P17_02_01_No)
         Me.Groupb259.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb259.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb259.Name = "Groupb259"
@@ -494,33 +494,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label292.Text = "¿Se cumplen estas condiciones para los materiales bituminosos y bituminosos modi" & _
             "ficados que se indican en el proyecto?"
         '
-        'Quavirix_P17_02_01_Si
+        'Radio_P17_02_01_Si
         '
-        Me.Quavirix_P17_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_02_01_Si.Checked = True
-        Me.Quavirix_P17_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_02_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_02_01_Si.Location = New System.Drawing.Point(16, 246)
-        Me.Quavirix_P17_02_01_Si.Name = "Quavirix_P17_02_01_Si"
-        Me.Quavirix_P17_02_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_02_01_Si.TabIndex = 0
-        Me.Quavirix_P17_02_01_Si.TabStop = True
-        Me.Quavirix_P17_02_01_Si.Tag = "1"
-        Me.Quavirix_P17_02_01_Si.Text = "Si"
+        Me.Radio_P17_02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_02_01_Si.Checked = True
+        Me.Radio_P17_02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_02_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_02_01_Si.Location = New System.Drawing.Point(16, 246)
+        Me.Radio_P17_02_01_Si.Name = "Radio_P17_02_01_Si"
+        Me.Radio_P17_02_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_02_01_Si.TabIndex = 0
+        Me.Radio_P17_02_01_Si.TabStop = True
+        Me.Radio_P17_02_01_Si.Tag = "1"
+        Me.Radio_P17_02_01_Si.Text = "Si"
         '
-        'Quavirix_P17_02_01_No
+        'Radio_P17_02_01_No
         '
-        Me.Quavirix_P17_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_02_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_02_01_No.Location = New System.Drawing.Point(16, 262)
-        Me.Quavirix_P17_02_01_No.Name = "Quavirix_P17_02_01_No"
-        Me.Quavirix_P17_02_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_02_01_No.TabIndex = 1
-        Me.Quavirix_P17_02_01_No.Tag = "2"
-        Me.Quavirix_P17_02_01_No.Text = "No"
+        Me.Radio_P17_02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_02_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_02_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_02_01_No.Location = New System.Drawing.Point(16, 262)
+        Me.Radio_P17_02_01_No.Name = "Radio_P17_02_01_No"
+        Me.Radio_P17_02_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_02_01_No.TabIndex = 1
+        Me.Radio_P17_02_01_No.Tag = "2"
+        Me.Radio_P17_02_01_No.Text = "No"
         '
         'Panel_DB_HS_17_03
         '
@@ -614,8 +614,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb264.Controls.Add(Me.Label298)
         Me.Groupb264.Controls.Add(Me.Label299)
         Me.Groupb264.Controls.Add(Me.Label300)
-        Me.Groupb264.Controls.Add(Me.Quavirix_P17_03_01_Si)
-        Me.Groupb264.Controls.Add(Me.Quavirix_P17_03_01_No)
+        Me.Groupb264.Controls.Add(Me.Radio_P17_03_01_Si)
+        Me.Groupb264.Controls.Add(Me.Radio_P17_03_01_No)
         Me.Groupb264.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb264.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb264.Name = "Groupb264"
@@ -703,27 +703,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label300.Text = "¿Se cumplen estas condiciones para el material poli (cloruro de vinilo) plastific" & _
             "ado que se indica en el proyecto?"
         '
-        'Quavirix_P17_03_01_Si
+        'Radio_P17_03_01_Si
         '
-        Me.Quavirix_P17_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_03_01_Si.Checked = True
-        Me.Quavirix_P17_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_03_01_Si.Location = New System.Drawing.Point(16, 246)
-        Me.Quavirix_P17_03_01_Si.Name = "Quavirix_P17_03_01_Si"
-        Me.Quavirix_P17_03_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_03_01_Si.TabIndex = 0
-        Me.Quavirix_P17_03_01_Si.TabStop = True
-        Me.Quavirix_P17_03_01_Si.Tag = "1"
-        Me.Quavirix_P17_03_01_Si.Text = "Si"
+        Me.Radio_P17_03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_03_01_Si.Checked = True
+        Me.Radio_P17_03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_03_01_Si.Location = New System.Drawing.Point(16, 246)
+        Me.Radio_P17_03_01_Si.Name = "Radio_P17_03_01_Si"
+        Me.Radio_P17_03_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_03_01_Si.TabIndex = 0
+        Me.Radio_P17_03_01_Si.TabStop = True
+        Me.Radio_P17_03_01_Si.Tag = "1"
+        Me.Radio_P17_03_01_Si.Text = "Si"
         '
-        'Quavirix_P17_03_01_No
+        'Radio_P17_03_01_No
         '
-        Me.Quavirix_P17_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_03_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_03_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     End Sub
 
 End Class

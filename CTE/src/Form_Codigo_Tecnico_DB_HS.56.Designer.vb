@@ -3,12 +3,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart23()
-        Me.Quavirix_P17_03_01_No.Location = New System.Drawing.Point(16, 262)
-        Me.Quavirix_P17_03_01_No.Name = "Quavirix_P17_03_01_No"
-        Me.Quavirix_P17_03_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_03_01_No.TabIndex = 1
-        Me.Quavirix_P17_03_01_No.Tag = "2"
-        Me.Quavirix_P17_03_01_No.Text = "No"
+        Me.Radio_P17_03_01_No.Location = New System.Drawing.Point(16, 262)
+        Me.Radio_P17_03_01_No.Name = "Radio_P17_03_01_No"
+        Me.Radio_P17_03_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_03_01_No.TabIndex = 1
+        Me.Radio_P17_03_01_No.Tag = "2"
+        Me.Radio_P17_03_01_No.Text = "No"
         '
         'Panel_DB_HS_17_04
         '
@@ -94,7 +94,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb104.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb104.BorderColor = System.Drawing.Color.Black
-        Me.Groupb104.Controls.Add(Me.Quavirix_P17_04_01_No)
+        Me.Groupb104.Controls.Add(Me.Radio_P17_04_01_No)
         Me.Groupb104.Controls.Add(Me.Label174)
         Me.Groupb104.Controls.Add(Me.Label176)
         Me.Groupb104.Controls.Add(Me.Control_advertencia_P17_04_01)
@@ -103,7 +103,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb104.Controls.Add(Me.Label226)
         Me.Groupb104.Controls.Add(Me.Label240)
         Me.Groupb104.Controls.Add(Me.Label241)
-        Me.Groupb104.Controls.Add(Me.Quavirix_P17_04_01_Si)
+        Me.Groupb104.Controls.Add(Me.Radio_P17_04_01_Si)
         Me.Groupb104.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb104.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb104.Name = "Groupb104"
@@ -112,18 +112,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb104.TabStop = False
         Me.Groupb104.Text = Nothing
         '
-        'Quavirix_P17_04_01_No
+        'Radio_P17_04_01_No
         '
-        Me.Quavirix_P17_04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_04_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_04_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_04_01_No.Location = New System.Drawing.Point(16, 262)
-        Me.Quavirix_P17_04_01_No.Name = "Quavirix_P17_04_01_No"
-        Me.Quavirix_P17_04_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_04_01_No.TabIndex = 156
-        Me.Quavirix_P17_04_01_No.Tag = "2"
-        Me.Quavirix_P17_04_01_No.Text = "No"
+        Me.Radio_P17_04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_04_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_04_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_04_01_No.Location = New System.Drawing.Point(16, 262)
+        Me.Radio_P17_04_01_No.Name = "Radio_P17_04_01_No"
+        Me.Radio_P17_04_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_04_01_No.TabIndex = 156
+        Me.Radio_P17_04_01_No.Tag = "2"
+        Me.Radio_P17_04_01_No.Text = "No"
         '
         'Label174
         '
@@ -204,20 +204,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label241.Text = "¿Se cumplen estas condiciones para el material etileno propileno dieno monómero q" & _
             "ue se indica en el proyecto?"
         '
-        'Quavirix_P17_04_01_Si
+        'Radio_P17_04_01_Si
         '
-        Me.Quavirix_P17_04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_04_01_Si.Checked = True
-        Me.Quavirix_P17_04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_04_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_04_01_Si.Location = New System.Drawing.Point(16, 246)
-        Me.Quavirix_P17_04_01_Si.Name = "Quavirix_P17_04_01_Si"
-        Me.Quavirix_P17_04_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_04_01_Si.TabIndex = 0
-        Me.Quavirix_P17_04_01_Si.TabStop = True
-        Me.Quavirix_P17_04_01_Si.Tag = "1"
-        Me.Quavirix_P17_04_01_Si.Text = "Si"
+        Me.Radio_P17_04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_04_01_Si.Checked = True
+        Me.Radio_P17_04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_04_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_04_01_Si.Location = New System.Drawing.Point(16, 246)
+        Me.Radio_P17_04_01_Si.Name = "Radio_P17_04_01_Si"
+        Me.Radio_P17_04_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_04_01_Si.TabIndex = 0
+        Me.Radio_P17_04_01_Si.TabStop = True
+        Me.Radio_P17_04_01_Si.Tag = "1"
+        Me.Radio_P17_04_01_Si.Text = "Si"
         '
         'Panel_DB_HS_17_05
         '
@@ -307,8 +307,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb105.Controls.Add(Me.Label259)
         Me.Groupb105.Controls.Add(Me.Label261)
         Me.Groupb105.Controls.Add(Me.Label262)
-        Me.Groupb105.Controls.Add(Me.Quavirix_P17_05_01_Si)
-        Me.Groupb105.Controls.Add(Me.Quavirix_P17_05_01_No)
+        Me.Groupb105.Controls.Add(Me.Radio_P17_05_01_Si)
+        Me.Groupb105.Controls.Add(Me.Radio_P17_05_01_No)
         Me.Groupb105.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb105.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb105.Name = "Groupb105"
@@ -357,33 +357,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label262.Text = "¿Se cumplen estas condiciones para el material Poliolefinas que se indica en el p" & _
             "royecto?"
         '
-        'Quavirix_P17_05_01_Si
+        'Radio_P17_05_01_Si
         '
-        Me.Quavirix_P17_05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_05_01_Si.Checked = True
-        Me.Quavirix_P17_05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_05_01_Si.Location = New System.Drawing.Point(16, 246)
-        Me.Quavirix_P17_05_01_Si.Name = "Quavirix_P17_05_01_Si"
-        Me.Quavirix_P17_05_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_05_01_Si.TabIndex = 0
-        Me.Quavirix_P17_05_01_Si.TabStop = True
-        Me.Quavirix_P17_05_01_Si.Tag = "1"
-        Me.Quavirix_P17_05_01_Si.Text = "Si"
+        Me.Radio_P17_05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_05_01_Si.Checked = True
+        Me.Radio_P17_05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_05_01_Si.Location = New System.Drawing.Point(16, 246)
+        Me.Radio_P17_05_01_Si.Name = "Radio_P17_05_01_Si"
+        Me.Radio_P17_05_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_05_01_Si.TabIndex = 0
+        Me.Radio_P17_05_01_Si.TabStop = True
+        Me.Radio_P17_05_01_Si.Tag = "1"
+        Me.Radio_P17_05_01_Si.Text = "Si"
         '
-        'Quavirix_P17_05_01_No
+        'Radio_P17_05_01_No
         '
-        Me.Quavirix_P17_05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_05_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_05_01_No.Location = New System.Drawing.Point(16, 262)
-        Me.Quavirix_P17_05_01_No.Name = "Quavirix_P17_05_01_No"
-        Me.Quavirix_P17_05_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_05_01_No.TabIndex = 1
-        Me.Quavirix_P17_05_01_No.Tag = "2"
-        Me.Quavirix_P17_05_01_No.Text = "No"
+        Me.Radio_P17_05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_05_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_05_01_No.Location = New System.Drawing.Point(16, 262)
+        Me.Radio_P17_05_01_No.Name = "Radio_P17_05_01_No"
+        Me.Radio_P17_05_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_05_01_No.TabIndex = 1
+        Me.Radio_P17_05_01_No.Tag = "2"
+        Me.Radio_P17_05_01_No.Text = "No"
         '
         'Panel_DB_HS_17_06
         '
@@ -476,8 +476,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb257.Controls.Add(Me.Label265)
         Me.Groupb257.Controls.Add(Me.Label266)
         Me.Groupb257.Controls.Add(Me.Label267)
-        Me.Groupb257.Controls.Add(Me.Quavirix_P17_06_01_Si)
-        Me.Groupb257.Controls.Add(Me.Quavirix_P17_06_01_No)
+        Me.Groupb257.Controls.Add(Me.Radio_P17_06_01_Si)
+        Me.Groupb257.Controls.Add(Me.Radio_P17_06_01_No)
         Me.Groupb257.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb257.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb257.Name = "Groupb257"
@@ -549,33 +549,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label267.Text = "¿Se cumplen estas condiciones para el Sistema de placas que se indica en el proye" & _
             "cto?"
         '
-        'Quavirix_P17_06_01_Si
+        'Radio_P17_06_01_Si
         '
-        Me.Quavirix_P17_06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_06_01_Si.Checked = True
-        Me.Quavirix_P17_06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_06_01_Si.Location = New System.Drawing.Point(16, 246)
-        Me.Quavirix_P17_06_01_Si.Name = "Quavirix_P17_06_01_Si"
-        Me.Quavirix_P17_06_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_06_01_Si.TabIndex = 0
-        Me.Quavirix_P17_06_01_Si.TabStop = True
-        Me.Quavirix_P17_06_01_Si.Tag = "1"
-        Me.Quavirix_P17_06_01_Si.Text = "Si"
+        Me.Radio_P17_06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_06_01_Si.Checked = True
+        Me.Radio_P17_06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_06_01_Si.Location = New System.Drawing.Point(16, 246)
+        Me.Radio_P17_06_01_Si.Name = "Radio_P17_06_01_Si"
+        Me.Radio_P17_06_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_06_01_Si.TabIndex = 0
+        Me.Radio_P17_06_01_Si.TabStop = True
+        Me.Radio_P17_06_01_Si.Tag = "1"
+        Me.Radio_P17_06_01_Si.Text = "Si"
         '
-        'Quavirix_P17_06_01_No
+        'Radio_P17_06_01_No
         '
-        Me.Quavirix_P17_06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_06_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_06_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_06_01_No.Location = New System.Drawing.Point(16, 262)
-        Me.Quavirix_P17_06_01_No.Name = "Quavirix_P17_06_01_No"
-        Me.Quavirix_P17_06_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P17_06_01_No.TabIndex = 1
-        Me.Quavirix_P17_06_01_No.Tag = "2"
-        Me.Quavirix_P17_06_01_No.Text = "No"
+        Me.Radio_P17_06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_06_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_06_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_06_01_No.Location = New System.Drawing.Point(16, 262)
+        Me.Radio_P17_06_01_No.Name = "Radio_P17_06_01_No"
+        Me.Radio_P17_06_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P17_06_01_No.TabIndex = 1
+        Me.Radio_P17_06_01_No.Tag = "2"
+        Me.Radio_P17_06_01_No.Text = "No"
         '
         'Panel_DB_HS_17_07
         '

@@ -49,8 +49,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb242.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb242.BorderColor = System.Drawing.Color.Black
-        Me.Groupb242.Controls.Add(Me.Quavirix_P18_01_Si)
-        Me.Groupb242.Controls.Add(Me.Quavirix_P18_01_No)
+        Me.Groupb242.Controls.Add(Me.Radio_P18_01_Si)
+        Me.Groupb242.Controls.Add(Me.Radio_P18_01_No)
         Me.Groupb242.Controls.Add(Me.Label214)
         Me.Groupb242.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb242.Location = New System.Drawing.Point(-1, -8)
@@ -60,34 +60,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb242.TabStop = False
         Me.Groupb242.Text = Nothing
         '
-        'Quavirix_P18_01_Si
+        'Radio_P18_01_Si
         '
-        Me.Quavirix_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_Si.Location = New System.Drawing.Point(16, 152)
-        Me.Quavirix_P18_01_Si.Name = "Quavirix_P18_01_Si"
-        Me.Quavirix_P18_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_Si.sPanel = "TPanel_P18_01_01"
-        Me.Quavirix_P18_01_Si.TabIndex = 0
-        Me.Quavirix_P18_01_Si.Tag = "1"
-        Me.Quavirix_P18_01_Si.Text = "Si"
+        Me.Radio_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_Si.Location = New System.Drawing.Point(16, 152)
+        Me.Radio_P18_01_Si.Name = "Radio_P18_01_Si"
+        Me.Radio_P18_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_Si.sPanel = "TPanel_P18_01_01"
+        Me.Radio_P18_01_Si.TabIndex = 0
+        Me.Radio_P18_01_Si.Tag = "1"
+        Me.Radio_P18_01_Si.Text = "Si"
         '
-        'Quavirix_P18_01_No
+        'Radio_P18_01_No
         '
-        Me.Quavirix_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_No.Checked = True
-        Me.Quavirix_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_No.Location = New System.Drawing.Point(16, 168)
-        Me.Quavirix_P18_01_No.Name = "Quavirix_P18_01_No"
-        Me.Quavirix_P18_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_No.TabIndex = 1
-        Me.Quavirix_P18_01_No.TabStop = True
-        Me.Quavirix_P18_01_No.Tag = "2"
-        Me.Quavirix_P18_01_No.Text = "No"
+        Me.Radio_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_No.Checked = True
+        Me.Radio_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_No.Location = New System.Drawing.Point(16, 168)
+        Me.Radio_P18_01_No.Name = "Radio_P18_01_No"
+        Me.Radio_P18_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_No.TabIndex = 1
+        Me.Radio_P18_01_No.TabStop = True
+        Me.Radio_P18_01_No.Tag = "2"
+        Me.Radio_P18_01_No.Text = "No"
         '
         'Label214
         '
@@ -122,8 +122,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb243.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb243.BorderColor = System.Drawing.Color.Black
         Me.Groupb243.Controls.Add(Me.PictureBox9)
-        Me.Groupb243.Controls.Add(Me.Quavirix_P18_01_Si_01_Si)
-        Me.Groupb243.Controls.Add(Me.Quavirix_P18_01_Si_01_No)
+        Me.Groupb243.Controls.Add(Me.Radio_P18_01_Si_01_Si)
+        Me.Groupb243.Controls.Add(Me.Radio_P18_01_Si_01_No)
         Me.Groupb243.Controls.Add(Me.Control_advertencia_P18_01)
         Me.Groupb243.Controls.Add(Me.Label215)
         Me.Groupb243.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -143,34 +143,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.PictureBox9.TabIndex = 88
         Me.PictureBox9.TabStop = False
         '
-        'Quavirix_P18_01_Si_01_Si
+        'Radio_P18_01_Si_01_Si
         '
-        Me.Quavirix_P18_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si_01_Si.Checked = True
-        Me.Quavirix_P18_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_Si_01_Si.Location = New System.Drawing.Point(16, 152)
-        Me.Quavirix_P18_01_Si_01_Si.Name = "Quavirix_P18_01_Si_01_Si"
-        Me.Quavirix_P18_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P18_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P18_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P18_01_Si_01_Si.Text = "Si"
+        Me.Radio_P18_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si_01_Si.Checked = True
+        Me.Radio_P18_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_Si_01_Si.Location = New System.Drawing.Point(16, 152)
+        Me.Radio_P18_01_Si_01_Si.Name = "Radio_P18_01_Si_01_Si"
+        Me.Radio_P18_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P18_01_Si_01_Si.TabStop = True
+        Me.Radio_P18_01_Si_01_Si.Tag = "1"
+        Me.Radio_P18_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P18_01_Si_01_No
+        'Radio_P18_01_Si_01_No
         '
-        Me.Quavirix_P18_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_Si_01_No.Location = New System.Drawing.Point(16, 168)
-        Me.Quavirix_P18_01_Si_01_No.Name = "Quavirix_P18_01_Si_01_No"
-        Me.Quavirix_P18_01_Si_01_No.sAdvertencia = "Control_advertencia_P18_01"
-        Me.Quavirix_P18_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P18_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P18_01_Si_01_No.Text = "No"
+        Me.Radio_P18_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_Si_01_No.Location = New System.Drawing.Point(16, 168)
+        Me.Radio_P18_01_Si_01_No.Name = "Radio_P18_01_Si_01_No"
+        Me.Radio_P18_01_Si_01_No.sAdvertencia = "Control_advertencia_P18_01"
+        Me.Radio_P18_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_Si_01_No.TabIndex = 1
+        Me.Radio_P18_01_Si_01_No.Tag = "2"
+        Me.Radio_P18_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P18_01
         '
@@ -292,8 +292,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb239.Controls.Add(Me.Label228)
         Me.Groupb239.Controls.Add(Me.Label229)
         Me.Groupb239.Controls.Add(Me.Label230)
-        Me.Groupb239.Controls.Add(Me.Quavirix_P19_01_Si_02_Si)
-        Me.Groupb239.Controls.Add(Me.Quavirix_P19_01_Si_02_No)
+        Me.Groupb239.Controls.Add(Me.Radio_P19_01_Si_02_Si)
+        Me.Groupb239.Controls.Add(Me.Radio_P19_01_Si_02_No)
         Me.Groupb239.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb239.Location = New System.Drawing.Point(-1, -10)
         Me.Groupb239.Name = "Groupb239"
@@ -381,34 +381,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label230.Text = "¿Se usan estos materiales u otro que produzca el mismo efecto? (apartado 2.4.3.5." & _
                            "2)"
         '
-        'Quavirix_P19_01_Si_02_Si
+        'Radio_P19_01_Si_02_Si
         '
-        Me.Quavirix_P19_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si_02_Si.Checked = True
-        Me.Quavirix_P19_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si_02_Si.Location = New System.Drawing.Point(16, 158)
-        Me.Quavirix_P19_01_Si_02_Si.Name = "Quavirix_P19_01_Si_02_Si"
-        Me.Quavirix_P19_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P19_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P19_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P19_01_Si_02_Si.Text = "Si"
+        Me.Radio_P19_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si_02_Si.Checked = True
+        Me.Radio_P19_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si_02_Si.Location = New System.Drawing.Point(16, 158)
+        Me.Radio_P19_01_Si_02_Si.Name = "Radio_P19_01_Si_02_Si"
+        Me.Radio_P19_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P19_01_Si_02_Si.TabStop = True
+        Me.Radio_P19_01_Si_02_Si.Tag = "1"
+        Me.Radio_P19_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P19_01_Si_02_No
+        'Radio_P19_01_Si_02_No
         '
-        Me.Quavirix_P19_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si_02_No.Location = New System.Drawing.Point(16, 174)
-        Me.Quavirix_P19_01_Si_02_No.Name = "Quavirix_P19_01_Si_02_No"
-        Me.Quavirix_P19_01_Si_02_No.sAdvertencia = "Control_advertencia_19_02"
-        Me.Quavirix_P19_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P19_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P19_01_Si_02_No.Text = "No"
+        Me.Radio_P19_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si_02_No.Location = New System.Drawing.Point(16, 174)
+        Me.Radio_P19_01_Si_02_No.Name = "Radio_P19_01_Si_02_No"
+        Me.Radio_P19_01_Si_02_No.sAdvertencia = "Control_advertencia_19_02"
+        Me.Radio_P19_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_Si_02_No.TabIndex = 1
+        Me.Radio_P19_01_Si_02_No.Tag = "2"
+        Me.Radio_P19_01_Si_02_No.Text = "No"
         '
         'TPanel_P19_01
         '
@@ -432,8 +432,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb247.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb247.BorderColor = System.Drawing.Color.Black
-        Me.Groupb247.Controls.Add(Me.Quavirix_P19_01_Si)
-        Me.Groupb247.Controls.Add(Me.Quavirix_P19_01_No)
+        Me.Groupb247.Controls.Add(Me.Radio_P19_01_Si)
+        Me.Groupb247.Controls.Add(Me.Radio_P19_01_No)
         Me.Groupb247.Controls.Add(Me.Label216)
         Me.Groupb247.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb247.Location = New System.Drawing.Point(-1, -8)
@@ -443,33 +443,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb247.TabStop = False
         Me.Groupb247.Text = Nothing
         '
-        'Quavirix_P19_01_Si
+        'Radio_P19_01_Si
         '
-        Me.Quavirix_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si.Checked = True
-        Me.Quavirix_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P19_01_Si.Name = "Quavirix_P19_01_Si"
-        Me.Quavirix_P19_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_Si.TabIndex = 0
-        Me.Quavirix_P19_01_Si.TabStop = True
-        Me.Quavirix_P19_01_Si.Tag = "1"
-        Me.Quavirix_P19_01_Si.Text = "Si"
+        Me.Radio_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si.Checked = True
+        Me.Radio_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P19_01_Si.Name = "Radio_P19_01_Si"
+        Me.Radio_P19_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_Si.TabIndex = 0
+        Me.Radio_P19_01_Si.TabStop = True
+        Me.Radio_P19_01_Si.Tag = "1"
+        Me.Radio_P19_01_Si.Text = "Si"
         '
-        'Quavirix_P19_01_No
+        'Radio_P19_01_No
         '
-        Me.Quavirix_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P19_01_No.Name = "Quavirix_P19_01_No"
-        Me.Quavirix_P19_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_No.TabIndex = 1
-        Me.Quavirix_P19_01_No.Tag = "2"
-        Me.Quavirix_P19_01_No.Text = "No"
+        Me.Radio_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P19_01_No.Name = "Radio_P19_01_No"
+        Me.Radio_P19_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_No.TabIndex = 1
+        Me.Radio_P19_01_No.Tag = "2"
+        Me.Radio_P19_01_No.Text = "No"
         '
         'Label216
         '
@@ -503,8 +503,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb248.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb248.BorderColor = System.Drawing.Color.Black
-        Me.Groupb248.Controls.Add(Me.Quavirix_P19_01_Si_01_Si)
-        Me.Groupb248.Controls.Add(Me.Quavirix_P19_01_Si_01_No)
+        Me.Groupb248.Controls.Add(Me.Radio_P19_01_Si_01_Si)
+        Me.Groupb248.Controls.Add(Me.Radio_P19_01_Si_01_No)
         Me.Groupb248.Controls.Add(Me.Control_advertencia_P19_01)
         Me.Groupb248.Controls.Add(Me.Label217)
         Me.Groupb248.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -515,34 +515,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb248.TabStop = False
         Me.Groupb248.Text = Nothing
         '
-        'Quavirix_P19_01_Si_01_Si
+        'Radio_P19_01_Si_01_Si
         '
-        Me.Quavirix_P19_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si_01_Si.Checked = True
-        Me.Quavirix_P19_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P19_01_Si_01_Si.Name = "Quavirix_P19_01_Si_01_Si"
-        Me.Quavirix_P19_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P19_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P19_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P19_01_Si_01_Si.Text = "Si"
+        Me.Radio_P19_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si_01_Si.Checked = True
+        Me.Radio_P19_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P19_01_Si_01_Si.Name = "Radio_P19_01_Si_01_Si"
+        Me.Radio_P19_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P19_01_Si_01_Si.TabStop = True
+        Me.Radio_P19_01_Si_01_Si.Tag = "1"
+        Me.Radio_P19_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P19_01_Si_01_No
+        'Radio_P19_01_Si_01_No
         '
-        Me.Quavirix_P19_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P19_01_Si_01_No.Name = "Quavirix_P19_01_Si_01_No"
-        Me.Quavirix_P19_01_Si_01_No.sAdvertencia = "Control_advertencia_P19_01"
-        Me.Quavirix_P19_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P19_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P19_01_Si_01_No.Text = "No"
+        Me.Radio_P19_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P19_01_Si_01_No.Name = "Radio_P19_01_Si_01_No"
+        Me.Radio_P19_01_Si_01_No.sAdvertencia = "Control_advertencia_P19_01"
+        Me.Radio_P19_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_Si_01_No.TabIndex = 1
+        Me.Radio_P19_01_Si_01_No.Tag = "2"
+        Me.Radio_P19_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P19_01
         '
@@ -655,8 +655,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb250.BorderColor = System.Drawing.Color.Black
         Me.Groupb250.Controls.Add(Me.TPanel_P20_01_01)
         Me.Groupb250.Controls.Add(Me.Label220)
-        Me.Groupb250.Controls.Add(Me.Quavirix_P20_01_Si)
-        Me.Groupb250.Controls.Add(Me.Quavirix_P20_01_No)
+        Me.Groupb250.Controls.Add(Me.Radio_P20_01_Si)
+        Me.Groupb250.Controls.Add(Me.Radio_P20_01_No)
         Me.Groupb250.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb250.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb250.Name = "Groupb250"
@@ -739,8 +739,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb265.BorderColor = System.Drawing.Color.Black
         Me.Groupb265.Controls.Add(Me.Control_advertencia_P20_03)
         Me.Groupb265.Controls.Add(Me.Label237)
-        Me.Groupb265.Controls.Add(Me.Quavirix_P20_01_03_Si)
-        Me.Groupb265.Controls.Add(Me.Quavirix_P20_01_03_No)
+        Me.Groupb265.Controls.Add(Me.Radio_P20_01_03_Si)
+        Me.Groupb265.Controls.Add(Me.Radio_P20_01_03_No)
         Me.Groupb265.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb265.Location = New System.Drawing.Point(-1, -8)
     End Sub

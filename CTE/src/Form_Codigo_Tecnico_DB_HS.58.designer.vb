@@ -35,34 +35,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "ubierta para realizar las operaciones de mantenimiento y evitar el deterioro del" & _
             " sistema? (apartado 2.4.3.5.4)"
         '
-        'Quavirix_P20_01_03_Si
+        'Radio_P20_01_03_Si
         '
-        Me.Quavirix_P20_01_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_03_Si.Checked = True
-        Me.Quavirix_P20_01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_03_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P20_01_03_Si.Name = "Quavirix_P20_01_03_Si"
-        Me.Quavirix_P20_01_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_03_Si.TabIndex = 0
-        Me.Quavirix_P20_01_03_Si.TabStop = True
-        Me.Quavirix_P20_01_03_Si.Tag = "1"
-        Me.Quavirix_P20_01_03_Si.Text = "Si"
+        Me.Radio_P20_01_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_03_Si.Checked = True
+        Me.Radio_P20_01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_03_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P20_01_03_Si.Name = "Radio_P20_01_03_Si"
+        Me.Radio_P20_01_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_03_Si.TabIndex = 0
+        Me.Radio_P20_01_03_Si.TabStop = True
+        Me.Radio_P20_01_03_Si.Tag = "1"
+        Me.Radio_P20_01_03_Si.Text = "Si"
         '
-        'Quavirix_P20_01_03_No
+        'Radio_P20_01_03_No
         '
-        Me.Quavirix_P20_01_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_03_No.Location = New System.Drawing.Point(16, 122)
-        Me.Quavirix_P20_01_03_No.Name = "Quavirix_P20_01_03_No"
-        Me.Quavirix_P20_01_03_No.sAdvertencia = "Control_advertencia_P20_03"
-        Me.Quavirix_P20_01_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_03_No.TabIndex = 1
-        Me.Quavirix_P20_01_03_No.Tag = "2"
-        Me.Quavirix_P20_01_03_No.Text = "No"
+        Me.Radio_P20_01_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_03_No.Location = New System.Drawing.Point(16, 122)
+        Me.Radio_P20_01_03_No.Name = "Radio_P20_01_03_No"
+        Me.Radio_P20_01_03_No.sAdvertencia = "Control_advertencia_P20_03"
+        Me.Radio_P20_01_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_03_No.TabIndex = 1
+        Me.Radio_P20_01_03_No.Tag = "2"
+        Me.Radio_P20_01_03_No.Text = "No"
         '
         'TPanel_P20_01_01_02
         '
@@ -90,8 +90,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb263.BorderColor = System.Drawing.Color.Black
         Me.Groupb263.Controls.Add(Me.Control_advertencia_P20_02)
         Me.Groupb263.Controls.Add(Me.Label236)
-        Me.Groupb263.Controls.Add(Me.Quavirix_P20_01_02_Si)
-        Me.Groupb263.Controls.Add(Me.Quavirix_P20_01_02_No)
+        Me.Groupb263.Controls.Add(Me.Radio_P20_01_02_Si)
+        Me.Groupb263.Controls.Add(Me.Radio_P20_01_02_No)
         Me.Groupb263.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb263.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb263.Name = "Groupb263"
@@ -125,34 +125,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "a en función de las diferentes zonas de exposición en la misma? (apartado 2.4.3.5" & _
             ".3)"
         '
-        'Quavirix_P20_01_02_Si
+        'Radio_P20_01_02_Si
         '
-        Me.Quavirix_P20_01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_02_Si.Checked = True
-        Me.Quavirix_P20_01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_02_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P20_01_02_Si.Name = "Quavirix_P20_01_02_Si"
-        Me.Quavirix_P20_01_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_02_Si.TabIndex = 0
-        Me.Quavirix_P20_01_02_Si.TabStop = True
-        Me.Quavirix_P20_01_02_Si.Tag = "1"
-        Me.Quavirix_P20_01_02_Si.Text = "Si"
+        Me.Radio_P20_01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_02_Si.Checked = True
+        Me.Radio_P20_01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_02_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P20_01_02_Si.Name = "Radio_P20_01_02_Si"
+        Me.Radio_P20_01_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_02_Si.TabIndex = 0
+        Me.Radio_P20_01_02_Si.TabStop = True
+        Me.Radio_P20_01_02_Si.Tag = "1"
+        Me.Radio_P20_01_02_Si.Text = "Si"
         '
-        'Quavirix_P20_01_02_No
+        'Radio_P20_01_02_No
         '
-        Me.Quavirix_P20_01_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_02_No.Location = New System.Drawing.Point(16, 122)
-        Me.Quavirix_P20_01_02_No.Name = "Quavirix_P20_01_02_No"
-        Me.Quavirix_P20_01_02_No.sAdvertencia = "Control_advertencia_P20_02"
-        Me.Quavirix_P20_01_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_02_No.TabIndex = 1
-        Me.Quavirix_P20_01_02_No.Tag = "2"
-        Me.Quavirix_P20_01_02_No.Text = "No"
+        Me.Radio_P20_01_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_02_No.Location = New System.Drawing.Point(16, 122)
+        Me.Radio_P20_01_02_No.Name = "Radio_P20_01_02_No"
+        Me.Radio_P20_01_02_No.sAdvertencia = "Control_advertencia_P20_02"
+        Me.Radio_P20_01_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_02_No.TabIndex = 1
+        Me.Radio_P20_01_02_No.Tag = "2"
+        Me.Radio_P20_01_02_No.Text = "No"
         '
         'TPanel_P20_01_01_01
         '
@@ -180,8 +180,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb253.BorderColor = System.Drawing.Color.Black
         Me.Groupb253.Controls.Add(Me.Control_advertencia_P20_01)
         Me.Groupb253.Controls.Add(Me.Label235)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P20_01_01_Si)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P20_01_01_No)
+        Me.Groupb253.Controls.Add(Me.Radio_P20_01_01_Si)
+        Me.Groupb253.Controls.Add(Me.Radio_P20_01_01_No)
         Me.Groupb253.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb253.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb253.Name = "Groupb253"
@@ -212,34 +212,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label235.TabIndex = 73
         Me.Label235.Text = "¿Se utiliza en una cubierta con pendiente menor del 5%? (apartado 2.4.3.5.2)"
         '
-        'Quavirix_P20_01_01_Si
+        'Radio_P20_01_01_Si
         '
-        Me.Quavirix_P20_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_01_Si.Checked = True
-        Me.Quavirix_P20_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P20_01_01_Si.Name = "Quavirix_P20_01_01_Si"
-        Me.Quavirix_P20_01_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_01_Si.TabIndex = 0
-        Me.Quavirix_P20_01_01_Si.TabStop = True
-        Me.Quavirix_P20_01_01_Si.Tag = "1"
-        Me.Quavirix_P20_01_01_Si.Text = "Si"
+        Me.Radio_P20_01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_01_Si.Checked = True
+        Me.Radio_P20_01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P20_01_01_Si.Name = "Radio_P20_01_01_Si"
+        Me.Radio_P20_01_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_01_Si.TabIndex = 0
+        Me.Radio_P20_01_01_Si.TabStop = True
+        Me.Radio_P20_01_01_Si.Tag = "1"
+        Me.Radio_P20_01_01_Si.Text = "Si"
         '
-        'Quavirix_P20_01_01_No
+        'Radio_P20_01_01_No
         '
-        Me.Quavirix_P20_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P20_01_01_No.Name = "Quavirix_P20_01_01_No"
-        Me.Quavirix_P20_01_01_No.sAdvertencia = "Control_advertencia_P20_01"
-        Me.Quavirix_P20_01_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_01_No.TabIndex = 1
-        Me.Quavirix_P20_01_01_No.Tag = "2"
-        Me.Quavirix_P20_01_01_No.Text = "No"
+        Me.Radio_P20_01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P20_01_01_No.Name = "Radio_P20_01_01_No"
+        Me.Radio_P20_01_01_No.sAdvertencia = "Control_advertencia_P20_01"
+        Me.Radio_P20_01_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_01_No.TabIndex = 1
+        Me.Radio_P20_01_01_No.Tag = "2"
+        Me.Radio_P20_01_01_No.Text = "No"
         '
         'Ckb_P20_02
         '
@@ -277,34 +277,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label220.TabIndex = 73
         Me.Label220.Text = "¿Existen capas de grava? (apartado 2.4.3.5.1)"
         '
-        'Quavirix_P20_01_Si
+        'Radio_P20_01_Si
         '
-        Me.Quavirix_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si.Checked = True
-        Me.Quavirix_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si.Location = New System.Drawing.Point(16, 36)
-        Me.Quavirix_P20_01_Si.Name = "Quavirix_P20_01_Si"
-        Me.Quavirix_P20_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_Si.sPanel = "TPanel_P20_01_01"
-        Me.Quavirix_P20_01_Si.TabIndex = 0
-        Me.Quavirix_P20_01_Si.TabStop = True
-        Me.Quavirix_P20_01_Si.Tag = "1"
-        Me.Quavirix_P20_01_Si.Text = "Si"
+        Me.Radio_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si.Checked = True
+        Me.Radio_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si.Location = New System.Drawing.Point(16, 36)
+        Me.Radio_P20_01_Si.Name = "Radio_P20_01_Si"
+        Me.Radio_P20_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_Si.sPanel = "TPanel_P20_01_01"
+        Me.Radio_P20_01_Si.TabIndex = 0
+        Me.Radio_P20_01_Si.TabStop = True
+        Me.Radio_P20_01_Si.Tag = "1"
+        Me.Radio_P20_01_Si.Text = "Si"
         '
-        'Quavirix_P20_01_No
+        'Radio_P20_01_No
         '
-        Me.Quavirix_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_No.Location = New System.Drawing.Point(16, 348)
-        Me.Quavirix_P20_01_No.Name = "Quavirix_P20_01_No"
-        Me.Quavirix_P20_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_No.TabIndex = 1
-        Me.Quavirix_P20_01_No.Tag = "2"
-        Me.Quavirix_P20_01_No.Text = "No"
+        Me.Radio_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_No.Location = New System.Drawing.Point(16, 348)
+        Me.Radio_P20_01_No.Name = "Radio_P20_01_No"
+        Me.Radio_P20_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_No.TabIndex = 1
+        Me.Radio_P20_01_No.Tag = "2"
+        Me.Radio_P20_01_No.Text = "No"
         '
         'Panel_DB_HS_21
         '
@@ -412,8 +412,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb271.Controls.Add(Me.Label232)
         Me.Groupb271.Controls.Add(Me.Label234)
         Me.Groupb271.Controls.Add(Me.Label238)
-        Me.Groupb271.Controls.Add(Me.Quavirix_P21_01_Si_01_Si)
-        Me.Groupb271.Controls.Add(Me.Quavirix_P21_01_Si_01_No)
+        Me.Groupb271.Controls.Add(Me.Radio_P21_01_Si_01_Si)
+        Me.Groupb271.Controls.Add(Me.Radio_P21_01_Si_01_No)
         Me.Groupb271.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb271.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb271.Name = "Groupb271"
@@ -606,34 +606,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label238.TabIndex = 73
         Me.Label238.Text = "¿El solado fijo tiene estas características?"
         '
-        'Quavirix_P21_01_Si_01_Si
+        'Radio_P21_01_Si_01_Si
         '
-        Me.Quavirix_P21_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si_01_Si.Checked = True
-        Me.Quavirix_P21_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_Si_01_Si.Location = New System.Drawing.Point(16, 208)
-        Me.Quavirix_P21_01_Si_01_Si.Name = "Quavirix_P21_01_Si_01_Si"
-        Me.Quavirix_P21_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P21_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P21_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P21_01_Si_01_Si.Text = "Si"
+        Me.Radio_P21_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si_01_Si.Checked = True
+        Me.Radio_P21_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_Si_01_Si.Location = New System.Drawing.Point(16, 208)
+        Me.Radio_P21_01_Si_01_Si.Name = "Radio_P21_01_Si_01_Si"
+        Me.Radio_P21_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P21_01_Si_01_Si.TabStop = True
+        Me.Radio_P21_01_Si_01_Si.Tag = "1"
+        Me.Radio_P21_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P21_01_Si_01_No
+        'Radio_P21_01_Si_01_No
         '
-        Me.Quavirix_P21_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_Si_01_No.Location = New System.Drawing.Point(16, 224)
-        Me.Quavirix_P21_01_Si_01_No.Name = "Quavirix_P21_01_Si_01_No"
-        Me.Quavirix_P21_01_Si_01_No.sAdvertencia = "Control_advertencia_P21_01"
-        Me.Quavirix_P21_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P21_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P21_01_Si_01_No.Text = "No"
+        Me.Radio_P21_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_Si_01_No.Location = New System.Drawing.Point(16, 224)
+        Me.Radio_P21_01_Si_01_No.Name = "Radio_P21_01_Si_01_No"
+        Me.Radio_P21_01_Si_01_No.sAdvertencia = "Control_advertencia_P21_01"
+        Me.Radio_P21_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_Si_01_No.TabIndex = 1
+        Me.Radio_P21_01_Si_01_No.Tag = "2"
+        Me.Radio_P21_01_Si_01_No.Text = "No"
         '
         'TPanel_P21_01
         '
@@ -657,8 +657,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb275.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb275.BorderColor = System.Drawing.Color.Black
-        Me.Groupb275.Controls.Add(Me.Quavirix_P21_01_Si)
-        Me.Groupb275.Controls.Add(Me.Quavirix_P21_01_No)
+        Me.Groupb275.Controls.Add(Me.Radio_P21_01_Si)
+        Me.Groupb275.Controls.Add(Me.Radio_P21_01_No)
         Me.Groupb275.Controls.Add(Me.Label239)
         Me.Groupb275.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb275.Location = New System.Drawing.Point(-1, -8)
@@ -668,34 +668,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb275.TabStop = False
         Me.Groupb275.Text = Nothing
         '
-        'Quavirix_P21_01_Si
+        'Radio_P21_01_Si
         '
-        Me.Quavirix_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P21_01_Si.Name = "Quavirix_P21_01_Si"
-        Me.Quavirix_P21_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_Si.sPanel = "TPanel_P21_01_01"
-        Me.Quavirix_P21_01_Si.TabIndex = 0
-        Me.Quavirix_P21_01_Si.Tag = "1"
-        Me.Quavirix_P21_01_Si.Text = "Si"
+        Me.Radio_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P21_01_Si.Name = "Radio_P21_01_Si"
+        Me.Radio_P21_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_Si.sPanel = "TPanel_P21_01_01"
+        Me.Radio_P21_01_Si.TabIndex = 0
+        Me.Radio_P21_01_Si.Tag = "1"
+        Me.Radio_P21_01_Si.Text = "Si"
         '
-        'Quavirix_P21_01_No
+        'Radio_P21_01_No
         '
-        Me.Quavirix_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_No.Checked = True
-        Me.Quavirix_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P21_01_No.Name = "Quavirix_P21_01_No"
-        Me.Quavirix_P21_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_No.TabIndex = 1
-        Me.Quavirix_P21_01_No.TabStop = True
-        Me.Quavirix_P21_01_No.Tag = "2"
-        Me.Quavirix_P21_01_No.Text = "No"
+        Me.Radio_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_No.Checked = True
+        Me.Radio_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P21_01_No.Name = "Radio_P21_01_No"
+        Me.Radio_P21_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_No.TabIndex = 1
+        Me.Radio_P21_01_No.TabStop = True
+        Me.Radio_P21_01_No.Tag = "2"
+        Me.Radio_P21_01_No.Text = "No"
         '
         'Label239
         '

@@ -60,8 +60,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb282.BorderColor = System.Drawing.Color.Black
         Me.Groupb282.Controls.Add(Me.TPanel_P22_01_01)
         Me.Groupb282.Controls.Add(Me.Label276)
-        Me.Groupb282.Controls.Add(Me.Quavirix_P22_01_Si)
-        Me.Groupb282.Controls.Add(Me.Quavirix_P22_01_No)
+        Me.Groupb282.Controls.Add(Me.Radio_P22_01_Si)
+        Me.Groupb282.Controls.Add(Me.Radio_P22_01_No)
         Me.Groupb282.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb282.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb282.Name = "Groupb282"
@@ -162,33 +162,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label276.TabIndex = 73
         Me.Label276.Text = "¿Existen solados flotantes? (apartado 2.4.3.5.3)"
         '
-        'Quavirix_P22_01_Si
+        'Radio_P22_01_Si
         '
-        Me.Quavirix_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si.Location = New System.Drawing.Point(16, 36)
-        Me.Quavirix_P22_01_Si.Name = "Quavirix_P22_01_Si"
-        Me.Quavirix_P22_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_Si.TabIndex = 0
-        Me.Quavirix_P22_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si.Text = "Si"
+        Me.Radio_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si.Location = New System.Drawing.Point(16, 36)
+        Me.Radio_P22_01_Si.Name = "Radio_P22_01_Si"
+        Me.Radio_P22_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_Si.TabIndex = 0
+        Me.Radio_P22_01_Si.Tag = "1"
+        Me.Radio_P22_01_Si.Text = "Si"
         '
-        'Quavirix_P22_01_No
+        'Radio_P22_01_No
         '
-        Me.Quavirix_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_No.Checked = True
-        Me.Quavirix_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_No.Location = New System.Drawing.Point(16, 156)
-        Me.Quavirix_P22_01_No.Name = "Quavirix_P22_01_No"
-        Me.Quavirix_P22_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_No.TabIndex = 1
-        Me.Quavirix_P22_01_No.TabStop = True
-        Me.Quavirix_P22_01_No.Tag = "2"
-        Me.Quavirix_P22_01_No.Text = "No"
+        Me.Radio_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_No.Checked = True
+        Me.Radio_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_No.Location = New System.Drawing.Point(16, 156)
+        Me.Radio_P22_01_No.Name = "Radio_P22_01_No"
+        Me.Radio_P22_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_No.TabIndex = 1
+        Me.Radio_P22_01_No.TabStop = True
+        Me.Radio_P22_01_No.Tag = "2"
+        Me.Radio_P22_01_No.Text = "No"
         '
         'Panel_DB_HS_22_01
         '
@@ -280,8 +280,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb293.Controls.Add(Me.Control_informacion_P2201_01)
         Me.Groupb293.Controls.Add(Me.Control_advertencia_P2201_03)
         Me.Groupb293.Controls.Add(Me.Label278)
-        Me.Groupb293.Controls.Add(Me.Quavirix_P2201_03_Si)
-        Me.Groupb293.Controls.Add(Me.Quavirix_P2201_03_No)
+        Me.Groupb293.Controls.Add(Me.Radio_P2201_03_Si)
+        Me.Groupb293.Controls.Add(Me.Radio_P2201_03_No)
         Me.Groupb293.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb293.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb293.Name = "Groupb293"
@@ -323,34 +323,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         "una plataforma de apoyo para repartir las cargas y se dispondrán sobre la capa s" & _
         "eparadora en el plano inclinado de escorrentía?"
         '
-        'Quavirix_P2201_03_Si
+        'Radio_P2201_03_Si
         '
-        Me.Quavirix_P2201_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_03_Si.Checked = True
-        Me.Quavirix_P2201_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_03_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P2201_03_Si.Name = "Quavirix_P2201_03_Si"
-        Me.Quavirix_P2201_03_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_03_Si.TabIndex = 0
-        Me.Quavirix_P2201_03_Si.TabStop = True
-        Me.Quavirix_P2201_03_Si.Tag = "1"
-        Me.Quavirix_P2201_03_Si.Text = "Si"
+        Me.Radio_P2201_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_03_Si.Checked = True
+        Me.Radio_P2201_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_03_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P2201_03_Si.Name = "Radio_P2201_03_Si"
+        Me.Radio_P2201_03_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_03_Si.TabIndex = 0
+        Me.Radio_P2201_03_Si.TabStop = True
+        Me.Radio_P2201_03_Si.Tag = "1"
+        Me.Radio_P2201_03_Si.Text = "Si"
         '
-        'Quavirix_P2201_03_No
+        'Radio_P2201_03_No
         '
-        Me.Quavirix_P2201_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_03_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P2201_03_No.Name = "Quavirix_P2201_03_No"
-        Me.Quavirix_P2201_03_No.sAdvertencia = "Control_advertencia_P2201_03"
-        Me.Quavirix_P2201_03_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_03_No.TabIndex = 1
-        Me.Quavirix_P2201_03_No.Tag = "2"
-        Me.Quavirix_P2201_03_No.Text = "No"
+        Me.Radio_P2201_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_03_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P2201_03_No.Name = "Radio_P2201_03_No"
+        Me.Radio_P2201_03_No.sAdvertencia = "Control_advertencia_P2201_03"
+        Me.Radio_P2201_03_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_03_No.TabIndex = 1
+        Me.Radio_P2201_03_No.Tag = "2"
+        Me.Radio_P2201_03_No.Text = "No"
         '
         'TPanel_P2201_04
         '
@@ -376,8 +376,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb292.BorderColor = System.Drawing.Color.Black
         Me.Groupb292.Controls.Add(Me.Control_advertencia_P2201_04)
         Me.Groupb292.Controls.Add(Me.Label273)
-        Me.Groupb292.Controls.Add(Me.Quavirix_P2201_04_Si)
-        Me.Groupb292.Controls.Add(Me.Quavirix_P2201_04_No)
+        Me.Groupb292.Controls.Add(Me.Radio_P2201_04_Si)
+        Me.Groupb292.Controls.Add(Me.Radio_P2201_04_No)
         Me.Groupb292.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb292.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb292.Name = "Groupb292"
@@ -408,34 +408,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label273.Text = "¿Las piezas serán resistentes a los esfuerzos de flexión a los que vayan a estar " & _
         "sometidos?"
         '
-        'Quavirix_P2201_04_Si
+        'Radio_P2201_04_Si
         '
-        Me.Quavirix_P2201_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_04_Si.Checked = True
-        Me.Quavirix_P2201_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_04_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_04_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P2201_04_Si.Name = "Quavirix_P2201_04_Si"
-        Me.Quavirix_P2201_04_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_04_Si.TabIndex = 0
-        Me.Quavirix_P2201_04_Si.TabStop = True
-        Me.Quavirix_P2201_04_Si.Tag = "1"
-        Me.Quavirix_P2201_04_Si.Text = "Si"
+        Me.Radio_P2201_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_04_Si.Checked = True
+        Me.Radio_P2201_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_04_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_04_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P2201_04_Si.Name = "Radio_P2201_04_Si"
+        Me.Radio_P2201_04_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_04_Si.TabIndex = 0
+        Me.Radio_P2201_04_Si.TabStop = True
+        Me.Radio_P2201_04_Si.Tag = "1"
+        Me.Radio_P2201_04_Si.Text = "Si"
         '
-        'Quavirix_P2201_04_No
+        'Radio_P2201_04_No
         '
-        Me.Quavirix_P2201_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_04_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_04_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P2201_04_No.Name = "Quavirix_P2201_04_No"
-        Me.Quavirix_P2201_04_No.sAdvertencia = "Control_advertencia_P2201_04"
-        Me.Quavirix_P2201_04_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_04_No.TabIndex = 1
-        Me.Quavirix_P2201_04_No.Tag = "2"
-        Me.Quavirix_P2201_04_No.Text = "No"
+        Me.Radio_P2201_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_04_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_04_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P2201_04_No.Name = "Radio_P2201_04_No"
+        Me.Radio_P2201_04_No.sAdvertencia = "Control_advertencia_P2201_04"
+        Me.Radio_P2201_04_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_04_No.TabIndex = 1
+        Me.Radio_P2201_04_No.Tag = "2"
+        Me.Radio_P2201_04_No.Text = "No"
         '
         'TPanel_P2201_02
         '
@@ -461,8 +461,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb291.BorderColor = System.Drawing.Color.Black
         Me.Groupb291.Controls.Add(Me.Control_advertencia_P2201_02)
         Me.Groupb291.Controls.Add(Me.Label272)
-        Me.Groupb291.Controls.Add(Me.Quavirix_P2201_02_Si)
-        Me.Groupb291.Controls.Add(Me.Quavirix_P2201_02_No)
+        Me.Groupb291.Controls.Add(Me.Radio_P2201_02_Si)
+        Me.Groupb291.Controls.Add(Me.Radio_P2201_02_No)
         Me.Groupb291.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb291.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb291.Name = "Groupb291"
@@ -492,34 +492,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label272.TabIndex = 73
         Me.Label272.Text = "¿Las piezas apoyadas sobre soportes se disponen horizontalmente?"
         '
-        'Quavirix_P2201_02_Si
+        'Radio_P2201_02_Si
         '
-        Me.Quavirix_P2201_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_02_Si.Checked = True
-        Me.Quavirix_P2201_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P2201_02_Si.Name = "Quavirix_P2201_02_Si"
-        Me.Quavirix_P2201_02_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_02_Si.TabIndex = 0
-        Me.Quavirix_P2201_02_Si.TabStop = True
-        Me.Quavirix_P2201_02_Si.Tag = "1"
-        Me.Quavirix_P2201_02_Si.Text = "Si"
+        Me.Radio_P2201_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_02_Si.Checked = True
+        Me.Radio_P2201_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P2201_02_Si.Name = "Radio_P2201_02_Si"
+        Me.Radio_P2201_02_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_02_Si.TabIndex = 0
+        Me.Radio_P2201_02_Si.TabStop = True
+        Me.Radio_P2201_02_Si.Tag = "1"
+        Me.Radio_P2201_02_Si.Text = "Si"
         '
-        'Quavirix_P2201_02_No
+        'Radio_P2201_02_No
         '
-        Me.Quavirix_P2201_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P2201_02_No.Name = "Quavirix_P2201_02_No"
-        Me.Quavirix_P2201_02_No.sAdvertencia = "Control_advertencia_P2201_02"
-        Me.Quavirix_P2201_02_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_02_No.TabIndex = 1
-        Me.Quavirix_P2201_02_No.Tag = "2"
-        Me.Quavirix_P2201_02_No.Text = "No"
+        Me.Radio_P2201_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P2201_02_No.Name = "Radio_P2201_02_No"
+        Me.Radio_P2201_02_No.sAdvertencia = "Control_advertencia_P2201_02"
+        Me.Radio_P2201_02_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_02_No.TabIndex = 1
+        Me.Radio_P2201_02_No.Tag = "2"
+        Me.Radio_P2201_02_No.Text = "No"
         '
         'TPanel_P2201_01
         '
@@ -545,8 +545,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb290.BorderColor = System.Drawing.Color.Black
         Me.Groupb290.Controls.Add(Me.Control_advertencia_P2201_01)
         Me.Groupb290.Controls.Add(Me.Label305)
-        Me.Groupb290.Controls.Add(Me.Quavirix_P2201_01_Si)
-        Me.Groupb290.Controls.Add(Me.Quavirix_P2201_01_No)
+        Me.Groupb290.Controls.Add(Me.Radio_P2201_01_Si)
+        Me.Groupb290.Controls.Add(Me.Radio_P2201_01_No)
         Me.Groupb290.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb290.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb290.Name = "Groupb290"
@@ -576,34 +576,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label305.TabIndex = 73
         Me.Label305.Text = "¿Las piezas sueltas se colocarán con junta abierta?"
         '
-        'Quavirix_P2201_01_Si
+        'Radio_P2201_01_Si
         '
-        Me.Quavirix_P2201_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_01_Si.Checked = True
-        Me.Quavirix_P2201_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P2201_01_Si.Name = "Quavirix_P2201_01_Si"
-        Me.Quavirix_P2201_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_01_Si.TabIndex = 0
-        Me.Quavirix_P2201_01_Si.TabStop = True
-        Me.Quavirix_P2201_01_Si.Tag = "1"
-        Me.Quavirix_P2201_01_Si.Text = "Si"
+        Me.Radio_P2201_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_01_Si.Checked = True
+        Me.Radio_P2201_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P2201_01_Si.Name = "Radio_P2201_01_Si"
+        Me.Radio_P2201_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_01_Si.TabIndex = 0
+        Me.Radio_P2201_01_Si.TabStop = True
+        Me.Radio_P2201_01_Si.Tag = "1"
+        Me.Radio_P2201_01_Si.Text = "Si"
         '
-        'Quavirix_P2201_01_No
+        'Radio_P2201_01_No
         '
-        Me.Quavirix_P2201_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2201_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2201_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2201_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2201_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P2201_01_No.Name = "Quavirix_P2201_01_No"
-        Me.Quavirix_P2201_01_No.sAdvertencia = "Control_advertencia_P2201_01"
-        Me.Quavirix_P2201_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2201_01_No.TabIndex = 1
-        Me.Quavirix_P2201_01_No.Tag = "2"
-        Me.Quavirix_P2201_01_No.Text = "No"
+        Me.Radio_P2201_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2201_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2201_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2201_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2201_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P2201_01_No.Name = "Radio_P2201_01_No"
+        Me.Radio_P2201_01_No.sAdvertencia = "Control_advertencia_P2201_01"
+        Me.Radio_P2201_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2201_01_No.TabIndex = 1
+        Me.Radio_P2201_01_No.Tag = "2"
+        Me.Radio_P2201_01_No.Text = "No"
         '
         'Panel_DB_HS_22_02
         '
@@ -691,8 +691,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb300.BorderColor = System.Drawing.Color.Black
         Me.Groupb300.Controls.Add(Me.Control_advertencia_P2202_01)
         Me.Groupb300.Controls.Add(Me.Label302)
-        Me.Groupb300.Controls.Add(Me.Quavirix_P2202_01_Si)
-        Me.Groupb300.Controls.Add(Me.Quavirix_P2202_01_No)
+        Me.Groupb300.Controls.Add(Me.Radio_P2202_01_Si)
+        Me.Groupb300.Controls.Add(Me.Radio_P2202_01_No)
         Me.Groupb300.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb300.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb300.Name = "Groupb300"
@@ -722,28 +722,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label302.TabIndex = 73
         Me.Label302.Text = "¿Las baldosas sueltas se colocarán con junta abierta?"
         '
-        'Quavirix_P2202_01_Si
+        'Radio_P2202_01_Si
         '
-        Me.Quavirix_P2202_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2202_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2202_01_Si.Checked = True
-        Me.Quavirix_P2202_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2202_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2202_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P2202_01_Si.Name = "Quavirix_P2202_01_Si"
-        Me.Quavirix_P2202_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2202_01_Si.TabIndex = 0
-        Me.Quavirix_P2202_01_Si.TabStop = True
-        Me.Quavirix_P2202_01_Si.Tag = "1"
-        Me.Quavirix_P2202_01_Si.Text = "Si"
+        Me.Radio_P2202_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2202_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2202_01_Si.Checked = True
+        Me.Radio_P2202_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2202_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2202_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P2202_01_Si.Name = "Radio_P2202_01_Si"
+        Me.Radio_P2202_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2202_01_Si.TabIndex = 0
+        Me.Radio_P2202_01_Si.TabStop = True
+        Me.Radio_P2202_01_Si.Tag = "1"
+        Me.Radio_P2202_01_Si.Text = "Si"
         '
-        'Quavirix_P2202_01_No
+        'Radio_P2202_01_No
         '
-        Me.Quavirix_P2202_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2202_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2202_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2202_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2202_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P2202_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2202_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2202_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2202_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2202_01_No.Location = New System.Drawing.Point(16, 48)
     End Sub
 
 End Class

@@ -5,18 +5,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P62_03 As controles.Groupb
     Friend WithEvents TPanel_P62_01 As controles.TransPanel
     Friend WithEvents Groupb_P62_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P62_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P62_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_No As controles.control_radio_flat
     Friend WithEvents Label_P62_02 As System.Windows.Forms.Label
     Friend WithEvents Label_P62_08 As System.Windows.Forms.Label
     Friend WithEvents Label_P62_07 As System.Windows.Forms.Label
     Friend WithEvents Label_P62_05 As System.Windows.Forms.Label
     Friend WithEvents Label_P62_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P62_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P62_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P62_01_Si_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P62_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P62_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P62_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P62_01_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P62_01 As controles.control_advertencia
@@ -29,10 +29,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P62_14 As System.Windows.Forms.Label
     Friend WithEvents Label_P62_15 As System.Windows.Forms.Label
     Friend WithEvents Label_P62_13 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P62_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P62_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P62_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P62_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P62_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label_P62_12 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P62_01_02 As controles.TransPanel
     Friend WithEvents TPanel_P62_01_02_01 As controles.TransPanel
@@ -43,8 +43,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P63_03 As controles.Groupb
     Friend WithEvents TPanel_P63_01 As controles.TransPanel
     Friend WithEvents Groupb_P63_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P63_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P63_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P63_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P63_01_No As controles.control_radio_flat
     Friend WithEvents Label_P63_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P63_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P63_01_02 As controles.Groupb
@@ -62,8 +62,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P63_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P63_05 As System.Windows.Forms.Label
     Friend WithEvents Label_P63_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P63_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P63_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P63_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P63_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P63_01 As controles.control_advertencia
     Friend WithEvents Label_P63_03 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_63 As System.Windows.Forms.Panel

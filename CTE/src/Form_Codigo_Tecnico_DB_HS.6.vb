@@ -30,8 +30,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb355.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb355.Controls.Add(Me.Control_advertencia_P30_04)
         Me.Groupb355.Controls.Add(Me.Label357)
-        Me.Groupb355.Controls.Add(Me.Quavirix_P30_04_Si)
-        Me.Groupb355.Controls.Add(Me.Quavirix_P30_04_No)
+        Me.Groupb355.Controls.Add(Me.Radio_P30_04_Si)
+        Me.Groupb355.Controls.Add(Me.Radio_P30_04_No)
         Me.Groupb355.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb355.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb355.Name = "Groupb355"
@@ -56,27 +56,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label357.Text = "¿Cuando el sumidero se dispone en la parte horizontal de la cubierta, se situará " & _
         "separado 50 cm como mínimo de los encuentros con los paramentos verticales o con " & _
         "cualquier otro elemento que sobresalga de la cubierta? (Apartado 2.4.4.1.4.6)"
-        Me.Quavirix_P30_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_04_Si.Checked = True
-        Me.Quavirix_P30_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_04_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P30_04_Si.Name = "Quavirix_P30_04_Si"
-        Me.Quavirix_P30_04_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_04_Si.TabIndex = 3
-        Me.Quavirix_P30_04_Si.TabStop = True
-        Me.Quavirix_P30_04_Si.Tag = "1"
-        Me.Quavirix_P30_04_Si.Text = "Si"
-        Me.Quavirix_P30_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_04_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P30_04_No.Name = "Quavirix_P30_04_No"
-        Me.Quavirix_P30_04_No.sAdvertencia = "Control_advertencia_P30_04"
-        Me.Quavirix_P30_04_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_04_No.TabIndex = 2
-        Me.Quavirix_P30_04_No.Tag = "2"
-        Me.Quavirix_P30_04_No.Text = "No"
+        Me.Radio_P30_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_04_Si.Checked = True
+        Me.Radio_P30_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_04_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P30_04_Si.Name = "Radio_P30_04_Si"
+        Me.Radio_P30_04_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_04_Si.TabIndex = 3
+        Me.Radio_P30_04_Si.TabStop = True
+        Me.Radio_P30_04_Si.Tag = "1"
+        Me.Radio_P30_04_Si.Text = "Si"
+        Me.Radio_P30_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_04_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P30_04_No.Name = "Radio_P30_04_No"
+        Me.Radio_P30_04_No.sAdvertencia = "Control_advertencia_P30_04"
+        Me.Radio_P30_04_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_04_No.TabIndex = 2
+        Me.Radio_P30_04_No.Tag = "2"
+        Me.Radio_P30_04_No.Text = "No"
         Me.TPanel_P30_03.Alto_fijo = 103
         Me.TPanel_P30_03.Ancho_fijo = 378
         Me.TPanel_P30_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -95,8 +95,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb354.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb354.Controls.Add(Me.Control_advertencia_P30_03)
         Me.Groupb354.Controls.Add(Me.Label353)
-        Me.Groupb354.Controls.Add(Me.Quavirix_P30_03_Si)
-        Me.Groupb354.Controls.Add(Me.Quavirix_P30_03_No)
+        Me.Groupb354.Controls.Add(Me.Radio_P30_03_Si)
+        Me.Groupb354.Controls.Add(Me.Radio_P30_03_No)
         Me.Groupb354.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb354.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb354.Name = "Groupb354"
@@ -120,27 +120,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label353.TabIndex = 0
         Me.Label353.Text = "¿La impermeabilización se prolongará 10 cm como mínimo por encima de las alas? (" & _
         "Apartado 2.4.4.1.4.4)"
-        Me.Quavirix_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_Si.Checked = True
-        Me.Quavirix_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P30_03_Si.Name = "Quavirix_P30_03_Si"
-        Me.Quavirix_P30_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_03_Si.TabIndex = 3
-        Me.Quavirix_P30_03_Si.TabStop = True
-        Me.Quavirix_P30_03_Si.Tag = "1"
-        Me.Quavirix_P30_03_Si.Text = "Si"
-        Me.Quavirix_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P30_03_No.Name = "Quavirix_P30_03_No"
-        Me.Quavirix_P30_03_No.sAdvertencia = "Control_advertencia_P30_03"
-        Me.Quavirix_P30_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_03_No.TabIndex = 2
-        Me.Quavirix_P30_03_No.Tag = "2"
-        Me.Quavirix_P30_03_No.Text = "No"
+        Me.Radio_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_Si.Checked = True
+        Me.Radio_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P30_03_Si.Name = "Radio_P30_03_Si"
+        Me.Radio_P30_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_03_Si.TabIndex = 3
+        Me.Radio_P30_03_Si.TabStop = True
+        Me.Radio_P30_03_Si.Tag = "1"
+        Me.Radio_P30_03_Si.Text = "Si"
+        Me.Radio_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P30_03_No.Name = "Radio_P30_03_No"
+        Me.Radio_P30_03_No.sAdvertencia = "Control_advertencia_P30_03"
+        Me.Radio_P30_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_03_No.TabIndex = 2
+        Me.Radio_P30_03_No.Tag = "2"
+        Me.Radio_P30_03_No.Text = "No"
         Me.TPanel_P30_01.Alto_fijo = 133
         Me.TPanel_P30_01.Ancho_fijo = 378
         Me.TPanel_P30_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -159,8 +159,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb352.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb352.Controls.Add(Me.Control_advertencia_P30_01)
         Me.Groupb352.Controls.Add(Me.Label351)
-        Me.Groupb352.Controls.Add(Me.Quavirix_P30_01_Si)
-        Me.Groupb352.Controls.Add(Me.Quavirix_P30_01_No)
+        Me.Groupb352.Controls.Add(Me.Radio_P30_01_Si)
+        Me.Groupb352.Controls.Add(Me.Radio_P30_01_No)
         Me.Groupb352.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb352.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb352.Name = "Groupb352"
@@ -186,27 +186,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         "er los sólidos que puedan obturar la bajante. En cubiertas transitables este elem" & _
         "ento estará enrasado con la capa de protección y en cubiertas no transitables, es" & _
         "te elemento sobresaldrá de la capa de protección? (Apartado 2.4.4.1.4.2)"
-        Me.Quavirix_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_Si.Checked = True
-        Me.Quavirix_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P30_01_Si.Name = "Quavirix_P30_01_Si"
-        Me.Quavirix_P30_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_01_Si.TabIndex = 3
-        Me.Quavirix_P30_01_Si.TabStop = True
-        Me.Quavirix_P30_01_Si.Tag = "1"
-        Me.Quavirix_P30_01_Si.Text = "Si"
-        Me.Quavirix_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P30_01_No.Name = "Quavirix_P30_01_No"
-        Me.Quavirix_P30_01_No.sAdvertencia = "Control_advertencia_P30_01"
-        Me.Quavirix_P30_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_01_No.TabIndex = 2
-        Me.Quavirix_P30_01_No.Tag = "2"
-        Me.Quavirix_P30_01_No.Text = "No"
+        Me.Radio_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_Si.Checked = True
+        Me.Radio_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P30_01_Si.Name = "Radio_P30_01_Si"
+        Me.Radio_P30_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_01_Si.TabIndex = 3
+        Me.Radio_P30_01_Si.TabStop = True
+        Me.Radio_P30_01_Si.Tag = "1"
+        Me.Radio_P30_01_Si.Text = "Si"
+        Me.Radio_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P30_01_No.Name = "Radio_P30_01_No"
+        Me.Radio_P30_01_No.sAdvertencia = "Control_advertencia_P30_01"
+        Me.Radio_P30_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_01_No.TabIndex = 2
+        Me.Radio_P30_01_No.Tag = "2"
+        Me.Radio_P30_01_No.Text = "No"
         Me.TPanel_P30_02.Alto_fijo = 133
         Me.TPanel_P30_02.Ancho_fijo = 378
         Me.TPanel_P30_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -225,8 +225,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb353.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb353.Controls.Add(Me.Control_advertencia_P30_02)
         Me.Groupb353.Controls.Add(Me.Label352)
-        Me.Groupb353.Controls.Add(Me.Quavirix_P30_02_Si)
-        Me.Groupb353.Controls.Add(Me.Quavirix_P30_02_No)
+        Me.Groupb353.Controls.Add(Me.Radio_P30_02_Si)
+        Me.Groupb353.Controls.Add(Me.Radio_P30_02_No)
         Me.Groupb353.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb353.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb353.Name = "Groupb353"
@@ -253,27 +253,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         " suficiente para que después de haberse dispuesto el impermeabilizante siga exist" & _
         "iendo una pendiente adecuada en el sentido de la evacuación? (Apartado 2.4.4.1.4." & _
         "3)"
-        Me.Quavirix_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_Si.Checked = True
-        Me.Quavirix_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P30_02_Si.Name = "Quavirix_P30_02_Si"
-        Me.Quavirix_P30_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_02_Si.TabIndex = 3
-        Me.Quavirix_P30_02_Si.TabStop = True
-        Me.Quavirix_P30_02_Si.Tag = "1"
-        Me.Quavirix_P30_02_Si.Text = "Si"
-        Me.Quavirix_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P30_02_No.Name = "Quavirix_P30_02_No"
-        Me.Quavirix_P30_02_No.sAdvertencia = "Control_advertencia_P30_02"
-        Me.Quavirix_P30_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_02_No.TabIndex = 2
-        Me.Quavirix_P30_02_No.Tag = "2"
-        Me.Quavirix_P30_02_No.Text = "No"
+        Me.Radio_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_Si.Checked = True
+        Me.Radio_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P30_02_Si.Name = "Radio_P30_02_Si"
+        Me.Radio_P30_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_02_Si.TabIndex = 3
+        Me.Radio_P30_02_Si.TabStop = True
+        Me.Radio_P30_02_Si.Tag = "1"
+        Me.Radio_P30_02_Si.Text = "Si"
+        Me.Radio_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P30_02_No.Name = "Radio_P30_02_No"
+        Me.Radio_P30_02_No.sAdvertencia = "Control_advertencia_P30_02"
+        Me.Radio_P30_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_02_No.TabIndex = 2
+        Me.Radio_P30_02_No.Tag = "2"
+        Me.Radio_P30_02_No.Text = "No"
         Me.Panel_DB_HS_31.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_31.Controls.Add(Me.Label358)
         Me.Panel_DB_HS_31.Controls.Add(Me.Groupb356)
@@ -342,8 +342,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb359.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb359.Controls.Add(Me.Control_advertencia_P31_01)
         Me.Groupb359.Controls.Add(Me.Label359)
-        Me.Groupb359.Controls.Add(Me.Quavirix_P31_01_Si)
-        Me.Groupb359.Controls.Add(Me.Quavirix_P31_01_No)
+        Me.Groupb359.Controls.Add(Me.Radio_P31_01_Si)
+        Me.Groupb359.Controls.Add(Me.Radio_P31_01_No)
         Me.Groupb359.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb359.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb359.Name = "Groupb359"
@@ -367,27 +367,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label359.TabIndex = 0
         Me.Label359.Text = "¿La unión del impermeabilizante con el sumidero o el canalón será estanca? (Apart" & _
         "ado 2.4.4.1.4.5)"
-        Me.Quavirix_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_Si.Checked = True
-        Me.Quavirix_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P31_01_Si.Name = "Quavirix_P31_01_Si"
-        Me.Quavirix_P31_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_01_Si.TabIndex = 3
-        Me.Quavirix_P31_01_Si.TabStop = True
-        Me.Quavirix_P31_01_Si.Tag = "1"
-        Me.Quavirix_P31_01_Si.Text = "Si"
-        Me.Quavirix_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P31_01_No.Name = "Quavirix_P31_01_No"
-        Me.Quavirix_P31_01_No.sAdvertencia = "Control_advertencia_P31_01"
-        Me.Quavirix_P31_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_01_No.TabIndex = 2
-        Me.Quavirix_P31_01_No.Tag = "2"
-        Me.Quavirix_P31_01_No.Text = "No"
+        Me.Radio_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_Si.Checked = True
+        Me.Radio_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P31_01_Si.Name = "Radio_P31_01_Si"
+        Me.Radio_P31_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_01_Si.TabIndex = 3
+        Me.Radio_P31_01_Si.TabStop = True
+        Me.Radio_P31_01_Si.Tag = "1"
+        Me.Radio_P31_01_Si.Text = "Si"
+        Me.Radio_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P31_01_No.Name = "Radio_P31_01_No"
+        Me.Radio_P31_01_No.sAdvertencia = "Control_advertencia_P31_01"
+        Me.Radio_P31_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_01_No.TabIndex = 2
+        Me.Radio_P31_01_No.Tag = "2"
+        Me.Radio_P31_01_No.Text = "No"
         Me.TPanel_P31_02.Alto_fijo = 75
         Me.TPanel_P31_02.Ancho_fijo = 378
         Me.TPanel_P31_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -406,8 +406,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb360.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb360.Controls.Add(Me.Control_advertencia_P31_02)
         Me.Groupb360.Controls.Add(Me.Label360)
-        Me.Groupb360.Controls.Add(Me.Quavirix_P31_02_Si)
-        Me.Groupb360.Controls.Add(Me.Quavirix_P31_02_No)
+        Me.Groupb360.Controls.Add(Me.Radio_P31_02_Si)
+        Me.Groupb360.Controls.Add(Me.Radio_P31_02_No)
         Me.Groupb360.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb360.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb360.Name = "Groupb360"
@@ -431,27 +431,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label360.TabIndex = 0
         Me.Label360.Text = "¿El borde superior del sumidero quedará por debajo del nivel de escorrentía de la" & _
         " cubierta? (Apartado 2.4.4.1.4.7)"
-        Me.Quavirix_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_Si.Checked = True
-        Me.Quavirix_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P31_02_Si.Name = "Quavirix_P31_02_Si"
-        Me.Quavirix_P31_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_02_Si.TabIndex = 3
-        Me.Quavirix_P31_02_Si.TabStop = True
-        Me.Quavirix_P31_02_Si.Tag = "1"
-        Me.Quavirix_P31_02_Si.Text = "Si"
-        Me.Quavirix_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P31_02_No.Name = "Quavirix_P31_02_No"
-        Me.Quavirix_P31_02_No.sAdvertencia = "Control_advertencia_P31_02"
-        Me.Quavirix_P31_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_02_No.TabIndex = 2
-        Me.Quavirix_P31_02_No.Tag = "2"
-        Me.Quavirix_P31_02_No.Text = "No"
+        Me.Radio_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_Si.Checked = True
+        Me.Radio_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P31_02_Si.Name = "Radio_P31_02_Si"
+        Me.Radio_P31_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_02_Si.TabIndex = 3
+        Me.Radio_P31_02_Si.TabStop = True
+        Me.Radio_P31_02_Si.Tag = "1"
+        Me.Radio_P31_02_Si.Text = "Si"
+        Me.Radio_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P31_02_No.Name = "Radio_P31_02_No"
+        Me.Radio_P31_02_No.sAdvertencia = "Control_advertencia_P31_02"
+        Me.Radio_P31_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_02_No.TabIndex = 2
+        Me.Radio_P31_02_No.Tag = "2"
+        Me.Radio_P31_02_No.Text = "No"
         Me.TPanel_P31_03.Alto_fijo = 119
         Me.TPanel_P31_03.Ancho_fijo = 378
         Me.TPanel_P31_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -469,8 +469,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P31_03.TabIndex = 147
         Me.Groupb361.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb361.Controls.Add(Me.Label361)
-        Me.Groupb361.Controls.Add(Me.Quavirix_P31_03_Si)
-        Me.Groupb361.Controls.Add(Me.Quavirix_P31_03_No)
+        Me.Groupb361.Controls.Add(Me.Radio_P31_03_Si)
+        Me.Groupb361.Controls.Add(Me.Radio_P31_03_No)
         Me.Groupb361.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb361.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb361.Name = "Groupb361"
@@ -484,27 +484,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label361.Size = New System.Drawing.Size(348, 74)
         Me.Label361.TabIndex = 0
         Me.Label361.Text = "¿Algún sumidero se dispone en un paramento vertical? (Apartado 2.4.4.1.4.8)"
-        Me.Quavirix_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P31_03_Si.Name = "Quavirix_P31_03_Si"
-        Me.Quavirix_P31_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_03_Si.sPanel = "TPanel_P31_03_01"
-        Me.Quavirix_P31_03_Si.TabIndex = 3
-        Me.Quavirix_P31_03_Si.Tag = "1"
-        Me.Quavirix_P31_03_Si.Text = "Si"
-        Me.Quavirix_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_No.Checked = True
-        Me.Quavirix_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P31_03_No.Name = "Quavirix_P31_03_No"
-        Me.Quavirix_P31_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_03_No.TabIndex = 2
-        Me.Quavirix_P31_03_No.TabStop = True
-        Me.Quavirix_P31_03_No.Tag = "2"
-        Me.Quavirix_P31_03_No.Text = "No"
+        Me.Radio_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P31_03_Si.Name = "Radio_P31_03_Si"
+        Me.Radio_P31_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_03_Si.sPanel = "TPanel_P31_03_01"
+        Me.Radio_P31_03_Si.TabIndex = 3
+        Me.Radio_P31_03_Si.Tag = "1"
+        Me.Radio_P31_03_Si.Text = "Si"
+        Me.Radio_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_No.Checked = True
+        Me.Radio_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P31_03_No.Name = "Radio_P31_03_No"
+        Me.Radio_P31_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_03_No.TabIndex = 2
+        Me.Radio_P31_03_No.TabStop = True
+        Me.Radio_P31_03_No.Tag = "2"
+        Me.Radio_P31_03_No.Text = "No"
         Me.TPanel_P31_03_01.Alto_fijo = 119
         Me.TPanel_P31_03_01.Ancho_fijo = 378
         Me.TPanel_P31_03_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -524,8 +524,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb362.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb362.Controls.Add(Me.Control_advertencia_P31_03)
         Me.Groupb362.Controls.Add(Me.Label362)
-        Me.Groupb362.Controls.Add(Me.Quavirix_P31_03_Si_01_Si)
-        Me.Groupb362.Controls.Add(Me.Quavirix_P31_03_Si_01_No)
+        Me.Groupb362.Controls.Add(Me.Radio_P31_03_Si_01_Si)
+        Me.Groupb362.Controls.Add(Me.Radio_P31_03_Si_01_No)
         Me.Groupb362.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb362.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb362.Name = "Groupb362"
@@ -551,27 +551,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         " y se dispondrá un impermeabilizante que cubra el ala vertical, que se extienda h" & _
         "asta 20 cm como mínimo por encima de la protección de la cubierta y cuyo remate s" & _
         "uperior se haga según lo descrito en el apartado 2.4.4.1.2?"
-        Me.Quavirix_P31_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_Si_01_Si.Checked = True
-        Me.Quavirix_P31_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P31_03_Si_01_Si.Name = "Quavirix_P31_03_Si_01_Si"
-        Me.Quavirix_P31_03_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_03_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P31_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P31_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P31_03_Si_01_Si.Text = "Si"
-        Me.Quavirix_P31_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P31_03_Si_01_No.Name = "Quavirix_P31_03_Si_01_No"
-        Me.Quavirix_P31_03_Si_01_No.sAdvertencia = "Control_advertencia_P31_03"
-        Me.Quavirix_P31_03_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_03_Si_01_No.TabIndex = 2
-        Me.Quavirix_P31_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P31_03_Si_01_No.Text = "No"
+        Me.Radio_P31_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_Si_01_Si.Checked = True
+        Me.Radio_P31_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P31_03_Si_01_Si.Name = "Radio_P31_03_Si_01_Si"
+        Me.Radio_P31_03_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_03_Si_01_Si.TabIndex = 3
+        Me.Radio_P31_03_Si_01_Si.TabStop = True
+        Me.Radio_P31_03_Si_01_Si.Tag = "1"
+        Me.Radio_P31_03_Si_01_Si.Text = "Si"
+        Me.Radio_P31_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P31_03_Si_01_No.Name = "Radio_P31_03_Si_01_No"
+        Me.Radio_P31_03_Si_01_No.sAdvertencia = "Control_advertencia_P31_03"
+        Me.Radio_P31_03_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_03_Si_01_No.TabIndex = 2
+        Me.Radio_P31_03_Si_01_No.Tag = "2"
+        Me.Radio_P31_03_Si_01_No.Text = "No"
         Me.Panel_DB_HS_32.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_32.Controls.Add(Me.Label363)
         Me.Panel_DB_HS_32.Controls.Add(Me.Groupb363)

@@ -4,14 +4,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart27()
         '
-        'Quavirix_P2202_01_No
+        'Radio_P2202_01_No
         '
-        Me.Quavirix_P2202_01_No.Name = "Quavirix_P2202_01_No"
-        Me.Quavirix_P2202_01_No.sAdvertencia = "Control_advertencia_P2202_01"
-        Me.Quavirix_P2202_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P2202_01_No.TabIndex = 1
-        Me.Quavirix_P2202_01_No.Tag = "2"
-        Me.Quavirix_P2202_01_No.Text = "No"
+        Me.Radio_P2202_01_No.Name = "Radio_P2202_01_No"
+        Me.Radio_P2202_01_No.sAdvertencia = "Control_advertencia_P2202_01"
+        Me.Radio_P2202_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P2202_01_No.TabIndex = 1
+        Me.Radio_P2202_01_No.Tag = "2"
+        Me.Radio_P2202_01_No.Text = "No"
         '
         'Panel_DB_HS_23
         '
@@ -99,8 +99,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb301.BorderColor = System.Drawing.Color.Black
         Me.Groupb301.Controls.Add(Me.TPanel_P23_01_01)
         Me.Groupb301.Controls.Add(Me.Label301)
-        Me.Groupb301.Controls.Add(Me.Quavirix_P23_01_Si)
-        Me.Groupb301.Controls.Add(Me.Quavirix_P23_01_No)
+        Me.Groupb301.Controls.Add(Me.Radio_P23_01_Si)
+        Me.Groupb301.Controls.Add(Me.Radio_P23_01_No)
         Me.Groupb301.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb301.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb301.Name = "Groupb301"
@@ -211,33 +211,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label301.TabIndex = 73
         Me.Label301.Text = "¿Existen capas de rodadura? (apartado 2.4.3.5.4)"
         '
-        'Quavirix_P23_01_Si
+        'Radio_P23_01_Si
         '
-        Me.Quavirix_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_Si.Location = New System.Drawing.Point(16, 36)
-        Me.Quavirix_P23_01_Si.Name = "Quavirix_P23_01_Si"
-        Me.Quavirix_P23_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_01_Si.TabIndex = 0
-        Me.Quavirix_P23_01_Si.Tag = "1"
-        Me.Quavirix_P23_01_Si.Text = "Si"
+        Me.Radio_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_Si.Location = New System.Drawing.Point(16, 36)
+        Me.Radio_P23_01_Si.Name = "Radio_P23_01_Si"
+        Me.Radio_P23_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_01_Si.TabIndex = 0
+        Me.Radio_P23_01_Si.Tag = "1"
+        Me.Radio_P23_01_Si.Text = "Si"
         '
-        'Quavirix_P23_01_No
+        'Radio_P23_01_No
         '
-        Me.Quavirix_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_No.Checked = True
-        Me.Quavirix_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_No.Location = New System.Drawing.Point(16, 178)
-        Me.Quavirix_P23_01_No.Name = "Quavirix_P23_01_No"
-        Me.Quavirix_P23_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_01_No.TabIndex = 1
-        Me.Quavirix_P23_01_No.TabStop = True
-        Me.Quavirix_P23_01_No.Tag = "2"
-        Me.Quavirix_P23_01_No.Text = "No"
+        Me.Radio_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_No.Checked = True
+        Me.Radio_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_No.Location = New System.Drawing.Point(16, 178)
+        Me.Radio_P23_01_No.Name = "Radio_P23_01_No"
+        Me.Radio_P23_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_01_No.TabIndex = 1
+        Me.Radio_P23_01_No.TabStop = True
+        Me.Radio_P23_01_No.Tag = "2"
+        Me.Radio_P23_01_No.Text = "No"
         '
         'Panel_DB_HS_23_01
         '
@@ -327,8 +327,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb306.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb306.BorderColor = System.Drawing.Color.Black
         Me.Groupb306.Controls.Add(Me.Label304)
-        Me.Groupb306.Controls.Add(Me.Quavirix_P2301_02_Si)
-        Me.Groupb306.Controls.Add(Me.Quavirix_P2301_02_No)
+        Me.Groupb306.Controls.Add(Me.Radio_P2301_02_Si)
+        Me.Groupb306.Controls.Add(Me.Radio_P2301_02_No)
         Me.Groupb306.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb306.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb306.Name = "Groupb306"
@@ -347,34 +347,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label304.Text = "¿El aglomerado asfáltico se vierte sobre una capa de mortero dispuesta sobre la i" & _
             "mpermeabilización?"
         '
-        'Quavirix_P2301_02_Si
+        'Radio_P2301_02_Si
         '
-        Me.Quavirix_P2301_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_02_Si.Location = New System.Drawing.Point(16, 134)
-        Me.Quavirix_P2301_02_Si.Name = "Quavirix_P2301_02_Si"
-        Me.Quavirix_P2301_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_02_Si.sPanel = "TPanel_P2301_02_01"
-        Me.Quavirix_P2301_02_Si.TabIndex = 0
-        Me.Quavirix_P2301_02_Si.Tag = "1"
-        Me.Quavirix_P2301_02_Si.Text = "Si"
+        Me.Radio_P2301_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_02_Si.Location = New System.Drawing.Point(16, 134)
+        Me.Radio_P2301_02_Si.Name = "Radio_P2301_02_Si"
+        Me.Radio_P2301_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_02_Si.sPanel = "TPanel_P2301_02_01"
+        Me.Radio_P2301_02_Si.TabIndex = 0
+        Me.Radio_P2301_02_Si.Tag = "1"
+        Me.Radio_P2301_02_Si.Text = "Si"
         '
-        'Quavirix_P2301_02_No
+        'Radio_P2301_02_No
         '
-        Me.Quavirix_P2301_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_02_No.Checked = True
-        Me.Quavirix_P2301_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_02_No.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P2301_02_No.Name = "Quavirix_P2301_02_No"
-        Me.Quavirix_P2301_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_02_No.TabIndex = 1
-        Me.Quavirix_P2301_02_No.TabStop = True
-        Me.Quavirix_P2301_02_No.Tag = "2"
-        Me.Quavirix_P2301_02_No.Text = "No"
+        Me.Radio_P2301_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_02_No.Checked = True
+        Me.Radio_P2301_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_02_No.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P2301_02_No.Name = "Radio_P2301_02_No"
+        Me.Radio_P2301_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_02_No.TabIndex = 1
+        Me.Radio_P2301_02_No.TabStop = True
+        Me.Radio_P2301_02_No.Tag = "2"
+        Me.Radio_P2301_02_No.Text = "No"
         '
         'TPanel_P2301_02_01
         '
@@ -401,8 +401,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb307.BorderColor = System.Drawing.Color.Black
         Me.Groupb307.Controls.Add(Me.Control_advertencia_P2301_02)
         Me.Groupb307.Controls.Add(Me.Label306)
-        Me.Groupb307.Controls.Add(Me.Quavirix_P2301_02_Si_01_Si)
-        Me.Groupb307.Controls.Add(Me.Quavirix_P2301_02_Si_01_No)
+        Me.Groupb307.Controls.Add(Me.Radio_P2301_02_Si_01_Si)
+        Me.Groupb307.Controls.Add(Me.Radio_P2301_02_Si_01_No)
         Me.Groupb307.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb307.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb307.Name = "Groupb307"
@@ -438,34 +438,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             " de tal manera que se evite su figuración. Esta capa de mortero debe aplicarse s" & _
             "obre el impermeabilizante en los puntos singulares que estén impermeabilizados?"
         '
-        'Quavirix_P2301_02_Si_01_Si
+        'Radio_P2301_02_Si_01_Si
         '
-        Me.Quavirix_P2301_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_02_Si_01_Si.Checked = True
-        Me.Quavirix_P2301_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_02_Si_01_Si.Location = New System.Drawing.Point(16, 134)
-        Me.Quavirix_P2301_02_Si_01_Si.Name = "Quavirix_P2301_02_Si_01_Si"
-        Me.Quavirix_P2301_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P2301_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P2301_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P2301_02_Si_01_Si.Text = "Si"
+        Me.Radio_P2301_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_02_Si_01_Si.Checked = True
+        Me.Radio_P2301_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_02_Si_01_Si.Location = New System.Drawing.Point(16, 134)
+        Me.Radio_P2301_02_Si_01_Si.Name = "Radio_P2301_02_Si_01_Si"
+        Me.Radio_P2301_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P2301_02_Si_01_Si.TabStop = True
+        Me.Radio_P2301_02_Si_01_Si.Tag = "1"
+        Me.Radio_P2301_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P2301_02_Si_01_No
+        'Radio_P2301_02_Si_01_No
         '
-        Me.Quavirix_P2301_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_02_Si_01_No.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P2301_02_Si_01_No.Name = "Quavirix_P2301_02_Si_01_No"
-        Me.Quavirix_P2301_02_Si_01_No.sAdvertencia = "Control_advertencia_P2301_02"
-        Me.Quavirix_P2301_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P2301_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P2301_02_Si_01_No.Text = "No"
+        Me.Radio_P2301_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_02_Si_01_No.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P2301_02_Si_01_No.Name = "Radio_P2301_02_Si_01_No"
+        Me.Radio_P2301_02_Si_01_No.sAdvertencia = "Control_advertencia_P2301_02"
+        Me.Radio_P2301_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_02_Si_01_No.TabIndex = 1
+        Me.Radio_P2301_02_Si_01_No.Tag = "2"
+        Me.Radio_P2301_02_Si_01_No.Text = "No"
         '
         'TPanel_P2301_01_01
         '
@@ -492,8 +492,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb308.BorderColor = System.Drawing.Color.Black
         Me.Groupb308.Controls.Add(Me.Control_advertencia_P2301_01)
         Me.Groupb308.Controls.Add(Me.Label307)
-        Me.Groupb308.Controls.Add(Me.Quavirix_P2301_01_Si_01_Si)
-        Me.Groupb308.Controls.Add(Me.Quavirix_P2301_01_Si_01_No)
+        Me.Groupb308.Controls.Add(Me.Radio_P2301_01_Si_01_Si)
+        Me.Groupb308.Controls.Add(Me.Radio_P2301_01_Si_01_No)
         Me.Groupb308.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb308.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb308.Name = "Groupb308"
@@ -525,34 +525,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label307.TabIndex = 73
         Me.Label307.Text = "¿El espesor mínimo de la capa de aglomerado será al menos de 8 cm?"
         '
-        'Quavirix_P2301_01_Si_01_Si
+        'Radio_P2301_01_Si_01_Si
         '
-        Me.Quavirix_P2301_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_01_Si_01_Si.Checked = True
-        Me.Quavirix_P2301_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P2301_01_Si_01_Si.Name = "Quavirix_P2301_01_Si_01_Si"
-        Me.Quavirix_P2301_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P2301_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P2301_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P2301_01_Si_01_Si.Text = "Si"
+        Me.Radio_P2301_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_01_Si_01_Si.Checked = True
+        Me.Radio_P2301_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P2301_01_Si_01_Si.Name = "Radio_P2301_01_Si_01_Si"
+        Me.Radio_P2301_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P2301_01_Si_01_Si.TabStop = True
+        Me.Radio_P2301_01_Si_01_Si.Tag = "1"
+        Me.Radio_P2301_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P2301_01_Si_01_No
+        'Radio_P2301_01_Si_01_No
         '
-        Me.Quavirix_P2301_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P2301_01_Si_01_No.Name = "Quavirix_P2301_01_Si_01_No"
-        Me.Quavirix_P2301_01_Si_01_No.sAdvertencia = "Control_advertencia_P2301_01"
-        Me.Quavirix_P2301_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P2301_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P2301_01_Si_01_No.Text = "No"
+        Me.Radio_P2301_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P2301_01_Si_01_No.Name = "Radio_P2301_01_Si_01_No"
+        Me.Radio_P2301_01_Si_01_No.sAdvertencia = "Control_advertencia_P2301_01"
+        Me.Radio_P2301_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_01_Si_01_No.TabIndex = 1
+        Me.Radio_P2301_01_Si_01_No.Tag = "2"
+        Me.Radio_P2301_01_Si_01_No.Text = "No"
         '
         'TPanel_P2301_01
         '
@@ -577,8 +577,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb309.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb309.BorderColor = System.Drawing.Color.Black
         Me.Groupb309.Controls.Add(Me.Label308)
-        Me.Groupb309.Controls.Add(Me.Quavirix_P2301_01_Si)
-        Me.Groupb309.Controls.Add(Me.Quavirix_P2301_01_No)
+        Me.Groupb309.Controls.Add(Me.Radio_P2301_01_Si)
+        Me.Groupb309.Controls.Add(Me.Radio_P2301_01_No)
         Me.Groupb309.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb309.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb309.Name = "Groupb309"
@@ -597,34 +597,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label308.Text = "¿El aglomerado asfáltico se vierte en caliente directamente sobre la impermeabiliz" & _
             "ación?"
         '
-        'Quavirix_P2301_01_Si
+        'Radio_P2301_01_Si
         '
-        Me.Quavirix_P2301_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P2301_01_Si.Name = "Quavirix_P2301_01_Si"
-        Me.Quavirix_P2301_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_01_Si.sPanel = "TPanel_P2301_01_01"
-        Me.Quavirix_P2301_01_Si.TabIndex = 0
-        Me.Quavirix_P2301_01_Si.Tag = "1"
-        Me.Quavirix_P2301_01_Si.Text = "Si"
+        Me.Radio_P2301_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P2301_01_Si.Name = "Radio_P2301_01_Si"
+        Me.Radio_P2301_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_01_Si.sPanel = "TPanel_P2301_01_01"
+        Me.Radio_P2301_01_Si.TabIndex = 0
+        Me.Radio_P2301_01_Si.Tag = "1"
+        Me.Radio_P2301_01_Si.Text = "Si"
         '
-        'Quavirix_P2301_01_No
+        'Radio_P2301_01_No
         '
-        Me.Quavirix_P2301_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P2301_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P2301_01_No.Checked = True
-        Me.Quavirix_P2301_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P2301_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P2301_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P2301_01_No.Name = "Quavirix_P2301_01_No"
-        Me.Quavirix_P2301_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P2301_01_No.TabIndex = 1
-        Me.Quavirix_P2301_01_No.TabStop = True
-        Me.Quavirix_P2301_01_No.Tag = "2"
-        Me.Quavirix_P2301_01_No.Text = "No"
+        Me.Radio_P2301_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P2301_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P2301_01_No.Checked = True
+        Me.Radio_P2301_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P2301_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P2301_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P2301_01_No.Name = "Radio_P2301_01_No"
+        Me.Radio_P2301_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P2301_01_No.TabIndex = 1
+        Me.Radio_P2301_01_No.TabStop = True
+        Me.Radio_P2301_01_No.Tag = "2"
+        Me.Radio_P2301_01_No.Text = "No"
         '
         'Panel_DB_HS_24
         '
@@ -716,8 +716,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb313.BorderColor = System.Drawing.Color.Black
         Me.Groupb313.Controls.Add(Me.Control_advertencia_P24_03)
         Me.Groupb313.Controls.Add(Me.Label310)
-        Me.Groupb313.Controls.Add(Me.Quavirix_P24_01_Si_03_Si)
-        Me.Groupb313.Controls.Add(Me.Quavirix_P24_01_Si_03_No)
+        Me.Groupb313.Controls.Add(Me.Radio_P24_01_Si_03_Si)
+        Me.Groupb313.Controls.Add(Me.Radio_P24_01_Si_03_No)
         Me.Groupb313.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb313.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb313.Name = "Groupb313"

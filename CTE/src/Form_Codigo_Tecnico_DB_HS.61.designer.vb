@@ -10,29 +10,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             " su estabilidad dependiendo de la pendiente de la cubierta, la altura máxima del" & _
             " faldón, el tipo de piezas y el solapo de las mismas, así como de la ubicación d" & _
             "el edificio?"
-        Me.Quavirix_P24_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_03_Si.Checked = True
-        Me.Quavirix_P24_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_03_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P24_01_Si_03_Si.Name = "Quavirix_P24_01_Si_03_Si"
-        Me.Quavirix_P24_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_03_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P24_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si_03_Si.Text = "Si"
-        Me.Quavirix_P24_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_03_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P24_01_Si_03_No.Name = "Quavirix_P24_01_Si_03_No"
-        Me.Quavirix_P24_01_Si_03_No.sAdvertencia = "Control_advertencia_P24_03"
-        Me.Quavirix_P24_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_03_No.TabIndex = 1
-        Me.Quavirix_P24_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P24_01_Si_03_No.Text = "No"
+        Me.Radio_P24_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_03_Si.Checked = True
+        Me.Radio_P24_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_03_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P24_01_Si_03_Si.Name = "Radio_P24_01_Si_03_Si"
+        Me.Radio_P24_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_03_Si.TabIndex = 0
+        Me.Radio_P24_01_Si_03_Si.TabStop = True
+        Me.Radio_P24_01_Si_03_Si.Tag = "1"
+        Me.Radio_P24_01_Si_03_Si.Text = "Si"
+        Me.Radio_P24_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_03_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P24_01_Si_03_No.Name = "Radio_P24_01_Si_03_No"
+        Me.Radio_P24_01_Si_03_No.sAdvertencia = "Control_advertencia_P24_03"
+        Me.Radio_P24_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_03_No.TabIndex = 1
+        Me.Radio_P24_01_Si_03_No.Tag = "2"
+        Me.Radio_P24_01_Si_03_No.Text = "No"
         Me.TPanel_P24_01_02.Alto_fijo = 107
         Me.TPanel_P24_01_02.Ancho_fijo = 378
         Me.TPanel_P24_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -54,8 +54,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb314.Controls.Add(Me.Control_informacion_P24_01)
         Me.Groupb314.Controls.Add(Me.Control_advertencia_P24_02)
         Me.Groupb314.Controls.Add(Me.Label311)
-        Me.Groupb314.Controls.Add(Me.Quavirix_P24_01_Si_02_Si)
-        Me.Groupb314.Controls.Add(Me.Quavirix_P24_01_Si_02_NO)
+        Me.Groupb314.Controls.Add(Me.Radio_P24_01_Si_02_Si)
+        Me.Groupb314.Controls.Add(Me.Radio_P24_01_Si_02_NO)
         Me.Groupb314.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb314.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb314.Name = "Groupb314"
@@ -87,29 +87,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label311.Text = "¿El solapo de las piezas se establecerá de acuerdo con la pendiente del elemento " & _
             "que les sirve de soporte y de otros factores relacionados con la situación de la" & _
             " cubierta, tales como zona eólica, tormentas y altitud topográfica?"
-        Me.Quavirix_P24_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_02_Si.Checked = True
-        Me.Quavirix_P24_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P24_01_Si_02_Si.Name = "Quavirix_P24_01_Si_02_Si"
-        Me.Quavirix_P24_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P24_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si_02_Si.Text = "Si"
-        Me.Quavirix_P24_01_Si_02_NO.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_02_NO.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_02_NO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_02_NO.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_02_NO.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P24_01_Si_02_NO.Name = "Quavirix_P24_01_Si_02_NO"
-        Me.Quavirix_P24_01_Si_02_NO.sAdvertencia = "Control_advertencia_P24_02"
-        Me.Quavirix_P24_01_Si_02_NO.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_02_NO.TabIndex = 1
-        Me.Quavirix_P24_01_Si_02_NO.Tag = "2"
-        Me.Quavirix_P24_01_Si_02_NO.Text = "No"
+        Me.Radio_P24_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_02_Si.Checked = True
+        Me.Radio_P24_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P24_01_Si_02_Si.Name = "Radio_P24_01_Si_02_Si"
+        Me.Radio_P24_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P24_01_Si_02_Si.TabStop = True
+        Me.Radio_P24_01_Si_02_Si.Tag = "1"
+        Me.Radio_P24_01_Si_02_Si.Text = "Si"
+        Me.Radio_P24_01_Si_02_NO.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_02_NO.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_02_NO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_02_NO.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_02_NO.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P24_01_Si_02_NO.Name = "Radio_P24_01_Si_02_NO"
+        Me.Radio_P24_01_Si_02_NO.sAdvertencia = "Control_advertencia_P24_02"
+        Me.Radio_P24_01_Si_02_NO.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_02_NO.TabIndex = 1
+        Me.Radio_P24_01_Si_02_NO.Tag = "2"
+        Me.Radio_P24_01_Si_02_NO.Text = "No"
         Me.TPanel_P24_01_01.Alto_fijo = 77
         Me.TPanel_P24_01_01.Ancho_fijo = 378
         Me.TPanel_P24_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -130,8 +130,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb315.BorderColor = System.Drawing.Color.Black
         Me.Groupb315.Controls.Add(Me.Control_advertencia_P24_01)
         Me.Groupb315.Controls.Add(Me.Label312)
-        Me.Groupb315.Controls.Add(Me.Quavirix_P24_01_Si_01_Si)
-        Me.Groupb315.Controls.Add(Me.Quavirix_P24_01_Si_01_No)
+        Me.Groupb315.Controls.Add(Me.Radio_P24_01_Si_01_Si)
+        Me.Groupb315.Controls.Add(Me.Radio_P24_01_Si_01_No)
         Me.Groupb315.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb315.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb315.Name = "Groupb315"
@@ -155,29 +155,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label312.TabIndex = 73
         Me.Label312.Text = "¿El tejado  (apartado 2.4.3.6) estará constituido por piezas de cobertura tales c" & _
             "omo tejas, pizarra, placas, etc.?"
-        Me.Quavirix_P24_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_01_Si.Checked = True
-        Me.Quavirix_P24_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P24_01_Si_01_Si.Name = "Quavirix_P24_01_Si_01_Si"
-        Me.Quavirix_P24_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P24_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P24_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P24_01_Si_01_No.Name = "Quavirix_P24_01_Si_01_No"
-        Me.Quavirix_P24_01_Si_01_No.sAdvertencia = "Control_advertencia_P24_01"
-        Me.Quavirix_P24_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P24_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P24_01_Si_01_No.Text = "No"
+        Me.Radio_P24_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_01_Si.Checked = True
+        Me.Radio_P24_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P24_01_Si_01_Si.Name = "Radio_P24_01_Si_01_Si"
+        Me.Radio_P24_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P24_01_Si_01_Si.TabStop = True
+        Me.Radio_P24_01_Si_01_Si.Tag = "1"
+        Me.Radio_P24_01_Si_01_Si.Text = "Si"
+        Me.Radio_P24_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P24_01_Si_01_No.Name = "Radio_P24_01_Si_01_No"
+        Me.Radio_P24_01_Si_01_No.sAdvertencia = "Control_advertencia_P24_01"
+        Me.Radio_P24_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_01_No.TabIndex = 1
+        Me.Radio_P24_01_Si_01_No.Tag = "2"
+        Me.Radio_P24_01_Si_01_No.Text = "No"
         Me.TPanel_P24_01.Alto_fijo = 77
         Me.TPanel_P24_01.Ancho_fijo = 378
         Me.TPanel_P24_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -196,8 +196,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb316.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb316.BorderColor = System.Drawing.Color.Black
         Me.Groupb316.Controls.Add(Me.Label314)
-        Me.Groupb316.Controls.Add(Me.Quavirix_P24_01_Si)
-        Me.Groupb316.Controls.Add(Me.Quavirix_P24_01_NO)
+        Me.Groupb316.Controls.Add(Me.Radio_P24_01_Si)
+        Me.Groupb316.Controls.Add(Me.Radio_P24_01_NO)
         Me.Groupb316.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb316.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb316.Name = "Groupb316"
@@ -211,28 +211,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label314.Size = New System.Drawing.Size(340, 30)
         Me.Label314.TabIndex = 73
         Me.Label314.Text = "¿En el proyecto se diseña algún Tejado?"
-        Me.Quavirix_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P24_01_Si.Name = "Quavirix_P24_01_Si"
-        Me.Quavirix_P24_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si.Text = "Si"
-        Me.Quavirix_P24_01_NO.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_NO.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_NO.Checked = True
-        Me.Quavirix_P24_01_NO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_NO.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_NO.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P24_01_NO.Name = "Quavirix_P24_01_NO"
-        Me.Quavirix_P24_01_NO.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_NO.TabIndex = 1
-        Me.Quavirix_P24_01_NO.TabStop = True
-        Me.Quavirix_P24_01_NO.Tag = "2"
-        Me.Quavirix_P24_01_NO.Text = "No"
+        Me.Radio_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P24_01_Si.Name = "Radio_P24_01_Si"
+        Me.Radio_P24_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si.TabIndex = 0
+        Me.Radio_P24_01_Si.Tag = "1"
+        Me.Radio_P24_01_Si.Text = "Si"
+        Me.Radio_P24_01_NO.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_NO.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_NO.Checked = True
+        Me.Radio_P24_01_NO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_NO.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_NO.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P24_01_NO.Name = "Radio_P24_01_NO"
+        Me.Radio_P24_01_NO.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_NO.TabIndex = 1
+        Me.Radio_P24_01_NO.TabStop = True
+        Me.Radio_P24_01_NO.Tag = "2"
+        Me.Radio_P24_01_NO.Text = "No"
         Me.Panel_DB_HS_25.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_25.Controls.Add(Me.Label315)
         Me.Panel_DB_HS_25.Controls.Add(Me.Groupb317)
@@ -303,8 +303,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb325.BorderColor = System.Drawing.Color.Black
         Me.Groupb325.Controls.Add(Me.Control_advertencia_P25_03)
         Me.Groupb325.Controls.Add(Me.Label321)
-        Me.Groupb325.Controls.Add(Me.Quavirix_P25_02_Si_02_Si)
-        Me.Groupb325.Controls.Add(Me.Quavirix_P25_02_Si_02_No)
+        Me.Groupb325.Controls.Add(Me.Radio_P25_02_Si_02_Si)
+        Me.Groupb325.Controls.Add(Me.Radio_P25_02_Si_02_No)
         Me.Groupb325.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb325.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb325.Name = "Groupb325"
@@ -328,29 +328,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label321.TabIndex = 73
         Me.Label321.Text = "¿Las juntas afectarán a las distintas capas de la cubierta a partir del elemento " & _
             "que sirve de soporte resistente? (apartado 2.4.4.1.1)"
-        Me.Quavirix_P25_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si_02_Si.Checked = True
-        Me.Quavirix_P25_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P25_02_Si_02_Si.Name = "Quavirix_P25_02_Si_02_Si"
-        Me.Quavirix_P25_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_02_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P25_02_Si_02_Si.TabStop = True
-        Me.Quavirix_P25_02_Si_02_Si.Tag = "1"
-        Me.Quavirix_P25_02_Si_02_Si.Text = "Si"
-        Me.Quavirix_P25_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P25_02_Si_02_No.Name = "Quavirix_P25_02_Si_02_No"
-        Me.Quavirix_P25_02_Si_02_No.sAdvertencia = "Control_advertencia_P25_03"
-        Me.Quavirix_P25_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_02_Si_02_No.TabIndex = 1
-        Me.Quavirix_P25_02_Si_02_No.Tag = "2"
-        Me.Quavirix_P25_02_Si_02_No.Text = "No"
+        Me.Radio_P25_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si_02_Si.Checked = True
+        Me.Radio_P25_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P25_02_Si_02_Si.Name = "Radio_P25_02_Si_02_Si"
+        Me.Radio_P25_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_02_Si_02_Si.TabIndex = 0
+        Me.Radio_P25_02_Si_02_Si.TabStop = True
+        Me.Radio_P25_02_Si_02_Si.Tag = "1"
+        Me.Radio_P25_02_Si_02_Si.Text = "Si"
+        Me.Radio_P25_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P25_02_Si_02_No.Name = "Radio_P25_02_Si_02_No"
+        Me.Radio_P25_02_Si_02_No.sAdvertencia = "Control_advertencia_P25_03"
+        Me.Radio_P25_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_02_Si_02_No.TabIndex = 1
+        Me.Radio_P25_02_Si_02_No.Tag = "2"
+        Me.Radio_P25_02_Si_02_No.Text = "No"
         Me.TPanel_P25_02_01.Alto_fijo = 91
         Me.TPanel_P25_02_01.Ancho_fijo = 378
         Me.TPanel_P25_02_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -371,8 +371,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb320.BorderColor = System.Drawing.Color.Black
         Me.Groupb320.Controls.Add(Me.Control_advertencia_P25_02)
         Me.Groupb320.Controls.Add(Me.Label316)
-        Me.Groupb320.Controls.Add(Me.Quavirix_P25_02_Si_01_Si)
-        Me.Groupb320.Controls.Add(Me.Quavirix_P25_02_Si_01_No)
+        Me.Groupb320.Controls.Add(Me.Radio_P25_02_Si_01_Si)
+        Me.Groupb320.Controls.Add(Me.Radio_P25_02_Si_01_No)
         Me.Groupb320.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb320.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb320.Name = "Groupb320"
@@ -397,29 +397,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label316.Text = "¿En las cubiertas planas se dispondrán juntas de dilatación de la cubierta y la d" & _
             "istancia entre juntas de dilatación contiguas será como máximo 15 m? (apartado 2" & _
             ".4.4.1.1)"
-        Me.Quavirix_P25_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si_01_Si.Checked = True
-        Me.Quavirix_P25_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P25_02_Si_01_Si.Name = "Quavirix_P25_02_Si_01_Si"
-        Me.Quavirix_P25_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P25_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P25_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P25_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P25_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P25_02_Si_01_No.Name = "Quavirix_P25_02_Si_01_No"
-        Me.Quavirix_P25_02_Si_01_No.sAdvertencia = "Control_advertencia_P25_02"
-        Me.Quavirix_P25_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P25_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P25_02_Si_01_No.Text = "No"
+        Me.Radio_P25_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si_01_Si.Checked = True
+        Me.Radio_P25_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P25_02_Si_01_Si.Name = "Radio_P25_02_Si_01_Si"
+        Me.Radio_P25_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P25_02_Si_01_Si.TabStop = True
+        Me.Radio_P25_02_Si_01_Si.Tag = "1"
+        Me.Radio_P25_02_Si_01_Si.Text = "Si"
+        Me.Radio_P25_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P25_02_Si_01_No.Name = "Radio_P25_02_Si_01_No"
+        Me.Radio_P25_02_Si_01_No.sAdvertencia = "Control_advertencia_P25_02"
+        Me.Radio_P25_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_02_Si_01_No.TabIndex = 1
+        Me.Radio_P25_02_Si_01_No.Tag = "2"
+        Me.Radio_P25_02_Si_01_No.Text = "No"
         Me.TPanel_P25_02.Alto_fijo = 91
         Me.TPanel_P25_02.Ancho_fijo = 378
         Me.TPanel_P25_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -438,8 +438,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb321.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb321.BorderColor = System.Drawing.Color.Black
         Me.Groupb321.Controls.Add(Me.Label317)
-        Me.Groupb321.Controls.Add(Me.Quavirix_P25_02_Si)
-        Me.Groupb321.Controls.Add(Me.Quavirix_P25_02_No)
+        Me.Groupb321.Controls.Add(Me.Radio_P25_02_Si)
+        Me.Groupb321.Controls.Add(Me.Radio_P25_02_No)
         Me.Groupb321.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb321.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb321.Name = "Groupb321"
@@ -453,28 +453,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label317.Size = New System.Drawing.Size(342, 44)
         Me.Label317.TabIndex = 73
         Me.Label317.Text = "¿Existen juntas de dilatación en cubiertas planas? (apartado 2.4.4.1.1)"
-        Me.Quavirix_P25_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P25_02_Si.Name = "Quavirix_P25_02_Si"
-        Me.Quavirix_P25_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_02_Si.TabIndex = 0
-        Me.Quavirix_P25_02_Si.Tag = "1"
-        Me.Quavirix_P25_02_Si.Text = "Si"
-        Me.Quavirix_P25_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_No.Checked = True
-        Me.Quavirix_P25_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P25_02_No.Name = "Quavirix_P25_02_No"
-        Me.Quavirix_P25_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_02_No.TabIndex = 1
-        Me.Quavirix_P25_02_No.TabStop = True
-        Me.Quavirix_P25_02_No.Tag = "2"
-        Me.Quavirix_P25_02_No.Text = "No"
+        Me.Radio_P25_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P25_02_Si.Name = "Radio_P25_02_Si"
+        Me.Radio_P25_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_02_Si.TabIndex = 0
+        Me.Radio_P25_02_Si.Tag = "1"
+        Me.Radio_P25_02_Si.Text = "Si"
+        Me.Radio_P25_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_No.Checked = True
+        Me.Radio_P25_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P25_02_No.Name = "Radio_P25_02_No"
+        Me.Radio_P25_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_02_No.TabIndex = 1
+        Me.Radio_P25_02_No.TabStop = True
+        Me.Radio_P25_02_No.Tag = "2"
+        Me.Radio_P25_02_No.Text = "No"
         Me.TPanel_P25_01.Alto_fijo = 121
         Me.TPanel_P25_01.Ancho_fijo = 378
         Me.TPanel_P25_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -494,8 +494,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb322.BorderColor = System.Drawing.Color.Black
         Me.Groupb322.Controls.Add(Me.Control_advertencia_P25_01)
         Me.Groupb322.Controls.Add(Me.Label318)
-        Me.Groupb322.Controls.Add(Me.Quavirix_P25_01_Si)
-        Me.Groupb322.Controls.Add(Me.Quavirix_P25_01_No)
+        Me.Groupb322.Controls.Add(Me.Radio_P25_01_Si)
+        Me.Groupb322.Controls.Add(Me.Radio_P25_01_No)
         Me.Groupb322.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb322.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb322.Name = "Groupb322"
@@ -521,29 +521,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "e refuerzo y de terminación, las de continuidad o discontinuidad, así como cualq" & _
             "uier otra que afecte al diseño, relativas al sistema de impermeabilización que" & _
             " se emplee? (apartado 2.4.4.1)"
-        Me.Quavirix_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si.Checked = True
-        Me.Quavirix_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P25_01_Si.Name = "Quavirix_P25_01_Si"
-        Me.Quavirix_P25_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_01_Si.TabIndex = 0
-        Me.Quavirix_P25_01_Si.TabStop = True
-        Me.Quavirix_P25_01_Si.Tag = "1"
-        Me.Quavirix_P25_01_Si.Text = "Si"
-        Me.Quavirix_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P25_01_No.Name = "Quavirix_P25_01_No"
-        Me.Quavirix_P25_01_No.sAdvertencia = "Control_advertencia_P25_01"
-        Me.Quavirix_P25_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_01_No.TabIndex = 1
-        Me.Quavirix_P25_01_No.Tag = "2"
-        Me.Quavirix_P25_01_No.Text = "No"
+        Me.Radio_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si.Checked = True
+        Me.Radio_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P25_01_Si.Name = "Radio_P25_01_Si"
+        Me.Radio_P25_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_01_Si.TabIndex = 0
+        Me.Radio_P25_01_Si.TabStop = True
+        Me.Radio_P25_01_Si.Tag = "1"
+        Me.Radio_P25_01_Si.Text = "Si"
+        Me.Radio_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P25_01_No.Name = "Radio_P25_01_No"
+        Me.Radio_P25_01_No.sAdvertencia = "Control_advertencia_P25_01"
+        Me.Radio_P25_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_01_No.TabIndex = 1
+        Me.Radio_P25_01_No.Tag = "2"
+        Me.Radio_P25_01_No.Text = "No"
         Me.Panel_DB_HS_26.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_26.Controls.Add(Me.Label322)
         Me.Panel_DB_HS_26.Controls.Add(Me.Groupb326)

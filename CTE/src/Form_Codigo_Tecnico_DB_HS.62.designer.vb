@@ -50,8 +50,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Groupb323.Controls.Add(Me.Label336)
 		Me.Groupb323.Controls.Add(Me.Label338)
 		Me.Groupb323.Controls.Add(Me.Label339)
-		Me.Groupb323.Controls.Add(Me.Quavirix_P26_03_Si)
-		Me.Groupb323.Controls.Add(Me.Quavirix_P26_03_No)
+		Me.Groupb323.Controls.Add(Me.Radio_P26_03_Si)
+		Me.Groupb323.Controls.Add(Me.Radio_P26_03_No)
 		Me.Groupb323.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb323.Location = New System.Drawing.Point(-1, -8)
 		Me.Groupb323.Name = "Groupb323"
@@ -149,34 +149,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Label339.Text = "¿En el solado, utilizado como capa de protección se dispondrán juntas de dilatac" & _
 			"ión con estas características?"
 		'
-		'Quavirix_P26_03_Si
+		'Radio_P26_03_Si
 		'
-		Me.Quavirix_P26_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_03_Si.Checked = True
-		Me.Quavirix_P26_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_03_Si.Location = New System.Drawing.Point(18, 216)
-		Me.Quavirix_P26_03_Si.Name = "Quavirix_P26_03_Si"
-		Me.Quavirix_P26_03_Si.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_03_Si.TabIndex = 0
-		Me.Quavirix_P26_03_Si.TabStop = True
-		Me.Quavirix_P26_03_Si.Tag = "1"
-		Me.Quavirix_P26_03_Si.Text = "Si"
+		Me.Radio_P26_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_03_Si.Checked = True
+		Me.Radio_P26_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_03_Si.Location = New System.Drawing.Point(18, 216)
+		Me.Radio_P26_03_Si.Name = "Radio_P26_03_Si"
+		Me.Radio_P26_03_Si.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_03_Si.TabIndex = 0
+		Me.Radio_P26_03_Si.TabStop = True
+		Me.Radio_P26_03_Si.Tag = "1"
+		Me.Radio_P26_03_Si.Text = "Si"
 		'
-		'Quavirix_P26_03_No
+		'Radio_P26_03_No
 		'
-		Me.Quavirix_P26_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_03_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_03_No.Location = New System.Drawing.Point(18, 232)
-		Me.Quavirix_P26_03_No.Name = "Quavirix_P26_03_No"
-		Me.Quavirix_P26_03_No.sAdvertencia = "Control_advertencia_P26_03"
-		Me.Quavirix_P26_03_No.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_03_No.TabIndex = 1
-		Me.Quavirix_P26_03_No.Tag = "2"
-		Me.Quavirix_P26_03_No.Text = "No"
+		Me.Radio_P26_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_03_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_03_No.Location = New System.Drawing.Point(18, 232)
+		Me.Radio_P26_03_No.Name = "Radio_P26_03_No"
+		Me.Radio_P26_03_No.sAdvertencia = "Control_advertencia_P26_03"
+		Me.Radio_P26_03_No.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_03_No.TabIndex = 1
+		Me.Radio_P26_03_No.Tag = "2"
+		Me.Radio_P26_03_No.Text = "No"
 		'
 		'TPanel_P26_01
 		'
@@ -201,8 +201,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Groupb330.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
 		Me.Groupb330.BorderColor = System.Drawing.Color.Black
 		Me.Groupb330.Controls.Add(Me.TPanel_P26_01_01)
-		Me.Groupb330.Controls.Add(Me.Quavirix_P26_01_Si)
-		Me.Groupb330.Controls.Add(Me.Quavirix_P26_01_No)
+		Me.Groupb330.Controls.Add(Me.Radio_P26_01_Si)
+		Me.Groupb330.Controls.Add(Me.Radio_P26_01_No)
 		Me.Groupb330.Controls.Add(Me.Label325)
 		Me.Groupb330.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb330.Location = New System.Drawing.Point(-1, -8)
@@ -238,8 +238,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Groupb331.BorderColor = System.Drawing.Color.Black
 		Me.Groupb331.Controls.Add(Me.Control_advertencia_P26_01)
 		Me.Groupb331.Controls.Add(Me.Label324)
-		Me.Groupb331.Controls.Add(Me.Quavirix_P26_01_Si_01_Si)
-		Me.Groupb331.Controls.Add(Me.Quavirix_P26_01_Si_01_No)
+		Me.Groupb331.Controls.Add(Me.Radio_P26_01_Si_01_Si)
+		Me.Groupb331.Controls.Add(Me.Radio_P26_01_Si_01_No)
 		Me.Groupb331.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb331.Location = New System.Drawing.Point(-1, -8)
 		Me.Groupb331.Name = "Groupb331"
@@ -271,63 +271,63 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 			"unta estructural se dispondrá la junta de dilatación coincidiendo con ellos? (ap" & _
 			"artado 2.4.4.1.1)"
 		'
-		'Quavirix_P26_01_Si_01_Si
+		'Radio_P26_01_Si_01_Si
 		'
-		Me.Quavirix_P26_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_01_Si_01_Si.Checked = True
-		Me.Quavirix_P26_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_01_Si_01_Si.Location = New System.Drawing.Point(16, 74)
-		Me.Quavirix_P26_01_Si_01_Si.Name = "Quavirix_P26_01_Si_01_Si"
-		Me.Quavirix_P26_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_01_Si_01_Si.TabIndex = 0
-		Me.Quavirix_P26_01_Si_01_Si.TabStop = True
-		Me.Quavirix_P26_01_Si_01_Si.Tag = "1"
-		Me.Quavirix_P26_01_Si_01_Si.Text = "Si"
+		Me.Radio_P26_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_01_Si_01_Si.Checked = True
+		Me.Radio_P26_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_01_Si_01_Si.Location = New System.Drawing.Point(16, 74)
+		Me.Radio_P26_01_Si_01_Si.Name = "Radio_P26_01_Si_01_Si"
+		Me.Radio_P26_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_01_Si_01_Si.TabIndex = 0
+		Me.Radio_P26_01_Si_01_Si.TabStop = True
+		Me.Radio_P26_01_Si_01_Si.Tag = "1"
+		Me.Radio_P26_01_Si_01_Si.Text = "Si"
 		'
-		'Quavirix_P26_01_Si_01_No
+		'Radio_P26_01_Si_01_No
 		'
-		Me.Quavirix_P26_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_01_Si_01_No.Location = New System.Drawing.Point(16, 90)
-		Me.Quavirix_P26_01_Si_01_No.Name = "Quavirix_P26_01_Si_01_No"
-		Me.Quavirix_P26_01_Si_01_No.sAdvertencia = "Control_advertencia_P26_01"
-		Me.Quavirix_P26_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_01_Si_01_No.TabIndex = 1
-		Me.Quavirix_P26_01_Si_01_No.Tag = "2"
-		Me.Quavirix_P26_01_Si_01_No.Text = "No"
+		Me.Radio_P26_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_01_Si_01_No.Location = New System.Drawing.Point(16, 90)
+		Me.Radio_P26_01_Si_01_No.Name = "Radio_P26_01_Si_01_No"
+		Me.Radio_P26_01_Si_01_No.sAdvertencia = "Control_advertencia_P26_01"
+		Me.Radio_P26_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_01_Si_01_No.TabIndex = 1
+		Me.Radio_P26_01_Si_01_No.Tag = "2"
+		Me.Radio_P26_01_Si_01_No.Text = "No"
 		'
-		'Quavirix_P26_01_Si
+		'Radio_P26_01_Si
 		'
-		Me.Quavirix_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_01_Si.Location = New System.Drawing.Point(16, 60)
-		Me.Quavirix_P26_01_Si.Name = "Quavirix_P26_01_Si"
-		Me.Quavirix_P26_01_Si.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_01_Si.sPanel = "TPanel_P26_01_01"
-		Me.Quavirix_P26_01_Si.TabIndex = 0
-		Me.Quavirix_P26_01_Si.Tag = "1"
-		Me.Quavirix_P26_01_Si.Text = "Si"
+		Me.Radio_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_01_Si.Location = New System.Drawing.Point(16, 60)
+		Me.Radio_P26_01_Si.Name = "Radio_P26_01_Si"
+		Me.Radio_P26_01_Si.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_01_Si.sPanel = "TPanel_P26_01_01"
+		Me.Radio_P26_01_Si.TabIndex = 0
+		Me.Radio_P26_01_Si.Tag = "1"
+		Me.Radio_P26_01_Si.Text = "Si"
 		'
-		'Quavirix_P26_01_No
+		'Radio_P26_01_No
 		'
-		Me.Quavirix_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_01_No.Checked = True
-		Me.Quavirix_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_01_No.Location = New System.Drawing.Point(16, 232)
-		Me.Quavirix_P26_01_No.Name = "Quavirix_P26_01_No"
-		Me.Quavirix_P26_01_No.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_01_No.TabIndex = 1
-		Me.Quavirix_P26_01_No.TabStop = True
-		Me.Quavirix_P26_01_No.Tag = "2"
-		Me.Quavirix_P26_01_No.Text = "No"
+		Me.Radio_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_01_No.Checked = True
+		Me.Radio_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_01_No.Location = New System.Drawing.Point(16, 232)
+		Me.Radio_P26_01_No.Name = "Radio_P26_01_No"
+		Me.Radio_P26_01_No.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_01_No.TabIndex = 1
+		Me.Radio_P26_01_No.TabStop = True
+		Me.Radio_P26_01_No.Tag = "2"
+		Me.Radio_P26_01_No.Text = "No"
 		'
 		'Label325
 		'
@@ -363,8 +363,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Groupb332.BorderColor = System.Drawing.Color.Black
 		Me.Groupb332.Controls.Add(Me.Control_advertencia_P26_04)
 		Me.Groupb332.Controls.Add(Me.Label326)
-		Me.Groupb332.Controls.Add(Me.Quavirix_P26_04_Si)
-		Me.Groupb332.Controls.Add(Me.Quavirix_P26_04_No)
+		Me.Groupb332.Controls.Add(Me.Radio_P26_04_Si)
+		Me.Groupb332.Controls.Add(Me.Radio_P26_04_No)
 		Me.Groupb332.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb332.Location = New System.Drawing.Point(-1, -8)
 		Me.Groupb332.Name = "Groupb332"
@@ -396,34 +396,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 			"su interior que quedará enrasado con la superficie de la capa de protección de l" & _
 			"a cubierta? (apartado 2.4.4.1.1.3)"
 		'
-		'Quavirix_P26_04_Si
+		'Radio_P26_04_Si
 		'
-		Me.Quavirix_P26_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_04_Si.Checked = True
-		Me.Quavirix_P26_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_04_Si.Location = New System.Drawing.Point(16, 76)
-		Me.Quavirix_P26_04_Si.Name = "Quavirix_P26_04_Si"
-		Me.Quavirix_P26_04_Si.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_04_Si.TabIndex = 0
-		Me.Quavirix_P26_04_Si.TabStop = True
-		Me.Quavirix_P26_04_Si.Tag = "1"
-		Me.Quavirix_P26_04_Si.Text = "Si"
+		Me.Radio_P26_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_04_Si.Checked = True
+		Me.Radio_P26_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_04_Si.Location = New System.Drawing.Point(16, 76)
+		Me.Radio_P26_04_Si.Name = "Radio_P26_04_Si"
+		Me.Radio_P26_04_Si.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_04_Si.TabIndex = 0
+		Me.Radio_P26_04_Si.TabStop = True
+		Me.Radio_P26_04_Si.Tag = "1"
+		Me.Radio_P26_04_Si.Text = "Si"
 		'
-		'Quavirix_P26_04_No
+		'Radio_P26_04_No
 		'
-		Me.Quavirix_P26_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_04_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_04_No.Location = New System.Drawing.Point(16, 92)
-		Me.Quavirix_P26_04_No.Name = "Quavirix_P26_04_No"
-		Me.Quavirix_P26_04_No.sAdvertencia = "Control_advertencia_P26_04"
-		Me.Quavirix_P26_04_No.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_04_No.TabIndex = 1
-		Me.Quavirix_P26_04_No.Tag = "2"
-		Me.Quavirix_P26_04_No.Text = "No"
+		Me.Radio_P26_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_04_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_04_No.Location = New System.Drawing.Point(16, 92)
+		Me.Radio_P26_04_No.Name = "Radio_P26_04_No"
+		Me.Radio_P26_04_No.sAdvertencia = "Control_advertencia_P26_04"
+		Me.Radio_P26_04_No.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_04_No.TabIndex = 1
+		Me.Radio_P26_04_No.Tag = "2"
+		Me.Radio_P26_04_No.Text = "No"
 		'
 		'TPanel_P26_02
 		'
@@ -449,8 +449,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Groupb333.BorderColor = System.Drawing.Color.Black
 		Me.Groupb333.Controls.Add(Me.Control_advertencia_P26_02)
 		Me.Groupb333.Controls.Add(Me.Label327)
-		Me.Groupb333.Controls.Add(Me.Quavirix_P26_02_Si)
-		Me.Groupb333.Controls.Add(Me.Quavirix_P26_02_No)
+		Me.Groupb333.Controls.Add(Me.Radio_P26_02_Si)
+		Me.Groupb333.Controls.Add(Me.Radio_P26_02_No)
 		Me.Groupb333.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb333.Location = New System.Drawing.Point(-1, -8)
 		Me.Groupb333.Name = "Groupb333"
@@ -481,34 +481,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Label327.Text = "¿Los bordes de las juntas de dilatación serán romos, con un ángulo de 45º aproxim" & _
 			"adamente, y la anchura de la junta será mayor que 3 cm? (apartado 2.4.4.1.1)"
 		'
-		'Quavirix_P26_02_Si
+		'Radio_P26_02_Si
 		'
-		Me.Quavirix_P26_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_02_Si.Checked = True
-		Me.Quavirix_P26_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_02_Si.Location = New System.Drawing.Point(16, 76)
-		Me.Quavirix_P26_02_Si.Name = "Quavirix_P26_02_Si"
-		Me.Quavirix_P26_02_Si.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_02_Si.TabIndex = 0
-		Me.Quavirix_P26_02_Si.TabStop = True
-		Me.Quavirix_P26_02_Si.Tag = "1"
-		Me.Quavirix_P26_02_Si.Text = "Si"
+		Me.Radio_P26_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_02_Si.Checked = True
+		Me.Radio_P26_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_02_Si.Location = New System.Drawing.Point(16, 76)
+		Me.Radio_P26_02_Si.Name = "Radio_P26_02_Si"
+		Me.Radio_P26_02_Si.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_02_Si.TabIndex = 0
+		Me.Radio_P26_02_Si.TabStop = True
+		Me.Radio_P26_02_Si.Tag = "1"
+		Me.Radio_P26_02_Si.Text = "Si"
 		'
-		'Quavirix_P26_02_No
+		'Radio_P26_02_No
 		'
-		Me.Quavirix_P26_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P26_02_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P26_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P26_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Quavirix_P26_02_No.Location = New System.Drawing.Point(16, 92)
-		Me.Quavirix_P26_02_No.Name = "Quavirix_P26_02_No"
-		Me.Quavirix_P26_02_No.sAdvertencia = "Control_advertencia_P26_02"
-		Me.Quavirix_P26_02_No.Size = New System.Drawing.Size(305, 19)
-		Me.Quavirix_P26_02_No.TabIndex = 1
-		Me.Quavirix_P26_02_No.Tag = "2"
-		Me.Quavirix_P26_02_No.Text = "No"
+		Me.Radio_P26_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P26_02_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P26_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P26_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Radio_P26_02_No.Location = New System.Drawing.Point(16, 92)
+		Me.Radio_P26_02_No.Name = "Radio_P26_02_No"
+		Me.Radio_P26_02_No.sAdvertencia = "Control_advertencia_P26_02"
+		Me.Radio_P26_02_No.Size = New System.Drawing.Size(305, 19)
+		Me.Radio_P26_02_No.TabIndex = 1
+		Me.Radio_P26_02_No.Tag = "2"
+		Me.Radio_P26_02_No.Text = "No"
 		'
 		'Panel_DB_HS_27
 		'
@@ -596,8 +596,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		'
 		Me.Groupb336.BorderColor = System.Drawing.Color.Black
 		Me.Groupb336.Controls.Add(Me.Label328)
-		Me.Groupb336.Controls.Add(Me.Quavirix_P27_01_Si)
-		Me.Groupb336.Controls.Add(Me.Quavirix_P27_01_No)
+		Me.Groupb336.Controls.Add(Me.Radio_P27_01_Si)
+		Me.Groupb336.Controls.Add(Me.Radio_P27_01_No)
 		Me.Groupb336.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb336.Location = New System.Drawing.Point(-1, -8)
 		Me.Groupb336.Name = "Groupb336"
@@ -616,32 +616,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Label328.Text = "¿En el proyecto existen encuentros de la cubierta con un paramento vertical? (apa" & _
 			"rtado 2.4.4.1.2)"
 		'
-		'Quavirix_P27_01_Si
+		'Radio_P27_01_Si
 		'
-		Me.Quavirix_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P27_01_Si.Location = New System.Drawing.Point(16, 60)
-		Me.Quavirix_P27_01_Si.Name = "Quavirix_P27_01_Si"
-		Me.Quavirix_P27_01_Si.Size = New System.Drawing.Size(308, 17)
-		Me.Quavirix_P27_01_Si.sPanel = "TPanel_P27_01_01"
-		Me.Quavirix_P27_01_Si.TabIndex = 3
-		Me.Quavirix_P27_01_Si.Tag = "1"
-		Me.Quavirix_P27_01_Si.Text = "Si"
+		Me.Radio_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P27_01_Si.Location = New System.Drawing.Point(16, 60)
+		Me.Radio_P27_01_Si.Name = "Radio_P27_01_Si"
+		Me.Radio_P27_01_Si.Size = New System.Drawing.Size(308, 17)
+		Me.Radio_P27_01_Si.sPanel = "TPanel_P27_01_01"
+		Me.Radio_P27_01_Si.TabIndex = 3
+		Me.Radio_P27_01_Si.Tag = "1"
+		Me.Radio_P27_01_Si.Text = "Si"
 		'
-		'Quavirix_P27_01_No
+		'Radio_P27_01_No
 		'
-		Me.Quavirix_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P27_01_No.Checked = True
-		Me.Quavirix_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P27_01_No.Location = New System.Drawing.Point(16, 76)
-		Me.Quavirix_P27_01_No.Name = "Quavirix_P27_01_No"
-		Me.Quavirix_P27_01_No.Size = New System.Drawing.Size(308, 17)
-		Me.Quavirix_P27_01_No.TabIndex = 2
-		Me.Quavirix_P27_01_No.TabStop = True
-		Me.Quavirix_P27_01_No.Tag = "2"
-		Me.Quavirix_P27_01_No.Text = "No"
+		Me.Radio_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P27_01_No.Checked = True
+		Me.Radio_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P27_01_No.Location = New System.Drawing.Point(16, 76)
+		Me.Radio_P27_01_No.Name = "Radio_P27_01_No"
+		Me.Radio_P27_01_No.Size = New System.Drawing.Size(308, 17)
+		Me.Radio_P27_01_No.TabIndex = 2
+		Me.Radio_P27_01_No.TabStop = True
+		Me.Radio_P27_01_No.Tag = "2"
+		Me.Radio_P27_01_No.Text = "No"
 		'
 		'TPanel_P27_01_02
 		'
@@ -700,8 +700,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 		Me.Groupb335.BorderColor = System.Drawing.Color.Black
 		Me.Groupb335.Controls.Add(Me.Control_advertencia_P27_01)
 		Me.Groupb335.Controls.Add(Me.Label323)
-		Me.Groupb335.Controls.Add(Me.Quavirix_P27_01_Si_01_Si)
-		Me.Groupb335.Controls.Add(Me.Quavirix_P27_01_Si_01_No)
+		Me.Groupb335.Controls.Add(Me.Radio_P27_01_Si_01_Si)
+		Me.Groupb335.Controls.Add(Me.Radio_P27_01_Si_01_No)
 		Me.Groupb335.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb335.Location = New System.Drawing.Point(-1, -8)
 		Me.Groupb335.Name = "Groupb335"
@@ -733,24 +733,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 			"e 20 cm como mínimo por encima de la protección de la cubierta (Véase la figura " & _
 			"2.13)?"
 		'
-		'Quavirix_P27_01_Si_01_Si
+		'Radio_P27_01_Si_01_Si
 		'
-		Me.Quavirix_P27_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P27_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P27_01_Si_01_Si.Checked = True
-		Me.Quavirix_P27_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P27_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-		Me.Quavirix_P27_01_Si_01_Si.Name = "Quavirix_P27_01_Si_01_Si"
-		Me.Quavirix_P27_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-		Me.Quavirix_P27_01_Si_01_Si.TabIndex = 3
-		Me.Quavirix_P27_01_Si_01_Si.TabStop = True
-		Me.Quavirix_P27_01_Si_01_Si.Tag = "1"
-		Me.Quavirix_P27_01_Si_01_Si.Text = "Si"
+		Me.Radio_P27_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P27_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P27_01_Si_01_Si.Checked = True
+		Me.Radio_P27_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P27_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+		Me.Radio_P27_01_Si_01_Si.Name = "Radio_P27_01_Si_01_Si"
+		Me.Radio_P27_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+		Me.Radio_P27_01_Si_01_Si.TabIndex = 3
+		Me.Radio_P27_01_Si_01_Si.TabStop = True
+		Me.Radio_P27_01_Si_01_Si.Tag = "1"
+		Me.Radio_P27_01_Si_01_Si.Text = "Si"
 		'
-		'Quavirix_P27_01_Si_01_No
+		'Radio_P27_01_Si_01_No
 		'
-		Me.Quavirix_P27_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P27_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P27_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P27_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P27_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P27_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
     End Sub
 End Class

@@ -7,15 +7,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart30()
         '
-        'Quavirix_P27_01_Si_01_No
+        'Radio_P27_01_Si_01_No
         '
-        Me.Quavirix_P27_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P27_01_Si_01_No.Name = "Quavirix_P27_01_Si_01_No"
-        Me.Quavirix_P27_01_Si_01_No.sAdvertencia = "Control_advertencia_P27_01"
-        Me.Quavirix_P27_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P27_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P27_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P27_01_Si_01_No.Text = "No"
+        Me.Radio_P27_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P27_01_Si_01_No.Name = "Radio_P27_01_Si_01_No"
+        Me.Radio_P27_01_Si_01_No.sAdvertencia = "Control_advertencia_P27_01"
+        Me.Radio_P27_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P27_01_Si_01_No.TabIndex = 2
+        Me.Radio_P27_01_Si_01_No.Tag = "2"
+        Me.Radio_P27_01_Si_01_No.Text = "No"
         '
         'Panel_DB_HS_28
         '
@@ -110,8 +110,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb337.Controls.Add(Me.Label344)
         Me.Groupb337.Controls.Add(Me.Label346)
         Me.Groupb337.Controls.Add(Me.Label347)
-        Me.Groupb337.Controls.Add(Me.Quavirix_P28_02_Si)
-        Me.Groupb337.Controls.Add(Me.Quavirix_P28_02_No)
+        Me.Groupb337.Controls.Add(Me.Radio_P28_02_Si)
+        Me.Groupb337.Controls.Add(Me.Radio_P28_02_No)
         Me.Groupb337.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb337.Location = New System.Drawing.Point(-1, -10)
         Me.Groupb337.Name = "Groupb337"
@@ -205,34 +205,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "realizarán de alguna de las formas siguientes o de cualquier otra que produzca e" & _
             "l mismo efecto?:"
         '
-        'Quavirix_P28_02_Si
+        'Radio_P28_02_Si
         '
-        Me.Quavirix_P28_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_02_Si.Checked = True
-        Me.Quavirix_P28_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_02_Si.Location = New System.Drawing.Point(18, 296)
-        Me.Quavirix_P28_02_Si.Name = "Quavirix_P28_02_Si"
-        Me.Quavirix_P28_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_02_Si.TabIndex = 0
-        Me.Quavirix_P28_02_Si.TabStop = True
-        Me.Quavirix_P28_02_Si.Tag = "1"
-        Me.Quavirix_P28_02_Si.Text = "Si"
+        Me.Radio_P28_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_02_Si.Checked = True
+        Me.Radio_P28_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_02_Si.Location = New System.Drawing.Point(18, 296)
+        Me.Radio_P28_02_Si.Name = "Radio_P28_02_Si"
+        Me.Radio_P28_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_02_Si.TabIndex = 0
+        Me.Radio_P28_02_Si.TabStop = True
+        Me.Radio_P28_02_Si.Tag = "1"
+        Me.Radio_P28_02_Si.Text = "Si"
         '
-        'Quavirix_P28_02_No
+        'Radio_P28_02_No
         '
-        Me.Quavirix_P28_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_02_No.Location = New System.Drawing.Point(18, 312)
-        Me.Quavirix_P28_02_No.Name = "Quavirix_P28_02_No"
-        Me.Quavirix_P28_02_No.sAdvertencia = "Control_advertencia_P28_02"
-        Me.Quavirix_P28_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_02_No.TabIndex = 1
-        Me.Quavirix_P28_02_No.Tag = "2"
-        Me.Quavirix_P28_02_No.Text = "No"
+        Me.Radio_P28_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_02_No.Location = New System.Drawing.Point(18, 312)
+        Me.Radio_P28_02_No.Name = "Radio_P28_02_No"
+        Me.Radio_P28_02_No.sAdvertencia = "Control_advertencia_P28_02"
+        Me.Radio_P28_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_02_No.TabIndex = 1
+        Me.Radio_P28_02_No.Tag = "2"
+        Me.Radio_P28_02_No.Text = "No"
         '
         'TPanel_P28_01
         '
@@ -257,8 +257,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb341.BorderColor = System.Drawing.Color.Black
         Me.Groupb341.Controls.Add(Me.Control_advertencia_P28_01)
         Me.Groupb341.Controls.Add(Me.Label340)
-        Me.Groupb341.Controls.Add(Me.Quavirix_P28_01_Si)
-        Me.Groupb341.Controls.Add(Me.Quavirix_P28_01_No)
+        Me.Groupb341.Controls.Add(Me.Radio_P28_01_Si)
+        Me.Groupb341.Controls.Add(Me.Radio_P28_01_No)
         Me.Groupb341.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb341.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb341.Name = "Groupb341"
@@ -290,32 +290,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "ura de 5 cm aproximadamente o achaflanándose una medida análoga según el sistema" & _
             " de impermeabilización?"
         '
-        'Quavirix_P28_01_Si
+        'Radio_P28_01_Si
         '
-        Me.Quavirix_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si.Checked = True
-        Me.Quavirix_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P28_01_Si.Name = "Quavirix_P28_01_Si"
-        Me.Quavirix_P28_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P28_01_Si.TabIndex = 3
-        Me.Quavirix_P28_01_Si.TabStop = True
-        Me.Quavirix_P28_01_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si.Text = "Si"
+        Me.Radio_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si.Checked = True
+        Me.Radio_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P28_01_Si.Name = "Radio_P28_01_Si"
+        Me.Radio_P28_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P28_01_Si.TabIndex = 3
+        Me.Radio_P28_01_Si.TabStop = True
+        Me.Radio_P28_01_Si.Tag = "1"
+        Me.Radio_P28_01_Si.Text = "Si"
         '
-        'Quavirix_P28_01_No
+        'Radio_P28_01_No
         '
-        Me.Quavirix_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P28_01_No.Name = "Quavirix_P28_01_No"
-        Me.Quavirix_P28_01_No.sAdvertencia = "Control_advertencia_P28_01"
-        Me.Quavirix_P28_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P28_01_No.TabIndex = 2
-        Me.Quavirix_P28_01_No.Tag = "2"
-        Me.Quavirix_P28_01_No.Text = "No"
+        Me.Radio_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P28_01_No.Name = "Radio_P28_01_No"
+        Me.Radio_P28_01_No.sAdvertencia = "Control_advertencia_P28_01"
+        Me.Radio_P28_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P28_01_No.TabIndex = 2
+        Me.Radio_P28_01_No.Tag = "2"
+        Me.Radio_P28_01_No.Text = "No"
         '
         'Panel_DB_HS_29
         '
@@ -404,8 +404,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb347.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb347.BorderColor = System.Drawing.Color.Black
-        Me.Groupb347.Controls.Add(Me.Quavirix_P29_02_Si)
-        Me.Groupb347.Controls.Add(Me.Quavirix_P29_02_No)
+        Me.Groupb347.Controls.Add(Me.Radio_P29_02_Si)
+        Me.Groupb347.Controls.Add(Me.Radio_P29_02_No)
         Me.Groupb347.Controls.Add(Me.Label348)
         Me.Groupb347.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb347.Location = New System.Drawing.Point(-1, -8)
@@ -415,34 +415,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb347.TabStop = False
         Me.Groupb347.Text = Nothing
         '
-        'Quavirix_P29_02_Si
+        'Radio_P29_02_Si
         '
-        Me.Quavirix_P29_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P29_02_Si.Name = "Quavirix_P29_02_Si"
-        Me.Quavirix_P29_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_02_Si.sPanel = "TPanel_P29_02_01"
-        Me.Quavirix_P29_02_Si.TabIndex = 0
-        Me.Quavirix_P29_02_Si.Tag = "1"
-        Me.Quavirix_P29_02_Si.Text = "Si"
+        Me.Radio_P29_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P29_02_Si.Name = "Radio_P29_02_Si"
+        Me.Radio_P29_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_02_Si.sPanel = "TPanel_P29_02_01"
+        Me.Radio_P29_02_Si.TabIndex = 0
+        Me.Radio_P29_02_Si.Tag = "1"
+        Me.Radio_P29_02_Si.Text = "Si"
         '
-        'Quavirix_P29_02_No
+        'Radio_P29_02_No
         '
-        Me.Quavirix_P29_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_No.Checked = True
-        Me.Quavirix_P29_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P29_02_No.Name = "Quavirix_P29_02_No"
-        Me.Quavirix_P29_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_02_No.TabIndex = 1
-        Me.Quavirix_P29_02_No.TabStop = True
-        Me.Quavirix_P29_02_No.Tag = "2"
-        Me.Quavirix_P29_02_No.Text = "No"
+        Me.Radio_P29_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_No.Checked = True
+        Me.Radio_P29_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P29_02_No.Name = "Radio_P29_02_No"
+        Me.Radio_P29_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_02_No.TabIndex = 1
+        Me.Radio_P29_02_No.TabStop = True
+        Me.Radio_P29_02_No.Tag = "2"
+        Me.Radio_P29_02_No.Text = "No"
         '
         'Label348
         '
@@ -477,8 +477,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb348.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb348.BorderColor = System.Drawing.Color.Black
-        Me.Groupb348.Controls.Add(Me.Quavirix_P29_02_Si_01_Si)
-        Me.Groupb348.Controls.Add(Me.Quavirix_P29_02_Si_01_No)
+        Me.Groupb348.Controls.Add(Me.Radio_P29_02_Si_01_Si)
+        Me.Groupb348.Controls.Add(Me.Radio_P29_02_Si_01_No)
         Me.Groupb348.Controls.Add(Me.Control_advertencia_P29_02)
         Me.Groupb348.Controls.Add(Me.Label349)
         Me.Groupb348.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -489,34 +489,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb348.TabStop = False
         Me.Groupb348.Text = Nothing
         '
-        'Quavirix_P29_02_Si_01_Si
+        'Radio_P29_02_Si_01_Si
         '
-        Me.Quavirix_P29_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_Si_01_Si.Checked = True
-        Me.Quavirix_P29_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P29_02_Si_01_Si.Name = "Quavirix_P29_02_Si_01_Si"
-        Me.Quavirix_P29_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P29_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P29_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P29_02_Si_01_Si.Text = "Si"
+        Me.Radio_P29_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_Si_01_Si.Checked = True
+        Me.Radio_P29_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P29_02_Si_01_Si.Name = "Radio_P29_02_Si_01_Si"
+        Me.Radio_P29_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P29_02_Si_01_Si.TabStop = True
+        Me.Radio_P29_02_Si_01_Si.Tag = "1"
+        Me.Radio_P29_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P29_02_Si_01_No
+        'Radio_P29_02_Si_01_No
         '
-        Me.Quavirix_P29_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P29_02_Si_01_No.Name = "Quavirix_P29_02_Si_01_No"
-        Me.Quavirix_P29_02_Si_01_No.sAdvertencia = "Control_advertencia_P29_02"
-        Me.Quavirix_P29_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P29_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P29_02_Si_01_No.Text = "No"
+        Me.Radio_P29_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P29_02_Si_01_No.Name = "Radio_P29_02_Si_01_No"
+        Me.Radio_P29_02_Si_01_No.sAdvertencia = "Control_advertencia_P29_02"
+        Me.Radio_P29_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_02_Si_01_No.TabIndex = 1
+        Me.Radio_P29_02_Si_01_No.Tag = "2"
+        Me.Radio_P29_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P29_02
         '
@@ -641,8 +641,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb346.BorderColor = System.Drawing.Color.Black
         Me.Groupb346.Controls.Add(Me.Label356)
-        Me.Groupb346.Controls.Add(Me.Quavirix_P29_01_Si)
-        Me.Groupb346.Controls.Add(Me.Quavirix_P29_01_No)
+        Me.Groupb346.Controls.Add(Me.Radio_P29_01_Si)
+        Me.Groupb346.Controls.Add(Me.Radio_P29_01_No)
         Me.Groupb346.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb346.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb346.Name = "Groupb346"
@@ -660,32 +660,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label356.TabIndex = 0
         Me.Label356.Text = "¿Existe encuentro de la cubierta con el borde lateral? (Apartado 2.4.4.1.3)"
         '
-        'Quavirix_P29_01_Si
+        'Radio_P29_01_Si
         '
-        Me.Quavirix_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si.Location = New System.Drawing.Point(16, 126)
-        Me.Quavirix_P29_01_Si.Name = "Quavirix_P29_01_Si"
-        Me.Quavirix_P29_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_01_Si.sPanel = "TPanel_P29_01_01"
-        Me.Quavirix_P29_01_Si.TabIndex = 3
-        Me.Quavirix_P29_01_Si.Tag = "1"
-        Me.Quavirix_P29_01_Si.Text = "Si"
+        Me.Radio_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si.Location = New System.Drawing.Point(16, 126)
+        Me.Radio_P29_01_Si.Name = "Radio_P29_01_Si"
+        Me.Radio_P29_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_01_Si.sPanel = "TPanel_P29_01_01"
+        Me.Radio_P29_01_Si.TabIndex = 3
+        Me.Radio_P29_01_Si.Tag = "1"
+        Me.Radio_P29_01_Si.Text = "Si"
         '
-        'Quavirix_P29_01_No
+        'Radio_P29_01_No
         '
-        Me.Quavirix_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_No.Checked = True
-        Me.Quavirix_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_No.Location = New System.Drawing.Point(16, 142)
-        Me.Quavirix_P29_01_No.Name = "Quavirix_P29_01_No"
-        Me.Quavirix_P29_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_01_No.TabIndex = 2
-        Me.Quavirix_P29_01_No.TabStop = True
-        Me.Quavirix_P29_01_No.Tag = "2"
-        Me.Quavirix_P29_01_No.Text = "No"
+        Me.Radio_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_No.Checked = True
+        Me.Radio_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_No.Location = New System.Drawing.Point(16, 142)
+        Me.Radio_P29_01_No.Name = "Radio_P29_01_No"
+        Me.Radio_P29_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_01_No.TabIndex = 2
+        Me.Radio_P29_01_No.TabStop = True
+        Me.Radio_P29_01_No.Tag = "2"
+        Me.Radio_P29_01_No.Text = "No"
         '
         'Panel_DB_HS_30
         '

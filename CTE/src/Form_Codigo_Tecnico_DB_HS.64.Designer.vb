@@ -62,8 +62,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb370.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb370.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb370.Controls.Add(Me.TPanel_P32_01_02_01)
-        Me.Groupb370.Controls.Add(Me.Quavirix_P32_01_Si_02_Si)
-        Me.Groupb370.Controls.Add(Me.Quavirix_P32_01_Si_02_No)
+        Me.Groupb370.Controls.Add(Me.Radio_P32_01_Si_02_Si)
+        Me.Groupb370.Controls.Add(Me.Radio_P32_01_Si_02_No)
         Me.Groupb370.Controls.Add(Me.Label369)
         Me.Groupb370.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb370.Location = New System.Drawing.Point(-1, -8)
@@ -99,8 +99,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb371.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb371.Controls.Add(Me.Control_advertencia_P32_02)
         Me.Groupb371.Controls.Add(Me.Label368)
-        Me.Groupb371.Controls.Add(Me.Quavirix_P32_01_Si_02_Si_01_Si)
-        Me.Groupb371.Controls.Add(Me.Quavirix_P32_01_Si_02_Si_01_No)
+        Me.Groupb371.Controls.Add(Me.Radio_P32_01_Si_02_Si_01_Si)
+        Me.Groupb371.Controls.Add(Me.Radio_P32_01_Si_02_Si_01_No)
         Me.Groupb371.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb371.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb371.Name = "Groupb371"
@@ -133,63 +133,63 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             " como mínimo de anchura centrada sobre dicho borde resuelto según lo descrito en " & _
             "el apartado 2.4.4.1.2?"
         '
-        'Quavirix_P32_01_Si_02_Si_01_Si
+        'Radio_P32_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Name = "Quavirix_P32_01_Si_02_Si_01_Si"
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P32_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P32_01_Si_02_Si_01_Si.Name = "Radio_P32_01_Si_02_Si_01_Si"
+        Me.Radio_P32_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P32_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P32_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_Si_02_Si_01_No
+        'Radio_P32_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P32_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Name = "Quavirix_P32_01_Si_02_Si_01_No"
-        Me.Quavirix_P32_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P32_02"
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P32_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P32_01_Si_02_Si_01_No.Name = "Radio_P32_01_Si_02_Si_01_No"
+        Me.Radio_P32_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P32_02"
+        Me.Radio_P32_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P32_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P32_01_Si_02_Si_01_No.Text = "No"
         '
-        'Quavirix_P32_01_Si_02_Si
+        'Radio_P32_01_Si_02_Si
         '
-        Me.Quavirix_P32_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P32_01_Si_02_Si.Name = "Quavirix_P32_01_Si_02_Si"
-        Me.Quavirix_P32_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_Si.sPanel = "TPanel_P32_01_02_01"
-        Me.Quavirix_P32_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P32_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si_02_Si.Text = "Si"
+        Me.Radio_P32_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P32_01_Si_02_Si.Name = "Radio_P32_01_Si_02_Si"
+        Me.Radio_P32_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_Si.sPanel = "TPanel_P32_01_02_01"
+        Me.Radio_P32_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P32_01_Si_02_Si.Tag = "1"
+        Me.Radio_P32_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P32_01_Si_02_No
+        'Radio_P32_01_Si_02_No
         '
-        Me.Quavirix_P32_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_No.Checked = True
-        Me.Quavirix_P32_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_No.Location = New System.Drawing.Point(16, 192)
-        Me.Quavirix_P32_01_Si_02_No.Name = "Quavirix_P32_01_Si_02_No"
-        Me.Quavirix_P32_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P32_01_Si_02_No.TabStop = True
-        Me.Quavirix_P32_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P32_01_Si_02_No.Text = "No"
+        Me.Radio_P32_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_No.Checked = True
+        Me.Radio_P32_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_No.Location = New System.Drawing.Point(16, 192)
+        Me.Radio_P32_01_Si_02_No.Name = "Radio_P32_01_Si_02_No"
+        Me.Radio_P32_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_No.TabIndex = 1
+        Me.Radio_P32_01_Si_02_No.TabStop = True
+        Me.Radio_P32_01_Si_02_No.Tag = "2"
+        Me.Radio_P32_01_Si_02_No.Text = "No"
         '
         'Label369
         '
@@ -222,8 +222,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb366.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb366.Controls.Add(Me.Label364)
-        Me.Groupb366.Controls.Add(Me.Quavirix_P32_01_Si)
-        Me.Groupb366.Controls.Add(Me.Quavirix_P32_01_No)
+        Me.Groupb366.Controls.Add(Me.Radio_P32_01_Si)
+        Me.Groupb366.Controls.Add(Me.Radio_P32_01_No)
         Me.Groupb366.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb366.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb366.Name = "Groupb366"
@@ -241,31 +241,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label364.TabIndex = 0
         Me.Label364.Text = "¿Se dispondrá algún canalón? (Apartado 2.4.4.1.4.9)"
         '
-        'Quavirix_P32_01_Si
+        'Radio_P32_01_Si
         '
-        Me.Quavirix_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P32_01_Si.Name = "Quavirix_P32_01_Si"
-        Me.Quavirix_P32_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P32_01_Si.TabIndex = 3
-        Me.Quavirix_P32_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P32_01_Si.Name = "Radio_P32_01_Si"
+        Me.Radio_P32_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P32_01_Si.TabIndex = 3
+        Me.Radio_P32_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_No
+        'Radio_P32_01_No
         '
-        Me.Quavirix_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_No.Checked = True
-        Me.Quavirix_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_01_No.Name = "Quavirix_P32_01_No"
-        Me.Quavirix_P32_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P32_01_No.TabIndex = 2
-        Me.Quavirix_P32_01_No.TabStop = True
-        Me.Quavirix_P32_01_No.Tag = "2"
-        Me.Quavirix_P32_01_No.Text = "No"
+        Me.Radio_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_No.Checked = True
+        Me.Radio_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_01_No.Name = "Radio_P32_01_No"
+        Me.Radio_P32_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P32_01_No.TabIndex = 2
+        Me.Radio_P32_01_No.TabStop = True
+        Me.Radio_P32_01_No.Tag = "2"
+        Me.Radio_P32_01_No.Text = "No"
         '
         'TPanel_P32_01_01
         '
@@ -291,8 +291,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb369.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb369.Controls.Add(Me.Control_advertencia_P32_01)
         Me.Groupb369.Controls.Add(Me.Label367)
-        Me.Groupb369.Controls.Add(Me.Quavirix_P32_01_Si_01_Si)
-        Me.Groupb369.Controls.Add(Me.Quavirix_P32_01_Si_01_No)
+        Me.Groupb369.Controls.Add(Me.Radio_P32_01_Si_01_Si)
+        Me.Groupb369.Controls.Add(Me.Radio_P32_01_Si_01_No)
         Me.Groupb369.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb369.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb369.Name = "Groupb369"
@@ -323,32 +323,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label367.Text = "¿El borde superior del canalón quedará por debajo del nivel de escorrentía de la " & _
             "cubierta y estará fijado al elemento que sirve de soporte?"
         '
-        'Quavirix_P32_01_Si_01_Si
+        'Radio_P32_01_Si_01_Si
         '
-        Me.Quavirix_P32_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_01_Si.Checked = True
-        Me.Quavirix_P32_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P32_01_Si_01_Si.Name = "Quavirix_P32_01_Si_01_Si"
-        Me.Quavirix_P32_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P32_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P32_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P32_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_01_Si.Checked = True
+        Me.Radio_P32_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P32_01_Si_01_Si.Name = "Radio_P32_01_Si_01_Si"
+        Me.Radio_P32_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P32_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P32_01_Si_01_Si.TabStop = True
+        Me.Radio_P32_01_Si_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_Si_01_No
+        'Radio_P32_01_Si_01_No
         '
-        Me.Quavirix_P32_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_01_Si_01_No.Name = "Quavirix_P32_01_Si_01_No"
-        Me.Quavirix_P32_01_Si_01_No.sAdvertencia = "Control_advertencia_P32_01"
-        Me.Quavirix_P32_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P32_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P32_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P32_01_Si_01_No.Text = "No"
+        Me.Radio_P32_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_01_Si_01_No.Name = "Radio_P32_01_Si_01_No"
+        Me.Radio_P32_01_Si_01_No.sAdvertencia = "Control_advertencia_P32_01"
+        Me.Radio_P32_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P32_01_Si_01_No.TabIndex = 2
+        Me.Radio_P32_01_Si_01_No.Tag = "2"
+        Me.Radio_P32_01_Si_01_No.Text = "No"
         '
         'Panel_DB_HS_33
         '
@@ -436,8 +436,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb375.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb375.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb375.Controls.Add(Me.TPanel_P33_01_01)
-        Me.Groupb375.Controls.Add(Me.Quavirix_P33_01_Si)
-        Me.Groupb375.Controls.Add(Me.Quavirix_P33_01_No)
+        Me.Groupb375.Controls.Add(Me.Radio_P33_01_Si)
+        Me.Groupb375.Controls.Add(Me.Radio_P33_01_No)
         Me.Groupb375.Controls.Add(Me.Label372)
         Me.Groupb375.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb375.Location = New System.Drawing.Point(-1, -8)
@@ -478,8 +478,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb376.Controls.Add(Me.Label378)
         Me.Groupb376.Controls.Add(Me.Label379)
         Me.Groupb376.Controls.Add(Me.Label371)
-        Me.Groupb376.Controls.Add(Me.Quavirix_P33_01_Si_01_Si)
-        Me.Groupb376.Controls.Add(Me.Quavirix_P33_01_Si_01_No)
+        Me.Groupb376.Controls.Add(Me.Radio_P33_01_Si_01_Si)
+        Me.Groupb376.Controls.Add(Me.Radio_P33_01_Si_01_No)
         Me.Groupb376.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb376.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb376.Name = "Groupb376"
@@ -554,61 +554,61 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label371.TabIndex = 73
         Me.Label371.Text = "¿Existe alguna de estos casos?"
         '
-        'Quavirix_P33_01_Si_01_Si
+        'Radio_P33_01_Si_01_Si
         '
-        Me.Quavirix_P33_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_01_Si.Location = New System.Drawing.Point(16, 162)
-        Me.Quavirix_P33_01_Si_01_Si.Name = "Quavirix_P33_01_Si_01_Si"
-        Me.Quavirix_P33_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P33_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P33_01_Si_01_Si.Text = "Si"
+        Me.Radio_P33_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_01_Si.Location = New System.Drawing.Point(16, 162)
+        Me.Radio_P33_01_Si_01_Si.Name = "Radio_P33_01_Si_01_Si"
+        Me.Radio_P33_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P33_01_Si_01_Si.Tag = "1"
+        Me.Radio_P33_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P33_01_Si_01_No
+        'Radio_P33_01_Si_01_No
         '
-        Me.Quavirix_P33_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_01_No.Checked = True
-        Me.Quavirix_P33_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_01_No.Location = New System.Drawing.Point(16, 178)
-        Me.Quavirix_P33_01_Si_01_No.Name = "Quavirix_P33_01_Si_01_No"
-        Me.Quavirix_P33_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P33_01_Si_01_No.TabStop = True
-        Me.Quavirix_P33_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P33_01_Si_01_No.Text = "No"
+        Me.Radio_P33_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_01_No.Checked = True
+        Me.Radio_P33_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_01_No.Location = New System.Drawing.Point(16, 178)
+        Me.Radio_P33_01_Si_01_No.Name = "Radio_P33_01_Si_01_No"
+        Me.Radio_P33_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_Si_01_No.TabIndex = 1
+        Me.Radio_P33_01_Si_01_No.TabStop = True
+        Me.Radio_P33_01_Si_01_No.Tag = "2"
+        Me.Radio_P33_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P33_01_Si
+        'Radio_P33_01_Si
         '
-        Me.Quavirix_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si.Checked = True
-        Me.Quavirix_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P33_01_Si.Name = "Quavirix_P33_01_Si"
-        Me.Quavirix_P33_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_Si.TabIndex = 0
-        Me.Quavirix_P33_01_Si.TabStop = True
-        Me.Quavirix_P33_01_Si.Tag = "1"
-        Me.Quavirix_P33_01_Si.Text = "Si"
+        Me.Radio_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si.Checked = True
+        Me.Radio_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P33_01_Si.Name = "Radio_P33_01_Si"
+        Me.Radio_P33_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_Si.TabIndex = 0
+        Me.Radio_P33_01_Si.TabStop = True
+        Me.Radio_P33_01_Si.Tag = "1"
+        Me.Radio_P33_01_Si.Text = "Si"
         '
-        'Quavirix_P33_01_No
+        'Radio_P33_01_No
         '
-        Me.Quavirix_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_No.Location = New System.Drawing.Point(16, 264)
-        Me.Quavirix_P33_01_No.Name = "Quavirix_P33_01_No"
-        Me.Quavirix_P33_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_No.TabIndex = 1
-        Me.Quavirix_P33_01_No.Tag = "2"
-        Me.Quavirix_P33_01_No.Text = "No"
+        Me.Radio_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_No.Location = New System.Drawing.Point(16, 264)
+        Me.Radio_P33_01_No.Name = "Radio_P33_01_No"
+        Me.Radio_P33_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_No.TabIndex = 1
+        Me.Radio_P33_01_No.Tag = "2"
+        Me.Radio_P33_01_No.Text = "No"
         '
         'Label372
         '
@@ -644,8 +644,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb373.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb373.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb373.Controls.Add(Me.Control_advertencia_P33_01)
-        Me.Groupb373.Controls.Add(Me.Quavirix_P33_01_Si_01_Si_01_Si)
-        Me.Groupb373.Controls.Add(Me.Quavirix_P33_01_Si_01_Si_01_No)
+        Me.Groupb373.Controls.Add(Me.Radio_P33_01_Si_01_Si_01_Si)
+        Me.Groupb373.Controls.Add(Me.Radio_P33_01_Si_01_Si_01_No)
         Me.Groupb373.Controls.Add(Me.Label370)
         Me.Groupb373.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb373.Location = New System.Drawing.Point(-1, -8)
@@ -667,34 +667,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P33_01.TabIndex = 74
         Me.Control_advertencia_P33_01.Visible = False
         '
-        'Quavirix_P33_01_Si_01_Si_01_Si
+        'Radio_P33_01_Si_01_Si_01_Si
         '
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.Name = "Quavirix_P33_01_Si_01_Si_01_Si"
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P33_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P33_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P33_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P33_01_Si_01_Si_01_Si.Name = "Radio_P33_01_Si_01_Si_01_Si"
+        Me.Radio_P33_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P33_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P33_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P33_01_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P33_01_Si_01_Si_01_No
+        'Radio_P33_01_Si_01_Si_01_No
         '
-        Me.Quavirix_P33_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P33_01_Si_01_Si_01_No.Name = "Quavirix_P33_01_Si_01_Si_01_No"
-        Me.Quavirix_P33_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P33_01"
-        Me.Quavirix_P33_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P33_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P33_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P33_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P33_01_Si_01_Si_01_No.Name = "Radio_P33_01_Si_01_Si_01_No"
+        Me.Radio_P33_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P33_01"
+        Me.Radio_P33_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P33_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P33_01_Si_01_Si_01_No.Text = "No"
         '
         'Label370
         '

@@ -67,8 +67,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb380.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb380.Controls.Add(Me.Control_advertencia_P34_03)
         Me.Groupb380.Controls.Add(Me.Label381)
-        Me.Groupb380.Controls.Add(Me.Quavirix_P34_03_Si)
-        Me.Groupb380.Controls.Add(Me.Quavirix_P34_03_No)
+        Me.Groupb380.Controls.Add(Me.Radio_P34_03_Si)
+        Me.Groupb380.Controls.Add(Me.Radio_P34_03_No)
         Me.Groupb380.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb380.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb380.Name = "Groupb380"
@@ -100,32 +100,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "vertical y dispondrá de una pendiente favorable a la evacuación? (apartado 2.4.4." & _
             "1.5.4)"
         '
-        'Quavirix_P34_03_Si
+        'Radio_P34_03_Si
         '
-        Me.Quavirix_P34_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_03_Si.Checked = True
-        Me.Quavirix_P34_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_03_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P34_03_Si.Name = "Quavirix_P34_03_Si"
-        Me.Quavirix_P34_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_03_Si.TabIndex = 3
-        Me.Quavirix_P34_03_Si.TabStop = True
-        Me.Quavirix_P34_03_Si.Tag = "1"
-        Me.Quavirix_P34_03_Si.Text = "Si"
+        Me.Radio_P34_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_03_Si.Checked = True
+        Me.Radio_P34_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_03_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P34_03_Si.Name = "Radio_P34_03_Si"
+        Me.Radio_P34_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_03_Si.TabIndex = 3
+        Me.Radio_P34_03_Si.TabStop = True
+        Me.Radio_P34_03_Si.Tag = "1"
+        Me.Radio_P34_03_Si.Text = "Si"
         '
-        'Quavirix_P34_03_No
+        'Radio_P34_03_No
         '
-        Me.Quavirix_P34_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_03_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P34_03_No.Name = "Quavirix_P34_03_No"
-        Me.Quavirix_P34_03_No.sAdvertencia = "Control_advertencia_P34_03"
-        Me.Quavirix_P34_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_03_No.TabIndex = 2
-        Me.Quavirix_P34_03_No.Tag = "2"
-        Me.Quavirix_P34_03_No.Text = "No"
+        Me.Radio_P34_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_03_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P34_03_No.Name = "Radio_P34_03_No"
+        Me.Radio_P34_03_No.sAdvertencia = "Control_advertencia_P34_03"
+        Me.Radio_P34_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_03_No.TabIndex = 2
+        Me.Radio_P34_03_No.Tag = "2"
+        Me.Radio_P34_03_No.Text = "No"
         '
         'TPanel_P34_01
         '
@@ -150,8 +150,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb381.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb381.Controls.Add(Me.Control_advertencia_P34_01)
         Me.Groupb381.Controls.Add(Me.Label382)
-        Me.Groupb381.Controls.Add(Me.Quavirix_P34_01_Si)
-        Me.Groupb381.Controls.Add(Me.Quavirix_P34_01_No)
+        Me.Groupb381.Controls.Add(Me.Radio_P34_01_Si)
+        Me.Groupb381.Controls.Add(Me.Radio_P34_01_No)
         Me.Groupb381.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb381.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb381.Name = "Groupb381"
@@ -183,32 +183,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "la suma de las de bajantes que evacuan el agua de la cubierta o de la parte de la" & _
             " cubierta a la que sirvan? (apartado 2.4.4.1.5.2)"
         '
-        'Quavirix_P34_01_Si
+        'Radio_P34_01_Si
         '
-        Me.Quavirix_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_Si.Checked = True
-        Me.Quavirix_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P34_01_Si.Name = "Quavirix_P34_01_Si"
-        Me.Quavirix_P34_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_01_Si.TabIndex = 3
-        Me.Quavirix_P34_01_Si.TabStop = True
-        Me.Quavirix_P34_01_Si.Tag = "1"
-        Me.Quavirix_P34_01_Si.Text = "Si"
+        Me.Radio_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_Si.Checked = True
+        Me.Radio_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P34_01_Si.Name = "Radio_P34_01_Si"
+        Me.Radio_P34_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_01_Si.TabIndex = 3
+        Me.Radio_P34_01_Si.TabStop = True
+        Me.Radio_P34_01_Si.Tag = "1"
+        Me.Radio_P34_01_Si.Text = "Si"
         '
-        'Quavirix_P34_01_No
+        'Radio_P34_01_No
         '
-        Me.Quavirix_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P34_01_No.Name = "Quavirix_P34_01_No"
-        Me.Quavirix_P34_01_No.sAdvertencia = "Control_advertencia_P34_01"
-        Me.Quavirix_P34_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_01_No.TabIndex = 2
-        Me.Quavirix_P34_01_No.Tag = "2"
-        Me.Quavirix_P34_01_No.Text = "No"
+        Me.Radio_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P34_01_No.Name = "Radio_P34_01_No"
+        Me.Radio_P34_01_No.sAdvertencia = "Control_advertencia_P34_01"
+        Me.Radio_P34_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_01_No.TabIndex = 2
+        Me.Radio_P34_01_No.Tag = "2"
+        Me.Radio_P34_01_No.Text = "No"
         '
         'TPanel_P34_02
         '
@@ -233,8 +233,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb382.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb382.Controls.Add(Me.Control_advertencia_P34_02)
         Me.Groupb382.Controls.Add(Me.Label383)
-        Me.Groupb382.Controls.Add(Me.Quavirix_P34_02_Si)
-        Me.Groupb382.Controls.Add(Me.Quavirix_P34_02_No)
+        Me.Groupb382.Controls.Add(Me.Radio_P34_02_Si)
+        Me.Groupb382.Controls.Add(Me.Radio_P34_02_No)
         Me.Groupb382.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb382.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb382.Name = "Groupb382"
@@ -267,32 +267,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "(Véase la figura 2.15) y en todo caso a un nivel más bajo de cualquier acceso a l" & _
             "a cubierta?  (apartado 2.4.4.1.5.3)"
         '
-        'Quavirix_P34_02_Si
+        'Radio_P34_02_Si
         '
-        Me.Quavirix_P34_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_02_Si.Checked = True
-        Me.Quavirix_P34_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P34_02_Si.Name = "Quavirix_P34_02_Si"
-        Me.Quavirix_P34_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_02_Si.TabIndex = 3
-        Me.Quavirix_P34_02_Si.TabStop = True
-        Me.Quavirix_P34_02_Si.Tag = "1"
-        Me.Quavirix_P34_02_Si.Text = "Si"
+        Me.Radio_P34_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_02_Si.Checked = True
+        Me.Radio_P34_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P34_02_Si.Name = "Radio_P34_02_Si"
+        Me.Radio_P34_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_02_Si.TabIndex = 3
+        Me.Radio_P34_02_Si.TabStop = True
+        Me.Radio_P34_02_Si.Tag = "1"
+        Me.Radio_P34_02_Si.Text = "Si"
         '
-        'Quavirix_P34_02_No
+        'Radio_P34_02_No
         '
-        Me.Quavirix_P34_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_02_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P34_02_No.Name = "Quavirix_P34_02_No"
-        Me.Quavirix_P34_02_No.sAdvertencia = "Control_advertencia_P34_02"
-        Me.Quavirix_P34_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_02_No.TabIndex = 2
-        Me.Quavirix_P34_02_No.Tag = "2"
-        Me.Quavirix_P34_02_No.Text = "No"
+        Me.Radio_P34_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_02_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P34_02_No.Name = "Radio_P34_02_No"
+        Me.Radio_P34_02_No.sAdvertencia = "Control_advertencia_P34_02"
+        Me.Radio_P34_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_02_No.TabIndex = 2
+        Me.Radio_P34_02_No.Tag = "2"
+        Me.Radio_P34_02_No.Text = "No"
         '
         'Panel_DB_HS_35
         '
@@ -468,8 +468,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb389.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb389.Controls.Add(Me.Label388)
-        Me.Groupb389.Controls.Add(Me.Quavirix_P35_02_Si)
-        Me.Groupb389.Controls.Add(Me.Quavirix_P35_02_No)
+        Me.Groupb389.Controls.Add(Me.Radio_P35_02_Si)
+        Me.Groupb389.Controls.Add(Me.Radio_P35_02_No)
         Me.Groupb389.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb389.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb389.Name = "Groupb389"
@@ -487,32 +487,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label388.TabIndex = 0
         Me.Label388.Text = "¿Existe anclaje de elementos en la cubierta plana? (apartado 2.4.4.1.7)"
         '
-        'Quavirix_P35_02_Si
+        'Radio_P35_02_Si
         '
-        Me.Quavirix_P35_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_02_Si.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P35_02_Si.Name = "Quavirix_P35_02_Si"
-        Me.Quavirix_P35_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_02_Si.sPanel = "TPanel_P35_02_01"
-        Me.Quavirix_P35_02_Si.TabIndex = 3
-        Me.Quavirix_P35_02_Si.Tag = "1"
-        Me.Quavirix_P35_02_Si.Text = "Si"
+        Me.Radio_P35_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_02_Si.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P35_02_Si.Name = "Radio_P35_02_Si"
+        Me.Radio_P35_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_02_Si.sPanel = "TPanel_P35_02_01"
+        Me.Radio_P35_02_Si.TabIndex = 3
+        Me.Radio_P35_02_Si.Tag = "1"
+        Me.Radio_P35_02_Si.Text = "Si"
         '
-        'Quavirix_P35_02_No
+        'Radio_P35_02_No
         '
-        Me.Quavirix_P35_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_02_No.Checked = True
-        Me.Quavirix_P35_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_02_No.Location = New System.Drawing.Point(16, 94)
-        Me.Quavirix_P35_02_No.Name = "Quavirix_P35_02_No"
-        Me.Quavirix_P35_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_02_No.TabIndex = 2
-        Me.Quavirix_P35_02_No.TabStop = True
-        Me.Quavirix_P35_02_No.Tag = "2"
-        Me.Quavirix_P35_02_No.Text = "No"
+        Me.Radio_P35_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_02_No.Checked = True
+        Me.Radio_P35_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_02_No.Location = New System.Drawing.Point(16, 94)
+        Me.Radio_P35_02_No.Name = "Radio_P35_02_No"
+        Me.Radio_P35_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_02_No.TabIndex = 2
+        Me.Radio_P35_02_No.TabStop = True
+        Me.Radio_P35_02_No.Tag = "2"
+        Me.Radio_P35_02_No.Text = "No"
         '
         'TPanel_P35_01_02
         '
@@ -538,8 +538,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb385.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb385.Controls.Add(Me.Control_advertencia_P35_02)
         Me.Groupb385.Controls.Add(Me.Label384)
-        Me.Groupb385.Controls.Add(Me.Quavirix_P35_01_Si_02_Si)
-        Me.Groupb385.Controls.Add(Me.Quavirix_P35_01_Si_02_No)
+        Me.Groupb385.Controls.Add(Me.Radio_P35_01_Si_02_Si)
+        Me.Groupb385.Controls.Add(Me.Radio_P35_01_Si_02_No)
         Me.Groupb385.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb385.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb385.Name = "Groupb385"
@@ -571,32 +571,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "iendan por el elemento pasante 20 cm como mínimo por encima de la protección de " & _
             "la cubierta? (apartado 2.4.4.1.6.2)"
         '
-        'Quavirix_P35_01_Si_02_Si
+        'Radio_P35_01_Si_02_Si
         '
-        Me.Quavirix_P35_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_02_Si.Checked = True
-        Me.Quavirix_P35_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P35_01_Si_02_Si.Name = "Quavirix_P35_01_Si_02_Si"
-        Me.Quavirix_P35_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P35_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P35_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si_02_Si.Text = "Si"
+        Me.Radio_P35_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_02_Si.Checked = True
+        Me.Radio_P35_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P35_01_Si_02_Si.Name = "Radio_P35_01_Si_02_Si"
+        Me.Radio_P35_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P35_01_Si_02_Si.TabStop = True
+        Me.Radio_P35_01_Si_02_Si.Tag = "1"
+        Me.Radio_P35_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P35_01_Si_02_No
+        'Radio_P35_01_Si_02_No
         '
-        Me.Quavirix_P35_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P35_01_Si_02_No.Name = "Quavirix_P35_01_Si_02_No"
-        Me.Quavirix_P35_01_Si_02_No.sAdvertencia = "Control_advertencia_P35_02"
-        Me.Quavirix_P35_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P35_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P35_01_Si_02_No.Text = "No"
+        Me.Radio_P35_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P35_01_Si_02_No.Name = "Radio_P35_01_Si_02_No"
+        Me.Radio_P35_01_Si_02_No.sAdvertencia = "Control_advertencia_P35_02"
+        Me.Radio_P35_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_01_Si_02_No.TabIndex = 2
+        Me.Radio_P35_01_Si_02_No.Tag = "2"
+        Me.Radio_P35_01_Si_02_No.Text = "No"
         '
         'TPanel_P35_01
         '
@@ -621,8 +621,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb387.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb387.Controls.Add(Me.Control_interrogacion_P35_01)
         Me.Groupb387.Controls.Add(Me.Label386)
-        Me.Groupb387.Controls.Add(Me.Quavirix_P35_01_Si)
-        Me.Groupb387.Controls.Add(Me.Quavirix_P35_01_No)
+        Me.Groupb387.Controls.Add(Me.Radio_P35_01_Si)
+        Me.Groupb387.Controls.Add(Me.Radio_P35_01_No)
         Me.Groupb387.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb387.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb387.Name = "Groupb387"
@@ -653,31 +653,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label386.Text = "¿Existe algún encuentro de la cubierta con elementos pasantes? (apartado 2.4.4.1." & _
             "6)"
         '
-        'Quavirix_P35_01_Si
+        'Radio_P35_01_Si
         '
-        Me.Quavirix_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P35_01_Si.Name = "Quavirix_P35_01_Si"
-        Me.Quavirix_P35_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_01_Si.TabIndex = 3
-        Me.Quavirix_P35_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si.Text = "Si"
+        Me.Radio_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P35_01_Si.Name = "Radio_P35_01_Si"
+        Me.Radio_P35_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_01_Si.TabIndex = 3
+        Me.Radio_P35_01_Si.Tag = "1"
+        Me.Radio_P35_01_Si.Text = "Si"
         '
-        'Quavirix_P35_01_No
+        'Radio_P35_01_No
         '
-        Me.Quavirix_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_No.Checked = True
-        Me.Quavirix_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P35_01_No.Name = "Quavirix_P35_01_No"
-        Me.Quavirix_P35_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_01_No.TabIndex = 2
-        Me.Quavirix_P35_01_No.TabStop = True
-        Me.Quavirix_P35_01_No.Tag = "2"
-        Me.Quavirix_P35_01_No.Text = "No"
+        Me.Radio_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_No.Checked = True
+        Me.Radio_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P35_01_No.Name = "Radio_P35_01_No"
+        Me.Radio_P35_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_01_No.TabIndex = 2
+        Me.Radio_P35_01_No.TabStop = True
+        Me.Radio_P35_01_No.Tag = "2"
+        Me.Radio_P35_01_No.Text = "No"
         '
         'TPanel_P35_01_01
         '
@@ -703,8 +703,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb388.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb388.Controls.Add(Me.Control_advertencia_P35_01)
         Me.Groupb388.Controls.Add(Me.Label387)
-        Me.Groupb388.Controls.Add(Me.Quavirix_P35_01_Si_01_Si)
-        Me.Groupb388.Controls.Add(Me.Quavirix_P35_01_Si_01_No)
+        Me.Groupb388.Controls.Add(Me.Radio_P35_01_Si_01_Si)
+        Me.Groupb388.Controls.Add(Me.Radio_P35_01_Si_01_No)
         Me.Groupb388.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb388.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb388.Name = "Groupb388"
@@ -736,27 +736,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             " con los paramentos verticales y de los elementos que sobresalgan de la cubierta?" & _
             " (apartado 2.4.4.1.6.1)"
         '
-        'Quavirix_P35_01_Si_01_Si
+        'Radio_P35_01_Si_01_Si
         '
-        Me.Quavirix_P35_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_01_Si.Checked = True
-        Me.Quavirix_P35_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P35_01_Si_01_Si.Name = "Quavirix_P35_01_Si_01_Si"
-        Me.Quavirix_P35_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P35_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P35_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si_01_Si.Text = "Si"
+        Me.Radio_P35_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_01_Si.Checked = True
+        Me.Radio_P35_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P35_01_Si_01_Si.Name = "Radio_P35_01_Si_01_Si"
+        Me.Radio_P35_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P35_01_Si_01_Si.TabStop = True
+        Me.Radio_P35_01_Si_01_Si.Tag = "1"
+        Me.Radio_P35_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P35_01_Si_01_No
+        'Radio_P35_01_Si_01_No
         '
-        Me.Quavirix_P35_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P35_01_Si_01_No.Name = "Quavirix_P35_01_Si_01_No"
-        Me.Quavirix_P35_01_Si_01_No.sAdvertencia = "Control_advertencia_P35_01"
+        Me.Radio_P35_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P35_01_Si_01_No.Name = "Radio_P35_01_Si_01_No"
+        Me.Radio_P35_01_Si_01_No.sAdvertencia = "Control_advertencia_P35_01"
     End Sub
 End Class

@@ -6,12 +6,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart34()
         ' 
-        ' Quavirix_P35_01_Si_01_No
+        ' Radio_P35_01_Si_01_No
         ' 
-        Me.Quavirix_P35_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P35_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P35_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P35_01_Si_01_No.Text = "No"
+        Me.Radio_P35_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P35_01_Si_01_No.TabIndex = 2
+        Me.Radio_P35_01_Si_01_No.Tag = "2"
+        Me.Radio_P35_01_Si_01_No.Text = "No"
         ' 
         ' Panel_DB_HS_36
         ' 
@@ -174,8 +174,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         ' 
         Me.Groupb394.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb394.Controls.Add(Me.Label391)
-        Me.Groupb394.Controls.Add(Me.Quavirix_P36_02_Si)
-        Me.Groupb394.Controls.Add(Me.Quavirix_P36_02_No)
+        Me.Groupb394.Controls.Add(Me.Radio_P36_02_Si)
+        Me.Groupb394.Controls.Add(Me.Radio_P36_02_No)
         Me.Groupb394.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb394.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb394.Name = "Groupb394"
@@ -193,32 +193,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label391.TabIndex = 0
         Me.Label391.Text = "¿En el proyecto existen accesos y aberturas en cubiertas planas situados en un p" & "aramento vertical? (apartado 2.4.4.1.9)"
         ' 
-        ' Quavirix_P36_02_Si
+        ' Radio_P36_02_Si
         ' 
-        Me.Quavirix_P36_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_02_Si.Location = New System.Drawing.Point(16, 176)
-        Me.Quavirix_P36_02_Si.Name = "Quavirix_P36_02_Si"
-        Me.Quavirix_P36_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P36_02_Si.sPanel = "TPanel_P36_02_01"
-        Me.Quavirix_P36_02_Si.TabIndex = 3
-        Me.Quavirix_P36_02_Si.Tag = "1"
-        Me.Quavirix_P36_02_Si.Text = "Si"
+        Me.Radio_P36_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_02_Si.Location = New System.Drawing.Point(16, 176)
+        Me.Radio_P36_02_Si.Name = "Radio_P36_02_Si"
+        Me.Radio_P36_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P36_02_Si.sPanel = "TPanel_P36_02_01"
+        Me.Radio_P36_02_Si.TabIndex = 3
+        Me.Radio_P36_02_Si.Tag = "1"
+        Me.Radio_P36_02_Si.Text = "Si"
         ' 
-        ' Quavirix_P36_02_No
+        ' Radio_P36_02_No
         ' 
-        Me.Quavirix_P36_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_02_No.Checked = True
-        Me.Quavirix_P36_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_02_No.Location = New System.Drawing.Point(16, 192)
-        Me.Quavirix_P36_02_No.Name = "Quavirix_P36_02_No"
-        Me.Quavirix_P36_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P36_02_No.TabIndex = 2
-        Me.Quavirix_P36_02_No.TabStop = True
-        Me.Quavirix_P36_02_No.Tag = "2"
-        Me.Quavirix_P36_02_No.Text = "No"
+        Me.Radio_P36_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_02_No.Checked = True
+        Me.Radio_P36_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_02_No.Location = New System.Drawing.Point(16, 192)
+        Me.Radio_P36_02_No.Name = "Radio_P36_02_No"
+        Me.Radio_P36_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P36_02_No.TabIndex = 2
+        Me.Radio_P36_02_No.TabStop = True
+        Me.Radio_P36_02_No.Tag = "2"
+        Me.Radio_P36_02_No.Text = "No"
         ' 
         ' TPanel_P36_01
         ' 
@@ -242,8 +242,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         ' 
         Me.Groupb396.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb396.Controls.Add(Me.Label393)
-        Me.Groupb396.Controls.Add(Me.Quavirix_P36_01_Si)
-        Me.Groupb396.Controls.Add(Me.Quavirix_P36_01_No)
+        Me.Groupb396.Controls.Add(Me.Radio_P36_01_Si)
+        Me.Groupb396.Controls.Add(Me.Radio_P36_01_No)
         Me.Groupb396.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb396.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb396.Name = "Groupb396"
@@ -261,32 +261,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label393.TabIndex = 0
         Me.Label393.Text = "¿En el proyecto existen rincones o esquinas en cubiertas planas? (apartado 2.4.4." & "1.8)"
         ' 
-        ' Quavirix_P36_01_Si
+        ' Radio_P36_01_Si
         ' 
-        Me.Quavirix_P36_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P36_01_Si.Name = "Quavirix_P36_01_Si"
-        Me.Quavirix_P36_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P36_01_Si.sPanel = "TPanel_P36_01_01"
-        Me.Quavirix_P36_01_Si.TabIndex = 3
-        Me.Quavirix_P36_01_Si.Tag = "1"
-        Me.Quavirix_P36_01_Si.Text = "Si"
+        Me.Radio_P36_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P36_01_Si.Name = "Radio_P36_01_Si"
+        Me.Radio_P36_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P36_01_Si.sPanel = "TPanel_P36_01_01"
+        Me.Radio_P36_01_Si.TabIndex = 3
+        Me.Radio_P36_01_Si.Tag = "1"
+        Me.Radio_P36_01_Si.Text = "Si"
         ' 
-        ' Quavirix_P36_01_No
+        ' Radio_P36_01_No
         ' 
-        Me.Quavirix_P36_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_01_No.Checked = True
-        Me.Quavirix_P36_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P36_01_No.Name = "Quavirix_P36_01_No"
-        Me.Quavirix_P36_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P36_01_No.TabIndex = 2
-        Me.Quavirix_P36_01_No.TabStop = True
-        Me.Quavirix_P36_01_No.Tag = "2"
-        Me.Quavirix_P36_01_No.Text = "No"
+        Me.Radio_P36_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_01_No.Checked = True
+        Me.Radio_P36_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P36_01_No.Name = "Radio_P36_01_No"
+        Me.Radio_P36_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P36_01_No.TabIndex = 2
+        Me.Radio_P36_01_No.TabStop = True
+        Me.Radio_P36_01_No.Tag = "2"
+        Me.Radio_P36_01_No.Text = "No"
         ' 
         ' TPanel_P36_01_01
         ' 
@@ -312,8 +312,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb397.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb397.Controls.Add(Me.Control_advertencia_P36_01)
         Me.Groupb397.Controls.Add(Me.Label394)
-        Me.Groupb397.Controls.Add(Me.Quavirix_P36_01_Si_01_Si)
-        Me.Groupb397.Controls.Add(Me.Quavirix_P36_01_Si_01_No)
+        Me.Groupb397.Controls.Add(Me.Radio_P36_01_Si_01_Si)
+        Me.Groupb397.Controls.Add(Me.Radio_P36_01_Si_01_No)
         Me.Groupb397.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb397.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb397.Name = "Groupb397"
@@ -343,32 +343,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label394.TabIndex = 0
         Me.Label394.Text = "¿En los rincones y las esquinas se dispondrán elementos de protección prefabrica" & "dos o realizados in situ hasta una distancia de 10 cm como mínimo desde el vérti" & "ce formado por los dos planos que conforman el rincón o la esquina y el plano de" & " la cubierta?"
         ' 
-        ' Quavirix_P36_01_Si_01_Si
+        ' Radio_P36_01_Si_01_Si
         ' 
-        Me.Quavirix_P36_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_01_Si_01_Si.Checked = True
-        Me.Quavirix_P36_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P36_01_Si_01_Si.Name = "Quavirix_P36_01_Si_01_Si"
-        Me.Quavirix_P36_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P36_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P36_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P36_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P36_01_Si_01_Si.Text = "Si"
+        Me.Radio_P36_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_01_Si_01_Si.Checked = True
+        Me.Radio_P36_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P36_01_Si_01_Si.Name = "Radio_P36_01_Si_01_Si"
+        Me.Radio_P36_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P36_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P36_01_Si_01_Si.TabStop = True
+        Me.Radio_P36_01_Si_01_Si.Tag = "1"
+        Me.Radio_P36_01_Si_01_Si.Text = "Si"
         ' 
-        ' Quavirix_P36_01_Si_01_No
+        ' Radio_P36_01_Si_01_No
         ' 
-        Me.Quavirix_P36_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P36_01_Si_01_No.Name = "Quavirix_P36_01_Si_01_No"
-        Me.Quavirix_P36_01_Si_01_No.sAdvertencia = "Control_advertencia_P36_01"
-        Me.Quavirix_P36_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P36_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P36_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P36_01_Si_01_No.Text = "No"
+        Me.Radio_P36_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P36_01_Si_01_No.Name = "Radio_P36_01_Si_01_No"
+        Me.Radio_P36_01_Si_01_No.sAdvertencia = "Control_advertencia_P36_01"
+        Me.Radio_P36_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P36_01_Si_01_No.TabIndex = 2
+        Me.Radio_P36_01_Si_01_No.Tag = "2"
+        Me.Radio_P36_01_Si_01_No.Text = "No"
         ' 
         ' Panel_DB_HS_37
         ' 
@@ -456,8 +456,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         ' 
         Me.Groupb402.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb402.Controls.Add(Me.Label397)
-        Me.Groupb402.Controls.Add(Me.Quavirix_P37_01_Si)
-        Me.Groupb402.Controls.Add(Me.Quavirix_P37_01_No)
+        Me.Groupb402.Controls.Add(Me.Radio_P37_01_Si)
+        Me.Groupb402.Controls.Add(Me.Radio_P37_01_No)
         Me.Groupb402.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb402.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb402.Name = "Groupb402"
@@ -475,32 +475,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label397.TabIndex = 0
         Me.Label397.Text = "¿En el proyecto existen accesos y aberturas en cubiertas planas situados en un p" & "aramento horizontal? (apartado 2.4.4.1.9)"
         ' 
-        ' Quavirix_P37_01_Si
+        ' Radio_P37_01_Si
         ' 
-        Me.Quavirix_P37_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P37_01_Si.Name = "Quavirix_P37_01_Si"
-        Me.Quavirix_P37_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_01_Si.sPanel = "TPanel_P37_01_01"
-        Me.Quavirix_P37_01_Si.TabIndex = 3
-        Me.Quavirix_P37_01_Si.Tag = "1"
-        Me.Quavirix_P37_01_Si.Text = "Si"
+        Me.Radio_P37_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P37_01_Si.Name = "Radio_P37_01_Si"
+        Me.Radio_P37_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_01_Si.sPanel = "TPanel_P37_01_01"
+        Me.Radio_P37_01_Si.TabIndex = 3
+        Me.Radio_P37_01_Si.Tag = "1"
+        Me.Radio_P37_01_Si.Text = "Si"
         ' 
-        ' Quavirix_P37_01_No
+        ' Radio_P37_01_No
         ' 
-        Me.Quavirix_P37_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_No.Checked = True
-        Me.Quavirix_P37_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P37_01_No.Name = "Quavirix_P37_01_No"
-        Me.Quavirix_P37_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_01_No.TabIndex = 2
-        Me.Quavirix_P37_01_No.TabStop = True
-        Me.Quavirix_P37_01_No.Tag = "2"
-        Me.Quavirix_P37_01_No.Text = "No"
+        Me.Radio_P37_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_No.Checked = True
+        Me.Radio_P37_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P37_01_No.Name = "Radio_P37_01_No"
+        Me.Radio_P37_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_01_No.TabIndex = 2
+        Me.Radio_P37_01_No.TabStop = True
+        Me.Radio_P37_01_No.Tag = "2"
+        Me.Radio_P37_01_No.Text = "No"
         ' 
         ' TPanel_P37_01_01
         ' 
@@ -527,8 +527,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb403.Controls.Add(Me.Control_informacion_P37_01)
         Me.Groupb403.Controls.Add(Me.Control_advertencia_P37_01)
         Me.Groupb403.Controls.Add(Me.Label398)
-        Me.Groupb403.Controls.Add(Me.Quavirix_P37_01_Si_01_Si)
-        Me.Groupb403.Controls.Add(Me.Quavirix_P37_01_Si_01_No)
+        Me.Groupb403.Controls.Add(Me.Radio_P37_01_Si_01_Si)
+        Me.Groupb403.Controls.Add(Me.Radio_P37_01_Si_01_No)
         Me.Groupb403.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb403.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb403.Name = "Groupb403"
@@ -568,32 +568,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label398.TabIndex = 0
         Me.Label398.Text = "¿Los accesos y las aberturas situados en el paramento horizontal de la cubierta " & " se realizarán disponiendo alrededor del hueco un antepecho de una altura po" & "r encima del la protección de la cubierta de 20 cm como mínimo e impermeabiliza" & "do según lo descrito en el apartado 2.4.4.1.2?"
         ' 
-        ' Quavirix_P37_01_Si_01_Si
+        ' Radio_P37_01_Si_01_Si
         ' 
-        Me.Quavirix_P37_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_Si_01_Si.Checked = True
-        Me.Quavirix_P37_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P37_01_Si_01_Si.Name = "Quavirix_P37_01_Si_01_Si"
-        Me.Quavirix_P37_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P37_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P37_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P37_01_Si_01_Si.Text = "Si"
+        Me.Radio_P37_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_Si_01_Si.Checked = True
+        Me.Radio_P37_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P37_01_Si_01_Si.Name = "Radio_P37_01_Si_01_Si"
+        Me.Radio_P37_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P37_01_Si_01_Si.TabStop = True
+        Me.Radio_P37_01_Si_01_Si.Tag = "1"
+        Me.Radio_P37_01_Si_01_Si.Text = "Si"
         ' 
-        ' Quavirix_P37_01_Si_01_No
+        ' Radio_P37_01_Si_01_No
         ' 
-        Me.Quavirix_P37_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P37_01_Si_01_No.Name = "Quavirix_P37_01_Si_01_No"
-        Me.Quavirix_P37_01_Si_01_No.sAdvertencia = "Control_advertencia_P37_01"
-        Me.Quavirix_P37_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P37_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P37_01_Si_01_No.Text = "No"
+        Me.Radio_P37_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P37_01_Si_01_No.Name = "Radio_P37_01_Si_01_No"
+        Me.Radio_P37_01_Si_01_No.sAdvertencia = "Control_advertencia_P37_01"
+        Me.Radio_P37_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_01_Si_01_No.TabIndex = 2
+        Me.Radio_P37_01_Si_01_No.Tag = "2"
+        Me.Radio_P37_01_Si_01_No.Text = "No"
         ' 
         ' Panel_DB_HS_38
         ' 
@@ -686,8 +686,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb416.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb416.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb416.Controls.Add(Me.TPanel_P38_02_03_01)
-        Me.Groupb416.Controls.Add(Me.Quavirix_P38_02_Si_03_Si)
-        Me.Groupb416.Controls.Add(Me.Quavirix_P38_02_Si_03_No)
+        Me.Groupb416.Controls.Add(Me.Radio_P38_02_Si_03_Si)
+        Me.Groupb416.Controls.Add(Me.Radio_P38_02_Si_03_No)
         Me.Groupb416.Controls.Add(Me.Label414)
         Me.Groupb416.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb416.Location = New System.Drawing.Point(-1, -8)
@@ -724,8 +724,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb417.Controls.Add(Me.Control_advertencia_P38_04)
         Me.Groupb417.Controls.Add(Me.Control_informacion_P38_02)
         Me.Groupb417.Controls.Add(Me.Label413)
-        Me.Groupb417.Controls.Add(Me.Quavirix_P38_02_Si_03_Si_01_Si)
-        Me.Groupb417.Controls.Add(Me.Quavirix_P38_02_Si_03_Si_01_No)
+        Me.Groupb417.Controls.Add(Me.Radio_P38_02_Si_03_Si_01_Si)
+        Me.Groupb417.Controls.Add(Me.Radio_P38_02_Si_03_Si_01_No)
         Me.Groupb417.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb417.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb417.Name = "Groupb417"

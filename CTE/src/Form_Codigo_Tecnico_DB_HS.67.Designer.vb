@@ -23,51 +23,51 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label413.Text = "¿En el encuentro de la cubierta con un paramento vertical en la parte inferior de" & _
             "l faldón se dispondrá un canalón realizado según lo dispuesto en el apartado 2.4." & _
             "4.2.9?"
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.Checked = True
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.Name = "Quavirix_P38_02_Si_03_Si_01_Si"
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P38_02_Si_03_Si_01_Si.Text = "Si"
-        Me.Quavirix_P38_02_Si_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_02_Si_03_Si_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P38_02_Si_03_Si_01_No.Name = "Quavirix_P38_02_Si_03_Si_01_No"
-        Me.Quavirix_P38_02_Si_03_Si_01_No.sAdvertencia = "Control_advertencia_P38_04"
-        Me.Quavirix_P38_02_Si_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_02_Si_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P38_02_Si_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P38_02_Si_03_Si_01_No.Text = "No"
-        Me.Quavirix_P38_02_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_02_Si_03_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P38_02_Si_03_Si.Name = "Quavirix_P38_02_Si_03_Si"
-        Me.Quavirix_P38_02_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_02_Si_03_Si.TabIndex = 0
-        Me.Quavirix_P38_02_Si_03_Si.Tag = "1"
-        Me.Quavirix_P38_02_Si_03_Si.Text = "Si"
-        Me.Quavirix_P38_02_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_03_No.Checked = True
-        Me.Quavirix_P38_02_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_02_Si_03_No.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P38_02_Si_03_No.Name = "Quavirix_P38_02_Si_03_No"
-        Me.Quavirix_P38_02_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_02_Si_03_No.TabIndex = 1
-        Me.Quavirix_P38_02_Si_03_No.TabStop = True
-        Me.Quavirix_P38_02_Si_03_No.Tag = "2"
-        Me.Quavirix_P38_02_Si_03_No.Text = "No"
+        Me.Radio_P38_02_Si_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_03_Si_01_Si.Checked = True
+        Me.Radio_P38_02_Si_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_02_Si_03_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P38_02_Si_03_Si_01_Si.Name = "Radio_P38_02_Si_03_Si_01_Si"
+        Me.Radio_P38_02_Si_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_02_Si_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P38_02_Si_03_Si_01_Si.TabStop = True
+        Me.Radio_P38_02_Si_03_Si_01_Si.Tag = "1"
+        Me.Radio_P38_02_Si_03_Si_01_Si.Text = "Si"
+        Me.Radio_P38_02_Si_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_02_Si_03_Si_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P38_02_Si_03_Si_01_No.Name = "Radio_P38_02_Si_03_Si_01_No"
+        Me.Radio_P38_02_Si_03_Si_01_No.sAdvertencia = "Control_advertencia_P38_04"
+        Me.Radio_P38_02_Si_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_02_Si_03_Si_01_No.TabIndex = 1
+        Me.Radio_P38_02_Si_03_Si_01_No.Tag = "2"
+        Me.Radio_P38_02_Si_03_Si_01_No.Text = "No"
+        Me.Radio_P38_02_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_02_Si_03_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P38_02_Si_03_Si.Name = "Radio_P38_02_Si_03_Si"
+        Me.Radio_P38_02_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_02_Si_03_Si.TabIndex = 0
+        Me.Radio_P38_02_Si_03_Si.Tag = "1"
+        Me.Radio_P38_02_Si_03_Si.Text = "Si"
+        Me.Radio_P38_02_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_03_No.Checked = True
+        Me.Radio_P38_02_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_02_Si_03_No.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P38_02_Si_03_No.Name = "Radio_P38_02_Si_03_No"
+        Me.Radio_P38_02_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_02_Si_03_No.TabIndex = 1
+        Me.Radio_P38_02_Si_03_No.TabStop = True
+        Me.Radio_P38_02_Si_03_No.Tag = "2"
+        Me.Radio_P38_02_Si_03_No.Text = "No"
         Me.Label414.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label414.Location = New System.Drawing.Point(8, 12)
         Me.Label414.Name = "Label414"
@@ -96,8 +96,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb408.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb408.Controls.Add(Me.Control_advertencia_P38_02)
         Me.Groupb408.Controls.Add(Me.Label401)
-        Me.Groupb408.Controls.Add(Me.Quavirix_P38_02_Si_01_Si)
-        Me.Groupb408.Controls.Add(Me.Quavirix_P38_02_Si_01_No)
+        Me.Groupb408.Controls.Add(Me.Radio_P38_02_Si_01_Si)
+        Me.Groupb408.Controls.Add(Me.Radio_P38_02_Si_01_No)
         Me.Groupb408.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb408.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb408.Name = "Groupb408"
@@ -121,27 +121,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label401.TabIndex = 0
         Me.Label401.Text = "¿En el encuentro de la cubierta con un paramento vertical se dispondrán elementos" & _
             " de protección prefabricados o realizados in situ?"
-        Me.Quavirix_P38_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_01_Si.Checked = True
-        Me.Quavirix_P38_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P38_02_Si_01_Si.Name = "Quavirix_P38_02_Si_01_Si"
-        Me.Quavirix_P38_02_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_02_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P38_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P38_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P38_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P38_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P38_02_Si_01_No.Name = "Quavirix_P38_02_Si_01_No"
-        Me.Quavirix_P38_02_Si_01_No.sAdvertencia = "Control_advertencia_P38_02"
-        Me.Quavirix_P38_02_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_02_Si_01_No.TabIndex = 2
-        Me.Quavirix_P38_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P38_02_Si_01_No.Text = "No"
+        Me.Radio_P38_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_01_Si.Checked = True
+        Me.Radio_P38_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P38_02_Si_01_Si.Name = "Radio_P38_02_Si_01_Si"
+        Me.Radio_P38_02_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_02_Si_01_Si.TabIndex = 3
+        Me.Radio_P38_02_Si_01_Si.TabStop = True
+        Me.Radio_P38_02_Si_01_Si.Tag = "1"
+        Me.Radio_P38_02_Si_01_Si.Text = "Si"
+        Me.Radio_P38_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P38_02_Si_01_No.Name = "Radio_P38_02_Si_01_No"
+        Me.Radio_P38_02_Si_01_No.sAdvertencia = "Control_advertencia_P38_02"
+        Me.Radio_P38_02_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_02_Si_01_No.TabIndex = 2
+        Me.Radio_P38_02_Si_01_No.Tag = "2"
+        Me.Radio_P38_02_Si_01_No.Text = "No"
         Me.TPanel_P38_02_02.Alto_fijo = 103
         Me.TPanel_P38_02_02.Ancho_fijo = 378
         Me.TPanel_P38_02_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -164,8 +164,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb406.Controls.Add(Me.Control_informacion_P38_01)
         Me.Groupb406.Controls.Add(Me.Control_advertencia_P38_03)
         Me.Groupb406.Controls.Add(Me.Label399)
-        Me.Groupb406.Controls.Add(Me.Quavirix_P38_02_Si_02_Si)
-        Me.Groupb406.Controls.Add(Me.Quavirix_P38_02_Si_02_No)
+        Me.Groupb406.Controls.Add(Me.Radio_P38_02_Si_02_Si)
+        Me.Groupb406.Controls.Add(Me.Radio_P38_02_Si_02_No)
         Me.Groupb406.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb406.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb406.Name = "Groupb406"
@@ -197,27 +197,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label399.Text = "¿Los elementos de protección cubrirán como mínimo una banda del paramento vertica" & _
             "l de 25 cm de altura por encima del tejado y su remate se realizará de forma sim" & _
             "ilar a la descrita en las cubiertas planas?"
-        Me.Quavirix_P38_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_02_Si.Checked = True
-        Me.Quavirix_P38_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_02_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P38_02_Si_02_Si.Name = "Quavirix_P38_02_Si_02_Si"
-        Me.Quavirix_P38_02_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_02_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P38_02_Si_02_Si.TabStop = True
-        Me.Quavirix_P38_02_Si_02_Si.Tag = "1"
-        Me.Quavirix_P38_02_Si_02_Si.Text = "Si"
-        Me.Quavirix_P38_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si_02_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P38_02_Si_02_No.Name = "Quavirix_P38_02_Si_02_No"
-        Me.Quavirix_P38_02_Si_02_No.sAdvertencia = "Control_advertencia_P38_03"
-        Me.Quavirix_P38_02_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_02_Si_02_No.TabIndex = 2
-        Me.Quavirix_P38_02_Si_02_No.Tag = "2"
-        Me.Quavirix_P38_02_Si_02_No.Text = "No"
+        Me.Radio_P38_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_02_Si.Checked = True
+        Me.Radio_P38_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_02_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P38_02_Si_02_Si.Name = "Radio_P38_02_Si_02_Si"
+        Me.Radio_P38_02_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_02_Si_02_Si.TabIndex = 3
+        Me.Radio_P38_02_Si_02_Si.TabStop = True
+        Me.Radio_P38_02_Si_02_Si.Tag = "1"
+        Me.Radio_P38_02_Si_02_Si.Text = "Si"
+        Me.Radio_P38_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si_02_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P38_02_Si_02_No.Name = "Radio_P38_02_Si_02_No"
+        Me.Radio_P38_02_Si_02_No.sAdvertencia = "Control_advertencia_P38_03"
+        Me.Radio_P38_02_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_02_Si_02_No.TabIndex = 2
+        Me.Radio_P38_02_Si_02_No.Tag = "2"
+        Me.Radio_P38_02_Si_02_No.Text = "No"
         Me.TPanel_P38_02.Alto_fijo = 89
         Me.TPanel_P38_02.Ancho_fijo = 378
         Me.TPanel_P38_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -235,8 +235,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P38_02.TabIndex = 151
         Me.Groupb407.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb407.Controls.Add(Me.Label400)
-        Me.Groupb407.Controls.Add(Me.Quavirix_P38_02_Si)
-        Me.Groupb407.Controls.Add(Me.Quavirix_P38_02_No)
+        Me.Groupb407.Controls.Add(Me.Radio_P38_02_Si)
+        Me.Groupb407.Controls.Add(Me.Radio_P38_02_No)
         Me.Groupb407.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb407.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb407.Name = "Groupb407"
@@ -250,26 +250,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label400.Size = New System.Drawing.Size(340, 30)
         Me.Label400.TabIndex = 0
         Me.Label400.Text = "¿Existe encuentro de la cubierta con un paramento vertical? (apartado 2.4.4.2.1)"
-        Me.Quavirix_P38_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P38_02_Si.Name = "Quavirix_P38_02_Si"
-        Me.Quavirix_P38_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_02_Si.TabIndex = 3
-        Me.Quavirix_P38_02_Si.Tag = "1"
-        Me.Quavirix_P38_02_Si.Text = "Si"
-        Me.Quavirix_P38_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_No.Checked = True
-        Me.Quavirix_P38_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P38_02_No.Name = "Quavirix_P38_02_No"
-        Me.Quavirix_P38_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_02_No.TabIndex = 2
-        Me.Quavirix_P38_02_No.TabStop = True
-        Me.Quavirix_P38_02_No.Tag = "2"
-        Me.Quavirix_P38_02_No.Text = "No"
+        Me.Radio_P38_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P38_02_Si.Name = "Radio_P38_02_Si"
+        Me.Radio_P38_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_02_Si.TabIndex = 3
+        Me.Radio_P38_02_Si.Tag = "1"
+        Me.Radio_P38_02_Si.Text = "Si"
+        Me.Radio_P38_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_No.Checked = True
+        Me.Radio_P38_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P38_02_No.Name = "Radio_P38_02_No"
+        Me.Radio_P38_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_02_No.TabIndex = 2
+        Me.Radio_P38_02_No.TabStop = True
+        Me.Radio_P38_02_No.Tag = "2"
+        Me.Radio_P38_02_No.Text = "No"
         Me.TPanel_P38_01.Alto_fijo = 163
         Me.TPanel_P38_01.Ancho_fijo = 378
         Me.TPanel_P38_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -288,8 +288,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb405.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb405.Controls.Add(Me.Control_advertencia_P38_01)
         Me.Groupb405.Controls.Add(Me.Label396)
-        Me.Groupb405.Controls.Add(Me.Quavirix_P38_01_Si)
-        Me.Groupb405.Controls.Add(Me.Quavirix_P38_01_No)
+        Me.Groupb405.Controls.Add(Me.Radio_P38_01_Si)
+        Me.Groupb405.Controls.Add(Me.Radio_P38_01_No)
         Me.Groupb405.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb405.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb405.Name = "Groupb405"
@@ -315,27 +315,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "das de refuerzo y de terminación, las de continuidad o discontinuidad, así como " & _
             "cualquier otra que afecte al diseño, relativas al sistema de impermeabilización " & _
             "que se emplee? (apartado 2.4.4.2)"
-        Me.Quavirix_P38_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_01_Si.Checked = True
-        Me.Quavirix_P38_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_01_Si.Location = New System.Drawing.Point(16, 134)
-        Me.Quavirix_P38_01_Si.Name = "Quavirix_P38_01_Si"
-        Me.Quavirix_P38_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_01_Si.TabIndex = 3
-        Me.Quavirix_P38_01_Si.TabStop = True
-        Me.Quavirix_P38_01_Si.Tag = "1"
-        Me.Quavirix_P38_01_Si.Text = "Si"
-        Me.Quavirix_P38_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_01_No.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P38_01_No.Name = "Quavirix_P38_01_No"
-        Me.Quavirix_P38_01_No.sAdvertencia = "Control_advertencia_P38_01"
-        Me.Quavirix_P38_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P38_01_No.TabIndex = 2
-        Me.Quavirix_P38_01_No.Tag = "2"
-        Me.Quavirix_P38_01_No.Text = "No"
+        Me.Radio_P38_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_01_Si.Checked = True
+        Me.Radio_P38_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_01_Si.Location = New System.Drawing.Point(16, 134)
+        Me.Radio_P38_01_Si.Name = "Radio_P38_01_Si"
+        Me.Radio_P38_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_01_Si.TabIndex = 3
+        Me.Radio_P38_01_Si.TabStop = True
+        Me.Radio_P38_01_Si.Tag = "1"
+        Me.Radio_P38_01_Si.Text = "Si"
+        Me.Radio_P38_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_01_No.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P38_01_No.Name = "Radio_P38_01_No"
+        Me.Radio_P38_01_No.sAdvertencia = "Control_advertencia_P38_01"
+        Me.Radio_P38_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P38_01_No.TabIndex = 2
+        Me.Radio_P38_01_No.Tag = "2"
+        Me.Radio_P38_01_No.Text = "No"
         Me.Panel_DB_HS_39.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_39.Controls.Add(Me.Label402)
         Me.Panel_DB_HS_39.Controls.Add(Me.Groupb409)
@@ -434,8 +434,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb413.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb413.Controls.Add(Me.Control_advertencia_P39_01)
         Me.Groupb413.Controls.Add(Me.Label404)
-        Me.Groupb413.Controls.Add(Me.Quavirix_P39_01_Si_01_Si)
-        Me.Groupb413.Controls.Add(Me.Quavirix_P39_01_Si_01_No)
+        Me.Groupb413.Controls.Add(Me.Radio_P39_01_Si_01_Si)
+        Me.Groupb413.Controls.Add(Me.Radio_P39_01_Si_01_No)
         Me.Groupb413.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb413.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb413.Name = "Groupb413"
@@ -459,27 +459,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label404.TabIndex = 0
         Me.Label404.Text = "¿Los elementos de protección se colocarán por encima de las piezas del tejado y s" & _
             "e prolongarán 10 cm como mínimo desde el encuentro? (Véase la figura 2.16)"
-        Me.Quavirix_P39_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_01_Si_01_Si.Checked = True
-        Me.Quavirix_P39_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P39_01_Si_01_Si.Name = "Quavirix_P39_01_Si_01_Si"
-        Me.Quavirix_P39_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P39_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P39_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P39_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P39_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P39_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P39_01_Si_01_No.Name = "Quavirix_P39_01_Si_01_No"
-        Me.Quavirix_P39_01_Si_01_No.sAdvertencia = "Control_advertencia_P39_01"
-        Me.Quavirix_P39_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P39_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P39_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P39_01_Si_01_No.Text = "No"
+        Me.Radio_P39_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_01_Si_01_Si.Checked = True
+        Me.Radio_P39_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P39_01_Si_01_Si.Name = "Radio_P39_01_Si_01_Si"
+        Me.Radio_P39_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P39_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P39_01_Si_01_Si.TabStop = True
+        Me.Radio_P39_01_Si_01_Si.Tag = "1"
+        Me.Radio_P39_01_Si_01_Si.Text = "Si"
+        Me.Radio_P39_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P39_01_Si_01_No.Name = "Radio_P39_01_Si_01_No"
+        Me.Radio_P39_01_Si_01_No.sAdvertencia = "Control_advertencia_P39_01"
+        Me.Radio_P39_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P39_01_Si_01_No.TabIndex = 2
+        Me.Radio_P39_01_Si_01_No.Tag = "2"
+        Me.Radio_P39_01_Si_01_No.Text = "No"
         Me.TPanel_P39_01.Alto_fijo = 89
         Me.TPanel_P39_01.Ancho_fijo = 378
         Me.TPanel_P39_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -497,8 +497,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P39_01.TabIndex = 151
         Me.Groupb414.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb414.Controls.Add(Me.Label405)
-        Me.Groupb414.Controls.Add(Me.Quavirix_P39_01_Si)
-        Me.Groupb414.Controls.Add(Me.Quavirix_P39_01_No)
+        Me.Groupb414.Controls.Add(Me.Radio_P39_01_Si)
+        Me.Groupb414.Controls.Add(Me.Radio_P39_01_No)
         Me.Groupb414.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb414.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb414.Name = "Groupb414"
@@ -513,26 +513,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label405.TabIndex = 0
         Me.Label405.Text = "¿Algún el encuentro de la cubierta con un paramento vertical se produce en la par" & _
             "te superior o lateral del faldón?"
-        Me.Quavirix_P39_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P39_01_Si.Name = "Quavirix_P39_01_Si"
-        Me.Quavirix_P39_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P39_01_Si.TabIndex = 3
-        Me.Quavirix_P39_01_Si.Tag = "1"
-        Me.Quavirix_P39_01_Si.Text = "Si"
-        Me.Quavirix_P39_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_01_No.Checked = True
-        Me.Quavirix_P39_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P39_01_No.Name = "Quavirix_P39_01_No"
-        Me.Quavirix_P39_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P39_01_No.TabIndex = 2
-        Me.Quavirix_P39_01_No.TabStop = True
-        Me.Quavirix_P39_01_No.Tag = "2"
-        Me.Quavirix_P39_01_No.Text = "No"
+        Me.Radio_P39_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P39_01_Si.Name = "Radio_P39_01_Si"
+        Me.Radio_P39_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P39_01_Si.TabIndex = 3
+        Me.Radio_P39_01_Si.Tag = "1"
+        Me.Radio_P39_01_Si.Text = "Si"
+        Me.Radio_P39_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_01_No.Checked = True
+        Me.Radio_P39_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P39_01_No.Name = "Radio_P39_01_No"
+        Me.Radio_P39_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P39_01_No.TabIndex = 2
+        Me.Radio_P39_01_No.TabStop = True
+        Me.Radio_P39_01_No.Tag = "2"
+        Me.Radio_P39_01_No.Text = "No"
         Me.Panel_DB_HS_40.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_40.Controls.Add(Me.Label403)
         Me.Panel_DB_HS_40.Controls.Add(Me.Groupb412)

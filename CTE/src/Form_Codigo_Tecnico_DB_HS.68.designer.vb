@@ -72,8 +72,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb447.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb447.Controls.Add(Me.Control_advertencia_P44_03)
         Me.Groupb447.Controls.Add(Me.Label429)
-        Me.Groupb447.Controls.Add(Me.Quavirix_P44_01_Si_03_Si)
-        Me.Groupb447.Controls.Add(Me.Quavirix_P44_01_Si_03_NO)
+        Me.Groupb447.Controls.Add(Me.Radio_P44_01_Si_03_Si)
+        Me.Groupb447.Controls.Add(Me.Radio_P44_01_Si_03_NO)
         Me.Groupb447.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb447.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb447.Name = "Groupb447"
@@ -105,32 +105,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "s o realizados in situ, que deben cubrir una banda del elemento pasante por encim" & _
             "a del tejado de 20 cm de altura como mínimo?"
         '
-        'Quavirix_P44_01_Si_03_Si
+        'Radio_P44_01_Si_03_Si
         '
-        Me.Quavirix_P44_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si_03_Si.Checked = True
-        Me.Quavirix_P44_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si_03_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P44_01_Si_03_Si.Name = "Quavirix_P44_01_Si_03_Si"
-        Me.Quavirix_P44_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_Si_03_Si.TabIndex = 3
-        Me.Quavirix_P44_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P44_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P44_01_Si_03_Si.Text = "Si"
+        Me.Radio_P44_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si_03_Si.Checked = True
+        Me.Radio_P44_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si_03_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P44_01_Si_03_Si.Name = "Radio_P44_01_Si_03_Si"
+        Me.Radio_P44_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_Si_03_Si.TabIndex = 3
+        Me.Radio_P44_01_Si_03_Si.TabStop = True
+        Me.Radio_P44_01_Si_03_Si.Tag = "1"
+        Me.Radio_P44_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P44_01_Si_03_NO
+        'Radio_P44_01_Si_03_NO
         '
-        Me.Quavirix_P44_01_Si_03_NO.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si_03_NO.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si_03_NO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si_03_NO.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P44_01_Si_03_NO.Name = "Quavirix_P44_01_Si_03_NO"
-        Me.Quavirix_P44_01_Si_03_NO.sAdvertencia = "Control_advertencia_P44_03"
-        Me.Quavirix_P44_01_Si_03_NO.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_Si_03_NO.TabIndex = 2
-        Me.Quavirix_P44_01_Si_03_NO.Tag = "2"
-        Me.Quavirix_P44_01_Si_03_NO.Text = "No"
+        Me.Radio_P44_01_Si_03_NO.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si_03_NO.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si_03_NO.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si_03_NO.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P44_01_Si_03_NO.Name = "Radio_P44_01_Si_03_NO"
+        Me.Radio_P44_01_Si_03_NO.sAdvertencia = "Control_advertencia_P44_03"
+        Me.Radio_P44_01_Si_03_NO.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_Si_03_NO.TabIndex = 2
+        Me.Radio_P44_01_Si_03_NO.Tag = "2"
+        Me.Radio_P44_01_Si_03_NO.Text = "No"
         '
         'TPanel_P44_01_02
         '
@@ -158,8 +158,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb448.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb448.Controls.Add(Me.Control_advertencia_P44_02)
         Me.Groupb448.Controls.Add(Me.Label430)
-        Me.Groupb448.Controls.Add(Me.Quavirix_P44_01_Si_02_Si)
-        Me.Groupb448.Controls.Add(Me.Quavirix_P44_01_Si_02_No)
+        Me.Groupb448.Controls.Add(Me.Radio_P44_01_Si_02_Si)
+        Me.Groupb448.Controls.Add(Me.Radio_P44_01_Si_02_No)
         Me.Groupb448.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb448.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb448.Name = "Groupb448"
@@ -190,32 +190,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label430.Text = "¿La parte superior del encuentro del faldón con el elemento pasante se resolverá " & _
             "de tal manera que se desvíe el agua hacia los lados del mismo?"
         '
-        'Quavirix_P44_01_Si_02_Si
+        'Radio_P44_01_Si_02_Si
         '
-        Me.Quavirix_P44_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si_02_Si.Checked = True
-        Me.Quavirix_P44_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P44_01_Si_02_Si.Name = "Quavirix_P44_01_Si_02_Si"
-        Me.Quavirix_P44_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P44_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P44_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P44_01_Si_02_Si.Text = "Si"
+        Me.Radio_P44_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si_02_Si.Checked = True
+        Me.Radio_P44_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P44_01_Si_02_Si.Name = "Radio_P44_01_Si_02_Si"
+        Me.Radio_P44_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P44_01_Si_02_Si.TabStop = True
+        Me.Radio_P44_01_Si_02_Si.Tag = "1"
+        Me.Radio_P44_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P44_01_Si_02_No
+        'Radio_P44_01_Si_02_No
         '
-        Me.Quavirix_P44_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P44_01_Si_02_No.Name = "Quavirix_P44_01_Si_02_No"
-        Me.Quavirix_P44_01_Si_02_No.sAdvertencia = "Control_advertencia_P44_02"
-        Me.Quavirix_P44_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P44_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P44_01_Si_02_No.Text = "No"
+        Me.Radio_P44_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P44_01_Si_02_No.Name = "Radio_P44_01_Si_02_No"
+        Me.Radio_P44_01_Si_02_No.sAdvertencia = "Control_advertencia_P44_02"
+        Me.Radio_P44_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_Si_02_No.TabIndex = 2
+        Me.Radio_P44_01_Si_02_No.Tag = "2"
+        Me.Radio_P44_01_Si_02_No.Text = "No"
         '
         'TPanel_P44_01_01
         '
@@ -243,8 +243,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb449.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb449.Controls.Add(Me.Control_advertencia_P44_01)
         Me.Groupb449.Controls.Add(Me.Label431)
-        Me.Groupb449.Controls.Add(Me.Quavirix_P44_01_Si_01_Si)
-        Me.Groupb449.Controls.Add(Me.Quavirix_P44_01_Si_01_No)
+        Me.Groupb449.Controls.Add(Me.Radio_P44_01_Si_01_Si)
+        Me.Groupb449.Controls.Add(Me.Radio_P44_01_Si_01_No)
         Me.Groupb449.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb449.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb449.Name = "Groupb449"
@@ -274,32 +274,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label431.TabIndex = 0
         Me.Label431.Text = "¿Algún elemento pasante se ubica en la limahoya?"
         '
-        'Quavirix_P44_01_Si_01_Si
+        'Radio_P44_01_Si_01_Si
         '
-        Me.Quavirix_P44_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P44_01_Si_01_Si.Name = "Quavirix_P44_01_Si_01_Si"
-        Me.Quavirix_P44_01_Si_01_Si.sAdvertencia = "Control_advertencia_P44_01"
-        Me.Quavirix_P44_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P44_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P44_01_Si_01_Si.Text = "Si"
+        Me.Radio_P44_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P44_01_Si_01_Si.Name = "Radio_P44_01_Si_01_Si"
+        Me.Radio_P44_01_Si_01_Si.sAdvertencia = "Control_advertencia_P44_01"
+        Me.Radio_P44_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P44_01_Si_01_Si.Tag = "1"
+        Me.Radio_P44_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P44_01_Si_01_No
+        'Radio_P44_01_Si_01_No
         '
-        Me.Quavirix_P44_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si_01_No.Checked = True
-        Me.Quavirix_P44_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P44_01_Si_01_No.Name = "Quavirix_P44_01_Si_01_No"
-        Me.Quavirix_P44_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P44_01_Si_01_No.TabStop = True
-        Me.Quavirix_P44_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P44_01_Si_01_No.Text = "No"
+        Me.Radio_P44_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si_01_No.Checked = True
+        Me.Radio_P44_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P44_01_Si_01_No.Name = "Radio_P44_01_Si_01_No"
+        Me.Radio_P44_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_Si_01_No.TabIndex = 2
+        Me.Radio_P44_01_Si_01_No.TabStop = True
+        Me.Radio_P44_01_Si_01_No.Tag = "2"
+        Me.Radio_P44_01_Si_01_No.Text = "No"
         '
         'TPanel_P44_01
         '
@@ -323,8 +323,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb450.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb450.Controls.Add(Me.Label432)
-        Me.Groupb450.Controls.Add(Me.Quavirix_P44_01_Si)
-        Me.Groupb450.Controls.Add(Me.Quavirix_P44_01_No)
+        Me.Groupb450.Controls.Add(Me.Radio_P44_01_Si)
+        Me.Groupb450.Controls.Add(Me.Radio_P44_01_No)
         Me.Groupb450.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb450.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb450.Name = "Groupb450"
@@ -343,31 +343,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label432.Text = "¿Existe algún encuentro de la cubierta con elementos pasantes? (apartado 2.4.4.2." & _
             "6)"
         '
-        'Quavirix_P44_01_Si
+        'Radio_P44_01_Si
         '
-        Me.Quavirix_P44_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P44_01_Si.Name = "Quavirix_P44_01_Si"
-        Me.Quavirix_P44_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_Si.TabIndex = 3
-        Me.Quavirix_P44_01_Si.Tag = "1"
-        Me.Quavirix_P44_01_Si.Text = "Si"
+        Me.Radio_P44_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P44_01_Si.Name = "Radio_P44_01_Si"
+        Me.Radio_P44_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_Si.TabIndex = 3
+        Me.Radio_P44_01_Si.Tag = "1"
+        Me.Radio_P44_01_Si.Text = "Si"
         '
-        'Quavirix_P44_01_No
+        'Radio_P44_01_No
         '
-        Me.Quavirix_P44_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_No.Checked = True
-        Me.Quavirix_P44_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P44_01_No.Name = "Quavirix_P44_01_No"
-        Me.Quavirix_P44_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P44_01_No.TabIndex = 2
-        Me.Quavirix_P44_01_No.TabStop = True
-        Me.Quavirix_P44_01_No.Tag = "2"
-        Me.Quavirix_P44_01_No.Text = "No"
+        Me.Radio_P44_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_No.Checked = True
+        Me.Radio_P44_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P44_01_No.Name = "Radio_P44_01_No"
+        Me.Radio_P44_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P44_01_No.TabIndex = 2
+        Me.Radio_P44_01_No.TabStop = True
+        Me.Radio_P44_01_No.Tag = "2"
+        Me.Radio_P44_01_No.Text = "No"
         '
         'Panel_DB_HS_45
         '
@@ -460,8 +460,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb455.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb455.Controls.Add(Me.Control_advertencia_P45_02)
         Me.Groupb455.Controls.Add(Me.Label435)
-        Me.Groupb455.Controls.Add(Me.Quavirix_P45_01_Si_02_Si)
-        Me.Groupb455.Controls.Add(Me.Quavirix_P45_01_Si_02_No)
+        Me.Groupb455.Controls.Add(Me.Radio_P45_01_Si_02_Si)
+        Me.Groupb455.Controls.Add(Me.Radio_P45_01_Si_02_No)
         Me.Groupb455.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb455.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb455.Name = "Groupb455"
@@ -493,32 +493,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "r encima de las piezas del tejado y se prolongarán 10 cm como mínimo desde el en" & _
             "cuentro y en la superior por debajo y prolongándose 10 cm como mínimo?"
         '
-        'Quavirix_P45_01_Si_02_Si
+        'Radio_P45_01_Si_02_Si
         '
-        Me.Quavirix_P45_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_Si_02_Si.Checked = True
-        Me.Quavirix_P45_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P45_01_Si_02_Si.Name = "Quavirix_P45_01_Si_02_Si"
-        Me.Quavirix_P45_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P45_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P45_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P45_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P45_01_Si_02_Si.Text = "Si"
+        Me.Radio_P45_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_Si_02_Si.Checked = True
+        Me.Radio_P45_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P45_01_Si_02_Si.Name = "Radio_P45_01_Si_02_Si"
+        Me.Radio_P45_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P45_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P45_01_Si_02_Si.TabStop = True
+        Me.Radio_P45_01_Si_02_Si.Tag = "1"
+        Me.Radio_P45_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P45_01_Si_02_No
+        'Radio_P45_01_Si_02_No
         '
-        Me.Quavirix_P45_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P45_01_Si_02_No.Name = "Quavirix_P45_01_Si_02_No"
-        Me.Quavirix_P45_01_Si_02_No.sAdvertencia = "Control_advertencia_P45_02"
-        Me.Quavirix_P45_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P45_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P45_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P45_01_Si_02_No.Text = "No"
+        Me.Radio_P45_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P45_01_Si_02_No.Name = "Radio_P45_01_Si_02_No"
+        Me.Radio_P45_01_Si_02_No.sAdvertencia = "Control_advertencia_P45_02"
+        Me.Radio_P45_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P45_01_Si_02_No.TabIndex = 2
+        Me.Radio_P45_01_Si_02_No.Tag = "2"
+        Me.Radio_P45_01_Si_02_No.Text = "No"
         '
         'TPanel_P45_01_01
         '
@@ -546,8 +546,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb456.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb456.Controls.Add(Me.Control_advertencia_P45_01)
         Me.Groupb456.Controls.Add(Me.Label436)
-        Me.Groupb456.Controls.Add(Me.Quavirix_P45_01_Si_01_Si)
-        Me.Groupb456.Controls.Add(Me.Quavirix_P45_01_Si_01_No)
+        Me.Groupb456.Controls.Add(Me.Radio_P45_01_Si_01_Si)
+        Me.Groupb456.Controls.Add(Me.Radio_P45_01_Si_01_No)
         Me.Groupb456.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb456.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb456.Name = "Groupb456"
@@ -579,32 +579,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "o el cerco del lucernario mediante elementos de protección prefabricados o reali" & _
             "zados in situ?"
         '
-        'Quavirix_P45_01_Si_01_Si
+        'Radio_P45_01_Si_01_Si
         '
-        Me.Quavirix_P45_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_Si_01_Si.Checked = True
-        Me.Quavirix_P45_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P45_01_Si_01_Si.Name = "Quavirix_P45_01_Si_01_Si"
-        Me.Quavirix_P45_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P45_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P45_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P45_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P45_01_Si_01_Si.Text = "Si"
+        Me.Radio_P45_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_Si_01_Si.Checked = True
+        Me.Radio_P45_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P45_01_Si_01_Si.Name = "Radio_P45_01_Si_01_Si"
+        Me.Radio_P45_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P45_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P45_01_Si_01_Si.TabStop = True
+        Me.Radio_P45_01_Si_01_Si.Tag = "1"
+        Me.Radio_P45_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P45_01_Si_01_No
+        'Radio_P45_01_Si_01_No
         '
-        Me.Quavirix_P45_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P45_01_Si_01_No.Name = "Quavirix_P45_01_Si_01_No"
-        Me.Quavirix_P45_01_Si_01_No.sAdvertencia = "Control_advertencia_P45_01"
-        Me.Quavirix_P45_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P45_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P45_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P45_01_Si_01_No.Text = "No"
+        Me.Radio_P45_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P45_01_Si_01_No.Name = "Radio_P45_01_Si_01_No"
+        Me.Radio_P45_01_Si_01_No.sAdvertencia = "Control_advertencia_P45_01"
+        Me.Radio_P45_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P45_01_Si_01_No.TabIndex = 2
+        Me.Radio_P45_01_Si_01_No.Tag = "2"
+        Me.Radio_P45_01_Si_01_No.Text = "No"
         '
         'TPanel_P45_01
         '
@@ -628,8 +628,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb457.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb457.Controls.Add(Me.Label437)
-        Me.Groupb457.Controls.Add(Me.Quavirix_P45_01_Si)
-        Me.Groupb457.Controls.Add(Me.Quavirix_P45_01_No)
+        Me.Groupb457.Controls.Add(Me.Radio_P45_01_Si)
+        Me.Groupb457.Controls.Add(Me.Radio_P45_01_No)
         Me.Groupb457.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb457.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb457.Name = "Groupb457"
@@ -647,31 +647,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label437.TabIndex = 0
         Me.Label437.Text = "¿En el proyecto existen lucernarios? (apartado 2.4.4.2.7)"
         '
-        'Quavirix_P45_01_Si
+        'Radio_P45_01_Si
         '
-        Me.Quavirix_P45_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P45_01_Si.Name = "Quavirix_P45_01_Si"
-        Me.Quavirix_P45_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P45_01_Si.TabIndex = 3
-        Me.Quavirix_P45_01_Si.Tag = "1"
-        Me.Quavirix_P45_01_Si.Text = "Si"
+        Me.Radio_P45_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P45_01_Si.Name = "Radio_P45_01_Si"
+        Me.Radio_P45_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P45_01_Si.TabIndex = 3
+        Me.Radio_P45_01_Si.Tag = "1"
+        Me.Radio_P45_01_Si.Text = "Si"
         '
-        'Quavirix_P45_01_No
+        'Radio_P45_01_No
         '
-        Me.Quavirix_P45_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_No.Checked = True
-        Me.Quavirix_P45_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P45_01_No.Name = "Quavirix_P45_01_No"
-        Me.Quavirix_P45_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P45_01_No.TabIndex = 2
-        Me.Quavirix_P45_01_No.TabStop = True
-        Me.Quavirix_P45_01_No.Tag = "2"
-        Me.Quavirix_P45_01_No.Text = "No"
+        Me.Radio_P45_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_No.Checked = True
+        Me.Radio_P45_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P45_01_No.Name = "Radio_P45_01_No"
+        Me.Radio_P45_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P45_01_No.TabIndex = 2
+        Me.Radio_P45_01_No.TabStop = True
+        Me.Radio_P45_01_No.Tag = "2"
+        Me.Radio_P45_01_No.Text = "No"
         '
         'Panel_DB_HS_46
         '

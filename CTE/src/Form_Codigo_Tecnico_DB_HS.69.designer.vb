@@ -15,8 +15,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb460.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb460.Controls.Add(Me.Control_advertencia_P46_02)
         Me.Groupb460.Controls.Add(Me.Label438)
-        Me.Groupb460.Controls.Add(Me.Quavirix_P46_01_Si_02_Si)
-        Me.Groupb460.Controls.Add(Me.Quavirix_P46_01_Si_02_No)
+        Me.Groupb460.Controls.Add(Me.Radio_P46_01_Si_02_Si)
+        Me.Groupb460.Controls.Add(Me.Radio_P46_01_Si_02_No)
         Me.Groupb460.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb460.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb460.Name = "Groupb460"
@@ -48,32 +48,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             "en una banda del elemento anclado de una altura de 20 cm como mínimo por encima" & _
             " del tejado?"
         '
-        'Quavirix_P46_01_Si_02_Si
+        'Radio_P46_01_Si_02_Si
         '
-        Me.Quavirix_P46_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_Si_02_Si.Checked = True
-        Me.Quavirix_P46_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_Si_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P46_01_Si_02_Si.Name = "Quavirix_P46_01_Si_02_Si"
-        Me.Quavirix_P46_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P46_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P46_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P46_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P46_01_Si_02_Si.Text = "Si"
+        Me.Radio_P46_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_Si_02_Si.Checked = True
+        Me.Radio_P46_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_Si_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P46_01_Si_02_Si.Name = "Radio_P46_01_Si_02_Si"
+        Me.Radio_P46_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P46_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P46_01_Si_02_Si.TabStop = True
+        Me.Radio_P46_01_Si_02_Si.Tag = "1"
+        Me.Radio_P46_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P46_01_Si_02_No
+        'Radio_P46_01_Si_02_No
         '
-        Me.Quavirix_P46_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_Si_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P46_01_Si_02_No.Name = "Quavirix_P46_01_Si_02_No"
-        Me.Quavirix_P46_01_Si_02_No.sAdvertencia = "Control_advertencia_P46_02"
-        Me.Quavirix_P46_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P46_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P46_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P46_01_Si_02_No.Text = "No"
+        Me.Radio_P46_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_Si_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P46_01_Si_02_No.Name = "Radio_P46_01_Si_02_No"
+        Me.Radio_P46_01_Si_02_No.sAdvertencia = "Control_advertencia_P46_02"
+        Me.Radio_P46_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P46_01_Si_02_No.TabIndex = 2
+        Me.Radio_P46_01_Si_02_No.Tag = "2"
+        Me.Radio_P46_01_Si_02_No.Text = "No"
         '
         'TPanel_P46_01_01
         '
@@ -101,8 +101,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb461.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb461.Controls.Add(Me.Control_advertencia_P46_01)
         Me.Groupb461.Controls.Add(Me.Label439)
-        Me.Groupb461.Controls.Add(Me.Quavirix_P46_01_Si_01_Si)
-        Me.Groupb461.Controls.Add(Me.Quavirix_P46_01_Si_01_No)
+        Me.Groupb461.Controls.Add(Me.Radio_P46_01_Si_01_Si)
+        Me.Groupb461.Controls.Add(Me.Radio_P46_01_Si_01_No)
         Me.Groupb461.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb461.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb461.Name = "Groupb461"
@@ -132,32 +132,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label439.TabIndex = 0
         Me.Label439.Text = "¿Algún anclaje se dispone en la limahoya?"
         '
-        'Quavirix_P46_01_Si_01_Si
+        'Radio_P46_01_Si_01_Si
         '
-        Me.Quavirix_P46_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P46_01_Si_01_Si.Name = "Quavirix_P46_01_Si_01_Si"
-        Me.Quavirix_P46_01_Si_01_Si.sAdvertencia = "Control_advertencia_P46_01"
-        Me.Quavirix_P46_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P46_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P46_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P46_01_Si_01_Si.Text = "Si"
+        Me.Radio_P46_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P46_01_Si_01_Si.Name = "Radio_P46_01_Si_01_Si"
+        Me.Radio_P46_01_Si_01_Si.sAdvertencia = "Control_advertencia_P46_01"
+        Me.Radio_P46_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P46_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P46_01_Si_01_Si.Tag = "1"
+        Me.Radio_P46_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P46_01_Si_01_No
+        'Radio_P46_01_Si_01_No
         '
-        Me.Quavirix_P46_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_Si_01_No.Checked = True
-        Me.Quavirix_P46_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P46_01_Si_01_No.Name = "Quavirix_P46_01_Si_01_No"
-        Me.Quavirix_P46_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P46_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P46_01_Si_01_No.TabStop = True
-        Me.Quavirix_P46_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P46_01_Si_01_No.Text = "No"
+        Me.Radio_P46_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_Si_01_No.Checked = True
+        Me.Radio_P46_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P46_01_Si_01_No.Name = "Radio_P46_01_Si_01_No"
+        Me.Radio_P46_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P46_01_Si_01_No.TabIndex = 2
+        Me.Radio_P46_01_Si_01_No.TabStop = True
+        Me.Radio_P46_01_Si_01_No.Tag = "2"
+        Me.Radio_P46_01_Si_01_No.Text = "No"
         '
         'TPanel_P46_01
         '
@@ -181,8 +181,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb462.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb462.Controls.Add(Me.Label440)
-        Me.Groupb462.Controls.Add(Me.Quavirix_P46_01_Si)
-        Me.Groupb462.Controls.Add(Me.Quavirix_P46_01_No)
+        Me.Groupb462.Controls.Add(Me.Radio_P46_01_Si)
+        Me.Groupb462.Controls.Add(Me.Radio_P46_01_No)
         Me.Groupb462.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb462.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb462.Name = "Groupb462"
@@ -201,31 +201,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label440.Text = "¿En el proyecto existen anclaje de elementos en cubiertas inclinadas? (apartado 2" & _
             ".4.4.2.8)"
         '
-        'Quavirix_P46_01_Si
+        'Radio_P46_01_Si
         '
-        Me.Quavirix_P46_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P46_01_Si.Name = "Quavirix_P46_01_Si"
-        Me.Quavirix_P46_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P46_01_Si.TabIndex = 3
-        Me.Quavirix_P46_01_Si.Tag = "1"
-        Me.Quavirix_P46_01_Si.Text = "Si"
+        Me.Radio_P46_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P46_01_Si.Name = "Radio_P46_01_Si"
+        Me.Radio_P46_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P46_01_Si.TabIndex = 3
+        Me.Radio_P46_01_Si.Tag = "1"
+        Me.Radio_P46_01_Si.Text = "Si"
         '
-        'Quavirix_P46_01_No
+        'Radio_P46_01_No
         '
-        Me.Quavirix_P46_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_No.Checked = True
-        Me.Quavirix_P46_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P46_01_No.Name = "Quavirix_P46_01_No"
-        Me.Quavirix_P46_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P46_01_No.TabIndex = 2
-        Me.Quavirix_P46_01_No.TabStop = True
-        Me.Quavirix_P46_01_No.Tag = "2"
-        Me.Quavirix_P46_01_No.Text = "No"
+        Me.Radio_P46_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_No.Checked = True
+        Me.Radio_P46_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P46_01_No.Name = "Radio_P46_01_No"
+        Me.Radio_P46_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P46_01_No.TabIndex = 2
+        Me.Radio_P46_01_No.TabStop = True
+        Me.Radio_P46_01_No.Tag = "2"
+        Me.Radio_P46_01_No.Text = "No"
         '
         'Panel_DB_HS_47
         '
@@ -318,8 +318,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb470.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb470.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb470.Controls.Add(Me.TPanel_P47_01_04_01)
-        Me.Groupb470.Controls.Add(Me.Quavirix_P47_01_Si_04_Si)
-        Me.Groupb470.Controls.Add(Me.Quavirix_P47_01_Si_04_No)
+        Me.Groupb470.Controls.Add(Me.Radio_P47_01_Si_04_Si)
+        Me.Groupb470.Controls.Add(Me.Radio_P47_01_Si_04_No)
         Me.Groupb470.Controls.Add(Me.Label447)
         Me.Groupb470.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb470.Location = New System.Drawing.Point(-1, -8)
@@ -355,8 +355,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb471.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb471.Controls.Add(Me.Control_advertencia_P47_04)
         Me.Groupb471.Controls.Add(Me.Label446)
-        Me.Groupb471.Controls.Add(Me.Quavirix_P47_01_Si_04_Si_01_Si)
-        Me.Groupb471.Controls.Add(Me.Quavirix_P47_01_Si_04_Si_01_No)
+        Me.Groupb471.Controls.Add(Me.Radio_P47_01_Si_04_Si_01_Si)
+        Me.Groupb471.Controls.Add(Me.Radio_P47_01_Si_04_Si_01_No)
         Me.Groupb471.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb471.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb471.Name = "Groupb471"
@@ -387,62 +387,62 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label446.Text = "¿Cuando el canalón es visto, se dispone el borde más cercano a la fachada de tal " & _
             "forma que quede por encima del borde exterior del mismo?"
         '
-        'Quavirix_P47_01_Si_04_Si_01_Si
+        'Radio_P47_01_Si_04_Si_01_Si
         '
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.Checked = True
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.Name = "Quavirix_P47_01_Si_04_Si_01_Si"
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.TabStop = True
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.Tag = "1"
-        Me.Quavirix_P47_01_Si_04_Si_01_Si.Text = "Si"
+        Me.Radio_P47_01_Si_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_04_Si_01_Si.Checked = True
+        Me.Radio_P47_01_Si_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P47_01_Si_04_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P47_01_Si_04_Si_01_Si.Name = "Radio_P47_01_Si_04_Si_01_Si"
+        Me.Radio_P47_01_Si_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P47_01_Si_04_Si_01_Si.TabIndex = 0
+        Me.Radio_P47_01_Si_04_Si_01_Si.TabStop = True
+        Me.Radio_P47_01_Si_04_Si_01_Si.Tag = "1"
+        Me.Radio_P47_01_Si_04_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P47_01_Si_04_Si_01_No
+        'Radio_P47_01_Si_04_Si_01_No
         '
-        Me.Quavirix_P47_01_Si_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P47_01_Si_04_Si_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P47_01_Si_04_Si_01_No.Name = "Quavirix_P47_01_Si_04_Si_01_No"
-        Me.Quavirix_P47_01_Si_04_Si_01_No.sAdvertencia = "Control_advertencia_P47_04"
-        Me.Quavirix_P47_01_Si_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P47_01_Si_04_Si_01_No.TabIndex = 1
-        Me.Quavirix_P47_01_Si_04_Si_01_No.Tag = "2"
-        Me.Quavirix_P47_01_Si_04_Si_01_No.Text = "No"
+        Me.Radio_P47_01_Si_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P47_01_Si_04_Si_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P47_01_Si_04_Si_01_No.Name = "Radio_P47_01_Si_04_Si_01_No"
+        Me.Radio_P47_01_Si_04_Si_01_No.sAdvertencia = "Control_advertencia_P47_04"
+        Me.Radio_P47_01_Si_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P47_01_Si_04_Si_01_No.TabIndex = 1
+        Me.Radio_P47_01_Si_04_Si_01_No.Tag = "2"
+        Me.Radio_P47_01_Si_04_Si_01_No.Text = "No"
         '
-        'Quavirix_P47_01_Si_04_Si
+        'Radio_P47_01_Si_04_Si
         '
-        Me.Quavirix_P47_01_Si_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P47_01_Si_04_Si.Location = New System.Drawing.Point(16, 28)
-        Me.Quavirix_P47_01_Si_04_Si.Name = "Quavirix_P47_01_Si_04_Si"
-        Me.Quavirix_P47_01_Si_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P47_01_Si_04_Si.TabIndex = 0
-        Me.Quavirix_P47_01_Si_04_Si.Tag = "1"
-        Me.Quavirix_P47_01_Si_04_Si.Text = "Si"
+        Me.Radio_P47_01_Si_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P47_01_Si_04_Si.Location = New System.Drawing.Point(16, 28)
+        Me.Radio_P47_01_Si_04_Si.Name = "Radio_P47_01_Si_04_Si"
+        Me.Radio_P47_01_Si_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P47_01_Si_04_Si.TabIndex = 0
+        Me.Radio_P47_01_Si_04_Si.Tag = "1"
+        Me.Radio_P47_01_Si_04_Si.Text = "Si"
         '
-        'Quavirix_P47_01_Si_04_No
+        'Radio_P47_01_Si_04_No
         '
-        Me.Quavirix_P47_01_Si_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_04_No.Checked = True
-        Me.Quavirix_P47_01_Si_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P47_01_Si_04_No.Location = New System.Drawing.Point(16, 132)
-        Me.Quavirix_P47_01_Si_04_No.Name = "Quavirix_P47_01_Si_04_No"
-        Me.Quavirix_P47_01_Si_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P47_01_Si_04_No.TabIndex = 1
-        Me.Quavirix_P47_01_Si_04_No.TabStop = True
-        Me.Quavirix_P47_01_Si_04_No.Tag = "2"
-        Me.Quavirix_P47_01_Si_04_No.Text = "No"
+        Me.Radio_P47_01_Si_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_04_No.Checked = True
+        Me.Radio_P47_01_Si_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P47_01_Si_04_No.Location = New System.Drawing.Point(16, 132)
+        Me.Radio_P47_01_Si_04_No.Name = "Radio_P47_01_Si_04_No"
+        Me.Radio_P47_01_Si_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P47_01_Si_04_No.TabIndex = 1
+        Me.Radio_P47_01_Si_04_No.TabStop = True
+        Me.Radio_P47_01_Si_04_No.Tag = "2"
+        Me.Radio_P47_01_Si_04_No.Text = "No"
         '
         'Label447
         '
@@ -479,8 +479,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb469.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb469.Controls.Add(Me.Control_advertencia_P47_03)
         Me.Groupb469.Controls.Add(Me.Label445)
-        Me.Groupb469.Controls.Add(Me.Quavirix_P47_01_Si_03_Si)
-        Me.Groupb469.Controls.Add(Me.Quavirix_P47_01_Si_03_No)
+        Me.Groupb469.Controls.Add(Me.Radio_P47_01_Si_03_Si)
+        Me.Groupb469.Controls.Add(Me.Radio_P47_01_Si_03_No)
         Me.Groupb469.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb469.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb469.Name = "Groupb469"
@@ -511,32 +511,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label445.Text = "¿Las piezas del tejado que vierten sobre el canalón sobresalen 5 cm como mínimo s" & _
             "obre el mismo?"
         '
-        'Quavirix_P47_01_Si_03_Si
+        'Radio_P47_01_Si_03_Si
         '
-        Me.Quavirix_P47_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_03_Si.Checked = True
-        Me.Quavirix_P47_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_03_Si.Location = New System.Drawing.Point(16, 40)
-        Me.Quavirix_P47_01_Si_03_Si.Name = "Quavirix_P47_01_Si_03_Si"
-        Me.Quavirix_P47_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_Si_03_Si.TabIndex = 3
-        Me.Quavirix_P47_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P47_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P47_01_Si_03_Si.Text = "Si"
+        Me.Radio_P47_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_03_Si.Checked = True
+        Me.Radio_P47_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_03_Si.Location = New System.Drawing.Point(16, 40)
+        Me.Radio_P47_01_Si_03_Si.Name = "Radio_P47_01_Si_03_Si"
+        Me.Radio_P47_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_Si_03_Si.TabIndex = 3
+        Me.Radio_P47_01_Si_03_Si.TabStop = True
+        Me.Radio_P47_01_Si_03_Si.Tag = "1"
+        Me.Radio_P47_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P47_01_Si_03_No
+        'Radio_P47_01_Si_03_No
         '
-        Me.Quavirix_P47_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_03_No.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P47_01_Si_03_No.Name = "Quavirix_P47_01_Si_03_No"
-        Me.Quavirix_P47_01_Si_03_No.sAdvertencia = "Control_advertencia_P47_03"
-        Me.Quavirix_P47_01_Si_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_Si_03_No.TabIndex = 2
-        Me.Quavirix_P47_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P47_01_Si_03_No.Text = "No"
+        Me.Radio_P47_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_03_No.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P47_01_Si_03_No.Name = "Radio_P47_01_Si_03_No"
+        Me.Radio_P47_01_Si_03_No.sAdvertencia = "Control_advertencia_P47_03"
+        Me.Radio_P47_01_Si_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_Si_03_No.TabIndex = 2
+        Me.Radio_P47_01_Si_03_No.Tag = "2"
+        Me.Radio_P47_01_Si_03_No.Text = "No"
         '
         'TPanel_P47_01_02
         '
@@ -564,8 +564,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb466.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb466.Controls.Add(Me.Control_advertencia_P47_02)
         Me.Groupb466.Controls.Add(Me.Label442)
-        Me.Groupb466.Controls.Add(Me.Quavirix_P47_01_Si_02_Si)
-        Me.Groupb466.Controls.Add(Me.Quavirix_P47_01_Si_02_No)
+        Me.Groupb466.Controls.Add(Me.Radio_P47_01_Si_02_Si)
+        Me.Groupb466.Controls.Add(Me.Radio_P47_01_Si_02_No)
         Me.Groupb466.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb466.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb466.Name = "Groupb466"
@@ -596,32 +596,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label442.Text = "¿Los canalones se disponen con una pendiente hacia el desagüe del 1% como mínimo?" & _
             ""
         '
-        'Quavirix_P47_01_Si_02_Si
+        'Radio_P47_01_Si_02_Si
         '
-        Me.Quavirix_P47_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_02_Si.Checked = True
-        Me.Quavirix_P47_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_02_Si.Location = New System.Drawing.Point(16, 40)
-        Me.Quavirix_P47_01_Si_02_Si.Name = "Quavirix_P47_01_Si_02_Si"
-        Me.Quavirix_P47_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P47_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P47_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P47_01_Si_02_Si.Text = "Si"
+        Me.Radio_P47_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_02_Si.Checked = True
+        Me.Radio_P47_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_02_Si.Location = New System.Drawing.Point(16, 40)
+        Me.Radio_P47_01_Si_02_Si.Name = "Radio_P47_01_Si_02_Si"
+        Me.Radio_P47_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P47_01_Si_02_Si.TabStop = True
+        Me.Radio_P47_01_Si_02_Si.Tag = "1"
+        Me.Radio_P47_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P47_01_Si_02_No
+        'Radio_P47_01_Si_02_No
         '
-        Me.Quavirix_P47_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_02_No.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P47_01_Si_02_No.Name = "Quavirix_P47_01_Si_02_No"
-        Me.Quavirix_P47_01_Si_02_No.sAdvertencia = "Control_advertencia_P47_02"
-        Me.Quavirix_P47_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P47_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P47_01_Si_02_No.Text = "No"
+        Me.Radio_P47_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_02_No.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P47_01_Si_02_No.Name = "Radio_P47_01_Si_02_No"
+        Me.Radio_P47_01_Si_02_No.sAdvertencia = "Control_advertencia_P47_02"
+        Me.Radio_P47_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_Si_02_No.TabIndex = 2
+        Me.Radio_P47_01_Si_02_No.Tag = "2"
+        Me.Radio_P47_01_Si_02_No.Text = "No"
         '
         'TPanel_P47_01_01
         '
@@ -649,8 +649,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb467.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb467.Controls.Add(Me.Control_advertencia_P47_01)
         Me.Groupb467.Controls.Add(Me.Label443)
-        Me.Groupb467.Controls.Add(Me.Quavirix_P47_01_Si_01_Si)
-        Me.Groupb467.Controls.Add(Me.Quavirix_P47_01_Si_01_No)
+        Me.Groupb467.Controls.Add(Me.Radio_P47_01_Si_01_Si)
+        Me.Groupb467.Controls.Add(Me.Radio_P47_01_Si_01_No)
         Me.Groupb467.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb467.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb467.Name = "Groupb467"
@@ -681,32 +681,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label443.Text = "¿Para la formación del canalón se disponen elementos de protección prefabricados " & _
             "o realizados in situ?"
         '
-        'Quavirix_P47_01_Si_01_Si
+        'Radio_P47_01_Si_01_Si
         '
-        Me.Quavirix_P47_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_01_Si.Checked = True
-        Me.Quavirix_P47_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_01_Si.Location = New System.Drawing.Point(16, 40)
-        Me.Quavirix_P47_01_Si_01_Si.Name = "Quavirix_P47_01_Si_01_Si"
-        Me.Quavirix_P47_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P47_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P47_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P47_01_Si_01_Si.Text = "Si"
+        Me.Radio_P47_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_01_Si.Checked = True
+        Me.Radio_P47_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_01_Si.Location = New System.Drawing.Point(16, 40)
+        Me.Radio_P47_01_Si_01_Si.Name = "Radio_P47_01_Si_01_Si"
+        Me.Radio_P47_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P47_01_Si_01_Si.TabStop = True
+        Me.Radio_P47_01_Si_01_Si.Tag = "1"
+        Me.Radio_P47_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P47_01_Si_01_No
+        'Radio_P47_01_Si_01_No
         '
-        Me.Quavirix_P47_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si_01_No.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P47_01_Si_01_No.Name = "Quavirix_P47_01_Si_01_No"
-        Me.Quavirix_P47_01_Si_01_No.sAdvertencia = "Control_advertencia_P47_01"
-        Me.Quavirix_P47_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P47_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P47_01_Si_01_No.Text = "No"
+        Me.Radio_P47_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si_01_No.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P47_01_Si_01_No.Name = "Radio_P47_01_Si_01_No"
+        Me.Radio_P47_01_Si_01_No.sAdvertencia = "Control_advertencia_P47_01"
+        Me.Radio_P47_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_Si_01_No.TabIndex = 2
+        Me.Radio_P47_01_Si_01_No.Tag = "2"
+        Me.Radio_P47_01_Si_01_No.Text = "No"
         '
         'TPanel_P47_01
         '
@@ -730,8 +730,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb468.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb468.Controls.Add(Me.Label444)
-        Me.Groupb468.Controls.Add(Me.Quavirix_P47_01_Si)
-        Me.Groupb468.Controls.Add(Me.Quavirix_P47_01_No)
+        Me.Groupb468.Controls.Add(Me.Radio_P47_01_Si)
+        Me.Groupb468.Controls.Add(Me.Radio_P47_01_No)
         Me.Groupb468.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb468.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb468.Name = "Groupb468"

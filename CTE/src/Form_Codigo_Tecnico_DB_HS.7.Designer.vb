@@ -2,13 +2,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Groupb_P61_03 As controles.Groupb
-    Friend WithEvents Quavirix_P61_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P61_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P61_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P61_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P61_01 As controles.control_advertencia
     Friend WithEvents TPanel_P61_01 As controles.TransPanel
     Friend WithEvents Groupb_P61_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P61_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P61_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P61_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P61_01_No As controles.control_radio_flat
     Friend WithEvents Label_P61_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P61_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P61_01_02 As controles.Groupb
@@ -26,14 +26,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P60_01 As controles.Groupb
     Friend WithEvents Groupb_P60_02 As controles.Groupb
     Friend WithEvents Groupb_P60_03 As controles.Groupb
-    Friend WithEvents Quavirix_P60_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P60_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P60_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P60_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P60_01 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS_60 As System.Windows.Forms.Panel
     Friend WithEvents TPanel_P60_01 As controles.TransPanel
     Friend WithEvents Groupb_P60_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P60_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P60_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P60_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P60_01_No As controles.control_radio_flat
     Friend WithEvents Label_P60_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P60_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P60_01_02 As controles.Groupb
@@ -59,20 +59,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P59_03 As controles.Groupb
     Friend WithEvents TPanel_P59_01 As controles.TransPanel
     Friend WithEvents Groupb_P59_04 As controles.Groupb
-    Friend WithEvents Quavirix_P59_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P59_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_No As controles.control_radio_flat
     Friend WithEvents Label_P59_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P59_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P59_05 As controles.Groupb
     Friend WithEvents Control_advertencia_P59_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P59_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P59_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P59_03 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P57_02 As controles.Groupb
     Friend WithEvents Control_advertencia_P57_01 As controles.control_advertencia
     Friend WithEvents Groupb_P57_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P57_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_No As controles.control_radio_flat
     Friend WithEvents Label_P57_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P57_01 As System.Windows.Forms.Label
 End Class

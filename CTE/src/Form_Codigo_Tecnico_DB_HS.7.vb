@@ -23,8 +23,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb419.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb419.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb419.Controls.Add(Me.TPanel_P40_01_02_01)
-        Me.Groupb419.Controls.Add(Me.Quavirix_P40_01_Si_02_Si)
-        Me.Groupb419.Controls.Add(Me.Quavirix_P40_01_Si_02_No)
+        Me.Groupb419.Controls.Add(Me.Radio_P40_01_Si_02_Si)
+        Me.Groupb419.Controls.Add(Me.Radio_P40_01_Si_02_No)
         Me.Groupb419.Controls.Add(Me.Label407)
         Me.Groupb419.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb419.Location = New System.Drawing.Point(-1, -8)
@@ -60,8 +60,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb420.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb420.Controls.Add(Me.Control_advertencia_P40_02)
         Me.Groupb420.Controls.Add(Me.Label406)
-        Me.Groupb420.Controls.Add(Me.Quavirix_P40_01_Si_02_Si_01_Si)
-        Me.Groupb420.Controls.Add(Me.Quavirix_P40_01_Si_02_Si_01_No)
+        Me.Groupb420.Controls.Add(Me.Radio_P40_01_Si_02_Si_01_Si)
+        Me.Groupb420.Controls.Add(Me.Radio_P40_01_Si_02_Si_01_No)
         Me.Groupb420.Controls.Add(Me.Label409)
         Me.Groupb420.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb420.Location = New System.Drawing.Point(-1, -8)
@@ -93,34 +93,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label406.Text = "Cuando el tejado sea de pizarra o de teja, para evitar la filtración de agua a tr" & _
         "avés de la unión de la primera hilada del tejado y el alero."
         '
-        'Quavirix_P40_01_Si_02_Si_01_Si
+        'Radio_P40_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 138)
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.Name = "Quavirix_P40_01_Si_02_Si_01_Si"
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P40_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P40_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P40_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P40_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 138)
+        Me.Radio_P40_01_Si_02_Si_01_Si.Name = "Radio_P40_01_Si_02_Si_01_Si"
+        Me.Radio_P40_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P40_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P40_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P40_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P40_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P40_01_Si_02_Si_01_No
+        'Radio_P40_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P40_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P40_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P40_01_Si_02_Si_01_No.Name = "Quavirix_P40_01_Si_02_Si_01_No"
-        Me.Quavirix_P40_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P40_02"
-        Me.Quavirix_P40_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P40_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P40_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P40_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P40_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P40_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P40_01_Si_02_Si_01_No.Name = "Radio_P40_01_Si_02_Si_01_No"
+        Me.Radio_P40_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P40_02"
+        Me.Radio_P40_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P40_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P40_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P40_01_Si_02_Si_01_No.Text = "No"
         '
         'Label409
         '
@@ -133,33 +133,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         "da de tal manera que tengan la misma pendiente que las de las siguientes, o bien" & _
         " se adoptará cualquier otra solución que produzca el mismo efecto?"
         '
-        'Quavirix_P40_01_Si_02_Si
+        'Radio_P40_01_Si_02_Si
         '
-        Me.Quavirix_P40_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P40_01_Si_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P40_01_Si_02_Si.Name = "Quavirix_P40_01_Si_02_Si"
-        Me.Quavirix_P40_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P40_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P40_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P40_01_Si_02_Si.Text = "Si"
+        Me.Radio_P40_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P40_01_Si_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P40_01_Si_02_Si.Name = "Radio_P40_01_Si_02_Si"
+        Me.Radio_P40_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P40_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P40_01_Si_02_Si.Tag = "1"
+        Me.Radio_P40_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P40_01_Si_02_No
+        'Radio_P40_01_Si_02_No
         '
-        Me.Quavirix_P40_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si_02_No.Checked = True
-        Me.Quavirix_P40_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P40_01_Si_02_No.Location = New System.Drawing.Point(16, 228)
-        Me.Quavirix_P40_01_Si_02_No.Name = "Quavirix_P40_01_Si_02_No"
-        Me.Quavirix_P40_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P40_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P40_01_Si_02_No.TabStop = True
-        Me.Quavirix_P40_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P40_01_Si_02_No.Text = "No"
+        Me.Radio_P40_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si_02_No.Checked = True
+        Me.Radio_P40_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P40_01_Si_02_No.Location = New System.Drawing.Point(16, 228)
+        Me.Radio_P40_01_Si_02_No.Name = "Radio_P40_01_Si_02_No"
+        Me.Radio_P40_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P40_01_Si_02_No.TabIndex = 1
+        Me.Radio_P40_01_Si_02_No.TabStop = True
+        Me.Radio_P40_01_Si_02_No.Tag = "2"
+        Me.Radio_P40_01_Si_02_No.Text = "No"
         '
         'Label407
         '
@@ -196,8 +196,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb421.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb421.Controls.Add(Me.Control_advertencia_P40_01)
         Me.Groupb421.Controls.Add(Me.Label408)
-        Me.Groupb421.Controls.Add(Me.Quavirix_P40_01_Si_01_Si)
-        Me.Groupb421.Controls.Add(Me.Quavirix_P40_01_Si_01_No)
+        Me.Groupb421.Controls.Add(Me.Radio_P40_01_Si_01_Si)
+        Me.Groupb421.Controls.Add(Me.Radio_P40_01_Si_01_No)
         Me.Groupb421.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb421.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb421.Name = "Groupb421"
@@ -228,32 +228,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label408.Text = "¿Las piezas del tejado sobresalen 5 cm como mínimo y media pieza como máximo del " & _
         "soporte que conforma el alero?"
         '
-        'Quavirix_P40_01_Si_01_Si
+        'Radio_P40_01_Si_01_Si
         '
-        Me.Quavirix_P40_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si_01_Si.Checked = True
-        Me.Quavirix_P40_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P40_01_Si_01_Si.Name = "Quavirix_P40_01_Si_01_Si"
-        Me.Quavirix_P40_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P40_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P40_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P40_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P40_01_Si_01_Si.Text = "Si"
+        Me.Radio_P40_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si_01_Si.Checked = True
+        Me.Radio_P40_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P40_01_Si_01_Si.Name = "Radio_P40_01_Si_01_Si"
+        Me.Radio_P40_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P40_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P40_01_Si_01_Si.TabStop = True
+        Me.Radio_P40_01_Si_01_Si.Tag = "1"
+        Me.Radio_P40_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P40_01_Si_01_No
+        'Radio_P40_01_Si_01_No
         '
-        Me.Quavirix_P40_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P40_01_Si_01_No.Name = "Quavirix_P40_01_Si_01_No"
-        Me.Quavirix_P40_01_Si_01_No.sAdvertencia = "Control_advertencia_P40_01"
-        Me.Quavirix_P40_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P40_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P40_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P40_01_Si_01_No.Text = "No"
+        Me.Radio_P40_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P40_01_Si_01_No.Name = "Radio_P40_01_Si_01_No"
+        Me.Radio_P40_01_Si_01_No.sAdvertencia = "Control_advertencia_P40_01"
+        Me.Radio_P40_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P40_01_Si_01_No.TabIndex = 2
+        Me.Radio_P40_01_Si_01_No.Tag = "2"
+        Me.Radio_P40_01_Si_01_No.Text = "No"
         '
         'TPanel_P40_01
         '
@@ -277,8 +277,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb423.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb423.Controls.Add(Me.Label410)
-        Me.Groupb423.Controls.Add(Me.Quavirix_P40_01_Si)
-        Me.Groupb423.Controls.Add(Me.Quavirix_P40_01_No)
+        Me.Groupb423.Controls.Add(Me.Radio_P40_01_Si)
+        Me.Groupb423.Controls.Add(Me.Radio_P40_01_No)
         Me.Groupb423.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb423.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb423.Name = "Groupb423"
@@ -296,31 +296,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label410.TabIndex = 0
         Me.Label410.Text = "¿En la cubierta inclinada del proyecto existen aleros? (apartado 2.4.4.2.2)"
         '
-        'Quavirix_P40_01_Si
+        'Radio_P40_01_Si
         '
-        Me.Quavirix_P40_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P40_01_Si.Name = "Quavirix_P40_01_Si"
-        Me.Quavirix_P40_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P40_01_Si.TabIndex = 3
-        Me.Quavirix_P40_01_Si.Tag = "1"
-        Me.Quavirix_P40_01_Si.Text = "Si"
+        Me.Radio_P40_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P40_01_Si.Name = "Radio_P40_01_Si"
+        Me.Radio_P40_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P40_01_Si.TabIndex = 3
+        Me.Radio_P40_01_Si.Tag = "1"
+        Me.Radio_P40_01_Si.Text = "Si"
         '
-        'Quavirix_P40_01_No
+        'Radio_P40_01_No
         '
-        Me.Quavirix_P40_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_No.Checked = True
-        Me.Quavirix_P40_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P40_01_No.Name = "Quavirix_P40_01_No"
-        Me.Quavirix_P40_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P40_01_No.TabIndex = 2
-        Me.Quavirix_P40_01_No.TabStop = True
-        Me.Quavirix_P40_01_No.Tag = "2"
-        Me.Quavirix_P40_01_No.Text = "No"
+        Me.Radio_P40_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_No.Checked = True
+        Me.Radio_P40_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P40_01_No.Name = "Radio_P40_01_No"
+        Me.Radio_P40_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P40_01_No.TabIndex = 2
+        Me.Radio_P40_01_No.TabStop = True
+        Me.Radio_P40_01_No.Tag = "2"
+        Me.Radio_P40_01_No.Text = "No"
         '
         'Panel_DB_HS_41
         '
@@ -556,8 +556,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb429.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb429.Controls.Add(Me.Label418)
-        Me.Groupb429.Controls.Add(Me.Quavirix_P41_01_Si)
-        Me.Groupb429.Controls.Add(Me.Quavirix_P41_01_No)
+        Me.Groupb429.Controls.Add(Me.Radio_P41_01_Si)
+        Me.Groupb429.Controls.Add(Me.Radio_P41_01_No)
         Me.Groupb429.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb429.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb429.Name = "Groupb429"
@@ -576,31 +576,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label418.Text = "¿En la cubierta inclinada del proyecto existe algún borde lateral? (apartado 2.4." & _
         "4.2.3)"
         '
-        'Quavirix_P41_01_Si
+        'Radio_P41_01_Si
         '
-        Me.Quavirix_P41_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P41_01_Si.Name = "Quavirix_P41_01_Si"
-        Me.Quavirix_P41_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P41_01_Si.TabIndex = 3
-        Me.Quavirix_P41_01_Si.Tag = "1"
-        Me.Quavirix_P41_01_Si.Text = "Si"
+        Me.Radio_P41_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P41_01_Si.Name = "Radio_P41_01_Si"
+        Me.Radio_P41_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P41_01_Si.TabIndex = 3
+        Me.Radio_P41_01_Si.Tag = "1"
+        Me.Radio_P41_01_Si.Text = "Si"
         '
-        'Quavirix_P41_01_No
+        'Radio_P41_01_No
         '
-        Me.Quavirix_P41_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_01_No.Checked = True
-        Me.Quavirix_P41_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P41_01_No.Name = "Quavirix_P41_01_No"
-        Me.Quavirix_P41_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P41_01_No.TabIndex = 2
-        Me.Quavirix_P41_01_No.TabStop = True
-        Me.Quavirix_P41_01_No.Tag = "2"
-        Me.Quavirix_P41_01_No.Text = "No"
+        Me.Radio_P41_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_01_No.Checked = True
+        Me.Radio_P41_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P41_01_No.Name = "Radio_P41_01_No"
+        Me.Radio_P41_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P41_01_No.TabIndex = 2
+        Me.Radio_P41_01_No.TabStop = True
+        Me.Radio_P41_01_No.Tag = "2"
+        Me.Radio_P41_01_No.Text = "No"
         '
         'Panel_DB_HS_42
         '
@@ -694,8 +694,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb433.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb433.Controls.Add(Me.Control_advertencia_P42_03)
         Me.Groupb433.Controls.Add(Me.Label417)
-        Me.Groupb433.Controls.Add(Me.Quavirix_P42_01_Si_03_Si)
-        Me.Groupb433.Controls.Add(Me.Quavirix_P42_01_Si_03_No)
+        Me.Groupb433.Controls.Add(Me.Radio_P42_01_Si_03_Si)
+        Me.Groupb433.Controls.Add(Me.Radio_P42_01_Si_03_No)
         Me.Groupb433.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb433.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb433.Name = "Groupb433"
@@ -726,23 +726,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label417.Text = "¿La separación entre las piezas del tejado de los dos faldones será 20 cm como mí" & _
         "nimo?"
         '
-        'Quavirix_P42_01_Si_03_Si
+        'Radio_P42_01_Si_03_Si
         '
-        Me.Quavirix_P42_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_Si_03_Si.Checked = True
-        Me.Quavirix_P42_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P42_01_Si_03_Si.Name = "Quavirix_P42_01_Si_03_Si"
-        Me.Quavirix_P42_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_Si_03_Si.TabIndex = 3
-        Me.Quavirix_P42_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P42_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P42_01_Si_03_Si.Text = "Si"
+        Me.Radio_P42_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si_03_Si.Checked = True
+        Me.Radio_P42_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P42_01_Si_03_Si.Name = "Radio_P42_01_Si_03_Si"
+        Me.Radio_P42_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_Si_03_Si.TabIndex = 3
+        Me.Radio_P42_01_Si_03_Si.TabStop = True
+        Me.Radio_P42_01_Si_03_Si.Tag = "1"
+        Me.Radio_P42_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P42_01_Si_03_No
+        'Radio_P42_01_Si_03_No
         '
-        Me.Quavirix_P42_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
     End Sub
 End Class

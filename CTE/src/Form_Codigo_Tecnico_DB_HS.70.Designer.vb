@@ -23,31 +23,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label444.TabIndex = 0
         Me.Label444.Text = "¿En el proyecto existen canalones en cubiertas inclinadas? (apartado 2.4.4.2.9)"
         '
-        'Quavirix_P47_01_Si
+        'Radio_P47_01_Si
         '
-        Me.Quavirix_P47_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_Si.Location = New System.Drawing.Point(16, 40)
-        Me.Quavirix_P47_01_Si.Name = "Quavirix_P47_01_Si"
-        Me.Quavirix_P47_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_Si.TabIndex = 3
-        Me.Quavirix_P47_01_Si.Tag = "1"
-        Me.Quavirix_P47_01_Si.Text = "Si"
+        Me.Radio_P47_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_Si.Location = New System.Drawing.Point(16, 40)
+        Me.Radio_P47_01_Si.Name = "Radio_P47_01_Si"
+        Me.Radio_P47_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_Si.TabIndex = 3
+        Me.Radio_P47_01_Si.Tag = "1"
+        Me.Radio_P47_01_Si.Text = "Si"
         '
-        'Quavirix_P47_01_No
+        'Radio_P47_01_No
         '
-        Me.Quavirix_P47_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P47_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P47_01_No.Checked = True
-        Me.Quavirix_P47_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P47_01_No.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P47_01_No.Name = "Quavirix_P47_01_No"
-        Me.Quavirix_P47_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P47_01_No.TabIndex = 2
-        Me.Quavirix_P47_01_No.TabStop = True
-        Me.Quavirix_P47_01_No.Tag = "2"
-        Me.Quavirix_P47_01_No.Text = "No"
+        Me.Radio_P47_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P47_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P47_01_No.Checked = True
+        Me.Radio_P47_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P47_01_No.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P47_01_No.Name = "Radio_P47_01_No"
+        Me.Radio_P47_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P47_01_No.TabIndex = 2
+        Me.Radio_P47_01_No.TabStop = True
+        Me.Radio_P47_01_No.Tag = "2"
+        Me.Radio_P47_01_No.Text = "No"
         '
         'Panel_DB_HS_48
         '
@@ -168,8 +168,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb476.BorderColor = System.Drawing.Color.Black
         Me.Groupb476.Controls.Add(Me.Label462)
-        Me.Groupb476.Controls.Add(Me.Quavirix_P48_01_Si)
-        Me.Groupb476.Controls.Add(Me.Quavirix_P48_01_No)
+        Me.Groupb476.Controls.Add(Me.Radio_P48_01_Si)
+        Me.Groupb476.Controls.Add(Me.Radio_P48_01_No)
         Me.Groupb476.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb476.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb476.Name = "Groupb476"
@@ -187,31 +187,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label462.TabIndex = 0
         Me.Label462.Text = "¿Existen canalones situados junto a un paramento vertical?"
         '
-        'Quavirix_P48_01_Si
+        'Radio_P48_01_Si
         '
-        Me.Quavirix_P48_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P48_01_Si.Name = "Quavirix_P48_01_Si"
-        Me.Quavirix_P48_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P48_01_Si.TabIndex = 3
-        Me.Quavirix_P48_01_Si.Tag = "1"
-        Me.Quavirix_P48_01_Si.Text = "Si"
+        Me.Radio_P48_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P48_01_Si.Name = "Radio_P48_01_Si"
+        Me.Radio_P48_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P48_01_Si.TabIndex = 3
+        Me.Radio_P48_01_Si.Tag = "1"
+        Me.Radio_P48_01_Si.Text = "Si"
         '
-        'Quavirix_P48_01_No
+        'Radio_P48_01_No
         '
-        Me.Quavirix_P48_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_No.Checked = True
-        Me.Quavirix_P48_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P48_01_No.Name = "Quavirix_P48_01_No"
-        Me.Quavirix_P48_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P48_01_No.TabIndex = 2
-        Me.Quavirix_P48_01_No.TabStop = True
-        Me.Quavirix_P48_01_No.Tag = "2"
-        Me.Quavirix_P48_01_No.Text = "No"
+        Me.Radio_P48_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_No.Checked = True
+        Me.Radio_P48_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P48_01_No.Name = "Radio_P48_01_No"
+        Me.Radio_P48_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P48_01_No.TabIndex = 2
+        Me.Radio_P48_01_No.TabStop = True
+        Me.Radio_P48_01_No.Tag = "2"
+        Me.Radio_P48_01_No.Text = "No"
         '
         'TPanel_P48_01_01
         '
@@ -244,8 +244,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb475.Controls.Add(Me.Label458)
         Me.Groupb475.Controls.Add(Me.Label460)
         Me.Groupb475.Controls.Add(Me.Label461)
-        Me.Groupb475.Controls.Add(Me.Quavirix_P48_01_Si_01_Si)
-        Me.Groupb475.Controls.Add(Me.Quavirix_P48_01_Si_1_No)
+        Me.Groupb475.Controls.Add(Me.Radio_P48_01_Si_01_Si)
+        Me.Groupb475.Controls.Add(Me.Radio_P48_01_Si_1_No)
         Me.Groupb475.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb475.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb475.Name = "Groupb475"
@@ -336,34 +336,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label461.TabIndex = 73
         Me.Label461.Text = "Se cumplen estos criterios:"
         '
-        'Quavirix_P48_01_Si_01_Si
+        'Radio_P48_01_Si_01_Si
         '
-        Me.Quavirix_P48_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_Si_01_Si.Checked = True
-        Me.Quavirix_P48_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_01_Si_01_Si.Location = New System.Drawing.Point(16, 308)
-        Me.Quavirix_P48_01_Si_01_Si.Name = "Quavirix_P48_01_Si_01_Si"
-        Me.Quavirix_P48_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P48_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P48_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P48_01_Si_01_Si.Text = "Si"
+        Me.Radio_P48_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_Si_01_Si.Checked = True
+        Me.Radio_P48_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_01_Si_01_Si.Location = New System.Drawing.Point(16, 308)
+        Me.Radio_P48_01_Si_01_Si.Name = "Radio_P48_01_Si_01_Si"
+        Me.Radio_P48_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P48_01_Si_01_Si.TabStop = True
+        Me.Radio_P48_01_Si_01_Si.Tag = "1"
+        Me.Radio_P48_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P48_01_Si_1_No
+        'Radio_P48_01_Si_1_No
         '
-        Me.Quavirix_P48_01_Si_1_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_Si_1_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_Si_1_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_Si_1_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_01_Si_1_No.Location = New System.Drawing.Point(16, 324)
-        Me.Quavirix_P48_01_Si_1_No.Name = "Quavirix_P48_01_Si_1_No"
-        Me.Quavirix_P48_01_Si_1_No.sAdvertencia = "Control_advertencia_P48_01"
-        Me.Quavirix_P48_01_Si_1_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_01_Si_1_No.TabIndex = 1
-        Me.Quavirix_P48_01_Si_1_No.Tag = "2"
-        Me.Quavirix_P48_01_Si_1_No.Text = "No"
+        Me.Radio_P48_01_Si_1_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_Si_1_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_Si_1_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_Si_1_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_01_Si_1_No.Location = New System.Drawing.Point(16, 324)
+        Me.Radio_P48_01_Si_1_No.Name = "Radio_P48_01_Si_1_No"
+        Me.Radio_P48_01_Si_1_No.sAdvertencia = "Control_advertencia_P48_01"
+        Me.Radio_P48_01_Si_1_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_01_Si_1_No.TabIndex = 1
+        Me.Radio_P48_01_Si_1_No.Tag = "2"
+        Me.Radio_P48_01_Si_1_No.Text = "No"
         '
         'Lbl_info_sig_ant
         '

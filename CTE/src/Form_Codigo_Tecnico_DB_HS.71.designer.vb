@@ -8,13 +8,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb480 As controles.Groupb
     Friend WithEvents Control_advertencia_P49_01 As controles.control_advertencia
     Friend WithEvents Label450 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P49_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P49_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P49_01 As controles.TransPanel
     Friend WithEvents Groupb482 As controles.Groupb
     Friend WithEvents Label452 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P49_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P49_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_No As controles.control_radio_flat
     Private Sub inicio_Panel_DB_HS_49()
         Me.Panel_DB_HS_49 = New System.Windows.Forms.Panel()
         Me.Label449 = New System.Windows.Forms.Label()
@@ -25,13 +25,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb480 = New controles.Groupb()
         Me.Control_advertencia_P49_01 = New controles.control_advertencia()
         Me.Label450 = New System.Windows.Forms.Label()
-        Me.Quavirix_P49_01_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P49_01_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P49_01_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P49_01_Si_01_No = New controles.control_radio_flat()
         Me.TPanel_P49_01 = New controles.TransPanel(Me.components)
         Me.Groupb482 = New controles.Groupb()
         Me.Label452 = New System.Windows.Forms.Label()
-        Me.Quavirix_P49_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P49_01_No = New controles.control_radio_flat()
+        Me.Radio_P49_01_Si = New controles.control_radio_flat()
+        Me.Radio_P49_01_No = New controles.control_radio_flat()
         Me.Panel_DB_HS_49.BackColor = System.Drawing.Color.White
         Me.Panel_DB_HS_49.Controls.Add(Me.Label449)
         Me.Panel_DB_HS_49.Controls.Add(Me.Groupb477)
@@ -120,8 +120,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb480.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb480.Controls.Add(Me.Control_advertencia_P49_01)
         Me.Groupb480.Controls.Add(Me.Label450)
-        Me.Groupb480.Controls.Add(Me.Quavirix_P49_01_Si_01_Si)
-        Me.Groupb480.Controls.Add(Me.Quavirix_P49_01_Si_01_No)
+        Me.Groupb480.Controls.Add(Me.Radio_P49_01_Si_01_Si)
+        Me.Groupb480.Controls.Add(Me.Radio_P49_01_Si_01_No)
         Me.Groupb480.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb480.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb480.Name = "Groupb480"
@@ -155,32 +155,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
             "analón sea de 20 cm como mínimo y el ala inferior del canalón irá por encima de " & _
             "las piezas del tejado?"
         '
-        'Quavirix_P49_01_Si_01_Si
+        'Radio_P49_01_Si_01_Si
         '
-        Me.Quavirix_P49_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_Si_01_Si.Checked = True
-        Me.Quavirix_P49_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_Si_01_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P49_01_Si_01_Si.Name = "Quavirix_P49_01_Si_01_Si"
-        Me.Quavirix_P49_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P49_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P49_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P49_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P49_01_Si_01_Si.Text = "Si"
+        Me.Radio_P49_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_Si_01_Si.Checked = True
+        Me.Radio_P49_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_Si_01_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P49_01_Si_01_Si.Name = "Radio_P49_01_Si_01_Si"
+        Me.Radio_P49_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P49_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P49_01_Si_01_Si.TabStop = True
+        Me.Radio_P49_01_Si_01_Si.Tag = "1"
+        Me.Radio_P49_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P49_01_Si_01_No
+        'Radio_P49_01_Si_01_No
         '
-        Me.Quavirix_P49_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_Si_01_No.Location = New System.Drawing.Point(16, 122)
-        Me.Quavirix_P49_01_Si_01_No.Name = "Quavirix_P49_01_Si_01_No"
-        Me.Quavirix_P49_01_Si_01_No.sAdvertencia = "Control_advertencia_P49_01"
-        Me.Quavirix_P49_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P49_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P49_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P49_01_Si_01_No.Text = "No"
+        Me.Radio_P49_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_Si_01_No.Location = New System.Drawing.Point(16, 122)
+        Me.Radio_P49_01_Si_01_No.Name = "Radio_P49_01_Si_01_No"
+        Me.Radio_P49_01_Si_01_No.sAdvertencia = "Control_advertencia_P49_01"
+        Me.Radio_P49_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P49_01_Si_01_No.TabIndex = 2
+        Me.Radio_P49_01_Si_01_No.Tag = "2"
+        Me.Radio_P49_01_Si_01_No.Text = "No"
         '
         'TPanel_P49_01
         '
@@ -204,8 +204,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb482.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb482.Controls.Add(Me.Label452)
-        Me.Groupb482.Controls.Add(Me.Quavirix_P49_01_Si)
-        Me.Groupb482.Controls.Add(Me.Quavirix_P49_01_No)
+        Me.Groupb482.Controls.Add(Me.Radio_P49_01_Si)
+        Me.Groupb482.Controls.Add(Me.Radio_P49_01_No)
         Me.Groupb482.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb482.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb482.Name = "Groupb482"
@@ -223,32 +223,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Label452.TabIndex = 0
         Me.Label452.Text = "¿Existen canalones situados en una zona intermedia del faldón?"
         '
-        'Quavirix_P49_01_Si
+        'Radio_P49_01_Si
         '
-        Me.Quavirix_P49_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P49_01_Si.Name = "Quavirix_P49_01_Si"
-        Me.Quavirix_P49_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P49_01_Si.TabIndex = 3
-        Me.Quavirix_P49_01_Si.sPanel = "TPanel_P49_01_01"
-        Me.Quavirix_P49_01_Si.Tag = "1"
-        Me.Quavirix_P49_01_Si.Text = "Si"
+        Me.Radio_P49_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P49_01_Si.Name = "Radio_P49_01_Si"
+        Me.Radio_P49_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P49_01_Si.TabIndex = 3
+        Me.Radio_P49_01_Si.sPanel = "TPanel_P49_01_01"
+        Me.Radio_P49_01_Si.Tag = "1"
+        Me.Radio_P49_01_Si.Text = "Si"
         '
-        'Quavirix_P49_01_No
+        'Radio_P49_01_No
         '
-        Me.Quavirix_P49_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_No.Checked = True
-        Me.Quavirix_P49_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_No.Location = New System.Drawing.Point(16, 122)
-        Me.Quavirix_P49_01_No.Name = "Quavirix_P49_01_No"
-        Me.Quavirix_P49_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P49_01_No.TabIndex = 2
-        Me.Quavirix_P49_01_No.TabStop = True
-        Me.Quavirix_P49_01_No.Tag = "2"
-        Me.Quavirix_P49_01_No.Text = "No"
+        Me.Radio_P49_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_No.Checked = True
+        Me.Radio_P49_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_No.Location = New System.Drawing.Point(16, 122)
+        Me.Radio_P49_01_No.Name = "Radio_P49_01_No"
+        Me.Radio_P49_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P49_01_No.TabIndex = 2
+        Me.Radio_P49_01_No.TabStop = True
+        Me.Radio_P49_01_No.Tag = "2"
+        Me.Radio_P49_01_No.Text = "No"
         '
         'Form_Codigo_Tecnico_DB_HS
         '

@@ -13,25 +13,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P52_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P52_03 = New controles.Groupb
         Me.Control_advertencia_P52_01 = New controles.control_advertencia
-        Me.Quavirix_P52_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P52_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P52_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P52_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P52_03 = New System.Windows.Forms.Label
         Me.TPanel_P52_02 = New controles.TransPanel(Me.components)
         Me.Groupb_P52_04 = New controles.Groupb
-        Me.Quavirix_P52_01_Si_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P52_01_Si_02_No = New controles.control_radio_flat
+        Me.Radio_P52_01_Si_02_Si = New controles.control_radio_flat
+        Me.Radio_P52_01_Si_02_No = New controles.control_radio_flat
         Me.Label_P52_04 = New System.Windows.Forms.Label
         Me.TPanel_P52_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P52_05 = New controles.Groupb
         Me.Label_P52_05 = New System.Windows.Forms.Label
-        Me.Quavirix_P52_01_Si_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P52_01_Si_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P52_01_Si_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P52_01_Si_02_Si_01_No = New controles.control_radio_flat
         Me.Control_advertencia_P52_02 = New controles.control_advertencia
         Me.TPanel_P52_03 = New controles.TransPanel(Me.components)
         Me.Pctb_P52_01 = New System.Windows.Forms.PictureBox
         Me.Groupb_P52_01_01 = New controles.Groupb
-        Me.Quavirix_P52_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P52_01_No = New controles.control_radio_flat
+        Me.Radio_P52_01_Si = New controles.control_radio_flat
+        Me.Radio_P52_01_No = New controles.control_radio_flat
         Me.Label_P52_02 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_52.SuspendLayout()
         Me.Groupb_P52_01.SuspendLayout()
@@ -109,8 +109,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P52_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P52_03.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P52_03.Controls.Add(Me.Control_advertencia_P52_01)
-        Me.Groupb_P52_03.Controls.Add(Me.Quavirix_P52_01_Si_01_Si)
-        Me.Groupb_P52_03.Controls.Add(Me.Quavirix_P52_01_Si_01_No)
+        Me.Groupb_P52_03.Controls.Add(Me.Radio_P52_01_Si_01_Si)
+        Me.Groupb_P52_03.Controls.Add(Me.Radio_P52_01_Si_01_No)
         Me.Groupb_P52_03.Controls.Add(Me.Label_P52_03)
         Me.Groupb_P52_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P52_03.Location = New System.Drawing.Point(-1, -8)
@@ -132,34 +132,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P52_01.TabIndex = 74
         Me.Control_advertencia_P52_01.Visible = False
         '
-        'Quavirix_P52_01_Si_01_Si
+        'Radio_P52_01_Si_01_Si
         '
-        Me.Quavirix_P52_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si_01_Si.Checked = True
-        Me.Quavirix_P52_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P52_01_Si_01_Si.Name = "Quavirix_P52_01_Si_01_Si"
-        Me.Quavirix_P52_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P52_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P52_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P52_01_Si_01_Si.Text = "Si"
+        Me.Radio_P52_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si_01_Si.Checked = True
+        Me.Radio_P52_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P52_01_Si_01_Si.Name = "Radio_P52_01_Si_01_Si"
+        Me.Radio_P52_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P52_01_Si_01_Si.TabStop = True
+        Me.Radio_P52_01_Si_01_Si.Tag = "1"
+        Me.Radio_P52_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P52_01_Si_01_No
+        'Radio_P52_01_Si_01_No
         '
-        Me.Quavirix_P52_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si_01_No.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P52_01_Si_01_No.Name = "Quavirix_P52_01_Si_01_No"
-        Me.Quavirix_P52_01_Si_01_No.sAdvertencia = "Control_advertencia_P52_01"
-        Me.Quavirix_P52_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P52_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P52_01_Si_01_No.Text = "No"
+        Me.Radio_P52_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si_01_No.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P52_01_Si_01_No.Name = "Radio_P52_01_Si_01_No"
+        Me.Radio_P52_01_Si_01_No.sAdvertencia = "Control_advertencia_P52_01"
+        Me.Radio_P52_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si_01_No.TabIndex = 1
+        Me.Radio_P52_01_Si_01_No.Tag = "2"
+        Me.Radio_P52_01_Si_01_No.Text = "No"
         '
         'Label_P52_03
         '
@@ -195,8 +195,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P52_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P52_04.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P52_04.Controls.Add(Me.Quavirix_P52_01_Si_02_Si)
-        Me.Groupb_P52_04.Controls.Add(Me.Quavirix_P52_01_Si_02_No)
+        Me.Groupb_P52_04.Controls.Add(Me.Radio_P52_01_Si_02_Si)
+        Me.Groupb_P52_04.Controls.Add(Me.Radio_P52_01_Si_02_No)
         Me.Groupb_P52_04.Controls.Add(Me.Label_P52_04)
         Me.Groupb_P52_04.Controls.Add(Me.TPanel_P52_02_01)
         Me.Groupb_P52_04.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -207,34 +207,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P52_04.TabStop = False
         Me.Groupb_P52_04.Text = Nothing
         '
-        'Quavirix_P52_01_Si_02_Si
+        'Radio_P52_01_Si_02_Si
         '
-        Me.Quavirix_P52_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si_02_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P52_01_Si_02_Si.Name = "Quavirix_P52_01_Si_02_Si"
-        Me.Quavirix_P52_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P52_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P52_01_Si_02_Si.Text = "Si"
+        Me.Radio_P52_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si_02_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P52_01_Si_02_Si.Name = "Radio_P52_01_Si_02_Si"
+        Me.Radio_P52_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P52_01_Si_02_Si.Tag = "1"
+        Me.Radio_P52_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P52_01_Si_02_No
+        'Radio_P52_01_Si_02_No
         '
-        Me.Quavirix_P52_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si_02_No.Checked = True
-        Me.Quavirix_P52_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si_02_No.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P52_01_Si_02_No.Name = "Quavirix_P52_01_Si_02_No"
-        Me.Quavirix_P52_01_Si_02_No.sAdvertencia = "Control_advertencia_P33_01"
-        Me.Quavirix_P52_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P52_01_Si_02_No.TabStop = True
-        Me.Quavirix_P52_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P52_01_Si_02_No.Text = "No"
+        Me.Radio_P52_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si_02_No.Checked = True
+        Me.Radio_P52_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si_02_No.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P52_01_Si_02_No.Name = "Radio_P52_01_Si_02_No"
+        Me.Radio_P52_01_Si_02_No.sAdvertencia = "Control_advertencia_P33_01"
+        Me.Radio_P52_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si_02_No.TabIndex = 1
+        Me.Radio_P52_01_Si_02_No.TabStop = True
+        Me.Radio_P52_01_Si_02_No.Tag = "2"
+        Me.Radio_P52_01_Si_02_No.Text = "No"
         '
         'Label_P52_04
         '
@@ -271,8 +271,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P52_05.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P52_05.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P52_05.Controls.Add(Me.Label_P52_05)
-        Me.Groupb_P52_05.Controls.Add(Me.Quavirix_P52_01_Si_02_Si_01_Si)
-        Me.Groupb_P52_05.Controls.Add(Me.Quavirix_P52_01_Si_02_Si_01_No)
+        Me.Groupb_P52_05.Controls.Add(Me.Radio_P52_01_Si_02_Si_01_Si)
+        Me.Groupb_P52_05.Controls.Add(Me.Radio_P52_01_Si_02_Si_01_No)
         Me.Groupb_P52_05.Controls.Add(Me.Control_advertencia_P52_02)
         Me.Groupb_P52_05.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P52_05.Location = New System.Drawing.Point(-1, -8)
@@ -292,34 +292,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P52_05.Text = "¿El diámetro de los sumideros de las canaletas de recogida del agua en los muros " & _
             "parcialmente estancos será, como mínimo de 110 mm? (apartado 3.2.1)"
         '
-        'Quavirix_P52_01_Si_02_Si_01_Si
+        'Radio_P52_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.Name = "Quavirix_P52_01_Si_02_Si_01_Si"
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P52_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P52_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P52_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P52_01_Si_02_Si_01_Si.Name = "Radio_P52_01_Si_02_Si_01_Si"
+        Me.Radio_P52_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P52_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P52_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P52_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P52_01_Si_02_Si_01_No
+        'Radio_P52_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P52_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P52_01_Si_02_Si_01_No.Name = "Quavirix_P52_01_Si_02_Si_01_No"
-        Me.Quavirix_P52_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P52_02"
-        Me.Quavirix_P52_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P52_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P52_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P52_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P52_01_Si_02_Si_01_No.Name = "Radio_P52_01_Si_02_Si_01_No"
+        Me.Radio_P52_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P52_02"
+        Me.Radio_P52_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P52_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P52_01_Si_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P52_02
         '
@@ -367,8 +367,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P52_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P52_01_01.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P52_01_01.Controls.Add(Me.Quavirix_P52_01_Si)
-        Me.Groupb_P52_01_01.Controls.Add(Me.Quavirix_P52_01_No)
+        Me.Groupb_P52_01_01.Controls.Add(Me.Radio_P52_01_Si)
+        Me.Groupb_P52_01_01.Controls.Add(Me.Radio_P52_01_No)
         Me.Groupb_P52_01_01.Controls.Add(Me.Label_P52_02)
         Me.Groupb_P52_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P52_01_01.Location = New System.Drawing.Point(4, 20)
@@ -378,33 +378,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P52_01_01.TabStop = False
         Me.Groupb_P52_01_01.Text = Nothing
         '
-        'Quavirix_P52_01_Si
+        'Radio_P52_01_Si
         '
-        Me.Quavirix_P52_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P52_01_Si.Name = "Quavirix_P52_01_Si"
-        Me.Quavirix_P52_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si.TabIndex = 0
-        Me.Quavirix_P52_01_Si.Tag = "1"
-        Me.Quavirix_P52_01_Si.Text = "Si"
+        Me.Radio_P52_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P52_01_Si.Name = "Radio_P52_01_Si"
+        Me.Radio_P52_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si.TabIndex = 0
+        Me.Radio_P52_01_Si.Tag = "1"
+        Me.Radio_P52_01_Si.Text = "Si"
         '
-        'Quavirix_P52_01_No
+        'Radio_P52_01_No
         '
-        Me.Quavirix_P52_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_No.Checked = True
-        Me.Quavirix_P52_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_No.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P52_01_No.Name = "Quavirix_P52_01_No"
-        Me.Quavirix_P52_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_No.TabIndex = 1
-        Me.Quavirix_P52_01_No.TabStop = True
-        Me.Quavirix_P52_01_No.Tag = "2"
-        Me.Quavirix_P52_01_No.Text = "No"
+        Me.Radio_P52_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_No.Checked = True
+        Me.Radio_P52_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_No.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P52_01_No.Name = "Radio_P52_01_No"
+        Me.Radio_P52_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_No.TabIndex = 1
+        Me.Radio_P52_01_No.TabStop = True
+        Me.Radio_P52_01_No.Tag = "2"
+        Me.Radio_P52_01_No.Text = "No"
         '
         'Label_P52_02
         '

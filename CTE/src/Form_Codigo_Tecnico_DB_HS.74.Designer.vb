@@ -9,25 +9,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P56_02 = New controles.TransPanel(Me.components)
         Me.Groupb_P56_01_04 = New controles.Groupb
         Me.Control_interrogacion_P56_02 = New controles.Control_interrogacion
-        Me.Quavirix_P56_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P56_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P56_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P56_02_Si_01_No = New controles.control_radio_flat
         Me.Label_P56_11 = New System.Windows.Forms.Label
         Me.Control_advertencia_P56_02 = New controles.control_advertencia
         Me.TPanel_P56_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P56_01_03 = New controles.Groupb
         Me.Control_interrogacion_P56_01 = New controles.Control_interrogacion
-        Me.Quavirix_P56_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P56_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P56_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P56_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P56_10 = New System.Windows.Forms.Label
         Me.Control_advertencia_P56_01 = New controles.control_advertencia
         Me.Control_informacion_P56_01 = New controles.Control_informacion
         Me.Groupb_P56_01_01 = New controles.Groupb
-        Me.Quavirix_P56_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P56_01_No = New controles.control_radio_flat
+        Me.Radio_P56_01_Si = New controles.control_radio_flat
+        Me.Radio_P56_01_No = New controles.control_radio_flat
         Me.Label_P56_02 = New System.Windows.Forms.Label
         Me.Groupb_P56_01_02 = New controles.Groupb
-        Me.Quavirix_P56_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P56_02_No = New controles.control_radio_flat
+        Me.Radio_P56_02_Si = New controles.control_radio_flat
+        Me.Radio_P56_02_No = New controles.control_radio_flat
         Me.Label_P56_03 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_56.SuspendLayout()
         Me.Groupb_P56_01.SuspendLayout()
@@ -119,8 +119,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P56_01_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P56_01_04.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P56_01_04.Controls.Add(Me.Control_interrogacion_P56_02)
-        Me.Groupb_P56_01_04.Controls.Add(Me.Quavirix_P56_02_Si_01_Si)
-        Me.Groupb_P56_01_04.Controls.Add(Me.Quavirix_P56_02_Si_01_No)
+        Me.Groupb_P56_01_04.Controls.Add(Me.Radio_P56_02_Si_01_Si)
+        Me.Groupb_P56_01_04.Controls.Add(Me.Radio_P56_02_Si_01_No)
         Me.Groupb_P56_01_04.Controls.Add(Me.Label_P56_11)
         Me.Groupb_P56_01_04.Controls.Add(Me.Control_advertencia_P56_02)
         Me.Groupb_P56_01_04.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -143,34 +143,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P56_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P56_02.TabIndex = 100
         '
-        'Quavirix_P56_02_Si_01_Si
+        'Radio_P56_02_Si_01_Si
         '
-        Me.Quavirix_P56_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_Si_01_Si.Checked = True
-        Me.Quavirix_P56_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P56_02_Si_01_Si.Name = "Quavirix_P56_02_Si_01_Si"
-        Me.Quavirix_P56_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P56_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P56_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P56_02_Si_01_Si.Text = "Si"
+        Me.Radio_P56_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_Si_01_Si.Checked = True
+        Me.Radio_P56_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P56_02_Si_01_Si.Name = "Radio_P56_02_Si_01_Si"
+        Me.Radio_P56_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P56_02_Si_01_Si.TabStop = True
+        Me.Radio_P56_02_Si_01_Si.Tag = "1"
+        Me.Radio_P56_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P56_02_Si_01_No
+        'Radio_P56_02_Si_01_No
         '
-        Me.Quavirix_P56_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_02_Si_01_No.Name = "Quavirix_P56_02_Si_01_No"
-        Me.Quavirix_P56_02_Si_01_No.sAdvertencia = "Control_advertencia_P56_02"
-        Me.Quavirix_P56_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P56_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P56_02_Si_01_No.Text = "No"
+        Me.Radio_P56_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_02_Si_01_No.Name = "Radio_P56_02_Si_01_No"
+        Me.Radio_P56_02_Si_01_No.sAdvertencia = "Control_advertencia_P56_02"
+        Me.Radio_P56_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_Si_01_No.TabIndex = 1
+        Me.Radio_P56_02_Si_01_No.Tag = "2"
+        Me.Radio_P56_02_Si_01_No.Text = "No"
         '
         'Label_P56_11
         '
@@ -218,8 +218,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P56_01_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P56_01_03.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P56_01_03.Controls.Add(Me.Control_interrogacion_P56_01)
-        Me.Groupb_P56_01_03.Controls.Add(Me.Quavirix_P56_01_Si_01_Si)
-        Me.Groupb_P56_01_03.Controls.Add(Me.Quavirix_P56_01_Si_01_No)
+        Me.Groupb_P56_01_03.Controls.Add(Me.Radio_P56_01_Si_01_Si)
+        Me.Groupb_P56_01_03.Controls.Add(Me.Radio_P56_01_Si_01_No)
         Me.Groupb_P56_01_03.Controls.Add(Me.Label_P56_10)
         Me.Groupb_P56_01_03.Controls.Add(Me.Control_advertencia_P56_01)
         Me.Groupb_P56_01_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -242,34 +242,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P56_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P56_01.TabIndex = 100
         '
-        'Quavirix_P56_01_Si_01_Si
+        'Radio_P56_01_Si_01_Si
         '
-        Me.Quavirix_P56_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_Si_01_Si.Checked = True
-        Me.Quavirix_P56_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P56_01_Si_01_Si.Name = "Quavirix_P56_01_Si_01_Si"
-        Me.Quavirix_P56_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P56_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P56_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P56_01_Si_01_Si.Text = "Si"
+        Me.Radio_P56_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_Si_01_Si.Checked = True
+        Me.Radio_P56_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P56_01_Si_01_Si.Name = "Radio_P56_01_Si_01_Si"
+        Me.Radio_P56_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P56_01_Si_01_Si.TabStop = True
+        Me.Radio_P56_01_Si_01_Si.Tag = "1"
+        Me.Radio_P56_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P56_01_Si_01_No
+        'Radio_P56_01_Si_01_No
         '
-        Me.Quavirix_P56_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P56_01_Si_01_No.Name = "Quavirix_P56_01_Si_01_No"
-        Me.Quavirix_P56_01_Si_01_No.sAdvertencia = "Control_advertencia_P56_01"
-        Me.Quavirix_P56_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P56_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P56_01_Si_01_No.Text = "No"
+        Me.Radio_P56_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P56_01_Si_01_No.Name = "Radio_P56_01_Si_01_No"
+        Me.Radio_P56_01_Si_01_No.sAdvertencia = "Control_advertencia_P56_01"
+        Me.Radio_P56_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_Si_01_No.TabIndex = 1
+        Me.Radio_P56_01_Si_01_No.Tag = "2"
+        Me.Radio_P56_01_Si_01_No.Text = "No"
         '
         'Label_P56_10
         '
@@ -311,8 +311,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P56_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P56_01_01.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P56_01_01.Controls.Add(Me.Quavirix_P56_01_Si)
-        Me.Groupb_P56_01_01.Controls.Add(Me.Quavirix_P56_01_No)
+        Me.Groupb_P56_01_01.Controls.Add(Me.Radio_P56_01_Si)
+        Me.Groupb_P56_01_01.Controls.Add(Me.Radio_P56_01_No)
         Me.Groupb_P56_01_01.Controls.Add(Me.Label_P56_02)
         Me.Groupb_P56_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P56_01_01.Location = New System.Drawing.Point(4, 20)
@@ -322,34 +322,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P56_01_01.TabStop = False
         Me.Groupb_P56_01_01.Text = Nothing
         '
-        'Quavirix_P56_01_Si
+        'Radio_P56_01_Si
         '
-        Me.Quavirix_P56_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P56_01_Si.Name = "Quavirix_P56_01_Si"
-        Me.Quavirix_P56_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_Si.sPanel = "TPanel_P56_01"
-        Me.Quavirix_P56_01_Si.TabIndex = 0
-        Me.Quavirix_P56_01_Si.Tag = "1"
-        Me.Quavirix_P56_01_Si.Text = "Si"
+        Me.Radio_P56_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P56_01_Si.Name = "Radio_P56_01_Si"
+        Me.Radio_P56_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_Si.sPanel = "TPanel_P56_01"
+        Me.Radio_P56_01_Si.TabIndex = 0
+        Me.Radio_P56_01_Si.Tag = "1"
+        Me.Radio_P56_01_Si.Text = "Si"
         '
-        'Quavirix_P56_01_No
+        'Radio_P56_01_No
         '
-        Me.Quavirix_P56_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_No.Checked = True
-        Me.Quavirix_P56_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P56_01_No.Name = "Quavirix_P56_01_No"
-        Me.Quavirix_P56_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_No.TabIndex = 1
-        Me.Quavirix_P56_01_No.TabStop = True
-        Me.Quavirix_P56_01_No.Tag = "2"
-        Me.Quavirix_P56_01_No.Text = "No"
+        Me.Radio_P56_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_No.Checked = True
+        Me.Radio_P56_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P56_01_No.Name = "Radio_P56_01_No"
+        Me.Radio_P56_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_No.TabIndex = 1
+        Me.Radio_P56_01_No.TabStop = True
+        Me.Radio_P56_01_No.Tag = "2"
+        Me.Radio_P56_01_No.Text = "No"
         '
         'Label_P56_02
         '
@@ -364,8 +364,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P56_01_02.BackColor = System.Drawing.Color.White
         Me.Groupb_P56_01_02.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P56_01_02.Controls.Add(Me.Quavirix_P56_02_Si)
-        Me.Groupb_P56_01_02.Controls.Add(Me.Quavirix_P56_02_No)
+        Me.Groupb_P56_01_02.Controls.Add(Me.Radio_P56_02_Si)
+        Me.Groupb_P56_01_02.Controls.Add(Me.Radio_P56_02_No)
         Me.Groupb_P56_01_02.Controls.Add(Me.Label_P56_03)
         Me.Groupb_P56_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P56_01_02.Location = New System.Drawing.Point(4, 160)
@@ -375,34 +375,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P56_01_02.TabStop = False
         Me.Groupb_P56_01_02.Text = Nothing
         '
-        'Quavirix_P56_02_Si
+        'Radio_P56_02_Si
         '
-        Me.Quavirix_P56_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P56_02_Si.Name = "Quavirix_P56_02_Si"
-        Me.Quavirix_P56_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_Si.sPanel = "TPanel_P56_02"
-        Me.Quavirix_P56_02_Si.TabIndex = 0
-        Me.Quavirix_P56_02_Si.Tag = "1"
-        Me.Quavirix_P56_02_Si.Text = "Si"
+        Me.Radio_P56_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P56_02_Si.Name = "Radio_P56_02_Si"
+        Me.Radio_P56_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_Si.sPanel = "TPanel_P56_02"
+        Me.Radio_P56_02_Si.TabIndex = 0
+        Me.Radio_P56_02_Si.Tag = "1"
+        Me.Radio_P56_02_Si.Text = "Si"
         '
-        'Quavirix_P56_02_No
+        'Radio_P56_02_No
         '
-        Me.Quavirix_P56_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_No.Checked = True
-        Me.Quavirix_P56_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_02_No.Name = "Quavirix_P56_02_No"
-        Me.Quavirix_P56_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_No.TabIndex = 1
-        Me.Quavirix_P56_02_No.TabStop = True
-        Me.Quavirix_P56_02_No.Tag = "2"
-        Me.Quavirix_P56_02_No.Text = "No"
+        Me.Radio_P56_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_No.Checked = True
+        Me.Radio_P56_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_02_No.Name = "Radio_P56_02_No"
+        Me.Radio_P56_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_No.TabIndex = 1
+        Me.Radio_P56_02_No.TabStop = True
+        Me.Radio_P56_02_No.Tag = "2"
+        Me.Radio_P56_02_No.Text = "No"
         '
         'Label_P56_03
         '

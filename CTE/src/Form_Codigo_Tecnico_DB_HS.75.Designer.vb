@@ -11,14 +11,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P59_03 = New controles.Groupb
         Me.TPanel_P59_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P59_04 = New controles.Groupb
-        Me.Quavirix_P59_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P59_01_No = New controles.control_radio_flat
+        Me.Radio_P59_01_Si = New controles.control_radio_flat
+        Me.Radio_P59_01_No = New controles.control_radio_flat
         Me.Label_P59_02 = New System.Windows.Forms.Label
         Me.TPanel_P59_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P59_05 = New controles.Groupb
         Me.Control_advertencia_P59_01 = New controles.control_advertencia
-        Me.Quavirix_P59_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P59_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P59_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P59_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P59_03 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_59.SuspendLayout()
         Me.Groupb_P59_01.SuspendLayout()
@@ -115,8 +115,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P59_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P59_04.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P59_04.Controls.Add(Me.Quavirix_P59_01_Si)
-        Me.Groupb_P59_04.Controls.Add(Me.Quavirix_P59_01_No)
+        Me.Groupb_P59_04.Controls.Add(Me.Radio_P59_01_Si)
+        Me.Groupb_P59_04.Controls.Add(Me.Radio_P59_01_No)
         Me.Groupb_P59_04.Controls.Add(Me.Label_P59_02)
         Me.Groupb_P59_04.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P59_04.Location = New System.Drawing.Point(-1, -8)
@@ -126,34 +126,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P59_04.TabStop = False
         Me.Groupb_P59_04.Text = Nothing
         '
-        'Quavirix_P59_01_Si
+        'Radio_P59_01_Si
         '
-        Me.Quavirix_P59_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P59_01_Si.Name = "Quavirix_P59_01_Si"
-        Me.Quavirix_P59_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_Si.sPanel = "TPanel_P59_01_01"
-        Me.Quavirix_P59_01_Si.TabIndex = 0
-        Me.Quavirix_P59_01_Si.Tag = "1"
-        Me.Quavirix_P59_01_Si.Text = "Si"
+        Me.Radio_P59_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P59_01_Si.Name = "Radio_P59_01_Si"
+        Me.Radio_P59_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_Si.sPanel = "TPanel_P59_01_01"
+        Me.Radio_P59_01_Si.TabIndex = 0
+        Me.Radio_P59_01_Si.Tag = "1"
+        Me.Radio_P59_01_Si.Text = "Si"
         '
-        'Quavirix_P59_01_No
+        'Radio_P59_01_No
         '
-        Me.Quavirix_P59_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_No.Checked = True
-        Me.Quavirix_P59_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P59_01_No.Name = "Quavirix_P59_01_No"
-        Me.Quavirix_P59_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_No.TabIndex = 1
-        Me.Quavirix_P59_01_No.TabStop = True
-        Me.Quavirix_P59_01_No.Tag = "2"
-        Me.Quavirix_P59_01_No.Text = "No"
+        Me.Radio_P59_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_No.Checked = True
+        Me.Radio_P59_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P59_01_No.Name = "Radio_P59_01_No"
+        Me.Radio_P59_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_No.TabIndex = 1
+        Me.Radio_P59_01_No.TabStop = True
+        Me.Radio_P59_01_No.Tag = "2"
+        Me.Radio_P59_01_No.Text = "No"
         '
         'Label_P59_02
         '
@@ -188,8 +188,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P59_05.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P59_05.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P59_05.Controls.Add(Me.Control_advertencia_P59_01)
-        Me.Groupb_P59_05.Controls.Add(Me.Quavirix_P59_01_Si_01_Si)
-        Me.Groupb_P59_05.Controls.Add(Me.Quavirix_P59_01_Si_01_No)
+        Me.Groupb_P59_05.Controls.Add(Me.Radio_P59_01_Si_01_Si)
+        Me.Groupb_P59_05.Controls.Add(Me.Radio_P59_01_Si_01_No)
         Me.Groupb_P59_05.Controls.Add(Me.Label_P59_03)
         Me.Groupb_P59_05.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P59_05.Location = New System.Drawing.Point(-1, -8)
@@ -211,34 +211,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P59_01.TabIndex = 74
         Me.Control_advertencia_P59_01.Visible = False
         '
-        'Quavirix_P59_01_Si_01_Si
+        'Radio_P59_01_Si_01_Si
         '
-        Me.Quavirix_P59_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_Si_01_Si.Checked = True
-        Me.Quavirix_P59_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P59_01_Si_01_Si.Name = "Quavirix_P59_01_Si_01_Si"
-        Me.Quavirix_P59_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P59_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P59_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P59_01_Si_01_Si.Text = "Si"
+        Me.Radio_P59_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_Si_01_Si.Checked = True
+        Me.Radio_P59_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P59_01_Si_01_Si.Name = "Radio_P59_01_Si_01_Si"
+        Me.Radio_P59_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P59_01_Si_01_Si.TabStop = True
+        Me.Radio_P59_01_Si_01_Si.Tag = "1"
+        Me.Radio_P59_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P59_01_Si_01_No
+        'Radio_P59_01_Si_01_No
         '
-        Me.Quavirix_P59_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P59_01_Si_01_No.Name = "Quavirix_P59_01_Si_01_No"
-        Me.Quavirix_P59_01_Si_01_No.sAdvertencia = "Control_advertencia_P59_01"
-        Me.Quavirix_P59_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P59_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P59_01_Si_01_No.Text = "No"
+        Me.Radio_P59_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P59_01_Si_01_No.Name = "Radio_P59_01_Si_01_No"
+        Me.Radio_P59_01_Si_01_No.sAdvertencia = "Control_advertencia_P59_01"
+        Me.Radio_P59_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_Si_01_No.TabIndex = 1
+        Me.Radio_P59_01_Si_01_No.Tag = "2"
+        Me.Radio_P59_01_Si_01_No.Text = "No"
         '
         'Label_P59_03
         '

@@ -18,10 +18,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P62_14 = New System.Windows.Forms.Label
         Me.Label_P62_15 = New System.Windows.Forms.Label
         Me.Label_P62_13 = New System.Windows.Forms.Label
-        Me.Quavirix_P62_01_Si_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P62_01_Si_02_Si_01_No = New controles.control_radio_flat
-        Me.Quavirix_P62_01_Si_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P62_01_Si_02_No = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_02_Si = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_02_No = New controles.control_radio_flat
         Me.Label_P62_12 = New System.Windows.Forms.Label
         Me.TPanel_P62_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P62_01_02 = New controles.Groupb
@@ -33,15 +33,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P62_05 = New System.Windows.Forms.Label
         Me.Label_P62_06 = New System.Windows.Forms.Label
         Me.Label_P62_04 = New System.Windows.Forms.Label
-        Me.Quavirix_P62_01_Si_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P62_01_Si_01_Si_01_No = New controles.control_radio_flat
-        Me.Quavirix_P62_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P62_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P62_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P62_03 = New System.Windows.Forms.Label
         Me.TPanel_P62_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P62_01_01 = New controles.Groupb
-        Me.Quavirix_P62_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P62_01_No = New controles.control_radio_flat
+        Me.Radio_P62_01_Si = New controles.control_radio_flat
+        Me.Radio_P62_01_No = New controles.control_radio_flat
         Me.Label_P62_02 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_62.SuspendLayout()
         Me.Groupb_P62_01.SuspendLayout()
@@ -147,8 +147,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P62_01_06.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P62_01_06.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P62_01_06.Controls.Add(Me.TPanel_P62_01_02_01)
-        Me.Groupb_P62_01_06.Controls.Add(Me.Quavirix_P62_01_Si_02_Si)
-        Me.Groupb_P62_01_06.Controls.Add(Me.Quavirix_P62_01_Si_02_No)
+        Me.Groupb_P62_01_06.Controls.Add(Me.Radio_P62_01_Si_02_Si)
+        Me.Groupb_P62_01_06.Controls.Add(Me.Radio_P62_01_Si_02_No)
         Me.Groupb_P62_01_06.Controls.Add(Me.Label_P62_12)
         Me.Groupb_P62_01_06.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P62_01_06.Location = New System.Drawing.Point(-1, -8)
@@ -186,8 +186,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P62_01_07.Controls.Add(Me.Label_P62_14)
         Me.Groupb_P62_01_07.Controls.Add(Me.Label_P62_15)
         Me.Groupb_P62_01_07.Controls.Add(Me.Label_P62_13)
-        Me.Groupb_P62_01_07.Controls.Add(Me.Quavirix_P62_01_Si_02_Si_01_Si)
-        Me.Groupb_P62_01_07.Controls.Add(Me.Quavirix_P62_01_Si_02_Si_01_No)
+        Me.Groupb_P62_01_07.Controls.Add(Me.Radio_P62_01_Si_02_Si_01_Si)
+        Me.Groupb_P62_01_07.Controls.Add(Me.Radio_P62_01_Si_02_Si_01_No)
         Me.Groupb_P62_01_07.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P62_01_07.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb_P62_01_07.Name = "Groupb_P62_01_07"
@@ -236,62 +236,62 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P62_13.Text = "¿En la ejecución del Caucho acrílico y resinas acrílicas se cumplirán estas condi" & _
         "ciones? (apartado 5.1.1.4.3)"
         '
-        'Quavirix_P62_01_Si_02_Si_01_Si
+        'Radio_P62_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.Name = "Quavirix_P62_01_Si_02_Si_01_Si"
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P62_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P62_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P62_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P62_01_Si_02_Si_01_Si.Name = "Radio_P62_01_Si_02_Si_01_Si"
+        Me.Radio_P62_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P62_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P62_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P62_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P62_01_Si_02_Si_01_No
+        'Radio_P62_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P62_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P62_01_Si_02_Si_01_No.Name = "Quavirix_P62_01_Si_02_Si_01_No"
-        Me.Quavirix_P62_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P62_02"
-        Me.Quavirix_P62_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P62_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P62_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P62_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P62_01_Si_02_Si_01_No.Name = "Radio_P62_01_Si_02_Si_01_No"
+        Me.Radio_P62_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P62_02"
+        Me.Radio_P62_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P62_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P62_01_Si_02_Si_01_No.Text = "No"
         '
-        'Quavirix_P62_01_Si_02_Si
+        'Radio_P62_01_Si_02_Si
         '
-        Me.Quavirix_P62_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_02_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P62_01_Si_02_Si.Name = "Quavirix_P62_01_Si_02_Si"
-        Me.Quavirix_P62_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P62_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P62_01_Si_02_Si.Text = "Si"
+        Me.Radio_P62_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_02_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P62_01_Si_02_Si.Name = "Radio_P62_01_Si_02_Si"
+        Me.Radio_P62_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P62_01_Si_02_Si.Tag = "1"
+        Me.Radio_P62_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P62_01_Si_02_No
+        'Radio_P62_01_Si_02_No
         '
-        Me.Quavirix_P62_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_02_No.Checked = True
-        Me.Quavirix_P62_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_02_No.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P62_01_Si_02_No.Name = "Quavirix_P62_01_Si_02_No"
-        Me.Quavirix_P62_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P62_01_Si_02_No.TabStop = True
-        Me.Quavirix_P62_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P62_01_Si_02_No.Text = "No"
+        Me.Radio_P62_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_02_No.Checked = True
+        Me.Radio_P62_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_02_No.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P62_01_Si_02_No.Name = "Radio_P62_01_Si_02_No"
+        Me.Radio_P62_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_02_No.TabIndex = 1
+        Me.Radio_P62_01_Si_02_No.TabStop = True
+        Me.Radio_P62_01_Si_02_No.Tag = "2"
+        Me.Radio_P62_01_Si_02_No.Text = "No"
         '
         'Label_P62_12
         '
@@ -326,8 +326,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P62_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P62_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P62_01_02.Controls.Add(Me.TPanel_P62_01_01_01)
-        Me.Groupb_P62_01_02.Controls.Add(Me.Quavirix_P62_01_Si_01_Si)
-        Me.Groupb_P62_01_02.Controls.Add(Me.Quavirix_P62_01_Si_01_No)
+        Me.Groupb_P62_01_02.Controls.Add(Me.Radio_P62_01_Si_01_Si)
+        Me.Groupb_P62_01_02.Controls.Add(Me.Radio_P62_01_Si_01_No)
         Me.Groupb_P62_01_02.Controls.Add(Me.Label_P62_03)
         Me.Groupb_P62_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P62_01_02.Location = New System.Drawing.Point(-1, -8)
@@ -367,8 +367,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P62_01_03.Controls.Add(Me.Label_P62_05)
         Me.Groupb_P62_01_03.Controls.Add(Me.Label_P62_06)
         Me.Groupb_P62_01_03.Controls.Add(Me.Label_P62_04)
-        Me.Groupb_P62_01_03.Controls.Add(Me.Quavirix_P62_01_Si_01_Si_01_Si)
-        Me.Groupb_P62_01_03.Controls.Add(Me.Quavirix_P62_01_Si_01_Si_01_No)
+        Me.Groupb_P62_01_03.Controls.Add(Me.Radio_P62_01_Si_01_Si_01_Si)
+        Me.Groupb_P62_01_03.Controls.Add(Me.Radio_P62_01_Si_01_Si_01_No)
         Me.Groupb_P62_01_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P62_01_03.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb_P62_01_03.Name = "Groupb_P62_01_03"
@@ -436,62 +436,62 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P62_04.Text = "¿En la ejecución los Polímeros Acrílicos cumplirán estas condiciones? (apartado 5" & _
         ".1.1.4.2)"
         '
-        'Quavirix_P62_01_Si_01_Si_01_Si
+        'Radio_P62_01_Si_01_Si_01_Si
         '
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.Name = "Quavirix_P62_01_Si_01_Si_01_Si"
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P62_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P62_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P62_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P62_01_Si_01_Si_01_Si.Name = "Radio_P62_01_Si_01_Si_01_Si"
+        Me.Radio_P62_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P62_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P62_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P62_01_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P62_01_Si_01_Si_01_No
+        'Radio_P62_01_Si_01_Si_01_No
         '
-        Me.Quavirix_P62_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 118)
-        Me.Quavirix_P62_01_Si_01_Si_01_No.Name = "Quavirix_P62_01_Si_01_Si_01_No"
-        Me.Quavirix_P62_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P62_01"
-        Me.Quavirix_P62_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P62_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P62_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P62_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 118)
+        Me.Radio_P62_01_Si_01_Si_01_No.Name = "Radio_P62_01_Si_01_Si_01_No"
+        Me.Radio_P62_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P62_01"
+        Me.Radio_P62_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P62_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P62_01_Si_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P62_01_Si_01_Si
+        'Radio_P62_01_Si_01_Si
         '
-        Me.Quavirix_P62_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P62_01_Si_01_Si.Name = "Quavirix_P62_01_Si_01_Si"
-        Me.Quavirix_P62_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P62_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P62_01_Si_01_Si.Text = "Si"
+        Me.Radio_P62_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P62_01_Si_01_Si.Name = "Radio_P62_01_Si_01_Si"
+        Me.Radio_P62_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P62_01_Si_01_Si.Tag = "1"
+        Me.Radio_P62_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P62_01_Si_01_No
+        'Radio_P62_01_Si_01_No
         '
-        Me.Quavirix_P62_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si_01_No.Checked = True
-        Me.Quavirix_P62_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si_01_No.Location = New System.Drawing.Point(16, 184)
-        Me.Quavirix_P62_01_Si_01_No.Name = "Quavirix_P62_01_Si_01_No"
-        Me.Quavirix_P62_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P62_01_Si_01_No.TabStop = True
-        Me.Quavirix_P62_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P62_01_Si_01_No.Text = "No"
+        Me.Radio_P62_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si_01_No.Checked = True
+        Me.Radio_P62_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si_01_No.Location = New System.Drawing.Point(16, 184)
+        Me.Radio_P62_01_Si_01_No.Name = "Radio_P62_01_Si_01_No"
+        Me.Radio_P62_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si_01_No.TabIndex = 1
+        Me.Radio_P62_01_Si_01_No.TabStop = True
+        Me.Radio_P62_01_Si_01_No.Tag = "2"
+        Me.Radio_P62_01_Si_01_No.Text = "No"
         '
         'Label_P62_03
         '
@@ -524,8 +524,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P62_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P62_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P62_01_01.Controls.Add(Me.Quavirix_P62_01_Si)
-        Me.Groupb_P62_01_01.Controls.Add(Me.Quavirix_P62_01_No)
+        Me.Groupb_P62_01_01.Controls.Add(Me.Radio_P62_01_Si)
+        Me.Groupb_P62_01_01.Controls.Add(Me.Radio_P62_01_No)
         Me.Groupb_P62_01_01.Controls.Add(Me.Label_P62_02)
         Me.Groupb_P62_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P62_01_01.Location = New System.Drawing.Point(-1, -8)
@@ -535,33 +535,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P62_01_01.TabStop = False
         Me.Groupb_P62_01_01.Text = Nothing
         '
-        'Quavirix_P62_01_Si
+        'Radio_P62_01_Si
         '
-        Me.Quavirix_P62_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P62_01_Si.Name = "Quavirix_P62_01_Si"
-        Me.Quavirix_P62_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si.TabIndex = 0
-        Me.Quavirix_P62_01_Si.Tag = "1"
-        Me.Quavirix_P62_01_Si.Text = "Si"
+        Me.Radio_P62_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P62_01_Si.Name = "Radio_P62_01_Si"
+        Me.Radio_P62_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si.TabIndex = 0
+        Me.Radio_P62_01_Si.Tag = "1"
+        Me.Radio_P62_01_Si.Text = "Si"
         '
-        'Quavirix_P62_01_No
+        'Radio_P62_01_No
         '
-        Me.Quavirix_P62_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_No.Checked = True
-        Me.Quavirix_P62_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P62_01_No.Name = "Quavirix_P62_01_No"
-        Me.Quavirix_P62_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_No.TabIndex = 1
-        Me.Quavirix_P62_01_No.TabStop = True
-        Me.Quavirix_P62_01_No.Tag = "2"
-        Me.Quavirix_P62_01_No.Text = "No"
+        Me.Radio_P62_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_No.Checked = True
+        Me.Radio_P62_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P62_01_No.Name = "Radio_P62_01_No"
+        Me.Radio_P62_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_No.TabIndex = 1
+        Me.Radio_P62_01_No.TabStop = True
+        Me.Radio_P62_01_No.Tag = "2"
+        Me.Radio_P62_01_No.Text = "No"
         '
         'Label_P62_02
         '

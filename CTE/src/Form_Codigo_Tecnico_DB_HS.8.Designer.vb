@@ -6,37 +6,37 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Control_interrogacion_P57_01 As controles.Control_interrogacion
     Friend WithEvents Groupb_P57_01_03 As controles.Groupb
     Friend WithEvents TPanel_P57_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P57_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P57_01 As controles.TransPanel
     Friend WithEvents Groupb_P57_01_02 As controles.Groupb
     Friend WithEvents Label_P57_08 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P57_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_57 As System.Windows.Forms.Panel
     Friend WithEvents Groupb_P56_02 As controles.Groupb
     Friend WithEvents Control_advertencia_P56_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P56_01 As controles.control_advertencia
     Friend WithEvents Groupb_P56_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P56_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_No As controles.control_radio_flat
     Friend WithEvents Label_P56_02 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P56_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P56_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_No As controles.control_radio_flat
     Friend WithEvents Label_P56_03 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P56_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P56_01 As controles.Groupb
     Friend WithEvents Control_informacion_P56_01 As controles.Control_informacion
     Friend WithEvents TPanel_P56_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P56_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P56_10 As System.Windows.Forms.Label
     Friend WithEvents Control_interrogacion_P56_01 As controles.Control_interrogacion
     Friend WithEvents TPanel_P56_02 As controles.TransPanel
     Friend WithEvents Control_interrogacion_P56_02 As controles.Control_interrogacion
-    Friend WithEvents Quavirix_P56_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P56_11 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P56_01_04 As controles.Groupb
     Friend WithEvents Groupb_P56_01_03 As controles.Groupb
@@ -44,16 +44,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P55_02 As controles.Groupb
     Friend WithEvents Control_advertencia_P55_02 As controles.control_advertencia
     Friend WithEvents Groupb_P55_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P55_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P55_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P55_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P55_02_No As controles.control_radio_flat
     Friend WithEvents Label_P55_03 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P55_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P55_01 As controles.Groupb
     Friend WithEvents Control_informacion_P55_01 As controles.Control_informacion
     Friend WithEvents TPanel_P55_02 As controles.TransPanel
     Friend WithEvents Control_interrogacion_P55_02 As controles.Control_interrogacion
-    Friend WithEvents Quavirix_P55_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P55_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P55_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P55_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P55_11 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS_55 As System.Windows.Forms.Panel
     Friend WithEvents Groupb_P55_01_04 As controles.Groupb
@@ -63,12 +63,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Control_advertencia_P54_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P54_01 As controles.control_advertencia
     Friend WithEvents Groupb_P54_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P54_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P54_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P54_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P54_01_No As controles.control_radio_flat
     Friend WithEvents Label_P54_02 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P54_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P54_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P54_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P54_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P54_02_No As controles.control_radio_flat
     Friend WithEvents Label_P54_03 As System.Windows.Forms.Label
     Friend WithEvents Label_P54_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P54_05 As System.Windows.Forms.Label

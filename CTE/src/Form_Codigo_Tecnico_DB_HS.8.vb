@@ -4,16 +4,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart37()
         '
-        'Quavirix_P42_01_Si_03_No
+        'Radio_P42_01_Si_03_No
         '
-        Me.Quavirix_P42_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P42_01_Si_03_No.Name = "Quavirix_P42_01_Si_03_No"
-        Me.Quavirix_P42_01_Si_03_No.sAdvertencia = "Control_advertencia_P42_03"
-        Me.Quavirix_P42_01_Si_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_Si_03_No.TabIndex = 2
-        Me.Quavirix_P42_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P42_01_Si_03_No.Text = "No"
+        Me.Radio_P42_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P42_01_Si_03_No.Name = "Radio_P42_01_Si_03_No"
+        Me.Radio_P42_01_Si_03_No.sAdvertencia = "Control_advertencia_P42_03"
+        Me.Radio_P42_01_Si_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_Si_03_No.TabIndex = 2
+        Me.Radio_P42_01_Si_03_No.Tag = "2"
+        Me.Radio_P42_01_Si_03_No.Text = "No"
         '
         'TPanel_P42_01_02
         '
@@ -41,8 +41,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb432.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb432.Controls.Add(Me.Control_advertencia_P42_02)
         Me.Groupb432.Controls.Add(Me.Label416)
-        Me.Groupb432.Controls.Add(Me.Quavirix_P42_01_Si_02_Si)
-        Me.Groupb432.Controls.Add(Me.Quavirix_P42_01_Si_02_No)
+        Me.Groupb432.Controls.Add(Me.Radio_P42_01_Si_02_Si)
+        Me.Groupb432.Controls.Add(Me.Radio_P42_01_Si_02_No)
         Me.Groupb432.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb432.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb432.Name = "Groupb432"
@@ -72,32 +72,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label416.TabIndex = 0
         Me.Label416.Text = "¿Las piezas del tejado sobresalen 5 cm como mínimo sobre la limahoya?"
         '
-        'Quavirix_P42_01_Si_02_Si
+        'Radio_P42_01_Si_02_Si
         '
-        Me.Quavirix_P42_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_Si_02_Si.Checked = True
-        Me.Quavirix_P42_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P42_01_Si_02_Si.Name = "Quavirix_P42_01_Si_02_Si"
-        Me.Quavirix_P42_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P42_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P42_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P42_01_Si_02_Si.Text = "Si"
+        Me.Radio_P42_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si_02_Si.Checked = True
+        Me.Radio_P42_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P42_01_Si_02_Si.Name = "Radio_P42_01_Si_02_Si"
+        Me.Radio_P42_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P42_01_Si_02_Si.TabStop = True
+        Me.Radio_P42_01_Si_02_Si.Tag = "1"
+        Me.Radio_P42_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P42_01_Si_02_No
+        'Radio_P42_01_Si_02_No
         '
-        Me.Quavirix_P42_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P42_01_Si_02_No.Name = "Quavirix_P42_01_Si_02_No"
-        Me.Quavirix_P42_01_Si_02_No.sAdvertencia = "Control_advertencia_P42_02"
-        Me.Quavirix_P42_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P42_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P42_01_Si_02_No.Text = "No"
+        Me.Radio_P42_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P42_01_Si_02_No.Name = "Radio_P42_01_Si_02_No"
+        Me.Radio_P42_01_Si_02_No.sAdvertencia = "Control_advertencia_P42_02"
+        Me.Radio_P42_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_Si_02_No.TabIndex = 2
+        Me.Radio_P42_01_Si_02_No.Tag = "2"
+        Me.Radio_P42_01_Si_02_No.Text = "No"
         '
         'TPanel_P42_01_01
         '
@@ -125,8 +125,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb434.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb434.Controls.Add(Me.Control_advertencia_P42_01)
         Me.Groupb434.Controls.Add(Me.Label421)
-        Me.Groupb434.Controls.Add(Me.Quavirix_P42_01_Si_01_Si)
-        Me.Groupb434.Controls.Add(Me.Quavirix_P42_01_Si_01_No)
+        Me.Groupb434.Controls.Add(Me.Radio_P42_01_Si_01_Si)
+        Me.Groupb434.Controls.Add(Me.Radio_P42_01_Si_01_No)
         Me.Groupb434.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb434.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb434.Name = "Groupb434"
@@ -157,32 +157,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label421.Text = "¿En las limahoyas se dispondrán elementos de protección prefabricados o realizado" & _
         "s in situ?"
         '
-        'Quavirix_P42_01_Si_01_Si
+        'Radio_P42_01_Si_01_Si
         '
-        Me.Quavirix_P42_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_Si_01_Si.Checked = True
-        Me.Quavirix_P42_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P42_01_Si_01_Si.Name = "Quavirix_P42_01_Si_01_Si"
-        Me.Quavirix_P42_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P42_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P42_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P42_01_Si_01_Si.Text = "Si"
+        Me.Radio_P42_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si_01_Si.Checked = True
+        Me.Radio_P42_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P42_01_Si_01_Si.Name = "Radio_P42_01_Si_01_Si"
+        Me.Radio_P42_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P42_01_Si_01_Si.TabStop = True
+        Me.Radio_P42_01_Si_01_Si.Tag = "1"
+        Me.Radio_P42_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P42_01_Si_01_No
+        'Radio_P42_01_Si_01_No
         '
-        Me.Quavirix_P42_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P42_01_Si_01_No.Name = "Quavirix_P42_01_Si_01_No"
-        Me.Quavirix_P42_01_Si_01_No.sAdvertencia = "Control_advertencia_P42_01"
-        Me.Quavirix_P42_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P42_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P42_01_Si_01_No.Text = "No"
+        Me.Radio_P42_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P42_01_Si_01_No.Name = "Radio_P42_01_Si_01_No"
+        Me.Radio_P42_01_Si_01_No.sAdvertencia = "Control_advertencia_P42_01"
+        Me.Radio_P42_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_Si_01_No.TabIndex = 2
+        Me.Radio_P42_01_Si_01_No.Tag = "2"
+        Me.Radio_P42_01_Si_01_No.Text = "No"
         '
         'TPanel_P42_01
         '
@@ -206,8 +206,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb435.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb435.Controls.Add(Me.Label422)
-        Me.Groupb435.Controls.Add(Me.Quavirix_P42_01_Si)
-        Me.Groupb435.Controls.Add(Me.Quavirix_P42_01_No)
+        Me.Groupb435.Controls.Add(Me.Radio_P42_01_Si)
+        Me.Groupb435.Controls.Add(Me.Radio_P42_01_No)
         Me.Groupb435.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb435.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb435.Name = "Groupb435"
@@ -225,31 +225,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label422.TabIndex = 0
         Me.Label422.Text = "¿En el proyecto existen limahoyas?"
         '
-        'Quavirix_P42_01_Si
+        'Radio_P42_01_Si
         '
-        Me.Quavirix_P42_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P42_01_Si.Name = "Quavirix_P42_01_Si"
-        Me.Quavirix_P42_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_Si.TabIndex = 3
-        Me.Quavirix_P42_01_Si.Tag = "1"
-        Me.Quavirix_P42_01_Si.Text = "Si"
+        Me.Radio_P42_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P42_01_Si.Name = "Radio_P42_01_Si"
+        Me.Radio_P42_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_Si.TabIndex = 3
+        Me.Radio_P42_01_Si.Tag = "1"
+        Me.Radio_P42_01_Si.Text = "Si"
         '
-        'Quavirix_P42_01_No
+        'Radio_P42_01_No
         '
-        Me.Quavirix_P42_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_No.Checked = True
-        Me.Quavirix_P42_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P42_01_No.Name = "Quavirix_P42_01_No"
-        Me.Quavirix_P42_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P42_01_No.TabIndex = 2
-        Me.Quavirix_P42_01_No.TabStop = True
-        Me.Quavirix_P42_01_No.Tag = "2"
-        Me.Quavirix_P42_01_No.Text = "No"
+        Me.Radio_P42_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_No.Checked = True
+        Me.Radio_P42_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P42_01_No.Name = "Radio_P42_01_No"
+        Me.Radio_P42_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P42_01_No.TabIndex = 2
+        Me.Radio_P42_01_No.TabStop = True
+        Me.Radio_P42_01_No.Tag = "2"
+        Me.Radio_P42_01_No.Text = "No"
         '
         'Panel_DB_HS_43
         '
@@ -341,8 +341,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb439.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb439.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb439.Controls.Add(Me.TPanel_P43_01_03_01)
-        Me.Groupb439.Controls.Add(Me.Quavirix_P43_01_Si_03_Si)
-        Me.Groupb439.Controls.Add(Me.Quavirix_P43_01_Si_03_No)
+        Me.Groupb439.Controls.Add(Me.Radio_P43_01_Si_03_Si)
+        Me.Groupb439.Controls.Add(Me.Radio_P43_01_Si_03_No)
         Me.Groupb439.Controls.Add(Me.Label428)
         Me.Groupb439.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb439.Location = New System.Drawing.Point(-1, -8)
@@ -378,8 +378,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb443.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb443.Controls.Add(Me.Control_advertencia_P43_03)
         Me.Groupb443.Controls.Add(Me.Label423)
-        Me.Groupb443.Controls.Add(Me.Quavirix_P43_01_Si_03_Si_01_Si)
-        Me.Groupb443.Controls.Add(Me.Quavirix_P43_01_Si_03_Si_01_No)
+        Me.Groupb443.Controls.Add(Me.Radio_P43_01_Si_03_Si_01_Si)
+        Me.Groupb443.Controls.Add(Me.Radio_P43_01_Si_03_Si_01_No)
         Me.Groupb443.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb443.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb443.Name = "Groupb443"
@@ -411,62 +411,62 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         " dirección o en un encuentro de cumbreras este encuentro se impermeabilizará con" & _
         " piezas especiales o baberos protectores?"
         '
-        'Quavirix_P43_01_Si_03_Si_01_Si
+        'Radio_P43_01_Si_03_Si_01_Si
         '
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.Checked = True
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.Name = "Quavirix_P43_01_Si_03_Si_01_Si"
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si_03_Si_01_Si.Text = "Si"
+        Me.Radio_P43_01_Si_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_03_Si_01_Si.Checked = True
+        Me.Radio_P43_01_Si_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_03_Si_01_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P43_01_Si_03_Si_01_Si.Name = "Radio_P43_01_Si_03_Si_01_Si"
+        Me.Radio_P43_01_Si_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P43_01_Si_03_Si_01_Si.TabStop = True
+        Me.Radio_P43_01_Si_03_Si_01_Si.Tag = "1"
+        Me.Radio_P43_01_Si_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P43_01_Si_03_Si_01_No
+        'Radio_P43_01_Si_03_Si_01_No
         '
-        Me.Quavirix_P43_01_Si_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_03_Si_01_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P43_01_Si_03_Si_01_No.Name = "Quavirix_P43_01_Si_03_Si_01_No"
-        Me.Quavirix_P43_01_Si_03_Si_01_No.sAdvertencia = "Control_advertencia_P43_03"
-        Me.Quavirix_P43_01_Si_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P43_01_Si_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P43_01_Si_03_Si_01_No.Text = "No"
+        Me.Radio_P43_01_Si_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_03_Si_01_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P43_01_Si_03_Si_01_No.Name = "Radio_P43_01_Si_03_Si_01_No"
+        Me.Radio_P43_01_Si_03_Si_01_No.sAdvertencia = "Control_advertencia_P43_03"
+        Me.Radio_P43_01_Si_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_03_Si_01_No.TabIndex = 1
+        Me.Radio_P43_01_Si_03_Si_01_No.Tag = "2"
+        Me.Radio_P43_01_Si_03_Si_01_No.Text = "No"
         '
-        'Quavirix_P43_01_Si_03_Si
+        'Radio_P43_01_Si_03_Si
         '
-        Me.Quavirix_P43_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_03_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P43_01_Si_03_Si.Name = "Quavirix_P43_01_Si_03_Si"
-        Me.Quavirix_P43_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_03_Si.TabIndex = 0
-        Me.Quavirix_P43_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si_03_Si.Text = "Si"
+        Me.Radio_P43_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_03_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P43_01_Si_03_Si.Name = "Radio_P43_01_Si_03_Si"
+        Me.Radio_P43_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_03_Si.TabIndex = 0
+        Me.Radio_P43_01_Si_03_Si.Tag = "1"
+        Me.Radio_P43_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P43_01_Si_03_No
+        'Radio_P43_01_Si_03_No
         '
-        Me.Quavirix_P43_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_03_No.Checked = True
-        Me.Quavirix_P43_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_03_No.Location = New System.Drawing.Point(16, 184)
-        Me.Quavirix_P43_01_Si_03_No.Name = "Quavirix_P43_01_Si_03_No"
-        Me.Quavirix_P43_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_03_No.TabIndex = 1
-        Me.Quavirix_P43_01_Si_03_No.TabStop = True
-        Me.Quavirix_P43_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P43_01_Si_03_No.Text = "No"
+        Me.Radio_P43_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_03_No.Checked = True
+        Me.Radio_P43_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_03_No.Location = New System.Drawing.Point(16, 184)
+        Me.Radio_P43_01_Si_03_No.Name = "Radio_P43_01_Si_03_No"
+        Me.Radio_P43_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_03_No.TabIndex = 1
+        Me.Radio_P43_01_Si_03_No.TabStop = True
+        Me.Radio_P43_01_Si_03_No.Tag = "2"
+        Me.Radio_P43_01_Si_03_No.Text = "No"
         '
         'Label428
         '
@@ -504,8 +504,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb440.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb440.Controls.Add(Me.Control_advertencia_P43_02)
         Me.Groupb440.Controls.Add(Me.Label424)
-        Me.Groupb440.Controls.Add(Me.Quavirix_P43_01_Si_02_Si)
-        Me.Groupb440.Controls.Add(Me.Quavirix_P43_01_Si_02_No)
+        Me.Groupb440.Controls.Add(Me.Radio_P43_01_Si_02_Si)
+        Me.Groupb440.Controls.Add(Me.Radio_P43_01_Si_02_No)
         Me.Groupb440.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb440.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb440.Name = "Groupb440"
@@ -536,32 +536,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label424.Text = "¿Las piezas del tejado de la última hilada horizontal superior y las de la cumbre" & _
         "ra y la limatesa se fijarán?"
         '
-        'Quavirix_P43_01_Si_02_Si
+        'Radio_P43_01_Si_02_Si
         '
-        Me.Quavirix_P43_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_02_Si.Checked = True
-        Me.Quavirix_P43_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_02_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P43_01_Si_02_Si.Name = "Quavirix_P43_01_Si_02_Si"
-        Me.Quavirix_P43_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P43_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P43_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P43_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si_02_Si.Text = "Si"
+        Me.Radio_P43_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_02_Si.Checked = True
+        Me.Radio_P43_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_02_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P43_01_Si_02_Si.Name = "Radio_P43_01_Si_02_Si"
+        Me.Radio_P43_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P43_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P43_01_Si_02_Si.TabStop = True
+        Me.Radio_P43_01_Si_02_Si.Tag = "1"
+        Me.Radio_P43_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P43_01_Si_02_No
+        'Radio_P43_01_Si_02_No
         '
-        Me.Quavirix_P43_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_02_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P43_01_Si_02_No.Name = "Quavirix_P43_01_Si_02_No"
-        Me.Quavirix_P43_01_Si_02_No.sAdvertencia = "Control_advertencia_P43_02"
-        Me.Quavirix_P43_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P43_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P43_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P43_01_Si_02_No.Text = "No"
+        Me.Radio_P43_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_02_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P43_01_Si_02_No.Name = "Radio_P43_01_Si_02_No"
+        Me.Radio_P43_01_Si_02_No.sAdvertencia = "Control_advertencia_P43_02"
+        Me.Radio_P43_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P43_01_Si_02_No.TabIndex = 2
+        Me.Radio_P43_01_Si_02_No.Tag = "2"
+        Me.Radio_P43_01_Si_02_No.Text = "No"
         '
         'TPanel_P43_01_01
         '
@@ -589,8 +589,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb441.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb441.Controls.Add(Me.Control_advertencia_P43_01)
         Me.Groupb441.Controls.Add(Me.Label425)
-        Me.Groupb441.Controls.Add(Me.Quavirix_P43_01_Si_01_Si)
-        Me.Groupb441.Controls.Add(Me.Quavirix_P43_01_Si_01_No)
+        Me.Groupb441.Controls.Add(Me.Radio_P43_01_Si_01_Si)
+        Me.Groupb441.Controls.Add(Me.Radio_P43_01_Si_01_No)
         Me.Groupb441.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb441.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb441.Name = "Groupb441"
@@ -621,32 +621,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label425.Text = "¿En las cumbreras y limatesas se dispondrán piezas especiales, que solapan 5 cm c" & _
         "omo mínimo sobre las piezas del tejado de ambos faldones?"
         '
-        'Quavirix_P43_01_Si_01_Si
+        'Radio_P43_01_Si_01_Si
         '
-        Me.Quavirix_P43_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_01_Si.Checked = True
-        Me.Quavirix_P43_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_01_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P43_01_Si_01_Si.Name = "Quavirix_P43_01_Si_01_Si"
-        Me.Quavirix_P43_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P43_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P43_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P43_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si_01_Si.Text = "Si"
+        Me.Radio_P43_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_01_Si.Checked = True
+        Me.Radio_P43_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_01_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P43_01_Si_01_Si.Name = "Radio_P43_01_Si_01_Si"
+        Me.Radio_P43_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P43_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P43_01_Si_01_Si.TabStop = True
+        Me.Radio_P43_01_Si_01_Si.Tag = "1"
+        Me.Radio_P43_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P43_01_Si_01_No
+        'Radio_P43_01_Si_01_No
         '
-        Me.Quavirix_P43_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_01_No.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P43_01_Si_01_No.Name = "Quavirix_P43_01_Si_01_No"
-        Me.Quavirix_P43_01_Si_01_No.sAdvertencia = "Control_advertencia_P43_01"
-        Me.Quavirix_P43_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P43_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P43_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P43_01_Si_01_No.Text = "No"
+        Me.Radio_P43_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_01_No.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P43_01_Si_01_No.Name = "Radio_P43_01_Si_01_No"
+        Me.Radio_P43_01_Si_01_No.sAdvertencia = "Control_advertencia_P43_01"
+        Me.Radio_P43_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P43_01_Si_01_No.TabIndex = 2
+        Me.Radio_P43_01_Si_01_No.Tag = "2"
+        Me.Radio_P43_01_Si_01_No.Text = "No"
         '
         'TPanel_P43_01
         '
@@ -670,8 +670,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb442.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb442.Controls.Add(Me.Label426)
-        Me.Groupb442.Controls.Add(Me.Quavirix_P43_01_Si)
-        Me.Groupb442.Controls.Add(Me.Quavirix_P43_01_No)
+        Me.Groupb442.Controls.Add(Me.Radio_P43_01_Si)
+        Me.Groupb442.Controls.Add(Me.Radio_P43_01_No)
         Me.Groupb442.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb442.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb442.Name = "Groupb442"
@@ -689,31 +689,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label426.TabIndex = 0
         Me.Label426.Text = "¿En el proyecto existen cumbreras y/o limatesas? (apartado 2.4.4.2.5)"
         '
-        'Quavirix_P43_01_Si
+        'Radio_P43_01_Si
         '
-        Me.Quavirix_P43_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P43_01_Si.Name = "Quavirix_P43_01_Si"
-        Me.Quavirix_P43_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P43_01_Si.TabIndex = 3
-        Me.Quavirix_P43_01_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si.Text = "Si"
+        Me.Radio_P43_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P43_01_Si.Name = "Radio_P43_01_Si"
+        Me.Radio_P43_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P43_01_Si.TabIndex = 3
+        Me.Radio_P43_01_Si.Tag = "1"
+        Me.Radio_P43_01_Si.Text = "Si"
         '
-        'Quavirix_P43_01_No
+        'Radio_P43_01_No
         '
-        Me.Quavirix_P43_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_No.Checked = True
-        Me.Quavirix_P43_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_No.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P43_01_No.Name = "Quavirix_P43_01_No"
-        Me.Quavirix_P43_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P43_01_No.TabIndex = 2
-        Me.Quavirix_P43_01_No.TabStop = True
-        Me.Quavirix_P43_01_No.Tag = "2"
-        Me.Quavirix_P43_01_No.Text = "No"
+        Me.Radio_P43_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_No.Checked = True
+        Me.Radio_P43_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_No.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P43_01_No.Name = "Radio_P43_01_No"
+        Me.Radio_P43_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P43_01_No.TabIndex = 2
+        Me.Radio_P43_01_No.TabStop = True
+        Me.Radio_P43_01_No.Tag = "2"
+        Me.Radio_P43_01_No.Text = "No"
         '
         'Panel_DB_HS_44
         '

@@ -13,40 +13,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P67_05_02 = New controles.Groupb
         Me.Label_P67_11 = New System.Windows.Forms.Label
         Me.Label_P67_10 = New System.Windows.Forms.Label
-        Me.Quavirix_P67_03_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P67_03_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P67_03_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P67_03_Si_01_No = New controles.control_radio_flat
         Me.Label_P67_07 = New System.Windows.Forms.Label
         Me.Label_P67_08 = New System.Windows.Forms.Label
         Me.Label_P67_09 = New System.Windows.Forms.Label
         Me.Control_advertencia_P67_03 = New controles.control_advertencia
         Me.TPanel_P67_03 = New controles.TransPanel(Me.components)
         Me.Groupb_P67_05_01 = New controles.Groupb
-        Me.Quavirix_P67_03_Si = New controles.control_radio_flat
-        Me.Quavirix_P67_03_No = New controles.control_radio_flat
+        Me.Radio_P67_03_Si = New controles.control_radio_flat
+        Me.Radio_P67_03_No = New controles.control_radio_flat
         Me.Label_P67_06 = New System.Windows.Forms.Label
         Me.Groupb_P67_04 = New controles.Groupb
         Me.TPanel_P67_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P67_04_02 = New controles.Groupb
-        Me.Quavirix_P67_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P67_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P67_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P67_02_Si_01_No = New controles.control_radio_flat
         Me.Label_P67_05 = New System.Windows.Forms.Label
         Me.Control_advertencia_P67_02 = New controles.control_advertencia
         Me.TPanel_P67_02 = New controles.TransPanel(Me.components)
         Me.Groupb_P67_04_01 = New controles.Groupb
-        Me.Quavirix_P67_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P67_02_No = New controles.control_radio_flat
+        Me.Radio_P67_02_Si = New controles.control_radio_flat
+        Me.Radio_P67_02_No = New controles.control_radio_flat
         Me.Label_P67_04 = New System.Windows.Forms.Label
         Me.Groupb_P67_03 = New controles.Groupb
         Me.TPanel_P67_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P67_01_02 = New controles.Groupb
-        Me.Quavirix_P67_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P67_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P67_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P67_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P67_03 = New System.Windows.Forms.Label
         Me.Control_advertencia_P67_01 = New controles.control_advertencia
         Me.TPanel_P67_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P67_01_01 = New controles.Groupb
-        Me.Quavirix_P67_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P67_01_No = New controles.control_radio_flat
+        Me.Radio_P67_01_Si = New controles.control_radio_flat
+        Me.Radio_P67_01_No = New controles.control_radio_flat
         Me.Label_P67_02 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_67.SuspendLayout()
         Me.Groupb_P67_01.SuspendLayout()
@@ -158,8 +158,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P67_05_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P67_05_02.Controls.Add(Me.Label_P67_11)
         Me.Groupb_P67_05_02.Controls.Add(Me.Label_P67_10)
-        Me.Groupb_P67_05_02.Controls.Add(Me.Quavirix_P67_03_Si_01_Si)
-        Me.Groupb_P67_05_02.Controls.Add(Me.Quavirix_P67_03_Si_01_No)
+        Me.Groupb_P67_05_02.Controls.Add(Me.Radio_P67_03_Si_01_Si)
+        Me.Groupb_P67_05_02.Controls.Add(Me.Radio_P67_03_Si_01_No)
         Me.Groupb_P67_05_02.Controls.Add(Me.Label_P67_07)
         Me.Groupb_P67_05_02.Controls.Add(Me.Label_P67_08)
         Me.Groupb_P67_05_02.Controls.Add(Me.Label_P67_09)
@@ -191,34 +191,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P67_10.TabIndex = 93
         Me.Label_P67_10.Text = "-"
         '
-        'Quavirix_P67_03_Si_01_Si
+        'Radio_P67_03_Si_01_Si
         '
-        Me.Quavirix_P67_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_03_Si_01_Si.Checked = True
-        Me.Quavirix_P67_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_03_Si_01_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P67_03_Si_01_Si.Name = "Quavirix_P67_03_Si_01_Si"
-        Me.Quavirix_P67_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P67_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P67_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P67_03_Si_01_Si.Text = "Si"
+        Me.Radio_P67_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_03_Si_01_Si.Checked = True
+        Me.Radio_P67_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_03_Si_01_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P67_03_Si_01_Si.Name = "Radio_P67_03_Si_01_Si"
+        Me.Radio_P67_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P67_03_Si_01_Si.TabStop = True
+        Me.Radio_P67_03_Si_01_Si.Tag = "1"
+        Me.Radio_P67_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P67_03_Si_01_No
+        'Radio_P67_03_Si_01_No
         '
-        Me.Quavirix_P67_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_03_Si_01_No.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P67_03_Si_01_No.Name = "Quavirix_P67_03_Si_01_No"
-        Me.Quavirix_P67_03_Si_01_No.sAdvertencia = "Control_advertencia_P67_03"
-        Me.Quavirix_P67_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P67_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P67_03_Si_01_No.Text = "No"
+        Me.Radio_P67_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_03_Si_01_No.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P67_03_Si_01_No.Name = "Radio_P67_03_Si_01_No"
+        Me.Radio_P67_03_Si_01_No.sAdvertencia = "Control_advertencia_P67_03"
+        Me.Radio_P67_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_03_Si_01_No.TabIndex = 1
+        Me.Radio_P67_03_Si_01_No.Tag = "2"
+        Me.Radio_P67_03_Si_01_No.Text = "No"
         '
         'Label_P67_07
         '
@@ -283,8 +283,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P67_05_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P67_05_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P67_05_01.Controls.Add(Me.Quavirix_P67_03_Si)
-        Me.Groupb_P67_05_01.Controls.Add(Me.Quavirix_P67_03_No)
+        Me.Groupb_P67_05_01.Controls.Add(Me.Radio_P67_03_Si)
+        Me.Groupb_P67_05_01.Controls.Add(Me.Radio_P67_03_No)
         Me.Groupb_P67_05_01.Controls.Add(Me.Label_P67_06)
         Me.Groupb_P67_05_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P67_05_01.Location = New System.Drawing.Point(-1, -8)
@@ -294,34 +294,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P67_05_01.TabStop = False
         Me.Groupb_P67_05_01.Text = Nothing
         '
-        'Quavirix_P67_03_Si
+        'Radio_P67_03_Si
         '
-        Me.Quavirix_P67_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_03_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P67_03_Si.Name = "Quavirix_P67_03_Si"
-        Me.Quavirix_P67_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_03_Si.sPanel = "TPanel_P67_03_01"
-        Me.Quavirix_P67_03_Si.TabIndex = 0
-        Me.Quavirix_P67_03_Si.Tag = "1"
-        Me.Quavirix_P67_03_Si.Text = "Si"
+        Me.Radio_P67_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_03_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P67_03_Si.Name = "Radio_P67_03_Si"
+        Me.Radio_P67_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_03_Si.sPanel = "TPanel_P67_03_01"
+        Me.Radio_P67_03_Si.TabIndex = 0
+        Me.Radio_P67_03_Si.Tag = "1"
+        Me.Radio_P67_03_Si.Text = "Si"
         '
-        'Quavirix_P67_03_No
+        'Radio_P67_03_No
         '
-        Me.Quavirix_P67_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_03_No.Checked = True
-        Me.Quavirix_P67_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_03_No.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P67_03_No.Name = "Quavirix_P67_03_No"
-        Me.Quavirix_P67_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_03_No.TabIndex = 1
-        Me.Quavirix_P67_03_No.TabStop = True
-        Me.Quavirix_P67_03_No.Tag = "2"
-        Me.Quavirix_P67_03_No.Text = "No"
+        Me.Radio_P67_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_03_No.Checked = True
+        Me.Radio_P67_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_03_No.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P67_03_No.Name = "Radio_P67_03_No"
+        Me.Radio_P67_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_03_No.TabIndex = 1
+        Me.Radio_P67_03_No.TabStop = True
+        Me.Radio_P67_03_No.Tag = "2"
+        Me.Radio_P67_03_No.Text = "No"
         '
         'Label_P67_06
         '
@@ -368,8 +368,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P67_04_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P67_04_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P67_04_02.Controls.Add(Me.Quavirix_P67_02_Si_01_Si)
-        Me.Groupb_P67_04_02.Controls.Add(Me.Quavirix_P67_02_Si_01_No)
+        Me.Groupb_P67_04_02.Controls.Add(Me.Radio_P67_02_Si_01_Si)
+        Me.Groupb_P67_04_02.Controls.Add(Me.Radio_P67_02_Si_01_No)
         Me.Groupb_P67_04_02.Controls.Add(Me.Label_P67_05)
         Me.Groupb_P67_04_02.Controls.Add(Me.Control_advertencia_P67_02)
         Me.Groupb_P67_04_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -380,34 +380,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P67_04_02.TabStop = False
         Me.Groupb_P67_04_02.Text = Nothing
         '
-        'Quavirix_P67_02_Si_01_Si
+        'Radio_P67_02_Si_01_Si
         '
-        Me.Quavirix_P67_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_02_Si_01_Si.Checked = True
-        Me.Quavirix_P67_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P67_02_Si_01_Si.Name = "Quavirix_P67_02_Si_01_Si"
-        Me.Quavirix_P67_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P67_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P67_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P67_02_Si_01_Si.Text = "Si"
+        Me.Radio_P67_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_02_Si_01_Si.Checked = True
+        Me.Radio_P67_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P67_02_Si_01_Si.Name = "Radio_P67_02_Si_01_Si"
+        Me.Radio_P67_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P67_02_Si_01_Si.TabStop = True
+        Me.Radio_P67_02_Si_01_Si.Tag = "1"
+        Me.Radio_P67_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P67_02_Si_01_No
+        'Radio_P67_02_Si_01_No
         '
-        Me.Quavirix_P67_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_02_Si_01_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P67_02_Si_01_No.Name = "Quavirix_P67_02_Si_01_No"
-        Me.Quavirix_P67_02_Si_01_No.sAdvertencia = "Control_advertencia_P67_02"
-        Me.Quavirix_P67_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P67_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P67_02_Si_01_No.Text = "No"
+        Me.Radio_P67_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_02_Si_01_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P67_02_Si_01_No.Name = "Radio_P67_02_Si_01_No"
+        Me.Radio_P67_02_Si_01_No.sAdvertencia = "Control_advertencia_P67_02"
+        Me.Radio_P67_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_02_Si_01_No.TabIndex = 1
+        Me.Radio_P67_02_Si_01_No.Tag = "2"
+        Me.Radio_P67_02_Si_01_No.Text = "No"
         '
         'Label_P67_05
         '
@@ -453,8 +453,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P67_04_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P67_04_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P67_04_01.Controls.Add(Me.Quavirix_P67_02_Si)
-        Me.Groupb_P67_04_01.Controls.Add(Me.Quavirix_P67_02_No)
+        Me.Groupb_P67_04_01.Controls.Add(Me.Radio_P67_02_Si)
+        Me.Groupb_P67_04_01.Controls.Add(Me.Radio_P67_02_No)
         Me.Groupb_P67_04_01.Controls.Add(Me.Label_P67_04)
         Me.Groupb_P67_04_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P67_04_01.Location = New System.Drawing.Point(-1, -8)
@@ -464,34 +464,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P67_04_01.TabStop = False
         Me.Groupb_P67_04_01.Text = Nothing
         '
-        'Quavirix_P67_02_Si
+        'Radio_P67_02_Si
         '
-        Me.Quavirix_P67_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_02_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P67_02_Si.Name = "Quavirix_P67_02_Si"
-        Me.Quavirix_P67_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_02_Si.sPanel = "TPanel_P67_02_01"
-        Me.Quavirix_P67_02_Si.TabIndex = 0
-        Me.Quavirix_P67_02_Si.Tag = "1"
-        Me.Quavirix_P67_02_Si.Text = "Si"
+        Me.Radio_P67_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_02_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P67_02_Si.Name = "Radio_P67_02_Si"
+        Me.Radio_P67_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_02_Si.sPanel = "TPanel_P67_02_01"
+        Me.Radio_P67_02_Si.TabIndex = 0
+        Me.Radio_P67_02_Si.Tag = "1"
+        Me.Radio_P67_02_Si.Text = "Si"
         '
-        'Quavirix_P67_02_No
+        'Radio_P67_02_No
         '
-        Me.Quavirix_P67_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_02_No.Checked = True
-        Me.Quavirix_P67_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_02_No.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P67_02_No.Name = "Quavirix_P67_02_No"
-        Me.Quavirix_P67_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_02_No.TabIndex = 1
-        Me.Quavirix_P67_02_No.TabStop = True
-        Me.Quavirix_P67_02_No.Tag = "2"
-        Me.Quavirix_P67_02_No.Text = "No"
+        Me.Radio_P67_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_02_No.Checked = True
+        Me.Radio_P67_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_02_No.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P67_02_No.Name = "Radio_P67_02_No"
+        Me.Radio_P67_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_02_No.TabIndex = 1
+        Me.Radio_P67_02_No.TabStop = True
+        Me.Radio_P67_02_No.Tag = "2"
+        Me.Radio_P67_02_No.Text = "No"
         '
         'Label_P67_04
         '
@@ -538,8 +538,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P67_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P67_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P67_01_02.Controls.Add(Me.Quavirix_P67_01_Si_01_Si)
-        Me.Groupb_P67_01_02.Controls.Add(Me.Quavirix_P67_01_Si_01_No)
+        Me.Groupb_P67_01_02.Controls.Add(Me.Radio_P67_01_Si_01_Si)
+        Me.Groupb_P67_01_02.Controls.Add(Me.Radio_P67_01_Si_01_No)
         Me.Groupb_P67_01_02.Controls.Add(Me.Label_P67_03)
         Me.Groupb_P67_01_02.Controls.Add(Me.Control_advertencia_P67_01)
         Me.Groupb_P67_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -550,34 +550,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P67_01_02.TabStop = False
         Me.Groupb_P67_01_02.Text = Nothing
         '
-        'Quavirix_P67_01_Si_01_Si
+        'Radio_P67_01_Si_01_Si
         '
-        Me.Quavirix_P67_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_01_Si_01_Si.Checked = True
-        Me.Quavirix_P67_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P67_01_Si_01_Si.Name = "Quavirix_P67_01_Si_01_Si"
-        Me.Quavirix_P67_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P67_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P67_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P67_01_Si_01_Si.Text = "Si"
+        Me.Radio_P67_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_01_Si_01_Si.Checked = True
+        Me.Radio_P67_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P67_01_Si_01_Si.Name = "Radio_P67_01_Si_01_Si"
+        Me.Radio_P67_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P67_01_Si_01_Si.TabStop = True
+        Me.Radio_P67_01_Si_01_Si.Tag = "1"
+        Me.Radio_P67_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P67_01_Si_01_No
+        'Radio_P67_01_Si_01_No
         '
-        Me.Quavirix_P67_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_01_Si_01_No.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P67_01_Si_01_No.Name = "Quavirix_P67_01_Si_01_No"
-        Me.Quavirix_P67_01_Si_01_No.sAdvertencia = "Control_advertencia_P67_01"
-        Me.Quavirix_P67_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P67_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P67_01_Si_01_No.Text = "No"
+        Me.Radio_P67_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_01_Si_01_No.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P67_01_Si_01_No.Name = "Radio_P67_01_Si_01_No"
+        Me.Radio_P67_01_Si_01_No.sAdvertencia = "Control_advertencia_P67_01"
+        Me.Radio_P67_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_01_Si_01_No.TabIndex = 1
+        Me.Radio_P67_01_Si_01_No.Tag = "2"
+        Me.Radio_P67_01_Si_01_No.Text = "No"
         '
         'Label_P67_03
         '
@@ -623,8 +623,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P67_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P67_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P67_01_01.Controls.Add(Me.Quavirix_P67_01_Si)
-        Me.Groupb_P67_01_01.Controls.Add(Me.Quavirix_P67_01_No)
+        Me.Groupb_P67_01_01.Controls.Add(Me.Radio_P67_01_Si)
+        Me.Groupb_P67_01_01.Controls.Add(Me.Radio_P67_01_No)
         Me.Groupb_P67_01_01.Controls.Add(Me.Label_P67_02)
         Me.Groupb_P67_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P67_01_01.Location = New System.Drawing.Point(-1, -8)
@@ -634,34 +634,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P67_01_01.TabStop = False
         Me.Groupb_P67_01_01.Text = Nothing
         '
-        'Quavirix_P67_01_Si
+        'Radio_P67_01_Si
         '
-        Me.Quavirix_P67_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P67_01_Si.Name = "Quavirix_P67_01_Si"
-        Me.Quavirix_P67_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_01_Si.sPanel = "TPanel_P67_01_01"
-        Me.Quavirix_P67_01_Si.TabIndex = 0
-        Me.Quavirix_P67_01_Si.Tag = "1"
-        Me.Quavirix_P67_01_Si.Text = "Si"
+        Me.Radio_P67_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P67_01_Si.Name = "Radio_P67_01_Si"
+        Me.Radio_P67_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_01_Si.sPanel = "TPanel_P67_01_01"
+        Me.Radio_P67_01_Si.TabIndex = 0
+        Me.Radio_P67_01_Si.Tag = "1"
+        Me.Radio_P67_01_Si.Text = "Si"
         '
-        'Quavirix_P67_01_No
+        'Radio_P67_01_No
         '
-        Me.Quavirix_P67_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_01_No.Checked = True
-        Me.Quavirix_P67_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_01_No.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P67_01_No.Name = "Quavirix_P67_01_No"
-        Me.Quavirix_P67_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P67_01_No.TabIndex = 1
-        Me.Quavirix_P67_01_No.TabStop = True
-        Me.Quavirix_P67_01_No.Tag = "2"
-        Me.Quavirix_P67_01_No.Text = "No"
+        Me.Radio_P67_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_01_No.Checked = True
+        Me.Radio_P67_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_01_No.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P67_01_No.Name = "Radio_P67_01_No"
+        Me.Radio_P67_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P67_01_No.TabIndex = 1
+        Me.Radio_P67_01_No.TabStop = True
+        Me.Radio_P67_01_No.Tag = "2"
+        Me.Radio_P67_01_No.Text = "No"
         '
         'Label_P67_02
         '

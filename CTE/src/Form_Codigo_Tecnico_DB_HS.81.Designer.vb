@@ -11,8 +11,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P68_03 = New controles.Groupb
         Me.TPanel_P68_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P68_01_01 = New controles.Groupb
-        Me.Quavirix_P68_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P68_01_No = New controles.control_radio_flat
+        Me.Radio_P68_01_Si = New controles.control_radio_flat
+        Me.Radio_P68_01_No = New controles.control_radio_flat
         Me.Label_P68_02 = New System.Windows.Forms.Label
         Me.TPanel_P68_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P68_01_02 = New controles.Groupb
@@ -32,8 +32,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P68_06 = New System.Windows.Forms.Label
         Me.Label_P68_05 = New System.Windows.Forms.Label
         Me.Label_P68_04 = New System.Windows.Forms.Label
-        Me.Quavirix_P68_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P68_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P68_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P68_01_Si_01_No = New controles.control_radio_flat
         Me.Control_advertencia_P68_01 = New controles.control_advertencia
         Me.Label_P68_03 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_68.SuspendLayout()
@@ -131,8 +131,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P68_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P68_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P68_01_01.Controls.Add(Me.Quavirix_P68_01_Si)
-        Me.Groupb_P68_01_01.Controls.Add(Me.Quavirix_P68_01_No)
+        Me.Groupb_P68_01_01.Controls.Add(Me.Radio_P68_01_Si)
+        Me.Groupb_P68_01_01.Controls.Add(Me.Radio_P68_01_No)
         Me.Groupb_P68_01_01.Controls.Add(Me.Label_P68_02)
         Me.Groupb_P68_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P68_01_01.Location = New System.Drawing.Point(-1, -8)
@@ -142,34 +142,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P68_01_01.TabStop = False
         Me.Groupb_P68_01_01.Text = Nothing
         '
-        'Quavirix_P68_01_Si
+        'Radio_P68_01_Si
         '
-        Me.Quavirix_P68_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P68_01_Si.Name = "Quavirix_P68_01_Si"
-        Me.Quavirix_P68_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P68_01_Si.sPanel = "TPanel_P68_01_01"
-        Me.Quavirix_P68_01_Si.TabIndex = 0
-        Me.Quavirix_P68_01_Si.Tag = "1"
-        Me.Quavirix_P68_01_Si.Text = "Si"
+        Me.Radio_P68_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P68_01_Si.Name = "Radio_P68_01_Si"
+        Me.Radio_P68_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P68_01_Si.sPanel = "TPanel_P68_01_01"
+        Me.Radio_P68_01_Si.TabIndex = 0
+        Me.Radio_P68_01_Si.Tag = "1"
+        Me.Radio_P68_01_Si.Text = "Si"
         '
-        'Quavirix_P68_01_No
+        'Radio_P68_01_No
         '
-        Me.Quavirix_P68_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_01_No.Checked = True
-        Me.Quavirix_P68_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P68_01_No.Name = "Quavirix_P68_01_No"
-        Me.Quavirix_P68_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P68_01_No.TabIndex = 1
-        Me.Quavirix_P68_01_No.TabStop = True
-        Me.Quavirix_P68_01_No.Tag = "2"
-        Me.Quavirix_P68_01_No.Text = "No"
+        Me.Radio_P68_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_01_No.Checked = True
+        Me.Radio_P68_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P68_01_No.Name = "Radio_P68_01_No"
+        Me.Radio_P68_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P68_01_No.TabIndex = 1
+        Me.Radio_P68_01_No.TabStop = True
+        Me.Radio_P68_01_No.Tag = "2"
+        Me.Radio_P68_01_No.Text = "No"
         '
         'Label_P68_02
         '
@@ -219,8 +219,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P68_01_02.Controls.Add(Me.Label_P68_06)
         Me.Groupb_P68_01_02.Controls.Add(Me.Label_P68_05)
         Me.Groupb_P68_01_02.Controls.Add(Me.Label_P68_04)
-        Me.Groupb_P68_01_02.Controls.Add(Me.Quavirix_P68_01_Si_01_Si)
-        Me.Groupb_P68_01_02.Controls.Add(Me.Quavirix_P68_01_Si_01_No)
+        Me.Groupb_P68_01_02.Controls.Add(Me.Radio_P68_01_Si_01_Si)
+        Me.Groupb_P68_01_02.Controls.Add(Me.Radio_P68_01_Si_01_No)
         Me.Groupb_P68_01_02.Controls.Add(Me.Control_advertencia_P68_01)
         Me.Groupb_P68_01_02.Controls.Add(Me.Label_P68_03)
         Me.Groupb_P68_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -385,34 +385,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P68_04.TabIndex = 94
         Me.Label_P68_04.Text = "-"
         '
-        'Quavirix_P68_01_Si_01_Si
+        'Radio_P68_01_Si_01_Si
         '
-        Me.Quavirix_P68_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_01_Si_01_Si.Checked = True
-        Me.Quavirix_P68_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_01_Si_01_Si.Location = New System.Drawing.Point(16, 344)
-        Me.Quavirix_P68_01_Si_01_Si.Name = "Quavirix_P68_01_Si_01_Si"
-        Me.Quavirix_P68_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P68_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P68_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P68_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P68_01_Si_01_Si.Text = "Si"
+        Me.Radio_P68_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_01_Si_01_Si.Checked = True
+        Me.Radio_P68_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_01_Si_01_Si.Location = New System.Drawing.Point(16, 344)
+        Me.Radio_P68_01_Si_01_Si.Name = "Radio_P68_01_Si_01_Si"
+        Me.Radio_P68_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P68_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P68_01_Si_01_Si.TabStop = True
+        Me.Radio_P68_01_Si_01_Si.Tag = "1"
+        Me.Radio_P68_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P68_01_Si_01_No
+        'Radio_P68_01_Si_01_No
         '
-        Me.Quavirix_P68_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_01_Si_01_No.Location = New System.Drawing.Point(16, 360)
-        Me.Quavirix_P68_01_Si_01_No.Name = "Quavirix_P68_01_Si_01_No"
-        Me.Quavirix_P68_01_Si_01_No.sAdvertencia = "Control_advertencia_P68_01"
-        Me.Quavirix_P68_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P68_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P68_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P68_01_Si_01_No.Text = "No"
+        Me.Radio_P68_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_01_Si_01_No.Location = New System.Drawing.Point(16, 360)
+        Me.Radio_P68_01_Si_01_No.Name = "Radio_P68_01_Si_01_No"
+        Me.Radio_P68_01_Si_01_No.sAdvertencia = "Control_advertencia_P68_01"
+        Me.Radio_P68_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P68_01_Si_01_No.TabIndex = 1
+        Me.Radio_P68_01_Si_01_No.Tag = "2"
+        Me.Radio_P68_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P68_01
         '

@@ -11,8 +11,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P70_05_02 = New controles.Groupb()
         Me.Label_P70_11 = New System.Windows.Forms.Label()
         Me.Label_P70_10 = New System.Windows.Forms.Label()
-        Me.Quavirix_P70_03_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P70_03_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P70_03_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P70_03_Si_01_No = New controles.control_radio_flat()
         Me.Label_P70_07 = New System.Windows.Forms.Label()
         Me.Label_P70_08 = New System.Windows.Forms.Label()
         Me.Label_P70_09 = New System.Windows.Forms.Label()
@@ -20,20 +20,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.TPanel_P70_03 = New controles.TransPanel(Me.components)
         Me.Groupb_P70_05_01 = New controles.Groupb()
         Me.Control_interrogacion_P70_01 = New controles.Control_interrogacion()
-        Me.Quavirix_P70_03_Si = New controles.control_radio_flat()
-        Me.Quavirix_P70_03_No = New controles.control_radio_flat()
+        Me.Radio_P70_03_Si = New controles.control_radio_flat()
+        Me.Radio_P70_03_No = New controles.control_radio_flat()
         Me.Label_P70_06 = New System.Windows.Forms.Label()
         Me.Groupb_P70_03 = New controles.Groupb()
         Me.TPanel_P70_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P70_01_02 = New controles.Groupb()
-        Me.Quavirix_P70_01_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P70_01_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P70_01_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P70_01_Si_01_No = New controles.control_radio_flat()
         Me.Label_P70_03 = New System.Windows.Forms.Label()
         Me.Control_advertencia_P70_01 = New controles.control_advertencia()
         Me.TPanel_P70_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P70_01_01 = New controles.Groupb()
-        Me.Quavirix_P70_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P70_01_No = New controles.control_radio_flat()
+        Me.Radio_P70_01_Si = New controles.control_radio_flat()
+        Me.Radio_P70_01_No = New controles.control_radio_flat()
         Me.Label_P70_02 = New System.Windows.Forms.Label()
         Me.Panel_DB_HS_70.SuspendLayout()
         Me.Groupb_P70_01.SuspendLayout()
@@ -139,8 +139,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P70_05_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P70_05_02.Controls.Add(Me.Label_P70_11)
         Me.Groupb_P70_05_02.Controls.Add(Me.Label_P70_10)
-        Me.Groupb_P70_05_02.Controls.Add(Me.Quavirix_P70_03_Si_01_Si)
-        Me.Groupb_P70_05_02.Controls.Add(Me.Quavirix_P70_03_Si_01_No)
+        Me.Groupb_P70_05_02.Controls.Add(Me.Radio_P70_03_Si_01_Si)
+        Me.Groupb_P70_05_02.Controls.Add(Me.Radio_P70_03_Si_01_No)
         Me.Groupb_P70_05_02.Controls.Add(Me.Label_P70_07)
         Me.Groupb_P70_05_02.Controls.Add(Me.Label_P70_08)
         Me.Groupb_P70_05_02.Controls.Add(Me.Label_P70_09)
@@ -174,34 +174,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Label_P70_10.TabIndex = 93
         Me.Label_P70_10.Text = "-"
         '
-        'Quavirix_P70_03_Si_01_Si
+        'Radio_P70_03_Si_01_Si
         '
-        Me.Quavirix_P70_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_03_Si_01_Si.Checked = True
-        Me.Quavirix_P70_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_03_Si_01_Si.Location = New System.Drawing.Point(16, 132)
-        Me.Quavirix_P70_03_Si_01_Si.Name = "Quavirix_P70_03_Si_01_Si"
-        Me.Quavirix_P70_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P70_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P70_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P70_03_Si_01_Si.Text = "Si"
+        Me.Radio_P70_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_03_Si_01_Si.Checked = True
+        Me.Radio_P70_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_03_Si_01_Si.Location = New System.Drawing.Point(16, 132)
+        Me.Radio_P70_03_Si_01_Si.Name = "Radio_P70_03_Si_01_Si"
+        Me.Radio_P70_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P70_03_Si_01_Si.TabStop = True
+        Me.Radio_P70_03_Si_01_Si.Tag = "1"
+        Me.Radio_P70_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P70_03_Si_01_No
+        'Radio_P70_03_Si_01_No
         '
-        Me.Quavirix_P70_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_03_Si_01_No.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P70_03_Si_01_No.Name = "Quavirix_P70_03_Si_01_No"
-        Me.Quavirix_P70_03_Si_01_No.sAdvertencia = "Control_advertencia_P70_03"
-        Me.Quavirix_P70_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P70_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P70_03_Si_01_No.Text = "No"
+        Me.Radio_P70_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_03_Si_01_No.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P70_03_Si_01_No.Name = "Radio_P70_03_Si_01_No"
+        Me.Radio_P70_03_Si_01_No.sAdvertencia = "Control_advertencia_P70_03"
+        Me.Radio_P70_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_03_Si_01_No.TabIndex = 1
+        Me.Radio_P70_03_Si_01_No.Tag = "2"
+        Me.Radio_P70_03_Si_01_No.Text = "No"
         '
         'Label_P70_07
         '
@@ -266,8 +266,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P70_05_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P70_05_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P70_05_01.Controls.Add(Me.Control_interrogacion_P70_01)
-        Me.Groupb_P70_05_01.Controls.Add(Me.Quavirix_P70_03_Si)
-        Me.Groupb_P70_05_01.Controls.Add(Me.Quavirix_P70_03_No)
+        Me.Groupb_P70_05_01.Controls.Add(Me.Radio_P70_03_Si)
+        Me.Groupb_P70_05_01.Controls.Add(Me.Radio_P70_03_No)
         Me.Groupb_P70_05_01.Controls.Add(Me.Label_P70_06)
         Me.Groupb_P70_05_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P70_05_01.Location = New System.Drawing.Point(-1, -8)
@@ -289,34 +289,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P70_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P70_01.TabIndex = 101
         '
-        'Quavirix_P70_03_Si
+        'Radio_P70_03_Si
         '
-        Me.Quavirix_P70_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_03_Si.Location = New System.Drawing.Point(16, 132)
-        Me.Quavirix_P70_03_Si.Name = "Quavirix_P70_03_Si"
-        Me.Quavirix_P70_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_03_Si.sPanel = "TPanel_P70_03_01"
-        Me.Quavirix_P70_03_Si.TabIndex = 0
-        Me.Quavirix_P70_03_Si.Tag = "1"
-        Me.Quavirix_P70_03_Si.Text = "Si"
+        Me.Radio_P70_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_03_Si.Location = New System.Drawing.Point(16, 132)
+        Me.Radio_P70_03_Si.Name = "Radio_P70_03_Si"
+        Me.Radio_P70_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_03_Si.sPanel = "TPanel_P70_03_01"
+        Me.Radio_P70_03_Si.TabIndex = 0
+        Me.Radio_P70_03_Si.Tag = "1"
+        Me.Radio_P70_03_Si.Text = "Si"
         '
-        'Quavirix_P70_03_No
+        'Radio_P70_03_No
         '
-        Me.Quavirix_P70_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_03_No.Checked = True
-        Me.Quavirix_P70_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_03_No.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P70_03_No.Name = "Quavirix_P70_03_No"
-        Me.Quavirix_P70_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_03_No.TabIndex = 1
-        Me.Quavirix_P70_03_No.TabStop = True
-        Me.Quavirix_P70_03_No.Tag = "2"
-        Me.Quavirix_P70_03_No.Text = "No"
+        Me.Radio_P70_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_03_No.Checked = True
+        Me.Radio_P70_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_03_No.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P70_03_No.Name = "Radio_P70_03_No"
+        Me.Radio_P70_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_03_No.TabIndex = 1
+        Me.Radio_P70_03_No.TabStop = True
+        Me.Radio_P70_03_No.Tag = "2"
+        Me.Radio_P70_03_No.Text = "No"
         '
         'Label_P70_06
         '
@@ -363,8 +363,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P70_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P70_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P70_01_02.Controls.Add(Me.Quavirix_P70_01_Si_01_Si)
-        Me.Groupb_P70_01_02.Controls.Add(Me.Quavirix_P70_01_Si_01_No)
+        Me.Groupb_P70_01_02.Controls.Add(Me.Radio_P70_01_Si_01_Si)
+        Me.Groupb_P70_01_02.Controls.Add(Me.Radio_P70_01_Si_01_No)
         Me.Groupb_P70_01_02.Controls.Add(Me.Label_P70_03)
         Me.Groupb_P70_01_02.Controls.Add(Me.Control_advertencia_P70_01)
         Me.Groupb_P70_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -375,34 +375,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P70_01_02.TabStop = False
         Me.Groupb_P70_01_02.Text = Nothing
         '
-        'Quavirix_P70_01_Si_01_Si
+        'Radio_P70_01_Si_01_Si
         '
-        Me.Quavirix_P70_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_01_Si_01_Si.Checked = True
-        Me.Quavirix_P70_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P70_01_Si_01_Si.Name = "Quavirix_P70_01_Si_01_Si"
-        Me.Quavirix_P70_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P70_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P70_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P70_01_Si_01_Si.Text = "Si"
+        Me.Radio_P70_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_01_Si_01_Si.Checked = True
+        Me.Radio_P70_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P70_01_Si_01_Si.Name = "Radio_P70_01_Si_01_Si"
+        Me.Radio_P70_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P70_01_Si_01_Si.TabStop = True
+        Me.Radio_P70_01_Si_01_Si.Tag = "1"
+        Me.Radio_P70_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P70_01_Si_01_No
+        'Radio_P70_01_Si_01_No
         '
-        Me.Quavirix_P70_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P70_01_Si_01_No.Name = "Quavirix_P70_01_Si_01_No"
-        Me.Quavirix_P70_01_Si_01_No.sAdvertencia = "Control_advertencia_P70_01"
-        Me.Quavirix_P70_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P70_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P70_01_Si_01_No.Text = "No"
+        Me.Radio_P70_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P70_01_Si_01_No.Name = "Radio_P70_01_Si_01_No"
+        Me.Radio_P70_01_Si_01_No.sAdvertencia = "Control_advertencia_P70_01"
+        Me.Radio_P70_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_01_Si_01_No.TabIndex = 1
+        Me.Radio_P70_01_Si_01_No.Tag = "2"
+        Me.Radio_P70_01_Si_01_No.Text = "No"
         '
         'Label_P70_03
         '
@@ -448,8 +448,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P70_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P70_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P70_01_01.Controls.Add(Me.Quavirix_P70_01_Si)
-        Me.Groupb_P70_01_01.Controls.Add(Me.Quavirix_P70_01_No)
+        Me.Groupb_P70_01_01.Controls.Add(Me.Radio_P70_01_Si)
+        Me.Groupb_P70_01_01.Controls.Add(Me.Radio_P70_01_No)
         Me.Groupb_P70_01_01.Controls.Add(Me.Label_P70_02)
         Me.Groupb_P70_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P70_01_01.Location = New System.Drawing.Point(-1, -8)
@@ -459,34 +459,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P70_01_01.TabStop = False
         Me.Groupb_P70_01_01.Text = Nothing
         '
-        'Quavirix_P70_01_Si
+        'Radio_P70_01_Si
         '
-        Me.Quavirix_P70_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P70_01_Si.Name = "Quavirix_P70_01_Si"
-        Me.Quavirix_P70_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_01_Si.sPanel = "TPanel_P70_01_01"
-        Me.Quavirix_P70_01_Si.TabIndex = 0
-        Me.Quavirix_P70_01_Si.Tag = "1"
-        Me.Quavirix_P70_01_Si.Text = "Si"
+        Me.Radio_P70_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P70_01_Si.Name = "Radio_P70_01_Si"
+        Me.Radio_P70_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_01_Si.sPanel = "TPanel_P70_01_01"
+        Me.Radio_P70_01_Si.TabIndex = 0
+        Me.Radio_P70_01_Si.Tag = "1"
+        Me.Radio_P70_01_Si.Text = "Si"
         '
-        'Quavirix_P70_01_No
+        'Radio_P70_01_No
         '
-        Me.Quavirix_P70_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_01_No.Checked = True
-        Me.Quavirix_P70_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P70_01_No.Name = "Quavirix_P70_01_No"
-        Me.Quavirix_P70_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_01_No.TabIndex = 1
-        Me.Quavirix_P70_01_No.TabStop = True
-        Me.Quavirix_P70_01_No.Tag = "2"
-        Me.Quavirix_P70_01_No.Text = "No"
+        Me.Radio_P70_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_01_No.Checked = True
+        Me.Radio_P70_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P70_01_No.Name = "Radio_P70_01_No"
+        Me.Radio_P70_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_01_No.TabIndex = 1
+        Me.Radio_P70_01_No.TabStop = True
+        Me.Radio_P70_01_No.Tag = "2"
+        Me.Radio_P70_01_No.Text = "No"
         '
         'Label_P70_02
         '

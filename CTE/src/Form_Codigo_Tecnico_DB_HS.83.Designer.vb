@@ -10,40 +10,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P71_04 = New controles.Groupb
         Me.TPanel_P71_03_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P71_04_02 = New controles.Groupb
-        Me.Quavirix_P71_03_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P71_03_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P71_03_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P71_03_Si_01_No = New controles.control_radio_flat
         Me.Label_P71_09 = New System.Windows.Forms.Label
         Me.Control_advertencia_P71_03 = New controles.control_advertencia
         Me.TPanel_P71_03 = New controles.TransPanel(Me.components)
         Me.Groupb_P71_04_01 = New controles.Groupb
-        Me.Quavirix_P71_03_Si = New controles.control_radio_flat
-        Me.Quavirix_P71_03_No = New controles.control_radio_flat
+        Me.Radio_P71_03_Si = New controles.control_radio_flat
+        Me.Radio_P71_03_No = New controles.control_radio_flat
         Me.Label_P71_08 = New System.Windows.Forms.Label
         Me.Groupb_P71_05 = New controles.Groupb
         Me.TPanel_P71_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P71_05_02 = New controles.Groupb
-        Me.Quavirix_P71_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P71_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P71_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P71_02_Si_01_No = New controles.control_radio_flat
         Me.Label_P71_07 = New System.Windows.Forms.Label
         Me.Control_advertencia_P71_02 = New controles.control_advertencia
         Me.TPanel_P71_02 = New controles.TransPanel(Me.components)
         Me.Groupb_P71_05_01 = New controles.Groupb
         Me.Control_interrogacion_P71_02 = New controles.Control_interrogacion
-        Me.Quavirix_P71_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P71_02_No = New controles.control_radio_flat
+        Me.Radio_P71_02_Si = New controles.control_radio_flat
+        Me.Radio_P71_02_No = New controles.control_radio_flat
         Me.Label_P71_06 = New System.Windows.Forms.Label
         Me.Groupb_P71_03 = New controles.Groupb
         Me.TPanel_P71_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P71_01_02 = New controles.Groupb
-        Me.Quavirix_P71_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P71_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P71_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P71_01_Si_01_No = New controles.control_radio_flat
         Me.Label_P71_03 = New System.Windows.Forms.Label
         Me.Control_advertencia_P71_01 = New controles.control_advertencia
         Me.TPanel_P71_01 = New controles.TransPanel(Me.components)
         Me.Groupb_P71_01_01 = New controles.Groupb
         Me.Control_interrogacion_P71_01 = New controles.Control_interrogacion
-        Me.Quavirix_P71_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P71_01_No = New controles.control_radio_flat
+        Me.Radio_P71_01_Si = New controles.control_radio_flat
+        Me.Radio_P71_01_No = New controles.control_radio_flat
         Me.Label_P71_02 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_71.SuspendLayout()
         Me.Groupb_P71_01.SuspendLayout()
@@ -153,8 +153,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P71_04_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P71_04_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P71_04_02.Controls.Add(Me.Quavirix_P71_03_Si_01_Si)
-        Me.Groupb_P71_04_02.Controls.Add(Me.Quavirix_P71_03_Si_01_No)
+        Me.Groupb_P71_04_02.Controls.Add(Me.Radio_P71_03_Si_01_Si)
+        Me.Groupb_P71_04_02.Controls.Add(Me.Radio_P71_03_Si_01_No)
         Me.Groupb_P71_04_02.Controls.Add(Me.Label_P71_09)
         Me.Groupb_P71_04_02.Controls.Add(Me.Control_advertencia_P71_03)
         Me.Groupb_P71_04_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -165,34 +165,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P71_04_02.TabStop = False
         Me.Groupb_P71_04_02.Text = Nothing
         '
-        'Quavirix_P71_03_Si_01_Si
+        'Radio_P71_03_Si_01_Si
         '
-        Me.Quavirix_P71_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_03_Si_01_Si.Checked = True
-        Me.Quavirix_P71_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P71_03_Si_01_Si.Name = "Quavirix_P71_03_Si_01_Si"
-        Me.Quavirix_P71_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P71_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P71_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P71_03_Si_01_Si.Text = "Si"
+        Me.Radio_P71_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_03_Si_01_Si.Checked = True
+        Me.Radio_P71_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P71_03_Si_01_Si.Name = "Radio_P71_03_Si_01_Si"
+        Me.Radio_P71_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P71_03_Si_01_Si.TabStop = True
+        Me.Radio_P71_03_Si_01_Si.Tag = "1"
+        Me.Radio_P71_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P71_03_Si_01_No
+        'Radio_P71_03_Si_01_No
         '
-        Me.Quavirix_P71_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P71_03_Si_01_No.Name = "Quavirix_P71_03_Si_01_No"
-        Me.Quavirix_P71_03_Si_01_No.sAdvertencia = "Control_advertencia_P71_03"
-        Me.Quavirix_P71_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P71_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P71_03_Si_01_No.Text = "No"
+        Me.Radio_P71_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P71_03_Si_01_No.Name = "Radio_P71_03_Si_01_No"
+        Me.Radio_P71_03_Si_01_No.sAdvertencia = "Control_advertencia_P71_03"
+        Me.Radio_P71_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_03_Si_01_No.TabIndex = 1
+        Me.Radio_P71_03_Si_01_No.Tag = "2"
+        Me.Radio_P71_03_Si_01_No.Text = "No"
         '
         'Label_P71_09
         '
@@ -238,8 +238,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P71_04_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P71_04_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P71_04_01.Controls.Add(Me.Quavirix_P71_03_Si)
-        Me.Groupb_P71_04_01.Controls.Add(Me.Quavirix_P71_03_No)
+        Me.Groupb_P71_04_01.Controls.Add(Me.Radio_P71_03_Si)
+        Me.Groupb_P71_04_01.Controls.Add(Me.Radio_P71_03_No)
         Me.Groupb_P71_04_01.Controls.Add(Me.Label_P71_08)
         Me.Groupb_P71_04_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P71_04_01.Location = New System.Drawing.Point(-1, -8)
@@ -249,34 +249,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P71_04_01.TabStop = False
         Me.Groupb_P71_04_01.Text = Nothing
         '
-        'Quavirix_P71_03_Si
+        'Radio_P71_03_Si
         '
-        Me.Quavirix_P71_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P71_03_Si.Name = "Quavirix_P71_03_Si"
-        Me.Quavirix_P71_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_03_Si.sPanel = "TPanel_P71_03_01"
-        Me.Quavirix_P71_03_Si.TabIndex = 0
-        Me.Quavirix_P71_03_Si.Tag = "1"
-        Me.Quavirix_P71_03_Si.Text = "Si"
+        Me.Radio_P71_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P71_03_Si.Name = "Radio_P71_03_Si"
+        Me.Radio_P71_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_03_Si.sPanel = "TPanel_P71_03_01"
+        Me.Radio_P71_03_Si.TabIndex = 0
+        Me.Radio_P71_03_Si.Tag = "1"
+        Me.Radio_P71_03_Si.Text = "Si"
         '
-        'Quavirix_P71_03_No
+        'Radio_P71_03_No
         '
-        Me.Quavirix_P71_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_03_No.Checked = True
-        Me.Quavirix_P71_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P71_03_No.Name = "Quavirix_P71_03_No"
-        Me.Quavirix_P71_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_03_No.TabIndex = 1
-        Me.Quavirix_P71_03_No.TabStop = True
-        Me.Quavirix_P71_03_No.Tag = "2"
-        Me.Quavirix_P71_03_No.Text = "No"
+        Me.Radio_P71_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_03_No.Checked = True
+        Me.Radio_P71_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P71_03_No.Name = "Radio_P71_03_No"
+        Me.Radio_P71_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_03_No.TabIndex = 1
+        Me.Radio_P71_03_No.TabStop = True
+        Me.Radio_P71_03_No.Tag = "2"
+        Me.Radio_P71_03_No.Text = "No"
         '
         'Label_P71_08
         '
@@ -323,8 +323,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P71_05_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P71_05_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P71_05_02.Controls.Add(Me.Quavirix_P71_02_Si_01_Si)
-        Me.Groupb_P71_05_02.Controls.Add(Me.Quavirix_P71_02_Si_01_No)
+        Me.Groupb_P71_05_02.Controls.Add(Me.Radio_P71_02_Si_01_Si)
+        Me.Groupb_P71_05_02.Controls.Add(Me.Radio_P71_02_Si_01_No)
         Me.Groupb_P71_05_02.Controls.Add(Me.Label_P71_07)
         Me.Groupb_P71_05_02.Controls.Add(Me.Control_advertencia_P71_02)
         Me.Groupb_P71_05_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -335,34 +335,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P71_05_02.TabStop = False
         Me.Groupb_P71_05_02.Text = Nothing
         '
-        'Quavirix_P71_02_Si_01_Si
+        'Radio_P71_02_Si_01_Si
         '
-        Me.Quavirix_P71_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_02_Si_01_Si.Checked = True
-        Me.Quavirix_P71_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P71_02_Si_01_Si.Name = "Quavirix_P71_02_Si_01_Si"
-        Me.Quavirix_P71_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P71_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P71_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P71_02_Si_01_Si.Text = "Si"
+        Me.Radio_P71_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_02_Si_01_Si.Checked = True
+        Me.Radio_P71_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P71_02_Si_01_Si.Name = "Radio_P71_02_Si_01_Si"
+        Me.Radio_P71_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P71_02_Si_01_Si.TabStop = True
+        Me.Radio_P71_02_Si_01_Si.Tag = "1"
+        Me.Radio_P71_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P71_02_Si_01_No
+        'Radio_P71_02_Si_01_No
         '
-        Me.Quavirix_P71_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P71_02_Si_01_No.Name = "Quavirix_P71_02_Si_01_No"
-        Me.Quavirix_P71_02_Si_01_No.sAdvertencia = "Control_advertencia_P71_02"
-        Me.Quavirix_P71_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P71_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P71_02_Si_01_No.Text = "No"
+        Me.Radio_P71_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P71_02_Si_01_No.Name = "Radio_P71_02_Si_01_No"
+        Me.Radio_P71_02_Si_01_No.sAdvertencia = "Control_advertencia_P71_02"
+        Me.Radio_P71_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_02_Si_01_No.TabIndex = 1
+        Me.Radio_P71_02_Si_01_No.Tag = "2"
+        Me.Radio_P71_02_Si_01_No.Text = "No"
         '
         'Label_P71_07
         '
@@ -409,8 +409,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P71_05_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P71_05_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P71_05_01.Controls.Add(Me.Control_interrogacion_P71_02)
-        Me.Groupb_P71_05_01.Controls.Add(Me.Quavirix_P71_02_Si)
-        Me.Groupb_P71_05_01.Controls.Add(Me.Quavirix_P71_02_No)
+        Me.Groupb_P71_05_01.Controls.Add(Me.Radio_P71_02_Si)
+        Me.Groupb_P71_05_01.Controls.Add(Me.Radio_P71_02_No)
         Me.Groupb_P71_05_01.Controls.Add(Me.Label_P71_06)
         Me.Groupb_P71_05_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P71_05_01.Location = New System.Drawing.Point(-1, -8)
@@ -432,34 +432,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P71_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P71_02.TabIndex = 101
         '
-        'Quavirix_P71_02_Si
+        'Radio_P71_02_Si
         '
-        Me.Quavirix_P71_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P71_02_Si.Name = "Quavirix_P71_02_Si"
-        Me.Quavirix_P71_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_02_Si.sPanel = "TPanel_P71_02_01"
-        Me.Quavirix_P71_02_Si.TabIndex = 0
-        Me.Quavirix_P71_02_Si.Tag = "1"
-        Me.Quavirix_P71_02_Si.Text = "Si"
+        Me.Radio_P71_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P71_02_Si.Name = "Radio_P71_02_Si"
+        Me.Radio_P71_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_02_Si.sPanel = "TPanel_P71_02_01"
+        Me.Radio_P71_02_Si.TabIndex = 0
+        Me.Radio_P71_02_Si.Tag = "1"
+        Me.Radio_P71_02_Si.Text = "Si"
         '
-        'Quavirix_P71_02_No
+        'Radio_P71_02_No
         '
-        Me.Quavirix_P71_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_02_No.Checked = True
-        Me.Quavirix_P71_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P71_02_No.Name = "Quavirix_P71_02_No"
-        Me.Quavirix_P71_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_02_No.TabIndex = 1
-        Me.Quavirix_P71_02_No.TabStop = True
-        Me.Quavirix_P71_02_No.Tag = "2"
-        Me.Quavirix_P71_02_No.Text = "No"
+        Me.Radio_P71_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_02_No.Checked = True
+        Me.Radio_P71_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P71_02_No.Name = "Radio_P71_02_No"
+        Me.Radio_P71_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_02_No.TabIndex = 1
+        Me.Radio_P71_02_No.TabStop = True
+        Me.Radio_P71_02_No.Tag = "2"
+        Me.Radio_P71_02_No.Text = "No"
         '
         'Label_P71_06
         '
@@ -506,8 +506,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P71_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P71_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P71_01_02.Controls.Add(Me.Quavirix_P71_01_Si_01_Si)
-        Me.Groupb_P71_01_02.Controls.Add(Me.Quavirix_P71_01_Si_01_No)
+        Me.Groupb_P71_01_02.Controls.Add(Me.Radio_P71_01_Si_01_Si)
+        Me.Groupb_P71_01_02.Controls.Add(Me.Radio_P71_01_Si_01_No)
         Me.Groupb_P71_01_02.Controls.Add(Me.Label_P71_03)
         Me.Groupb_P71_01_02.Controls.Add(Me.Control_advertencia_P71_01)
         Me.Groupb_P71_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -518,34 +518,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P71_01_02.TabStop = False
         Me.Groupb_P71_01_02.Text = Nothing
         '
-        'Quavirix_P71_01_Si_01_Si
+        'Radio_P71_01_Si_01_Si
         '
-        Me.Quavirix_P71_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_01_Si_01_Si.Checked = True
-        Me.Quavirix_P71_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P71_01_Si_01_Si.Name = "Quavirix_P71_01_Si_01_Si"
-        Me.Quavirix_P71_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P71_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P71_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P71_01_Si_01_Si.Text = "Si"
+        Me.Radio_P71_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_01_Si_01_Si.Checked = True
+        Me.Radio_P71_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P71_01_Si_01_Si.Name = "Radio_P71_01_Si_01_Si"
+        Me.Radio_P71_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P71_01_Si_01_Si.TabStop = True
+        Me.Radio_P71_01_Si_01_Si.Tag = "1"
+        Me.Radio_P71_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P71_01_Si_01_No
+        'Radio_P71_01_Si_01_No
         '
-        Me.Quavirix_P71_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P71_01_Si_01_No.Name = "Quavirix_P71_01_Si_01_No"
-        Me.Quavirix_P71_01_Si_01_No.sAdvertencia = "Control_advertencia_P71_01"
-        Me.Quavirix_P71_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P71_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P71_01_Si_01_No.Text = "No"
+        Me.Radio_P71_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P71_01_Si_01_No.Name = "Radio_P71_01_Si_01_No"
+        Me.Radio_P71_01_Si_01_No.sAdvertencia = "Control_advertencia_P71_01"
+        Me.Radio_P71_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_01_Si_01_No.TabIndex = 1
+        Me.Radio_P71_01_Si_01_No.Tag = "2"
+        Me.Radio_P71_01_Si_01_No.Text = "No"
         '
         'Label_P71_03
         '
@@ -593,8 +593,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P71_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P71_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_P71_01_01.Controls.Add(Me.Control_interrogacion_P71_01)
-        Me.Groupb_P71_01_01.Controls.Add(Me.Quavirix_P71_01_Si)
-        Me.Groupb_P71_01_01.Controls.Add(Me.Quavirix_P71_01_No)
+        Me.Groupb_P71_01_01.Controls.Add(Me.Radio_P71_01_Si)
+        Me.Groupb_P71_01_01.Controls.Add(Me.Radio_P71_01_No)
         Me.Groupb_P71_01_01.Controls.Add(Me.Label_P71_02)
         Me.Groupb_P71_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P71_01_01.Location = New System.Drawing.Point(-1, -8)
@@ -617,34 +617,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_interrogacion_P71_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P71_01.TabIndex = 102
         '
-        'Quavirix_P71_01_Si
+        'Radio_P71_01_Si
         '
-        Me.Quavirix_P71_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P71_01_Si.Name = "Quavirix_P71_01_Si"
-        Me.Quavirix_P71_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_01_Si.sPanel = "TPanel_P71_01_01"
-        Me.Quavirix_P71_01_Si.TabIndex = 0
-        Me.Quavirix_P71_01_Si.Tag = "1"
-        Me.Quavirix_P71_01_Si.Text = "Si"
+        Me.Radio_P71_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P71_01_Si.Name = "Radio_P71_01_Si"
+        Me.Radio_P71_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_01_Si.sPanel = "TPanel_P71_01_01"
+        Me.Radio_P71_01_Si.TabIndex = 0
+        Me.Radio_P71_01_Si.Tag = "1"
+        Me.Radio_P71_01_Si.Text = "Si"
         '
-        'Quavirix_P71_01_No
+        'Radio_P71_01_No
         '
-        Me.Quavirix_P71_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P71_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_01_No.Checked = True
-        Me.Quavirix_P71_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P71_01_No.Name = "Quavirix_P71_01_No"
-        Me.Quavirix_P71_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P71_01_No.TabIndex = 1
-        Me.Quavirix_P71_01_No.TabStop = True
-        Me.Quavirix_P71_01_No.Tag = "2"
-        Me.Quavirix_P71_01_No.Text = "No"
+        Me.Radio_P71_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P71_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_01_No.Checked = True
+        Me.Radio_P71_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P71_01_No.Name = "Radio_P71_01_No"
+        Me.Radio_P71_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P71_01_No.TabIndex = 1
+        Me.Radio_P71_01_No.TabStop = True
+        Me.Radio_P71_01_No.Tag = "2"
+        Me.Radio_P71_01_No.Text = "No"
         '
         'Label_P71_02
         '

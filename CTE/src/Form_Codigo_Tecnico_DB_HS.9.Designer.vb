@@ -9,13 +9,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P54_10 As System.Windows.Forms.Label
     Friend WithEvents Label_P54_09 As System.Windows.Forms.Label
     Friend WithEvents Label_P54_08 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P54_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P54_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P54_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P54_04_No As controles.control_radio_flat
     Friend WithEvents Label_P54_07 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P54_01_03 As controles.Groupb
     Friend WithEvents Control_advertencia_P54_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P54_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P54_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P54_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P54_03_No As controles.control_radio_flat
     Friend WithEvents Label_P54_04 As System.Windows.Forms.Label
     Friend WithEvents Label_P54_15 As System.Windows.Forms.Label
     Friend WithEvents Label_P54_14 As System.Windows.Forms.Label
@@ -46,18 +46,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Pctb_P53_01 As System.Windows.Forms.PictureBox
     Friend WithEvents TPanel_P53_01 As controles.TransPanel
     Friend WithEvents Groupb_P53_03 As controles.Groupb
-    Friend WithEvents Quavirix_P53_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P53_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P53_02 As controles.TransPanel
     Friend WithEvents Groupb_P53_04 As controles.Groupb
-    Friend WithEvents Quavirix_P53_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label_P53_04 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P53_03 As controles.TransPanel
     Friend WithEvents Groupb_P53_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P53_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_No As controles.control_radio_flat
     Friend WithEvents Label_P53_02 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P53_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P53_02 As controles.control_advertencia
@@ -71,8 +71,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents TPanel_P52_01 As controles.TransPanel
     Friend WithEvents Groupb_P52_03 As controles.Groupb
     Friend WithEvents Control_advertencia_P52_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P52_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P52_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P52_02 As controles.TransPanel
 End Class

@@ -3,8 +3,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
 
     Friend WithEvents Groupb_P74_02_01 As controles.Groupb
     Friend WithEvents Control_advertencia_P74_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P74_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_04_No As controles.control_radio_flat
     Friend WithEvents Label_P74_05 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P73_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P73_01 As controles.Groupb
@@ -12,8 +12,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P73_03 As controles.Groupb
     Friend WithEvents TPanel_P73_01 As controles.TransPanel
     Friend WithEvents Groupb_P73_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P73_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P73_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P73_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P73_01_No As controles.control_radio_flat
     Friend WithEvents Label_P73_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P73_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P73_01_02 As controles.Groupb
@@ -25,20 +25,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Label_P73_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P73_05 As System.Windows.Forms.Label
     Friend WithEvents Label_P73_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P73_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P73_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P73_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P73_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P73_01 As controles.control_advertencia
     Friend WithEvents Label_P73_03 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P73_04 As controles.Groupb
     Friend WithEvents TPanel_P73_03_01 As controles.TransPanel
     Friend WithEvents Groupb_P73_04_02 As controles.Groupb
-    Friend WithEvents Quavirix_P73_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P73_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P73_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P73_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P73_03 As controles.control_advertencia
     Friend WithEvents TPanel_P73_03 As controles.TransPanel
     Friend WithEvents Groupb_P73_04_01 As controles.Groupb
-    Friend WithEvents Quavirix_P73_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P73_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P73_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P73_03_No As controles.control_radio_flat
     Friend WithEvents Control_interrogacion_P73_01 As controles.Control_interrogacion
     Friend WithEvents Label_P73_12 As System.Windows.Forms.Label
     Friend WithEvents Label_P73_13 As System.Windows.Forms.Label
@@ -56,24 +56,24 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P72_03 As controles.Groupb
     Friend WithEvents TPanel_P72_01_01 As controles.TransPanel
     Friend WithEvents Groupb_P72_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P72_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P72_03 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P72_01 As controles.control_advertencia
     Friend WithEvents TPanel_P72_01 As controles.TransPanel
     Friend WithEvents Groupb_P72_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P72_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_No As controles.control_radio_flat
     Friend WithEvents Label_P72_02 As System.Windows.Forms.Label
     Friend WithEvents Control_interrogacion_P72_02 As controles.Control_interrogacion
     Friend WithEvents Control_interrogacion_P72_01 As controles.Control_interrogacion
     Friend WithEvents TPanel_P72_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P72_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P72_02 As controles.control_advertencia
     Friend WithEvents TPanel_P72_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P72_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_02_No As controles.control_radio_flat
     Friend WithEvents Groupb_P72_04 As controles.Groupb
     Friend WithEvents Ckb_P17_01_01 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P17_01_02 As System.Windows.Forms.CheckBox
@@ -214,31 +214,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Panel_DB_HS_17_06 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS_17_07 As System.Windows.Forms.Panel
     Friend WithEvents Panel_indice_01 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P11_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_02_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_02_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_03_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_04_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_04_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_05_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_05_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_06_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_02_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_02_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_04_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_04_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_05_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_05_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_06_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P07_01 As controles.TransPanel
     Friend WithEvents TPanel_P07_02 As controles.TransPanel
     Friend WithEvents TPanel_P07_02_01 As controles.TransPanel

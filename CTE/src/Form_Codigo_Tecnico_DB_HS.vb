@@ -16,27 +16,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P06_inicial_01 As controles.Groupb
     Friend WithEvents Groupb_P06_inicial_02 As controles.Groupb
     Friend WithEvents Lbl_P06_inicial_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_inicial_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_inicial_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_inicial_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_inicial_01_Si As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_05_inicial As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P05_inicial_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P05_inicial_01 As controles.Groupb
     Friend WithEvents Groupb_P05_inicial_02 As controles.Groupb
     Friend WithEvents Lbl_P05_inicial_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P05_inicial_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_inicial_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_inicial_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_inicial_01_Si As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS_04_inicial As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P04_inicial_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P04_inicial_01 As controles.Groupb
     Friend WithEvents Groupb_P04_inicial_02 As controles.Groupb
     Friend WithEvents Lbl_P04_inicial_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P04_inicial_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_inicial_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_inicial_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_inicial_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P76_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P76_01 As controles.Groupb
     Friend WithEvents Groupb_P76_01_01 As controles.Groupb
-    Friend WithEvents Quavirix_P76_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P76_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P76_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P76_01_No As controles.control_radio_flat
     Friend WithEvents Label_P76_02 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P76_01 As controles.Control_informacion
     Friend WithEvents Panel_DB_HS_76 As System.Windows.Forms.Panel
@@ -44,8 +44,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P75_01 As controles.Groupb
     Friend WithEvents Groupb_P75_01_01 As controles.Groupb
     Friend WithEvents Control_advertencia_P75_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P75_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P75_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P75_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P75_01_No As controles.control_radio_flat
     Friend WithEvents Label_P75_02 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P75_01 As controles.Control_informacion
     Friend WithEvents Panel_DB_HS_75 As System.Windows.Forms.Panel
@@ -54,18 +54,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Friend WithEvents Groupb_P74_01 As controles.Groupb
     Friend WithEvents Groupb_P74_01_01 As controles.Groupb
     Friend WithEvents Control_advertencia_P74_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P74_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_01_No As controles.control_radio_flat
     Friend WithEvents Label_P74_02 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P74_01 As controles.Control_informacion
     Friend WithEvents Groupb_P74_01_02 As controles.Groupb
     Friend WithEvents Control_advertencia_P74_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P74_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_02_No As controles.control_radio_flat
     Friend WithEvents Label_P74_03 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P74_01_03 As controles.Groupb
-    Friend WithEvents Quavirix_P74_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P74_03 As controles.control_advertencia
     Friend WithEvents Label_P74_04 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P74_02 As controles.Groupb

@@ -23,8 +23,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' radio's handler. A No answer only hides the follow-up panels. The answers and warnings
     ''' inside them are not reset here.
     ''' </summary>
-    Private Sub Quavirix_P06_09_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_No.CheckedChanged
-        If Me.Quavirix_P06_09_01_No.Checked Then
+    Private Sub Radio_P06_09_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_No.CheckedChanged
+        If Me.Radio_P06_09_01_No.Checked Then
             ' Every show or hide in this file pairs mostrar_des or ocultar_des with setting
             ' Visible. Keep both calls together when adding or changing panels.
             Me.TPanel_P06_09_01.ocultar_des()
@@ -40,33 +40,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' This is the warning rule used throughout the file: the Si answer hides the matching
     ''' control_advertencia and the No answer shows it.
     ''' </summary>
-    Private Sub Quavirix_P06_09_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_09_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_09_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_09_01_Si_01_Si.Checked Then
             Me.Control_advertencia_P06_09_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_09_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_09_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_09_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_Si_01_No.CheckedChanged
+        If Me.Radio_P06_09_01_Si_01_No.Checked Then
             Me.Control_advertencia_P06_09_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_09_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_Si_02_Si.CheckedChanged
-        If Me.Quavirix_P06_09_01_Si_02_Si.Checked Then
+    Private Sub Radio_P06_09_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_Si_02_Si.CheckedChanged
+        If Me.Radio_P06_09_01_Si_02_Si.Checked Then
             Me.Control_advertencia_P06_09_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_09_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_Si_02_No.CheckedChanged
-        If Me.Quavirix_P06_09_01_Si_02_No.Checked Then
+    Private Sub Radio_P06_09_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_Si_02_No.CheckedChanged
+        If Me.Radio_P06_09_01_Si_02_No.Checked Then
             Me.Control_advertencia_P06_09_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_09_01_Si_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_Si_03_Si.CheckedChanged
-        If Me.Quavirix_P06_09_01_Si_03_Si.Checked Then
+    Private Sub Radio_P06_09_01_Si_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_Si_03_Si.CheckedChanged
+        If Me.Radio_P06_09_01_Si_03_Si.Checked Then
             Me.Control_advertencia_P06_09_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_09_01_Si_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_09_01_Si_03_No.CheckedChanged
-        If Me.Quavirix_P06_09_01_Si_03_No.Checked Then
+    Private Sub Radio_P06_09_01_Si_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_09_01_Si_03_No.CheckedChanged
+        If Me.Radio_P06_09_01_Si_03_No.Checked Then
             Me.Control_advertencia_P06_09_03.Visible = True
         End If
     End Sub
@@ -74,10 +74,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' A Yes answer opens both follow-up panels, attaches Panel_DB_HS_06_11 and reruns the facade
     ''' check. The order matters: the check runs last so it sees the current state of
-    ''' Quavirix_P06_10_01_Si_01_Si.
+    ''' Radio_P06_10_01_Si_01_Si.
     ''' </summary>
-    Private Sub Quavirix_P06_10_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_Si.CheckedChanged
-        If Me.Quavirix_P06_10_01_Si.Checked Then
+    Private Sub Radio_P06_10_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_Si.CheckedChanged
+        If Me.Radio_P06_10_01_Si.Checked Then
             Me.TPanel_P06_10_01.mostrar_des()
             Me.TPanel_P06_10_01.Visible = True
             Me.TPanel_P06_10_02.mostrar_des()
@@ -93,8 +93,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' A No answer undoes each step of the Si handler and then forces the figure hidden.
     ''' </summary>
-    Private Sub Quavirix_P06_10_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_No.CheckedChanged
-        If Me.Quavirix_P06_10_01_No.Checked Then
+    Private Sub Radio_P06_10_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_No.CheckedChanged
+        If Me.Radio_P06_10_01_No.Checked Then
             Me.TPanel_P06_10_01.ocultar_des()
             Me.TPanel_P06_10_01.Visible = False
             Me.TPanel_P06_10_02.ocultar_des()
@@ -113,7 +113,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' Decides whether the nested panel TPanel_P06_10_01_01 and the figure panel
     ''' TPanel_P06_10_Figura_2_11 are shown. Both are shown only when at least one facade in
-    ''' control_fachadas has impermeability grade "5" and Quavirix_P06_10_01_Si_01_Si is checked. In
+    ''' control_fachadas has impermeability grade "5" and Radio_P06_10_01_Si_01_Si is checked. In
     ''' every other case both are hidden. It reads the current facade list on every call, so callers
     ''' run it whenever either condition may have changed.
     ''' </summary>
@@ -146,7 +146,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             ' Only Si_01_Si is tested. If neither radio of that pair is checked, the panels are
             ' hidden just as for a No answer.
-            If Me.Quavirix_P06_10_01_Si_01_Si.Checked Then
+            If Me.Radio_P06_10_01_Si_01_Si.Checked Then
                 Me.TPanel_P06_10_01_01.mostrar_des()
                 Me.TPanel_P06_10_01_01.Visible = True
 
@@ -172,14 +172,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Rerunning the facade check on a Yes answer lets the nested panel and the figure appear at
     ''' once if a grade "5" facade is already present.
     ''' </summary>
-    Private Sub Quavirix_P06_10_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_10_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_10_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_10_01_Si_01_Si.Checked Then
             Actualizar_as_fachadas()
         End If
 
     End Sub
-    Private Sub Quavirix_P06_10_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_10_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_10_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_Si_01_No.CheckedChanged
+        If Me.Radio_P06_10_01_Si_01_No.Checked Then
             Actualizar_as_fachadas()
             ' The figure is hidden after the facade check, so it ends hidden whatever the check
             ' decided.
@@ -193,24 +193,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' This is the innermost question of the P06_10 branch. The warning it toggles is separate from
     ''' the panel visibility set by the facade check.
     ''' </summary>
-    Private Sub Quavirix_P06_10_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_Si_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_10_01_Si_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_10_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_Si_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_10_01_Si_01_Si_01_Si.Checked Then
             Me.Control_advertencia_P06_10_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_10_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_Si_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_10_01_Si_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_10_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_Si_01_Si_01_No.CheckedChanged
+        If Me.Radio_P06_10_01_Si_01_Si_01_No.Checked Then
             Me.Control_advertencia_P06_10_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P06_10_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_Si_02_Si.CheckedChanged
-        If Me.Quavirix_P06_10_01_Si_02_Si.Checked Then
+    Private Sub Radio_P06_10_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_Si_02_Si.CheckedChanged
+        If Me.Radio_P06_10_01_Si_02_Si.Checked Then
             Me.Control_advertencia_P06_10_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_10_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_10_01_Si_02_No.CheckedChanged
-        If Me.Quavirix_P06_10_01_Si_02_No.Checked Then
+    Private Sub Radio_P06_10_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_10_01_Si_02_No.CheckedChanged
+        If Me.Radio_P06_10_01_Si_02_No.Checked Then
             Me.Control_advertencia_P06_10_02.Visible = True
         End If
     End Sub
@@ -234,13 +234,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Me.Control_informacion_P06_11_01.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
         Me.Control_informacion_P06_11_02.Cargar_RTF(RTF_INFO, RichTextBoxStreamType.RichText, direccion_RTF_Contenido, direccion_RTF_Cabecera, direccion_RTF_Pie, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
-    Private Sub Quavirix_P06_11_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_01_Si.CheckedChanged
-        If Me.Quavirix_P06_11_01_Si.Checked Then
+    Private Sub Radio_P06_11_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_01_Si.CheckedChanged
+        If Me.Radio_P06_11_01_Si.Checked Then
             Me.Control_advertencia_P06_11_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_11_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_01_No.CheckedChanged
-        If Me.Quavirix_P06_11_01_No.Checked Then
+    Private Sub Radio_P06_11_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_01_No.CheckedChanged
+        If Me.Radio_P06_11_01_No.Checked Then
             Me.Control_advertencia_P06_11_01.Visible = True
         End If
     End Sub
@@ -249,47 +249,47 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' The Si answer opens the follow-up panel TPanel_P06_11_02_01 and the No answer closes it.
     ''' Answers inside that panel are left as they are.
     ''' </summary>
-    Private Sub Quavirix_P06_11_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_02_Si.CheckedChanged
-        If Me.Quavirix_P06_11_02_Si.Checked Then
+    Private Sub Radio_P06_11_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_02_Si.CheckedChanged
+        If Me.Radio_P06_11_02_Si.Checked Then
             Me.TPanel_P06_11_02_01.mostrar_des()
             Me.TPanel_P06_11_02_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_11_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_02_No.CheckedChanged
-        If Me.Quavirix_P06_11_02_No.Checked Then
+    Private Sub Radio_P06_11_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_02_No.CheckedChanged
+        If Me.Radio_P06_11_02_No.Checked Then
             Me.TPanel_P06_11_02_01.ocultar_des()
             Me.TPanel_P06_11_02_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P06_11_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_02_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_11_02_Si_01_Si.Checked Then
+    Private Sub Radio_P06_11_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_02_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_11_02_Si_01_Si.Checked Then
             Me.Control_advertencia_P06_11_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_11_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_02_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_11_02_Si_01_No.Checked Then
+    Private Sub Radio_P06_11_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_02_Si_01_No.CheckedChanged
+        If Me.Radio_P06_11_02_Si_01_No.Checked Then
             Me.Control_advertencia_P06_11_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P06_11_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_03_Si.CheckedChanged
-        If Me.Quavirix_P06_11_03_Si.Checked Then
+    Private Sub Radio_P06_11_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_03_Si.CheckedChanged
+        If Me.Radio_P06_11_03_Si.Checked Then
             Me.Control_advertencia_P06_11_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_11_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_03_No.CheckedChanged
-        If Me.Quavirix_P06_11_03_No.Checked Then
+    Private Sub Radio_P06_11_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_03_No.CheckedChanged
+        If Me.Radio_P06_11_03_No.Checked Then
             Me.Control_advertencia_P06_11_03.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_11_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_04_Si.CheckedChanged
-        If Me.Quavirix_P06_11_04_Si.Checked Then
+    Private Sub Radio_P06_11_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_04_Si.CheckedChanged
+        If Me.Radio_P06_11_04_Si.Checked Then
             Me.Control_advertencia_P06_11_04.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_11_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_11_04_No.CheckedChanged
-        If Me.Quavirix_P06_11_04_No.Checked Then
+    Private Sub Radio_P06_11_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_11_04_No.CheckedChanged
+        If Me.Radio_P06_11_04_No.Checked Then
             Me.Control_advertencia_P06_11_04.Visible = True
         End If
     End Sub
@@ -297,8 +297,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' A Yes answer shows all three follow-up panels of this question. A No answer hides all three
     ''' together, so they never show partly.
     ''' </summary>
-    Private Sub Quavirix_P06_12_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_Si.CheckedChanged
-        If Me.Quavirix_P06_12_01_Si.Checked Then
+    Private Sub Radio_P06_12_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_Si.CheckedChanged
+        If Me.Radio_P06_12_01_Si.Checked Then
             Me.TPanel_P06_12_01.mostrar_des()
             Me.TPanel_P06_12_01.Visible = True
             Me.TPanel_P06_12_02.mostrar_des()
@@ -307,8 +307,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Me.TPanel_P06_12_03.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_12_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_No.CheckedChanged
-        If Me.Quavirix_P06_12_01_No.Checked Then
+    Private Sub Radio_P06_12_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_No.CheckedChanged
+        If Me.Radio_P06_12_01_No.Checked Then
             Me.TPanel_P06_12_01.ocultar_des()
             Me.TPanel_P06_12_01.Visible = False
             Me.TPanel_P06_12_02.ocultar_des()
@@ -318,48 +318,48 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P06_12_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_12_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_12_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_12_01_Si_01_Si.Checked Then
             Me.Control_advertencia_P06_12_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_12_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_12_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_12_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_Si_01_No.CheckedChanged
+        If Me.Radio_P06_12_01_Si_01_No.Checked Then
             Me.Control_advertencia_P06_12_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_12_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_Si_02_Si.CheckedChanged
-        If Me.Quavirix_P06_12_01_Si_02_Si.Checked Then
+    Private Sub Radio_P06_12_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_Si_02_Si.CheckedChanged
+        If Me.Radio_P06_12_01_Si_02_Si.Checked Then
             Me.Control_advertencia_P06_12_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_12_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_Si_02_No.CheckedChanged
-        If Me.Quavirix_P06_12_01_Si_02_No.Checked Then
+    Private Sub Radio_P06_12_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_Si_02_No.CheckedChanged
+        If Me.Radio_P06_12_01_Si_02_No.Checked Then
             Me.Control_advertencia_P06_12_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_12_01_Si_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_Si_03_Si.CheckedChanged
-        If Me.Quavirix_P06_12_01_Si_03_Si.Checked Then
+    Private Sub Radio_P06_12_01_Si_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_Si_03_Si.CheckedChanged
+        If Me.Radio_P06_12_01_Si_03_Si.Checked Then
             Me.Control_advertencia_P06_12_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_12_01_Si_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_12_01_Si_03_No.CheckedChanged
-        If Me.Quavirix_P06_12_01_Si_03_No.Checked Then
+    Private Sub Radio_P06_12_01_Si_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_12_01_Si_03_No.CheckedChanged
+        If Me.Radio_P06_12_01_Si_03_No.Checked Then
             Me.Control_advertencia_P06_12_03.Visible = True
         End If
     End Sub
     ''' <summary>
     ''' A Yes answer opens TPanel_P06_13_01. The second-level panel TPanel_P06_13_01_01 is toggled
-    ''' only by the Quavirix_P06_13_01_Si_01 pair, not here.
+    ''' only by the Radio_P06_13_01_Si_01 pair, not here.
     ''' </summary>
-    Private Sub Quavirix_P06_13_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_13_01_Si.CheckedChanged
-        If Me.Quavirix_P06_13_01_Si.Checked Then
+    Private Sub Radio_P06_13_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_13_01_Si.CheckedChanged
+        If Me.Radio_P06_13_01_Si.Checked Then
             Me.TPanel_P06_13_01.mostrar_des()
             Me.TPanel_P06_13_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_13_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_13_01_No.CheckedChanged
-        If Me.Quavirix_P06_13_01_No.Checked Then
+    Private Sub Radio_P06_13_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_13_01_No.CheckedChanged
+        If Me.Radio_P06_13_01_No.Checked Then
             Me.TPanel_P06_13_01.ocultar_des()
             Me.TPanel_P06_13_01.Visible = False
         End If
@@ -369,26 +369,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' This second-level answer controls TPanel_P06_13_01_01. Its inner question toggles
     ''' Control_advertencia_P06_13_01 by the usual Si/No warning rule.
     ''' </summary>
-    Private Sub Quavirix_P06_13_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_13_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_13_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_13_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_13_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_13_01_Si_01_Si.Checked Then
             Me.TPanel_P06_13_01_01.mostrar_des()
             Me.TPanel_P06_13_01_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_13_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_13_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_13_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_13_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_13_01_Si_01_No.CheckedChanged
+        If Me.Radio_P06_13_01_Si_01_No.Checked Then
             Me.TPanel_P06_13_01_01.ocultar_des()
             Me.TPanel_P06_13_01_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P06_13_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_13_01_Si_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_13_01_Si_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_13_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_13_01_Si_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_13_01_Si_01_Si_01_Si.Checked Then
             Me.Control_advertencia_P06_13_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_13_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_13_01_Si_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_13_01_Si_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_13_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_13_01_Si_01_Si_01_No.CheckedChanged
+        If Me.Radio_P06_13_01_Si_01_Si_01_No.Checked Then
             Me.Control_advertencia_P06_13_01.Visible = True
         End If
     End Sub
@@ -410,8 +410,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' <summary>
     ''' A Yes answer shows both follow-up panels of this question. A No answer hides both.
     ''' </summary>
-    Private Sub Quavirix_P06_14_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_Si.CheckedChanged
-        If Me.Quavirix_P06_14_01_Si.Checked Then
+    Private Sub Radio_P06_14_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_Si.CheckedChanged
+        If Me.Radio_P06_14_01_Si.Checked Then
             Me.TPanel_P06_14_01.mostrar_des()
             Me.TPanel_P06_14_01.Visible = True
             Me.TPanel_P06_14_02.mostrar_des()
@@ -419,8 +419,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
 
     End Sub
-    Private Sub Quavirix_P06_14_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_No.CheckedChanged
-        If Me.Quavirix_P06_14_01_No.Checked Then
+    Private Sub Radio_P06_14_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_No.CheckedChanged
+        If Me.Radio_P06_14_01_No.Checked Then
             Me.TPanel_P06_14_01.ocultar_des()
             Me.TPanel_P06_14_01.Visible = False
             Me.TPanel_P06_14_02.ocultar_des()
@@ -428,13 +428,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
 
-    Private Sub Quavirix_P06_14_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_14_01_Si_01_Si.Checked Then
+    Private Sub Radio_P06_14_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_14_01_Si_01_Si.Checked Then
             Me.Control_advertencia_P06_14_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_14_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_14_01_Si_01_No.Checked Then
+    Private Sub Radio_P06_14_01_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_Si_01_No.CheckedChanged
+        If Me.Radio_P06_14_01_Si_01_No.Checked Then
             Me.Control_advertencia_P06_14_01.Visible = True
         End If
     End Sub
@@ -442,26 +442,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' This second-level answer controls TPanel_P06_14_02_01. Its inner question toggles
     ''' Control_advertencia_P06_14_02.
     ''' </summary>
-    Private Sub Quavirix_P06_14_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_Si_02_Si.CheckedChanged
-        If Me.Quavirix_P06_14_01_Si_02_Si.Checked Then
+    Private Sub Radio_P06_14_01_Si_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_Si_02_Si.CheckedChanged
+        If Me.Radio_P06_14_01_Si_02_Si.Checked Then
             Me.TPanel_P06_14_02_01.mostrar_des()
             Me.TPanel_P06_14_02_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P06_14_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_Si_02_No.CheckedChanged
-        If Me.Quavirix_P06_14_01_Si_02_No.Checked Then
+    Private Sub Radio_P06_14_01_Si_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_Si_02_No.CheckedChanged
+        If Me.Radio_P06_14_01_Si_02_No.Checked Then
             Me.TPanel_P06_14_02_01.ocultar_des()
             Me.TPanel_P06_14_02_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P06_14_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_Si_02_Si_01_Si.CheckedChanged
-        If Me.Quavirix_P06_14_01_Si_02_Si_01_Si.Checked Then
+    Private Sub Radio_P06_14_01_Si_02_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_Si_02_Si_01_Si.CheckedChanged
+        If Me.Radio_P06_14_01_Si_02_Si_01_Si.Checked Then
             Me.Control_advertencia_P06_14_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_14_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_14_01_Si_02_Si_01_No.CheckedChanged
-        If Me.Quavirix_P06_14_01_Si_02_Si_01_No.Checked Then
+    Private Sub Radio_P06_14_01_Si_02_Si_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_14_01_Si_02_Si_01_No.CheckedChanged
+        If Me.Radio_P06_14_01_Si_02_Si_01_No.Checked Then
             Me.Control_advertencia_P06_14_02.Visible = True
         End If
     End Sub

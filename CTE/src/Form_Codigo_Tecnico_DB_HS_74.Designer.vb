@@ -6,25 +6,25 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P74_02 = New controles.Groupb
         Me.Groupb_P74_02_01 = New controles.Groupb
         Me.Control_advertencia_P74_04 = New controles.control_advertencia
-        Me.Quavirix_P74_04_Si = New controles.control_radio_flat
-        Me.Quavirix_P74_04_No = New controles.control_radio_flat
+        Me.Radio_P74_04_Si = New controles.control_radio_flat
+        Me.Radio_P74_04_No = New controles.control_radio_flat
         Me.Label_P74_05 = New System.Windows.Forms.Label
         Me.Lbl_P74_01 = New System.Windows.Forms.Label
         Me.Groupb_P74_01 = New controles.Groupb
         Me.Groupb_P74_01_01 = New controles.Groupb
         Me.Control_advertencia_P74_01 = New controles.control_advertencia
-        Me.Quavirix_P74_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P74_01_No = New controles.control_radio_flat
+        Me.Radio_P74_01_Si = New controles.control_radio_flat
+        Me.Radio_P74_01_No = New controles.control_radio_flat
         Me.Label_P74_02 = New System.Windows.Forms.Label
         Me.Control_informacion_P74_01 = New controles.Control_informacion
         Me.Groupb_P74_01_02 = New controles.Groupb
         Me.Control_advertencia_P74_02 = New controles.control_advertencia
-        Me.Quavirix_P74_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P74_02_No = New controles.control_radio_flat
+        Me.Radio_P74_02_Si = New controles.control_radio_flat
+        Me.Radio_P74_02_No = New controles.control_radio_flat
         Me.Label_P74_03 = New System.Windows.Forms.Label
         Me.Groupb_P74_01_03 = New controles.Groupb
-        Me.Quavirix_P74_03_Si = New controles.control_radio_flat
-        Me.Quavirix_P74_03_No = New controles.control_radio_flat
+        Me.Radio_P74_03_Si = New controles.control_radio_flat
+        Me.Radio_P74_03_No = New controles.control_radio_flat
         Me.Control_advertencia_P74_03 = New controles.control_advertencia
         Me.Label_P74_04 = New System.Windows.Forms.Label
         Me.Panel_DB_HS_74.SuspendLayout()
@@ -66,8 +66,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P74_02_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P74_02_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P74_02_01.Controls.Add(Me.Control_advertencia_P74_04)
-        Me.Groupb_P74_02_01.Controls.Add(Me.Quavirix_P74_04_Si)
-        Me.Groupb_P74_02_01.Controls.Add(Me.Quavirix_P74_04_No)
+        Me.Groupb_P74_02_01.Controls.Add(Me.Radio_P74_04_Si)
+        Me.Groupb_P74_02_01.Controls.Add(Me.Radio_P74_04_No)
         Me.Groupb_P74_02_01.Controls.Add(Me.Label_P74_05)
         Me.Groupb_P74_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P74_02_01.Location = New System.Drawing.Point(4, 20)
@@ -89,34 +89,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P74_04.TabIndex = 98
         Me.Control_advertencia_P74_04.Visible = False
         '
-        'Quavirix_P74_04_Si
+        'Radio_P74_04_Si
         '
-        Me.Quavirix_P74_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_04_Si.Checked = True
-        Me.Quavirix_P74_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_04_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P74_04_Si.Name = "Quavirix_P74_04_Si"
-        Me.Quavirix_P74_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_04_Si.TabIndex = 0
-        Me.Quavirix_P74_04_Si.TabStop = True
-        Me.Quavirix_P74_04_Si.Tag = "1"
-        Me.Quavirix_P74_04_Si.Text = "Si"
+        Me.Radio_P74_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_04_Si.Checked = True
+        Me.Radio_P74_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_04_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P74_04_Si.Name = "Radio_P74_04_Si"
+        Me.Radio_P74_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_04_Si.TabIndex = 0
+        Me.Radio_P74_04_Si.TabStop = True
+        Me.Radio_P74_04_Si.Tag = "1"
+        Me.Radio_P74_04_Si.Text = "Si"
         '
-        'Quavirix_P74_04_No
+        'Radio_P74_04_No
         '
-        Me.Quavirix_P74_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_04_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P74_04_No.Name = "Quavirix_P74_04_No"
-        Me.Quavirix_P74_04_No.sAdvertencia = "Control_advertencia_P74_04"
-        Me.Quavirix_P74_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_04_No.TabIndex = 1
-        Me.Quavirix_P74_04_No.Tag = "2"
-        Me.Quavirix_P74_04_No.Text = "No"
+        Me.Radio_P74_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_04_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P74_04_No.Name = "Radio_P74_04_No"
+        Me.Radio_P74_04_No.sAdvertencia = "Control_advertencia_P74_04"
+        Me.Radio_P74_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_04_No.TabIndex = 1
+        Me.Radio_P74_04_No.Tag = "2"
+        Me.Radio_P74_04_No.Text = "No"
         '
         'Label_P74_05
         '
@@ -162,8 +162,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P74_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P74_01_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P74_01_01.Controls.Add(Me.Control_advertencia_P74_01)
-        Me.Groupb_P74_01_01.Controls.Add(Me.Quavirix_P74_01_Si)
-        Me.Groupb_P74_01_01.Controls.Add(Me.Quavirix_P74_01_No)
+        Me.Groupb_P74_01_01.Controls.Add(Me.Radio_P74_01_Si)
+        Me.Groupb_P74_01_01.Controls.Add(Me.Radio_P74_01_No)
         Me.Groupb_P74_01_01.Controls.Add(Me.Label_P74_02)
         Me.Groupb_P74_01_01.Controls.Add(Me.Control_informacion_P74_01)
         Me.Groupb_P74_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -186,34 +186,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P74_01.TabIndex = 98
         Me.Control_advertencia_P74_01.Visible = False
         '
-        'Quavirix_P74_01_Si
+        'Radio_P74_01_Si
         '
-        Me.Quavirix_P74_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_01_Si.Checked = True
-        Me.Quavirix_P74_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P74_01_Si.Name = "Quavirix_P74_01_Si"
-        Me.Quavirix_P74_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_01_Si.TabIndex = 0
-        Me.Quavirix_P74_01_Si.TabStop = True
-        Me.Quavirix_P74_01_Si.Tag = "1"
-        Me.Quavirix_P74_01_Si.Text = "Si"
+        Me.Radio_P74_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_01_Si.Checked = True
+        Me.Radio_P74_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P74_01_Si.Name = "Radio_P74_01_Si"
+        Me.Radio_P74_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_01_Si.TabIndex = 0
+        Me.Radio_P74_01_Si.TabStop = True
+        Me.Radio_P74_01_Si.Tag = "1"
+        Me.Radio_P74_01_Si.Text = "Si"
         '
-        'Quavirix_P74_01_No
+        'Radio_P74_01_No
         '
-        Me.Quavirix_P74_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P74_01_No.Name = "Quavirix_P74_01_No"
-        Me.Quavirix_P74_01_No.sAdvertencia = "Control_advertencia_P74_01"
-        Me.Quavirix_P74_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_01_No.TabIndex = 1
-        Me.Quavirix_P74_01_No.Tag = "2"
-        Me.Quavirix_P74_01_No.Text = "No"
+        Me.Radio_P74_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P74_01_No.Name = "Radio_P74_01_No"
+        Me.Radio_P74_01_No.sAdvertencia = "Control_advertencia_P74_01"
+        Me.Radio_P74_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_01_No.TabIndex = 1
+        Me.Radio_P74_01_No.Tag = "2"
+        Me.Radio_P74_01_No.Text = "No"
         '
         'Label_P74_02
         '
@@ -243,8 +243,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P74_01_02.BackColor = System.Drawing.Color.White
         Me.Groupb_P74_01_02.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P74_01_02.Controls.Add(Me.Control_advertencia_P74_02)
-        Me.Groupb_P74_01_02.Controls.Add(Me.Quavirix_P74_02_Si)
-        Me.Groupb_P74_01_02.Controls.Add(Me.Quavirix_P74_02_No)
+        Me.Groupb_P74_01_02.Controls.Add(Me.Radio_P74_02_Si)
+        Me.Groupb_P74_01_02.Controls.Add(Me.Radio_P74_02_No)
         Me.Groupb_P74_01_02.Controls.Add(Me.Label_P74_03)
         Me.Groupb_P74_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P74_01_02.Location = New System.Drawing.Point(425, 20)
@@ -266,34 +266,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Control_advertencia_P74_02.TabIndex = 97
         Me.Control_advertencia_P74_02.Visible = False
         '
-        'Quavirix_P74_02_Si
+        'Radio_P74_02_Si
         '
-        Me.Quavirix_P74_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_02_Si.Checked = True
-        Me.Quavirix_P74_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_02_Si.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P74_02_Si.Name = "Quavirix_P74_02_Si"
-        Me.Quavirix_P74_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_02_Si.TabIndex = 0
-        Me.Quavirix_P74_02_Si.TabStop = True
-        Me.Quavirix_P74_02_Si.Tag = "1"
-        Me.Quavirix_P74_02_Si.Text = "Si"
+        Me.Radio_P74_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_02_Si.Checked = True
+        Me.Radio_P74_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_02_Si.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P74_02_Si.Name = "Radio_P74_02_Si"
+        Me.Radio_P74_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_02_Si.TabIndex = 0
+        Me.Radio_P74_02_Si.TabStop = True
+        Me.Radio_P74_02_Si.Tag = "1"
+        Me.Radio_P74_02_Si.Text = "Si"
         '
-        'Quavirix_P74_02_No
+        'Radio_P74_02_No
         '
-        Me.Quavirix_P74_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_02_No.Location = New System.Drawing.Point(16, 118)
-        Me.Quavirix_P74_02_No.Name = "Quavirix_P74_02_No"
-        Me.Quavirix_P74_02_No.sAdvertencia = "Control_advertencia_P74_02"
-        Me.Quavirix_P74_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_02_No.TabIndex = 1
-        Me.Quavirix_P74_02_No.Tag = "2"
-        Me.Quavirix_P74_02_No.Text = "No"
+        Me.Radio_P74_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_02_No.Location = New System.Drawing.Point(16, 118)
+        Me.Radio_P74_02_No.Name = "Radio_P74_02_No"
+        Me.Radio_P74_02_No.sAdvertencia = "Control_advertencia_P74_02"
+        Me.Radio_P74_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_02_No.TabIndex = 1
+        Me.Radio_P74_02_No.Tag = "2"
+        Me.Radio_P74_02_No.Text = "No"
         '
         'Label_P74_03
         '
@@ -311,8 +311,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         '
         Me.Groupb_P74_01_03.BackColor = System.Drawing.Color.White
         Me.Groupb_P74_01_03.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P74_01_03.Controls.Add(Me.Quavirix_P74_03_Si)
-        Me.Groupb_P74_01_03.Controls.Add(Me.Quavirix_P74_03_No)
+        Me.Groupb_P74_01_03.Controls.Add(Me.Radio_P74_03_Si)
+        Me.Groupb_P74_01_03.Controls.Add(Me.Radio_P74_03_No)
         Me.Groupb_P74_01_03.Controls.Add(Me.Control_advertencia_P74_03)
         Me.Groupb_P74_01_03.Controls.Add(Me.Label_P74_04)
         Me.Groupb_P74_01_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -323,34 +323,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS
         Me.Groupb_P74_01_03.TabStop = False
         Me.Groupb_P74_01_03.Text = Nothing
         '
-        'Quavirix_P74_03_Si
+        'Radio_P74_03_Si
         '
-        Me.Quavirix_P74_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_03_Si.Checked = True
-        Me.Quavirix_P74_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_03_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P74_03_Si.Name = "Quavirix_P74_03_Si"
-        Me.Quavirix_P74_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_03_Si.TabIndex = 0
-        Me.Quavirix_P74_03_Si.TabStop = True
-        Me.Quavirix_P74_03_Si.Tag = "1"
-        Me.Quavirix_P74_03_Si.Text = "Si"
+        Me.Radio_P74_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_03_Si.Checked = True
+        Me.Radio_P74_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_03_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P74_03_Si.Name = "Radio_P74_03_Si"
+        Me.Radio_P74_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_03_Si.TabIndex = 0
+        Me.Radio_P74_03_Si.TabStop = True
+        Me.Radio_P74_03_Si.Tag = "1"
+        Me.Radio_P74_03_Si.Text = "Si"
         '
-        'Quavirix_P74_03_No
+        'Radio_P74_03_No
         '
-        Me.Quavirix_P74_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_03_No.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P74_03_No.Name = "Quavirix_P74_03_No"
-        Me.Quavirix_P74_03_No.sAdvertencia = "Control_advertencia_P74_03"
-        Me.Quavirix_P74_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P74_03_No.TabIndex = 1
-        Me.Quavirix_P74_03_No.Tag = "2"
-        Me.Quavirix_P74_03_No.Text = "No"
+        Me.Radio_P74_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_03_No.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P74_03_No.Name = "Radio_P74_03_No"
+        Me.Radio_P74_03_No.sAdvertencia = "Control_advertencia_P74_03"
+        Me.Radio_P74_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P74_03_No.TabIndex = 1
+        Me.Radio_P74_03_No.Tag = "2"
+        Me.Radio_P74_03_No.Text = "No"
         '
         'Control_advertencia_P74_03
         '

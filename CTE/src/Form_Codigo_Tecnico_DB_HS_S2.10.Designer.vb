@@ -47,8 +47,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb31.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb31.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb31.Controls.Add(Me.Control_informacion_P13_01)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P13_01_Si)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P13_01_No)
+        Me.Groupb31.Controls.Add(Me.Radio_P13_01_Si)
+        Me.Groupb31.Controls.Add(Me.Radio_P13_01_No)
         Me.Groupb31.Controls.Add(Me.Control_advertencia_P13_01)
         Me.Groupb31.Controls.Add(Me.Label44)
         Me.Groupb31.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -69,34 +69,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Control_informacion_P13_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P13_01.TabIndex = 176
         '
-        'Quavirix_P13_01_Si
+        'Radio_P13_01_Si
         '
-        Me.Quavirix_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si.Checked = True
-        Me.Quavirix_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P13_01_Si.Name = "Quavirix_P13_01_Si"
-        Me.Quavirix_P13_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Si.TabIndex = 0
-        Me.Quavirix_P13_01_Si.TabStop = True
-        Me.Quavirix_P13_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si.Text = "Si"
+        Me.Radio_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si.Checked = True
+        Me.Radio_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P13_01_Si.Name = "Radio_P13_01_Si"
+        Me.Radio_P13_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Si.TabIndex = 0
+        Me.Radio_P13_01_Si.TabStop = True
+        Me.Radio_P13_01_Si.Tag = "1"
+        Me.Radio_P13_01_Si.Text = "Si"
         '
-        'Quavirix_P13_01_No
+        'Radio_P13_01_No
         '
-        Me.Quavirix_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P13_01_No.Name = "Quavirix_P13_01_No"
-        Me.Quavirix_P13_01_No.sAdvertencia = "Control_advertencia_P13_01"
-        Me.Quavirix_P13_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_No.TabIndex = 1
-        Me.Quavirix_P13_01_No.Tag = "2"
-        Me.Quavirix_P13_01_No.Text = "No"
+        Me.Radio_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P13_01_No.Name = "Radio_P13_01_No"
+        Me.Radio_P13_01_No.sAdvertencia = "Control_advertencia_P13_01"
+        Me.Radio_P13_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_No.TabIndex = 1
+        Me.Radio_P13_01_No.Tag = "2"
+        Me.Radio_P13_01_No.Text = "No"
         '
         'Control_advertencia_P13_01
         '
@@ -200,8 +200,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb33.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb33.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb33.Controls.Add(Me.Control_informacion_P14_04)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P14_01_No_01_Si)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P14_01_No_01_No)
+        Me.Groupb33.Controls.Add(Me.Radio_P14_01_No_01_Si)
+        Me.Groupb33.Controls.Add(Me.Radio_P14_01_No_01_No)
         Me.Groupb33.Controls.Add(Me.Control_advertencia_P14_03)
         Me.Groupb33.Controls.Add(Me.Label51)
         Me.Groupb33.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -222,34 +222,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Control_informacion_P14_04.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P14_04.TabIndex = 175
         '
-        'Quavirix_P14_01_No_01_Si
+        'Radio_P14_01_No_01_Si
         '
-        Me.Quavirix_P14_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_No_01_Si.Checked = True
-        Me.Quavirix_P14_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P14_01_No_01_Si.Name = "Quavirix_P14_01_No_01_Si"
-        Me.Quavirix_P14_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_No_01_Si.TabStop = True
-        Me.Quavirix_P14_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_No_01_Si.Text = "Si"
+        Me.Radio_P14_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_No_01_Si.Checked = True
+        Me.Radio_P14_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P14_01_No_01_Si.Name = "Radio_P14_01_No_01_Si"
+        Me.Radio_P14_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_No_01_Si.TabIndex = 0
+        Me.Radio_P14_01_No_01_Si.TabStop = True
+        Me.Radio_P14_01_No_01_Si.Tag = "1"
+        Me.Radio_P14_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P14_01_No_01_No
+        'Radio_P14_01_No_01_No
         '
-        Me.Quavirix_P14_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_No_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P14_01_No_01_No.Name = "Quavirix_P14_01_No_01_No"
-        Me.Quavirix_P14_01_No_01_No.sAdvertencia = "Control_advertencia_P14_03"
-        Me.Quavirix_P14_01_No_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_No_01_No.Tag = "2"
-        Me.Quavirix_P14_01_No_01_No.Text = "No"
+        Me.Radio_P14_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_No_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P14_01_No_01_No.Name = "Radio_P14_01_No_01_No"
+        Me.Radio_P14_01_No_01_No.sAdvertencia = "Control_advertencia_P14_03"
+        Me.Radio_P14_01_No_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_No_01_No.TabIndex = 1
+        Me.Radio_P14_01_No_01_No.Tag = "2"
+        Me.Radio_P14_01_No_01_No.Text = "No"
         '
         'Control_advertencia_P14_03
         '
@@ -277,8 +277,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb29.BackColor = System.Drawing.Color.White
         Me.Groupb29.BorderColor = System.Drawing.Color.Black
-        Me.Groupb29.Controls.Add(Me.Quavirix_P14_01_Si)
-        Me.Groupb29.Controls.Add(Me.Quavirix_P14_01_No)
+        Me.Groupb29.Controls.Add(Me.Radio_P14_01_Si)
+        Me.Groupb29.Controls.Add(Me.Radio_P14_01_No)
         Me.Groupb29.Controls.Add(Me.Label49)
         Me.Groupb29.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb29.Location = New System.Drawing.Point(7, 20)
@@ -288,35 +288,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb29.TabStop = False
         Me.Groupb29.Text = Nothing
         '
-        'Quavirix_P14_01_Si
+        'Radio_P14_01_Si
         '
-        Me.Quavirix_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P14_01_Si.Name = "Quavirix_P14_01_Si"
-        Me.Quavirix_P14_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si.sPanel = "TPanel_P14_01"
-        Me.Quavirix_P14_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si.Checked = True
+        Me.Radio_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P14_01_Si.Name = "Radio_P14_01_Si"
+        Me.Radio_P14_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si.sPanel = "TPanel_P14_01"
+        Me.Radio_P14_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si.TabStop = True
+        Me.Radio_P14_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si.Text = "Si"
         '
-        'Quavirix_P14_01_No
+        'Radio_P14_01_No
         '
-        Me.Quavirix_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_No.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P14_01_No.Name = "Quavirix_P14_01_No"
-        Me.Quavirix_P14_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_No.sPanel = "TPanel_P14_02"
-        Me.Quavirix_P14_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_No.Tag = "2"
-        Me.Quavirix_P14_01_No.Text = "No"
+        Me.Radio_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_No.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P14_01_No.Name = "Radio_P14_01_No"
+        Me.Radio_P14_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_No.sPanel = "TPanel_P14_02"
+        Me.Radio_P14_01_No.TabIndex = 1
+        Me.Radio_P14_01_No.Tag = "2"
+        Me.Radio_P14_01_No.Text = "No"
         '
         'Label49
         '
@@ -352,8 +352,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb375.Controls.Add(Me.Control_informacion_P14_01)
         Me.Groupb375.Controls.Add(Me.TPanel_P14_01_02)
         Me.Groupb375.Controls.Add(Me.TPanel_P14_01_01)
-        Me.Groupb375.Controls.Add(Me.Quavirix_P14_01_Si_01_Si)
-        Me.Groupb375.Controls.Add(Me.Quavirix_P14_01_Si_01_No)
+        Me.Groupb375.Controls.Add(Me.Radio_P14_01_Si_01_Si)
+        Me.Groupb375.Controls.Add(Me.Radio_P14_01_Si_01_No)
         Me.Groupb375.Controls.Add(Me.Label372)
         Me.Groupb375.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb375.Location = New System.Drawing.Point(-1, -8)
@@ -400,8 +400,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb32.Controls.Add(Me.Control_informacion_P14_03)
         Me.Groupb32.Controls.Add(Me.Control_advertencia_P14_02)
         Me.Groupb32.Controls.Add(Me.Label50)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P14_01_Si_01_No_01_Si)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P14_01_Si_01_No_01_No)
+        Me.Groupb32.Controls.Add(Me.Radio_P14_01_Si_01_No_01_Si)
+        Me.Groupb32.Controls.Add(Me.Radio_P14_01_Si_01_No_01_No)
         Me.Groupb32.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb32.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb32.Name = "Groupb32"
@@ -442,34 +442,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label50.Text = "¿Se dispondrán en cada vivienda espacios para almacenar cada una de las cinco fra" & _
             "cciones de los residuos ordinarios generados en ella? (apartado 2.3.1)"
         '
-        'Quavirix_P14_01_Si_01_No_01_Si
+        'Radio_P14_01_Si_01_No_01_Si
         '
-        Me.Quavirix_P14_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_No_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P14_01_Si_01_No_01_Si.Name = "Quavirix_P14_01_Si_01_No_01_Si"
-        Me.Quavirix_P14_01_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si_01_No_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_No_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_No_01_Si.Checked = True
+        Me.Radio_P14_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P14_01_Si_01_No_01_Si.Name = "Radio_P14_01_Si_01_No_01_Si"
+        Me.Radio_P14_01_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_No_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si_01_No_01_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_No_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P14_01_Si_01_No_01_No
+        'Radio_P14_01_Si_01_No_01_No
         '
-        Me.Quavirix_P14_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P14_01_Si_01_No_01_No.Name = "Quavirix_P14_01_Si_01_No_01_No"
-        Me.Quavirix_P14_01_Si_01_No_01_No.sAdvertencia = "Control_advertencia_P14_02"
-        Me.Quavirix_P14_01_Si_01_No_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_Si_01_No_01_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_No_01_No.Text = "No"
+        Me.Radio_P14_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P14_01_Si_01_No_01_No.Name = "Radio_P14_01_Si_01_No_01_No"
+        Me.Radio_P14_01_Si_01_No_01_No.sAdvertencia = "Control_advertencia_P14_02"
+        Me.Radio_P14_01_Si_01_No_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_No_01_No.TabIndex = 1
+        Me.Radio_P14_01_Si_01_No_01_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_No_01_No.Text = "No"
         '
         'TPanel_P14_01_01
         '
@@ -497,8 +497,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb376.Controls.Add(Me.Control_informacion_P14_02)
         Me.Groupb376.Controls.Add(Me.Control_advertencia_P14_01)
         Me.Groupb376.Controls.Add(Me.Label371)
-        Me.Groupb376.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_01_Si)
-        Me.Groupb376.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_01_No)
+        Me.Groupb376.Controls.Add(Me.Radio_P14_01_Si_01_Si_01_Si)
+        Me.Groupb376.Controls.Add(Me.Radio_P14_01_Si_01_Si_01_No)
         Me.Groupb376.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb376.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb376.Name = "Groupb376"
@@ -539,64 +539,64 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label371.Text = "¿Se dispondrán en cada vivienda espacios para almacenar el resto de las cinco fra" & _
             "cciones de los residuos ordinarios generados en ella? (apartado 2.3.2)"
         '
-        'Quavirix_P14_01_Si_01_Si_01_Si
+        'Radio_P14_01_Si_01_Si_01_Si
         '
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Name = "Quavirix_P14_01_Si_01_Si_01_Si"
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P14_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P14_01_Si_01_Si_01_Si.Name = "Radio_P14_01_Si_01_Si_01_Si"
+        Me.Radio_P14_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P14_01_Si_01_Si_01_No
+        'Radio_P14_01_Si_01_Si_01_No
         '
-        Me.Quavirix_P14_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Name = "Quavirix_P14_01_Si_01_Si_01_No"
-        Me.Quavirix_P14_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P14_01"
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P14_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P14_01_Si_01_Si_01_No.Name = "Radio_P14_01_Si_01_Si_01_No"
+        Me.Radio_P14_01_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P14_01"
+        Me.Radio_P14_01_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P14_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P14_01_Si_01_Si
+        'Radio_P14_01_Si_01_Si
         '
-        Me.Quavirix_P14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P14_01_Si_01_Si.Name = "Quavirix_P14_01_Si_01_Si"
-        Me.Quavirix_P14_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_Si.sPanel = "TPanel_P14_01_01"
-        Me.Quavirix_P14_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si.Checked = True
+        Me.Radio_P14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P14_01_Si_01_Si.Name = "Radio_P14_01_Si_01_Si"
+        Me.Radio_P14_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_Si.sPanel = "TPanel_P14_01_01"
+        Me.Radio_P14_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si_01_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P14_01_Si_01_No
+        'Radio_P14_01_Si_01_No
         '
-        Me.Quavirix_P14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_No.Location = New System.Drawing.Point(16, 178)
-        Me.Quavirix_P14_01_Si_01_No.Name = "Quavirix_P14_01_Si_01_No"
-        Me.Quavirix_P14_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_No.sPanel = "TPanel_P14_01_02"
-        Me.Quavirix_P14_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_No.Text = "No"
+        Me.Radio_P14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_No.Location = New System.Drawing.Point(16, 178)
+        Me.Radio_P14_01_Si_01_No.Name = "Radio_P14_01_Si_01_No"
+        Me.Radio_P14_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_No.sPanel = "TPanel_P14_01_02"
+        Me.Radio_P14_01_Si_01_No.TabIndex = 1
+        Me.Radio_P14_01_Si_01_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_No.Text = "No"
         '
         'Label372
         '
@@ -651,8 +651,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb39.BackColor = System.Drawing.Color.White
         Me.Groupb39.BorderColor = System.Drawing.Color.Black
-        Me.Groupb39.Controls.Add(Me.Quavirix_P16_01_Si)
-        Me.Groupb39.Controls.Add(Me.Quavirix_P16_01_No)
+        Me.Groupb39.Controls.Add(Me.Radio_P16_01_Si)
+        Me.Groupb39.Controls.Add(Me.Radio_P16_01_No)
         Me.Groupb39.Controls.Add(Me.Label57)
         Me.Groupb39.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb39.Location = New System.Drawing.Point(7, 20)
@@ -662,35 +662,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb39.TabStop = False
         Me.Groupb39.Text = Nothing
         '
-        'Quavirix_P16_01_Si
+        'Radio_P16_01_Si
         '
-        Me.Quavirix_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_Si.Checked = True
-        Me.Quavirix_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P16_01_Si.Name = "Quavirix_P16_01_Si"
-        Me.Quavirix_P16_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_01_Si.sPanel = "TPanel_P14_01"
-        Me.Quavirix_P16_01_Si.TabIndex = 0
-        Me.Quavirix_P16_01_Si.TabStop = True
-        Me.Quavirix_P16_01_Si.Tag = "1"
-        Me.Quavirix_P16_01_Si.Text = "Si"
+        Me.Radio_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_Si.Checked = True
+        Me.Radio_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P16_01_Si.Name = "Radio_P16_01_Si"
+        Me.Radio_P16_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_01_Si.sPanel = "TPanel_P14_01"
+        Me.Radio_P16_01_Si.TabIndex = 0
+        Me.Radio_P16_01_Si.TabStop = True
+        Me.Radio_P16_01_Si.Tag = "1"
+        Me.Radio_P16_01_Si.Text = "Si"
         '
-        'Quavirix_P16_01_No
+        'Radio_P16_01_No
         '
-        Me.Quavirix_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P16_01_No.Name = "Quavirix_P16_01_No"
-        Me.Quavirix_P16_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_01_No.sPanel = "TPanel_P14_02"
-        Me.Quavirix_P16_01_No.TabIndex = 1
-        Me.Quavirix_P16_01_No.Tag = "2"
-        Me.Quavirix_P16_01_No.Text = "No"
+        Me.Radio_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P16_01_No.Name = "Radio_P16_01_No"
+        Me.Radio_P16_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_01_No.sPanel = "TPanel_P14_02"
+        Me.Radio_P16_01_No.TabIndex = 1
+        Me.Radio_P16_01_No.Tag = "2"
+        Me.Radio_P16_01_No.Text = "No"
         '
         'Label57
         '
@@ -708,8 +708,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb35.BackColor = System.Drawing.Color.White
         Me.Groupb35.BorderColor = System.Drawing.Color.Black
-        Me.Groupb35.Controls.Add(Me.Quavirix_P16_02_Si)
-        Me.Groupb35.Controls.Add(Me.Quavirix_P16_02_No)
+        Me.Groupb35.Controls.Add(Me.Radio_P16_02_Si)
+        Me.Groupb35.Controls.Add(Me.Radio_P16_02_No)
         Me.Groupb35.Controls.Add(Me.Label53)
         Me.Groupb35.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb35.Location = New System.Drawing.Point(7, 148)
@@ -719,13 +719,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb35.TabStop = False
         Me.Groupb35.Text = Nothing
         '
-        'Quavirix_P16_02_Si
+        'Radio_P16_02_Si
         '
-        Me.Quavirix_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si.Checked = True
-        Me.Quavirix_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si.Checked = True
+        Me.Radio_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     End Sub
 
 End Class

@@ -6,30 +6,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     Private Sub InitializeComponentPart8()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S2))
         '
-        'Quavirix_P16_02_Si
+        'Radio_P16_02_Si
         '
-        Me.Quavirix_P16_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_02_Si.Name = "Quavirix_P16_02_Si"
-        Me.Quavirix_P16_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_Si.sPanel = "TPanel_P14_01"
-        Me.Quavirix_P16_02_Si.TabIndex = 0
-        Me.Quavirix_P16_02_Si.TabStop = True
-        Me.Quavirix_P16_02_Si.Tag = "1"
-        Me.Quavirix_P16_02_Si.Text = "Si"
+        Me.Radio_P16_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_02_Si.Name = "Radio_P16_02_Si"
+        Me.Radio_P16_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_Si.sPanel = "TPanel_P14_01"
+        Me.Radio_P16_02_Si.TabIndex = 0
+        Me.Radio_P16_02_Si.TabStop = True
+        Me.Radio_P16_02_Si.Tag = "1"
+        Me.Radio_P16_02_Si.Text = "Si"
         '
-        'Quavirix_P16_02_No
+        'Radio_P16_02_No
         '
-        Me.Quavirix_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P16_02_No.Name = "Quavirix_P16_02_No"
-        Me.Quavirix_P16_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_No.sPanel = "TPanel_P14_02"
-        Me.Quavirix_P16_02_No.TabIndex = 1
-        Me.Quavirix_P16_02_No.Tag = "2"
-        Me.Quavirix_P16_02_No.Text = "No"
+        Me.Radio_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P16_02_No.Name = "Radio_P16_02_No"
+        Me.Radio_P16_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_No.sPanel = "TPanel_P14_02"
+        Me.Radio_P16_02_No.TabIndex = 1
+        Me.Radio_P16_02_No.Tag = "2"
+        Me.Radio_P16_02_No.Text = "No"
         '
         'Label53
         '
@@ -140,8 +140,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb40.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb40.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb40.Controls.Add(Me.Quavirix_P17_01_Si)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P17_01_No)
+        Me.Groupb40.Controls.Add(Me.Radio_P17_01_Si)
+        Me.Groupb40.Controls.Add(Me.Radio_P17_01_No)
         Me.Groupb40.Controls.Add(Me.Control_advertencia_P17_01)
         Me.Groupb40.Controls.Add(Me.Label67)
         Me.Groupb40.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -152,34 +152,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb40.TabStop = False
         Me.Groupb40.Text = Nothing
         '
-        'Quavirix_P17_01_Si
+        'Radio_P17_01_Si
         '
-        Me.Quavirix_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si.Checked = True
-        Me.Quavirix_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P17_01_Si.Name = "Quavirix_P17_01_Si"
-        Me.Quavirix_P17_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si.TabIndex = 0
-        Me.Quavirix_P17_01_Si.TabStop = True
-        Me.Quavirix_P17_01_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si.Text = "Si"
+        Me.Radio_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si.Checked = True
+        Me.Radio_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P17_01_Si.Name = "Radio_P17_01_Si"
+        Me.Radio_P17_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si.TabIndex = 0
+        Me.Radio_P17_01_Si.TabStop = True
+        Me.Radio_P17_01_Si.Tag = "1"
+        Me.Radio_P17_01_Si.Text = "Si"
         '
-        'Quavirix_P17_01_No
+        'Radio_P17_01_No
         '
-        Me.Quavirix_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P17_01_No.Name = "Quavirix_P17_01_No"
-        Me.Quavirix_P17_01_No.sAdvertencia = "Control_advertencia_P17_01"
-        Me.Quavirix_P17_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_No.TabIndex = 1
-        Me.Quavirix_P17_01_No.Tag = "2"
-        Me.Quavirix_P17_01_No.Text = "No"
+        Me.Radio_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P17_01_No.Name = "Radio_P17_01_No"
+        Me.Radio_P17_01_No.sAdvertencia = "Control_advertencia_P17_01"
+        Me.Radio_P17_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_No.TabIndex = 1
+        Me.Radio_P17_01_No.Tag = "2"
+        Me.Radio_P17_01_No.Text = "No"
         '
         'Control_advertencia_P17_01
         '
@@ -226,8 +226,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb38.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb38.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb38.Controls.Add(Me.Quavirix_P17_02_Si)
-        Me.Groupb38.Controls.Add(Me.Quavirix_P17_02_No)
+        Me.Groupb38.Controls.Add(Me.Radio_P17_02_Si)
+        Me.Groupb38.Controls.Add(Me.Radio_P17_02_No)
         Me.Groupb38.Controls.Add(Me.Control_advertencia_P17_02)
         Me.Groupb38.Controls.Add(Me.Label66)
         Me.Groupb38.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -238,34 +238,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb38.TabStop = False
         Me.Groupb38.Text = Nothing
         '
-        'Quavirix_P17_02_Si
+        'Radio_P17_02_Si
         '
-        Me.Quavirix_P17_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_02_Si.Checked = True
-        Me.Quavirix_P17_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P17_02_Si.Name = "Quavirix_P17_02_Si"
-        Me.Quavirix_P17_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_02_Si.TabIndex = 0
-        Me.Quavirix_P17_02_Si.TabStop = True
-        Me.Quavirix_P17_02_Si.Tag = "1"
-        Me.Quavirix_P17_02_Si.Text = "Si"
+        Me.Radio_P17_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_02_Si.Checked = True
+        Me.Radio_P17_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P17_02_Si.Name = "Radio_P17_02_Si"
+        Me.Radio_P17_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_02_Si.TabIndex = 0
+        Me.Radio_P17_02_Si.TabStop = True
+        Me.Radio_P17_02_Si.Tag = "1"
+        Me.Radio_P17_02_Si.Text = "Si"
         '
-        'Quavirix_P17_02_No
+        'Radio_P17_02_No
         '
-        Me.Quavirix_P17_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P17_02_No.Name = "Quavirix_P17_02_No"
-        Me.Quavirix_P17_02_No.sAdvertencia = "Control_advertencia_P17_02"
-        Me.Quavirix_P17_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_02_No.TabIndex = 1
-        Me.Quavirix_P17_02_No.Tag = "2"
-        Me.Quavirix_P17_02_No.Text = "No"
+        Me.Radio_P17_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P17_02_No.Name = "Radio_P17_02_No"
+        Me.Radio_P17_02_No.sAdvertencia = "Control_advertencia_P17_02"
+        Me.Radio_P17_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_02_No.TabIndex = 1
+        Me.Radio_P17_02_No.Tag = "2"
+        Me.Radio_P17_02_No.Text = "No"
         '
         'Control_advertencia_P17_02
         '
@@ -312,8 +312,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb41.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb41.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb41.Controls.Add(Me.Quavirix_P17_03_Si)
-        Me.Groupb41.Controls.Add(Me.Quavirix_P17_03_No)
+        Me.Groupb41.Controls.Add(Me.Radio_P17_03_Si)
+        Me.Groupb41.Controls.Add(Me.Radio_P17_03_No)
         Me.Groupb41.Controls.Add(Me.Control_advertencia_P17_03)
         Me.Groupb41.Controls.Add(Me.Label55)
         Me.Groupb41.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -324,34 +324,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb41.TabStop = False
         Me.Groupb41.Text = Nothing
         '
-        'Quavirix_P17_03_Si
+        'Radio_P17_03_Si
         '
-        Me.Quavirix_P17_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_03_Si.Checked = True
-        Me.Quavirix_P17_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P17_03_Si.Name = "Quavirix_P17_03_Si"
-        Me.Quavirix_P17_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_03_Si.TabIndex = 0
-        Me.Quavirix_P17_03_Si.TabStop = True
-        Me.Quavirix_P17_03_Si.Tag = "1"
-        Me.Quavirix_P17_03_Si.Text = "Si"
+        Me.Radio_P17_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_03_Si.Checked = True
+        Me.Radio_P17_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P17_03_Si.Name = "Radio_P17_03_Si"
+        Me.Radio_P17_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_03_Si.TabIndex = 0
+        Me.Radio_P17_03_Si.TabStop = True
+        Me.Radio_P17_03_Si.Tag = "1"
+        Me.Radio_P17_03_Si.Text = "Si"
         '
-        'Quavirix_P17_03_No
+        'Radio_P17_03_No
         '
-        Me.Quavirix_P17_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P17_03_No.Name = "Quavirix_P17_03_No"
-        Me.Quavirix_P17_03_No.sAdvertencia = "Control_advertencia_P17_03"
-        Me.Quavirix_P17_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_03_No.TabIndex = 1
-        Me.Quavirix_P17_03_No.Tag = "2"
-        Me.Quavirix_P17_03_No.Text = "No"
+        Me.Radio_P17_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P17_03_No.Name = "Radio_P17_03_No"
+        Me.Radio_P17_03_No.sAdvertencia = "Control_advertencia_P17_03"
+        Me.Radio_P17_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_03_No.TabIndex = 1
+        Me.Radio_P17_03_No.Tag = "2"
+        Me.Radio_P17_03_No.Text = "No"
         '
         'Control_advertencia_P17_03
         '
@@ -482,8 +482,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb43.Controls.Add(Me.Label69)
         Me.Groupb43.Controls.Add(Me.Label70)
         Me.Groupb43.Controls.Add(Me.Label71)
-        Me.Groupb43.Controls.Add(Me.Quavirix_P18_02_Si)
-        Me.Groupb43.Controls.Add(Me.Quavirix_P18_02_No)
+        Me.Groupb43.Controls.Add(Me.Radio_P18_02_Si)
+        Me.Groupb43.Controls.Add(Me.Radio_P18_02_No)
         Me.Groupb43.Controls.Add(Me.Control_advertencia_P18_02)
         Me.Groupb43.Controls.Add(Me.Label72)
         Me.Groupb43.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -573,34 +573,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label71.TabIndex = 100
         Me.Label71.Text = "a)"
         '
-        'Quavirix_P18_02_Si
+        'Radio_P18_02_Si
         '
-        Me.Quavirix_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_Si.Checked = True
-        Me.Quavirix_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_02_Si.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P18_02_Si.Name = "Quavirix_P18_02_Si"
-        Me.Quavirix_P18_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_02_Si.TabIndex = 0
-        Me.Quavirix_P18_02_Si.TabStop = True
-        Me.Quavirix_P18_02_Si.Tag = "1"
-        Me.Quavirix_P18_02_Si.Text = "Si"
+        Me.Radio_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_Si.Checked = True
+        Me.Radio_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_02_Si.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P18_02_Si.Name = "Radio_P18_02_Si"
+        Me.Radio_P18_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_02_Si.TabIndex = 0
+        Me.Radio_P18_02_Si.TabStop = True
+        Me.Radio_P18_02_Si.Tag = "1"
+        Me.Radio_P18_02_Si.Text = "Si"
         '
-        'Quavirix_P18_02_No
+        'Radio_P18_02_No
         '
-        Me.Quavirix_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_02_No.Location = New System.Drawing.Point(16, 166)
-        Me.Quavirix_P18_02_No.Name = "Quavirix_P18_02_No"
-        Me.Quavirix_P18_02_No.sAdvertencia = "Control_advertencia_P18_02"
-        Me.Quavirix_P18_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_02_No.TabIndex = 1
-        Me.Quavirix_P18_02_No.Tag = "2"
-        Me.Quavirix_P18_02_No.Text = "No"
+        Me.Radio_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_02_No.Location = New System.Drawing.Point(16, 166)
+        Me.Radio_P18_02_No.Name = "Radio_P18_02_No"
+        Me.Radio_P18_02_No.sAdvertencia = "Control_advertencia_P18_02"
+        Me.Radio_P18_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_02_No.TabIndex = 1
+        Me.Radio_P18_02_No.Tag = "2"
+        Me.Radio_P18_02_No.Text = "No"
         '
         'Control_advertencia_P18_02
         '
@@ -647,8 +647,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb42.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb42.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb42.Controls.Add(Me.Quavirix_P18_01_Si)
-        Me.Groupb42.Controls.Add(Me.Quavirix_P18_01_No)
+        Me.Groupb42.Controls.Add(Me.Radio_P18_01_Si)
+        Me.Groupb42.Controls.Add(Me.Radio_P18_01_No)
         Me.Groupb42.Controls.Add(Me.Control_advertencia_P18_01)
         Me.Groupb42.Controls.Add(Me.Label58)
         Me.Groupb42.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -659,34 +659,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb42.TabStop = False
         Me.Groupb42.Text = Nothing
         '
-        'Quavirix_P18_01_Si
+        'Radio_P18_01_Si
         '
-        Me.Quavirix_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si.Checked = True
-        Me.Quavirix_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P18_01_Si.Name = "Quavirix_P18_01_Si"
-        Me.Quavirix_P18_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_Si.TabIndex = 0
-        Me.Quavirix_P18_01_Si.TabStop = True
-        Me.Quavirix_P18_01_Si.Tag = "1"
-        Me.Quavirix_P18_01_Si.Text = "Si"
+        Me.Radio_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si.Checked = True
+        Me.Radio_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P18_01_Si.Name = "Radio_P18_01_Si"
+        Me.Radio_P18_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_Si.TabIndex = 0
+        Me.Radio_P18_01_Si.TabStop = True
+        Me.Radio_P18_01_Si.Tag = "1"
+        Me.Radio_P18_01_Si.Text = "Si"
         '
-        'Quavirix_P18_01_No
+        'Radio_P18_01_No
         '
-        Me.Quavirix_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P18_01_No.Name = "Quavirix_P18_01_No"
-        Me.Quavirix_P18_01_No.sAdvertencia = "Control_advertencia_P18_01"
-        Me.Quavirix_P18_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_No.TabIndex = 1
-        Me.Quavirix_P18_01_No.Tag = "2"
-        Me.Quavirix_P18_01_No.Text = "No"
+        Me.Radio_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P18_01_No.Name = "Radio_P18_01_No"
+        Me.Radio_P18_01_No.sAdvertencia = "Control_advertencia_P18_01"
+        Me.Radio_P18_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_No.TabIndex = 1
+        Me.Radio_P18_01_No.Tag = "2"
+        Me.Radio_P18_01_No.Text = "No"
         '
         'Control_advertencia_P18_01
         '
@@ -732,8 +732,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb44.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb44.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb44.Controls.Add(Me.Quavirix_P18_03_Si)
-        Me.Groupb44.Controls.Add(Me.Quavirix_P18_03_No)
+        Me.Groupb44.Controls.Add(Me.Radio_P18_03_Si)
+        Me.Groupb44.Controls.Add(Me.Radio_P18_03_No)
         Me.Groupb44.Controls.Add(Me.Control_advertencia_P18_03)
         Me.Groupb44.Controls.Add(Me.Label60)
         Me.Groupb44.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -744,10 +744,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb44.TabStop = False
         Me.Groupb44.Text = Nothing
         '
-        'Quavirix_P18_03_Si
+        'Radio_P18_03_Si
         '
-        Me.Quavirix_P18_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_03_Si.ButtonColor = System.Drawing.SystemColors.Control
     End Sub
 
 End Class

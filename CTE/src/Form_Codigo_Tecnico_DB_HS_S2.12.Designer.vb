@@ -7,27 +7,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart9()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S2))
-        Me.Quavirix_P18_03_Si.Checked = True
-        Me.Quavirix_P18_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P18_03_Si.Name = "Quavirix_P18_03_Si"
-        Me.Quavirix_P18_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_03_Si.TabIndex = 0
-        Me.Quavirix_P18_03_Si.TabStop = True
-        Me.Quavirix_P18_03_Si.Tag = "1"
-        Me.Quavirix_P18_03_Si.Text = "Si"
-        Me.Quavirix_P18_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P18_03_No.Name = "Quavirix_P18_03_No"
-        Me.Quavirix_P18_03_No.sAdvertencia = "Control_advertencia_P18_03"
-        Me.Quavirix_P18_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_03_No.TabIndex = 1
-        Me.Quavirix_P18_03_No.Tag = "2"
-        Me.Quavirix_P18_03_No.Text = "No"
+        Me.Radio_P18_03_Si.Checked = True
+        Me.Radio_P18_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P18_03_Si.Name = "Radio_P18_03_Si"
+        Me.Radio_P18_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_03_Si.TabIndex = 0
+        Me.Radio_P18_03_Si.TabStop = True
+        Me.Radio_P18_03_Si.Tag = "1"
+        Me.Radio_P18_03_Si.Text = "Si"
+        Me.Radio_P18_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P18_03_No.Name = "Radio_P18_03_No"
+        Me.Radio_P18_03_No.sAdvertencia = "Control_advertencia_P18_03"
+        Me.Radio_P18_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_03_No.TabIndex = 1
+        Me.Radio_P18_03_No.Tag = "2"
+        Me.Radio_P18_03_No.Text = "No"
         Me.Control_advertencia_P18_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P18_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P18_03.Cursor = System.Windows.Forms.Cursors.Hand
@@ -74,8 +74,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb45.Text = "Apéndice A Terminología"
         Me.Groupb46.BackColor = System.Drawing.Color.White
         Me.Groupb46.BorderColor = System.Drawing.Color.Black
-        Me.Groupb46.Controls.Add(Me.Quavirix_P19_01_Si)
-        Me.Groupb46.Controls.Add(Me.Quavirix_P19_01_No)
+        Me.Groupb46.Controls.Add(Me.Radio_P19_01_Si)
+        Me.Groupb46.Controls.Add(Me.Radio_P19_01_No)
         Me.Groupb46.Controls.Add(Me.Label61)
         Me.Groupb46.Controls.Add(Me.Control_informacion_P19_01)
         Me.Groupb46.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -85,28 +85,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb46.TabIndex = 166
         Me.Groupb46.TabStop = False
         Me.Groupb46.Text = Nothing
-        Me.Quavirix_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P19_01_Si.Name = "Quavirix_P19_01_Si"
-        Me.Quavirix_P19_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_Si.TabIndex = 0
-        Me.Quavirix_P19_01_Si.Tag = "1"
-        Me.Quavirix_P19_01_Si.Text = "Si"
-        Me.Quavirix_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_No.Checked = True
-        Me.Quavirix_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P19_01_No.Name = "Quavirix_P19_01_No"
-        Me.Quavirix_P19_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_No.TabIndex = 1
-        Me.Quavirix_P19_01_No.TabStop = True
-        Me.Quavirix_P19_01_No.Tag = "2"
-        Me.Quavirix_P19_01_No.Text = "No"
+        Me.Radio_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P19_01_Si.Name = "Radio_P19_01_Si"
+        Me.Radio_P19_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_Si.TabIndex = 0
+        Me.Radio_P19_01_Si.Tag = "1"
+        Me.Radio_P19_01_Si.Text = "Si"
+        Me.Radio_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_No.Checked = True
+        Me.Radio_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P19_01_No.Name = "Radio_P19_01_No"
+        Me.Radio_P19_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_No.TabIndex = 1
+        Me.Radio_P19_01_No.TabStop = True
+        Me.Radio_P19_01_No.Tag = "2"
+        Me.Radio_P19_01_No.Text = "No"
         Me.Label61.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label61.Location = New System.Drawing.Point(8, 12)
         Me.Label61.Name = "Label61"
@@ -178,8 +178,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb52.BackColor = System.Drawing.Color.White
         Me.Groupb52.BorderColor = System.Drawing.Color.Black
         Me.Groupb52.Controls.Add(Me.Control_informacion_P04B_01)
-        Me.Groupb52.Controls.Add(Me.Quavirix_P04B_01_Si)
-        Me.Groupb52.Controls.Add(Me.Quavirix_P04B_01_No)
+        Me.Groupb52.Controls.Add(Me.Radio_P04B_01_Si)
+        Me.Groupb52.Controls.Add(Me.Radio_P04B_01_No)
         Me.Groupb52.Controls.Add(Me.Label79)
         Me.Groupb52.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb52.Location = New System.Drawing.Point(7, 20)
@@ -195,28 +195,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Control_informacion_P04B_01.Name = "Control_informacion_P04B_01"
         Me.Control_informacion_P04B_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P04B_01.TabIndex = 176
-        Me.Quavirix_P04B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04B_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04B_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P04B_01_Si.Name = "Quavirix_P04B_01_Si"
-        Me.Quavirix_P04B_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P04B_01_Si.TabIndex = 0
-        Me.Quavirix_P04B_01_Si.Tag = "1"
-        Me.Quavirix_P04B_01_Si.Text = "Si"
-        Me.Quavirix_P04B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04B_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04B_01_No.Checked = True
-        Me.Quavirix_P04B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04B_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04B_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P04B_01_No.Name = "Quavirix_P04B_01_No"
-        Me.Quavirix_P04B_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P04B_01_No.TabIndex = 1
-        Me.Quavirix_P04B_01_No.TabStop = True
-        Me.Quavirix_P04B_01_No.Tag = "2"
-        Me.Quavirix_P04B_01_No.Text = "No"
+        Me.Radio_P04B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04B_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04B_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P04B_01_Si.Name = "Radio_P04B_01_Si"
+        Me.Radio_P04B_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P04B_01_Si.TabIndex = 0
+        Me.Radio_P04B_01_Si.Tag = "1"
+        Me.Radio_P04B_01_Si.Text = "Si"
+        Me.Radio_P04B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04B_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04B_01_No.Checked = True
+        Me.Radio_P04B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04B_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04B_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P04B_01_No.Name = "Radio_P04B_01_No"
+        Me.Radio_P04B_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P04B_01_No.TabIndex = 1
+        Me.Radio_P04B_01_No.TabStop = True
+        Me.Radio_P04B_01_No.Tag = "2"
+        Me.Radio_P04B_01_No.Text = "No"
         Me.Label79.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label79.Location = New System.Drawing.Point(8, 12)
         Me.Label79.Name = "Label79"

@@ -3,13 +3,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
 
     Friend WithEvents TPanel_P08_01 As controles.TransPanel
     Friend WithEvents Groupb5 As controles.Groupb
-    Friend WithEvents Quavirix_P08_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_No As controles.control_radio_flat
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P08_01_02 As controles.TransPanel
     Friend WithEvents Groupb6 As controles.Groupb
-    Friend WithEvents Quavirix_P08_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P08_02 As controles.control_advertencia
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS2_09 As System.Windows.Forms.Panel
@@ -23,8 +23,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P09_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P09_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P09_01 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS2_10 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -55,30 +55,30 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Groupb11 As controles.Groupb
     Friend WithEvents TPanel_P11_01 As controles.TransPanel
     Friend WithEvents Groupb18 As controles.Groupb
-    Friend WithEvents Quavirix_P11_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P11_01 As controles.control_advertencia
     Friend WithEvents Label31 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P11_03 As controles.TransPanel
     Friend WithEvents Groupb20 As controles.Groupb
-    Friend WithEvents Quavirix_P11_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P11_03 As controles.control_advertencia
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P11_04 As controles.TransPanel
     Friend WithEvents Groupb12 As controles.Groupb
-    Friend WithEvents Quavirix_P11_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P11_04 As controles.control_advertencia
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P11_02 As controles.TransPanel
     Friend WithEvents Groupb19 As controles.Groupb
-    Friend WithEvents Quavirix_P11_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P11_02 As controles.control_advertencia
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P11_06 As controles.TransPanel
     Friend WithEvents Groupb21 As controles.Groupb
-    Friend WithEvents Quavirix_P11_06_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_06_Si As controles.control_radio_flat
 
 End Class

@@ -11,14 +11,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents TPanel_P14_02 As controles.TransPanel
     Friend WithEvents Groupb33 As controles.Groupb
     Friend WithEvents Label51 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P14_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_No_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P14_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P14_02 As controles.control_advertencia
 
@@ -39,20 +39,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Groupb36 As controles.Groupb
     Friend WithEvents TransPanel3 As controles.TransPanel
     Friend WithEvents Groupb38 As controles.Groupb
-    Friend WithEvents Quavirix_P17_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P17_02 As controles.control_advertencia
     Friend WithEvents Label66 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P17_01 As controles.TransPanel
     Friend WithEvents Groupb40 As controles.Groupb
-    Friend WithEvents Quavirix_P17_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P17_01 As controles.control_advertencia
     Friend WithEvents Label67 As System.Windows.Forms.Label
     Friend WithEvents TransPanel4 As controles.TransPanel
     Friend WithEvents Groupb41 As controles.Groupb
-    Friend WithEvents Quavirix_P17_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P17_03 As controles.control_advertencia
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS2_18 As System.Windows.Forms.Panel
@@ -60,14 +60,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Groupb37 As controles.Groupb
     Friend WithEvents TPanel_P18_01 As controles.TransPanel
     Friend WithEvents Groupb42 As controles.Groupb
-    Friend WithEvents Quavirix_P18_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P18_01 As controles.control_advertencia
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P18_03 As controles.TransPanel
     Friend WithEvents Groupb44 As controles.Groupb
-    Friend WithEvents Quavirix_P18_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P18_03 As controles.control_advertencia
     Friend WithEvents Label60 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P18_02 As controles.TransPanel
@@ -80,5 +80,5 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents Label70 As System.Windows.Forms.Label
     Friend WithEvents Label71 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P18_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_02_Si As controles.control_radio_flat
 End Class

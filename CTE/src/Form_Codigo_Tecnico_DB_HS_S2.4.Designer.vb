@@ -1,15 +1,15 @@
 Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P18_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P18_02 As controles.control_advertencia
     Friend WithEvents Label72 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS2_19 As System.Windows.Forms.Panel
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents Groupb45 As controles.Groupb
     Friend WithEvents Groupb46 As controles.Groupb
-    Friend WithEvents Quavirix_P19_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_No As controles.control_radio_flat
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P19_01 As controles.Control_informacion
     Friend WithEvents Label73 As System.Windows.Forms.Label
@@ -20,8 +20,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Panel_DB_HS2_04B As System.Windows.Forms.Panel
     Friend WithEvents TransPanel6 As controles.TransPanel
     Friend WithEvents TPanel_P04B_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P04B_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04B_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04B_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04B_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS2_15 As System.Windows.Forms.Panel
     Friend WithEvents Label75 As System.Windows.Forms.Label
     Friend WithEvents Groupb48 As controles.Groupb
@@ -35,17 +35,17 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Control_informacion_P11_02 As controles.Control_informacion
     Friend WithEvents Control_informacion_P13_01 As controles.Control_informacion
     Friend WithEvents Groupb49 As controles.Groupb
-    Friend WithEvents Quavirix_P14_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P03_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P05_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_No As controles.control_radio_flat
     Friend WithEvents TextControl_09_invisible As controles.TextControl_01
     Friend WithEvents Ctrl_almacens As CTE.Control_almacens
     Friend WithEvents Ctrl_Espazos_de_reserva As CTE.Control_Espazos_de_reserva

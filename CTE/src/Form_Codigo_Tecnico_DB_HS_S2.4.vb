@@ -36,8 +36,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P10_02_01.Visible = False
         Me.Groupb15.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb15.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb15.Controls.Add(Me.Quavirix_P10_02_Si_01_Si)
-        Me.Groupb15.Controls.Add(Me.Quavirix_P10_02_Si_01_No)
+        Me.Groupb15.Controls.Add(Me.Radio_P10_02_Si_01_Si)
+        Me.Groupb15.Controls.Add(Me.Radio_P10_02_Si_01_No)
         Me.Groupb15.Controls.Add(Me.Control_advertencia_P10_02)
         Me.Groupb15.Controls.Add(Me.Label23)
         Me.Groupb15.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -47,29 +47,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb15.TabIndex = 166
         Me.Groupb15.TabStop = False
         Me.Groupb15.Text = Nothing
-        Me.Quavirix_P10_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si_01_Si.Checked = True
-        Me.Quavirix_P10_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P10_02_Si_01_Si.Name = "Quavirix_P10_02_Si_01_Si"
-        Me.Quavirix_P10_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P10_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P10_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P10_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P10_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P10_02_Si_01_No.Name = "Quavirix_P10_02_Si_01_No"
-        Me.Quavirix_P10_02_Si_01_No.sAdvertencia = "Control_advertencia_P10_02"
-        Me.Quavirix_P10_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P10_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P10_02_Si_01_No.Text = "No"
+        Me.Radio_P10_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si_01_Si.Checked = True
+        Me.Radio_P10_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P10_02_Si_01_Si.Name = "Radio_P10_02_Si_01_Si"
+        Me.Radio_P10_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P10_02_Si_01_Si.TabStop = True
+        Me.Radio_P10_02_Si_01_Si.Tag = "1"
+        Me.Radio_P10_02_Si_01_Si.Text = "Si"
+        Me.Radio_P10_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P10_02_Si_01_No.Name = "Radio_P10_02_Si_01_No"
+        Me.Radio_P10_02_Si_01_No.sAdvertencia = "Control_advertencia_P10_02"
+        Me.Radio_P10_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si_01_No.TabIndex = 1
+        Me.Radio_P10_02_Si_01_No.Tag = "2"
+        Me.Radio_P10_02_Si_01_No.Text = "No"
         Me.Control_advertencia_P10_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -104,8 +104,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P10_02.TabIndex = 181
         Me.Groupb16.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb16.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb16.Controls.Add(Me.Quavirix_P10_02_Si)
-        Me.Groupb16.Controls.Add(Me.Quavirix_P10_02_No)
+        Me.Groupb16.Controls.Add(Me.Radio_P10_02_Si)
+        Me.Groupb16.Controls.Add(Me.Radio_P10_02_No)
         Me.Groupb16.Controls.Add(Me.Label24)
         Me.Groupb16.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb16.Location = New System.Drawing.Point(-1, -8)
@@ -114,28 +114,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb16.TabIndex = 166
         Me.Groupb16.TabStop = False
         Me.Groupb16.Text = Nothing
-        Me.Quavirix_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P10_02_Si.Name = "Quavirix_P10_02_Si"
-        Me.Quavirix_P10_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si.TabIndex = 0
-        Me.Quavirix_P10_02_Si.Tag = "1"
-        Me.Quavirix_P10_02_Si.Text = "Si"
-        Me.Quavirix_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_No.Checked = True
-        Me.Quavirix_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_No.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P10_02_No.Name = "Quavirix_P10_02_No"
-        Me.Quavirix_P10_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_No.TabIndex = 1
-        Me.Quavirix_P10_02_No.TabStop = True
-        Me.Quavirix_P10_02_No.Tag = "2"
-        Me.Quavirix_P10_02_No.Text = "No"
+        Me.Radio_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P10_02_Si.Name = "Radio_P10_02_Si"
+        Me.Radio_P10_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si.TabIndex = 0
+        Me.Radio_P10_02_Si.Tag = "1"
+        Me.Radio_P10_02_Si.Text = "Si"
+        Me.Radio_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_No.Checked = True
+        Me.Radio_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_No.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P10_02_No.Name = "Radio_P10_02_No"
+        Me.Radio_P10_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_No.TabIndex = 1
+        Me.Radio_P10_02_No.TabStop = True
+        Me.Radio_P10_02_No.Tag = "2"
+        Me.Radio_P10_02_No.Text = "No"
         Me.Label24.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label24.Location = New System.Drawing.Point(8, 12)
         Me.Label24.Name = "Label24"
@@ -159,8 +159,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P10_01.TabIndex = 179
         Me.Groupb17.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb17.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb17.Controls.Add(Me.Quavirix_P10_01_Si)
-        Me.Groupb17.Controls.Add(Me.Quavirix_P10_01_No)
+        Me.Groupb17.Controls.Add(Me.Radio_P10_01_Si)
+        Me.Groupb17.Controls.Add(Me.Radio_P10_01_No)
         Me.Groupb17.Controls.Add(Me.Control_advertencia_P10_01)
         Me.Groupb17.Controls.Add(Me.Label25)
         Me.Groupb17.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -170,29 +170,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb17.TabIndex = 166
         Me.Groupb17.TabStop = False
         Me.Groupb17.Text = Nothing
-        Me.Quavirix_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_Si.Checked = True
-        Me.Quavirix_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P10_01_Si.Name = "Quavirix_P10_01_Si"
-        Me.Quavirix_P10_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_Si.TabIndex = 0
-        Me.Quavirix_P10_01_Si.TabStop = True
-        Me.Quavirix_P10_01_Si.Tag = "1"
-        Me.Quavirix_P10_01_Si.Text = "Si"
-        Me.Quavirix_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P10_01_No.Name = "Quavirix_P10_01_No"
-        Me.Quavirix_P10_01_No.sAdvertencia = "Control_advertencia_P10_01"
-        Me.Quavirix_P10_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_No.TabIndex = 1
-        Me.Quavirix_P10_01_No.Tag = "2"
-        Me.Quavirix_P10_01_No.Text = "No"
+        Me.Radio_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_Si.Checked = True
+        Me.Radio_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P10_01_Si.Name = "Radio_P10_01_Si"
+        Me.Radio_P10_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_Si.TabIndex = 0
+        Me.Radio_P10_01_Si.TabStop = True
+        Me.Radio_P10_01_Si.Tag = "1"
+        Me.Radio_P10_01_Si.Text = "Si"
+        Me.Radio_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P10_01_No.Name = "Radio_P10_01_No"
+        Me.Radio_P10_01_No.sAdvertencia = "Control_advertencia_P10_01"
+        Me.Radio_P10_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_No.TabIndex = 1
+        Me.Radio_P10_01_No.Tag = "2"
+        Me.Radio_P10_01_No.Text = "No"
         Me.Control_advertencia_P10_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -270,8 +270,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P11_06.TabIndex = 186
         Me.Groupb21.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb21.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb21.Controls.Add(Me.Quavirix_P11_06_Si)
-        Me.Groupb21.Controls.Add(Me.Quavirix_P11_06_No)
+        Me.Groupb21.Controls.Add(Me.Radio_P11_06_Si)
+        Me.Groupb21.Controls.Add(Me.Radio_P11_06_No)
         Me.Groupb21.Controls.Add(Me.Control_advertencia_P11_06)
         Me.Groupb21.Controls.Add(Me.Label26)
         Me.Groupb21.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -281,29 +281,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb21.TabIndex = 166
         Me.Groupb21.TabStop = False
         Me.Groupb21.Text = Nothing
-        Me.Quavirix_P11_06_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_06_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_06_Si.Checked = True
-        Me.Quavirix_P11_06_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_06_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_06_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P11_06_Si.Name = "Quavirix_P11_06_Si"
-        Me.Quavirix_P11_06_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_06_Si.TabIndex = 0
-        Me.Quavirix_P11_06_Si.TabStop = True
-        Me.Quavirix_P11_06_Si.Tag = "1"
-        Me.Quavirix_P11_06_Si.Text = "Si"
-        Me.Quavirix_P11_06_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_06_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_06_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_06_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_06_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P11_06_No.Name = "Quavirix_P11_06_No"
-        Me.Quavirix_P11_06_No.sAdvertencia = "Control_advertencia_P11_06"
-        Me.Quavirix_P11_06_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_06_No.TabIndex = 1
-        Me.Quavirix_P11_06_No.Tag = "2"
-        Me.Quavirix_P11_06_No.Text = "No"
+        Me.Radio_P11_06_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_06_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_06_Si.Checked = True
+        Me.Radio_P11_06_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_06_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_06_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P11_06_Si.Name = "Radio_P11_06_Si"
+        Me.Radio_P11_06_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_06_Si.TabIndex = 0
+        Me.Radio_P11_06_Si.TabStop = True
+        Me.Radio_P11_06_Si.Tag = "1"
+        Me.Radio_P11_06_Si.Text = "Si"
+        Me.Radio_P11_06_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_06_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_06_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_06_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_06_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P11_06_No.Name = "Radio_P11_06_No"
+        Me.Radio_P11_06_No.sAdvertencia = "Control_advertencia_P11_06"
+        Me.Radio_P11_06_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_06_No.TabIndex = 1
+        Me.Radio_P11_06_No.Tag = "2"
+        Me.Radio_P11_06_No.Text = "No"
         Me.Control_advertencia_P11_06.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_06.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_06.Cursor = System.Windows.Forms.Cursors.Hand
@@ -341,8 +341,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb22.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb22.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb22.Controls.Add(Me.Control_informacion_P11_02)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P11_05_Si)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P11_05_No)
+        Me.Groupb22.Controls.Add(Me.Radio_P11_05_Si)
+        Me.Groupb22.Controls.Add(Me.Radio_P11_05_No)
         Me.Groupb22.Controls.Add(Me.Control_advertencia_P11_05)
         Me.Groupb22.Controls.Add(Me.Label27)
         Me.Groupb22.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -359,29 +359,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Control_informacion_P11_02.Name = "Control_informacion_P11_02"
         Me.Control_informacion_P11_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P11_02.TabIndex = 101
-        Me.Quavirix_P11_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_05_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_05_Si.Checked = True
-        Me.Quavirix_P11_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_05_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P11_05_Si.Name = "Quavirix_P11_05_Si"
-        Me.Quavirix_P11_05_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_05_Si.TabIndex = 0
-        Me.Quavirix_P11_05_Si.TabStop = True
-        Me.Quavirix_P11_05_Si.Tag = "1"
-        Me.Quavirix_P11_05_Si.Text = "Si"
-        Me.Quavirix_P11_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_05_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_05_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P11_05_No.Name = "Quavirix_P11_05_No"
-        Me.Quavirix_P11_05_No.sAdvertencia = "Control_advertencia_P11_05"
-        Me.Quavirix_P11_05_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_05_No.TabIndex = 1
-        Me.Quavirix_P11_05_No.Tag = "2"
-        Me.Quavirix_P11_05_No.Text = "No"
+        Me.Radio_P11_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_05_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_05_Si.Checked = True
+        Me.Radio_P11_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_05_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P11_05_Si.Name = "Radio_P11_05_Si"
+        Me.Radio_P11_05_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_05_Si.TabIndex = 0
+        Me.Radio_P11_05_Si.TabStop = True
+        Me.Radio_P11_05_Si.Tag = "1"
+        Me.Radio_P11_05_Si.Text = "Si"
+        Me.Radio_P11_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_05_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_05_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P11_05_No.Name = "Radio_P11_05_No"
+        Me.Radio_P11_05_No.sAdvertencia = "Control_advertencia_P11_05"
+        Me.Radio_P11_05_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_05_No.TabIndex = 1
+        Me.Radio_P11_05_No.Tag = "2"
+        Me.Radio_P11_05_No.Text = "No"
         Me.Control_advertencia_P11_05.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_05.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_05.Cursor = System.Windows.Forms.Cursors.Hand
@@ -417,8 +417,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb19.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb19.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb19.Controls.Add(Me.Control_informacion_P11_01)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P11_02_Si)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P11_02_No)
+        Me.Groupb19.Controls.Add(Me.Radio_P11_02_Si)
+        Me.Groupb19.Controls.Add(Me.Radio_P11_02_No)
         Me.Groupb19.Controls.Add(Me.Control_advertencia_P11_02)
         Me.Groupb19.Controls.Add(Me.Label21)
         Me.Groupb19.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -435,29 +435,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Control_informacion_P11_01.Name = "Control_informacion_P11_01"
         Me.Control_informacion_P11_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P11_01.TabIndex = 100
-        Me.Quavirix_P11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_02_Si.Checked = True
-        Me.Quavirix_P11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_02_Si.Name = "Quavirix_P11_02_Si"
-        Me.Quavirix_P11_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_02_Si.TabIndex = 0
-        Me.Quavirix_P11_02_Si.TabStop = True
-        Me.Quavirix_P11_02_Si.Tag = "1"
-        Me.Quavirix_P11_02_Si.Text = "Si"
-        Me.Quavirix_P11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P11_02_No.Name = "Quavirix_P11_02_No"
-        Me.Quavirix_P11_02_No.sAdvertencia = "Control_advertencia_P11_02"
-        Me.Quavirix_P11_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_02_No.TabIndex = 1
-        Me.Quavirix_P11_02_No.Tag = "2"
-        Me.Quavirix_P11_02_No.Text = "No"
+        Me.Radio_P11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_02_Si.Checked = True
+        Me.Radio_P11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_02_Si.Name = "Radio_P11_02_Si"
+        Me.Radio_P11_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_02_Si.TabIndex = 0
+        Me.Radio_P11_02_Si.TabStop = True
+        Me.Radio_P11_02_Si.Tag = "1"
+        Me.Radio_P11_02_Si.Text = "Si"
+        Me.Radio_P11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P11_02_No.Name = "Radio_P11_02_No"
+        Me.Radio_P11_02_No.sAdvertencia = "Control_advertencia_P11_02"
+        Me.Radio_P11_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_02_No.TabIndex = 1
+        Me.Radio_P11_02_No.Tag = "2"
+        Me.Radio_P11_02_No.Text = "No"
         Me.Control_advertencia_P11_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -492,8 +492,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P11_04.TabIndex = 183
         Me.Groupb12.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb12.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb12.Controls.Add(Me.Quavirix_P11_04_Si)
-        Me.Groupb12.Controls.Add(Me.Quavirix_P11_04_No)
+        Me.Groupb12.Controls.Add(Me.Radio_P11_04_Si)
+        Me.Groupb12.Controls.Add(Me.Radio_P11_04_No)
         Me.Groupb12.Controls.Add(Me.Control_advertencia_P11_04)
         Me.Groupb12.Controls.Add(Me.Label20)
         Me.Groupb12.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -503,29 +503,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb12.TabIndex = 166
         Me.Groupb12.TabStop = False
         Me.Groupb12.Text = Nothing
-        Me.Quavirix_P11_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_04_Si.Checked = True
-        Me.Quavirix_P11_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P11_04_Si.Name = "Quavirix_P11_04_Si"
-        Me.Quavirix_P11_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_04_Si.TabIndex = 0
-        Me.Quavirix_P11_04_Si.TabStop = True
-        Me.Quavirix_P11_04_Si.Tag = "1"
-        Me.Quavirix_P11_04_Si.Text = "Si"
-        Me.Quavirix_P11_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P11_04_No.Name = "Quavirix_P11_04_No"
-        Me.Quavirix_P11_04_No.sAdvertencia = "Control_advertencia_P11_04"
-        Me.Quavirix_P11_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_04_No.TabIndex = 1
-        Me.Quavirix_P11_04_No.Tag = "2"
-        Me.Quavirix_P11_04_No.Text = "No"
+        Me.Radio_P11_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_04_Si.Checked = True
+        Me.Radio_P11_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P11_04_Si.Name = "Radio_P11_04_Si"
+        Me.Radio_P11_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_04_Si.TabIndex = 0
+        Me.Radio_P11_04_Si.TabStop = True
+        Me.Radio_P11_04_Si.Tag = "1"
+        Me.Radio_P11_04_Si.Text = "Si"
+        Me.Radio_P11_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P11_04_No.Name = "Radio_P11_04_No"
+        Me.Radio_P11_04_No.sAdvertencia = "Control_advertencia_P11_04"
+        Me.Radio_P11_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_04_No.TabIndex = 1
+        Me.Radio_P11_04_No.Tag = "2"
+        Me.Radio_P11_04_No.Text = "No"
         Me.Control_advertencia_P11_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_04.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_04.Cursor = System.Windows.Forms.Cursors.Hand
@@ -560,8 +560,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P11_01.TabIndex = 182
         Me.Groupb18.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb18.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb18.Controls.Add(Me.Quavirix_P11_01_Si)
-        Me.Groupb18.Controls.Add(Me.Quavirix_P11_01_No)
+        Me.Groupb18.Controls.Add(Me.Radio_P11_01_Si)
+        Me.Groupb18.Controls.Add(Me.Radio_P11_01_No)
         Me.Groupb18.Controls.Add(Me.Control_advertencia_P11_01)
         Me.Groupb18.Controls.Add(Me.Label31)
         Me.Groupb18.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -571,21 +571,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb18.TabIndex = 166
         Me.Groupb18.TabStop = False
         Me.Groupb18.Text = Nothing
-        Me.Quavirix_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si.Checked = True
-        Me.Quavirix_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_01_Si.Name = "Quavirix_P11_01_Si"
-        Me.Quavirix_P11_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_Si.TabIndex = 0
-        Me.Quavirix_P11_01_Si.TabStop = True
-        Me.Quavirix_P11_01_Si.Tag = "1"
-        Me.Quavirix_P11_01_Si.Text = "Si"
-        Me.Quavirix_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si.Checked = True
+        Me.Radio_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_01_Si.Name = "Radio_P11_01_Si"
+        Me.Radio_P11_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_Si.TabIndex = 0
+        Me.Radio_P11_01_Si.TabStop = True
+        Me.Radio_P11_01_Si.Tag = "1"
+        Me.Radio_P11_01_Si.Text = "Si"
+        Me.Radio_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
     End Sub
 
 End Class

@@ -409,16 +409,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         ' Yes with guided answers uses template B with generated XML. Yes with free text uses
         ' template A with only the title, and the user's text is pasted in later. No uses template
         ' B with the fixed text. If neither radio is checked, template B gets only the title.
-        If Quavirix_P01_01_Si.Checked Then
+        If Radio_P01_01_Si.Checked Then
 
-            If Quavirix_01_asistencia.Checked Then
+            If Radio_01_asistencia.Checked Then
                 Fichero = "plantilla_B_T2"
                 exemplo = exemplo & Xerar_XML_HS2()
-            ElseIf Quavirix_01_texto.Checked Then
+            ElseIf Radio_01_texto.Checked Then
                 Fichero = "plantilla_A_T2"
 
             End If
-        ElseIf Quavirix_P01_01_No.Checked Then
+        ElseIf Radio_P01_01_No.Checked Then
             Fichero = "plantilla_B_T2"
             exemplo = exemplo & "<texto_rtf>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_seccion_02_texto_02",
                                                                  idiomaToInt, "Textos_xml_DB_HS2", True)) & "</texto_rtf>"
@@ -455,7 +455,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         sDirectorio = _ruta_proxecto & Directorio & System.IO.Path.DirectorySeparatorChar & Fichero
         ' The user's free text is inserted only for the Yes plus free-text choice, matching
         ' template A.
-        If Quavirix_P01_01_Si.Checked And Quavirix_01_texto.Checked Then
+        If Radio_P01_01_Si.Checked And Radio_01_texto.Checked Then
             ReDim sTextos_nome_interno(0)
 
             ReDim ctrl(0)
@@ -690,7 +690,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         End If
         Dim reserva As Tipos_de_datos.Estructuras.Item_Espacios_de_reserva = Ctrl_Espazos_de_reserva.Espacios_de_reserva
         ' The reserve space prints only when the project provides one (question P04B answered Yes).
-        If reserva.Espacios_de_reserva IsNot Nothing And Quavirix_P04B_01_Si.Checked Then
+        If reserva.Espacios_de_reserva IsNot Nothing And Radio_P04B_01_Si.Checked Then
             For Each r As Tipos_de_datos.Estructuras.Item_Espacio_de_reserva In reserva.Espacios_de_reserva
                 texto &= "<espazo_reserva><nome>" & pasar_texto_a_texto_xml_rtf(r.sNome_espacio) & "</nome><superficie_db_hs>" & Format(r.dSrHS, "############0.####") & "</superficie_db_hs><superficie_proxecto>" & r.dSrP & "</superficie_proxecto></espazo_reserva>"
             Next

@@ -105,8 +105,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb_P79_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P79_01_01.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P79_01_01.Controls.Add(Me.Quavirix_P03_01_Si)
-        Me.Groupb_P79_01_01.Controls.Add(Me.Quavirix_P03_01_No)
+        Me.Groupb_P79_01_01.Controls.Add(Me.Radio_P03_01_Si)
+        Me.Groupb_P79_01_01.Controls.Add(Me.Radio_P03_01_No)
         Me.Groupb_P79_01_01.Controls.Add(Me.Label_P79_02)
         Me.Groupb_P79_01_01.Controls.Add(Me.Control_informacion_P03_01)
         Me.Groupb_P79_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -117,34 +117,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P79_01_01.TabStop = False
         Me.Groupb_P79_01_01.Text = Nothing
         '
-        'Quavirix_P03_01_Si
+        'Radio_P03_01_Si
         '
-        Me.Quavirix_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P03_01_Si.Name = "Quavirix_P03_01_Si"
-        Me.Quavirix_P03_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P03_01_Si.TabIndex = 0
-        Me.Quavirix_P03_01_Si.Tag = "1"
-        Me.Quavirix_P03_01_Si.Text = "Si"
+        Me.Radio_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P03_01_Si.Name = "Radio_P03_01_Si"
+        Me.Radio_P03_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P03_01_Si.TabIndex = 0
+        Me.Radio_P03_01_Si.Tag = "1"
+        Me.Radio_P03_01_Si.Text = "Si"
         '
-        'Quavirix_P03_01_No
+        'Radio_P03_01_No
         '
-        Me.Quavirix_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_No.Checked = True
-        Me.Quavirix_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P03_01_No.Name = "Quavirix_P03_01_No"
-        Me.Quavirix_P03_01_No.sAdvertencia = "Control_advertencia_P79_01"
-        Me.Quavirix_P03_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P03_01_No.TabIndex = 1
-        Me.Quavirix_P03_01_No.TabStop = True
-        Me.Quavirix_P03_01_No.Tag = "2"
-        Me.Quavirix_P03_01_No.Text = "No"
+        Me.Radio_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_No.Checked = True
+        Me.Radio_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P03_01_No.Name = "Radio_P03_01_No"
+        Me.Radio_P03_01_No.sAdvertencia = "Control_advertencia_P79_01"
+        Me.Radio_P03_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P03_01_No.TabIndex = 1
+        Me.Radio_P03_01_No.TabStop = True
+        Me.Radio_P03_01_No.Tag = "2"
+        Me.Radio_P03_01_No.Text = "No"
         '
         'Label_P79_02
         '
@@ -261,8 +261,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P86_01_02_01.Controls.Add(Me.Label_P86_06)
         Me.Groupb_P86_01_02_01.Controls.Add(Me.Label_P86_055)
         Me.Groupb_P86_01_02_01.Controls.Add(Me.Label_P86_045)
-        Me.Groupb_P86_01_02_01.Controls.Add(Me.Quavirix_P86_03_Si)
-        Me.Groupb_P86_01_02_01.Controls.Add(Me.Quavirix_P86_03_No)
+        Me.Groupb_P86_01_02_01.Controls.Add(Me.Radio_P86_03_Si)
+        Me.Groupb_P86_01_02_01.Controls.Add(Me.Radio_P86_03_No)
         Me.Groupb_P86_01_02_01.Controls.Add(Me.Control_advertencia_P86_03)
         Me.Groupb_P86_01_02_01.Controls.Add(Me.Lbl_P86_09)
         Me.Groupb_P86_01_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -313,34 +313,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label_P86_045.TabIndex = 100
         Me.Label_P86_045.Text = "-"
         '
-        'Quavirix_P86_03_Si
+        'Radio_P86_03_Si
         '
-        Me.Quavirix_P86_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_03_Si.Checked = True
-        Me.Quavirix_P86_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_03_Si.Location = New System.Drawing.Point(16, 156)
-        Me.Quavirix_P86_03_Si.Name = "Quavirix_P86_03_Si"
-        Me.Quavirix_P86_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_03_Si.TabIndex = 0
-        Me.Quavirix_P86_03_Si.TabStop = True
-        Me.Quavirix_P86_03_Si.Tag = "1"
-        Me.Quavirix_P86_03_Si.Text = "Si"
+        Me.Radio_P86_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_03_Si.Checked = True
+        Me.Radio_P86_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_03_Si.Location = New System.Drawing.Point(16, 156)
+        Me.Radio_P86_03_Si.Name = "Radio_P86_03_Si"
+        Me.Radio_P86_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_03_Si.TabIndex = 0
+        Me.Radio_P86_03_Si.TabStop = True
+        Me.Radio_P86_03_Si.Tag = "1"
+        Me.Radio_P86_03_Si.Text = "Si"
         '
-        'Quavirix_P86_03_No
+        'Radio_P86_03_No
         '
-        Me.Quavirix_P86_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_03_No.Location = New System.Drawing.Point(16, 172)
-        Me.Quavirix_P86_03_No.Name = "Quavirix_P86_03_No"
-        Me.Quavirix_P86_03_No.sAdvertencia = "Control_advertencia_P86_03"
-        Me.Quavirix_P86_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_03_No.TabIndex = 1
-        Me.Quavirix_P86_03_No.Tag = "2"
-        Me.Quavirix_P86_03_No.Text = "No"
+        Me.Radio_P86_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_03_No.Location = New System.Drawing.Point(16, 172)
+        Me.Radio_P86_03_No.Name = "Radio_P86_03_No"
+        Me.Radio_P86_03_No.sAdvertencia = "Control_advertencia_P86_03"
+        Me.Radio_P86_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_03_No.TabIndex = 1
+        Me.Radio_P86_03_No.Tag = "2"
+        Me.Radio_P86_03_No.Text = "No"
         '
         'Control_advertencia_P86_03
         '
@@ -387,8 +387,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb_P86_02_02_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P86_02_02_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P86_02_02_01_01.Controls.Add(Me.Quavirix_P86_02_Si_01_Si)
-        Me.Groupb_P86_02_02_01_01.Controls.Add(Me.Quavirix_P86_02_Si_01_No)
+        Me.Groupb_P86_02_02_01_01.Controls.Add(Me.Radio_P86_02_Si_01_Si)
+        Me.Groupb_P86_02_02_01_01.Controls.Add(Me.Radio_P86_02_Si_01_No)
         Me.Groupb_P86_02_02_01_01.Controls.Add(Me.Control_advertencia_P86_02)
         Me.Groupb_P86_02_02_01_01.Controls.Add(Me.Lbl_P86_123)
         Me.Groupb_P86_02_02_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -399,34 +399,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P86_02_02_01_01.TabStop = False
         Me.Groupb_P86_02_02_01_01.Text = Nothing
         '
-        'Quavirix_P86_02_Si_01_Si
+        'Radio_P86_02_Si_01_Si
         '
-        Me.Quavirix_P86_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_02_Si_01_Si.Checked = True
-        Me.Quavirix_P86_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_02_Si_01_Si.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P86_02_Si_01_Si.Name = "Quavirix_P86_02_Si_01_Si"
-        Me.Quavirix_P86_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P86_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P86_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P86_02_Si_01_Si.Text = "Si"
+        Me.Radio_P86_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_02_Si_01_Si.Checked = True
+        Me.Radio_P86_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_02_Si_01_Si.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P86_02_Si_01_Si.Name = "Radio_P86_02_Si_01_Si"
+        Me.Radio_P86_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P86_02_Si_01_Si.TabStop = True
+        Me.Radio_P86_02_Si_01_Si.Tag = "1"
+        Me.Radio_P86_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P86_02_Si_01_No
+        'Radio_P86_02_Si_01_No
         '
-        Me.Quavirix_P86_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_02_Si_01_No.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P86_02_Si_01_No.Name = "Quavirix_P86_02_Si_01_No"
-        Me.Quavirix_P86_02_Si_01_No.sAdvertencia = "Control_advertencia_P86_02"
-        Me.Quavirix_P86_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P86_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P86_02_Si_01_No.Text = "No"
+        Me.Radio_P86_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_02_Si_01_No.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P86_02_Si_01_No.Name = "Radio_P86_02_Si_01_No"
+        Me.Radio_P86_02_Si_01_No.sAdvertencia = "Control_advertencia_P86_02"
+        Me.Radio_P86_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_02_Si_01_No.TabIndex = 1
+        Me.Radio_P86_02_Si_01_No.Tag = "2"
+        Me.Radio_P86_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P86_02
         '
@@ -474,8 +474,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb_P86_02_02_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P86_02_02_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P86_02_02_01.Controls.Add(Me.Quavirix_P86_02_Si)
-        Me.Groupb_P86_02_02_01.Controls.Add(Me.Quavirix_P86_02_No)
+        Me.Groupb_P86_02_02_01.Controls.Add(Me.Radio_P86_02_Si)
+        Me.Groupb_P86_02_02_01.Controls.Add(Me.Radio_P86_02_No)
         Me.Groupb_P86_02_02_01.Controls.Add(Me.Label_P86_05)
         Me.Groupb_P86_02_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P86_02_02_01.Location = New System.Drawing.Point(-1, -8)
@@ -485,34 +485,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P86_02_02_01.TabStop = False
         Me.Groupb_P86_02_02_01.Text = Nothing
         '
-        'Quavirix_P86_02_Si
+        'Radio_P86_02_Si
         '
-        Me.Quavirix_P86_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_02_Si.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P86_02_Si.Name = "Quavirix_P86_02_Si"
-        Me.Quavirix_P86_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_02_Si.sPanel = "TPanel_P86_02_01"
-        Me.Quavirix_P86_02_Si.TabIndex = 0
-        Me.Quavirix_P86_02_Si.Tag = "1"
-        Me.Quavirix_P86_02_Si.Text = "Si"
+        Me.Radio_P86_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_02_Si.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P86_02_Si.Name = "Radio_P86_02_Si"
+        Me.Radio_P86_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_02_Si.sPanel = "TPanel_P86_02_01"
+        Me.Radio_P86_02_Si.TabIndex = 0
+        Me.Radio_P86_02_Si.Tag = "1"
+        Me.Radio_P86_02_Si.Text = "Si"
         '
-        'Quavirix_P86_02_No
+        'Radio_P86_02_No
         '
-        Me.Quavirix_P86_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_02_No.Checked = True
-        Me.Quavirix_P86_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_02_No.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P86_02_No.Name = "Quavirix_P86_02_No"
-        Me.Quavirix_P86_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_02_No.TabIndex = 1
-        Me.Quavirix_P86_02_No.TabStop = True
-        Me.Quavirix_P86_02_No.Tag = "2"
-        Me.Quavirix_P86_02_No.Text = "No"
+        Me.Radio_P86_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_02_No.Checked = True
+        Me.Radio_P86_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_02_No.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P86_02_No.Name = "Radio_P86_02_No"
+        Me.Radio_P86_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_02_No.TabIndex = 1
+        Me.Radio_P86_02_No.TabStop = True
+        Me.Radio_P86_02_No.Tag = "2"
+        Me.Radio_P86_02_No.Text = "No"
         '
         'Label_P86_05
         '
@@ -545,8 +545,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb_P86_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P86_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P86_01_02.Controls.Add(Me.Quavirix_P86_01_Si)
-        Me.Groupb_P86_01_02.Controls.Add(Me.Quavirix_P86_01_No)
+        Me.Groupb_P86_01_02.Controls.Add(Me.Radio_P86_01_Si)
+        Me.Groupb_P86_01_02.Controls.Add(Me.Radio_P86_01_No)
         Me.Groupb_P86_01_02.Controls.Add(Me.Control_advertencia_P86_01)
         Me.Groupb_P86_01_02.Controls.Add(Me.Label_P86_03)
         Me.Groupb_P86_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -557,34 +557,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P86_01_02.TabStop = False
         Me.Groupb_P86_01_02.Text = Nothing
         '
-        'Quavirix_P86_01_Si
+        'Radio_P86_01_Si
         '
-        Me.Quavirix_P86_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si.Checked = True
-        Me.Quavirix_P86_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P86_01_Si.Name = "Quavirix_P86_01_Si"
-        Me.Quavirix_P86_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si.TabIndex = 0
-        Me.Quavirix_P86_01_Si.TabStop = True
-        Me.Quavirix_P86_01_Si.Tag = "1"
-        Me.Quavirix_P86_01_Si.Text = "Si"
+        Me.Radio_P86_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si.Checked = True
+        Me.Radio_P86_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P86_01_Si.Name = "Radio_P86_01_Si"
+        Me.Radio_P86_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si.TabIndex = 0
+        Me.Radio_P86_01_Si.TabStop = True
+        Me.Radio_P86_01_Si.Tag = "1"
+        Me.Radio_P86_01_Si.Text = "Si"
         '
-        'Quavirix_P86_01_No
+        'Radio_P86_01_No
         '
-        Me.Quavirix_P86_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_No.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P86_01_No.Name = "Quavirix_P86_01_No"
-        Me.Quavirix_P86_01_No.sAdvertencia = "Control_advertencia_P86_01"
-        Me.Quavirix_P86_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_No.TabIndex = 1
-        Me.Quavirix_P86_01_No.Tag = "2"
-        Me.Quavirix_P86_01_No.Text = "No"
+        Me.Radio_P86_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_No.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P86_01_No.Name = "Radio_P86_01_No"
+        Me.Radio_P86_01_No.sAdvertencia = "Control_advertencia_P86_01"
+        Me.Radio_P86_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_No.TabIndex = 1
+        Me.Radio_P86_01_No.Tag = "2"
+        Me.Radio_P86_01_No.Text = "No"
         '
         'Control_advertencia_P86_01
         '
@@ -685,8 +685,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb_P82_01_02_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P82_01_02_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P82_01_02_02.Controls.Add(Me.Quavirix_P82_04_Si)
-        Me.Groupb_P82_01_02_02.Controls.Add(Me.Quavirix_P82_04_No)
+        Me.Groupb_P82_01_02_02.Controls.Add(Me.Radio_P82_04_Si)
+        Me.Groupb_P82_01_02_02.Controls.Add(Me.Radio_P82_04_No)
         Me.Groupb_P82_01_02_02.Controls.Add(Me.Control_advertencia_P82_04)
         Me.Groupb_P82_01_02_02.Controls.Add(Me.Lbl_P82_10)
         Me.Groupb_P82_01_02_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -697,31 +697,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P82_01_02_02.TabStop = False
         Me.Groupb_P82_01_02_02.Text = Nothing
         '
-        'Quavirix_P82_04_Si
+        'Radio_P82_04_Si
         '
-        Me.Quavirix_P82_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_04_Si.Checked = True
-        Me.Quavirix_P82_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_04_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P82_04_Si.Name = "Quavirix_P82_04_Si"
-        Me.Quavirix_P82_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_04_Si.TabIndex = 0
-        Me.Quavirix_P82_04_Si.TabStop = True
-        Me.Quavirix_P82_04_Si.Tag = "1"
-        Me.Quavirix_P82_04_Si.Text = "Si"
+        Me.Radio_P82_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_04_Si.Checked = True
+        Me.Radio_P82_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_04_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P82_04_Si.Name = "Radio_P82_04_Si"
+        Me.Radio_P82_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_04_Si.TabIndex = 0
+        Me.Radio_P82_04_Si.TabStop = True
+        Me.Radio_P82_04_Si.Tag = "1"
+        Me.Radio_P82_04_Si.Text = "Si"
         '
-        'Quavirix_P82_04_No
+        'Radio_P82_04_No
         '
-        Me.Quavirix_P82_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_04_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P82_04_No.Name = "Quavirix_P82_04_No"
-        Me.Quavirix_P82_04_No.sAdvertencia = "Control_advertencia_P82_04"
-        Me.Quavirix_P82_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_04_No.TabIndex = 1
+        Me.Radio_P82_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_04_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P82_04_No.Name = "Radio_P82_04_No"
+        Me.Radio_P82_04_No.sAdvertencia = "Control_advertencia_P82_04"
+        Me.Radio_P82_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_04_No.TabIndex = 1
     End Sub
 End Class

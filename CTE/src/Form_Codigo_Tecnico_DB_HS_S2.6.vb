@@ -20,18 +20,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
 
 
     ' The answer that the section applies, which the main window reads to mark the DB-HS summary.
-    Private Sub Quavirix_P01_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged
-        Es_de_aplicacion = Quavirix_P01_01_Si.Checked
+    Private Sub Radio_P01_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P01_01_Si.CheckedChanged
+        Es_de_aplicacion = Radio_P01_01_Si.Checked
         RaiseEvent Evento_HS_e_de_aplicacion()
     End Sub
 
     '#Seccion P_8_1
-    Private Sub Quavirix_P08_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si.CheckedChanged
-        Sub_Quavirix_P08_01_Si()
+    Private Sub Radio_P08_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P08_01_Si.CheckedChanged
+        Sub_Radio_P08_01_Si()
     End Sub
 
-    Private Sub Quavirix_P08_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_No.CheckedChanged
-        Sub_Quavirix_P08_01_Si()
+    Private Sub Radio_P08_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P08_01_No.CheckedChanged
+        Sub_Radio_P08_01_Si()
     End Sub
 
     ''' <summary>
@@ -39,8 +39,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     ''' CheckedChanged. The current state is read each time, so the order of the two events does not
     ''' matter. If neither button is checked, nothing changes.
     ''' </summary>
-    Private Sub Sub_Quavirix_P08_01_Si()
-        If Quavirix_P08_01_Si.Checked Then
+    Private Sub Sub_Radio_P08_01_Si()
+        If Radio_P08_01_Si.Checked Then
             TPanel_P08_01_01.mostrar_des()
             TPanel_P08_01_01.Visible = True
             TPanel_P08_01_02.mostrar_des()
@@ -48,7 +48,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             ' Panel 09 is placed, with reference to panel 08, only while "Si" is chosen, and it is
             ' removed again on "No".
             Poner_Panel(Me.Panel_DB_HS2_09, Panel_DB_HS2_08)
-        ElseIf Quavirix_P08_01_No.Checked Then
+        ElseIf Radio_P08_01_No.Checked Then
             TPanel_P08_01_01.ocultar_des()
             TPanel_P08_01_01.Visible = False
             TPanel_P08_01_02.ocultar_des()
@@ -58,20 +58,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     End Sub
 
     'P_10_2
-    Private Sub Quavirix_P10_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_Si.CheckedChanged
-        Sub_Quavirix_P10_02_Si()
+    Private Sub Radio_P10_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_02_Si.CheckedChanged
+        Sub_Radio_P10_02_Si()
     End Sub
 
-    Private Sub Quavirix_P10_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_No.CheckedChanged
-        Sub_Quavirix_P10_02_Si()
+    Private Sub Radio_P10_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_02_No.CheckedChanged
+        Sub_Radio_P10_02_Si()
     End Sub
 
     ''' <summary>
     ''' Same pattern as P08_01: both radio events call this, and only the checked state decides what
     ''' is shown. P10_03 is shown and hidden together with the P10_02 panels.
     ''' </summary>
-    Private Sub Sub_Quavirix_P10_02_Si()
-        If Quavirix_P10_02_Si.Checked Then
+    Private Sub Sub_Radio_P10_02_Si()
+        If Radio_P10_02_Si.Checked Then
             TPanel_P10_02_01.mostrar_des()
             TPanel_P10_02_01.Visible = True
             TPanel_P10_02_02.mostrar_des()
@@ -81,7 +81,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             ' Panel 13 is placed, with reference to panel 12, only while "Si" is chosen, and it is
             ' removed again on "No".
             Poner_Panel(Me.Panel_DB_HS2_13, Panel_DB_HS2_12)
-        ElseIf Quavirix_P10_02_No.Checked Then
+        ElseIf Radio_P10_02_No.Checked Then
             TPanel_P10_02_01.ocultar_des()
             TPanel_P10_02_01.Visible = False
             TPanel_P10_02_02.ocultar_des()

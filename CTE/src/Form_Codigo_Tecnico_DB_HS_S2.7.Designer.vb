@@ -4,8 +4,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
 
-        Me.Quavirix_P82_04_No.Tag = "2"
-        Me.Quavirix_P82_04_No.Text = "No"
+        Me.Radio_P82_04_No.Tag = "2"
+        Me.Radio_P82_04_No.Text = "No"
         Me.Control_advertencia_P82_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_04.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_04.Cursor = System.Windows.Forms.Cursors.Hand
@@ -38,8 +38,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P82_03.TabIndex = 179
         Me.Groupb_P82_01_02_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P82_01_02_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P82_01_02_01.Controls.Add(Me.Quavirix_P82_03_Si)
-        Me.Groupb_P82_01_02_01.Controls.Add(Me.Quavirix_P82_03_No)
+        Me.Groupb_P82_01_02_01.Controls.Add(Me.Radio_P82_03_Si)
+        Me.Groupb_P82_01_02_01.Controls.Add(Me.Radio_P82_03_No)
         Me.Groupb_P82_01_02_01.Controls.Add(Me.Control_advertencia_P82_03)
         Me.Groupb_P82_01_02_01.Controls.Add(Me.Lbl_P82_09)
         Me.Groupb_P82_01_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -49,29 +49,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P82_01_02_01.TabIndex = 166
         Me.Groupb_P82_01_02_01.TabStop = False
         Me.Groupb_P82_01_02_01.Text = Nothing
-        Me.Quavirix_P82_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_03_Si.Checked = True
-        Me.Quavirix_P82_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P82_03_Si.Name = "Quavirix_P82_03_Si"
-        Me.Quavirix_P82_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_03_Si.TabIndex = 0
-        Me.Quavirix_P82_03_Si.TabStop = True
-        Me.Quavirix_P82_03_Si.Tag = "1"
-        Me.Quavirix_P82_03_Si.Text = "Si"
-        Me.Quavirix_P82_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P82_03_No.Name = "Quavirix_P82_03_No"
-        Me.Quavirix_P82_03_No.sAdvertencia = "Control_advertencia_P82_03"
-        Me.Quavirix_P82_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_03_No.TabIndex = 1
-        Me.Quavirix_P82_03_No.Tag = "2"
-        Me.Quavirix_P82_03_No.Text = "No"
+        Me.Radio_P82_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_03_Si.Checked = True
+        Me.Radio_P82_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P82_03_Si.Name = "Radio_P82_03_Si"
+        Me.Radio_P82_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_03_Si.TabIndex = 0
+        Me.Radio_P82_03_Si.TabStop = True
+        Me.Radio_P82_03_Si.Tag = "1"
+        Me.Radio_P82_03_Si.Text = "Si"
+        Me.Radio_P82_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P82_03_No.Name = "Radio_P82_03_No"
+        Me.Radio_P82_03_No.sAdvertencia = "Control_advertencia_P82_03"
+        Me.Radio_P82_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_03_No.TabIndex = 1
+        Me.Radio_P82_03_No.Tag = "2"
+        Me.Radio_P82_03_No.Text = "No"
         Me.Control_advertencia_P82_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_03.Cursor = System.Windows.Forms.Cursors.Hand
@@ -117,8 +117,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P82_02.TabIndex = 181
         Me.Groupb_P82_02_02_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P82_02_02_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P82_02_02_01.Controls.Add(Me.Quavirix_P82_02_Si)
-        Me.Groupb_P82_02_02_01.Controls.Add(Me.Quavirix_P82_02_No)
+        Me.Groupb_P82_02_02_01.Controls.Add(Me.Radio_P82_02_Si)
+        Me.Groupb_P82_02_02_01.Controls.Add(Me.Radio_P82_02_No)
         Me.Groupb_P82_02_02_01.Controls.Add(Me.Control_advertencia_P82_02)
         Me.Groupb_P82_02_02_01.Controls.Add(Me.Label_P82_05)
         Me.Groupb_P82_02_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -128,29 +128,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P82_02_02_01.TabIndex = 166
         Me.Groupb_P82_02_02_01.TabStop = False
         Me.Groupb_P82_02_02_01.Text = Nothing
-        Me.Quavirix_P82_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_02_Si.Checked = True
-        Me.Quavirix_P82_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_02_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P82_02_Si.Name = "Quavirix_P82_02_Si"
-        Me.Quavirix_P82_02_Si.sAdvertencia = "Control_advertencia_P82_02"
-        Me.Quavirix_P82_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_02_Si.TabIndex = 0
-        Me.Quavirix_P82_02_Si.TabStop = True
-        Me.Quavirix_P82_02_Si.Tag = "1"
-        Me.Quavirix_P82_02_Si.Text = "Si"
-        Me.Quavirix_P82_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_02_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P82_02_No.Name = "Quavirix_P82_02_No"
-        Me.Quavirix_P82_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_02_No.TabIndex = 1
-        Me.Quavirix_P82_02_No.Tag = "2"
-        Me.Quavirix_P82_02_No.Text = "No"
+        Me.Radio_P82_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_02_Si.Checked = True
+        Me.Radio_P82_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_02_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P82_02_Si.Name = "Radio_P82_02_Si"
+        Me.Radio_P82_02_Si.sAdvertencia = "Control_advertencia_P82_02"
+        Me.Radio_P82_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_02_Si.TabIndex = 0
+        Me.Radio_P82_02_Si.TabStop = True
+        Me.Radio_P82_02_Si.Tag = "1"
+        Me.Radio_P82_02_Si.Text = "Si"
+        Me.Radio_P82_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_02_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P82_02_No.Name = "Radio_P82_02_No"
+        Me.Radio_P82_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_02_No.TabIndex = 1
+        Me.Radio_P82_02_No.Tag = "2"
+        Me.Radio_P82_02_No.Text = "No"
         Me.Control_advertencia_P82_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -185,8 +185,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P82_01.TabIndex = 179
         Me.Groupb_P82_01_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb_P82_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb_P82_01_02.Controls.Add(Me.Quavirix_P82_01_Si)
-        Me.Groupb_P82_01_02.Controls.Add(Me.Quavirix_P82_01_No)
+        Me.Groupb_P82_01_02.Controls.Add(Me.Radio_P82_01_Si)
+        Me.Groupb_P82_01_02.Controls.Add(Me.Radio_P82_01_No)
         Me.Groupb_P82_01_02.Controls.Add(Me.Control_advertencia_P82_01)
         Me.Groupb_P82_01_02.Controls.Add(Me.Label_P82_03)
         Me.Groupb_P82_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -196,29 +196,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P82_01_02.TabIndex = 166
         Me.Groupb_P82_01_02.TabStop = False
         Me.Groupb_P82_01_02.Text = Nothing
-        Me.Quavirix_P82_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_01_Si.Checked = True
-        Me.Quavirix_P82_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P82_01_Si.Name = "Quavirix_P82_01_Si"
-        Me.Quavirix_P82_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_01_Si.TabIndex = 0
-        Me.Quavirix_P82_01_Si.TabStop = True
-        Me.Quavirix_P82_01_Si.Tag = "1"
-        Me.Quavirix_P82_01_Si.Text = "Si"
-        Me.Quavirix_P82_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P82_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P82_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P82_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P82_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P82_01_No.Name = "Quavirix_P82_01_No"
-        Me.Quavirix_P82_01_No.sAdvertencia = "Control_advertencia_P82_01"
-        Me.Quavirix_P82_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P82_01_No.TabIndex = 1
-        Me.Quavirix_P82_01_No.Tag = "2"
-        Me.Quavirix_P82_01_No.Text = "No"
+        Me.Radio_P82_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_01_Si.Checked = True
+        Me.Radio_P82_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P82_01_Si.Name = "Radio_P82_01_Si"
+        Me.Radio_P82_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_01_Si.TabIndex = 0
+        Me.Radio_P82_01_Si.TabStop = True
+        Me.Radio_P82_01_Si.Tag = "1"
+        Me.Radio_P82_01_Si.Text = "Si"
+        Me.Radio_P82_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P82_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P82_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P82_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P82_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P82_01_No.Name = "Radio_P82_01_No"
+        Me.Radio_P82_01_No.sAdvertencia = "Control_advertencia_P82_01"
+        Me.Radio_P82_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P82_01_No.TabIndex = 1
+        Me.Radio_P82_01_No.Tag = "2"
+        Me.Radio_P82_01_No.Text = "No"
         Me.Control_advertencia_P82_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P82_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -266,8 +266,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P81_01.Text = "Instalaciones de traslado por bajantes (artículo 2.2)"
         Me.Groupb_P81_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P81_01_01.BorderColor = System.Drawing.Color.Black
-        Me.Groupb_P81_01_01.Controls.Add(Me.Quavirix_P05_01_Si)
-        Me.Groupb_P81_01_01.Controls.Add(Me.Quavirix_P05_01_No)
+        Me.Groupb_P81_01_01.Controls.Add(Me.Radio_P05_01_Si)
+        Me.Groupb_P81_01_01.Controls.Add(Me.Radio_P05_01_No)
         Me.Groupb_P81_01_01.Controls.Add(Me.Label_P81_02)
         Me.Groupb_P81_01_01.Controls.Add(Me.Control_informacion_P05_01)
         Me.Groupb_P81_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -277,28 +277,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P81_01_01.TabIndex = 166
         Me.Groupb_P81_01_01.TabStop = False
         Me.Groupb_P81_01_01.Text = Nothing
-        Me.Quavirix_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P05_01_Si.Name = "Quavirix_P05_01_Si"
-        Me.Quavirix_P05_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_01_Si.TabIndex = 0
-        Me.Quavirix_P05_01_Si.Tag = "1"
-        Me.Quavirix_P05_01_Si.Text = "Si"
-        Me.Quavirix_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_No.Checked = True
-        Me.Quavirix_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P05_01_No.Name = "Quavirix_P05_01_No"
-        Me.Quavirix_P05_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_01_No.TabIndex = 1
-        Me.Quavirix_P05_01_No.TabStop = True
-        Me.Quavirix_P05_01_No.Tag = "2"
-        Me.Quavirix_P05_01_No.Text = "No"
+        Me.Radio_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P05_01_Si.Name = "Radio_P05_01_Si"
+        Me.Radio_P05_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_01_Si.TabIndex = 0
+        Me.Radio_P05_01_Si.Tag = "1"
+        Me.Radio_P05_01_Si.Text = "Si"
+        Me.Radio_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_No.Checked = True
+        Me.Radio_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P05_01_No.Name = "Radio_P05_01_No"
+        Me.Radio_P05_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_01_No.TabIndex = 1
+        Me.Radio_P05_01_No.TabStop = True
+        Me.Radio_P05_01_No.Tag = "2"
+        Me.Radio_P05_01_No.Text = "No"
         Me.Label_P81_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label_P81_02.Location = New System.Drawing.Point(8, 12)
         Me.Label_P81_02.Name = "Label_P81_02"
@@ -342,8 +342,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb_P78_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P78_01_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P78_01_01.Controls.Add(Me.Label_P78_02)
-        Me.Groupb_P78_01_01.Controls.Add(Me.Quavirix_P01_01_No)
-        Me.Groupb_P78_01_01.Controls.Add(Me.Quavirix_P01_01_Si)
+        Me.Groupb_P78_01_01.Controls.Add(Me.Radio_P01_01_No)
+        Me.Groupb_P78_01_01.Controls.Add(Me.Radio_P01_01_Si)
         Me.Groupb_P78_01_01.Controls.Add(Me.Control_informacion_P01_01)
         Me.Groupb_P78_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P78_01_01.ForeColor = System.Drawing.Color.Black
@@ -362,26 +362,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label_P78_02.TabIndex = 46
         Me.Label_P78_02.Text = "¿Es de aplicación la sección HS 2 (""Recogida y evacuación de residuos"")? (Ver inf" & _
             "ormación)"
-        Me.Quavirix_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_No.Checked = True
-        Me.Quavirix_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_No.Location = New System.Drawing.Point(8, 72)
-        Me.Quavirix_P01_01_No.Name = "Quavirix_P01_01_No"
-        Me.Quavirix_P01_01_No.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P01_01_No.TabIndex = 1
-        Me.Quavirix_P01_01_No.TabStop = True
-        Me.Quavirix_P01_01_No.Tag = "2"
-        Me.Quavirix_P01_01_No.Text = "No"
-        Me.Quavirix_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_Si.Location = New System.Drawing.Point(8, 56)
-        Me.Quavirix_P01_01_Si.Name = "Quavirix_P01_01_Si"
-        Me.Quavirix_P01_01_Si.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P01_01_Si.TabIndex = 0
-        Me.Quavirix_P01_01_Si.Tag = "1"
-        Me.Quavirix_P01_01_Si.Text = "Si"
+        Me.Radio_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_No.Checked = True
+        Me.Radio_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_No.Location = New System.Drawing.Point(8, 72)
+        Me.Radio_P01_01_No.Name = "Radio_P01_01_No"
+        Me.Radio_P01_01_No.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_01_No.TabIndex = 1
+        Me.Radio_P01_01_No.TabStop = True
+        Me.Radio_P01_01_No.Tag = "2"
+        Me.Radio_P01_01_No.Text = "No"
+        Me.Radio_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_Si.Location = New System.Drawing.Point(8, 56)
+        Me.Radio_P01_01_Si.Name = "Radio_P01_01_Si"
+        Me.Radio_P01_01_Si.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_01_Si.TabIndex = 0
+        Me.Radio_P01_01_Si.Tag = "1"
+        Me.Radio_P01_01_Si.Text = "Si"
         Me.Control_informacion_P01_01.BackColor = System.Drawing.Color.White
         Me.Control_informacion_P01_01.CorDeFondo = System.Drawing.Color.White
         Me.Control_informacion_P01_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -512,8 +512,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label73.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Me.Gbx_tipo_justificacion.Controls.Add(Me.Label12)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
         Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 56)
         Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -528,26 +528,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "¿De que manera desea describir y justificar la Sección 2 ""Recogida y evacuación d" & _
             "e residuos"" del DB-HS?"
-        Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_asistencia.TabIndex = 3
-        Me.Quavirix_01_asistencia.Tag = "1"
-        Me.Quavirix_01_asistencia.Text = "Mediante asistencia del programa"
-        Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 52)
-        Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Me.Quavirix_01_texto.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_texto.TabIndex = 2
-        Me.Quavirix_01_texto.Tag = "2"
-        Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Me.Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_asistencia.TabIndex = 3
+        Me.Radio_01_asistencia.Tag = "1"
+        Me.Radio_01_asistencia.Text = "Mediante asistencia del programa"
+        Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_texto.Location = New System.Drawing.Point(16, 52)
+        Me.Radio_01_texto.Name = "Radio_01_texto"
+        Me.Radio_01_texto.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_texto.TabIndex = 2
+        Me.Radio_01_texto.Tag = "2"
+        Me.Radio_01_texto.Text = "Mediante texto personalizado"
         Me.TPanel_P01_01_01.Alto_fijo = 374
         Me.TPanel_P01_01_01.Ancho_fijo = 725
         Me.TPanel_P01_01_01.Controls.Add(Me.TextControl_011)

@@ -54,7 +54,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             If Not TC_totais Is Nothing Then
                 almacene_filas = TC_totais.Tables(0).Rows.Count
                 If almacene_filas > 0 Then
-                    TC_totais = TC_c1.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'", error_txt)
+                    TC_totais = TC_c1.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'", error_txt)
                     If error_txt = "" Then
                         If Not TC_totais Is Nothing Then
                             almacene_filas = TC_totais.Tables(0).Rows.Count
@@ -64,7 +64,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
                         End If
                     End If
 
-                    TC_totais = TC_c1.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia'", error_txt)
+                    TC_totais = TC_c1.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia'", error_txt)
                     If error_txt = "" Then
                         If Not TC_totais Is Nothing Then
                             almacene_filas_asistencia = TC_totais.Tables(0).Rows.Count
@@ -73,7 +73,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
                             End If
                         End If
                     End If
-                    TC_totais = TC_c1.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_texto'", error_txt)
+                    TC_totais = TC_c1.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_texto'", error_txt)
                     If error_txt = "" Then
                         If Not TC_totais Is Nothing Then
                             almacene_filas_texto = TC_totais.Tables(0).Rows.Count
@@ -202,35 +202,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         If almacens_con_datos And espazos_de_reserva.Espacios_de_reserva IsNot Nothing Then
 
             ' Each pair is compared by the same item index only, never across indexes.
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_01.V_Checkeado And Ctrl_almacens.Control_fraccion_item_01.V_Checkeado And CType(Me.Quavirix_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_01.V_Checkeado And Ctrl_almacens.Control_fraccion_item_01.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
                 Ctrl_almacens.Control_fraccion_item_01.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_01.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_01.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_01.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_02.V_Checkeado And Ctrl_almacens.Control_fraccion_item_02.V_Checkeado And CType(Me.Quavirix_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_02.V_Checkeado And Ctrl_almacens.Control_fraccion_item_02.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
                 Ctrl_almacens.Control_fraccion_item_02.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_02.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_02.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_02.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_03.V_Checkeado And Ctrl_almacens.Control_fraccion_item_03.V_Checkeado And CType(Me.Quavirix_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_03.V_Checkeado And Ctrl_almacens.Control_fraccion_item_03.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
                 Ctrl_almacens.Control_fraccion_item_03.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_03.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_03.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_03.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_04.V_Checkeado And Ctrl_almacens.Control_fraccion_item_04.V_Checkeado And CType(Me.Quavirix_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_04.V_Checkeado And Ctrl_almacens.Control_fraccion_item_04.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
                 Ctrl_almacens.Control_fraccion_item_04.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_04.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_04.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_04.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_05.V_Checkeado And Ctrl_almacens.Control_fraccion_item_05.V_Checkeado And CType(Me.Quavirix_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_05.V_Checkeado And Ctrl_almacens.Control_fraccion_item_05.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
                 Ctrl_almacens.Control_fraccion_item_05.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_05.Mostrar_advertencia = True
             Else
@@ -242,11 +242,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
 
     End Sub
 
-    Private Sub Quavirix_P04B_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04B_01_Si.CheckedChanged
+    Private Sub Radio_P04B_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04B_01_Si.CheckedChanged
         Colocar_espacios_de_reserva()
     End Sub
 
-    Private Sub Quavirix_P04B_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04B_01_No.CheckedChanged
+    Private Sub Radio_P04B_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04B_01_No.CheckedChanged
         Colocar_espacios_de_reserva()
     End Sub
 
@@ -256,10 +256,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     ''' state.
     ''' </summary>
     Private Sub Colocar_espacios_de_reserva()
-        If CType(Me.Quavirix_P04B_01_Si, RadioButton).Checked Then
+        If CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
             TPanel_P04B_01.mostrar_des()
             TPanel_P04B_01.Visible = True
-        ElseIf CType(Me.Quavirix_P04B_01_No, RadioButton).Checked Then
+        ElseIf CType(Me.Radio_P04B_01_No, RadioButton).Checked Then
             TPanel_P04B_01.ocultar_des()
             TPanel_P04B_01.Visible = False
         End If

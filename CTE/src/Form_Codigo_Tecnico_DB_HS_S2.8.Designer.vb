@@ -124,8 +124,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb4.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb4.Controls.Add(Me.Quavirix_P08_01_Si_01_Si)
-        Me.Groupb4.Controls.Add(Me.Quavirix_P08_01_Si_01_No)
+        Me.Groupb4.Controls.Add(Me.Radio_P08_01_Si_01_Si)
+        Me.Groupb4.Controls.Add(Me.Radio_P08_01_Si_01_No)
         Me.Groupb4.Controls.Add(Me.Control_advertencia_P08_01)
         Me.Groupb4.Controls.Add(Me.Label8)
         Me.Groupb4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -136,34 +136,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb4.TabStop = False
         Me.Groupb4.Text = Nothing
         '
-        'Quavirix_P08_01_Si_01_Si
+        'Radio_P08_01_Si_01_Si
         '
-        Me.Quavirix_P08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_01_Si.Checked = True
-        Me.Quavirix_P08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_01_Si.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P08_01_Si_01_Si.Name = "Quavirix_P08_01_Si_01_Si"
-        Me.Quavirix_P08_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P08_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si_01_Si.Text = "Si"
+        Me.Radio_P08_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_01_Si.Checked = True
+        Me.Radio_P08_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_01_Si.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P08_01_Si_01_Si.Name = "Radio_P08_01_Si_01_Si"
+        Me.Radio_P08_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P08_01_Si_01_Si.TabStop = True
+        Me.Radio_P08_01_Si_01_Si.Tag = "1"
+        Me.Radio_P08_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P08_01_Si_01_No
+        'Radio_P08_01_Si_01_No
         '
-        Me.Quavirix_P08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_01_No.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P08_01_Si_01_No.Name = "Quavirix_P08_01_Si_01_No"
-        Me.Quavirix_P08_01_Si_01_No.sAdvertencia = "Control_advertencia_P08_01"
-        Me.Quavirix_P08_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P08_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P08_01_Si_01_No.Text = "No"
+        Me.Radio_P08_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_01_No.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P08_01_Si_01_No.Name = "Radio_P08_01_Si_01_No"
+        Me.Radio_P08_01_Si_01_No.sAdvertencia = "Control_advertencia_P08_01"
+        Me.Radio_P08_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_01_No.TabIndex = 1
+        Me.Radio_P08_01_Si_01_No.Tag = "2"
+        Me.Radio_P08_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P08_01
         '
@@ -211,8 +211,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb5.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb5.Controls.Add(Me.Quavirix_P08_01_Si)
-        Me.Groupb5.Controls.Add(Me.Quavirix_P08_01_No)
+        Me.Groupb5.Controls.Add(Me.Radio_P08_01_Si)
+        Me.Groupb5.Controls.Add(Me.Radio_P08_01_No)
         Me.Groupb5.Controls.Add(Me.Label9)
         Me.Groupb5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb5.Location = New System.Drawing.Point(-1, -8)
@@ -222,33 +222,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb5.TabStop = False
         Me.Groupb5.Text = Nothing
         '
-        'Quavirix_P08_01_Si
+        'Radio_P08_01_Si
         '
-        Me.Quavirix_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si.Location = New System.Drawing.Point(16, 84)
-        Me.Quavirix_P08_01_Si.Name = "Quavirix_P08_01_Si"
-        Me.Quavirix_P08_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si.Text = "Si"
+        Me.Radio_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si.Location = New System.Drawing.Point(16, 84)
+        Me.Radio_P08_01_Si.Name = "Radio_P08_01_Si"
+        Me.Radio_P08_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si.TabIndex = 0
+        Me.Radio_P08_01_Si.Tag = "1"
+        Me.Radio_P08_01_Si.Text = "Si"
         '
-        'Quavirix_P08_01_No
+        'Radio_P08_01_No
         '
-        Me.Quavirix_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_No.Checked = True
-        Me.Quavirix_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_No.Location = New System.Drawing.Point(16, 100)
-        Me.Quavirix_P08_01_No.Name = "Quavirix_P08_01_No"
-        Me.Quavirix_P08_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_No.TabIndex = 1
-        Me.Quavirix_P08_01_No.TabStop = True
-        Me.Quavirix_P08_01_No.Tag = "2"
-        Me.Quavirix_P08_01_No.Text = "No"
+        Me.Radio_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_No.Checked = True
+        Me.Radio_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_No.Location = New System.Drawing.Point(16, 100)
+        Me.Radio_P08_01_No.Name = "Radio_P08_01_No"
+        Me.Radio_P08_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_No.TabIndex = 1
+        Me.Radio_P08_01_No.TabStop = True
+        Me.Radio_P08_01_No.Tag = "2"
+        Me.Radio_P08_01_No.Text = "No"
         '
         'Label9
         '
@@ -282,8 +282,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         '
         Me.Groupb6.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb6.Controls.Add(Me.Quavirix_P08_01_Si_02_Si)
-        Me.Groupb6.Controls.Add(Me.Quavirix_P08_01_Si_02_No)
+        Me.Groupb6.Controls.Add(Me.Radio_P08_01_Si_02_Si)
+        Me.Groupb6.Controls.Add(Me.Radio_P08_01_Si_02_No)
         Me.Groupb6.Controls.Add(Me.Control_advertencia_P08_02)
         Me.Groupb6.Controls.Add(Me.Label10)
         Me.Groupb6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -294,34 +294,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb6.TabStop = False
         Me.Groupb6.Text = Nothing
         '
-        'Quavirix_P08_01_Si_02_Si
+        'Radio_P08_01_Si_02_Si
         '
-        Me.Quavirix_P08_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_02_Si.Checked = True
-        Me.Quavirix_P08_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_02_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P08_01_Si_02_Si.Name = "Quavirix_P08_01_Si_02_Si"
-        Me.Quavirix_P08_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P08_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si_02_Si.Text = "Si"
+        Me.Radio_P08_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_02_Si.Checked = True
+        Me.Radio_P08_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_02_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P08_01_Si_02_Si.Name = "Radio_P08_01_Si_02_Si"
+        Me.Radio_P08_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P08_01_Si_02_Si.TabStop = True
+        Me.Radio_P08_01_Si_02_Si.Tag = "1"
+        Me.Radio_P08_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P08_01_Si_02_No
+        'Radio_P08_01_Si_02_No
         '
-        Me.Quavirix_P08_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si_02_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P08_01_Si_02_No.Name = "Quavirix_P08_01_Si_02_No"
-        Me.Quavirix_P08_01_Si_02_No.sAdvertencia = "Control_advertencia_P08_02"
-        Me.Quavirix_P08_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P08_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P08_01_Si_02_No.Text = "No"
+        Me.Radio_P08_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si_02_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P08_01_Si_02_No.Name = "Radio_P08_01_Si_02_No"
+        Me.Radio_P08_01_Si_02_No.sAdvertencia = "Control_advertencia_P08_02"
+        Me.Radio_P08_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si_02_No.TabIndex = 1
+        Me.Radio_P08_01_Si_02_No.Tag = "2"
+        Me.Radio_P08_01_Si_02_No.Text = "No"
         '
         'Control_advertencia_P08_02
         '
@@ -441,8 +441,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb9.Controls.Add(Me.Label15)
         Me.Groupb9.Controls.Add(Me.Label16)
         Me.Groupb9.Controls.Add(Me.Label17)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P09_01_Si)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P09_01_No)
+        Me.Groupb9.Controls.Add(Me.Radio_P09_01_Si)
+        Me.Groupb9.Controls.Add(Me.Radio_P09_01_No)
         Me.Groupb9.Controls.Add(Me.Control_advertencia_P09_01)
         Me.Groupb9.Controls.Add(Me.Label18)
         Me.Groupb9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -491,34 +491,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label17.TabIndex = 100
         Me.Label17.Text = "a)"
         '
-        'Quavirix_P09_01_Si
+        'Radio_P09_01_Si
         '
-        Me.Quavirix_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_Si.Checked = True
-        Me.Quavirix_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_Si.Location = New System.Drawing.Point(16, 162)
-        Me.Quavirix_P09_01_Si.Name = "Quavirix_P09_01_Si"
-        Me.Quavirix_P09_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_01_Si.TabIndex = 0
-        Me.Quavirix_P09_01_Si.TabStop = True
-        Me.Quavirix_P09_01_Si.Tag = "1"
-        Me.Quavirix_P09_01_Si.Text = "Si"
+        Me.Radio_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_Si.Checked = True
+        Me.Radio_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_Si.Location = New System.Drawing.Point(16, 162)
+        Me.Radio_P09_01_Si.Name = "Radio_P09_01_Si"
+        Me.Radio_P09_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_01_Si.TabIndex = 0
+        Me.Radio_P09_01_Si.TabStop = True
+        Me.Radio_P09_01_Si.Tag = "1"
+        Me.Radio_P09_01_Si.Text = "Si"
         '
-        'Quavirix_P09_01_No
+        'Radio_P09_01_No
         '
-        Me.Quavirix_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_No.Location = New System.Drawing.Point(16, 178)
-        Me.Quavirix_P09_01_No.Name = "Quavirix_P09_01_No"
-        Me.Quavirix_P09_01_No.sAdvertencia = "Control_advertencia_P09_01"
-        Me.Quavirix_P09_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_01_No.TabIndex = 1
-        Me.Quavirix_P09_01_No.Tag = "2"
-        Me.Quavirix_P09_01_No.Text = "No"
+        Me.Radio_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_No.Location = New System.Drawing.Point(16, 178)
+        Me.Radio_P09_01_No.Name = "Radio_P09_01_No"
+        Me.Radio_P09_01_No.sAdvertencia = "Control_advertencia_P09_01"
+        Me.Radio_P09_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_01_No.TabIndex = 1
+        Me.Radio_P09_01_No.Tag = "2"
+        Me.Radio_P09_01_No.Text = "No"
         '
         'Control_advertencia_P09_01
         '
@@ -662,8 +662,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb14.Controls.Add(Me.Label5)
         Me.Groupb14.Controls.Add(Me.Label6)
         Me.Groupb14.Controls.Add(Me.Label7)
-        Me.Groupb14.Controls.Add(Me.Quavirix_P10_02_Si_02_Si)
-        Me.Groupb14.Controls.Add(Me.Quavirix_P10_02_Si_02_No)
+        Me.Groupb14.Controls.Add(Me.Radio_P10_02_Si_02_Si)
+        Me.Groupb14.Controls.Add(Me.Radio_P10_02_Si_02_No)
         Me.Groupb14.Controls.Add(Me.Control_advertencia_P10_03)
         Me.Groupb14.Controls.Add(Me.Label22)
         Me.Groupb14.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -712,34 +712,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label7.TabIndex = 100
         Me.Label7.Text = "a)"
         '
-        'Quavirix_P10_02_Si_02_Si
+        'Radio_P10_02_Si_02_Si
         '
-        Me.Quavirix_P10_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si_02_Si.Checked = True
-        Me.Quavirix_P10_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si_02_Si.Location = New System.Drawing.Point(16, 162)
-        Me.Quavirix_P10_02_Si_02_Si.Name = "Quavirix_P10_02_Si_02_Si"
-        Me.Quavirix_P10_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P10_02_Si_02_Si.TabStop = True
-        Me.Quavirix_P10_02_Si_02_Si.Tag = "1"
-        Me.Quavirix_P10_02_Si_02_Si.Text = "Si"
+        Me.Radio_P10_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si_02_Si.Checked = True
+        Me.Radio_P10_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si_02_Si.Location = New System.Drawing.Point(16, 162)
+        Me.Radio_P10_02_Si_02_Si.Name = "Radio_P10_02_Si_02_Si"
+        Me.Radio_P10_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si_02_Si.TabIndex = 0
+        Me.Radio_P10_02_Si_02_Si.TabStop = True
+        Me.Radio_P10_02_Si_02_Si.Tag = "1"
+        Me.Radio_P10_02_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P10_02_Si_02_No
+        'Radio_P10_02_Si_02_No
         '
-        Me.Quavirix_P10_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si_02_No.Location = New System.Drawing.Point(16, 178)
-        Me.Quavirix_P10_02_Si_02_No.Name = "Quavirix_P10_02_Si_02_No"
-        Me.Quavirix_P10_02_Si_02_No.sAdvertencia = "Control_advertencia_P10_03"
-        Me.Quavirix_P10_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si_02_No.TabIndex = 1
-        Me.Quavirix_P10_02_Si_02_No.Tag = "2"
-        Me.Quavirix_P10_02_Si_02_No.Text = "No"
+        Me.Radio_P10_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si_02_No.Location = New System.Drawing.Point(16, 178)
+        Me.Radio_P10_02_Si_02_No.Name = "Radio_P10_02_Si_02_No"
+        Me.Radio_P10_02_Si_02_No.sAdvertencia = "Control_advertencia_P10_03"
+        Me.Radio_P10_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si_02_No.TabIndex = 1
+        Me.Radio_P10_02_Si_02_No.Tag = "2"
+        Me.Radio_P10_02_Si_02_No.Text = "No"
         '
         'Control_advertencia_P10_03
         '

@@ -7,14 +7,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S2))
-        Me.Quavirix_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P11_01_No.Name = "Quavirix_P11_01_No"
-        Me.Quavirix_P11_01_No.sAdvertencia = "Control_advertencia_P11_01"
-        Me.Quavirix_P11_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_No.TabIndex = 1
-        Me.Quavirix_P11_01_No.Tag = "2"
-        Me.Quavirix_P11_01_No.Text = "No"
+        Me.Radio_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P11_01_No.Name = "Radio_P11_01_No"
+        Me.Radio_P11_01_No.sAdvertencia = "Control_advertencia_P11_01"
+        Me.Radio_P11_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_No.TabIndex = 1
+        Me.Radio_P11_01_No.Tag = "2"
+        Me.Radio_P11_01_No.Text = "No"
         Me.Control_advertencia_P11_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -49,8 +49,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P11_03.TabIndex = 179
         Me.Groupb20.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb20.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb20.Controls.Add(Me.Quavirix_P11_03_Si)
-        Me.Groupb20.Controls.Add(Me.Quavirix_P11_03_No)
+        Me.Groupb20.Controls.Add(Me.Radio_P11_03_Si)
+        Me.Groupb20.Controls.Add(Me.Radio_P11_03_No)
         Me.Groupb20.Controls.Add(Me.Control_advertencia_P11_03)
         Me.Groupb20.Controls.Add(Me.Label33)
         Me.Groupb20.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -60,29 +60,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb20.TabIndex = 166
         Me.Groupb20.TabStop = False
         Me.Groupb20.Text = Nothing
-        Me.Quavirix_P11_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_03_Si.Checked = True
-        Me.Quavirix_P11_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P11_03_Si.Name = "Quavirix_P11_03_Si"
-        Me.Quavirix_P11_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_03_Si.TabIndex = 0
-        Me.Quavirix_P11_03_Si.TabStop = True
-        Me.Quavirix_P11_03_Si.Tag = "1"
-        Me.Quavirix_P11_03_Si.Text = "Si"
-        Me.Quavirix_P11_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P11_03_No.Name = "Quavirix_P11_03_No"
-        Me.Quavirix_P11_03_No.sAdvertencia = "Control_advertencia_P11_03"
-        Me.Quavirix_P11_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_03_No.TabIndex = 1
-        Me.Quavirix_P11_03_No.Tag = "2"
-        Me.Quavirix_P11_03_No.Text = "No"
+        Me.Radio_P11_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_03_Si.Checked = True
+        Me.Radio_P11_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P11_03_Si.Name = "Radio_P11_03_Si"
+        Me.Radio_P11_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_03_Si.TabIndex = 0
+        Me.Radio_P11_03_Si.TabStop = True
+        Me.Radio_P11_03_Si.Tag = "1"
+        Me.Radio_P11_03_Si.Text = "Si"
+        Me.Radio_P11_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P11_03_No.Name = "Radio_P11_03_No"
+        Me.Radio_P11_03_No.sAdvertencia = "Control_advertencia_P11_03"
+        Me.Radio_P11_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_03_No.TabIndex = 1
+        Me.Radio_P11_03_No.Tag = "2"
+        Me.Radio_P11_03_No.Text = "No"
         Me.Control_advertencia_P11_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P11_03.Cursor = System.Windows.Forms.Cursors.Hand
@@ -201,8 +201,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb263.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb263.Controls.Add(Me.Control_advertencia_P12_02)
         Me.Groupb263.Controls.Add(Me.Label236)
-        Me.Groupb263.Controls.Add(Me.Quavirix_P12_02_Si)
-        Me.Groupb263.Controls.Add(Me.Quavirix_P12_02_No)
+        Me.Groupb263.Controls.Add(Me.Radio_P12_02_Si)
+        Me.Groupb263.Controls.Add(Me.Radio_P12_02_No)
         Me.Groupb263.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb263.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb263.Name = "Groupb263"
@@ -226,29 +226,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label236.TabIndex = 73
         Me.Label236.Text = "¿Las compuertas rectangulares tendrán unas dimensiones comprendidas entre 300x300" & _
             " y 350x350 mm? (apartado 2.2.3.5)"
-        Me.Quavirix_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_Si.Checked = True
-        Me.Quavirix_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P12_02_Si.Name = "Quavirix_P12_02_Si"
-        Me.Quavirix_P12_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_Si.TabIndex = 0
-        Me.Quavirix_P12_02_Si.TabStop = True
-        Me.Quavirix_P12_02_Si.Tag = "1"
-        Me.Quavirix_P12_02_Si.Text = "Si"
-        Me.Quavirix_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P12_02_No.Name = "Quavirix_P12_02_No"
-        Me.Quavirix_P12_02_No.sAdvertencia = "Control_advertencia_P12_02"
-        Me.Quavirix_P12_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_No.TabIndex = 1
-        Me.Quavirix_P12_02_No.Tag = "2"
-        Me.Quavirix_P12_02_No.Text = "No"
+        Me.Radio_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_Si.Checked = True
+        Me.Radio_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P12_02_Si.Name = "Radio_P12_02_Si"
+        Me.Radio_P12_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_Si.TabIndex = 0
+        Me.Radio_P12_02_Si.TabStop = True
+        Me.Radio_P12_02_Si.Tag = "1"
+        Me.Radio_P12_02_Si.Text = "Si"
+        Me.Radio_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P12_02_No.Name = "Radio_P12_02_No"
+        Me.Radio_P12_02_No.sAdvertencia = "Control_advertencia_P12_02"
+        Me.Radio_P12_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_No.TabIndex = 1
+        Me.Radio_P12_02_No.Tag = "2"
+        Me.Radio_P12_02_No.Text = "No"
         Me.TPanel_P12_01_01.Alto_fijo = 77
         Me.TPanel_P12_01_01.Ancho_fijo = 355
         Me.TPanel_P12_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -270,8 +270,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb253.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb253.Controls.Add(Me.Control_advertencia_P12_01)
         Me.Groupb253.Controls.Add(Me.Label235)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P12_01_Si)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P12_01_No)
+        Me.Groupb253.Controls.Add(Me.Radio_P12_01_Si)
+        Me.Groupb253.Controls.Add(Me.Radio_P12_01_No)
         Me.Groupb253.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb253.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb253.Name = "Groupb253"
@@ -296,29 +296,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label235.TabIndex = 73
         Me.Label235.Text = "¿Las compuertas circulares tendrán un diámetro comprendido entre 300 y 350 mm? (a" & _
             "partado 2.2.3.5)"
-        Me.Quavirix_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si.Checked = True
-        Me.Quavirix_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P12_01_Si.Name = "Quavirix_P12_01_Si"
-        Me.Quavirix_P12_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_Si.TabIndex = 0
-        Me.Quavirix_P12_01_Si.TabStop = True
-        Me.Quavirix_P12_01_Si.Tag = "1"
-        Me.Quavirix_P12_01_Si.Text = "Si"
-        Me.Quavirix_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P12_01_No.Name = "Quavirix_P12_01_No"
-        Me.Quavirix_P12_01_No.sAdvertencia = "Control_advertencia_P12_01"
-        Me.Quavirix_P12_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_No.TabIndex = 1
-        Me.Quavirix_P12_01_No.Tag = "2"
-        Me.Quavirix_P12_01_No.Text = "No"
+        Me.Radio_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si.Checked = True
+        Me.Radio_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P12_01_Si.Name = "Radio_P12_01_Si"
+        Me.Radio_P12_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_Si.TabIndex = 0
+        Me.Radio_P12_01_Si.TabStop = True
+        Me.Radio_P12_01_Si.Tag = "1"
+        Me.Radio_P12_01_Si.Text = "Si"
+        Me.Radio_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P12_01_No.Name = "Radio_P12_01_No"
+        Me.Radio_P12_01_No.sAdvertencia = "Control_advertencia_P12_01"
+        Me.Radio_P12_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_No.TabIndex = 1
+        Me.Radio_P12_01_No.Tag = "2"
+        Me.Radio_P12_01_No.Text = "No"
         Me.Ckb_P12_02.Location = New System.Drawing.Point(16, 134)
         Me.Ckb_P12_02.Name = "Ckb_P12_02"
         Me.Ckb_P12_02.Size = New System.Drawing.Size(320, 20)
@@ -354,8 +354,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.TPanel_P12_02.TabIndex = 179
         Me.Groupb30.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb30.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb30.Controls.Add(Me.Quavirix_P12_03_Si)
-        Me.Groupb30.Controls.Add(Me.Quavirix_P12_03_No)
+        Me.Groupb30.Controls.Add(Me.Radio_P12_03_Si)
+        Me.Groupb30.Controls.Add(Me.Radio_P12_03_No)
         Me.Groupb30.Controls.Add(Me.Control_advertencia_P12_03)
         Me.Groupb30.Controls.Add(Me.Label38)
         Me.Groupb30.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -365,29 +365,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb30.TabIndex = 166
         Me.Groupb30.TabStop = False
         Me.Groupb30.Text = Nothing
-        Me.Quavirix_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_Si.Checked = True
-        Me.Quavirix_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_Si.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P12_03_Si.Name = "Quavirix_P12_03_Si"
-        Me.Quavirix_P12_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_Si.TabIndex = 0
-        Me.Quavirix_P12_03_Si.TabStop = True
-        Me.Quavirix_P12_03_Si.Tag = "1"
-        Me.Quavirix_P12_03_Si.Text = "Si"
-        Me.Quavirix_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_No.Location = New System.Drawing.Point(16, 136)
-        Me.Quavirix_P12_03_No.Name = "Quavirix_P12_03_No"
-        Me.Quavirix_P12_03_No.sAdvertencia = "Control_advertencia_P12_03"
-        Me.Quavirix_P12_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_No.TabIndex = 1
-        Me.Quavirix_P12_03_No.Tag = "2"
-        Me.Quavirix_P12_03_No.Text = "No"
+        Me.Radio_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_Si.Checked = True
+        Me.Radio_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_Si.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P12_03_Si.Name = "Radio_P12_03_Si"
+        Me.Radio_P12_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_Si.TabIndex = 0
+        Me.Radio_P12_03_Si.TabStop = True
+        Me.Radio_P12_03_Si.Tag = "1"
+        Me.Radio_P12_03_Si.Text = "Si"
+        Me.Radio_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_No.Location = New System.Drawing.Point(16, 136)
+        Me.Radio_P12_03_No.Name = "Radio_P12_03_No"
+        Me.Radio_P12_03_No.sAdvertencia = "Control_advertencia_P12_03"
+        Me.Radio_P12_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_No.TabIndex = 1
+        Me.Radio_P12_03_No.Tag = "2"
+        Me.Radio_P12_03_No.Text = "No"
         Me.Control_advertencia_P12_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P12_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P12_03.Cursor = System.Windows.Forms.Cursors.Hand
@@ -475,8 +475,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Groupb27.Controls.Add(Me.Label37)
         Me.Groupb27.Controls.Add(Me.Label39)
         Me.Groupb27.Controls.Add(Me.Label40)
-        Me.Groupb27.Controls.Add(Me.Quavirix_P13_02_Si)
-        Me.Groupb27.Controls.Add(Me.Quavirix_P13_02_No)
+        Me.Groupb27.Controls.Add(Me.Radio_P13_02_Si)
+        Me.Groupb27.Controls.Add(Me.Radio_P13_02_No)
         Me.Groupb27.Controls.Add(Me.Control_advertencia_P13_02)
         Me.Groupb27.Controls.Add(Me.Label41)
         Me.Groupb27.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -555,29 +555,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         Me.Label40.Size = New System.Drawing.Size(16, 16)
         Me.Label40.TabIndex = 100
         Me.Label40.Text = "a)"
-        Me.Quavirix_P13_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si.Checked = True
-        Me.Quavirix_P13_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si.Location = New System.Drawing.Point(16, 210)
-        Me.Quavirix_P13_02_Si.Name = "Quavirix_P13_02_Si"
-        Me.Quavirix_P13_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si.TabIndex = 0
-        Me.Quavirix_P13_02_Si.TabStop = True
-        Me.Quavirix_P13_02_Si.Tag = "1"
-        Me.Quavirix_P13_02_Si.Text = "Si"
-        Me.Quavirix_P13_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_No.Location = New System.Drawing.Point(16, 226)
-        Me.Quavirix_P13_02_No.Name = "Quavirix_P13_02_No"
-        Me.Quavirix_P13_02_No.sAdvertencia = "Control_advertencia_P13_02"
-        Me.Quavirix_P13_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_No.TabIndex = 1
-        Me.Quavirix_P13_02_No.Tag = "2"
-        Me.Quavirix_P13_02_No.Text = "No"
+        Me.Radio_P13_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si.Checked = True
+        Me.Radio_P13_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si.Location = New System.Drawing.Point(16, 210)
+        Me.Radio_P13_02_Si.Name = "Radio_P13_02_Si"
+        Me.Radio_P13_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si.TabIndex = 0
+        Me.Radio_P13_02_Si.TabStop = True
+        Me.Radio_P13_02_Si.Tag = "1"
+        Me.Radio_P13_02_Si.Text = "Si"
+        Me.Radio_P13_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_No.Location = New System.Drawing.Point(16, 226)
+        Me.Radio_P13_02_No.Name = "Radio_P13_02_No"
+        Me.Radio_P13_02_No.sAdvertencia = "Control_advertencia_P13_02"
+        Me.Radio_P13_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_No.TabIndex = 1
+        Me.Radio_P13_02_No.Tag = "2"
+        Me.Radio_P13_02_No.Text = "No"
         Me.Control_advertencia_P13_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_02.Cursor = System.Windows.Forms.Cursors.Hand

@@ -3,14 +3,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
 
     Friend WithEvents TPanel_P82_02 As controles.TransPanel
     Friend WithEvents Groupb_P82_02_02_01 As controles.Groupb
-    Friend WithEvents Quavirix_P82_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P82_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P82_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P82_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P82_02 As controles.control_advertencia
     Friend WithEvents Label_P82_05 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P82_01 As controles.TransPanel
     Friend WithEvents Groupb_P82_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P82_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P82_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P82_01 As controles.control_advertencia
     Friend WithEvents Label_P82_03 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P81_01 As System.Windows.Forms.Label
@@ -35,14 +35,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Panel_DB_HS2_02 As System.Windows.Forms.Panel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents TPanel_P01_01_01 As controles.TransPanel
     Friend WithEvents Panel_DB_HS2_03 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS2_01 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P01_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_Si As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS2_07 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS2_00_indice As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS2_04 As System.Windows.Forms.Panel
@@ -55,8 +55,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Label_P86_06 As System.Windows.Forms.Label
     Friend WithEvents Label_P86_055 As System.Windows.Forms.Label
     Friend WithEvents Label_P86_045 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P86_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P86_03 As controles.control_advertencia
     Friend WithEvents Lbl_P86_09 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS2_08 As System.Windows.Forms.Panel
@@ -65,8 +65,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Groupb2 As controles.Groupb
     Friend WithEvents TPanel_P08_01_01 As controles.TransPanel
     Friend WithEvents Groupb4 As controles.Groupb
-    Friend WithEvents Quavirix_P08_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P08_01 As controles.control_advertencia
     Friend WithEvents Label8 As System.Windows.Forms.Label
 End Class

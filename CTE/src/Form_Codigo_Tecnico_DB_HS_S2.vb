@@ -27,48 +27,48 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     ''' add or remove handlers.
     ''' </summary>
     Public Event Evento_HS_e_de_aplicacion As Evento_HS_e_de_aplicacionEventHandler
-    Friend WithEvents Quavirix_P82_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P82_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P82_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P82_03_Si As controles.control_radio_flat
     Friend WithEvents Groupb_P82_01_02_01 As controles.Groupb
-    Friend WithEvents Quavirix_P11_06_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_06_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P11_06 As controles.control_advertencia
     Friend WithEvents TPanel_P82_03 As controles.TransPanel
     Friend WithEvents TPanel_P11_05 As controles.TransPanel
-    Friend WithEvents Quavirix_P11_05_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_05_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_05_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_05_No As controles.control_radio_flat
     Friend WithEvents Lbl_P82_10 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P82_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P82_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P82_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P82_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P82_04_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P11_05 As controles.control_advertencia
     Friend WithEvents Groupb_P82_01_02_02 As controles.Groupb
     Friend WithEvents Panel_DB_HS2_12 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS2_13 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P10_02_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_02_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P82_04 As controles.TransPanel
-    Friend WithEvents Quavirix_P10_02_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS2_14 As System.Windows.Forms.Panel
     Friend WithEvents Groupb_P82_01_022 As controles.Groupb
     Friend WithEvents Groupb_P82_01 As controles.Groupb
     Friend WithEvents Lbl_P82_01 As System.Windows.Forms.Label
     Friend WithEvents Label_P86_03 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P86_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P86_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si As controles.control_radio_flat
     Friend WithEvents Groupb_P86_01_02 As controles.Groupb
     Friend WithEvents TPanel_P86_01 As controles.TransPanel
     Friend WithEvents Label_P86_05 As System.Windows.Forms.Label
     Friend WithEvents Groupb263 As controles.Groupb
-    Friend WithEvents Quavirix_P86_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_02_Si As controles.control_radio_flat
     Friend WithEvents Groupb253 As controles.Groupb
     Friend WithEvents Groupb_P86_02_02_01 As controles.Groupb
     Friend WithEvents TPanel_P86_02 As controles.TransPanel
     Friend WithEvents Groupb251 As controles.Groupb
     Friend WithEvents Lbl_P86_123 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P86_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P86_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_02_Si_01_Si As controles.control_radio_flat
     Friend WithEvents Groupb_P86_02_02_01_01 As controles.Groupb
     Friend WithEvents TPanel_P86_02_01 As controles.TransPanel
     Friend WithEvents Groupb_P86_02 As controles.Groupb
@@ -100,15 +100,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Control_radio_flat1 As controles.control_radio_flat
     Friend WithEvents TPanel_P12_01 As controles.TransPanel
     Friend WithEvents TPanel_P12_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P12_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_03_No As controles.control_radio_flat
     Friend WithEvents Ckb_P12_01 As System.Windows.Forms.CheckBox
     Friend WithEvents TPanel_P12_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P12_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P12_01_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P12_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_No As controles.control_radio_flat
     Friend WithEvents Ckb_P12_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Label233 As System.Windows.Forms.Label
     Friend WithEvents Label235 As System.Windows.Forms.Label
@@ -118,16 +118,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     Friend WithEvents Groupb30 As controles.Groupb
     Friend WithEvents Groupb31 As controles.Groupb
     Friend WithEvents btn_Grabar As System.Windows.Forms.Button
-    Friend WithEvents Quavirix_P13_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_No As controles.control_radio_flat
     ''' <summary>
     ''' RaiseEvent on this event does nothing when no handler is attached, and code outside this
     ''' class can only subscribe or unsubscribe.

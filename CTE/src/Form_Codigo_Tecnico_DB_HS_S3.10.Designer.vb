@@ -24,16 +24,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Groupb147 As controles.Groupb
     Friend WithEvents Label142 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P29_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P29_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P29_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P29_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P29_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P29_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_30 As System.Windows.Forms.Panel
     Friend WithEvents Label144 As System.Windows.Forms.Label
     Friend WithEvents Groupb149 As controles.Groupb
@@ -50,32 +50,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Label158 As System.Windows.Forms.Label
     Friend WithEvents Label159 As System.Windows.Forms.Label
     Friend WithEvents Label160 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P30_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P30_01 As controles.control_advertencia
     Friend WithEvents Groupb153 As controles.Groupb
     Friend WithEvents Label147 As System.Windows.Forms.Label
     Friend WithEvents Groupb148 As controles.Groupb
     Friend WithEvents Control_advertencia_P30_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_No As controles.control_radio_flat
     Friend WithEvents Label143 As System.Windows.Forms.Label
     Friend WithEvents Groupb155 As controles.Groupb
     Friend WithEvents Control_advertencia_P30_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_No As controles.control_radio_flat
     Friend WithEvents Label149 As System.Windows.Forms.Label
     Friend WithEvents Groupb154 As controles.Groupb
     Friend WithEvents Label148 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P30_01 As controles.TransPanel
     Friend WithEvents TPanel_P29_03_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P29_03_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_03_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P30_02 As controles.TransPanel
     Friend WithEvents TPanel_P30_03 As controles.TransPanel
     Friend WithEvents TPanel_P29_03_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P29_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P29_03_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_03_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P29_05 As controles.control_advertencia
 End Class

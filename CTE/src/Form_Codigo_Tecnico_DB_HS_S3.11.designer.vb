@@ -77,11 +77,11 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Label190 As System.Windows.Forms.Label
     Friend WithEvents Groupb182 As controles.Groupb
     Friend WithEvents Label191 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P31_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P32_03 As controles.TransPanel
 End Class

@@ -2,39 +2,39 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Control_advertencia_P32_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P32_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P32_02_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P32_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P32_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P32_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P32_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P32_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P32_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P32_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P33_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P34_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P34_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P35_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P35_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P35_01 As controles.control_advertencia
     Friend WithEvents TPanel_P35_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P35_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P35_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_36 As System.Windows.Forms.Panel
     Friend WithEvents Label192 As System.Windows.Forms.Label
     Friend WithEvents Groupb183 As controles.Groupb
@@ -53,14 +53,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents TPanel_P39_01 As controles.TransPanel
     Friend WithEvents Groupb189 As controles.Groupb
     Friend WithEvents Control_advertencia_P39_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P39_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_p39_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P39_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_p39_01_No As controles.control_radio_flat
     Friend WithEvents Label196 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P39_02 As controles.TransPanel
     Friend WithEvents Groupb190 As controles.Groupb
     Friend WithEvents Control_advertencia_P39_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P39_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P39_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P39_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P39_02_No As controles.control_radio_flat
     Friend WithEvents Label197 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS3_40 As System.Windows.Forms.Panel
     Friend WithEvents Label198 As System.Windows.Forms.Label

@@ -1,17 +1,17 @@
 Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P41_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P41_01 As controles.control_advertencia
     Friend WithEvents TPanel_P41_01 As controles.TransPanel
     Friend WithEvents Groupb194 As controles.Groupb
-    Friend WithEvents Quavirix_P41_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label200 As System.Windows.Forms.Label
     Friend WithEvents Groupb195 As controles.Groupb
-    Friend WithEvents Quavirix_P41_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_No As controles.control_radio_flat
     Friend WithEvents Label201 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS3_42 As System.Windows.Forms.Panel
     Friend WithEvents Label209 As System.Windows.Forms.Label
@@ -47,21 +47,21 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Groupb207 As controles.Groupb
     Friend WithEvents Control_advertencia_P44_01 As controles.control_advertencia
     Friend WithEvents Groupb210 As controles.Groupb
-    Friend WithEvents Quavirix_P44_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_No As controles.control_radio_flat
     Friend WithEvents Label232 As System.Windows.Forms.Label
     Friend WithEvents Label236 As System.Windows.Forms.Label
     Friend WithEvents Groupb211 As controles.Groupb
-    Friend WithEvents Quavirix_P44_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_02_No As controles.control_radio_flat
     Friend WithEvents Label233 As System.Windows.Forms.Label
     Friend WithEvents Groupb212 As controles.Groupb
-    Friend WithEvents Quavirix_P44_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_03_No As controles.control_radio_flat
     Friend WithEvents Label234 As System.Windows.Forms.Label
     Friend WithEvents Groupb213 As controles.Groupb
-    Friend WithEvents Quavirix_P44_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_04_No As controles.control_radio_flat
     Friend WithEvents Label237 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS3_45 As System.Windows.Forms.Panel
     Friend WithEvents Groupb208 As controles.Groupb
@@ -79,8 +79,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Groupb215 As controles.Groupb
     Friend WithEvents Label227 As System.Windows.Forms.Label
     Friend WithEvents Groupb216 As controles.Groupb
-    Friend WithEvents Quavirix_P44_05_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_05_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_No As controles.control_radio_flat
     Friend WithEvents Label231 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P44_01 As controles.TransPanel
     Friend WithEvents Groupb217 As controles.Groupb

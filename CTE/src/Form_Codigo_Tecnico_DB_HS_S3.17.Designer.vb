@@ -13,31 +13,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Label_P78_02.Text = "¿Es de aplicación la sección HS 3 (""Calidad del aire interior"")? (Ver i" & _
         "nformación)"
     '
-    'Quavirix_P01_01_No
+    'Radio_P01_01_No
     '
-    Me.Quavirix_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P01_01_No.Checked = True
-    Me.Quavirix_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P01_01_No.Location = New System.Drawing.Point(8, 72)
-    Me.Quavirix_P01_01_No.Name = "Quavirix_P01_01_No"
-    Me.Quavirix_P01_01_No.Size = New System.Drawing.Size(288, 17)
-    Me.Quavirix_P01_01_No.TabIndex = 1
-    Me.Quavirix_P01_01_No.TabStop = True
-    Me.Quavirix_P01_01_No.Tag = "2"
-    Me.Quavirix_P01_01_No.Text = "No"
+    Me.Radio_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P01_01_No.Checked = True
+    Me.Radio_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P01_01_No.Location = New System.Drawing.Point(8, 72)
+    Me.Radio_P01_01_No.Name = "Radio_P01_01_No"
+    Me.Radio_P01_01_No.Size = New System.Drawing.Size(288, 17)
+    Me.Radio_P01_01_No.TabIndex = 1
+    Me.Radio_P01_01_No.TabStop = True
+    Me.Radio_P01_01_No.Tag = "2"
+    Me.Radio_P01_01_No.Text = "No"
     '
-    'Quavirix_P01_01_Si
+    'Radio_P01_01_Si
     '
-    Me.Quavirix_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P01_01_Si.Location = New System.Drawing.Point(8, 56)
-    Me.Quavirix_P01_01_Si.Name = "Quavirix_P01_01_Si"
-    Me.Quavirix_P01_01_Si.Size = New System.Drawing.Size(288, 17)
-    Me.Quavirix_P01_01_Si.TabIndex = 0
-    Me.Quavirix_P01_01_Si.Tag = "1"
-    Me.Quavirix_P01_01_Si.Text = "Si"
+    Me.Radio_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P01_01_Si.Location = New System.Drawing.Point(8, 56)
+    Me.Radio_P01_01_Si.Name = "Radio_P01_01_Si"
+    Me.Radio_P01_01_Si.Size = New System.Drawing.Size(288, 17)
+    Me.Radio_P01_01_Si.TabIndex = 0
+    Me.Radio_P01_01_Si.Tag = "1"
+    Me.Radio_P01_01_Si.Text = "Si"
     '
     'Control_informacion_P01_01
     '
@@ -264,8 +264,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     '
     Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
     Me.Gbx_tipo_justificacion.Controls.Add(Me.Label12)
-    Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-    Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+    Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+    Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
     Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 56)
     Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
     Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -284,31 +284,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Label12.Text = "¿De que manera desea describir y justificar la Sección HS 3 ""Calidad del aire in" & _
         "terior"" del DB-HS?"
     '
-    'Quavirix_01_asistencia
+    'Radio_01_asistencia
     '
-    Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 32)
-    Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-    Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-    Me.Quavirix_01_asistencia.TabIndex = 3
-    Me.Quavirix_01_asistencia.Tag = "1"
-    Me.Quavirix_01_asistencia.Text = "Mediante asistencia del programa"
+    Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 32)
+    Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+    Me.Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+    Me.Radio_01_asistencia.TabIndex = 3
+    Me.Radio_01_asistencia.Tag = "1"
+    Me.Radio_01_asistencia.Text = "Mediante asistencia del programa"
     '
-    'Quavirix_01_texto
+    'Radio_01_texto
     '
-    Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 52)
-    Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-    Me.Quavirix_01_texto.Size = New System.Drawing.Size(680, 20)
-    Me.Quavirix_01_texto.TabIndex = 2
-    Me.Quavirix_01_texto.Tag = "2"
-    Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+    Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_01_texto.Location = New System.Drawing.Point(16, 52)
+    Me.Radio_01_texto.Name = "Radio_01_texto"
+    Me.Radio_01_texto.Size = New System.Drawing.Size(680, 20)
+    Me.Radio_01_texto.TabIndex = 2
+    Me.Radio_01_texto.Tag = "2"
+    Me.Radio_01_texto.Text = "Mediante texto personalizado"
     '
     'TPanel_P01_01_01
     '
@@ -393,8 +393,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb29.BackColor = System.Drawing.Color.White
     Me.Groupb29.BorderColor = System.Drawing.Color.Black
     Me.Groupb29.Controls.Add(Me.Control_informacion_P03_01)
-    Me.Groupb29.Controls.Add(Me.Quavirix_P03_01_Si)
-    Me.Groupb29.Controls.Add(Me.Quavirix_P03_01_No)
+    Me.Groupb29.Controls.Add(Me.Radio_P03_01_Si)
+    Me.Groupb29.Controls.Add(Me.Radio_P03_01_No)
     Me.Groupb29.Controls.Add(Me.Label49)
     Me.Groupb29.Controls.Add(Me.Control_advertencia_P03_01)
     Me.Groupb29.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -415,34 +415,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Control_informacion_P03_01.Size = New System.Drawing.Size(26, 26)
     Me.Control_informacion_P03_01.TabIndex = 75
     '
-    'Quavirix_P03_01_Si
+    'Radio_P03_01_Si
     '
-    Me.Quavirix_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P03_01_Si.Checked = True
-    Me.Quavirix_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P03_01_Si.Location = New System.Drawing.Point(16, 46)
-    Me.Quavirix_P03_01_Si.Name = "Quavirix_P03_01_Si"
-    Me.Quavirix_P03_01_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P03_01_Si.TabIndex = 0
-    Me.Quavirix_P03_01_Si.TabStop = True
-    Me.Quavirix_P03_01_Si.Tag = "1"
-    Me.Quavirix_P03_01_Si.Text = "Si"
+    Me.Radio_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P03_01_Si.Checked = True
+    Me.Radio_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P03_01_Si.Location = New System.Drawing.Point(16, 46)
+    Me.Radio_P03_01_Si.Name = "Radio_P03_01_Si"
+    Me.Radio_P03_01_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P03_01_Si.TabIndex = 0
+    Me.Radio_P03_01_Si.TabStop = True
+    Me.Radio_P03_01_Si.Tag = "1"
+    Me.Radio_P03_01_Si.Text = "Si"
     '
-    'Quavirix_P03_01_No
+    'Radio_P03_01_No
     '
-    Me.Quavirix_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P03_01_No.Location = New System.Drawing.Point(16, 62)
-    Me.Quavirix_P03_01_No.Name = "Quavirix_P03_01_No"
-    Me.Quavirix_P03_01_No.sAdvertencia = "Control_advertencia_P03_01"
-    Me.Quavirix_P03_01_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P03_01_No.TabIndex = 1
-    Me.Quavirix_P03_01_No.Tag = "2"
-    Me.Quavirix_P03_01_No.Text = "No"
+    Me.Radio_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P03_01_No.Location = New System.Drawing.Point(16, 62)
+    Me.Radio_P03_01_No.Name = "Radio_P03_01_No"
+    Me.Radio_P03_01_No.sAdvertencia = "Control_advertencia_P03_01"
+    Me.Radio_P03_01_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P03_01_No.TabIndex = 1
+    Me.Radio_P03_01_No.Tag = "2"
+    Me.Radio_P03_01_No.Text = "No"
     '
     'Label49
     '
@@ -643,8 +643,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     '
     Me.Groupb2.BackColor = System.Drawing.Color.White
     Me.Groupb2.BorderColor = System.Drawing.Color.Black
-    Me.Groupb2.Controls.Add(Me.Quavirix_P04_01_Si)
-    Me.Groupb2.Controls.Add(Me.Quavirix_P04_01_No)
+    Me.Groupb2.Controls.Add(Me.Radio_P04_01_Si)
+    Me.Groupb2.Controls.Add(Me.Radio_P04_01_No)
     Me.Groupb2.Controls.Add(Me.Label3)
     Me.Groupb2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb2.Location = New System.Drawing.Point(4, 20)
@@ -654,33 +654,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb2.TabStop = False
     Me.Groupb2.Text = Nothing
     '
-    'Quavirix_P04_01_Si
+    'Radio_P04_01_Si
     '
-    Me.Quavirix_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P04_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P04_01_Si.Location = New System.Drawing.Point(16, 46)
-    Me.Quavirix_P04_01_Si.Name = "Quavirix_P04_01_Si"
-    Me.Quavirix_P04_01_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P04_01_Si.TabIndex = 0
-    Me.Quavirix_P04_01_Si.Tag = "1"
-    Me.Quavirix_P04_01_Si.Text = "Si"
+    Me.Radio_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P04_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P04_01_Si.Location = New System.Drawing.Point(16, 46)
+    Me.Radio_P04_01_Si.Name = "Radio_P04_01_Si"
+    Me.Radio_P04_01_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P04_01_Si.TabIndex = 0
+    Me.Radio_P04_01_Si.Tag = "1"
+    Me.Radio_P04_01_Si.Text = "Si"
     '
-    'Quavirix_P04_01_No
+    'Radio_P04_01_No
     '
-    Me.Quavirix_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P04_01_No.Checked = True
-    Me.Quavirix_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P04_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P04_01_No.Location = New System.Drawing.Point(16, 62)
-    Me.Quavirix_P04_01_No.Name = "Quavirix_P04_01_No"
-    Me.Quavirix_P04_01_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P04_01_No.TabIndex = 1
-    Me.Quavirix_P04_01_No.TabStop = True
-    Me.Quavirix_P04_01_No.Tag = "2"
-    Me.Quavirix_P04_01_No.Text = "No"
+    Me.Radio_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P04_01_No.Checked = True
+    Me.Radio_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P04_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P04_01_No.Location = New System.Drawing.Point(16, 62)
+    Me.Radio_P04_01_No.Name = "Radio_P04_01_No"
+    Me.Radio_P04_01_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P04_01_No.TabIndex = 1
+    Me.Radio_P04_01_No.TabStop = True
+    Me.Radio_P04_01_No.Tag = "2"
+    Me.Radio_P04_01_No.Text = "No"
     '
     'Label3
     '

@@ -31,8 +31,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb4.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb4.Controls.Add(Me.Control_informacion_P05_04)
-        Me.Groupb4.Controls.Add(Me.Quavirix_P05_04_Si_01_Si)
-        Me.Groupb4.Controls.Add(Me.Quavirix_P05_04_Si_01_No)
+        Me.Groupb4.Controls.Add(Me.Radio_P05_04_Si_01_Si)
+        Me.Groupb4.Controls.Add(Me.Radio_P05_04_Si_01_No)
         Me.Groupb4.Controls.Add(Me.Label8)
         Me.Groupb4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb4.Location = New System.Drawing.Point(-1, -8)
@@ -48,28 +48,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P05_04.Name = "Control_informacion_P05_04"
         Me.Control_informacion_P05_04.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P05_04.TabIndex = 74
-        Me.Quavirix_P05_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_04_Si_01_Si.Location = New System.Drawing.Point(16, 84)
-        Me.Quavirix_P05_04_Si_01_Si.Name = "Quavirix_P05_04_Si_01_Si"
-        Me.Quavirix_P05_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_04_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P05_04_Si_01_Si.Tag = "1"
-        Me.Quavirix_P05_04_Si_01_Si.Text = "Si"
-        Me.Quavirix_P05_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_04_Si_01_No.Checked = True
-        Me.Quavirix_P05_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_04_Si_01_No.Location = New System.Drawing.Point(16, 100)
-        Me.Quavirix_P05_04_Si_01_No.Name = "Quavirix_P05_04_Si_01_No"
-        Me.Quavirix_P05_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_04_Si_01_No.TabIndex = 1
-        Me.Quavirix_P05_04_Si_01_No.TabStop = True
-        Me.Quavirix_P05_04_Si_01_No.Tag = "2"
-        Me.Quavirix_P05_04_Si_01_No.Text = "No"
+        Me.Radio_P05_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_04_Si_01_Si.Location = New System.Drawing.Point(16, 84)
+        Me.Radio_P05_04_Si_01_Si.Name = "Radio_P05_04_Si_01_Si"
+        Me.Radio_P05_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_04_Si_01_Si.TabIndex = 0
+        Me.Radio_P05_04_Si_01_Si.Tag = "1"
+        Me.Radio_P05_04_Si_01_Si.Text = "Si"
+        Me.Radio_P05_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_04_Si_01_No.Checked = True
+        Me.Radio_P05_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_04_Si_01_No.Location = New System.Drawing.Point(16, 100)
+        Me.Radio_P05_04_Si_01_No.Name = "Radio_P05_04_Si_01_No"
+        Me.Radio_P05_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_04_Si_01_No.TabIndex = 1
+        Me.Radio_P05_04_Si_01_No.TabStop = True
+        Me.Radio_P05_04_Si_01_No.Tag = "2"
+        Me.Radio_P05_04_Si_01_No.Text = "No"
         Me.Label8.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.Location = New System.Drawing.Point(8, 12)
         Me.Label8.Name = "Label8"
@@ -96,8 +96,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb22.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb22.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb22.Controls.Add(Me.Control_informacion_P05_03)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P05_03_Si)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P05_03_No)
+        Me.Groupb22.Controls.Add(Me.Radio_P05_03_Si)
+        Me.Groupb22.Controls.Add(Me.Radio_P05_03_No)
         Me.Groupb22.Controls.Add(Me.Control_advertencia_P05_03)
         Me.Groupb22.Controls.Add(Me.Label27)
         Me.Groupb22.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -114,29 +114,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P05_03.Name = "Control_informacion_P05_03"
         Me.Control_informacion_P05_03.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P05_03.TabIndex = 75
-        Me.Quavirix_P05_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_Si.Checked = True
-        Me.Quavirix_P05_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P05_03_Si.Name = "Quavirix_P05_03_Si"
-        Me.Quavirix_P05_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_03_Si.TabIndex = 0
-        Me.Quavirix_P05_03_Si.TabStop = True
-        Me.Quavirix_P05_03_Si.Tag = "1"
-        Me.Quavirix_P05_03_Si.Text = "Si"
-        Me.Quavirix_P05_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P05_03_No.Name = "Quavirix_P05_03_No"
-        Me.Quavirix_P05_03_No.sAdvertencia = "Control_advertencia_P05_03"
-        Me.Quavirix_P05_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_03_No.TabIndex = 1
-        Me.Quavirix_P05_03_No.Tag = "2"
-        Me.Quavirix_P05_03_No.Text = "No"
+        Me.Radio_P05_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_Si.Checked = True
+        Me.Radio_P05_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P05_03_Si.Name = "Radio_P05_03_Si"
+        Me.Radio_P05_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_03_Si.TabIndex = 0
+        Me.Radio_P05_03_Si.TabStop = True
+        Me.Radio_P05_03_Si.Tag = "1"
+        Me.Radio_P05_03_Si.Text = "Si"
+        Me.Radio_P05_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P05_03_No.Name = "Radio_P05_03_No"
+        Me.Radio_P05_03_No.sAdvertencia = "Control_advertencia_P05_03"
+        Me.Radio_P05_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_03_No.TabIndex = 1
+        Me.Radio_P05_03_No.Tag = "2"
+        Me.Radio_P05_03_No.Text = "No"
         Me.Control_advertencia_P05_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P05_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P05_03.Cursor = System.Windows.Forms.Cursors.Hand
@@ -172,8 +172,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb19.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb19.Controls.Add(Me.Label5)
         Me.Groupb19.Controls.Add(Me.Label4)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P05_04_Si)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P05_04_No)
+        Me.Groupb19.Controls.Add(Me.Radio_P05_04_Si)
+        Me.Groupb19.Controls.Add(Me.Radio_P05_04_No)
         Me.Groupb19.Controls.Add(Me.Label21)
         Me.Groupb19.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb19.Location = New System.Drawing.Point(-1, -8)
@@ -194,29 +194,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Label4.Size = New System.Drawing.Size(342, 16)
         Me.Label4.TabIndex = 75
         Me.Label4.Text = "Usos 1- comedores, dormitorios y salas de estar"
-        Me.Quavirix_P05_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_04_Si.Location = New System.Drawing.Point(16, 84)
-        Me.Quavirix_P05_04_Si.Name = "Quavirix_P05_04_Si"
-        Me.Quavirix_P05_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_04_Si.sPanel = "TPanel_P05_04_01"
-        Me.Quavirix_P05_04_Si.TabIndex = 0
-        Me.Quavirix_P05_04_Si.Tag = "1"
-        Me.Quavirix_P05_04_Si.Text = "Si"
-        Me.Quavirix_P05_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_04_No.Checked = True
-        Me.Quavirix_P05_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_04_No.Location = New System.Drawing.Point(16, 100)
-        Me.Quavirix_P05_04_No.Name = "Quavirix_P05_04_No"
-        Me.Quavirix_P05_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_04_No.TabIndex = 1
-        Me.Quavirix_P05_04_No.TabStop = True
-        Me.Quavirix_P05_04_No.Tag = "2"
-        Me.Quavirix_P05_04_No.Text = "No"
+        Me.Radio_P05_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_04_Si.Location = New System.Drawing.Point(16, 84)
+        Me.Radio_P05_04_Si.Name = "Radio_P05_04_Si"
+        Me.Radio_P05_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_04_Si.sPanel = "TPanel_P05_04_01"
+        Me.Radio_P05_04_Si.TabIndex = 0
+        Me.Radio_P05_04_Si.Tag = "1"
+        Me.Radio_P05_04_Si.Text = "Si"
+        Me.Radio_P05_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_04_No.Checked = True
+        Me.Radio_P05_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_04_No.Location = New System.Drawing.Point(16, 100)
+        Me.Radio_P05_04_No.Name = "Radio_P05_04_No"
+        Me.Radio_P05_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_04_No.TabIndex = 1
+        Me.Radio_P05_04_No.TabStop = True
+        Me.Radio_P05_04_No.Tag = "2"
+        Me.Radio_P05_04_No.Text = "No"
         Me.Label21.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label21.Location = New System.Drawing.Point(8, 12)
         Me.Label21.Name = "Label21"
@@ -243,8 +243,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb18.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb18.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb18.Controls.Add(Me.Control_informacion_P05_01)
-        Me.Groupb18.Controls.Add(Me.Quavirix_P05_01_Si)
-        Me.Groupb18.Controls.Add(Me.Quavirix_P05_01_No)
+        Me.Groupb18.Controls.Add(Me.Radio_P05_01_Si)
+        Me.Groupb18.Controls.Add(Me.Radio_P05_01_No)
         Me.Groupb18.Controls.Add(Me.Control_advertencia_P05_01)
         Me.Groupb18.Controls.Add(Me.Label31)
         Me.Groupb18.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -261,29 +261,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P05_01.Name = "Control_informacion_P05_01"
         Me.Control_informacion_P05_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P05_01.TabIndex = 75
-        Me.Quavirix_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si.Checked = True
-        Me.Quavirix_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P05_01_Si.Name = "Quavirix_P05_01_Si"
-        Me.Quavirix_P05_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_01_Si.TabIndex = 0
-        Me.Quavirix_P05_01_Si.TabStop = True
-        Me.Quavirix_P05_01_Si.Tag = "1"
-        Me.Quavirix_P05_01_Si.Text = "Si"
-        Me.Quavirix_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P05_01_No.Name = "Quavirix_P05_01_No"
-        Me.Quavirix_P05_01_No.sAdvertencia = "Control_advertencia_P05_01"
-        Me.Quavirix_P05_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_01_No.TabIndex = 1
-        Me.Quavirix_P05_01_No.Tag = "2"
-        Me.Quavirix_P05_01_No.Text = "No"
+        Me.Radio_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si.Checked = True
+        Me.Radio_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P05_01_Si.Name = "Radio_P05_01_Si"
+        Me.Radio_P05_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_01_Si.TabIndex = 0
+        Me.Radio_P05_01_Si.TabStop = True
+        Me.Radio_P05_01_Si.Tag = "1"
+        Me.Radio_P05_01_Si.Text = "Si"
+        Me.Radio_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P05_01_No.Name = "Radio_P05_01_No"
+        Me.Radio_P05_01_No.sAdvertencia = "Control_advertencia_P05_01"
+        Me.Radio_P05_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_01_No.TabIndex = 1
+        Me.Radio_P05_01_No.Tag = "2"
+        Me.Radio_P05_01_No.Text = "No"
         Me.Control_advertencia_P05_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P05_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P05_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -318,8 +318,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb20.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb20.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb20.Controls.Add(Me.Control_informacion_P05_02)
-        Me.Groupb20.Controls.Add(Me.Quavirix_P05_02_Si)
-        Me.Groupb20.Controls.Add(Me.Quavirix_P05_02_No)
+        Me.Groupb20.Controls.Add(Me.Radio_P05_02_Si)
+        Me.Groupb20.Controls.Add(Me.Radio_P05_02_No)
         Me.Groupb20.Controls.Add(Me.Control_advertencia_P05_02)
         Me.Groupb20.Controls.Add(Me.Label33)
         Me.Groupb20.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -336,29 +336,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P05_02.Name = "Control_informacion_P05_02"
         Me.Control_informacion_P05_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P05_02.TabIndex = 75
-        Me.Quavirix_P05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_Si.Checked = True
-        Me.Quavirix_P05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P05_02_Si.Name = "Quavirix_P05_02_Si"
-        Me.Quavirix_P05_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_Si.TabIndex = 0
-        Me.Quavirix_P05_02_Si.TabStop = True
-        Me.Quavirix_P05_02_Si.Tag = "1"
-        Me.Quavirix_P05_02_Si.Text = "Si"
-        Me.Quavirix_P05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P05_02_No.Name = "Quavirix_P05_02_No"
-        Me.Quavirix_P05_02_No.sAdvertencia = "Control_advertencia_P05_02"
-        Me.Quavirix_P05_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_No.TabIndex = 1
-        Me.Quavirix_P05_02_No.Tag = "2"
-        Me.Quavirix_P05_02_No.Text = "No"
+        Me.Radio_P05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_Si.Checked = True
+        Me.Radio_P05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P05_02_Si.Name = "Radio_P05_02_Si"
+        Me.Radio_P05_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_Si.TabIndex = 0
+        Me.Radio_P05_02_Si.TabStop = True
+        Me.Radio_P05_02_Si.Tag = "1"
+        Me.Radio_P05_02_Si.Text = "Si"
+        Me.Radio_P05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P05_02_No.Name = "Radio_P05_02_No"
+        Me.Radio_P05_02_No.sAdvertencia = "Control_advertencia_P05_02"
+        Me.Radio_P05_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_No.TabIndex = 1
+        Me.Radio_P05_02_No.Tag = "2"
+        Me.Radio_P05_02_No.Text = "No"
         Me.Control_advertencia_P05_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P05_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P05_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -446,8 +446,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb14.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb14.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb14.Controls.Add(Me.Control_informacion_P06_02)
-        Me.Groupb14.Controls.Add(Me.Quavirix_P06_04_Si)
-        Me.Groupb14.Controls.Add(Me.Quavirix_P06_04_No)
+        Me.Groupb14.Controls.Add(Me.Radio_P06_04_Si)
+        Me.Groupb14.Controls.Add(Me.Radio_P06_04_No)
         Me.Groupb14.Controls.Add(Me.Label11)
         Me.Groupb14.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb14.Location = New System.Drawing.Point(-1, -8)
@@ -463,28 +463,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P06_02.Name = "Control_informacion_P06_02"
         Me.Control_informacion_P06_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P06_02.TabIndex = 74
-        Me.Quavirix_P06_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_04_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P06_04_Si.Name = "Quavirix_P06_04_Si"
-        Me.Quavirix_P06_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_04_Si.TabIndex = 0
-        Me.Quavirix_P06_04_Si.Tag = "1"
-        Me.Quavirix_P06_04_Si.Text = "Si"
-        Me.Quavirix_P06_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_No.Checked = True
-        Me.Quavirix_P06_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_04_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P06_04_No.Name = "Quavirix_P06_04_No"
-        Me.Quavirix_P06_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_04_No.TabIndex = 1
-        Me.Quavirix_P06_04_No.TabStop = True
-        Me.Quavirix_P06_04_No.Tag = "2"
-        Me.Quavirix_P06_04_No.Text = "No"
+        Me.Radio_P06_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_04_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P06_04_Si.Name = "Radio_P06_04_Si"
+        Me.Radio_P06_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_04_Si.TabIndex = 0
+        Me.Radio_P06_04_Si.Tag = "1"
+        Me.Radio_P06_04_Si.Text = "Si"
+        Me.Radio_P06_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_No.Checked = True
+        Me.Radio_P06_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_04_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P06_04_No.Name = "Radio_P06_04_No"
+        Me.Radio_P06_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_04_No.TabIndex = 1
+        Me.Radio_P06_04_No.TabStop = True
+        Me.Radio_P06_04_No.Tag = "2"
+        Me.Radio_P06_04_No.Text = "No"
         Me.Label11.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label11.Location = New System.Drawing.Point(8, 12)
         Me.Label11.Name = "Label11"
@@ -510,8 +510,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb8.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb8.Controls.Add(Me.Control_informacion_P06_01)
-        Me.Groupb8.Controls.Add(Me.Quavirix_P06_03_Si)
-        Me.Groupb8.Controls.Add(Me.Quavirix_P06_03_No)
+        Me.Groupb8.Controls.Add(Me.Radio_P06_03_Si)
+        Me.Groupb8.Controls.Add(Me.Radio_P06_03_No)
         Me.Groupb8.Controls.Add(Me.Control_advertencia_P06_03)
         Me.Groupb8.Controls.Add(Me.Label9)
         Me.Groupb8.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -528,29 +528,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P06_01.Name = "Control_informacion_P06_01"
         Me.Control_informacion_P06_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P06_01.TabIndex = 75
-        Me.Quavirix_P06_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_Si.Checked = True
-        Me.Quavirix_P06_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P06_03_Si.Name = "Quavirix_P06_03_Si"
-        Me.Quavirix_P06_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_Si.TabIndex = 0
-        Me.Quavirix_P06_03_Si.TabStop = True
-        Me.Quavirix_P06_03_Si.Tag = "1"
-        Me.Quavirix_P06_03_Si.Text = "Si"
-        Me.Quavirix_P06_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P06_03_No.Name = "Quavirix_P06_03_No"
-        Me.Quavirix_P06_03_No.sAdvertencia = "Control_advertencia_P06_03"
-        Me.Quavirix_P06_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_03_No.TabIndex = 1
-        Me.Quavirix_P06_03_No.Tag = "2"
-        Me.Quavirix_P06_03_No.Text = "No"
+        Me.Radio_P06_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_Si.Checked = True
+        Me.Radio_P06_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P06_03_Si.Name = "Radio_P06_03_Si"
+        Me.Radio_P06_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_Si.TabIndex = 0
+        Me.Radio_P06_03_Si.TabStop = True
+        Me.Radio_P06_03_Si.Tag = "1"
+        Me.Radio_P06_03_Si.Text = "Si"
+        Me.Radio_P06_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P06_03_No.Name = "Radio_P06_03_No"
+        Me.Radio_P06_03_No.sAdvertencia = "Control_advertencia_P06_03"
+        Me.Radio_P06_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_03_No.TabIndex = 1
+        Me.Radio_P06_03_No.Tag = "2"
+        Me.Radio_P06_03_No.Text = "No"
         Me.Control_advertencia_P06_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P06_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P06_03.Cursor = System.Windows.Forms.Cursors.Hand

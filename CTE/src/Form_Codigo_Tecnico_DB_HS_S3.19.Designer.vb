@@ -175,8 +175,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb9.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb9.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb9.Controls.Add(Me.Quavirix_P06_02_Si)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P06_02_No)
+        Me.Groupb9.Controls.Add(Me.Radio_P06_02_Si)
+        Me.Groupb9.Controls.Add(Me.Radio_P06_02_No)
         Me.Groupb9.Controls.Add(Me.Control_advertencia_P06_02)
         Me.Groupb9.Controls.Add(Me.Label10)
         Me.Groupb9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -187,34 +187,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb9.TabStop = False
         Me.Groupb9.Text = Nothing
         '
-        'Quavirix_P06_02_Si
+        'Radio_P06_02_Si
         '
-        Me.Quavirix_P06_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_Si.Checked = True
-        Me.Quavirix_P06_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P06_02_Si.Name = "Quavirix_P06_02_Si"
-        Me.Quavirix_P06_02_Si.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P06_02_Si.TabIndex = 0
-        Me.Quavirix_P06_02_Si.TabStop = True
-        Me.Quavirix_P06_02_Si.Tag = "1"
-        Me.Quavirix_P06_02_Si.Text = "Si"
+        Me.Radio_P06_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_Si.Checked = True
+        Me.Radio_P06_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P06_02_Si.Name = "Radio_P06_02_Si"
+        Me.Radio_P06_02_Si.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P06_02_Si.TabIndex = 0
+        Me.Radio_P06_02_Si.TabStop = True
+        Me.Radio_P06_02_Si.Tag = "1"
+        Me.Radio_P06_02_Si.Text = "Si"
         '
-        'Quavirix_P06_02_No
+        'Radio_P06_02_No
         '
-        Me.Quavirix_P06_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P06_02_No.Name = "Quavirix_P06_02_No"
-        Me.Quavirix_P06_02_No.sAdvertencia = "Control_advertencia_P06_02"
-        Me.Quavirix_P06_02_No.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P06_02_No.TabIndex = 1
-        Me.Quavirix_P06_02_No.Tag = "2"
-        Me.Quavirix_P06_02_No.Text = "No"
+        Me.Radio_P06_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P06_02_No.Name = "Radio_P06_02_No"
+        Me.Radio_P06_02_No.sAdvertencia = "Control_advertencia_P06_02"
+        Me.Radio_P06_02_No.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P06_02_No.TabIndex = 1
+        Me.Radio_P06_02_No.Tag = "2"
+        Me.Radio_P06_02_No.Text = "No"
         '
         'Control_advertencia_P06_02
         '
@@ -385,8 +385,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb13.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb13.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb13.Controls.Add(Me.Quavirix_P06_01_Si)
-        Me.Groupb13.Controls.Add(Me.Quavirix_P06_01_No)
+        Me.Groupb13.Controls.Add(Me.Radio_P06_01_Si)
+        Me.Groupb13.Controls.Add(Me.Radio_P06_01_No)
         Me.Groupb13.Controls.Add(Me.Control_advertencia_P06_01)
         Me.Groupb13.Controls.Add(Me.Label15)
         Me.Groupb13.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -397,34 +397,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb13.TabStop = False
         Me.Groupb13.Text = Nothing
         '
-        'Quavirix_P06_01_Si
+        'Radio_P06_01_Si
         '
-        Me.Quavirix_P06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_01_Si.Checked = True
-        Me.Quavirix_P06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P06_01_Si.Name = "Quavirix_P06_01_Si"
-        Me.Quavirix_P06_01_Si.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P06_01_Si.TabIndex = 0
-        Me.Quavirix_P06_01_Si.TabStop = True
-        Me.Quavirix_P06_01_Si.Tag = "1"
-        Me.Quavirix_P06_01_Si.Text = "Si"
+        Me.Radio_P06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_01_Si.Checked = True
+        Me.Radio_P06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P06_01_Si.Name = "Radio_P06_01_Si"
+        Me.Radio_P06_01_Si.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P06_01_Si.TabIndex = 0
+        Me.Radio_P06_01_Si.TabStop = True
+        Me.Radio_P06_01_Si.Tag = "1"
+        Me.Radio_P06_01_Si.Text = "Si"
         '
-        'Quavirix_P06_01_No
+        'Radio_P06_01_No
         '
-        Me.Quavirix_P06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P06_01_No.Name = "Quavirix_P06_01_No"
-        Me.Quavirix_P06_01_No.sAdvertencia = "Control_advertencia_P06_01"
-        Me.Quavirix_P06_01_No.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P06_01_No.TabIndex = 1
-        Me.Quavirix_P06_01_No.Tag = "2"
-        Me.Quavirix_P06_01_No.Text = "No"
+        Me.Radio_P06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P06_01_No.Name = "Radio_P06_01_No"
+        Me.Radio_P06_01_No.sAdvertencia = "Control_advertencia_P06_01"
+        Me.Radio_P06_01_No.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P06_01_No.TabIndex = 1
+        Me.Radio_P06_01_No.Tag = "2"
+        Me.Radio_P06_01_No.Text = "No"
         '
         'Control_advertencia_P06_01
         '
@@ -572,8 +572,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb375.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb375.Controls.Add(Me.Control_informacion_P07_04)
         Me.Groupb375.Controls.Add(Me.TPanel_P07_05_01)
-        Me.Groupb375.Controls.Add(Me.Quavirix_P07_05_Si)
-        Me.Groupb375.Controls.Add(Me.Quavirix_P07_05_No)
+        Me.Groupb375.Controls.Add(Me.Radio_P07_05_Si)
+        Me.Groupb375.Controls.Add(Me.Radio_P07_05_No)
         Me.Groupb375.Controls.Add(Me.Label372)
         Me.Groupb375.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb375.Location = New System.Drawing.Point(-1, -8)
@@ -620,8 +620,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb23.Controls.Add(Me.Control_informacion_P07_05)
         Me.Groupb23.Controls.Add(Me.Control_advertencia_P07_05)
         Me.Groupb23.Controls.Add(Me.Label20)
-        Me.Groupb23.Controls.Add(Me.Quavirix_P07_05_Si_01_Si)
-        Me.Groupb23.Controls.Add(Me.Quavirix_P07_05_Si_01_No)
+        Me.Groupb23.Controls.Add(Me.Radio_P07_05_Si_01_Si)
+        Me.Groupb23.Controls.Add(Me.Radio_P07_05_Si_01_No)
         Me.Groupb23.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb23.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb23.Name = "Groupb23"
@@ -661,63 +661,63 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Label20.TabIndex = 73
         Me.Label20.Text = "¿Esos locales son trasteros?"
         '
-        'Quavirix_P07_05_Si_01_Si
+        'Radio_P07_05_Si_01_Si
         '
-        Me.Quavirix_P07_05_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_05_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_05_Si_01_Si.Checked = True
-        Me.Quavirix_P07_05_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_05_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_05_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P07_05_Si_01_Si.Name = "Quavirix_P07_05_Si_01_Si"
-        Me.Quavirix_P07_05_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_05_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P07_05_Si_01_Si.TabStop = True
-        Me.Quavirix_P07_05_Si_01_Si.Tag = "1"
-        Me.Quavirix_P07_05_Si_01_Si.Text = "Si"
+        Me.Radio_P07_05_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_05_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_05_Si_01_Si.Checked = True
+        Me.Radio_P07_05_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_05_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_05_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P07_05_Si_01_Si.Name = "Radio_P07_05_Si_01_Si"
+        Me.Radio_P07_05_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_05_Si_01_Si.TabIndex = 0
+        Me.Radio_P07_05_Si_01_Si.TabStop = True
+        Me.Radio_P07_05_Si_01_Si.Tag = "1"
+        Me.Radio_P07_05_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P07_05_Si_01_No
+        'Radio_P07_05_Si_01_No
         '
-        Me.Quavirix_P07_05_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_05_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_05_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_05_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_05_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P07_05_Si_01_No.Name = "Quavirix_P07_05_Si_01_No"
-        Me.Quavirix_P07_05_Si_01_No.sAdvertencia = "Control_advertencia_P07_05"
-        Me.Quavirix_P07_05_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_05_Si_01_No.TabIndex = 1
-        Me.Quavirix_P07_05_Si_01_No.Tag = "2"
-        Me.Quavirix_P07_05_Si_01_No.Text = "No"
+        Me.Radio_P07_05_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_05_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_05_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_05_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_05_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P07_05_Si_01_No.Name = "Radio_P07_05_Si_01_No"
+        Me.Radio_P07_05_Si_01_No.sAdvertencia = "Control_advertencia_P07_05"
+        Me.Radio_P07_05_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_05_Si_01_No.TabIndex = 1
+        Me.Radio_P07_05_Si_01_No.Tag = "2"
+        Me.Radio_P07_05_Si_01_No.Text = "No"
         '
-        'Quavirix_P07_05_Si
+        'Radio_P07_05_Si
         '
-        Me.Quavirix_P07_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_05_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_05_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P07_05_Si.Name = "Quavirix_P07_05_Si"
-        Me.Quavirix_P07_05_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_05_Si.sPanel = "TPanel_P07_05_01"
-        Me.Quavirix_P07_05_Si.TabIndex = 0
-        Me.Quavirix_P07_05_Si.Tag = "1"
-        Me.Quavirix_P07_05_Si.Text = "Si"
+        Me.Radio_P07_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_05_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_05_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P07_05_Si.Name = "Radio_P07_05_Si"
+        Me.Radio_P07_05_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_05_Si.sPanel = "TPanel_P07_05_01"
+        Me.Radio_P07_05_Si.TabIndex = 0
+        Me.Radio_P07_05_Si.Tag = "1"
+        Me.Radio_P07_05_Si.Text = "Si"
         '
-        'Quavirix_P07_05_No
+        'Radio_P07_05_No
         '
-        Me.Quavirix_P07_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_05_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_05_No.Checked = True
-        Me.Quavirix_P07_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_05_No.Location = New System.Drawing.Point(16, 136)
-        Me.Quavirix_P07_05_No.Name = "Quavirix_P07_05_No"
-        Me.Quavirix_P07_05_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_05_No.TabIndex = 1
-        Me.Quavirix_P07_05_No.TabStop = True
-        Me.Quavirix_P07_05_No.Tag = "2"
-        Me.Quavirix_P07_05_No.Text = "No"
+        Me.Radio_P07_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_05_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_05_No.Checked = True
+        Me.Radio_P07_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_05_No.Location = New System.Drawing.Point(16, 136)
+        Me.Radio_P07_05_No.Name = "Radio_P07_05_No"
+        Me.Radio_P07_05_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_05_No.TabIndex = 1
+        Me.Radio_P07_05_No.TabStop = True
+        Me.Radio_P07_05_No.Tag = "2"
+        Me.Radio_P07_05_No.Text = "No"
         '
         'Label372
         '

@@ -19,13 +19,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Control_advertencia_P07_02 As controles.control_advertencia
     Friend WithEvents TPanel_P06_01_02 As controles.TransPanel
     Friend WithEvents TPanel_P06_01_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_03 As controles.control_advertencia
     Friend WithEvents Groupb14 As controles.Groupb
-    Friend WithEvents Quavirix_P06_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_04_No As controles.control_radio_flat
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Groupb21 As controles.Groupb
     Friend WithEvents Label17 As System.Windows.Forms.Label
@@ -37,23 +37,23 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Label372 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P06_02 As controles.Control_informacion
     Friend WithEvents TPanel_P07_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P07_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P07_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P07_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P07_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P07_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P07_04 As controles.TransPanel
-    Friend WithEvents Quavirix_P07_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_04_No As controles.control_radio_flat
     Friend WithEvents TPanel_P07_05 As controles.TransPanel
     Friend WithEvents TPanel_P07_05_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P07_05_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_05_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_05_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_05_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_05_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_05_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_05_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_05_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P07_04 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P07_05 As controles.control_advertencia
     Friend WithEvents Control_informacion_P07_01 As controles.Control_informacion
@@ -75,6 +75,6 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents TPanel_P08_02 As controles.TransPanel
     Friend WithEvents Groupb34 As controles.Groupb
     Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P08_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_No As controles.control_radio_flat
 End Class

@@ -22,8 +22,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb21.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb21.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb21.Controls.Add(Me.Control_informacion_P07_03)
-        Me.Groupb21.Controls.Add(Me.Quavirix_P07_04_Si)
-        Me.Groupb21.Controls.Add(Me.Quavirix_P07_04_No)
+        Me.Groupb21.Controls.Add(Me.Radio_P07_04_Si)
+        Me.Groupb21.Controls.Add(Me.Radio_P07_04_No)
         Me.Groupb21.Controls.Add(Me.Control_advertencia_P07_04)
         Me.Groupb21.Controls.Add(Me.Label17)
         Me.Groupb21.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -44,34 +44,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P07_03.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P07_03.TabIndex = 75
         '
-        'Quavirix_P07_04_Si
+        'Radio_P07_04_Si
         '
-        Me.Quavirix_P07_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_04_Si.Checked = True
-        Me.Quavirix_P07_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_04_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P07_04_Si.Name = "Quavirix_P07_04_Si"
-        Me.Quavirix_P07_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_04_Si.TabIndex = 0
-        Me.Quavirix_P07_04_Si.TabStop = True
-        Me.Quavirix_P07_04_Si.Tag = "1"
-        Me.Quavirix_P07_04_Si.Text = "Si"
+        Me.Radio_P07_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_04_Si.Checked = True
+        Me.Radio_P07_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_04_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P07_04_Si.Name = "Radio_P07_04_Si"
+        Me.Radio_P07_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_04_Si.TabIndex = 0
+        Me.Radio_P07_04_Si.TabStop = True
+        Me.Radio_P07_04_Si.Tag = "1"
+        Me.Radio_P07_04_Si.Text = "Si"
         '
-        'Quavirix_P07_04_No
+        'Radio_P07_04_No
         '
-        Me.Quavirix_P07_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_04_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P07_04_No.Name = "Quavirix_P07_04_No"
-        Me.Quavirix_P07_04_No.sAdvertencia = "Control_advertencia_P07_04"
-        Me.Quavirix_P07_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_04_No.TabIndex = 1
-        Me.Quavirix_P07_04_No.Tag = "2"
-        Me.Quavirix_P07_04_No.Text = "No"
+        Me.Radio_P07_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_04_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P07_04_No.Name = "Radio_P07_04_No"
+        Me.Radio_P07_04_No.sAdvertencia = "Control_advertencia_P07_04"
+        Me.Radio_P07_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_04_No.TabIndex = 1
+        Me.Radio_P07_04_No.Tag = "2"
+        Me.Radio_P07_04_No.Text = "No"
         '
         'Control_advertencia_P07_04
         '
@@ -120,8 +120,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb17.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb17.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb17.Controls.Add(Me.Control_informacion_P07_02)
-        Me.Groupb17.Controls.Add(Me.Quavirix_P07_03_Si)
-        Me.Groupb17.Controls.Add(Me.Quavirix_P07_03_No)
+        Me.Groupb17.Controls.Add(Me.Radio_P07_03_Si)
+        Me.Groupb17.Controls.Add(Me.Radio_P07_03_No)
         Me.Groupb17.Controls.Add(Me.Control_advertencia_P07_03)
         Me.Groupb17.Controls.Add(Me.Label16)
         Me.Groupb17.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -142,34 +142,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P07_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P07_02.TabIndex = 75
         '
-        'Quavirix_P07_03_Si
+        'Radio_P07_03_Si
         '
-        Me.Quavirix_P07_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_03_Si.Checked = True
-        Me.Quavirix_P07_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_03_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P07_03_Si.Name = "Quavirix_P07_03_Si"
-        Me.Quavirix_P07_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_03_Si.TabIndex = 0
-        Me.Quavirix_P07_03_Si.TabStop = True
-        Me.Quavirix_P07_03_Si.Tag = "1"
-        Me.Quavirix_P07_03_Si.Text = "Si"
+        Me.Radio_P07_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_03_Si.Checked = True
+        Me.Radio_P07_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_03_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P07_03_Si.Name = "Radio_P07_03_Si"
+        Me.Radio_P07_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_03_Si.TabIndex = 0
+        Me.Radio_P07_03_Si.TabStop = True
+        Me.Radio_P07_03_Si.Tag = "1"
+        Me.Radio_P07_03_Si.Text = "Si"
         '
-        'Quavirix_P07_03_No
+        'Radio_P07_03_No
         '
-        Me.Quavirix_P07_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_03_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P07_03_No.Name = "Quavirix_P07_03_No"
-        Me.Quavirix_P07_03_No.sAdvertencia = "Control_advertencia_P07_03"
-        Me.Quavirix_P07_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_03_No.TabIndex = 1
-        Me.Quavirix_P07_03_No.Tag = "2"
-        Me.Quavirix_P07_03_No.Text = "No"
+        Me.Radio_P07_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_03_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P07_03_No.Name = "Radio_P07_03_No"
+        Me.Radio_P07_03_No.sAdvertencia = "Control_advertencia_P07_03"
+        Me.Radio_P07_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_03_No.TabIndex = 1
+        Me.Radio_P07_03_No.Tag = "2"
+        Me.Radio_P07_03_No.Text = "No"
         '
         'Control_advertencia_P07_03
         '
@@ -217,8 +217,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb25.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb25.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb25.Controls.Add(Me.Quavirix_P07_01_Si)
-        Me.Groupb25.Controls.Add(Me.Quavirix_P07_01_No)
+        Me.Groupb25.Controls.Add(Me.Radio_P07_01_Si)
+        Me.Groupb25.Controls.Add(Me.Radio_P07_01_No)
         Me.Groupb25.Controls.Add(Me.Control_advertencia_P07_01)
         Me.Groupb25.Controls.Add(Me.Label18)
         Me.Groupb25.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -229,34 +229,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb25.TabStop = False
         Me.Groupb25.Text = Nothing
         '
-        'Quavirix_P07_01_Si
+        'Radio_P07_01_Si
         '
-        Me.Quavirix_P07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si.Checked = True
-        Me.Quavirix_P07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P07_01_Si.Name = "Quavirix_P07_01_Si"
-        Me.Quavirix_P07_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si.TabIndex = 0
-        Me.Quavirix_P07_01_Si.TabStop = True
-        Me.Quavirix_P07_01_Si.Tag = "1"
-        Me.Quavirix_P07_01_Si.Text = "Si"
+        Me.Radio_P07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si.Checked = True
+        Me.Radio_P07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P07_01_Si.Name = "Radio_P07_01_Si"
+        Me.Radio_P07_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si.TabIndex = 0
+        Me.Radio_P07_01_Si.TabStop = True
+        Me.Radio_P07_01_Si.Tag = "1"
+        Me.Radio_P07_01_Si.Text = "Si"
         '
-        'Quavirix_P07_01_No
+        'Radio_P07_01_No
         '
-        Me.Quavirix_P07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_No.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P07_01_No.Name = "Quavirix_P07_01_No"
-        Me.Quavirix_P07_01_No.sAdvertencia = "Control_advertencia_P07_01"
-        Me.Quavirix_P07_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_No.TabIndex = 1
-        Me.Quavirix_P07_01_No.Tag = "2"
-        Me.Quavirix_P07_01_No.Text = "No"
+        Me.Radio_P07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_No.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P07_01_No.Name = "Radio_P07_01_No"
+        Me.Radio_P07_01_No.sAdvertencia = "Control_advertencia_P07_01"
+        Me.Radio_P07_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_No.TabIndex = 1
+        Me.Radio_P07_01_No.Tag = "2"
+        Me.Radio_P07_01_No.Text = "No"
         '
         'Control_advertencia_P07_01
         '
@@ -303,8 +303,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb26.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb26.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb26.Controls.Add(Me.Control_informacion_P07_01)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P07_02_Si)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P07_02_No)
+        Me.Groupb26.Controls.Add(Me.Radio_P07_02_Si)
+        Me.Groupb26.Controls.Add(Me.Radio_P07_02_No)
         Me.Groupb26.Controls.Add(Me.Control_advertencia_P07_02)
         Me.Groupb26.Controls.Add(Me.Label22)
         Me.Groupb26.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -325,34 +325,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P07_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P07_01.TabIndex = 75
         '
-        'Quavirix_P07_02_Si
+        'Radio_P07_02_Si
         '
-        Me.Quavirix_P07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_02_Si.Checked = True
-        Me.Quavirix_P07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_02_Si.Location = New System.Drawing.Point(16, 156)
-        Me.Quavirix_P07_02_Si.Name = "Quavirix_P07_02_Si"
-        Me.Quavirix_P07_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_02_Si.TabIndex = 0
-        Me.Quavirix_P07_02_Si.TabStop = True
-        Me.Quavirix_P07_02_Si.Tag = "1"
-        Me.Quavirix_P07_02_Si.Text = "Si"
+        Me.Radio_P07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_02_Si.Checked = True
+        Me.Radio_P07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_02_Si.Location = New System.Drawing.Point(16, 156)
+        Me.Radio_P07_02_Si.Name = "Radio_P07_02_Si"
+        Me.Radio_P07_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_02_Si.TabIndex = 0
+        Me.Radio_P07_02_Si.TabStop = True
+        Me.Radio_P07_02_Si.Tag = "1"
+        Me.Radio_P07_02_Si.Text = "Si"
         '
-        'Quavirix_P07_02_No
+        'Radio_P07_02_No
         '
-        Me.Quavirix_P07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_02_No.Location = New System.Drawing.Point(16, 172)
-        Me.Quavirix_P07_02_No.Name = "Quavirix_P07_02_No"
-        Me.Quavirix_P07_02_No.sAdvertencia = "Control_advertencia_P07_02"
-        Me.Quavirix_P07_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_02_No.TabIndex = 1
-        Me.Quavirix_P07_02_No.Tag = "2"
-        Me.Quavirix_P07_02_No.Text = "No"
+        Me.Radio_P07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_02_No.Location = New System.Drawing.Point(16, 172)
+        Me.Radio_P07_02_No.Name = "Radio_P07_02_No"
+        Me.Radio_P07_02_No.sAdvertencia = "Control_advertencia_P07_02"
+        Me.Radio_P07_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_02_No.TabIndex = 1
+        Me.Radio_P07_02_No.Tag = "2"
+        Me.Radio_P07_02_No.Text = "No"
         '
         'Control_advertencia_P07_02
         '
@@ -468,8 +468,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb34.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb34.Controls.Add(Me.Control_informacion_P08_01)
         Me.Groupb34.Controls.Add(Me.Control_advertencia_P08_02)
-        Me.Groupb34.Controls.Add(Me.Quavirix_P08_02_Si)
-        Me.Groupb34.Controls.Add(Me.Quavirix_P08_02_No)
+        Me.Groupb34.Controls.Add(Me.Radio_P08_02_Si)
+        Me.Groupb34.Controls.Add(Me.Radio_P08_02_No)
         Me.Groupb34.Controls.Add(Me.Label26)
         Me.Groupb34.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb34.Location = New System.Drawing.Point(-1, -8)
@@ -501,35 +501,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P08_02.TabIndex = 76
         Me.Control_advertencia_P08_02.Visible = False
         '
-        'Quavirix_P08_02_Si
+        'Radio_P08_02_Si
         '
-        Me.Quavirix_P08_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_Si.Checked = True
-        Me.Quavirix_P08_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_Si.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P08_02_Si.Name = "Quavirix_P08_02_Si"
-        Me.Quavirix_P08_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_Si.sPanel = "TPanel_P08_02_01"
-        Me.Quavirix_P08_02_Si.TabIndex = 0
-        Me.Quavirix_P08_02_Si.TabStop = True
-        Me.Quavirix_P08_02_Si.Tag = "1"
-        Me.Quavirix_P08_02_Si.Text = "Si"
+        Me.Radio_P08_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_Si.Checked = True
+        Me.Radio_P08_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_Si.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P08_02_Si.Name = "Radio_P08_02_Si"
+        Me.Radio_P08_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_Si.sPanel = "TPanel_P08_02_01"
+        Me.Radio_P08_02_Si.TabIndex = 0
+        Me.Radio_P08_02_Si.TabStop = True
+        Me.Radio_P08_02_Si.Tag = "1"
+        Me.Radio_P08_02_Si.Text = "Si"
         '
-        'Quavirix_P08_02_No
+        'Radio_P08_02_No
         '
-        Me.Quavirix_P08_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_No.Location = New System.Drawing.Point(16, 166)
-        Me.Quavirix_P08_02_No.Name = "Quavirix_P08_02_No"
-        Me.Quavirix_P08_02_No.sAdvertencia = "Control_advertencia_P08_02"
-        Me.Quavirix_P08_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_No.TabIndex = 1
-        Me.Quavirix_P08_02_No.Tag = "2"
-        Me.Quavirix_P08_02_No.Text = "No"
+        Me.Radio_P08_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_No.Location = New System.Drawing.Point(16, 166)
+        Me.Radio_P08_02_No.Name = "Radio_P08_02_No"
+        Me.Radio_P08_02_No.sAdvertencia = "Control_advertencia_P08_02"
+        Me.Radio_P08_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_No.TabIndex = 1
+        Me.Radio_P08_02_No.Tag = "2"
+        Me.Radio_P08_02_No.Text = "No"
         '
         'Label26
         '
@@ -567,8 +567,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb30.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb30.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb30.Controls.Add(Me.TPanel_P08_02_01_01)
-        Me.Groupb30.Controls.Add(Me.Quavirix_P08_02_Si_01_Si)
-        Me.Groupb30.Controls.Add(Me.Quavirix_P08_02_Si_01_No)
+        Me.Groupb30.Controls.Add(Me.Radio_P08_02_Si_01_Si)
+        Me.Groupb30.Controls.Add(Me.Radio_P08_02_Si_01_No)
         Me.Groupb30.Controls.Add(Me.Label25)
         Me.Groupb30.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb30.Location = New System.Drawing.Point(-1, -8)
@@ -604,8 +604,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb31.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb31.Controls.Add(Me.Control_advertencia_P08_03)
         Me.Groupb31.Controls.Add(Me.Label24)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P08_02_Si_01_Si_01_Si)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P08_02_Si_01_Si_01_No)
+        Me.Groupb31.Controls.Add(Me.Radio_P08_02_Si_01_Si_01_Si)
+        Me.Groupb31.Controls.Add(Me.Radio_P08_02_Si_01_Si_01_No)
         Me.Groupb31.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb31.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb31.Name = "Groupb31"
@@ -637,63 +637,63 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             " conexión con el conducto sólo cuando esté funcionando o de cualquier otro sistem" & _
             "a antirrevoco?"
         '
-        'Quavirix_P08_02_Si_01_Si_01_Si
+        'Radio_P08_02_Si_01_Si_01_Si
         '
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.Name = "Quavirix_P08_02_Si_01_Si_01_Si"
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P08_02_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P08_02_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P08_02_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P08_02_Si_01_Si_01_Si.Name = "Radio_P08_02_Si_01_Si_01_Si"
+        Me.Radio_P08_02_Si_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_Si_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P08_02_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P08_02_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P08_02_Si_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P08_02_Si_01_Si_01_No
+        'Radio_P08_02_Si_01_Si_01_No
         '
-        Me.Quavirix_P08_02_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P08_02_Si_01_Si_01_No.Name = "Quavirix_P08_02_Si_01_Si_01_No"
-        Me.Quavirix_P08_02_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P08_03"
-        Me.Quavirix_P08_02_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_Si_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P08_02_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P08_02_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P08_02_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P08_02_Si_01_Si_01_No.Name = "Radio_P08_02_Si_01_Si_01_No"
+        Me.Radio_P08_02_Si_01_Si_01_No.sAdvertencia = "Control_advertencia_P08_03"
+        Me.Radio_P08_02_Si_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_Si_01_Si_01_No.TabIndex = 1
+        Me.Radio_P08_02_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P08_02_Si_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P08_02_Si_01_Si
+        'Radio_P08_02_Si_01_Si
         '
-        Me.Quavirix_P08_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P08_02_Si_01_Si.Name = "Quavirix_P08_02_Si_01_Si"
-        Me.Quavirix_P08_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_Si_01_Si.sPanel = "TPanel_P08_02_01_01"
-        Me.Quavirix_P08_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P08_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P08_02_Si_01_Si.Text = "Si"
+        Me.Radio_P08_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P08_02_Si_01_Si.Name = "Radio_P08_02_Si_01_Si"
+        Me.Radio_P08_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_Si_01_Si.sPanel = "TPanel_P08_02_01_01"
+        Me.Radio_P08_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P08_02_Si_01_Si.Tag = "1"
+        Me.Radio_P08_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P08_02_Si_01_No
+        'Radio_P08_02_Si_01_No
         '
-        Me.Quavirix_P08_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_Si_01_No.Checked = True
-        Me.Quavirix_P08_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_Si_01_No.Location = New System.Drawing.Point(16, 166)
-        Me.Quavirix_P08_02_Si_01_No.Name = "Quavirix_P08_02_Si_01_No"
-        Me.Quavirix_P08_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P08_02_Si_01_No.TabStop = True
-        Me.Quavirix_P08_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P08_02_Si_01_No.Text = "No"
+        Me.Radio_P08_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_Si_01_No.Checked = True
+        Me.Radio_P08_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_Si_01_No.Location = New System.Drawing.Point(16, 166)
+        Me.Radio_P08_02_Si_01_No.Name = "Radio_P08_02_Si_01_No"
+        Me.Radio_P08_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_02_Si_01_No.TabIndex = 1
+        Me.Radio_P08_02_Si_01_No.TabStop = True
+        Me.Radio_P08_02_Si_01_No.Tag = "2"
+        Me.Radio_P08_02_Si_01_No.Text = "No"
         '
         'Label25
         '
@@ -727,8 +727,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb35.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb35.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb35.Controls.Add(Me.Quavirix_P08_01_Si)
-        Me.Groupb35.Controls.Add(Me.Quavirix_P08_01_No)
+        Me.Groupb35.Controls.Add(Me.Radio_P08_01_Si)
+        Me.Groupb35.Controls.Add(Me.Radio_P08_01_No)
         Me.Groupb35.Controls.Add(Me.Control_advertencia_P08_01)
         Me.Groupb35.Controls.Add(Me.Label29)
         Me.Groupb35.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -8,29 +8,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub InitializeComponentPart7()
         Me.Groupb35.TabStop = False
         Me.Groupb35.Text = Nothing
-        Me.Quavirix_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si.Checked = True
-        Me.Quavirix_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si.Location = New System.Drawing.Point(16, 180)
-        Me.Quavirix_P08_01_Si.Name = "Quavirix_P08_01_Si"
-        Me.Quavirix_P08_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si.TabStop = True
-        Me.Quavirix_P08_01_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si.Text = "Si"
-        Me.Quavirix_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_No.Location = New System.Drawing.Point(16, 196)
-        Me.Quavirix_P08_01_No.Name = "Quavirix_P08_01_No"
-        Me.Quavirix_P08_01_No.sAdvertencia = "Control_advertencia_P08_01"
-        Me.Quavirix_P08_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_No.TabIndex = 1
-        Me.Quavirix_P08_01_No.Tag = "2"
-        Me.Quavirix_P08_01_No.Text = "No"
+        Me.Radio_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si.Checked = True
+        Me.Radio_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si.Location = New System.Drawing.Point(16, 180)
+        Me.Radio_P08_01_Si.Name = "Radio_P08_01_Si"
+        Me.Radio_P08_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si.TabIndex = 0
+        Me.Radio_P08_01_Si.TabStop = True
+        Me.Radio_P08_01_Si.Tag = "1"
+        Me.Radio_P08_01_Si.Text = "Si"
+        Me.Radio_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_No.Location = New System.Drawing.Point(16, 196)
+        Me.Radio_P08_01_No.Name = "Radio_P08_01_No"
+        Me.Radio_P08_01_No.sAdvertencia = "Control_advertencia_P08_01"
+        Me.Radio_P08_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_No.TabIndex = 1
+        Me.Radio_P08_01_No.Tag = "2"
+        Me.Radio_P08_01_No.Text = "No"
         Me.Control_advertencia_P08_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P08_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P08_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -89,8 +89,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb49.Text = "Almacenes de residuos (artículo 3.1.2)"
         Me.Groupb40.BackColor = System.Drawing.Color.White
         Me.Groupb40.BorderColor = System.Drawing.Color.Black
-        Me.Groupb40.Controls.Add(Me.Quavirix_P09_01_Si)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P09_01_No)
+        Me.Groupb40.Controls.Add(Me.Radio_P09_01_Si)
+        Me.Groupb40.Controls.Add(Me.Radio_P09_01_No)
         Me.Groupb40.Controls.Add(Me.Label35)
         Me.Groupb40.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb40.Location = New System.Drawing.Point(4, 20)
@@ -99,28 +99,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb40.TabIndex = 166
         Me.Groupb40.TabStop = False
         Me.Groupb40.Text = Nothing
-        Me.Quavirix_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_Si.Location = New System.Drawing.Point(16, 54)
-        Me.Quavirix_P09_01_Si.Name = "Quavirix_P09_01_Si"
-        Me.Quavirix_P09_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_01_Si.TabIndex = 0
-        Me.Quavirix_P09_01_Si.Tag = "1"
-        Me.Quavirix_P09_01_Si.Text = "Si"
-        Me.Quavirix_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_No.Checked = True
-        Me.Quavirix_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_No.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P09_01_No.Name = "Quavirix_P09_01_No"
-        Me.Quavirix_P09_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_01_No.TabIndex = 1
-        Me.Quavirix_P09_01_No.TabStop = True
-        Me.Quavirix_P09_01_No.Tag = "2"
-        Me.Quavirix_P09_01_No.Text = "No"
+        Me.Radio_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_Si.Location = New System.Drawing.Point(16, 54)
+        Me.Radio_P09_01_Si.Name = "Radio_P09_01_Si"
+        Me.Radio_P09_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_01_Si.TabIndex = 0
+        Me.Radio_P09_01_Si.Tag = "1"
+        Me.Radio_P09_01_Si.Text = "Si"
+        Me.Radio_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_No.Checked = True
+        Me.Radio_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_No.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P09_01_No.Name = "Radio_P09_01_No"
+        Me.Radio_P09_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_01_No.TabIndex = 1
+        Me.Radio_P09_01_No.TabStop = True
+        Me.Radio_P09_01_No.Tag = "2"
+        Me.Radio_P09_01_No.Text = "No"
         Me.Label35.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label35.Location = New System.Drawing.Point(8, 12)
         Me.Label35.Name = "Label35"
@@ -281,8 +281,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.TPanel_P10_01_01.Visible = False
         Me.Groupb42.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb42.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb42.Controls.Add(Me.Quavirix_P10_01_Si_01_Si)
-        Me.Groupb42.Controls.Add(Me.Quavirix_P10_01_Si_01_No)
+        Me.Groupb42.Controls.Add(Me.Radio_P10_01_Si_01_Si)
+        Me.Groupb42.Controls.Add(Me.Radio_P10_01_Si_01_No)
         Me.Groupb42.Controls.Add(Me.Control_advertencia_P10_01)
         Me.Groupb42.Controls.Add(Me.Label37)
         Me.Groupb42.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -292,29 +292,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb42.TabIndex = 166
         Me.Groupb42.TabStop = False
         Me.Groupb42.Text = Nothing
-        Me.Quavirix_P10_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_Si_01_Si.Checked = True
-        Me.Quavirix_P10_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P10_01_Si_01_Si.Name = "Quavirix_P10_01_Si_01_Si"
-        Me.Quavirix_P10_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P10_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P10_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P10_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P10_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P10_01_Si_01_No.Name = "Quavirix_P10_01_Si_01_No"
-        Me.Quavirix_P10_01_Si_01_No.sAdvertencia = "Control_advertencia_P10_01"
-        Me.Quavirix_P10_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P10_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P10_01_Si_01_No.Text = "No"
+        Me.Radio_P10_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_Si_01_Si.Checked = True
+        Me.Radio_P10_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P10_01_Si_01_Si.Name = "Radio_P10_01_Si_01_Si"
+        Me.Radio_P10_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P10_01_Si_01_Si.TabStop = True
+        Me.Radio_P10_01_Si_01_Si.Tag = "1"
+        Me.Radio_P10_01_Si_01_Si.Text = "Si"
+        Me.Radio_P10_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P10_01_Si_01_No.Name = "Radio_P10_01_Si_01_No"
+        Me.Radio_P10_01_Si_01_No.sAdvertencia = "Control_advertencia_P10_01"
+        Me.Radio_P10_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_Si_01_No.TabIndex = 1
+        Me.Radio_P10_01_Si_01_No.Tag = "2"
+        Me.Radio_P10_01_Si_01_No.Text = "No"
         Me.Control_advertencia_P10_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -350,8 +350,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.TPanel_P10_02_01.Visible = False
         Me.Groupb43.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb43.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb43.Controls.Add(Me.Quavirix_P10_02_Si_01_Si)
-        Me.Groupb43.Controls.Add(Me.Quavirix_P10_02_Si_01_No)
+        Me.Groupb43.Controls.Add(Me.Radio_P10_02_Si_01_Si)
+        Me.Groupb43.Controls.Add(Me.Radio_P10_02_Si_01_No)
         Me.Groupb43.Controls.Add(Me.Control_advertencia_P10_02)
         Me.Groupb43.Controls.Add(Me.Label38)
         Me.Groupb43.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -361,29 +361,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb43.TabIndex = 166
         Me.Groupb43.TabStop = False
         Me.Groupb43.Text = Nothing
-        Me.Quavirix_P10_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si_01_Si.Checked = True
-        Me.Quavirix_P10_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P10_02_Si_01_Si.Name = "Quavirix_P10_02_Si_01_Si"
-        Me.Quavirix_P10_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P10_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P10_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P10_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P10_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P10_02_Si_01_No.Name = "Quavirix_P10_02_Si_01_No"
-        Me.Quavirix_P10_02_Si_01_No.sAdvertencia = "Control_advertencia_P10_02"
-        Me.Quavirix_P10_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P10_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P10_02_Si_01_No.Text = "No"
+        Me.Radio_P10_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si_01_Si.Checked = True
+        Me.Radio_P10_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P10_02_Si_01_Si.Name = "Radio_P10_02_Si_01_Si"
+        Me.Radio_P10_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P10_02_Si_01_Si.TabStop = True
+        Me.Radio_P10_02_Si_01_Si.Tag = "1"
+        Me.Radio_P10_02_Si_01_Si.Text = "Si"
+        Me.Radio_P10_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P10_02_Si_01_No.Name = "Radio_P10_02_Si_01_No"
+        Me.Radio_P10_02_Si_01_No.sAdvertencia = "Control_advertencia_P10_02"
+        Me.Radio_P10_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si_01_No.TabIndex = 1
+        Me.Radio_P10_02_Si_01_No.Tag = "2"
+        Me.Radio_P10_02_Si_01_No.Text = "No"
         Me.Control_advertencia_P10_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P10_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -419,8 +419,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb44.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb44.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb44.Controls.Add(Me.Control_informacion_P10_01)
-        Me.Groupb44.Controls.Add(Me.Quavirix_P10_01_Si)
-        Me.Groupb44.Controls.Add(Me.Quavirix_P10_01_No)
+        Me.Groupb44.Controls.Add(Me.Radio_P10_01_Si)
+        Me.Groupb44.Controls.Add(Me.Radio_P10_01_No)
         Me.Groupb44.Controls.Add(Me.Label39)
         Me.Groupb44.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb44.Location = New System.Drawing.Point(-1, -8)
@@ -436,29 +436,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P10_01.Name = "Control_informacion_P10_01"
         Me.Control_informacion_P10_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P10_01.TabIndex = 74
-        Me.Quavirix_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P10_01_Si.Name = "Quavirix_P10_01_Si"
-        Me.Quavirix_P10_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_Si.sPanel = "TPanel_P10_01_01"
-        Me.Quavirix_P10_01_Si.TabIndex = 0
-        Me.Quavirix_P10_01_Si.Tag = "1"
-        Me.Quavirix_P10_01_Si.Text = "Si"
-        Me.Quavirix_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_No.Checked = True
-        Me.Quavirix_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P10_01_No.Name = "Quavirix_P10_01_No"
-        Me.Quavirix_P10_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_No.TabIndex = 1
-        Me.Quavirix_P10_01_No.TabStop = True
-        Me.Quavirix_P10_01_No.Tag = "2"
-        Me.Quavirix_P10_01_No.Text = "No"
+        Me.Radio_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P10_01_Si.Name = "Radio_P10_01_Si"
+        Me.Radio_P10_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_Si.sPanel = "TPanel_P10_01_01"
+        Me.Radio_P10_01_Si.TabIndex = 0
+        Me.Radio_P10_01_Si.Tag = "1"
+        Me.Radio_P10_01_Si.Text = "Si"
+        Me.Radio_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_No.Checked = True
+        Me.Radio_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P10_01_No.Name = "Radio_P10_01_No"
+        Me.Radio_P10_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_No.TabIndex = 1
+        Me.Radio_P10_01_No.TabStop = True
+        Me.Radio_P10_01_No.Tag = "2"
+        Me.Radio_P10_01_No.Text = "No"
         Me.Label39.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label39.Location = New System.Drawing.Point(8, 12)
         Me.Label39.Name = "Label39"
@@ -483,8 +483,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb45.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb45.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb45.Controls.Add(Me.Control_informacion_P10_02)
-        Me.Groupb45.Controls.Add(Me.Quavirix_P10_02_Si)
-        Me.Groupb45.Controls.Add(Me.Quavirix_P10_02_No)
+        Me.Groupb45.Controls.Add(Me.Radio_P10_02_Si)
+        Me.Groupb45.Controls.Add(Me.Radio_P10_02_No)
         Me.Groupb45.Controls.Add(Me.Label40)
         Me.Groupb45.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb45.Location = New System.Drawing.Point(-1, -8)
@@ -500,29 +500,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P10_02.Name = "Control_informacion_P10_02"
         Me.Control_informacion_P10_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P10_02.TabIndex = 74
-        Me.Quavirix_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P10_02_Si.Name = "Quavirix_P10_02_Si"
-        Me.Quavirix_P10_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si.sPanel = "TPanel_P10_02_01"
-        Me.Quavirix_P10_02_Si.TabIndex = 0
-        Me.Quavirix_P10_02_Si.Tag = "1"
-        Me.Quavirix_P10_02_Si.Text = "Si"
-        Me.Quavirix_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_No.Checked = True
-        Me.Quavirix_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P10_02_No.Name = "Quavirix_P10_02_No"
-        Me.Quavirix_P10_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_No.TabIndex = 1
-        Me.Quavirix_P10_02_No.TabStop = True
-        Me.Quavirix_P10_02_No.Tag = "2"
-        Me.Quavirix_P10_02_No.Text = "No"
+        Me.Radio_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P10_02_Si.Name = "Radio_P10_02_Si"
+        Me.Radio_P10_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si.sPanel = "TPanel_P10_02_01"
+        Me.Radio_P10_02_Si.TabIndex = 0
+        Me.Radio_P10_02_Si.Tag = "1"
+        Me.Radio_P10_02_Si.Text = "Si"
+        Me.Radio_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_No.Checked = True
+        Me.Radio_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P10_02_No.Name = "Radio_P10_02_No"
+        Me.Radio_P10_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_No.TabIndex = 1
+        Me.Radio_P10_02_No.TabStop = True
+        Me.Radio_P10_02_No.Tag = "2"
+        Me.Radio_P10_02_No.Text = "No"
         Me.Label40.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label40.Location = New System.Drawing.Point(8, 12)
         Me.Label40.Name = "Label40"

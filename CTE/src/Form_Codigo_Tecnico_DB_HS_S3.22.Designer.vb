@@ -6,25 +6,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart9()
-        Me.Quavirix_P12_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P12_01_Si_01_Si.Name = "Quavirix_P12_01_Si_01_Si"
-        Me.Quavirix_P12_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P12_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P12_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P12_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P12_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P12_01_Si_01_No.Name = "Quavirix_P12_01_Si_01_No"
-        Me.Quavirix_P12_01_Si_01_No.sAdvertencia = "Control_advertencia_P12_01"
-        Me.Quavirix_P12_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P12_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P12_01_Si_01_No.Text = "No"
+        Me.Radio_P12_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P12_01_Si_01_Si.Name = "Radio_P12_01_Si_01_Si"
+        Me.Radio_P12_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P12_01_Si_01_Si.TabStop = True
+        Me.Radio_P12_01_Si_01_Si.Tag = "1"
+        Me.Radio_P12_01_Si_01_Si.Text = "Si"
+        Me.Radio_P12_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P12_01_Si_01_No.Name = "Radio_P12_01_Si_01_No"
+        Me.Radio_P12_01_Si_01_No.sAdvertencia = "Control_advertencia_P12_01"
+        Me.Radio_P12_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_Si_01_No.TabIndex = 1
+        Me.Radio_P12_01_Si_01_No.Tag = "2"
+        Me.Radio_P12_01_Si_01_No.Text = "No"
         Me.Control_advertencia_P12_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P12_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P12_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -60,8 +60,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb60.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb60.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb60.Controls.Add(Me.Control_informacion_P12_01)
-        Me.Groupb60.Controls.Add(Me.Quavirix_P12_01_Si)
-        Me.Groupb60.Controls.Add(Me.Quavirix_P12_01_No)
+        Me.Groupb60.Controls.Add(Me.Radio_P12_01_Si)
+        Me.Groupb60.Controls.Add(Me.Radio_P12_01_No)
         Me.Groupb60.Controls.Add(Me.Label55)
         Me.Groupb60.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb60.Location = New System.Drawing.Point(-1, -8)
@@ -77,28 +77,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P12_01.Name = "Control_informacion_P12_01"
         Me.Control_informacion_P12_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P12_01.TabIndex = 74
-        Me.Quavirix_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P12_01_Si.Name = "Quavirix_P12_01_Si"
-        Me.Quavirix_P12_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_Si.TabIndex = 0
-        Me.Quavirix_P12_01_Si.Tag = "1"
-        Me.Quavirix_P12_01_Si.Text = "Si"
-        Me.Quavirix_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_No.Checked = True
-        Me.Quavirix_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P12_01_No.Name = "Quavirix_P12_01_No"
-        Me.Quavirix_P12_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_No.TabIndex = 1
-        Me.Quavirix_P12_01_No.TabStop = True
-        Me.Quavirix_P12_01_No.Tag = "2"
-        Me.Quavirix_P12_01_No.Text = "No"
+        Me.Radio_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P12_01_Si.Name = "Radio_P12_01_Si"
+        Me.Radio_P12_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_Si.TabIndex = 0
+        Me.Radio_P12_01_Si.Tag = "1"
+        Me.Radio_P12_01_Si.Text = "Si"
+        Me.Radio_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_No.Checked = True
+        Me.Radio_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P12_01_No.Name = "Radio_P12_01_No"
+        Me.Radio_P12_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_No.TabIndex = 1
+        Me.Radio_P12_01_No.TabStop = True
+        Me.Radio_P12_01_No.Tag = "2"
+        Me.Radio_P12_01_No.Text = "No"
         Me.Label55.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label55.Location = New System.Drawing.Point(8, 12)
         Me.Label55.Name = "Label55"
@@ -165,8 +165,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb59.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb59.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb59.Controls.Add(Me.Control_informacion_P14_03)
-        Me.Groupb59.Controls.Add(Me.Quavirix_P14_01_Si_02_Si)
-        Me.Groupb59.Controls.Add(Me.Quavirix_P14_01_Si_02_No)
+        Me.Groupb59.Controls.Add(Me.Radio_P14_01_Si_02_Si)
+        Me.Groupb59.Controls.Add(Me.Radio_P14_01_Si_02_No)
         Me.Groupb59.Controls.Add(Me.Control_advertencia_P14_02)
         Me.Groupb59.Controls.Add(Me.Label52)
         Me.Groupb59.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -183,29 +183,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P14_03.Name = "Control_informacion_P14_03"
         Me.Control_informacion_P14_03.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P14_03.TabIndex = 75
-        Me.Quavirix_P14_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P14_01_Si_02_Si.Name = "Quavirix_P14_01_Si_02_Si"
-        Me.Quavirix_P14_01_Si_02_Si.sAdvertencia = "Control_advertencia_P14_02"
-        Me.Quavirix_P14_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_02_Si.Text = "Si"
-        Me.Quavirix_P14_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_02_No.Checked = True
-        Me.Quavirix_P14_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P14_01_Si_02_No.Name = "Quavirix_P14_01_Si_02_No"
-        Me.Quavirix_P14_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P14_01_Si_02_No.TabStop = True
-        Me.Quavirix_P14_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_02_No.Text = "No"
+        Me.Radio_P14_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P14_01_Si_02_Si.Name = "Radio_P14_01_Si_02_Si"
+        Me.Radio_P14_01_Si_02_Si.sAdvertencia = "Control_advertencia_P14_02"
+        Me.Radio_P14_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P14_01_Si_02_Si.Tag = "1"
+        Me.Radio_P14_01_Si_02_Si.Text = "Si"
+        Me.Radio_P14_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_02_No.Checked = True
+        Me.Radio_P14_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P14_01_Si_02_No.Name = "Radio_P14_01_Si_02_No"
+        Me.Radio_P14_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_02_No.TabIndex = 1
+        Me.Radio_P14_01_Si_02_No.TabStop = True
+        Me.Radio_P14_01_Si_02_No.Tag = "2"
+        Me.Radio_P14_01_Si_02_No.Text = "No"
         Me.Control_advertencia_P14_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P14_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P14_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -242,8 +242,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb61.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb61.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb61.Controls.Add(Me.Control_informacion_P14_02)
-        Me.Groupb61.Controls.Add(Me.Quavirix_P14_01_Si_01_Si)
-        Me.Groupb61.Controls.Add(Me.Quavirix_P14_01_Si_01_No)
+        Me.Groupb61.Controls.Add(Me.Radio_P14_01_Si_01_Si)
+        Me.Groupb61.Controls.Add(Me.Radio_P14_01_Si_01_No)
         Me.Groupb61.Controls.Add(Me.Label54)
         Me.Groupb61.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb61.Location = New System.Drawing.Point(-1, -8)
@@ -259,29 +259,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P14_02.Name = "Control_informacion_P14_02"
         Me.Control_informacion_P14_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P14_02.TabIndex = 74
-        Me.Quavirix_P14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P14_01_Si_01_Si.Name = "Quavirix_P14_01_Si_01_Si"
-        Me.Quavirix_P14_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P14_01_Si_01_No.Name = "Quavirix_P14_01_Si_01_No"
-        Me.Quavirix_P14_01_Si_01_No.sAdvertencia = "Control_advertencia_P14_01"
-        Me.Quavirix_P14_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_No.Text = "No"
+        Me.Radio_P14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si.Checked = True
+        Me.Radio_P14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P14_01_Si_01_Si.Name = "Radio_P14_01_Si_01_Si"
+        Me.Radio_P14_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si_01_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P14_01_Si_01_No.Name = "Radio_P14_01_Si_01_No"
+        Me.Radio_P14_01_Si_01_No.sAdvertencia = "Control_advertencia_P14_01"
+        Me.Radio_P14_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si_01_No.TabIndex = 1
+        Me.Radio_P14_01_Si_01_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_No.Text = "No"
         Me.Label54.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label54.Location = New System.Drawing.Point(8, 12)
         Me.Label54.Name = "Label54"
@@ -307,8 +307,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb62.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb62.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb62.Controls.Add(Me.Control_informacion_P14_01)
-        Me.Groupb62.Controls.Add(Me.Quavirix_P14_01_Si)
-        Me.Groupb62.Controls.Add(Me.Quavirix_P14_01_No)
+        Me.Groupb62.Controls.Add(Me.Radio_P14_01_Si)
+        Me.Groupb62.Controls.Add(Me.Radio_P14_01_No)
         Me.Groupb62.Controls.Add(Me.Label56)
         Me.Groupb62.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb62.Location = New System.Drawing.Point(-1, -8)
@@ -324,28 +324,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P14_01.Name = "Control_informacion_P14_01"
         Me.Control_informacion_P14_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P14_01.TabIndex = 74
-        Me.Quavirix_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P14_01_Si.Name = "Quavirix_P14_01_Si"
-        Me.Quavirix_P14_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si.Text = "Si"
-        Me.Quavirix_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_No.Checked = True
-        Me.Quavirix_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P14_01_No.Name = "Quavirix_P14_01_No"
-        Me.Quavirix_P14_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_No.TabStop = True
-        Me.Quavirix_P14_01_No.Tag = "2"
-        Me.Quavirix_P14_01_No.Text = "No"
+        Me.Radio_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P14_01_Si.Name = "Radio_P14_01_Si"
+        Me.Radio_P14_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si.Text = "Si"
+        Me.Radio_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_No.Checked = True
+        Me.Radio_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P14_01_No.Name = "Radio_P14_01_No"
+        Me.Radio_P14_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_No.TabIndex = 1
+        Me.Radio_P14_01_No.TabStop = True
+        Me.Radio_P14_01_No.Tag = "2"
+        Me.Radio_P14_01_No.Text = "No"
         Me.Label56.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label56.Location = New System.Drawing.Point(8, 12)
         Me.Label56.Name = "Label56"
@@ -415,8 +415,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb65.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb65.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb65.Controls.Add(Me.Control_informacion_P13_04)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P13_02_Si_03_Si)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P13_02_Si_03_No)
+        Me.Groupb65.Controls.Add(Me.Radio_P13_02_Si_03_Si)
+        Me.Groupb65.Controls.Add(Me.Radio_P13_02_Si_03_No)
         Me.Groupb65.Controls.Add(Me.Control_advertencia_P13_04)
         Me.Groupb65.Controls.Add(Me.Label58)
         Me.Groupb65.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -433,29 +433,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P13_04.Name = "Control_informacion_P13_04"
         Me.Control_informacion_P13_04.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P13_04.TabIndex = 75
-        Me.Quavirix_P13_02_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_03_Si.Checked = True
-        Me.Quavirix_P13_02_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_03_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P13_02_Si_03_Si.Name = "Quavirix_P13_02_Si_03_Si"
-        Me.Quavirix_P13_02_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_03_Si.TabIndex = 0
-        Me.Quavirix_P13_02_Si_03_Si.TabStop = True
-        Me.Quavirix_P13_02_Si_03_Si.Tag = "1"
-        Me.Quavirix_P13_02_Si_03_Si.Text = "Si"
-        Me.Quavirix_P13_02_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_03_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P13_02_Si_03_No.Name = "Quavirix_P13_02_Si_03_No"
-        Me.Quavirix_P13_02_Si_03_No.sAdvertencia = "Control_advertencia_P13_04"
-        Me.Quavirix_P13_02_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_03_No.TabIndex = 1
-        Me.Quavirix_P13_02_Si_03_No.Tag = "2"
-        Me.Quavirix_P13_02_Si_03_No.Text = "No"
+        Me.Radio_P13_02_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_03_Si.Checked = True
+        Me.Radio_P13_02_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_03_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P13_02_Si_03_Si.Name = "Radio_P13_02_Si_03_Si"
+        Me.Radio_P13_02_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_03_Si.TabIndex = 0
+        Me.Radio_P13_02_Si_03_Si.TabStop = True
+        Me.Radio_P13_02_Si_03_Si.Tag = "1"
+        Me.Radio_P13_02_Si_03_Si.Text = "Si"
+        Me.Radio_P13_02_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_03_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P13_02_Si_03_No.Name = "Radio_P13_02_Si_03_No"
+        Me.Radio_P13_02_Si_03_No.sAdvertencia = "Control_advertencia_P13_04"
+        Me.Radio_P13_02_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_03_No.TabIndex = 1
+        Me.Radio_P13_02_Si_03_No.Tag = "2"
+        Me.Radio_P13_02_Si_03_No.Text = "No"
         Me.Control_advertencia_P13_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_04.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_04.Cursor = System.Windows.Forms.Cursors.Hand
@@ -490,8 +490,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb66.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb66.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb66.Controls.Add(Me.Control_informacion_P13_03)
-        Me.Groupb66.Controls.Add(Me.Quavirix_P13_02_Si_02_Si)
-        Me.Groupb66.Controls.Add(Me.Quavirix_P13_02_Si_02_No)
+        Me.Groupb66.Controls.Add(Me.Radio_P13_02_Si_02_Si)
+        Me.Groupb66.Controls.Add(Me.Radio_P13_02_Si_02_No)
         Me.Groupb66.Controls.Add(Me.Control_advertencia_P13_03)
         Me.Groupb66.Controls.Add(Me.Label59)
         Me.Groupb66.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -508,29 +508,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P13_03.Name = "Control_informacion_P13_03"
         Me.Control_informacion_P13_03.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P13_03.TabIndex = 75
-        Me.Quavirix_P13_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_02_Si.Checked = True
-        Me.Quavirix_P13_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P13_02_Si_02_Si.Name = "Quavirix_P13_02_Si_02_Si"
-        Me.Quavirix_P13_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P13_02_Si_02_Si.TabStop = True
-        Me.Quavirix_P13_02_Si_02_Si.Tag = "1"
-        Me.Quavirix_P13_02_Si_02_Si.Text = "Si"
-        Me.Quavirix_P13_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P13_02_Si_02_No.Name = "Quavirix_P13_02_Si_02_No"
-        Me.Quavirix_P13_02_Si_02_No.sAdvertencia = "Control_advertencia_P13_03"
-        Me.Quavirix_P13_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_02_No.TabIndex = 1
-        Me.Quavirix_P13_02_Si_02_No.Tag = "2"
-        Me.Quavirix_P13_02_Si_02_No.Text = "No"
+        Me.Radio_P13_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_02_Si.Checked = True
+        Me.Radio_P13_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P13_02_Si_02_Si.Name = "Radio_P13_02_Si_02_Si"
+        Me.Radio_P13_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_02_Si.TabIndex = 0
+        Me.Radio_P13_02_Si_02_Si.TabStop = True
+        Me.Radio_P13_02_Si_02_Si.Tag = "1"
+        Me.Radio_P13_02_Si_02_Si.Text = "Si"
+        Me.Radio_P13_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P13_02_Si_02_No.Name = "Radio_P13_02_Si_02_No"
+        Me.Radio_P13_02_Si_02_No.sAdvertencia = "Control_advertencia_P13_03"
+        Me.Radio_P13_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_02_No.TabIndex = 1
+        Me.Radio_P13_02_Si_02_No.Tag = "2"
+        Me.Radio_P13_02_Si_02_No.Text = "No"
         Me.Control_advertencia_P13_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_03.Cursor = System.Windows.Forms.Cursors.Hand
@@ -565,8 +565,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.TPanel_P13_01_01.Visible = False
         Me.Groupb67.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb67.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb67.Controls.Add(Me.Quavirix_P13_01_Si_01_Si)
-        Me.Groupb67.Controls.Add(Me.Quavirix_P13_01_Si_01_No)
+        Me.Groupb67.Controls.Add(Me.Radio_P13_01_Si_01_Si)
+        Me.Groupb67.Controls.Add(Me.Radio_P13_01_Si_01_No)
         Me.Groupb67.Controls.Add(Me.Control_advertencia_P13_01)
         Me.Groupb67.Controls.Add(Me.Label60)
         Me.Groupb67.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

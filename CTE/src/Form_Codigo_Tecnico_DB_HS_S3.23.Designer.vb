@@ -8,29 +8,29 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb67.TabIndex = 166
         Me.Groupb67.TabStop = False
         Me.Groupb67.Text = Nothing
-        Me.Quavirix_P13_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P13_01_Si_01_Si.Name = "Quavirix_P13_01_Si_01_Si"
-        Me.Quavirix_P13_01_Si_01_Si.sAdvertencia = "Control_advertencia_P13_01"
-        Me.Quavirix_P13_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P13_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P13_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_01_No.Checked = True
-        Me.Quavirix_P13_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P13_01_Si_01_No.Name = "Quavirix_P13_01_Si_01_No"
-        Me.Quavirix_P13_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P13_01_Si_01_No.TabStop = True
-        Me.Quavirix_P13_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P13_01_Si_01_No.Text = "No"
+        Me.Radio_P13_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P13_01_Si_01_Si.Name = "Radio_P13_01_Si_01_Si"
+        Me.Radio_P13_01_Si_01_Si.sAdvertencia = "Control_advertencia_P13_01"
+        Me.Radio_P13_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P13_01_Si_01_Si.Tag = "1"
+        Me.Radio_P13_01_Si_01_Si.Text = "Si"
+        Me.Radio_P13_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_01_No.Checked = True
+        Me.Radio_P13_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P13_01_Si_01_No.Name = "Radio_P13_01_Si_01_No"
+        Me.Radio_P13_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Si_01_No.TabIndex = 1
+        Me.Radio_P13_01_Si_01_No.TabStop = True
+        Me.Radio_P13_01_Si_01_No.Tag = "2"
+        Me.Radio_P13_01_Si_01_No.Text = "No"
         Me.Control_advertencia_P13_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -65,8 +65,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb68.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb68.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb68.Controls.Add(Me.Control_informacion_P13_02)
-        Me.Groupb68.Controls.Add(Me.Quavirix_P13_02_Si_01_Si)
-        Me.Groupb68.Controls.Add(Me.Quavirix_P13_02_Si_01_No)
+        Me.Groupb68.Controls.Add(Me.Radio_P13_02_Si_01_Si)
+        Me.Groupb68.Controls.Add(Me.Radio_P13_02_Si_01_No)
         Me.Groupb68.Controls.Add(Me.Control_advertencia_P13_02)
         Me.Groupb68.Controls.Add(Me.Label61)
         Me.Groupb68.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -83,29 +83,29 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P13_02.Name = "Control_informacion_P13_02"
         Me.Control_informacion_P13_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P13_02.TabIndex = 75
-        Me.Quavirix_P13_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_01_Si.Checked = True
-        Me.Quavirix_P13_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P13_02_Si_01_Si.Name = "Quavirix_P13_02_Si_01_Si"
-        Me.Quavirix_P13_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P13_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P13_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P13_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P13_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P13_02_Si_01_No.Name = "Quavirix_P13_02_Si_01_No"
-        Me.Quavirix_P13_02_Si_01_No.sAdvertencia = "Control_advertencia_P13_02"
-        Me.Quavirix_P13_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P13_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P13_02_Si_01_No.Text = "No"
+        Me.Radio_P13_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_01_Si.Checked = True
+        Me.Radio_P13_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P13_02_Si_01_Si.Name = "Radio_P13_02_Si_01_Si"
+        Me.Radio_P13_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P13_02_Si_01_Si.TabStop = True
+        Me.Radio_P13_02_Si_01_Si.Tag = "1"
+        Me.Radio_P13_02_Si_01_Si.Text = "Si"
+        Me.Radio_P13_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P13_02_Si_01_No.Name = "Radio_P13_02_Si_01_No"
+        Me.Radio_P13_02_Si_01_No.sAdvertencia = "Control_advertencia_P13_02"
+        Me.Radio_P13_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si_01_No.TabIndex = 1
+        Me.Radio_P13_02_Si_01_No.Tag = "2"
+        Me.Radio_P13_02_Si_01_No.Text = "No"
         Me.Control_advertencia_P13_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P13_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -141,8 +141,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb69.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb69.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb69.Controls.Add(Me.Control_informacion_P13_01)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P13_01_Si)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P13_01_No)
+        Me.Groupb69.Controls.Add(Me.Radio_P13_01_Si)
+        Me.Groupb69.Controls.Add(Me.Radio_P13_01_No)
         Me.Groupb69.Controls.Add(Me.Label62)
         Me.Groupb69.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb69.Location = New System.Drawing.Point(-1, -8)
@@ -158,29 +158,29 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P13_01.Name = "Control_informacion_P13_01"
         Me.Control_informacion_P13_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P13_01.TabIndex = 74
-        Me.Quavirix_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P13_01_Si.Name = "Quavirix_P13_01_Si"
-        Me.Quavirix_P13_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Si.sPanel = "TPanel_P13_01_01"
-        Me.Quavirix_P13_01_Si.TabIndex = 0
-        Me.Quavirix_P13_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si.Text = "Si"
-        Me.Quavirix_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_No.Checked = True
-        Me.Quavirix_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P13_01_No.Name = "Quavirix_P13_01_No"
-        Me.Quavirix_P13_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_No.TabIndex = 1
-        Me.Quavirix_P13_01_No.TabStop = True
-        Me.Quavirix_P13_01_No.Tag = "2"
-        Me.Quavirix_P13_01_No.Text = "No"
+        Me.Radio_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P13_01_Si.Name = "Radio_P13_01_Si"
+        Me.Radio_P13_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Si.sPanel = "TPanel_P13_01_01"
+        Me.Radio_P13_01_Si.TabIndex = 0
+        Me.Radio_P13_01_Si.Tag = "1"
+        Me.Radio_P13_01_Si.Text = "Si"
+        Me.Radio_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_No.Checked = True
+        Me.Radio_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P13_01_No.Name = "Radio_P13_01_No"
+        Me.Radio_P13_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_No.TabIndex = 1
+        Me.Radio_P13_01_No.TabStop = True
+        Me.Radio_P13_01_No.Tag = "2"
+        Me.Radio_P13_01_No.Text = "No"
         Me.Label62.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label62.Location = New System.Drawing.Point(8, 12)
         Me.Label62.Name = "Label62"
@@ -204,8 +204,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.TPanel_P13_02.TabIndex = 179
         Me.Groupb70.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb70.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb70.Controls.Add(Me.Quavirix_P13_02_Si)
-        Me.Groupb70.Controls.Add(Me.Quavirix_P13_02_No)
+        Me.Groupb70.Controls.Add(Me.Radio_P13_02_Si)
+        Me.Groupb70.Controls.Add(Me.Radio_P13_02_No)
         Me.Groupb70.Controls.Add(Me.Label63)
         Me.Groupb70.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb70.Location = New System.Drawing.Point(-1, -8)
@@ -214,28 +214,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb70.TabIndex = 166
         Me.Groupb70.TabStop = False
         Me.Groupb70.Text = Nothing
-        Me.Quavirix_P13_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P13_02_Si.Name = "Quavirix_P13_02_Si"
-        Me.Quavirix_P13_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_Si.TabIndex = 0
-        Me.Quavirix_P13_02_Si.Tag = "1"
-        Me.Quavirix_P13_02_Si.Text = "Si"
-        Me.Quavirix_P13_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_No.Checked = True
-        Me.Quavirix_P13_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P13_02_No.Name = "Quavirix_P13_02_No"
-        Me.Quavirix_P13_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_02_No.TabIndex = 1
-        Me.Quavirix_P13_02_No.TabStop = True
-        Me.Quavirix_P13_02_No.Tag = "2"
-        Me.Quavirix_P13_02_No.Text = "No"
+        Me.Radio_P13_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P13_02_Si.Name = "Radio_P13_02_Si"
+        Me.Radio_P13_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_Si.TabIndex = 0
+        Me.Radio_P13_02_Si.Tag = "1"
+        Me.Radio_P13_02_Si.Text = "Si"
+        Me.Radio_P13_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_No.Checked = True
+        Me.Radio_P13_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P13_02_No.Name = "Radio_P13_02_No"
+        Me.Radio_P13_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_02_No.TabIndex = 1
+        Me.Radio_P13_02_No.TabStop = True
+        Me.Radio_P13_02_No.Tag = "2"
+        Me.Radio_P13_02_No.Text = "No"
         Me.Label63.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label63.Location = New System.Drawing.Point(8, 12)
         Me.Label63.Name = "Label63"
@@ -295,8 +295,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.PctBox_P17_01.TabStop = False
         Me.Groupb73.BackColor = System.Drawing.Color.White
         Me.Groupb73.BorderColor = System.Drawing.Color.Black
-        Me.Groupb73.Controls.Add(Me.Quavirix_P15_01_Si)
-        Me.Groupb73.Controls.Add(Me.Quavirix_P15_01_No)
+        Me.Groupb73.Controls.Add(Me.Radio_P15_01_Si)
+        Me.Groupb73.Controls.Add(Me.Radio_P15_01_No)
         Me.Groupb73.Controls.Add(Me.Label65)
         Me.Groupb73.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb73.Location = New System.Drawing.Point(4, 20)
@@ -305,28 +305,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb73.TabIndex = 166
         Me.Groupb73.TabStop = False
         Me.Groupb73.Text = Nothing
-        Me.Quavirix_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_Si.Location = New System.Drawing.Point(16, 82)
-        Me.Quavirix_P15_01_Si.Name = "Quavirix_P15_01_Si"
-        Me.Quavirix_P15_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_01_Si.TabIndex = 0
-        Me.Quavirix_P15_01_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si.Text = "Si"
-        Me.Quavirix_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_No.Checked = True
-        Me.Quavirix_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_No.Location = New System.Drawing.Point(16, 98)
-        Me.Quavirix_P15_01_No.Name = "Quavirix_P15_01_No"
-        Me.Quavirix_P15_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_01_No.TabIndex = 1
-        Me.Quavirix_P15_01_No.TabStop = True
-        Me.Quavirix_P15_01_No.Tag = "2"
-        Me.Quavirix_P15_01_No.Text = "No"
+        Me.Radio_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_Si.Location = New System.Drawing.Point(16, 82)
+        Me.Radio_P15_01_Si.Name = "Radio_P15_01_Si"
+        Me.Radio_P15_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_Si.TabIndex = 0
+        Me.Radio_P15_01_Si.Tag = "1"
+        Me.Radio_P15_01_Si.Text = "Si"
+        Me.Radio_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_No.Checked = True
+        Me.Radio_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_No.Location = New System.Drawing.Point(16, 98)
+        Me.Radio_P15_01_No.Name = "Radio_P15_01_No"
+        Me.Radio_P15_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_No.TabIndex = 1
+        Me.Radio_P15_01_No.TabStop = True
+        Me.Radio_P15_01_No.Tag = "2"
+        Me.Radio_P15_01_No.Text = "No"
         Me.Label65.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label65.Location = New System.Drawing.Point(8, 12)
         Me.Label65.Name = "Label65"
@@ -532,8 +532,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.TPanel_P16_03_01.Visible = False
         Me.Groupb77.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb77.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb77.Controls.Add(Me.Quavirix_P16_03_Si_01_Si)
-        Me.Groupb77.Controls.Add(Me.Quavirix_P16_03_Si_01_No)
+        Me.Groupb77.Controls.Add(Me.Radio_P16_03_Si_01_Si)
+        Me.Groupb77.Controls.Add(Me.Radio_P16_03_Si_01_No)
         Me.Groupb77.Controls.Add(Me.Control_advertencia_P16_03)
         Me.Groupb77.Controls.Add(Me.Label68)
         Me.Groupb77.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -543,29 +543,29 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb77.TabIndex = 166
         Me.Groupb77.TabStop = False
         Me.Groupb77.Text = Nothing
-        Me.Quavirix_P16_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_Si_01_Si.Checked = True
-        Me.Quavirix_P16_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P16_03_Si_01_Si.Name = "Quavirix_P16_03_Si_01_Si"
-        Me.Quavirix_P16_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P16_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P16_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P16_03_Si_01_Si.Text = "Si"
-        Me.Quavirix_P16_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_03_Si_01_No.Name = "Quavirix_P16_03_Si_01_No"
-        Me.Quavirix_P16_03_Si_01_No.sAdvertencia = "Control_advertencia_P16_03"
-        Me.Quavirix_P16_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P16_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P16_03_Si_01_No.Text = "No"
+        Me.Radio_P16_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_Si_01_Si.Checked = True
+        Me.Radio_P16_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P16_03_Si_01_Si.Name = "Radio_P16_03_Si_01_Si"
+        Me.Radio_P16_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P16_03_Si_01_Si.TabStop = True
+        Me.Radio_P16_03_Si_01_Si.Tag = "1"
+        Me.Radio_P16_03_Si_01_Si.Text = "Si"
+        Me.Radio_P16_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_03_Si_01_No.Name = "Radio_P16_03_Si_01_No"
+        Me.Radio_P16_03_Si_01_No.sAdvertencia = "Control_advertencia_P16_03"
+        Me.Radio_P16_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_Si_01_No.TabIndex = 1
+        Me.Radio_P16_03_Si_01_No.Tag = "2"
+        Me.Radio_P16_03_Si_01_No.Text = "No"
         Me.Control_advertencia_P16_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P16_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P16_03.Cursor = System.Windows.Forms.Cursors.Hand

@@ -50,8 +50,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb78.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb78.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb78.Controls.Add(Me.Quavirix_P16_03_Si)
-        Me.Groupb78.Controls.Add(Me.Quavirix_P16_03_No)
+        Me.Groupb78.Controls.Add(Me.Radio_P16_03_Si)
+        Me.Groupb78.Controls.Add(Me.Radio_P16_03_No)
         Me.Groupb78.Controls.Add(Me.Label69)
         Me.Groupb78.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb78.Location = New System.Drawing.Point(-1, -8)
@@ -61,34 +61,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb78.TabStop = False
         Me.Groupb78.Text = Nothing
         '
-        'Quavirix_P16_03_Si
+        'Radio_P16_03_Si
         '
-        Me.Quavirix_P16_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P16_03_Si.Name = "Quavirix_P16_03_Si"
-        Me.Quavirix_P16_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_Si.sPanel = "TPanel_P16_03_01"
-        Me.Quavirix_P16_03_Si.TabIndex = 0
-        Me.Quavirix_P16_03_Si.Tag = "1"
-        Me.Quavirix_P16_03_Si.Text = "Si"
+        Me.Radio_P16_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P16_03_Si.Name = "Radio_P16_03_Si"
+        Me.Radio_P16_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_Si.sPanel = "TPanel_P16_03_01"
+        Me.Radio_P16_03_Si.TabIndex = 0
+        Me.Radio_P16_03_Si.Tag = "1"
+        Me.Radio_P16_03_Si.Text = "Si"
         '
-        'Quavirix_P16_03_No
+        'Radio_P16_03_No
         '
-        Me.Quavirix_P16_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_03_No.Checked = True
-        Me.Quavirix_P16_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_03_No.Name = "Quavirix_P16_03_No"
-        Me.Quavirix_P16_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_03_No.TabIndex = 1
-        Me.Quavirix_P16_03_No.TabStop = True
-        Me.Quavirix_P16_03_No.Tag = "2"
-        Me.Quavirix_P16_03_No.Text = "No"
+        Me.Radio_P16_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_03_No.Checked = True
+        Me.Radio_P16_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_03_No.Name = "Radio_P16_03_No"
+        Me.Radio_P16_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_03_No.TabIndex = 1
+        Me.Radio_P16_03_No.TabStop = True
+        Me.Radio_P16_03_No.Tag = "2"
+        Me.Radio_P16_03_No.Text = "No"
         '
         'Label69
         '
@@ -123,8 +123,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb80.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb80.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb80.Controls.Add(Me.Quavirix_P16_02_Si_01_Si)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P16_02_Si_01_No)
+        Me.Groupb80.Controls.Add(Me.Radio_P16_02_Si_01_Si)
+        Me.Groupb80.Controls.Add(Me.Radio_P16_02_Si_01_No)
         Me.Groupb80.Controls.Add(Me.Control_advertencia_P16_02)
         Me.Groupb80.Controls.Add(Me.Label71)
         Me.Groupb80.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -135,34 +135,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb80.TabStop = False
         Me.Groupb80.Text = Nothing
         '
-        'Quavirix_P16_02_Si_01_Si
+        'Radio_P16_02_Si_01_Si
         '
-        Me.Quavirix_P16_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si_01_Si.Checked = True
-        Me.Quavirix_P16_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P16_02_Si_01_Si.Name = "Quavirix_P16_02_Si_01_Si"
-        Me.Quavirix_P16_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P16_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P16_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P16_02_Si_01_Si.Text = "Si"
+        Me.Radio_P16_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si_01_Si.Checked = True
+        Me.Radio_P16_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P16_02_Si_01_Si.Name = "Radio_P16_02_Si_01_Si"
+        Me.Radio_P16_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P16_02_Si_01_Si.TabStop = True
+        Me.Radio_P16_02_Si_01_Si.Tag = "1"
+        Me.Radio_P16_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P16_02_Si_01_No
+        'Radio_P16_02_Si_01_No
         '
-        Me.Quavirix_P16_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_02_Si_01_No.Name = "Quavirix_P16_02_Si_01_No"
-        Me.Quavirix_P16_02_Si_01_No.sAdvertencia = "Control_advertencia_P16_02"
-        Me.Quavirix_P16_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P16_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P16_02_Si_01_No.Text = "No"
+        Me.Radio_P16_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_02_Si_01_No.Name = "Radio_P16_02_Si_01_No"
+        Me.Radio_P16_02_Si_01_No.sAdvertencia = "Control_advertencia_P16_02"
+        Me.Radio_P16_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_Si_01_No.TabIndex = 1
+        Me.Radio_P16_02_Si_01_No.Tag = "2"
+        Me.Radio_P16_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P16_02
         '
@@ -210,8 +210,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb81.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb81.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb81.Controls.Add(Me.Control_informacion_P16_01)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P16_01_Si)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P16_01_No)
+        Me.Groupb81.Controls.Add(Me.Radio_P16_01_Si)
+        Me.Groupb81.Controls.Add(Me.Radio_P16_01_No)
         Me.Groupb81.Controls.Add(Me.Control_advertencia_P16_01)
         Me.Groupb81.Controls.Add(Me.Label72)
         Me.Groupb81.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -232,34 +232,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P16_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P16_01.TabIndex = 75
         '
-        'Quavirix_P16_01_Si
+        'Radio_P16_01_Si
         '
-        Me.Quavirix_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_Si.Checked = True
-        Me.Quavirix_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_01_Si.Location = New System.Drawing.Point(16, 174)
-        Me.Quavirix_P16_01_Si.Name = "Quavirix_P16_01_Si"
-        Me.Quavirix_P16_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_01_Si.TabIndex = 0
-        Me.Quavirix_P16_01_Si.TabStop = True
-        Me.Quavirix_P16_01_Si.Tag = "1"
-        Me.Quavirix_P16_01_Si.Text = "Si"
+        Me.Radio_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_Si.Checked = True
+        Me.Radio_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_01_Si.Location = New System.Drawing.Point(16, 174)
+        Me.Radio_P16_01_Si.Name = "Radio_P16_01_Si"
+        Me.Radio_P16_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_01_Si.TabIndex = 0
+        Me.Radio_P16_01_Si.TabStop = True
+        Me.Radio_P16_01_Si.Tag = "1"
+        Me.Radio_P16_01_Si.Text = "Si"
         '
-        'Quavirix_P16_01_No
+        'Radio_P16_01_No
         '
-        Me.Quavirix_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_01_No.Location = New System.Drawing.Point(16, 190)
-        Me.Quavirix_P16_01_No.Name = "Quavirix_P16_01_No"
-        Me.Quavirix_P16_01_No.sAdvertencia = "Control_advertencia_P16_01"
-        Me.Quavirix_P16_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_01_No.TabIndex = 1
-        Me.Quavirix_P16_01_No.Tag = "2"
-        Me.Quavirix_P16_01_No.Text = "No"
+        Me.Radio_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_01_No.Location = New System.Drawing.Point(16, 190)
+        Me.Radio_P16_01_No.Name = "Radio_P16_01_No"
+        Me.Radio_P16_01_No.sAdvertencia = "Control_advertencia_P16_01"
+        Me.Radio_P16_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_01_No.TabIndex = 1
+        Me.Radio_P16_01_No.Tag = "2"
+        Me.Radio_P16_01_No.Text = "No"
         '
         'Control_advertencia_P16_01
         '
@@ -306,8 +306,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb82.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb82.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb82.Controls.Add(Me.Quavirix_P16_02_Si)
-        Me.Groupb82.Controls.Add(Me.Quavirix_P16_02_No)
+        Me.Groupb82.Controls.Add(Me.Radio_P16_02_Si)
+        Me.Groupb82.Controls.Add(Me.Radio_P16_02_No)
         Me.Groupb82.Controls.Add(Me.Label74)
         Me.Groupb82.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb82.Location = New System.Drawing.Point(-1, -8)
@@ -317,34 +317,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb82.TabStop = False
         Me.Groupb82.Text = Nothing
         '
-        'Quavirix_P16_02_Si
+        'Radio_P16_02_Si
         '
-        Me.Quavirix_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P16_02_Si.Name = "Quavirix_P16_02_Si"
-        Me.Quavirix_P16_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_Si.sPanel = "TPanel_P16_02_01"
-        Me.Quavirix_P16_02_Si.TabIndex = 0
-        Me.Quavirix_P16_02_Si.Tag = "1"
-        Me.Quavirix_P16_02_Si.Text = "Si"
+        Me.Radio_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P16_02_Si.Name = "Radio_P16_02_Si"
+        Me.Radio_P16_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_Si.sPanel = "TPanel_P16_02_01"
+        Me.Radio_P16_02_Si.TabIndex = 0
+        Me.Radio_P16_02_Si.Tag = "1"
+        Me.Radio_P16_02_Si.Text = "Si"
         '
-        'Quavirix_P16_02_No
+        'Radio_P16_02_No
         '
-        Me.Quavirix_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_No.Checked = True
-        Me.Quavirix_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P16_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P16_02_No.Name = "Quavirix_P16_02_No"
-        Me.Quavirix_P16_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P16_02_No.TabIndex = 1
-        Me.Quavirix_P16_02_No.TabStop = True
-        Me.Quavirix_P16_02_No.Tag = "2"
-        Me.Quavirix_P16_02_No.Text = "No"
+        Me.Radio_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_No.Checked = True
+        Me.Radio_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P16_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P16_02_No.Name = "Radio_P16_02_No"
+        Me.Radio_P16_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P16_02_No.TabIndex = 1
+        Me.Radio_P16_02_No.TabStop = True
+        Me.Radio_P16_02_No.Tag = "2"
+        Me.Radio_P16_02_No.Text = "No"
         '
         'Label74
         '
@@ -449,8 +449,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb90.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb90.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb90.Controls.Add(Me.Control_informacion_P17_02)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P17_01_Si_02_Si)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P17_01_Si_02_No)
+        Me.Groupb90.Controls.Add(Me.Radio_P17_01_Si_02_Si)
+        Me.Groupb90.Controls.Add(Me.Radio_P17_01_Si_02_No)
         Me.Groupb90.Controls.Add(Me.Control_advertencia_P17_02)
         Me.Groupb90.Controls.Add(Me.Label81)
         Me.Groupb90.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -471,34 +471,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P17_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P17_02.TabIndex = 75
         '
-        'Quavirix_P17_01_Si_02_Si
+        'Radio_P17_01_Si_02_Si
         '
-        Me.Quavirix_P17_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_02_Si.Checked = True
-        Me.Quavirix_P17_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P17_01_Si_02_Si.Name = "Quavirix_P17_01_Si_02_Si"
-        Me.Quavirix_P17_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P17_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P17_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si_02_Si.Text = "Si"
+        Me.Radio_P17_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_02_Si.Checked = True
+        Me.Radio_P17_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P17_01_Si_02_Si.Name = "Radio_P17_01_Si_02_Si"
+        Me.Radio_P17_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P17_01_Si_02_Si.TabStop = True
+        Me.Radio_P17_01_Si_02_Si.Tag = "1"
+        Me.Radio_P17_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P17_01_Si_02_No
+        'Radio_P17_01_Si_02_No
         '
-        Me.Quavirix_P17_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P17_01_Si_02_No.Name = "Quavirix_P17_01_Si_02_No"
-        Me.Quavirix_P17_01_Si_02_No.sAdvertencia = "Control_advertencia_P17_02"
-        Me.Quavirix_P17_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P17_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P17_01_Si_02_No.Text = "No"
+        Me.Radio_P17_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P17_01_Si_02_No.Name = "Radio_P17_01_Si_02_No"
+        Me.Radio_P17_01_Si_02_No.sAdvertencia = "Control_advertencia_P17_02"
+        Me.Radio_P17_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_02_No.TabIndex = 1
+        Me.Radio_P17_01_Si_02_No.Tag = "2"
+        Me.Radio_P17_01_Si_02_No.Text = "No"
         '
         'Control_advertencia_P17_02
         '
@@ -546,8 +546,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb89.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb89.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb89.Controls.Add(Me.Control_informacion_P17_01)
-        Me.Groupb89.Controls.Add(Me.Quavirix_P17_01_Si_01_Si)
-        Me.Groupb89.Controls.Add(Me.Quavirix_P17_01_Si_01_No)
+        Me.Groupb89.Controls.Add(Me.Radio_P17_01_Si_01_Si)
+        Me.Groupb89.Controls.Add(Me.Radio_P17_01_Si_01_No)
         Me.Groupb89.Controls.Add(Me.Control_advertencia_P17_01)
         Me.Groupb89.Controls.Add(Me.Label80)
         Me.Groupb89.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -568,34 +568,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P17_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P17_01.TabIndex = 75
         '
-        'Quavirix_P17_01_Si_01_Si
+        'Radio_P17_01_Si_01_Si
         '
-        Me.Quavirix_P17_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_01_Si.Checked = True
-        Me.Quavirix_P17_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P17_01_Si_01_Si.Name = "Quavirix_P17_01_Si_01_Si"
-        Me.Quavirix_P17_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P17_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P17_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si_01_Si.Text = "Si"
+        Me.Radio_P17_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_01_Si.Checked = True
+        Me.Radio_P17_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P17_01_Si_01_Si.Name = "Radio_P17_01_Si_01_Si"
+        Me.Radio_P17_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P17_01_Si_01_Si.TabStop = True
+        Me.Radio_P17_01_Si_01_Si.Tag = "1"
+        Me.Radio_P17_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P17_01_Si_01_No
+        'Radio_P17_01_Si_01_No
         '
-        Me.Quavirix_P17_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P17_01_Si_01_No.Name = "Quavirix_P17_01_Si_01_No"
-        Me.Quavirix_P17_01_Si_01_No.sAdvertencia = "Control_advertencia_P17_01"
-        Me.Quavirix_P17_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P17_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P17_01_Si_01_No.Text = "No"
+        Me.Radio_P17_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P17_01_Si_01_No.Name = "Radio_P17_01_Si_01_No"
+        Me.Radio_P17_01_Si_01_No.sAdvertencia = "Control_advertencia_P17_01"
+        Me.Radio_P17_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_01_No.TabIndex = 1
+        Me.Radio_P17_01_Si_01_No.Tag = "2"
+        Me.Radio_P17_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P17_01
         '
@@ -643,8 +643,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb84.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb84.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb84.Controls.Add(Me.Quavirix_P17_02_Si_01_Si)
-        Me.Groupb84.Controls.Add(Me.Quavirix_P17_02_Si_01_No)
+        Me.Groupb84.Controls.Add(Me.Radio_P17_02_Si_01_Si)
+        Me.Groupb84.Controls.Add(Me.Radio_P17_02_Si_01_No)
         Me.Groupb84.Controls.Add(Me.Control_advertencia_P17_03)
         Me.Groupb84.Controls.Add(Me.Label75)
         Me.Groupb84.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -655,34 +655,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb84.TabStop = False
         Me.Groupb84.Text = Nothing
         '
-        'Quavirix_P17_02_Si_01_Si
+        'Radio_P17_02_Si_01_Si
         '
-        Me.Quavirix_P17_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_02_Si_01_Si.Checked = True
-        Me.Quavirix_P17_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P17_02_Si_01_Si.Name = "Quavirix_P17_02_Si_01_Si"
-        Me.Quavirix_P17_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P17_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P17_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P17_02_Si_01_Si.Text = "Si"
+        Me.Radio_P17_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_02_Si_01_Si.Checked = True
+        Me.Radio_P17_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P17_02_Si_01_Si.Name = "Radio_P17_02_Si_01_Si"
+        Me.Radio_P17_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P17_02_Si_01_Si.TabStop = True
+        Me.Radio_P17_02_Si_01_Si.Tag = "1"
+        Me.Radio_P17_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P17_02_Si_01_No
+        'Radio_P17_02_Si_01_No
         '
-        Me.Quavirix_P17_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P17_02_Si_01_No.Name = "Quavirix_P17_02_Si_01_No"
-        Me.Quavirix_P17_02_Si_01_No.sAdvertencia = "Control_advertencia_P17_03"
-        Me.Quavirix_P17_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P17_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P17_02_Si_01_No.Text = "No"
+        Me.Radio_P17_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P17_02_Si_01_No.Name = "Radio_P17_02_Si_01_No"
+        Me.Radio_P17_02_Si_01_No.sAdvertencia = "Control_advertencia_P17_03"
+        Me.Radio_P17_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_02_Si_01_No.TabIndex = 1
+        Me.Radio_P17_02_Si_01_No.Tag = "2"
+        Me.Radio_P17_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P17_03
         '
@@ -729,8 +729,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb85.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb85.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb85.Controls.Add(Me.Quavirix_P17_02_Si)
-        Me.Groupb85.Controls.Add(Me.Quavirix_P17_02_No)
+        Me.Groupb85.Controls.Add(Me.Radio_P17_02_Si)
+        Me.Groupb85.Controls.Add(Me.Radio_P17_02_No)
         Me.Groupb85.Controls.Add(Me.Label76)
         Me.Groupb85.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb85.Location = New System.Drawing.Point(-1, -8)

@@ -6,29 +6,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S3))
         Groupb85.TabStop = False
         Groupb85.Text = Nothing
-        Quavirix_P17_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P17_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P17_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P17_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P17_02_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P17_02_Si.Name = "Quavirix_P17_02_Si"
-        Quavirix_P17_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P17_02_Si.sPanel = "TPanel_P17_02_01"
-        Quavirix_P17_02_Si.TabIndex = 0
-        Quavirix_P17_02_Si.Tag = "1"
-        Quavirix_P17_02_Si.Text = "Si"
-        Quavirix_P17_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P17_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P17_02_No.Checked = True
-        Quavirix_P17_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P17_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P17_02_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P17_02_No.Name = "Quavirix_P17_02_No"
-        Quavirix_P17_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P17_02_No.TabIndex = 1
-        Quavirix_P17_02_No.TabStop = True
-        Quavirix_P17_02_No.Tag = "2"
-        Quavirix_P17_02_No.Text = "No"
+        Radio_P17_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P17_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P17_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P17_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P17_02_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P17_02_Si.Name = "Radio_P17_02_Si"
+        Radio_P17_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P17_02_Si.sPanel = "TPanel_P17_02_01"
+        Radio_P17_02_Si.TabIndex = 0
+        Radio_P17_02_Si.Tag = "1"
+        Radio_P17_02_Si.Text = "Si"
+        Radio_P17_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P17_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P17_02_No.Checked = True
+        Radio_P17_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P17_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P17_02_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P17_02_No.Name = "Radio_P17_02_No"
+        Radio_P17_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P17_02_No.TabIndex = 1
+        Radio_P17_02_No.TabStop = True
+        Radio_P17_02_No.Tag = "2"
+        Radio_P17_02_No.Text = "No"
         Label76.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label76.Location = New System.Drawing.Point(8, 12)
         Label76.Name = "Label76"
@@ -54,8 +54,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         TPanel_P17_01.TabIndex = 182
         Groupb87.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb87.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb87.Controls.Add(Me.Quavirix_P17_01_Si)
-        Groupb87.Controls.Add(Me.Quavirix_P17_01_No)
+        Groupb87.Controls.Add(Me.Radio_P17_01_Si)
+        Groupb87.Controls.Add(Me.Radio_P17_01_No)
         Groupb87.Controls.Add(Me.Label78)
         Groupb87.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb87.Location = New System.Drawing.Point(-1, -8)
@@ -64,28 +64,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb87.TabIndex = 166
         Groupb87.TabStop = False
         Groupb87.Text = Nothing
-        Quavirix_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P17_01_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P17_01_Si.Name = "Quavirix_P17_01_Si"
-        Quavirix_P17_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P17_01_Si.TabIndex = 0
-        Quavirix_P17_01_Si.Tag = "1"
-        Quavirix_P17_01_Si.Text = "Si"
-        Quavirix_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P17_01_No.Checked = True
-        Quavirix_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P17_01_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P17_01_No.Name = "Quavirix_P17_01_No"
-        Quavirix_P17_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P17_01_No.TabIndex = 1
-        Quavirix_P17_01_No.TabStop = True
-        Quavirix_P17_01_No.Tag = "2"
-        Quavirix_P17_01_No.Text = "No"
+        Radio_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P17_01_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P17_01_Si.Name = "Radio_P17_01_Si"
+        Radio_P17_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P17_01_Si.TabIndex = 0
+        Radio_P17_01_Si.Tag = "1"
+        Radio_P17_01_Si.Text = "Si"
+        Radio_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P17_01_No.Checked = True
+        Radio_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P17_01_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P17_01_No.Name = "Radio_P17_01_No"
+        Radio_P17_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P17_01_No.TabIndex = 1
+        Radio_P17_01_No.TabStop = True
+        Radio_P17_01_No.Tag = "2"
+        Radio_P17_01_No.Text = "No"
         Label78.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label78.Location = New System.Drawing.Point(8, 12)
         Label78.Name = "Label78"
@@ -156,8 +156,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         TPanel_P18_04_01.Visible = False
         Groupb167.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb167.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb167.Controls.Add(Me.Quavirix_P18_04_Si_01_Si)
-        Groupb167.Controls.Add(Me.Quavirix_P18_04_Si_01_No)
+        Groupb167.Controls.Add(Me.Radio_P18_04_Si_01_Si)
+        Groupb167.Controls.Add(Me.Radio_P18_04_Si_01_No)
         Groupb167.Controls.Add(Me.Control_advertencia_P18_04)
         Groupb167.Controls.Add(Me.Label168)
         Groupb167.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -167,29 +167,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb167.TabIndex = 166
         Groupb167.TabStop = False
         Groupb167.Text = Nothing
-        Quavirix_P18_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_04_Si_01_Si.Checked = True
-        Quavirix_P18_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_04_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P18_04_Si_01_Si.Name = "Quavirix_P18_04_Si_01_Si"
-        Quavirix_P18_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_04_Si_01_Si.TabIndex = 0
-        Quavirix_P18_04_Si_01_Si.TabStop = True
-        Quavirix_P18_04_Si_01_Si.Tag = "1"
-        Quavirix_P18_04_Si_01_Si.Text = "Si"
-        Quavirix_P18_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_04_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P18_04_Si_01_No.Name = "Quavirix_P18_04_Si_01_No"
-        Quavirix_P18_04_Si_01_No.sAdvertencia = "Control_advertencia_P18_04"
-        Quavirix_P18_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_04_Si_01_No.TabIndex = 1
-        Quavirix_P18_04_Si_01_No.Tag = "2"
-        Quavirix_P18_04_Si_01_No.Text = "No"
+        Radio_P18_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_04_Si_01_Si.Checked = True
+        Radio_P18_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_04_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P18_04_Si_01_Si.Name = "Radio_P18_04_Si_01_Si"
+        Radio_P18_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_04_Si_01_Si.TabIndex = 0
+        Radio_P18_04_Si_01_Si.TabStop = True
+        Radio_P18_04_Si_01_Si.Tag = "1"
+        Radio_P18_04_Si_01_Si.Text = "Si"
+        Radio_P18_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_04_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P18_04_Si_01_No.Name = "Radio_P18_04_Si_01_No"
+        Radio_P18_04_Si_01_No.sAdvertencia = "Control_advertencia_P18_04"
+        Radio_P18_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_04_Si_01_No.TabIndex = 1
+        Radio_P18_04_Si_01_No.Tag = "2"
+        Radio_P18_04_Si_01_No.Text = "No"
         Control_advertencia_P18_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P18_04.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P18_04.Cursor = System.Windows.Forms.Cursors.Hand
@@ -224,8 +224,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         TPanel_P18_04.TabIndex = 192
         Groupb202.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb202.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb202.Controls.Add(Me.Quavirix_P18_04_Si)
-        Groupb202.Controls.Add(Me.Quavirix_P18_04_No)
+        Groupb202.Controls.Add(Me.Radio_P18_04_Si)
+        Groupb202.Controls.Add(Me.Radio_P18_04_No)
         Groupb202.Controls.Add(Me.Label266)
         Groupb202.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb202.Location = New System.Drawing.Point(-1, -8)
@@ -234,29 +234,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb202.TabIndex = 166
         Groupb202.TabStop = False
         Groupb202.Text = Nothing
-        Quavirix_P18_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_04_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P18_04_Si.Name = "Quavirix_P18_04_Si"
-        Quavirix_P18_04_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_04_Si.sPanel = "TPanel_P18_04_01"
-        Quavirix_P18_04_Si.TabIndex = 0
-        Quavirix_P18_04_Si.Tag = "1"
-        Quavirix_P18_04_Si.Text = "Si"
-        Quavirix_P18_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_04_No.Checked = True
-        Quavirix_P18_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_04_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P18_04_No.Name = "Quavirix_P18_04_No"
-        Quavirix_P18_04_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_04_No.TabIndex = 1
-        Quavirix_P18_04_No.TabStop = True
-        Quavirix_P18_04_No.Tag = "2"
-        Quavirix_P18_04_No.Text = "No"
+        Radio_P18_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_04_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P18_04_Si.Name = "Radio_P18_04_Si"
+        Radio_P18_04_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_04_Si.sPanel = "TPanel_P18_04_01"
+        Radio_P18_04_Si.TabIndex = 0
+        Radio_P18_04_Si.Tag = "1"
+        Radio_P18_04_Si.Text = "Si"
+        Radio_P18_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_04_No.Checked = True
+        Radio_P18_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_04_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P18_04_No.Name = "Radio_P18_04_No"
+        Radio_P18_04_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_04_No.TabIndex = 1
+        Radio_P18_04_No.TabStop = True
+        Radio_P18_04_No.Tag = "2"
+        Radio_P18_04_No.Text = "No"
         Label266.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label266.Location = New System.Drawing.Point(8, 12)
         Label266.Name = "Label266"
@@ -290,8 +290,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         TPanel_P18_03.TabIndex = 188
         Groupb92.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb92.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb92.Controls.Add(Me.Quavirix_P18_03_Si)
-        Groupb92.Controls.Add(Me.Quavirix_P18_03_No)
+        Groupb92.Controls.Add(Me.Radio_P18_03_Si)
+        Groupb92.Controls.Add(Me.Radio_P18_03_No)
         Groupb92.Controls.Add(Me.Control_advertencia_P18_03)
         Groupb92.Controls.Add(Me.Label82)
         Groupb92.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -301,29 +301,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb92.TabIndex = 166
         Groupb92.TabStop = False
         Groupb92.Text = Nothing
-        Quavirix_P18_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_03_Si.Checked = True
-        Quavirix_P18_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_03_Si.Location = New System.Drawing.Point(16, 60)
-        Quavirix_P18_03_Si.Name = "Quavirix_P18_03_Si"
-        Quavirix_P18_03_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_03_Si.TabIndex = 0
-        Quavirix_P18_03_Si.TabStop = True
-        Quavirix_P18_03_Si.Tag = "1"
-        Quavirix_P18_03_Si.Text = "Si"
-        Quavirix_P18_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_03_No.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P18_03_No.Name = "Quavirix_P18_03_No"
-        Quavirix_P18_03_No.sAdvertencia = "Control_advertencia_P18_03"
-        Quavirix_P18_03_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_03_No.TabIndex = 1
-        Quavirix_P18_03_No.Tag = "2"
-        Quavirix_P18_03_No.Text = "No"
+        Radio_P18_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_03_Si.Checked = True
+        Radio_P18_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_03_Si.Location = New System.Drawing.Point(16, 60)
+        Radio_P18_03_Si.Name = "Radio_P18_03_Si"
+        Radio_P18_03_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_03_Si.TabIndex = 0
+        Radio_P18_03_Si.TabStop = True
+        Radio_P18_03_Si.Tag = "1"
+        Radio_P18_03_Si.Text = "Si"
+        Radio_P18_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_03_No.Location = New System.Drawing.Point(16, 76)
+        Radio_P18_03_No.Name = "Radio_P18_03_No"
+        Radio_P18_03_No.sAdvertencia = "Control_advertencia_P18_03"
+        Radio_P18_03_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_03_No.TabIndex = 1
+        Radio_P18_03_No.Tag = "2"
+        Radio_P18_03_No.Text = "No"
         Control_advertencia_P18_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P18_03.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P18_03.Cursor = System.Windows.Forms.Cursors.Hand
@@ -357,8 +357,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         TPanel_P18_02.TabIndex = 187
         Groupb93.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb93.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb93.Controls.Add(Me.Quavirix_P18_02_Si)
-        Groupb93.Controls.Add(Me.Quavirix_P18_02_No)
+        Groupb93.Controls.Add(Me.Radio_P18_02_Si)
+        Groupb93.Controls.Add(Me.Radio_P18_02_No)
         Groupb93.Controls.Add(Me.Control_advertencia_P18_02)
         Groupb93.Controls.Add(Me.Label83)
         Groupb93.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -368,29 +368,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb93.TabIndex = 166
         Groupb93.TabStop = False
         Groupb93.Text = Nothing
-        Quavirix_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_02_Si.Checked = True
-        Quavirix_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_02_Si.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P18_02_Si.Name = "Quavirix_P18_02_Si"
-        Quavirix_P18_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_02_Si.TabIndex = 0
-        Quavirix_P18_02_Si.TabStop = True
-        Quavirix_P18_02_Si.Tag = "1"
-        Quavirix_P18_02_Si.Text = "Si"
-        Quavirix_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_02_No.Location = New System.Drawing.Point(16, 92)
-        Quavirix_P18_02_No.Name = "Quavirix_P18_02_No"
-        Quavirix_P18_02_No.sAdvertencia = "Control_advertencia_P18_02"
-        Quavirix_P18_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_02_No.TabIndex = 1
-        Quavirix_P18_02_No.Tag = "2"
-        Quavirix_P18_02_No.Text = "No"
+        Radio_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_02_Si.Checked = True
+        Radio_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_02_Si.Location = New System.Drawing.Point(16, 76)
+        Radio_P18_02_Si.Name = "Radio_P18_02_Si"
+        Radio_P18_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_02_Si.TabIndex = 0
+        Radio_P18_02_Si.TabStop = True
+        Radio_P18_02_Si.Tag = "1"
+        Radio_P18_02_Si.Text = "Si"
+        Radio_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_02_No.Location = New System.Drawing.Point(16, 92)
+        Radio_P18_02_No.Name = "Radio_P18_02_No"
+        Radio_P18_02_No.sAdvertencia = "Control_advertencia_P18_02"
+        Radio_P18_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_02_No.TabIndex = 1
+        Radio_P18_02_No.Tag = "2"
+        Radio_P18_02_No.Text = "No"
         Control_advertencia_P18_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P18_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P18_02.Cursor = System.Windows.Forms.Cursors.Hand
@@ -427,8 +427,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb97.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb97.Controls.Add(Me.Control_informacion_P18_01)
         Groupb97.Controls.Add(Me.Control_advertencia_P18_01)
-        Groupb97.Controls.Add(Me.Quavirix_P18_01_Si)
-        Groupb97.Controls.Add(Me.Quavirix_P18_01_No)
+        Groupb97.Controls.Add(Me.Radio_P18_01_Si)
+        Groupb97.Controls.Add(Me.Radio_P18_01_No)
         Groupb97.Controls.Add(Me.Label87)
         Groupb97.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb97.Location = New System.Drawing.Point(-1, -8)
@@ -453,29 +453,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_advertencia_P18_01.Size = New System.Drawing.Size(24, 24)
         Control_advertencia_P18_01.TabIndex = 75
         Control_advertencia_P18_01.Visible = False
-        Quavirix_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_01_Si.Checked = True
-        Quavirix_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_01_Si.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P18_01_Si.Name = "Quavirix_P18_01_Si"
-        Quavirix_P18_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_01_Si.TabIndex = 0
-        Quavirix_P18_01_Si.TabStop = True
-        Quavirix_P18_01_Si.Tag = "1"
-        Quavirix_P18_01_Si.Text = "Si"
-        Quavirix_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P18_01_No.Location = New System.Drawing.Point(16, 92)
-        Quavirix_P18_01_No.Name = "Quavirix_P18_01_No"
-        Quavirix_P18_01_No.sAdvertencia = "Control_advertencia_P18_01"
-        Quavirix_P18_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P18_01_No.TabIndex = 1
-        Quavirix_P18_01_No.Tag = "2"
-        Quavirix_P18_01_No.Text = "No"
+        Radio_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_01_Si.Checked = True
+        Radio_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_01_Si.Location = New System.Drawing.Point(16, 76)
+        Radio_P18_01_Si.Name = "Radio_P18_01_Si"
+        Radio_P18_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_01_Si.TabIndex = 0
+        Radio_P18_01_Si.TabStop = True
+        Radio_P18_01_Si.Tag = "1"
+        Radio_P18_01_Si.Text = "Si"
+        Radio_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P18_01_No.Location = New System.Drawing.Point(16, 92)
+        Radio_P18_01_No.Name = "Radio_P18_01_No"
+        Radio_P18_01_No.sAdvertencia = "Control_advertencia_P18_01"
+        Radio_P18_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P18_01_No.TabIndex = 1
+        Radio_P18_01_No.Tag = "2"
+        Radio_P18_01_No.Text = "No"
         Label87.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label87.Location = New System.Drawing.Point(8, 12)
         Label87.Name = "Label87"
@@ -557,8 +557,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb95.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb95.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb95.Controls.Add(Me.Control_informacion_P19_02)
-        Groupb95.Controls.Add(Me.Quavirix_P19_01_Si_02_Si)
-        Groupb95.Controls.Add(Me.Quavirix_P19_01_Si_02_No)
+        Groupb95.Controls.Add(Me.Radio_P19_01_Si_02_Si)
+        Groupb95.Controls.Add(Me.Radio_P19_01_Si_02_No)
         Groupb95.Controls.Add(Me.Control_advertencia_P19_02)
         Groupb95.Controls.Add(Me.Label84)
         Groupb95.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -575,14 +575,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_informacion_P19_02.Name = "Control_informacion_P19_02"
         Control_informacion_P19_02.Size = New System.Drawing.Size(26, 26)
         Control_informacion_P19_02.TabIndex = 75
-        Quavirix_P19_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P19_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P19_01_Si_02_Si.Checked = True
-        Quavirix_P19_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P19_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P19_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P19_01_Si_02_Si.Name = "Quavirix_P19_01_Si_02_Si"
-        Quavirix_P19_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P19_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P19_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P19_01_Si_02_Si.Checked = True
+        Radio_P19_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P19_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P19_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P19_01_Si_02_Si.Name = "Radio_P19_01_Si_02_Si"
+        Radio_P19_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
     End Sub
 
 End Class

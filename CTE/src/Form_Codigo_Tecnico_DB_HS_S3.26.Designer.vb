@@ -92,8 +92,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb108.BackColor = System.Drawing.Color.White
         Me.Groupb108.BorderColor = System.Drawing.Color.Black
-        Me.Groupb108.Controls.Add(Me.Quavirix_P21_01_Si)
-        Me.Groupb108.Controls.Add(Me.Quavirix_P21_01_No)
+        Me.Groupb108.Controls.Add(Me.Radio_P21_01_Si)
+        Me.Groupb108.Controls.Add(Me.Radio_P21_01_No)
         Me.Groupb108.Controls.Add(Me.Label95)
         Me.Groupb108.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb108.Location = New System.Drawing.Point(4, 20)
@@ -103,35 +103,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb108.TabStop = False
         Me.Groupb108.Text = Nothing
         '
-        'Quavirix_P21_01_Si
+        'Radio_P21_01_Si
         '
-        Me.Quavirix_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P21_01_Si.Name = "Quavirix_P21_01_Si"
-        Me.Quavirix_P21_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_Si.sPanel = "TPanel_P21_01"
-        Me.Quavirix_P21_01_Si.TabIndex = 0
-        Me.Quavirix_P21_01_Si.Tag = "1"
-        Me.Quavirix_P21_01_Si.Text = "Si"
+        Me.Radio_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P21_01_Si.Name = "Radio_P21_01_Si"
+        Me.Radio_P21_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_Si.sPanel = "TPanel_P21_01"
+        Me.Radio_P21_01_Si.TabIndex = 0
+        Me.Radio_P21_01_Si.Tag = "1"
+        Me.Radio_P21_01_Si.Text = "Si"
         '
-        'Quavirix_P21_01_No
+        'Radio_P21_01_No
         '
-        Me.Quavirix_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_No.Checked = True
-        Me.Quavirix_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P21_01_No.Name = "Quavirix_P21_01_No"
-        Me.Quavirix_P21_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_No.sPanel = Nothing
-        Me.Quavirix_P21_01_No.TabIndex = 1
-        Me.Quavirix_P21_01_No.TabStop = True
-        Me.Quavirix_P21_01_No.Tag = "2"
-        Me.Quavirix_P21_01_No.Text = "No"
+        Me.Radio_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_No.Checked = True
+        Me.Radio_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P21_01_No.Name = "Radio_P21_01_No"
+        Me.Radio_P21_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_No.sPanel = Nothing
+        Me.Radio_P21_01_No.TabIndex = 1
+        Me.Radio_P21_01_No.TabStop = True
+        Me.Radio_P21_01_No.Tag = "2"
+        Me.Radio_P21_01_No.Text = "No"
         '
         'Label95
         '
@@ -314,8 +314,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb114.Controls.Add(Me.Lkl_P22_02)
         Me.Groupb114.Controls.Add(Me.Lkl_P22_01)
         Me.Groupb114.Controls.Add(Me.Label100)
-        Me.Groupb114.Controls.Add(Me.Quavirix_P22_01_Si)
-        Me.Groupb114.Controls.Add(Me.Quavirix_P22_01_No)
+        Me.Groupb114.Controls.Add(Me.Radio_P22_01_Si)
+        Me.Groupb114.Controls.Add(Me.Radio_P22_01_No)
         Me.Groupb114.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb114.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb114.Name = "Groupb114"
@@ -362,8 +362,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb116.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb116.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb116.Controls.Add(Me.Quavirix_P22_01_No_01_Si)
-        Me.Groupb116.Controls.Add(Me.Quavirix_P22_01_No_01_No)
+        Me.Groupb116.Controls.Add(Me.Radio_P22_01_No_01_Si)
+        Me.Groupb116.Controls.Add(Me.Radio_P22_01_No_01_No)
         Me.Groupb116.Controls.Add(Me.Control_advertencia_P22_04)
         Me.Groupb116.Controls.Add(Me.Label102)
         Me.Groupb116.Cursor = System.Windows.Forms.Cursors.Hand
@@ -375,34 +375,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb116.TabStop = False
         Me.Groupb116.Text = Nothing
         '
-        'Quavirix_P22_01_No_01_Si
+        'Radio_P22_01_No_01_Si
         '
-        Me.Quavirix_P22_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_No_01_Si.Checked = True
-        Me.Quavirix_P22_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P22_01_No_01_Si.Name = "Quavirix_P22_01_No_01_Si"
-        Me.Quavirix_P22_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P22_01_No_01_Si.TabStop = True
-        Me.Quavirix_P22_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_No_01_Si.Text = "Si"
+        Me.Radio_P22_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_No_01_Si.Checked = True
+        Me.Radio_P22_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P22_01_No_01_Si.Name = "Radio_P22_01_No_01_Si"
+        Me.Radio_P22_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_No_01_Si.TabIndex = 0
+        Me.Radio_P22_01_No_01_Si.TabStop = True
+        Me.Radio_P22_01_No_01_Si.Tag = "1"
+        Me.Radio_P22_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P22_01_No_01_No
+        'Radio_P22_01_No_01_No
         '
-        Me.Quavirix_P22_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_No_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P22_01_No_01_No.Name = "Quavirix_P22_01_No_01_No"
-        Me.Quavirix_P22_01_No_01_No.sAdvertencia = "Control_advertencia_P22_04"
-        Me.Quavirix_P22_01_No_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P22_01_No_01_No.Tag = "2"
-        Me.Quavirix_P22_01_No_01_No.Text = "No"
+        Me.Radio_P22_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_No_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P22_01_No_01_No.Name = "Radio_P22_01_No_01_No"
+        Me.Radio_P22_01_No_01_No.sAdvertencia = "Control_advertencia_P22_04"
+        Me.Radio_P22_01_No_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_No_01_No.TabIndex = 1
+        Me.Radio_P22_01_No_01_No.Tag = "2"
+        Me.Radio_P22_01_No_01_No.Text = "No"
         '
         'Control_advertencia_P22_04
         '
@@ -454,8 +454,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb113.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb113.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb113.Controls.Add(Me.TPanel_P22_01_02_01)
-        Me.Groupb113.Controls.Add(Me.Quavirix_P22_01_Si_02_Si)
-        Me.Groupb113.Controls.Add(Me.Quavirix_P22_01_Si_02_No)
+        Me.Groupb113.Controls.Add(Me.Radio_P22_01_Si_02_Si)
+        Me.Groupb113.Controls.Add(Me.Radio_P22_01_Si_02_No)
         Me.Groupb113.Controls.Add(Me.Label99)
         Me.Groupb113.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb113.Location = New System.Drawing.Point(-1, -8)
@@ -489,8 +489,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb115.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb115.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb115.Controls.Add(Me.Quavirix_P22_01_Si_02_Si_01_Si)
-        Me.Groupb115.Controls.Add(Me.Quavirix_P22_01_Si_02_Si_01_No)
+        Me.Groupb115.Controls.Add(Me.Radio_P22_01_Si_02_Si_01_Si)
+        Me.Groupb115.Controls.Add(Me.Radio_P22_01_Si_02_Si_01_No)
         Me.Groupb115.Controls.Add(Me.Control_advertencia_P22_02)
         Me.Groupb115.Controls.Add(Me.Label101)
         Me.Groupb115.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -501,34 +501,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb115.TabStop = False
         Me.Groupb115.Text = Nothing
         '
-        'Quavirix_P22_01_Si_02_Si_01_Si
+        'Radio_P22_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.Name = "Quavirix_P22_01_Si_02_Si_01_Si"
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(312, 19)
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P22_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P22_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P22_01_Si_02_Si_01_Si.Name = "Radio_P22_01_Si_02_Si_01_Si"
+        Me.Radio_P22_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(312, 19)
+        Me.Radio_P22_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P22_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P22_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P22_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P22_01_Si_02_Si_01_No
+        'Radio_P22_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P22_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P22_01_Si_02_Si_01_No.Name = "Quavirix_P22_01_Si_02_Si_01_No"
-        Me.Quavirix_P22_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P22_02"
-        Me.Quavirix_P22_01_Si_02_Si_01_No.Size = New System.Drawing.Size(312, 19)
-        Me.Quavirix_P22_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P22_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P22_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P22_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P22_01_Si_02_Si_01_No.Name = "Radio_P22_01_Si_02_Si_01_No"
+        Me.Radio_P22_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P22_02"
+        Me.Radio_P22_01_Si_02_Si_01_No.Size = New System.Drawing.Size(312, 19)
+        Me.Radio_P22_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P22_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P22_01_Si_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P22_02
         '
@@ -552,34 +552,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Label101.Text = "¿Se dispondrá de otra abertura equidistante de ambas, con una tolerancia máxima de" & _
             "l 5%? (apartado 3.1.4.1.1 del HS3)"
         '
-        'Quavirix_P22_01_Si_02_Si
+        'Radio_P22_01_Si_02_Si
         '
-        Me.Quavirix_P22_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P22_01_Si_02_Si.Name = "Quavirix_P22_01_Si_02_Si"
-        Me.Quavirix_P22_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_Si_02_Si.sPanel = "TPanel_P22_01_02_01"
-        Me.Quavirix_P22_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P22_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si_02_Si.Text = "Si"
+        Me.Radio_P22_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P22_01_Si_02_Si.Name = "Radio_P22_01_Si_02_Si"
+        Me.Radio_P22_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_Si_02_Si.sPanel = "TPanel_P22_01_02_01"
+        Me.Radio_P22_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P22_01_Si_02_Si.Tag = "1"
+        Me.Radio_P22_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P22_01_Si_02_No
+        'Radio_P22_01_Si_02_No
         '
-        Me.Quavirix_P22_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_02_No.Checked = True
-        Me.Quavirix_P22_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si_02_No.Location = New System.Drawing.Point(16, 116)
-        Me.Quavirix_P22_01_Si_02_No.Name = "Quavirix_P22_01_Si_02_No"
-        Me.Quavirix_P22_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P22_01_Si_02_No.TabStop = True
-        Me.Quavirix_P22_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P22_01_Si_02_No.Text = "No"
+        Me.Radio_P22_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_02_No.Checked = True
+        Me.Radio_P22_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si_02_No.Location = New System.Drawing.Point(16, 116)
+        Me.Radio_P22_01_Si_02_No.Name = "Radio_P22_01_Si_02_No"
+        Me.Radio_P22_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_Si_02_No.TabIndex = 1
+        Me.Radio_P22_01_Si_02_No.TabStop = True
+        Me.Radio_P22_01_Si_02_No.Tag = "2"
+        Me.Radio_P22_01_Si_02_No.Text = "No"
         '
         'Label99
         '
@@ -616,8 +616,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb112.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb112.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb112.Controls.Add(Me.Control_informacion_P22_01)
-        Me.Groupb112.Controls.Add(Me.Quavirix_P22_01_Si_01_Si)
-        Me.Groupb112.Controls.Add(Me.Quavirix_P22_01_Si_01_No)
+        Me.Groupb112.Controls.Add(Me.Radio_P22_01_Si_01_Si)
+        Me.Groupb112.Controls.Add(Me.Radio_P22_01_Si_01_No)
         Me.Groupb112.Controls.Add(Me.Control_advertencia_P22_01)
         Me.Groupb112.Controls.Add(Me.Label98)
         Me.Groupb112.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -638,34 +638,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P22_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P22_01.TabIndex = 75
         '
-        'Quavirix_P22_01_Si_01_Si
+        'Radio_P22_01_Si_01_Si
         '
-        Me.Quavirix_P22_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_01_Si.Checked = True
-        Me.Quavirix_P22_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P22_01_Si_01_Si.Name = "Quavirix_P22_01_Si_01_Si"
-        Me.Quavirix_P22_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P22_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P22_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si_01_Si.Text = "Si"
+        Me.Radio_P22_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_01_Si.Checked = True
+        Me.Radio_P22_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P22_01_Si_01_Si.Name = "Radio_P22_01_Si_01_Si"
+        Me.Radio_P22_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P22_01_Si_01_Si.TabStop = True
+        Me.Radio_P22_01_Si_01_Si.Tag = "1"
+        Me.Radio_P22_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P22_01_Si_01_No
+        'Radio_P22_01_Si_01_No
         '
-        Me.Quavirix_P22_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P22_01_Si_01_No.Name = "Quavirix_P22_01_Si_01_No"
-        Me.Quavirix_P22_01_Si_01_No.sAdvertencia = "Control_advertencia_P22_01"
-        Me.Quavirix_P22_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P22_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P22_01_Si_01_No.Text = "No"
+        Me.Radio_P22_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P22_01_Si_01_No.Name = "Radio_P22_01_Si_01_No"
+        Me.Radio_P22_01_Si_01_No.sAdvertencia = "Control_advertencia_P22_01"
+        Me.Radio_P22_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_Si_01_No.TabIndex = 1
+        Me.Radio_P22_01_Si_01_No.Tag = "2"
+        Me.Radio_P22_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P22_01
         '

@@ -9,32 +9,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
          Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S3))
         Me.Label100.TabIndex = 73
         Me.Label100.Text = "¿Qué aberturas se utilizarán? (apartado 3.1.4.1.2 del HS3)"
-        Me.Quavirix_P22_01_Si.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si.Location = New System.Drawing.Point(16, 34)
-        Me.Quavirix_P22_01_Si.Name = "Quavirix_P22_01_Si"
-        Me.Quavirix_P22_01_Si.Size = New System.Drawing.Size(106, 19)
-        Me.Quavirix_P22_01_Si.TabIndex = 87
-        Me.Quavirix_P22_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si.Text = "Quavirix"
+        Me.Radio_P22_01_Si.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si.Location = New System.Drawing.Point(16, 34)
+        Me.Radio_P22_01_Si.Name = "Radio_P22_01_Si"
+        Me.Radio_P22_01_Si.Size = New System.Drawing.Size(106, 19)
+        Me.Radio_P22_01_Si.TabIndex = 87
+        Me.Radio_P22_01_Si.Tag = "1"
+        Me.Radio_P22_01_Si.Text = "Radio"
         '
-        'Quavirix_P22_01_No
+        'Radio_P22_01_No
         '
-        Me.Quavirix_P22_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_No.Location = New System.Drawing.Point(16, 288)
-        Me.Quavirix_P22_01_No.Name = "Quavirix_P22_01_No"
-        Me.Quavirix_P22_01_No.Size = New System.Drawing.Size(100, 19)
-        Me.Quavirix_P22_01_No.sPanel = "TPanel_P22_03"
-        Me.Quavirix_P22_01_No.TabIndex = 88
-        Me.Quavirix_P22_01_No.Tag = "2"
-        Me.Quavirix_P22_01_No.Text = "Quavirix"
+        Me.Radio_P22_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_No.Location = New System.Drawing.Point(16, 288)
+        Me.Radio_P22_01_No.Name = "Radio_P22_01_No"
+        Me.Radio_P22_01_No.Size = New System.Drawing.Size(100, 19)
+        Me.Radio_P22_01_No.sPanel = "TPanel_P22_03"
+        Me.Radio_P22_01_No.TabIndex = 88
+        Me.Radio_P22_01_No.Tag = "2"
+        Me.Radio_P22_01_No.Text = "Radio"
         '
         'Panel_DB_HS3_23
         '
@@ -170,8 +170,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb119.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb119.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb119.Controls.Add(Me.Quavirix_P23_02_Si)
-        Me.Groupb119.Controls.Add(Me.Quavirix_P23_02_No)
+        Me.Groupb119.Controls.Add(Me.Radio_P23_02_Si)
+        Me.Groupb119.Controls.Add(Me.Radio_P23_02_No)
         Me.Groupb119.Controls.Add(Me.Control_advertencia_P23_03)
         Me.Groupb119.Controls.Add(Me.Label104)
         Me.Groupb119.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -182,34 +182,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb119.TabStop = False
         Me.Groupb119.Text = Nothing
         '
-        'Quavirix_P23_02_Si
+        'Radio_P23_02_Si
         '
-        Me.Quavirix_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_Si.Checked = True
-        Me.Quavirix_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P23_02_Si.Name = "Quavirix_P23_02_Si"
-        Me.Quavirix_P23_02_Si.Size = New System.Drawing.Size(312, 19)
-        Me.Quavirix_P23_02_Si.TabIndex = 0
-        Me.Quavirix_P23_02_Si.TabStop = True
-        Me.Quavirix_P23_02_Si.Tag = "1"
-        Me.Quavirix_P23_02_Si.Text = "Si"
+        Me.Radio_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_Si.Checked = True
+        Me.Radio_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P23_02_Si.Name = "Radio_P23_02_Si"
+        Me.Radio_P23_02_Si.Size = New System.Drawing.Size(312, 19)
+        Me.Radio_P23_02_Si.TabIndex = 0
+        Me.Radio_P23_02_Si.TabStop = True
+        Me.Radio_P23_02_Si.Tag = "1"
+        Me.Radio_P23_02_Si.Text = "Si"
         '
-        'Quavirix_P23_02_No
+        'Radio_P23_02_No
         '
-        Me.Quavirix_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P23_02_No.Name = "Quavirix_P23_02_No"
-        Me.Quavirix_P23_02_No.sAdvertencia = "Control_advertencia_P23_03"
-        Me.Quavirix_P23_02_No.Size = New System.Drawing.Size(312, 19)
-        Me.Quavirix_P23_02_No.TabIndex = 1
-        Me.Quavirix_P23_02_No.Tag = "2"
-        Me.Quavirix_P23_02_No.Text = "No"
+        Me.Radio_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P23_02_No.Name = "Radio_P23_02_No"
+        Me.Radio_P23_02_No.sAdvertencia = "Control_advertencia_P23_03"
+        Me.Radio_P23_02_No.Size = New System.Drawing.Size(312, 19)
+        Me.Radio_P23_02_No.TabIndex = 1
+        Me.Radio_P23_02_No.Tag = "2"
+        Me.Radio_P23_02_No.Text = "No"
         '
         'Control_advertencia_P23_03
         '
@@ -476,8 +476,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb123.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb123.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb123.Controls.Add(Me.Quavirix_P23_01_Si)
-        Me.Groupb123.Controls.Add(Me.Quavirix_P23_01_No)
+        Me.Groupb123.Controls.Add(Me.Radio_P23_01_Si)
+        Me.Groupb123.Controls.Add(Me.Radio_P23_01_No)
         Me.Groupb123.Controls.Add(Me.Label108)
         Me.Groupb123.Controls.Add(Me.Control_advertencia_P23_01)
         Me.Groupb123.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -488,34 +488,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb123.TabStop = False
         Me.Groupb123.Text = Nothing
         '
-        'Quavirix_P23_01_Si
+        'Radio_P23_01_Si
         '
-        Me.Quavirix_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P23_01_Si.Name = "Quavirix_P23_01_Si"
-        Me.Quavirix_P23_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_01_Si.sPanel = "TPanel_P23_01_01"
-        Me.Quavirix_P23_01_Si.TabIndex = 0
-        Me.Quavirix_P23_01_Si.Tag = "1"
-        Me.Quavirix_P23_01_Si.Text = "Si"
+        Me.Radio_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P23_01_Si.Name = "Radio_P23_01_Si"
+        Me.Radio_P23_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_01_Si.sPanel = "TPanel_P23_01_01"
+        Me.Radio_P23_01_Si.TabIndex = 0
+        Me.Radio_P23_01_Si.Tag = "1"
+        Me.Radio_P23_01_Si.Text = "Si"
         '
-        'Quavirix_P23_01_No
+        'Radio_P23_01_No
         '
-        Me.Quavirix_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_No.Checked = True
-        Me.Quavirix_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P23_01_No.Name = "Quavirix_P23_01_No"
-        Me.Quavirix_P23_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_01_No.TabIndex = 1
-        Me.Quavirix_P23_01_No.TabStop = True
-        Me.Quavirix_P23_01_No.Tag = "2"
-        Me.Quavirix_P23_01_No.Text = "No"
+        Me.Radio_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_No.Checked = True
+        Me.Radio_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P23_01_No.Name = "Radio_P23_01_No"
+        Me.Radio_P23_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_01_No.TabIndex = 1
+        Me.Radio_P23_01_No.TabStop = True
+        Me.Radio_P23_01_No.Tag = "2"
+        Me.Radio_P23_01_No.Text = "No"
         '
         'Label108
         '
@@ -631,8 +631,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb128.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb128.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb128.Controls.Add(Me.Quavirix_P24_01_Si_01_Si)
-        Me.Groupb128.Controls.Add(Me.Quavirix_P24_01_Si_01_No)
+        Me.Groupb128.Controls.Add(Me.Radio_P24_01_Si_01_Si)
+        Me.Groupb128.Controls.Add(Me.Radio_P24_01_Si_01_No)
         Me.Groupb128.Controls.Add(Me.Control_advertencia_P24_01)
         Me.Groupb128.Controls.Add(Me.Label112)
         Me.Groupb128.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -643,34 +643,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb128.TabStop = False
         Me.Groupb128.Text = Nothing
         '
-        'Quavirix_P24_01_Si_01_Si
+        'Radio_P24_01_Si_01_Si
         '
-        Me.Quavirix_P24_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_01_Si.Checked = True
-        Me.Quavirix_P24_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P24_01_Si_01_Si.Name = "Quavirix_P24_01_Si_01_Si"
-        Me.Quavirix_P24_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P24_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si_01_Si.Text = "Si"
+        Me.Radio_P24_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_01_Si.Checked = True
+        Me.Radio_P24_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P24_01_Si_01_Si.Name = "Radio_P24_01_Si_01_Si"
+        Me.Radio_P24_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P24_01_Si_01_Si.TabStop = True
+        Me.Radio_P24_01_Si_01_Si.Tag = "1"
+        Me.Radio_P24_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P24_01_Si_01_No
+        'Radio_P24_01_Si_01_No
         '
-        Me.Quavirix_P24_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P24_01_Si_01_No.Name = "Quavirix_P24_01_Si_01_No"
-        Me.Quavirix_P24_01_Si_01_No.sAdvertencia = "Control_advertencia_P24_01"
-        Me.Quavirix_P24_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P24_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P24_01_Si_01_No.Text = "No"
+        Me.Radio_P24_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P24_01_Si_01_No.Name = "Radio_P24_01_Si_01_No"
+        Me.Radio_P24_01_Si_01_No.sAdvertencia = "Control_advertencia_P24_01"
+        Me.Radio_P24_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si_01_No.TabIndex = 1
+        Me.Radio_P24_01_Si_01_No.Tag = "2"
+        Me.Radio_P24_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P24_01
         '
@@ -718,8 +718,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb130.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb130.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb130.Controls.Add(Me.Quavirix_P24_02_Si)
-        Me.Groupb130.Controls.Add(Me.Quavirix_P24_02_No)
+        Me.Groupb130.Controls.Add(Me.Radio_P24_02_Si)
+        Me.Groupb130.Controls.Add(Me.Radio_P24_02_No)
         Me.Groupb130.Controls.Add(Me.Control_advertencia_P24_03)
         Me.Groupb130.Controls.Add(Me.Label114)
         Me.Groupb130.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -730,14 +730,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb130.TabStop = False
         Me.Groupb130.Text = Nothing
         '
-        'Quavirix_P24_02_Si
+        'Radio_P24_02_Si
         '
-        Me.Quavirix_P24_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_02_Si.Checked = True
-        Me.Quavirix_P24_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_02_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P24_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_02_Si.Checked = True
+        Me.Radio_P24_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_02_Si.Location = New System.Drawing.Point(16, 104)
     End Sub
 
 End Class

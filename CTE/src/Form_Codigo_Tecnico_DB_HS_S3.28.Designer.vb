@@ -7,28 +7,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart16()
         '
-        'Quavirix_P24_02_Si
+        'Radio_P24_02_Si
         '
-        Me.Quavirix_P24_02_Si.Name = "Quavirix_P24_02_Si"
-        Me.Quavirix_P24_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_02_Si.TabIndex = 0
-        Me.Quavirix_P24_02_Si.TabStop = True
-        Me.Quavirix_P24_02_Si.Tag = "1"
-        Me.Quavirix_P24_02_Si.Text = "Si"
+        Me.Radio_P24_02_Si.Name = "Radio_P24_02_Si"
+        Me.Radio_P24_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_02_Si.TabIndex = 0
+        Me.Radio_P24_02_Si.TabStop = True
+        Me.Radio_P24_02_Si.Tag = "1"
+        Me.Radio_P24_02_Si.Text = "Si"
         '
-        'Quavirix_P24_02_No
+        'Radio_P24_02_No
         '
-        Me.Quavirix_P24_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_02_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P24_02_No.Name = "Quavirix_P24_02_No"
-        Me.Quavirix_P24_02_No.sAdvertencia = "Control_advertencia_P24_03"
-        Me.Quavirix_P24_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_02_No.TabIndex = 1
-        Me.Quavirix_P24_02_No.Tag = "2"
-        Me.Quavirix_P24_02_No.Text = "No"
+        Me.Radio_P24_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_02_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P24_02_No.Name = "Radio_P24_02_No"
+        Me.Radio_P24_02_No.sAdvertencia = "Control_advertencia_P24_03"
+        Me.Radio_P24_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_02_No.TabIndex = 1
+        Me.Radio_P24_02_No.Tag = "2"
+        Me.Radio_P24_02_No.Text = "No"
         '
         'Control_advertencia_P24_03
         '
@@ -77,8 +77,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb132.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb132.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb132.Controls.Add(Me.Control_informacion_P24_01)
-        Me.Groupb132.Controls.Add(Me.Quavirix_P24_01_Si)
-        Me.Groupb132.Controls.Add(Me.Quavirix_P24_01_No)
+        Me.Groupb132.Controls.Add(Me.Radio_P24_01_Si)
+        Me.Groupb132.Controls.Add(Me.Radio_P24_01_No)
         Me.Groupb132.Controls.Add(Me.Label116)
         Me.Groupb132.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb132.Location = New System.Drawing.Point(-1, -8)
@@ -98,34 +98,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P24_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P24_01.TabIndex = 74
         '
-        'Quavirix_P24_01_Si
+        'Radio_P24_01_Si
         '
-        Me.Quavirix_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P24_01_Si.Name = "Quavirix_P24_01_Si"
-        Me.Quavirix_P24_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si.sPanel = "TPanel_P24_01_01"
-        Me.Quavirix_P24_01_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si.Text = "Si"
+        Me.Radio_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P24_01_Si.Name = "Radio_P24_01_Si"
+        Me.Radio_P24_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si.sPanel = "TPanel_P24_01_01"
+        Me.Radio_P24_01_Si.TabIndex = 0
+        Me.Radio_P24_01_Si.Tag = "1"
+        Me.Radio_P24_01_Si.Text = "Si"
         '
-        'Quavirix_P24_01_No
+        'Radio_P24_01_No
         '
-        Me.Quavirix_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_No.Checked = True
-        Me.Quavirix_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P24_01_No.Name = "Quavirix_P24_01_No"
-        Me.Quavirix_P24_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_No.TabIndex = 1
-        Me.Quavirix_P24_01_No.TabStop = True
-        Me.Quavirix_P24_01_No.Tag = "2"
-        Me.Quavirix_P24_01_No.Text = "No"
+        Me.Radio_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_No.Checked = True
+        Me.Radio_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P24_01_No.Name = "Radio_P24_01_No"
+        Me.Radio_P24_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_No.TabIndex = 1
+        Me.Radio_P24_01_No.TabStop = True
+        Me.Radio_P24_01_No.Tag = "2"
+        Me.Radio_P24_01_No.Text = "No"
         '
         'Label116
         '
@@ -399,8 +399,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb131.Controls.Add(Me.Label121)
         Me.Groupb131.Controls.Add(Me.Label124)
         Me.Groupb131.Controls.Add(Me.Label125)
-        Me.Groupb131.Controls.Add(Me.Quavirix_P25_01_Si)
-        Me.Groupb131.Controls.Add(Me.Quavirix_P25_01_No)
+        Me.Groupb131.Controls.Add(Me.Radio_P25_01_Si)
+        Me.Groupb131.Controls.Add(Me.Radio_P25_01_No)
         Me.Groupb131.Controls.Add(Me.Control_advertencia_P25_01)
         Me.Groupb131.Controls.Add(Me.Label126)
         Me.Groupb131.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -450,34 +450,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Label125.TabIndex = 100
         Me.Label125.Text = "a)"
         '
-        'Quavirix_P25_01_Si
+        'Radio_P25_01_Si
         '
-        Me.Quavirix_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si.Checked = True
-        Me.Quavirix_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_Si.Location = New System.Drawing.Point(16, 198)
-        Me.Quavirix_P25_01_Si.Name = "Quavirix_P25_01_Si"
-        Me.Quavirix_P25_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_01_Si.TabIndex = 0
-        Me.Quavirix_P25_01_Si.TabStop = True
-        Me.Quavirix_P25_01_Si.Tag = "1"
-        Me.Quavirix_P25_01_Si.Text = "Si"
+        Me.Radio_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si.Checked = True
+        Me.Radio_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_Si.Location = New System.Drawing.Point(16, 198)
+        Me.Radio_P25_01_Si.Name = "Radio_P25_01_Si"
+        Me.Radio_P25_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_01_Si.TabIndex = 0
+        Me.Radio_P25_01_Si.TabStop = True
+        Me.Radio_P25_01_Si.Tag = "1"
+        Me.Radio_P25_01_Si.Text = "Si"
         '
-        'Quavirix_P25_01_No
+        'Radio_P25_01_No
         '
-        Me.Quavirix_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_No.Location = New System.Drawing.Point(16, 214)
-        Me.Quavirix_P25_01_No.Name = "Quavirix_P25_01_No"
-        Me.Quavirix_P25_01_No.sAdvertencia = "Control_advertencia_P25_01"
-        Me.Quavirix_P25_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P25_01_No.TabIndex = 1
-        Me.Quavirix_P25_01_No.Tag = "2"
-        Me.Quavirix_P25_01_No.Text = "No"
+        Me.Radio_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_No.Location = New System.Drawing.Point(16, 214)
+        Me.Radio_P25_01_No.Name = "Radio_P25_01_No"
+        Me.Radio_P25_01_No.sAdvertencia = "Control_advertencia_P25_01"
+        Me.Radio_P25_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P25_01_No.TabIndex = 1
+        Me.Radio_P25_01_No.Tag = "2"
+        Me.Radio_P25_01_No.Text = "No"
         '
         'Control_advertencia_P25_01
         '
@@ -632,8 +632,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.GBox_P26_04.BackColor = System.Drawing.Color.White
         Me.GBox_P26_04.BorderColor = System.Drawing.Color.Black
-        Me.GBox_P26_04.Controls.Add(Me.Quavirix_P26_02_Si)
-        Me.GBox_P26_04.Controls.Add(Me.Quavirix_P26_02_No)
+        Me.GBox_P26_04.Controls.Add(Me.Radio_P26_02_Si)
+        Me.GBox_P26_04.Controls.Add(Me.Radio_P26_02_No)
         Me.GBox_P26_04.Controls.Add(Me.Label129)
         Me.GBox_P26_04.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P26_04.Location = New System.Drawing.Point(4, 20)
@@ -643,33 +643,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.GBox_P26_04.TabStop = False
         Me.GBox_P26_04.Text = Nothing
         '
-        'Quavirix_P26_02_Si
+        'Radio_P26_02_Si
         '
-        Me.Quavirix_P26_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_Si.Checked = True
-        Me.Quavirix_P26_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P26_02_Si.Name = "Quavirix_P26_02_Si"
-        Me.Quavirix_P26_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_02_Si.TabIndex = 74
-        Me.Quavirix_P26_02_Si.TabStop = True
-        Me.Quavirix_P26_02_Si.Tag = "1"
-        Me.Quavirix_P26_02_Si.Text = "Si"
+        Me.Radio_P26_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_Si.Checked = True
+        Me.Radio_P26_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P26_02_Si.Name = "Radio_P26_02_Si"
+        Me.Radio_P26_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_02_Si.TabIndex = 74
+        Me.Radio_P26_02_Si.TabStop = True
+        Me.Radio_P26_02_Si.Tag = "1"
+        Me.Radio_P26_02_Si.Text = "Si"
         '
-        'Quavirix_P26_02_No
+        'Radio_P26_02_No
         '
-        Me.Quavirix_P26_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P26_02_No.Name = "Quavirix_P26_02_No"
-        Me.Quavirix_P26_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_02_No.TabIndex = 75
-        Me.Quavirix_P26_02_No.Tag = "2"
-        Me.Quavirix_P26_02_No.Text = "No"
+        Me.Radio_P26_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P26_02_No.Name = "Radio_P26_02_No"
+        Me.Radio_P26_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_02_No.TabIndex = 75
+        Me.Radio_P26_02_No.Tag = "2"
+        Me.Radio_P26_02_No.Text = "No"
         '
         'Label129
         '
@@ -707,8 +707,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.GBox_P26_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.GBox_P26_03.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GBox_P26_03.Controls.Add(Me.Control_advertencia_P26_01)
-        Me.GBox_P26_03.Controls.Add(Me.Quavirix_P26_02_Si_01_Si)
-        Me.GBox_P26_03.Controls.Add(Me.Quavirix_P26_02_Si_01_No)
+        Me.GBox_P26_03.Controls.Add(Me.Radio_P26_02_Si_01_Si)
+        Me.GBox_P26_03.Controls.Add(Me.Radio_P26_02_Si_01_No)
         Me.GBox_P26_03.Controls.Add(Me.Label117)
         Me.GBox_P26_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P26_03.ForeColor = System.Drawing.Color.Black
@@ -731,8 +731,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P26_01.TabIndex = 76
         Me.Control_advertencia_P26_01.Visible = False
         '
-        'Quavirix_P26_02_Si_01_Si
+        'Radio_P26_02_Si_01_Si
         '
-        Me.Quavirix_P26_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
     End Sub
 End Class

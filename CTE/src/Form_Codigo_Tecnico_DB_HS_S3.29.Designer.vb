@@ -8,32 +8,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub InitializeComponentPart18()
 
         Me.Control_advertencia_P29_04.Visible = False
-        Me.Quavirix_P29_03_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si_02_Si.Checked = True
-        Me.Quavirix_P29_03_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P29_03_Si_02_Si.Name = "Quavirix_P29_03_Si_02_Si"
-        Me.Quavirix_P29_03_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_Si_02_Si.TabIndex = 74
-        Me.Quavirix_P29_03_Si_02_Si.TabStop = True
-        Me.Quavirix_P29_03_Si_02_Si.Tag = "1"
-        Me.Quavirix_P29_03_Si_02_Si.Text = "Si"
+        Me.Radio_P29_03_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si_02_Si.Checked = True
+        Me.Radio_P29_03_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P29_03_Si_02_Si.Name = "Radio_P29_03_Si_02_Si"
+        Me.Radio_P29_03_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_Si_02_Si.TabIndex = 74
+        Me.Radio_P29_03_Si_02_Si.TabStop = True
+        Me.Radio_P29_03_Si_02_Si.Tag = "1"
+        Me.Radio_P29_03_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P29_03_Si_02_No
+        'Radio_P29_03_Si_02_No
         '
-        Me.Quavirix_P29_03_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_Si_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P29_03_Si_02_No.Name = "Quavirix_P29_03_Si_02_No"
-        Me.Quavirix_P29_03_Si_02_No.sAdvertencia = "Control_advertencia_P29_04"
-        Me.Quavirix_P29_03_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_Si_02_No.TabIndex = 75
-        Me.Quavirix_P29_03_Si_02_No.Tag = "2"
-        Me.Quavirix_P29_03_Si_02_No.Text = "No"
+        Me.Radio_P29_03_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_Si_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P29_03_Si_02_No.Name = "Radio_P29_03_Si_02_No"
+        Me.Radio_P29_03_Si_02_No.sAdvertencia = "Control_advertencia_P29_04"
+        Me.Radio_P29_03_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_Si_02_No.TabIndex = 75
+        Me.Radio_P29_03_Si_02_No.Tag = "2"
+        Me.Radio_P29_03_Si_02_No.Text = "No"
         '
         'Label148
         '
@@ -70,8 +70,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb153.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb153.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb153.Controls.Add(Me.Control_advertencia_P29_05)
-        Me.Groupb153.Controls.Add(Me.Quavirix_P29_03_Si_03_Si)
-        Me.Groupb153.Controls.Add(Me.Quavirix_P29_03_Si_03_No)
+        Me.Groupb153.Controls.Add(Me.Radio_P29_03_Si_03_Si)
+        Me.Groupb153.Controls.Add(Me.Radio_P29_03_Si_03_No)
         Me.Groupb153.Controls.Add(Me.Label147)
         Me.Groupb153.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb153.Location = New System.Drawing.Point(-1, -8)
@@ -93,34 +93,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P29_05.TabIndex = 77
         Me.Control_advertencia_P29_05.Visible = False
         '
-        'Quavirix_P29_03_Si_03_Si
+        'Radio_P29_03_Si_03_Si
         '
-        Me.Quavirix_P29_03_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si_03_Si.Checked = True
-        Me.Quavirix_P29_03_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_Si_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P29_03_Si_03_Si.Name = "Quavirix_P29_03_Si_03_Si"
-        Me.Quavirix_P29_03_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_Si_03_Si.TabIndex = 74
-        Me.Quavirix_P29_03_Si_03_Si.TabStop = True
-        Me.Quavirix_P29_03_Si_03_Si.Tag = "1"
-        Me.Quavirix_P29_03_Si_03_Si.Text = "Si"
+        Me.Radio_P29_03_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si_03_Si.Checked = True
+        Me.Radio_P29_03_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_Si_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P29_03_Si_03_Si.Name = "Radio_P29_03_Si_03_Si"
+        Me.Radio_P29_03_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_Si_03_Si.TabIndex = 74
+        Me.Radio_P29_03_Si_03_Si.TabStop = True
+        Me.Radio_P29_03_Si_03_Si.Tag = "1"
+        Me.Radio_P29_03_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P29_03_Si_03_No
+        'Radio_P29_03_Si_03_No
         '
-        Me.Quavirix_P29_03_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_Si_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P29_03_Si_03_No.Name = "Quavirix_P29_03_Si_03_No"
-        Me.Quavirix_P29_03_Si_03_No.sAdvertencia = "Control_advertencia_P29_05"
-        Me.Quavirix_P29_03_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_Si_03_No.TabIndex = 75
-        Me.Quavirix_P29_03_Si_03_No.Tag = "2"
-        Me.Quavirix_P29_03_Si_03_No.Text = "No"
+        Me.Radio_P29_03_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_Si_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P29_03_Si_03_No.Name = "Radio_P29_03_Si_03_No"
+        Me.Radio_P29_03_Si_03_No.sAdvertencia = "Control_advertencia_P29_05"
+        Me.Radio_P29_03_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_Si_03_No.TabIndex = 75
+        Me.Radio_P29_03_Si_03_No.Tag = "2"
+        Me.Radio_P29_03_Si_03_No.Text = "No"
         '
         'Label147
         '
@@ -157,8 +157,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb147.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb147.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb147.Controls.Add(Me.Control_advertencia_P29_03)
-        Me.Groupb147.Controls.Add(Me.Quavirix_P29_03_Si_01_Si)
-        Me.Groupb147.Controls.Add(Me.Quavirix_P29_03_Si_01_No)
+        Me.Groupb147.Controls.Add(Me.Radio_P29_03_Si_01_Si)
+        Me.Groupb147.Controls.Add(Me.Radio_P29_03_Si_01_No)
         Me.Groupb147.Controls.Add(Me.Label142)
         Me.Groupb147.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb147.Location = New System.Drawing.Point(-1, -8)
@@ -180,34 +180,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P29_03.TabIndex = 76
         Me.Control_advertencia_P29_03.Visible = False
         '
-        'Quavirix_P29_03_Si_01_Si
+        'Radio_P29_03_Si_01_Si
         '
-        Me.Quavirix_P29_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si_01_Si.Checked = True
-        Me.Quavirix_P29_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P29_03_Si_01_Si.Name = "Quavirix_P29_03_Si_01_Si"
-        Me.Quavirix_P29_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P29_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P29_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P29_03_Si_01_Si.Text = "Si"
+        Me.Radio_P29_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si_01_Si.Checked = True
+        Me.Radio_P29_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P29_03_Si_01_Si.Name = "Radio_P29_03_Si_01_Si"
+        Me.Radio_P29_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_Si_01_Si.TabIndex = 74
+        Me.Radio_P29_03_Si_01_Si.TabStop = True
+        Me.Radio_P29_03_Si_01_Si.Tag = "1"
+        Me.Radio_P29_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P29_03_Si_01_No
+        'Radio_P29_03_Si_01_No
         '
-        Me.Quavirix_P29_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P29_03_Si_01_No.Name = "Quavirix_P29_03_Si_01_No"
-        Me.Quavirix_P29_03_Si_01_No.sAdvertencia = "Control_advertencia_P29_03"
-        Me.Quavirix_P29_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_Si_01_No.TabIndex = 75
-        Me.Quavirix_P29_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P29_03_Si_01_No.Text = "No"
+        Me.Radio_P29_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P29_03_Si_01_No.Name = "Radio_P29_03_Si_01_No"
+        Me.Radio_P29_03_Si_01_No.sAdvertencia = "Control_advertencia_P29_03"
+        Me.Radio_P29_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_Si_01_No.TabIndex = 75
+        Me.Radio_P29_03_Si_01_No.Tag = "2"
+        Me.Radio_P29_03_Si_01_No.Text = "No"
         '
         'Label142
         '
@@ -243,8 +243,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb146.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb146.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb146.Controls.Add(Me.Control_informacion_P29_02)
-        Me.Groupb146.Controls.Add(Me.Quavirix_P29_03_Si)
-        Me.Groupb146.Controls.Add(Me.Quavirix_P29_03_No)
+        Me.Groupb146.Controls.Add(Me.Radio_P29_03_Si)
+        Me.Groupb146.Controls.Add(Me.Radio_P29_03_No)
         Me.Groupb146.Controls.Add(Me.Label141)
         Me.Groupb146.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb146.Location = New System.Drawing.Point(-1, -8)
@@ -264,33 +264,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P29_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P29_02.TabIndex = 76
         '
-        'Quavirix_P29_03_Si
+        'Radio_P29_03_Si
         '
-        Me.Quavirix_P29_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P29_03_Si.Name = "Quavirix_P29_03_Si"
-        Me.Quavirix_P29_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_Si.TabIndex = 74
-        Me.Quavirix_P29_03_Si.Tag = "1"
-        Me.Quavirix_P29_03_Si.Text = "Si"
+        Me.Radio_P29_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P29_03_Si.Name = "Radio_P29_03_Si"
+        Me.Radio_P29_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_Si.TabIndex = 74
+        Me.Radio_P29_03_Si.Tag = "1"
+        Me.Radio_P29_03_Si.Text = "Si"
         '
-        'Quavirix_P29_03_No
+        'Radio_P29_03_No
         '
-        Me.Quavirix_P29_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_No.Checked = True
-        Me.Quavirix_P29_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P29_03_No.Name = "Quavirix_P29_03_No"
-        Me.Quavirix_P29_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_03_No.TabIndex = 75
-        Me.Quavirix_P29_03_No.TabStop = True
-        Me.Quavirix_P29_03_No.Tag = "2"
-        Me.Quavirix_P29_03_No.Text = "No"
+        Me.Radio_P29_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_No.Checked = True
+        Me.Radio_P29_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P29_03_No.Name = "Radio_P29_03_No"
+        Me.Radio_P29_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_03_No.TabIndex = 75
+        Me.Radio_P29_03_No.TabStop = True
+        Me.Radio_P29_03_No.Tag = "2"
+        Me.Radio_P29_03_No.Text = "No"
         '
         'Label141
         '
@@ -326,8 +326,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb144.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb144.Controls.Add(Me.Control_informacion_P29_01)
         Me.Groupb144.Controls.Add(Me.Control_advertencia_P29_01)
-        Me.Groupb144.Controls.Add(Me.Quavirix_P29_01_Si)
-        Me.Groupb144.Controls.Add(Me.Quavirix_P29_01_No)
+        Me.Groupb144.Controls.Add(Me.Radio_P29_01_Si)
+        Me.Groupb144.Controls.Add(Me.Radio_P29_01_No)
         Me.Groupb144.Controls.Add(Me.Label139)
         Me.Groupb144.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb144.ForeColor = System.Drawing.Color.Black
@@ -360,34 +360,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P29_01.TabIndex = 76
         Me.Control_advertencia_P29_01.Visible = False
         '
-        'Quavirix_P29_01_Si
+        'Radio_P29_01_Si
         '
-        Me.Quavirix_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si.Checked = True
-        Me.Quavirix_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P29_01_Si.Name = "Quavirix_P29_01_Si"
-        Me.Quavirix_P29_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_01_Si.TabIndex = 74
-        Me.Quavirix_P29_01_Si.TabStop = True
-        Me.Quavirix_P29_01_Si.Tag = "1"
-        Me.Quavirix_P29_01_Si.Text = "Si"
+        Me.Radio_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si.Checked = True
+        Me.Radio_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P29_01_Si.Name = "Radio_P29_01_Si"
+        Me.Radio_P29_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_01_Si.TabIndex = 74
+        Me.Radio_P29_01_Si.TabStop = True
+        Me.Radio_P29_01_Si.Tag = "1"
+        Me.Radio_P29_01_Si.Text = "Si"
         '
-        'Quavirix_P29_01_No
+        'Radio_P29_01_No
         '
-        Me.Quavirix_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P29_01_No.Name = "Quavirix_P29_01_No"
-        Me.Quavirix_P29_01_No.sAdvertencia = "Control_advertencia_P29_01"
-        Me.Quavirix_P29_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_01_No.TabIndex = 75
-        Me.Quavirix_P29_01_No.Tag = "2"
-        Me.Quavirix_P29_01_No.Text = "No"
+        Me.Radio_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P29_01_No.Name = "Radio_P29_01_No"
+        Me.Radio_P29_01_No.sAdvertencia = "Control_advertencia_P29_01"
+        Me.Radio_P29_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_01_No.TabIndex = 75
+        Me.Radio_P29_01_No.Tag = "2"
+        Me.Radio_P29_01_No.Text = "No"
         '
         'Label139
         '
@@ -423,8 +423,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb145.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb145.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb145.Controls.Add(Me.Control_advertencia_P29_02)
-        Me.Groupb145.Controls.Add(Me.Quavirix_P29_02_Si)
-        Me.Groupb145.Controls.Add(Me.Quavirix_P29_02_No)
+        Me.Groupb145.Controls.Add(Me.Radio_P29_02_Si)
+        Me.Groupb145.Controls.Add(Me.Radio_P29_02_No)
         Me.Groupb145.Controls.Add(Me.Label140)
         Me.Groupb145.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb145.Location = New System.Drawing.Point(-1, -8)
@@ -446,34 +446,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P29_02.TabIndex = 76
         Me.Control_advertencia_P29_02.Visible = False
         '
-        'Quavirix_P29_02_Si
+        'Radio_P29_02_Si
         '
-        Me.Quavirix_P29_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_Si.Checked = True
-        Me.Quavirix_P29_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P29_02_Si.Name = "Quavirix_P29_02_Si"
-        Me.Quavirix_P29_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_02_Si.TabIndex = 74
-        Me.Quavirix_P29_02_Si.TabStop = True
-        Me.Quavirix_P29_02_Si.Tag = "1"
-        Me.Quavirix_P29_02_Si.Text = "Si"
+        Me.Radio_P29_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_Si.Checked = True
+        Me.Radio_P29_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P29_02_Si.Name = "Radio_P29_02_Si"
+        Me.Radio_P29_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_02_Si.TabIndex = 74
+        Me.Radio_P29_02_Si.TabStop = True
+        Me.Radio_P29_02_Si.Tag = "1"
+        Me.Radio_P29_02_Si.Text = "Si"
         '
-        'Quavirix_P29_02_No
+        'Radio_P29_02_No
         '
-        Me.Quavirix_P29_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P29_02_No.Name = "Quavirix_P29_02_No"
-        Me.Quavirix_P29_02_No.sAdvertencia = "Control_advertencia_P29_02"
-        Me.Quavirix_P29_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P29_02_No.TabIndex = 75
-        Me.Quavirix_P29_02_No.Tag = "2"
-        Me.Quavirix_P29_02_No.Text = "No"
+        Me.Radio_P29_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P29_02_No.Name = "Radio_P29_02_No"
+        Me.Radio_P29_02_No.sAdvertencia = "Control_advertencia_P29_02"
+        Me.Radio_P29_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P29_02_No.TabIndex = 75
+        Me.Radio_P29_02_No.Tag = "2"
+        Me.Radio_P29_02_No.Text = "No"
         '
         'Label140
         '
@@ -560,8 +560,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb155.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb155.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb155.Controls.Add(Me.Control_advertencia_P30_03)
-        Me.Groupb155.Controls.Add(Me.Quavirix_P30_03_Si)
-        Me.Groupb155.Controls.Add(Me.Quavirix_P30_03_No)
+        Me.Groupb155.Controls.Add(Me.Radio_P30_03_Si)
+        Me.Groupb155.Controls.Add(Me.Radio_P30_03_No)
         Me.Groupb155.Controls.Add(Me.Label149)
         Me.Groupb155.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb155.Location = New System.Drawing.Point(-1, -8)
@@ -583,34 +583,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P30_03.TabIndex = 76
         Me.Control_advertencia_P30_03.Visible = False
         '
-        'Quavirix_P30_03_Si
+        'Radio_P30_03_Si
         '
-        Me.Quavirix_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_Si.Checked = True
-        Me.Quavirix_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_03_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P30_03_Si.Name = "Quavirix_P30_03_Si"
-        Me.Quavirix_P30_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P30_03_Si.TabIndex = 74
-        Me.Quavirix_P30_03_Si.TabStop = True
-        Me.Quavirix_P30_03_Si.Tag = "1"
-        Me.Quavirix_P30_03_Si.Text = "Si"
+        Me.Radio_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_Si.Checked = True
+        Me.Radio_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_03_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P30_03_Si.Name = "Radio_P30_03_Si"
+        Me.Radio_P30_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P30_03_Si.TabIndex = 74
+        Me.Radio_P30_03_Si.TabStop = True
+        Me.Radio_P30_03_Si.Tag = "1"
+        Me.Radio_P30_03_Si.Text = "Si"
         '
-        'Quavirix_P30_03_No
+        'Radio_P30_03_No
         '
-        Me.Quavirix_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_03_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P30_03_No.Name = "Quavirix_P30_03_No"
-        Me.Quavirix_P30_03_No.sAdvertencia = "Control_advertencia_P30_03"
-        Me.Quavirix_P30_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P30_03_No.TabIndex = 75
-        Me.Quavirix_P30_03_No.Tag = "2"
-        Me.Quavirix_P30_03_No.Text = "No"
+        Me.Radio_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_03_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P30_03_No.Name = "Radio_P30_03_No"
+        Me.Radio_P30_03_No.sAdvertencia = "Control_advertencia_P30_03"
+        Me.Radio_P30_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P30_03_No.TabIndex = 75
+        Me.Radio_P30_03_No.Tag = "2"
+        Me.Radio_P30_03_No.Text = "No"
         '
         'Label149
         '
@@ -647,8 +647,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb148.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb148.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb148.Controls.Add(Me.Control_advertencia_P30_02)
-        Me.Groupb148.Controls.Add(Me.Quavirix_P30_02_Si)
-        Me.Groupb148.Controls.Add(Me.Quavirix_P30_02_No)
+        Me.Groupb148.Controls.Add(Me.Radio_P30_02_Si)
+        Me.Groupb148.Controls.Add(Me.Radio_P30_02_No)
         Me.Groupb148.Controls.Add(Me.Label143)
         Me.Groupb148.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb148.Location = New System.Drawing.Point(-1, -8)
@@ -670,34 +670,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P30_02.TabIndex = 76
         Me.Control_advertencia_P30_02.Visible = False
         '
-        'Quavirix_P30_02_Si
+        'Radio_P30_02_Si
         '
-        Me.Quavirix_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_Si.Checked = True
-        Me.Quavirix_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P30_02_Si.Name = "Quavirix_P30_02_Si"
-        Me.Quavirix_P30_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P30_02_Si.TabIndex = 74
-        Me.Quavirix_P30_02_Si.TabStop = True
-        Me.Quavirix_P30_02_Si.Tag = "1"
-        Me.Quavirix_P30_02_Si.Text = "Si"
+        Me.Radio_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_Si.Checked = True
+        Me.Radio_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P30_02_Si.Name = "Radio_P30_02_Si"
+        Me.Radio_P30_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P30_02_Si.TabIndex = 74
+        Me.Radio_P30_02_Si.TabStop = True
+        Me.Radio_P30_02_Si.Tag = "1"
+        Me.Radio_P30_02_Si.Text = "Si"
         '
-        'Quavirix_P30_02_No
+        'Radio_P30_02_No
         '
-        Me.Quavirix_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_02_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P30_02_No.Name = "Quavirix_P30_02_No"
-        Me.Quavirix_P30_02_No.sAdvertencia = "Control_advertencia_P30_02"
-        Me.Quavirix_P30_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P30_02_No.TabIndex = 75
-        Me.Quavirix_P30_02_No.Tag = "2"
-        Me.Quavirix_P30_02_No.Text = "No"
+        Me.Radio_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_02_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P30_02_No.Name = "Radio_P30_02_No"
+        Me.Radio_P30_02_No.sAdvertencia = "Control_advertencia_P30_02"
+        Me.Radio_P30_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P30_02_No.TabIndex = 75
+        Me.Radio_P30_02_No.Tag = "2"
+        Me.Radio_P30_02_No.Text = "No"
         '
         'Label143
         '

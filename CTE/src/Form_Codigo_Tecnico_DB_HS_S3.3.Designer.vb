@@ -3,12 +3,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
 
     Friend WithEvents TPanel_P08_02_01 As controles.TransPanel
     Friend WithEvents TPanel_P08_02_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P08_02_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_02_Si_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P08_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P08_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P08_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P08_03 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P08_02 As controles.control_advertencia
@@ -33,28 +33,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Groupb38 As controles.Groupb
     Friend WithEvents TPanel_P10_01_01 As controles.TransPanel
     Friend WithEvents Groupb42 As controles.Groupb
-    Friend WithEvents Quavirix_P10_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P10_01 As controles.control_advertencia
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P10_02_01 As controles.TransPanel
     Friend WithEvents Groupb43 As controles.Groupb
-    Friend WithEvents Quavirix_P10_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P10_02 As controles.control_advertencia
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P10_01 As controles.TransPanel
     Friend WithEvents Groupb44 As controles.Groupb
-    Friend WithEvents Quavirix_P10_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_01_No As controles.control_radio_flat
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P10_02 As controles.TransPanel
     Friend WithEvents Groupb45 As controles.Groupb
-    Friend WithEvents Quavirix_P10_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P10_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P10_02_No As controles.control_radio_flat
     Friend WithEvents Label40 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P09_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P09_01 As controles.TransPanel
     Friend WithEvents Panel_DB_HS3_11 As System.Windows.Forms.Panel
     Friend WithEvents Label34 As System.Windows.Forms.Label

@@ -24,8 +24,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb52.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb52.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb52.Controls.Add(Me.Control_informacion_P11_04)
-    Me.Groupb52.Controls.Add(Me.Quavirix_P11_02_Si_03_Si)
-    Me.Groupb52.Controls.Add(Me.Quavirix_P11_02_Si_03_No)
+    Me.Groupb52.Controls.Add(Me.Radio_P11_02_Si_03_Si)
+    Me.Groupb52.Controls.Add(Me.Radio_P11_02_Si_03_No)
     Me.Groupb52.Controls.Add(Me.Control_advertencia_P11_04)
     Me.Groupb52.Controls.Add(Me.Label45)
     Me.Groupb52.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -46,34 +46,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Control_informacion_P11_04.Size = New System.Drawing.Size(26, 26)
     Me.Control_informacion_P11_04.TabIndex = 75
     '
-    'Quavirix_P11_02_Si_03_Si
+    'Radio_P11_02_Si_03_Si
     '
-    Me.Quavirix_P11_02_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_Si_03_Si.Checked = True
-    Me.Quavirix_P11_02_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_Si_03_Si.Location = New System.Drawing.Point(16, 32)
-    Me.Quavirix_P11_02_Si_03_Si.Name = "Quavirix_P11_02_Si_03_Si"
-    Me.Quavirix_P11_02_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_Si_03_Si.TabIndex = 0
-    Me.Quavirix_P11_02_Si_03_Si.TabStop = True
-    Me.Quavirix_P11_02_Si_03_Si.Tag = "1"
-    Me.Quavirix_P11_02_Si_03_Si.Text = "Si"
+    Me.Radio_P11_02_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_Si_03_Si.Checked = True
+    Me.Radio_P11_02_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_Si_03_Si.Location = New System.Drawing.Point(16, 32)
+    Me.Radio_P11_02_Si_03_Si.Name = "Radio_P11_02_Si_03_Si"
+    Me.Radio_P11_02_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_Si_03_Si.TabIndex = 0
+    Me.Radio_P11_02_Si_03_Si.TabStop = True
+    Me.Radio_P11_02_Si_03_Si.Tag = "1"
+    Me.Radio_P11_02_Si_03_Si.Text = "Si"
     '
-    'Quavirix_P11_02_Si_03_No
+    'Radio_P11_02_Si_03_No
     '
-    Me.Quavirix_P11_02_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_Si_03_No.Location = New System.Drawing.Point(16, 48)
-    Me.Quavirix_P11_02_Si_03_No.Name = "Quavirix_P11_02_Si_03_No"
-    Me.Quavirix_P11_02_Si_03_No.sAdvertencia = "Control_advertencia_P11_04"
-    Me.Quavirix_P11_02_Si_03_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_Si_03_No.TabIndex = 1
-    Me.Quavirix_P11_02_Si_03_No.Tag = "2"
-    Me.Quavirix_P11_02_Si_03_No.Text = "No"
+    Me.Radio_P11_02_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_Si_03_No.Location = New System.Drawing.Point(16, 48)
+    Me.Radio_P11_02_Si_03_No.Name = "Radio_P11_02_Si_03_No"
+    Me.Radio_P11_02_Si_03_No.sAdvertencia = "Control_advertencia_P11_04"
+    Me.Radio_P11_02_Si_03_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_Si_03_No.TabIndex = 1
+    Me.Radio_P11_02_Si_03_No.Tag = "2"
+    Me.Radio_P11_02_Si_03_No.Text = "No"
     '
     'Control_advertencia_P11_04
     '
@@ -120,8 +120,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb51.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb51.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb51.Controls.Add(Me.Control_informacion_P11_03)
-    Me.Groupb51.Controls.Add(Me.Quavirix_P11_02_Si_02_Si)
-    Me.Groupb51.Controls.Add(Me.Quavirix_P11_02_Si_02_No)
+    Me.Groupb51.Controls.Add(Me.Radio_P11_02_Si_02_Si)
+    Me.Groupb51.Controls.Add(Me.Radio_P11_02_Si_02_No)
     Me.Groupb51.Controls.Add(Me.Control_advertencia_P11_03)
     Me.Groupb51.Controls.Add(Me.Label44)
     Me.Groupb51.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -142,34 +142,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Control_informacion_P11_03.Size = New System.Drawing.Size(26, 26)
     Me.Control_informacion_P11_03.TabIndex = 75
     '
-    'Quavirix_P11_02_Si_02_Si
+    'Radio_P11_02_Si_02_Si
     '
-    Me.Quavirix_P11_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_Si_02_Si.Checked = True
-    Me.Quavirix_P11_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-    Me.Quavirix_P11_02_Si_02_Si.Name = "Quavirix_P11_02_Si_02_Si"
-    Me.Quavirix_P11_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_Si_02_Si.TabIndex = 0
-    Me.Quavirix_P11_02_Si_02_Si.TabStop = True
-    Me.Quavirix_P11_02_Si_02_Si.Tag = "1"
-    Me.Quavirix_P11_02_Si_02_Si.Text = "Si"
+    Me.Radio_P11_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_Si_02_Si.Checked = True
+    Me.Radio_P11_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+    Me.Radio_P11_02_Si_02_Si.Name = "Radio_P11_02_Si_02_Si"
+    Me.Radio_P11_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_Si_02_Si.TabIndex = 0
+    Me.Radio_P11_02_Si_02_Si.TabStop = True
+    Me.Radio_P11_02_Si_02_Si.Tag = "1"
+    Me.Radio_P11_02_Si_02_Si.Text = "Si"
     '
-    'Quavirix_P11_02_Si_02_No
+    'Radio_P11_02_Si_02_No
     '
-    Me.Quavirix_P11_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
-    Me.Quavirix_P11_02_Si_02_No.Name = "Quavirix_P11_02_Si_02_No"
-    Me.Quavirix_P11_02_Si_02_No.sAdvertencia = "Control_advertencia_P11_03"
-    Me.Quavirix_P11_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_Si_02_No.TabIndex = 1
-    Me.Quavirix_P11_02_Si_02_No.Tag = "2"
-    Me.Quavirix_P11_02_Si_02_No.Text = "No"
+    Me.Radio_P11_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
+    Me.Radio_P11_02_Si_02_No.Name = "Radio_P11_02_Si_02_No"
+    Me.Radio_P11_02_Si_02_No.sAdvertencia = "Control_advertencia_P11_03"
+    Me.Radio_P11_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_Si_02_No.TabIndex = 1
+    Me.Radio_P11_02_Si_02_No.Tag = "2"
+    Me.Radio_P11_02_Si_02_No.Text = "No"
     '
     'Control_advertencia_P11_03
     '
@@ -216,8 +216,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     '
     Me.Groupb46.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb46.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-    Me.Groupb46.Controls.Add(Me.Quavirix_P11_01_Si_01_Si)
-    Me.Groupb46.Controls.Add(Me.Quavirix_P11_01_Si_01_No)
+    Me.Groupb46.Controls.Add(Me.Radio_P11_01_Si_01_Si)
+    Me.Groupb46.Controls.Add(Me.Radio_P11_01_Si_01_No)
     Me.Groupb46.Controls.Add(Me.Control_advertencia_P11_01)
     Me.Groupb46.Controls.Add(Me.Label36)
     Me.Groupb46.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -228,34 +228,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb46.TabStop = False
     Me.Groupb46.Text = Nothing
     '
-    'Quavirix_P11_01_Si_01_Si
+    'Radio_P11_01_Si_01_Si
     '
-    Me.Quavirix_P11_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_01_Si_01_Si.Checked = True
-    Me.Quavirix_P11_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-    Me.Quavirix_P11_01_Si_01_Si.Name = "Quavirix_P11_01_Si_01_Si"
-    Me.Quavirix_P11_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_01_Si_01_Si.TabIndex = 0
-    Me.Quavirix_P11_01_Si_01_Si.TabStop = True
-    Me.Quavirix_P11_01_Si_01_Si.Tag = "1"
-    Me.Quavirix_P11_01_Si_01_Si.Text = "Si"
+    Me.Radio_P11_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_01_Si_01_Si.Checked = True
+    Me.Radio_P11_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+    Me.Radio_P11_01_Si_01_Si.Name = "Radio_P11_01_Si_01_Si"
+    Me.Radio_P11_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_01_Si_01_Si.TabIndex = 0
+    Me.Radio_P11_01_Si_01_Si.TabStop = True
+    Me.Radio_P11_01_Si_01_Si.Tag = "1"
+    Me.Radio_P11_01_Si_01_Si.Text = "Si"
     '
-    'Quavirix_P11_01_Si_01_No
+    'Radio_P11_01_Si_01_No
     '
-    Me.Quavirix_P11_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-    Me.Quavirix_P11_01_Si_01_No.Name = "Quavirix_P11_01_Si_01_No"
-    Me.Quavirix_P11_01_Si_01_No.sAdvertencia = "Control_advertencia_P11_01"
-    Me.Quavirix_P11_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_01_Si_01_No.TabIndex = 1
-    Me.Quavirix_P11_01_Si_01_No.Tag = "2"
-    Me.Quavirix_P11_01_Si_01_No.Text = "No"
+    Me.Radio_P11_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+    Me.Radio_P11_01_Si_01_No.Name = "Radio_P11_01_Si_01_No"
+    Me.Radio_P11_01_Si_01_No.sAdvertencia = "Control_advertencia_P11_01"
+    Me.Radio_P11_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_01_Si_01_No.TabIndex = 1
+    Me.Radio_P11_01_Si_01_No.Tag = "2"
+    Me.Radio_P11_01_Si_01_No.Text = "No"
     '
     'Control_advertencia_P11_01
     '
@@ -302,8 +302,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb47.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb47.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb47.Controls.Add(Me.Control_informacion_P11_02)
-    Me.Groupb47.Controls.Add(Me.Quavirix_P11_02_Si_01_Si)
-    Me.Groupb47.Controls.Add(Me.Quavirix_P11_02_Si_01_No)
+    Me.Groupb47.Controls.Add(Me.Radio_P11_02_Si_01_Si)
+    Me.Groupb47.Controls.Add(Me.Radio_P11_02_Si_01_No)
     Me.Groupb47.Controls.Add(Me.Control_advertencia_P11_02)
     Me.Groupb47.Controls.Add(Me.Label41)
     Me.Groupb47.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -324,34 +324,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Control_informacion_P11_02.Size = New System.Drawing.Size(26, 26)
     Me.Control_informacion_P11_02.TabIndex = 75
     '
-    'Quavirix_P11_02_Si_01_Si
+    'Radio_P11_02_Si_01_Si
     '
-    Me.Quavirix_P11_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_Si_01_Si.Checked = True
-    Me.Quavirix_P11_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-    Me.Quavirix_P11_02_Si_01_Si.Name = "Quavirix_P11_02_Si_01_Si"
-    Me.Quavirix_P11_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_Si_01_Si.TabIndex = 0
-    Me.Quavirix_P11_02_Si_01_Si.TabStop = True
-    Me.Quavirix_P11_02_Si_01_Si.Tag = "1"
-    Me.Quavirix_P11_02_Si_01_Si.Text = "Si"
+    Me.Radio_P11_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_Si_01_Si.Checked = True
+    Me.Radio_P11_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+    Me.Radio_P11_02_Si_01_Si.Name = "Radio_P11_02_Si_01_Si"
+    Me.Radio_P11_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_Si_01_Si.TabIndex = 0
+    Me.Radio_P11_02_Si_01_Si.TabStop = True
+    Me.Radio_P11_02_Si_01_Si.Tag = "1"
+    Me.Radio_P11_02_Si_01_Si.Text = "Si"
     '
-    'Quavirix_P11_02_Si_01_No
+    'Radio_P11_02_Si_01_No
     '
-    Me.Quavirix_P11_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-    Me.Quavirix_P11_02_Si_01_No.Name = "Quavirix_P11_02_Si_01_No"
-    Me.Quavirix_P11_02_Si_01_No.sAdvertencia = "Control_advertencia_P11_02"
-    Me.Quavirix_P11_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_Si_01_No.TabIndex = 1
-    Me.Quavirix_P11_02_Si_01_No.Tag = "2"
-    Me.Quavirix_P11_02_Si_01_No.Text = "No"
+    Me.Radio_P11_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+    Me.Radio_P11_02_Si_01_No.Name = "Radio_P11_02_Si_01_No"
+    Me.Radio_P11_02_Si_01_No.sAdvertencia = "Control_advertencia_P11_02"
+    Me.Radio_P11_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_Si_01_No.TabIndex = 1
+    Me.Radio_P11_02_Si_01_No.Tag = "2"
+    Me.Radio_P11_02_Si_01_No.Text = "No"
     '
     'Control_advertencia_P11_02
     '
@@ -399,8 +399,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb48.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb48.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb48.Controls.Add(Me.Control_informacion_P11_01)
-    Me.Groupb48.Controls.Add(Me.Quavirix_P11_01_Si)
-    Me.Groupb48.Controls.Add(Me.Quavirix_P11_01_No)
+    Me.Groupb48.Controls.Add(Me.Radio_P11_01_Si)
+    Me.Groupb48.Controls.Add(Me.Radio_P11_01_No)
     Me.Groupb48.Controls.Add(Me.Label42)
     Me.Groupb48.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb48.Location = New System.Drawing.Point(-1, -8)
@@ -420,34 +420,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Control_informacion_P11_01.Size = New System.Drawing.Size(26, 26)
     Me.Control_informacion_P11_01.TabIndex = 74
     '
-    'Quavirix_P11_01_Si
+    'Radio_P11_01_Si
     '
-    Me.Quavirix_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_01_Si.Location = New System.Drawing.Point(16, 46)
-    Me.Quavirix_P11_01_Si.Name = "Quavirix_P11_01_Si"
-    Me.Quavirix_P11_01_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_01_Si.sPanel = "TPanel_P11_01_01"
-    Me.Quavirix_P11_01_Si.TabIndex = 0
-    Me.Quavirix_P11_01_Si.Tag = "1"
-    Me.Quavirix_P11_01_Si.Text = "Si"
+    Me.Radio_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_01_Si.Location = New System.Drawing.Point(16, 46)
+    Me.Radio_P11_01_Si.Name = "Radio_P11_01_Si"
+    Me.Radio_P11_01_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_01_Si.sPanel = "TPanel_P11_01_01"
+    Me.Radio_P11_01_Si.TabIndex = 0
+    Me.Radio_P11_01_Si.Tag = "1"
+    Me.Radio_P11_01_Si.Text = "Si"
     '
-    'Quavirix_P11_01_No
+    'Radio_P11_01_No
     '
-    Me.Quavirix_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_01_No.Checked = True
-    Me.Quavirix_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_01_No.Location = New System.Drawing.Point(16, 62)
-    Me.Quavirix_P11_01_No.Name = "Quavirix_P11_01_No"
-    Me.Quavirix_P11_01_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_01_No.TabIndex = 1
-    Me.Quavirix_P11_01_No.TabStop = True
-    Me.Quavirix_P11_01_No.Tag = "2"
-    Me.Quavirix_P11_01_No.Text = "No"
+    Me.Radio_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_01_No.Checked = True
+    Me.Radio_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_01_No.Location = New System.Drawing.Point(16, 62)
+    Me.Radio_P11_01_No.Name = "Radio_P11_01_No"
+    Me.Radio_P11_01_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_01_No.TabIndex = 1
+    Me.Radio_P11_01_No.TabStop = True
+    Me.Radio_P11_01_No.Tag = "2"
+    Me.Radio_P11_01_No.Text = "No"
     '
     'Label42
     '
@@ -480,8 +480,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     '
     Me.Groupb50.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb50.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-    Me.Groupb50.Controls.Add(Me.Quavirix_P11_02_Si)
-    Me.Groupb50.Controls.Add(Me.Quavirix_P11_02_No)
+    Me.Groupb50.Controls.Add(Me.Radio_P11_02_Si)
+    Me.Groupb50.Controls.Add(Me.Radio_P11_02_No)
     Me.Groupb50.Controls.Add(Me.Label43)
     Me.Groupb50.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb50.Location = New System.Drawing.Point(-1, -8)
@@ -491,33 +491,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb50.TabStop = False
     Me.Groupb50.Text = Nothing
     '
-    'Quavirix_P11_02_Si
+    'Radio_P11_02_Si
     '
-    Me.Quavirix_P11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_Si.Location = New System.Drawing.Point(16, 46)
-    Me.Quavirix_P11_02_Si.Name = "Quavirix_P11_02_Si"
-    Me.Quavirix_P11_02_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_Si.TabIndex = 0
-    Me.Quavirix_P11_02_Si.Tag = "1"
-    Me.Quavirix_P11_02_Si.Text = "Si"
+    Me.Radio_P11_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_Si.Location = New System.Drawing.Point(16, 46)
+    Me.Radio_P11_02_Si.Name = "Radio_P11_02_Si"
+    Me.Radio_P11_02_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_Si.TabIndex = 0
+    Me.Radio_P11_02_Si.Tag = "1"
+    Me.Radio_P11_02_Si.Text = "Si"
     '
-    'Quavirix_P11_02_No
+    'Radio_P11_02_No
     '
-    Me.Quavirix_P11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P11_02_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P11_02_No.Checked = True
-    Me.Quavirix_P11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P11_02_No.Location = New System.Drawing.Point(16, 62)
-    Me.Quavirix_P11_02_No.Name = "Quavirix_P11_02_No"
-    Me.Quavirix_P11_02_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P11_02_No.TabIndex = 1
-    Me.Quavirix_P11_02_No.TabStop = True
-    Me.Quavirix_P11_02_No.Tag = "2"
-    Me.Quavirix_P11_02_No.Text = "No"
+    Me.Radio_P11_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P11_02_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P11_02_No.Checked = True
+    Me.Radio_P11_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P11_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P11_02_No.Location = New System.Drawing.Point(16, 62)
+    Me.Radio_P11_02_No.Name = "Radio_P11_02_No"
+    Me.Radio_P11_02_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P11_02_No.TabIndex = 1
+    Me.Radio_P11_02_No.TabStop = True
+    Me.Radio_P11_02_No.Tag = "2"
+    Me.Radio_P11_02_No.Text = "No"
     '
     'Label43
     '
@@ -605,8 +605,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb56.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb56.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb56.Controls.Add(Me.Control_informacion_P12_03)
-    Me.Groupb56.Controls.Add(Me.Quavirix_P12_01_Si_02_Si)
-    Me.Groupb56.Controls.Add(Me.Quavirix_P12_01_Si_02_No)
+    Me.Groupb56.Controls.Add(Me.Radio_P12_01_Si_02_Si)
+    Me.Groupb56.Controls.Add(Me.Radio_P12_01_Si_02_No)
     Me.Groupb56.Controls.Add(Me.Control_advertencia_P12_02)
     Me.Groupb56.Controls.Add(Me.Label50)
     Me.Groupb56.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -627,34 +627,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Control_informacion_P12_03.Size = New System.Drawing.Size(26, 26)
     Me.Control_informacion_P12_03.TabIndex = 75
     '
-    'Quavirix_P12_01_Si_02_Si
+    'Radio_P12_01_Si_02_Si
     '
-    Me.Quavirix_P12_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P12_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P12_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P12_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P12_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-    Me.Quavirix_P12_01_Si_02_Si.Name = "Quavirix_P12_01_Si_02_Si"
-    Me.Quavirix_P12_01_Si_02_Si.sAdvertencia = "Control_advertencia_P12_02"
-    Me.Quavirix_P12_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P12_01_Si_02_Si.TabIndex = 0
-    Me.Quavirix_P12_01_Si_02_Si.Tag = "1"
-    Me.Quavirix_P12_01_Si_02_Si.Text = "Si"
+    Me.Radio_P12_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P12_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P12_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P12_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P12_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+    Me.Radio_P12_01_Si_02_Si.Name = "Radio_P12_01_Si_02_Si"
+    Me.Radio_P12_01_Si_02_Si.sAdvertencia = "Control_advertencia_P12_02"
+    Me.Radio_P12_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P12_01_Si_02_Si.TabIndex = 0
+    Me.Radio_P12_01_Si_02_Si.Tag = "1"
+    Me.Radio_P12_01_Si_02_Si.Text = "Si"
     '
-    'Quavirix_P12_01_Si_02_No
+    'Radio_P12_01_Si_02_No
     '
-    Me.Quavirix_P12_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P12_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P12_01_Si_02_No.Checked = True
-    Me.Quavirix_P12_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P12_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.Quavirix_P12_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
-    Me.Quavirix_P12_01_Si_02_No.Name = "Quavirix_P12_01_Si_02_No"
-    Me.Quavirix_P12_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-    Me.Quavirix_P12_01_Si_02_No.TabIndex = 1
-    Me.Quavirix_P12_01_Si_02_No.TabStop = True
-    Me.Quavirix_P12_01_Si_02_No.Tag = "2"
-    Me.Quavirix_P12_01_Si_02_No.Text = "No"
+    Me.Radio_P12_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P12_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P12_01_Si_02_No.Checked = True
+    Me.Radio_P12_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P12_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.Radio_P12_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
+    Me.Radio_P12_01_Si_02_No.Name = "Radio_P12_01_Si_02_No"
+    Me.Radio_P12_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+    Me.Radio_P12_01_Si_02_No.TabIndex = 1
+    Me.Radio_P12_01_Si_02_No.TabStop = True
+    Me.Radio_P12_01_Si_02_No.Tag = "2"
+    Me.Radio_P12_01_Si_02_No.Text = "No"
     '
     'Control_advertencia_P12_02
     '
@@ -703,8 +703,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Groupb58.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
     Me.Groupb58.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb58.Controls.Add(Me.Control_informacion_P12_02)
-    Me.Groupb58.Controls.Add(Me.Quavirix_P12_01_Si_01_Si)
-    Me.Groupb58.Controls.Add(Me.Quavirix_P12_01_Si_01_No)
+    Me.Groupb58.Controls.Add(Me.Radio_P12_01_Si_01_Si)
+    Me.Groupb58.Controls.Add(Me.Radio_P12_01_Si_01_No)
     Me.Groupb58.Controls.Add(Me.Control_advertencia_P12_01)
     Me.Groupb58.Controls.Add(Me.Label53)
     Me.Groupb58.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -725,12 +725,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Me.Control_informacion_P12_02.Size = New System.Drawing.Size(26, 26)
     Me.Control_informacion_P12_02.TabIndex = 75
     '
-    'Quavirix_P12_01_Si_01_Si
+    'Radio_P12_01_Si_01_Si
     '
-    Me.Quavirix_P12_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P12_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P12_01_Si_01_Si.Checked = True
-    Me.Quavirix_P12_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P12_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P12_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P12_01_Si_01_Si.Checked = True
+    Me.Radio_P12_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
 
   End Sub
 

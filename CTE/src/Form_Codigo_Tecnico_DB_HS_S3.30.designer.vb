@@ -16,8 +16,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb151.Controls.Add(Me.Label151)
         Me.Groupb151.Controls.Add(Me.Label152)
         Me.Groupb151.Controls.Add(Me.Label153)
-        Me.Groupb151.Controls.Add(Me.Quavirix_P30_01_Si)
-        Me.Groupb151.Controls.Add(Me.Quavirix_P30_01_No)
+        Me.Groupb151.Controls.Add(Me.Radio_P30_01_Si)
+        Me.Groupb151.Controls.Add(Me.Radio_P30_01_No)
         Me.Groupb151.Controls.Add(Me.Control_advertencia_P30_01)
         Me.Groupb151.Controls.Add(Me.Label154)
         Me.Groupb151.Controls.Add(Me.Label159)
@@ -128,34 +128,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Label153.TabIndex = 100
         Me.Label153.Text = "1."
         '
-        'Quavirix_P30_01_Si
+        'Radio_P30_01_Si
         '
-        Me.Quavirix_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_Si.Checked = True
-        Me.Quavirix_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_01_Si.Location = New System.Drawing.Point(16, 218)
-        Me.Quavirix_P30_01_Si.Name = "Quavirix_P30_01_Si"
-        Me.Quavirix_P30_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P30_01_Si.TabIndex = 0
-        Me.Quavirix_P30_01_Si.TabStop = True
-        Me.Quavirix_P30_01_Si.Tag = "1"
-        Me.Quavirix_P30_01_Si.Text = "Si"
+        Me.Radio_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_Si.Checked = True
+        Me.Radio_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_01_Si.Location = New System.Drawing.Point(16, 218)
+        Me.Radio_P30_01_Si.Name = "Radio_P30_01_Si"
+        Me.Radio_P30_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P30_01_Si.TabIndex = 0
+        Me.Radio_P30_01_Si.TabStop = True
+        Me.Radio_P30_01_Si.Tag = "1"
+        Me.Radio_P30_01_Si.Text = "Si"
         '
-        'Quavirix_P30_01_No
+        'Radio_P30_01_No
         '
-        Me.Quavirix_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_01_No.Location = New System.Drawing.Point(16, 234)
-        Me.Quavirix_P30_01_No.Name = "Quavirix_P30_01_No"
-        Me.Quavirix_P30_01_No.sAdvertencia = "Control_advertencia_P30_01"
-        Me.Quavirix_P30_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P30_01_No.TabIndex = 1
-        Me.Quavirix_P30_01_No.Tag = "2"
-        Me.Quavirix_P30_01_No.Text = "No"
+        Me.Radio_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_01_No.Location = New System.Drawing.Point(16, 234)
+        Me.Radio_P30_01_No.Name = "Radio_P30_01_No"
+        Me.Radio_P30_01_No.sAdvertencia = "Control_advertencia_P30_01"
+        Me.Radio_P30_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P30_01_No.TabIndex = 1
+        Me.Radio_P30_01_No.Tag = "2"
+        Me.Radio_P30_01_No.Text = "No"
         '
         'Control_advertencia_P30_01
         '
@@ -297,8 +297,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb160.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb160.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb160.Controls.Add(Me.Control_advertencia_P31_03)
-        Me.Groupb160.Controls.Add(Me.Quavirix_P31_03_Si)
-        Me.Groupb160.Controls.Add(Me.Quavirix_P31_03_No)
+        Me.Groupb160.Controls.Add(Me.Radio_P31_03_Si)
+        Me.Groupb160.Controls.Add(Me.Radio_P31_03_No)
         Me.Groupb160.Controls.Add(Me.Label163)
         Me.Groupb160.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb160.Location = New System.Drawing.Point(-1, -8)
@@ -320,34 +320,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P31_03.TabIndex = 77
         Me.Control_advertencia_P31_03.Visible = False
         '
-        'Quavirix_P31_03_Si
+        'Radio_P31_03_Si
         '
-        Me.Quavirix_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_Si.Checked = True
-        Me.Quavirix_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P31_03_Si.Name = "Quavirix_P31_03_Si"
-        Me.Quavirix_P31_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P31_03_Si.TabIndex = 74
-        Me.Quavirix_P31_03_Si.TabStop = True
-        Me.Quavirix_P31_03_Si.Tag = "1"
-        Me.Quavirix_P31_03_Si.Text = "Si"
+        Me.Radio_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_Si.Checked = True
+        Me.Radio_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P31_03_Si.Name = "Radio_P31_03_Si"
+        Me.Radio_P31_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P31_03_Si.TabIndex = 74
+        Me.Radio_P31_03_Si.TabStop = True
+        Me.Radio_P31_03_Si.Tag = "1"
+        Me.Radio_P31_03_Si.Text = "Si"
         '
-        'Quavirix_P31_03_No
+        'Radio_P31_03_No
         '
-        Me.Quavirix_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P31_03_No.Name = "Quavirix_P31_03_No"
-        Me.Quavirix_P31_03_No.sAdvertencia = "Control_advertencia_P31_03"
-        Me.Quavirix_P31_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P31_03_No.TabIndex = 75
-        Me.Quavirix_P31_03_No.Tag = "2"
-        Me.Quavirix_P31_03_No.Text = "No"
+        Me.Radio_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P31_03_No.Name = "Radio_P31_03_No"
+        Me.Radio_P31_03_No.sAdvertencia = "Control_advertencia_P31_03"
+        Me.Radio_P31_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P31_03_No.TabIndex = 75
+        Me.Radio_P31_03_No.Tag = "2"
+        Me.Radio_P31_03_No.Text = "No"
         '
         'Label163
         '
@@ -384,8 +384,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb161.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb161.Controls.Add(Me.Control_informacion_P31_01)
         Me.Groupb161.Controls.Add(Me.Control_advertencia_P31_01)
-        Me.Groupb161.Controls.Add(Me.Quavirix_P31_01_Si)
-        Me.Groupb161.Controls.Add(Me.Quavirix_P31_01_No)
+        Me.Groupb161.Controls.Add(Me.Radio_P31_01_Si)
+        Me.Groupb161.Controls.Add(Me.Radio_P31_01_No)
         Me.Groupb161.Controls.Add(Me.Label164)
         Me.Groupb161.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb161.ForeColor = System.Drawing.Color.Black
@@ -418,34 +418,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P31_01.TabIndex = 76
         Me.Control_advertencia_P31_01.Visible = False
         '
-        'Quavirix_P31_01_Si
+        'Radio_P31_01_Si
         '
-        Me.Quavirix_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_Si.Checked = True
-        Me.Quavirix_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P31_01_Si.Name = "Quavirix_P31_01_Si"
-        Me.Quavirix_P31_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P31_01_Si.TabIndex = 74
-        Me.Quavirix_P31_01_Si.TabStop = True
-        Me.Quavirix_P31_01_Si.Tag = "1"
-        Me.Quavirix_P31_01_Si.Text = "Si"
+        Me.Radio_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_Si.Checked = True
+        Me.Radio_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P31_01_Si.Name = "Radio_P31_01_Si"
+        Me.Radio_P31_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P31_01_Si.TabIndex = 74
+        Me.Radio_P31_01_Si.TabStop = True
+        Me.Radio_P31_01_Si.Tag = "1"
+        Me.Radio_P31_01_Si.Text = "Si"
         '
-        'Quavirix_P31_01_No
+        'Radio_P31_01_No
         '
-        Me.Quavirix_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P31_01_No.Name = "Quavirix_P31_01_No"
-        Me.Quavirix_P31_01_No.sAdvertencia = "Control_advertencia_P31_01"
-        Me.Quavirix_P31_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P31_01_No.TabIndex = 75
-        Me.Quavirix_P31_01_No.Tag = "2"
-        Me.Quavirix_P31_01_No.Text = "No"
+        Me.Radio_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P31_01_No.Name = "Radio_P31_01_No"
+        Me.Radio_P31_01_No.sAdvertencia = "Control_advertencia_P31_01"
+        Me.Radio_P31_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P31_01_No.TabIndex = 75
+        Me.Radio_P31_01_No.Tag = "2"
+        Me.Radio_P31_01_No.Text = "No"
         '
         'Label164
         '
@@ -483,8 +483,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb162.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb162.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb162.Controls.Add(Me.Control_advertencia_P31_02)
-        Me.Groupb162.Controls.Add(Me.Quavirix_P31_02_Si)
-        Me.Groupb162.Controls.Add(Me.Quavirix_P31_02_No)
+        Me.Groupb162.Controls.Add(Me.Radio_P31_02_Si)
+        Me.Groupb162.Controls.Add(Me.Radio_P31_02_No)
         Me.Groupb162.Controls.Add(Me.Label165)
         Me.Groupb162.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb162.Location = New System.Drawing.Point(-1, -8)
@@ -506,34 +506,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P31_02.TabIndex = 76
         Me.Control_advertencia_P31_02.Visible = False
         '
-        'Quavirix_P31_02_Si
+        'Radio_P31_02_Si
         '
-        Me.Quavirix_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_Si.Checked = True
-        Me.Quavirix_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P31_02_Si.Name = "Quavirix_P31_02_Si"
-        Me.Quavirix_P31_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P31_02_Si.TabIndex = 74
-        Me.Quavirix_P31_02_Si.TabStop = True
-        Me.Quavirix_P31_02_Si.Tag = "1"
-        Me.Quavirix_P31_02_Si.Text = "Si"
+        Me.Radio_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_Si.Checked = True
+        Me.Radio_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P31_02_Si.Name = "Radio_P31_02_Si"
+        Me.Radio_P31_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P31_02_Si.TabIndex = 74
+        Me.Radio_P31_02_Si.TabStop = True
+        Me.Radio_P31_02_Si.Tag = "1"
+        Me.Radio_P31_02_Si.Text = "Si"
         '
-        'Quavirix_P31_02_No
+        'Radio_P31_02_No
         '
-        Me.Quavirix_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P31_02_No.Name = "Quavirix_P31_02_No"
-        Me.Quavirix_P31_02_No.sAdvertencia = "Control_advertencia_P31_02"
-        Me.Quavirix_P31_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P31_02_No.TabIndex = 75
-        Me.Quavirix_P31_02_No.Tag = "2"
-        Me.Quavirix_P31_02_No.Text = "No"
+        Me.Radio_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P31_02_No.Name = "Radio_P31_02_No"
+        Me.Radio_P31_02_No.sAdvertencia = "Control_advertencia_P31_02"
+        Me.Radio_P31_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P31_02_No.TabIndex = 75
+        Me.Radio_P31_02_No.Tag = "2"
+        Me.Radio_P31_02_No.Text = "No"
         '
         'Label165
         '
@@ -623,8 +623,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb169.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb169.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb169.Controls.Add(Me.Control_advertencia_P32_03)
-        Me.Groupb169.Controls.Add(Me.Quavirix_P32_03_Si)
-        Me.Groupb169.Controls.Add(Me.Quavirix_P32_03_No)
+        Me.Groupb169.Controls.Add(Me.Radio_P32_03_Si)
+        Me.Groupb169.Controls.Add(Me.Radio_P32_03_No)
         Me.Groupb169.Controls.Add(Me.Label180)
         Me.Groupb169.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb169.ForeColor = System.Drawing.Color.Black
@@ -647,34 +647,34 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P32_03.TabIndex = 76
         Me.Control_advertencia_P32_03.Visible = False
         '
-        'Quavirix_P32_03_Si
+        'Radio_P32_03_Si
         '
-        Me.Quavirix_P32_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_03_Si.Checked = True
-        Me.Quavirix_P32_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P32_03_Si.Name = "Quavirix_P32_03_Si"
-        Me.Quavirix_P32_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_03_Si.TabIndex = 74
-        Me.Quavirix_P32_03_Si.TabStop = True
-        Me.Quavirix_P32_03_Si.Tag = "1"
-        Me.Quavirix_P32_03_Si.Text = "Si"
+        Me.Radio_P32_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_03_Si.Checked = True
+        Me.Radio_P32_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P32_03_Si.Name = "Radio_P32_03_Si"
+        Me.Radio_P32_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_03_Si.TabIndex = 74
+        Me.Radio_P32_03_Si.TabStop = True
+        Me.Radio_P32_03_Si.Tag = "1"
+        Me.Radio_P32_03_Si.Text = "Si"
         '
-        'Quavirix_P32_03_No
+        'Radio_P32_03_No
         '
-        Me.Quavirix_P32_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P32_03_No.Name = "Quavirix_P32_03_No"
-        Me.Quavirix_P32_03_No.sAdvertencia = "Control_advertencia_P32_03"
-        Me.Quavirix_P32_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_03_No.TabIndex = 75
-        Me.Quavirix_P32_03_No.Tag = "2"
-        Me.Quavirix_P32_03_No.Text = "No"
+        Me.Radio_P32_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P32_03_No.Name = "Radio_P32_03_No"
+        Me.Radio_P32_03_No.sAdvertencia = "Control_advertencia_P32_03"
+        Me.Radio_P32_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_03_No.TabIndex = 75
+        Me.Radio_P32_03_No.Tag = "2"
+        Me.Radio_P32_03_No.Text = "No"
         '
         'Label180
         '
@@ -711,8 +711,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb159.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb159.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb159.Controls.Add(Me.Control_advertencia_P32_02)
-        Me.Groupb159.Controls.Add(Me.Quavirix_P32_02_Si_01_Si)
-        Me.Groupb159.Controls.Add(Me.Quavirix_P32_02_Si_01_No)
+        Me.Groupb159.Controls.Add(Me.Radio_P32_02_Si_01_Si)
+        Me.Groupb159.Controls.Add(Me.Radio_P32_02_Si_01_No)
         Me.Groupb159.Controls.Add(Me.Label161)
         Me.Groupb159.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb159.Location = New System.Drawing.Point(-1, -8)

@@ -14,34 +14,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P32_02.TabIndex = 77
         Me.Control_advertencia_P32_02.Visible = False
         '
-        'Quavirix_P32_02_Si_01_Si
+        'Radio_P32_02_Si_01_Si
         '
-        Me.Quavirix_P32_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_02_Si_01_Si.Checked = True
-        Me.Quavirix_P32_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_02_Si_01_Si.Name = "Quavirix_P32_02_Si_01_Si"
-        Me.Quavirix_P32_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_02_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P32_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P32_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P32_02_Si_01_Si.Text = "Si"
+        Me.Radio_P32_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_02_Si_01_Si.Checked = True
+        Me.Radio_P32_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_02_Si_01_Si.Name = "Radio_P32_02_Si_01_Si"
+        Me.Radio_P32_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_02_Si_01_Si.TabIndex = 74
+        Me.Radio_P32_02_Si_01_Si.TabStop = True
+        Me.Radio_P32_02_Si_01_Si.Tag = "1"
+        Me.Radio_P32_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P32_02_Si_01_No
+        'Radio_P32_02_Si_01_No
         '
-        Me.Quavirix_P32_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P32_02_Si_01_No.Name = "Quavirix_P32_02_Si_01_No"
-        Me.Quavirix_P32_02_Si_01_No.sAdvertencia = "Control_advertencia_P32_02"
-        Me.Quavirix_P32_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_02_Si_01_No.TabIndex = 75
-        Me.Quavirix_P32_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P32_02_Si_01_No.Text = "No"
+        Me.Radio_P32_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P32_02_Si_01_No.Name = "Radio_P32_02_Si_01_No"
+        Me.Radio_P32_02_Si_01_No.sAdvertencia = "Control_advertencia_P32_02"
+        Me.Radio_P32_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_02_Si_01_No.TabIndex = 75
+        Me.Radio_P32_02_Si_01_No.Tag = "2"
+        Me.Radio_P32_02_Si_01_No.Text = "No"
         '
         'Label161
         '
@@ -78,8 +78,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb163.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb163.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb163.Controls.Add(Me.Control_advertencia_P32_01)
-        Me.Groupb163.Controls.Add(Me.Quavirix_P32_01_Si)
-        Me.Groupb163.Controls.Add(Me.Quavirix_P32_01_No)
+        Me.Groupb163.Controls.Add(Me.Radio_P32_01_Si)
+        Me.Groupb163.Controls.Add(Me.Radio_P32_01_No)
         Me.Groupb163.Controls.Add(Me.Label162)
         Me.Groupb163.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb163.ForeColor = System.Drawing.Color.Black
@@ -102,34 +102,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P32_01.TabIndex = 76
         Me.Control_advertencia_P32_01.Visible = False
         '
-        'Quavirix_P32_01_Si
+        'Radio_P32_01_Si
         '
-        Me.Quavirix_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si.Checked = True
-        Me.Quavirix_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_01_Si.Name = "Quavirix_P32_01_Si"
-        Me.Quavirix_P32_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si.TabIndex = 74
-        Me.Quavirix_P32_01_Si.TabStop = True
-        Me.Quavirix_P32_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si.Checked = True
+        Me.Radio_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_01_Si.Name = "Radio_P32_01_Si"
+        Me.Radio_P32_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si.TabIndex = 74
+        Me.Radio_P32_01_Si.TabStop = True
+        Me.Radio_P32_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_No
+        'Radio_P32_01_No
         '
-        Me.Quavirix_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P32_01_No.Name = "Quavirix_P32_01_No"
-        Me.Quavirix_P32_01_No.sAdvertencia = "Control_advertencia_P32_01"
-        Me.Quavirix_P32_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_No.TabIndex = 75
-        Me.Quavirix_P32_01_No.Tag = "2"
-        Me.Quavirix_P32_01_No.Text = "No"
+        Me.Radio_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P32_01_No.Name = "Radio_P32_01_No"
+        Me.Radio_P32_01_No.sAdvertencia = "Control_advertencia_P32_01"
+        Me.Radio_P32_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_No.TabIndex = 75
+        Me.Radio_P32_01_No.Tag = "2"
+        Me.Radio_P32_01_No.Text = "No"
         '
         'Label162
         '
@@ -165,8 +165,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb164.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb164.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb164.Controls.Add(Me.Quavirix_P32_02_Si)
-        Me.Groupb164.Controls.Add(Me.Quavirix_P32_02_No)
+        Me.Groupb164.Controls.Add(Me.Radio_P32_02_Si)
+        Me.Groupb164.Controls.Add(Me.Radio_P32_02_No)
         Me.Groupb164.Controls.Add(Me.Label166)
         Me.Groupb164.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb164.Location = New System.Drawing.Point(-1, -8)
@@ -176,34 +176,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb164.TabStop = False
         Me.Groupb164.Text = Nothing
         '
-        'Quavirix_P32_02_Si
+        'Radio_P32_02_Si
         '
-        Me.Quavirix_P32_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_02_Si.Name = "Quavirix_P32_02_Si"
-        Me.Quavirix_P32_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_02_Si.sPanel = "TPanel_P32_02_01"
-        Me.Quavirix_P32_02_Si.TabIndex = 74
-        Me.Quavirix_P32_02_Si.Tag = "1"
-        Me.Quavirix_P32_02_Si.Text = "Si"
+        Me.Radio_P32_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_02_Si.Name = "Radio_P32_02_Si"
+        Me.Radio_P32_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_02_Si.sPanel = "TPanel_P32_02_01"
+        Me.Radio_P32_02_Si.TabIndex = 74
+        Me.Radio_P32_02_Si.Tag = "1"
+        Me.Radio_P32_02_Si.Text = "Si"
         '
-        'Quavirix_P32_02_No
+        'Radio_P32_02_No
         '
-        Me.Quavirix_P32_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_02_No.Checked = True
-        Me.Quavirix_P32_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P32_02_No.Name = "Quavirix_P32_02_No"
-        Me.Quavirix_P32_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_02_No.TabIndex = 75
-        Me.Quavirix_P32_02_No.TabStop = True
-        Me.Quavirix_P32_02_No.Tag = "2"
-        Me.Quavirix_P32_02_No.Text = "No"
+        Me.Radio_P32_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_02_No.Checked = True
+        Me.Radio_P32_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P32_02_No.Name = "Radio_P32_02_No"
+        Me.Radio_P32_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_02_No.TabIndex = 75
+        Me.Radio_P32_02_No.TabStop = True
+        Me.Radio_P32_02_No.Tag = "2"
+        Me.Radio_P32_02_No.Text = "No"
         '
         'Label166
         '
@@ -284,8 +284,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb168.Controls.Add(Me.Label175)
         Me.Groupb168.Controls.Add(Me.Label176)
         Me.Groupb168.Controls.Add(Me.Label177)
-        Me.Groupb168.Controls.Add(Me.Quavirix_P33_01_Si)
-        Me.Groupb168.Controls.Add(Me.Quavirix_P33_01_No)
+        Me.Groupb168.Controls.Add(Me.Radio_P33_01_Si)
+        Me.Groupb168.Controls.Add(Me.Radio_P33_01_No)
         Me.Groupb168.Controls.Add(Me.Control_advertencia_P33_01)
         Me.Groupb168.Controls.Add(Me.Label178)
         Me.Groupb168.Controls.Add(Me.Label179)
@@ -396,34 +396,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Label177.TabIndex = 100
         Me.Label177.Text = "1."
         '
-        'Quavirix_P33_01_Si
+        'Radio_P33_01_Si
         '
-        Me.Quavirix_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si.Checked = True
-        Me.Quavirix_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si.Location = New System.Drawing.Point(16, 218)
-        Me.Quavirix_P33_01_Si.Name = "Quavirix_P33_01_Si"
-        Me.Quavirix_P33_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_Si.TabIndex = 0
-        Me.Quavirix_P33_01_Si.TabStop = True
-        Me.Quavirix_P33_01_Si.Tag = "1"
-        Me.Quavirix_P33_01_Si.Text = "Si"
+        Me.Radio_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si.Checked = True
+        Me.Radio_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si.Location = New System.Drawing.Point(16, 218)
+        Me.Radio_P33_01_Si.Name = "Radio_P33_01_Si"
+        Me.Radio_P33_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_Si.TabIndex = 0
+        Me.Radio_P33_01_Si.TabStop = True
+        Me.Radio_P33_01_Si.Tag = "1"
+        Me.Radio_P33_01_Si.Text = "Si"
         '
-        'Quavirix_P33_01_No
+        'Radio_P33_01_No
         '
-        Me.Quavirix_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_No.Location = New System.Drawing.Point(16, 234)
-        Me.Quavirix_P33_01_No.Name = "Quavirix_P33_01_No"
-        Me.Quavirix_P33_01_No.sAdvertencia = "Control_advertencia_P33_01"
-        Me.Quavirix_P33_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P33_01_No.TabIndex = 1
-        Me.Quavirix_P33_01_No.Tag = "2"
-        Me.Quavirix_P33_01_No.Text = "No"
+        Me.Radio_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_No.Location = New System.Drawing.Point(16, 234)
+        Me.Radio_P33_01_No.Name = "Radio_P33_01_No"
+        Me.Radio_P33_01_No.sAdvertencia = "Control_advertencia_P33_01"
+        Me.Radio_P33_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P33_01_No.TabIndex = 1
+        Me.Radio_P33_01_No.Tag = "2"
+        Me.Radio_P33_01_No.Text = "No"
         '
         'Control_advertencia_P33_01
         '
@@ -563,8 +563,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb173.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb173.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb173.Controls.Add(Me.TPanel_P34_01_01)
-        Me.Groupb173.Controls.Add(Me.Quavirix_P34_01_Si)
-        Me.Groupb173.Controls.Add(Me.Quavirix_P34_01_No)
+        Me.Groupb173.Controls.Add(Me.Radio_P34_01_Si)
+        Me.Groupb173.Controls.Add(Me.Radio_P34_01_No)
         Me.Groupb173.Controls.Add(Me.Label183)
         Me.Groupb173.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb173.ForeColor = System.Drawing.Color.Black
@@ -601,8 +601,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb253.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb253.Controls.Add(Me.Control_advertencia_P34_01)
         Me.Groupb253.Controls.Add(Me.Label235)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P34_01_Si_01_Si)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P34_01_Si_01_No)
+        Me.Groupb253.Controls.Add(Me.Radio_P34_01_Si_01_Si)
+        Me.Groupb253.Controls.Add(Me.Radio_P34_01_Si_01_No)
         Me.Groupb253.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb253.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb253.Name = "Groupb253"
@@ -636,64 +636,64 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             "ca en el conducto de extracción inmediatamente por debajo del ramal siguiente? " & _
             "(véanse los ejemplos de la figura). (apartado 3.2.4.7 HS3)"
         '
-        'Quavirix_P34_01_Si_01_Si
+        'Radio_P34_01_Si_01_Si
         '
-        Me.Quavirix_P34_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_Si_01_Si.Checked = True
-        Me.Quavirix_P34_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P34_01_Si_01_Si.Name = "Quavirix_P34_01_Si_01_Si"
-        Me.Quavirix_P34_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P34_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P34_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P34_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P34_01_Si_01_Si.Text = "Si"
+        Me.Radio_P34_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_Si_01_Si.Checked = True
+        Me.Radio_P34_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P34_01_Si_01_Si.Name = "Radio_P34_01_Si_01_Si"
+        Me.Radio_P34_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P34_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P34_01_Si_01_Si.TabStop = True
+        Me.Radio_P34_01_Si_01_Si.Tag = "1"
+        Me.Radio_P34_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P34_01_Si_01_No
+        'Radio_P34_01_Si_01_No
         '
-        Me.Quavirix_P34_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P34_01_Si_01_No.Name = "Quavirix_P34_01_Si_01_No"
-        Me.Quavirix_P34_01_Si_01_No.sAdvertencia = "Control_advertencia_P34_01"
-        Me.Quavirix_P34_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P34_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P34_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P34_01_Si_01_No.Text = "No"
+        Me.Radio_P34_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P34_01_Si_01_No.Name = "Radio_P34_01_Si_01_No"
+        Me.Radio_P34_01_Si_01_No.sAdvertencia = "Control_advertencia_P34_01"
+        Me.Radio_P34_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P34_01_Si_01_No.TabIndex = 1
+        Me.Radio_P34_01_Si_01_No.Tag = "2"
+        Me.Radio_P34_01_Si_01_No.Text = "No"
         '
-        'Quavirix_P34_01_Si
+        'Radio_P34_01_Si
         '
-        Me.Quavirix_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P34_01_Si.Name = "Quavirix_P34_01_Si"
-        Me.Quavirix_P34_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P34_01_Si.sPanel = "TPanel_P34_01_01"
-        Me.Quavirix_P34_01_Si.TabIndex = 74
-        Me.Quavirix_P34_01_Si.Tag = "1"
-        Me.Quavirix_P34_01_Si.Text = "Si"
+        Me.Radio_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P34_01_Si.Name = "Radio_P34_01_Si"
+        Me.Radio_P34_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P34_01_Si.sPanel = "TPanel_P34_01_01"
+        Me.Radio_P34_01_Si.TabIndex = 74
+        Me.Radio_P34_01_Si.Tag = "1"
+        Me.Radio_P34_01_Si.Text = "Si"
         '
-        'Quavirix_P34_01_No
+        'Radio_P34_01_No
         '
-        Me.Quavirix_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_No.Checked = True
-        Me.Quavirix_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_01_No.Location = New System.Drawing.Point(16, 212)
-        Me.Quavirix_P34_01_No.Name = "Quavirix_P34_01_No"
-        Me.Quavirix_P34_01_No.sAdvertencia = Nothing
-        Me.Quavirix_P34_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P34_01_No.TabIndex = 75
-        Me.Quavirix_P34_01_No.TabStop = True
-        Me.Quavirix_P34_01_No.Tag = "2"
-        Me.Quavirix_P34_01_No.Text = "No"
+        Me.Radio_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_No.Checked = True
+        Me.Radio_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_01_No.Location = New System.Drawing.Point(16, 212)
+        Me.Radio_P34_01_No.Name = "Radio_P34_01_No"
+        Me.Radio_P34_01_No.sAdvertencia = Nothing
+        Me.Radio_P34_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P34_01_No.TabIndex = 75
+        Me.Radio_P34_01_No.TabStop = True
+        Me.Radio_P34_01_No.Tag = "2"
+        Me.Radio_P34_01_No.Text = "No"
         '
         'Label183
         '

@@ -55,8 +55,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb181.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb181.Controls.Add(Me.Control_informacion_P35_03)
         Me.Groupb181.Controls.Add(Me.Control_advertencia_P35_04)
-        Me.Groupb181.Controls.Add(Me.Quavirix_P35_02_Si_01_Si)
-        Me.Groupb181.Controls.Add(Me.Quavirix_P35_02_Si_01_No)
+        Me.Groupb181.Controls.Add(Me.Radio_P35_02_Si_01_Si)
+        Me.Groupb181.Controls.Add(Me.Radio_P35_02_Si_01_No)
         Me.Groupb181.Controls.Add(Me.Label190)
         Me.Groupb181.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb181.ForeColor = System.Drawing.Color.Black
@@ -89,34 +89,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P35_04.TabIndex = 76
         Me.Control_advertencia_P35_04.Visible = False
         '
-        'Quavirix_P35_02_Si_01_Si
+        'Radio_P35_02_Si_01_Si
         '
-        Me.Quavirix_P35_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_02_Si_01_Si.Checked = True
-        Me.Quavirix_P35_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P35_02_Si_01_Si.Name = "Quavirix_P35_02_Si_01_Si"
-        Me.Quavirix_P35_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_02_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P35_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P35_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P35_02_Si_01_Si.Text = "Si"
+        Me.Radio_P35_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_02_Si_01_Si.Checked = True
+        Me.Radio_P35_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P35_02_Si_01_Si.Name = "Radio_P35_02_Si_01_Si"
+        Me.Radio_P35_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_02_Si_01_Si.TabIndex = 74
+        Me.Radio_P35_02_Si_01_Si.TabStop = True
+        Me.Radio_P35_02_Si_01_Si.Tag = "1"
+        Me.Radio_P35_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P35_02_Si_01_No
+        'Radio_P35_02_Si_01_No
         '
-        Me.Quavirix_P35_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P35_02_Si_01_No.Name = "Quavirix_P35_02_Si_01_No"
-        Me.Quavirix_P35_02_Si_01_No.sAdvertencia = "Control_advertencia_P35_04"
-        Me.Quavirix_P35_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_02_Si_01_No.TabIndex = 75
-        Me.Quavirix_P35_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P35_02_Si_01_No.Text = "No"
+        Me.Radio_P35_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P35_02_Si_01_No.Name = "Radio_P35_02_Si_01_No"
+        Me.Radio_P35_02_Si_01_No.sAdvertencia = "Control_advertencia_P35_04"
+        Me.Radio_P35_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_02_Si_01_No.TabIndex = 75
+        Me.Radio_P35_02_Si_01_No.Tag = "2"
+        Me.Radio_P35_02_Si_01_No.Text = "No"
         '
         'Label190
         '
@@ -133,8 +133,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb182.BackColor = System.Drawing.Color.White
         Me.Groupb182.BorderColor = System.Drawing.Color.Black
-        Me.Groupb182.Controls.Add(Me.Quavirix_P35_02_Si)
-        Me.Groupb182.Controls.Add(Me.Quavirix_P35_02_No)
+        Me.Groupb182.Controls.Add(Me.Radio_P35_02_Si)
+        Me.Groupb182.Controls.Add(Me.Radio_P35_02_No)
         Me.Groupb182.Controls.Add(Me.Label191)
         Me.Groupb182.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb182.Location = New System.Drawing.Point(4, 20)
@@ -144,34 +144,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb182.TabStop = False
         Me.Groupb182.Text = Nothing
         '
-        'Quavirix_P35_02_Si
+        'Radio_P35_02_Si
         '
-        Me.Quavirix_P35_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P35_02_Si.Name = "Quavirix_P35_02_Si"
-        Me.Quavirix_P35_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_02_Si.sPanel = "TPanel_P35_04"
-        Me.Quavirix_P35_02_Si.TabIndex = 74
-        Me.Quavirix_P35_02_Si.Tag = "1"
-        Me.Quavirix_P35_02_Si.Text = "Si"
+        Me.Radio_P35_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P35_02_Si.Name = "Radio_P35_02_Si"
+        Me.Radio_P35_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_02_Si.sPanel = "TPanel_P35_04"
+        Me.Radio_P35_02_Si.TabIndex = 74
+        Me.Radio_P35_02_Si.Tag = "1"
+        Me.Radio_P35_02_Si.Text = "Si"
         '
-        'Quavirix_P35_02_No
+        'Radio_P35_02_No
         '
-        Me.Quavirix_P35_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_02_No.Checked = True
-        Me.Quavirix_P35_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P35_02_No.Name = "Quavirix_P35_02_No"
-        Me.Quavirix_P35_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_02_No.TabIndex = 75
-        Me.Quavirix_P35_02_No.TabStop = True
-        Me.Quavirix_P35_02_No.Tag = "2"
-        Me.Quavirix_P35_02_No.Text = "No"
+        Me.Radio_P35_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_02_No.Checked = True
+        Me.Radio_P35_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P35_02_No.Name = "Radio_P35_02_No"
+        Me.Radio_P35_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_02_No.TabIndex = 75
+        Me.Radio_P35_02_No.TabStop = True
+        Me.Radio_P35_02_No.Tag = "2"
+        Me.Radio_P35_02_No.Text = "No"
         '
         'Label191
         '
@@ -224,8 +224,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb234.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb234.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb234.Controls.Add(Me.Control_advertencia_P35_03)
-        Me.Groupb234.Controls.Add(Me.Quavirix_P35_01_Si_03_Si)
-        Me.Groupb234.Controls.Add(Me.Quavirix_P35_01_Si_03_No)
+        Me.Groupb234.Controls.Add(Me.Radio_P35_01_Si_03_Si)
+        Me.Groupb234.Controls.Add(Me.Radio_P35_01_Si_03_No)
         Me.Groupb234.Controls.Add(Me.Label261)
         Me.Groupb234.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb234.Location = New System.Drawing.Point(-1, -8)
@@ -247,34 +247,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P35_03.TabIndex = 76
         Me.Control_advertencia_P35_03.Visible = False
         '
-        'Quavirix_P35_01_Si_03_Si
+        'Radio_P35_01_Si_03_Si
         '
-        Me.Quavirix_P35_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_03_Si.Checked = True
-        Me.Quavirix_P35_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_03_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P35_01_Si_03_Si.Name = "Quavirix_P35_01_Si_03_Si"
-        Me.Quavirix_P35_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_03_Si.TabIndex = 74
-        Me.Quavirix_P35_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P35_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si_03_Si.Text = "Si"
+        Me.Radio_P35_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_03_Si.Checked = True
+        Me.Radio_P35_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_03_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P35_01_Si_03_Si.Name = "Radio_P35_01_Si_03_Si"
+        Me.Radio_P35_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_03_Si.TabIndex = 74
+        Me.Radio_P35_01_Si_03_Si.TabStop = True
+        Me.Radio_P35_01_Si_03_Si.Tag = "1"
+        Me.Radio_P35_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P35_01_Si_03_No
+        'Radio_P35_01_Si_03_No
         '
-        Me.Quavirix_P35_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_03_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P35_01_Si_03_No.Name = "Quavirix_P35_01_Si_03_No"
-        Me.Quavirix_P35_01_Si_03_No.sAdvertencia = "Control_advertencia_P35_03"
-        Me.Quavirix_P35_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_03_No.TabIndex = 75
-        Me.Quavirix_P35_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P35_01_Si_03_No.Text = "No"
+        Me.Radio_P35_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_03_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P35_01_Si_03_No.Name = "Radio_P35_01_Si_03_No"
+        Me.Radio_P35_01_Si_03_No.sAdvertencia = "Control_advertencia_P35_03"
+        Me.Radio_P35_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_03_No.TabIndex = 75
+        Me.Radio_P35_01_Si_03_No.Tag = "2"
+        Me.Radio_P35_01_Si_03_No.Text = "No"
         '
         'Label261
         '
@@ -314,8 +314,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb176.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb176.Controls.Add(Me.Control_informacion_P35_01)
         Me.Groupb176.Controls.Add(Me.Control_advertencia_P35_01)
-        Me.Groupb176.Controls.Add(Me.Quavirix_P35_01_Si_01_Si)
-        Me.Groupb176.Controls.Add(Me.Quavirix_P35_01_Si_01_No)
+        Me.Groupb176.Controls.Add(Me.Radio_P35_01_Si_01_Si)
+        Me.Groupb176.Controls.Add(Me.Radio_P35_01_Si_01_No)
         Me.Groupb176.Controls.Add(Me.Label187)
         Me.Groupb176.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb176.ForeColor = System.Drawing.Color.Black
@@ -348,34 +348,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P35_01.TabIndex = 76
         Me.Control_advertencia_P35_01.Visible = False
         '
-        'Quavirix_P35_01_Si_01_Si
+        'Radio_P35_01_Si_01_Si
         '
-        Me.Quavirix_P35_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_01_Si.Checked = True
-        Me.Quavirix_P35_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P35_01_Si_01_Si.Name = "Quavirix_P35_01_Si_01_Si"
-        Me.Quavirix_P35_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P35_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P35_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si_01_Si.Text = "Si"
+        Me.Radio_P35_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_01_Si.Checked = True
+        Me.Radio_P35_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P35_01_Si_01_Si.Name = "Radio_P35_01_Si_01_Si"
+        Me.Radio_P35_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_01_Si.TabIndex = 74
+        Me.Radio_P35_01_Si_01_Si.TabStop = True
+        Me.Radio_P35_01_Si_01_Si.Tag = "1"
+        Me.Radio_P35_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P35_01_Si_01_No
+        'Radio_P35_01_Si_01_No
         '
-        Me.Quavirix_P35_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P35_01_Si_01_No.Name = "Quavirix_P35_01_Si_01_No"
-        Me.Quavirix_P35_01_Si_01_No.sAdvertencia = "Control_advertencia_P35_01"
-        Me.Quavirix_P35_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_01_No.TabIndex = 75
-        Me.Quavirix_P35_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P35_01_Si_01_No.Text = "No"
+        Me.Radio_P35_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P35_01_Si_01_No.Name = "Radio_P35_01_Si_01_No"
+        Me.Radio_P35_01_Si_01_No.sAdvertencia = "Control_advertencia_P35_01"
+        Me.Radio_P35_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_01_No.TabIndex = 75
+        Me.Radio_P35_01_Si_01_No.Tag = "2"
+        Me.Radio_P35_01_Si_01_No.Text = "No"
         '
         'Label187
         '
@@ -391,8 +391,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb178.BackColor = System.Drawing.Color.White
         Me.Groupb178.BorderColor = System.Drawing.Color.Black
-        Me.Groupb178.Controls.Add(Me.Quavirix_P35_01_Si)
-        Me.Groupb178.Controls.Add(Me.Quavirix_P35_01_No)
+        Me.Groupb178.Controls.Add(Me.Radio_P35_01_Si)
+        Me.Groupb178.Controls.Add(Me.Radio_P35_01_No)
         Me.Groupb178.Controls.Add(Me.Label188)
         Me.Groupb178.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb178.Location = New System.Drawing.Point(4, 20)
@@ -402,33 +402,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb178.TabStop = False
         Me.Groupb178.Text = Nothing
         '
-        'Quavirix_P35_01_Si
+        'Radio_P35_01_Si
         '
-        Me.Quavirix_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P35_01_Si.Name = "Quavirix_P35_01_Si"
-        Me.Quavirix_P35_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si.TabIndex = 74
-        Me.Quavirix_P35_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si.Text = "Si"
+        Me.Radio_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P35_01_Si.Name = "Radio_P35_01_Si"
+        Me.Radio_P35_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si.TabIndex = 74
+        Me.Radio_P35_01_Si.Tag = "1"
+        Me.Radio_P35_01_Si.Text = "Si"
         '
-        'Quavirix_P35_01_No
+        'Radio_P35_01_No
         '
-        Me.Quavirix_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_No.Checked = True
-        Me.Quavirix_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P35_01_No.Name = "Quavirix_P35_01_No"
-        Me.Quavirix_P35_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_No.TabIndex = 75
-        Me.Quavirix_P35_01_No.TabStop = True
-        Me.Quavirix_P35_01_No.Tag = "2"
-        Me.Quavirix_P35_01_No.Text = "No"
+        Me.Radio_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_No.Checked = True
+        Me.Radio_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P35_01_No.Name = "Radio_P35_01_No"
+        Me.Radio_P35_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_No.TabIndex = 75
+        Me.Radio_P35_01_No.TabStop = True
+        Me.Radio_P35_01_No.Tag = "2"
+        Me.Radio_P35_01_No.Text = "No"
         '
         'Label188
         '
@@ -465,8 +465,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb179.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb179.Controls.Add(Me.Control_informacion_P35_02)
         Me.Groupb179.Controls.Add(Me.Control_advertencia_P35_02)
-        Me.Groupb179.Controls.Add(Me.Quavirix_P35_01_Si_02_Si)
-        Me.Groupb179.Controls.Add(Me.Quavirix_P35_01_Si_02_No)
+        Me.Groupb179.Controls.Add(Me.Radio_P35_01_Si_02_Si)
+        Me.Groupb179.Controls.Add(Me.Radio_P35_01_Si_02_No)
         Me.Groupb179.Controls.Add(Me.Label189)
         Me.Groupb179.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb179.Location = New System.Drawing.Point(-1, -8)
@@ -498,34 +498,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P35_02.TabIndex = 76
         Me.Control_advertencia_P35_02.Visible = False
         '
-        'Quavirix_P35_01_Si_02_Si
+        'Radio_P35_01_Si_02_Si
         '
-        Me.Quavirix_P35_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_02_Si.Checked = True
-        Me.Quavirix_P35_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P35_01_Si_02_Si.Name = "Quavirix_P35_01_Si_02_Si"
-        Me.Quavirix_P35_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_02_Si.TabIndex = 74
-        Me.Quavirix_P35_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P35_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si_02_Si.Text = "Si"
+        Me.Radio_P35_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_02_Si.Checked = True
+        Me.Radio_P35_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P35_01_Si_02_Si.Name = "Radio_P35_01_Si_02_Si"
+        Me.Radio_P35_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_02_Si.TabIndex = 74
+        Me.Radio_P35_01_Si_02_Si.TabStop = True
+        Me.Radio_P35_01_Si_02_Si.Tag = "1"
+        Me.Radio_P35_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P35_01_Si_02_No
+        'Radio_P35_01_Si_02_No
         '
-        Me.Quavirix_P35_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P35_01_Si_02_No.Name = "Quavirix_P35_01_Si_02_No"
-        Me.Quavirix_P35_01_Si_02_No.sAdvertencia = "Control_advertencia_P35_02"
-        Me.Quavirix_P35_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_02_No.TabIndex = 75
-        Me.Quavirix_P35_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P35_01_Si_02_No.Text = "No"
+        Me.Radio_P35_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P35_01_Si_02_No.Name = "Radio_P35_01_Si_02_No"
+        Me.Radio_P35_01_Si_02_No.sAdvertencia = "Control_advertencia_P35_02"
+        Me.Radio_P35_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_02_No.TabIndex = 75
+        Me.Radio_P35_01_Si_02_No.Tag = "2"
+        Me.Radio_P35_01_Si_02_No.Text = "No"
         '
         'Label189
         '

@@ -220,8 +220,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb217.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb217.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb217.Controls.Add(Control_advertencia_P44_05)
-        Groupb217.Controls.Add(Quavirix_P44_05_Si_01_Si)
-        Groupb217.Controls.Add(Quavirix_P44_05_Si_01_No)
+        Groupb217.Controls.Add(Radio_P44_05_Si_01_Si)
+        Groupb217.Controls.Add(Radio_P44_05_Si_01_No)
         Groupb217.Controls.Add(Label242)
         Groupb217.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb217.Location = New System.Drawing.Point(-1, -8)
@@ -239,29 +239,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_advertencia_P44_05.Size = New System.Drawing.Size(24, 24)
         Control_advertencia_P44_05.TabIndex = 76
         Control_advertencia_P44_05.Visible = False
-        Quavirix_P44_05_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P44_05_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_05_Si_01_Si.Checked = True
-        Quavirix_P44_05_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_05_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_05_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P44_05_Si_01_Si.Name = "Quavirix_P44_05_Si_01_Si"
-        Quavirix_P44_05_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_05_Si_01_Si.TabIndex = 74
-        Quavirix_P44_05_Si_01_Si.TabStop = True
-        Quavirix_P44_05_Si_01_Si.Tag = "1"
-        Quavirix_P44_05_Si_01_Si.Text = "Si"
-        Quavirix_P44_05_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P44_05_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_05_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_05_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_05_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Quavirix_P44_05_Si_01_No.Name = "Quavirix_P44_05_Si_01_No"
-        Quavirix_P44_05_Si_01_No.sAdvertencia = "Control_advertencia_P44_05"
-        Quavirix_P44_05_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_05_Si_01_No.TabIndex = 75
-        Quavirix_P44_05_Si_01_No.Tag = "2"
-        Quavirix_P44_05_Si_01_No.Text = "No"
+        Radio_P44_05_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P44_05_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_05_Si_01_Si.Checked = True
+        Radio_P44_05_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_05_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_05_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Radio_P44_05_Si_01_Si.Name = "Radio_P44_05_Si_01_Si"
+        Radio_P44_05_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_05_Si_01_Si.TabIndex = 74
+        Radio_P44_05_Si_01_Si.TabStop = True
+        Radio_P44_05_Si_01_Si.Tag = "1"
+        Radio_P44_05_Si_01_Si.Text = "Si"
+        Radio_P44_05_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P44_05_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_05_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_05_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_05_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Radio_P44_05_Si_01_No.Name = "Radio_P44_05_Si_01_No"
+        Radio_P44_05_Si_01_No.sAdvertencia = "Control_advertencia_P44_05"
+        Radio_P44_05_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_05_Si_01_No.TabIndex = 75
+        Radio_P44_05_Si_01_No.Tag = "2"
+        Radio_P44_05_Si_01_No.Text = "No"
         Label242.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label242.Location = New System.Drawing.Point(8, 12)
         Label242.Name = "Label242"
@@ -273,8 +273,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             ".2.5 del HS3)"
         Groupb213.BackColor = System.Drawing.Color.White
         Groupb213.BorderColor = System.Drawing.Color.Black
-        Groupb213.Controls.Add(Quavirix_P44_04_Si)
-        Groupb213.Controls.Add(Quavirix_P44_04_No)
+        Groupb213.Controls.Add(Radio_P44_04_Si)
+        Groupb213.Controls.Add(Radio_P44_04_No)
         Groupb213.Controls.Add(Label237)
         Groupb213.Controls.Add(Control_advertencia_P44_04)
         Groupb213.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -285,29 +285,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb213.TabIndex = 194
         Groupb213.TabStop = False
         Groupb213.Text = Nothing
-        Quavirix_P44_04_Si.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_04_Si.Checked = True
-        Quavirix_P44_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_04_Si.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P44_04_Si.Name = "Quavirix_P44_04_Si"
-        Quavirix_P44_04_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_04_Si.TabIndex = 74
-        Quavirix_P44_04_Si.TabStop = True
-        Quavirix_P44_04_Si.Tag = "1"
-        Quavirix_P44_04_Si.Text = "Si"
-        Quavirix_P44_04_No.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_04_No.Location = New System.Drawing.Point(16, 92)
-        Quavirix_P44_04_No.Name = "Quavirix_P44_04_No"
-        Quavirix_P44_04_No.sAdvertencia = "Control_advertencia_P44_04"
-        Quavirix_P44_04_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_04_No.TabIndex = 75
-        Quavirix_P44_04_No.Tag = "2"
-        Quavirix_P44_04_No.Text = "No"
+        Radio_P44_04_Si.BorderColor = System.Drawing.Color.Black
+        Radio_P44_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_04_Si.Checked = True
+        Radio_P44_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_04_Si.Location = New System.Drawing.Point(16, 76)
+        Radio_P44_04_Si.Name = "Radio_P44_04_Si"
+        Radio_P44_04_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_04_Si.TabIndex = 74
+        Radio_P44_04_Si.TabStop = True
+        Radio_P44_04_Si.Tag = "1"
+        Radio_P44_04_Si.Text = "Si"
+        Radio_P44_04_No.BorderColor = System.Drawing.Color.Black
+        Radio_P44_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_04_No.Location = New System.Drawing.Point(16, 92)
+        Radio_P44_04_No.Name = "Radio_P44_04_No"
+        Radio_P44_04_No.sAdvertencia = "Control_advertencia_P44_04"
+        Radio_P44_04_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_04_No.TabIndex = 75
+        Radio_P44_04_No.Tag = "2"
+        Radio_P44_04_No.Text = "No"
         Label237.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label237.Location = New System.Drawing.Point(8, 12)
         Label237.Name = "Label237"
@@ -327,8 +327,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_advertencia_P44_04.Visible = False
         Groupb210.BackColor = System.Drawing.Color.White
         Groupb210.BorderColor = System.Drawing.Color.Black
-        Groupb210.Controls.Add(Quavirix_P44_01_Si)
-        Groupb210.Controls.Add(Quavirix_P44_01_No)
+        Groupb210.Controls.Add(Radio_P44_01_Si)
+        Groupb210.Controls.Add(Radio_P44_01_No)
         Groupb210.Controls.Add(Label232)
         Groupb210.Controls.Add(Control_advertencia_P44_01)
         Groupb210.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -339,29 +339,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb210.TabIndex = 187
         Groupb210.TabStop = False
         Groupb210.Text = Nothing
-        Quavirix_P44_01_Si.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_01_Si.Checked = True
-        Quavirix_P44_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_01_Si.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P44_01_Si.Name = "Quavirix_P44_01_Si"
-        Quavirix_P44_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_01_Si.TabIndex = 74
-        Quavirix_P44_01_Si.TabStop = True
-        Quavirix_P44_01_Si.Tag = "1"
-        Quavirix_P44_01_Si.Text = "Si"
-        Quavirix_P44_01_No.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_01_No.Location = New System.Drawing.Point(16, 92)
-        Quavirix_P44_01_No.Name = "Quavirix_P44_01_No"
-        Quavirix_P44_01_No.sAdvertencia = "Control_advertencia_P44_01"
-        Quavirix_P44_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_01_No.TabIndex = 75
-        Quavirix_P44_01_No.Tag = "2"
-        Quavirix_P44_01_No.Text = "No"
+        Radio_P44_01_Si.BorderColor = System.Drawing.Color.Black
+        Radio_P44_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_01_Si.Checked = True
+        Radio_P44_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_01_Si.Location = New System.Drawing.Point(16, 76)
+        Radio_P44_01_Si.Name = "Radio_P44_01_Si"
+        Radio_P44_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_01_Si.TabIndex = 74
+        Radio_P44_01_Si.TabStop = True
+        Radio_P44_01_Si.Tag = "1"
+        Radio_P44_01_Si.Text = "Si"
+        Radio_P44_01_No.BorderColor = System.Drawing.Color.Black
+        Radio_P44_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_01_No.Location = New System.Drawing.Point(16, 92)
+        Radio_P44_01_No.Name = "Radio_P44_01_No"
+        Radio_P44_01_No.sAdvertencia = "Control_advertencia_P44_01"
+        Radio_P44_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_01_No.TabIndex = 75
+        Radio_P44_01_No.Tag = "2"
+        Radio_P44_01_No.Text = "No"
         Label232.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label232.Location = New System.Drawing.Point(8, 12)
         Label232.Name = "Label232"
@@ -381,8 +381,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_advertencia_P44_01.Visible = False
         Groupb211.BackColor = System.Drawing.Color.White
         Groupb211.BorderColor = System.Drawing.Color.Black
-        Groupb211.Controls.Add(Quavirix_P44_02_Si)
-        Groupb211.Controls.Add(Quavirix_P44_02_No)
+        Groupb211.Controls.Add(Radio_P44_02_Si)
+        Groupb211.Controls.Add(Radio_P44_02_No)
         Groupb211.Controls.Add(Label233)
         Groupb211.Controls.Add(Control_advertencia_P44_02)
         Groupb211.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -393,29 +393,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb211.TabIndex = 192
         Groupb211.TabStop = False
         Groupb211.Text = Nothing
-        Quavirix_P44_02_Si.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_02_Si.Checked = True
-        Quavirix_P44_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_02_Si.Location = New System.Drawing.Point(16, 60)
-        Quavirix_P44_02_Si.Name = "Quavirix_P44_02_Si"
-        Quavirix_P44_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_02_Si.TabIndex = 74
-        Quavirix_P44_02_Si.TabStop = True
-        Quavirix_P44_02_Si.Tag = "1"
-        Quavirix_P44_02_Si.Text = "Si"
-        Quavirix_P44_02_No.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_02_No.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P44_02_No.Name = "Quavirix_P44_02_No"
-        Quavirix_P44_02_No.sAdvertencia = "Control_advertencia_P44_02"
-        Quavirix_P44_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_02_No.TabIndex = 75
-        Quavirix_P44_02_No.Tag = "2"
-        Quavirix_P44_02_No.Text = "No"
+        Radio_P44_02_Si.BorderColor = System.Drawing.Color.Black
+        Radio_P44_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_02_Si.Checked = True
+        Radio_P44_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_02_Si.Location = New System.Drawing.Point(16, 60)
+        Radio_P44_02_Si.Name = "Radio_P44_02_Si"
+        Radio_P44_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_02_Si.TabIndex = 74
+        Radio_P44_02_Si.TabStop = True
+        Radio_P44_02_Si.Tag = "1"
+        Radio_P44_02_Si.Text = "Si"
+        Radio_P44_02_No.BorderColor = System.Drawing.Color.Black
+        Radio_P44_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_02_No.Location = New System.Drawing.Point(16, 76)
+        Radio_P44_02_No.Name = "Radio_P44_02_No"
+        Radio_P44_02_No.sAdvertencia = "Control_advertencia_P44_02"
+        Radio_P44_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_02_No.TabIndex = 75
+        Radio_P44_02_No.Tag = "2"
+        Radio_P44_02_No.Text = "No"
         Label233.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label233.Location = New System.Drawing.Point(8, 12)
         Label233.Name = "Label233"
@@ -434,8 +434,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_advertencia_P44_02.Visible = False
         Groupb212.BackColor = System.Drawing.Color.White
         Groupb212.BorderColor = System.Drawing.Color.Black
-        Groupb212.Controls.Add(Quavirix_P44_03_Si)
-        Groupb212.Controls.Add(Quavirix_P44_03_No)
+        Groupb212.Controls.Add(Radio_P44_03_Si)
+        Groupb212.Controls.Add(Radio_P44_03_No)
         Groupb212.Controls.Add(Label234)
         Groupb212.Controls.Add(Control_advertencia_P44_03)
         Groupb212.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -446,29 +446,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb212.TabIndex = 193
         Groupb212.TabStop = False
         Groupb212.Text = Nothing
-        Quavirix_P44_03_Si.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_03_Si.Checked = True
-        Quavirix_P44_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_03_Si.Location = New System.Drawing.Point(16, 60)
-        Quavirix_P44_03_Si.Name = "Quavirix_P44_03_Si"
-        Quavirix_P44_03_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_03_Si.TabIndex = 74
-        Quavirix_P44_03_Si.TabStop = True
-        Quavirix_P44_03_Si.Tag = "1"
-        Quavirix_P44_03_Si.Text = "Si"
-        Quavirix_P44_03_No.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_03_No.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P44_03_No.Name = "Quavirix_P44_03_No"
-        Quavirix_P44_03_No.sAdvertencia = "Control_advertencia_P44_03"
-        Quavirix_P44_03_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_03_No.TabIndex = 75
-        Quavirix_P44_03_No.Tag = "2"
-        Quavirix_P44_03_No.Text = "No"
+        Radio_P44_03_Si.BorderColor = System.Drawing.Color.Black
+        Radio_P44_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_03_Si.Checked = True
+        Radio_P44_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_03_Si.Location = New System.Drawing.Point(16, 60)
+        Radio_P44_03_Si.Name = "Radio_P44_03_Si"
+        Radio_P44_03_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_03_Si.TabIndex = 74
+        Radio_P44_03_Si.TabStop = True
+        Radio_P44_03_Si.Tag = "1"
+        Radio_P44_03_Si.Text = "Si"
+        Radio_P44_03_No.BorderColor = System.Drawing.Color.Black
+        Radio_P44_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_03_No.Location = New System.Drawing.Point(16, 76)
+        Radio_P44_03_No.Name = "Radio_P44_03_No"
+        Radio_P44_03_No.sAdvertencia = "Control_advertencia_P44_03"
+        Radio_P44_03_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_03_No.TabIndex = 75
+        Radio_P44_03_No.Tag = "2"
+        Radio_P44_03_No.Text = "No"
         Label234.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label234.Location = New System.Drawing.Point(8, 12)
         Label234.Name = "Label234"
@@ -488,8 +488,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Groupb216.BackColor = System.Drawing.Color.White
         Groupb216.BorderColor = System.Drawing.Color.Black
         Groupb216.Controls.Add(Control_informacion_P44_01)
-        Groupb216.Controls.Add(Quavirix_P44_05_Si)
-        Groupb216.Controls.Add(Quavirix_P44_05_No)
+        Groupb216.Controls.Add(Radio_P44_05_Si)
+        Groupb216.Controls.Add(Radio_P44_05_No)
         Groupb216.Controls.Add(Label231)
         Groupb216.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb216.ForeColor = System.Drawing.Color.Black
@@ -506,29 +506,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Control_informacion_P44_01.Name = "Control_informacion_P44_01"
         Control_informacion_P44_01.Size = New System.Drawing.Size(26, 26)
         Control_informacion_P44_01.TabIndex = 76
-        Quavirix_P44_05_Si.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_05_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_05_Si.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P44_05_Si.Name = "Quavirix_P44_05_Si"
-        Quavirix_P44_05_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_05_Si.sPanel = "TPanel_P44_01"
-        Quavirix_P44_05_Si.TabIndex = 74
-        Quavirix_P44_05_Si.Tag = "1"
-        Quavirix_P44_05_Si.Text = "Si"
-        Quavirix_P44_05_No.BorderColor = System.Drawing.Color.Black
-        Quavirix_P44_05_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P44_05_No.Checked = True
-        Quavirix_P44_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P44_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P44_05_No.Location = New System.Drawing.Point(16, 106)
-        Quavirix_P44_05_No.Name = "Quavirix_P44_05_No"
-        Quavirix_P44_05_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P44_05_No.TabIndex = 75
-        Quavirix_P44_05_No.TabStop = True
-        Quavirix_P44_05_No.Tag = "2"
-        Quavirix_P44_05_No.Text = "No"
+        Radio_P44_05_Si.BorderColor = System.Drawing.Color.Black
+        Radio_P44_05_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_05_Si.Location = New System.Drawing.Point(16, 90)
+        Radio_P44_05_Si.Name = "Radio_P44_05_Si"
+        Radio_P44_05_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_05_Si.sPanel = "TPanel_P44_01"
+        Radio_P44_05_Si.TabIndex = 74
+        Radio_P44_05_Si.Tag = "1"
+        Radio_P44_05_Si.Text = "Si"
+        Radio_P44_05_No.BorderColor = System.Drawing.Color.Black
+        Radio_P44_05_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P44_05_No.Checked = True
+        Radio_P44_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P44_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P44_05_No.Location = New System.Drawing.Point(16, 106)
+        Radio_P44_05_No.Name = "Radio_P44_05_No"
+        Radio_P44_05_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P44_05_No.TabIndex = 75
+        Radio_P44_05_No.TabStop = True
+        Radio_P44_05_No.Tag = "2"
+        Radio_P44_05_No.Text = "No"
         Label231.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label231.Location = New System.Drawing.Point(8, 12)
         Label231.Name = "Label231"

@@ -25,8 +25,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb219.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb219.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb219.Controls.Add(Me.Quavirix_P45_03_Si_01_Si)
-        Me.Groupb219.Controls.Add(Me.Quavirix_P45_03_Si_01_No)
+        Me.Groupb219.Controls.Add(Me.Radio_P45_03_Si_01_Si)
+        Me.Groupb219.Controls.Add(Me.Radio_P45_03_Si_01_No)
         Me.Groupb219.Controls.Add(Me.Label243)
         Me.Groupb219.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb219.Location = New System.Drawing.Point(-1, -8)
@@ -36,33 +36,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb219.TabStop = False
         Me.Groupb219.Text = Nothing
         '
-        'Quavirix_P45_03_Si_01_Si
+        'Radio_P45_03_Si_01_Si
         '
-        Me.Quavirix_P45_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_03_Si_01_Si.Checked = True
-        Me.Quavirix_P45_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P45_03_Si_01_Si.Name = "Quavirix_P45_03_Si_01_Si"
-        Me.Quavirix_P45_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_03_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P45_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P45_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P45_03_Si_01_Si.Text = "Si"
+        Me.Radio_P45_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_03_Si_01_Si.Checked = True
+        Me.Radio_P45_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P45_03_Si_01_Si.Name = "Radio_P45_03_Si_01_Si"
+        Me.Radio_P45_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_03_Si_01_Si.TabIndex = 74
+        Me.Radio_P45_03_Si_01_Si.TabStop = True
+        Me.Radio_P45_03_Si_01_Si.Tag = "1"
+        Me.Radio_P45_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P45_03_Si_01_No
+        'Radio_P45_03_Si_01_No
         '
-        Me.Quavirix_P45_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P45_03_Si_01_No.Name = "Quavirix_P45_03_Si_01_No"
-        Me.Quavirix_P45_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_03_Si_01_No.TabIndex = 75
-        Me.Quavirix_P45_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P45_03_Si_01_No.Text = "No"
+        Me.Radio_P45_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P45_03_Si_01_No.Name = "Radio_P45_03_Si_01_No"
+        Me.Radio_P45_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_03_Si_01_No.TabIndex = 75
+        Me.Radio_P45_03_Si_01_No.Tag = "2"
+        Me.Radio_P45_03_Si_01_No.Text = "No"
         '
         'Label243
         '
@@ -114,8 +114,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb215.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb215.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb215.Controls.Add(Me.Quavirix_P45_02_Si)
-        Me.Groupb215.Controls.Add(Me.Quavirix_P45_02_No)
+        Me.Groupb215.Controls.Add(Me.Radio_P45_02_Si)
+        Me.Groupb215.Controls.Add(Me.Radio_P45_02_No)
         Me.Groupb215.Controls.Add(Me.Control_advertencia_P45_02)
         Me.Groupb215.Controls.Add(Me.Label227)
         Me.Groupb215.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -126,34 +126,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb215.TabStop = False
         Me.Groupb215.Text = Nothing
         '
-        'Quavirix_P45_02_Si
+        'Radio_P45_02_Si
         '
-        Me.Quavirix_P45_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_02_Si.Checked = True
-        Me.Quavirix_P45_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P45_02_Si.Name = "Quavirix_P45_02_Si"
-        Me.Quavirix_P45_02_Si.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P45_02_Si.TabIndex = 0
-        Me.Quavirix_P45_02_Si.TabStop = True
-        Me.Quavirix_P45_02_Si.Tag = "1"
-        Me.Quavirix_P45_02_Si.Text = "Si"
+        Me.Radio_P45_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_02_Si.Checked = True
+        Me.Radio_P45_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P45_02_Si.Name = "Radio_P45_02_Si"
+        Me.Radio_P45_02_Si.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P45_02_Si.TabIndex = 0
+        Me.Radio_P45_02_Si.TabStop = True
+        Me.Radio_P45_02_Si.Tag = "1"
+        Me.Radio_P45_02_Si.Text = "Si"
         '
-        'Quavirix_P45_02_No
+        'Radio_P45_02_No
         '
-        Me.Quavirix_P45_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P45_02_No.Name = "Quavirix_P45_02_No"
-        Me.Quavirix_P45_02_No.sAdvertencia = "Control_advertencia_P45_02"
-        Me.Quavirix_P45_02_No.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P45_02_No.TabIndex = 1
-        Me.Quavirix_P45_02_No.Tag = "2"
-        Me.Quavirix_P45_02_No.Text = "No"
+        Me.Radio_P45_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P45_02_No.Name = "Radio_P45_02_No"
+        Me.Radio_P45_02_No.sAdvertencia = "Control_advertencia_P45_02"
+        Me.Radio_P45_02_No.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P45_02_No.TabIndex = 1
+        Me.Radio_P45_02_No.Tag = "2"
+        Me.Radio_P45_02_No.Text = "No"
         '
         'Control_advertencia_P45_02
         '
@@ -229,8 +229,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb218.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb218.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb218.Controls.Add(Me.Quavirix_P45_01_Si)
-        Me.Groupb218.Controls.Add(Me.Quavirix_P45_01_No)
+        Me.Groupb218.Controls.Add(Me.Radio_P45_01_Si)
+        Me.Groupb218.Controls.Add(Me.Radio_P45_01_No)
         Me.Groupb218.Controls.Add(Me.Control_advertencia_P45_01)
         Me.Groupb218.Controls.Add(Me.Label238)
         Me.Groupb218.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -241,34 +241,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb218.TabStop = False
         Me.Groupb218.Text = Nothing
         '
-        'Quavirix_P45_01_Si
+        'Radio_P45_01_Si
         '
-        Me.Quavirix_P45_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_Si.Checked = True
-        Me.Quavirix_P45_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P45_01_Si.Name = "Quavirix_P45_01_Si"
-        Me.Quavirix_P45_01_Si.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P45_01_Si.TabIndex = 0
-        Me.Quavirix_P45_01_Si.TabStop = True
-        Me.Quavirix_P45_01_Si.Tag = "1"
-        Me.Quavirix_P45_01_Si.Text = "Si"
+        Me.Radio_P45_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_Si.Checked = True
+        Me.Radio_P45_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P45_01_Si.Name = "Radio_P45_01_Si"
+        Me.Radio_P45_01_Si.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P45_01_Si.TabIndex = 0
+        Me.Radio_P45_01_Si.TabStop = True
+        Me.Radio_P45_01_Si.Tag = "1"
+        Me.Radio_P45_01_Si.Text = "Si"
         '
-        'Quavirix_P45_01_No
+        'Radio_P45_01_No
         '
-        Me.Quavirix_P45_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P45_01_No.Name = "Quavirix_P45_01_No"
-        Me.Quavirix_P45_01_No.sAdvertencia = "Control_advertencia_P45_01"
-        Me.Quavirix_P45_01_No.Size = New System.Drawing.Size(260, 19)
-        Me.Quavirix_P45_01_No.TabIndex = 1
-        Me.Quavirix_P45_01_No.Tag = "2"
-        Me.Quavirix_P45_01_No.Text = "No"
+        Me.Radio_P45_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P45_01_No.Name = "Radio_P45_01_No"
+        Me.Radio_P45_01_No.sAdvertencia = "Control_advertencia_P45_01"
+        Me.Radio_P45_01_No.Size = New System.Drawing.Size(260, 19)
+        Me.Radio_P45_01_No.TabIndex = 1
+        Me.Radio_P45_01_No.Tag = "2"
+        Me.Radio_P45_01_No.Text = "No"
         '
         'Control_advertencia_P45_01
         '
@@ -297,8 +297,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb220.BackColor = System.Drawing.Color.White
         Me.Groupb220.BorderColor = System.Drawing.Color.Black
-        Me.Groupb220.Controls.Add(Me.Quavirix_P45_03_Si)
-        Me.Groupb220.Controls.Add(Me.Quavirix_P45_03_No)
+        Me.Groupb220.Controls.Add(Me.Radio_P45_03_Si)
+        Me.Groupb220.Controls.Add(Me.Radio_P45_03_No)
         Me.Groupb220.Controls.Add(Me.Label244)
         Me.Groupb220.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb220.ForeColor = System.Drawing.Color.Black
@@ -309,34 +309,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb220.TabStop = False
         Me.Groupb220.Text = Nothing
         '
-        'Quavirix_P45_03_Si
+        'Radio_P45_03_Si
         '
-        Me.Quavirix_P45_03_Si.BorderColor = System.Drawing.Color.Black
-        Me.Quavirix_P45_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P45_03_Si.Name = "Quavirix_P45_03_Si"
-        Me.Quavirix_P45_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_03_Si.sPanel = "TPanel_P45_03"
-        Me.Quavirix_P45_03_Si.TabIndex = 74
-        Me.Quavirix_P45_03_Si.Tag = "1"
-        Me.Quavirix_P45_03_Si.Text = "Si"
+        Me.Radio_P45_03_Si.BorderColor = System.Drawing.Color.Black
+        Me.Radio_P45_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P45_03_Si.Name = "Radio_P45_03_Si"
+        Me.Radio_P45_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_03_Si.sPanel = "TPanel_P45_03"
+        Me.Radio_P45_03_Si.TabIndex = 74
+        Me.Radio_P45_03_Si.Tag = "1"
+        Me.Radio_P45_03_Si.Text = "Si"
         '
-        'Quavirix_P45_03_No
+        'Radio_P45_03_No
         '
-        Me.Quavirix_P45_03_No.BorderColor = System.Drawing.Color.Black
-        Me.Quavirix_P45_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_03_No.Checked = True
-        Me.Quavirix_P45_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P45_03_No.Name = "Quavirix_P45_03_No"
-        Me.Quavirix_P45_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_03_No.TabIndex = 75
-        Me.Quavirix_P45_03_No.TabStop = True
-        Me.Quavirix_P45_03_No.Tag = "2"
-        Me.Quavirix_P45_03_No.Text = "No"
+        Me.Radio_P45_03_No.BorderColor = System.Drawing.Color.Black
+        Me.Radio_P45_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_03_No.Checked = True
+        Me.Radio_P45_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P45_03_No.Name = "Radio_P45_03_No"
+        Me.Radio_P45_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_03_No.TabIndex = 75
+        Me.Radio_P45_03_No.TabStop = True
+        Me.Radio_P45_03_No.Tag = "2"
+        Me.Radio_P45_03_No.Text = "No"
         '
         'Label244
         '
@@ -424,8 +424,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb225.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb225.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb225.Controls.Add(Me.Control_advertencia_P46_03)
-        Me.Groupb225.Controls.Add(Me.Quavirix_P46_03_Si)
-        Me.Groupb225.Controls.Add(Me.Quavirix_P46_03_No)
+        Me.Groupb225.Controls.Add(Me.Radio_P46_03_Si)
+        Me.Groupb225.Controls.Add(Me.Radio_P46_03_No)
         Me.Groupb225.Controls.Add(Me.Label247)
         Me.Groupb225.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb225.Location = New System.Drawing.Point(-1, -8)
@@ -447,34 +447,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P46_03.TabIndex = 76
         Me.Control_advertencia_P46_03.Visible = False
         '
-        'Quavirix_P46_03_Si
+        'Radio_P46_03_Si
         '
-        Me.Quavirix_P46_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_03_Si.Checked = True
-        Me.Quavirix_P46_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P46_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P46_03_Si.Name = "Quavirix_P46_03_Si"
-        Me.Quavirix_P46_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P46_03_Si.TabIndex = 74
-        Me.Quavirix_P46_03_Si.TabStop = True
-        Me.Quavirix_P46_03_Si.Tag = "1"
-        Me.Quavirix_P46_03_Si.Text = "Si"
+        Me.Radio_P46_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_03_Si.Checked = True
+        Me.Radio_P46_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P46_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P46_03_Si.Name = "Radio_P46_03_Si"
+        Me.Radio_P46_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P46_03_Si.TabIndex = 74
+        Me.Radio_P46_03_Si.TabStop = True
+        Me.Radio_P46_03_Si.Tag = "1"
+        Me.Radio_P46_03_Si.Text = "Si"
         '
-        'Quavirix_P46_03_No
+        'Radio_P46_03_No
         '
-        Me.Quavirix_P46_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P46_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P46_03_No.Name = "Quavirix_P46_03_No"
-        Me.Quavirix_P46_03_No.sAdvertencia = "Control_advertencia_P46_03"
-        Me.Quavirix_P46_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P46_03_No.TabIndex = 75
-        Me.Quavirix_P46_03_No.Tag = "2"
-        Me.Quavirix_P46_03_No.Text = "No"
+        Me.Radio_P46_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P46_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P46_03_No.Name = "Radio_P46_03_No"
+        Me.Radio_P46_03_No.sAdvertencia = "Control_advertencia_P46_03"
+        Me.Radio_P46_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P46_03_No.TabIndex = 75
+        Me.Radio_P46_03_No.Tag = "2"
+        Me.Radio_P46_03_No.Text = "No"
         '
         'Label247
         '
@@ -510,8 +510,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb224.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb224.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb224.Controls.Add(Me.Control_advertencia_P46_02)
-        Me.Groupb224.Controls.Add(Me.Quavirix_P46_02_Si)
-        Me.Groupb224.Controls.Add(Me.Quavirix_P46_02_No)
+        Me.Groupb224.Controls.Add(Me.Radio_P46_02_Si)
+        Me.Groupb224.Controls.Add(Me.Radio_P46_02_No)
         Me.Groupb224.Controls.Add(Me.Label246)
         Me.Groupb224.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb224.Location = New System.Drawing.Point(-1, -8)
@@ -533,34 +533,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P46_02.TabIndex = 76
         Me.Control_advertencia_P46_02.Visible = False
         '
-        'Quavirix_P46_02_Si
+        'Radio_P46_02_Si
         '
-        Me.Quavirix_P46_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_02_Si.Checked = True
-        Me.Quavirix_P46_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P46_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P46_02_Si.Name = "Quavirix_P46_02_Si"
-        Me.Quavirix_P46_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P46_02_Si.TabIndex = 74
-        Me.Quavirix_P46_02_Si.TabStop = True
-        Me.Quavirix_P46_02_Si.Tag = "1"
-        Me.Quavirix_P46_02_Si.Text = "Si"
+        Me.Radio_P46_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_02_Si.Checked = True
+        Me.Radio_P46_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P46_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P46_02_Si.Name = "Radio_P46_02_Si"
+        Me.Radio_P46_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P46_02_Si.TabIndex = 74
+        Me.Radio_P46_02_Si.TabStop = True
+        Me.Radio_P46_02_Si.Tag = "1"
+        Me.Radio_P46_02_Si.Text = "Si"
         '
-        'Quavirix_P46_02_No
+        'Radio_P46_02_No
         '
-        Me.Quavirix_P46_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P46_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P46_02_No.Name = "Quavirix_P46_02_No"
-        Me.Quavirix_P46_02_No.sAdvertencia = "Control_advertencia_P46_02"
-        Me.Quavirix_P46_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P46_02_No.TabIndex = 75
-        Me.Quavirix_P46_02_No.Tag = "2"
-        Me.Quavirix_P46_02_No.Text = "No"
+        Me.Radio_P46_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P46_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P46_02_No.Name = "Radio_P46_02_No"
+        Me.Radio_P46_02_No.sAdvertencia = "Control_advertencia_P46_02"
+        Me.Radio_P46_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P46_02_No.TabIndex = 75
+        Me.Radio_P46_02_No.Tag = "2"
+        Me.Radio_P46_02_No.Text = "No"
         '
         'Label246
         '
@@ -596,8 +596,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb223.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb223.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb223.Controls.Add(Me.Control_advertencia_P46_01)
-        Me.Groupb223.Controls.Add(Me.Quavirix_P46_01_Si)
-        Me.Groupb223.Controls.Add(Me.Quavirix_P46_01_No)
+        Me.Groupb223.Controls.Add(Me.Radio_P46_01_Si)
+        Me.Groupb223.Controls.Add(Me.Radio_P46_01_No)
         Me.Groupb223.Controls.Add(Me.Label245)
         Me.Groupb223.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb223.Location = New System.Drawing.Point(-1, -8)
@@ -619,34 +619,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P46_01.TabIndex = 76
         Me.Control_advertencia_P46_01.Visible = False
         '
-        'Quavirix_P46_01_Si
+        'Radio_P46_01_Si
         '
-        Me.Quavirix_P46_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_Si.Checked = True
-        Me.Quavirix_P46_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P46_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P46_01_Si.Name = "Quavirix_P46_01_Si"
-        Me.Quavirix_P46_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P46_01_Si.TabIndex = 74
-        Me.Quavirix_P46_01_Si.TabStop = True
-        Me.Quavirix_P46_01_Si.Tag = "1"
-        Me.Quavirix_P46_01_Si.Text = "Si"
+        Me.Radio_P46_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_Si.Checked = True
+        Me.Radio_P46_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P46_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P46_01_Si.Name = "Radio_P46_01_Si"
+        Me.Radio_P46_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P46_01_Si.TabIndex = 74
+        Me.Radio_P46_01_Si.TabStop = True
+        Me.Radio_P46_01_Si.Tag = "1"
+        Me.Radio_P46_01_Si.Text = "Si"
         '
-        'Quavirix_P46_01_No
+        'Radio_P46_01_No
         '
-        Me.Quavirix_P46_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P46_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P46_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P46_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P46_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P46_01_No.Name = "Quavirix_P46_01_No"
-        Me.Quavirix_P46_01_No.sAdvertencia = "Control_advertencia_P46_01"
-        Me.Quavirix_P46_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P46_01_No.TabIndex = 75
-        Me.Quavirix_P46_01_No.Tag = "2"
-        Me.Quavirix_P46_01_No.Text = "No"
+        Me.Radio_P46_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P46_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P46_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P46_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P46_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P46_01_No.Name = "Radio_P46_01_No"
+        Me.Radio_P46_01_No.sAdvertencia = "Control_advertencia_P46_01"
+        Me.Radio_P46_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P46_01_No.TabIndex = 75
+        Me.Radio_P46_01_No.Tag = "2"
+        Me.Radio_P46_01_No.Text = "No"
         '
         'Label245
         '

@@ -165,8 +165,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb230.BackColor = System.Drawing.Color.White
         Me.Groupb230.BorderColor = System.Drawing.Color.Black
         Me.Groupb230.Controls.Add(Me.Control_advertencia_P48_01)
-        Me.Groupb230.Controls.Add(Me.Quavirix_P48_01_Si)
-        Me.Groupb230.Controls.Add(Me.Quavirix_P48_01_No)
+        Me.Groupb230.Controls.Add(Me.Radio_P48_01_Si)
+        Me.Groupb230.Controls.Add(Me.Radio_P48_01_No)
         Me.Groupb230.Controls.Add(Me.Label258)
         Me.Groupb230.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb230.Location = New System.Drawing.Point(7, 20)
@@ -188,34 +188,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P48_01.TabIndex = 76
         Me.Control_advertencia_P48_01.Visible = False
         '
-        'Quavirix_P48_01_Si
+        'Radio_P48_01_Si
         '
-        Me.Quavirix_P48_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_Si.Checked = True
-        Me.Quavirix_P48_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P48_01_Si.Name = "Quavirix_P48_01_Si"
-        Me.Quavirix_P48_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_01_Si.TabIndex = 74
-        Me.Quavirix_P48_01_Si.TabStop = True
-        Me.Quavirix_P48_01_Si.Tag = "1"
-        Me.Quavirix_P48_01_Si.Text = "Si"
+        Me.Radio_P48_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_Si.Checked = True
+        Me.Radio_P48_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P48_01_Si.Name = "Radio_P48_01_Si"
+        Me.Radio_P48_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_01_Si.TabIndex = 74
+        Me.Radio_P48_01_Si.TabStop = True
+        Me.Radio_P48_01_Si.Tag = "1"
+        Me.Radio_P48_01_Si.Text = "Si"
         '
-        'Quavirix_P48_01_No
+        'Radio_P48_01_No
         '
-        Me.Quavirix_P48_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P48_01_No.Name = "Quavirix_P48_01_No"
-        Me.Quavirix_P48_01_No.sAdvertencia = "Control_advertencia_P48_01"
-        Me.Quavirix_P48_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_01_No.TabIndex = 75
-        Me.Quavirix_P48_01_No.Tag = "2"
-        Me.Quavirix_P48_01_No.Text = "No"
+        Me.Radio_P48_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P48_01_No.Name = "Radio_P48_01_No"
+        Me.Radio_P48_01_No.sAdvertencia = "Control_advertencia_P48_01"
+        Me.Radio_P48_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_01_No.TabIndex = 75
+        Me.Radio_P48_01_No.Tag = "2"
+        Me.Radio_P48_01_No.Text = "No"
         '
         'Label258
         '
@@ -272,8 +272,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb233.BackColor = System.Drawing.Color.White
         Me.Groupb233.BorderColor = System.Drawing.Color.Black
         Me.Groupb233.Controls.Add(Me.Control_informacion_P49_01)
-        Me.Groupb233.Controls.Add(Me.Quavirix_P49_01_Si)
-        Me.Groupb233.Controls.Add(Me.Quavirix_P49_01_No)
+        Me.Groupb233.Controls.Add(Me.Radio_P49_01_Si)
+        Me.Groupb233.Controls.Add(Me.Radio_P49_01_No)
         Me.Groupb233.Controls.Add(Me.Label259)
         Me.Groupb233.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb233.Location = New System.Drawing.Point(7, 20)
@@ -293,34 +293,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_informacion_P49_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P49_01.TabIndex = 76
         '
-        'Quavirix_P49_01_Si
+        'Radio_P49_01_Si
         '
-        Me.Quavirix_P49_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_Si.Checked = True
-        Me.Quavirix_P49_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P49_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P49_01_Si.Name = "Quavirix_P49_01_Si"
-        Me.Quavirix_P49_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P49_01_Si.TabIndex = 74
-        Me.Quavirix_P49_01_Si.TabStop = True
-        Me.Quavirix_P49_01_Si.Tag = "1"
-        Me.Quavirix_P49_01_Si.Text = "Si"
+        Me.Radio_P49_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_Si.Checked = True
+        Me.Radio_P49_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P49_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P49_01_Si.Name = "Radio_P49_01_Si"
+        Me.Radio_P49_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P49_01_Si.TabIndex = 74
+        Me.Radio_P49_01_Si.TabStop = True
+        Me.Radio_P49_01_Si.Tag = "1"
+        Me.Radio_P49_01_Si.Text = "Si"
         '
-        'Quavirix_P49_01_No
+        'Radio_P49_01_No
         '
-        Me.Quavirix_P49_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P49_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P49_01_No.Name = "Quavirix_P49_01_No"
-        Me.Quavirix_P49_01_No.sAdvertencia = Nothing
-        Me.Quavirix_P49_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P49_01_No.TabIndex = 75
-        Me.Quavirix_P49_01_No.Tag = "2"
-        Me.Quavirix_P49_01_No.Text = "No"
+        Me.Radio_P49_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P49_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P49_01_No.Name = "Radio_P49_01_No"
+        Me.Radio_P49_01_No.sAdvertencia = Nothing
+        Me.Radio_P49_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P49_01_No.TabIndex = 75
+        Me.Radio_P49_01_No.Tag = "2"
+        Me.Radio_P49_01_No.Text = "No"
         '
         'Label259
         '
@@ -411,8 +411,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb204.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb204.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb204.Controls.Add(Me.Control_advertencia_P43_01)
-        Me.Groupb204.Controls.Add(Me.Quavirix_P43_01_Si_01_Si)
-        Me.Groupb204.Controls.Add(Me.Quavirix_P43_01_Si_01_No)
+        Me.Groupb204.Controls.Add(Me.Radio_P43_01_Si_01_Si)
+        Me.Groupb204.Controls.Add(Me.Radio_P43_01_Si_01_No)
         Me.Groupb204.Controls.Add(Me.Label228)
         Me.Groupb204.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb204.Location = New System.Drawing.Point(-1, -8)
@@ -434,34 +434,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P43_01.TabIndex = 77
         Me.Control_advertencia_P43_01.Visible = False
         '
-        'Quavirix_P43_01_Si_01_Si
+        'Radio_P43_01_Si_01_Si
         '
-        Me.Quavirix_P43_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_01_Si.Checked = True
-        Me.Quavirix_P43_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_01_Si_01_Si.Name = "Quavirix_P43_01_Si_01_Si"
-        Me.Quavirix_P43_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P43_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P43_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si_01_Si.Text = "Si"
+        Me.Radio_P43_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_01_Si.Checked = True
+        Me.Radio_P43_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_01_Si_01_Si.Name = "Radio_P43_01_Si_01_Si"
+        Me.Radio_P43_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_01_Si.TabIndex = 74
+        Me.Radio_P43_01_Si_01_Si.TabStop = True
+        Me.Radio_P43_01_Si_01_Si.Tag = "1"
+        Me.Radio_P43_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P43_01_Si_01_No
+        'Radio_P43_01_Si_01_No
         '
-        Me.Quavirix_P43_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P43_01_Si_01_No.Name = "Quavirix_P43_01_Si_01_No"
-        Me.Quavirix_P43_01_Si_01_No.sAdvertencia = "Control_advertencia_P43_01"
-        Me.Quavirix_P43_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_01_No.TabIndex = 75
-        Me.Quavirix_P43_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P43_01_Si_01_No.Text = "No"
+        Me.Radio_P43_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P43_01_Si_01_No.Name = "Radio_P43_01_Si_01_No"
+        Me.Radio_P43_01_Si_01_No.sAdvertencia = "Control_advertencia_P43_01"
+        Me.Radio_P43_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_01_No.TabIndex = 75
+        Me.Radio_P43_01_Si_01_No.Tag = "2"
+        Me.Radio_P43_01_Si_01_No.Text = "No"
         '
         'Label228
         '
@@ -498,8 +498,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb206.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb206.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb206.Controls.Add(Me.Quavirix_P43_01_Si_02_Si)
-        Me.Groupb206.Controls.Add(Me.Quavirix_P43_01_Si_02_No)
+        Me.Groupb206.Controls.Add(Me.Radio_P43_01_Si_02_Si)
+        Me.Groupb206.Controls.Add(Me.Radio_P43_01_Si_02_No)
         Me.Groupb206.Controls.Add(Me.Label230)
         Me.Groupb206.Controls.Add(Me.Control_advertencia_P43_02)
         Me.Groupb206.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -510,34 +510,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb206.TabStop = False
         Me.Groupb206.Text = Nothing
         '
-        'Quavirix_P43_01_Si_02_Si
+        'Radio_P43_01_Si_02_Si
         '
-        Me.Quavirix_P43_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_02_Si.Checked = True
-        Me.Quavirix_P43_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P43_01_Si_02_Si.Name = "Quavirix_P43_01_Si_02_Si"
-        Me.Quavirix_P43_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_02_Si.TabIndex = 74
-        Me.Quavirix_P43_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P43_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si_02_Si.Text = "Si"
+        Me.Radio_P43_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_02_Si.Checked = True
+        Me.Radio_P43_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P43_01_Si_02_Si.Name = "Radio_P43_01_Si_02_Si"
+        Me.Radio_P43_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_02_Si.TabIndex = 74
+        Me.Radio_P43_01_Si_02_Si.TabStop = True
+        Me.Radio_P43_01_Si_02_Si.Tag = "1"
+        Me.Radio_P43_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P43_01_Si_02_No
+        'Radio_P43_01_Si_02_No
         '
-        Me.Quavirix_P43_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_01_Si_02_No.Name = "Quavirix_P43_01_Si_02_No"
-        Me.Quavirix_P43_01_Si_02_No.sAdvertencia = "Control_advertencia_P43_02"
-        Me.Quavirix_P43_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si_02_No.TabIndex = 75
-        Me.Quavirix_P43_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P43_01_Si_02_No.Text = "No"
+        Me.Radio_P43_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_01_Si_02_No.Name = "Radio_P43_01_Si_02_No"
+        Me.Radio_P43_01_Si_02_No.sAdvertencia = "Control_advertencia_P43_02"
+        Me.Radio_P43_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si_02_No.TabIndex = 75
+        Me.Radio_P43_01_Si_02_No.Tag = "2"
+        Me.Radio_P43_01_Si_02_No.Text = "No"
         '
         'Label230
         '
@@ -565,8 +565,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb205.BackColor = System.Drawing.Color.White
         Me.Groupb205.BorderColor = System.Drawing.Color.Black
-        Me.Groupb205.Controls.Add(Me.Quavirix_P43_01_Si)
-        Me.Groupb205.Controls.Add(Me.Quavirix_P43_01_No)
+        Me.Groupb205.Controls.Add(Me.Radio_P43_01_Si)
+        Me.Groupb205.Controls.Add(Me.Radio_P43_01_No)
         Me.Groupb205.Controls.Add(Me.Label229)
         Me.Groupb205.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb205.ForeColor = System.Drawing.Color.Black
@@ -577,34 +577,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb205.TabStop = False
         Me.Groupb205.Text = Nothing
         '
-        'Quavirix_P43_01_Si
+        'Radio_P43_01_Si
         '
-        Me.Quavirix_P43_01_Si.BorderColor = System.Drawing.Color.Black
-        Me.Quavirix_P43_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_01_Si.Name = "Quavirix_P43_01_Si"
-        Me.Quavirix_P43_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si.TabIndex = 74
-        Me.Quavirix_P43_01_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si.Text = "Si"
+        Me.Radio_P43_01_Si.BorderColor = System.Drawing.Color.Black
+        Me.Radio_P43_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_01_Si.Name = "Radio_P43_01_Si"
+        Me.Radio_P43_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si.TabIndex = 74
+        Me.Radio_P43_01_Si.Tag = "1"
+        Me.Radio_P43_01_Si.Text = "Si"
         '
-        'Quavirix_P43_01_No
+        'Radio_P43_01_No
         '
-        Me.Quavirix_P43_01_No.BorderColor = System.Drawing.Color.Black
-        Me.Quavirix_P43_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_No.Checked = True
-        Me.Quavirix_P43_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P43_01_No.Name = "Quavirix_P43_01_No"
-        Me.Quavirix_P43_01_No.sAdvertencia = "Control_advertencia_P32_01"
-        Me.Quavirix_P43_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_No.TabIndex = 75
-        Me.Quavirix_P43_01_No.TabStop = True
-        Me.Quavirix_P43_01_No.Tag = "2"
-        Me.Quavirix_P43_01_No.Text = "No"
+        Me.Radio_P43_01_No.BorderColor = System.Drawing.Color.Black
+        Me.Radio_P43_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_No.Checked = True
+        Me.Radio_P43_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P43_01_No.Name = "Radio_P43_01_No"
+        Me.Radio_P43_01_No.sAdvertencia = "Control_advertencia_P32_01"
+        Me.Radio_P43_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_No.TabIndex = 75
+        Me.Radio_P43_01_No.TabStop = True
+        Me.Radio_P43_01_No.Tag = "2"
+        Me.Radio_P43_01_No.Text = "No"
         '
         'Label229
         '
@@ -640,8 +640,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb237.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb237.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb237.Controls.Add(Me.Control_advertencia_P43_03)
-        Me.Groupb237.Controls.Add(Me.Quavirix_P43_02_Si_01_Si)
-        Me.Groupb237.Controls.Add(Me.Quavirix_P43_02_Si_01_No)
+        Me.Groupb237.Controls.Add(Me.Radio_P43_02_Si_01_Si)
+        Me.Groupb237.Controls.Add(Me.Radio_P43_02_Si_01_No)
         Me.Groupb237.Controls.Add(Me.Label264)
         Me.Groupb237.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb237.Location = New System.Drawing.Point(-1, -8)
@@ -663,34 +663,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P43_03.TabIndex = 76
         Me.Control_advertencia_P43_03.Visible = False
         '
-        'Quavirix_P43_02_Si_01_Si
+        'Radio_P43_02_Si_01_Si
         '
-        Me.Quavirix_P43_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_Si_01_Si.Checked = True
-        Me.Quavirix_P43_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_02_Si_01_Si.Name = "Quavirix_P43_02_Si_01_Si"
-        Me.Quavirix_P43_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P43_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P43_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P43_02_Si_01_Si.Text = "Si"
+        Me.Radio_P43_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_Si_01_Si.Checked = True
+        Me.Radio_P43_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_02_Si_01_Si.Name = "Radio_P43_02_Si_01_Si"
+        Me.Radio_P43_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_Si_01_Si.TabIndex = 74
+        Me.Radio_P43_02_Si_01_Si.TabStop = True
+        Me.Radio_P43_02_Si_01_Si.Tag = "1"
+        Me.Radio_P43_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P43_02_Si_01_No
+        'Radio_P43_02_Si_01_No
         '
-        Me.Quavirix_P43_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P43_02_Si_01_No.Name = "Quavirix_P43_02_Si_01_No"
-        Me.Quavirix_P43_02_Si_01_No.sAdvertencia = "Control_advertencia_P43_03"
-        Me.Quavirix_P43_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_Si_01_No.TabIndex = 75
-        Me.Quavirix_P43_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P43_02_Si_01_No.Text = "No"
+        Me.Radio_P43_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P43_02_Si_01_No.Name = "Radio_P43_02_Si_01_No"
+        Me.Radio_P43_02_Si_01_No.sAdvertencia = "Control_advertencia_P43_03"
+        Me.Radio_P43_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_Si_01_No.TabIndex = 75
+        Me.Radio_P43_02_Si_01_No.Tag = "2"
+        Me.Radio_P43_02_Si_01_No.Text = "No"
         '
         'Label264
         '
@@ -707,8 +707,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.Groupb242.BackColor = System.Drawing.Color.White
         Me.Groupb242.BorderColor = System.Drawing.Color.Black
-        Me.Groupb242.Controls.Add(Me.Quavirix_P43_02_Si)
-        Me.Groupb242.Controls.Add(Me.Quavirix_P43_02_No)
+        Me.Groupb242.Controls.Add(Me.Radio_P43_02_Si)
+        Me.Groupb242.Controls.Add(Me.Radio_P43_02_No)
         Me.Groupb242.Controls.Add(Me.Label270)
         Me.Groupb242.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb242.ForeColor = System.Drawing.Color.Black
@@ -719,31 +719,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb242.TabStop = False
         Me.Groupb242.Text = Nothing
         '
-        'Quavirix_P43_02_Si
+        'Radio_P43_02_Si
         '
-        Me.Quavirix_P43_02_Si.BorderColor = System.Drawing.Color.Black
-        Me.Quavirix_P43_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_02_Si.Name = "Quavirix_P43_02_Si"
-        Me.Quavirix_P43_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_Si.sPanel = "TPanel_P43_03"
-        Me.Quavirix_P43_02_Si.TabIndex = 74
-        Me.Quavirix_P43_02_Si.Tag = "1"
-        Me.Quavirix_P43_02_Si.Text = "Si"
+        Me.Radio_P43_02_Si.BorderColor = System.Drawing.Color.Black
+        Me.Radio_P43_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_02_Si.Name = "Radio_P43_02_Si"
+        Me.Radio_P43_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_Si.sPanel = "TPanel_P43_03"
+        Me.Radio_P43_02_Si.TabIndex = 74
+        Me.Radio_P43_02_Si.Tag = "1"
+        Me.Radio_P43_02_Si.Text = "Si"
         '
-        'Quavirix_P43_02_No
+        'Radio_P43_02_No
         '
-        Me.Quavirix_P43_02_No.BorderColor = System.Drawing.Color.Black
-        Me.Quavirix_P43_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_No.Checked = True
-        Me.Quavirix_P43_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P43_02_No.Name = "Quavirix_P43_02_No"
-        Me.Quavirix_P43_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_No.TabIndex = 75
+        Me.Radio_P43_02_No.BorderColor = System.Drawing.Color.Black
+        Me.Radio_P43_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_No.Checked = True
+        Me.Radio_P43_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P43_02_No.Name = "Radio_P43_02_No"
+        Me.Radio_P43_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_No.TabIndex = 75
     End Sub
 
 End Class

@@ -5,11 +5,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub InitializeComponentPart26()
       Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S3))
       '
-      'Quavirix_P43_02_No
+      'Radio_P43_02_No
       '
-      Me.Quavirix_P43_02_No.TabStop = True
-      Me.Quavirix_P43_02_No.Tag = "2"
-      Me.Quavirix_P43_02_No.Text = "No"
+      Me.Radio_P43_02_No.TabStop = True
+      Me.Radio_P43_02_No.Tag = "2"
+      Me.Radio_P43_02_No.Text = "No"
       '
       'Label270
       '

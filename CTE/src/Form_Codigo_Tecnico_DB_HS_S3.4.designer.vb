@@ -25,26 +25,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents TPanel_P12_01 As controles.TransPanel
     Friend WithEvents Groupb60 As controles.Groupb
     Friend WithEvents Label55 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P11_02_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P12_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P12_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P12_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_14 As System.Windows.Forms.Panel
     Friend WithEvents Label47 As System.Windows.Forms.Label
     Friend WithEvents Groupb55 As controles.Groupb
@@ -57,15 +57,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Groupb62 As controles.Groupb
     Friend WithEvents Control_informacion_P14_01 As controles.Control_informacion
     Friend WithEvents Label56 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P14_01_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P14_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P14_02 As controles.control_advertencia
     Friend WithEvents TPanel_P14_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P14_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P14_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P14_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si As controles.control_radio_flat
 End Class

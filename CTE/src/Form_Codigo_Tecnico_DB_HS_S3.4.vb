@@ -6,33 +6,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart17()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S3))
         '
-        'Quavirix_P26_02_Si_01_Si
+        'Radio_P26_02_Si_01_Si
         '
-        Me.Quavirix_P26_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_Si_01_Si.Checked = True
-        Me.Quavirix_P26_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P26_02_Si_01_Si.Name = "Quavirix_P26_02_Si_01_Si"
-        Me.Quavirix_P26_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_02_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P26_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P26_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P26_02_Si_01_Si.Text = "Si"
+        Me.Radio_P26_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_Si_01_Si.Checked = True
+        Me.Radio_P26_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P26_02_Si_01_Si.Name = "Radio_P26_02_Si_01_Si"
+        Me.Radio_P26_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_02_Si_01_Si.TabIndex = 74
+        Me.Radio_P26_02_Si_01_Si.TabStop = True
+        Me.Radio_P26_02_Si_01_Si.Tag = "1"
+        Me.Radio_P26_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P26_02_Si_01_No
+        'Radio_P26_02_Si_01_No
         '
-        Me.Quavirix_P26_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P26_02_Si_01_No.Name = "Quavirix_P26_02_Si_01_No"
-        Me.Quavirix_P26_02_Si_01_No.sAdvertencia = "Control_advertencia_P26_01"
-        Me.Quavirix_P26_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_02_Si_01_No.TabIndex = 75
-        Me.Quavirix_P26_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P26_02_Si_01_No.Text = "No"
+        Me.Radio_P26_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P26_02_Si_01_No.Name = "Radio_P26_02_Si_01_No"
+        Me.Radio_P26_02_Si_01_No.sAdvertencia = "Control_advertencia_P26_01"
+        Me.Radio_P26_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_02_Si_01_No.TabIndex = 75
+        Me.Radio_P26_02_Si_01_No.Tag = "2"
+        Me.Radio_P26_02_Si_01_No.Text = "No"
         '
         'Label117
         '
@@ -48,8 +48,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         '
         Me.GBox_P26_01.BackColor = System.Drawing.Color.White
         Me.GBox_P26_01.BorderColor = System.Drawing.Color.Black
-        Me.GBox_P26_01.Controls.Add(Me.Quavirix_P26_01_Si)
-        Me.GBox_P26_01.Controls.Add(Me.Quavirix_P26_01_No)
+        Me.GBox_P26_01.Controls.Add(Me.Radio_P26_01_Si)
+        Me.GBox_P26_01.Controls.Add(Me.Radio_P26_01_No)
         Me.GBox_P26_01.Controls.Add(Me.Label119)
         Me.GBox_P26_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P26_01.Location = New System.Drawing.Point(4, 134)
@@ -59,33 +59,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.GBox_P26_01.TabStop = False
         Me.GBox_P26_01.Text = Nothing
         '
-        'Quavirix_P26_01_Si
+        'Radio_P26_01_Si
         '
-        Me.Quavirix_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P26_01_Si.Name = "Quavirix_P26_01_Si"
-        Me.Quavirix_P26_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_01_Si.TabIndex = 74
-        Me.Quavirix_P26_01_Si.Tag = "1"
-        Me.Quavirix_P26_01_Si.Text = "Si"
+        Me.Radio_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P26_01_Si.Name = "Radio_P26_01_Si"
+        Me.Radio_P26_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_01_Si.TabIndex = 74
+        Me.Radio_P26_01_Si.Tag = "1"
+        Me.Radio_P26_01_Si.Text = "Si"
         '
-        'Quavirix_P26_01_No
+        'Radio_P26_01_No
         '
-        Me.Quavirix_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_01_No.Checked = True
-        Me.Quavirix_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P26_01_No.Name = "Quavirix_P26_01_No"
-        Me.Quavirix_P26_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_01_No.TabIndex = 75
-        Me.Quavirix_P26_01_No.TabStop = True
-        Me.Quavirix_P26_01_No.Tag = "2"
-        Me.Quavirix_P26_01_No.Text = "No"
+        Me.Radio_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_01_No.Checked = True
+        Me.Radio_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P26_01_No.Name = "Radio_P26_01_No"
+        Me.Radio_P26_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_01_No.TabIndex = 75
+        Me.Radio_P26_01_No.TabStop = True
+        Me.Radio_P26_01_No.Tag = "2"
+        Me.Radio_P26_01_No.Text = "No"
         '
         'Label119
         '
@@ -121,8 +121,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.GBox_P26_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.GBox_P26_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GBox_P26_02.Controls.Add(Me.Control_advertencia_P26_02)
-        Me.GBox_P26_02.Controls.Add(Me.Quavirix_P26_02_Si_02_Si)
-        Me.GBox_P26_02.Controls.Add(Me.Quavirix_P26_02_Si_02_No)
+        Me.GBox_P26_02.Controls.Add(Me.Radio_P26_02_Si_02_Si)
+        Me.GBox_P26_02.Controls.Add(Me.Radio_P26_02_Si_02_No)
         Me.GBox_P26_02.Controls.Add(Me.Label130)
         Me.GBox_P26_02.Controls.Add(Me.Control_informacion_P26_01)
         Me.GBox_P26_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -145,34 +145,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P26_02.TabIndex = 76
         Me.Control_advertencia_P26_02.Visible = False
         '
-        'Quavirix_P26_02_Si_02_Si
+        'Radio_P26_02_Si_02_Si
         '
-        Me.Quavirix_P26_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_Si_02_Si.Checked = True
-        Me.Quavirix_P26_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_02_Si_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P26_02_Si_02_Si.Name = "Quavirix_P26_02_Si_02_Si"
-        Me.Quavirix_P26_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_02_Si_02_Si.TabIndex = 74
-        Me.Quavirix_P26_02_Si_02_Si.TabStop = True
-        Me.Quavirix_P26_02_Si_02_Si.Tag = "1"
-        Me.Quavirix_P26_02_Si_02_Si.Text = "Si"
+        Me.Radio_P26_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_Si_02_Si.Checked = True
+        Me.Radio_P26_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_02_Si_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P26_02_Si_02_Si.Name = "Radio_P26_02_Si_02_Si"
+        Me.Radio_P26_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_02_Si_02_Si.TabIndex = 74
+        Me.Radio_P26_02_Si_02_Si.TabStop = True
+        Me.Radio_P26_02_Si_02_Si.Tag = "1"
+        Me.Radio_P26_02_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P26_02_Si_02_No
+        'Radio_P26_02_Si_02_No
         '
-        Me.Quavirix_P26_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P26_02_Si_02_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P26_02_Si_02_No.Name = "Quavirix_P26_02_Si_02_No"
-        Me.Quavirix_P26_02_Si_02_No.sAdvertencia = "Control_advertencia_P26_02"
-        Me.Quavirix_P26_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P26_02_Si_02_No.TabIndex = 75
-        Me.Quavirix_P26_02_Si_02_No.Tag = "2"
-        Me.Quavirix_P26_02_Si_02_No.Text = "No"
+        Me.Radio_P26_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P26_02_Si_02_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P26_02_Si_02_No.Name = "Radio_P26_02_Si_02_No"
+        Me.Radio_P26_02_Si_02_No.sAdvertencia = "Control_advertencia_P26_02"
+        Me.Radio_P26_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P26_02_Si_02_No.TabIndex = 75
+        Me.Radio_P26_02_Si_02_No.Tag = "2"
+        Me.Radio_P26_02_Si_02_No.Text = "No"
         '
         'Label130
         '
@@ -273,8 +273,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb138.Controls.Add(Me.Label128)
         Me.Groupb138.Controls.Add(Me.Label131)
         Me.Groupb138.Controls.Add(Me.Label132)
-        Me.Groupb138.Controls.Add(Me.Quavirix_P27_01_Si)
-        Me.Groupb138.Controls.Add(Me.Quavirix_P27_01_No)
+        Me.Groupb138.Controls.Add(Me.Radio_P27_01_Si)
+        Me.Groupb138.Controls.Add(Me.Radio_P27_01_No)
         Me.Groupb138.Controls.Add(Me.Control_advertencia_P27_01)
         Me.Groupb138.Controls.Add(Me.Label133)
         Me.Groupb138.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -355,34 +355,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Label132.TabIndex = 100
         Me.Label132.Text = "a)"
         '
-        'Quavirix_P27_01_Si
+        'Radio_P27_01_Si
         '
-        Me.Quavirix_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_Si.Checked = True
-        Me.Quavirix_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P27_01_Si.Location = New System.Drawing.Point(16, 368)
-        Me.Quavirix_P27_01_Si.Name = "Quavirix_P27_01_Si"
-        Me.Quavirix_P27_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P27_01_Si.TabIndex = 0
-        Me.Quavirix_P27_01_Si.TabStop = True
-        Me.Quavirix_P27_01_Si.Tag = "1"
-        Me.Quavirix_P27_01_Si.Text = "Si"
+        Me.Radio_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_Si.Checked = True
+        Me.Radio_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P27_01_Si.Location = New System.Drawing.Point(16, 368)
+        Me.Radio_P27_01_Si.Name = "Radio_P27_01_Si"
+        Me.Radio_P27_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P27_01_Si.TabIndex = 0
+        Me.Radio_P27_01_Si.TabStop = True
+        Me.Radio_P27_01_Si.Tag = "1"
+        Me.Radio_P27_01_Si.Text = "Si"
         '
-        'Quavirix_P27_01_No
+        'Radio_P27_01_No
         '
-        Me.Quavirix_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P27_01_No.Location = New System.Drawing.Point(16, 384)
-        Me.Quavirix_P27_01_No.Name = "Quavirix_P27_01_No"
-        Me.Quavirix_P27_01_No.sAdvertencia = "Control_advertencia_P27_01"
-        Me.Quavirix_P27_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P27_01_No.TabIndex = 1
-        Me.Quavirix_P27_01_No.Tag = "2"
-        Me.Quavirix_P27_01_No.Text = "No"
+        Me.Radio_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P27_01_No.Location = New System.Drawing.Point(16, 384)
+        Me.Radio_P27_01_No.Name = "Radio_P27_01_No"
+        Me.Radio_P27_01_No.sAdvertencia = "Control_advertencia_P27_01"
+        Me.Radio_P27_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P27_01_No.TabIndex = 1
+        Me.Radio_P27_01_No.Tag = "2"
+        Me.Radio_P27_01_No.Text = "No"
         '
         'Control_advertencia_P27_01
         '
@@ -482,8 +482,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb140.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb140.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb140.Controls.Add(Me.Control_advertencia_P28_01)
-        Me.Groupb140.Controls.Add(Me.Quavirix_P28_01_Si)
-        Me.Groupb140.Controls.Add(Me.Quavirix_P28_01_No)
+        Me.Groupb140.Controls.Add(Me.Radio_P28_01_Si)
+        Me.Groupb140.Controls.Add(Me.Radio_P28_01_No)
         Me.Groupb140.Controls.Add(Me.Label136)
         Me.Groupb140.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb140.ForeColor = System.Drawing.Color.Black
@@ -506,34 +506,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P28_01.TabIndex = 76
         Me.Control_advertencia_P28_01.Visible = False
         '
-        'Quavirix_P28_01_Si
+        'Radio_P28_01_Si
         '
-        Me.Quavirix_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si.Checked = True
-        Me.Quavirix_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P28_01_Si.Name = "Quavirix_P28_01_Si"
-        Me.Quavirix_P28_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_01_Si.TabIndex = 74
-        Me.Quavirix_P28_01_Si.TabStop = True
-        Me.Quavirix_P28_01_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si.Text = "Si"
+        Me.Radio_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si.Checked = True
+        Me.Radio_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P28_01_Si.Name = "Radio_P28_01_Si"
+        Me.Radio_P28_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_01_Si.TabIndex = 74
+        Me.Radio_P28_01_Si.TabStop = True
+        Me.Radio_P28_01_Si.Tag = "1"
+        Me.Radio_P28_01_Si.Text = "Si"
         '
-        'Quavirix_P28_01_No
+        'Radio_P28_01_No
         '
-        Me.Quavirix_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P28_01_No.Name = "Quavirix_P28_01_No"
-        Me.Quavirix_P28_01_No.sAdvertencia = "Control_advertencia_P28_01"
-        Me.Quavirix_P28_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_01_No.TabIndex = 75
-        Me.Quavirix_P28_01_No.Tag = "2"
-        Me.Quavirix_P28_01_No.Text = "No"
+        Me.Radio_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P28_01_No.Name = "Radio_P28_01_No"
+        Me.Radio_P28_01_No.sAdvertencia = "Control_advertencia_P28_01"
+        Me.Radio_P28_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_01_No.TabIndex = 75
+        Me.Radio_P28_01_No.Tag = "2"
+        Me.Radio_P28_01_No.Text = "No"
         '
         'Label136
         '
@@ -569,8 +569,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb142.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb142.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb142.Controls.Add(Me.Control_advertencia_P28_02)
-        Me.Groupb142.Controls.Add(Me.Quavirix_P28_02_Si)
-        Me.Groupb142.Controls.Add(Me.Quavirix_P28_02_No)
+        Me.Groupb142.Controls.Add(Me.Radio_P28_02_Si)
+        Me.Groupb142.Controls.Add(Me.Radio_P28_02_No)
         Me.Groupb142.Controls.Add(Me.Label138)
         Me.Groupb142.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb142.Location = New System.Drawing.Point(-1, -8)
@@ -592,34 +592,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Control_advertencia_P28_02.TabIndex = 76
         Me.Control_advertencia_P28_02.Visible = False
         '
-        'Quavirix_P28_02_Si
+        'Radio_P28_02_Si
         '
-        Me.Quavirix_P28_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_02_Si.Checked = True
-        Me.Quavirix_P28_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P28_02_Si.Name = "Quavirix_P28_02_Si"
-        Me.Quavirix_P28_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_02_Si.TabIndex = 74
-        Me.Quavirix_P28_02_Si.TabStop = True
-        Me.Quavirix_P28_02_Si.Tag = "1"
-        Me.Quavirix_P28_02_Si.Text = "Si"
+        Me.Radio_P28_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_02_Si.Checked = True
+        Me.Radio_P28_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P28_02_Si.Name = "Radio_P28_02_Si"
+        Me.Radio_P28_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_02_Si.TabIndex = 74
+        Me.Radio_P28_02_Si.TabStop = True
+        Me.Radio_P28_02_Si.Tag = "1"
+        Me.Radio_P28_02_Si.Text = "Si"
         '
-        'Quavirix_P28_02_No
+        'Radio_P28_02_No
         '
-        Me.Quavirix_P28_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P28_02_No.Name = "Quavirix_P28_02_No"
-        Me.Quavirix_P28_02_No.sAdvertencia = "Control_advertencia_P28_02"
-        Me.Quavirix_P28_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_02_No.TabIndex = 75
-        Me.Quavirix_P28_02_No.Tag = "2"
-        Me.Quavirix_P28_02_No.Text = "No"
+        Me.Radio_P28_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P28_02_No.Name = "Radio_P28_02_No"
+        Me.Radio_P28_02_No.sAdvertencia = "Control_advertencia_P28_02"
+        Me.Radio_P28_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_02_No.TabIndex = 75
+        Me.Radio_P28_02_No.Tag = "2"
+        Me.Radio_P28_02_No.Text = "No"
         '
         'Label138
         '
@@ -712,8 +712,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Me.Groupb154.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb154.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb154.Controls.Add(Me.Control_advertencia_P29_04)
-        Me.Groupb154.Controls.Add(Me.Quavirix_P29_03_Si_02_Si)
-        Me.Groupb154.Controls.Add(Me.Quavirix_P29_03_Si_02_No)
+        Me.Groupb154.Controls.Add(Me.Radio_P29_03_Si_02_Si)
+        Me.Groupb154.Controls.Add(Me.Radio_P29_03_Si_02_No)
         Me.Groupb154.Controls.Add(Me.Label148)
         Me.Groupb154.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb154.ForeColor = System.Drawing.Color.Black

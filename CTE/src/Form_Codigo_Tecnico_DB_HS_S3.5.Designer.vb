@@ -18,8 +18,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents TPanel_P16_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P16_01 As controles.control_advertencia
     Friend WithEvents TPanel_P16_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P15_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_No As controles.control_radio_flat
     Friend WithEvents Ckb_P15_03 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P15_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P15_01 As System.Windows.Forms.CheckBox
@@ -45,8 +45,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Control_advertencia_P17_03 As controles.control_advertencia
     Friend WithEvents TPanel_P17_02 As controles.TransPanel
     Friend WithEvents TPanel_P17_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P17_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_18 As System.Windows.Forms.Panel
     Friend WithEvents Label77 As System.Windows.Forms.Label
     Friend WithEvents Groupb86 As controles.Groupb

@@ -13,15 +13,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' event is raised. The event is raised after Es_de_aplicacion is set, so handlers see the new
     ''' value.
     ''' </summary>
-    Private Sub Sub_Quavirix_P01_01_Si()
-        If Quavirix_P01_01_Si.Checked Then
+    Private Sub Sub_Radio_P01_01_Si()
+        If Radio_P01_01_Si.Checked Then
             Es_de_aplicacion = True
             ' Panel 02 is shown inside panel 01 before the justification panels are laid out from
             ' the radios' current state.
             Poner_Panel(Panel_DB_HS3_02, Panel_DB_HS3_01)
-            Colocar_paneles_QUAVIRIX_01_asistencia()
+            Colocar_paneles_RADIO_01_asistencia()
             RaiseEvent Evento_HS_e_de_aplicacion()
-        ElseIf Quavirix_P01_01_No.Checked Then
+        ElseIf Radio_P01_01_No.Checked Then
             Es_de_aplicacion = False
             ' Panel 01 stays. Every panel from 02 to 49, including 43_b, must be listed here, or a
             ' new panel would stay visible when the section does not apply.
@@ -132,11 +132,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     End Sub
 
 #Region "Sub para o control"
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles Radio_01_texto.CheckedChanged
         ' Only this radio is wired here, so the layout is refreshed whenever its checked state
         ' changes.
-        Colocar_paneles_QUAVIRIX_01_asistencia()
+        Colocar_paneles_RADIO_01_asistencia()
     End Sub
 #End Region
 #Region "rtf HS"
@@ -218,7 +218,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             If Not ds Is Nothing Then
                 num_filas = ds.Tables(0).Rows.Count
                 If num_filas > 0 Then
-                    ds = ac_datos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'", err)
+                    ds = ac_datos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'", err)
                     If err = "" Then
                         If Not ds Is Nothing Then
                             num_filas = ds.Tables(0).Rows.Count
@@ -227,7 +227,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                             End If
                         End If
                     End If
-                    ds = ac_datos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia'", err)
+                    ds = ac_datos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia'", err)
                     If err = "" Then
                         If Not ds Is Nothing Then
                             num_filas = ds.Tables(0).Rows.Count
@@ -236,7 +236,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                             End If
                         End If
                     End If
-                    ds = ac_datos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_texto'", err)
+                    ds = ac_datos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_texto'", err)
                     If err = "" Then
                         If Not ds Is Nothing Then
                             num_filas = ds.Tables(0).Rows.Count
@@ -345,15 +345,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
         ' If Si is checked with neither justification option, or neither Si nor No is checked, the
         ' report uses plantilla_B_T2 and holds only the title.
-        If Quavirix_P01_01_Si.Checked Then
-            If Quavirix_01_asistencia.Checked Then
+        If Radio_P01_01_Si.Checked Then
+            If Radio_01_asistencia.Checked Then
                 fichero = "plantilla_B_T2"
                 texto_a_meter_xml += Xerar_XML_HS3()
-            ElseIf Quavirix_01_texto.Checked Then
+            ElseIf Radio_01_texto.Checked Then
                 fichero = "plantilla_A_T2"
 
             End If
-        ElseIf Quavirix_P01_01_No.Checked Then
+        ElseIf Radio_P01_01_No.Checked Then
             fichero = "plantilla_B_T2"
             texto_a_meter_xml += "<texto_rtf>" + pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_seccion_03_texto_02", CType(idiomaToInt, Idiomas.Idiomasutilidades.Idiomas), "Textos_xml_DB_HS3", True)) + "</texto_rtf>"
         End If
@@ -379,7 +379,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' The user's free text from TextControl_011 goes in at the "mem_texto_rtf_mem" mark of the
         ' template output. This has to run before the move below, because it works on the
         ' template-named file that the move renames.
-        If Quavirix_P01_01_Si.Checked And Quavirix_01_texto.Checked Then
+        If Radio_P01_01_Si.Checked And Radio_01_texto.Checked Then
             Dim nomes_temp_insert_text(0) As String
             Dim controls_temp_insert_text(0) As TextControl_01
             nomes_temp_insert_text(0) = "mem_texto_rtf_mem"
@@ -465,7 +465,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Dim aTextcontrols(0) As controles.TextControl_01
         aTextcontrols(0) = TextControl_011
         funciones.funciones.Cargar_TextControis(aTextcontrols, _ruta_proxecto & IO.Path.DirectorySeparatorChar & "07 BD" & IO.Path.DirectorySeparatorChar & "Textos" & IO.Path.DirectorySeparatorChar & Me.Name)
-        Sub_Quavirix_P01_01_Si()
+        Sub_Radio_P01_01_Si()
         Comprobar_lbl_siguiente_y_anterior()
         modificado = False
     End Sub
@@ -488,12 +488,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
     End Sub
 
-    Private Sub Quavirix_P01_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged, Quavirix_P01_01_No.CheckedChanged
-        Sub_Quavirix_P01_01_Si()
+    Private Sub Radio_P01_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_01_Si.CheckedChanged, Radio_P01_01_No.CheckedChanged
+        Sub_Radio_P01_01_Si()
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        Colocar_paneles_QUAVIRIX_01_asistencia()
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        Colocar_paneles_RADIO_01_asistencia()
     End Sub
 
     ''' <summary>
@@ -503,8 +503,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' Comprobar_ checks) are left out and placed after their anchors by the replays below. Free text
     ''' keeps only the text box of panel 02.
     ''' </summary>
-    Private Sub Colocar_paneles_QUAVIRIX_01_asistencia()
-        If Quavirix_01_asistencia.Checked Then
+    Private Sub Colocar_paneles_RADIO_01_asistencia()
+        If Radio_01_asistencia.Checked Then
             TPanel_P01_01_01.ocultar_des()
             TPanel_P01_01_01.Visible = False
             Poner_Panel(Panel_DB_HS3_03, Panel_DB_HS3_02)
@@ -533,12 +533,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
             ' Replays each parent question's current answer after the chain exists, so its panels
             ' and, through the Comprobar_ checks, those of the openings and ducts come back.
-            Colocar_paneles_Quavirix_P04_01_Si()
-            Colocar_paneles_Quavirix_P09_01_Si()
-            Colocar_paneles_Quavirix_P15_01_Si()
-            Colocar_paneles_Quavirix_P21_01_Si()
+            Colocar_paneles_Radio_P04_01_Si()
+            Colocar_paneles_Radio_P09_01_Si()
+            Colocar_paneles_Radio_P15_01_Si()
+            Colocar_paneles_Radio_P21_01_Si()
 
-        ElseIf Quavirix_01_texto.Checked Then
+        ElseIf Radio_01_texto.Checked Then
             TPanel_P01_01_01.mostrar_des()
             TPanel_P01_01_01.Visible = True
             Quitar_Panel(Panel_DB_HS3_03)
@@ -593,18 +593,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     End Sub
 
     ''' <summary>
-    ''' Same pattern as Colocar_paneles_Quavirix_P09_01_Si: dwellings (P04 Si) show the choice of
+    ''' Same pattern as Colocar_paneles_Radio_P09_01_Si: dwellings (P04 Si) show the choice of
     ''' their ventilation system and bring the dwelling panels 05 to 08 after panel 04.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P04_01_Si()
-        If Quavirix_P04_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P04_01_Si()
+        If Radio_P04_01_Si.Checked Then
             TPanel_P04_02.mostrar_des()
             TPanel_P04_02.Visible = True
             Poner_Panel(Panel_DB_HS3_05, Panel_DB_HS3_04)
             Poner_Panel(Panel_DB_HS3_06, Panel_DB_HS3_05)
             Poner_Panel(Panel_DB_HS3_07, Panel_DB_HS3_06)
             Poner_Panel(Panel_DB_HS3_08, Panel_DB_HS3_07)
-        ElseIf Quavirix_P04_01_No.Checked Then
+        ElseIf Radio_P04_01_No.Checked Then
             TPanel_P04_02.ocultar_des()
             TPanel_P04_02.Visible = False
             Quitar_Panel(Panel_DB_HS3_05)
@@ -619,8 +619,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P04_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_Si.CheckedChanged, Quavirix_P04_01_No.CheckedChanged
-        Colocar_paneles_Quavirix_P04_01_Si()
+    Private Sub Radio_P04_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P04_01_Si.CheckedChanged, Radio_P04_01_No.CheckedChanged
+        Colocar_paneles_Radio_P04_01_Si()
     End Sub
 
     ' The general ventilation system of the dwellings (hybrid or mechanical) decides the duct panels.
@@ -659,10 +659,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ' garages with a mechanical system.
     Private Sub Comprobar_conductos_extraccion_para_ventilacion_mecanica()
         Dim mecanica As Boolean = False
-        If Quavirix_P04_01_Si.Checked And Ckb_P04_02.Checked Then mecanica = True
-        If Quavirix_P09_01_Si.Checked And Ckb_P09_03.Checked And ((Quavirix_P13_02_Si.Checked And Quavirix_P13_02_Si_01_Si.Checked) Or Quavirix_P14_01_Si.Checked) Then mecanica = True
-        If Quavirix_P15_01_Si.Checked And Ckb_P15_03.Checked And ((Quavirix_P19_01_Si.Checked And Quavirix_P19_01_Si_01_Si.Checked) Or Quavirix_P20_01_Si.Checked Or Quavirix_P20_02_Si.Checked) Then mecanica = True
-        If Quavirix_P21_01_Si.Checked And Ckb_P21_02.Checked Then mecanica = True
+        If Radio_P04_01_Si.Checked And Ckb_P04_02.Checked Then mecanica = True
+        If Radio_P09_01_Si.Checked And Ckb_P09_03.Checked And ((Radio_P13_02_Si.Checked And Radio_P13_02_Si_01_Si.Checked) Or Radio_P14_01_Si.Checked) Then mecanica = True
+        If Radio_P15_01_Si.Checked And Ckb_P15_03.Checked And ((Radio_P19_01_Si.Checked And Radio_P19_01_Si_01_Si.Checked) Or Radio_P20_01_Si.Checked Or Radio_P20_02_Si.Checked) Then mecanica = True
+        If Radio_P21_01_Si.Checked And Ckb_P21_02.Checked Then mecanica = True
         If mecanica Then
             If Array.IndexOf(Paneles, Panel_DB_HS3_37) > -1 Then
                 Poner_Panel(Panel_Db_HS3_38, Panel_DB_HS3_37)

@@ -6,8 +6,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents TPanel_P19_02_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P19_03 As controles.control_advertencia
     Friend WithEvents TPanel_P19_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P19_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_20 As System.Windows.Forms.Panel
     Friend WithEvents Label90 As System.Windows.Forms.Label
     Friend WithEvents Groupb101 As controles.Groupb
@@ -62,10 +62,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Control_advertencia_P22_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P22_04 As controles.control_advertencia
     Friend WithEvents TPanel_P22_01_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P22_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_23 As System.Windows.Forms.Panel
     Friend WithEvents Label103 As System.Windows.Forms.Label
     Friend WithEvents Groupb117 As controles.Groupb

@@ -56,7 +56,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                     "</texto_rtf>"
 
         ' 3.2.1.- Exixencias xenerais
-        If Quavirix_P03_01_Si.Checked = True Then
+        If Radio_P03_01_Si.Checked = True Then
             bln_db_hs_02 = True
             ' This text goes through pasar_texto_a_texto_xml_rtf before it is wrapped. Most other
             ' resource texts in this method are inserted as read.
@@ -66,7 +66,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' 3.3.1.1.- Provisión de auga fría
-        If Quavirix_P04_01_Si.Checked Then
+        If Radio_P04_01_Si.Checked Then
 
             If Ckb_P04_01.Checked Then
                 bln_db_hs_03 = True
@@ -88,7 +88,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
         ' 3.3.1.1.3.- Sistemas de tratamento de auga
         bln_db_hs_03_01_01_01 = False
-        If Quavirix_P05_01_Si.Checked Then
+        If Radio_P05_01_Si.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
@@ -96,7 +96,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
             resultado = resultado & "<db_hs_s3_3_1_1_03_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_03_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_03_01>"
         End If
-        If Quavirix_P05_02_Si.Checked Then
+        If Radio_P05_02_Si.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
@@ -104,7 +104,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
             resultado = resultado & "<db_hs_s3_3_1_1_03_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_03_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_03_02>"
         End If
-        If Quavirix_P05_03_Si.Checked Then
+        If Radio_P05_03_Si.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
@@ -119,7 +119,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' 3.3.1.1.4.- Aparatos de contaxe
-        If Quavirix_P05_04_Si.Checked And Quavirix_P05_04_Si_01_Si.Checked Then
+        If Radio_P05_04_Si.Checked And Radio_P05_04_Si_01_Si.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
@@ -148,7 +148,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 resultado = resultado & "<db_hs_s3_3_1_1_09>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_09", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_09>"
                 ' P06_01 Si adds the 10 element only when option 02 is ticked, and it always
                 ' follows the 09 element.
-                If Quavirix_P06_01_Si.Checked Then
+                If Radio_P06_01_Si.Checked Then
                     resultado = resultado & "<db_hs_s3_3_1_1_10>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_10", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_10>"
                 End If
             End If
@@ -184,7 +184,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 resultado = resultado & "<db_hs_s3_3_1_1_14>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_14", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_14>"
                 ' P06_02 Si adds the 15 element only when option 02 is ticked, and it always
                 ' follows the 14 element.
-                If Quavirix_P06_02_Si.Checked Then
+                If Radio_P06_02_Si.Checked Then
                     resultado = resultado & "<db_hs_s3_3_1_1_15>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_15", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_15>"
                 End If
             End If
@@ -201,14 +201,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' Posibilidade de esvaio por completo da instalación de subministro de auga
-        If Quavirix_P06_03_Si.Checked Then
+        If Radio_P06_03_Si.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
 
             resultado = resultado & "<db_hs_s3_3_1_1_17>" & _
                             IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_17", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_17>"
-        ElseIf Quavirix_P06_03_No.Checked Then
+        ElseIf Radio_P06_03_No.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
@@ -218,30 +218,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' 3.3.1.1.6.- Establecementos sanitarios ou/e edificios oficiais
-        If Quavirix_P06_04_Si.Checked Then
+        If Radio_P06_04_Si.Checked Then
             ' All P07 answers count only when P06_04 is Si.
-            If Quavirix_P07_01_Si.Checked Then
+            If Radio_P07_01_Si.Checked Then
                 bln_db_hs_03 = True
                 bln_db_hs_03_01 = True
                 bln_db_hs_03_01_01 = True
 
                 resultado = resultado & "<db_hs_s3_3_1_1_19>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_19", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_19>"
             End If
-            If Quavirix_P07_02_Si.Checked Then
+            If Radio_P07_02_Si.Checked Then
                 bln_db_hs_03 = True
                 bln_db_hs_03_01 = True
                 bln_db_hs_03_01_01 = True
 
                 resultado = resultado & "<db_hs_s3_3_1_1_20>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_20", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_20>"
             End If
-            If Quavirix_P07_03_Si.Checked Then
+            If Radio_P07_03_Si.Checked Then
                 bln_db_hs_03 = True
                 bln_db_hs_03_01 = True
                 bln_db_hs_03_01_01 = True
 
                 resultado = resultado & "<db_hs_s3_3_1_1_21>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_21", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_21>"
             End If
-            If Quavirix_P07_04_Si.Checked Then
+            If Radio_P07_04_Si.Checked Then
                 bln_db_hs_03 = True
                 bln_db_hs_03_01 = True
                 bln_db_hs_03_01_01 = True
@@ -250,13 +250,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
             ' Si adds the 23 text only when its follow-up is also Si. No adds the 24 text. Si with
             ' any other follow-up adds nothing.
-            If Quavirix_P07_05_Si.Checked And Quavirix_P07_05_Si_01_Si.Checked Then
+            If Radio_P07_05_Si.Checked And Radio_P07_05_Si_01_Si.Checked Then
                 bln_db_hs_03 = True
                 bln_db_hs_03_01 = True
                 bln_db_hs_03_01_01 = True
 
                 resultado = resultado & "<db_hs_s3_3_1_1_23>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_23", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_23>"
-            ElseIf Quavirix_P07_05_No.Checked Then
+            ElseIf Radio_P07_05_No.Checked Then
                 bln_db_hs_03 = True
                 bln_db_hs_03_01 = True
                 bln_db_hs_03_01_01 = True
@@ -266,24 +266,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' 3.3.1.1.7.- Outros sistemas de aproveitamento de auga
-        If Quavirix_P08_01_Si.Checked Then
+        If Radio_P08_01_Si.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
 
             resultado = resultado & "<db_hs_s3_3_1_1_25>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_25", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_25>"
         End If
-        If Quavirix_P08_02_Si.Checked Then
+        If Radio_P08_02_Si.Checked Then
             bln_db_hs_03 = True
             bln_db_hs_03_01 = True
             bln_db_hs_03_01_01 = True
 
             resultado = resultado & "<db_hs_s3_3_1_1_26>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_26", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_26>"
-            If Quavirix_P08_02_Si_01_Si.Checked Then resultado = resultado & "<db_hs_s3_3_1_1_27>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_27", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_27>"
+            If Radio_P08_02_Si_01_Si.Checked Then resultado = resultado & "<db_hs_s3_3_1_1_27>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_1_27", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_1_27>"
         End If
 
         ' 3.3.1.2.- Provisión de auga acumulada
-        If Quavirix_P09_01_Si.Checked Then
+        If Radio_P09_01_Si.Checked Then
             ' Set by ticking any tank type on its own, before any sub-answer is checked. The
             ' 3.3.1.2.02 heading below therefore appears whenever at least one type box is ticked.
             Dim bln_db_hs_03_01_02_02 As Boolean = False
@@ -302,11 +302,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 bln_db_hs_03_01_02_02 = True
                 resultado = resultado & "<db_hs_s3_3_1_2_02_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_01>"
 
-                If Quavirix_P10_01_Si.Checked And Quavirix_P10_01_Si_01_Si.Checked Then
+                If Radio_P10_01_Si.Checked And Radio_P10_01_Si_01_Si.Checked Then
                     bln_db_hs_03_02_02_01 = True
                     resultado = resultado & "<db_hs_s3_3_1_2_02_01_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_01_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_01_01_01>"
                 End If
-                If Quavirix_P10_02_Si.Checked And Quavirix_P10_02_Si_01_Si.Checked Then
+                If Radio_P10_02_Si.Checked And Radio_P10_02_Si_01_Si.Checked Then
                     bln_db_hs_03_02_02_01 = True
                     resultado = resultado & "<db_hs_s3_3_1_2_02_01_01_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_01_01_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_01_01_02>"
                 End If
@@ -322,31 +322,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 bln_db_hs_03_01_02_02 = True
                 resultado = resultado & "<db_hs_s3_3_1_2_02_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_02>"
 
-                If Quavirix_P11_01_Si.Checked And Quavirix_P11_01_Si_01_Si.Checked Then
+                If Radio_P11_01_Si.Checked And Radio_P11_01_Si_01_Si.Checked Then
                     bln_db_hs_03_02_02_02_01 = True
                     resultado = resultado & "<db_hs_s3_3_1_2_02_02_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_02_01_01>"
                 End If
                 ' The P12_01 answers sit inside the P11_02 Si branch, so they add nothing unless
                 ' P11_02 is answered Si.
-                If Quavirix_P11_02_Si.Checked Then
-                    If Quavirix_P11_02_Si_01_Si.Checked Then
+                If Radio_P11_02_Si.Checked Then
+                    If Radio_P11_02_Si_01_Si.Checked Then
                         bln_db_hs_03_02_02_02_01 = True
                         resultado = resultado & "<db_hs_s3_3_1_2_02_02_01_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_02_01_02>"
                     End If
-                    If Quavirix_P11_02_Si_02_Si.Checked Then
+                    If Radio_P11_02_Si_02_Si.Checked Then
                         bln_db_hs_03_02_02_02_01 = True
                         resultado = resultado & "<db_hs_s3_3_1_2_02_02_01_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_02_01_03>"
                     End If
-                    If Quavirix_P11_02_Si_03_Si.Checked Then
+                    If Radio_P11_02_Si_03_Si.Checked Then
                         bln_db_hs_03_02_02_02_01 = True
                         resultado = resultado & "<db_hs_s3_3_1_2_02_02_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_02_01_04>"
                     End If
-                    If Quavirix_P12_01_Si.Checked Then
-                        If Quavirix_P12_01_Si_01_Si.Checked Then
+                    If Radio_P12_01_Si.Checked Then
+                        If Radio_P12_01_Si_01_Si.Checked Then
                             bln_db_hs_03_02_02_02_01 = True
                             resultado = resultado & "<db_hs_s3_3_1_2_02_02_01_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_02_01_05>"
                         End If
-                        If Quavirix_P12_01_Si_02_Si.Checked Then
+                        If Radio_P12_01_Si_02_Si.Checked Then
                             bln_db_hs_03_02_02_02_01 = True
                             resultado = resultado & "<db_hs_s3_3_1_2_02_02_01_06>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_06", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_02_01_06>"
                         End If
@@ -364,31 +364,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 bln_db_hs_03_01_02_02 = True
                 resultado = resultado & "<db_hs_s3_3_1_2_02_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03>"
 
-                If Quavirix_P13_01_Si.Checked And Quavirix_P13_01_Si_01_No.Checked Then
+                If Radio_P13_01_Si.Checked And Radio_P13_01_Si_01_No.Checked Then
                     bln_db_hs_03_02_02_03_01 = True
                     resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_03_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_01>"
                 End If
                 ' The P14_01 answers sit inside the P13_02 Si branch, so they add nothing unless
                 ' P13_02 is answered Si.
-                If Quavirix_P13_02_Si.Checked Then
-                    If Quavirix_P13_02_Si_01_Si.Checked Then
+                If Radio_P13_02_Si.Checked Then
+                    If Radio_P13_02_Si_01_Si.Checked Then
                         bln_db_hs_03_02_02_03_01 = True
                         resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_02>"
                     End If
-                    If Quavirix_P13_02_Si_02_Si.Checked Then
+                    If Radio_P13_02_Si_02_Si.Checked Then
                         bln_db_hs_03_02_02_03_01 = True
                         resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_03>"
                     End If
-                    If Quavirix_P13_02_Si_03_Si.Checked Then
+                    If Radio_P13_02_Si_03_Si.Checked Then
                         bln_db_hs_03_02_02_03_01 = True
                         resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_04>"
                     End If
-                    If Quavirix_P14_01_Si.Checked Then
-                        If Quavirix_P14_01_Si_01_Si.Checked Then
+                    If Radio_P14_01_Si.Checked Then
+                        If Radio_P14_01_Si_01_Si.Checked Then
                             bln_db_hs_03_02_02_03_01 = True
                             resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_05>"
                         End If
-                        If Quavirix_P14_01_Si_02_Si.Checked Then
+                        If Radio_P14_01_Si_02_Si.Checked Then
                             bln_db_hs_03_02_02_03_01 = True
                             resultado = resultado & "<db_hs_s3_3_1_2_02_03_01_06>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_2_02_02_01_06", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_2_02_03_01_06>"
                         End If
@@ -404,7 +404,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
         '3.3.1.3.- Características do sistema de bombeo e impulsión de auga acumulada fría
-        If Quavirix_P15_01_Si.Checked Then
+        If Radio_P15_01_Si.Checked Then
             ' Set by each of the three pump-type boxes, so the shared 3.3.1.3.02 heading appears
             ' when any pump type is ticked.
             Dim bln_db_hs_03_03_01_02_03_06 As Boolean = False
@@ -422,17 +422,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 resultado = resultado & "<db_hs_s3_3_1_3_02_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_01>"
 
                 '--- P16_01
-                If Quavirix_P16_01_Si.Checked Then
+                If Radio_P16_01_Si.Checked Then
                     bln_db_hs_03_01_01_01_04_09 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_01_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_01_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_01_01_01>"
                 End If
                 '--- P16_02, P16_02_01
-                If Quavirix_P16_02_Si.Checked And Quavirix_P16_02_Si_01_Si.Checked Then
+                If Radio_P16_02_Si.Checked And Radio_P16_02_Si_01_Si.Checked Then
                     bln_db_hs_03_01_01_01_04_09 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_01_01_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_01_01_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_01_01_02>"
                 End If
                 '--- P16_03, P16_03_01
-                If Quavirix_P16_03_Si.Checked And Quavirix_P16_03_Si_01_Si.Checked Then
+                If Radio_P16_03_Si.Checked And Radio_P16_03_Si_01_Si.Checked Then
                     bln_db_hs_03_01_01_01_04_09 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_01_01_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_01_01_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_01_01_03>"
                 End If
@@ -450,39 +450,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 bln_db_hs_03_03_01_02_03_06 = True
                 resultado = resultado & "<db_hs_s3_3_1_3_02_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02>"
                 '--- P17_01
-                If Quavirix_P17_01_Si.Checked And Quavirix_P17_01_Si_01_Si.Checked Then
+                If Radio_P17_01_Si.Checked And Radio_P17_01_Si_01_Si.Checked Then
                     bln_db_hs_03_01_03_01_03 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_02_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02_01_01>"
                 End If
                 ' Each follow-up of P17_01 is tested on its own, so both elements can appear.
                 ' Elements here are appended in answer order, not tag order: 01_01, 01_02, 01_04,
                 ' 01_03, 01_05, 01_06, 01_07.
-                If Quavirix_P17_01_Si.Checked And Quavirix_P17_01_Si_02_Si.Checked Then
+                If Radio_P17_01_Si.Checked And Radio_P17_01_Si_02_Si.Checked Then
                     bln_db_hs_03_01_03_01_03 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_02_01_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02_01_02>"
                 End If
                 '--- P17_02, P17_02_01
-                If Quavirix_P17_02_Si.Checked And Quavirix_P17_02_Si_01_Si.Checked Then
+                If Radio_P17_02_Si.Checked And Radio_P17_02_Si_01_Si.Checked Then
                     bln_db_hs_03_01_03_01_03 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_02_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02_01_04>"
                 End If
                 '--- P18_01
-                If Quavirix_P18_01_Si.Checked Then
+                If Radio_P18_01_Si.Checked Then
                     bln_db_hs_03_01_03_01_03 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_02_01_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02_01_03>"
                 End If
                 '--- P18_02
-                If Quavirix_P18_02_Si.Checked Then
+                If Radio_P18_02_Si.Checked Then
                     bln_db_hs_03_01_03_01_03 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_02_01_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02_01_05>"
                 End If
                 '--- P18_03
-                If Quavirix_P18_03_Si.Checked Then
+                If Radio_P18_03_Si.Checked Then
                     bln_db_hs_03_01_03_01_03 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_02_01_06>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_06", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02_01_06>"
                 End If
                 '--- P18_04
-                If Quavirix_P18_04_Si.Checked And Quavirix_P18_04_Si_01_Si.Checked Then
+                If Radio_P18_04_Si.Checked And Radio_P18_04_Si_01_Si.Checked Then
                     bln_db_hs_03_01_03_01_03 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_02_01_07>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_07", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_02_01_07>"
                 End If
@@ -500,31 +500,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 resultado = resultado & "<db_hs_s3_3_1_3_02_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03>"
 
                 '--- P19_01
-                If Quavirix_P19_01_Si.Checked And Quavirix_P19_01_Si_01_Si.Checked Then
+                If Radio_P19_01_Si.Checked And Radio_P19_01_Si_01_Si.Checked Then
                     bln_db_hs_03_03_01_03_01_02_03_05_06 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_03_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_01>"
                 End If
-                If Quavirix_P19_01_Si.Checked And Quavirix_P19_01_Si_02_Si.Checked Then
+                If Radio_P19_01_Si.Checked And Radio_P19_01_Si_02_Si.Checked Then
                     bln_db_hs_03_03_01_03_01_02_03_05_06 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_02>"
                 End If
                 '--- P19_02, P19_02_01
-                If Quavirix_P19_02_Si.Checked And Quavirix_P19_02_Si_01_Si.Checked Then
+                If Radio_P19_02_Si.Checked And Radio_P19_02_Si_01_Si.Checked Then
                     bln_db_hs_03_03_01_03_01_02_03_05_06 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_03_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_04>"
                 End If
                 '--- P20_01
-                If Quavirix_P20_01_Si.Checked Then
+                If Radio_P20_01_Si.Checked Then
                     bln_db_hs_03_03_01_03_01_02_03_05_06 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_03>"
                 End If
                 '--- P20_02
-                If Quavirix_P20_02_Si.Checked Then
+                If Radio_P20_02_Si.Checked Then
                     bln_db_hs_03_03_01_03_01_02_03_05_06 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_05>"
                 End If
                 '--- P20_03
-                If quavirix_P20_03_Si.Checked Then
+                If radio_P20_03_Si.Checked Then
                     bln_db_hs_03_03_01_03_01_02_03_05_06 = True
                     resultado = resultado & "<db_hs_s3_3_1_3_02_03_01_06>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_3_02_02_01_06", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_3_02_03_01_06>"
                 End If
@@ -542,7 +542,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         '3.3.1.4.- Aparatos e elementos de distribución de auga fría
-        If Quavirix_P21_01_Si.Checked Then
+        If Radio_P21_01_Si.Checked Then
             ' Set when either equipment group is ticked. It controls the 3.3.1.4.02 heading
             ' written after both groups.
             Dim bln_db_hs_03_04_01_02_03_04_07 As Boolean = False
@@ -560,22 +560,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 bln_db_hs_03_04_01_02_03_04_07 = True
                 resultado = resultado & "<db_hs_s3_3_1_4_02_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_01>"
                 ' Se ten inodoros con cisterna ou secantes
-                If Quavirix_P22_01_Si.Checked And Quavirix_P22_01_Si_01_Si.Checked Then
+                If Radio_P22_01_Si.Checked And Radio_P22_01_Si_01_Si.Checked Then
                     bln_db_hs_03_04_01_02_01_01_01_01 = True
                     resultado = resultado & "<db_hs_s3_3_1_4_02_01_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_01_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_01_01_01>"
                 End If
                 ' Se ten inodoro sen cisterna con conexión calquera
-                If Quavirix_P22_01_Si.Checked And Quavirix_P22_01_Si_02_Si.Checked And Quavirix_P22_01_Si_02_Si_01_Si.Checked Then
+                If Radio_P22_01_Si.Checked And Radio_P22_01_Si_02_Si.Checked And Radio_P22_01_Si_02_Si_01_Si.Checked Then
                     bln_db_hs_03_04_01_02_01_01_01_01 = True
                     resultado = resultado & "<db_hs_s3_3_1_4_02_01_01_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_01_01_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_01_01_02>"
                 End If
                 ' Se NON ten inodoros con cisterna ou secantes
-                If Quavirix_P22_01_No.Checked And Quavirix_P22_01_No_01_Si.Checked And Not Control_advertencia_P22_03.Visible Then
+                If Radio_P22_01_No.Checked And Radio_P22_01_No_01_Si.Checked And Not Control_advertencia_P22_03.Visible Then
                     bln_db_hs_03_04_01_02_01_01_01_01 = True
                     ' When both branches' radio conditions hold, the warning's visibility alone
                     ' decides between the 03 and 04 elements. Exactly one of them is written.
                     resultado = resultado & "<db_hs_s3_3_1_4_02_01_01_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_01_01_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_01_01_03>"
-                ElseIf Quavirix_P22_01_No.Checked And Quavirix_P22_01_No_01_Si.Checked And Control_advertencia_P22_03.Visible Then
+                ElseIf Radio_P22_01_No.Checked And Radio_P22_01_No_01_Si.Checked And Control_advertencia_P22_03.Visible Then
 
                     ' Se NON ten inodoros con cisterna ou secantes e se amosa a advertencia
                     bln_db_hs_03_04_01_02_01_01_01_01 = True
@@ -605,7 +605,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
                 ' Ventilation by depression for the car park's own use (3.1.4.2.1); its options
                 ' P23_01/P23_02 show only when that answer is Si.
-                If Quavirix_P23_01_Si.Checked Then
+                If Radio_P23_01_Si.Checked Then
                     resultado = resultado & "<db_hs_s3_3_1_4_02_02_01_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_02_01_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_02_01_01>"
 
                     If Ckb_P23_01.Checked Then
@@ -653,11 +653,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 End If
 
                 ' Instalación mediante grupo de presión
-                If Quavirix_P23_02_Si.Checked Then
+                If Radio_P23_02_Si.Checked Then
                     resultado = resultado & "<db_hs_s3_3_1_4_02_02_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_02_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_02_01_04>"
                 End If
                 'Colocación de válvula anti retorno
-                If Quavirix_P24_01_Si.Checked And Quavirix_P24_01_Si_01_Si.Checked Then
+                If Radio_P24_01_Si.Checked And Radio_P24_01_Si_01_Si.Checked Then
                     resultado = resultado & "<db_hs_s3_3_1_4_02_02_01_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_02_01_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_02_01_05>"
                 End If
                 ' The 01_06 element is written on every pass through this branch, with no answer
@@ -675,7 +675,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                 ' _n_plazas is a field and is not parsed from Txt_plazas_garage here, so the two
                 ' may differ. The comparison is strict: 5 places gives no text and 6 places gives
                 ' the 07 element. And evaluates both operands, which are both plain reads here.
-                If _n_plazas > 5 And Quavirix_P24_02_Si.Checked Then
+                If _n_plazas > 5 And Radio_P24_02_Si.Checked Then
                     resultado = resultado & "<db_hs_s3_3_1_4_02_02_01_07>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_1_4_02_02_01_07", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_1_4_02_02_01_07>"
                 End If
 
@@ -702,7 +702,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             If Ckb_P25_03.Checked Then
                 resultado = resultado & "<db_hs_s3_3_2_1_01_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_1_01_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_1_01_03>"
             End If
-            If Quavirix_P25_01_Si.Checked Then
+            If Radio_P25_01_Si.Checked Then
                 resultado = resultado & "<db_hs_s3_3_2_1_01_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_1_01_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_1_01_04>"
             End If
         End If
@@ -721,9 +721,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
 
-        ' Unlike its sub-answers below, the 03 element depends only on Quavirix_P26_02_Si and is
+        ' Unlike its sub-answers below, the 03 element depends only on Radio_P26_02_Si and is
         ' written even when GBox_P26_01 is hidden.
-        If Quavirix_P26_02_Si.Checked Then
+        If Radio_P26_02_Si.Checked Then
             bln_db_hs_03_02_01 = True
             bln_db_hs_03_02 = True
             bln_db_hs_03 = True
@@ -733,14 +733,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' 04 and 05 sub-answers are included only while that group is shown, even if the radios
         ' underneath are still checked from an earlier session.
         If GBox_P26_01.Visible Then
-            If Quavirix_P26_02_Si.Checked Then
-                If Quavirix_P26_02_Si_01_Si.Checked Then
+            If Radio_P26_02_Si.Checked Then
+                If Radio_P26_02_Si_01_Si.Checked Then
                     bln_db_hs_03_02_01 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
                     resultado = resultado & "<db_hs_s3_3_2_1_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_1_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_1_04>"
                 End If
-                If Quavirix_P26_02_Si_02_Si.Checked Then
+                If Radio_P26_02_Si_02_Si.Checked Then
                     bln_db_hs_03_02_01 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
@@ -754,7 +754,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' panel. Array.IndexOf throws ArgumentNullException if Paneles is Nothing, so Paneles must
         ' be set before this runs.
         If Array.IndexOf(Paneles, Panel_DB_HS3_27) > -1 Then
-            If Quavirix_P27_01_Si.Checked Then
+            If Radio_P27_01_Si.Checked Then
                 bln_db_hs_03_02_01 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
@@ -764,13 +764,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
         ' 3.3.2.2.- Acumulación de ACS
         If Array.IndexOf(Paneles, Panel_DB_HS3_28) > -1 Then
-            If Quavirix_P28_01_Si.Checked Then
+            If Radio_P28_01_Si.Checked Then
                 bln_db_hs_03_02_02 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_2_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_2_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_2_01>"
             End If
-            If Quavirix_P28_02_Si.Checked Then
+            If Radio_P28_02_Si.Checked Then
                 bln_db_hs_03_02_02 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
@@ -779,13 +779,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
         ' 3.3.2.3.- Bombas de recirculación
         If Array.IndexOf(Paneles, Panel_DB_HS3_29) > -1 Then
-            If Quavirix_P29_01_Si.Checked Then
+            If Radio_P29_01_Si.Checked Then
                 bln_db_hs_03_02_03 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_3_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_01>"
             End If
-            If Quavirix_P29_02_Si.Checked Then
+            If Radio_P29_02_Si.Checked Then
                 bln_db_hs_03_02_03 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
@@ -793,39 +793,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
             ' The P30 answers sit inside the P29_03 Si branch, so they add nothing unless P29_03
             ' is Si.
-            If Quavirix_P29_03_Si.Checked Then
-                If Quavirix_P29_03_Si_01_Si.Checked Then
+            If Radio_P29_03_Si.Checked Then
+                If Radio_P29_03_Si_01_Si.Checked Then
                     bln_db_hs_03_02_03 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
                     resultado = resultado & "<db_hs_s3_3_2_3_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_03>"
                 End If
-                If Quavirix_P29_03_Si_02_Si.Checked Then
+                If Radio_P29_03_Si_02_Si.Checked Then
                     bln_db_hs_03_02_03 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
                     resultado = resultado & "<db_hs_s3_3_2_3_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_05>"
                 End If
-                If Quavirix_P29_03_Si_03_Si.Checked Then
+                If Radio_P29_03_Si_03_Si.Checked Then
                     bln_db_hs_03_02_03 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
                     resultado = resultado & "<db_hs_s3_3_2_3_08>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_08", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_08>"
                 End If
                 ' Elements in this branch are appended in answer order, not tag-number order.
-                If Quavirix_P30_01_Si.Checked Then
+                If Radio_P30_01_Si.Checked Then
                     bln_db_hs_03_02_03 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
                     resultado = resultado & "<db_hs_s3_3_2_3_06>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_06", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_06>"
                 End If
-                If Quavirix_P30_02_Si.Checked Then
+                If Radio_P30_02_Si.Checked Then
                     bln_db_hs_03_02_03 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
                     resultado = resultado & "<db_hs_s3_3_2_3_04>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_3_04", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_3_04>"
                 End If
-                If Quavirix_P30_03_Si.Checked Then
+                If Radio_P30_03_Si.Checked Then
                     bln_db_hs_03_02_03 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
@@ -837,25 +837,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
         '3.3.2.4.- Aparatos e elementos de distribución de auga quente
         If Array.IndexOf(Paneles, Panel_DB_HS3_31) > -1 Then
-            If Quavirix_P31_01_Si.Checked Then
+            If Radio_P31_01_Si.Checked Then
                 bln_db_hs_03_02_04 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_4_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_4_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_4_01>"
             End If
-            If Quavirix_P31_02_Si.Checked Then
+            If Radio_P31_02_Si.Checked Then
                 bln_db_hs_03_02_04 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_4_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_4_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_4_02>"
             End If
-            If Quavirix_P31_03_Si.Checked Then
+            If Radio_P31_03_Si.Checked Then
                 bln_db_hs_03_02_04 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_4_03>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_4_03", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_4_03>"
             End If
-            If Quavirix_P32_01_Si.Checked Then
+            If Radio_P32_01_Si.Checked Then
                 bln_db_hs_03_02_04 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
@@ -864,29 +864,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
             ' The 05 text needs both P32_02 Si and its follow-up Si. Si with any other follow-up
             ' adds nothing.
-            If Quavirix_P32_02_Si.Checked Then
-                If Quavirix_P32_02_Si_01_Si.Checked Then
+            If Radio_P32_02_Si.Checked Then
+                If Radio_P32_02_Si_01_Si.Checked Then
                     bln_db_hs_03_02_04 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
                     resultado = resultado & "<db_hs_s3_3_2_4_05>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_4_05", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_4_05>"
                 End If
             End If
-            If Quavirix_P32_03_Si.Checked Then
+            If Radio_P32_03_Si.Checked Then
                 bln_db_hs_03_02_04 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_4_07>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_4_07", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_4_07>"
             End If
-            If Quavirix_P33_01_Si.Checked Then
+            If Radio_P33_01_Si.Checked Then
                 bln_db_hs_03_02_04 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_4_06>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_4_06", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_4_06>"
             End If
             ' The 08 text needs both P34_01 Si and its follow-up Si.
-            If Quavirix_P34_01_Si.Checked Then
-                If Quavirix_P34_01_Si_01_Si.Checked Then
+            If Radio_P34_01_Si.Checked Then
+                If Radio_P34_01_Si_01_Si.Checked Then
                     bln_db_hs_03_02_04 = True
                     bln_db_hs_03_02 = True
                     bln_db_hs_03 = True
@@ -896,20 +896,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' 3.3.2.5.
-        If Quavirix_P35_01_Si.Checked Then
-            If Quavirix_P35_01_Si_01_Si.Checked Then
+        If Radio_P35_01_Si.Checked Then
+            If Radio_P35_01_Si_01_Si.Checked Then
                 bln_db_hs_03_02_05 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_5_01>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_5_01", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_5_01>"
             End If
-            If Quavirix_P35_01_Si_02_Si.Checked Then
+            If Radio_P35_01_Si_02_Si.Checked Then
                 bln_db_hs_03_02_05 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
                 resultado = resultado & "<db_hs_s3_3_2_5_02>" & IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_3_2_5_02", idiomaToInt(), "Textos_xml_DB_HS3", True) & "</db_hs_s3_3_2_5_02>"
             End If
-            If Quavirix_P35_01_Si_03_Si.Checked Then
+            If Radio_P35_01_Si_03_Si.Checked Then
                 bln_db_hs_03_02_05 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
@@ -919,8 +919,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         '3.3.2.6.
-        If Quavirix_P35_02_Si.Checked Then
-            If Quavirix_P35_02_Si_01_Si.Checked Then
+        If Radio_P35_02_Si.Checked Then
+            If Radio_P35_02_Si_01_Si.Checked Then
                 bln_db_hs_03_02_06 = True
                 bln_db_hs_03_02 = True
                 bln_db_hs_03 = True
@@ -970,7 +970,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' 3.4.3.
         If Array.IndexOf(Paneles, Panel_DB_HS3_39) > -1 Then
             ' Either P39 answer sets the 3.4.3 title. The two elements are independent.
-            If Quavirix_P39_01_Si.Checked Then
+            If Radio_P39_01_Si.Checked Then
                 bln_db_hs_04 = True
                 bln_db_hs_04_03 = True
 
@@ -978,7 +978,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                             IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_4_3_01", idiomaToInt(), "Textos_xml_DB_HS3", True) &
                         "</db_hs_s3_4_3_01>"
             End If
-            If Quavirix_P39_02_Si.Checked Then
+            If Radio_P39_02_Si.Checked Then
                 bln_db_hs_04 = True
                 bln_db_hs_04_03 = True
                 resultado = resultado & "<db_hs_s3_4_3_02>" &
@@ -1001,7 +1001,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
         ' 3.5.1.
 
-        If Quavirix_P41_01_Si.Checked Then
+        If Radio_P41_01_Si.Checked Then
             bln_db_hs_05 = True
             bln_db_hs_05_01 = True
 
@@ -1010,8 +1010,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                     "</db_hs_s3_5_1_01>"
         End If
         ' The 02 text needs both P41_02 Si and its follow-up Si.
-        If Quavirix_P41_02_Si.Checked Then
-            If Quavirix_P41_02_Si_01_Si.Checked Then
+        If Radio_P41_02_Si.Checked Then
+            If Radio_P41_02_Si_01_Si.Checked Then
                 bln_db_hs_05 = True
                 bln_db_hs_05_01 = True
 
@@ -1022,10 +1022,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' 3.6.1.1.
-        If Quavirix_P43_01_Si.Checked Then
+        If Radio_P43_01_Si.Checked Then
             ' The P43_01 follow-ups are tested independently, so both the 01 and 02 elements can
             ' appear together.
-            If Quavirix_P43_01_Si_01_Si.Checked Then
+            If Radio_P43_01_Si_01_Si.Checked Then
                 bln_db_hs_06 = True
                 bln_db_hs_06_01 = True
                 bln_db_hs_06_01_01 = True
@@ -1034,7 +1034,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                             IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_6_1_1_01", idiomaToInt(), "Textos_xml_DB_HS3", True) &
                         "</db_hs_s3_6_1_1_01>"
             End If
-            If Quavirix_P43_01_Si_02_Si.Checked Then
+            If Radio_P43_01_Si_02_Si.Checked Then
                 bln_db_hs_06 = True
                 bln_db_hs_06_01 = True
                 bln_db_hs_06_01_01 = True
@@ -1044,8 +1044,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
         ' guión 43.2
-        If Quavirix_P43_02_Si.Checked Then
-            If Quavirix_P43_02_Si_01_Si.Checked Then
+        If Radio_P43_02_Si.Checked Then
+            If Radio_P43_02_Si_01_Si.Checked Then
                 bln_db_hs_06 = True
                 bln_db_hs_06_01 = True
                 bln_db_hs_06_01_01 = True
@@ -1056,7 +1056,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
         ' 3.6.1.2.
         ' guión 44.1
-        If Quavirix_P44_01_Si.Checked Then
+        If Radio_P44_01_Si.Checked Then
             bln_db_hs_06 = True
             bln_db_hs_06_01 = True
             bln_db_hs_06_01_02 = True
@@ -1066,7 +1066,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                             "</db_hs_s3_6_1_2_01>"
         End If
         ' guión 44.2
-        If Quavirix_P44_02_Si.Checked Then
+        If Radio_P44_02_Si.Checked Then
             bln_db_hs_06 = True
             bln_db_hs_06_01 = True
             bln_db_hs_06_01_02 = True
@@ -1075,7 +1075,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                         "</db_hs_s3_6_1_2_02>"
         End If
         'guión  44.3
-        If Quavirix_P44_03_Si.Checked Then
+        If Radio_P44_03_Si.Checked Then
             bln_db_hs_06 = True
             bln_db_hs_06_01 = True
             bln_db_hs_06_01_02 = True
@@ -1085,7 +1085,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         'guión 44.4
-        If Quavirix_P44_04_Si.Checked Then
+        If Radio_P44_04_Si.Checked Then
             bln_db_hs_06 = True
             bln_db_hs_06_01 = True
             bln_db_hs_06_01_02 = True
@@ -1094,10 +1094,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                             "</db_hs_s3_6_1_2_04>"
         End If
         ' guión 44.5
-        If Quavirix_P44_05_Si.Checked Then
+        If Radio_P44_05_Si.Checked Then
             ' The 07 element needs P44_05 Si and its follow-up Si. It is appended before 05 and
             ' 06, which come from P45.
-            If Quavirix_P44_05_Si_01_Si.Checked Then
+            If Radio_P44_05_Si_01_Si.Checked Then
                 bln_db_hs_06 = True
                 bln_db_hs_06_01 = True
                 bln_db_hs_06_01_02 = True
@@ -1110,7 +1110,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' The P45_01 and P45_02 radios count only while their checkboxes are ticked. P45_03 below
         ' has no checkbox and is read directly.
         If Ckb_P45_01.Checked Then
-            If Quavirix_P45_01_Si.Checked Then
+            If Radio_P45_01_Si.Checked Then
                 bln_db_hs_06 = True
                 bln_db_hs_06_01 = True
                 bln_db_hs_06_01_02 = True
@@ -1121,7 +1121,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
         If Ckb_P45_02.Checked Then
-            If Quavirix_P45_02_Si.Checked Then
+            If Radio_P45_02_Si.Checked Then
                 bln_db_hs_06 = True
                 bln_db_hs_06_01 = True
                 bln_db_hs_06_01_02 = True
@@ -1132,8 +1132,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
             End If
         End If
-        If Quavirix_P45_03_Si.Checked Then
-            If Quavirix_P45_03_Si_01_Si.Checked Then
+        If Radio_P45_03_Si.Checked Then
+            If Radio_P45_03_Si_01_Si.Checked Then
                 bln_db_hs_06 = True
                 bln_db_hs_06_01 = True
                 bln_db_hs_06_01_02 = True
@@ -1144,7 +1144,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         '3.6.1.3.
-        If Quavirix_P46_01_Si.Checked Then
+        If Radio_P46_01_Si.Checked Then
             bln_db_hs_06 = True
             bln_db_hs_06_01 = True
             bln_db_hs_06_01_03 = True
@@ -1152,7 +1152,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                         IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_6_1_3_01", idiomaToInt(), "Textos_xml_DB_HS3", True) &
                         "</db_hs_s3_6_1_3_01>"
         End If
-        If Quavirix_P46_02_Si.Checked Then
+        If Radio_P46_02_Si.Checked Then
             bln_db_hs_06 = True
             bln_db_hs_06_01 = True
             bln_db_hs_06_01_03 = True
@@ -1160,7 +1160,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
                         IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_6_1_3_02", idiomaToInt(), "Textos_xml_DB_HS3", True) &
                         "</db_hs_s3_6_1_3_02>"
         End If
-        If Quavirix_P46_03_Si.Checked Then
+        If Radio_P46_03_Si.Checked Then
             bln_db_hs_06 = True
             bln_db_hs_06_01 = True
             bln_db_hs_06_01_03 = True
@@ -1170,7 +1170,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         '3.7.- Infraestructuras para a recuperación de recursos
-        If Quavirix_P48_01_Si.Checked Then
+        If Radio_P48_01_Si.Checked Then
             bln_db_hs_07 = True
             resultado = resultado & "<db_hs_s3_7_01>" &
                     IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_7_01", idiomaToInt(), "Textos_xml_DB_HS3", True) &
@@ -1178,7 +1178,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         ' Anexo
-        If Quavirix_P49_01_Si.Checked Then
+        If Radio_P49_01_Si.Checked Then
             resultado = resultado & "<db_hs_s3_anexo_a>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(
                         IdiomasUtilidades.leer_arquivo_resx("db_hs_s3_anexo_a", idiomaToInt(), "Textos_xml_DB_HS3", True)) &
                         "</db_hs_s3_anexo_a>"

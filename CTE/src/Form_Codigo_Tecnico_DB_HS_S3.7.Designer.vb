@@ -54,14 +54,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Control_informacion_P11_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P11_02 As controles.Control_informacion
     Friend WithEvents Control_informacion_P15_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P16_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P16_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P17_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P17_02 As controles.Control_informacion

@@ -15,9 +15,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' button event. It reads the Checked values, not the sender, so both runs reach the same panel
     ''' state. With neither button checked, no panel changes, but the checks below still run.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P09_01_Si()
+    Private Sub Colocar_paneles_Radio_P09_01_Si()
 
-        If Quavirix_P09_01_Si.Checked Then
+        If Radio_P09_01_Si.Checked Then
             TPanel_P09_01.mostrar_des()
             TPanel_P09_01.Visible = True
 
@@ -27,7 +27,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Colocar_paneles_Ckb_P09_01()
             Colocar_paneles_Ckb_P09_02()
             Colocar_paneles_Ckb_P09_03()
-        ElseIf Quavirix_P09_01_No.Checked Then
+        ElseIf Radio_P09_01_No.Checked Then
             ' On No, panels 10 to 14 are removed whatever the checkboxes say. The ticks themselves
             ' are left as they are, so answering Si again brings back the same panels through the
             ' helpers above.
@@ -54,12 +54,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P09_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P09_01_Si()
+    Private Sub Radio_P09_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P09_01_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P09_01_Si()
     End Sub
 
-    Private Sub Quavirix_P09_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P09_01_Si()
+    Private Sub Radio_P09_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P09_01_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P09_01_Si()
     End Sub
 #End Region
 
@@ -183,21 +183,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' Both buttons of each yes/no pair call the same check. Changing the answer therefore runs it
     ''' once for the button that clears and once for the one that sets.
     ''' </summary>
-    Private Sub Quavirix_P10_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_Si.CheckedChanged
+    Private Sub Radio_P10_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_01_Si.CheckedChanged
         Comprobar_abertura_de_mixta()
     End Sub
 
-    Private Sub Quavirix_P10_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_No.CheckedChanged
+    Private Sub Radio_P10_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_01_No.CheckedChanged
         Comprobar_abertura_de_mixta()
     End Sub
 #End Region
 
 #Region "Pregunta 10_02"
-    Private Sub Quavirix_P10_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_Si.CheckedChanged
+    Private Sub Radio_P10_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_02_Si.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 
-    Private Sub Quavirix_P10_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P10_02_No.CheckedChanged
+    Private Sub Radio_P10_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P10_02_No.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 #End Region
@@ -229,9 +229,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' All three follow-up panels of P11_02 are shown or hidden together. Afterwards only the
     ''' passage opening check and the hybrid extraction duct check rerun.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P11_02_Si()
+    Private Sub Colocar_paneles_Radio_P11_02_Si()
 
-        If Quavirix_P11_02_Si.Checked Then
+        If Radio_P11_02_Si.Checked Then
             Me.TPanel_P11_02_01.mostrar_des()
             Me.TPanel_P11_02_01.Visible = True
 
@@ -241,7 +241,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Me.TPanel_P11_02_03.mostrar_des()
             Me.TPanel_P11_02_03.Visible = True
 
-        ElseIf Quavirix_P11_02_No.Checked Then
+        ElseIf Radio_P11_02_No.Checked Then
             Me.TPanel_P11_02_01.ocultar_des()
             Me.TPanel_P11_02_01.Visible = False
 
@@ -258,40 +258,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P11_02_Si()
+    Private Sub Radio_P11_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P11_02_Si()
     End Sub
 
-    Private Sub Quavirix_P11_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P11_02_Si()
+    Private Sub Radio_P11_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P11_02_Si()
     End Sub
 #End Region
 
 #Region "Pregunta 11_01"
-    Private Sub Quavirix_P11_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si.CheckedChanged
+    Private Sub Radio_P11_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_01_Si.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 
-    Private Sub Quavirix_P11_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_No.CheckedChanged
+    Private Sub Radio_P11_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_01_No.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 
 #Region "Pregunta 11_02_03"
-    Private Sub Quavirix_P11_02_Si_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_03_Si.CheckedChanged
+    Private Sub Radio_P11_02_Si_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si_03_Si.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_03_No.CheckedChanged
+    Private Sub Radio_P11_02_Si_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si_03_No.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 #End Region
 
 #Region "Pregunta 11_02_01"
-    Private Sub Quavirix_P11_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_01_Si.CheckedChanged
+    Private Sub Radio_P11_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si_01_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 
-    Private Sub Quavirix_P11_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P11_02_Si_01_No.CheckedChanged
+    Private Sub Radio_P11_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P11_02_Si_01_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 #End Region
@@ -321,15 +321,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' <summary>
     ''' Its Si alone calls for the hybrid extraction ducts, so that check reruns, as P11_02's does.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P12_01_Si()
-        If Quavirix_P12_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P12_01_Si()
+        If Radio_P12_01_Si.Checked Then
             Me.TPanel_P12_01_01.mostrar_des()
             Me.TPanel_P12_01_01.Visible = True
 
             Me.TPanel_P12_01_02.mostrar_des()
             Me.TPanel_P12_01_02.Visible = True
 
-        ElseIf Quavirix_P12_01_No.Checked Then
+        ElseIf Radio_P12_01_No.Checked Then
             Me.TPanel_P12_01_01.ocultar_des()
             Me.TPanel_P12_01_01.Visible = False
 
@@ -340,12 +340,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 
-    Private Sub Quavirix_P12_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P12_01_Si()
+    Private Sub Radio_P12_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_01_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P12_01_Si()
     End Sub
 
-    Private Sub Quavirix_P12_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P12_01_Si()
+    Private Sub Radio_P12_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P12_01_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P12_01_Si()
     End Sub
 #End Region
 
@@ -354,8 +354,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' All three follow-up panels of P13_02 are shown or hidden together. The mechanical duct check
     ''' reruns here, where P11_02 reruns the hybrid one.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P13_02_Si()
-        If Quavirix_P13_02_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P13_02_Si()
+        If Radio_P13_02_Si.Checked Then
             Me.TPanel_P13_02_01.mostrar_des()
             Me.TPanel_P13_02_01.Visible = True
 
@@ -365,7 +365,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Me.TPanel_P13_02_03.mostrar_des()
             Me.TPanel_P13_02_03.Visible = True
 
-        ElseIf Quavirix_P13_02_No.Checked Then
+        ElseIf Radio_P13_02_No.Checked Then
             Me.TPanel_P13_02_01.ocultar_des()
             Me.TPanel_P13_02_01.Visible = False
 
@@ -382,55 +382,55 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P13_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P13_02_Si()
+    Private Sub Radio_P13_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P13_02_Si()
     End Sub
 
-    Private Sub Quavirix_P13_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P13_02_Si()
+    Private Sub Radio_P13_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P13_02_Si()
     End Sub
 #End Region
 
 #Region "Pregunta 13_01"
-    Private Sub Quavirix_P13_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_Si.CheckedChanged
+    Private Sub Radio_P13_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_01_Si.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 
-    Private Sub Quavirix_P13_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_No.CheckedChanged
+    Private Sub Radio_P13_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_01_No.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 #End Region
 
 #Region "Pregunta 13_02_03"
-    Private Sub Quavirix_P13_02_Si_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si_03_Si.CheckedChanged
+    Private Sub Radio_P13_02_Si_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si_03_Si.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 
-    Private Sub Quavirix_P13_02_Si_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si_03_No.CheckedChanged
+    Private Sub Radio_P13_02_Si_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si_03_No.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 #End Region
 
 #Region "Pregunta 13_02_01"
-    Private Sub Quavirix_P13_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si_01_Si.CheckedChanged
+    Private Sub Radio_P13_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si_01_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P13_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_Si_01_No.CheckedChanged
+    Private Sub Radio_P13_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P13_02_Si_01_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 #End Region
 
 #Region "Pregunta 14_01"
-    Private Sub Colocar_paneles_Quavirix_P14_01_Si()
-        If Quavirix_P14_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P14_01_Si()
+        If Radio_P14_01_Si.Checked Then
             Me.TPanel_P14_01_01.mostrar_des()
             Me.TPanel_P14_01_01.Visible = True
 
             Me.TPanel_P14_01_02.mostrar_des()
             Me.TPanel_P14_01_02.Visible = True
 
-        ElseIf Quavirix_P14_01_No.Checked Then
+        ElseIf Radio_P14_01_No.Checked Then
             Me.TPanel_P14_01_01.ocultar_des()
             Me.TPanel_P14_01_01.Visible = False
 
@@ -441,12 +441,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P14_01_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P14_01_Si()
+    Private Sub Radio_P14_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P14_01_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P14_01_Si()
     End Sub
 
-    Private Sub Quavirix_P14_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P14_01_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P14_01_Si()
+    Private Sub Radio_P14_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P14_01_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P14_01_Si()
     End Sub
 #End Region
 
@@ -454,12 +454,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
 #Region "Pregunta 15_01"
     ''' <summary>
-    ''' Second block with the same pattern as Colocar_paneles_Quavirix_P09_01_Si. Panels 16 to 20 are
+    ''' Second block with the same pattern as Colocar_paneles_Radio_P09_01_Si. Panels 16 to 20 are
     ''' anchored from Panel_DB_HS3_15, and the three checkbox helpers must run in this order for the
     ''' same anchor lookups.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P15_01_Si()
-        If Me.Quavirix_P15_01_Si.Checked = True Then
+    Private Sub Colocar_paneles_Radio_P15_01_Si()
+        If Me.Radio_P15_01_Si.Checked = True Then
             Me.Tpanel_P15_01.mostrar_des()
             Me.Tpanel_P15_01.Visible = True
 
@@ -467,7 +467,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Me.Colocar_paneles_Ckb_P15_02()
             Me.Colocar_paneles_Ckb_P15_03()
 
-        ElseIf Me.Quavirix_P15_01_No.Checked = True Then
+        ElseIf Me.Radio_P15_01_No.Checked = True Then
             ' On No, panels 16 to 20 are removed regardless of the ticks. The ticks are kept, so
             ' answering Si again restores the same panels.
             Me.Tpanel_P15_01.ocultar_des()
@@ -491,12 +491,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P15_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P15_01_Si()
+    Private Sub Radio_P15_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P15_01_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P15_01_Si()
     End Sub
 
-    Private Sub Quavirix_P15_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P15_01_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P15_01_Si()
+    Private Sub Radio_P15_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P15_01_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P15_01_Si()
     End Sub
 
 #Region "Pregunta 15_01_01"
@@ -584,41 +584,41 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 #End Region
 
 #Region "Pregunta 16_01"
-    Private Sub Quavirix_P16_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_01_Si.CheckedChanged
+    Private Sub Radio_P16_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_01_Si.CheckedChanged
         Comprobar_abertura_de_mixta()
     End Sub
 
-    Private Sub Quavirix_P16_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_01_No.CheckedChanged
+    Private Sub Radio_P16_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_01_No.CheckedChanged
         Comprobar_abertura_de_mixta()
     End Sub
 #End Region
 
 #Region "Pregunta 16_03"
-    Private Sub Quavirix_P16_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_03_Si.CheckedChanged
+    Private Sub Radio_P16_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_03_Si.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 
-    Private Sub Quavirix_P16_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_03_No.CheckedChanged
+    Private Sub Radio_P16_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_03_No.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 #End Region
 
 #Region "Pregunta 16_02_01"
-    Private Sub Quavirix_P16_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_Si_01_Si.CheckedChanged
+    Private Sub Radio_P16_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_Si_01_Si.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 
-    Private Sub Quavirix_P16_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_Si_01_No.CheckedChanged
+    Private Sub Radio_P16_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_Si_01_No.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 #End Region
 
 #Region "Pregunta 16_02"
-    Private Sub Quavirix_P16_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_Si.CheckedChanged
+    Private Sub Radio_P16_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_Si.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 
-    Private Sub Quavirix_P16_02_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_No.CheckedChanged
+    Private Sub Radio_P16_02_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P16_02_No.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 #End Region
@@ -628,14 +628,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' Both follow-up panels are shown or hidden together. The passage opening check and the hybrid
     ''' duct check then rerun on either branch.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P17_01_Si()
-        If Quavirix_P17_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P17_01_Si()
+        If Radio_P17_01_Si.Checked Then
             Me.TPanel_P17_01_01.mostrar_des()
             Me.TPanel_P17_01_01.Visible = True
             Me.TPanel_P17_01_02.mostrar_des()
             Me.TPanel_P17_01_02.Visible = True
 
-        ElseIf Quavirix_P17_01_No.Checked Then
+        ElseIf Radio_P17_01_No.Checked Then
             Me.TPanel_P17_01_01.ocultar_des()
             Me.TPanel_P17_01_01.Visible = False
             Me.TPanel_P17_01_02.ocultar_des()
@@ -648,42 +648,42 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
     End Sub
 
-    Private Sub Quavirix_P17_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P17_01_Si()
+    Private Sub Radio_P17_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_01_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P17_01_Si()
     End Sub
 
-    Private Sub Quavirix_P17_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P17_01_Si()
+    Private Sub Radio_P17_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_01_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P17_01_Si()
     End Sub
 
 #Region "Pregunta 17_01_02"
 
-    Private Sub Quavirix_P17_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_Si_02_Si.CheckedChanged
+    Private Sub Radio_P17_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_01_Si_02_Si.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 
-    Private Sub Quavirix_P17_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_Si_02_No.CheckedChanged
+    Private Sub Radio_P17_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_01_Si_02_No.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 #End Region
 
 #Region "Pregunta 17_02"
 
-    Private Sub Quavirix_P17_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_02_Si.CheckedChanged
+    Private Sub Radio_P17_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_02_Si.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 
-    Private Sub Quavirix_P17_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_02_No.CheckedChanged
+    Private Sub Radio_P17_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_02_No.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 #End Region
 
 #Region "Pregunta 17_01_01"
-    Private Sub Quavirix_P17_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P17_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_01_Si_01_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 
-    Private Sub Quavirix_P17_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P17_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P17_01_Si_01_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 #End Region
@@ -704,21 +704,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
 
 #Region "Pregunta 18_01"
-    Private Sub Quavirix_P18_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P18_01_Si.CheckedChanged
+    Private Sub Radio_P18_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P18_01_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 
-    Private Sub Quavirix_P18_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P18_01_No.CheckedChanged
+    Private Sub Radio_P18_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P18_01_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 #End Region
 
 #Region "Pregunta 18_02"
-    Private Sub Quavirix_P18_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P18_02_Si.CheckedChanged
+    Private Sub Radio_P18_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P18_02_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 
-    Private Sub Quavirix_P18_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P18_02_No.CheckedChanged
+    Private Sub Radio_P18_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P18_02_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_hibrida()
     End Sub
 #End Region
@@ -728,14 +728,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' Both follow-up panels are shown or hidden together. The passage opening check and the
     ''' mechanical duct check then rerun on either branch.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P19_01_Si()
-        If Quavirix_P19_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P19_01_Si()
+        If Radio_P19_01_Si.Checked Then
             Me.TPanel_P19_01_01.mostrar_des()
             Me.TPanel_P19_01_01.Visible = True
             Me.TPanel_P19_01_02.mostrar_des()
             Me.TPanel_P19_01_02.Visible = True
 
-        ElseIf Quavirix_P19_01_No.Checked Then
+        ElseIf Radio_P19_01_No.Checked Then
             Me.TPanel_P19_01_01.ocultar_des()
             Me.TPanel_P19_01_01.Visible = False
             Me.TPanel_P19_01_02.ocultar_des()
@@ -746,61 +746,61 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P19_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_01_Si.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P19_01_Si()
+    Private Sub Radio_P19_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_01_Si.CheckedChanged
+        Me.Colocar_paneles_Radio_P19_01_Si()
     End Sub
 
-    Private Sub Quavirix_P19_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_01_No.CheckedChanged
-        Me.Colocar_paneles_Quavirix_P19_01_Si()
+    Private Sub Radio_P19_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_01_No.CheckedChanged
+        Me.Colocar_paneles_Radio_P19_01_Si()
     End Sub
 #End Region
 
 #Region "Pregunta 19_01_01"
-    Private Sub Quavirix_P19_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P19_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_01_Si_01_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P19_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P19_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_01_Si_01_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 #End Region
 
 #Region "Pregunta 19_02"
-    Private Sub Quavirix_P19_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_02_Si.CheckedChanged
+    Private Sub Radio_P19_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_02_Si.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 
-    Private Sub Quavirix_P19_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_02_No.CheckedChanged
+    Private Sub Radio_P19_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_02_No.CheckedChanged
         Comprobar_abertura_de_admision()
     End Sub
 #End Region
 
 #Region "Pregunta 19_01_02"
-    Private Sub Quavirix_P19_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_01_Si_02_Si.CheckedChanged
+    Private Sub Radio_P19_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_01_Si_02_Si.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 
-    Private Sub Quavirix_P19_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P19_01_Si_02_No.CheckedChanged
+    Private Sub Radio_P19_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P19_01_Si_02_No.CheckedChanged
         Comprobar_abertura_de_paso()
     End Sub
 #End Region
 
 #Region "Pregunta 20_01"
-    Private Sub Quavirix_P20_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_Si.CheckedChanged
+    Private Sub Radio_P20_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P20_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_No.CheckedChanged
+    Private Sub Radio_P20_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 #End Region
 
 #Region "Pregunta 20_02"
-    Private Sub Quavirix_P20_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_02_Si.CheckedChanged
+    Private Sub Radio_P20_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_02_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 
-    Private Sub Quavirix_P20_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_02_No.CheckedChanged
+    Private Sub Radio_P20_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_02_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
 #End Region
@@ -827,17 +827,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
     ''' <summary>
     ''' Unlike the other yes/no pairs, these handlers act only for the button that became checked. A
-    ''' change of answer therefore runs Colocar_paneles_Quavirix_P21_01_Si once, not twice.
+    ''' change of answer therefore runs Colocar_paneles_Radio_P21_01_Si once, not twice.
     ''' </summary>
-    Private Sub Quavirix_P21_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_Si.CheckedChanged
-        If Me.Quavirix_P21_01_Si.Checked = True Then
-            Me.Colocar_paneles_Quavirix_P21_01_Si()
+    Private Sub Radio_P21_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_Si.CheckedChanged
+        If Me.Radio_P21_01_Si.Checked = True Then
+            Me.Colocar_paneles_Radio_P21_01_Si()
         End If
     End Sub
 
-    Private Sub Quavirix_P21_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_No.CheckedChanged
-        If Me.Quavirix_P21_01_No.Checked = True Then
-            Me.Colocar_paneles_Quavirix_P21_01_Si()
+    Private Sub Radio_P21_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_No.CheckedChanged
+        If Me.Radio_P21_01_No.Checked = True Then
+            Me.Colocar_paneles_Radio_P21_01_Si()
         End If
     End Sub
 #End Region

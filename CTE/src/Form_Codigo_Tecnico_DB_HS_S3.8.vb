@@ -17,10 +17,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
     ''' <summary>
     ''' With neither radio checked, no panel is touched, but the four checks below still run. They
-    ''' read Quavirix_P21_01_Si and its boxes, so they must run after the panels are laid out.
+    ''' read Radio_P21_01_Si and its boxes, so they must run after the panels are laid out.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P21_01_Si()
-        If Quavirix_P21_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P21_01_Si()
+        If Radio_P21_01_Si.Checked Then
             TPanel_P21_01.mostrar_des()
             TPanel_P21_01.Visible = True
             TPanel_P21_02.mostrar_des()
@@ -29,8 +29,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Colocar_paneles_Ckb_P21_02()
             ' The P22 layout is reapplied after its parent panels are shown again, so its
             ' sub-panels and the garage warning match the current answers.
-            Colocar_paneles_Quavirix_P22_01_Si()
-        ElseIf Quavirix_P21_01_No.Checked Then
+            Colocar_paneles_Radio_P22_01_Si()
+        ElseIf Radio_P21_01_No.Checked Then
             TPanel_P21_01.ocultar_des()
             TPanel_P21_01.Visible = False
             TPanel_P21_02.ocultar_des()
@@ -55,9 +55,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         Catch ex As Exception
             Txt_plazas_garage.Text = _n_plazas
         End Try
-        ' This rule is repeated in Colocar_paneles_Quavirix_P22_01_Si. Both places must use the same
+        ' This rule is repeated in Colocar_paneles_Radio_P22_01_Si. Both places must use the same
         ' threshold, or the warning will depend on which control changed last.
-        If (Quavirix_P22_01_No.Checked And _n_plazas >= 5) Then
+        If (Radio_P22_01_No.Checked And _n_plazas >= 5) Then
             Control_advertencia_P22_03.Visible = True
         Else
             Control_advertencia_P22_03.Visible = False
@@ -106,21 +106,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' Both radios call the same layout, so it runs twice per switch. The second run makes no
     ''' further change.
     ''' </summary>
-    Private Sub Quavirix_P22_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P22_01_Si.CheckedChanged
-        Colocar_paneles_Quavirix_P22_01_Si()
+    Private Sub Radio_P22_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P22_01_Si.CheckedChanged
+        Colocar_paneles_Radio_P22_01_Si()
     End Sub
-    Private Sub Quavirix_P22_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P22_01_No.CheckedChanged
-        Colocar_paneles_Quavirix_P22_01_Si()
+    Private Sub Radio_P22_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P22_01_No.CheckedChanged
+        Colocar_paneles_Radio_P22_01_Si()
     End Sub
-    Private Sub Colocar_paneles_Quavirix_P22_01_Si()
-        If Quavirix_P22_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P22_01_Si()
+        If Radio_P22_01_Si.Checked Then
             TPanel_P22_01_01.mostrar_des()
             TPanel_P22_01_01.Visible = True
             TPanel_P22_01_02.mostrar_des()
             TPanel_P22_01_02.Visible = True
             ' A "Si" answer hides the warning whatever the number of places.
             Control_advertencia_P22_03.Visible = False
-        ElseIf Quavirix_P22_01_No.Checked Then
+        ElseIf Radio_P22_01_No.Checked Then
             TPanel_P22_01_01.ocultar_des()
             TPanel_P22_01_01.Visible = False
             TPanel_P22_01_02.ocultar_des()
@@ -182,10 +182,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub Ckb_P23_02_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ckb_P23_02.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
-    Private Sub Quavirix_P23_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_Si.CheckedChanged
+    Private Sub Radio_P23_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P23_01_Si.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
-    Private Sub Quavirix_P23_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_No.CheckedChanged
+    Private Sub Radio_P23_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P23_01_No.CheckedChanged
         Comprobar_conductos_extraccion_para_ventilacion_mecanica()
     End Sub
     ''' <summary>
@@ -264,16 +264,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             Control_advertencia_P24_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P24_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_02_Si.CheckedChanged
+    Private Sub Radio_P24_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_02_Si.CheckedChanged
         ' CheckedChanged fires on both radios when the answer switches. The guard makes the check
         ' run once, from the radio that became checked.
-        If Quavirix_P24_02_Si.Checked Then
+        If Radio_P24_02_Si.Checked Then
             Comprobar_aspiradores_hibridos_mecanicos_o_extractores()
         End If
     End Sub
-    Private Sub Quavirix_P24_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_02_No.CheckedChanged
+    Private Sub Radio_P24_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_02_No.CheckedChanged
         ' Same guard as the "Si" handler: only the newly checked radio runs the check.
-        If Quavirix_P24_02_No.Checked Then
+        If Radio_P24_02_No.Checked Then
             Comprobar_aspiradores_hibridos_mecanicos_o_extractores()
         End If
     End Sub
@@ -401,8 +401,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' is cleared and panel 28 removed. An unanswered radio pair counts as not "Si".
     ''' </summary>
     Private Sub Comprobar_abertura_de_admision()
-        If Quavirix_P04_01_Si.Checked Then
-            If Quavirix_P05_01_Si.Checked Then
+        If Radio_P04_01_Si.Checked Then
+            If Radio_P05_01_Si.Checked Then
                 Sub_poner_opciones_admision()
                 Exit Sub
             End If
@@ -424,51 +424,51 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
         'esto es para ampliacion
         If Ckb_P09_01.Checked Then
-            If Quavirix_P10_02_Si.Checked Then
+            If Radio_P10_02_Si.Checked Then
                 Sub_poner_opciones_admision()
                 Exit Sub
             End If
         End If
         'esto es para reforma
         If Ckb_P09_02.Checked Then
-            If Quavirix_P11_01_Si.Checked Then
+            If Radio_P11_01_Si.Checked Then
                 Sub_poner_opciones_admision()
                 Exit Sub
             End If
         End If
         'esto es para cambio de uso
         If Ckb_P09_03.Checked Then
-            If Quavirix_P13_01_Si.Checked Then
+            If Radio_P13_01_Si.Checked Then
                 Sub_poner_opciones_admision()
                 Exit Sub
             End If
         End If
         'esto es para intervencion parcial
-        If Quavirix_P15_01_Si.Checked Then
+        If Radio_P15_01_Si.Checked Then
             If Ckb_P15_01.Checked Then
-                If Quavirix_P16_03_Si.Checked Then
+                If Radio_P16_03_Si.Checked Then
                     Sub_poner_opciones_admision()
                     Exit Sub
                 End If
             End If
 
             If Ckb_P15_02.Checked Then
-                If Quavirix_P17_02_Si.Checked Then
+                If Radio_P17_02_Si.Checked Then
                     Sub_poner_opciones_admision()
                     Exit Sub
                 End If
             End If
             If Ckb_P15_03.Checked Then
-                If Quavirix_P19_02_Si.Checked Then
+                If Radio_P19_02_Si.Checked Then
                     Sub_poner_opciones_admision()
                     Exit Sub
                 End If
             End If
         End If
 
-        If Quavirix_P21_01_Si.Checked Then
+        If Radio_P21_01_Si.Checked Then
             If Ckb_P21_01.Checked Then
-                If Quavirix_P22_01_No.Checked Then
+                If Radio_P22_01_No.Checked Then
                     Sub_poner_opciones_admision()
                     Exit Sub
                 End If
@@ -503,7 +503,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub Comprobar_abertura_de_mixta()
         'esto es para ampliacion
         If Ckb_P09_01.Checked Then
-            If Quavirix_P10_01_Si.Checked Then
+            If Radio_P10_01_Si.Checked Then
                 Ckb_P25_02.Enabled = True
                 Ckb_P25_02.Checked = True
                 Ckb_P25_02.Enabled = False
@@ -511,9 +511,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
 
-        If Quavirix_P15_01_Si.Checked Then
+        If Radio_P15_01_Si.Checked Then
             If Ckb_P15_01.Checked Then
-                If Quavirix_P16_01_Si.Checked Then
+                If Radio_P16_01_Si.Checked Then
                     Ckb_P25_02.Enabled = True
                     Ckb_P25_02.Checked = True
                     Ckb_P25_02.Enabled = False
@@ -522,9 +522,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
 
-        If Quavirix_P21_01_Si.Checked Then
+        If Radio_P21_01_Si.Checked Then
             If Ckb_P21_01.Checked Then
-                If Quavirix_P22_01_Si.Checked Then
+                If Radio_P22_01_Si.Checked Then
                     Ckb_P25_02.Enabled = True
                     Ckb_P25_02.Checked = True
                     Ckb_P25_02.Enabled = False
@@ -543,14 +543,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' </summary>
     Private Sub Comprobar_abertura_de_paso()
         'esto es para nueva construccion
-        If Quavirix_P04_01_Si.Checked Then
-            If Quavirix_P05_03_Si.Checked Then
+        If Radio_P04_01_Si.Checked Then
+            If Radio_P05_03_Si.Checked Then
                 GBox_P25_02.Visible = True
                 Exit Sub
             End If
 
-            If Quavirix_P06_04_Si.Checked Then
-                If Quavirix_P07_01_Si.Checked Then
+            If Radio_P06_04_Si.Checked Then
+                If Radio_P07_01_Si.Checked Then
                     GBox_P25_02.Visible = True
                     Exit Sub
                 End If
@@ -558,8 +558,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         End If
 
         If Ckb_P09_02.Checked Then
-            If Quavirix_P11_02_Si.Checked Then
-                If Quavirix_P11_02_Si_01_Si.Checked Then
+            If Radio_P11_02_Si.Checked Then
+                If Radio_P11_02_Si_01_Si.Checked Then
                     GBox_P25_02.Visible = True
                     Exit Sub
                 End If
@@ -568,8 +568,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
 
         'esto es para cambio de uso
         If Ckb_P09_03.Checked Then
-            If Quavirix_P13_02_Si.Checked Then
-                If Quavirix_P13_02_Si_01_Si.Checked Then
+            If Radio_P13_02_Si.Checked Then
+                If Radio_P13_02_Si_01_Si.Checked Then
                     GBox_P25_02.Visible = True
                     Exit Sub
                 End If
@@ -577,21 +577,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
         'esto es para intervencion parcial
-        If Quavirix_P15_01_Si.Checked Then
+        If Radio_P15_01_Si.Checked Then
             If Ckb_P15_01.Checked Then
-                If Quavirix_P16_02_Si.Checked And Quavirix_P16_02_Si_01_Si.Checked Then
+                If Radio_P16_02_Si.Checked And Radio_P16_02_Si_01_Si.Checked Then
                     GBox_P25_02.Visible = True
                     Exit Sub
                 End If
             End If
             If Ckb_P15_02.Checked Then
-                If Quavirix_P17_01_Si.Checked And Quavirix_P17_01_Si_02_Si.Checked Then
+                If Radio_P17_01_Si.Checked And Radio_P17_01_Si_02_Si.Checked Then
                     GBox_P25_02.Visible = True
                     Exit Sub
                 End If
             End If
             If Ckb_P15_03.Checked Then
-                If Quavirix_P19_01_Si.Checked And Quavirix_P19_01_Si_02_Si.Checked Then
+                If Radio_P19_01_Si.Checked And Radio_P19_01_Si_02_Si.Checked Then
                     GBox_P25_02.Visible = True
                     Exit Sub
                 End If
@@ -640,7 +640,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' </summary>
     Private Sub Comprobar_abertura_de_ventilacion()
         'esto es para nuea construccion 
-        If Quavirix_P04_01_Si.Checked Then
+        If Radio_P04_01_Si.Checked Then
             If Ckb_P04_01.Checked Then
                 Sub_poner_opciones_abertura_de_ventilacion()
                 Exit Sub
@@ -651,7 +651,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
 
-        If Quavirix_P09_01_Si.Checked Then
+        If Radio_P09_01_Si.Checked Then
             If Ckb_P09_01.Checked Then
                 Sub_poner_opciones_abertura_de_ventilacion()
                 Exit Sub
@@ -666,7 +666,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
 
-        If Quavirix_P15_01_Si.Checked Then
+        If Radio_P15_01_Si.Checked Then
             If Ckb_P15_01.Checked Then
                 Sub_poner_opciones_abertura_de_ventilacion()
                 Exit Sub
@@ -681,7 +681,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
 
-        If Quavirix_P21_01_Si.Checked Then
+        If Radio_P21_01_Si.Checked Then
             If Ckb_P21_01.Checked Then
                 Sub_poner_opciones_abertura_de_ventilacion()
                 Exit Sub
@@ -692,7 +692,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
             End If
         End If
 
-        ' The panels are hidden here directly, because Colocar_paneles_Quavirix_P26_01_Si would keep
+        ' The panels are hidden here directly, because Colocar_paneles_Radio_P26_01_Si would keep
         ' them shown while "Si" is still checked.
         GBox_P26_01.Visible = False
         TPanel_P26_01.ocultar_des()
@@ -707,22 +707,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
         ' Panel 36 is anchored on 35 before the P26 sub-panels are laid out from the current
         ' answer.
         Poner_Panel(Panel_DB_HS3_36, Panel_DB_HS3_35)
-        Colocar_paneles_Quavirix_P26_01_Si()
+        Colocar_paneles_Radio_P26_01_Si()
         GBox_P26_01.Visible = True
     End Sub
-    Private Sub Quavirix_P26_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_01_Si.CheckedChanged
-        Colocar_paneles_Quavirix_P26_01_Si()
+    Private Sub Radio_P26_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_01_Si.CheckedChanged
+        Colocar_paneles_Radio_P26_01_Si()
     End Sub
-    Private Sub Quavirix_P26_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_01_No.CheckedChanged
-        Colocar_paneles_Quavirix_P26_01_Si()
+    Private Sub Radio_P26_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_01_No.CheckedChanged
+        Colocar_paneles_Radio_P26_01_Si()
     End Sub
-    Private Sub Colocar_paneles_Quavirix_P26_01_Si()
-        If Quavirix_P26_01_Si.Checked Then
+    Private Sub Colocar_paneles_Radio_P26_01_Si()
+        If Radio_P26_01_Si.Checked Then
             TPanel_P26_01.mostrar_des()
             TPanel_P26_01.Visible = True
             TPanel_P26_02.mostrar_des()
             TPanel_P26_02.Visible = True
-        ElseIf Quavirix_P26_01_No.Checked Then
+        ElseIf Radio_P26_01_No.Checked Then
             TPanel_P26_01.ocultar_des()
             TPanel_P26_01.Visible = False
             TPanel_P26_02.ocultar_des()
@@ -736,21 +736,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Private Sub Comprobar_ventilacion_hibrida()
 
         'esto es para nuea construccion 
-        If Quavirix_P04_01_Si.Checked Then
+        If Radio_P04_01_Si.Checked Then
             If Ckb_P04_01.Checked Then
                 Poner_Panel(Panel_DB_HS3_27, Panel_DB_HS3_26)
                 Exit Sub
             End If
         End If
 
-        If Quavirix_P09_01_Si.Checked Then
+        If Radio_P09_01_Si.Checked Then
             If Ckb_P09_02.Checked Then
                 Poner_Panel(Panel_DB_HS3_27, Panel_DB_HS3_26)
                 Exit Sub
             End If
         End If
 
-        If Quavirix_P15_01_Si.Checked Then
+        If Radio_P15_01_Si.Checked Then
             If Ckb_P15_02.Checked Then
                 Poner_Panel(Panel_DB_HS3_27, Panel_DB_HS3_26)
                 Exit Sub
@@ -766,32 +766,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     ''' </summary>
     Private Sub Comprobar_conductos_extraccion_para_ventilacion_hibrida()
 
-        If Quavirix_P09_01_Si.Checked Then
+        If Radio_P09_01_Si.Checked Then
             If Ckb_P09_02.Checked Then
                 ' Both the question and its follow-up must be "Si". A "Si" to P12_01 alone is
                 ' enough.
-                If Quavirix_P11_02_Si.Checked And Quavirix_P11_02_Si_01_Si.Checked Then
+                If Radio_P11_02_Si.Checked And Radio_P11_02_Si_01_Si.Checked Then
                     Sub_poner_opciones_extraccion_hibrida()
                     Exit Sub
                 End If
-                If Quavirix_P12_01_Si.Checked Then
+                If Radio_P12_01_Si.Checked Then
                     Sub_poner_opciones_extraccion_hibrida()
                     Exit Sub
                 End If
             End If
         End If
 
-        If Quavirix_P15_01_Si.Checked Then
+        If Radio_P15_01_Si.Checked Then
             If Ckb_P15_02.Checked Then
-                If Quavirix_P17_01_Si.Checked And Quavirix_P17_01_Si_01_Si.Checked Then
+                If Radio_P17_01_Si.Checked And Radio_P17_01_Si_01_Si.Checked Then
                     Sub_poner_opciones_extraccion_hibrida()
                     Exit Sub
                 End If
-                If Quavirix_P18_01_Si.Checked Then
+                If Radio_P18_01_Si.Checked Then
                     Sub_poner_opciones_extraccion_hibrida()
                     Exit Sub
                 End If
-                If Quavirix_P18_02_Si.Checked Then
+                If Radio_P18_02_Si.Checked Then
                     Sub_poner_opciones_extraccion_hibrida()
                     Exit Sub
                 End If

@@ -2,14 +2,14 @@ Imports controles
 Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P23_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_25 As System.Windows.Forms.Panel
     Friend WithEvents Label106 As System.Windows.Forms.Label
     Friend WithEvents Groupb121 As controles.Groupb
@@ -26,8 +26,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Label124 As System.Windows.Forms.Label
     Friend WithEvents Label125 As System.Windows.Forms.Label
     Friend WithEvents Label126 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P25_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P25_01 As controles.control_advertencia
     Friend WithEvents Label113 As System.Windows.Forms.Label
     Friend WithEvents GBox_P25_01 As controles.Groupb
@@ -48,10 +48,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents GBox_P26_01 As controles.Groupb
     Friend WithEvents Label119 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P26_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P26_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P26_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P26_02 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS3_27 As System.Windows.Forms.Panel
@@ -63,8 +63,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Label128 As System.Windows.Forms.Label
     Friend WithEvents Label131 As System.Windows.Forms.Label
     Friend WithEvents Label132 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P27_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P27_01 As controles.control_advertencia
     Friend WithEvents Label133 As System.Windows.Forms.Label
     Friend WithEvents Label123 As System.Windows.Forms.Label

@@ -19,19 +19,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P05_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P05_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P05_03 As controles.control_advertencia
     Friend WithEvents TPanel_P05_04 As controles.TransPanel
-    Friend WithEvents Quavirix_P05_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_04_No As controles.control_radio_flat
     Friend WithEvents TPanel_P05_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P05_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P05_01 As controles.control_advertencia
     Friend WithEvents TPanel_P05_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P05_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P05_02 As controles.control_advertencia
     Friend WithEvents TPanel_P05_04_01 As controles.TransPanel
     Friend WithEvents Groupb4 As controles.Groupb
@@ -50,8 +50,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Groupb376 As controles.Groupb
     Friend WithEvents TPanel_P06_01 As controles.TransPanel
     Friend WithEvents TPanel_P06_01_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P06_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_01 As controles.control_advertencia
     Friend WithEvents Ckb_P06_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P06_01 As System.Windows.Forms.CheckBox
@@ -67,7 +67,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Ckb_P06_02_01 As System.Windows.Forms.CheckBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Groupb9 As controles.Groupb
-    Friend WithEvents Quavirix_P06_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_02 As controles.control_advertencia
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Groupb8 As controles.Groupb

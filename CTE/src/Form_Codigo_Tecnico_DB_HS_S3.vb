@@ -19,33 +19,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Control_advertencia_P43_01 As controles.control_advertencia
     Friend WithEvents Label49 As System.Windows.Forms.Label
     ''' <summary>
-    ''' Each Si field has a matching No field with the same Pnn_mm part, as Quavirix_P43_01_Si and
-    ''' Quavirix_P43_01_No. Rename both together so the pair stays matched by name.
+    ''' Each Si field has a matching No field with the same Pnn_mm part, as Radio_P43_01_Si and
+    ''' Radio_P43_01_No. Rename both together so the pair stays matched by name.
     ''' </summary>
-    Friend WithEvents Quavirix_P43_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_No As controles.control_radio_flat
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P45_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P45_01 As controles.control_advertencia
     Friend WithEvents TPanel_P45_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P45_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P46_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P46_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P46_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P48_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P48_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_No As controles.control_radio_flat
     ''' <summary>
-    ''' Longer names extend an existing one, as Quavirix_P43_01_Si_01_Si extends Quavirix_P43_01_Si. Each
+    ''' Longer names extend an existing one, as Radio_P43_01_Si_01_Si extends Radio_P43_01_Si. Each
     ''' extended name is its own field and its own control.
     ''' </summary>
-    Friend WithEvents Quavirix_P43_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label_P78_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P78_01 As controles.Groupb
     Friend WithEvents Groupb_P78_01_01 As controles.Groupb
@@ -55,8 +55,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Lbl_P77_09 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P77_08 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P77_07 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_Si As controles.control_radio_flat
     Friend WithEvents Groupb33 As controles.Groupb
     Friend WithEvents Groupb28 As controles.Groupb
     Friend WithEvents Ctrl_imagen_P08_01 As controles.Ctrl_imagen
@@ -71,34 +71,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Control_informacion_P27_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P25_02 As controles.Control_informacion
     Friend WithEvents Control_informacion_P25_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P43_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_Si_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P43_03 As controles.TransPanel
     Friend WithEvents TPanel_P43_02 As controles.TransPanel
     Friend WithEvents Panel_DB_HS3_43_b As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P35_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_03_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P35_03 As controles.TransPanel
     Friend WithEvents Control_advertencia_P35_04 As controles.control_advertencia
     Friend WithEvents TPanel_P35_04 As controles.TransPanel
     Friend WithEvents TextControl_011 As controles.TextControl_01
-    Friend WithEvents Quavirix_P26_02_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_02_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_Si_01_Si As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_49 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS3_48 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS3_47 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P46_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_03_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P46_03 As controles.control_advertencia
     Friend WithEvents TransPanel10 As controles.TransPanel
-    Friend WithEvents Quavirix_P46_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_02_Si As controles.control_radio_flat
     Friend WithEvents TransPanel9 As controles.TransPanel
     ''' <summary>
     ''' These four control types have no namespace qualifier. They resolve from namespace CTE or
@@ -111,22 +111,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Ctrl_locais_ventas_portas_HS3 As Control_locais_ventas_portas_HS3
     Friend WithEvents TransPanel8 As controles.TransPanel
     Friend WithEvents Panel_DB_HS3_46 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P45_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_03_Si_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P45_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P45_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_02_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P45_02 As controles.TransPanel
     Friend WithEvents Control_informacion_P03_01 As controles.Control_informacion
     Friend WithEvents Ckb_P45_01 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P45_02 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P44_05_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_05_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_Si_01_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P44_05 As controles.control_advertencia
-    Friend WithEvents Quavirix_P49_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P49_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_Si As controles.control_radio_flat
     Friend WithEvents Control_informacion_P35_01 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P35_03 As controles.control_advertencia
     Friend WithEvents Label262 As System.Windows.Forms.Label
@@ -216,8 +216,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Lkl_seguinte As System.Windows.Forms.LinkLabel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P01_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Panel_DB_HS3_01 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS3_00_indice As System.Windows.Forms.Panel
@@ -226,15 +226,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents Panel_DB_HS3_03 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS3_04 As System.Windows.Forms.Panel
     Friend WithEvents TPanel_P04_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P04_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_No As controles.control_radio_flat
     Friend WithEvents Ckb_P04_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P28_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_02_No As controles.control_radio_flat
     Friend WithEvents Btn_rematar As System.Windows.Forms.Button
     Friend WithEvents progressCaracteristicas As controles.BarraProgreso
-    Friend WithEvents Quavirix_P28_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_02_Si As controles.control_radio_flat
     Friend WithEvents Btn_visualizar As System.Windows.Forms.Button
     ''' <summary>
     ''' Container for components that are disposed along with the form. It stays Nothing when no

@@ -5,26 +5,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
    Private Sub InitializeComponentPart13()
        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S3))
        '
-       'Quavirix_P19_01_Si_02_Si
+       'Radio_P19_01_Si_02_Si
        '
-       Me.Quavirix_P19_01_Si_02_Si.TabIndex = 0
-       Me.Quavirix_P19_01_Si_02_Si.TabStop = True
-       Me.Quavirix_P19_01_Si_02_Si.Tag = "1"
-       Me.Quavirix_P19_01_Si_02_Si.Text = "Si"
+       Me.Radio_P19_01_Si_02_Si.TabIndex = 0
+       Me.Radio_P19_01_Si_02_Si.TabStop = True
+       Me.Radio_P19_01_Si_02_Si.Tag = "1"
+       Me.Radio_P19_01_Si_02_Si.Text = "Si"
        '
-       'Quavirix_P19_01_Si_02_No
+       'Radio_P19_01_Si_02_No
        '
-       Me.Quavirix_P19_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
-       Me.Quavirix_P19_01_Si_02_No.Name = "Quavirix_P19_01_Si_02_No"
-       Me.Quavirix_P19_01_Si_02_No.sAdvertencia = "Control_advertencia_P19_02"
-       Me.Quavirix_P19_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_01_Si_02_No.TabIndex = 1
-       Me.Quavirix_P19_01_Si_02_No.Tag = "2"
-       Me.Quavirix_P19_01_Si_02_No.Text = "No"
+       Me.Radio_P19_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_01_Si_02_No.Location = New System.Drawing.Point(16, 62)
+       Me.Radio_P19_01_Si_02_No.Name = "Radio_P19_01_Si_02_No"
+       Me.Radio_P19_01_Si_02_No.sAdvertencia = "Control_advertencia_P19_02"
+       Me.Radio_P19_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_01_Si_02_No.TabIndex = 1
+       Me.Radio_P19_01_Si_02_No.Tag = "2"
+       Me.Radio_P19_01_Si_02_No.Text = "No"
        '
        'Control_advertencia_P19_02
        '
@@ -72,8 +72,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Groupb96.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
        Me.Groupb96.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
        Me.Groupb96.Controls.Add(Me.Control_informacion_P19_01)
-       Me.Groupb96.Controls.Add(Me.Quavirix_P19_01_Si_01_Si)
-       Me.Groupb96.Controls.Add(Me.Quavirix_P19_01_Si_01_No)
+       Me.Groupb96.Controls.Add(Me.Radio_P19_01_Si_01_Si)
+       Me.Groupb96.Controls.Add(Me.Radio_P19_01_Si_01_No)
        Me.Groupb96.Controls.Add(Me.Control_advertencia_P19_01)
        Me.Groupb96.Controls.Add(Me.Label85)
        Me.Groupb96.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -94,34 +94,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Control_informacion_P19_01.Size = New System.Drawing.Size(26, 26)
        Me.Control_informacion_P19_01.TabIndex = 74
        '
-       'Quavirix_P19_01_Si_01_Si
+       'Radio_P19_01_Si_01_Si
        '
-       Me.Quavirix_P19_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_01_Si_01_Si.Checked = True
-       Me.Quavirix_P19_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-       Me.Quavirix_P19_01_Si_01_Si.Name = "Quavirix_P19_01_Si_01_Si"
-       Me.Quavirix_P19_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_01_Si_01_Si.TabIndex = 0
-       Me.Quavirix_P19_01_Si_01_Si.TabStop = True
-       Me.Quavirix_P19_01_Si_01_Si.Tag = "1"
-       Me.Quavirix_P19_01_Si_01_Si.Text = "Si"
+       Me.Radio_P19_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_01_Si_01_Si.Checked = True
+       Me.Radio_P19_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+       Me.Radio_P19_01_Si_01_Si.Name = "Radio_P19_01_Si_01_Si"
+       Me.Radio_P19_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_01_Si_01_Si.TabIndex = 0
+       Me.Radio_P19_01_Si_01_Si.TabStop = True
+       Me.Radio_P19_01_Si_01_Si.Tag = "1"
+       Me.Radio_P19_01_Si_01_Si.Text = "Si"
        '
-       'Quavirix_P19_01_Si_01_No
+       'Radio_P19_01_Si_01_No
        '
-       Me.Quavirix_P19_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-       Me.Quavirix_P19_01_Si_01_No.Name = "Quavirix_P19_01_Si_01_No"
-       Me.Quavirix_P19_01_Si_01_No.sAdvertencia = "Control_advertencia_P19_01"
-       Me.Quavirix_P19_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_01_Si_01_No.TabIndex = 1
-       Me.Quavirix_P19_01_Si_01_No.Tag = "2"
-       Me.Quavirix_P19_01_Si_01_No.Text = "No"
+       Me.Radio_P19_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+       Me.Radio_P19_01_Si_01_No.Name = "Radio_P19_01_Si_01_No"
+       Me.Radio_P19_01_Si_01_No.sAdvertencia = "Control_advertencia_P19_01"
+       Me.Radio_P19_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_01_Si_01_No.TabIndex = 1
+       Me.Radio_P19_01_Si_01_No.Tag = "2"
+       Me.Radio_P19_01_Si_01_No.Text = "No"
        '
        'Control_advertencia_P19_01
        '
@@ -169,8 +169,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        '
        Me.Groupb98.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
        Me.Groupb98.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-       Me.Groupb98.Controls.Add(Me.Quavirix_P19_02_Si_01_Si)
-       Me.Groupb98.Controls.Add(Me.Quavirix_P19_02_Si_01_No)
+       Me.Groupb98.Controls.Add(Me.Radio_P19_02_Si_01_Si)
+       Me.Groupb98.Controls.Add(Me.Radio_P19_02_Si_01_No)
        Me.Groupb98.Controls.Add(Me.Control_advertencia_P19_03)
        Me.Groupb98.Controls.Add(Me.Label86)
        Me.Groupb98.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -181,34 +181,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Groupb98.TabStop = False
        Me.Groupb98.Text = Nothing
        '
-       'Quavirix_P19_02_Si_01_Si
+       'Radio_P19_02_Si_01_Si
        '
-       Me.Quavirix_P19_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_02_Si_01_Si.Checked = True
-       Me.Quavirix_P19_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-       Me.Quavirix_P19_02_Si_01_Si.Name = "Quavirix_P19_02_Si_01_Si"
-       Me.Quavirix_P19_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_02_Si_01_Si.TabIndex = 0
-       Me.Quavirix_P19_02_Si_01_Si.TabStop = True
-       Me.Quavirix_P19_02_Si_01_Si.Tag = "1"
-       Me.Quavirix_P19_02_Si_01_Si.Text = "Si"
+       Me.Radio_P19_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_02_Si_01_Si.Checked = True
+       Me.Radio_P19_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+       Me.Radio_P19_02_Si_01_Si.Name = "Radio_P19_02_Si_01_Si"
+       Me.Radio_P19_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_02_Si_01_Si.TabIndex = 0
+       Me.Radio_P19_02_Si_01_Si.TabStop = True
+       Me.Radio_P19_02_Si_01_Si.Tag = "1"
+       Me.Radio_P19_02_Si_01_Si.Text = "Si"
        '
-       'Quavirix_P19_02_Si_01_No
+       'Radio_P19_02_Si_01_No
        '
-       Me.Quavirix_P19_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-       Me.Quavirix_P19_02_Si_01_No.Name = "Quavirix_P19_02_Si_01_No"
-       Me.Quavirix_P19_02_Si_01_No.sAdvertencia = "Control_advertencia_P19_03"
-       Me.Quavirix_P19_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_02_Si_01_No.TabIndex = 1
-       Me.Quavirix_P19_02_Si_01_No.Tag = "2"
-       Me.Quavirix_P19_02_Si_01_No.Text = "No"
+       Me.Radio_P19_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+       Me.Radio_P19_02_Si_01_No.Name = "Radio_P19_02_Si_01_No"
+       Me.Radio_P19_02_Si_01_No.sAdvertencia = "Control_advertencia_P19_03"
+       Me.Radio_P19_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_02_Si_01_No.TabIndex = 1
+       Me.Radio_P19_02_Si_01_No.Tag = "2"
+       Me.Radio_P19_02_Si_01_No.Text = "No"
        '
        'Control_advertencia_P19_03
        '
@@ -255,8 +255,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        '
        Me.Groupb99.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
        Me.Groupb99.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-       Me.Groupb99.Controls.Add(Me.Quavirix_P19_02_Si)
-       Me.Groupb99.Controls.Add(Me.Quavirix_P19_02_No)
+       Me.Groupb99.Controls.Add(Me.Radio_P19_02_Si)
+       Me.Groupb99.Controls.Add(Me.Radio_P19_02_No)
        Me.Groupb99.Controls.Add(Me.Label88)
        Me.Groupb99.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.Groupb99.Location = New System.Drawing.Point(-1, -8)
@@ -266,34 +266,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Groupb99.TabStop = False
        Me.Groupb99.Text = Nothing
        '
-       'Quavirix_P19_02_Si
+       'Radio_P19_02_Si
        '
-       Me.Quavirix_P19_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_02_Si.Location = New System.Drawing.Point(16, 46)
-       Me.Quavirix_P19_02_Si.Name = "Quavirix_P19_02_Si"
-       Me.Quavirix_P19_02_Si.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_02_Si.sPanel = "TPanel_P19_02_01"
-       Me.Quavirix_P19_02_Si.TabIndex = 0
-       Me.Quavirix_P19_02_Si.Tag = "1"
-       Me.Quavirix_P19_02_Si.Text = "Si"
+       Me.Radio_P19_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_02_Si.Location = New System.Drawing.Point(16, 46)
+       Me.Radio_P19_02_Si.Name = "Radio_P19_02_Si"
+       Me.Radio_P19_02_Si.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_02_Si.sPanel = "TPanel_P19_02_01"
+       Me.Radio_P19_02_Si.TabIndex = 0
+       Me.Radio_P19_02_Si.Tag = "1"
+       Me.Radio_P19_02_Si.Text = "Si"
        '
-       'Quavirix_P19_02_No
+       'Radio_P19_02_No
        '
-       Me.Quavirix_P19_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_02_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_02_No.Checked = True
-       Me.Quavirix_P19_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_02_No.Location = New System.Drawing.Point(16, 62)
-       Me.Quavirix_P19_02_No.Name = "Quavirix_P19_02_No"
-       Me.Quavirix_P19_02_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_02_No.TabIndex = 1
-       Me.Quavirix_P19_02_No.TabStop = True
-       Me.Quavirix_P19_02_No.Tag = "2"
-       Me.Quavirix_P19_02_No.Text = "No"
+       Me.Radio_P19_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_02_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_02_No.Checked = True
+       Me.Radio_P19_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_02_No.Location = New System.Drawing.Point(16, 62)
+       Me.Radio_P19_02_No.Name = "Radio_P19_02_No"
+       Me.Radio_P19_02_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_02_No.TabIndex = 1
+       Me.Radio_P19_02_No.TabStop = True
+       Me.Radio_P19_02_No.Tag = "2"
+       Me.Radio_P19_02_No.Text = "No"
        '
        'Label88
        '
@@ -328,8 +328,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        '
        Me.Groupb100.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
        Me.Groupb100.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-       Me.Groupb100.Controls.Add(Me.Quavirix_P19_01_Si)
-       Me.Groupb100.Controls.Add(Me.Quavirix_P19_01_No)
+       Me.Groupb100.Controls.Add(Me.Radio_P19_01_Si)
+       Me.Groupb100.Controls.Add(Me.Radio_P19_01_No)
        Me.Groupb100.Controls.Add(Me.Label89)
        Me.Groupb100.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.Groupb100.Location = New System.Drawing.Point(-1, -8)
@@ -339,33 +339,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Groupb100.TabStop = False
        Me.Groupb100.Text = Nothing
        '
-       'Quavirix_P19_01_Si
+       'Radio_P19_01_Si
        '
-       Me.Quavirix_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_01_Si.Location = New System.Drawing.Point(16, 46)
-       Me.Quavirix_P19_01_Si.Name = "Quavirix_P19_01_Si"
-       Me.Quavirix_P19_01_Si.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_01_Si.TabIndex = 0
-       Me.Quavirix_P19_01_Si.Tag = "1"
-       Me.Quavirix_P19_01_Si.Text = "Si"
+       Me.Radio_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_01_Si.Location = New System.Drawing.Point(16, 46)
+       Me.Radio_P19_01_Si.Name = "Radio_P19_01_Si"
+       Me.Radio_P19_01_Si.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_01_Si.TabIndex = 0
+       Me.Radio_P19_01_Si.Tag = "1"
+       Me.Radio_P19_01_Si.Text = "Si"
        '
-       'Quavirix_P19_01_No
+       'Radio_P19_01_No
        '
-       Me.Quavirix_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P19_01_No.Checked = True
-       Me.Quavirix_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P19_01_No.Location = New System.Drawing.Point(16, 62)
-       Me.Quavirix_P19_01_No.Name = "Quavirix_P19_01_No"
-       Me.Quavirix_P19_01_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P19_01_No.TabIndex = 1
-       Me.Quavirix_P19_01_No.TabStop = True
-       Me.Quavirix_P19_01_No.Tag = "2"
-       Me.Quavirix_P19_01_No.Text = "No"
+       Me.Radio_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P19_01_No.Checked = True
+       Me.Radio_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P19_01_No.Location = New System.Drawing.Point(16, 62)
+       Me.Radio_P19_01_No.Name = "Radio_P19_01_No"
+       Me.Radio_P19_01_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P19_01_No.TabIndex = 1
+       Me.Radio_P19_01_No.TabStop = True
+       Me.Radio_P19_01_No.Tag = "2"
+       Me.Radio_P19_01_No.Text = "No"
        '
        'Label89
        '
@@ -466,8 +466,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        '
        Me.Groupb103.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
        Me.Groupb103.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-       Me.Groupb103.Controls.Add(Me.quavirix_P20_03_si)
-       Me.Groupb103.Controls.Add(Me.Quavirix_P20_03_No)
+       Me.Groupb103.Controls.Add(Me.radio_P20_03_si)
+       Me.Groupb103.Controls.Add(Me.Radio_P20_03_No)
        Me.Groupb103.Controls.Add(Me.Control_advertencia_P20_03)
        Me.Groupb103.Controls.Add(Me.Label91)
        Me.Groupb103.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -478,34 +478,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Groupb103.TabStop = False
        Me.Groupb103.Text = Nothing
        '
-       'quavirix_P20_03_si
+       'radio_P20_03_si
        '
-       Me.quavirix_P20_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.quavirix_P20_03_si.ButtonColor = System.Drawing.SystemColors.Control
-       Me.quavirix_P20_03_si.Checked = True
-       Me.quavirix_P20_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.quavirix_P20_03_si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.quavirix_P20_03_si.Location = New System.Drawing.Point(16, 60)
-       Me.quavirix_P20_03_si.Name = "quavirix_P20_03_si"
-       Me.quavirix_P20_03_si.Size = New System.Drawing.Size(305, 19)
-       Me.quavirix_P20_03_si.TabIndex = 75
-       Me.quavirix_P20_03_si.TabStop = True
-       Me.quavirix_P20_03_si.Tag = "1"
-       Me.quavirix_P20_03_si.Text = "Si"
+       Me.radio_P20_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.radio_P20_03_si.ButtonColor = System.Drawing.SystemColors.Control
+       Me.radio_P20_03_si.Checked = True
+       Me.radio_P20_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.radio_P20_03_si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.radio_P20_03_si.Location = New System.Drawing.Point(16, 60)
+       Me.radio_P20_03_si.Name = "radio_P20_03_si"
+       Me.radio_P20_03_si.Size = New System.Drawing.Size(305, 19)
+       Me.radio_P20_03_si.TabIndex = 75
+       Me.radio_P20_03_si.TabStop = True
+       Me.radio_P20_03_si.Tag = "1"
+       Me.radio_P20_03_si.Text = "Si"
        '
-       'Quavirix_P20_03_No
+       'Radio_P20_03_No
        '
-       Me.Quavirix_P20_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P20_03_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P20_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P20_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P20_03_No.Location = New System.Drawing.Point(16, 76)
-       Me.Quavirix_P20_03_No.Name = "Quavirix_P20_03_No"
-       Me.Quavirix_P20_03_No.sAdvertencia = "Control_advertencia_P20_03"
-       Me.Quavirix_P20_03_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P20_03_No.TabIndex = 1
-       Me.Quavirix_P20_03_No.Tag = "2"
-       Me.Quavirix_P20_03_No.Text = "No"
+       Me.Radio_P20_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P20_03_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P20_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P20_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P20_03_No.Location = New System.Drawing.Point(16, 76)
+       Me.Radio_P20_03_No.Name = "Radio_P20_03_No"
+       Me.Radio_P20_03_No.sAdvertencia = "Control_advertencia_P20_03"
+       Me.Radio_P20_03_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P20_03_No.TabIndex = 1
+       Me.Radio_P20_03_No.Tag = "2"
+       Me.Radio_P20_03_No.Text = "No"
        '
        'Control_advertencia_P20_03
        '
@@ -551,8 +551,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        '
        Me.Groupb104.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
        Me.Groupb104.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-       Me.Groupb104.Controls.Add(Me.Quavirix_P20_02_Si)
-       Me.Groupb104.Controls.Add(Me.Quavirix_P20_02_No)
+       Me.Groupb104.Controls.Add(Me.Radio_P20_02_Si)
+       Me.Groupb104.Controls.Add(Me.Radio_P20_02_No)
        Me.Groupb104.Controls.Add(Me.Control_advertencia_P20_02)
        Me.Groupb104.Controls.Add(Me.Label92)
        Me.Groupb104.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -563,34 +563,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Groupb104.TabStop = False
        Me.Groupb104.Text = Nothing
        '
-       'Quavirix_P20_02_Si
+       'Radio_P20_02_Si
        '
-       Me.Quavirix_P20_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P20_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P20_02_Si.Checked = True
-       Me.Quavirix_P20_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P20_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P20_02_Si.Location = New System.Drawing.Point(16, 76)
-       Me.Quavirix_P20_02_Si.Name = "Quavirix_P20_02_Si"
-       Me.Quavirix_P20_02_Si.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P20_02_Si.TabIndex = 0
-       Me.Quavirix_P20_02_Si.TabStop = True
-       Me.Quavirix_P20_02_Si.Tag = "1"
-       Me.Quavirix_P20_02_Si.Text = "Si"
+       Me.Radio_P20_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P20_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P20_02_Si.Checked = True
+       Me.Radio_P20_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P20_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P20_02_Si.Location = New System.Drawing.Point(16, 76)
+       Me.Radio_P20_02_Si.Name = "Radio_P20_02_Si"
+       Me.Radio_P20_02_Si.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P20_02_Si.TabIndex = 0
+       Me.Radio_P20_02_Si.TabStop = True
+       Me.Radio_P20_02_Si.Tag = "1"
+       Me.Radio_P20_02_Si.Text = "Si"
        '
-       'Quavirix_P20_02_No
+       'Radio_P20_02_No
        '
-       Me.Quavirix_P20_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P20_02_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P20_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P20_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P20_02_No.Location = New System.Drawing.Point(16, 92)
-       Me.Quavirix_P20_02_No.Name = "Quavirix_P20_02_No"
-       Me.Quavirix_P20_02_No.sAdvertencia = "Control_advertencia_P20_02"
-       Me.Quavirix_P20_02_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P20_02_No.TabIndex = 1
-       Me.Quavirix_P20_02_No.Tag = "2"
-       Me.Quavirix_P20_02_No.Text = "No"
+       Me.Radio_P20_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P20_02_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P20_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P20_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P20_02_No.Location = New System.Drawing.Point(16, 92)
+       Me.Radio_P20_02_No.Name = "Radio_P20_02_No"
+       Me.Radio_P20_02_No.sAdvertencia = "Control_advertencia_P20_02"
+       Me.Radio_P20_02_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P20_02_No.TabIndex = 1
+       Me.Radio_P20_02_No.Tag = "2"
+       Me.Radio_P20_02_No.Text = "No"
        '
        'Control_advertencia_P20_02
        '
@@ -637,10 +637,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        '
        Me.Groupb105.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
        Me.Groupb105.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-       Me.Groupb105.Controls.Add(Me.Quavirix_P20_01_Si)
+       Me.Groupb105.Controls.Add(Me.Radio_P20_01_Si)
        Me.Groupb105.Controls.Add(Me.Control_informacion_P20_01)
        Me.Groupb105.Controls.Add(Me.Control_advertencia_P20_01)
-       Me.Groupb105.Controls.Add(Me.Quavirix_P20_01_No)
+       Me.Groupb105.Controls.Add(Me.Radio_P20_01_No)
        Me.Groupb105.Controls.Add(Me.Label93)
        Me.Groupb105.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
        Me.Groupb105.Location = New System.Drawing.Point(-1, -8)
@@ -650,20 +650,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Groupb105.TabStop = False
        Me.Groupb105.Text = Nothing
        '
-       'Quavirix_P20_01_Si
+       'Radio_P20_01_Si
        '
-       Me.Quavirix_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P20_01_Si.Checked = True
-       Me.Quavirix_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P20_01_Si.Location = New System.Drawing.Point(16, 76)
-       Me.Quavirix_P20_01_Si.Name = "Quavirix_P20_01_Si"
-       Me.Quavirix_P20_01_Si.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P20_01_Si.TabIndex = 77
-       Me.Quavirix_P20_01_Si.TabStop = True
-       Me.Quavirix_P20_01_Si.Tag = "1"
-       Me.Quavirix_P20_01_Si.Text = "Si"
+       Me.Radio_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P20_01_Si.Checked = True
+       Me.Radio_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P20_01_Si.Location = New System.Drawing.Point(16, 76)
+       Me.Radio_P20_01_Si.Name = "Radio_P20_01_Si"
+       Me.Radio_P20_01_Si.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P20_01_Si.TabIndex = 77
+       Me.Radio_P20_01_Si.TabStop = True
+       Me.Radio_P20_01_Si.Tag = "1"
+       Me.Radio_P20_01_Si.Text = "Si"
        '
        'Control_informacion_P20_01
        '
@@ -687,19 +687,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S3
        Me.Control_advertencia_P20_01.TabIndex = 75
        Me.Control_advertencia_P20_01.Visible = False
        '
-       'Quavirix_P20_01_No
+       'Radio_P20_01_No
        '
-       Me.Quavirix_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-       Me.Quavirix_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
-       Me.Quavirix_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-       Me.Quavirix_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-       Me.Quavirix_P20_01_No.Location = New System.Drawing.Point(16, 92)
-       Me.Quavirix_P20_01_No.Name = "Quavirix_P20_01_No"
-       Me.Quavirix_P20_01_No.sAdvertencia = "Control_advertencia_P20_01"
-       Me.Quavirix_P20_01_No.Size = New System.Drawing.Size(305, 19)
-       Me.Quavirix_P20_01_No.TabIndex = 1
-       Me.Quavirix_P20_01_No.Tag = "2"
-       Me.Quavirix_P20_01_No.Text = "No"
+       Me.Radio_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+       Me.Radio_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
+       Me.Radio_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+       Me.Radio_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+       Me.Radio_P20_01_No.Location = New System.Drawing.Point(16, 92)
+       Me.Radio_P20_01_No.Name = "Radio_P20_01_No"
+       Me.Radio_P20_01_No.sAdvertencia = "Control_advertencia_P20_01"
+       Me.Radio_P20_01_No.Size = New System.Drawing.Size(305, 19)
+       Me.Radio_P20_01_No.TabIndex = 1
+       Me.Radio_P20_01_No.Tag = "2"
+       Me.Radio_P20_01_No.Text = "No"
        '
        'Label93
        '

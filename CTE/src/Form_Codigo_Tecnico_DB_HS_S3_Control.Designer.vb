@@ -1,7 +1,7 @@
 Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P14_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS3_13 As System.Windows.Forms.Panel
     Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents Groupb63 As controles.Groupb
@@ -9,40 +9,40 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S3
     Friend WithEvents TPanel_P13_02_03 As controles.TransPanel
     Friend WithEvents Groupb65 As controles.Groupb
     Friend WithEvents Control_informacion_P13_04 As controles.Control_informacion
-    Friend WithEvents Quavirix_P13_02_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P13_04 As controles.control_advertencia
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P13_02_02 As controles.TransPanel
     Friend WithEvents Groupb66 As controles.Groupb
     Friend WithEvents Control_informacion_P13_03 As controles.Control_informacion
-    Friend WithEvents Quavirix_P13_02_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P13_03 As controles.control_advertencia
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P13_01_01 As controles.TransPanel
     Friend WithEvents Groupb67 As controles.Groupb
-    Friend WithEvents Quavirix_P13_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P13_01 As controles.control_advertencia
     Friend WithEvents Label60 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P13_02_01 As controles.TransPanel
     Friend WithEvents Groupb68 As controles.Groupb
     Friend WithEvents Control_informacion_P13_02 As controles.Control_informacion
-    Friend WithEvents Quavirix_P13_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P13_02 As controles.control_advertencia
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P13_01 As controles.TransPanel
     Friend WithEvents Groupb69 As controles.Groupb
     Friend WithEvents Control_informacion_P13_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P13_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_No As controles.control_radio_flat
     Friend WithEvents Label62 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P13_02 As controles.TransPanel
     Friend WithEvents Groupb70 As controles.Groupb
-    Friend WithEvents Quavirix_P13_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_No As controles.control_radio_flat
     Friend WithEvents Label63 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P11_03 As controles.Control_informacion
     Friend WithEvents Control_informacion_P11_04 As controles.Control_informacion

@@ -22,12 +22,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P25_02_01 As controles.TransPanel
     Friend WithEvents Control_informacion_P25_02 As controles.Control_informacion
-    Friend WithEvents Quavirix_P25_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P25_02 As controles.control_advertencia
     Friend WithEvents TPanel_P25_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P25_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_P25_01 As controles.Control_informacion
     Friend WithEvents Panel_DB_HS4_28 As System.Windows.Forms.Panel
     Friend WithEvents Label31 As System.Windows.Forms.Label
@@ -40,10 +40,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb109 As controles.Groupb
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P26_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P28_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_No As controles.control_radio_flat
     Friend WithEvents Ckb_P26_01 As System.Windows.Forms.CheckBox
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents Ctrl_imagen_P26_01 As controles.Ctrl_imagen
@@ -61,10 +61,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P28_01_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P28_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P28_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P28_02 As controles.control_advertencia
     Friend WithEvents Label45 As System.Windows.Forms.Label

@@ -11,8 +11,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb469 = New controles.Groupb()
         Me.Groupb476 = New controles.Groupb()
         Me.Control_advertencia_P90_01 = New controles.control_advertencia()
-        Me.Quavirix_P90_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P90_01_No = New controles.control_radio_flat()
+        Me.Radio_P90_01_Si = New controles.control_radio_flat()
+        Me.Radio_P90_01_No = New controles.control_radio_flat()
         Me.Label369 = New System.Windows.Forms.Label()
         Me.Control_informacion_P90_01 = New controles.Control_informacion()
         ' Layout is suspended on the panel, its group boxes and the form before the property
@@ -66,8 +66,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         ' with the first added on top.
         Me.Groupb476.Controls.Add(Me.Control_informacion_P90_01)
         Me.Groupb476.Controls.Add(Me.Control_advertencia_P90_01)
-        Me.Groupb476.Controls.Add(Me.Quavirix_P90_01_Si)
-        Me.Groupb476.Controls.Add(Me.Quavirix_P90_01_No)
+        Me.Groupb476.Controls.Add(Me.Radio_P90_01_Si)
+        Me.Groupb476.Controls.Add(Me.Radio_P90_01_No)
         Me.Groupb476.Controls.Add(Me.Label369)
         Me.Groupb476.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb476.Location = New System.Drawing.Point(8, 20)
@@ -89,42 +89,42 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         ' The warning starts hidden to match the default answer, because Si is checked below. Only
         ' the No button carries an sAdvertencia link, so Si has no warning tied to it.
         Me.Control_advertencia_P90_01.Visible = False
-        'Quavirix_P90_01_Si
-        Me.Quavirix_P90_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P90_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P90_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        'Radio_P90_01_Si
+        Me.Radio_P90_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P90_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P90_01_Si.ButtonColor = System.Drawing.SystemColors.Control
         ' Si is the preselected answer to the maintenance question, so the form opens with the No
         ' answer and its warning inactive.
-        Me.Quavirix_P90_01_Si.Checked = True
-        Me.Quavirix_P90_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P90_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P90_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P90_01_Si.Name = "Quavirix_P90_01_Si"
-        Me.Quavirix_P90_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P90_01_Si.TabIndex = 0
+        Me.Radio_P90_01_Si.Checked = True
+        Me.Radio_P90_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P90_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P90_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P90_01_Si.Name = "Radio_P90_01_Si"
+        Me.Radio_P90_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P90_01_Si.TabIndex = 0
         ' TabStop is set only on the preselected button of each pair: Si here, and No in both
         ' appendix questions.
-        Me.Quavirix_P90_01_Si.TabStop = True
+        Me.Radio_P90_01_Si.TabStop = True
         ' Tag "1" marks Si and "2" marks No in every question built in this file. Keep that
         ' pairing when adding or editing answers, so tags mean the same thing everywhere.
-        Me.Quavirix_P90_01_Si.Tag = "1"
-        Me.Quavirix_P90_01_Si.Text = "Si"
-        'Quavirix_P90_01_No
-        Me.Quavirix_P90_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P90_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P90_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P90_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P90_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P90_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P90_01_No.Name = "Quavirix_P90_01_No"
+        Me.Radio_P90_01_Si.Tag = "1"
+        Me.Radio_P90_01_Si.Text = "Si"
+        'Radio_P90_01_No
+        Me.Radio_P90_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P90_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P90_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P90_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P90_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P90_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P90_01_No.Name = "Radio_P90_01_No"
         ' This string equals the Name given to Control_advertencia_P90_01 above. The No answer
         ' refers to its warning by name, not by object reference, so if either control is renamed,
         ' keep the two strings identical.
-        Me.Quavirix_P90_01_No.sAdvertencia = "Control_advertencia_P90_01"
-        Me.Quavirix_P90_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P90_01_No.TabIndex = 1
-        Me.Quavirix_P90_01_No.Tag = "2"
-        Me.Quavirix_P90_01_No.Text = "No"
+        Me.Radio_P90_01_No.sAdvertencia = "Control_advertencia_P90_01"
+        Me.Radio_P90_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P90_01_No.TabIndex = 1
+        Me.Radio_P90_01_No.Tag = "2"
+        Me.Radio_P90_01_No.Text = "No"
         'Label369
         Me.Label369.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label369.Location = New System.Drawing.Point(8, 12)
@@ -160,13 +160,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb475 = New controles.Groupb()
         Me.Groupb479 = New controles.Groupb()
         Me.Groupb480 = New controles.Groupb()
-        Me.Quavirix_P91_02_Si = New controles.control_radio_flat()
-        Me.Quavirix_P91_02_No = New controles.control_radio_flat()
+        Me.Radio_P91_02_Si = New controles.control_radio_flat()
+        Me.Radio_P91_02_No = New controles.control_radio_flat()
         Me.Label372 = New System.Windows.Forms.Label()
         Me.Groupb477 = New controles.Groupb()
         Me.Groupb478 = New controles.Groupb()
-        Me.Quavirix_P91_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P91_01_No = New controles.control_radio_flat()
+        Me.Radio_P91_01_Si = New controles.control_radio_flat()
+        Me.Radio_P91_01_No = New controles.control_radio_flat()
         Me.Label371 = New System.Windows.Forms.Label()
         Me.Control_informacion_P91_01 = New controles.Control_informacion()
         Me.Control_informacion_P91_02 = New controles.Control_informacion()
@@ -230,8 +230,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb480.BorderColor = System.Drawing.Color.Black
         ' The information icon is added first, so it sits above the other controls in the box.
         Me.Groupb480.Controls.Add(Me.Control_informacion_P91_02)
-        Me.Groupb480.Controls.Add(Me.Quavirix_P91_02_Si)
-        Me.Groupb480.Controls.Add(Me.Quavirix_P91_02_No)
+        Me.Groupb480.Controls.Add(Me.Radio_P91_02_Si)
+        Me.Groupb480.Controls.Add(Me.Radio_P91_02_No)
         Me.Groupb480.Controls.Add(Me.Label372)
         Me.Groupb480.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb480.Location = New System.Drawing.Point(4, 20)
@@ -240,34 +240,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb480.TabIndex = 187
         Me.Groupb480.TabStop = False
         Me.Groupb480.Text = Nothing
-        'Quavirix_P91_02_Si
-        Me.Quavirix_P91_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P91_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P91_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P91_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P91_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P91_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P91_02_Si.Name = "Quavirix_P91_02_Si"
-        Me.Quavirix_P91_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P91_02_Si.TabIndex = 0
-        Me.Quavirix_P91_02_Si.Tag = "1"
-        Me.Quavirix_P91_02_Si.Text = "Si"
-        'Quavirix_P91_02_No
-        Me.Quavirix_P91_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P91_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P91_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        'Radio_P91_02_Si
+        Me.Radio_P91_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P91_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P91_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P91_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P91_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P91_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P91_02_Si.Name = "Radio_P91_02_Si"
+        Me.Radio_P91_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P91_02_Si.TabIndex = 0
+        Me.Radio_P91_02_Si.Tag = "1"
+        Me.Radio_P91_02_Si.Text = "Si"
+        'Radio_P91_02_No
+        Me.Radio_P91_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P91_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P91_02_No.ButtonColor = System.Drawing.SystemColors.Control
         ' For both appendix questions the preselected answer is No, the opposite of the
         ' maintenance question's default.
-        Me.Quavirix_P91_02_No.Checked = True
-        Me.Quavirix_P91_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P91_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P91_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P91_02_No.Name = "Quavirix_P91_02_No"
-        Me.Quavirix_P91_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P91_02_No.TabIndex = 1
-        Me.Quavirix_P91_02_No.TabStop = True
-        Me.Quavirix_P91_02_No.Tag = "2"
-        Me.Quavirix_P91_02_No.Text = "No"
+        Me.Radio_P91_02_No.Checked = True
+        Me.Radio_P91_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P91_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P91_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P91_02_No.Name = "Radio_P91_02_No"
+        Me.Radio_P91_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P91_02_No.TabIndex = 1
+        Me.Radio_P91_02_No.TabStop = True
+        Me.Radio_P91_02_No.Tag = "2"
+        Me.Radio_P91_02_No.Text = "No"
         'Label372
         Me.Label372.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label372.Location = New System.Drawing.Point(8, 12)
@@ -292,8 +292,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb478.BackColor = System.Drawing.Color.White
         Me.Groupb478.BorderColor = System.Drawing.Color.Black
         Me.Groupb478.Controls.Add(Me.Control_informacion_P91_01)
-        Me.Groupb478.Controls.Add(Me.Quavirix_P91_01_Si)
-        Me.Groupb478.Controls.Add(Me.Quavirix_P91_01_No)
+        Me.Groupb478.Controls.Add(Me.Radio_P91_01_Si)
+        Me.Groupb478.Controls.Add(Me.Radio_P91_01_No)
         Me.Groupb478.Controls.Add(Me.Label371)
         Me.Groupb478.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb478.Location = New System.Drawing.Point(4, 20)
@@ -302,32 +302,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb478.TabIndex = 187
         Me.Groupb478.TabStop = False
         Me.Groupb478.Text = Nothing
-        'Quavirix_P91_01_Si
-        Me.Quavirix_P91_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P91_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P91_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P91_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P91_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P91_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P91_01_Si.Name = "Quavirix_P91_01_Si"
-        Me.Quavirix_P91_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P91_01_Si.TabIndex = 0
-        Me.Quavirix_P91_01_Si.Tag = "1"
-        Me.Quavirix_P91_01_Si.Text = "Si"
-        'Quavirix_P91_01_No
-        Me.Quavirix_P91_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P91_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P91_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P91_01_No.Checked = True
-        Me.Quavirix_P91_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P91_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P91_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P91_01_No.Name = "Quavirix_P91_01_No"
-        Me.Quavirix_P91_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P91_01_No.TabIndex = 1
-        Me.Quavirix_P91_01_No.TabStop = True
-        Me.Quavirix_P91_01_No.Tag = "2"
-        Me.Quavirix_P91_01_No.Text = "No"
+        'Radio_P91_01_Si
+        Me.Radio_P91_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P91_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P91_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P91_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P91_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P91_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P91_01_Si.Name = "Radio_P91_01_Si"
+        Me.Radio_P91_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P91_01_Si.TabIndex = 0
+        Me.Radio_P91_01_Si.Tag = "1"
+        Me.Radio_P91_01_Si.Text = "Si"
+        'Radio_P91_01_No
+        Me.Radio_P91_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P91_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P91_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P91_01_No.Checked = True
+        Me.Radio_P91_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P91_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P91_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P91_01_No.Name = "Radio_P91_01_No"
+        Me.Radio_P91_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P91_01_No.TabIndex = 1
+        Me.Radio_P91_01_No.TabStop = True
+        Me.Radio_P91_01_No.Tag = "2"
+        Me.Radio_P91_01_No.Text = "No"
         'Label371
         Me.Label371.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label371.Location = New System.Drawing.Point(8, 12)

@@ -8,10 +8,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P27_01 As controles.TransPanel
     Friend WithEvents TPanel_P27_01_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P27_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P27_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_29 As System.Windows.Forms.Panel
     Friend WithEvents Label46 As System.Windows.Forms.Label
     Friend WithEvents Groupb114 As controles.Groupb
@@ -37,8 +37,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb121 As controles.Groupb
     Friend WithEvents TPanel_P30_01 As controles.TransPanel
     Friend WithEvents Groupb125 As controles.Groupb
-    Friend WithEvents Quavirix_P30_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_No As controles.control_radio_flat
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P30_01 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS4_31 As System.Windows.Forms.Panel
@@ -47,37 +47,37 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb131 As controles.Groupb
     Friend WithEvents TPanel_P31_04 As controles.TransPanel
     Friend WithEvents Groupb132 As controles.Groupb
-    Friend WithEvents Quavirix_P31_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P31_04 As controles.control_advertencia
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P31_03 As controles.TransPanel
     Friend WithEvents Groupb133 As controles.Groupb
-    Friend WithEvents Quavirix_P31_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P31_03 As controles.control_advertencia
     Friend WithEvents Label62 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P31_02 As controles.TransPanel
     Friend WithEvents Groupb137 As controles.Groupb
-    Friend WithEvents Quavirix_P31_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P31_02 As controles.control_advertencia
     Friend WithEvents Label66 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P31_01 As controles.TransPanel
     Friend WithEvents Groupb139 As controles.Groupb
-    Friend WithEvents Quavirix_P31_01_A As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_01_B As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_01_C As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_A As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_B As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_C As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P31_01 As controles.control_advertencia
     Friend WithEvents Label68 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P30_02 As controles.TransPanel
     Friend WithEvents Groupb122 As controles.Groupb
     Friend WithEvents Control_advertencia_P30_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_No As controles.control_radio_flat
     Friend WithEvents Label52 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P30_04 As controles.TransPanel
     Friend WithEvents Groupb124 As controles.Groupb
     Friend WithEvents Control_advertencia_P30_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_04_Si As controles.control_radio_flat
 End Class

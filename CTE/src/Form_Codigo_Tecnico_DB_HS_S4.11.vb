@@ -70,7 +70,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
                 Dim filas As Integer = datos_DB_S1.Tables(0).Rows.Count
                 If filas > 0 Then
                     'miro o primeiro control
-                    datos_DB_S1 = meuAccesoDatos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = '" & "FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si" & "'", error_txt)
+                    datos_DB_S1 = meuAccesoDatos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = '" & "FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si" & "'", error_txt)
                     If error_txt = "" Then
                         If Not datos_DB_S1 Is Nothing Then
                             filas = datos_DB_S1.Tables(0).Rows.Count
@@ -83,7 +83,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
                     End If
 
                     'miro o segundo control
-                    datos_DB_S1 = meuAccesoDatos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = '" & "FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia" & "'", error_txt)
+                    datos_DB_S1 = meuAccesoDatos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = '" & "FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia" & "'", error_txt)
                     If error_txt = "" Then
                         If Not datos_DB_S1 Is Nothing Then
                             filas = datos_DB_S1.Tables(0).Rows.Count
@@ -94,7 +94,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
                     End If
 
                     'miro o terceiro control
-                    datos_DB_S1 = meuAccesoDatos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = '" & "FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_texto" & "'", error_txt)
+                    datos_DB_S1 = meuAccesoDatos.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = '" & "FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_texto" & "'", error_txt)
                     If error_txt = "" Then
                         If Not datos_DB_S1 Is Nothing Then
                             filas = datos_DB_S1.Tables(0).Rows.Count
@@ -107,9 +107,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             End If
         End If
 
-        ' Template choice from the three flags. A row for Quavirix_01_asistencia gives plantilla_DB_SI
+        ' Template choice from the three flags. A row for Radio_01_asistencia gives plantilla_DB_SI
         ' with the introduction, and further down the merge of the other sections. Otherwise a row
-        ' for Quavirix_01_texto gives "plantilla" with the user's own text. Any other case gives
+        ' for Radio_01_texto gives "plantilla" with the user's own text. Any other case gives
         ' plantilla_DB_SI. Since TallerGrande is tested first, it wins when both rows exist.
         If tallerPequenyo Then
             If TallerGrande Then
@@ -215,15 +215,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         ' With neither radio checked, or Si without a justification type, plantilla_B_T2 is used
         ' with only the title.
-        If Quavirix_P01_01_Si.Checked Then
-            If Quavirix_01_asistencia.Checked Then
+        If Radio_P01_01_Si.Checked Then
+            If Radio_01_asistencia.Checked Then
                 fichero = "plantilla_B_T2"
                 texto_rtf = texto_rtf & Xerar_XML_HS4()
-            ElseIf Quavirix_01_texto.Checked Then
+            ElseIf Radio_01_texto.Checked Then
                 fichero = "plantilla_A_T2"
             End If
 
-        ElseIf Quavirix_P01_01_No.Checked Then
+        ElseIf Radio_P01_01_No.Checked Then
             fichero = "plantilla_B_T2"
             'hay que incluirle la primera parte del texto
             texto_rtf = texto_rtf & "<texto_rtf>" & pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_seccion_04_texto_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</texto_rtf>"
@@ -256,7 +256,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         ' As in xerar_rtf_HS, the user's text is inserted into the template-named file before it
         ' is moved to the output name.
-        If Quavirix_P01_01_Si.Checked And Quavirix_01_texto.Checked Then
+        If Radio_P01_01_Si.Checked And Radio_01_texto.Checked Then
             Dim nomes_controis(0) As String
             Dim controis_para_gardar_rtf(0) As controles.TextControl_01
             nomes_controis(0) = "mem_texto_rtf_mem"
@@ -312,43 +312,43 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 
         ' Each checked item adds its body and marks the headings above it. The headings are
-        ' appended after all bodies and after the appendices below. Example: only Quavirix_P89_04_Si
+        ' appended after all bodies and after the appendices below. Example: only Radio_P89_04_Si
         ' checked gives the 6, 6.3 and 6.3.2 titles, with no 6.1 or 6.2 title.
-        If Quavirix_P89_01_Si.Checked Then
+        If Radio_P89_01_Si.Checked Then
             Mostrar_Seccion_005 = True
             Mostrar_Seccion_0051 = True
             Texto_xml = Texto_xml & "<db_hs_s4_6_1_01>" & leer_arquivo_resx("db_hs_s4_6_1_01", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_6_1_01>"
         End If
 
-        If Quavirix_P89_02_Si.Checked Then
+        If Radio_P89_02_Si.Checked Then
             Mostrar_Seccion_005 = True
             Mostrar_Seccion_0052 = True
             Texto_xml = Texto_xml & "<db_hs_s4_6_2_01>" & leer_arquivo_resx("db_hs_s4_6_2_01", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_6_2_01>"
         End If
 
-        If Quavirix_P89_03_Si.Checked Then
+        If Radio_P89_03_Si.Checked Then
             Mostrar_Seccion_005 = True
             Mostrar_Seccion_0053 = True
             Mostrar_Seccion_00531 = True
             Texto_xml = Texto_xml & "<db_hs_s4_6_3_1_01>" & leer_arquivo_resx("db_hs_s4_6_3_1_01", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_6_3_1_01>"
         End If
 
-        If Quavirix_P89_04_Si.Checked Then
+        If Radio_P89_04_Si.Checked Then
             Mostrar_Seccion_005 = True
             Mostrar_Seccion_0053 = True
             Mostrar_Seccion_00532 = True
             Texto_xml = Texto_xml & "<db_hs_s4_6_3_2_01>" & leer_arquivo_resx("db_hs_s4_6_3_2_01", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_6_3_2_01>"
         End If
 
-        If Quavirix_P90_01_Si.Checked Then
+        If Radio_P90_01_Si.Checked Then
             Texto_xml = Texto_xml & "<db_hs_s4_7_titulo>" & leer_arquivo_resx("db_hs_s4_7_titulo", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_7_titulo>"
             Texto_xml = Texto_xml & "<db_hs_s4_7_01>" & leer_arquivo_resx("db_hs_s4_7_01", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_7_01>"
         End If
 
-        If Quavirix_P91_01_Si.Checked Then
+        If Radio_P91_01_Si.Checked Then
             Texto_xml = Texto_xml & "<db_hs_s4_apendice_A>" & leer_arquivo_resx("db_hs_s4_apendice_A", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_apendice_A>"
         End If
-        If Quavirix_P91_02_Si.Checked Then
+        If Radio_P91_02_Si.Checked Then
             Texto_xml = Texto_xml & "<db_hs_s4_apendice_D>" & leer_arquivo_resx("db_hs_s4_apendice_D", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_apendice_D>"
         End If
 

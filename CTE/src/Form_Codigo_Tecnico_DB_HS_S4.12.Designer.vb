@@ -1,25 +1,25 @@
 Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P30_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_04_No As controles.control_radio_flat
     Friend WithEvents Label54 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P30_03 As controles.TransPanel
     Friend WithEvents Groupb126 As controles.Groupb
     Friend WithEvents Control_advertencia_P30_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_No As controles.control_radio_flat
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents Control_interrogacion_P25_01 As controles.Control_interrogacion
     Friend WithEvents Control_interrogacion_P27_01 As controles.Control_interrogacion
     Friend WithEvents Control_interrogacion_P27_02 As controles.Control_interrogacion
-    Friend WithEvents Quavirix_P29_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_Si_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_32 As System.Windows.Forms.Panel
     Friend WithEvents Groupb123 As controles.Groupb
     Friend WithEvents Groupb127 As controles.Groupb
@@ -37,33 +37,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb135 As controles.Groupb
     Friend WithEvents Control_advertencia_P32_01 As controles.control_advertencia
     Friend WithEvents Label63 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P32_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_33 As System.Windows.Forms.Panel
     Friend WithEvents Label64 As System.Windows.Forms.Label
     Friend WithEvents Groupb136 As controles.Groupb
     Friend WithEvents Groupb138 As controles.Groupb
     Friend WithEvents TPanel_P33_01_01 As controles.TransPanel
     Friend WithEvents Groupb140 As controles.Groupb
-    Friend WithEvents Quavirix_P33_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P33_01 As controles.control_advertencia
     Friend WithEvents Label65 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P33_01_02 As controles.TransPanel
     Friend WithEvents Groupb142 As controles.Groupb
-    Friend WithEvents Quavirix_P33_01_Si_02_A As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_Si_02_B As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_02_A As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si_02_B As controles.control_radio_flat
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P33_01 As controles.TransPanel
     Friend WithEvents Groupb143 As controles.Groupb
-    Friend WithEvents Quavirix_P33_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_No As controles.control_radio_flat
     Friend WithEvents Label70 As System.Windows.Forms.Label
     Friend WithEvents Label71 As System.Windows.Forms.Label
     Friend WithEvents Label72 As System.Windows.Forms.Label

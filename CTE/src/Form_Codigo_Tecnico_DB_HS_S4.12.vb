@@ -38,45 +38,45 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 
         ' Paragraph 01 is appended after 02 and 03, so elements do not follow their key numbers.
-        If Quavirix_P03_01_Si.Checked = True Then contido &= "<db_hs_s4_2_1_1_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_01>"
-        If Quavirix_P04_01_Si.Checked = True Then contido &= "<db_hs_s4_2_1_1_04>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_04", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_04>"
+        If Radio_P03_01_Si.Checked = True Then contido &= "<db_hs_s4_2_1_1_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_01>"
+        If Radio_P04_01_Si.Checked = True Then contido &= "<db_hs_s4_2_1_1_04>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_04", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_04>"
         ' Yes and No give different paragraphs. With neither checked, nothing is written for this
         ' question.
-        If Quavirix_P05_01_Si.Checked = True Then
+        If Radio_P05_01_Si.Checked = True Then
             contido &= "<db_hs_s4_2_1_1_05>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_05", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_05>"
-        ElseIf Quavirix_P05_01_No.Checked = True Then
+        ElseIf Radio_P05_01_No.Checked = True Then
             contido &= "<db_hs_s4_2_1_1_06>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_06", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_06>"
         End If
-        If Quavirix_P05_02_Si.Checked = True Then contido &= "<db_hs_s4_2_1_1_07>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_07", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_07>"
+        If Radio_P05_02_Si.Checked = True Then contido &= "<db_hs_s4_2_1_1_07>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_1_07", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_1_07>"
 
         ' In a single-line If, every statement after Then and its colons runs only when the
         ' condition holds. The flag and the append both belong to the If, so splitting this line
         ' changes behaviour.
-        If Quavirix_P06_01_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_01>"
-        If Quavirix_P06_02_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_02>"
-        If Quavirix_P07_01_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_03>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_03", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_03>"
-        If Quavirix_P07_02_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_04>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_04", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_04>"
+        If Radio_P06_01_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_01>"
+        If Radio_P06_02_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_02>"
+        If Radio_P07_01_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_03>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_03", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_03>"
+        If Radio_P07_02_Si.Checked = True Then comprobar_2_1_2 = True : contido &= "<db_hs_s4_2_1_2_04>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_2_04", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_2_04>"
 
-        If Quavirix_P08_01_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_01>"
-        If Quavirix_P09_01_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_02>"
-        If Quavirix_P09_02_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_03>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_03", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_03>"
-        If Quavirix_P09_03_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_04>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_04", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_04>"
+        If Radio_P08_01_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_01>"
+        If Radio_P09_01_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_02>"
+        If Radio_P09_02_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_03>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_03", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_03>"
+        If Radio_P09_03_Si.Checked = True Then comprobar_2_1_3 = True : contido &= "<db_hs_s4_2_1_3_04>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_3_04", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_3_04>"
 
         ' This paragraph counts only while its group box is visible, so a checked answer left in a
         ' hidden group is ignored. Visible also reads False when any parent is hidden or the form
         ' is not shown, and the text is then dropped too.
-        If Quavirix_P10_01_Si.Checked = True And GBox_P10_01.Visible = True Then comprobar_2_1_4 = True : contido &= "<db_hs_s4_2_1_4_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_4_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_4_01>"
-        If Quavirix_P10_02_Si.Checked = True Then comprobar_2_1_4 = True : contido &= "<db_hs_s4_2_1_4_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_4_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_4_02>"
+        If Radio_P10_01_Si.Checked = True And GBox_P10_01.Visible = True Then comprobar_2_1_4 = True : contido &= "<db_hs_s4_2_1_4_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_4_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_4_01>"
+        If Radio_P10_02_Si.Checked = True Then comprobar_2_1_4 = True : contido &= "<db_hs_s4_2_1_4_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_1_4_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_1_4_02>"
 
         ' The follow-up answer counts only together with its parent answer, so a follow-up left
         ' checked after the parent changed to No adds nothing.
-        If Quavirix_P11_01_Si.Checked = True And Quavirix_P11_01_Si_01_Si.Checked = True Then comprobar_2_2 = True : contido &= "<db_hs_s4_2_2_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_2_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_2_01>"
+        If Radio_P11_01_Si.Checked = True And Radio_P11_01_Si_01_Si.Checked = True Then comprobar_2_2 = True : contido &= "<db_hs_s4_2_2_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_2_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_2_01>"
 
-        If Quavirix_P12_01_Si.Checked = True Then comprobar_2_3 = True : contido &= "<db_hs_s4_2_3_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_3_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_3_01>"
+        If Radio_P12_01_Si.Checked = True Then comprobar_2_3 = True : contido &= "<db_hs_s4_2_3_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_3_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_3_01>"
         ' Each pair of parent and follow-up answers must both be checked. Any one such pair is
         ' enough to bring in the 2.3 heading.
-        If Quavirix_P12_02_Si.Checked = True And Quavirix_P12_02_Si_01_Si.Checked = True Then comprobar_2_3 = True : contido &= "<db_hs_s4_2_3_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_3_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_3_02>"
-        If Quavirix_P12_03_Si.Checked = True And Quavirix_P12_03_Si_01_Si.Checked = True Then comprobar_2_3 = True : contido &= "<db_hs_s4_2_3_03>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_3_03", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_3_03>"
+        If Radio_P12_02_Si.Checked = True And Radio_P12_02_Si_01_Si.Checked = True Then comprobar_2_3 = True : contido &= "<db_hs_s4_2_3_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_3_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_3_02>"
+        If Radio_P12_03_Si.Checked = True And Radio_P12_03_Si_01_Si.Checked = True Then comprobar_2_3 = True : contido &= "<db_hs_s4_2_3_03>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_2_3_03", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_2_3_03>"
 
 
         ' Unlike the 2.x headings, the section 3 heading is always written, even when neither
@@ -85,8 +85,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         ' Single and multiple supply exclude each other. Each paragraph also needs its own
         ' follow-up answer, so neither may appear.
-        If Quavirix_P13_01_Unica.Checked = True And Quavirix_P13_01_Unica_01_Si.Checked = True Then contido &= "<db_hs_s4_3_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_01>"
-        If Quavirix_P13_01_Multiple.Checked = True And Quavirix_P13_01_Multiple_01_Si.Checked = True Then contido &= "<db_hs_s4_3_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_02>"
+        If Radio_P13_01_Unica.Checked = True And Radio_P13_01_Unica_01_Si.Checked = True Then contido &= "<db_hs_s4_3_01>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_01", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_01>"
+        If Radio_P13_01_Multiple.Checked = True And Radio_P13_01_Multiple_01_Si.Checked = True Then contido &= "<db_hs_s4_3_02>" & pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_02>"
 
         ' These headings are appended last because each flag is only known after every answer in
         ' its section has been checked. Moved above the answer lines, they would never appear,

@@ -25,10 +25,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb151 As controles.Groupb
     Friend WithEvents Label80 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P35_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P35_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_36 As System.Windows.Forms.Panel
     Friend WithEvents Label81 As System.Windows.Forms.Label
     Friend WithEvents Groupb152 As controles.Groupb
@@ -50,19 +50,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb155 As controles.Groupb
     Friend WithEvents TPanel_P37_02 As controles.TransPanel
     Friend WithEvents Groupb158 As controles.Groupb
-    Friend WithEvents Quavirix_P37_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P37_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P37_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P37_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P37_02 As controles.control_advertencia
     Friend WithEvents TPanel_P37_01 As controles.TransPanel
     Friend WithEvents Groupb159 As controles.Groupb
-    Friend WithEvents Quavirix_P37_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P37_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_No As controles.control_radio_flat
     Friend WithEvents Label92 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P37_01 As controles.control_advertencia
     Friend WithEvents TPanel_P37_03 As controles.TransPanel
     Friend WithEvents Groupb160 As controles.Groupb
-    Friend WithEvents Quavirix_P37_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P37_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P37_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P37_03_No As controles.control_radio_flat
     Friend WithEvents Label93 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P37_03 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS4_38 As System.Windows.Forms.Panel
@@ -72,14 +72,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label97 As System.Windows.Forms.Label
     Friend WithEvents Label98 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P38_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P38_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_01_No As controles.control_radio_flat
     Friend WithEvents Groupb163 As controles.Groupb
     Friend WithEvents Control_advertencia_P38_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P38_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_02_No As controles.control_radio_flat
     Friend WithEvents Label94 As System.Windows.Forms.Label
     Friend WithEvents Groupb164 As controles.Groupb
-    Friend WithEvents Quavirix_P38_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_03_Si As controles.control_radio_flat
 
 End Class

@@ -1,19 +1,19 @@
 Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P38_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_03_No As controles.control_radio_flat
     Friend WithEvents Label95 As System.Windows.Forms.Label
     Friend WithEvents Groupb165 As controles.Groupb
-    Friend WithEvents Quavirix_P38_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_04_No As controles.control_radio_flat
     Friend WithEvents Label96 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P38_03 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P38_04 As controles.control_advertencia
     Friend WithEvents TPanel_P38_01 As controles.TransPanel
     Friend WithEvents Groupb167 As controles.Groupb
     Friend WithEvents Label99 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P38_04_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P38_04_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P38_04_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P38_04_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_39 As System.Windows.Forms.Panel
     Friend WithEvents Groupb168 As controles.Groupb
     Friend WithEvents Groupb169 As controles.Groupb
@@ -25,20 +25,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label104 As System.Windows.Forms.Label
     Friend WithEvents Label105 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P39_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P39_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P39_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P39_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P39_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P39_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P39_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P39_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P39_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P39_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P39_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P39_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P39_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P39_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_40 As System.Windows.Forms.Panel
     Friend WithEvents Groupb171 As controles.Groupb
     Friend WithEvents Groupb172 As controles.Groupb
     Friend WithEvents Groupb176 As controles.Groupb
     Friend WithEvents Control_advertencia_P40_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P40_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P40_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P40_01_No As controles.control_radio_flat
     Friend WithEvents Label101 As System.Windows.Forms.Label
     Friend WithEvents Label107 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_41 As System.Windows.Forms.Panel
@@ -46,16 +46,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb178 As controles.Groupb
     Friend WithEvents Groupb179 As controles.Groupb
     Friend WithEvents Control_advertencia_P41_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P41_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_01_No As controles.control_radio_flat
     Friend WithEvents Label102 As System.Windows.Forms.Label
     Friend WithEvents Groupb180 As controles.Groupb
     Friend WithEvents Groupb181 As controles.Groupb
     Friend WithEvents Label106 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P41_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_No As controles.control_radio_flat
     Friend WithEvents Label108 As System.Windows.Forms.Label
     Friend WithEvents Label109 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P39_02 As controles.control_advertencia
@@ -65,18 +65,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb184 As controles.Groupb
     Friend WithEvents Groupb185 As controles.Groupb
     Friend WithEvents Control_advertencia_P42_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P42_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P42_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P42_01_No As controles.control_radio_flat
     Friend WithEvents Label111 As System.Windows.Forms.Label
     Friend WithEvents Groupb186 As controles.Groupb
     Friend WithEvents TPanel_P42_01 As controles.TransPanel
     Friend WithEvents Groupb187 As controles.Groupb
     Friend WithEvents Label112 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P42_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P42_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P42_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P42_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P42_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P42_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P42_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P42_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P42_02_No As controles.control_radio_flat
     Friend WithEvents Label113 As System.Windows.Forms.Label
     Friend WithEvents Label114 As System.Windows.Forms.Label
     Friend WithEvents Groupb182 As controles.Groupb

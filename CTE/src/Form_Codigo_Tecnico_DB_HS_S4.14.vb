@@ -25,29 +25,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 
         ' Subsection 1 needs both the P47 option and its sub-option checked.
-        If Quavirix_P47_01_Si.Checked = True And Quavirix_P47_01_Si_01_Si.Checked = True Then
+        If Radio_P47_01_Si.Checked = True And Radio_P47_01_Si_01_Si.Checked = True Then
             db_hs_s4_4 = True
             db_hs_s4_4_1 = True
             Cadena_codigo = Cadena_codigo & "<db_hs_s4_4_1_01>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_4_1_01", idiomaToInt(), "Textos_xml_DB_HS4", True)) & "</db_hs_s4_4_1_01>"
         End If
         ' P48_01 to P48_04 map to subsections 2 to 5, one higher than their own number, because
         ' subsection 1 comes from P47. For example, P48_03 fills db_hs_s4_4_4.
-        If Quavirix_P48_01_Si.Checked = True Then
+        If Radio_P48_01_Si.Checked = True Then
             db_hs_s4_4 = True
             db_hs_s4_4_2 = True
             Cadena_codigo = Cadena_codigo & "<db_hs_s4_4_2_01>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_4_2_01", idiomaToInt(), "Textos_xml_DB_HS4", True)) & "</db_hs_s4_4_2_01>"
         End If
-        If Quavirix_P48_02_Si.Checked = True Then
+        If Radio_P48_02_Si.Checked = True Then
             db_hs_s4_4 = True
             db_hs_s4_4_3 = True
             Cadena_codigo = Cadena_codigo & "<db_hs_s4_4_3_01>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_4_3_01", idiomaToInt(), "Textos_xml_DB_HS4", True)) & "</db_hs_s4_4_3_01>"
         End If
-        If Quavirix_P48_03_Si.Checked = True Then
+        If Radio_P48_03_Si.Checked = True Then
             db_hs_s4_4 = True
             db_hs_s4_4_4 = True
             Cadena_codigo = Cadena_codigo & "<db_hs_s4_4_4_01>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_4_4_01", idiomaToInt(), "Textos_xml_DB_HS4", True)) & "</db_hs_s4_4_4_01>"
         End If
-        If Quavirix_P48_04_Si.Checked = True Then
+        If Radio_P48_04_Si.Checked = True Then
             db_hs_s4_4 = True
             db_hs_s4_4_5 = True
             Cadena_codigo = Cadena_codigo & "<db_hs_s4_4_5_01>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_4_5_01", idiomaToInt(), "Textos_xml_DB_HS4", True)) & "</db_hs_s4_4_5_01>"

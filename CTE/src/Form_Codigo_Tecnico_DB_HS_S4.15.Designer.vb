@@ -2,8 +2,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Label110 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P41_02_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P41_02_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P41_02_No_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P41_02 As controles.control_advertencia
     Friend WithEvents TPanel_P41_02 As controles.TransPanel
     Friend WithEvents Panel_DB_HS4_43 As System.Windows.Forms.Panel
@@ -38,18 +38,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label123 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P43_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P43_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P43_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_03_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_03_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P43_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_03_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_03_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P43_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P43_03_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_44 As System.Windows.Forms.Panel
     Friend WithEvents Groupb199 As controles.Groupb
     Friend WithEvents TPanel_P44_01 As controles.TransPanel
@@ -67,15 +67,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb200 As controles.Groupb
     Friend WithEvents Label130 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P44_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P44_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P44_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P44_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P44_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P44_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P44_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P44_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_04_No As controles.control_radio_flat
 End Class

@@ -1,28 +1,28 @@
 Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P44_05_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_05_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_05_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P44_05_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_No As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P44_05_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P44_05 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P44_06 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS4_45 As System.Windows.Forms.Panel
     Friend WithEvents Groupb207 As controles.Groupb
     Friend WithEvents Groupb208 As controles.Groupb
     Friend WithEvents Control_advertencia_P45_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P45_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_01_No As controles.control_radio_flat
     Friend WithEvents Label131 As System.Windows.Forms.Label
     Friend WithEvents Groupb212 As controles.Groupb
     Friend WithEvents Control_advertencia_P45_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P45_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_02_No As controles.control_radio_flat
     Friend WithEvents Label135 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P45_01 As controles.TransPanel
     Friend WithEvents Groupb213 As controles.Groupb
-    Friend WithEvents Quavirix_P45_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P45_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P45_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P45_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P45_03 As controles.control_advertencia
     Friend WithEvents Label136 As System.Windows.Forms.Label
     Friend WithEvents Label137 As System.Windows.Forms.Label
@@ -43,38 +43,38 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb215 As controles.Groupb
     Friend WithEvents Control_advertencia_P46_04 As controles.control_advertencia
     Friend WithEvents Label139 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P46_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P46_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P46_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P46_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_47 As System.Windows.Forms.Panel
     Friend WithEvents Label140 As System.Windows.Forms.Label
     Friend WithEvents Groupb216 As controles.Groupb
     Friend WithEvents Groupb218 As controles.Groupb
-    Friend WithEvents Quavirix_P47_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_No As controles.control_radio_flat
     Friend WithEvents Label141 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P47_01 As controles.TransPanel
     Friend WithEvents Groupb217 As controles.Groupb
-    Friend WithEvents Quavirix_P47_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P47_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P47_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P47_01 As controles.control_advertencia
     Friend WithEvents Label142 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_48 As System.Windows.Forms.Panel
     Friend WithEvents Groupb219 As controles.Groupb
     Friend WithEvents Groupb220 As controles.Groupb
     Friend WithEvents Control_advertencia_P48_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P48_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P48_01_No As controles.control_radio_flat
     Friend WithEvents Label143 As System.Windows.Forms.Label
     Friend WithEvents Groupb221 As controles.Groupb
     Friend WithEvents Control_advertencia_P48_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P48_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P48_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P48_02_No As controles.control_radio_flat
     Friend WithEvents Label144 As System.Windows.Forms.Label
     Friend WithEvents Label149 As System.Windows.Forms.Label
     Friend WithEvents Groupb222 As controles.Groupb

@@ -19,12 +19,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P3-03 Idem P2.75
-    Private Sub Quavirix_P43_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P43_03_Si.CheckedChanged
-        Sub_Quavirix_P43_03_Si()
+    Private Sub Radio_P43_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P43_03_Si.CheckedChanged
+        Sub_Radio_P43_03_Si()
     End Sub
 
-    Private Sub Quavirix_P43_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P43_03_No.CheckedChanged
-        Sub_Quavirix_P43_03_Si()
+    Private Sub Radio_P43_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P43_03_No.CheckedChanged
+        Sub_Radio_P43_03_Si()
     End Sub
 
     ''' <summary>
@@ -32,9 +32,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     ''' rather than which one fired. Running it twice for one answer gives the same result. If
     ''' neither button is checked, the panels keep whatever state they had.
     ''' </summary>
-    Private Sub Sub_Quavirix_P43_03_Si()
+    Private Sub Sub_Radio_P43_03_Si()
         ' Si is tested first, so if both were ever checked the panels would be shown.
-        If Quavirix_P43_03_Si.Checked Then
+        If Radio_P43_03_Si.Checked Then
             ' Every panel change pairs mostrar_des or ocultar_des with setting Visible. Keep the
             ' two together when panels are added.
             TPanel_P43_04.mostrar_des()
@@ -42,7 +42,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             TPanel_P43_05.mostrar_des()
             TPanel_P43_05.Visible = True
 
-        ElseIf Quavirix_P43_03_No.Checked Then
+        ElseIf Radio_P43_03_No.Checked Then
             TPanel_P43_04.ocultar_des()
             TPanel_P43_04.Visible = False
             TPanel_P43_05.ocultar_des()
@@ -118,25 +118,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P51_02_Aplicación.Tendido de cables( ver P2.51 y 52)
-    Private Sub Quavirix_P51_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P51_02_Si.CheckedChanged
-        Sub_Quavirix_P51_02_Si()
+    Private Sub Radio_P51_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P51_02_Si.CheckedChanged
+        Sub_Radio_P51_02_Si()
     End Sub
-    Private Sub Quavirix_P51_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P51_02_No.CheckedChanged
-        Sub_Quavirix_P51_02_Si()
+    Private Sub Radio_P51_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P51_02_No.CheckedChanged
+        Sub_Radio_P51_02_Si()
     End Sub
 
     ''' <summary>
     ''' Shows or hides TPanel_P51_02 and TPanel_P51_03 together, following the same Si-first rule.
     ''' </summary>
-    Private Sub Sub_Quavirix_P51_02_Si()
-        If Quavirix_P51_02_Si.Checked Then
+    Private Sub Sub_Radio_P51_02_Si()
+        If Radio_P51_02_Si.Checked Then
             TPanel_P51_02.mostrar_des()
             TPanel_P51_02.Visible = True
 
             TPanel_P51_03.mostrar_des()
             TPanel_P51_03.Visible = True
 
-        ElseIf Quavirix_P51_02_No.Checked Then
+        ElseIf Radio_P51_02_No.Checked Then
             TPanel_P51_02.ocultar_des()
             TPanel_P51_02.Visible = False
             TPanel_P51_03.ocultar_des()
@@ -146,14 +146,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P52_03_Diseño y dimensionado de instalaciones eléctricas (ver P2.52)
-    Private Sub Quavirix_P52_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P52_03_Si.CheckedChanged
-        Sub_Quavirix_P52_03_Si()
+    Private Sub Radio_P52_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P52_03_Si.CheckedChanged
+        Sub_Radio_P52_03_Si()
     End Sub
-    Private Sub Quavirix_P52_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P52_03_No.CheckedChanged
-        Sub_Quavirix_P52_03_Si()
+    Private Sub Radio_P52_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P52_03_No.CheckedChanged
+        Sub_Radio_P52_03_Si()
     End Sub
-    Private Sub Sub_Quavirix_P52_03_Si()
-        If Quavirix_P52_03_Si.Checked Then
+    Private Sub Sub_Radio_P52_03_Si()
+        If Radio_P52_03_Si.Checked Then
             TPanel_P52_01.mostrar_des()
             TPanel_P52_01.Visible = True
 
@@ -161,7 +161,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             ' same answer.
             Poner_Panel(Panel_DB_HS4_53, Panel_DB_HS4_52)
 
-        ElseIf Quavirix_P52_03_No.Checked Then
+        ElseIf Radio_P52_03_No.Checked Then
             TPanel_P52_01.ocultar_des()
             TPanel_P52_01.Visible = False
 
@@ -170,24 +170,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         End If
     End Sub
 
-    Private Sub Quavirix_P53_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P53_01_Si.CheckedChanged
-        Sub_Quavirix_P53_01_Si()
+    Private Sub Radio_P53_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P53_01_Si.CheckedChanged
+        Sub_Radio_P53_01_Si()
     End Sub
-    Private Sub Quavirix_P53_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P53_01_No.CheckedChanged
-        Sub_Quavirix_P53_01_Si()
+    Private Sub Radio_P53_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P53_01_No.CheckedChanged
+        Sub_Radio_P53_01_Si()
     End Sub
 
     ''' <summary>
     ''' Both P53 TPanels follow the answer together.
     ''' </summary>
-    Private Sub Sub_Quavirix_P53_01_Si()
-        If Quavirix_P53_01_Si.Checked Then
+    Private Sub Sub_Radio_P53_01_Si()
+        If Radio_P53_01_Si.Checked Then
             TPanel_P53_01_01.mostrar_des()
             TPanel_P53_01_01.Visible = True
             TPanel_P53_01_02.mostrar_des()
             TPanel_P53_01_02.Visible = True
 
-        ElseIf Quavirix_P53_01_No.Checked Then
+        ElseIf Radio_P53_01_No.Checked Then
             TPanel_P53_01_01.ocultar_des()
             TPanel_P53_01_01.Visible = False
             TPanel_P53_01_02.ocultar_des()
@@ -217,15 +217,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
     
     'P55_01_Definición de líneas mediante esquemas unifilares con los diámetros calculados
-    Private Sub Quavirix_P55_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P55_01_Si.CheckedChanged
-        Sub_Quavirix_P55_01_Si()
+    Private Sub Radio_P55_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P55_01_Si.CheckedChanged
+        Sub_Radio_P55_01_Si()
     End Sub
-    Private Sub Quavirix_P55_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P55_01_No.CheckedChanged
-        Sub_Quavirix_P55_01_Si()
+    Private Sub Radio_P55_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P55_01_No.CheckedChanged
+        Sub_Radio_P55_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P55_01_Si()
-        If Quavirix_P55_01_Si.Checked Then
+    Private Sub Sub_Radio_P55_01_Si()
+        If Radio_P55_01_Si.Checked Then
             TPanel_P55_01.mostrar_des()
             TPanel_P55_01.Visible = True
             ' Each call's second argument is the panel placed by the call before it, chaining 56
@@ -234,7 +234,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             Poner_Panel(Panel_DB_HS4_57, Panel_DB_HS4_56)
             Poner_Panel(Panel_DB_HS4_58, Panel_DB_HS4_57)
 
-        ElseIf Quavirix_P55_01_No.Checked Then
+        ElseIf Radio_P55_01_No.Checked Then
             TPanel_P55_01.ocultar_des()
             TPanel_P55_01.Visible = False
             ' A No answer takes out all three chained panels together, whichever of them were
@@ -247,38 +247,38 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P61_01_En ramales de sección constante.
-    Private Sub Quavirix_P61_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P61_01_Si.CheckedChanged
-        Sub_Quavirix_P61_01_Si()
+    Private Sub Radio_P61_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P61_01_Si.CheckedChanged
+        Sub_Radio_P61_01_Si()
     End Sub
-    Private Sub Quavirix_P61_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P61_01_No.CheckedChanged
-        Sub_Quavirix_P61_01_Si()
+    Private Sub Radio_P61_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P61_01_No.CheckedChanged
+        Sub_Radio_P61_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P61_01_Si()
-        If Quavirix_P61_01_Si.Checked Then
+    Private Sub Sub_Radio_P61_01_Si()
+        If Radio_P61_01_Si.Checked Then
             ' Only the panel list changes here, because no TPanel belongs to this question.
             Poner_Panel(Panel_DB_HS4_62, Panel_DB_HS4_61)
 
-        ElseIf Quavirix_P61_01_No.Checked = True Then
+        ElseIf Radio_P61_01_No.Checked = True Then
             Quitar_Panel(Panel_DB_HS4_62)
             
         End If
     End Sub
 
     'P65_01_Aislamiento térmico en conductos de agua
-    Private Sub Quavirix_P65_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P65_01_Si.CheckedChanged
-        Sub_Quavirix_P65_01_Si()
+    Private Sub Radio_P65_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P65_01_Si.CheckedChanged
+        Sub_Radio_P65_01_Si()
     End Sub
-    Private Sub Quavirix_P65_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P65_01_No.CheckedChanged
-        Sub_Quavirix_P65_01_Si()
+    Private Sub Radio_P65_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P65_01_No.CheckedChanged
+        Sub_Radio_P65_01_Si()
     End Sub
 
     ''' <summary>
     ''' Shows or hides the three P65 TPanels together, using the same Si-first rule as the other
     ''' answers.
     ''' </summary>
-    Private Sub Sub_Quavirix_P65_01_Si()
-        If Quavirix_P65_01_Si.Checked Then
+    Private Sub Sub_Radio_P65_01_Si()
+        If Radio_P65_01_Si.Checked Then
             TPanel_P65_01.mostrar_des()
             TPanel_P65_01.Visible = True
             TPanel_P65_02.mostrar_des()
@@ -287,7 +287,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             TPanel_P65_03.Visible = True
 
 
-        ElseIf Quavirix_P65_01_No.Checked Then
+        ElseIf Radio_P65_01_No.Checked Then
             TPanel_P65_01.ocultar_des()
             TPanel_P65_01.Visible = False
             TPanel_P65_02.ocultar_des()
@@ -300,24 +300,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 
     'P69_01_Aislamiento térmico y acústico en conductos de extracción de aire
-    Private Sub Quavirix_P69_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P69_01_Si.CheckedChanged
-        Sub_Quavirix_P69_01_Si()
+    Private Sub Radio_P69_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P69_01_Si.CheckedChanged
+        Sub_Radio_P69_01_Si()
     End Sub
-    Private Sub Quavirix_P69_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P69_01_No.CheckedChanged
-        Sub_Quavirix_P69_01_Si()
+    Private Sub Radio_P69_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P69_01_No.CheckedChanged
+        Sub_Radio_P69_01_Si()
     End Sub
 
     ''' <summary>
     ''' Both P69 TPanels follow the answer together.
     ''' </summary>
-    Private Sub Sub_Quavirix_P69_01_Si()
-        If Quavirix_P69_01_Si.Checked Then
+    Private Sub Sub_Radio_P69_01_Si()
+        If Radio_P69_01_Si.Checked Then
             TPanel_P69_01.mostrar_des()
             TPanel_P69_01.Visible = True
             TPanel_P69_02.mostrar_des()
             TPanel_P69_02.Visible = True
 
-        ElseIf Quavirix_P69_01_No.Checked Then
+        ElseIf Radio_P69_01_No.Checked Then
             TPanel_P69_01.ocultar_des()
             TPanel_P69_01.Visible = False
             TPanel_P69_02.ocultar_des()
@@ -327,20 +327,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P70_01_Barandillas
-    Private Sub Quavirix_P70_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P70_01_Si.CheckedChanged
-        Sub_Quavirix_P70_01_Si()
+    Private Sub Radio_P70_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P70_01_Si.CheckedChanged
+        Sub_Radio_P70_01_Si()
     End Sub
-    Private Sub Quavirix_P70_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P70_01_No.CheckedChanged
-        Sub_Quavirix_P70_01_Si()
+    Private Sub Radio_P70_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P70_01_No.CheckedChanged
+        Sub_Radio_P70_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P70_01_Si()
-        If Quavirix_P70_01_Si.Checked Then
+    Private Sub Sub_Radio_P70_01_Si()
+        If Radio_P70_01_Si.Checked Then
             ' Panel 71 goes after 70, then 72 after 71, so the second call depends on the first.
             Poner_Panel(Panel_DB_HS4_71, Panel_DB_HS4_70)
             Poner_Panel(Panel_DB_HS4_72, Panel_DB_HS4_71)
 
-        ElseIf Quavirix_P70_01_No.Checked Then
+        ElseIf Radio_P70_01_No.Checked Then
             ' No removes both panels placed on Si.
             Quitar_Panel(Panel_DB_HS4_71)
             Quitar_Panel(Panel_DB_HS4_72)
@@ -367,21 +367,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P73_01. Dimensionado y trazado de las conducciones
-    Private Sub Quavirix_P73_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P73_01_Si.CheckedChanged
-        Sub_Quavirix_P73_01_Si()
+    Private Sub Radio_P73_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P73_01_Si.CheckedChanged
+        Sub_Radio_P73_01_Si()
     End Sub
-    Private Sub Quavirix_P73_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P73_01_No.CheckedChanged
-        Sub_Quavirix_P73_01_Si()
+    Private Sub Radio_P73_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P73_01_No.CheckedChanged
+        Sub_Radio_P73_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P73_01_Si()
-        If Quavirix_P73_01_Si.Checked Then
+    Private Sub Sub_Radio_P73_01_Si()
+        If Radio_P73_01_Si.Checked Then
             ' Panel 74 goes after 73, then 75 after 74.
             Poner_Panel(Panel_DB_HS4_74, Panel_DB_HS4_73)
             Poner_Panel(Panel_DB_HS4_75, Panel_DB_HS4_74)
 
 
-        ElseIf Quavirix_P73_01_No.Checked Then
+        ElseIf Radio_P73_01_No.Checked Then
             Quitar_Panel(Panel_DB_HS4_74)
             Quitar_Panel(Panel_DB_HS4_75)
 
@@ -389,20 +389,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P76_01_Evacuación de las aguas residuales y pluviales
-    Private Sub Quavirix_P76_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P76_01_Si.CheckedChanged
-        Sub_Quavirix_P76_01_Si()
+    Private Sub Radio_P76_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P76_01_Si.CheckedChanged
+        Sub_Radio_P76_01_Si()
     End Sub
-    Private Sub Quavirix_P76_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P76_01_No.CheckedChanged
-        Sub_Quavirix_P76_01_Si()
+    Private Sub Radio_P76_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P76_01_No.CheckedChanged
+        Sub_Radio_P76_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P76_01_Si()
-        If Quavirix_P76_01_Si.Checked Then
+    Private Sub Sub_Radio_P76_01_Si()
+        If Radio_P76_01_Si.Checked Then
             ' The chain is 77 after 76, 78 after 77, then 79 after 78.
             Poner_Panel(Panel_DB_HS4_77, Panel_DB_HS4_76)
             Poner_Panel(Panel_DB_HS4_78, Panel_DB_HS4_77)
             Poner_Panel(Panel_DB_HS4_79, Panel_DB_HS4_78)
-        ElseIf Quavirix_P76_01_No.Checked Then
+        ElseIf Radio_P76_01_No.Checked Then
             Quitar_Panel(Panel_DB_HS4_77)
             Quitar_Panel(Panel_DB_HS4_78)
             Quitar_Panel(Panel_DB_HS4_79)
@@ -410,39 +410,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P80_01_Amianto
-    Private Sub Quavirix_P80_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P80_01_Si.CheckedChanged
-        Sub_Quavirix_P80_01_Si()
+    Private Sub Radio_P80_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P80_01_Si.CheckedChanged
+        Sub_Radio_P80_01_Si()
     End Sub
 
     ''' <summary>
-    ''' This handler is wired to Quavirix_P80_01_No, so it drives the P80 answer despite its name.
+    ''' This handler is wired to Radio_P80_01_No, so it drives the P80 answer despite its name.
     ''' </summary>
-    Private Sub Quavirix_P81_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P80_01_No.CheckedChanged
-        Sub_Quavirix_P80_01_Si()
+    Private Sub Radio_P81_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P80_01_No.CheckedChanged
+        Sub_Radio_P80_01_Si()
     End Sub
 
     ''' <summary>
     ''' A Si answer places panel 81 after 80, and a No answer removes it.
     ''' </summary>
-    Private Sub Sub_Quavirix_P80_01_Si()
-        If Quavirix_P80_01_Si.Checked Then
+    Private Sub Sub_Radio_P80_01_Si()
+        If Radio_P80_01_Si.Checked Then
             Poner_Panel(Panel_DB_HS4_81, Panel_DB_HS4_80)
 
-        ElseIf Quavirix_P80_01_No.Checked Then
+        ElseIf Radio_P80_01_No.Checked Then
             Quitar_Panel(Panel_DB_HS4_81)
         End If
     End Sub
 
     'P82_01_Instalación de tubos y aparatos en cubiertas
-    Private Sub Quavirix_P82_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P82_01_Si.CheckedChanged
-        Sub_Quavirix_P82_01_Si()
+    Private Sub Radio_P82_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P82_01_Si.CheckedChanged
+        Sub_Radio_P82_01_Si()
     End Sub
-    Private Sub Quavirix_P82_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P82_01_No.CheckedChanged
-        Sub_Quavirix_P82_01_Si()
+    Private Sub Radio_P82_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P82_01_No.CheckedChanged
+        Sub_Radio_P82_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P82_01_Si()
-        If Quavirix_P82_01_Si.Checked Then
+    Private Sub Sub_Radio_P82_01_Si()
+        If Radio_P82_01_Si.Checked Then
             TPanel_P82_01.mostrar_des()
             TPanel_P82_01.Visible = True
             TPanel_P82_02.mostrar_des()
@@ -450,7 +450,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             ' On Si, panel 83 is added together with the two P82 TPanels. On No, all three go.
             Poner_Panel(Panel_DB_HS4_83, Panel_DB_HS4_82)
 
-        ElseIf Quavirix_P82_01_No.Checked Then
+        ElseIf Radio_P82_01_No.Checked Then
             TPanel_P82_01.ocultar_des()
             TPanel_P82_01.Visible = False
             TPanel_P82_02.ocultar_des()
@@ -460,24 +460,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P83_02_Evacuación de humos y gases de la combustión
-    Private Sub Quavirix_P83_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P83_02_Si.CheckedChanged
-        Sub_Quavirix_P83_02_Si()
+    Private Sub Radio_P83_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P83_02_Si.CheckedChanged
+        Sub_Radio_P83_02_Si()
     End Sub
-    Private Sub Quavirix_P83_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P83_02_No.CheckedChanged
-        Sub_Quavirix_P83_02_Si()
+    Private Sub Radio_P83_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P83_02_No.CheckedChanged
+        Sub_Radio_P83_02_Si()
     End Sub
 
     ''' <summary>
     ''' Both P83 TPanels follow the answer together.
     ''' </summary>
-    Private Sub Sub_Quavirix_P83_02_Si()
-        If Quavirix_P83_02_Si.Checked Then
+    Private Sub Sub_Radio_P83_02_Si()
+        If Radio_P83_02_Si.Checked Then
             TPanel_P83_02_01.mostrar_des()
             TPanel_P83_02_01.Visible = True
             TPanel_P83_02_02.mostrar_des()
             TPanel_P83_02_02.Visible = True
 
-        ElseIf Quavirix_P83_02_No.Checked Then
+        ElseIf Radio_P83_02_No.Checked Then
             TPanel_P83_02_01.ocultar_des()
             TPanel_P83_02_01.Visible = False
             TPanel_P83_02_02.ocultar_des()
@@ -487,24 +487,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P85_01_Punto limpio
-    Private Sub Quavirix_P85_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P85_01_Si.CheckedChanged
-        Sub_Quavirix_P85_01_Si()
+    Private Sub Radio_P85_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P85_01_Si.CheckedChanged
+        Sub_Radio_P85_01_Si()
     End Sub
-    Private Sub Quavirix_P85_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P85_01_No.CheckedChanged
-        Sub_Quavirix_P85_01_Si()
+    Private Sub Radio_P85_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P85_01_No.CheckedChanged
+        Sub_Radio_P85_01_Si()
     End Sub
 
     ''' <summary>
     ''' Both P85 TPanels follow the answer together.
     ''' </summary>
-    Private Sub Sub_Quavirix_P85_01_Si()
-        If Quavirix_P85_01_Si.Checked Then
+    Private Sub Sub_Radio_P85_01_Si()
+        If Radio_P85_01_Si.Checked Then
             TPanel_P85_01.mostrar_des()
             TPanel_P85_01.Visible = True
             TPanel_P85_02.mostrar_des()
             TPanel_P85_02.Visible = True
 
-        ElseIf Quavirix_P85_01_No.Checked Then
+        ElseIf Radio_P85_01_No.Checked Then
             TPanel_P85_01.ocultar_des()
             TPanel_P85_01.Visible = False
             TPanel_P85_02.ocultar_des()
@@ -513,15 +513,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     End Sub
 
     'P86_01_Accesibilidad
-    Private Sub Quavirix_P86_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P86_01_Si.CheckedChanged
-        Sub_Quavirix_P86_01_Si()
+    Private Sub Radio_P86_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P86_01_Si.CheckedChanged
+        Sub_Radio_P86_01_Si()
     End Sub
-    Private Sub Quavirix_P86_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P86_01_No.CheckedChanged
-        Sub_Quavirix_P86_01_Si()
+    Private Sub Radio_P86_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P86_01_No.CheckedChanged
+        Sub_Radio_P86_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P86_01_Si()
-        If Quavirix_P86_01_Si.Checked Then
+    Private Sub Sub_Radio_P86_01_Si()
+        If Radio_P86_01_Si.Checked Then
             TPanel_P86_01.mostrar_des()
             TPanel_P86_01.Visible = True
             TPanel_P86_02.mostrar_des()
@@ -529,7 +529,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             ' Panel 87 follows the P86 answer together with its two TPanels.
             Poner_Panel(Panel_DB_HS4_87, Panel_DB_HS4_86)
 
-        ElseIf Quavirix_P86_01_No.Checked Then
+        ElseIf Radio_P86_01_No.Checked Then
             TPanel_P86_01.ocultar_des()
             TPanel_P86_01.Visible = False
             TPanel_P86_02.ocultar_des()

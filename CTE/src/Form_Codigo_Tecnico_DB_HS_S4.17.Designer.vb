@@ -4,8 +4,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb223 As controles.Groupb
     Friend WithEvents Groupb225 As controles.Groupb
     Friend WithEvents Groupb226 As controles.Groupb
-    Friend WithEvents Quavirix_P48_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P48_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P48_03_No As controles.control_radio_flat
     Friend WithEvents Label146 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P48_03 As controles.Control_informacion
     Friend WithEvents Control_informacion_P48_01 As controles.Control_informacion
@@ -17,61 +17,61 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label147 As System.Windows.Forms.Label
     Friend WithEvents Label151 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P49_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P49_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P49_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P49_01_No As controles.control_radio_flat
     Friend WithEvents Groupb229 As controles.Groupb
     Friend WithEvents Control_advertencia_P49_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P49_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P49_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P49_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P49_02_No As controles.control_radio_flat
     Friend WithEvents Label148 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_50 As System.Windows.Forms.Panel
     Friend WithEvents Groupb230 As controles.Groupb
     Friend WithEvents Groupb231 As controles.Groupb
     Friend WithEvents Groupb232 As controles.Groupb
     Friend WithEvents Control_advertencia_P50_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P50_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P50_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P50_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P50_01_No As controles.control_radio_flat
     Friend WithEvents Label150 As System.Windows.Forms.Label
     Friend WithEvents Groupb233 As controles.Groupb
-    Friend WithEvents Quavirix_P50_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P50_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P50_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P50_02_No As controles.control_radio_flat
     Friend WithEvents Label152 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P50_01 As controles.TransPanel
     Friend WithEvents Groupb234 As controles.Groupb
     Friend WithEvents Label153 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P50_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P50_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P50_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P50_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P50_02 As controles.control_advertencia
     Friend WithEvents Label155 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_51 As System.Windows.Forms.Panel
     Friend WithEvents Groupb237 As controles.Groupb
     Friend WithEvents Groupb238 As controles.Groupb
     Friend WithEvents Groupb242 As controles.Groupb
-    Friend WithEvents Quavirix_P51_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P51_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P51_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P51_01_No As controles.control_radio_flat
     Friend WithEvents Label160 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P51_01 As controles.TransPanel
     Friend WithEvents Groupb243 As controles.Groupb
     Friend WithEvents Label161 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P51_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P51_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P51_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P51_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P51_01 As controles.control_advertencia
     Friend WithEvents Label162 As System.Windows.Forms.Label
     Friend WithEvents Groupb239 As controles.Groupb
-    Friend WithEvents Quavirix_P51_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P51_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P51_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P51_02_No As controles.control_radio_flat
     Friend WithEvents Label157 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P51_02 As controles.TransPanel
     Friend WithEvents Groupb240 As controles.Groupb
     Friend WithEvents Label158 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P51_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P51_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P51_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P51_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P51_02 As controles.control_advertencia
     Friend WithEvents TPanel_P51_03 As controles.TransPanel
     Friend WithEvents Groupb241 As controles.Groupb
     Friend WithEvents Label159 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P51_02_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P51_02_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P51_02_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P51_02_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P51_03 As controles.control_advertencia
     Friend WithEvents Ctrl_imagen_P47_01 As controles.Ctrl_imagen
     Friend WithEvents Lbl_axuda_P29_01 As System.Windows.Forms.Label

@@ -2,24 +2,24 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Lbl_Axuda_P49_01 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P36_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P36_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P36_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P36_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P36_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P36_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P36_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P35_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P36_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P36_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P35_01_No_01_No As controles.control_radio_flat
     Friend WithEvents Ckb_P43_04 As System.Windows.Forms.CheckBox
     Friend WithEvents Groupb236 As controles.Groupb
     Friend WithEvents Label154 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P48_04 As controles.Control_informacion
     Friend WithEvents Control_utilidades2 As controles.Control_utilidades
-    Friend WithEvents Quavirix_P48_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P48_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P48_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P48_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P48_04 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS4_52 As System.Windows.Forms.Panel
     Friend WithEvents Groupb224 As controles.Groupb
@@ -35,15 +35,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb247 As controles.Groupb
     Friend WithEvents Label165 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P52_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P52_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P52_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P52_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P52_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P52_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P52_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_53 As System.Windows.Forms.Panel
     Friend WithEvents Groupb248 As controles.Groupb
     Friend WithEvents Groupb249 As controles.Groupb
@@ -61,18 +61,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb255 As controles.Groupb
     Friend WithEvents Label172 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P53_03_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P53_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P53_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P53_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P53_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P53_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P53_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P53_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P53_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P53_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_02_No As controles.control_radio_flat
 End Class

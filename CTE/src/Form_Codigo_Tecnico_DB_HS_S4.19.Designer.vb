@@ -2,8 +2,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
     Friend WithEvents TPanel_P53_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P53_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P53_04 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P53_01 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P53_03 As controles.control_advertencia
@@ -13,10 +13,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb257 As controles.Groupb
     Friend WithEvents Control_advertencia_P53_02 As controles.control_advertencia
     Friend WithEvents Label173 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P53_01_Si_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_Si_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P53_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P53_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Label174 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_54 As System.Windows.Forms.Panel
     Friend WithEvents Groupb258 As controles.Groupb
@@ -27,18 +27,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Ckb_P54_01 As System.Windows.Forms.CheckBox
     Friend WithEvents Label175 As System.Windows.Forms.Label
     Friend WithEvents Groupb264 As controles.Groupb
-    Friend WithEvents Quavirix_P54_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P54_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P54_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P54_01_No As controles.control_radio_flat
     Friend WithEvents Label179 As System.Windows.Forms.Label
     Friend WithEvents Groupb265 As controles.Groupb
-    Friend WithEvents Quavirix_P54_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P54_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P54_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P54_02_No As controles.control_radio_flat
     Friend WithEvents Label180 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P54_02 As controles.TransPanel
     Friend WithEvents Groupb266 As controles.Groupb
     Friend WithEvents Label181 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P54_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P54_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P54_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P54_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P54_02 As controles.control_advertencia
     Friend WithEvents Label184 As System.Windows.Forms.Label
     Friend WithEvents Label176 As System.Windows.Forms.Label
@@ -50,14 +50,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb261 As controles.Groupb
     Friend WithEvents Groupb262 As controles.Groupb
     Friend WithEvents Groupb268 As controles.Groupb
-    Friend WithEvents Quavirix_P55_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P55_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P55_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P55_01_No As controles.control_radio_flat
     Friend WithEvents Label191 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P55_01 As controles.TransPanel
     Friend WithEvents Groupb269 As controles.Groupb
     Friend WithEvents Label192 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P55_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P55_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P55_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P55_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P55_01 As controles.control_advertencia
     Friend WithEvents Label193 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_56 As System.Windows.Forms.Panel
@@ -66,13 +66,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P56_03 As controles.TransPanel
     Friend WithEvents Groupb272 As controles.Groupb
     Friend WithEvents Label187 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P56_03_01 As controles.TransPanel
     Friend WithEvents Groupb273 As controles.Groupb
     Friend WithEvents Label188 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P56_02 As controles.control_advertencia
     Friend WithEvents TPanel_P56_02 As controles.TransPanel
     Friend WithEvents Groupb274 As controles.Groupb

@@ -1,12 +1,12 @@
 Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P85_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P85_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P85_01 As controles.control_advertencia
     Friend WithEvents Groupb445 As controles.Groupb
-    Friend WithEvents Quavirix_P85_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P85_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_No As controles.control_radio_flat
     Friend WithEvents Label346 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_86 As System.Windows.Forms.Panel
     Friend WithEvents Label349 As System.Windows.Forms.Label
@@ -18,27 +18,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb451 As controles.Groupb
     Friend WithEvents Control_advertencia_P86_03 As controles.control_advertencia
     Friend WithEvents Label350 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P86_01_Si_02_C_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_Si_02_C_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_Si_02_C As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_Si_02_A As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_Si_02_B As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_02_C_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_02_C_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_02_C As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_02_A As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_02_B As controles.control_radio_flat
     Friend WithEvents TPanel_P86_02_01 As controles.TransPanel
     Friend WithEvents Groupb452 As controles.Groupb
     Friend WithEvents Control_advertencia_P86_02 As controles.control_advertencia
     Friend WithEvents Label351 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P86_01_Si_02_B_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_Si_02_B_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_02_B_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_02_B_01_No As controles.control_radio_flat
     Friend WithEvents Label352 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P86_01 As controles.TransPanel
     Friend WithEvents Groupb453 As controles.Groupb
     Friend WithEvents Label353 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P86_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P86_01 As controles.control_advertencia
     Friend WithEvents Groupb454 As controles.Groupb
-    Friend WithEvents Quavirix_P86_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P86_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P86_01_No As controles.control_radio_flat
     Friend WithEvents Label354 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_87 As System.Windows.Forms.Panel
     Friend WithEvents Label355 As System.Windows.Forms.Label
@@ -47,32 +47,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P87_02 As controles.TransPanel
     Friend WithEvents Groupb458 As controles.Groupb
     Friend WithEvents Label357 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P87_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P87_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P87_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P87_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P87_02_01 As controles.TransPanel
     Friend WithEvents Groupb459 As controles.Groupb
     Friend WithEvents Control_advertencia_P87_02 As controles.control_advertencia
     Friend WithEvents Label358 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P87_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P87_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P87_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P87_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P87_01 As controles.TransPanel
     Friend WithEvents Groupb460 As controles.Groupb
     Friend WithEvents Label359 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P87_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P87_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P87_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P87_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P87_01_01 As controles.TransPanel
     Friend WithEvents Groupb461 As controles.Groupb
     Friend WithEvents Control_advertencia_P87_01 As controles.control_advertencia
     Friend WithEvents Label360 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P87_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P87_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P87_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P87_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_88 As System.Windows.Forms.Panel
     Friend WithEvents Label356 As System.Windows.Forms.Label
     Friend WithEvents Groupb457 As controles.Groupb
     Friend WithEvents Groupb464 As controles.Groupb
     Friend WithEvents Groupb465 As controles.Groupb
-    Friend WithEvents Quavirix_P88_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P88_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P88_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P88_02_No As controles.control_radio_flat
     Friend WithEvents Label362 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P88_02 As controles.control_advertencia
 End Class

@@ -2,35 +2,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Label189 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P56_01 As controles.TransPanel
     Friend WithEvents Groupb275 As controles.Groupb
     Friend WithEvents Label190 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P56_02_01 As controles.TransPanel
     Friend WithEvents Groupb276 As controles.Groupb
     Friend WithEvents Label194 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P56_01_01 As controles.TransPanel
     Friend WithEvents Groupb277 As controles.Groupb
     Friend WithEvents Label195 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P56_01 As controles.control_advertencia
     Friend WithEvents Label196 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P56_04 As controles.TransPanel
     Friend WithEvents Groupb270 As controles.Groupb
     Friend WithEvents Label185 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_04_No As controles.control_radio_flat
     Friend WithEvents TPanel_P56_04_01 As controles.TransPanel
     Friend WithEvents Groupb271 As controles.Groupb
     Friend WithEvents Label186 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P56_04_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P56_04_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P56_04_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P56_04_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P56_03 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS4_57 As System.Windows.Forms.Panel
     Friend WithEvents Groupb278 As controles.Groupb
@@ -51,28 +51,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label204 As System.Windows.Forms.Label
     Friend WithEvents Label205 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P57_04 As controles.TransPanel
-    Friend WithEvents Quavirix_P57_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_04_No As controles.control_radio_flat
     Friend WithEvents TPanel_P57_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P57_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P57_03_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P57_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P57_03 As controles.control_advertencia
     Friend WithEvents TPanel_P57_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P57_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P57_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P57_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P57_02_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P57_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P57_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P57_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P57_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P57_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P57_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P57_01 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS4_58 As System.Windows.Forms.Panel
     Friend WithEvents Groupb281 As controles.Groupb

@@ -15,28 +15,28 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label211 As System.Windows.Forms.Label
     Friend WithEvents Label212 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P58_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P58_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P58_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P58_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P58_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P58_04 As controles.TransPanel
-    Friend WithEvents Quavirix_P58_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P58_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P58_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P58_04_No As controles.control_radio_flat
     Friend WithEvents TPanel_P58_04_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P58_04_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P58_04_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P58_04_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P58_04_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P58_03 As controles.control_advertencia
     Friend WithEvents TPanel_P58_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P58_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P58_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P58_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P58_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P58_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P58_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P58_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P58_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P58_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P58_03_01 As controles.TransPanel
     Friend WithEvents Control_advertencia_P58_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P58_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P58_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P58_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P58_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P58_02_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P58_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P58_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P58_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P58_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P58_01 As controles.control_advertencia
     Friend WithEvents Panel_DB_HS4_59 As System.Windows.Forms.Panel
     Friend WithEvents Groupb296 As controles.Groupb
@@ -52,29 +52,29 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb300 As controles.Groupb
     Friend WithEvents Control_advertencia_P59_03 As controles.control_advertencia
     Friend WithEvents Label216 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P59_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P59_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P59_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P59_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P59_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P59_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P59_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P59_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P59_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_60 As System.Windows.Forms.Panel
     Friend WithEvents Groupb301 As controles.Groupb
     Friend WithEvents Groupb302 As controles.Groupb
     Friend WithEvents Groupb303 As controles.Groupb
     Friend WithEvents Control_advertencia_P60_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P60_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P60_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P60_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P60_01_No As controles.control_radio_flat
     Friend WithEvents Label217 As System.Windows.Forms.Label
     Friend WithEvents Groupb304 As controles.Groupb
-    Friend WithEvents Quavirix_P60_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P60_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P60_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P60_02_No As controles.control_radio_flat
     Friend WithEvents Label218 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P60_01 As controles.TransPanel
     Friend WithEvents Groupb305 As controles.Groupb
     Friend WithEvents Label219 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P60_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P60_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P60_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P60_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P60_02 As controles.control_advertencia
     Friend WithEvents Label220 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_61 As System.Windows.Forms.Panel

@@ -7,37 +7,37 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb309 As Groupb
     Friend WithEvents Label222 As System.Windows.Forms.Label
     Friend WithEvents Label224 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P61_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P61_01_No As control_radio_flat
+    Friend WithEvents Radio_P61_01_Si As control_radio_flat
+    Friend WithEvents Radio_P61_01_No As control_radio_flat
     Friend WithEvents Panel_DB_HS4_62 As System.Windows.Forms.Panel
     Friend WithEvents Groupb308 As Groupb
     Friend WithEvents Groupb310 As Groupb
     Friend WithEvents TPanel_P62_01 As TransPanel
     Friend WithEvents Groupb311 As Groupb
     Friend WithEvents Label221 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P62_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P62_01_No As control_radio_flat
+    Friend WithEvents Radio_P62_01_Si As control_radio_flat
+    Friend WithEvents Radio_P62_01_No As control_radio_flat
     Friend WithEvents TPanel_P62_03 As TransPanel
     Friend WithEvents Groupb314 As Groupb
     Friend WithEvents Label226 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P62_03_Si As control_radio_flat
-    Friend WithEvents Quavirix_P62_03_No As control_radio_flat
+    Friend WithEvents Radio_P62_03_Si As control_radio_flat
+    Friend WithEvents Radio_P62_03_No As control_radio_flat
     Friend WithEvents TPanel_P62_02 As TransPanel
     Friend WithEvents Groupb315 As Groupb
     Friend WithEvents Label227 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P62_02_Si As control_radio_flat
-    Friend WithEvents Quavirix_P62_02_No As control_radio_flat
+    Friend WithEvents Radio_P62_02_Si As control_radio_flat
+    Friend WithEvents Radio_P62_02_No As control_radio_flat
     Friend WithEvents TPanel_P62_03_01 As TransPanel
     Friend WithEvents Groupb316 As Groupb
     Friend WithEvents Control_advertencia_P62_03 As control_advertencia
     Friend WithEvents Label228 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P62_03_Si_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P62_03_Si_01_No As control_radio_flat
+    Friend WithEvents Radio_P62_03_Si_01_Si As control_radio_flat
+    Friend WithEvents Radio_P62_03_Si_01_No As control_radio_flat
     Friend WithEvents TPanel_P62_02_01 As TransPanel
     Friend WithEvents Groupb317 As Groupb
     Friend WithEvents Label229 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P62_02_Si_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P62_02_Si_01_No As control_radio_flat
+    Friend WithEvents Radio_P62_02_Si_01_Si As control_radio_flat
+    Friend WithEvents Radio_P62_02_Si_01_No As control_radio_flat
     Friend WithEvents Control_advertencia_P62_02 As control_advertencia
     Friend WithEvents Label230 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P62_01 As control_advertencia
@@ -46,29 +46,29 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb313 As Groupb
     Friend WithEvents Groupb318 As Groupb
     Friend WithEvents Control_advertencia_P63_01 As control_advertencia
-    Friend WithEvents Quavirix_P63_02_Si As control_radio_flat
-    Friend WithEvents Quavirix_P63_02_No As control_radio_flat
+    Friend WithEvents Radio_P63_02_Si As control_radio_flat
+    Friend WithEvents Radio_P63_02_No As control_radio_flat
     Friend WithEvents Label223 As System.Windows.Forms.Label
     Friend WithEvents Groupb319 As Groupb
-    Friend WithEvents Quavirix_P63_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P63_01_No As control_radio_flat
+    Friend WithEvents Radio_P63_01_Si As control_radio_flat
+    Friend WithEvents Radio_P63_01_No As control_radio_flat
     Friend WithEvents Label225 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P63_01 As TransPanel
     Friend WithEvents Groupb320 As Groupb
     Friend WithEvents Label231 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P63_01_Si_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P63_01_Si_01_No As control_radio_flat
+    Friend WithEvents Radio_P63_01_Si_01_Si As control_radio_flat
+    Friend WithEvents Radio_P63_01_Si_01_No As control_radio_flat
     Friend WithEvents Control_advertencia_P63_04 As control_advertencia
     Friend WithEvents Label232 As System.Windows.Forms.Label
     Friend WithEvents Groupb321 As Groupb
     Friend WithEvents Control_advertencia_P63_02 As control_advertencia
-    Friend WithEvents Quavirix_P63_03_Si As control_radio_flat
-    Friend WithEvents Quavirix_P63_03_No As control_radio_flat
+    Friend WithEvents Radio_P63_03_Si As control_radio_flat
+    Friend WithEvents Radio_P63_03_No As control_radio_flat
     Friend WithEvents Label233 As System.Windows.Forms.Label
     Friend WithEvents Groupb322 As Groupb
     Friend WithEvents Control_advertencia_P63_03 As control_advertencia
-    Friend WithEvents Quavirix_P63_04_Si As control_radio_flat
-    Friend WithEvents Quavirix_P63_04_No As control_radio_flat
+    Friend WithEvents Radio_P63_04_Si As control_radio_flat
+    Friend WithEvents Radio_P63_04_No As control_radio_flat
     Friend WithEvents Label234 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_64 As System.Windows.Forms.Panel
     Friend WithEvents Label236 As System.Windows.Forms.Label
@@ -79,6 +79,6 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label239 As System.Windows.Forms.Label
     Friend WithEvents Label240 As System.Windows.Forms.Label
     Friend WithEvents Label241 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P64_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P64_01_No As control_radio_flat
+    Friend WithEvents Radio_P64_01_Si As control_radio_flat
+    Friend WithEvents Radio_P64_01_No As control_radio_flat
 End Class

@@ -5,14 +5,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label288 As System.Windows.Forms.Label
     Friend WithEvents Groupb358 As controles.Groupb
     Friend WithEvents Label271 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P69_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P69_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P69_01 As controles.control_advertencia
     Friend WithEvents TPanel_P69_01 As controles.TransPanel
     Friend WithEvents Groupb357 As controles.Groupb
     Friend WithEvents Label270 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P69_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P69_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P69_02 As controles.control_advertencia
     Friend WithEvents TPanel_P69_02 As controles.TransPanel
     Friend WithEvents Panel_DB_HS4_71 As System.Windows.Forms.Panel
@@ -26,36 +26,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb361 As controles.Groupb
     Friend WithEvents Label273 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P71_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P71_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P71_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P71_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P71_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P71_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P71_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P71_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P71_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P71_01 As controles.control_advertencia
     Friend WithEvents TPanel_P72_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P72_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P72_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P72_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P72_01 As controles.control_advertencia
     Friend WithEvents TPanel_P72_04 As controles.TransPanel
     Friend WithEvents Control_advertencia_P72_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P72_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_04_No As controles.control_radio_flat
     Friend WithEvents TPanel_P72_03 As controles.TransPanel
     Friend WithEvents Control_advertencia_P72_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P72_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_03_No As controles.control_radio_flat
     Friend WithEvents TPanel_P72_02 As controles.TransPanel
     Friend WithEvents Control_advertencia_P72_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P72_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P72_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P72_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P72_02_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_73 As System.Windows.Forms.Panel
     Friend WithEvents Label276 As System.Windows.Forms.Label
     Friend WithEvents Groupb364 As controles.Groupb

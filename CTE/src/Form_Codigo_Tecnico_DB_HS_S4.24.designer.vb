@@ -10,33 +10,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label299 As System.Windows.Forms.Label
     Friend WithEvents Groupb389 As controles.Groupb
     Friend WithEvents Label300 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P73_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P73_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P73_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P73_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P74_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P74_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P74_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P74_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P74_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P74_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P74_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P74_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P74_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P74_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P75_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P75_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P75_04_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P75_04_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P75_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P75_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P75_04_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P75_04_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P75_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P75_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P75_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P75_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P75_03_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P75_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P75_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P75_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P75_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P75_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P75_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P75_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P75_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P75_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P75_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P74_04 As controles.TransPanel
     Friend WithEvents TPanel_P74_03 As controles.TransPanel
     Friend WithEvents TPanel_P74_02 As controles.TransPanel
@@ -51,8 +51,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb390 As controles.Groupb
     Friend WithEvents Groupb391 As controles.Groupb
     Friend WithEvents Groupb392 As controles.Groupb
-    Friend WithEvents Quavirix_P76_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P76_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P76_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P76_01_No As controles.control_radio_flat
     Friend WithEvents Label302 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_77 As System.Windows.Forms.Panel
     Friend WithEvents Label303 As System.Windows.Forms.Label
@@ -61,19 +61,19 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P77_04 As controles.TransPanel
     Friend WithEvents Groupb395 As controles.Groupb
     Friend WithEvents Control_advertencia_P77_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P77_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P77_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P77_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P77_04_No As controles.control_radio_flat
     Friend WithEvents Label304 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P77_03 As controles.TransPanel
     Friend WithEvents Groupb396 As controles.Groupb
     Friend WithEvents Control_advertencia_P77_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P77_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P77_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P77_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P77_03_No As controles.control_radio_flat
     Friend WithEvents Label305 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P77_02 As controles.TransPanel
     Friend WithEvents Groupb397 As controles.Groupb
     Friend WithEvents Control_advertencia_P77_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P77_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P77_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P77_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P77_02_No As controles.control_radio_flat
     Friend WithEvents Label306 As System.Windows.Forms.Label
 End Class

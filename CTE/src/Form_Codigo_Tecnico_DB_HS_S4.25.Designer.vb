@@ -3,8 +3,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
 
     Friend WithEvents TPanel_P77_01 As controles.TransPanel
     Friend WithEvents Groupb398 As controles.Groupb
-    Friend WithEvents Quavirix_P77_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P77_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P77_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P77_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P77_01 As controles.control_advertencia
     Friend WithEvents Label307 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_78 As System.Windows.Forms.Panel
@@ -14,25 +14,25 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P78_03 As controles.TransPanel
     Friend WithEvents Groupb402 As controles.Groupb
     Friend WithEvents Control_advertencia_P78_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P78_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P78_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P78_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P78_03_No As controles.control_radio_flat
     Friend WithEvents Label310 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P78_02 As controles.TransPanel
     Friend WithEvents Groupb403 As controles.Groupb
     Friend WithEvents Control_advertencia_P78_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P78_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P78_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P78_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P78_02_No As controles.control_radio_flat
     Friend WithEvents Label311 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P78_01 As controles.TransPanel
     Friend WithEvents Groupb404 As controles.Groupb
-    Friend WithEvents Quavirix_P78_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P78_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P78_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P78_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P78_01 As controles.control_advertencia
     Friend WithEvents Label312 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P78_04 As controles.TransPanel
     Friend WithEvents Groupb401 As controles.Groupb
-    Friend WithEvents Quavirix_P78_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P78_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P78_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P78_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P78_04 As controles.control_advertencia
     Friend WithEvents Label309 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_79 As System.Windows.Forms.Panel
@@ -42,18 +42,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P79_01 As controles.TransPanel
     Friend WithEvents Groupb407 As controles.Groupb
     Friend WithEvents Label314 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P79_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P79_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P79_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P79_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P79_01_01 As controles.TransPanel
     Friend WithEvents Groupb408 As controles.Groupb
     Friend WithEvents Label315 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P79_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P79_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P79_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P79_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P79_02 As controles.TransPanel
     Friend WithEvents Groupb409 As controles.Groupb
     Friend WithEvents Label316 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P79_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P79_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P79_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P79_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P79_02_01 As controles.TransPanel
     Friend WithEvents Groupb411 As controles.Groupb
     Friend WithEvents Ckb_P79_02 As System.Windows.Forms.CheckBox

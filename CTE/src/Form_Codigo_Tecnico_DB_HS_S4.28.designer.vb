@@ -38,31 +38,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label10.Size = New System.Drawing.Size(16, 16)
         Me.Label10.TabIndex = 100
         Me.Label10.Text = "a)"
-        Me.Quavirix_P04_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_Si.Checked = True
-        Me.Quavirix_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_Si.Location = New System.Drawing.Point(16, 234)
-        Me.Quavirix_P04_01_Si.Name = "Quavirix_P04_01_Si"
-        Me.Quavirix_P04_01_Si.Size = New System.Drawing.Size(314, 19)
-        Me.Quavirix_P04_01_Si.TabIndex = 0
-        Me.Quavirix_P04_01_Si.TabStop = True
-        Me.Quavirix_P04_01_Si.Tag = "1"
-        Me.Quavirix_P04_01_Si.Text = "Si"
-        Me.Quavirix_P04_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_No.Location = New System.Drawing.Point(16, 250)
-        Me.Quavirix_P04_01_No.Name = "Quavirix_P04_01_No"
-        Me.Quavirix_P04_01_No.sAdvertencia = "Control_advertencia_P04_01"
-        Me.Quavirix_P04_01_No.Size = New System.Drawing.Size(314, 19)
-        Me.Quavirix_P04_01_No.TabIndex = 1
-        Me.Quavirix_P04_01_No.Tag = "2"
-        Me.Quavirix_P04_01_No.Text = "No"
+        Me.Radio_P04_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_Si.Checked = True
+        Me.Radio_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_Si.Location = New System.Drawing.Point(16, 234)
+        Me.Radio_P04_01_Si.Name = "Radio_P04_01_Si"
+        Me.Radio_P04_01_Si.Size = New System.Drawing.Size(314, 19)
+        Me.Radio_P04_01_Si.TabIndex = 0
+        Me.Radio_P04_01_Si.TabStop = True
+        Me.Radio_P04_01_Si.Tag = "1"
+        Me.Radio_P04_01_Si.Text = "Si"
+        Me.Radio_P04_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_No.Location = New System.Drawing.Point(16, 250)
+        Me.Radio_P04_01_No.Name = "Radio_P04_01_No"
+        Me.Radio_P04_01_No.sAdvertencia = "Control_advertencia_P04_01"
+        Me.Radio_P04_01_No.Size = New System.Drawing.Size(314, 19)
+        Me.Radio_P04_01_No.TabIndex = 1
+        Me.Radio_P04_01_No.Tag = "2"
+        Me.Radio_P04_01_No.Text = "No"
         Me.Control_advertencia_P04_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P04_01.BackColor = System.Drawing.Color.White
         Me.Control_advertencia_P04_01.CorDeFondo = System.Drawing.Color.White
@@ -124,8 +124,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb6.Text = "Calidad del agua (artículo 2.1.1)"
         Me.Groupb9.BackColor = System.Drawing.Color.White
         Me.Groupb9.BorderColor = System.Drawing.Color.Black
-        Me.Groupb9.Controls.Add(Me.Quavirix_P05_01_Si)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P05_01_No)
+        Me.Groupb9.Controls.Add(Me.Radio_P05_01_Si)
+        Me.Groupb9.Controls.Add(Me.Radio_P05_01_No)
         Me.Groupb9.Controls.Add(Me.Lbl_P05_01)
         Me.Groupb9.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb9.Location = New System.Drawing.Point(4, 20)
@@ -134,30 +134,30 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb9.TabIndex = 166
         Me.Groupb9.TabStop = False
         Me.Groupb9.Text = Nothing
-        Me.Quavirix_P05_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si.Checked = True
-        Me.Quavirix_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P05_01_Si.Name = "Quavirix_P05_01_Si"
-        Me.Quavirix_P05_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_01_Si.TabIndex = 0
-        Me.Quavirix_P05_01_Si.TabStop = True
-        Me.Quavirix_P05_01_Si.Tag = "1"
-        Me.Quavirix_P05_01_Si.Text = "Si"
-        Me.Quavirix_P05_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P05_01_No.Name = "Quavirix_P05_01_No"
-        Me.Quavirix_P05_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_01_No.TabIndex = 1
-        Me.Quavirix_P05_01_No.Tag = "2"
-        Me.Quavirix_P05_01_No.Text = "No"
+        Me.Radio_P05_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si.Checked = True
+        Me.Radio_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P05_01_Si.Name = "Radio_P05_01_Si"
+        Me.Radio_P05_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_01_Si.TabIndex = 0
+        Me.Radio_P05_01_Si.TabStop = True
+        Me.Radio_P05_01_Si.Tag = "1"
+        Me.Radio_P05_01_Si.Text = "Si"
+        Me.Radio_P05_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P05_01_No.Name = "Radio_P05_01_No"
+        Me.Radio_P05_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_01_No.TabIndex = 1
+        Me.Radio_P05_01_No.Tag = "2"
+        Me.Radio_P05_01_No.Text = "No"
         Me.Lbl_P05_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Lbl_P05_01.Location = New System.Drawing.Point(8, 12)
         Me.Lbl_P05_01.Name = "Lbl_P05_01"
@@ -167,8 +167,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "e protección o sistemas de tratamiento de agua? (apartado 2.1.1.4 HS4)"
         Me.Groupb8.BackColor = System.Drawing.Color.White
         Me.Groupb8.BorderColor = System.Drawing.Color.Black
-        Me.Groupb8.Controls.Add(Me.Quavirix_P05_02_Si)
-        Me.Groupb8.Controls.Add(Me.Quavirix_P05_02_No)
+        Me.Groupb8.Controls.Add(Me.Radio_P05_02_Si)
+        Me.Groupb8.Controls.Add(Me.Radio_P05_02_No)
         Me.Groupb8.Controls.Add(Me.Control_advertencia_P05_01)
         Me.Groupb8.Controls.Add(Me.Lbl_P05_02)
         Me.Groupb8.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -178,31 +178,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb8.TabIndex = 166
         Me.Groupb8.TabStop = False
         Me.Groupb8.Text = Nothing
-        Me.Quavirix_P05_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_Si.Checked = True
-        Me.Quavirix_P05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_Si.Location = New System.Drawing.Point(18, 46)
-        Me.Quavirix_P05_02_Si.Name = "Quavirix_P05_02_Si"
-        Me.Quavirix_P05_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_Si.TabIndex = 178
-        Me.Quavirix_P05_02_Si.TabStop = True
-        Me.Quavirix_P05_02_Si.Tag = "1"
-        Me.Quavirix_P05_02_Si.Text = "Si"
-        Me.Quavirix_P05_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_02_No.Location = New System.Drawing.Point(18, 62)
-        Me.Quavirix_P05_02_No.Name = "Quavirix_P05_02_No"
-        Me.Quavirix_P05_02_No.sAdvertencia = "Control_advertencia_P05_01"
-        Me.Quavirix_P05_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P05_02_No.TabIndex = 179
-        Me.Quavirix_P05_02_No.Tag = "2"
-        Me.Quavirix_P05_02_No.Text = "No"
+        Me.Radio_P05_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_Si.Checked = True
+        Me.Radio_P05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_Si.Location = New System.Drawing.Point(18, 46)
+        Me.Radio_P05_02_Si.Name = "Radio_P05_02_Si"
+        Me.Radio_P05_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_Si.TabIndex = 178
+        Me.Radio_P05_02_Si.TabStop = True
+        Me.Radio_P05_02_Si.Tag = "1"
+        Me.Radio_P05_02_Si.Text = "Si"
+        Me.Radio_P05_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_02_No.Location = New System.Drawing.Point(18, 62)
+        Me.Radio_P05_02_No.Name = "Radio_P05_02_No"
+        Me.Radio_P05_02_No.sAdvertencia = "Control_advertencia_P05_01"
+        Me.Radio_P05_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P05_02_No.TabIndex = 179
+        Me.Radio_P05_02_No.Tag = "2"
+        Me.Radio_P05_02_No.Text = "No"
         Me.Control_advertencia_P05_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P05_01.BackColor = System.Drawing.Color.White
         Me.Control_advertencia_P05_01.CorDeFondo = System.Drawing.Color.White
@@ -274,8 +274,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb11.Controls.Add(Me.Label22)
         Me.Groupb11.Controls.Add(Me.Lbl_P06_02)
         Me.Groupb11.Controls.Add(Me.Label26)
-        Me.Groupb11.Controls.Add(Me.Quavirix_P06_01_Si)
-        Me.Groupb11.Controls.Add(Me.Quavirix_P06_01_No)
+        Me.Groupb11.Controls.Add(Me.Radio_P06_01_Si)
+        Me.Groupb11.Controls.Add(Me.Radio_P06_01_No)
         Me.Groupb11.Controls.Add(Me.Control_advertencia_P06_01)
         Me.Groupb11.Controls.Add(Me.Lbl_P06_01)
         Me.Groupb11.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -345,31 +345,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label26.Size = New System.Drawing.Size(16, 16)
         Me.Label26.TabIndex = 100
         Me.Label26.Text = "a)"
-        Me.Quavirix_P06_01_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Quavirix_P06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_01_Si.Checked = True
-        Me.Quavirix_P06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_01_Si.Location = New System.Drawing.Point(16, 138)
-        Me.Quavirix_P06_01_Si.Name = "Quavirix_P06_01_Si"
-        Me.Quavirix_P06_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_01_Si.TabIndex = 0
-        Me.Quavirix_P06_01_Si.TabStop = True
-        Me.Quavirix_P06_01_Si.Tag = "1"
-        Me.Quavirix_P06_01_Si.Text = "Si"
-        Me.Quavirix_P06_01_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Quavirix_P06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_01_No.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P06_01_No.Name = "Quavirix_P06_01_No"
-        Me.Quavirix_P06_01_No.sAdvertencia = "Control_advertencia_P06_01"
-        Me.Quavirix_P06_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_01_No.TabIndex = 1
-        Me.Quavirix_P06_01_No.Tag = "2"
-        Me.Quavirix_P06_01_No.Text = "No"
+        Me.Radio_P06_01_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.Radio_P06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_01_Si.Checked = True
+        Me.Radio_P06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_01_Si.Location = New System.Drawing.Point(16, 138)
+        Me.Radio_P06_01_Si.Name = "Radio_P06_01_Si"
+        Me.Radio_P06_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_01_Si.TabIndex = 0
+        Me.Radio_P06_01_Si.TabStop = True
+        Me.Radio_P06_01_Si.Tag = "1"
+        Me.Radio_P06_01_Si.Text = "Si"
+        Me.Radio_P06_01_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.Radio_P06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_01_No.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P06_01_No.Name = "Radio_P06_01_No"
+        Me.Radio_P06_01_No.sAdvertencia = "Control_advertencia_P06_01"
+        Me.Radio_P06_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_01_No.TabIndex = 1
+        Me.Radio_P06_01_No.Tag = "2"
+        Me.Radio_P06_01_No.Text = "No"
         Me.Control_advertencia_P06_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P06_01.BackColor = System.Drawing.Color.White
         Me.Control_advertencia_P06_01.CorDeFondo = System.Drawing.Color.White
@@ -390,8 +390,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "lte necesario?: (apartado 2.1.2.1 HS4)"
         Me.Groupb12.BackColor = System.Drawing.Color.White
         Me.Groupb12.BorderColor = System.Drawing.Color.Black
-        Me.Groupb12.Controls.Add(Me.Quavirix_P06_02_Si)
-        Me.Groupb12.Controls.Add(Me.Quavirix_P06_02_No)
+        Me.Groupb12.Controls.Add(Me.Radio_P06_02_Si)
+        Me.Groupb12.Controls.Add(Me.Radio_P06_02_No)
         Me.Groupb12.Controls.Add(Me.Control_advertencia_P06_02)
         Me.Groupb12.Controls.Add(Me.Lbl_P06_08)
         Me.Groupb12.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -401,31 +401,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb12.TabIndex = 166
         Me.Groupb12.TabStop = False
         Me.Groupb12.Text = Nothing
-        Me.Quavirix_P06_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P06_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_Si.Checked = True
-        Me.Quavirix_P06_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P06_02_Si.Name = "Quavirix_P06_02_Si"
-        Me.Quavirix_P06_02_Si.sAdvertencia = "Control_advertencia_P06_02"
-        Me.Quavirix_P06_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_02_Si.TabIndex = 0
-        Me.Quavirix_P06_02_Si.TabStop = True
-        Me.Quavirix_P06_02_Si.Tag = "1"
-        Me.Quavirix_P06_02_Si.Text = "Si"
-        Me.Quavirix_P06_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P06_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P06_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P06_02_No.Name = "Quavirix_P06_02_No"
-        Me.Quavirix_P06_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P06_02_No.TabIndex = 1
-        Me.Quavirix_P06_02_No.Tag = "2"
-        Me.Quavirix_P06_02_No.Text = "No"
+        Me.Radio_P06_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P06_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_Si.Checked = True
+        Me.Radio_P06_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P06_02_Si.Name = "Radio_P06_02_Si"
+        Me.Radio_P06_02_Si.sAdvertencia = "Control_advertencia_P06_02"
+        Me.Radio_P06_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_02_Si.TabIndex = 0
+        Me.Radio_P06_02_Si.TabStop = True
+        Me.Radio_P06_02_Si.Tag = "1"
+        Me.Radio_P06_02_Si.Text = "Si"
+        Me.Radio_P06_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P06_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P06_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P06_02_No.Name = "Radio_P06_02_No"
+        Me.Radio_P06_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P06_02_No.TabIndex = 1
+        Me.Radio_P06_02_No.Tag = "2"
+        Me.Radio_P06_02_No.Text = "No"
         Me.Control_advertencia_P06_02.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P06_02.BackColor = System.Drawing.Color.White
         Me.Control_advertencia_P06_02.CorDeFondo = System.Drawing.Color.White
@@ -489,8 +489,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb14.Text = "Protección contra retornos (artículo 2.1.2)"
         Me.Groupb16.BackColor = System.Drawing.Color.White
         Me.Groupb16.BorderColor = System.Drawing.Color.Black
-        Me.Groupb16.Controls.Add(Me.Quavirix_P07_01_Si)
-        Me.Groupb16.Controls.Add(Me.Quavirix_P07_01_No)
+        Me.Groupb16.Controls.Add(Me.Radio_P07_01_Si)
+        Me.Groupb16.Controls.Add(Me.Radio_P07_01_No)
         Me.Groupb16.Controls.Add(Me.Control_advertencia_P07_01)
         Me.Groupb16.Controls.Add(Me.Lbl_P07_01)
         Me.Groupb16.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -500,31 +500,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb16.TabIndex = 166
         Me.Groupb16.TabStop = False
         Me.Groupb16.Text = Nothing
-        Me.Quavirix_P07_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_Si.Checked = True
-        Me.Quavirix_P07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P07_01_Si.Name = "Quavirix_P07_01_Si"
-        Me.Quavirix_P07_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_Si.TabIndex = 0
-        Me.Quavirix_P07_01_Si.TabStop = True
-        Me.Quavirix_P07_01_Si.Tag = "1"
-        Me.Quavirix_P07_01_Si.Text = "Si"
-        Me.Quavirix_P07_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P07_01_No.Name = "Quavirix_P07_01_No"
-        Me.Quavirix_P07_01_No.sAdvertencia = "Control_advertencia_P07_01"
-        Me.Quavirix_P07_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_01_No.TabIndex = 1
-        Me.Quavirix_P07_01_No.Tag = "2"
-        Me.Quavirix_P07_01_No.Text = "No"
+        Me.Radio_P07_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P07_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_Si.Checked = True
+        Me.Radio_P07_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P07_01_Si.Name = "Radio_P07_01_Si"
+        Me.Radio_P07_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_Si.TabIndex = 0
+        Me.Radio_P07_01_Si.TabStop = True
+        Me.Radio_P07_01_Si.Tag = "1"
+        Me.Radio_P07_01_Si.Text = "Si"
+        Me.Radio_P07_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P07_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P07_01_No.Name = "Radio_P07_01_No"
+        Me.Radio_P07_01_No.sAdvertencia = "Control_advertencia_P07_01"
+        Me.Radio_P07_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_01_No.TabIndex = 1
+        Me.Radio_P07_01_No.Tag = "2"
+        Me.Radio_P07_01_No.Text = "No"
         Me.Control_advertencia_P07_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P07_01.BackColor = System.Drawing.Color.White
         Me.Control_advertencia_P07_01.CorDeFondo = System.Drawing.Color.White
@@ -544,8 +544,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "tal modo que no se produzcan retornos? (apartado 2.1.2.3 HS4)"
         Me.Groupb15.BackColor = System.Drawing.Color.White
         Me.Groupb15.BorderColor = System.Drawing.Color.Black
-        Me.Groupb15.Controls.Add(Me.Quavirix_P07_02_Si)
-        Me.Groupb15.Controls.Add(Me.Quavirix_P07_02_No)
+        Me.Groupb15.Controls.Add(Me.Radio_P07_02_Si)
+        Me.Groupb15.Controls.Add(Me.Radio_P07_02_No)
         Me.Groupb15.Controls.Add(Me.Control_advertencia_P07_02)
         Me.Groupb15.Controls.Add(Me.Lbl_P07_02)
         Me.Groupb15.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -555,10 +555,10 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb15.TabIndex = 166
         Me.Groupb15.TabStop = False
         Me.Groupb15.Text = Nothing
-        Me.Quavirix_P07_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_02_Si.Checked = True
-        Me.Quavirix_P07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_02_Si.Checked = True
+        Me.Radio_P07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
     End Sub
 End Class

@@ -8,31 +8,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub InitializeComponentPart6()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S4))
         '
-        'Quavirix_P07_02_Si
+        'Radio_P07_02_Si
         '
-        Me.Quavirix_P07_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P07_02_Si.Name = "Quavirix_P07_02_Si"
-        Me.Quavirix_P07_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_02_Si.TabIndex = 0
-        Me.Quavirix_P07_02_Si.TabStop = True
-        Me.Quavirix_P07_02_Si.Tag = "1"
-        Me.Quavirix_P07_02_Si.Text = "Si"
+        Me.Radio_P07_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P07_02_Si.Name = "Radio_P07_02_Si"
+        Me.Radio_P07_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_02_Si.TabIndex = 0
+        Me.Radio_P07_02_Si.TabStop = True
+        Me.Radio_P07_02_Si.Tag = "1"
+        Me.Radio_P07_02_Si.Text = "Si"
         '
-        'Quavirix_P07_02_No
+        'Radio_P07_02_No
         '
-        Me.Quavirix_P07_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P07_02_No.Name = "Quavirix_P07_02_No"
-        Me.Quavirix_P07_02_No.sAdvertencia = "Control_advertencia_P07_02"
-        Me.Quavirix_P07_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P07_02_No.TabIndex = 1
-        Me.Quavirix_P07_02_No.Tag = "2"
-        Me.Quavirix_P07_02_No.Text = "No"
+        Me.Radio_P07_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P07_02_No.Name = "Radio_P07_02_No"
+        Me.Radio_P07_02_No.sAdvertencia = "Control_advertencia_P07_02"
+        Me.Radio_P07_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P07_02_No.TabIndex = 1
+        Me.Radio_P07_02_No.Tag = "2"
+        Me.Radio_P07_02_No.Text = "No"
         '
         'Control_advertencia_P07_02
         '
@@ -127,8 +127,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb19.BackColor = System.Drawing.Color.White
         Me.Groupb19.BorderColor = System.Drawing.Color.Black
-        Me.Groupb19.Controls.Add(Me.Quavirix_P08_01_Si)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P08_01_No)
+        Me.Groupb19.Controls.Add(Me.Radio_P08_01_Si)
+        Me.Groupb19.Controls.Add(Me.Radio_P08_01_No)
         Me.Groupb19.Controls.Add(Me.Control_advertencia_P08_01)
         Me.Groupb19.Controls.Add(Me.Lbl_P08_01)
         Me.Groupb19.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -139,36 +139,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb19.TabStop = False
         Me.Groupb19.Text = Nothing
         '
-        'Quavirix_P08_01_Si
+        'Radio_P08_01_Si
         '
-        Me.Quavirix_P08_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si.Checked = True
-        Me.Quavirix_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P08_01_Si.Name = "Quavirix_P08_01_Si"
-        Me.Quavirix_P08_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_Si.TabIndex = 0
-        Me.Quavirix_P08_01_Si.TabStop = True
-        Me.Quavirix_P08_01_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si.Text = "Si"
+        Me.Radio_P08_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si.Checked = True
+        Me.Radio_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P08_01_Si.Name = "Radio_P08_01_Si"
+        Me.Radio_P08_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_Si.TabIndex = 0
+        Me.Radio_P08_01_Si.TabStop = True
+        Me.Radio_P08_01_Si.Tag = "1"
+        Me.Radio_P08_01_Si.Text = "Si"
         '
-        'Quavirix_P08_01_No
+        'Radio_P08_01_No
         '
-        Me.Quavirix_P08_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P08_01_No.Name = "Quavirix_P08_01_No"
-        Me.Quavirix_P08_01_No.sAdvertencia = "Control_advertencia_P08_01"
-        Me.Quavirix_P08_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P08_01_No.TabIndex = 1
-        Me.Quavirix_P08_01_No.Tag = "2"
-        Me.Quavirix_P08_01_No.Text = "No"
+        Me.Radio_P08_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P08_01_No.Name = "Radio_P08_01_No"
+        Me.Radio_P08_01_No.sAdvertencia = "Control_advertencia_P08_01"
+        Me.Radio_P08_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P08_01_No.TabIndex = 1
+        Me.Radio_P08_01_No.Tag = "2"
+        Me.Radio_P08_01_No.Text = "No"
         '
         'Control_advertencia_P08_01
         '
@@ -255,8 +255,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb22.Controls.Add(Me.Label3)
         Me.Groupb22.Controls.Add(Me.Lbl_P09_01a)
         Me.Groupb22.Controls.Add(Me.Label5)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P09_01_Si)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P09_01_No)
+        Me.Groupb22.Controls.Add(Me.Radio_P09_01_Si)
+        Me.Groupb22.Controls.Add(Me.Radio_P09_01_No)
         Me.Groupb22.Controls.Add(Me.Control_advertencia_P09_01)
         Me.Groupb22.Controls.Add(Me.Lbl_P09_01)
         Me.Groupb22.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -303,36 +303,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label5.TabIndex = 110
         Me.Label5.Text = "a)"
         '
-        'Quavirix_P09_01_Si
+        'Radio_P09_01_Si
         '
-        Me.Quavirix_P09_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_Si.Checked = True
-        Me.Quavirix_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P09_01_Si.Name = "Quavirix_P09_01_Si"
-        Me.Quavirix_P09_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_01_Si.TabIndex = 0
-        Me.Quavirix_P09_01_Si.TabStop = True
-        Me.Quavirix_P09_01_Si.Tag = "1"
-        Me.Quavirix_P09_01_Si.Text = "Si"
+        Me.Radio_P09_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_Si.Checked = True
+        Me.Radio_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P09_01_Si.Name = "Radio_P09_01_Si"
+        Me.Radio_P09_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_01_Si.TabIndex = 0
+        Me.Radio_P09_01_Si.TabStop = True
+        Me.Radio_P09_01_Si.Tag = "1"
+        Me.Radio_P09_01_Si.Text = "Si"
         '
-        'Quavirix_P09_01_No
+        'Radio_P09_01_No
         '
-        Me.Quavirix_P09_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_No.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P09_01_No.Name = "Quavirix_P09_01_No"
-        Me.Quavirix_P09_01_No.sAdvertencia = "Control_advertencia_P09_01"
-        Me.Quavirix_P09_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_01_No.TabIndex = 1
-        Me.Quavirix_P09_01_No.Tag = "2"
-        Me.Quavirix_P09_01_No.Text = "No"
+        Me.Radio_P09_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_No.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P09_01_No.Name = "Radio_P09_01_No"
+        Me.Radio_P09_01_No.sAdvertencia = "Control_advertencia_P09_01"
+        Me.Radio_P09_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_01_No.TabIndex = 1
+        Me.Radio_P09_01_No.Tag = "2"
+        Me.Radio_P09_01_No.Text = "No"
         '
         'Control_advertencia_P09_01
         '
@@ -361,8 +361,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb23.BackColor = System.Drawing.Color.White
         Me.Groupb23.BorderColor = System.Drawing.Color.Black
-        Me.Groupb23.Controls.Add(Me.Quavirix_P09_02_Si)
-        Me.Groupb23.Controls.Add(Me.Quavirix_P09_02_No)
+        Me.Groupb23.Controls.Add(Me.Radio_P09_02_Si)
+        Me.Groupb23.Controls.Add(Me.Radio_P09_02_No)
         Me.Groupb23.Controls.Add(Me.Control_advertencia_P09_02)
         Me.Groupb23.Controls.Add(Me.Lbl_P09_02)
         Me.Groupb23.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -373,36 +373,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb23.TabStop = False
         Me.Groupb23.Text = Nothing
         '
-        'Quavirix_P09_02_Si
+        'Radio_P09_02_Si
         '
-        Me.Quavirix_P09_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P09_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_02_Si.Checked = True
-        Me.Quavirix_P09_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P09_02_Si.Name = "Quavirix_P09_02_Si"
-        Me.Quavirix_P09_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_02_Si.TabIndex = 0
-        Me.Quavirix_P09_02_Si.TabStop = True
-        Me.Quavirix_P09_02_Si.Tag = "1"
-        Me.Quavirix_P09_02_Si.Text = "Si"
+        Me.Radio_P09_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P09_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_02_Si.Checked = True
+        Me.Radio_P09_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P09_02_Si.Name = "Radio_P09_02_Si"
+        Me.Radio_P09_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_02_Si.TabIndex = 0
+        Me.Radio_P09_02_Si.TabStop = True
+        Me.Radio_P09_02_Si.Tag = "1"
+        Me.Radio_P09_02_Si.Text = "Si"
         '
-        'Quavirix_P09_02_No
+        'Radio_P09_02_No
         '
-        Me.Quavirix_P09_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P09_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P09_02_No.Name = "Quavirix_P09_02_No"
-        Me.Quavirix_P09_02_No.sAdvertencia = "Control_advertencia_P09_02"
-        Me.Quavirix_P09_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_02_No.TabIndex = 1
-        Me.Quavirix_P09_02_No.Tag = "2"
-        Me.Quavirix_P09_02_No.Text = "No"
+        Me.Radio_P09_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P09_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P09_02_No.Name = "Radio_P09_02_No"
+        Me.Radio_P09_02_No.sAdvertencia = "Control_advertencia_P09_02"
+        Me.Radio_P09_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_02_No.TabIndex = 1
+        Me.Radio_P09_02_No.Tag = "2"
+        Me.Radio_P09_02_No.Text = "No"
         '
         'Control_advertencia_P09_02
         '
@@ -431,8 +431,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb24.BackColor = System.Drawing.Color.White
         Me.Groupb24.BorderColor = System.Drawing.Color.Black
-        Me.Groupb24.Controls.Add(Me.Quavirix_P09_03_Si)
-        Me.Groupb24.Controls.Add(Me.Quavirix_P09_03_No)
+        Me.Groupb24.Controls.Add(Me.Radio_P09_03_Si)
+        Me.Groupb24.Controls.Add(Me.Radio_P09_03_No)
         Me.Groupb24.Controls.Add(Me.Control_advertencia_P09_03)
         Me.Groupb24.Controls.Add(Me.Lbl_P09_03)
         Me.Groupb24.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -443,36 +443,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb24.TabStop = False
         Me.Groupb24.Text = Nothing
         '
-        'Quavirix_P09_03_Si
+        'Radio_P09_03_Si
         '
-        Me.Quavirix_P09_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P09_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_03_Si.Checked = True
-        Me.Quavirix_P09_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P09_03_Si.Name = "Quavirix_P09_03_Si"
-        Me.Quavirix_P09_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_03_Si.TabIndex = 0
-        Me.Quavirix_P09_03_Si.TabStop = True
-        Me.Quavirix_P09_03_Si.Tag = "1"
-        Me.Quavirix_P09_03_Si.Text = "Si"
+        Me.Radio_P09_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P09_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_03_Si.Checked = True
+        Me.Radio_P09_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P09_03_Si.Name = "Radio_P09_03_Si"
+        Me.Radio_P09_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_03_Si.TabIndex = 0
+        Me.Radio_P09_03_Si.TabStop = True
+        Me.Radio_P09_03_Si.Tag = "1"
+        Me.Radio_P09_03_Si.Text = "Si"
         '
-        'Quavirix_P09_03_No
+        'Radio_P09_03_No
         '
-        Me.Quavirix_P09_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P09_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P09_03_No.Name = "Quavirix_P09_03_No"
-        Me.Quavirix_P09_03_No.sAdvertencia = "Control_advertencia_P09_03"
-        Me.Quavirix_P09_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P09_03_No.TabIndex = 1
-        Me.Quavirix_P09_03_No.Tag = "2"
-        Me.Quavirix_P09_03_No.Text = "No"
+        Me.Radio_P09_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P09_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P09_03_No.Name = "Radio_P09_03_No"
+        Me.Radio_P09_03_No.sAdvertencia = "Control_advertencia_P09_03"
+        Me.Radio_P09_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P09_03_No.TabIndex = 1
+        Me.Radio_P09_03_No.Tag = "2"
+        Me.Radio_P09_03_No.Text = "No"
         '
         'Control_advertencia_P09_03
         '
@@ -556,8 +556,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.GBox_P10_02.BackColor = System.Drawing.Color.White
         Me.GBox_P10_02.BorderColor = System.Drawing.Color.Black
-        Me.GBox_P10_02.Controls.Add(Me.Quavirix_P10_02_Si)
-        Me.GBox_P10_02.Controls.Add(Me.Quavirix_P10_02_No)
+        Me.GBox_P10_02.Controls.Add(Me.Radio_P10_02_Si)
+        Me.GBox_P10_02.Controls.Add(Me.Radio_P10_02_No)
         Me.GBox_P10_02.Controls.Add(Me.Control_advertencia_P10_02)
         Me.GBox_P10_02.Controls.Add(Me.Lbl_P10_02)
         Me.GBox_P10_02.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -568,36 +568,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.GBox_P10_02.TabStop = False
         Me.GBox_P10_02.Text = Nothing
         '
-        'Quavirix_P10_02_Si
+        'Radio_P10_02_Si
         '
-        Me.Quavirix_P10_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_Si.Checked = True
-        Me.Quavirix_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P10_02_Si.Name = "Quavirix_P10_02_Si"
-        Me.Quavirix_P10_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_Si.TabIndex = 0
-        Me.Quavirix_P10_02_Si.TabStop = True
-        Me.Quavirix_P10_02_Si.Tag = "1"
-        Me.Quavirix_P10_02_Si.Text = "Si"
+        Me.Radio_P10_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P10_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_Si.Checked = True
+        Me.Radio_P10_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P10_02_Si.Name = "Radio_P10_02_Si"
+        Me.Radio_P10_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_Si.TabIndex = 0
+        Me.Radio_P10_02_Si.TabStop = True
+        Me.Radio_P10_02_Si.Tag = "1"
+        Me.Radio_P10_02_Si.Text = "Si"
         '
-        'Quavirix_P10_02_No
+        'Radio_P10_02_No
         '
-        Me.Quavirix_P10_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P10_02_No.Name = "Quavirix_P10_02_No"
-        Me.Quavirix_P10_02_No.sAdvertencia = "Control_advertencia_P10_02"
-        Me.Quavirix_P10_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_02_No.TabIndex = 1
-        Me.Quavirix_P10_02_No.Tag = "2"
-        Me.Quavirix_P10_02_No.Text = "No"
+        Me.Radio_P10_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P10_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P10_02_No.Name = "Radio_P10_02_No"
+        Me.Radio_P10_02_No.sAdvertencia = "Control_advertencia_P10_02"
+        Me.Radio_P10_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_02_No.TabIndex = 1
+        Me.Radio_P10_02_No.Tag = "2"
+        Me.Radio_P10_02_No.Text = "No"
         '
         'Control_advertencia_P10_02
         '
@@ -628,8 +628,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.GBox_P10_01.BackColor = System.Drawing.Color.White
         Me.GBox_P10_01.BorderColor = System.Drawing.Color.Black
-        Me.GBox_P10_01.Controls.Add(Me.Quavirix_P10_01_Si)
-        Me.GBox_P10_01.Controls.Add(Me.Quavirix_P10_01_No)
+        Me.GBox_P10_01.Controls.Add(Me.Radio_P10_01_Si)
+        Me.GBox_P10_01.Controls.Add(Me.Radio_P10_01_No)
         Me.GBox_P10_01.Controls.Add(Me.Control_advertencia_P10_01)
         Me.GBox_P10_01.Controls.Add(Me.Lbl_P10_01)
         Me.GBox_P10_01.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -640,36 +640,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.GBox_P10_01.TabStop = False
         Me.GBox_P10_01.Text = Nothing
         '
-        'Quavirix_P10_01_Si
+        'Radio_P10_01_Si
         '
-        Me.Quavirix_P10_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_Si.Checked = True
-        Me.Quavirix_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P10_01_Si.Name = "Quavirix_P10_01_Si"
-        Me.Quavirix_P10_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_Si.TabIndex = 0
-        Me.Quavirix_P10_01_Si.TabStop = True
-        Me.Quavirix_P10_01_Si.Tag = "1"
-        Me.Quavirix_P10_01_Si.Text = "Si"
+        Me.Radio_P10_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_Si.Checked = True
+        Me.Radio_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P10_01_Si.Name = "Radio_P10_01_Si"
+        Me.Radio_P10_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_Si.TabIndex = 0
+        Me.Radio_P10_01_Si.TabStop = True
+        Me.Radio_P10_01_Si.Tag = "1"
+        Me.Radio_P10_01_Si.Text = "Si"
         '
-        'Quavirix_P10_01_No
+        'Radio_P10_01_No
         '
-        Me.Quavirix_P10_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P10_01_No.Name = "Quavirix_P10_01_No"
-        Me.Quavirix_P10_01_No.sAdvertencia = "Control_advertencia_P10_01"
-        Me.Quavirix_P10_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P10_01_No.TabIndex = 1
-        Me.Quavirix_P10_01_No.Tag = "2"
-        Me.Quavirix_P10_01_No.Text = "No"
+        Me.Radio_P10_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P10_01_No.Name = "Radio_P10_01_No"
+        Me.Radio_P10_01_No.sAdvertencia = "Control_advertencia_P10_01"
+        Me.Radio_P10_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P10_01_No.TabIndex = 1
+        Me.Radio_P10_01_No.Tag = "2"
+        Me.Radio_P10_01_No.Text = "No"
         '
         'Control_advertencia_P10_01
         '

@@ -4,8 +4,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb462 As controles.Groupb
     Friend WithEvents Groupb463 As controles.Groupb
     Friend WithEvents Control_advertencia_P88_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P88_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P88_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P88_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P88_01_No As controles.control_radio_flat
     Friend WithEvents Label361 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P88_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P88_02 As controles.Control_informacion
@@ -14,26 +14,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb473 As controles.Groupb
     Friend WithEvents Groupb474 As controles.Groupb
     Friend WithEvents Control_advertencia_P89_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P89_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P89_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P89_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P89_03_No As controles.control_radio_flat
     Friend WithEvents Label366 As System.Windows.Forms.Label
     Friend WithEvents Groupb468 As controles.Groupb
     Friend WithEvents Control_advertencia_P89_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P89_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P89_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P89_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P89_04_No As controles.control_radio_flat
     Friend WithEvents Label367 As System.Windows.Forms.Label
     Friend WithEvents Groupb467 As controles.Groupb
     Friend WithEvents Groupb471 As controles.Groupb
     Friend WithEvents Control_advertencia_P89_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P89_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P89_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P89_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P89_02_No As controles.control_radio_flat
     Friend WithEvents Label364 As System.Windows.Forms.Label
     Friend WithEvents Label363 As System.Windows.Forms.Label
     Friend WithEvents Groupb466 As controles.Groupb
     Friend WithEvents Groupb470 As controles.Groupb
     Friend WithEvents Control_advertencia_P89_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P89_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P89_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P89_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P89_01_No As controles.control_radio_flat
     Friend WithEvents Label365 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P89_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P89_02 As controles.Control_informacion
@@ -44,8 +44,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb469 As controles.Groupb
     Friend WithEvents Groupb476 As controles.Groupb
     Friend WithEvents Control_advertencia_P90_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P90_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P90_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P90_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P90_01_No As controles.control_radio_flat
     Friend WithEvents Label369 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P90_01 As controles.Control_informacion
     Friend WithEvents Panel_DB_HS4_91 As System.Windows.Forms.Panel
@@ -53,13 +53,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb475 As controles.Groupb
     Friend WithEvents Groupb479 As controles.Groupb
     Friend WithEvents Groupb480 As controles.Groupb
-    Friend WithEvents Quavirix_P91_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P91_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P91_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P91_02_No As controles.control_radio_flat
     Friend WithEvents Label372 As System.Windows.Forms.Label
     Friend WithEvents Groupb477 As controles.Groupb
     Friend WithEvents Groupb478 As controles.Groupb
-    Friend WithEvents Quavirix_P91_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P91_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P91_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P91_01_No As controles.control_radio_flat
     Friend WithEvents Label371 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P91_01 As controles.Control_informacion
     Friend WithEvents Control_informacion_P91_02 As controles.Control_informacion

@@ -6,7 +6,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart8()
-        Me.Groupb43.Controls.Add(Me.Quavirix_P13_01_Multiple)
+        Me.Groupb43.Controls.Add(Me.Radio_P13_01_Multiple)
         Me.Groupb43.Controls.Add(Me.Lbl_P13_01)
         Me.Groupb43.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb43.Location = New System.Drawing.Point(7, 20)
@@ -16,37 +16,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb43.TabStop = False
         Me.Groupb43.Text = Nothing
         '
-        'Quavirix_P13_01_Unica
+        'Radio_P13_01_Unica
         '
-        Me.Quavirix_P13_01_Unica.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_01_Unica.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Unica.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Unica.Checked = True
-        Me.Quavirix_P13_01_Unica.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Unica.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Unica.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P13_01_Unica.Name = "Quavirix_P13_01_Unica"
-        Me.Quavirix_P13_01_Unica.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Unica.sPanel = "TPanel_P13_01_unica"
-        Me.Quavirix_P13_01_Unica.TabIndex = 0
-        Me.Quavirix_P13_01_Unica.TabStop = True
-        Me.Quavirix_P13_01_Unica.Tag = "1"
-        Me.Quavirix_P13_01_Unica.Text = "Única"
+        Me.Radio_P13_01_Unica.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_01_Unica.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Unica.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Unica.Checked = True
+        Me.Radio_P13_01_Unica.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Unica.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Unica.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P13_01_Unica.Name = "Radio_P13_01_Unica"
+        Me.Radio_P13_01_Unica.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Unica.sPanel = "TPanel_P13_01_unica"
+        Me.Radio_P13_01_Unica.TabIndex = 0
+        Me.Radio_P13_01_Unica.TabStop = True
+        Me.Radio_P13_01_Unica.Tag = "1"
+        Me.Radio_P13_01_Unica.Text = "Única"
         '
-        'Quavirix_P13_01_Multiple
+        'Radio_P13_01_Multiple
         '
-        Me.Quavirix_P13_01_Multiple.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_01_Multiple.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Multiple.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Multiple.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Multiple.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Multiple.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P13_01_Multiple.Name = "Quavirix_P13_01_Multiple"
-        Me.Quavirix_P13_01_Multiple.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Multiple.sPanel = "TPanel_P13_01_multiple"
-        Me.Quavirix_P13_01_Multiple.TabIndex = 1
-        Me.Quavirix_P13_01_Multiple.Tag = "2"
-        Me.Quavirix_P13_01_Multiple.Text = "Múltiple"
+        Me.Radio_P13_01_Multiple.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_01_Multiple.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Multiple.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Multiple.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Multiple.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Multiple.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P13_01_Multiple.Name = "Radio_P13_01_Multiple"
+        Me.Radio_P13_01_Multiple.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Multiple.sPanel = "TPanel_P13_01_multiple"
+        Me.Radio_P13_01_Multiple.TabIndex = 1
+        Me.Radio_P13_01_Multiple.Tag = "2"
+        Me.Radio_P13_01_Multiple.Text = "Múltiple"
         '
         'Lbl_P13_01
         '
@@ -80,8 +80,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb42.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb42.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb42.Controls.Add(Me.Quavirix_P13_01_Unica_01_Si)
-        Me.Groupb42.Controls.Add(Me.Quavirix_P13_01_Unica_01_No)
+        Me.Groupb42.Controls.Add(Me.Radio_P13_01_Unica_01_Si)
+        Me.Groupb42.Controls.Add(Me.Radio_P13_01_Unica_01_No)
         Me.Groupb42.Controls.Add(Me.Control_advertencia_P13_02)
         Me.Groupb42.Controls.Add(Me.Lbl_P13_01_unica)
         Me.Groupb42.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -92,36 +92,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb42.TabStop = False
         Me.Groupb42.Text = Nothing
         '
-        'Quavirix_P13_01_Unica_01_Si
+        'Radio_P13_01_Unica_01_Si
         '
-        Me.Quavirix_P13_01_Unica_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_01_Unica_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Unica_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Unica_01_Si.Checked = True
-        Me.Quavirix_P13_01_Unica_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Unica_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Unica_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P13_01_Unica_01_Si.Name = "Quavirix_P13_01_Unica_01_Si"
-        Me.Quavirix_P13_01_Unica_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Unica_01_Si.TabIndex = 0
-        Me.Quavirix_P13_01_Unica_01_Si.TabStop = True
-        Me.Quavirix_P13_01_Unica_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Unica_01_Si.Text = "Si"
+        Me.Radio_P13_01_Unica_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_01_Unica_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Unica_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Unica_01_Si.Checked = True
+        Me.Radio_P13_01_Unica_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Unica_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Unica_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P13_01_Unica_01_Si.Name = "Radio_P13_01_Unica_01_Si"
+        Me.Radio_P13_01_Unica_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Unica_01_Si.TabIndex = 0
+        Me.Radio_P13_01_Unica_01_Si.TabStop = True
+        Me.Radio_P13_01_Unica_01_Si.Tag = "1"
+        Me.Radio_P13_01_Unica_01_Si.Text = "Si"
         '
-        'Quavirix_P13_01_Unica_01_No
+        'Radio_P13_01_Unica_01_No
         '
-        Me.Quavirix_P13_01_Unica_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_01_Unica_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Unica_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Unica_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Unica_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Unica_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P13_01_Unica_01_No.Name = "Quavirix_P13_01_Unica_01_No"
-        Me.Quavirix_P13_01_Unica_01_No.sAdvertencia = "Control_advertencia_P13_02"
-        Me.Quavirix_P13_01_Unica_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Unica_01_No.TabIndex = 1
-        Me.Quavirix_P13_01_Unica_01_No.Tag = "2"
-        Me.Quavirix_P13_01_Unica_01_No.Text = "No"
+        Me.Radio_P13_01_Unica_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_01_Unica_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Unica_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Unica_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Unica_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Unica_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P13_01_Unica_01_No.Name = "Radio_P13_01_Unica_01_No"
+        Me.Radio_P13_01_Unica_01_No.sAdvertencia = "Control_advertencia_P13_02"
+        Me.Radio_P13_01_Unica_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Unica_01_No.TabIndex = 1
+        Me.Radio_P13_01_Unica_01_No.Tag = "2"
+        Me.Radio_P13_01_Unica_01_No.Text = "No"
         '
         'Control_advertencia_P13_02
         '
@@ -170,8 +170,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb41.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb41.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb41.Controls.Add(Me.Quavirix_P13_01_Multiple_01_Si)
-        Me.Groupb41.Controls.Add(Me.Quavirix_P13_01_Multiple_01_No)
+        Me.Groupb41.Controls.Add(Me.Radio_P13_01_Multiple_01_Si)
+        Me.Groupb41.Controls.Add(Me.Radio_P13_01_Multiple_01_No)
         Me.Groupb41.Controls.Add(Me.Control_advertencia_P13_01)
         Me.Groupb41.Controls.Add(Me.Lbl_P13_01_multiple)
         Me.Groupb41.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -182,36 +182,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb41.TabStop = False
         Me.Groupb41.Text = Nothing
         '
-        'Quavirix_P13_01_Multiple_01_Si
+        'Radio_P13_01_Multiple_01_Si
         '
-        Me.Quavirix_P13_01_Multiple_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_01_Multiple_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Multiple_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Multiple_01_Si.Checked = True
-        Me.Quavirix_P13_01_Multiple_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Multiple_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Multiple_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P13_01_Multiple_01_Si.Name = "Quavirix_P13_01_Multiple_01_Si"
-        Me.Quavirix_P13_01_Multiple_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Multiple_01_Si.TabIndex = 0
-        Me.Quavirix_P13_01_Multiple_01_Si.TabStop = True
-        Me.Quavirix_P13_01_Multiple_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Multiple_01_Si.Text = "Si"
+        Me.Radio_P13_01_Multiple_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_01_Multiple_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Multiple_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Multiple_01_Si.Checked = True
+        Me.Radio_P13_01_Multiple_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Multiple_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Multiple_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P13_01_Multiple_01_Si.Name = "Radio_P13_01_Multiple_01_Si"
+        Me.Radio_P13_01_Multiple_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Multiple_01_Si.TabIndex = 0
+        Me.Radio_P13_01_Multiple_01_Si.TabStop = True
+        Me.Radio_P13_01_Multiple_01_Si.Tag = "1"
+        Me.Radio_P13_01_Multiple_01_Si.Text = "Si"
         '
-        'Quavirix_P13_01_Multiple_01_No
+        'Radio_P13_01_Multiple_01_No
         '
-        Me.Quavirix_P13_01_Multiple_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_01_Multiple_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Multiple_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Multiple_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Multiple_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_01_Multiple_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P13_01_Multiple_01_No.Name = "Quavirix_P13_01_Multiple_01_No"
-        Me.Quavirix_P13_01_Multiple_01_No.sAdvertencia = "Control_advertencia_P13_01"
-        Me.Quavirix_P13_01_Multiple_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P13_01_Multiple_01_No.TabIndex = 1
-        Me.Quavirix_P13_01_Multiple_01_No.Tag = "2"
-        Me.Quavirix_P13_01_Multiple_01_No.Text = "No"
+        Me.Radio_P13_01_Multiple_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_01_Multiple_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Multiple_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Multiple_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Multiple_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_01_Multiple_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P13_01_Multiple_01_No.Name = "Radio_P13_01_Multiple_01_No"
+        Me.Radio_P13_01_Multiple_01_No.sAdvertencia = "Control_advertencia_P13_01"
+        Me.Radio_P13_01_Multiple_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P13_01_Multiple_01_No.TabIndex = 1
+        Me.Radio_P13_01_Multiple_01_No.Tag = "2"
+        Me.Radio_P13_01_Multiple_01_No.Text = "No"
         '
         'Control_advertencia_P13_01
         '
@@ -279,8 +279,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb47.BackColor = System.Drawing.Color.White
         Me.Groupb47.BorderColor = System.Drawing.Color.Black
-        Me.Groupb47.Controls.Add(Me.Quavirix_P14_01_Si)
-        Me.Groupb47.Controls.Add(Me.Quavirix_P14_01_No)
+        Me.Groupb47.Controls.Add(Me.Radio_P14_01_Si)
+        Me.Groupb47.Controls.Add(Me.Radio_P14_01_No)
         Me.Groupb47.Controls.Add(Me.Lbl_P14_01)
         Me.Groupb47.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb47.Location = New System.Drawing.Point(4, 20)
@@ -290,35 +290,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb47.TabStop = False
         Me.Groupb47.Text = Nothing
         '
-        'Quavirix_P14_01_Si
+        'Radio_P14_01_Si
         '
-        Me.Quavirix_P14_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_Si.Location = New System.Drawing.Point(16, 36)
-        Me.Quavirix_P14_01_Si.Name = "Quavirix_P14_01_Si"
-        Me.Quavirix_P14_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_Si.TabIndex = 0
-        Me.Quavirix_P14_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_Si.Location = New System.Drawing.Point(16, 36)
+        Me.Radio_P14_01_Si.Name = "Radio_P14_01_Si"
+        Me.Radio_P14_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_Si.TabIndex = 0
+        Me.Radio_P14_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si.Text = "Si"
         '
-        'Quavirix_P14_01_No
+        'Radio_P14_01_No
         '
-        Me.Quavirix_P14_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_No.Checked = True
-        Me.Quavirix_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P14_01_No.Location = New System.Drawing.Point(16, 52)
-        Me.Quavirix_P14_01_No.Name = "Quavirix_P14_01_No"
-        Me.Quavirix_P14_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P14_01_No.TabIndex = 1
-        Me.Quavirix_P14_01_No.TabStop = True
-        Me.Quavirix_P14_01_No.Tag = "2"
-        Me.Quavirix_P14_01_No.Text = "No"
+        Me.Radio_P14_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_No.Checked = True
+        Me.Radio_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P14_01_No.Location = New System.Drawing.Point(16, 52)
+        Me.Radio_P14_01_No.Name = "Radio_P14_01_No"
+        Me.Radio_P14_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P14_01_No.TabIndex = 1
+        Me.Radio_P14_01_No.TabStop = True
+        Me.Radio_P14_01_No.Tag = "2"
+        Me.Radio_P14_01_No.Text = "No"
         '
         'Lbl_P14_01
         '
@@ -424,8 +424,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb50.Controls.Add(Me.Lbl_P15_03c)
         Me.Groupb50.Controls.Add(Me.Lbl_P15_03a)
         Me.Groupb50.Controls.Add(Me.Lbl_P15_03)
-        Me.Groupb50.Controls.Add(Me.Quavirix_P15_02_Si_si)
-        Me.Groupb50.Controls.Add(Me.Quavirix_P15_02_Si_no)
+        Me.Groupb50.Controls.Add(Me.Radio_P15_02_Si_si)
+        Me.Groupb50.Controls.Add(Me.Radio_P15_02_Si_no)
         Me.Groupb50.Controls.Add(Me.Control_advertencia_P15_02)
         Me.Groupb50.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb50.Location = New System.Drawing.Point(-1, -8)
@@ -472,36 +472,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Lbl_P15_03.Text = "¿Los equipos a instalar (además de la captación propiamente dicha) serán los sigui" & _
             "entes?:"
         '
-        'Quavirix_P15_02_Si_si
+        'Radio_P15_02_Si_si
         '
-        Me.Quavirix_P15_02_Si_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P15_02_Si_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_02_Si_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_02_Si_si.Checked = True
-        Me.Quavirix_P15_02_Si_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_02_Si_si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_02_Si_si.Location = New System.Drawing.Point(18, 90)
-        Me.Quavirix_P15_02_Si_si.Name = "Quavirix_P15_02_Si_si"
-        Me.Quavirix_P15_02_Si_si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_02_Si_si.TabIndex = 178
-        Me.Quavirix_P15_02_Si_si.TabStop = True
-        Me.Quavirix_P15_02_Si_si.Tag = "1"
-        Me.Quavirix_P15_02_Si_si.Text = "Si"
+        Me.Radio_P15_02_Si_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P15_02_Si_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_02_Si_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_02_Si_si.Checked = True
+        Me.Radio_P15_02_Si_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_02_Si_si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_02_Si_si.Location = New System.Drawing.Point(18, 90)
+        Me.Radio_P15_02_Si_si.Name = "Radio_P15_02_Si_si"
+        Me.Radio_P15_02_Si_si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_02_Si_si.TabIndex = 178
+        Me.Radio_P15_02_Si_si.TabStop = True
+        Me.Radio_P15_02_Si_si.Tag = "1"
+        Me.Radio_P15_02_Si_si.Text = "Si"
         '
-        'Quavirix_P15_02_Si_no
+        'Radio_P15_02_Si_no
         '
-        Me.Quavirix_P15_02_Si_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P15_02_Si_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_02_Si_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_02_Si_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_02_Si_no.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_02_Si_no.Location = New System.Drawing.Point(18, 106)
-        Me.Quavirix_P15_02_Si_no.Name = "Quavirix_P15_02_Si_no"
-        Me.Quavirix_P15_02_Si_no.sAdvertencia = "Control_advertencia_P15_02"
-        Me.Quavirix_P15_02_Si_no.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_02_Si_no.TabIndex = 179
-        Me.Quavirix_P15_02_Si_no.Tag = "2"
-        Me.Quavirix_P15_02_Si_no.Text = "No"
+        Me.Radio_P15_02_Si_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P15_02_Si_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_02_Si_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_02_Si_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_02_Si_no.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_02_Si_no.Location = New System.Drawing.Point(18, 106)
+        Me.Radio_P15_02_Si_no.Name = "Radio_P15_02_Si_no"
+        Me.Radio_P15_02_Si_no.sAdvertencia = "Control_advertencia_P15_02"
+        Me.Radio_P15_02_Si_no.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_02_Si_no.TabIndex = 179
+        Me.Radio_P15_02_Si_no.Tag = "2"
+        Me.Radio_P15_02_Si_no.Text = "No"
         '
         'Control_advertencia_P15_02
         '
@@ -540,8 +540,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb48.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb48.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb48.Controls.Add(Me.Quavirix_P15_02_Si)
-        Me.Groupb48.Controls.Add(Me.Quavirix_P15_02_No)
+        Me.Groupb48.Controls.Add(Me.Radio_P15_02_Si)
+        Me.Groupb48.Controls.Add(Me.Radio_P15_02_No)
         Me.Groupb48.Controls.Add(Me.Lbl_P15_02)
         Me.Groupb48.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb48.Location = New System.Drawing.Point(-1, -8)
@@ -551,36 +551,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb48.TabStop = False
         Me.Groupb48.Text = Nothing
         '
-        'Quavirix_P15_02_Si
+        'Radio_P15_02_Si
         '
-        Me.Quavirix_P15_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P15_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_02_Si.Location = New System.Drawing.Point(18, 90)
-        Me.Quavirix_P15_02_Si.Name = "Quavirix_P15_02_Si"
-        Me.Quavirix_P15_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_02_Si.sPanel = "TPanel_P15_02_01"
-        Me.Quavirix_P15_02_Si.TabIndex = 178
-        Me.Quavirix_P15_02_Si.Tag = "1"
-        Me.Quavirix_P15_02_Si.Text = "Si"
+        Me.Radio_P15_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P15_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_02_Si.Location = New System.Drawing.Point(18, 90)
+        Me.Radio_P15_02_Si.Name = "Radio_P15_02_Si"
+        Me.Radio_P15_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_02_Si.sPanel = "TPanel_P15_02_01"
+        Me.Radio_P15_02_Si.TabIndex = 178
+        Me.Radio_P15_02_Si.Tag = "1"
+        Me.Radio_P15_02_Si.Text = "Si"
         '
-        'Quavirix_P15_02_No
+        'Radio_P15_02_No
         '
-        Me.Quavirix_P15_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P15_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_02_No.Checked = True
-        Me.Quavirix_P15_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_02_No.Location = New System.Drawing.Point(18, 106)
-        Me.Quavirix_P15_02_No.Name = "Quavirix_P15_02_No"
-        Me.Quavirix_P15_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_02_No.TabIndex = 179
-        Me.Quavirix_P15_02_No.TabStop = True
-        Me.Quavirix_P15_02_No.Tag = "2"
-        Me.Quavirix_P15_02_No.Text = "No"
+        Me.Radio_P15_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P15_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_02_No.Checked = True
+        Me.Radio_P15_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_02_No.Location = New System.Drawing.Point(18, 106)
+        Me.Radio_P15_02_No.Name = "Radio_P15_02_No"
+        Me.Radio_P15_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_02_No.TabIndex = 179
+        Me.Radio_P15_02_No.TabStop = True
+        Me.Radio_P15_02_No.Tag = "2"
+        Me.Radio_P15_02_No.Text = "No"
         '
         'Lbl_P15_02
         '
@@ -622,8 +622,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb49.Controls.Add(Me.Label9)
         Me.Groupb49.Controls.Add(Me.Lbl_P15_01a)
         Me.Groupb49.Controls.Add(Me.Label15)
-        Me.Groupb49.Controls.Add(Me.Quavirix_P15_01_Si)
-        Me.Groupb49.Controls.Add(Me.Quavirix_P15_01_No)
+        Me.Groupb49.Controls.Add(Me.Radio_P15_01_Si)
+        Me.Groupb49.Controls.Add(Me.Radio_P15_01_No)
         Me.Groupb49.Controls.Add(Me.Control_advertencia_P15_01)
         Me.Groupb49.Controls.Add(Me.Lbl_P15_01)
         Me.Groupb49.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -702,17 +702,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label15.TabIndex = 179
         Me.Label15.Text = "a)"
         '
-        'Quavirix_P15_01_Si
+        'Radio_P15_01_Si
         '
-        Me.Quavirix_P15_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si.Checked = True
-        Me.Quavirix_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_Si.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P15_01_Si.Name = "Quavirix_P15_01_Si"
-        Me.Quavirix_P15_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si.Checked = True
+        Me.Radio_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_Si.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P15_01_Si.Name = "Radio_P15_01_Si"
+        Me.Radio_P15_01_Si.Size = New System.Drawing.Size(305, 19)
     End Sub
 
 End Class

@@ -6,27 +6,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart9()
-        'Quavirix_P15_01_Si
+        'Radio_P15_01_Si
         '
-        Me.Quavirix_P15_01_Si.TabIndex = 0
-        Me.Quavirix_P15_01_Si.TabStop = True
-        Me.Quavirix_P15_01_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si.Text = "Si"
+        Me.Radio_P15_01_Si.TabIndex = 0
+        Me.Radio_P15_01_Si.TabStop = True
+        Me.Radio_P15_01_Si.Tag = "1"
+        Me.Radio_P15_01_Si.Text = "Si"
         '
-        'Quavirix_P15_01_No
+        'Radio_P15_01_No
         '
-        Me.Quavirix_P15_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P15_01_No.Location = New System.Drawing.Point(16, 118)
-        Me.Quavirix_P15_01_No.Name = "Quavirix_P15_01_No"
-        Me.Quavirix_P15_01_No.sAdvertencia = "Control_advertencia_P15_01"
-        Me.Quavirix_P15_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P15_01_No.TabIndex = 1
-        Me.Quavirix_P15_01_No.Tag = "2"
-        Me.Quavirix_P15_01_No.Text = "No"
+        Me.Radio_P15_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P15_01_No.Location = New System.Drawing.Point(16, 118)
+        Me.Radio_P15_01_No.Name = "Radio_P15_01_No"
+        Me.Radio_P15_01_No.sAdvertencia = "Control_advertencia_P15_01"
+        Me.Radio_P15_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P15_01_No.TabIndex = 1
+        Me.Radio_P15_01_No.Tag = "2"
+        Me.Radio_P15_01_No.Text = "No"
         '
         'Control_advertencia_P15_01
         '
@@ -216,8 +216,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb57.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb57.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb57.Controls.Add(Me.Control_interrogacion_P17_01)
-        Me.Groupb57.Controls.Add(Me.Quavirix_P17_01_Si)
-        Me.Groupb57.Controls.Add(Me.Quavirix_P17_01_No)
+        Me.Groupb57.Controls.Add(Me.Radio_P17_01_Si)
+        Me.Groupb57.Controls.Add(Me.Radio_P17_01_No)
         Me.Groupb57.Controls.Add(Me.Lbl_P17_01)
         Me.Groupb57.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb57.Location = New System.Drawing.Point(-1, -8)
@@ -239,35 +239,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_interrogacion_P17_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P17_01.TabIndex = 74
         '
-        'Quavirix_P17_01_Si
+        'Radio_P17_01_Si
         '
-        Me.Quavirix_P17_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P17_01_Si.Name = "Quavirix_P17_01_Si"
-        Me.Quavirix_P17_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si.TabIndex = 0
-        Me.Quavirix_P17_01_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si.Text = "Si"
+        Me.Radio_P17_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P17_01_Si.Name = "Radio_P17_01_Si"
+        Me.Radio_P17_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si.TabIndex = 0
+        Me.Radio_P17_01_Si.Tag = "1"
+        Me.Radio_P17_01_Si.Text = "Si"
         '
-        'Quavirix_P17_01_No
+        'Radio_P17_01_No
         '
-        Me.Quavirix_P17_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No.Checked = True
-        Me.Quavirix_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P17_01_No.Name = "Quavirix_P17_01_No"
-        Me.Quavirix_P17_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_No.TabIndex = 1
-        Me.Quavirix_P17_01_No.TabStop = True
-        Me.Quavirix_P17_01_No.Tag = "2"
-        Me.Quavirix_P17_01_No.Text = "No"
+        Me.Radio_P17_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No.Checked = True
+        Me.Radio_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P17_01_No.Name = "Radio_P17_01_No"
+        Me.Radio_P17_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_No.TabIndex = 1
+        Me.Radio_P17_01_No.TabStop = True
+        Me.Radio_P17_01_No.Tag = "2"
+        Me.Radio_P17_01_No.Text = "No"
         '
         'Lbl_P17_01
         '
@@ -303,8 +303,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb58.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb58.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb58.Controls.Add(Me.Control_advertencia_P17_02)
-        Me.Groupb58.Controls.Add(Me.Quavirix_P17_01_Si_02_Si)
-        Me.Groupb58.Controls.Add(Me.Quavirix_P17_01_Si_02_No)
+        Me.Groupb58.Controls.Add(Me.Radio_P17_01_Si_02_Si)
+        Me.Groupb58.Controls.Add(Me.Radio_P17_01_Si_02_No)
         Me.Groupb58.Controls.Add(Me.Lbl_P17_03)
         Me.Groupb58.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb58.Location = New System.Drawing.Point(-1, -8)
@@ -327,36 +327,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P17_02.TabIndex = 181
         Me.Control_advertencia_P17_02.Visible = False
         '
-        'Quavirix_P17_01_Si_02_Si
+        'Radio_P17_01_Si_02_Si
         '
-        Me.Quavirix_P17_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_02_Si.Checked = True
-        Me.Quavirix_P17_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_02_Si.Location = New System.Drawing.Point(18, 46)
-        Me.Quavirix_P17_01_Si_02_Si.Name = "Quavirix_P17_01_Si_02_Si"
-        Me.Quavirix_P17_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_02_Si.TabIndex = 178
-        Me.Quavirix_P17_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P17_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si_02_Si.Text = "Si"
+        Me.Radio_P17_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_02_Si.Checked = True
+        Me.Radio_P17_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_02_Si.Location = New System.Drawing.Point(18, 46)
+        Me.Radio_P17_01_Si_02_Si.Name = "Radio_P17_01_Si_02_Si"
+        Me.Radio_P17_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_02_Si.TabIndex = 178
+        Me.Radio_P17_01_Si_02_Si.TabStop = True
+        Me.Radio_P17_01_Si_02_Si.Tag = "1"
+        Me.Radio_P17_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P17_01_Si_02_No
+        'Radio_P17_01_Si_02_No
         '
-        Me.Quavirix_P17_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_02_No.Location = New System.Drawing.Point(18, 62)
-        Me.Quavirix_P17_01_Si_02_No.Name = "Quavirix_P17_01_Si_02_No"
-        Me.Quavirix_P17_01_Si_02_No.sAdvertencia = "Control_advertencia_P17_02"
-        Me.Quavirix_P17_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_02_No.TabIndex = 179
-        Me.Quavirix_P17_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P17_01_Si_02_No.Text = "No"
+        Me.Radio_P17_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_02_No.Location = New System.Drawing.Point(18, 62)
+        Me.Radio_P17_01_Si_02_No.Name = "Radio_P17_01_Si_02_No"
+        Me.Radio_P17_01_Si_02_No.sAdvertencia = "Control_advertencia_P17_02"
+        Me.Radio_P17_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_02_No.TabIndex = 179
+        Me.Radio_P17_01_Si_02_No.Tag = "2"
+        Me.Radio_P17_01_Si_02_No.Text = "No"
         '
         'Lbl_P17_03
         '
@@ -401,8 +401,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb55.Controls.Add(Me.Lbl_P17_02c)
         Me.Groupb55.Controls.Add(Me.Lbl_P17_02a)
         Me.Groupb55.Controls.Add(Me.Lbl_P17_02)
-        Me.Groupb55.Controls.Add(Me.Quavirix_P17_01_Si_01_Si)
-        Me.Groupb55.Controls.Add(Me.Quavirix_P17_01_Si_01_No)
+        Me.Groupb55.Controls.Add(Me.Radio_P17_01_Si_01_Si)
+        Me.Groupb55.Controls.Add(Me.Radio_P17_01_Si_01_No)
         Me.Groupb55.Controls.Add(Me.Control_advertencia_P17_01)
         Me.Groupb55.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb55.Location = New System.Drawing.Point(-1, -8)
@@ -496,36 +496,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "os siguientes elementos con instalación realizada en un plano paralelo al del sue" & _
             "lo? (apartado 3.2.1.2.3.1 HS4)"
         '
-        'Quavirix_P17_01_Si_01_Si
+        'Radio_P17_01_Si_01_Si
         '
-        Me.Quavirix_P17_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_01_Si.Checked = True
-        Me.Quavirix_P17_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_01_Si.Location = New System.Drawing.Point(18, 176)
-        Me.Quavirix_P17_01_Si_01_Si.Name = "Quavirix_P17_01_Si_01_Si"
-        Me.Quavirix_P17_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_01_Si.TabIndex = 178
-        Me.Quavirix_P17_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P17_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si_01_Si.Text = "Si"
+        Me.Radio_P17_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_01_Si.Checked = True
+        Me.Radio_P17_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_01_Si.Location = New System.Drawing.Point(18, 176)
+        Me.Radio_P17_01_Si_01_Si.Name = "Radio_P17_01_Si_01_Si"
+        Me.Radio_P17_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_01_Si.TabIndex = 178
+        Me.Radio_P17_01_Si_01_Si.TabStop = True
+        Me.Radio_P17_01_Si_01_Si.Tag = "1"
+        Me.Radio_P17_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P17_01_Si_01_No
+        'Radio_P17_01_Si_01_No
         '
-        Me.Quavirix_P17_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_01_No.Location = New System.Drawing.Point(18, 192)
-        Me.Quavirix_P17_01_Si_01_No.Name = "Quavirix_P17_01_Si_01_No"
-        Me.Quavirix_P17_01_Si_01_No.sAdvertencia = "Control_advertencia_P17_01"
-        Me.Quavirix_P17_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_01_No.TabIndex = 179
-        Me.Quavirix_P17_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P17_01_Si_01_No.Text = "No"
+        Me.Radio_P17_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_01_No.Location = New System.Drawing.Point(18, 192)
+        Me.Radio_P17_01_Si_01_No.Name = "Radio_P17_01_Si_01_No"
+        Me.Radio_P17_01_Si_01_No.sAdvertencia = "Control_advertencia_P17_01"
+        Me.Radio_P17_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_01_No.TabIndex = 179
+        Me.Radio_P17_01_Si_01_No.Tag = "2"
+        Me.Radio_P17_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P17_01
         '
@@ -566,8 +566,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb59.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb59.Controls.Add(Me.Control_interrogacion_P17_02)
         Me.Groupb59.Controls.Add(Me.Control_advertencia_P17_03)
-        Me.Groupb59.Controls.Add(Me.Quavirix_P17_01_Si_03_Si)
-        Me.Groupb59.Controls.Add(Me.Quavirix_P17_01_Si_03_No)
+        Me.Groupb59.Controls.Add(Me.Radio_P17_01_Si_03_Si)
+        Me.Groupb59.Controls.Add(Me.Radio_P17_01_Si_03_No)
         Me.Groupb59.Controls.Add(Me.Lbl_P17_04)
         Me.Groupb59.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb59.Location = New System.Drawing.Point(-1, -8)
@@ -602,36 +602,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P17_03.TabIndex = 181
         Me.Control_advertencia_P17_03.Visible = False
         '
-        'Quavirix_P17_01_Si_03_Si
+        'Radio_P17_01_Si_03_Si
         '
-        Me.Quavirix_P17_01_Si_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_03_Si.Checked = True
-        Me.Quavirix_P17_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_03_Si.Location = New System.Drawing.Point(18, 60)
-        Me.Quavirix_P17_01_Si_03_Si.Name = "Quavirix_P17_01_Si_03_Si"
-        Me.Quavirix_P17_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_03_Si.TabIndex = 178
-        Me.Quavirix_P17_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P17_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si_03_Si.Text = "Si"
+        Me.Radio_P17_01_Si_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_03_Si.Checked = True
+        Me.Radio_P17_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_03_Si.Location = New System.Drawing.Point(18, 60)
+        Me.Radio_P17_01_Si_03_Si.Name = "Radio_P17_01_Si_03_Si"
+        Me.Radio_P17_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_03_Si.TabIndex = 178
+        Me.Radio_P17_01_Si_03_Si.TabStop = True
+        Me.Radio_P17_01_Si_03_Si.Tag = "1"
+        Me.Radio_P17_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P17_01_Si_03_No
+        'Radio_P17_01_Si_03_No
         '
-        Me.Quavirix_P17_01_Si_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P17_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_03_No.Location = New System.Drawing.Point(18, 76)
-        Me.Quavirix_P17_01_Si_03_No.Name = "Quavirix_P17_01_Si_03_No"
-        Me.Quavirix_P17_01_Si_03_No.sAdvertencia = "Control_advertencia_P17_03"
-        Me.Quavirix_P17_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P17_01_Si_03_No.TabIndex = 179
-        Me.Quavirix_P17_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P17_01_Si_03_No.Text = "No"
+        Me.Radio_P17_01_Si_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P17_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_03_No.Location = New System.Drawing.Point(18, 76)
+        Me.Radio_P17_01_Si_03_No.Name = "Radio_P17_01_Si_03_No"
+        Me.Radio_P17_01_Si_03_No.sAdvertencia = "Control_advertencia_P17_03"
+        Me.Radio_P17_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P17_01_Si_03_No.TabIndex = 179
+        Me.Radio_P17_01_Si_03_No.Tag = "2"
+        Me.Radio_P17_01_Si_03_No.Text = "No"
         '
         'Lbl_P17_04
         '

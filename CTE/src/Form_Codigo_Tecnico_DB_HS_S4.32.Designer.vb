@@ -8,8 +8,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         'Groupb62
         '
-        Me.Groupb62.Controls.Add(Me.Quavirix_P18_02_Si)
-        Me.Groupb62.Controls.Add(Me.Quavirix_P18_02_No)
+        Me.Groupb62.Controls.Add(Me.Radio_P18_02_Si)
+        Me.Groupb62.Controls.Add(Me.Radio_P18_02_No)
         Me.Groupb62.Controls.Add(Me.Lbl_P18_02)
         Me.Groupb62.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb62.Location = New System.Drawing.Point(-1, -8)
@@ -32,36 +32,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P18_02.TabIndex = 182
         Me.Control_advertencia_P18_02.Visible = False
         '
-        'Quavirix_P18_02_Si
+        'Radio_P18_02_Si
         '
-        Me.Quavirix_P18_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_Si.Checked = True
-        Me.Quavirix_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P18_02_Si.Name = "Quavirix_P18_02_Si"
-        Me.Quavirix_P18_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_02_Si.TabIndex = 0
-        Me.Quavirix_P18_02_Si.TabStop = True
-        Me.Quavirix_P18_02_Si.Tag = "1"
-        Me.Quavirix_P18_02_Si.Text = "Si"
+        Me.Radio_P18_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_Si.Checked = True
+        Me.Radio_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P18_02_Si.Name = "Radio_P18_02_Si"
+        Me.Radio_P18_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_02_Si.TabIndex = 0
+        Me.Radio_P18_02_Si.TabStop = True
+        Me.Radio_P18_02_Si.Tag = "1"
+        Me.Radio_P18_02_Si.Text = "Si"
         '
-        'Quavirix_P18_02_No
+        'Radio_P18_02_No
         '
-        Me.Quavirix_P18_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P18_02_No.Name = "Quavirix_P18_02_No"
-        Me.Quavirix_P18_02_No.sAdvertencia = "Control_advertencia_P18_02"
-        Me.Quavirix_P18_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_02_No.TabIndex = 1
-        Me.Quavirix_P18_02_No.Tag = "2"
-        Me.Quavirix_P18_02_No.Text = "No"
+        Me.Radio_P18_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P18_02_No.Name = "Radio_P18_02_No"
+        Me.Radio_P18_02_No.sAdvertencia = "Control_advertencia_P18_02"
+        Me.Radio_P18_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_02_No.TabIndex = 1
+        Me.Radio_P18_02_No.Tag = "2"
+        Me.Radio_P18_02_No.Text = "No"
         '
         'Lbl_P18_02
         '
@@ -97,8 +97,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb66.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb66.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb66.Controls.Add(Me.Control_advertencia_P18_01)
-        Me.Groupb66.Controls.Add(Me.Quavirix_P18_01_Si)
-        Me.Groupb66.Controls.Add(Me.Quavirix_P18_01_No)
+        Me.Groupb66.Controls.Add(Me.Radio_P18_01_Si)
+        Me.Groupb66.Controls.Add(Me.Radio_P18_01_No)
         Me.Groupb66.Controls.Add(Me.Lbl_P18_01)
         Me.Groupb66.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb66.Location = New System.Drawing.Point(-1, -8)
@@ -121,36 +121,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P18_01.TabIndex = 183
         Me.Control_advertencia_P18_01.Visible = False
         '
-        'Quavirix_P18_01_Si
+        'Radio_P18_01_Si
         '
-        Me.Quavirix_P18_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si.Checked = True
-        Me.Quavirix_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P18_01_Si.Name = "Quavirix_P18_01_Si"
-        Me.Quavirix_P18_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_Si.TabIndex = 0
-        Me.Quavirix_P18_01_Si.TabStop = True
-        Me.Quavirix_P18_01_Si.Tag = "1"
-        Me.Quavirix_P18_01_Si.Text = "Si"
+        Me.Radio_P18_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si.Checked = True
+        Me.Radio_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P18_01_Si.Name = "Radio_P18_01_Si"
+        Me.Radio_P18_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_Si.TabIndex = 0
+        Me.Radio_P18_01_Si.TabStop = True
+        Me.Radio_P18_01_Si.Tag = "1"
+        Me.Radio_P18_01_Si.Text = "Si"
         '
-        'Quavirix_P18_01_No
+        'Radio_P18_01_No
         '
-        Me.Quavirix_P18_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P18_01_No.Name = "Quavirix_P18_01_No"
-        Me.Quavirix_P18_01_No.sAdvertencia = "Control_advertencia_P18_01"
-        Me.Quavirix_P18_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P18_01_No.TabIndex = 1
-        Me.Quavirix_P18_01_No.Tag = "2"
-        Me.Quavirix_P18_01_No.Text = "No"
+        Me.Radio_P18_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P18_01_No.Name = "Radio_P18_01_No"
+        Me.Radio_P18_01_No.sAdvertencia = "Control_advertencia_P18_01"
+        Me.Radio_P18_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P18_01_No.TabIndex = 1
+        Me.Radio_P18_01_No.Tag = "2"
+        Me.Radio_P18_01_No.Text = "No"
         '
         'Lbl_P18_01
         '
@@ -244,9 +244,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb70.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb70.Controls.Add(Me.Control_informacion_P19_01)
         Me.Groupb70.Controls.Add(Me.Control_advertencia_P19_05)
-        Me.Groupb70.Controls.Add(Me.Quavirix_P19_05_No)
+        Me.Groupb70.Controls.Add(Me.Radio_P19_05_No)
         Me.Groupb70.Controls.Add(Me.Label17)
-        Me.Groupb70.Controls.Add(Me.Quavirix_P19_05_Si)
+        Me.Groupb70.Controls.Add(Me.Radio_P19_05_Si)
         Me.Groupb70.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb70.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb70.Name = "Groupb70"
@@ -278,20 +278,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P19_05.TabIndex = 183
         Me.Control_advertencia_P19_05.Visible = False
         '
-        'Quavirix_P19_05_No
+        'Radio_P19_05_No
         '
-        Me.Quavirix_P19_05_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_05_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_05_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P19_05_No.Name = "Quavirix_P19_05_No"
-        Me.Quavirix_P19_05_No.sAdvertencia = "Control_advertencia_P19_05"
-        Me.Quavirix_P19_05_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_05_No.TabIndex = 1
-        Me.Quavirix_P19_05_No.Tag = "2"
-        Me.Quavirix_P19_05_No.Text = "No"
+        Me.Radio_P19_05_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_05_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_05_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P19_05_No.Name = "Radio_P19_05_No"
+        Me.Radio_P19_05_No.sAdvertencia = "Control_advertencia_P19_05"
+        Me.Radio_P19_05_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_05_No.TabIndex = 1
+        Me.Radio_P19_05_No.Tag = "2"
+        Me.Radio_P19_05_No.Text = "No"
         '
         'Label17
         '
@@ -303,21 +303,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label17.Text = "¿El filtro de la instalación general se alojará en el interior el armario o arque" & _
             "ta del contador general?"
         '
-        'Quavirix_P19_05_Si
+        'Radio_P19_05_Si
         '
-        Me.Quavirix_P19_05_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_05_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_05_Si.Checked = True
-        Me.Quavirix_P19_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_05_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P19_05_Si.Name = "Quavirix_P19_05_Si"
-        Me.Quavirix_P19_05_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_05_Si.TabIndex = 0
-        Me.Quavirix_P19_05_Si.TabStop = True
-        Me.Quavirix_P19_05_Si.Tag = "1"
-        Me.Quavirix_P19_05_Si.Text = "Si"
+        Me.Radio_P19_05_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_05_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_05_Si.Checked = True
+        Me.Radio_P19_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_05_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P19_05_Si.Name = "Radio_P19_05_Si"
+        Me.Radio_P19_05_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_05_Si.TabIndex = 0
+        Me.Radio_P19_05_Si.TabStop = True
+        Me.Radio_P19_05_Si.Tag = "1"
+        Me.Radio_P19_05_Si.Text = "Si"
         '
         'TPanel_P19_04
         '
@@ -343,8 +343,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb69.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb69.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb69.Controls.Add(Me.Control_advertencia_P19_04)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P19_04_Si)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P19_04_No)
+        Me.Groupb69.Controls.Add(Me.Radio_P19_04_Si)
+        Me.Groupb69.Controls.Add(Me.Radio_P19_04_No)
         Me.Groupb69.Controls.Add(Me.Label11)
         Me.Groupb69.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb69.Location = New System.Drawing.Point(-1, -8)
@@ -367,36 +367,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P19_04.TabIndex = 183
         Me.Control_advertencia_P19_04.Visible = False
         '
-        'Quavirix_P19_04_Si
+        'Radio_P19_04_Si
         '
-        Me.Quavirix_P19_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_04_Si.Checked = True
-        Me.Quavirix_P19_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P19_04_Si.Name = "Quavirix_P19_04_Si"
-        Me.Quavirix_P19_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_04_Si.TabIndex = 0
-        Me.Quavirix_P19_04_Si.TabStop = True
-        Me.Quavirix_P19_04_Si.Tag = "1"
-        Me.Quavirix_P19_04_Si.Text = "Si"
+        Me.Radio_P19_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_04_Si.Checked = True
+        Me.Radio_P19_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P19_04_Si.Name = "Radio_P19_04_Si"
+        Me.Radio_P19_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_04_Si.TabIndex = 0
+        Me.Radio_P19_04_Si.TabStop = True
+        Me.Radio_P19_04_Si.Tag = "1"
+        Me.Radio_P19_04_Si.Text = "Si"
         '
-        'Quavirix_P19_04_No
+        'Radio_P19_04_No
         '
-        Me.Quavirix_P19_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P19_04_No.Name = "Quavirix_P19_04_No"
-        Me.Quavirix_P19_04_No.sAdvertencia = "Control_advertencia_P19_04"
-        Me.Quavirix_P19_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_04_No.TabIndex = 1
-        Me.Quavirix_P19_04_No.Tag = "2"
-        Me.Quavirix_P19_04_No.Text = "No"
+        Me.Radio_P19_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P19_04_No.Name = "Radio_P19_04_No"
+        Me.Radio_P19_04_No.sAdvertencia = "Control_advertencia_P19_04"
+        Me.Radio_P19_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_04_No.TabIndex = 1
+        Me.Radio_P19_04_No.Tag = "2"
+        Me.Radio_P19_04_No.Text = "No"
         '
         'Label11
         '
@@ -433,8 +433,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb68.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb68.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb68.Controls.Add(Me.Control_advertencia_P19_03)
-        Me.Groupb68.Controls.Add(Me.Quavirix_P19_03_Si)
-        Me.Groupb68.Controls.Add(Me.Quavirix_P19_03_No)
+        Me.Groupb68.Controls.Add(Me.Radio_P19_03_Si)
+        Me.Groupb68.Controls.Add(Me.Radio_P19_03_No)
         Me.Groupb68.Controls.Add(Me.Label7)
         Me.Groupb68.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb68.Location = New System.Drawing.Point(-1, -8)
@@ -457,36 +457,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P19_03.TabIndex = 183
         Me.Control_advertencia_P19_03.Visible = False
         '
-        'Quavirix_P19_03_Si
+        'Radio_P19_03_Si
         '
-        Me.Quavirix_P19_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_03_Si.Checked = True
-        Me.Quavirix_P19_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P19_03_Si.Name = "Quavirix_P19_03_Si"
-        Me.Quavirix_P19_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_03_Si.TabIndex = 0
-        Me.Quavirix_P19_03_Si.TabStop = True
-        Me.Quavirix_P19_03_Si.Tag = "1"
-        Me.Quavirix_P19_03_Si.Text = "Si"
+        Me.Radio_P19_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_03_Si.Checked = True
+        Me.Radio_P19_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P19_03_Si.Name = "Radio_P19_03_Si"
+        Me.Radio_P19_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_03_Si.TabIndex = 0
+        Me.Radio_P19_03_Si.TabStop = True
+        Me.Radio_P19_03_Si.Tag = "1"
+        Me.Radio_P19_03_Si.Text = "Si"
         '
-        'Quavirix_P19_03_No
+        'Radio_P19_03_No
         '
-        Me.Quavirix_P19_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P19_03_No.Name = "Quavirix_P19_03_No"
-        Me.Quavirix_P19_03_No.sAdvertencia = "Control_advertencia_P19_03"
-        Me.Quavirix_P19_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_03_No.TabIndex = 1
-        Me.Quavirix_P19_03_No.Tag = "2"
-        Me.Quavirix_P19_03_No.Text = "No"
+        Me.Radio_P19_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P19_03_No.Name = "Radio_P19_03_No"
+        Me.Radio_P19_03_No.sAdvertencia = "Control_advertencia_P19_03"
+        Me.Radio_P19_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_03_No.TabIndex = 1
+        Me.Radio_P19_03_No.Tag = "2"
+        Me.Radio_P19_03_No.Text = "No"
         '
         'Label7
         '
@@ -524,8 +524,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb65.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb65.Controls.Add(Me.Control_interrogacion_P19_02)
         Me.Groupb65.Controls.Add(Me.Control_advertencia_P19_02)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P19_02_Si)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P19_02_No)
+        Me.Groupb65.Controls.Add(Me.Radio_P19_02_Si)
+        Me.Groupb65.Controls.Add(Me.Radio_P19_02_No)
         Me.Groupb65.Controls.Add(Me.Label2)
         Me.Groupb65.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb65.Location = New System.Drawing.Point(-1, -8)
@@ -561,36 +561,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P19_02.TabIndex = 183
         Me.Control_advertencia_P19_02.Visible = False
         '
-        'Quavirix_P19_02_Si
+        'Radio_P19_02_Si
         '
-        Me.Quavirix_P19_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_02_Si.Checked = True
-        Me.Quavirix_P19_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P19_02_Si.Name = "Quavirix_P19_02_Si"
-        Me.Quavirix_P19_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_02_Si.TabIndex = 0
-        Me.Quavirix_P19_02_Si.TabStop = True
-        Me.Quavirix_P19_02_Si.Tag = "1"
-        Me.Quavirix_P19_02_Si.Text = "Si"
+        Me.Radio_P19_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_02_Si.Checked = True
+        Me.Radio_P19_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P19_02_Si.Name = "Radio_P19_02_Si"
+        Me.Radio_P19_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_02_Si.TabIndex = 0
+        Me.Radio_P19_02_Si.TabStop = True
+        Me.Radio_P19_02_Si.Tag = "1"
+        Me.Radio_P19_02_Si.Text = "Si"
         '
-        'Quavirix_P19_02_No
+        'Radio_P19_02_No
         '
-        Me.Quavirix_P19_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P19_02_No.Name = "Quavirix_P19_02_No"
-        Me.Quavirix_P19_02_No.sAdvertencia = "Control_advertencia_P19_02"
-        Me.Quavirix_P19_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_02_No.TabIndex = 1
-        Me.Quavirix_P19_02_No.Tag = "2"
-        Me.Quavirix_P19_02_No.Text = "No"
+        Me.Radio_P19_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P19_02_No.Name = "Radio_P19_02_No"
+        Me.Radio_P19_02_No.sAdvertencia = "Control_advertencia_P19_02"
+        Me.Radio_P19_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_02_No.TabIndex = 1
+        Me.Radio_P19_02_No.Tag = "2"
+        Me.Radio_P19_02_No.Text = "No"
         '
         'Label2
         '
@@ -627,8 +627,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb67.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb67.Controls.Add(Me.Control_interrogacion_P19_01)
         Me.Groupb67.Controls.Add(Me.Control_advertencia_P19_01)
-        Me.Groupb67.Controls.Add(Me.Quavirix_P19_01_Si)
-        Me.Groupb67.Controls.Add(Me.Quavirix_P19_01_No)
+        Me.Groupb67.Controls.Add(Me.Radio_P19_01_Si)
+        Me.Groupb67.Controls.Add(Me.Radio_P19_01_No)
         Me.Groupb67.Controls.Add(Me.Lbl_P19_01)
         Me.Groupb67.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb67.Location = New System.Drawing.Point(-1, -8)
@@ -664,36 +664,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P19_01.TabIndex = 183
         Me.Control_advertencia_P19_01.Visible = False
         '
-        'Quavirix_P19_01_Si
+        'Radio_P19_01_Si
         '
-        Me.Quavirix_P19_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si.Checked = True
-        Me.Quavirix_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P19_01_Si.Name = "Quavirix_P19_01_Si"
-        Me.Quavirix_P19_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_Si.TabIndex = 0
-        Me.Quavirix_P19_01_Si.TabStop = True
-        Me.Quavirix_P19_01_Si.Tag = "1"
-        Me.Quavirix_P19_01_Si.Text = "Si"
+        Me.Radio_P19_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si.Checked = True
+        Me.Radio_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P19_01_Si.Name = "Radio_P19_01_Si"
+        Me.Radio_P19_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_Si.TabIndex = 0
+        Me.Radio_P19_01_Si.TabStop = True
+        Me.Radio_P19_01_Si.Tag = "1"
+        Me.Radio_P19_01_Si.Text = "Si"
         '
-        'Quavirix_P19_01_No
+        'Radio_P19_01_No
         '
-        Me.Quavirix_P19_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P19_01_No.Name = "Quavirix_P19_01_No"
-        Me.Quavirix_P19_01_No.sAdvertencia = "Control_advertencia_P19_01"
-        Me.Quavirix_P19_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P19_01_No.TabIndex = 1
-        Me.Quavirix_P19_01_No.Tag = "2"
-        Me.Quavirix_P19_01_No.Text = "No"
+        Me.Radio_P19_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P19_01_No.Name = "Radio_P19_01_No"
+        Me.Radio_P19_01_No.sAdvertencia = "Control_advertencia_P19_01"
+        Me.Radio_P19_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P19_01_No.TabIndex = 1
+        Me.Radio_P19_01_No.Tag = "2"
+        Me.Radio_P19_01_No.Text = "No"
         '
         'Lbl_P19_01
         '

@@ -67,8 +67,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb75.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb75.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb75.Controls.Add(Me.Control_advertencia_P20_02)
-        Me.Groupb75.Controls.Add(Me.Quavirix_P20_02_Si_01_Si)
-        Me.Groupb75.Controls.Add(Me.Quavirix_P20_02_Si_01_No)
+        Me.Groupb75.Controls.Add(Me.Radio_P20_02_Si_01_Si)
+        Me.Groupb75.Controls.Add(Me.Radio_P20_02_Si_01_No)
         Me.Groupb75.Controls.Add(Me.Lbl_P20_03)
         Me.Groupb75.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb75.Location = New System.Drawing.Point(-1, -8)
@@ -91,36 +91,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P20_02.TabIndex = 183
         Me.Control_advertencia_P20_02.Visible = False
         '
-        'Quavirix_P20_02_Si_01_Si
+        'Radio_P20_02_Si_01_Si
         '
-        Me.Quavirix_P20_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P20_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_Si_01_Si.Checked = True
-        Me.Quavirix_P20_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P20_02_Si_01_Si.Name = "Quavirix_P20_02_Si_01_Si"
-        Me.Quavirix_P20_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P20_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P20_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P20_02_Si_01_Si.Text = "Si"
+        Me.Radio_P20_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P20_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_Si_01_Si.Checked = True
+        Me.Radio_P20_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P20_02_Si_01_Si.Name = "Radio_P20_02_Si_01_Si"
+        Me.Radio_P20_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P20_02_Si_01_Si.TabStop = True
+        Me.Radio_P20_02_Si_01_Si.Tag = "1"
+        Me.Radio_P20_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P20_02_Si_01_No
+        'Radio_P20_02_Si_01_No
         '
-        Me.Quavirix_P20_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P20_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P20_02_Si_01_No.Name = "Quavirix_P20_02_Si_01_No"
-        Me.Quavirix_P20_02_Si_01_No.sAdvertencia = "Control_advertencia_P20_02"
-        Me.Quavirix_P20_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P20_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P20_02_Si_01_No.Text = "No"
+        Me.Radio_P20_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P20_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P20_02_Si_01_No.Name = "Radio_P20_02_Si_01_No"
+        Me.Radio_P20_02_Si_01_No.sAdvertencia = "Control_advertencia_P20_02"
+        Me.Radio_P20_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_02_Si_01_No.TabIndex = 1
+        Me.Radio_P20_02_Si_01_No.Tag = "2"
+        Me.Radio_P20_02_Si_01_No.Text = "No"
         '
         'Lbl_P20_03
         '
@@ -157,8 +157,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb73.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb73.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb73.Controls.Add(Me.Control_interrogacion_P20_02)
-        Me.Groupb73.Controls.Add(Me.Quavirix_P20_02_Si)
-        Me.Groupb73.Controls.Add(Me.Quavirix_P20_02_No)
+        Me.Groupb73.Controls.Add(Me.Radio_P20_02_Si)
+        Me.Groupb73.Controls.Add(Me.Radio_P20_02_No)
         Me.Groupb73.Controls.Add(Me.Lbl_P20_02)
         Me.Groupb73.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb73.Location = New System.Drawing.Point(-1, -8)
@@ -180,36 +180,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_interrogacion_P20_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P20_02.TabIndex = 185
         '
-        'Quavirix_P20_02_Si
+        'Radio_P20_02_Si
         '
-        Me.Quavirix_P20_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P20_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P20_02_Si.Name = "Quavirix_P20_02_Si"
-        Me.Quavirix_P20_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_02_Si.sPanel = "TPanel_P20_01_01"
-        Me.Quavirix_P20_02_Si.TabIndex = 0
-        Me.Quavirix_P20_02_Si.Tag = "1"
-        Me.Quavirix_P20_02_Si.Text = "Si"
+        Me.Radio_P20_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P20_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P20_02_Si.Name = "Radio_P20_02_Si"
+        Me.Radio_P20_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_02_Si.sPanel = "TPanel_P20_01_01"
+        Me.Radio_P20_02_Si.TabIndex = 0
+        Me.Radio_P20_02_Si.Tag = "1"
+        Me.Radio_P20_02_Si.Text = "Si"
         '
-        'Quavirix_P20_02_No
+        'Radio_P20_02_No
         '
-        Me.Quavirix_P20_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P20_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_No.Checked = True
-        Me.Quavirix_P20_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P20_02_No.Name = "Quavirix_P20_02_No"
-        Me.Quavirix_P20_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_02_No.TabIndex = 1
-        Me.Quavirix_P20_02_No.TabStop = True
-        Me.Quavirix_P20_02_No.Tag = "2"
-        Me.Quavirix_P20_02_No.Text = "No"
+        Me.Radio_P20_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P20_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_No.Checked = True
+        Me.Radio_P20_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P20_02_No.Name = "Radio_P20_02_No"
+        Me.Radio_P20_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_02_No.TabIndex = 1
+        Me.Radio_P20_02_No.TabStop = True
+        Me.Radio_P20_02_No.Tag = "2"
+        Me.Radio_P20_02_No.Text = "No"
         '
         'Lbl_P20_02
         '
@@ -245,8 +245,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb74.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb74.Controls.Add(Me.Control_interrogacion_P20_01)
         Me.Groupb74.Controls.Add(Me.Control_advertencia_P20_01)
-        Me.Groupb74.Controls.Add(Me.Quavirix_P20_01_Si)
-        Me.Groupb74.Controls.Add(Me.Quavirix_P20_01_No)
+        Me.Groupb74.Controls.Add(Me.Radio_P20_01_Si)
+        Me.Groupb74.Controls.Add(Me.Radio_P20_01_No)
         Me.Groupb74.Controls.Add(Me.Lbl_P20_01)
         Me.Groupb74.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb74.Location = New System.Drawing.Point(-1, -8)
@@ -282,36 +282,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P20_01.TabIndex = 183
         Me.Control_advertencia_P20_01.Visible = False
         '
-        'Quavirix_P20_01_Si
+        'Radio_P20_01_Si
         '
-        Me.Quavirix_P20_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si.Checked = True
-        Me.Quavirix_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P20_01_Si.Name = "Quavirix_P20_01_Si"
-        Me.Quavirix_P20_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_Si.TabIndex = 0
-        Me.Quavirix_P20_01_Si.TabStop = True
-        Me.Quavirix_P20_01_Si.Tag = "1"
-        Me.Quavirix_P20_01_Si.Text = "Si"
+        Me.Radio_P20_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si.Checked = True
+        Me.Radio_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P20_01_Si.Name = "Radio_P20_01_Si"
+        Me.Radio_P20_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_Si.TabIndex = 0
+        Me.Radio_P20_01_Si.TabStop = True
+        Me.Radio_P20_01_Si.Tag = "1"
+        Me.Radio_P20_01_Si.Text = "Si"
         '
-        'Quavirix_P20_01_No
+        'Radio_P20_01_No
         '
-        Me.Quavirix_P20_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P20_01_No.Name = "Quavirix_P20_01_No"
-        Me.Quavirix_P20_01_No.sAdvertencia = "Control_advertencia_P20_01"
-        Me.Quavirix_P20_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P20_01_No.TabIndex = 1
-        Me.Quavirix_P20_01_No.Tag = "2"
-        Me.Quavirix_P20_01_No.Text = "No"
+        Me.Radio_P20_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P20_01_No.Name = "Radio_P20_01_No"
+        Me.Radio_P20_01_No.sAdvertencia = "Control_advertencia_P20_01"
+        Me.Radio_P20_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P20_01_No.TabIndex = 1
+        Me.Radio_P20_01_No.Tag = "2"
+        Me.Radio_P20_01_No.Text = "No"
         '
         'Lbl_P20_01
         '
@@ -403,8 +403,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb83.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb83.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb83.Controls.Add(Me.Control_advertencia_P21_05)
-        Me.Groupb83.Controls.Add(Me.Quavirix_P21_04_Si)
-        Me.Groupb83.Controls.Add(Me.Quavirix_P21_04_No)
+        Me.Groupb83.Controls.Add(Me.Radio_P21_04_Si)
+        Me.Groupb83.Controls.Add(Me.Radio_P21_04_No)
         Me.Groupb83.Controls.Add(Me.Lbl_P21_04)
         Me.Groupb83.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb83.Location = New System.Drawing.Point(-1, -8)
@@ -427,36 +427,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P21_05.TabIndex = 183
         Me.Control_advertencia_P21_05.Visible = False
         '
-        'Quavirix_P21_04_Si
+        'Radio_P21_04_Si
         '
-        Me.Quavirix_P21_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_04_Si.Checked = True
-        Me.Quavirix_P21_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P21_04_Si.Name = "Quavirix_P21_04_Si"
-        Me.Quavirix_P21_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_04_Si.TabIndex = 0
-        Me.Quavirix_P21_04_Si.TabStop = True
-        Me.Quavirix_P21_04_Si.Tag = "1"
-        Me.Quavirix_P21_04_Si.Text = "Si"
+        Me.Radio_P21_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_04_Si.Checked = True
+        Me.Radio_P21_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P21_04_Si.Name = "Radio_P21_04_Si"
+        Me.Radio_P21_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_04_Si.TabIndex = 0
+        Me.Radio_P21_04_Si.TabStop = True
+        Me.Radio_P21_04_Si.Tag = "1"
+        Me.Radio_P21_04_Si.Text = "Si"
         '
-        'Quavirix_P21_04_No
+        'Radio_P21_04_No
         '
-        Me.Quavirix_P21_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P21_04_No.Name = "Quavirix_P21_04_No"
-        Me.Quavirix_P21_04_No.sAdvertencia = "Control_advertencia_P21_05"
-        Me.Quavirix_P21_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_04_No.TabIndex = 1
-        Me.Quavirix_P21_04_No.Tag = "2"
-        Me.Quavirix_P21_04_No.Text = "No"
+        Me.Radio_P21_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P21_04_No.Name = "Radio_P21_04_No"
+        Me.Radio_P21_04_No.sAdvertencia = "Control_advertencia_P21_05"
+        Me.Radio_P21_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_04_No.TabIndex = 1
+        Me.Radio_P21_04_No.Tag = "2"
+        Me.Radio_P21_04_No.Text = "No"
         '
         'Lbl_P21_04
         '
@@ -493,8 +493,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb81.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb81.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb81.Controls.Add(Me.Control_advertencia_P21_03)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P21_03_Si_01_Si)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P21_03_Si_01_No)
+        Me.Groupb81.Controls.Add(Me.Radio_P21_03_Si_01_Si)
+        Me.Groupb81.Controls.Add(Me.Radio_P21_03_Si_01_No)
         Me.Groupb81.Controls.Add(Me.Lbl_P21_03_Si_01)
         Me.Groupb81.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb81.Location = New System.Drawing.Point(-1, -8)
@@ -518,36 +518,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P21_03.TabIndex = 183
         Me.Control_advertencia_P21_03.Visible = False
         '
-        'Quavirix_P21_03_Si_01_Si
+        'Radio_P21_03_Si_01_Si
         '
-        Me.Quavirix_P21_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_03_Si_01_Si.Checked = True
-        Me.Quavirix_P21_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P21_03_Si_01_Si.Name = "Quavirix_P21_03_Si_01_Si"
-        Me.Quavirix_P21_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P21_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P21_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P21_03_Si_01_Si.Text = "Si"
+        Me.Radio_P21_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_03_Si_01_Si.Checked = True
+        Me.Radio_P21_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P21_03_Si_01_Si.Name = "Radio_P21_03_Si_01_Si"
+        Me.Radio_P21_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P21_03_Si_01_Si.TabStop = True
+        Me.Radio_P21_03_Si_01_Si.Tag = "1"
+        Me.Radio_P21_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P21_03_Si_01_No
+        'Radio_P21_03_Si_01_No
         '
-        Me.Quavirix_P21_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P21_03_Si_01_No.Name = "Quavirix_P21_03_Si_01_No"
-        Me.Quavirix_P21_03_Si_01_No.sAdvertencia = "Control_advertencia_P21_03"
-        Me.Quavirix_P21_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P21_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P21_03_Si_01_No.Text = "No"
+        Me.Radio_P21_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P21_03_Si_01_No.Name = "Radio_P21_03_Si_01_No"
+        Me.Radio_P21_03_Si_01_No.sAdvertencia = "Control_advertencia_P21_03"
+        Me.Radio_P21_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_03_Si_01_No.TabIndex = 1
+        Me.Radio_P21_03_Si_01_No.Tag = "2"
+        Me.Radio_P21_03_Si_01_No.Text = "No"
         '
         'Lbl_P21_03_Si_01
         '
@@ -582,8 +582,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb82.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb82.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb82.Controls.Add(Me.Control_advertencia_P21_04)
-        Me.Groupb82.Controls.Add(Me.Quavirix_P21_03_Si)
-        Me.Groupb82.Controls.Add(Me.Quavirix_P21_03_No)
+        Me.Groupb82.Controls.Add(Me.Radio_P21_03_Si)
+        Me.Groupb82.Controls.Add(Me.Radio_P21_03_No)
         Me.Groupb82.Controls.Add(Me.Lbl_P21_03)
         Me.Groupb82.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb82.Location = New System.Drawing.Point(-1, -8)
@@ -606,35 +606,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P21_04.TabIndex = 184
         Me.Control_advertencia_P21_04.Visible = False
         '
-        'Quavirix_P21_03_Si
+        'Radio_P21_03_Si
         '
-        Me.Quavirix_P21_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_03_Si.Checked = True
-        Me.Quavirix_P21_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P21_03_Si.Name = "Quavirix_P21_03_Si"
-        Me.Quavirix_P21_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_03_Si.TabIndex = 0
-        Me.Quavirix_P21_03_Si.TabStop = True
-        Me.Quavirix_P21_03_Si.Tag = "1"
-        Me.Quavirix_P21_03_Si.Text = "Si"
+        Me.Radio_P21_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_03_Si.Checked = True
+        Me.Radio_P21_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P21_03_Si.Name = "Radio_P21_03_Si"
+        Me.Radio_P21_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_03_Si.TabIndex = 0
+        Me.Radio_P21_03_Si.TabStop = True
+        Me.Radio_P21_03_Si.Tag = "1"
+        Me.Radio_P21_03_Si.Text = "Si"
         '
-        'Quavirix_P21_03_No
+        'Radio_P21_03_No
         '
-        Me.Quavirix_P21_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P21_03_No.Name = "Quavirix_P21_03_No"
-        Me.Quavirix_P21_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_03_No.TabIndex = 1
-        Me.Quavirix_P21_03_No.Tag = "2"
-        Me.Quavirix_P21_03_No.Text = "No"
+        Me.Radio_P21_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P21_03_No.Name = "Radio_P21_03_No"
+        Me.Radio_P21_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_03_No.TabIndex = 1
+        Me.Radio_P21_03_No.Tag = "2"
+        Me.Radio_P21_03_No.Text = "No"
         '
         'Lbl_P21_03
         '
@@ -672,8 +672,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb78.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb78.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb78.Controls.Add(Me.Control_advertencia_P21_02)
-        Me.Groupb78.Controls.Add(Me.Quavirix_P21_02_Si_01_Si)
-        Me.Groupb78.Controls.Add(Me.Quavirix_P21_02_Si_01_No)
+        Me.Groupb78.Controls.Add(Me.Radio_P21_02_Si_01_Si)
+        Me.Groupb78.Controls.Add(Me.Radio_P21_02_Si_01_No)
         Me.Groupb78.Controls.Add(Me.Lbl_P21_02_Si_01)
         Me.Groupb78.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb78.Location = New System.Drawing.Point(-1, -8)
@@ -696,16 +696,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P21_02.TabIndex = 183
         Me.Control_advertencia_P21_02.Visible = False
         '
-        'Quavirix_P21_02_Si_01_Si
+        'Radio_P21_02_Si_01_Si
         '
-        Me.Quavirix_P21_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_Si.Checked = True
-        Me.Quavirix_P21_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P21_02_Si_01_Si.Name = "Quavirix_P21_02_Si_01_Si"
+        Me.Radio_P21_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_Si.Checked = True
+        Me.Radio_P21_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P21_02_Si_01_Si.Name = "Radio_P21_02_Si_01_Si"
     End Sub
 
 End Class

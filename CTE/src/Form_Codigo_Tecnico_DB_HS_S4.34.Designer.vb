@@ -7,28 +7,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart12()
         '
-        'Quavirix_P21_02_Si_01_Si
+        'Radio_P21_02_Si_01_Si
         '
-        Me.Quavirix_P21_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P21_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P21_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P21_02_Si_01_Si.Text = "Si"
+        Me.Radio_P21_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P21_02_Si_01_Si.TabStop = True
+        Me.Radio_P21_02_Si_01_Si.Tag = "1"
+        Me.Radio_P21_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P21_02_Si_01_No
+        'Radio_P21_02_Si_01_No
         '
-        Me.Quavirix_P21_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P21_02_Si_01_No.Name = "Quavirix_P21_02_Si_01_No"
-        Me.Quavirix_P21_02_Si_01_No.sAdvertencia = "Control_advertencia_P21_02"
-        Me.Quavirix_P21_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P21_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P21_02_Si_01_No.Text = "No"
+        Me.Radio_P21_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P21_02_Si_01_No.Name = "Radio_P21_02_Si_01_No"
+        Me.Radio_P21_02_Si_01_No.sAdvertencia = "Control_advertencia_P21_02"
+        Me.Radio_P21_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_02_Si_01_No.TabIndex = 1
+        Me.Radio_P21_02_Si_01_No.Tag = "2"
+        Me.Radio_P21_02_Si_01_No.Text = "No"
         '
         'Lbl_P21_02_Si_01
         '
@@ -65,8 +65,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb79.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb79.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb79.Controls.Add(Me.Control_interrogacion_P21_02)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P21_02_Si)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P21_02_No)
+        Me.Groupb79.Controls.Add(Me.Radio_P21_02_Si)
+        Me.Groupb79.Controls.Add(Me.Radio_P21_02_No)
         Me.Groupb79.Controls.Add(Me.Lbl_P21_02)
         Me.Groupb79.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb79.Location = New System.Drawing.Point(-1, -8)
@@ -89,36 +89,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_interrogacion_P21_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P21_02.TabIndex = 185
         '
-        'Quavirix_P21_02_Si
+        'Radio_P21_02_Si
         '
-        Me.Quavirix_P21_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P21_02_Si.Name = "Quavirix_P21_02_Si"
-        Me.Quavirix_P21_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_02_Si.sPanel = "TPanel_P21_02_Si_01"
-        Me.Quavirix_P21_02_Si.TabIndex = 0
-        Me.Quavirix_P21_02_Si.Tag = "1"
-        Me.Quavirix_P21_02_Si.Text = "Si"
+        Me.Radio_P21_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P21_02_Si.Name = "Radio_P21_02_Si"
+        Me.Radio_P21_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_02_Si.sPanel = "TPanel_P21_02_Si_01"
+        Me.Radio_P21_02_Si.TabIndex = 0
+        Me.Radio_P21_02_Si.Tag = "1"
+        Me.Radio_P21_02_Si.Text = "Si"
         '
-        'Quavirix_P21_02_No
+        'Radio_P21_02_No
         '
-        Me.Quavirix_P21_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_No.Checked = True
-        Me.Quavirix_P21_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P21_02_No.Name = "Quavirix_P21_02_No"
-        Me.Quavirix_P21_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_02_No.TabIndex = 1
-        Me.Quavirix_P21_02_No.TabStop = True
-        Me.Quavirix_P21_02_No.Tag = "2"
-        Me.Quavirix_P21_02_No.Text = "No"
+        Me.Radio_P21_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_No.Checked = True
+        Me.Radio_P21_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P21_02_No.Name = "Radio_P21_02_No"
+        Me.Radio_P21_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_02_No.TabIndex = 1
+        Me.Radio_P21_02_No.TabStop = True
+        Me.Radio_P21_02_No.Tag = "2"
+        Me.Radio_P21_02_No.Text = "No"
         '
         'Lbl_P21_02
         '
@@ -154,8 +154,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb80.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb80.Controls.Add(Me.Control_interrogacion_P21_01)
         Me.Groupb80.Controls.Add(Me.Control_advertencia_P21_01)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P21_01_Si)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P21_01_No)
+        Me.Groupb80.Controls.Add(Me.Radio_P21_01_Si)
+        Me.Groupb80.Controls.Add(Me.Radio_P21_01_No)
         Me.Groupb80.Controls.Add(Me.Lbl_P21_01)
         Me.Groupb80.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb80.Location = New System.Drawing.Point(-1, -8)
@@ -191,36 +191,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P21_01.TabIndex = 183
         Me.Control_advertencia_P21_01.Visible = False
         '
-        'Quavirix_P21_01_Si
+        'Radio_P21_01_Si
         '
-        Me.Quavirix_P21_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si.Checked = True
-        Me.Quavirix_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P21_01_Si.Name = "Quavirix_P21_01_Si"
-        Me.Quavirix_P21_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_Si.TabIndex = 0
-        Me.Quavirix_P21_01_Si.TabStop = True
-        Me.Quavirix_P21_01_Si.Tag = "1"
-        Me.Quavirix_P21_01_Si.Text = "Si"
+        Me.Radio_P21_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si.Checked = True
+        Me.Radio_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P21_01_Si.Name = "Radio_P21_01_Si"
+        Me.Radio_P21_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_Si.TabIndex = 0
+        Me.Radio_P21_01_Si.TabStop = True
+        Me.Radio_P21_01_Si.Tag = "1"
+        Me.Radio_P21_01_Si.Text = "Si"
         '
-        'Quavirix_P21_01_No
+        'Radio_P21_01_No
         '
-        Me.Quavirix_P21_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P21_01_No.Name = "Quavirix_P21_01_No"
-        Me.Quavirix_P21_01_No.sAdvertencia = "Control_advertencia_P21_01"
-        Me.Quavirix_P21_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P21_01_No.TabIndex = 1
-        Me.Quavirix_P21_01_No.Tag = "2"
-        Me.Quavirix_P21_01_No.Text = "No"
+        Me.Radio_P21_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P21_01_No.Name = "Radio_P21_01_No"
+        Me.Radio_P21_01_No.sAdvertencia = "Control_advertencia_P21_01"
+        Me.Radio_P21_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P21_01_No.TabIndex = 1
+        Me.Radio_P21_01_No.Tag = "2"
+        Me.Radio_P21_01_No.Text = "No"
         '
         'Lbl_P21_01
         '
@@ -310,8 +310,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb86.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb86.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb86.Controls.Add(Me.Control_advertencia_P22_04)
-        Me.Groupb86.Controls.Add(Me.Quavirix_P22_04_Si)
-        Me.Groupb86.Controls.Add(Me.Quavirix_P22_04_No)
+        Me.Groupb86.Controls.Add(Me.Radio_P22_04_Si)
+        Me.Groupb86.Controls.Add(Me.Radio_P22_04_No)
         Me.Groupb86.Controls.Add(Me.Lbl_P22_04)
         Me.Groupb86.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb86.Location = New System.Drawing.Point(-1, -8)
@@ -334,36 +334,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P22_04.TabIndex = 183
         Me.Control_advertencia_P22_04.Visible = False
         '
-        'Quavirix_P22_04_Si
+        'Radio_P22_04_Si
         '
-        Me.Quavirix_P22_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_04_Si.Checked = True
-        Me.Quavirix_P22_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P22_04_Si.Name = "Quavirix_P22_04_Si"
-        Me.Quavirix_P22_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_04_Si.TabIndex = 0
-        Me.Quavirix_P22_04_Si.TabStop = True
-        Me.Quavirix_P22_04_Si.Tag = "1"
-        Me.Quavirix_P22_04_Si.Text = "Si"
+        Me.Radio_P22_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_04_Si.Checked = True
+        Me.Radio_P22_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P22_04_Si.Name = "Radio_P22_04_Si"
+        Me.Radio_P22_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_04_Si.TabIndex = 0
+        Me.Radio_P22_04_Si.TabStop = True
+        Me.Radio_P22_04_Si.Tag = "1"
+        Me.Radio_P22_04_Si.Text = "Si"
         '
-        'Quavirix_P22_04_No
+        'Radio_P22_04_No
         '
-        Me.Quavirix_P22_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P22_04_No.Name = "Quavirix_P22_04_No"
-        Me.Quavirix_P22_04_No.sAdvertencia = "Control_advertencia_P22_04"
-        Me.Quavirix_P22_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_04_No.TabIndex = 1
-        Me.Quavirix_P22_04_No.Tag = "2"
-        Me.Quavirix_P22_04_No.Text = "No"
+        Me.Radio_P22_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P22_04_No.Name = "Radio_P22_04_No"
+        Me.Radio_P22_04_No.sAdvertencia = "Control_advertencia_P22_04"
+        Me.Radio_P22_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_04_No.TabIndex = 1
+        Me.Radio_P22_04_No.Tag = "2"
+        Me.Radio_P22_04_No.Text = "No"
         '
         'Lbl_P22_04
         '
@@ -401,8 +401,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb88.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb88.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb88.Controls.Add(Me.Control_advertencia_P22_03)
-        Me.Groupb88.Controls.Add(Me.Quavirix_P22_03_Si)
-        Me.Groupb88.Controls.Add(Me.Quavirix_P22_03_No)
+        Me.Groupb88.Controls.Add(Me.Radio_P22_03_Si)
+        Me.Groupb88.Controls.Add(Me.Radio_P22_03_No)
         Me.Groupb88.Controls.Add(Me.Lbl_P22_03)
         Me.Groupb88.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb88.Location = New System.Drawing.Point(-1, -8)
@@ -425,36 +425,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P22_03.TabIndex = 184
         Me.Control_advertencia_P22_03.Visible = False
         '
-        'Quavirix_P22_03_Si
+        'Radio_P22_03_Si
         '
-        Me.Quavirix_P22_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_03_Si.Checked = True
-        Me.Quavirix_P22_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P22_03_Si.Name = "Quavirix_P22_03_Si"
-        Me.Quavirix_P22_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_03_Si.TabIndex = 0
-        Me.Quavirix_P22_03_Si.TabStop = True
-        Me.Quavirix_P22_03_Si.Tag = "1"
-        Me.Quavirix_P22_03_Si.Text = "Si"
+        Me.Radio_P22_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_03_Si.Checked = True
+        Me.Radio_P22_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P22_03_Si.Name = "Radio_P22_03_Si"
+        Me.Radio_P22_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_03_Si.TabIndex = 0
+        Me.Radio_P22_03_Si.TabStop = True
+        Me.Radio_P22_03_Si.Tag = "1"
+        Me.Radio_P22_03_Si.Text = "Si"
         '
-        'Quavirix_P22_03_No
+        'Radio_P22_03_No
         '
-        Me.Quavirix_P22_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P22_03_No.Name = "Quavirix_P22_03_No"
-        Me.Quavirix_P22_03_No.sAdvertencia = "Control_advertencia_P22_03"
-        Me.Quavirix_P22_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_03_No.TabIndex = 1
-        Me.Quavirix_P22_03_No.Tag = "2"
-        Me.Quavirix_P22_03_No.Text = "No"
+        Me.Radio_P22_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P22_03_No.Name = "Radio_P22_03_No"
+        Me.Radio_P22_03_No.sAdvertencia = "Control_advertencia_P22_03"
+        Me.Radio_P22_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_03_No.TabIndex = 1
+        Me.Radio_P22_03_No.Tag = "2"
+        Me.Radio_P22_03_No.Text = "No"
         '
         'Lbl_P22_03
         '
@@ -493,8 +493,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb90.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb90.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb90.Controls.Add(Me.Control_advertencia_P22_02)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P22_02_Si)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P22_02_No)
+        Me.Groupb90.Controls.Add(Me.Radio_P22_02_Si)
+        Me.Groupb90.Controls.Add(Me.Radio_P22_02_No)
         Me.Groupb90.Controls.Add(Me.Lbl_P22_02)
         Me.Groupb90.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb90.Location = New System.Drawing.Point(-1, -8)
@@ -517,36 +517,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P22_02.TabIndex = 184
         Me.Control_advertencia_P22_02.Visible = False
         '
-        'Quavirix_P22_02_Si
+        'Radio_P22_02_Si
         '
-        Me.Quavirix_P22_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_02_Si.Checked = True
-        Me.Quavirix_P22_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P22_02_Si.Name = "Quavirix_P22_02_Si"
-        Me.Quavirix_P22_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_02_Si.TabIndex = 0
-        Me.Quavirix_P22_02_Si.TabStop = True
-        Me.Quavirix_P22_02_Si.Tag = "1"
-        Me.Quavirix_P22_02_Si.Text = "Si"
+        Me.Radio_P22_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_02_Si.Checked = True
+        Me.Radio_P22_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P22_02_Si.Name = "Radio_P22_02_Si"
+        Me.Radio_P22_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_02_Si.TabIndex = 0
+        Me.Radio_P22_02_Si.TabStop = True
+        Me.Radio_P22_02_Si.Tag = "1"
+        Me.Radio_P22_02_Si.Text = "Si"
         '
-        'Quavirix_P22_02_No
+        'Radio_P22_02_No
         '
-        Me.Quavirix_P22_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P22_02_No.Name = "Quavirix_P22_02_No"
-        Me.Quavirix_P22_02_No.sAdvertencia = "Control_advertencia_P22_02"
-        Me.Quavirix_P22_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_02_No.TabIndex = 1
-        Me.Quavirix_P22_02_No.Tag = "2"
-        Me.Quavirix_P22_02_No.Text = "No"
+        Me.Radio_P22_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P22_02_No.Name = "Radio_P22_02_No"
+        Me.Radio_P22_02_No.sAdvertencia = "Control_advertencia_P22_02"
+        Me.Radio_P22_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_02_No.TabIndex = 1
+        Me.Radio_P22_02_No.Tag = "2"
+        Me.Radio_P22_02_No.Text = "No"
         '
         'Lbl_P22_02
         '
@@ -585,8 +585,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb91.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb91.Controls.Add(Me.Control_interrogacion_P22_01)
         Me.Groupb91.Controls.Add(Me.Control_advertencia_P22_01)
-        Me.Groupb91.Controls.Add(Me.Quavirix_P22_01_Si)
-        Me.Groupb91.Controls.Add(Me.Quavirix_P22_01_No)
+        Me.Groupb91.Controls.Add(Me.Radio_P22_01_Si)
+        Me.Groupb91.Controls.Add(Me.Radio_P22_01_No)
         Me.Groupb91.Controls.Add(Me.Lbl_P22_01)
         Me.Groupb91.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb91.Location = New System.Drawing.Point(-1, -8)
@@ -621,36 +621,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P22_01.TabIndex = 183
         Me.Control_advertencia_P22_01.Visible = False
         '
-        'Quavirix_P22_01_Si
+        'Radio_P22_01_Si
         '
-        Me.Quavirix_P22_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si.Checked = True
-        Me.Quavirix_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P22_01_Si.Name = "Quavirix_P22_01_Si"
-        Me.Quavirix_P22_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_Si.TabIndex = 0
-        Me.Quavirix_P22_01_Si.TabStop = True
-        Me.Quavirix_P22_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si.Text = "Si"
+        Me.Radio_P22_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si.Checked = True
+        Me.Radio_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P22_01_Si.Name = "Radio_P22_01_Si"
+        Me.Radio_P22_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_Si.TabIndex = 0
+        Me.Radio_P22_01_Si.TabStop = True
+        Me.Radio_P22_01_Si.Tag = "1"
+        Me.Radio_P22_01_Si.Text = "Si"
         '
-        'Quavirix_P22_01_No
+        'Radio_P22_01_No
         '
-        Me.Quavirix_P22_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P22_01_No.Name = "Quavirix_P22_01_No"
-        Me.Quavirix_P22_01_No.sAdvertencia = "Control_advertencia_P22_01"
-        Me.Quavirix_P22_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P22_01_No.TabIndex = 1
-        Me.Quavirix_P22_01_No.Tag = "2"
-        Me.Quavirix_P22_01_No.Text = "No"
+        Me.Radio_P22_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P22_01_No.Name = "Radio_P22_01_No"
+        Me.Radio_P22_01_No.sAdvertencia = "Control_advertencia_P22_01"
+        Me.Radio_P22_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P22_01_No.TabIndex = 1
+        Me.Radio_P22_01_No.Tag = "2"
+        Me.Radio_P22_01_No.Text = "No"
         '
         'Lbl_P22_01
         '

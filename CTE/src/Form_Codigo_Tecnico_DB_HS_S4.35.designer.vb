@@ -25,8 +25,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb94.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb94.Controls.Add(Me.Control_advertencia_P23_03)
         Me.Groupb94.Controls.Add(Me.Control_informacion_P23_01)
-        Me.Groupb94.Controls.Add(Me.Quavirix_P23_03_Si)
-        Me.Groupb94.Controls.Add(Me.Quavirix_P23_03_No)
+        Me.Groupb94.Controls.Add(Me.Radio_P23_03_Si)
+        Me.Groupb94.Controls.Add(Me.Radio_P23_03_No)
         Me.Groupb94.Controls.Add(Me.Lbl_P23_03)
         Me.Groupb94.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb94.Location = New System.Drawing.Point(-1, -8)
@@ -60,36 +60,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_informacion_P23_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P23_01.TabIndex = 178
         '
-        'Quavirix_P23_03_Si
+        'Radio_P23_03_Si
         '
-        Me.Quavirix_P23_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P23_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_03_Si.Checked = True
-        Me.Quavirix_P23_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P23_03_Si.Name = "Quavirix_P23_03_Si"
-        Me.Quavirix_P23_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_03_Si.TabIndex = 0
-        Me.Quavirix_P23_03_Si.TabStop = True
-        Me.Quavirix_P23_03_Si.Tag = "1"
-        Me.Quavirix_P23_03_Si.Text = "Si"
+        Me.Radio_P23_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P23_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_03_Si.Checked = True
+        Me.Radio_P23_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P23_03_Si.Name = "Radio_P23_03_Si"
+        Me.Radio_P23_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_03_Si.TabIndex = 0
+        Me.Radio_P23_03_Si.TabStop = True
+        Me.Radio_P23_03_Si.Tag = "1"
+        Me.Radio_P23_03_Si.Text = "Si"
         '
-        'Quavirix_P23_03_No
+        'Radio_P23_03_No
         '
-        Me.Quavirix_P23_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P23_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P23_03_No.Name = "Quavirix_P23_03_No"
-        Me.Quavirix_P23_03_No.sAdvertencia = "Control_advertencia_P23_03"
-        Me.Quavirix_P23_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_03_No.TabIndex = 1
-        Me.Quavirix_P23_03_No.Tag = "2"
-        Me.Quavirix_P23_03_No.Text = "No"
+        Me.Radio_P23_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P23_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P23_03_No.Name = "Radio_P23_03_No"
+        Me.Radio_P23_03_No.sAdvertencia = "Control_advertencia_P23_03"
+        Me.Radio_P23_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_03_No.TabIndex = 1
+        Me.Radio_P23_03_No.Tag = "2"
+        Me.Radio_P23_03_No.Text = "No"
         '
         'Lbl_P23_03
         '
@@ -126,8 +126,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb92.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb92.Controls.Add(Me.Control_interrogacion_P23_02)
         Me.Groupb92.Controls.Add(Me.Control_advertencia_P23_02)
-        Me.Groupb92.Controls.Add(Me.Quavirix_P23_02_Si)
-        Me.Groupb92.Controls.Add(Me.Quavirix_P23_02_No)
+        Me.Groupb92.Controls.Add(Me.Radio_P23_02_Si)
+        Me.Groupb92.Controls.Add(Me.Radio_P23_02_No)
         Me.Groupb92.Controls.Add(Me.Lbl_P23_02)
         Me.Groupb92.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb92.Location = New System.Drawing.Point(-1, -8)
@@ -164,36 +164,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P23_02.TabIndex = 183
         Me.Control_advertencia_P23_02.Visible = False
         '
-        'Quavirix_P23_02_Si
+        'Radio_P23_02_Si
         '
-        Me.Quavirix_P23_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_Si.Checked = True
-        Me.Quavirix_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P23_02_Si.Name = "Quavirix_P23_02_Si"
-        Me.Quavirix_P23_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_02_Si.TabIndex = 0
-        Me.Quavirix_P23_02_Si.TabStop = True
-        Me.Quavirix_P23_02_Si.Tag = "1"
-        Me.Quavirix_P23_02_Si.Text = "Si"
+        Me.Radio_P23_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_Si.Checked = True
+        Me.Radio_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P23_02_Si.Name = "Radio_P23_02_Si"
+        Me.Radio_P23_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_02_Si.TabIndex = 0
+        Me.Radio_P23_02_Si.TabStop = True
+        Me.Radio_P23_02_Si.Tag = "1"
+        Me.Radio_P23_02_Si.Text = "Si"
         '
-        'Quavirix_P23_02_No
+        'Radio_P23_02_No
         '
-        Me.Quavirix_P23_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P23_02_No.Name = "Quavirix_P23_02_No"
-        Me.Quavirix_P23_02_No.sAdvertencia = "Control_advertencia_P23_02"
-        Me.Quavirix_P23_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_02_No.TabIndex = 1
-        Me.Quavirix_P23_02_No.Tag = "2"
-        Me.Quavirix_P23_02_No.Text = "No"
+        Me.Radio_P23_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P23_02_No.Name = "Radio_P23_02_No"
+        Me.Radio_P23_02_No.sAdvertencia = "Control_advertencia_P23_02"
+        Me.Radio_P23_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_02_No.TabIndex = 1
+        Me.Radio_P23_02_No.Tag = "2"
+        Me.Radio_P23_02_No.Text = "No"
         '
         'Lbl_P23_02
         '
@@ -231,8 +231,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb93.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb93.Controls.Add(Me.Control_interrogacion_P23_01)
         Me.Groupb93.Controls.Add(Me.Control_advertencia_P23_01)
-        Me.Groupb93.Controls.Add(Me.Quavirix_P23_01_Si)
-        Me.Groupb93.Controls.Add(Me.Quavirix_P23_01_No)
+        Me.Groupb93.Controls.Add(Me.Radio_P23_01_Si)
+        Me.Groupb93.Controls.Add(Me.Radio_P23_01_No)
         Me.Groupb93.Controls.Add(Me.Lbl_P23_01)
         Me.Groupb93.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb93.Location = New System.Drawing.Point(-1, -8)
@@ -269,36 +269,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P23_01.TabIndex = 183
         Me.Control_advertencia_P23_01.Visible = False
         '
-        'Quavirix_P23_01_Si
+        'Radio_P23_01_Si
         '
-        Me.Quavirix_P23_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_Si.Checked = True
-        Me.Quavirix_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P23_01_Si.Name = "Quavirix_P23_01_Si"
-        Me.Quavirix_P23_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_01_Si.TabIndex = 0
-        Me.Quavirix_P23_01_Si.TabStop = True
-        Me.Quavirix_P23_01_Si.Tag = "1"
-        Me.Quavirix_P23_01_Si.Text = "Si"
+        Me.Radio_P23_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_Si.Checked = True
+        Me.Radio_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P23_01_Si.Name = "Radio_P23_01_Si"
+        Me.Radio_P23_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_01_Si.TabIndex = 0
+        Me.Radio_P23_01_Si.TabStop = True
+        Me.Radio_P23_01_Si.Tag = "1"
+        Me.Radio_P23_01_Si.Text = "Si"
         '
-        'Quavirix_P23_01_No
+        'Radio_P23_01_No
         '
-        Me.Quavirix_P23_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P23_01_No.Name = "Quavirix_P23_01_No"
-        Me.Quavirix_P23_01_No.sAdvertencia = "Control_advertencia_P23_01"
-        Me.Quavirix_P23_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P23_01_No.TabIndex = 1
-        Me.Quavirix_P23_01_No.Tag = "2"
-        Me.Quavirix_P23_01_No.Text = "No"
+        Me.Radio_P23_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P23_01_No.Name = "Radio_P23_01_No"
+        Me.Radio_P23_01_No.sAdvertencia = "Control_advertencia_P23_01"
+        Me.Radio_P23_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P23_01_No.TabIndex = 1
+        Me.Radio_P23_01_No.Tag = "2"
+        Me.Radio_P23_01_No.Text = "No"
         '
         'Lbl_P23_01
         '
@@ -393,8 +393,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb99.Controls.Add(Me.Lbl_P24_01a)
         Me.Groupb99.Controls.Add(Me.Label36)
         Me.Groupb99.Controls.Add(Me.Control_informacion_P24_01)
-        Me.Groupb99.Controls.Add(Me.Quavirix_P24_01_Si)
-        Me.Groupb99.Controls.Add(Me.Quavirix_P24_01_No)
+        Me.Groupb99.Controls.Add(Me.Radio_P24_01_Si)
+        Me.Groupb99.Controls.Add(Me.Radio_P24_01_No)
         Me.Groupb99.Controls.Add(Me.Control_advertencia_P24_01)
         Me.Groupb99.Controls.Add(Me.Lbl_P24_01)
         Me.Groupb99.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -494,36 +494,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_informacion_P24_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P24_01.TabIndex = 178
         '
-        'Quavirix_P24_01_Si
+        'Radio_P24_01_Si
         '
-        Me.Quavirix_P24_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si.Checked = True
-        Me.Quavirix_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P24_01_Si.Name = "Quavirix_P24_01_Si"
-        Me.Quavirix_P24_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si.TabStop = True
-        Me.Quavirix_P24_01_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si.Text = "Si"
+        Me.Radio_P24_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si.Checked = True
+        Me.Radio_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P24_01_Si.Name = "Radio_P24_01_Si"
+        Me.Radio_P24_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_Si.TabIndex = 0
+        Me.Radio_P24_01_Si.TabStop = True
+        Me.Radio_P24_01_Si.Tag = "1"
+        Me.Radio_P24_01_Si.Text = "Si"
         '
-        'Quavirix_P24_01_No
+        'Radio_P24_01_No
         '
-        Me.Quavirix_P24_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_No.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P24_01_No.Name = "Quavirix_P24_01_No"
-        Me.Quavirix_P24_01_No.sAdvertencia = "Control_advertencia_P24_01"
-        Me.Quavirix_P24_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P24_01_No.TabIndex = 1
-        Me.Quavirix_P24_01_No.Tag = "2"
-        Me.Quavirix_P24_01_No.Text = "No"
+        Me.Radio_P24_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_No.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P24_01_No.Name = "Radio_P24_01_No"
+        Me.Radio_P24_01_No.sAdvertencia = "Control_advertencia_P24_01"
+        Me.Radio_P24_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P24_01_No.TabIndex = 1
+        Me.Radio_P24_01_No.Tag = "2"
+        Me.Radio_P24_01_No.Text = "No"
         '
         'Control_advertencia_P24_01
         '
@@ -628,8 +628,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb104.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb104.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb104.Controls.Add(Me.Control_interrogacion_P25_01)
-        Me.Groupb104.Controls.Add(Me.Quavirix_P25_02_Si_01_Si)
-        Me.Groupb104.Controls.Add(Me.Quavirix_P25_02_Si_01_No)
+        Me.Groupb104.Controls.Add(Me.Radio_P25_02_Si_01_Si)
+        Me.Groupb104.Controls.Add(Me.Radio_P25_02_Si_01_No)
         Me.Groupb104.Controls.Add(Me.Control_advertencia_P25_02)
         Me.Groupb104.Controls.Add(Me.Label29)
         Me.Groupb104.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -652,36 +652,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_interrogacion_P25_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P25_01.TabIndex = 75
         '
-        'Quavirix_P25_02_Si_01_Si
+        'Radio_P25_02_Si_01_Si
         '
-        Me.Quavirix_P25_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si_01_Si.Checked = True
-        Me.Quavirix_P25_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P25_02_Si_01_Si.Name = "Quavirix_P25_02_Si_01_Si"
-        Me.Quavirix_P25_02_Si_01_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P25_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P25_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P25_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P25_02_Si_01_Si.Text = "Si"
+        Me.Radio_P25_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si_01_Si.Checked = True
+        Me.Radio_P25_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P25_02_Si_01_Si.Name = "Radio_P25_02_Si_01_Si"
+        Me.Radio_P25_02_Si_01_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P25_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P25_02_Si_01_Si.TabStop = True
+        Me.Radio_P25_02_Si_01_Si.Tag = "1"
+        Me.Radio_P25_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P25_02_Si_01_No
+        'Radio_P25_02_Si_01_No
         '
-        Me.Quavirix_P25_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P25_02_Si_01_No.Name = "Quavirix_P25_02_Si_01_No"
-        Me.Quavirix_P25_02_Si_01_No.sAdvertencia = "Control_advertencia_P25_02"
-        Me.Quavirix_P25_02_Si_01_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P25_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P25_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P25_02_Si_01_No.Text = "No"
+        Me.Radio_P25_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P25_02_Si_01_No.Name = "Radio_P25_02_Si_01_No"
+        Me.Radio_P25_02_Si_01_No.sAdvertencia = "Control_advertencia_P25_02"
+        Me.Radio_P25_02_Si_01_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P25_02_Si_01_No.TabIndex = 1
+        Me.Radio_P25_02_Si_01_No.Tag = "2"
+        Me.Radio_P25_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P25_02
         '

@@ -21,8 +21,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P25_02.TabIndex = 179
         Me.Groupb105.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb105.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb105.Controls.Add(Me.Quavirix_P25_02_Si)
-        Me.Groupb105.Controls.Add(Me.Quavirix_P25_02_No)
+        Me.Groupb105.Controls.Add(Me.Radio_P25_02_Si)
+        Me.Groupb105.Controls.Add(Me.Radio_P25_02_No)
         Me.Groupb105.Controls.Add(Me.Label30)
         Me.Groupb105.Controls.Add(Me.Control_informacion_P25_02)
         Me.Groupb105.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -32,31 +32,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb105.TabIndex = 166
         Me.Groupb105.TabStop = False
         Me.Groupb105.Text = Nothing
-        Me.Quavirix_P25_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P25_02_Si.Name = "Quavirix_P25_02_Si"
-        Me.Quavirix_P25_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P25_02_Si.sPanel = "TPanel_P25_02_01"
-        Me.Quavirix_P25_02_Si.TabIndex = 0
-        Me.Quavirix_P25_02_Si.Tag = "1"
-        Me.Quavirix_P25_02_Si.Text = "Si"
-        Me.Quavirix_P25_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_No.Checked = True
-        Me.Quavirix_P25_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P25_02_No.Name = "Quavirix_P25_02_No"
-        Me.Quavirix_P25_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P25_02_No.TabIndex = 1
-        Me.Quavirix_P25_02_No.TabStop = True
-        Me.Quavirix_P25_02_No.Tag = "2"
-        Me.Quavirix_P25_02_No.Text = "No"
+        Me.Radio_P25_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P25_02_Si.Name = "Radio_P25_02_Si"
+        Me.Radio_P25_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P25_02_Si.sPanel = "TPanel_P25_02_01"
+        Me.Radio_P25_02_Si.TabIndex = 0
+        Me.Radio_P25_02_Si.Tag = "1"
+        Me.Radio_P25_02_Si.Text = "Si"
+        Me.Radio_P25_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_No.Checked = True
+        Me.Radio_P25_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P25_02_No.Name = "Radio_P25_02_No"
+        Me.Radio_P25_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P25_02_No.TabIndex = 1
+        Me.Radio_P25_02_No.TabStop = True
+        Me.Radio_P25_02_No.Tag = "2"
+        Me.Radio_P25_02_No.Text = "No"
         Me.Label30.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label30.Location = New System.Drawing.Point(8, 12)
         Me.Label30.Name = "Label30"
@@ -101,8 +101,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb101.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb101.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb101.Controls.Add(Me.Control_informacion_P25_01)
-        Me.Groupb101.Controls.Add(Me.Quavirix_P25_01_Si_01_Si)
-        Me.Groupb101.Controls.Add(Me.Quavirix_P25_01_Si_01_No)
+        Me.Groupb101.Controls.Add(Me.Radio_P25_01_Si_01_Si)
+        Me.Groupb101.Controls.Add(Me.Radio_P25_01_Si_01_No)
         Me.Groupb101.Controls.Add(Me.Control_advertencia_P25_01)
         Me.Groupb101.Controls.Add(Me.Label20)
         Me.Groupb101.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -119,31 +119,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_informacion_P25_01.Name = "Control_informacion_P25_01"
         Me.Control_informacion_P25_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_P25_01.TabIndex = 75
-        Me.Quavirix_P25_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si_01_Si.Checked = True
-        Me.Quavirix_P25_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P25_01_Si_01_Si.Name = "Quavirix_P25_01_Si_01_Si"
-        Me.Quavirix_P25_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P25_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P25_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P25_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P25_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P25_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P25_01_Si_01_No.Name = "Quavirix_P25_01_Si_01_No"
-        Me.Quavirix_P25_01_Si_01_No.sAdvertencia = "Control_advertencia_P25_01"
-        Me.Quavirix_P25_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P25_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P25_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P25_01_Si_01_No.Text = "No"
+        Me.Radio_P25_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si_01_Si.Checked = True
+        Me.Radio_P25_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P25_01_Si_01_Si.Name = "Radio_P25_01_Si_01_Si"
+        Me.Radio_P25_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P25_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P25_01_Si_01_Si.TabStop = True
+        Me.Radio_P25_01_Si_01_Si.Tag = "1"
+        Me.Radio_P25_01_Si_01_Si.Text = "Si"
+        Me.Radio_P25_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P25_01_Si_01_No.Name = "Radio_P25_01_Si_01_No"
+        Me.Radio_P25_01_Si_01_No.sAdvertencia = "Control_advertencia_P25_01"
+        Me.Radio_P25_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P25_01_Si_01_No.TabIndex = 1
+        Me.Radio_P25_01_Si_01_No.Tag = "2"
+        Me.Radio_P25_01_Si_01_No.Text = "No"
         Me.Control_advertencia_P25_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P25_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P25_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -180,8 +180,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P25_01.TabIndex = 179
         Me.Groupb100.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb100.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb100.Controls.Add(Me.Quavirix_P25_01_Si)
-        Me.Groupb100.Controls.Add(Me.Quavirix_P25_01_No)
+        Me.Groupb100.Controls.Add(Me.Radio_P25_01_Si)
+        Me.Groupb100.Controls.Add(Me.Radio_P25_01_No)
         Me.Groupb100.Controls.Add(Me.Lbl_P25_01)
         Me.Groupb100.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb100.Location = New System.Drawing.Point(-1, -8)
@@ -190,31 +190,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb100.TabIndex = 166
         Me.Groupb100.TabStop = False
         Me.Groupb100.Text = Nothing
-        Me.Quavirix_P25_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P25_01_Si.Name = "Quavirix_P25_01_Si"
-        Me.Quavirix_P25_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P25_01_Si.sPanel = "TPanel_P25_01_01"
-        Me.Quavirix_P25_01_Si.TabIndex = 0
-        Me.Quavirix_P25_01_Si.Tag = "1"
-        Me.Quavirix_P25_01_Si.Text = "Si"
-        Me.Quavirix_P25_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_No.Checked = True
-        Me.Quavirix_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P25_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P25_01_No.Name = "Quavirix_P25_01_No"
-        Me.Quavirix_P25_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P25_01_No.TabIndex = 1
-        Me.Quavirix_P25_01_No.TabStop = True
-        Me.Quavirix_P25_01_No.Tag = "2"
-        Me.Quavirix_P25_01_No.Text = "No"
+        Me.Radio_P25_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P25_01_Si.Name = "Radio_P25_01_Si"
+        Me.Radio_P25_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P25_01_Si.sPanel = "TPanel_P25_01_01"
+        Me.Radio_P25_01_Si.TabIndex = 0
+        Me.Radio_P25_01_Si.Tag = "1"
+        Me.Radio_P25_01_Si.Text = "Si"
+        Me.Radio_P25_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_No.Checked = True
+        Me.Radio_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P25_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P25_01_No.Name = "Radio_P25_01_No"
+        Me.Radio_P25_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P25_01_No.TabIndex = 1
+        Me.Radio_P25_01_No.TabStop = True
+        Me.Radio_P25_01_No.Tag = "2"
+        Me.Radio_P25_01_No.Text = "No"
         Me.Lbl_P25_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Lbl_P25_01.Location = New System.Drawing.Point(8, 12)
         Me.Lbl_P25_01.Name = "Lbl_P25_01"
@@ -450,8 +450,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb173.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb173.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb173.Controls.Add(Me.TPanel_P28_01_02_02)
-        Me.Groupb173.Controls.Add(Me.Quavirix_P28_01_Si_02_Si)
-        Me.Groupb173.Controls.Add(Me.Quavirix_P28_01_Si_02_No)
+        Me.Groupb173.Controls.Add(Me.Radio_P28_01_Si_02_Si)
+        Me.Groupb173.Controls.Add(Me.Radio_P28_01_Si_02_No)
         Me.Groupb173.Controls.Add(Me.Label41)
         Me.Groupb173.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb173.ForeColor = System.Drawing.Color.Black
@@ -482,8 +482,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb56.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb56.Controls.Add(Me.Control_advertencia_P28_02)
         Me.Groupb56.Controls.Add(Me.Label40)
-        Me.Groupb56.Controls.Add(Me.Quavirix_P28_01_Si_02_Si_01_Si)
-        Me.Groupb56.Controls.Add(Me.Quavirix_P28_01_Si_02_Si_01_No)
+        Me.Groupb56.Controls.Add(Me.Radio_P28_01_Si_02_Si_01_Si)
+        Me.Groupb56.Controls.Add(Me.Radio_P28_01_Si_02_Si_01_No)
         Me.Groupb56.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb56.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb56.Name = "Groupb56"
@@ -508,55 +508,55 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label40.TabIndex = 73
         Me.Label40.Text = "¿Se instalarán válvulas limitadoras de tal forma que no se supere la presión máxi" & _
             "ma de servicio en los puntos de utilización? "
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Name = "Quavirix_P28_01_Si_02_Si_01_Si"
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P28_01_Si_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P28_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P28_01_Si_02_Si_01_No.Name = "Quavirix_P28_01_Si_02_Si_01_No"
-        Me.Quavirix_P28_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P28_02"
-        Me.Quavirix_P28_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P28_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P28_01_Si_02_Si_01_No.Text = "No"
-        Me.Quavirix_P28_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P28_01_Si_02_Si.Name = "Quavirix_P28_01_Si_02_Si"
-        Me.Quavirix_P28_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_01_Si_02_Si.sPanel = "TPanel_P28_01_02_02"
-        Me.Quavirix_P28_01_Si_02_Si.TabIndex = 74
-        Me.Quavirix_P28_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si_02_Si.Text = "Si"
-        Me.Quavirix_P28_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P28_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_02_No.Checked = True
-        Me.Quavirix_P28_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si_02_No.Location = New System.Drawing.Point(16, 166)
-        Me.Quavirix_P28_01_Si_02_No.Name = "Quavirix_P28_01_Si_02_No"
-        Me.Quavirix_P28_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P28_01_Si_02_No.TabIndex = 75
-        Me.Quavirix_P28_01_Si_02_No.TabStop = True
-        Me.Quavirix_P28_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P28_01_Si_02_No.Text = "No"
+        Me.Radio_P28_01_Si_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P28_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P28_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P28_01_Si_02_Si_01_Si.Name = "Radio_P28_01_Si_02_Si_01_Si"
+        Me.Radio_P28_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P28_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P28_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P28_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P28_01_Si_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P28_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P28_01_Si_02_Si_01_No.Name = "Radio_P28_01_Si_02_Si_01_No"
+        Me.Radio_P28_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P28_02"
+        Me.Radio_P28_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P28_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P28_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P28_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P28_01_Si_02_Si.Name = "Radio_P28_01_Si_02_Si"
+        Me.Radio_P28_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_01_Si_02_Si.sPanel = "TPanel_P28_01_02_02"
+        Me.Radio_P28_01_Si_02_Si.TabIndex = 74
+        Me.Radio_P28_01_Si_02_Si.Tag = "1"
+        Me.Radio_P28_01_Si_02_Si.Text = "Si"
+        Me.Radio_P28_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P28_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_02_No.Checked = True
+        Me.Radio_P28_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si_02_No.Location = New System.Drawing.Point(16, 166)
+        Me.Radio_P28_01_Si_02_No.Name = "Radio_P28_01_Si_02_No"
+        Me.Radio_P28_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P28_01_Si_02_No.TabIndex = 75
+        Me.Radio_P28_01_Si_02_No.TabStop = True
+        Me.Radio_P28_01_Si_02_No.Tag = "2"
+        Me.Radio_P28_01_Si_02_No.Text = "No"
         Me.Label41.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label41.Location = New System.Drawing.Point(8, 12)
         Me.Label41.Name = "Label41"

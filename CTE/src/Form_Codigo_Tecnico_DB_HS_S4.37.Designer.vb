@@ -27,8 +27,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb108.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb108.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb108.Controls.Add(Me.Quavirix_P28_01_Si_01_Si)
-        Me.Groupb108.Controls.Add(Me.Quavirix_P28_01_Si_01_No)
+        Me.Groupb108.Controls.Add(Me.Radio_P28_01_Si_01_Si)
+        Me.Groupb108.Controls.Add(Me.Radio_P28_01_Si_01_No)
         Me.Groupb108.Controls.Add(Me.Control_advertencia_P28_01)
         Me.Groupb108.Controls.Add(Me.Label33)
         Me.Groupb108.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -39,36 +39,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb108.TabStop = False
         Me.Groupb108.Text = Nothing
         '
-        'Quavirix_P28_01_Si_01_Si
+        'Radio_P28_01_Si_01_Si
         '
-        Me.Quavirix_P28_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P28_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_01_Si.Checked = True
-        Me.Quavirix_P28_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P28_01_Si_01_Si.Name = "Quavirix_P28_01_Si_01_Si"
-        Me.Quavirix_P28_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P28_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P28_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P28_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si_01_Si.Text = "Si"
+        Me.Radio_P28_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P28_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_01_Si.Checked = True
+        Me.Radio_P28_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P28_01_Si_01_Si.Name = "Radio_P28_01_Si_01_Si"
+        Me.Radio_P28_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P28_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P28_01_Si_01_Si.TabStop = True
+        Me.Radio_P28_01_Si_01_Si.Tag = "1"
+        Me.Radio_P28_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P28_01_Si_01_No
+        'Radio_P28_01_Si_01_No
         '
-        Me.Quavirix_P28_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P28_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P28_01_Si_01_No.Name = "Quavirix_P28_01_Si_01_No"
-        Me.Quavirix_P28_01_Si_01_No.sAdvertencia = "Control_advertencia_P28_01"
-        Me.Quavirix_P28_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P28_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P28_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P28_01_Si_01_No.Text = "No"
+        Me.Radio_P28_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P28_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P28_01_Si_01_No.Name = "Radio_P28_01_Si_01_No"
+        Me.Radio_P28_01_Si_01_No.sAdvertencia = "Control_advertencia_P28_01"
+        Me.Radio_P28_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P28_01_Si_01_No.TabIndex = 1
+        Me.Radio_P28_01_Si_01_No.Tag = "2"
+        Me.Radio_P28_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P28_01
         '
@@ -117,8 +117,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb109.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb109.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb109.Controls.Add(Me.Quavirix_P28_01_Si)
-        Me.Groupb109.Controls.Add(Me.Quavirix_P28_01_No)
+        Me.Groupb109.Controls.Add(Me.Radio_P28_01_Si)
+        Me.Groupb109.Controls.Add(Me.Radio_P28_01_No)
         Me.Groupb109.Controls.Add(Me.Label35)
         Me.Groupb109.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb109.Location = New System.Drawing.Point(-1, -8)
@@ -128,35 +128,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb109.TabStop = False
         Me.Groupb109.Text = Nothing
         '
-        'Quavirix_P28_01_Si
+        'Radio_P28_01_Si
         '
-        Me.Quavirix_P28_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P28_01_Si.Name = "Quavirix_P28_01_Si"
-        Me.Quavirix_P28_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P28_01_Si.TabIndex = 0
-        Me.Quavirix_P28_01_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si.Text = "Si"
+        Me.Radio_P28_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P28_01_Si.Name = "Radio_P28_01_Si"
+        Me.Radio_P28_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P28_01_Si.TabIndex = 0
+        Me.Radio_P28_01_Si.Tag = "1"
+        Me.Radio_P28_01_Si.Text = "Si"
         '
-        'Quavirix_P28_01_No
+        'Radio_P28_01_No
         '
-        Me.Quavirix_P28_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_No.Checked = True
-        Me.Quavirix_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P28_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P28_01_No.Name = "Quavirix_P28_01_No"
-        Me.Quavirix_P28_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P28_01_No.TabIndex = 1
-        Me.Quavirix_P28_01_No.TabStop = True
-        Me.Quavirix_P28_01_No.Tag = "2"
-        Me.Quavirix_P28_01_No.Text = "No"
+        Me.Radio_P28_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_No.Checked = True
+        Me.Radio_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P28_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P28_01_No.Name = "Radio_P28_01_No"
+        Me.Radio_P28_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P28_01_No.TabIndex = 1
+        Me.Radio_P28_01_No.TabStop = True
+        Me.Radio_P28_01_No.Tag = "2"
+        Me.Radio_P28_01_No.Text = "No"
         '
         'Label35
         '
@@ -260,8 +260,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb110.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb110.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb110.Controls.Add(Me.Control_interrogacion_P27_01)
-        Me.Groupb110.Controls.Add(Me.Quavirix_P27_01_Si)
-        Me.Groupb110.Controls.Add(Me.Quavirix_P27_01_No)
+        Me.Groupb110.Controls.Add(Me.Radio_P27_01_Si)
+        Me.Groupb110.Controls.Add(Me.Radio_P27_01_No)
         Me.Groupb110.Controls.Add(Me.Label44)
         Me.Groupb110.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb110.ForeColor = System.Drawing.Color.Black
@@ -285,37 +285,37 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_interrogacion_P27_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P27_01.TabIndex = 179
         '
-        'Quavirix_P27_01_Si
+        'Radio_P27_01_Si
         '
-        Me.Quavirix_P27_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P27_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P27_01_Si.Name = "Quavirix_P27_01_Si"
-        Me.Quavirix_P27_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P27_01_Si.sPanel = "TPanel_P27_01_01"
-        Me.Quavirix_P27_01_Si.TabIndex = 74
-        Me.Quavirix_P27_01_Si.Tag = "1"
-        Me.Quavirix_P27_01_Si.Text = "Si"
+        Me.Radio_P27_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P27_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P27_01_Si.Name = "Radio_P27_01_Si"
+        Me.Radio_P27_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P27_01_Si.sPanel = "TPanel_P27_01_01"
+        Me.Radio_P27_01_Si.TabIndex = 74
+        Me.Radio_P27_01_Si.Tag = "1"
+        Me.Radio_P27_01_Si.Text = "Si"
         '
-        'Quavirix_P27_01_No
+        'Radio_P27_01_No
         '
-        Me.Quavirix_P27_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_No.Checked = True
-        Me.Quavirix_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P27_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P27_01_No.Name = "Quavirix_P27_01_No"
-        Me.Quavirix_P27_01_No.sAdvertencia = "Control_advertencia_P31_01"
-        Me.Quavirix_P27_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P27_01_No.TabIndex = 75
-        Me.Quavirix_P27_01_No.TabStop = True
-        Me.Quavirix_P27_01_No.Tag = "2"
-        Me.Quavirix_P27_01_No.Text = "No"
+        Me.Radio_P27_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_No.Checked = True
+        Me.Radio_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P27_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P27_01_No.Name = "Radio_P27_01_No"
+        Me.Radio_P27_01_No.sAdvertencia = "Control_advertencia_P31_01"
+        Me.Radio_P27_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P27_01_No.TabIndex = 75
+        Me.Radio_P27_01_No.TabStop = True
+        Me.Radio_P27_01_No.Tag = "2"
+        Me.Radio_P27_01_No.Text = "No"
         '
         'Label44
         '
@@ -354,8 +354,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb111.Controls.Add(Me.Control_interrogacion_P27_02)
         Me.Groupb111.Controls.Add(Me.Control_advertencia_P27_01)
         Me.Groupb111.Controls.Add(Me.Label42)
-        Me.Groupb111.Controls.Add(Me.Quavirix_P27_01_Si_01_Si)
-        Me.Groupb111.Controls.Add(Me.Quavirix_P27_01_Si_01_No)
+        Me.Groupb111.Controls.Add(Me.Radio_P27_01_Si_01_Si)
+        Me.Groupb111.Controls.Add(Me.Radio_P27_01_Si_01_No)
         Me.Groupb111.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb111.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb111.Name = "Groupb111"
@@ -400,36 +400,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label42.Text = "¿Las dimensiones de dicho local serán suficientes para realizar las operaciones d" & _
             "e mantenimiento? (apartado 3.2.1.5.1.3 HS4)"
         '
-        'Quavirix_P27_01_Si_01_Si
+        'Radio_P27_01_Si_01_Si
         '
-        Me.Quavirix_P27_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P27_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_Si_01_Si.Checked = True
-        Me.Quavirix_P27_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P27_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P27_01_Si_01_Si.Name = "Quavirix_P27_01_Si_01_Si"
-        Me.Quavirix_P27_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P27_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P27_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P27_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P27_01_Si_01_Si.Text = "Si"
+        Me.Radio_P27_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P27_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_Si_01_Si.Checked = True
+        Me.Radio_P27_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P27_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P27_01_Si_01_Si.Name = "Radio_P27_01_Si_01_Si"
+        Me.Radio_P27_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P27_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P27_01_Si_01_Si.TabStop = True
+        Me.Radio_P27_01_Si_01_Si.Tag = "1"
+        Me.Radio_P27_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P27_01_Si_01_No
+        'Radio_P27_01_Si_01_No
         '
-        Me.Quavirix_P27_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P27_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P27_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P27_01_Si_01_No.Name = "Quavirix_P27_01_Si_01_No"
-        Me.Quavirix_P27_01_Si_01_No.sAdvertencia = "Control_advertencia_P27_01"
-        Me.Quavirix_P27_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P27_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P27_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P27_01_Si_01_No.Text = "No"
+        Me.Radio_P27_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P27_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P27_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P27_01_Si_01_No.Name = "Radio_P27_01_Si_01_No"
+        Me.Radio_P27_01_Si_01_No.sAdvertencia = "Control_advertencia_P27_01"
+        Me.Radio_P27_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P27_01_Si_01_No.TabIndex = 1
+        Me.Radio_P27_01_Si_01_No.Tag = "2"
+        Me.Radio_P27_01_Si_01_No.Text = "No"
         '
         'Panel_DB_HS4_29
         '
@@ -509,8 +509,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb117.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb117.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb117.Controls.Add(Me.Quavirix_P29_01_Si_03_Si)
-        Me.Groupb117.Controls.Add(Me.Quavirix_P29_01_Si_03_No)
+        Me.Groupb117.Controls.Add(Me.Radio_P29_01_Si_03_Si)
+        Me.Groupb117.Controls.Add(Me.Radio_P29_01_Si_03_No)
         Me.Groupb117.Controls.Add(Me.Control_advertencia_P29_03)
         Me.Groupb117.Controls.Add(Me.Label48)
         Me.Groupb117.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -521,36 +521,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb117.TabStop = False
         Me.Groupb117.Text = Nothing
         '
-        'Quavirix_P29_01_Si_03_Si
+        'Radio_P29_01_Si_03_Si
         '
-        Me.Quavirix_P29_01_Si_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si_03_Si.Checked = True
-        Me.Quavirix_P29_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si_03_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P29_01_Si_03_Si.Name = "Quavirix_P29_01_Si_03_Si"
-        Me.Quavirix_P29_01_Si_03_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P29_01_Si_03_Si.TabIndex = 0
-        Me.Quavirix_P29_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P29_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P29_01_Si_03_Si.Text = "Si"
+        Me.Radio_P29_01_Si_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si_03_Si.Checked = True
+        Me.Radio_P29_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si_03_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P29_01_Si_03_Si.Name = "Radio_P29_01_Si_03_Si"
+        Me.Radio_P29_01_Si_03_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P29_01_Si_03_Si.TabIndex = 0
+        Me.Radio_P29_01_Si_03_Si.TabStop = True
+        Me.Radio_P29_01_Si_03_Si.Tag = "1"
+        Me.Radio_P29_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P29_01_Si_03_No
+        'Radio_P29_01_Si_03_No
         '
-        Me.Quavirix_P29_01_Si_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si_03_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P29_01_Si_03_No.Name = "Quavirix_P29_01_Si_03_No"
-        Me.Quavirix_P29_01_Si_03_No.sAdvertencia = "Control_advertencia_P29_03"
-        Me.Quavirix_P29_01_Si_03_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P29_01_Si_03_No.TabIndex = 1
-        Me.Quavirix_P29_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P29_01_Si_03_No.Text = "No"
+        Me.Radio_P29_01_Si_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si_03_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P29_01_Si_03_No.Name = "Radio_P29_01_Si_03_No"
+        Me.Radio_P29_01_Si_03_No.sAdvertencia = "Control_advertencia_P29_03"
+        Me.Radio_P29_01_Si_03_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P29_01_Si_03_No.TabIndex = 1
+        Me.Radio_P29_01_Si_03_No.Tag = "2"
+        Me.Radio_P29_01_Si_03_No.Text = "No"
         '
         'Control_advertencia_P29_03
         '
@@ -600,8 +600,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb116.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb116.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb116.Controls.Add(Me.Quavirix_P29_01_Si_02_Si)
-        Me.Groupb116.Controls.Add(Me.Quavirix_P29_01_Si_02_No)
+        Me.Groupb116.Controls.Add(Me.Radio_P29_01_Si_02_Si)
+        Me.Groupb116.Controls.Add(Me.Radio_P29_01_Si_02_No)
         Me.Groupb116.Controls.Add(Me.Control_advertencia_P29_02)
         Me.Groupb116.Controls.Add(Me.Label47)
         Me.Groupb116.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -612,36 +612,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb116.TabStop = False
         Me.Groupb116.Text = Nothing
         '
-        'Quavirix_P29_01_Si_02_Si
+        'Radio_P29_01_Si_02_Si
         '
-        Me.Quavirix_P29_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si_02_Si.Checked = True
-        Me.Quavirix_P29_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P29_01_Si_02_Si.Name = "Quavirix_P29_01_Si_02_Si"
-        Me.Quavirix_P29_01_Si_02_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P29_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P29_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P29_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P29_01_Si_02_Si.Text = "Si"
+        Me.Radio_P29_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si_02_Si.Checked = True
+        Me.Radio_P29_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P29_01_Si_02_Si.Name = "Radio_P29_01_Si_02_Si"
+        Me.Radio_P29_01_Si_02_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P29_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P29_01_Si_02_Si.TabStop = True
+        Me.Radio_P29_01_Si_02_Si.Tag = "1"
+        Me.Radio_P29_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P29_01_Si_02_No
+        'Radio_P29_01_Si_02_No
         '
-        Me.Quavirix_P29_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P29_01_Si_02_No.Name = "Quavirix_P29_01_Si_02_No"
-        Me.Quavirix_P29_01_Si_02_No.sAdvertencia = "Control_advertencia_P29_02"
-        Me.Quavirix_P29_01_Si_02_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P29_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P29_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P29_01_Si_02_No.Text = "No"
+        Me.Radio_P29_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P29_01_Si_02_No.Name = "Radio_P29_01_Si_02_No"
+        Me.Radio_P29_01_Si_02_No.sAdvertencia = "Control_advertencia_P29_02"
+        Me.Radio_P29_01_Si_02_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P29_01_Si_02_No.TabIndex = 1
+        Me.Radio_P29_01_Si_02_No.Tag = "2"
+        Me.Radio_P29_01_Si_02_No.Text = "No"
         '
         'Control_advertencia_P29_02
         '
@@ -693,8 +693,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb118.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb118.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb118.Controls.Add(Me.Lbl_axuda_P29_01)
-        Me.Groupb118.Controls.Add(Me.Quavirix_P29_01_Si_01_Si)
-        Me.Groupb118.Controls.Add(Me.Quavirix_P29_01_Si_01_No)
+        Me.Groupb118.Controls.Add(Me.Radio_P29_01_Si_01_Si)
+        Me.Groupb118.Controls.Add(Me.Radio_P29_01_Si_01_No)
         Me.Groupb118.Controls.Add(Me.Control_advertencia_P29_01)
         Me.Groupb118.Controls.Add(Me.Label49)
         Me.Groupb118.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -17,36 +17,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Lbl_axuda_P29_01.TabIndex = 348
         Me.Lbl_axuda_P29_01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Quavirix_P29_01_Si_01_Si
+        'Radio_P29_01_Si_01_Si
         '
-        Me.Quavirix_P29_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si_01_Si.Checked = True
-        Me.Quavirix_P29_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P29_01_Si_01_Si.Name = "Quavirix_P29_01_Si_01_Si"
-        Me.Quavirix_P29_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P29_01_Si_01_Si.TabIndex = 77
-        Me.Quavirix_P29_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P29_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P29_01_Si_01_Si.Text = "SÍ se cumplirán esas condiciones (Ver info)"
+        Me.Radio_P29_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si_01_Si.Checked = True
+        Me.Radio_P29_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P29_01_Si_01_Si.Name = "Radio_P29_01_Si_01_Si"
+        Me.Radio_P29_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P29_01_Si_01_Si.TabIndex = 77
+        Me.Radio_P29_01_Si_01_Si.TabStop = True
+        Me.Radio_P29_01_Si_01_Si.Tag = "1"
+        Me.Radio_P29_01_Si_01_Si.Text = "SÍ se cumplirán esas condiciones (Ver info)"
         '
-        'Quavirix_P29_01_Si_01_No
+        'Radio_P29_01_Si_01_No
         '
-        Me.Quavirix_P29_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P29_01_Si_01_No.Name = "Quavirix_P29_01_Si_01_No"
-        Me.Quavirix_P29_01_Si_01_No.sAdvertencia = "Control_advertencia_P29_01"
-        Me.Quavirix_P29_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P29_01_Si_01_No.TabIndex = 78
-        Me.Quavirix_P29_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P29_01_Si_01_No.Text = "NO se cumplirán esas condiciones"
+        Me.Radio_P29_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P29_01_Si_01_No.Name = "Radio_P29_01_Si_01_No"
+        Me.Radio_P29_01_Si_01_No.sAdvertencia = "Control_advertencia_P29_01"
+        Me.Radio_P29_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P29_01_Si_01_No.TabIndex = 78
+        Me.Radio_P29_01_Si_01_No.Tag = "2"
+        Me.Radio_P29_01_Si_01_No.Text = "NO se cumplirán esas condiciones"
         '
         'Control_advertencia_P29_01
         '
@@ -95,8 +95,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb119.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb119.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb119.Controls.Add(Me.Quavirix_P29_01_Si)
-        Me.Groupb119.Controls.Add(Me.Quavirix_P29_01_No)
+        Me.Groupb119.Controls.Add(Me.Radio_P29_01_Si)
+        Me.Groupb119.Controls.Add(Me.Radio_P29_01_No)
         Me.Groupb119.Controls.Add(Me.Label50)
         Me.Groupb119.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb119.Location = New System.Drawing.Point(-1, -8)
@@ -106,35 +106,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb119.TabStop = False
         Me.Groupb119.Text = Nothing
         '
-        'Quavirix_P29_01_Si
+        'Radio_P29_01_Si
         '
-        Me.Quavirix_P29_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P29_01_Si.Name = "Quavirix_P29_01_Si"
-        Me.Quavirix_P29_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P29_01_Si.TabIndex = 0
-        Me.Quavirix_P29_01_Si.Tag = "1"
-        Me.Quavirix_P29_01_Si.Text = "Si"
+        Me.Radio_P29_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P29_01_Si.Name = "Radio_P29_01_Si"
+        Me.Radio_P29_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P29_01_Si.TabIndex = 0
+        Me.Radio_P29_01_Si.Tag = "1"
+        Me.Radio_P29_01_Si.Text = "Si"
         '
-        'Quavirix_P29_01_No
+        'Radio_P29_01_No
         '
-        Me.Quavirix_P29_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_No.Checked = True
-        Me.Quavirix_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P29_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P29_01_No.Name = "Quavirix_P29_01_No"
-        Me.Quavirix_P29_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P29_01_No.TabIndex = 1
-        Me.Quavirix_P29_01_No.TabStop = True
-        Me.Quavirix_P29_01_No.Tag = "2"
-        Me.Quavirix_P29_01_No.Text = "No"
+        Me.Radio_P29_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_No.Checked = True
+        Me.Radio_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P29_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P29_01_No.Name = "Radio_P29_01_No"
+        Me.Radio_P29_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P29_01_No.TabIndex = 1
+        Me.Radio_P29_01_No.TabStop = True
+        Me.Radio_P29_01_No.Tag = "2"
+        Me.Radio_P29_01_No.Text = "No"
         '
         'Label50
         '
@@ -224,8 +224,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb124.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb124.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb124.Controls.Add(Me.Control_advertencia_P30_04)
-        Me.Groupb124.Controls.Add(Me.Quavirix_P30_04_Si)
-        Me.Groupb124.Controls.Add(Me.Quavirix_P30_04_No)
+        Me.Groupb124.Controls.Add(Me.Radio_P30_04_Si)
+        Me.Groupb124.Controls.Add(Me.Radio_P30_04_No)
         Me.Groupb124.Controls.Add(Me.Label54)
         Me.Groupb124.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb124.Location = New System.Drawing.Point(-1, -8)
@@ -248,36 +248,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P30_04.TabIndex = 75
         Me.Control_advertencia_P30_04.Visible = False
         '
-        'Quavirix_P30_04_Si
+        'Radio_P30_04_Si
         '
-        Me.Quavirix_P30_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_04_Si.Checked = True
-        Me.Quavirix_P30_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P30_04_Si.Name = "Quavirix_P30_04_Si"
-        Me.Quavirix_P30_04_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_04_Si.TabIndex = 0
-        Me.Quavirix_P30_04_Si.TabStop = True
-        Me.Quavirix_P30_04_Si.Tag = "1"
-        Me.Quavirix_P30_04_Si.Text = "Si"
+        Me.Radio_P30_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_04_Si.Checked = True
+        Me.Radio_P30_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P30_04_Si.Name = "Radio_P30_04_Si"
+        Me.Radio_P30_04_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_04_Si.TabIndex = 0
+        Me.Radio_P30_04_Si.TabStop = True
+        Me.Radio_P30_04_Si.Tag = "1"
+        Me.Radio_P30_04_Si.Text = "Si"
         '
-        'Quavirix_P30_04_No
+        'Radio_P30_04_No
         '
-        Me.Quavirix_P30_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P30_04_No.Name = "Quavirix_P30_04_No"
-        Me.Quavirix_P30_04_No.sAdvertencia = "Control_advertencia_P30_04"
-        Me.Quavirix_P30_04_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_04_No.TabIndex = 1
-        Me.Quavirix_P30_04_No.Tag = "2"
-        Me.Quavirix_P30_04_No.Text = "No"
+        Me.Radio_P30_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P30_04_No.Name = "Radio_P30_04_No"
+        Me.Radio_P30_04_No.sAdvertencia = "Control_advertencia_P30_04"
+        Me.Radio_P30_04_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_04_No.TabIndex = 1
+        Me.Radio_P30_04_No.Tag = "2"
+        Me.Radio_P30_04_No.Text = "No"
         '
         'Label54
         '
@@ -314,8 +314,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb126.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb126.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb126.Controls.Add(Me.Control_advertencia_P30_03)
-        Me.Groupb126.Controls.Add(Me.Quavirix_P30_03_Si)
-        Me.Groupb126.Controls.Add(Me.Quavirix_P30_03_No)
+        Me.Groupb126.Controls.Add(Me.Radio_P30_03_Si)
+        Me.Groupb126.Controls.Add(Me.Radio_P30_03_No)
         Me.Groupb126.Controls.Add(Me.Label56)
         Me.Groupb126.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb126.Location = New System.Drawing.Point(-1, -8)
@@ -338,36 +338,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P30_03.TabIndex = 75
         Me.Control_advertencia_P30_03.Visible = False
         '
-        'Quavirix_P30_03_Si
+        'Radio_P30_03_Si
         '
-        Me.Quavirix_P30_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_Si.Checked = True
-        Me.Quavirix_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P30_03_Si.Name = "Quavirix_P30_03_Si"
-        Me.Quavirix_P30_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_03_Si.TabIndex = 0
-        Me.Quavirix_P30_03_Si.TabStop = True
-        Me.Quavirix_P30_03_Si.Tag = "1"
-        Me.Quavirix_P30_03_Si.Text = "Si"
+        Me.Radio_P30_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_Si.Checked = True
+        Me.Radio_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P30_03_Si.Name = "Radio_P30_03_Si"
+        Me.Radio_P30_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_03_Si.TabIndex = 0
+        Me.Radio_P30_03_Si.TabStop = True
+        Me.Radio_P30_03_Si.Tag = "1"
+        Me.Radio_P30_03_Si.Text = "Si"
         '
-        'Quavirix_P30_03_No
+        'Radio_P30_03_No
         '
-        Me.Quavirix_P30_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P30_03_No.Name = "Quavirix_P30_03_No"
-        Me.Quavirix_P30_03_No.sAdvertencia = "Control_advertencia_P30_03"
-        Me.Quavirix_P30_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_03_No.TabIndex = 1
-        Me.Quavirix_P30_03_No.Tag = "2"
-        Me.Quavirix_P30_03_No.Text = "No"
+        Me.Radio_P30_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P30_03_No.Name = "Radio_P30_03_No"
+        Me.Radio_P30_03_No.sAdvertencia = "Control_advertencia_P30_03"
+        Me.Radio_P30_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_03_No.TabIndex = 1
+        Me.Radio_P30_03_No.Tag = "2"
+        Me.Radio_P30_03_No.Text = "No"
         '
         'Label56
         '
@@ -404,8 +404,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb122.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb122.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb122.Controls.Add(Me.Control_advertencia_P30_02)
-        Me.Groupb122.Controls.Add(Me.Quavirix_P30_02_Si)
-        Me.Groupb122.Controls.Add(Me.Quavirix_P30_02_No)
+        Me.Groupb122.Controls.Add(Me.Radio_P30_02_Si)
+        Me.Groupb122.Controls.Add(Me.Radio_P30_02_No)
         Me.Groupb122.Controls.Add(Me.Label52)
         Me.Groupb122.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb122.Location = New System.Drawing.Point(-1, -8)
@@ -428,36 +428,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P30_02.TabIndex = 75
         Me.Control_advertencia_P30_02.Visible = False
         '
-        'Quavirix_P30_02_Si
+        'Radio_P30_02_Si
         '
-        Me.Quavirix_P30_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_Si.Checked = True
-        Me.Quavirix_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P30_02_Si.Name = "Quavirix_P30_02_Si"
-        Me.Quavirix_P30_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_02_Si.TabIndex = 0
-        Me.Quavirix_P30_02_Si.TabStop = True
-        Me.Quavirix_P30_02_Si.Tag = "1"
-        Me.Quavirix_P30_02_Si.Text = "Si"
+        Me.Radio_P30_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_Si.Checked = True
+        Me.Radio_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P30_02_Si.Name = "Radio_P30_02_Si"
+        Me.Radio_P30_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_02_Si.TabIndex = 0
+        Me.Radio_P30_02_Si.TabStop = True
+        Me.Radio_P30_02_Si.Tag = "1"
+        Me.Radio_P30_02_Si.Text = "Si"
         '
-        'Quavirix_P30_02_No
+        'Radio_P30_02_No
         '
-        Me.Quavirix_P30_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P30_02_No.Name = "Quavirix_P30_02_No"
-        Me.Quavirix_P30_02_No.sAdvertencia = "Control_advertencia_P30_02"
-        Me.Quavirix_P30_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_02_No.TabIndex = 1
-        Me.Quavirix_P30_02_No.Tag = "2"
-        Me.Quavirix_P30_02_No.Text = "No"
+        Me.Radio_P30_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P30_02_No.Name = "Radio_P30_02_No"
+        Me.Radio_P30_02_No.sAdvertencia = "Control_advertencia_P30_02"
+        Me.Radio_P30_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_02_No.TabIndex = 1
+        Me.Radio_P30_02_No.Tag = "2"
+        Me.Radio_P30_02_No.Text = "No"
         '
         'Label52
         '
@@ -493,8 +493,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb125.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb125.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb125.Controls.Add(Me.Control_advertencia_P30_01)
-        Me.Groupb125.Controls.Add(Me.Quavirix_P30_01_Si)
-        Me.Groupb125.Controls.Add(Me.Quavirix_P30_01_No)
+        Me.Groupb125.Controls.Add(Me.Radio_P30_01_Si)
+        Me.Groupb125.Controls.Add(Me.Radio_P30_01_No)
         Me.Groupb125.Controls.Add(Me.Label55)
         Me.Groupb125.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb125.Location = New System.Drawing.Point(-1, -8)
@@ -517,36 +517,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P30_01.TabIndex = 75
         Me.Control_advertencia_P30_01.Visible = False
         '
-        'Quavirix_P30_01_Si
+        'Radio_P30_01_Si
         '
-        Me.Quavirix_P30_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_Si.Checked = True
-        Me.Quavirix_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P30_01_Si.Name = "Quavirix_P30_01_Si"
-        Me.Quavirix_P30_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_01_Si.TabIndex = 0
-        Me.Quavirix_P30_01_Si.TabStop = True
-        Me.Quavirix_P30_01_Si.Tag = "1"
-        Me.Quavirix_P30_01_Si.Text = "Si"
+        Me.Radio_P30_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_Si.Checked = True
+        Me.Radio_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P30_01_Si.Name = "Radio_P30_01_Si"
+        Me.Radio_P30_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_01_Si.TabIndex = 0
+        Me.Radio_P30_01_Si.TabStop = True
+        Me.Radio_P30_01_Si.Tag = "1"
+        Me.Radio_P30_01_Si.Text = "Si"
         '
-        'Quavirix_P30_01_No
+        'Radio_P30_01_No
         '
-        Me.Quavirix_P30_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P30_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P30_01_No.Name = "Quavirix_P30_01_No"
-        Me.Quavirix_P30_01_No.sAdvertencia = "Control_advertencia_P30_01"
-        Me.Quavirix_P30_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P30_01_No.TabIndex = 1
-        Me.Quavirix_P30_01_No.Tag = "2"
-        Me.Quavirix_P30_01_No.Text = "No"
+        Me.Radio_P30_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P30_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P30_01_No.Name = "Radio_P30_01_No"
+        Me.Radio_P30_01_No.sAdvertencia = "Control_advertencia_P30_01"
+        Me.Radio_P30_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P30_01_No.TabIndex = 1
+        Me.Radio_P30_01_No.Tag = "2"
+        Me.Radio_P30_01_No.Text = "No"
         '
         'Label55
         '
@@ -636,8 +636,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb132.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb132.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb132.Controls.Add(Me.Quavirix_P31_04_Si)
-        Me.Groupb132.Controls.Add(Me.Quavirix_P31_04_No)
+        Me.Groupb132.Controls.Add(Me.Radio_P31_04_Si)
+        Me.Groupb132.Controls.Add(Me.Radio_P31_04_No)
         Me.Groupb132.Controls.Add(Me.Control_advertencia_P31_04)
         Me.Groupb132.Controls.Add(Me.Label61)
         Me.Groupb132.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -648,36 +648,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb132.TabStop = False
         Me.Groupb132.Text = Nothing
         '
-        'Quavirix_P31_04_Si
+        'Radio_P31_04_Si
         '
-        Me.Quavirix_P31_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_04_Si.Checked = True
-        Me.Quavirix_P31_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P31_04_Si.Name = "Quavirix_P31_04_Si"
-        Me.Quavirix_P31_04_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P31_04_Si.TabIndex = 0
-        Me.Quavirix_P31_04_Si.TabStop = True
-        Me.Quavirix_P31_04_Si.Tag = "1"
-        Me.Quavirix_P31_04_Si.Text = "Si"
+        Me.Radio_P31_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_04_Si.Checked = True
+        Me.Radio_P31_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P31_04_Si.Name = "Radio_P31_04_Si"
+        Me.Radio_P31_04_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P31_04_Si.TabIndex = 0
+        Me.Radio_P31_04_Si.TabStop = True
+        Me.Radio_P31_04_Si.Tag = "1"
+        Me.Radio_P31_04_Si.Text = "Si"
         '
-        'Quavirix_P31_04_No
+        'Radio_P31_04_No
         '
-        Me.Quavirix_P31_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P31_04_No.Name = "Quavirix_P31_04_No"
-        Me.Quavirix_P31_04_No.sAdvertencia = "Control_advertencia_P31_04"
-        Me.Quavirix_P31_04_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P31_04_No.TabIndex = 1
-        Me.Quavirix_P31_04_No.Tag = "2"
-        Me.Quavirix_P31_04_No.Text = "No"
+        Me.Radio_P31_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P31_04_No.Name = "Radio_P31_04_No"
+        Me.Radio_P31_04_No.sAdvertencia = "Control_advertencia_P31_04"
+        Me.Radio_P31_04_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P31_04_No.TabIndex = 1
+        Me.Radio_P31_04_No.Tag = "2"
+        Me.Radio_P31_04_No.Text = "No"
         '
         'Control_advertencia_P31_04
         '
@@ -725,7 +725,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb133.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb133.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb133.Controls.Add(Me.Quavirix_P31_03_Si)
+        Me.Groupb133.Controls.Add(Me.Radio_P31_03_Si)
     End Sub
 
 End Class

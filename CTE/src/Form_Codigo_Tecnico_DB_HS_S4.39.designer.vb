@@ -5,7 +5,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart17()
-        Me.Groupb133.Controls.Add(Me.Quavirix_P31_03_No)
+        Me.Groupb133.Controls.Add(Me.Radio_P31_03_No)
         Me.Groupb133.Controls.Add(Me.Control_advertencia_P31_03)
         Me.Groupb133.Controls.Add(Me.Label62)
         Me.Groupb133.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -16,36 +16,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb133.TabStop = False
         Me.Groupb133.Text = Nothing
         '
-        'Quavirix_P31_03_Si
+        'Radio_P31_03_Si
         '
-        Me.Quavirix_P31_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_Si.Checked = True
-        Me.Quavirix_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P31_03_Si.Name = "Quavirix_P31_03_Si"
-        Me.Quavirix_P31_03_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P31_03_Si.TabIndex = 0
-        Me.Quavirix_P31_03_Si.TabStop = True
-        Me.Quavirix_P31_03_Si.Tag = "1"
-        Me.Quavirix_P31_03_Si.Text = "Si"
+        Me.Radio_P31_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_Si.Checked = True
+        Me.Radio_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P31_03_Si.Name = "Radio_P31_03_Si"
+        Me.Radio_P31_03_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P31_03_Si.TabIndex = 0
+        Me.Radio_P31_03_Si.TabStop = True
+        Me.Radio_P31_03_Si.Tag = "1"
+        Me.Radio_P31_03_Si.Text = "Si"
         '
-        'Quavirix_P31_03_No
+        'Radio_P31_03_No
         '
-        Me.Quavirix_P31_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P31_03_No.Name = "Quavirix_P31_03_No"
-        Me.Quavirix_P31_03_No.sAdvertencia = "Control_advertencia_P31_03"
-        Me.Quavirix_P31_03_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P31_03_No.TabIndex = 1
-        Me.Quavirix_P31_03_No.Tag = "2"
-        Me.Quavirix_P31_03_No.Text = "No"
+        Me.Radio_P31_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P31_03_No.Name = "Radio_P31_03_No"
+        Me.Radio_P31_03_No.sAdvertencia = "Control_advertencia_P31_03"
+        Me.Radio_P31_03_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P31_03_No.TabIndex = 1
+        Me.Radio_P31_03_No.Tag = "2"
+        Me.Radio_P31_03_No.Text = "No"
         '
         'Control_advertencia_P31_03
         '
@@ -94,8 +94,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb137.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb137.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb137.Controls.Add(Me.Quavirix_P31_02_Si)
-        Me.Groupb137.Controls.Add(Me.Quavirix_P31_02_No)
+        Me.Groupb137.Controls.Add(Me.Radio_P31_02_Si)
+        Me.Groupb137.Controls.Add(Me.Radio_P31_02_No)
         Me.Groupb137.Controls.Add(Me.Control_advertencia_P31_02)
         Me.Groupb137.Controls.Add(Me.Label66)
         Me.Groupb137.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -106,36 +106,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb137.TabStop = False
         Me.Groupb137.Text = Nothing
         '
-        'Quavirix_P31_02_Si
+        'Radio_P31_02_Si
         '
-        Me.Quavirix_P31_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_Si.Checked = True
-        Me.Quavirix_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P31_02_Si.Name = "Quavirix_P31_02_Si"
-        Me.Quavirix_P31_02_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P31_02_Si.TabIndex = 0
-        Me.Quavirix_P31_02_Si.TabStop = True
-        Me.Quavirix_P31_02_Si.Tag = "1"
-        Me.Quavirix_P31_02_Si.Text = "Si"
+        Me.Radio_P31_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_Si.Checked = True
+        Me.Radio_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P31_02_Si.Name = "Radio_P31_02_Si"
+        Me.Radio_P31_02_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P31_02_Si.TabIndex = 0
+        Me.Radio_P31_02_Si.TabStop = True
+        Me.Radio_P31_02_Si.Tag = "1"
+        Me.Radio_P31_02_Si.Text = "Si"
         '
-        'Quavirix_P31_02_No
+        'Radio_P31_02_No
         '
-        Me.Quavirix_P31_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P31_02_No.Name = "Quavirix_P31_02_No"
-        Me.Quavirix_P31_02_No.sAdvertencia = "Control_advertencia_P31_02"
-        Me.Quavirix_P31_02_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P31_02_No.TabIndex = 1
-        Me.Quavirix_P31_02_No.Tag = "2"
-        Me.Quavirix_P31_02_No.Text = "No"
+        Me.Radio_P31_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P31_02_No.Name = "Radio_P31_02_No"
+        Me.Radio_P31_02_No.sAdvertencia = "Control_advertencia_P31_02"
+        Me.Radio_P31_02_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P31_02_No.TabIndex = 1
+        Me.Radio_P31_02_No.Tag = "2"
+        Me.Radio_P31_02_No.Text = "No"
         '
         'Control_advertencia_P31_02
         '
@@ -183,9 +183,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb139.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb139.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb139.Controls.Add(Me.Quavirix_P31_01_A)
-        Me.Groupb139.Controls.Add(Me.Quavirix_P31_01_B)
-        Me.Groupb139.Controls.Add(Me.Quavirix_P31_01_C)
+        Me.Groupb139.Controls.Add(Me.Radio_P31_01_A)
+        Me.Groupb139.Controls.Add(Me.Radio_P31_01_B)
+        Me.Groupb139.Controls.Add(Me.Radio_P31_01_C)
         Me.Groupb139.Controls.Add(Me.Control_advertencia_P31_01)
         Me.Groupb139.Controls.Add(Me.Label68)
         Me.Groupb139.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -196,50 +196,50 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb139.TabStop = False
         Me.Groupb139.Text = Nothing
         '
-        'Quavirix_P31_01_A
+        'Radio_P31_01_A
         '
-        Me.Quavirix_P31_01_A.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_01_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_A.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_A.Checked = True
-        Me.Quavirix_P31_01_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_01_A.Location = New System.Drawing.Point(16, 31)
-        Me.Quavirix_P31_01_A.Name = "Quavirix_P31_01_A"
-        Me.Quavirix_P31_01_A.Size = New System.Drawing.Size(580, 19)
-        Me.Quavirix_P31_01_A.TabIndex = 75
-        Me.Quavirix_P31_01_A.TabStop = True
-        Me.Quavirix_P31_01_A.Tag = "1"
-        Me.Quavirix_P31_01_A.Text = "En un local de uso exclusivo. (Opción preferente según HS4)"
+        Me.Radio_P31_01_A.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_01_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_A.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_A.Checked = True
+        Me.Radio_P31_01_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_01_A.Location = New System.Drawing.Point(16, 31)
+        Me.Radio_P31_01_A.Name = "Radio_P31_01_A"
+        Me.Radio_P31_01_A.Size = New System.Drawing.Size(580, 19)
+        Me.Radio_P31_01_A.TabIndex = 75
+        Me.Radio_P31_01_A.TabStop = True
+        Me.Radio_P31_01_A.Tag = "1"
+        Me.Radio_P31_01_A.Text = "En un local de uso exclusivo. (Opción preferente según HS4)"
         '
-        'Quavirix_P31_01_B
+        'Radio_P31_01_B
         '
-        Me.Quavirix_P31_01_B.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_01_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_B.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_01_B.Location = New System.Drawing.Point(16, 51)
-        Me.Quavirix_P31_01_B.Name = "Quavirix_P31_01_B"
-        Me.Quavirix_P31_01_B.Size = New System.Drawing.Size(580, 19)
-        Me.Quavirix_P31_01_B.TabIndex = 0
-        Me.Quavirix_P31_01_B.Tag = "1"
-        Me.Quavirix_P31_01_B.Text = "En un local que comparte espacio de instalación con el sistema de sobreelevación"
+        Me.Radio_P31_01_B.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_01_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_B.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_01_B.Location = New System.Drawing.Point(16, 51)
+        Me.Radio_P31_01_B.Name = "Radio_P31_01_B"
+        Me.Radio_P31_01_B.Size = New System.Drawing.Size(580, 19)
+        Me.Radio_P31_01_B.TabIndex = 0
+        Me.Radio_P31_01_B.Tag = "1"
+        Me.Radio_P31_01_B.Text = "En un local que comparte espacio de instalación con el sistema de sobreelevación"
         '
-        'Quavirix_P31_01_C
+        'Radio_P31_01_C
         '
-        Me.Quavirix_P31_01_C.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P31_01_C.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_C.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_C.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_C.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P31_01_C.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P31_01_C.Name = "Quavirix_P31_01_C"
-        Me.Quavirix_P31_01_C.sAdvertencia = "Control_advertencia_P31_01"
-        Me.Quavirix_P31_01_C.Size = New System.Drawing.Size(580, 19)
-        Me.Quavirix_P31_01_C.TabIndex = 1
-        Me.Quavirix_P31_01_C.Tag = "2"
-        Me.Quavirix_P31_01_C.Text = "Otro local"
+        Me.Radio_P31_01_C.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P31_01_C.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_C.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_C.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_C.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P31_01_C.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P31_01_C.Name = "Radio_P31_01_C"
+        Me.Radio_P31_01_C.sAdvertencia = "Control_advertencia_P31_01"
+        Me.Radio_P31_01_C.Size = New System.Drawing.Size(580, 19)
+        Me.Radio_P31_01_C.TabIndex = 1
+        Me.Radio_P31_01_C.Tag = "2"
+        Me.Radio_P31_01_C.Text = "Otro local"
         '
         'Control_advertencia_P31_01
         '
@@ -330,8 +330,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb129.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb129.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb129.Controls.Add(Me.TPanel_P32_02_01)
-        Me.Groupb129.Controls.Add(Me.Quavirix_P32_01_Si_02_Si)
-        Me.Groupb129.Controls.Add(Me.Quavirix_P32_01_Si_02_No)
+        Me.Groupb129.Controls.Add(Me.Radio_P32_01_Si_02_Si)
+        Me.Groupb129.Controls.Add(Me.Radio_P32_01_Si_02_No)
         Me.Groupb129.Controls.Add(Me.Label59)
         Me.Groupb129.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb129.ForeColor = System.Drawing.Color.Black
@@ -368,8 +368,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb134.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb134.Controls.Add(Me.Control_advertencia_P32_02)
         Me.Groupb134.Controls.Add(Me.Label58)
-        Me.Groupb134.Controls.Add(Me.Quavirix_P32_01_Si_02_Si_01_Si)
-        Me.Groupb134.Controls.Add(Me.Quavirix_P32_01_Si_02_Si_01_No)
+        Me.Groupb134.Controls.Add(Me.Radio_P32_01_Si_02_Si_01_Si)
+        Me.Groupb134.Controls.Add(Me.Radio_P32_01_Si_02_Si_01_No)
         Me.Groupb134.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb134.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb134.Name = "Groupb134"
@@ -402,66 +402,66 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "l lavavajillas, se dispondrán sendas tomas de agua caliente para permitir la ins" & _
             "talación de equipos bitérmicos? (apartado 3.2.2.1.2 HS4)"
         '
-        'Quavirix_P32_01_Si_02_Si_01_Si
+        'Radio_P32_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Name = "Quavirix_P32_01_Si_02_Si_01_Si"
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P32_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P32_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_01_Si_02_Si_01_Si.Name = "Radio_P32_01_Si_02_Si_01_Si"
+        Me.Radio_P32_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P32_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P32_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_Si_02_Si_01_No
+        'Radio_P32_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P32_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Name = "Quavirix_P32_01_Si_02_Si_01_No"
-        Me.Quavirix_P32_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P32_02"
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P32_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P32_01_Si_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P32_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P32_01_Si_02_Si_01_No.Name = "Radio_P32_01_Si_02_Si_01_No"
+        Me.Radio_P32_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P32_02"
+        Me.Radio_P32_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P32_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P32_01_Si_02_Si_01_No.Text = "No"
         '
-        'Quavirix_P32_01_Si_02_Si
+        'Radio_P32_01_Si_02_Si
         '
-        Me.Quavirix_P32_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P32_01_Si_02_Si.Name = "Quavirix_P32_01_Si_02_Si"
-        Me.Quavirix_P32_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_Si.sPanel = "TPanel_P32_02_01"
-        Me.Quavirix_P32_01_Si_02_Si.TabIndex = 74
-        Me.Quavirix_P32_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si_02_Si.Text = "Si"
+        Me.Radio_P32_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P32_01_Si_02_Si.Name = "Radio_P32_01_Si_02_Si"
+        Me.Radio_P32_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_Si.sPanel = "TPanel_P32_02_01"
+        Me.Radio_P32_01_Si_02_Si.TabIndex = 74
+        Me.Radio_P32_01_Si_02_Si.Tag = "1"
+        Me.Radio_P32_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P32_01_Si_02_No
+        'Radio_P32_01_Si_02_No
         '
-        Me.Quavirix_P32_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P32_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_02_No.Checked = True
-        Me.Quavirix_P32_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_02_No.Location = New System.Drawing.Point(16, 192)
-        Me.Quavirix_P32_01_Si_02_No.Name = "Quavirix_P32_01_Si_02_No"
-        Me.Quavirix_P32_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si_02_No.TabIndex = 75
-        Me.Quavirix_P32_01_Si_02_No.TabStop = True
-        Me.Quavirix_P32_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P32_01_Si_02_No.Text = "No"
+        Me.Radio_P32_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P32_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_02_No.Checked = True
+        Me.Radio_P32_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_02_No.Location = New System.Drawing.Point(16, 192)
+        Me.Radio_P32_01_Si_02_No.Name = "Radio_P32_01_Si_02_No"
+        Me.Radio_P32_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si_02_No.TabIndex = 75
+        Me.Radio_P32_01_Si_02_No.TabStop = True
+        Me.Radio_P32_01_Si_02_No.Tag = "2"
+        Me.Radio_P32_01_Si_02_No.Text = "No"
         '
         'Label59
         '
@@ -497,8 +497,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb135.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb135.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb135.Controls.Add(Me.Quavirix_P32_01_Si_01_Si)
-        Me.Groupb135.Controls.Add(Me.Quavirix_P32_01_Si_01_No)
+        Me.Groupb135.Controls.Add(Me.Radio_P32_01_Si_01_Si)
+        Me.Groupb135.Controls.Add(Me.Radio_P32_01_Si_01_No)
         Me.Groupb135.Controls.Add(Me.Control_advertencia_P32_01)
         Me.Groupb135.Controls.Add(Me.Label63)
         Me.Groupb135.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -509,36 +509,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb135.TabStop = False
         Me.Groupb135.Text = Nothing
         '
-        'Quavirix_P32_01_Si_01_Si
+        'Radio_P32_01_Si_01_Si
         '
-        Me.Quavirix_P32_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P32_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_01_Si.Checked = True
-        Me.Quavirix_P32_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P32_01_Si_01_Si.Name = "Quavirix_P32_01_Si_01_Si"
-        Me.Quavirix_P32_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P32_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P32_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P32_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P32_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_01_Si.Checked = True
+        Me.Radio_P32_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P32_01_Si_01_Si.Name = "Radio_P32_01_Si_01_Si"
+        Me.Radio_P32_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P32_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P32_01_Si_01_Si.TabStop = True
+        Me.Radio_P32_01_Si_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_Si_01_No
+        'Radio_P32_01_Si_01_No
         '
-        Me.Quavirix_P32_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P32_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_01_Si_01_No.Name = "Quavirix_P32_01_Si_01_No"
-        Me.Quavirix_P32_01_Si_01_No.sAdvertencia = "Control_advertencia_P32_01"
-        Me.Quavirix_P32_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P32_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P32_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P32_01_Si_01_No.Text = "No"
+        Me.Radio_P32_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P32_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_01_Si_01_No.Name = "Radio_P32_01_Si_01_No"
+        Me.Radio_P32_01_Si_01_No.sAdvertencia = "Control_advertencia_P32_01"
+        Me.Radio_P32_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P32_01_Si_01_No.TabIndex = 1
+        Me.Radio_P32_01_Si_01_No.Tag = "2"
+        Me.Radio_P32_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P32_01
         '
@@ -567,8 +567,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb128.BackColor = System.Drawing.Color.White
         Me.Groupb128.BorderColor = System.Drawing.Color.Black
-        Me.Groupb128.Controls.Add(Me.Quavirix_P32_01_Si)
-        Me.Groupb128.Controls.Add(Me.Quavirix_P32_01_No)
+        Me.Groupb128.Controls.Add(Me.Radio_P32_01_Si)
+        Me.Groupb128.Controls.Add(Me.Radio_P32_01_No)
         Me.Groupb128.Controls.Add(Me.Label53)
         Me.Groupb128.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb128.Location = New System.Drawing.Point(4, 20)
@@ -578,35 +578,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb128.TabStop = False
         Me.Groupb128.Text = Nothing
         '
-        'Quavirix_P32_01_Si
+        'Radio_P32_01_Si
         '
-        Me.Quavirix_P32_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P32_01_Si.Name = "Quavirix_P32_01_Si"
-        Me.Quavirix_P32_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_Si.TabIndex = 0
-        Me.Quavirix_P32_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P32_01_Si.Name = "Radio_P32_01_Si"
+        Me.Radio_P32_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_Si.TabIndex = 0
+        Me.Radio_P32_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_No
+        'Radio_P32_01_No
         '
-        Me.Quavirix_P32_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_No.Checked = True
-        Me.Quavirix_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P32_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P32_01_No.Name = "Quavirix_P32_01_No"
-        Me.Quavirix_P32_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P32_01_No.TabIndex = 1
-        Me.Quavirix_P32_01_No.TabStop = True
-        Me.Quavirix_P32_01_No.Tag = "2"
-        Me.Quavirix_P32_01_No.Text = "No"
+        Me.Radio_P32_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_No.Checked = True
+        Me.Radio_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P32_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P32_01_No.Name = "Radio_P32_01_No"
+        Me.Radio_P32_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P32_01_No.TabIndex = 1
+        Me.Radio_P32_01_No.TabStop = True
+        Me.Radio_P32_01_No.Tag = "2"
+        Me.Radio_P32_01_No.Text = "No"
         '
         'Label53
         '
@@ -709,8 +709,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb140.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb140.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb140.Controls.Add(Me.Quavirix_P33_01_Si_01_Si)
-        Me.Groupb140.Controls.Add(Me.Quavirix_P33_01_Si_01_No)
+        Me.Groupb140.Controls.Add(Me.Radio_P33_01_Si_01_Si)
+        Me.Groupb140.Controls.Add(Me.Radio_P33_01_Si_01_No)
         Me.Groupb140.Controls.Add(Me.Control_advertencia_P33_01)
         Me.Groupb140.Controls.Add(Me.Label65)
     End Sub

@@ -2,8 +2,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
     Friend WithEvents progressCaracteristicas As controles.BarraProgreso
-    Friend WithEvents Quavirix_P01_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P77_05 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P77_04 As System.Windows.Forms.Label
     Friend WithEvents Panel_indice_P77 As System.Windows.Forms.Panel
@@ -16,8 +16,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Lbl_P77_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P77_01 As System.Windows.Forms.Label
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TPanel_P01_01_01 As controles.TransPanel
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents TextControl_09_invisible As controles.TextControl_01
@@ -37,8 +37,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb_P82_02_02_01 As controles.Groupb
     Friend WithEvents Lbl_P03_02 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P82_01_02 As controles.Groupb
-    Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P03_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb_P03_02 As controles.Groupb
     Friend WithEvents Panel_DB_HS4_04 As System.Windows.Forms.Panel
@@ -52,8 +52,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P04_02 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P04_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P04_01 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P04_06 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label

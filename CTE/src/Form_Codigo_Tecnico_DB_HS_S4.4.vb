@@ -38,8 +38,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb31.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb31.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb31.Controls.Add(Me.Quavirix_P11_01_Si_01_Si)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P11_01_Si_01_No)
+        Me.Groupb31.Controls.Add(Me.Radio_P11_01_Si_01_Si)
+        Me.Groupb31.Controls.Add(Me.Radio_P11_01_Si_01_No)
         Me.Groupb31.Controls.Add(Me.Control_advertencia_P11_01)
         Me.Groupb31.Controls.Add(Me.Lbl_P11_02)
         Me.Groupb31.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -50,36 +50,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb31.TabStop = False
         Me.Groupb31.Text = Nothing
         '
-        'Quavirix_P11_01_Si_01_Si
+        'Radio_P11_01_Si_01_Si
         '
-        Me.Quavirix_P11_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P11_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si_01_Si.Checked = True
-        Me.Quavirix_P11_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P11_01_Si_01_Si.Name = "Quavirix_P11_01_Si_01_Si"
-        Me.Quavirix_P11_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P11_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P11_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P11_01_Si_01_Si.Text = "Si"
+        Me.Radio_P11_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P11_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si_01_Si.Checked = True
+        Me.Radio_P11_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P11_01_Si_01_Si.Name = "Radio_P11_01_Si_01_Si"
+        Me.Radio_P11_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P11_01_Si_01_Si.TabStop = True
+        Me.Radio_P11_01_Si_01_Si.Tag = "1"
+        Me.Radio_P11_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P11_01_Si_01_No
+        'Radio_P11_01_Si_01_No
         '
-        Me.Quavirix_P11_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P11_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_01_Si_01_No.Name = "Quavirix_P11_01_Si_01_No"
-        Me.Quavirix_P11_01_Si_01_No.sAdvertencia = "Control_advertencia_P11_01"
-        Me.Quavirix_P11_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P11_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P11_01_Si_01_No.Text = "No"
+        Me.Radio_P11_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P11_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_01_Si_01_No.Name = "Radio_P11_01_Si_01_No"
+        Me.Radio_P11_01_Si_01_No.sAdvertencia = "Control_advertencia_P11_01"
+        Me.Radio_P11_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_Si_01_No.TabIndex = 1
+        Me.Radio_P11_01_Si_01_No.Tag = "2"
+        Me.Radio_P11_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P11_01
         '
@@ -109,8 +109,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb32.BackColor = System.Drawing.Color.White
         Me.Groupb32.BorderColor = System.Drawing.Color.Black
-        Me.Groupb32.Controls.Add(Me.Quavirix_P11_01_Si)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P11_01_No)
+        Me.Groupb32.Controls.Add(Me.Radio_P11_01_Si)
+        Me.Groupb32.Controls.Add(Me.Radio_P11_01_No)
         Me.Groupb32.Controls.Add(Me.Lbl_P11_01)
         Me.Groupb32.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb32.Location = New System.Drawing.Point(7, 20)
@@ -120,36 +120,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb32.TabStop = False
         Me.Groupb32.Text = Nothing
         '
-        'Quavirix_P11_01_Si
+        'Radio_P11_01_Si
         '
-        Me.Quavirix_P11_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P11_01_Si.Name = "Quavirix_P11_01_Si"
-        Me.Quavirix_P11_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_Si.sPanel = "TPanel_P11_01"
-        Me.Quavirix_P11_01_Si.TabIndex = 0
-        Me.Quavirix_P11_01_Si.Tag = "1"
-        Me.Quavirix_P11_01_Si.Text = "Si"
+        Me.Radio_P11_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P11_01_Si.Name = "Radio_P11_01_Si"
+        Me.Radio_P11_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_Si.sPanel = "TPanel_P11_01"
+        Me.Radio_P11_01_Si.TabIndex = 0
+        Me.Radio_P11_01_Si.Tag = "1"
+        Me.Radio_P11_01_Si.Text = "Si"
         '
-        'Quavirix_P11_01_No
+        'Radio_P11_01_No
         '
-        Me.Quavirix_P11_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_No.Checked = True
-        Me.Quavirix_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P11_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P11_01_No.Name = "Quavirix_P11_01_No"
-        Me.Quavirix_P11_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P11_01_No.TabIndex = 1
-        Me.Quavirix_P11_01_No.TabStop = True
-        Me.Quavirix_P11_01_No.Tag = "2"
-        Me.Quavirix_P11_01_No.Text = "No"
+        Me.Radio_P11_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_No.Checked = True
+        Me.Radio_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P11_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P11_01_No.Name = "Radio_P11_01_No"
+        Me.Radio_P11_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P11_01_No.TabIndex = 1
+        Me.Radio_P11_01_No.TabStop = True
+        Me.Radio_P11_01_No.Tag = "2"
+        Me.Radio_P11_01_No.Text = "No"
         '
         'Lbl_P11_01
         '
@@ -208,8 +208,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb34.BackColor = System.Drawing.Color.White
         Me.Groupb34.BorderColor = System.Drawing.Color.Black
-        Me.Groupb34.Controls.Add(Me.Quavirix_P12_01_Si)
-        Me.Groupb34.Controls.Add(Me.Quavirix_P12_01_No)
+        Me.Groupb34.Controls.Add(Me.Radio_P12_01_Si)
+        Me.Groupb34.Controls.Add(Me.Radio_P12_01_No)
         Me.Groupb34.Controls.Add(Me.Control_advertencia_P12_01)
         Me.Groupb34.Controls.Add(Me.Lbl_P12_01)
         Me.Groupb34.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -220,36 +220,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb34.TabStop = False
         Me.Groupb34.Text = Nothing
         '
-        'Quavirix_P12_01_Si
+        'Radio_P12_01_Si
         '
-        Me.Quavirix_P12_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si.Checked = True
-        Me.Quavirix_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P12_01_Si.Name = "Quavirix_P12_01_Si"
-        Me.Quavirix_P12_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_Si.TabIndex = 0
-        Me.Quavirix_P12_01_Si.TabStop = True
-        Me.Quavirix_P12_01_Si.Tag = "1"
-        Me.Quavirix_P12_01_Si.Text = "Si"
+        Me.Radio_P12_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si.Checked = True
+        Me.Radio_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P12_01_Si.Name = "Radio_P12_01_Si"
+        Me.Radio_P12_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_Si.TabIndex = 0
+        Me.Radio_P12_01_Si.TabStop = True
+        Me.Radio_P12_01_Si.Tag = "1"
+        Me.Radio_P12_01_Si.Text = "Si"
         '
-        'Quavirix_P12_01_No
+        'Radio_P12_01_No
         '
-        Me.Quavirix_P12_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P12_01_No.Name = "Quavirix_P12_01_No"
-        Me.Quavirix_P12_01_No.sAdvertencia = "Control_advertencia_P12_01"
-        Me.Quavirix_P12_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_01_No.TabIndex = 1
-        Me.Quavirix_P12_01_No.Tag = "2"
-        Me.Quavirix_P12_01_No.Text = "No"
+        Me.Radio_P12_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P12_01_No.Name = "Radio_P12_01_No"
+        Me.Radio_P12_01_No.sAdvertencia = "Control_advertencia_P12_01"
+        Me.Radio_P12_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_01_No.TabIndex = 1
+        Me.Radio_P12_01_No.Tag = "2"
+        Me.Radio_P12_01_No.Text = "No"
         '
         'Control_advertencia_P12_01
         '
@@ -298,8 +298,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb37.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb37.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb37.Controls.Add(Me.Quavirix_P12_03_Si_01_Si)
-        Me.Groupb37.Controls.Add(Me.Quavirix_P12_03_Si_01_No)
+        Me.Groupb37.Controls.Add(Me.Radio_P12_03_Si_01_Si)
+        Me.Groupb37.Controls.Add(Me.Radio_P12_03_Si_01_No)
         Me.Groupb37.Controls.Add(Me.Control_advertencia_P12_03)
         Me.Groupb37.Controls.Add(Me.Lbl_P12_05)
         Me.Groupb37.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -310,36 +310,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb37.TabStop = False
         Me.Groupb37.Text = Nothing
         '
-        'Quavirix_P12_03_Si_01_Si
+        'Radio_P12_03_Si_01_Si
         '
-        Me.Quavirix_P12_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_Si_01_Si.Checked = True
-        Me.Quavirix_P12_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P12_03_Si_01_Si.Name = "Quavirix_P12_03_Si_01_Si"
-        Me.Quavirix_P12_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P12_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P12_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P12_03_Si_01_Si.Text = "Si"
+        Me.Radio_P12_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_Si_01_Si.Checked = True
+        Me.Radio_P12_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P12_03_Si_01_Si.Name = "Radio_P12_03_Si_01_Si"
+        Me.Radio_P12_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P12_03_Si_01_Si.TabStop = True
+        Me.Radio_P12_03_Si_01_Si.Tag = "1"
+        Me.Radio_P12_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P12_03_Si_01_No
+        'Radio_P12_03_Si_01_No
         '
-        Me.Quavirix_P12_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P12_03_Si_01_No.Name = "Quavirix_P12_03_Si_01_No"
-        Me.Quavirix_P12_03_Si_01_No.sAdvertencia = "Control_advertencia_P12_03"
-        Me.Quavirix_P12_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P12_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P12_03_Si_01_No.Text = "No"
+        Me.Radio_P12_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P12_03_Si_01_No.Name = "Radio_P12_03_Si_01_No"
+        Me.Radio_P12_03_Si_01_No.sAdvertencia = "Control_advertencia_P12_03"
+        Me.Radio_P12_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_Si_01_No.TabIndex = 1
+        Me.Radio_P12_03_Si_01_No.Tag = "2"
+        Me.Radio_P12_03_Si_01_No.Text = "No"
         '
         'Control_advertencia_P12_03
         '
@@ -389,8 +389,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb35.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb35.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb35.Controls.Add(Me.Quavirix_P12_02_Si_01_Si)
-        Me.Groupb35.Controls.Add(Me.Quavirix_P12_02_Si_01_No)
+        Me.Groupb35.Controls.Add(Me.Radio_P12_02_Si_01_Si)
+        Me.Groupb35.Controls.Add(Me.Radio_P12_02_Si_01_No)
         Me.Groupb35.Controls.Add(Me.Control_advertencia_P12_02)
         Me.Groupb35.Controls.Add(Me.Lbl_P12_03)
         Me.Groupb35.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -401,36 +401,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb35.TabStop = False
         Me.Groupb35.Text = Nothing
         '
-        'Quavirix_P12_02_Si_01_Si
+        'Radio_P12_02_Si_01_Si
         '
-        Me.Quavirix_P12_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_Si_01_Si.Checked = True
-        Me.Quavirix_P12_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P12_02_Si_01_Si.Name = "Quavirix_P12_02_Si_01_Si"
-        Me.Quavirix_P12_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P12_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P12_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P12_02_Si_01_Si.Text = "Si"
+        Me.Radio_P12_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_Si_01_Si.Checked = True
+        Me.Radio_P12_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P12_02_Si_01_Si.Name = "Radio_P12_02_Si_01_Si"
+        Me.Radio_P12_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P12_02_Si_01_Si.TabStop = True
+        Me.Radio_P12_02_Si_01_Si.Tag = "1"
+        Me.Radio_P12_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P12_02_Si_01_No
+        'Radio_P12_02_Si_01_No
         '
-        Me.Quavirix_P12_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P12_02_Si_01_No.Name = "Quavirix_P12_02_Si_01_No"
-        Me.Quavirix_P12_02_Si_01_No.sAdvertencia = "Control_advertencia_P12_02"
-        Me.Quavirix_P12_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P12_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P12_02_Si_01_No.Text = "No"
+        Me.Radio_P12_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P12_02_Si_01_No.Name = "Radio_P12_02_Si_01_No"
+        Me.Radio_P12_02_Si_01_No.sAdvertencia = "Control_advertencia_P12_02"
+        Me.Radio_P12_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_Si_01_No.TabIndex = 1
+        Me.Radio_P12_02_Si_01_No.Tag = "2"
+        Me.Radio_P12_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P12_02
         '
@@ -458,8 +458,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb36.BackColor = System.Drawing.Color.White
         Me.Groupb36.BorderColor = System.Drawing.Color.Black
-        Me.Groupb36.Controls.Add(Me.Quavirix_P12_02_Si)
-        Me.Groupb36.Controls.Add(Me.Quavirix_P12_02_No)
+        Me.Groupb36.Controls.Add(Me.Radio_P12_02_Si)
+        Me.Groupb36.Controls.Add(Me.Radio_P12_02_No)
         Me.Groupb36.Controls.Add(Me.Lbl_P12_02)
         Me.Groupb36.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb36.Location = New System.Drawing.Point(7, 103)
@@ -469,36 +469,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb36.TabStop = False
         Me.Groupb36.Text = Nothing
         '
-        'Quavirix_P12_02_Si
+        'Radio_P12_02_Si
         '
-        Me.Quavirix_P12_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P12_02_Si.Name = "Quavirix_P12_02_Si"
-        Me.Quavirix_P12_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_Si.sPanel = "TPanel_P12_01"
-        Me.Quavirix_P12_02_Si.TabIndex = 0
-        Me.Quavirix_P12_02_Si.Tag = "1"
-        Me.Quavirix_P12_02_Si.Text = "Si"
+        Me.Radio_P12_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P12_02_Si.Name = "Radio_P12_02_Si"
+        Me.Radio_P12_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_Si.sPanel = "TPanel_P12_01"
+        Me.Radio_P12_02_Si.TabIndex = 0
+        Me.Radio_P12_02_Si.Tag = "1"
+        Me.Radio_P12_02_Si.Text = "Si"
         '
-        'Quavirix_P12_02_No
+        'Radio_P12_02_No
         '
-        Me.Quavirix_P12_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_No.Checked = True
-        Me.Quavirix_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P12_02_No.Name = "Quavirix_P12_02_No"
-        Me.Quavirix_P12_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_02_No.TabIndex = 1
-        Me.Quavirix_P12_02_No.TabStop = True
-        Me.Quavirix_P12_02_No.Tag = "2"
-        Me.Quavirix_P12_02_No.Text = "No"
+        Me.Radio_P12_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_No.Checked = True
+        Me.Radio_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P12_02_No.Name = "Radio_P12_02_No"
+        Me.Radio_P12_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_02_No.TabIndex = 1
+        Me.Radio_P12_02_No.TabStop = True
+        Me.Radio_P12_02_No.Tag = "2"
+        Me.Radio_P12_02_No.Text = "No"
         '
         'Lbl_P12_02
         '
@@ -514,8 +514,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb38.BackColor = System.Drawing.Color.White
         Me.Groupb38.BorderColor = System.Drawing.Color.Black
-        Me.Groupb38.Controls.Add(Me.Quavirix_P12_03_Si)
-        Me.Groupb38.Controls.Add(Me.Quavirix_P12_03_No)
+        Me.Groupb38.Controls.Add(Me.Radio_P12_03_Si)
+        Me.Groupb38.Controls.Add(Me.Radio_P12_03_No)
         Me.Groupb38.Controls.Add(Me.Lbl_P12_04)
         Me.Groupb38.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb38.Location = New System.Drawing.Point(7, 199)
@@ -525,36 +525,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb38.TabStop = False
         Me.Groupb38.Text = Nothing
         '
-        'Quavirix_P12_03_Si
+        'Radio_P12_03_Si
         '
-        Me.Quavirix_P12_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P12_03_Si.Name = "Quavirix_P12_03_Si"
-        Me.Quavirix_P12_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_Si.sPanel = "TPanel_P12_02"
-        Me.Quavirix_P12_03_Si.TabIndex = 0
-        Me.Quavirix_P12_03_Si.Tag = "1"
-        Me.Quavirix_P12_03_Si.Text = "Si"
+        Me.Radio_P12_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P12_03_Si.Name = "Radio_P12_03_Si"
+        Me.Radio_P12_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_Si.sPanel = "TPanel_P12_02"
+        Me.Radio_P12_03_Si.TabIndex = 0
+        Me.Radio_P12_03_Si.Tag = "1"
+        Me.Radio_P12_03_Si.Text = "Si"
         '
-        'Quavirix_P12_03_No
+        'Radio_P12_03_No
         '
-        Me.Quavirix_P12_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_No.Checked = True
-        Me.Quavirix_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P12_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P12_03_No.Name = "Quavirix_P12_03_No"
-        Me.Quavirix_P12_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P12_03_No.TabIndex = 1
-        Me.Quavirix_P12_03_No.TabStop = True
-        Me.Quavirix_P12_03_No.Tag = "2"
-        Me.Quavirix_P12_03_No.Text = "No"
+        Me.Radio_P12_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_No.Checked = True
+        Me.Radio_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P12_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P12_03_No.Name = "Radio_P12_03_No"
+        Me.Radio_P12_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P12_03_No.TabIndex = 1
+        Me.Radio_P12_03_No.TabStop = True
+        Me.Radio_P12_03_No.Tag = "2"
+        Me.Radio_P12_03_No.Text = "No"
         '
         'Lbl_P12_04
         '
@@ -640,8 +640,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb39.BackColor = System.Drawing.Color.White
         Me.Groupb39.BorderColor = System.Drawing.Color.Black
-        Me.Groupb39.Controls.Add(Me.Quavirix_P13_02_a)
-        Me.Groupb39.Controls.Add(Me.Quavirix_P13_02_b)
+        Me.Groupb39.Controls.Add(Me.Radio_P13_02_a)
+        Me.Groupb39.Controls.Add(Me.Radio_P13_02_b)
         Me.Groupb39.Controls.Add(Me.Lbl_P13_03)
         Me.Groupb39.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb39.Location = New System.Drawing.Point(7, 20)
@@ -651,37 +651,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb39.TabStop = False
         Me.Groupb39.Text = Nothing
         '
-        'Quavirix_P13_02_a
+        'Radio_P13_02_a
         '
-        Me.Quavirix_P13_02_a.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_02_a.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_a.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_a.Checked = True
-        Me.Quavirix_P13_02_a.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Quavirix_P13_02_a.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_a.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P13_02_a.Name = "Quavirix_P13_02_a"
-        Me.Quavirix_P13_02_a.Size = New System.Drawing.Size(336, 79)
-        Me.Quavirix_P13_02_a.TabIndex = 0
-        Me.Quavirix_P13_02_a.TabStop = True
-        Me.Quavirix_P13_02_a.Tag = "1"
-        Me.Quavirix_P13_02_a.Text = "a) Red con contador general único, según el esquema de la figura 3.1, y compuesta" & _
+        Me.Radio_P13_02_a.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_02_a.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_a.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_a.Checked = True
+        Me.Radio_P13_02_a.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Radio_P13_02_a.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_a.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P13_02_a.Name = "Radio_P13_02_a"
+        Me.Radio_P13_02_a.Size = New System.Drawing.Size(336, 79)
+        Me.Radio_P13_02_a.TabIndex = 0
+        Me.Radio_P13_02_a.TabStop = True
+        Me.Radio_P13_02_a.Tag = "1"
+        Me.Radio_P13_02_a.Text = "a) Red con contador general único, según el esquema de la figura 3.1, y compuesta" & _
         " por la acometida, la instalación general que contiene un armario o arqueta del " & _
         "contador general, un tubo de alimentación y un distribuidor principal; y las derivaciones colectivas."
         '
-        'Quavirix_P13_02_b
+        'Radio_P13_02_b
         '
-        Me.Quavirix_P13_02_b.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P13_02_b.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_02_b.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_02_b.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_02_b.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P13_02_b.Location = New System.Drawing.Point(16, 186)
-        Me.Quavirix_P13_02_b.Name = "Quavirix_P13_02_b"
-        Me.Quavirix_P13_02_b.Size = New System.Drawing.Size(336, 64)
-        Me.Quavirix_P13_02_b.TabIndex = 1
-        Me.Quavirix_P13_02_b.Tag = "2"
-        Me.Quavirix_P13_02_b.Text = "b) Red con contadores aislados, según el esquema de la figura 3.2, compuesta por " & _
+        Me.Radio_P13_02_b.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P13_02_b.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_02_b.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_02_b.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_02_b.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P13_02_b.Location = New System.Drawing.Point(16, 186)
+        Me.Radio_P13_02_b.Name = "Radio_P13_02_b"
+        Me.Radio_P13_02_b.Size = New System.Drawing.Size(336, 64)
+        Me.Radio_P13_02_b.TabIndex = 1
+        Me.Radio_P13_02_b.Tag = "2"
+        Me.Radio_P13_02_b.Text = "b) Red con contadores aislados, según el esquema de la figura 3.2, compuesta por " & _
         "la acometida, la instalación general que contiene los contadores aislados, las i" & _
         "nstalaciones particulares y las derivaciones colectivas."
         '
@@ -713,7 +713,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb43.BackColor = System.Drawing.Color.White
         Me.Groupb43.BorderColor = System.Drawing.Color.Black
-        Me.Groupb43.Controls.Add(Me.Quavirix_P13_01_Unica)
+        Me.Groupb43.Controls.Add(Me.Radio_P13_01_Unica)
     End Sub
 #End Region
 

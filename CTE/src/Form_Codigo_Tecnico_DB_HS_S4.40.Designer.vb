@@ -13,31 +13,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb140.TabIndex = 166
         Me.Groupb140.TabStop = False
         Me.Groupb140.Text = Nothing
-        Me.Quavirix_P33_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P33_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_01_Si.Checked = True
-        Me.Quavirix_P33_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P33_01_Si_01_Si.Name = "Quavirix_P33_01_Si_01_Si"
-        Me.Quavirix_P33_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P33_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P33_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P33_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P33_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P33_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P33_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P33_01_Si_01_No.Name = "Quavirix_P33_01_Si_01_No"
-        Me.Quavirix_P33_01_Si_01_No.sAdvertencia = "Control_advertencia_P33_01"
-        Me.Quavirix_P33_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
-        Me.Quavirix_P33_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P33_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P33_01_Si_01_No.Text = "No"
+        Me.Radio_P33_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P33_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_01_Si.Checked = True
+        Me.Radio_P33_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P33_01_Si_01_Si.Name = "Radio_P33_01_Si_01_Si"
+        Me.Radio_P33_01_Si_01_Si.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P33_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P33_01_Si_01_Si.TabStop = True
+        Me.Radio_P33_01_Si_01_Si.Tag = "1"
+        Me.Radio_P33_01_Si_01_Si.Text = "Si"
+        Me.Radio_P33_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P33_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P33_01_Si_01_No.Name = "Radio_P33_01_Si_01_No"
+        Me.Radio_P33_01_Si_01_No.sAdvertencia = "Control_advertencia_P33_01"
+        Me.Radio_P33_01_Si_01_No.Size = New System.Drawing.Size(302, 19)
+        Me.Radio_P33_01_Si_01_No.TabIndex = 1
+        Me.Radio_P33_01_Si_01_No.Tag = "2"
+        Me.Radio_P33_01_Si_01_No.Text = "No"
         Me.Control_advertencia_P33_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P33_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P33_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -81,8 +81,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb142.Controls.Add(Me.Label74)
         Me.Groupb142.Controls.Add(Me.Label72)
         Me.Groupb142.Controls.Add(Me.Label71)
-        Me.Groupb142.Controls.Add(Me.Quavirix_P33_01_Si_02_A)
-        Me.Groupb142.Controls.Add(Me.Quavirix_P33_01_Si_02_B)
+        Me.Groupb142.Controls.Add(Me.Radio_P33_01_Si_02_A)
+        Me.Groupb142.Controls.Add(Me.Radio_P33_01_Si_02_B)
         Me.Groupb142.Controls.Add(Me.Label69)
         Me.Groupb142.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb142.Location = New System.Drawing.Point(-1, -8)
@@ -130,31 +130,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label71.Size = New System.Drawing.Size(10, 16)
         Me.Label71.TabIndex = 80
         Me.Label71.Text = "-"
-        Me.Quavirix_P33_01_Si_02_A.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P33_01_Si_02_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_02_A.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_02_A.Checked = True
-        Me.Quavirix_P33_01_Si_02_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_02_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_02_A.Location = New System.Drawing.Point(16, 45)
-        Me.Quavirix_P33_01_Si_02_A.Name = "Quavirix_P33_01_Si_02_A"
-        Me.Quavirix_P33_01_Si_02_A.Size = New System.Drawing.Size(356, 34)
-        Me.Quavirix_P33_01_Si_02_A.TabIndex = 77
-        Me.Quavirix_P33_01_Si_02_A.TabStop = True
-        Me.Quavirix_P33_01_Si_02_A.Tag = "1"
-        Me.Quavirix_P33_01_Si_02_A.Text = "Un colector de retorno en las distribuciones por grupos múltiples de columnas co" & _
+        Me.Radio_P33_01_Si_02_A.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P33_01_Si_02_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_02_A.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_02_A.Checked = True
+        Me.Radio_P33_01_Si_02_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_02_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_02_A.Location = New System.Drawing.Point(16, 45)
+        Me.Radio_P33_01_Si_02_A.Name = "Radio_P33_01_Si_02_A"
+        Me.Radio_P33_01_Si_02_A.Size = New System.Drawing.Size(356, 34)
+        Me.Radio_P33_01_Si_02_A.TabIndex = 77
+        Me.Radio_P33_01_Si_02_A.TabStop = True
+        Me.Radio_P33_01_Si_02_A.Tag = "1"
+        Me.Radio_P33_01_Si_02_A.Text = "Un colector de retorno en las distribuciones por grupos múltiples de columnas co" & _
             "n estas características:"
-        Me.Quavirix_P33_01_Si_02_B.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P33_01_Si_02_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si_02_B.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si_02_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si_02_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si_02_B.Location = New System.Drawing.Point(16, 195)
-        Me.Quavirix_P33_01_Si_02_B.Name = "Quavirix_P33_01_Si_02_B"
-        Me.Quavirix_P33_01_Si_02_B.Size = New System.Drawing.Size(358, 49)
-        Me.Quavirix_P33_01_Si_02_B.TabIndex = 78
-        Me.Quavirix_P33_01_Si_02_B.Tag = "2"
-        Me.Quavirix_P33_01_Si_02_B.Text = "Columnas de retorno: desde el extremo superior de las columnas de ida, o desde el" & _
+        Me.Radio_P33_01_Si_02_B.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P33_01_Si_02_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si_02_B.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si_02_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si_02_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si_02_B.Location = New System.Drawing.Point(16, 195)
+        Me.Radio_P33_01_Si_02_B.Name = "Radio_P33_01_Si_02_B"
+        Me.Radio_P33_01_Si_02_B.Size = New System.Drawing.Size(358, 49)
+        Me.Radio_P33_01_Si_02_B.TabIndex = 78
+        Me.Radio_P33_01_Si_02_B.Tag = "2"
+        Me.Radio_P33_01_Si_02_B.Text = "Columnas de retorno: desde el extremo superior de las columnas de ida, o desde el" & _
             " colector de retorno, hasta el acumulador o calentador centralizado."
         Me.Label69.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label69.Location = New System.Drawing.Point(8, 12)
@@ -180,8 +180,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P33_01.TabIndex = 179
         Me.Groupb143.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb143.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb143.Controls.Add(Me.Quavirix_P33_01_Si)
-        Me.Groupb143.Controls.Add(Me.Quavirix_P33_01_No)
+        Me.Groupb143.Controls.Add(Me.Radio_P33_01_Si)
+        Me.Groupb143.Controls.Add(Me.Radio_P33_01_No)
         Me.Groupb143.Controls.Add(Me.Label70)
         Me.Groupb143.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb143.Location = New System.Drawing.Point(-1, -8)
@@ -190,30 +190,30 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb143.TabIndex = 166
         Me.Groupb143.TabStop = False
         Me.Groupb143.Text = Nothing
-        Me.Quavirix_P33_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P33_01_Si.Name = "Quavirix_P33_01_Si"
-        Me.Quavirix_P33_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P33_01_Si.TabIndex = 0
-        Me.Quavirix_P33_01_Si.Tag = "1"
-        Me.Quavirix_P33_01_Si.Text = "Si"
-        Me.Quavirix_P33_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_No.Checked = True
-        Me.Quavirix_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P33_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P33_01_No.Name = "Quavirix_P33_01_No"
-        Me.Quavirix_P33_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P33_01_No.TabIndex = 1
-        Me.Quavirix_P33_01_No.TabStop = True
-        Me.Quavirix_P33_01_No.Tag = "2"
-        Me.Quavirix_P33_01_No.Text = "No"
+        Me.Radio_P33_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P33_01_Si.Name = "Radio_P33_01_Si"
+        Me.Radio_P33_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P33_01_Si.TabIndex = 0
+        Me.Radio_P33_01_Si.Tag = "1"
+        Me.Radio_P33_01_Si.Text = "Si"
+        Me.Radio_P33_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_No.Checked = True
+        Me.Radio_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P33_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P33_01_No.Name = "Radio_P33_01_No"
+        Me.Radio_P33_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P33_01_No.TabIndex = 1
+        Me.Radio_P33_01_No.TabStop = True
+        Me.Radio_P33_01_No.Tag = "2"
+        Me.Radio_P33_01_No.Text = "No"
         Me.Label70.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label70.Location = New System.Drawing.Point(8, 12)
         Me.Label70.Name = "Label70"
@@ -280,8 +280,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P34_02.TabIndex = 180
         Me.Groupb146.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb146.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb146.Controls.Add(Me.Quavirix_P34_02_Si)
-        Me.Groupb146.Controls.Add(Me.Quavirix_P34_02_No)
+        Me.Groupb146.Controls.Add(Me.Radio_P34_02_Si)
+        Me.Groupb146.Controls.Add(Me.Radio_P34_02_No)
         Me.Groupb146.Controls.Add(Me.Label78)
         Me.Groupb146.Controls.Add(Me.Control_advertencia_P34_02)
         Me.Groupb146.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -291,31 +291,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb146.TabIndex = 166
         Me.Groupb146.TabStop = False
         Me.Groupb146.Text = Nothing
-        Me.Quavirix_P34_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P34_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_02_Si.Checked = True
-        Me.Quavirix_P34_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P34_02_Si.Name = "Quavirix_P34_02_Si"
-        Me.Quavirix_P34_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P34_02_Si.TabIndex = 0
-        Me.Quavirix_P34_02_Si.TabStop = True
-        Me.Quavirix_P34_02_Si.Tag = "1"
-        Me.Quavirix_P34_02_Si.Text = "Si"
-        Me.Quavirix_P34_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P34_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P34_02_No.Name = "Quavirix_P34_02_No"
-        Me.Quavirix_P34_02_No.sAdvertencia = "Control_advertencia_P34_02"
-        Me.Quavirix_P34_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P34_02_No.TabIndex = 1
-        Me.Quavirix_P34_02_No.Tag = "2"
-        Me.Quavirix_P34_02_No.Text = "No"
+        Me.Radio_P34_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P34_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_02_Si.Checked = True
+        Me.Radio_P34_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P34_02_Si.Name = "Radio_P34_02_Si"
+        Me.Radio_P34_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P34_02_Si.TabIndex = 0
+        Me.Radio_P34_02_Si.TabStop = True
+        Me.Radio_P34_02_Si.Tag = "1"
+        Me.Radio_P34_02_Si.Text = "Si"
+        Me.Radio_P34_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P34_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P34_02_No.Name = "Radio_P34_02_No"
+        Me.Radio_P34_02_No.sAdvertencia = "Control_advertencia_P34_02"
+        Me.Radio_P34_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P34_02_No.TabIndex = 1
+        Me.Radio_P34_02_No.Tag = "2"
+        Me.Radio_P34_02_No.Text = "No"
         Me.Label78.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label78.Location = New System.Drawing.Point(8, 12)
         Me.Label78.Name = "Label78"
@@ -353,8 +353,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P34_01.TabIndex = 179
         Me.Groupb149.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb149.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb149.Controls.Add(Me.Quavirix_P34_01_Si)
-        Me.Groupb149.Controls.Add(Me.Quavirix_P34_01_No)
+        Me.Groupb149.Controls.Add(Me.Radio_P34_01_Si)
+        Me.Groupb149.Controls.Add(Me.Radio_P34_01_No)
         Me.Groupb149.Controls.Add(Me.Label87)
         Me.Groupb149.Controls.Add(Me.Control_advertencia_P34_01)
         Me.Groupb149.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -364,31 +364,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb149.TabIndex = 166
         Me.Groupb149.TabStop = False
         Me.Groupb149.Text = Nothing
-        Me.Quavirix_P34_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_Si.Checked = True
-        Me.Quavirix_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P34_01_Si.Name = "Quavirix_P34_01_Si"
-        Me.Quavirix_P34_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P34_01_Si.TabIndex = 0
-        Me.Quavirix_P34_01_Si.TabStop = True
-        Me.Quavirix_P34_01_Si.Tag = "1"
-        Me.Quavirix_P34_01_Si.Text = "Si"
-        Me.Quavirix_P34_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P34_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P34_01_No.Name = "Quavirix_P34_01_No"
-        Me.Quavirix_P34_01_No.sAdvertencia = "Control_advertencia_P34_01"
-        Me.Quavirix_P34_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P34_01_No.TabIndex = 1
-        Me.Quavirix_P34_01_No.Tag = "2"
-        Me.Quavirix_P34_01_No.Text = "No"
+        Me.Radio_P34_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_Si.Checked = True
+        Me.Radio_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P34_01_Si.Name = "Radio_P34_01_Si"
+        Me.Radio_P34_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P34_01_Si.TabIndex = 0
+        Me.Radio_P34_01_Si.TabStop = True
+        Me.Radio_P34_01_Si.Tag = "1"
+        Me.Radio_P34_01_Si.Text = "Si"
+        Me.Radio_P34_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P34_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P34_01_No.Name = "Radio_P34_01_No"
+        Me.Radio_P34_01_No.sAdvertencia = "Control_advertencia_P34_01"
+        Me.Radio_P34_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P34_01_No.TabIndex = 1
+        Me.Radio_P34_01_No.Tag = "2"
+        Me.Radio_P34_01_No.Text = "No"
         Me.Label87.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label87.Location = New System.Drawing.Point(8, 12)
         Me.Label87.Name = "Label87"
@@ -457,8 +457,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb150.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb150.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb150.Controls.Add(Me.Label67)
-        Me.Groupb150.Controls.Add(Me.Quavirix_P35_01_Si_01_Si)
-        Me.Groupb150.Controls.Add(Me.Quavirix_P35_01_Si_01_No)
+        Me.Groupb150.Controls.Add(Me.Radio_P35_01_Si_01_Si)
+        Me.Groupb150.Controls.Add(Me.Radio_P35_01_Si_01_No)
         Me.Groupb150.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb150.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb150.Name = "Groupb150"
@@ -475,32 +475,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "funcionando de forma análoga a como se especifica para las del grupo de presión " & _
             "de agua fría Pudiendo estar en el caso de las instalaciones individuales incorpo" & _
             "rada al equipo de producción? (apartado 3.2.2.1.7 HS4)"
-        Me.Quavirix_P35_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P35_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_01_Si.Checked = True
-        Me.Quavirix_P35_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_01_Si.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_P35_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P35_01_Si_01_Si.Name = "Quavirix_P35_01_Si_01_Si"
-        Me.Quavirix_P35_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P35_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P35_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P35_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P35_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si_01_No.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_P35_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P35_01_Si_01_No.Name = "Quavirix_P35_01_Si_01_No"
-        Me.Quavirix_P35_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P35_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P35_01_Si_01_No.Text = "No"
+        Me.Radio_P35_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P35_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_01_Si.Checked = True
+        Me.Radio_P35_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_01_Si.ForeColor = System.Drawing.Color.Black
+        Me.Radio_P35_01_Si_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P35_01_Si_01_Si.Name = "Radio_P35_01_Si_01_Si"
+        Me.Radio_P35_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P35_01_Si_01_Si.TabStop = True
+        Me.Radio_P35_01_Si_01_Si.Tag = "1"
+        Me.Radio_P35_01_Si_01_Si.Text = "Si"
+        Me.Radio_P35_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P35_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si_01_No.ForeColor = System.Drawing.Color.Black
+        Me.Radio_P35_01_Si_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P35_01_Si_01_No.Name = "Radio_P35_01_Si_01_No"
+        Me.Radio_P35_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si_01_No.TabIndex = 1
+        Me.Radio_P35_01_Si_01_No.Tag = "2"
+        Me.Radio_P35_01_Si_01_No.Text = "No"
         Me.Tpanel_P35_01.Alto_fijo = 135
         Me.Tpanel_P35_01.Ancho_fijo = 378
         Me.Tpanel_P35_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -519,8 +519,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Tpanel_P35_01.TabIndex = 193
         Me.Groupb148.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb148.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb148.Controls.Add(Me.Quavirix_P35_01_Si)
-        Me.Groupb148.Controls.Add(Me.Quavirix_P35_01_No)
+        Me.Groupb148.Controls.Add(Me.Radio_P35_01_Si)
+        Me.Groupb148.Controls.Add(Me.Radio_P35_01_No)
         Me.Groupb148.Controls.Add(Me.Label79)
         Me.Groupb148.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb148.ForeColor = System.Drawing.Color.Black
@@ -530,32 +530,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb148.TabIndex = 187
         Me.Groupb148.TabStop = False
         Me.Groupb148.Text = Nothing
-        Me.Quavirix_P35_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si.Checked = True
-        Me.Quavirix_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P35_01_Si.Name = "Quavirix_P35_01_Si"
-        Me.Quavirix_P35_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_Si.sPanel = "Tpanel_P35_01_01"
-        Me.Quavirix_P35_01_Si.TabIndex = 74
-        Me.Quavirix_P35_01_Si.TabStop = True
-        Me.Quavirix_P35_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si.Text = "Si"
-        Me.Quavirix_P35_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P35_01_No.Name = "Quavirix_P35_01_No"
-        Me.Quavirix_P35_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_No.sPanel = "Tpanel_P35_01_02"
-        Me.Quavirix_P35_01_No.TabIndex = 75
-        Me.Quavirix_P35_01_No.Tag = "2"
-        Me.Quavirix_P35_01_No.Text = "No"
+        Me.Radio_P35_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si.Checked = True
+        Me.Radio_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P35_01_Si.Name = "Radio_P35_01_Si"
+        Me.Radio_P35_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_Si.sPanel = "Tpanel_P35_01_01"
+        Me.Radio_P35_01_Si.TabIndex = 74
+        Me.Radio_P35_01_Si.TabStop = True
+        Me.Radio_P35_01_Si.Tag = "1"
+        Me.Radio_P35_01_Si.Text = "Si"
+        Me.Radio_P35_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P35_01_No.Name = "Radio_P35_01_No"
+        Me.Radio_P35_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_No.sPanel = "Tpanel_P35_01_02"
+        Me.Radio_P35_01_No.TabIndex = 75
+        Me.Radio_P35_01_No.Tag = "2"
+        Me.Radio_P35_01_No.Text = "No"
         Me.Label79.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label79.Location = New System.Drawing.Point(8, 12)
         Me.Label79.Name = "Label79"

@@ -43,8 +43,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb167.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb167.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb167.Controls.Add(Me.Quavirix_P38_04_Si_01_Si)
-        Me.Groupb167.Controls.Add(Me.Quavirix_P38_04_Si_01_No)
+        Me.Groupb167.Controls.Add(Me.Radio_P38_04_Si_01_Si)
+        Me.Groupb167.Controls.Add(Me.Radio_P38_04_Si_01_No)
         Me.Groupb167.Controls.Add(Me.Control_advertencia_P38_04)
         Me.Groupb167.Controls.Add(Me.Label99)
         Me.Groupb167.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -55,36 +55,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb167.TabStop = False
         Me.Groupb167.Text = Nothing
         '
-        'Quavirix_P38_04_Si_01_Si
+        'Radio_P38_04_Si_01_Si
         '
-        Me.Quavirix_P38_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_04_Si_01_Si.Checked = True
-        Me.Quavirix_P38_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_04_Si_01_Si.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P38_04_Si_01_Si.Name = "Quavirix_P38_04_Si_01_Si"
-        Me.Quavirix_P38_04_Si_01_Si.Size = New System.Drawing.Size(307, 19)
-        Me.Quavirix_P38_04_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P38_04_Si_01_Si.TabStop = True
-        Me.Quavirix_P38_04_Si_01_Si.Tag = "1"
-        Me.Quavirix_P38_04_Si_01_Si.Text = "Si"
+        Me.Radio_P38_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_04_Si_01_Si.Checked = True
+        Me.Radio_P38_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_04_Si_01_Si.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P38_04_Si_01_Si.Name = "Radio_P38_04_Si_01_Si"
+        Me.Radio_P38_04_Si_01_Si.Size = New System.Drawing.Size(307, 19)
+        Me.Radio_P38_04_Si_01_Si.TabIndex = 0
+        Me.Radio_P38_04_Si_01_Si.TabStop = True
+        Me.Radio_P38_04_Si_01_Si.Tag = "1"
+        Me.Radio_P38_04_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P38_04_Si_01_No
+        'Radio_P38_04_Si_01_No
         '
-        Me.Quavirix_P38_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_04_Si_01_No.Location = New System.Drawing.Point(16, 91)
-        Me.Quavirix_P38_04_Si_01_No.Name = "Quavirix_P38_04_Si_01_No"
-        Me.Quavirix_P38_04_Si_01_No.sAdvertencia = "Control_advertencia_P38_04"
-        Me.Quavirix_P38_04_Si_01_No.Size = New System.Drawing.Size(307, 19)
-        Me.Quavirix_P38_04_Si_01_No.TabIndex = 1
-        Me.Quavirix_P38_04_Si_01_No.Tag = "2"
-        Me.Quavirix_P38_04_Si_01_No.Text = "No"
+        Me.Radio_P38_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_04_Si_01_No.Location = New System.Drawing.Point(16, 91)
+        Me.Radio_P38_04_Si_01_No.Name = "Radio_P38_04_Si_01_No"
+        Me.Radio_P38_04_Si_01_No.sAdvertencia = "Control_advertencia_P38_04"
+        Me.Radio_P38_04_Si_01_No.Size = New System.Drawing.Size(307, 19)
+        Me.Radio_P38_04_Si_01_No.TabIndex = 1
+        Me.Radio_P38_04_Si_01_No.Tag = "2"
+        Me.Radio_P38_04_Si_01_No.Text = "No"
         '
         'Control_advertencia_P38_04
         '
@@ -115,8 +115,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb166.BackColor = System.Drawing.Color.White
         Me.Groupb166.BorderColor = System.Drawing.Color.Black
         Me.Groupb166.Controls.Add(Me.Control_advertencia_P38_01)
-        Me.Groupb166.Controls.Add(Me.Quavirix_P38_01_Si)
-        Me.Groupb166.Controls.Add(Me.Quavirix_P38_01_No)
+        Me.Groupb166.Controls.Add(Me.Radio_P38_01_Si)
+        Me.Groupb166.Controls.Add(Me.Radio_P38_01_No)
         Me.Groupb166.Controls.Add(Me.Label97)
         Me.Groupb166.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb166.Location = New System.Drawing.Point(4, 20)
@@ -139,36 +139,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P38_01.TabIndex = 74
         Me.Control_advertencia_P38_01.Visible = False
         '
-        'Quavirix_P38_01_Si
+        'Radio_P38_01_Si
         '
-        Me.Quavirix_P38_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_01_Si.Checked = True
-        Me.Quavirix_P38_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P38_01_Si.Name = "Quavirix_P38_01_Si"
-        Me.Quavirix_P38_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_01_Si.TabIndex = 0
-        Me.Quavirix_P38_01_Si.TabStop = True
-        Me.Quavirix_P38_01_Si.Tag = "1"
-        Me.Quavirix_P38_01_Si.Text = "Si"
+        Me.Radio_P38_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_01_Si.Checked = True
+        Me.Radio_P38_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P38_01_Si.Name = "Radio_P38_01_Si"
+        Me.Radio_P38_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_01_Si.TabIndex = 0
+        Me.Radio_P38_01_Si.TabStop = True
+        Me.Radio_P38_01_Si.Tag = "1"
+        Me.Radio_P38_01_Si.Text = "Si"
         '
-        'Quavirix_P38_01_No
+        'Radio_P38_01_No
         '
-        Me.Quavirix_P38_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P38_01_No.Name = "Quavirix_P38_01_No"
-        Me.Quavirix_P38_01_No.sAdvertencia = "Control_advertencia_P38_01"
-        Me.Quavirix_P38_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_01_No.TabIndex = 1
-        Me.Quavirix_P38_01_No.Tag = "2"
-        Me.Quavirix_P38_01_No.Text = "No"
+        Me.Radio_P38_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P38_01_No.Name = "Radio_P38_01_No"
+        Me.Radio_P38_01_No.sAdvertencia = "Control_advertencia_P38_01"
+        Me.Radio_P38_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_01_No.TabIndex = 1
+        Me.Radio_P38_01_No.Tag = "2"
+        Me.Radio_P38_01_No.Text = "No"
         '
         'Label97
         '
@@ -186,8 +186,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb163.BackColor = System.Drawing.Color.White
         Me.Groupb163.BorderColor = System.Drawing.Color.Black
         Me.Groupb163.Controls.Add(Me.Control_advertencia_P38_02)
-        Me.Groupb163.Controls.Add(Me.Quavirix_P38_02_Si)
-        Me.Groupb163.Controls.Add(Me.Quavirix_P38_02_No)
+        Me.Groupb163.Controls.Add(Me.Radio_P38_02_Si)
+        Me.Groupb163.Controls.Add(Me.Radio_P38_02_No)
         Me.Groupb163.Controls.Add(Me.Label94)
         Me.Groupb163.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb163.Location = New System.Drawing.Point(4, 102)
@@ -211,36 +211,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P38_02.TabIndex = 74
         Me.Control_advertencia_P38_02.Visible = False
         '
-        'Quavirix_P38_02_Si
+        'Radio_P38_02_Si
         '
-        Me.Quavirix_P38_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P38_02_Si.Name = "Quavirix_P38_02_Si"
-        Me.Quavirix_P38_02_Si.sAdvertencia = "Control_advertencia_P38_02"
-        Me.Quavirix_P38_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_02_Si.TabIndex = 0
-        Me.Quavirix_P38_02_Si.Tag = "1"
-        Me.Quavirix_P38_02_Si.Text = "Si"
+        Me.Radio_P38_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P38_02_Si.Name = "Radio_P38_02_Si"
+        Me.Radio_P38_02_Si.sAdvertencia = "Control_advertencia_P38_02"
+        Me.Radio_P38_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_02_Si.TabIndex = 0
+        Me.Radio_P38_02_Si.Tag = "1"
+        Me.Radio_P38_02_Si.Text = "Si"
         '
-        'Quavirix_P38_02_No
+        'Radio_P38_02_No
         '
-        Me.Quavirix_P38_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_02_No.Checked = True
-        Me.Quavirix_P38_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P38_02_No.Name = "Quavirix_P38_02_No"
-        Me.Quavirix_P38_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_02_No.TabIndex = 1
-        Me.Quavirix_P38_02_No.TabStop = True
-        Me.Quavirix_P38_02_No.Tag = "2"
-        Me.Quavirix_P38_02_No.Text = "No"
+        Me.Radio_P38_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_02_No.Checked = True
+        Me.Radio_P38_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P38_02_No.Name = "Radio_P38_02_No"
+        Me.Radio_P38_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_02_No.TabIndex = 1
+        Me.Radio_P38_02_No.TabStop = True
+        Me.Radio_P38_02_No.Tag = "2"
+        Me.Radio_P38_02_No.Text = "No"
         '
         'Label94
         '
@@ -257,8 +257,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb164.BackColor = System.Drawing.Color.White
         Me.Groupb164.BorderColor = System.Drawing.Color.Black
         Me.Groupb164.Controls.Add(Me.Control_advertencia_P38_03)
-        Me.Groupb164.Controls.Add(Me.Quavirix_P38_03_Si)
-        Me.Groupb164.Controls.Add(Me.Quavirix_P38_03_No)
+        Me.Groupb164.Controls.Add(Me.Radio_P38_03_Si)
+        Me.Groupb164.Controls.Add(Me.Radio_P38_03_No)
         Me.Groupb164.Controls.Add(Me.Label95)
         Me.Groupb164.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb164.Location = New System.Drawing.Point(4, 170)
@@ -284,36 +284,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P38_03.TabIndex = 74
         Me.Control_advertencia_P38_03.Visible = False
         '
-        'Quavirix_P38_03_Si
+        'Radio_P38_03_Si
         '
-        Me.Quavirix_P38_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P38_03_Si.Name = "Quavirix_P38_03_Si"
-        Me.Quavirix_P38_03_Si.sAdvertencia = "Control_advertencia_P38_03"
-        Me.Quavirix_P38_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_03_Si.TabIndex = 0
-        Me.Quavirix_P38_03_Si.Tag = "1"
-        Me.Quavirix_P38_03_Si.Text = "Si"
+        Me.Radio_P38_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P38_03_Si.Name = "Radio_P38_03_Si"
+        Me.Radio_P38_03_Si.sAdvertencia = "Control_advertencia_P38_03"
+        Me.Radio_P38_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_03_Si.TabIndex = 0
+        Me.Radio_P38_03_Si.Tag = "1"
+        Me.Radio_P38_03_Si.Text = "Si"
         '
-        'Quavirix_P38_03_No
+        'Radio_P38_03_No
         '
-        Me.Quavirix_P38_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_03_No.Checked = True
-        Me.Quavirix_P38_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P38_03_No.Name = "Quavirix_P38_03_No"
-        Me.Quavirix_P38_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_03_No.TabIndex = 1
-        Me.Quavirix_P38_03_No.TabStop = True
-        Me.Quavirix_P38_03_No.Tag = "2"
-        Me.Quavirix_P38_03_No.Text = "No"
+        Me.Radio_P38_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_03_No.Checked = True
+        Me.Radio_P38_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P38_03_No.Name = "Radio_P38_03_No"
+        Me.Radio_P38_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_03_No.TabIndex = 1
+        Me.Radio_P38_03_No.TabStop = True
+        Me.Radio_P38_03_No.Tag = "2"
+        Me.Radio_P38_03_No.Text = "No"
         '
         'Label95
         '
@@ -331,8 +331,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb165.BackColor = System.Drawing.Color.White
         Me.Groupb165.BorderColor = System.Drawing.Color.Black
-        Me.Groupb165.Controls.Add(Me.Quavirix_P38_04_Si)
-        Me.Groupb165.Controls.Add(Me.Quavirix_P38_04_No)
+        Me.Groupb165.Controls.Add(Me.Radio_P38_04_Si)
+        Me.Groupb165.Controls.Add(Me.Radio_P38_04_No)
         Me.Groupb165.Controls.Add(Me.Label96)
         Me.Groupb165.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb165.Location = New System.Drawing.Point(4, 252)
@@ -342,35 +342,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb165.TabStop = False
         Me.Groupb165.Text = Nothing
         '
-        'Quavirix_P38_04_Si
+        'Radio_P38_04_Si
         '
-        Me.Quavirix_P38_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_04_Si.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P38_04_Si.Name = "Quavirix_P38_04_Si"
-        Me.Quavirix_P38_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_04_Si.sPanel = "TPanel_P38_01"
-        Me.Quavirix_P38_04_Si.TabIndex = 0
-        Me.Quavirix_P38_04_Si.Tag = "1"
-        Me.Quavirix_P38_04_Si.Text = "Si"
+        Me.Radio_P38_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_04_Si.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P38_04_Si.Name = "Radio_P38_04_Si"
+        Me.Radio_P38_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_04_Si.sPanel = "TPanel_P38_01"
+        Me.Radio_P38_04_Si.TabIndex = 0
+        Me.Radio_P38_04_Si.Tag = "1"
+        Me.Radio_P38_04_Si.Text = "Si"
         '
-        'Quavirix_P38_04_No
+        'Radio_P38_04_No
         '
-        Me.Quavirix_P38_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P38_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P38_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P38_04_No.Checked = True
-        Me.Quavirix_P38_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P38_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P38_04_No.Location = New System.Drawing.Point(16, 91)
-        Me.Quavirix_P38_04_No.Name = "Quavirix_P38_04_No"
-        Me.Quavirix_P38_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P38_04_No.TabIndex = 1
-        Me.Quavirix_P38_04_No.TabStop = True
-        Me.Quavirix_P38_04_No.Tag = "2"
-        Me.Quavirix_P38_04_No.Text = "No"
+        Me.Radio_P38_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P38_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P38_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P38_04_No.Checked = True
+        Me.Radio_P38_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P38_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P38_04_No.Location = New System.Drawing.Point(16, 91)
+        Me.Radio_P38_04_No.Name = "Radio_P38_04_No"
+        Me.Radio_P38_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P38_04_No.TabIndex = 1
+        Me.Radio_P38_04_No.TabStop = True
+        Me.Radio_P38_04_No.Tag = "2"
+        Me.Radio_P38_04_No.Text = "No"
         '
         'Label96
         '
@@ -441,8 +441,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb170.BackColor = System.Drawing.Color.White
         Me.Groupb170.BorderColor = System.Drawing.Color.Black
         Me.Groupb170.Controls.Add(Me.Control_advertencia_P39_01)
-        Me.Groupb170.Controls.Add(Me.Quavirix_P39_01_Si)
-        Me.Groupb170.Controls.Add(Me.Quavirix_P39_01_No)
+        Me.Groupb170.Controls.Add(Me.Radio_P39_01_Si)
+        Me.Groupb170.Controls.Add(Me.Radio_P39_01_No)
         Me.Groupb170.Controls.Add(Me.Label100)
         Me.Groupb170.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb170.Location = New System.Drawing.Point(4, 20)
@@ -465,36 +465,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P39_01.TabIndex = 74
         Me.Control_advertencia_P39_01.Visible = False
         '
-        'Quavirix_P39_01_Si
+        'Radio_P39_01_Si
         '
-        Me.Quavirix_P39_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P39_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_01_Si.Checked = True
-        Me.Quavirix_P39_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P39_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P39_01_Si.Name = "Quavirix_P39_01_Si"
-        Me.Quavirix_P39_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P39_01_Si.TabIndex = 0
-        Me.Quavirix_P39_01_Si.TabStop = True
-        Me.Quavirix_P39_01_Si.Tag = "1"
-        Me.Quavirix_P39_01_Si.Text = "Si"
+        Me.Radio_P39_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P39_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_01_Si.Checked = True
+        Me.Radio_P39_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P39_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P39_01_Si.Name = "Radio_P39_01_Si"
+        Me.Radio_P39_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P39_01_Si.TabIndex = 0
+        Me.Radio_P39_01_Si.TabStop = True
+        Me.Radio_P39_01_Si.Tag = "1"
+        Me.Radio_P39_01_Si.Text = "Si"
         '
-        'Quavirix_P39_01_No
+        'Radio_P39_01_No
         '
-        Me.Quavirix_P39_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P39_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P39_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P39_01_No.Name = "Quavirix_P39_01_No"
-        Me.Quavirix_P39_01_No.sAdvertencia = "Control_advertencia_P39_01"
-        Me.Quavirix_P39_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P39_01_No.TabIndex = 1
-        Me.Quavirix_P39_01_No.Tag = "2"
-        Me.Quavirix_P39_01_No.Text = "No"
+        Me.Radio_P39_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P39_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P39_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P39_01_No.Name = "Radio_P39_01_No"
+        Me.Radio_P39_01_No.sAdvertencia = "Control_advertencia_P39_01"
+        Me.Radio_P39_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P39_01_No.TabIndex = 1
+        Me.Radio_P39_01_No.Tag = "2"
+        Me.Radio_P39_01_No.Text = "No"
         '
         'Label100
         '
@@ -512,8 +512,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb174.BackColor = System.Drawing.Color.White
         Me.Groupb174.BorderColor = System.Drawing.Color.Black
-        Me.Groupb174.Controls.Add(Me.Quavirix_P39_02_Si)
-        Me.Groupb174.Controls.Add(Me.Quavirix_P39_02_No)
+        Me.Groupb174.Controls.Add(Me.Radio_P39_02_Si)
+        Me.Groupb174.Controls.Add(Me.Radio_P39_02_No)
         Me.Groupb174.Controls.Add(Me.Label104)
         Me.Groupb174.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb174.Location = New System.Drawing.Point(4, 116)
@@ -523,36 +523,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb174.TabStop = False
         Me.Groupb174.Text = Nothing
         '
-        'Quavirix_P39_02_Si
+        'Radio_P39_02_Si
         '
-        Me.Quavirix_P39_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P39_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P39_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P39_02_Si.Name = "Quavirix_P39_02_Si"
-        Me.Quavirix_P39_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P39_02_Si.sPanel = "TPanel_P39_01"
-        Me.Quavirix_P39_02_Si.TabIndex = 0
-        Me.Quavirix_P39_02_Si.Tag = "1"
-        Me.Quavirix_P39_02_Si.Text = "Si"
+        Me.Radio_P39_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P39_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P39_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P39_02_Si.Name = "Radio_P39_02_Si"
+        Me.Radio_P39_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P39_02_Si.sPanel = "TPanel_P39_01"
+        Me.Radio_P39_02_Si.TabIndex = 0
+        Me.Radio_P39_02_Si.Tag = "1"
+        Me.Radio_P39_02_Si.Text = "Si"
         '
-        'Quavirix_P39_02_No
+        'Radio_P39_02_No
         '
-        Me.Quavirix_P39_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P39_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_02_No.Checked = True
-        Me.Quavirix_P39_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P39_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P39_02_No.Name = "Quavirix_P39_02_No"
-        Me.Quavirix_P39_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P39_02_No.TabIndex = 1
-        Me.Quavirix_P39_02_No.TabStop = True
-        Me.Quavirix_P39_02_No.Tag = "2"
-        Me.Quavirix_P39_02_No.Text = "No"
+        Me.Radio_P39_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P39_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_02_No.Checked = True
+        Me.Radio_P39_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P39_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P39_02_No.Name = "Radio_P39_02_No"
+        Me.Radio_P39_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P39_02_No.TabIndex = 1
+        Me.Radio_P39_02_No.TabStop = True
+        Me.Radio_P39_02_No.Tag = "2"
+        Me.Radio_P39_02_No.Text = "No"
         '
         'Label104
         '
@@ -588,8 +588,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb175.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb175.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb175.Controls.Add(Me.Label103)
-        Me.Groupb175.Controls.Add(Me.Quavirix_P39_02_Si_01_Si)
-        Me.Groupb175.Controls.Add(Me.Quavirix_P39_02_Si_01_No)
+        Me.Groupb175.Controls.Add(Me.Radio_P39_02_Si_01_Si)
+        Me.Groupb175.Controls.Add(Me.Radio_P39_02_Si_01_No)
         Me.Groupb175.Controls.Add(Me.Control_advertencia_P39_02)
         Me.Groupb175.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb175.Location = New System.Drawing.Point(-1, -8)
@@ -609,36 +609,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label103.Text = "¿Los rociadores de ducha manual tendrán incorporado un dispositivo antirretorno? " & _
             "(apartado 3.3.2.2 HS4)"
         '
-        'Quavirix_P39_02_Si_01_Si
+        'Radio_P39_02_Si_01_Si
         '
-        Me.Quavirix_P39_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P39_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_02_Si_01_Si.Checked = True
-        Me.Quavirix_P39_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P39_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P39_02_Si_01_Si.Name = "Quavirix_P39_02_Si_01_Si"
-        Me.Quavirix_P39_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P39_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P39_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P39_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P39_02_Si_01_Si.Text = "Si"
+        Me.Radio_P39_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P39_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_02_Si_01_Si.Checked = True
+        Me.Radio_P39_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P39_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P39_02_Si_01_Si.Name = "Radio_P39_02_Si_01_Si"
+        Me.Radio_P39_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P39_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P39_02_Si_01_Si.TabStop = True
+        Me.Radio_P39_02_Si_01_Si.Tag = "1"
+        Me.Radio_P39_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P39_02_Si_01_No
+        'Radio_P39_02_Si_01_No
         '
-        Me.Quavirix_P39_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P39_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P39_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P39_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P39_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P39_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P39_02_Si_01_No.Name = "Quavirix_P39_02_Si_01_No"
-        Me.Quavirix_P39_02_Si_01_No.sAdvertencia = "Control_advertencia_P39_02"
-        Me.Quavirix_P39_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P39_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P39_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P39_02_Si_01_No.Text = "No"
+        Me.Radio_P39_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P39_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P39_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P39_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P39_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P39_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P39_02_Si_01_No.Name = "Radio_P39_02_Si_01_No"
+        Me.Radio_P39_02_Si_01_No.sAdvertencia = "Control_advertencia_P39_02"
+        Me.Radio_P39_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P39_02_Si_01_No.TabIndex = 1
+        Me.Radio_P39_02_Si_01_No.Tag = "2"
+        Me.Radio_P39_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P39_02
         '
@@ -710,8 +710,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb176.BackColor = System.Drawing.Color.White
         Me.Groupb176.BorderColor = System.Drawing.Color.Black
         Me.Groupb176.Controls.Add(Me.Control_advertencia_P40_01)
-        Me.Groupb176.Controls.Add(Me.Quavirix_P40_01_Si)
-        Me.Groupb176.Controls.Add(Me.Quavirix_P40_01_No)
+        Me.Groupb176.Controls.Add(Me.Radio_P40_01_Si)
+        Me.Groupb176.Controls.Add(Me.Radio_P40_01_No)
         Me.Groupb176.Controls.Add(Me.Label101)
         Me.Groupb176.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     End Sub

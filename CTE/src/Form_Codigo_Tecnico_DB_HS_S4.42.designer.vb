@@ -20,31 +20,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P40_01.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P40_01.TabIndex = 74
         Me.Control_advertencia_P40_01.Visible = False
-        Me.Quavirix_P40_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P40_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_Si.Checked = True
-        Me.Quavirix_P40_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P40_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P40_01_Si.Name = "Quavirix_P40_01_Si"
-        Me.Quavirix_P40_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P40_01_Si.TabIndex = 0
-        Me.Quavirix_P40_01_Si.TabStop = True
-        Me.Quavirix_P40_01_Si.Tag = "1"
-        Me.Quavirix_P40_01_Si.Text = "Si"
-        Me.Quavirix_P40_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P40_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P40_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P40_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P40_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P40_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P40_01_No.Name = "Quavirix_P40_01_No"
-        Me.Quavirix_P40_01_No.sAdvertencia = "Control_advertencia_P40_01"
-        Me.Quavirix_P40_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P40_01_No.TabIndex = 1
-        Me.Quavirix_P40_01_No.Tag = "2"
-        Me.Quavirix_P40_01_No.Text = "No"
+        Me.Radio_P40_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P40_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_Si.Checked = True
+        Me.Radio_P40_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P40_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P40_01_Si.Name = "Radio_P40_01_Si"
+        Me.Radio_P40_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P40_01_Si.TabIndex = 0
+        Me.Radio_P40_01_Si.TabStop = True
+        Me.Radio_P40_01_Si.Tag = "1"
+        Me.Radio_P40_01_Si.Text = "Si"
+        Me.Radio_P40_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P40_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P40_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P40_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P40_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P40_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P40_01_No.Name = "Radio_P40_01_No"
+        Me.Radio_P40_01_No.sAdvertencia = "Control_advertencia_P40_01"
+        Me.Radio_P40_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P40_01_No.TabIndex = 1
+        Me.Radio_P40_01_No.Tag = "2"
+        Me.Radio_P40_01_No.Text = "No"
         Me.Label101.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label101.Location = New System.Drawing.Point(8, 12)
         Me.Label101.Name = "Label101"
@@ -101,8 +101,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb179.BackColor = System.Drawing.Color.White
         Me.Groupb179.BorderColor = System.Drawing.Color.Black
         Me.Groupb179.Controls.Add(Me.Control_advertencia_P41_01)
-        Me.Groupb179.Controls.Add(Me.Quavirix_P41_01_Si)
-        Me.Groupb179.Controls.Add(Me.Quavirix_P41_01_No)
+        Me.Groupb179.Controls.Add(Me.Radio_P41_01_Si)
+        Me.Groupb179.Controls.Add(Me.Radio_P41_01_No)
         Me.Groupb179.Controls.Add(Me.Label102)
         Me.Groupb179.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb179.Location = New System.Drawing.Point(4, 20)
@@ -121,31 +121,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P41_01.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P41_01.TabIndex = 74
         Me.Control_advertencia_P41_01.Visible = False
-        Me.Quavirix_P41_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_01_Si.Checked = True
-        Me.Quavirix_P41_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P41_01_Si.Name = "Quavirix_P41_01_Si"
-        Me.Quavirix_P41_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_01_Si.TabIndex = 0
-        Me.Quavirix_P41_01_Si.TabStop = True
-        Me.Quavirix_P41_01_Si.Tag = "1"
-        Me.Quavirix_P41_01_Si.Text = "Si"
-        Me.Quavirix_P41_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P41_01_No.Name = "Quavirix_P41_01_No"
-        Me.Quavirix_P41_01_No.sAdvertencia = "Control_advertencia_P41_01"
-        Me.Quavirix_P41_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_01_No.TabIndex = 1
-        Me.Quavirix_P41_01_No.Tag = "2"
-        Me.Quavirix_P41_01_No.Text = "No"
+        Me.Radio_P41_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_01_Si.Checked = True
+        Me.Radio_P41_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P41_01_Si.Name = "Radio_P41_01_Si"
+        Me.Radio_P41_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_01_Si.TabIndex = 0
+        Me.Radio_P41_01_Si.TabStop = True
+        Me.Radio_P41_01_Si.Tag = "1"
+        Me.Radio_P41_01_Si.Text = "Si"
+        Me.Radio_P41_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P41_01_No.Name = "Radio_P41_01_No"
+        Me.Radio_P41_01_No.sAdvertencia = "Control_advertencia_P41_01"
+        Me.Radio_P41_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_01_No.TabIndex = 1
+        Me.Radio_P41_01_No.Tag = "2"
+        Me.Radio_P41_01_No.Text = "No"
         Me.Label102.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label102.Location = New System.Drawing.Point(8, 12)
         Me.Label102.Name = "Label102"
@@ -156,8 +156,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         "l? (apartado 3.3.4.1 HS4)"
         Me.Groupb180.BackColor = System.Drawing.Color.White
         Me.Groupb180.BorderColor = System.Drawing.Color.Black
-        Me.Groupb180.Controls.Add(Me.Quavirix_P41_02_Si)
-        Me.Groupb180.Controls.Add(Me.Quavirix_P41_02_No)
+        Me.Groupb180.Controls.Add(Me.Radio_P41_02_Si)
+        Me.Groupb180.Controls.Add(Me.Radio_P41_02_No)
         Me.Groupb180.Controls.Add(Me.Label108)
         Me.Groupb180.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb180.Location = New System.Drawing.Point(4, 102)
@@ -166,32 +166,32 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb180.TabIndex = 169
         Me.Groupb180.TabStop = False
         Me.Groupb180.Text = Nothing
-        Me.Quavirix_P41_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_02_Si.Checked = True
-        Me.Quavirix_P41_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P41_02_Si.Name = "Quavirix_P41_02_Si"
-        Me.Quavirix_P41_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_02_Si.sPanel = "TPanel_P41_01"
-        Me.Quavirix_P41_02_Si.TabIndex = 0
-        Me.Quavirix_P41_02_Si.TabStop = True
-        Me.Quavirix_P41_02_Si.Tag = "1"
-        Me.Quavirix_P41_02_Si.Text = "Si"
-        Me.Quavirix_P41_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P41_02_No.Name = "Quavirix_P41_02_No"
-        Me.Quavirix_P41_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_02_No.sPanel = "TPanel_P41_02"
-        Me.Quavirix_P41_02_No.TabIndex = 1
-        Me.Quavirix_P41_02_No.Tag = "2"
-        Me.Quavirix_P41_02_No.Text = "No"
+        Me.Radio_P41_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_02_Si.Checked = True
+        Me.Radio_P41_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P41_02_Si.Name = "Radio_P41_02_Si"
+        Me.Radio_P41_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_02_Si.sPanel = "TPanel_P41_01"
+        Me.Radio_P41_02_Si.TabIndex = 0
+        Me.Radio_P41_02_Si.TabStop = True
+        Me.Radio_P41_02_Si.Tag = "1"
+        Me.Radio_P41_02_Si.Text = "Si"
+        Me.Radio_P41_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P41_02_No.Name = "Radio_P41_02_No"
+        Me.Radio_P41_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_02_No.sPanel = "TPanel_P41_02"
+        Me.Radio_P41_02_No.TabIndex = 1
+        Me.Radio_P41_02_No.Tag = "2"
+        Me.Radio_P41_02_No.Text = "No"
         Me.Label108.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label108.Location = New System.Drawing.Point(8, 12)
         Me.Label108.Name = "Label108"
@@ -219,8 +219,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb182.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb182.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb182.Controls.Add(Me.Label110)
-        Me.Groupb182.Controls.Add(Me.Quavirix_P41_02_No_01_Si)
-        Me.Groupb182.Controls.Add(Me.Quavirix_P41_02_No_01_No)
+        Me.Groupb182.Controls.Add(Me.Radio_P41_02_No_01_Si)
+        Me.Groupb182.Controls.Add(Me.Radio_P41_02_No_01_No)
         Me.Groupb182.Controls.Add(Me.Control_advertencia_P41_02)
         Me.Groupb182.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb182.Location = New System.Drawing.Point(-1, -8)
@@ -236,31 +236,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label110.TabIndex = 73
         Me.Label110.Text = "¿Las derivaciones de uso colectivo de los edificios se conectan directamente a la" & _
         " red pública de distribución? (apartado 3.3.4.2 HS4)"
-        Me.Quavirix_P41_02_No_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_02_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_02_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_02_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_02_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_02_No_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P41_02_No_01_Si.Name = "Quavirix_P41_02_No_01_Si"
-        Me.Quavirix_P41_02_No_01_Si.sAdvertencia = "Control_advertencia_P41_02"
-        Me.Quavirix_P41_02_No_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_02_No_01_Si.TabIndex = 0
-        Me.Quavirix_P41_02_No_01_Si.Tag = "1"
-        Me.Quavirix_P41_02_No_01_Si.Text = "Si"
-        Me.Quavirix_P41_02_No_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_02_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_02_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_02_No_01_No.Checked = True
-        Me.Quavirix_P41_02_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_02_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_02_No_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P41_02_No_01_No.Name = "Quavirix_P41_02_No_01_No"
-        Me.Quavirix_P41_02_No_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_02_No_01_No.TabIndex = 1
-        Me.Quavirix_P41_02_No_01_No.TabStop = True
-        Me.Quavirix_P41_02_No_01_No.Tag = "2"
-        Me.Quavirix_P41_02_No_01_No.Text = "No"
+        Me.Radio_P41_02_No_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_02_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_02_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_02_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_02_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_02_No_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P41_02_No_01_Si.Name = "Radio_P41_02_No_01_Si"
+        Me.Radio_P41_02_No_01_Si.sAdvertencia = "Control_advertencia_P41_02"
+        Me.Radio_P41_02_No_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_02_No_01_Si.TabIndex = 0
+        Me.Radio_P41_02_No_01_Si.Tag = "1"
+        Me.Radio_P41_02_No_01_Si.Text = "Si"
+        Me.Radio_P41_02_No_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_02_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_02_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_02_No_01_No.Checked = True
+        Me.Radio_P41_02_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_02_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_02_No_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P41_02_No_01_No.Name = "Radio_P41_02_No_01_No"
+        Me.Radio_P41_02_No_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_02_No_01_No.TabIndex = 1
+        Me.Radio_P41_02_No_01_No.TabStop = True
+        Me.Radio_P41_02_No_01_No.Tag = "2"
+        Me.Radio_P41_02_No_01_No.Text = "No"
         Me.Control_advertencia_P41_02.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P41_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P41_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -292,8 +292,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb181.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb181.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb181.Controls.Add(Me.Label106)
-        Me.Groupb181.Controls.Add(Me.Quavirix_P41_02_Si_01_Si)
-        Me.Groupb181.Controls.Add(Me.Quavirix_P41_02_Si_01_No)
+        Me.Groupb181.Controls.Add(Me.Radio_P41_02_Si_01_Si)
+        Me.Groupb181.Controls.Add(Me.Radio_P41_02_Si_01_No)
         Me.Groupb181.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb181.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb181.Name = "Groupb181"
@@ -308,30 +308,30 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label106.TabIndex = 73
         Me.Label106.Text = "¿Las derivaciones de uso colectivo de los edificios se conectan directamente a la" & _
         " red pública de distribución? (apartado 3.3.4.2 HS4)"
-        Me.Quavirix_P41_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_02_Si_01_Si.Checked = True
-        Me.Quavirix_P41_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P41_02_Si_01_Si.Name = "Quavirix_P41_02_Si_01_Si"
-        Me.Quavirix_P41_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P41_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P41_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P41_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P41_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P41_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P41_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P41_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P41_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P41_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P41_02_Si_01_No.Name = "Quavirix_P41_02_Si_01_No"
-        Me.Quavirix_P41_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P41_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P41_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P41_02_Si_01_No.Text = "No"
+        Me.Radio_P41_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_02_Si_01_Si.Checked = True
+        Me.Radio_P41_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P41_02_Si_01_Si.Name = "Radio_P41_02_Si_01_Si"
+        Me.Radio_P41_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P41_02_Si_01_Si.TabStop = True
+        Me.Radio_P41_02_Si_01_Si.Tag = "1"
+        Me.Radio_P41_02_Si_01_Si.Text = "Si"
+        Me.Radio_P41_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P41_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P41_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P41_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P41_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P41_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P41_02_Si_01_No.Name = "Radio_P41_02_Si_01_No"
+        Me.Radio_P41_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P41_02_Si_01_No.TabIndex = 1
+        Me.Radio_P41_02_Si_01_No.Tag = "2"
+        Me.Radio_P41_02_Si_01_No.Text = "No"
         Me.Label109.BackColor = System.Drawing.Color.White
         Me.Label109.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label109.Cursor = System.Windows.Forms.Cursors.Hand
@@ -377,8 +377,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb185.BackColor = System.Drawing.Color.White
         Me.Groupb185.BorderColor = System.Drawing.Color.Black
         Me.Groupb185.Controls.Add(Me.Control_advertencia_P42_01)
-        Me.Groupb185.Controls.Add(Me.Quavirix_P42_01_Si)
-        Me.Groupb185.Controls.Add(Me.Quavirix_P42_01_No)
+        Me.Groupb185.Controls.Add(Me.Radio_P42_01_Si)
+        Me.Groupb185.Controls.Add(Me.Radio_P42_01_No)
         Me.Groupb185.Controls.Add(Me.Label111)
         Me.Groupb185.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb185.Location = New System.Drawing.Point(4, 20)
@@ -397,31 +397,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P42_01.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P42_01.TabIndex = 74
         Me.Control_advertencia_P42_01.Visible = False
-        Me.Quavirix_P42_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P42_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_Si.Checked = True
-        Me.Quavirix_P42_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P42_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P42_01_Si.Name = "Quavirix_P42_01_Si"
-        Me.Quavirix_P42_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P42_01_Si.TabIndex = 0
-        Me.Quavirix_P42_01_Si.TabStop = True
-        Me.Quavirix_P42_01_Si.Tag = "1"
-        Me.Quavirix_P42_01_Si.Text = "Si"
-        Me.Quavirix_P42_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P42_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P42_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P42_01_No.Name = "Quavirix_P42_01_No"
-        Me.Quavirix_P42_01_No.sAdvertencia = "Control_advertencia_P42_01"
-        Me.Quavirix_P42_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P42_01_No.TabIndex = 1
-        Me.Quavirix_P42_01_No.Tag = "2"
-        Me.Quavirix_P42_01_No.Text = "No"
+        Me.Radio_P42_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P42_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_Si.Checked = True
+        Me.Radio_P42_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P42_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P42_01_Si.Name = "Radio_P42_01_Si"
+        Me.Radio_P42_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P42_01_Si.TabIndex = 0
+        Me.Radio_P42_01_Si.TabStop = True
+        Me.Radio_P42_01_Si.Tag = "1"
+        Me.Radio_P42_01_Si.Text = "Si"
+        Me.Radio_P42_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P42_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P42_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P42_01_No.Name = "Radio_P42_01_No"
+        Me.Radio_P42_01_No.sAdvertencia = "Control_advertencia_P42_01"
+        Me.Radio_P42_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P42_01_No.TabIndex = 1
+        Me.Radio_P42_01_No.Tag = "2"
+        Me.Radio_P42_01_No.Text = "No"
         Me.Label111.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label111.Location = New System.Drawing.Point(8, 12)
         Me.Label111.Name = "Label111"
@@ -432,8 +432,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         "do 3.3.5 HS4)"
         Me.Groupb186.BackColor = System.Drawing.Color.White
         Me.Groupb186.BorderColor = System.Drawing.Color.Black
-        Me.Groupb186.Controls.Add(Me.Quavirix_P42_02_Si)
-        Me.Groupb186.Controls.Add(Me.Quavirix_P42_02_No)
+        Me.Groupb186.Controls.Add(Me.Radio_P42_02_Si)
+        Me.Groupb186.Controls.Add(Me.Radio_P42_02_No)
         Me.Groupb186.Controls.Add(Me.Label113)
         Me.Groupb186.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb186.Location = New System.Drawing.Point(4, 102)
@@ -442,31 +442,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb186.TabIndex = 169
         Me.Groupb186.TabStop = False
         Me.Groupb186.Text = Nothing
-        Me.Quavirix_P42_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P42_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P42_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P42_02_Si.Name = "Quavirix_P42_02_Si"
-        Me.Quavirix_P42_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P42_02_Si.sPanel = "TPanel_P42_01"
-        Me.Quavirix_P42_02_Si.TabIndex = 0
-        Me.Quavirix_P42_02_Si.Tag = "1"
-        Me.Quavirix_P42_02_Si.Text = "Si"
-        Me.Quavirix_P42_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P42_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_02_No.Checked = True
-        Me.Quavirix_P42_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P42_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P42_02_No.Name = "Quavirix_P42_02_No"
-        Me.Quavirix_P42_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P42_02_No.TabIndex = 1
-        Me.Quavirix_P42_02_No.TabStop = True
-        Me.Quavirix_P42_02_No.Tag = "2"
-        Me.Quavirix_P42_02_No.Text = "No"
+        Me.Radio_P42_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P42_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P42_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P42_02_Si.Name = "Radio_P42_02_Si"
+        Me.Radio_P42_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P42_02_Si.sPanel = "TPanel_P42_01"
+        Me.Radio_P42_02_Si.TabIndex = 0
+        Me.Radio_P42_02_Si.Tag = "1"
+        Me.Radio_P42_02_Si.Text = "Si"
+        Me.Radio_P42_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P42_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_02_No.Checked = True
+        Me.Radio_P42_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P42_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P42_02_No.Name = "Radio_P42_02_No"
+        Me.Radio_P42_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P42_02_No.TabIndex = 1
+        Me.Radio_P42_02_No.TabStop = True
+        Me.Radio_P42_02_No.Tag = "2"
+        Me.Radio_P42_02_No.Text = "No"
         Me.Label113.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label113.Location = New System.Drawing.Point(8, 12)
         Me.Label113.Name = "Label113"
@@ -494,8 +494,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb187.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb187.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb187.Controls.Add(Me.Label112)
-        Me.Groupb187.Controls.Add(Me.Quavirix_P42_02_Si_01_Si)
-        Me.Groupb187.Controls.Add(Me.Quavirix_P42_02_Si_01_No)
+        Me.Groupb187.Controls.Add(Me.Radio_P42_02_Si_01_Si)
+        Me.Groupb187.Controls.Add(Me.Radio_P42_02_Si_01_No)
         Me.Groupb187.Controls.Add(Me.Control_advertencia_P42_02)
         Me.Groupb187.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb187.Location = New System.Drawing.Point(-1, -8)
@@ -511,31 +511,31 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label112.TabIndex = 73
         Me.Label112.Text = "¿Las calderas se empalmarán directamente a la red pública de distribución? (apart" & _
         "ado 3.3.5 HS4)"
-        Me.Quavirix_P42_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P42_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P42_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P42_02_Si_01_Si.Name = "Quavirix_P42_02_Si_01_Si"
-        Me.Quavirix_P42_02_Si_01_Si.sAdvertencia = "Control_advertencia_P42_02"
-        Me.Quavirix_P42_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P42_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P42_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P42_02_Si_01_Si.Text = "Si"
-        Me.Quavirix_P42_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P42_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P42_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P42_02_Si_01_No.Checked = True
-        Me.Quavirix_P42_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P42_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P42_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P42_02_Si_01_No.Name = "Quavirix_P42_02_Si_01_No"
-        Me.Quavirix_P42_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P42_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P42_02_Si_01_No.TabStop = True
-        Me.Quavirix_P42_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P42_02_Si_01_No.Text = "No"
+        Me.Radio_P42_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P42_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P42_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P42_02_Si_01_Si.Name = "Radio_P42_02_Si_01_Si"
+        Me.Radio_P42_02_Si_01_Si.sAdvertencia = "Control_advertencia_P42_02"
+        Me.Radio_P42_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P42_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P42_02_Si_01_Si.Tag = "1"
+        Me.Radio_P42_02_Si_01_Si.Text = "Si"
+        Me.Radio_P42_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P42_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P42_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P42_02_Si_01_No.Checked = True
+        Me.Radio_P42_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P42_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P42_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P42_02_Si_01_No.Name = "Radio_P42_02_Si_01_No"
+        Me.Radio_P42_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P42_02_Si_01_No.TabIndex = 1
+        Me.Radio_P42_02_Si_01_No.TabStop = True
+        Me.Radio_P42_02_Si_01_No.Tag = "2"
+        Me.Radio_P42_02_Si_01_No.Text = "No"
         Me.Control_advertencia_P42_02.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P42_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Control_advertencia_P42_02.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))

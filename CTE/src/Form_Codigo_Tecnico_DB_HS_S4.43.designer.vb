@@ -121,8 +121,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb190.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb190.Controls.Add(Me.Control_advertencia_P43_03)
         Me.Groupb190.Controls.Add(Me.Label115)
-        Me.Groupb190.Controls.Add(Me.Quavirix_P43_03_Si_01_Si)
-        Me.Groupb190.Controls.Add(Me.Quavirix_P43_03_Si_01_No)
+        Me.Groupb190.Controls.Add(Me.Radio_P43_03_Si_01_Si)
+        Me.Groupb190.Controls.Add(Me.Radio_P43_03_Si_01_No)
         Me.Groupb190.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb190.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb190.Name = "Groupb190"
@@ -154,36 +154,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label115.Text = "¿Esas bombas van equipadas con dispositivos de protección y aislamiento que impid" & _
             "en que se produzca depresión en la red? "
         '
-        'Quavirix_P43_03_Si_01_Si
+        'Radio_P43_03_Si_01_Si
         '
-        Me.Quavirix_P43_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_03_Si_01_Si.Checked = True
-        Me.Quavirix_P43_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P43_03_Si_01_Si.Name = "Quavirix_P43_03_Si_01_Si"
-        Me.Quavirix_P43_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P43_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P43_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P43_03_Si_01_Si.Text = "Si"
+        Me.Radio_P43_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_03_Si_01_Si.Checked = True
+        Me.Radio_P43_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P43_03_Si_01_Si.Name = "Radio_P43_03_Si_01_Si"
+        Me.Radio_P43_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P43_03_Si_01_Si.TabStop = True
+        Me.Radio_P43_03_Si_01_Si.Tag = "1"
+        Me.Radio_P43_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P43_03_Si_01_No
+        'Radio_P43_03_Si_01_No
         '
-        Me.Quavirix_P43_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P43_03_Si_01_No.Name = "Quavirix_P43_03_Si_01_No"
-        Me.Quavirix_P43_03_Si_01_No.sAdvertencia = "Control_advertencia_P43_03"
-        Me.Quavirix_P43_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P43_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P43_03_Si_01_No.Text = "No"
+        Me.Radio_P43_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P43_03_Si_01_No.Name = "Radio_P43_03_Si_01_No"
+        Me.Radio_P43_03_Si_01_No.sAdvertencia = "Control_advertencia_P43_03"
+        Me.Radio_P43_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_03_Si_01_No.TabIndex = 1
+        Me.Radio_P43_03_Si_01_No.Tag = "2"
+        Me.Radio_P43_03_Si_01_No.Text = "No"
         '
         'TPanel_P43_05
         '
@@ -210,8 +210,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb195.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb195.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb195.Controls.Add(Me.Label121)
-        Me.Groupb195.Controls.Add(Me.Quavirix_P43_03_Si_02_Si)
-        Me.Groupb195.Controls.Add(Me.Quavirix_P43_03_Si_02_No)
+        Me.Groupb195.Controls.Add(Me.Radio_P43_03_Si_02_Si)
+        Me.Groupb195.Controls.Add(Me.Radio_P43_03_Si_02_No)
         Me.Groupb195.Controls.Add(Me.Control_advertencia_P43_04)
         Me.Groupb195.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb195.Location = New System.Drawing.Point(-1, -8)
@@ -233,36 +233,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "ción y un depósito de protección contra las sobrepresiones producidas por golpe " & _
             "de ariete? (apartado 3.3.6 HS4)"
         '
-        'Quavirix_P43_03_Si_02_Si
+        'Radio_P43_03_Si_02_Si
         '
-        Me.Quavirix_P43_03_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_03_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_03_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_03_Si_02_Si.Checked = True
-        Me.Quavirix_P43_03_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_03_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_03_Si_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P43_03_Si_02_Si.Name = "Quavirix_P43_03_Si_02_Si"
-        Me.Quavirix_P43_03_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_03_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P43_03_Si_02_Si.TabStop = True
-        Me.Quavirix_P43_03_Si_02_Si.Tag = "1"
-        Me.Quavirix_P43_03_Si_02_Si.Text = "Si"
+        Me.Radio_P43_03_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_03_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_03_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_03_Si_02_Si.Checked = True
+        Me.Radio_P43_03_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_03_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_03_Si_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P43_03_Si_02_Si.Name = "Radio_P43_03_Si_02_Si"
+        Me.Radio_P43_03_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_03_Si_02_Si.TabIndex = 0
+        Me.Radio_P43_03_Si_02_Si.TabStop = True
+        Me.Radio_P43_03_Si_02_Si.Tag = "1"
+        Me.Radio_P43_03_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P43_03_Si_02_No
+        'Radio_P43_03_Si_02_No
         '
-        Me.Quavirix_P43_03_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_03_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_03_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_03_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_03_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_03_Si_02_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P43_03_Si_02_No.Name = "Quavirix_P43_03_Si_02_No"
-        Me.Quavirix_P43_03_Si_02_No.sAdvertencia = "Control_advertencia_P43_04"
-        Me.Quavirix_P43_03_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_03_Si_02_No.TabIndex = 1
-        Me.Quavirix_P43_03_Si_02_No.Tag = "2"
-        Me.Quavirix_P43_03_Si_02_No.Text = "No"
+        Me.Radio_P43_03_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_03_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_03_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_03_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_03_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_03_Si_02_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P43_03_Si_02_No.Name = "Radio_P43_03_Si_02_No"
+        Me.Radio_P43_03_Si_02_No.sAdvertencia = "Control_advertencia_P43_04"
+        Me.Radio_P43_03_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_03_Si_02_No.TabIndex = 1
+        Me.Radio_P43_03_Si_02_No.Tag = "2"
+        Me.Radio_P43_03_Si_02_No.Text = "No"
         '
         'Control_advertencia_P43_04
         '
@@ -360,8 +360,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb191.BackColor = System.Drawing.Color.White
         Me.Groupb191.BorderColor = System.Drawing.Color.Black
-        Me.Groupb191.Controls.Add(Me.Quavirix_P43_01_Si)
-        Me.Groupb191.Controls.Add(Me.Quavirix_P43_01_No)
+        Me.Groupb191.Controls.Add(Me.Radio_P43_01_Si)
+        Me.Groupb191.Controls.Add(Me.Radio_P43_01_No)
         Me.Groupb191.Controls.Add(Me.Label116)
         Me.Groupb191.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb191.Location = New System.Drawing.Point(4, 20)
@@ -371,37 +371,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb191.TabStop = False
         Me.Groupb191.Text = Nothing
         '
-        'Quavirix_P43_01_Si
+        'Radio_P43_01_Si
         '
-        Me.Quavirix_P43_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_Si.Checked = True
-        Me.Quavirix_P43_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P43_01_Si.Name = "Quavirix_P43_01_Si"
-        Me.Quavirix_P43_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_Si.sPanel = "TPanel_P43_01"
-        Me.Quavirix_P43_01_Si.TabIndex = 0
-        Me.Quavirix_P43_01_Si.TabStop = True
-        Me.Quavirix_P43_01_Si.Tag = "1"
-        Me.Quavirix_P43_01_Si.Text = "Si"
+        Me.Radio_P43_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_Si.Checked = True
+        Me.Radio_P43_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P43_01_Si.Name = "Radio_P43_01_Si"
+        Me.Radio_P43_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_Si.sPanel = "TPanel_P43_01"
+        Me.Radio_P43_01_Si.TabIndex = 0
+        Me.Radio_P43_01_Si.TabStop = True
+        Me.Radio_P43_01_Si.Tag = "1"
+        Me.Radio_P43_01_Si.Text = "Si"
         '
-        'Quavirix_P43_01_No
+        'Radio_P43_01_No
         '
-        Me.Quavirix_P43_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_01_No.Name = "Quavirix_P43_01_No"
-        Me.Quavirix_P43_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_01_No.sPanel = "TPanel_P43_02"
-        Me.Quavirix_P43_01_No.TabIndex = 1
-        Me.Quavirix_P43_01_No.Tag = "2"
-        Me.Quavirix_P43_01_No.Text = "No"
+        Me.Radio_P43_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_01_No.Name = "Radio_P43_01_No"
+        Me.Radio_P43_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_01_No.sPanel = "TPanel_P43_02"
+        Me.Radio_P43_01_No.TabIndex = 1
+        Me.Radio_P43_01_No.Tag = "2"
+        Me.Radio_P43_01_No.Text = "No"
         '
         'Label116
         '
@@ -417,8 +417,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb196.BackColor = System.Drawing.Color.White
         Me.Groupb196.BorderColor = System.Drawing.Color.Black
-        Me.Groupb196.Controls.Add(Me.Quavirix_P43_02_Si)
-        Me.Groupb196.Controls.Add(Me.Quavirix_P43_02_No)
+        Me.Groupb196.Controls.Add(Me.Radio_P43_02_Si)
+        Me.Groupb196.Controls.Add(Me.Radio_P43_02_No)
         Me.Groupb196.Controls.Add(Me.Label122)
         Me.Groupb196.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb196.Location = New System.Drawing.Point(4, 116)
@@ -428,36 +428,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb196.TabStop = False
         Me.Groupb196.Text = Nothing
         '
-        'Quavirix_P43_02_Si
+        'Radio_P43_02_Si
         '
-        Me.Quavirix_P43_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P43_02_Si.Name = "Quavirix_P43_02_Si"
-        Me.Quavirix_P43_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_Si.sPanel = "TPanel_P43_03"
-        Me.Quavirix_P43_02_Si.TabIndex = 0
-        Me.Quavirix_P43_02_Si.Tag = "1"
-        Me.Quavirix_P43_02_Si.Text = "Si"
+        Me.Radio_P43_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P43_02_Si.Name = "Radio_P43_02_Si"
+        Me.Radio_P43_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_Si.sPanel = "TPanel_P43_03"
+        Me.Radio_P43_02_Si.TabIndex = 0
+        Me.Radio_P43_02_Si.Tag = "1"
+        Me.Radio_P43_02_Si.Text = "Si"
         '
-        'Quavirix_P43_02_No
+        'Radio_P43_02_No
         '
-        Me.Quavirix_P43_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_No.Checked = True
-        Me.Quavirix_P43_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_02_No.Name = "Quavirix_P43_02_No"
-        Me.Quavirix_P43_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_No.TabIndex = 1
-        Me.Quavirix_P43_02_No.TabStop = True
-        Me.Quavirix_P43_02_No.Tag = "2"
-        Me.Quavirix_P43_02_No.Text = "No"
+        Me.Radio_P43_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_No.Checked = True
+        Me.Radio_P43_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_02_No.Name = "Radio_P43_02_No"
+        Me.Radio_P43_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_No.TabIndex = 1
+        Me.Radio_P43_02_No.TabStop = True
+        Me.Radio_P43_02_No.Tag = "2"
+        Me.Radio_P43_02_No.Text = "No"
         '
         'Label122
         '
@@ -493,8 +493,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb198.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb198.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb198.Controls.Add(Me.Label123)
-        Me.Groupb198.Controls.Add(Me.Quavirix_P43_02_Si_01_Si)
-        Me.Groupb198.Controls.Add(Me.Quavirix_P43_02_Si_01_No)
+        Me.Groupb198.Controls.Add(Me.Radio_P43_02_Si_01_Si)
+        Me.Groupb198.Controls.Add(Me.Radio_P43_02_Si_01_No)
         Me.Groupb198.Controls.Add(Me.Control_advertencia_P43_02)
         Me.Groupb198.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb198.Location = New System.Drawing.Point(-1, -8)
@@ -514,36 +514,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label123.Text = "¿En esos grupos se instalará una válvula antirretorno, de tipo membrana, para amo" & _
             "rtiguar los posibles golpes de ariete? (apartado 3.3.6.3 HS4)"
         '
-        'Quavirix_P43_02_Si_01_Si
+        'Radio_P43_02_Si_01_Si
         '
-        Me.Quavirix_P43_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_Si_01_Si.Checked = True
-        Me.Quavirix_P43_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P43_02_Si_01_Si.Name = "Quavirix_P43_02_Si_01_Si"
-        Me.Quavirix_P43_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P43_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P43_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P43_02_Si_01_Si.Text = "Si"
+        Me.Radio_P43_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_Si_01_Si.Checked = True
+        Me.Radio_P43_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P43_02_Si_01_Si.Name = "Radio_P43_02_Si_01_Si"
+        Me.Radio_P43_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P43_02_Si_01_Si.TabStop = True
+        Me.Radio_P43_02_Si_01_Si.Tag = "1"
+        Me.Radio_P43_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P43_02_Si_01_No
+        'Radio_P43_02_Si_01_No
         '
-        Me.Quavirix_P43_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P43_02_Si_01_No.Name = "Quavirix_P43_02_Si_01_No"
-        Me.Quavirix_P43_02_Si_01_No.sAdvertencia = "Control_advertencia_P43_02"
-        Me.Quavirix_P43_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P43_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P43_02_Si_01_No.Text = "No"
+        Me.Radio_P43_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P43_02_Si_01_No.Name = "Radio_P43_02_Si_01_No"
+        Me.Radio_P43_02_Si_01_No.sAdvertencia = "Control_advertencia_P43_02"
+        Me.Radio_P43_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_02_Si_01_No.TabIndex = 1
+        Me.Radio_P43_02_Si_01_No.Tag = "2"
+        Me.Radio_P43_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P43_02
         '
@@ -562,8 +562,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb194.BackColor = System.Drawing.Color.White
         Me.Groupb194.BorderColor = System.Drawing.Color.Black
-        Me.Groupb194.Controls.Add(Me.Quavirix_P43_03_Si)
-        Me.Groupb194.Controls.Add(Me.Quavirix_P43_03_No)
+        Me.Groupb194.Controls.Add(Me.Radio_P43_03_Si)
+        Me.Groupb194.Controls.Add(Me.Radio_P43_03_No)
         Me.Groupb194.Controls.Add(Me.Label120)
         Me.Groupb194.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb194.Location = New System.Drawing.Point(4, 212)
@@ -573,35 +573,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb194.TabStop = False
         Me.Groupb194.Text = Nothing
         '
-        'Quavirix_P43_03_Si
+        'Radio_P43_03_Si
         '
-        Me.Quavirix_P43_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P43_03_Si.Name = "Quavirix_P43_03_Si"
-        Me.Quavirix_P43_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_03_Si.TabIndex = 0
-        Me.Quavirix_P43_03_Si.Tag = "1"
-        Me.Quavirix_P43_03_Si.Text = "Si"
+        Me.Radio_P43_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P43_03_Si.Name = "Radio_P43_03_Si"
+        Me.Radio_P43_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_03_Si.TabIndex = 0
+        Me.Radio_P43_03_Si.Tag = "1"
+        Me.Radio_P43_03_Si.Text = "Si"
         '
-        'Quavirix_P43_03_No
+        'Radio_P43_03_No
         '
-        Me.Quavirix_P43_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P43_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P43_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P43_03_No.Checked = True
-        Me.Quavirix_P43_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P43_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P43_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P43_03_No.Name = "Quavirix_P43_03_No"
-        Me.Quavirix_P43_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P43_03_No.TabIndex = 1
-        Me.Quavirix_P43_03_No.TabStop = True
-        Me.Quavirix_P43_03_No.Tag = "2"
-        Me.Quavirix_P43_03_No.Text = "No"
+        Me.Radio_P43_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P43_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P43_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P43_03_No.Checked = True
+        Me.Radio_P43_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P43_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P43_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P43_03_No.Name = "Radio_P43_03_No"
+        Me.Radio_P43_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P43_03_No.TabIndex = 1
+        Me.Radio_P43_03_No.TabStop = True
+        Me.Radio_P43_03_No.Tag = "2"
+        Me.Radio_P43_03_No.Text = "No"
         '
         'Label120
         '
@@ -662,8 +662,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb203.BackColor = System.Drawing.Color.White
         Me.Groupb203.BorderColor = System.Drawing.Color.Black
         Me.Groupb203.Controls.Add(Me.Control_advertencia_P44_01)
-        Me.Groupb203.Controls.Add(Me.Quavirix_P44_01_Si)
-        Me.Groupb203.Controls.Add(Me.Quavirix_P44_01_No)
+        Me.Groupb203.Controls.Add(Me.Radio_P44_01_Si)
+        Me.Groupb203.Controls.Add(Me.Radio_P44_01_No)
         Me.Groupb203.Controls.Add(Me.Label125)
         Me.Groupb203.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb203.Location = New System.Drawing.Point(8, 30)
@@ -686,36 +686,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P44_01.TabIndex = 74
         Me.Control_advertencia_P44_01.Visible = False
         '
-        'Quavirix_P44_01_Si
+        'Radio_P44_01_Si
         '
-        Me.Quavirix_P44_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_Si.Checked = True
-        Me.Quavirix_P44_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P44_01_Si.Name = "Quavirix_P44_01_Si"
-        Me.Quavirix_P44_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_01_Si.TabIndex = 0
-        Me.Quavirix_P44_01_Si.TabStop = True
-        Me.Quavirix_P44_01_Si.Tag = "1"
-        Me.Quavirix_P44_01_Si.Text = "Si"
+        Me.Radio_P44_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_Si.Checked = True
+        Me.Radio_P44_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P44_01_Si.Name = "Radio_P44_01_Si"
+        Me.Radio_P44_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_01_Si.TabIndex = 0
+        Me.Radio_P44_01_Si.TabStop = True
+        Me.Radio_P44_01_Si.Tag = "1"
+        Me.Radio_P44_01_Si.Text = "Si"
         '
-        'Quavirix_P44_01_No
+        'Radio_P44_01_No
         '
-        Me.Quavirix_P44_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P44_01_No.Name = "Quavirix_P44_01_No"
-        Me.Quavirix_P44_01_No.sAdvertencia = "Control_advertencia_P44_01"
-        Me.Quavirix_P44_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_01_No.TabIndex = 1
-        Me.Quavirix_P44_01_No.Tag = "2"
-        Me.Quavirix_P44_01_No.Text = "No"
+        Me.Radio_P44_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P44_01_No.Name = "Radio_P44_01_No"
+        Me.Radio_P44_01_No.sAdvertencia = "Control_advertencia_P44_01"
+        Me.Radio_P44_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_01_No.TabIndex = 1
+        Me.Radio_P44_01_No.Tag = "2"
+        Me.Radio_P44_01_No.Text = "No"
         '
         'Label125
         '

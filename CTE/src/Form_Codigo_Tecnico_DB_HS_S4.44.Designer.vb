@@ -18,32 +18,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_advertencia_P46_01.Size = New Size(24, 24)
         Control_advertencia_P46_01.TabIndex = 75
         Control_advertencia_P46_01.Visible = False
-        Quavirix_P46_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_01_Si.Checked = True
-        Quavirix_P46_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_01_Si.Location = New Point(16, 88)
-        Quavirix_P46_01_Si.Name = "Quavirix_P46_01_Si"
-        Quavirix_P46_01_Si.Size = New Size(305, 19)
-        Quavirix_P46_01_Si.sPanel = "TPanel_P46_01"
-        Quavirix_P46_01_Si.TabIndex = 0
-        Quavirix_P46_01_Si.TabStop = True
-        Quavirix_P46_01_Si.Tag = "1"
-        Quavirix_P46_01_Si.Text = "Si"
-        Quavirix_P46_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_01_No.Location = New Point(16, 104)
-        Quavirix_P46_01_No.Name = "Quavirix_P46_01_No"
-        Quavirix_P46_01_No.sAdvertencia = "Control_advertencia_P46_01"
-        Quavirix_P46_01_No.Size = New Size(305, 19)
-        Quavirix_P46_01_No.TabIndex = 1
-        Quavirix_P46_01_No.Tag = "2"
-        Quavirix_P46_01_No.Text = "No"
+        Radio_P46_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_01_Si.Checked = True
+        Radio_P46_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_01_Si.Location = New Point(16, 88)
+        Radio_P46_01_Si.Name = "Radio_P46_01_Si"
+        Radio_P46_01_Si.Size = New Size(305, 19)
+        Radio_P46_01_Si.sPanel = "TPanel_P46_01"
+        Radio_P46_01_Si.TabIndex = 0
+        Radio_P46_01_Si.TabStop = True
+        Radio_P46_01_Si.Tag = "1"
+        Radio_P46_01_Si.Text = "Si"
+        Radio_P46_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_01_No.Location = New Point(16, 104)
+        Radio_P46_01_No.Name = "Radio_P46_01_No"
+        Radio_P46_01_No.sAdvertencia = "Control_advertencia_P46_01"
+        Radio_P46_01_No.Size = New Size(305, 19)
+        Radio_P46_01_No.TabIndex = 1
+        Radio_P46_01_No.Tag = "2"
+        Radio_P46_01_No.Text = "No"
         Label133.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label133.Location = New Point(8, 12)
         Label133.Name = "Label133"
@@ -69,8 +69,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         TPanel_P46_01.TabIndex = 179
         Groupb214.BackColor = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb214.BorderColor = Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb214.Controls.Add(Quavirix_P46_01_Si_01_Si)
-        Groupb214.Controls.Add(Quavirix_P46_01_Si_01_No)
+        Groupb214.Controls.Add(Radio_P46_01_Si_01_Si)
+        Groupb214.Controls.Add(Radio_P46_01_Si_01_No)
         Groupb214.Controls.Add(Control_advertencia_P46_02)
         Groupb214.Controls.Add(Label134)
         Groupb214.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -80,31 +80,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb214.TabIndex = 166
         Groupb214.TabStop = False
         Groupb214.Text = Nothing
-        Quavirix_P46_01_Si_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_01_Si_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_01_Si_01_Si.Checked = True
-        Quavirix_P46_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_01_Si_01_Si.Location = New Point(16, 89)
-        Quavirix_P46_01_Si_01_Si.Name = "Quavirix_P46_01_Si_01_Si"
-        Quavirix_P46_01_Si_01_Si.Size = New Size(307, 19)
-        Quavirix_P46_01_Si_01_Si.TabIndex = 0
-        Quavirix_P46_01_Si_01_Si.TabStop = True
-        Quavirix_P46_01_Si_01_Si.Tag = "1"
-        Quavirix_P46_01_Si_01_Si.Text = "Si"
-        Quavirix_P46_01_Si_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_01_Si_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_01_Si_01_No.Location = New Point(16, 105)
-        Quavirix_P46_01_Si_01_No.Name = "Quavirix_P46_01_Si_01_No"
-        Quavirix_P46_01_Si_01_No.sAdvertencia = "Control_advertencia_P46_02"
-        Quavirix_P46_01_Si_01_No.Size = New Size(307, 19)
-        Quavirix_P46_01_Si_01_No.TabIndex = 1
-        Quavirix_P46_01_Si_01_No.Tag = "2"
-        Quavirix_P46_01_Si_01_No.Text = "No"
+        Radio_P46_01_Si_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_01_Si_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_01_Si_01_Si.Checked = True
+        Radio_P46_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_01_Si_01_Si.Location = New Point(16, 89)
+        Radio_P46_01_Si_01_Si.Name = "Radio_P46_01_Si_01_Si"
+        Radio_P46_01_Si_01_Si.Size = New Size(307, 19)
+        Radio_P46_01_Si_01_Si.TabIndex = 0
+        Radio_P46_01_Si_01_Si.TabStop = True
+        Radio_P46_01_Si_01_Si.Tag = "1"
+        Radio_P46_01_Si_01_Si.Text = "Si"
+        Radio_P46_01_Si_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_01_Si_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_01_Si_01_No.Location = New Point(16, 105)
+        Radio_P46_01_Si_01_No.Name = "Radio_P46_01_Si_01_No"
+        Radio_P46_01_Si_01_No.sAdvertencia = "Control_advertencia_P46_02"
+        Radio_P46_01_Si_01_No.Size = New Size(307, 19)
+        Radio_P46_01_Si_01_No.TabIndex = 1
+        Radio_P46_01_Si_01_No.Tag = "2"
+        Radio_P46_01_Si_01_No.Text = "No"
         Control_advertencia_P46_02.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Control_advertencia_P46_02.BackColor = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P46_02.CorDeFondo = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -127,8 +127,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb210.BackColor = Color.White
         Groupb210.BorderColor = Color.Black
         Groupb210.Controls.Add(Control_advertencia_P46_03)
-        Groupb210.Controls.Add(Quavirix_P46_02_Si)
-        Groupb210.Controls.Add(Quavirix_P46_02_No)
+        Groupb210.Controls.Add(Radio_P46_02_Si)
+        Groupb210.Controls.Add(Radio_P46_02_No)
         Groupb210.Controls.Add(Label132)
         Groupb210.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb210.Location = New Point(8, 154)
@@ -147,32 +147,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_advertencia_P46_03.Size = New Size(24, 24)
         Control_advertencia_P46_03.TabIndex = 75
         Control_advertencia_P46_03.Visible = False
-        Quavirix_P46_02_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_02_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_02_Si.Checked = True
-        Quavirix_P46_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_02_Si.Location = New Point(16, 46)
-        Quavirix_P46_02_Si.Name = "Quavirix_P46_02_Si"
-        Quavirix_P46_02_Si.Size = New Size(305, 19)
-        Quavirix_P46_02_Si.sPanel = "TPanel_P46_02"
-        Quavirix_P46_02_Si.TabIndex = 0
-        Quavirix_P46_02_Si.TabStop = True
-        Quavirix_P46_02_Si.Tag = "1"
-        Quavirix_P46_02_Si.Text = "Si"
-        Quavirix_P46_02_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_02_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_02_No.Location = New Point(16, 62)
-        Quavirix_P46_02_No.Name = "Quavirix_P46_02_No"
-        Quavirix_P46_02_No.sAdvertencia = "Control_advertencia_P46_03"
-        Quavirix_P46_02_No.Size = New Size(305, 19)
-        Quavirix_P46_02_No.TabIndex = 1
-        Quavirix_P46_02_No.Tag = "2"
-        Quavirix_P46_02_No.Text = "No"
+        Radio_P46_02_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_02_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_02_Si.Checked = True
+        Radio_P46_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_02_Si.Location = New Point(16, 46)
+        Radio_P46_02_Si.Name = "Radio_P46_02_Si"
+        Radio_P46_02_Si.Size = New Size(305, 19)
+        Radio_P46_02_Si.sPanel = "TPanel_P46_02"
+        Radio_P46_02_Si.TabIndex = 0
+        Radio_P46_02_Si.TabStop = True
+        Radio_P46_02_Si.Tag = "1"
+        Radio_P46_02_Si.Text = "Si"
+        Radio_P46_02_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_02_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_02_No.Location = New Point(16, 62)
+        Radio_P46_02_No.Name = "Radio_P46_02_No"
+        Radio_P46_02_No.sAdvertencia = "Control_advertencia_P46_03"
+        Radio_P46_02_No.Size = New Size(305, 19)
+        Radio_P46_02_No.TabIndex = 1
+        Radio_P46_02_No.Tag = "2"
+        Radio_P46_02_No.Text = "No"
         Label132.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label132.Location = New Point(8, 12)
         Label132.Name = "Label132"
@@ -199,8 +199,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         TPanel_P46_02.TabIndex = 181
         Groupb215.BackColor = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb215.BorderColor = Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb215.Controls.Add(Quavirix_P46_02_Si_01_Si)
-        Groupb215.Controls.Add(Quavirix_P46_02_Si_01_No)
+        Groupb215.Controls.Add(Radio_P46_02_Si_01_Si)
+        Groupb215.Controls.Add(Radio_P46_02_Si_01_No)
         Groupb215.Controls.Add(Control_advertencia_P46_04)
         Groupb215.Controls.Add(Label139)
         Groupb215.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -210,31 +210,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb215.TabIndex = 166
         Groupb215.TabStop = False
         Groupb215.Text = Nothing
-        Quavirix_P46_02_Si_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_02_Si_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_02_Si_01_Si.Checked = True
-        Quavirix_P46_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_02_Si_01_Si.Location = New Point(16, 47)
-        Quavirix_P46_02_Si_01_Si.Name = "Quavirix_P46_02_Si_01_Si"
-        Quavirix_P46_02_Si_01_Si.Size = New Size(307, 19)
-        Quavirix_P46_02_Si_01_Si.TabIndex = 0
-        Quavirix_P46_02_Si_01_Si.TabStop = True
-        Quavirix_P46_02_Si_01_Si.Tag = "1"
-        Quavirix_P46_02_Si_01_Si.Text = "Si"
-        Quavirix_P46_02_Si_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P46_02_Si_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P46_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P46_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P46_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P46_02_Si_01_No.Location = New Point(16, 63)
-        Quavirix_P46_02_Si_01_No.Name = "Quavirix_P46_02_Si_01_No"
-        Quavirix_P46_02_Si_01_No.sAdvertencia = "Control_advertencia_P46_04"
-        Quavirix_P46_02_Si_01_No.Size = New Size(307, 19)
-        Quavirix_P46_02_Si_01_No.TabIndex = 1
-        Quavirix_P46_02_Si_01_No.Tag = "2"
-        Quavirix_P46_02_Si_01_No.Text = "No"
+        Radio_P46_02_Si_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_02_Si_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_02_Si_01_Si.Checked = True
+        Radio_P46_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_02_Si_01_Si.Location = New Point(16, 47)
+        Radio_P46_02_Si_01_Si.Name = "Radio_P46_02_Si_01_Si"
+        Radio_P46_02_Si_01_Si.Size = New Size(307, 19)
+        Radio_P46_02_Si_01_Si.TabIndex = 0
+        Radio_P46_02_Si_01_Si.TabStop = True
+        Radio_P46_02_Si_01_Si.Tag = "1"
+        Radio_P46_02_Si_01_Si.Text = "Si"
+        Radio_P46_02_Si_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P46_02_Si_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P46_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P46_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P46_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P46_02_Si_01_No.Location = New Point(16, 63)
+        Radio_P46_02_Si_01_No.Name = "Radio_P46_02_Si_01_No"
+        Radio_P46_02_Si_01_No.sAdvertencia = "Control_advertencia_P46_04"
+        Radio_P46_02_Si_01_No.Size = New Size(307, 19)
+        Radio_P46_02_Si_01_No.TabIndex = 1
+        Radio_P46_02_Si_01_No.Tag = "2"
+        Radio_P46_02_Si_01_No.Text = "No"
         Control_advertencia_P46_04.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Control_advertencia_P46_04.BackColor = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P46_04.CorDeFondo = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -314,8 +314,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         TPanel_P47_01.Visible = False
         Groupb217.BackColor = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb217.BorderColor = Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb217.Controls.Add(Quavirix_P47_01_Si_01_Si)
-        Groupb217.Controls.Add(Quavirix_P47_01_Si_01_No)
+        Groupb217.Controls.Add(Radio_P47_01_Si_01_Si)
+        Groupb217.Controls.Add(Radio_P47_01_Si_01_No)
         Groupb217.Controls.Add(Control_advertencia_P47_01)
         Groupb217.Controls.Add(Label142)
         Groupb217.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -325,31 +325,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb217.TabIndex = 166
         Groupb217.TabStop = False
         Groupb217.Text = Nothing
-        Quavirix_P47_01_Si_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P47_01_Si_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P47_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P47_01_Si_01_Si.Checked = True
-        Quavirix_P47_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P47_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P47_01_Si_01_Si.Location = New Point(16, 59)
-        Quavirix_P47_01_Si_01_Si.Name = "Quavirix_P47_01_Si_01_Si"
-        Quavirix_P47_01_Si_01_Si.Size = New Size(307, 19)
-        Quavirix_P47_01_Si_01_Si.TabIndex = 0
-        Quavirix_P47_01_Si_01_Si.TabStop = True
-        Quavirix_P47_01_Si_01_Si.Tag = "1"
-        Quavirix_P47_01_Si_01_Si.Text = "Si"
-        Quavirix_P47_01_Si_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P47_01_Si_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P47_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P47_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P47_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P47_01_Si_01_No.Location = New Point(16, 77)
-        Quavirix_P47_01_Si_01_No.Name = "Quavirix_P47_01_Si_01_No"
-        Quavirix_P47_01_Si_01_No.sAdvertencia = "Control_advertencia_P47_01"
-        Quavirix_P47_01_Si_01_No.Size = New Size(307, 19)
-        Quavirix_P47_01_Si_01_No.TabIndex = 1
-        Quavirix_P47_01_Si_01_No.Tag = "2"
-        Quavirix_P47_01_Si_01_No.Text = "No"
+        Radio_P47_01_Si_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P47_01_Si_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P47_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P47_01_Si_01_Si.Checked = True
+        Radio_P47_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P47_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P47_01_Si_01_Si.Location = New Point(16, 59)
+        Radio_P47_01_Si_01_Si.Name = "Radio_P47_01_Si_01_Si"
+        Radio_P47_01_Si_01_Si.Size = New Size(307, 19)
+        Radio_P47_01_Si_01_Si.TabIndex = 0
+        Radio_P47_01_Si_01_Si.TabStop = True
+        Radio_P47_01_Si_01_Si.Tag = "1"
+        Radio_P47_01_Si_01_Si.Text = "Si"
+        Radio_P47_01_Si_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P47_01_Si_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P47_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P47_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P47_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P47_01_Si_01_No.Location = New Point(16, 77)
+        Radio_P47_01_Si_01_No.Name = "Radio_P47_01_Si_01_No"
+        Radio_P47_01_Si_01_No.sAdvertencia = "Control_advertencia_P47_01"
+        Radio_P47_01_Si_01_No.Size = New Size(307, 19)
+        Radio_P47_01_Si_01_No.TabIndex = 1
+        Radio_P47_01_Si_01_No.Tag = "2"
+        Radio_P47_01_Si_01_No.Text = "No"
         Control_advertencia_P47_01.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Control_advertencia_P47_01.BackColor = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Control_advertencia_P47_01.CorDeFondo = Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -370,8 +370,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     " HS4)"
         Groupb218.BackColor = Color.White
         Groupb218.BorderColor = Color.Black
-        Groupb218.Controls.Add(Quavirix_P47_01_Si)
-        Groupb218.Controls.Add(Quavirix_P47_01_No)
+        Groupb218.Controls.Add(Radio_P47_01_Si)
+        Groupb218.Controls.Add(Radio_P47_01_No)
         Groupb218.Controls.Add(Label141)
         Groupb218.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb218.Location = New Point(8, 30)
@@ -380,31 +380,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb218.TabIndex = 166
         Groupb218.TabStop = False
         Groupb218.Text = Nothing
-        Quavirix_P47_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P47_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P47_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P47_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P47_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P47_01_Si.Location = New Point(16, 58)
-        Quavirix_P47_01_Si.Name = "Quavirix_P47_01_Si"
-        Quavirix_P47_01_Si.Size = New Size(305, 19)
-        Quavirix_P47_01_Si.sPanel = "TPanel_P47_01"
-        Quavirix_P47_01_Si.TabIndex = 0
-        Quavirix_P47_01_Si.Tag = "1"
-        Quavirix_P47_01_Si.Text = "Si"
-        Quavirix_P47_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
-        Quavirix_P47_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P47_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P47_01_No.Checked = True
-        Quavirix_P47_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P47_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P47_01_No.Location = New Point(16, 76)
-        Quavirix_P47_01_No.Name = "Quavirix_P47_01_No"
-        Quavirix_P47_01_No.Size = New Size(305, 19)
-        Quavirix_P47_01_No.TabIndex = 1
-        Quavirix_P47_01_No.TabStop = True
-        Quavirix_P47_01_No.Tag = "2"
-        Quavirix_P47_01_No.Text = "No"
+        Radio_P47_01_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P47_01_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P47_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P47_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P47_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P47_01_Si.Location = New Point(16, 58)
+        Radio_P47_01_Si.Name = "Radio_P47_01_Si"
+        Radio_P47_01_Si.Size = New Size(305, 19)
+        Radio_P47_01_Si.sPanel = "TPanel_P47_01"
+        Radio_P47_01_Si.TabIndex = 0
+        Radio_P47_01_Si.Tag = "1"
+        Radio_P47_01_Si.Text = "Si"
+        Radio_P47_01_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Radio_P47_01_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P47_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P47_01_No.Checked = True
+        Radio_P47_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P47_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P47_01_No.Location = New Point(16, 76)
+        Radio_P47_01_No.Name = "Radio_P47_01_No"
+        Radio_P47_01_No.Size = New Size(305, 19)
+        Radio_P47_01_No.TabIndex = 1
+        Radio_P47_01_No.TabStop = True
+        Radio_P47_01_No.Tag = "2"
+        Radio_P47_01_No.Text = "No"
         Label141.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Label141.Location = New Point(8, 12)
         Label141.Name = "Label141"
@@ -448,8 +448,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb236.BorderColor = Color.Black
         Groupb236.Controls.Add(Control_utilidades2)
         Groupb236.Controls.Add(Control_informacion_P48_04)
-        Groupb236.Controls.Add(Quavirix_P48_04_Si)
-        Groupb236.Controls.Add(Quavirix_P48_04_No)
+        Groupb236.Controls.Add(Radio_P48_04_Si)
+        Groupb236.Controls.Add(Radio_P48_04_No)
         Groupb236.Controls.Add(Control_advertencia_P48_04)
         Groupb236.Controls.Add(Label154)
         Groupb236.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -476,31 +476,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_informacion_P48_04.Name = "Control_informacion_P48_04"
         Control_informacion_P48_04.Size = New Size(26, 26)
         Control_informacion_P48_04.TabIndex = 75
-        Quavirix_P48_04_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Quavirix_P48_04_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P48_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P48_04_Si.Checked = True
-        Quavirix_P48_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P48_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P48_04_Si.Location = New Point(109, 46)
-        Quavirix_P48_04_Si.Name = "Quavirix_P48_04_Si"
-        Quavirix_P48_04_Si.Size = New Size(304, 19)
-        Quavirix_P48_04_Si.TabIndex = 0
-        Quavirix_P48_04_Si.TabStop = True
-        Quavirix_P48_04_Si.Tag = "1"
-        Quavirix_P48_04_Si.Text = "Si"
-        Quavirix_P48_04_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Quavirix_P48_04_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P48_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P48_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P48_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P48_04_No.Location = New Point(109, 62)
-        Quavirix_P48_04_No.Name = "Quavirix_P48_04_No"
-        Quavirix_P48_04_No.sAdvertencia = "Control_advertencia_P48_04"
-        Quavirix_P48_04_No.Size = New Size(304, 19)
-        Quavirix_P48_04_No.TabIndex = 1
-        Quavirix_P48_04_No.Tag = "2"
-        Quavirix_P48_04_No.Text = "No"
+        Radio_P48_04_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Radio_P48_04_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P48_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P48_04_Si.Checked = True
+        Radio_P48_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P48_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P48_04_Si.Location = New Point(109, 46)
+        Radio_P48_04_Si.Name = "Radio_P48_04_Si"
+        Radio_P48_04_Si.Size = New Size(304, 19)
+        Radio_P48_04_Si.TabIndex = 0
+        Radio_P48_04_Si.TabStop = True
+        Radio_P48_04_Si.Tag = "1"
+        Radio_P48_04_Si.Text = "Si"
+        Radio_P48_04_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Radio_P48_04_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P48_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P48_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P48_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P48_04_No.Location = New Point(109, 62)
+        Radio_P48_04_No.Name = "Radio_P48_04_No"
+        Radio_P48_04_No.sAdvertencia = "Control_advertencia_P48_04"
+        Radio_P48_04_No.Size = New Size(304, 19)
+        Radio_P48_04_No.TabIndex = 1
+        Radio_P48_04_No.Tag = "2"
+        Radio_P48_04_No.Text = "No"
         Control_advertencia_P48_04.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Control_advertencia_P48_04.BackColor = Color.White
         Control_advertencia_P48_04.CorDeFondo = Color.White
@@ -531,8 +531,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb226.BackColor = Color.White
         Groupb226.BorderColor = Color.Black
         Groupb226.Controls.Add(Control_advertencia_P48_03)
-        Groupb226.Controls.Add(Quavirix_P48_03_Si)
-        Groupb226.Controls.Add(Quavirix_P48_03_No)
+        Groupb226.Controls.Add(Radio_P48_03_Si)
+        Groupb226.Controls.Add(Radio_P48_03_No)
         Groupb226.Controls.Add(Label146)
         Groupb226.Controls.Add(Control_informacion_P48_03)
         Groupb226.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -552,23 +552,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_advertencia_P48_03.Size = New Size(24, 24)
         Control_advertencia_P48_03.TabIndex = 74
         Control_advertencia_P48_03.Visible = False
-        Quavirix_P48_03_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Quavirix_P48_03_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P48_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P48_03_Si.Checked = True
-        Quavirix_P48_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P48_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P48_03_Si.Location = New Point(16, 32)
-        Quavirix_P48_03_Si.Name = "Quavirix_P48_03_Si"
-        Quavirix_P48_03_Si.Size = New Size(305, 19)
-        Quavirix_P48_03_Si.TabIndex = 0
-        Quavirix_P48_03_Si.TabStop = True
-        Quavirix_P48_03_Si.Tag = "1"
-        Quavirix_P48_03_Si.Text = "Si"
-        Quavirix_P48_03_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Quavirix_P48_03_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P48_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P48_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P48_03_Si.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Radio_P48_03_Si.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P48_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P48_03_Si.Checked = True
+        Radio_P48_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P48_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P48_03_Si.Location = New Point(16, 32)
+        Radio_P48_03_Si.Name = "Radio_P48_03_Si"
+        Radio_P48_03_Si.Size = New Size(305, 19)
+        Radio_P48_03_Si.TabIndex = 0
+        Radio_P48_03_Si.TabStop = True
+        Radio_P48_03_Si.Tag = "1"
+        Radio_P48_03_Si.Text = "Si"
+        Radio_P48_03_No.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Radio_P48_03_No.BorderColor = Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P48_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P48_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
     End Sub
 
 End Class

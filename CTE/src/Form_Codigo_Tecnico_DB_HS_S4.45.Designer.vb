@@ -8,16 +8,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Private Sub InitializeComponentPart25()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_HS_S4))
         '
-        'Quavirix_P48_03_No
+        'Radio_P48_03_No
         '
-        Me.Quavirix_P48_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_03_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P48_03_No.Name = "Quavirix_P48_03_No"
-        Me.Quavirix_P48_03_No.sAdvertencia = "Control_advertencia_P48_03"
-        Me.Quavirix_P48_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_03_No.TabIndex = 1
-        Me.Quavirix_P48_03_No.Tag = "2"
-        Me.Quavirix_P48_03_No.Text = "No"
+        Me.Radio_P48_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_03_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P48_03_No.Name = "Radio_P48_03_No"
+        Me.Radio_P48_03_No.sAdvertencia = "Control_advertencia_P48_03"
+        Me.Radio_P48_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_03_No.TabIndex = 1
+        Me.Radio_P48_03_No.Tag = "2"
+        Me.Radio_P48_03_No.Text = "No"
         '
         'Label146
         '
@@ -60,8 +60,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb221.BorderColor = System.Drawing.Color.Black
         Me.Groupb221.Controls.Add(Me.Control_informacion_P48_02)
         Me.Groupb221.Controls.Add(Me.Control_advertencia_P48_02)
-        Me.Groupb221.Controls.Add(Me.Quavirix_P48_02_Si)
-        Me.Groupb221.Controls.Add(Me.Quavirix_P48_02_No)
+        Me.Groupb221.Controls.Add(Me.Radio_P48_02_Si)
+        Me.Groupb221.Controls.Add(Me.Radio_P48_02_No)
         Me.Groupb221.Controls.Add(Me.Label144)
         Me.Groupb221.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb221.Location = New System.Drawing.Point(8, 20)
@@ -94,36 +94,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P48_02.TabIndex = 74
         Me.Control_advertencia_P48_02.Visible = False
         '
-        'Quavirix_P48_02_Si
+        'Radio_P48_02_Si
         '
-        Me.Quavirix_P48_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P48_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_02_Si.Checked = True
-        Me.Quavirix_P48_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P48_02_Si.Name = "Quavirix_P48_02_Si"
-        Me.Quavirix_P48_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_02_Si.TabIndex = 0
-        Me.Quavirix_P48_02_Si.TabStop = True
-        Me.Quavirix_P48_02_Si.Tag = "1"
-        Me.Quavirix_P48_02_Si.Text = "Si"
+        Me.Radio_P48_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P48_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_02_Si.Checked = True
+        Me.Radio_P48_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P48_02_Si.Name = "Radio_P48_02_Si"
+        Me.Radio_P48_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_02_Si.TabIndex = 0
+        Me.Radio_P48_02_Si.TabStop = True
+        Me.Radio_P48_02_Si.Tag = "1"
+        Me.Radio_P48_02_Si.Text = "Si"
         '
-        'Quavirix_P48_02_No
+        'Radio_P48_02_No
         '
-        Me.Quavirix_P48_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P48_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P48_02_No.Name = "Quavirix_P48_02_No"
-        Me.Quavirix_P48_02_No.sAdvertencia = "Control_advertencia_P48_02"
-        Me.Quavirix_P48_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_02_No.TabIndex = 1
-        Me.Quavirix_P48_02_No.Tag = "2"
-        Me.Quavirix_P48_02_No.Text = "No"
+        Me.Radio_P48_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P48_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P48_02_No.Name = "Radio_P48_02_No"
+        Me.Radio_P48_02_No.sAdvertencia = "Control_advertencia_P48_02"
+        Me.Radio_P48_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_02_No.TabIndex = 1
+        Me.Radio_P48_02_No.Tag = "2"
+        Me.Radio_P48_02_No.Text = "No"
         '
         'Label144
         '
@@ -154,8 +154,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb220.BorderColor = System.Drawing.Color.Black
         Me.Groupb220.Controls.Add(Me.Control_informacion_P48_01)
         Me.Groupb220.Controls.Add(Me.Control_advertencia_P48_01)
-        Me.Groupb220.Controls.Add(Me.Quavirix_P48_01_Si)
-        Me.Groupb220.Controls.Add(Me.Quavirix_P48_01_No)
+        Me.Groupb220.Controls.Add(Me.Radio_P48_01_Si)
+        Me.Groupb220.Controls.Add(Me.Radio_P48_01_No)
         Me.Groupb220.Controls.Add(Me.Label143)
         Me.Groupb220.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb220.Location = New System.Drawing.Point(8, 20)
@@ -188,36 +188,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P48_01.TabIndex = 74
         Me.Control_advertencia_P48_01.Visible = False
         '
-        'Quavirix_P48_01_Si
+        'Radio_P48_01_Si
         '
-        Me.Quavirix_P48_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P48_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_Si.Checked = True
-        Me.Quavirix_P48_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P48_01_Si.Name = "Quavirix_P48_01_Si"
-        Me.Quavirix_P48_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_01_Si.TabIndex = 0
-        Me.Quavirix_P48_01_Si.TabStop = True
-        Me.Quavirix_P48_01_Si.Tag = "1"
-        Me.Quavirix_P48_01_Si.Text = "Si"
+        Me.Radio_P48_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P48_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_Si.Checked = True
+        Me.Radio_P48_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P48_01_Si.Name = "Radio_P48_01_Si"
+        Me.Radio_P48_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_01_Si.TabIndex = 0
+        Me.Radio_P48_01_Si.TabStop = True
+        Me.Radio_P48_01_Si.Tag = "1"
+        Me.Radio_P48_01_Si.Text = "Si"
         '
-        'Quavirix_P48_01_No
+        'Radio_P48_01_No
         '
-        Me.Quavirix_P48_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P48_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P48_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P48_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P48_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P48_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P48_01_No.Name = "Quavirix_P48_01_No"
-        Me.Quavirix_P48_01_No.sAdvertencia = "Control_advertencia_P48_01"
-        Me.Quavirix_P48_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P48_01_No.TabIndex = 1
-        Me.Quavirix_P48_01_No.Tag = "2"
-        Me.Quavirix_P48_01_No.Text = "No"
+        Me.Radio_P48_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P48_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P48_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P48_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P48_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P48_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P48_01_No.Name = "Radio_P48_01_No"
+        Me.Radio_P48_01_No.sAdvertencia = "Control_advertencia_P48_01"
+        Me.Radio_P48_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P48_01_No.TabIndex = 1
+        Me.Radio_P48_01_No.Tag = "2"
+        Me.Radio_P48_01_No.Text = "No"
         '
         'Label143
         '
@@ -274,8 +274,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb228.BackColor = System.Drawing.Color.White
         Me.Groupb228.BorderColor = System.Drawing.Color.Black
         Me.Groupb228.Controls.Add(Me.Control_advertencia_P49_01)
-        Me.Groupb228.Controls.Add(Me.Quavirix_P49_01_Si)
-        Me.Groupb228.Controls.Add(Me.Quavirix_P49_01_No)
+        Me.Groupb228.Controls.Add(Me.Radio_P49_01_Si)
+        Me.Groupb228.Controls.Add(Me.Radio_P49_01_No)
         Me.Groupb228.Controls.Add(Me.Label147)
         Me.Groupb228.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb228.Location = New System.Drawing.Point(8, 30)
@@ -298,36 +298,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P49_01.TabIndex = 74
         Me.Control_advertencia_P49_01.Visible = False
         '
-        'Quavirix_P49_01_Si
+        'Radio_P49_01_Si
         '
-        Me.Quavirix_P49_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P49_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_Si.Checked = True
-        Me.Quavirix_P49_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P49_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P49_01_Si.Name = "Quavirix_P49_01_Si"
-        Me.Quavirix_P49_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P49_01_Si.TabIndex = 0
-        Me.Quavirix_P49_01_Si.TabStop = True
-        Me.Quavirix_P49_01_Si.Tag = "1"
-        Me.Quavirix_P49_01_Si.Text = "Si"
+        Me.Radio_P49_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P49_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_Si.Checked = True
+        Me.Radio_P49_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P49_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P49_01_Si.Name = "Radio_P49_01_Si"
+        Me.Radio_P49_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P49_01_Si.TabIndex = 0
+        Me.Radio_P49_01_Si.TabStop = True
+        Me.Radio_P49_01_Si.Tag = "1"
+        Me.Radio_P49_01_Si.Text = "Si"
         '
-        'Quavirix_P49_01_No
+        'Radio_P49_01_No
         '
-        Me.Quavirix_P49_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P49_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P49_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P49_01_No.Name = "Quavirix_P49_01_No"
-        Me.Quavirix_P49_01_No.sAdvertencia = "Control_advertencia_P49_01"
-        Me.Quavirix_P49_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P49_01_No.TabIndex = 1
-        Me.Quavirix_P49_01_No.Tag = "2"
-        Me.Quavirix_P49_01_No.Text = "No"
+        Me.Radio_P49_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P49_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P49_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P49_01_No.Name = "Radio_P49_01_No"
+        Me.Radio_P49_01_No.sAdvertencia = "Control_advertencia_P49_01"
+        Me.Radio_P49_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P49_01_No.TabIndex = 1
+        Me.Radio_P49_01_No.Tag = "2"
+        Me.Radio_P49_01_No.Text = "No"
         '
         'Label147
         '
@@ -347,8 +347,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb229.BorderColor = System.Drawing.Color.Black
         Me.Groupb229.Controls.Add(Me.Lbl_Axuda_P49_01)
         Me.Groupb229.Controls.Add(Me.Control_advertencia_P49_02)
-        Me.Groupb229.Controls.Add(Me.Quavirix_P49_02_Si)
-        Me.Groupb229.Controls.Add(Me.Quavirix_P49_02_No)
+        Me.Groupb229.Controls.Add(Me.Radio_P49_02_Si)
+        Me.Groupb229.Controls.Add(Me.Radio_P49_02_No)
         Me.Groupb229.Controls.Add(Me.Label148)
         Me.Groupb229.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb229.Location = New System.Drawing.Point(8, 112)
@@ -384,36 +384,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P49_02.TabIndex = 74
         Me.Control_advertencia_P49_02.Visible = False
         '
-        'Quavirix_P49_02_Si
+        'Radio_P49_02_Si
         '
-        Me.Quavirix_P49_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P49_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_02_Si.Checked = True
-        Me.Quavirix_P49_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P49_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P49_02_Si.Name = "Quavirix_P49_02_Si"
-        Me.Quavirix_P49_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P49_02_Si.TabIndex = 0
-        Me.Quavirix_P49_02_Si.TabStop = True
-        Me.Quavirix_P49_02_Si.Tag = "1"
-        Me.Quavirix_P49_02_Si.Text = "Si"
+        Me.Radio_P49_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P49_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_02_Si.Checked = True
+        Me.Radio_P49_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P49_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P49_02_Si.Name = "Radio_P49_02_Si"
+        Me.Radio_P49_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P49_02_Si.TabIndex = 0
+        Me.Radio_P49_02_Si.TabStop = True
+        Me.Radio_P49_02_Si.Tag = "1"
+        Me.Radio_P49_02_Si.Text = "Si"
         '
-        'Quavirix_P49_02_No
+        'Radio_P49_02_No
         '
-        Me.Quavirix_P49_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P49_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P49_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P49_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P49_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P49_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P49_02_No.Name = "Quavirix_P49_02_No"
-        Me.Quavirix_P49_02_No.sAdvertencia = "Control_advertencia_P49_02"
-        Me.Quavirix_P49_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P49_02_No.TabIndex = 1
-        Me.Quavirix_P49_02_No.Tag = "2"
-        Me.Quavirix_P49_02_No.Text = "No"
+        Me.Radio_P49_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P49_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P49_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P49_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P49_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P49_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P49_02_No.Name = "Radio_P49_02_No"
+        Me.Radio_P49_02_No.sAdvertencia = "Control_advertencia_P49_02"
+        Me.Radio_P49_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P49_02_No.TabIndex = 1
+        Me.Radio_P49_02_No.Tag = "2"
+        Me.Radio_P49_02_No.Text = "No"
         '
         'Label148
         '
@@ -487,8 +487,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb232.BackColor = System.Drawing.Color.White
         Me.Groupb232.BorderColor = System.Drawing.Color.Black
         Me.Groupb232.Controls.Add(Me.Control_advertencia_P50_01)
-        Me.Groupb232.Controls.Add(Me.Quavirix_P50_01_Si)
-        Me.Groupb232.Controls.Add(Me.Quavirix_P50_01_No)
+        Me.Groupb232.Controls.Add(Me.Radio_P50_01_Si)
+        Me.Groupb232.Controls.Add(Me.Radio_P50_01_No)
         Me.Groupb232.Controls.Add(Me.Label150)
         Me.Groupb232.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb232.Location = New System.Drawing.Point(4, 20)
@@ -511,36 +511,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P50_01.TabIndex = 74
         Me.Control_advertencia_P50_01.Visible = False
         '
-        'Quavirix_P50_01_Si
+        'Radio_P50_01_Si
         '
-        Me.Quavirix_P50_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P50_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P50_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_01_Si.Checked = True
-        Me.Quavirix_P50_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P50_01_Si.Name = "Quavirix_P50_01_Si"
-        Me.Quavirix_P50_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_01_Si.TabIndex = 0
-        Me.Quavirix_P50_01_Si.TabStop = True
-        Me.Quavirix_P50_01_Si.Tag = "1"
-        Me.Quavirix_P50_01_Si.Text = "Si"
+        Me.Radio_P50_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P50_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P50_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_01_Si.Checked = True
+        Me.Radio_P50_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P50_01_Si.Name = "Radio_P50_01_Si"
+        Me.Radio_P50_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_01_Si.TabIndex = 0
+        Me.Radio_P50_01_Si.TabStop = True
+        Me.Radio_P50_01_Si.Tag = "1"
+        Me.Radio_P50_01_Si.Text = "Si"
         '
-        'Quavirix_P50_01_No
+        'Radio_P50_01_No
         '
-        Me.Quavirix_P50_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P50_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P50_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P50_01_No.Name = "Quavirix_P50_01_No"
-        Me.Quavirix_P50_01_No.sAdvertencia = "Control_advertencia_P50_01"
-        Me.Quavirix_P50_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_01_No.TabIndex = 1
-        Me.Quavirix_P50_01_No.Tag = "2"
-        Me.Quavirix_P50_01_No.Text = "No"
+        Me.Radio_P50_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P50_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P50_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P50_01_No.Name = "Radio_P50_01_No"
+        Me.Radio_P50_01_No.sAdvertencia = "Control_advertencia_P50_01"
+        Me.Radio_P50_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_01_No.TabIndex = 1
+        Me.Radio_P50_01_No.Tag = "2"
+        Me.Radio_P50_01_No.Text = "No"
         '
         'Label150
         '
@@ -560,8 +560,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb233.BackColor = System.Drawing.Color.White
         Me.Groupb233.BorderColor = System.Drawing.Color.Black
-        Me.Groupb233.Controls.Add(Me.Quavirix_P50_02_Si)
-        Me.Groupb233.Controls.Add(Me.Quavirix_P50_02_No)
+        Me.Groupb233.Controls.Add(Me.Radio_P50_02_Si)
+        Me.Groupb233.Controls.Add(Me.Radio_P50_02_No)
         Me.Groupb233.Controls.Add(Me.Label152)
         Me.Groupb233.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb233.Location = New System.Drawing.Point(4, 132)
@@ -571,36 +571,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb233.TabStop = False
         Me.Groupb233.Text = Nothing
         '
-        'Quavirix_P50_02_Si
+        'Radio_P50_02_Si
         '
-        Me.Quavirix_P50_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P50_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P50_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_02_Si.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P50_02_Si.Name = "Quavirix_P50_02_Si"
-        Me.Quavirix_P50_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_02_Si.sPanel = "TPanel_P50_01"
-        Me.Quavirix_P50_02_Si.TabIndex = 0
-        Me.Quavirix_P50_02_Si.Tag = "1"
-        Me.Quavirix_P50_02_Si.Text = "Si"
+        Me.Radio_P50_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P50_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P50_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_02_Si.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P50_02_Si.Name = "Radio_P50_02_Si"
+        Me.Radio_P50_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_02_Si.sPanel = "TPanel_P50_01"
+        Me.Radio_P50_02_Si.TabIndex = 0
+        Me.Radio_P50_02_Si.Tag = "1"
+        Me.Radio_P50_02_Si.Text = "Si"
         '
-        'Quavirix_P50_02_No
+        'Radio_P50_02_No
         '
-        Me.Quavirix_P50_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P50_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P50_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_02_No.Checked = True
-        Me.Quavirix_P50_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_02_No.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P50_02_No.Name = "Quavirix_P50_02_No"
-        Me.Quavirix_P50_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_02_No.TabIndex = 1
-        Me.Quavirix_P50_02_No.TabStop = True
-        Me.Quavirix_P50_02_No.Tag = "2"
-        Me.Quavirix_P50_02_No.Text = "No"
+        Me.Radio_P50_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P50_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P50_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_02_No.Checked = True
+        Me.Radio_P50_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_02_No.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P50_02_No.Name = "Radio_P50_02_No"
+        Me.Radio_P50_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_02_No.TabIndex = 1
+        Me.Radio_P50_02_No.TabStop = True
+        Me.Radio_P50_02_No.Tag = "2"
+        Me.Radio_P50_02_No.Text = "No"
         '
         'Label152
         '
@@ -636,8 +636,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb234.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb234.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb234.Controls.Add(Me.Label153)
-        Me.Groupb234.Controls.Add(Me.Quavirix_P50_02_Si_01_Si)
-        Me.Groupb234.Controls.Add(Me.Quavirix_P50_02_Si_01_No)
+        Me.Groupb234.Controls.Add(Me.Radio_P50_02_Si_01_Si)
+        Me.Groupb234.Controls.Add(Me.Radio_P50_02_Si_01_No)
         Me.Groupb234.Controls.Add(Me.Control_advertencia_P50_02)
         Me.Groupb234.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb234.Location = New System.Drawing.Point(-1, -8)
@@ -662,37 +662,37 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     " debidamente ventilados y contarán con un adecuado sistema de vaciado?  (apartad" &
     "o 5.1.1.1.2 HS4) "
         '
-        'Quavirix_P50_02_Si_01_Si
+        'Radio_P50_02_Si_01_Si
         '
-        Me.Quavirix_P50_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P50_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P50_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_02_Si_01_Si.Checked = True
-        Me.Quavirix_P50_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_02_Si_01_Si.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P50_02_Si_01_Si.Name = "Quavirix_P50_02_Si_01_Si"
-        Me.Quavirix_P50_02_Si_01_Si.sAdvertencia = Nothing
-        Me.Quavirix_P50_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P50_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P50_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P50_02_Si_01_Si.Text = "Si"
+        Me.Radio_P50_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P50_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P50_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_02_Si_01_Si.Checked = True
+        Me.Radio_P50_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_02_Si_01_Si.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P50_02_Si_01_Si.Name = "Radio_P50_02_Si_01_Si"
+        Me.Radio_P50_02_Si_01_Si.sAdvertencia = Nothing
+        Me.Radio_P50_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P50_02_Si_01_Si.TabStop = True
+        Me.Radio_P50_02_Si_01_Si.Tag = "1"
+        Me.Radio_P50_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P50_02_Si_01_No
+        'Radio_P50_02_Si_01_No
         '
-        Me.Quavirix_P50_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P50_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P50_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P50_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P50_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P50_02_Si_01_No.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P50_02_Si_01_No.Name = "Quavirix_P50_02_Si_01_No"
-        Me.Quavirix_P50_02_Si_01_No.sAdvertencia = "Control_advertencia_P50_02"
-        Me.Quavirix_P50_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P50_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P50_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P50_02_Si_01_No.Text = "No"
+        Me.Radio_P50_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P50_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P50_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P50_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P50_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P50_02_Si_01_No.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P50_02_Si_01_No.Name = "Radio_P50_02_Si_01_No"
+        Me.Radio_P50_02_Si_01_No.sAdvertencia = "Control_advertencia_P50_02"
+        Me.Radio_P50_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P50_02_Si_01_No.TabIndex = 1
+        Me.Radio_P50_02_Si_01_No.Tag = "2"
+        Me.Radio_P50_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P50_02
         '

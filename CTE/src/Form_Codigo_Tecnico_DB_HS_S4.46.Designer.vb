@@ -13,36 +13,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         '
         '
-        'Quavirix_P52_02_Si
+        'Radio_P52_02_Si
         '
-        Me.Quavirix_P52_02_Si.Anchor = System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        Me.Quavirix_P52_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_02_Si.Checked = True
-        Me.Quavirix_P52_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P52_02_Si.Name = "Quavirix_P52_02_Si"
-        Me.Quavirix_P52_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_02_Si.TabIndex = 0
-        Me.Quavirix_P52_02_Si.TabStop = True
-        Me.Quavirix_P52_02_Si.Tag = "1"
-        Me.Quavirix_P52_02_Si.Text = "Si"
+        Me.Radio_P52_02_Si.Anchor = System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Radio_P52_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_02_Si.Checked = True
+        Me.Radio_P52_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P52_02_Si.Name = "Radio_P52_02_Si"
+        Me.Radio_P52_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_02_Si.TabIndex = 0
+        Me.Radio_P52_02_Si.TabStop = True
+        Me.Radio_P52_02_Si.Tag = "1"
+        Me.Radio_P52_02_Si.Text = "Si"
         '
-        'Quavirix_P52_02_No
+        'Radio_P52_02_No
         '
-        Me.Quavirix_P52_02_No.Anchor = System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        Me.Quavirix_P52_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P52_02_No.Name = "Quavirix_P52_02_No"
-        Me.Quavirix_P52_02_No.sAdvertencia = "Control_advertencia_P52_02"
-        Me.Quavirix_P52_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_02_No.TabIndex = 1
-        Me.Quavirix_P52_02_No.Tag = "2"
-        Me.Quavirix_P52_02_No.Text = "No"
+        Me.Radio_P52_02_No.Anchor = System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.Radio_P52_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P52_02_No.Name = "Radio_P52_02_No"
+        Me.Radio_P52_02_No.sAdvertencia = "Control_advertencia_P52_02"
+        Me.Radio_P52_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_02_No.TabIndex = 1
+        Me.Radio_P52_02_No.Tag = "2"
+        Me.Radio_P52_02_No.Text = "No"
         '
         'Label165
         '
@@ -142,8 +142,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb256.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb256.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb256.Controls.Add(Me.TPanel_P53_01_02_01)
-        Me.Groupb256.Controls.Add(Me.Quavirix_P53_01_Si_02_Si)
-        Me.Groupb256.Controls.Add(Me.Quavirix_P53_01_Si_02_No)
+        Me.Groupb256.Controls.Add(Me.Radio_P53_01_Si_02_Si)
+        Me.Groupb256.Controls.Add(Me.Radio_P53_01_Si_02_No)
         Me.Groupb256.Controls.Add(Me.Label174)
         Me.Groupb256.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb256.ForeColor = System.Drawing.Color.Black
@@ -183,8 +183,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb257.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb257.Controls.Add(Me.Control_advertencia_P53_02)
         Me.Groupb257.Controls.Add(Me.Label173)
-        Me.Groupb257.Controls.Add(Me.Quavirix_P53_01_Si_02_Si_01_Si)
-        Me.Groupb257.Controls.Add(Me.Quavirix_P53_01_Si_02_Si_01_No)
+        Me.Groupb257.Controls.Add(Me.Radio_P53_01_Si_02_Si_01_Si)
+        Me.Groupb257.Controls.Add(Me.Radio_P53_01_Si_02_Si_01_No)
         Me.Groupb257.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb257.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb257.Name = "Groupb257"
@@ -216,66 +216,66 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label173.TabIndex = 73
         Me.Label173.Text = "¿Se seguirán las instrucciones del fabricante?"
         '
-        'Quavirix_P53_01_Si_02_Si_01_Si
+        'Radio_P53_01_Si_02_Si_01_Si
         '
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Checked = True
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Name = "Quavirix_P53_01_Si_02_Si_01_Si"
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P53_01_Si_02_Si_01_Si.Text = "Si"
+        Me.Radio_P53_01_Si_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_01_Si_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_Si_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_Si_02_Si_01_Si.Checked = True
+        Me.Radio_P53_01_Si_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_Si_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_Si_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P53_01_Si_02_Si_01_Si.Name = "Radio_P53_01_Si_02_Si_01_Si"
+        Me.Radio_P53_01_Si_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_Si_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P53_01_Si_02_Si_01_Si.TabStop = True
+        Me.Radio_P53_01_Si_02_Si_01_Si.Tag = "1"
+        Me.Radio_P53_01_Si_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P53_01_Si_02_Si_01_No
+        'Radio_P53_01_Si_02_Si_01_No
         '
-        Me.Quavirix_P53_01_Si_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P53_01_Si_02_Si_01_No.Name = "Quavirix_P53_01_Si_02_Si_01_No"
-        Me.Quavirix_P53_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P53_02"
-        Me.Quavirix_P53_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_Si_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P53_01_Si_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P53_01_Si_02_Si_01_No.Text = "No"
+        Me.Radio_P53_01_Si_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_01_Si_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_Si_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_Si_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_Si_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_Si_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P53_01_Si_02_Si_01_No.Name = "Radio_P53_01_Si_02_Si_01_No"
+        Me.Radio_P53_01_Si_02_Si_01_No.sAdvertencia = "Control_advertencia_P53_02"
+        Me.Radio_P53_01_Si_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_Si_02_Si_01_No.TabIndex = 1
+        Me.Radio_P53_01_Si_02_Si_01_No.Tag = "2"
+        Me.Radio_P53_01_Si_02_Si_01_No.Text = "No"
         '
-        'Quavirix_P53_01_Si_02_Si
+        'Radio_P53_01_Si_02_Si
         '
-        Me.Quavirix_P53_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P53_01_Si_02_Si.Name = "Quavirix_P53_01_Si_02_Si"
-        Me.Quavirix_P53_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_Si_02_Si.sPanel = "TPanel_P53_01_02_01"
-        Me.Quavirix_P53_01_Si_02_Si.TabIndex = 74
-        Me.Quavirix_P53_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P53_01_Si_02_Si.Text = "Si"
+        Me.Radio_P53_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_Si_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P53_01_Si_02_Si.Name = "Radio_P53_01_Si_02_Si"
+        Me.Radio_P53_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_Si_02_Si.sPanel = "TPanel_P53_01_02_01"
+        Me.Radio_P53_01_Si_02_Si.TabIndex = 74
+        Me.Radio_P53_01_Si_02_Si.Tag = "1"
+        Me.Radio_P53_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P53_01_Si_02_No
+        'Radio_P53_01_Si_02_No
         '
-        Me.Quavirix_P53_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_Si_02_No.Checked = True
-        Me.Quavirix_P53_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_Si_02_No.Location = New System.Drawing.Point(16, 136)
-        Me.Quavirix_P53_01_Si_02_No.Name = "Quavirix_P53_01_Si_02_No"
-        Me.Quavirix_P53_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_Si_02_No.TabIndex = 75
-        Me.Quavirix_P53_01_Si_02_No.TabStop = True
-        Me.Quavirix_P53_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P53_01_Si_02_No.Text = "No"
+        Me.Radio_P53_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_Si_02_No.Checked = True
+        Me.Radio_P53_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_Si_02_No.Location = New System.Drawing.Point(16, 136)
+        Me.Radio_P53_01_Si_02_No.Name = "Radio_P53_01_Si_02_No"
+        Me.Radio_P53_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_Si_02_No.TabIndex = 75
+        Me.Radio_P53_01_Si_02_No.TabStop = True
+        Me.Radio_P53_01_Si_02_No.Tag = "2"
+        Me.Radio_P53_01_Si_02_No.Text = "No"
         '
         'Label174
         '
@@ -313,8 +313,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb251.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb251.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb251.Controls.Add(Me.Label167)
-        Me.Groupb251.Controls.Add(Me.Quavirix_P53_01_Si)
-        Me.Groupb251.Controls.Add(Me.Quavirix_P53_01_No)
+        Me.Groupb251.Controls.Add(Me.Radio_P53_01_Si)
+        Me.Groupb251.Controls.Add(Me.Radio_P53_01_No)
         Me.Groupb251.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb251.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb251.Name = "Groupb251"
@@ -332,35 +332,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label167.TabIndex = 73
         Me.Label167.Text = "¿Se soldarán tubos de acero galvanizado o zincado?"
         '
-        'Quavirix_P53_01_Si
+        'Radio_P53_01_Si
         '
-        Me.Quavirix_P53_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P53_01_Si.Name = "Quavirix_P53_01_Si"
-        Me.Quavirix_P53_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_Si.TabIndex = 0
-        Me.Quavirix_P53_01_Si.Tag = "1"
-        Me.Quavirix_P53_01_Si.Text = "Si"
+        Me.Radio_P53_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P53_01_Si.Name = "Radio_P53_01_Si"
+        Me.Radio_P53_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_Si.TabIndex = 0
+        Me.Radio_P53_01_Si.Tag = "1"
+        Me.Radio_P53_01_Si.Text = "Si"
         '
-        'Quavirix_P53_01_No
+        'Radio_P53_01_No
         '
-        Me.Quavirix_P53_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_No.Checked = True
-        Me.Quavirix_P53_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P53_01_No.Name = "Quavirix_P53_01_No"
-        Me.Quavirix_P53_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_No.TabIndex = 1
-        Me.Quavirix_P53_01_No.TabStop = True
-        Me.Quavirix_P53_01_No.Tag = "2"
-        Me.Quavirix_P53_01_No.Text = "No"
+        Me.Radio_P53_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_No.Checked = True
+        Me.Radio_P53_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P53_01_No.Name = "Radio_P53_01_No"
+        Me.Radio_P53_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_No.TabIndex = 1
+        Me.Radio_P53_01_No.TabStop = True
+        Me.Radio_P53_01_No.Tag = "2"
+        Me.Radio_P53_01_No.Text = "No"
         '
         'TPanel_P53_01_01
         '
@@ -390,8 +390,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb252.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb252.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb252.Controls.Add(Me.Label168)
-        Me.Groupb252.Controls.Add(Me.Quavirix_P53_01_Si_01_Si)
-        Me.Groupb252.Controls.Add(Me.Quavirix_P53_01_Si_01_No)
+        Me.Groupb252.Controls.Add(Me.Radio_P53_01_Si_01_Si)
+        Me.Groupb252.Controls.Add(Me.Radio_P53_01_Si_01_No)
         Me.Groupb252.Controls.Add(Me.Control_advertencia_P53_01)
         Me.Groupb252.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb252.Location = New System.Drawing.Point(-1, -8)
@@ -411,36 +411,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label168.Text = "¿Despues de la soldadura la protección interior se restablece o se aplica una nue" & _
             "va?"
         '
-        'Quavirix_P53_01_Si_01_Si
+        'Radio_P53_01_Si_01_Si
         '
-        Me.Quavirix_P53_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_Si_01_Si.Checked = True
-        Me.Quavirix_P53_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P53_01_Si_01_Si.Name = "Quavirix_P53_01_Si_01_Si"
-        Me.Quavirix_P53_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P53_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P53_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P53_01_Si_01_Si.Text = "Si"
+        Me.Radio_P53_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_Si_01_Si.Checked = True
+        Me.Radio_P53_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P53_01_Si_01_Si.Name = "Radio_P53_01_Si_01_Si"
+        Me.Radio_P53_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P53_01_Si_01_Si.TabStop = True
+        Me.Radio_P53_01_Si_01_Si.Tag = "1"
+        Me.Radio_P53_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P53_01_Si_01_No
+        'Radio_P53_01_Si_01_No
         '
-        Me.Quavirix_P53_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P53_01_Si_01_No.Name = "Quavirix_P53_01_Si_01_No"
-        Me.Quavirix_P53_01_Si_01_No.sAdvertencia = "Control_advertencia_P53_01"
-        Me.Quavirix_P53_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P53_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P53_01_Si_01_No.Text = "No"
+        Me.Radio_P53_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P53_01_Si_01_No.Name = "Radio_P53_01_Si_01_No"
+        Me.Radio_P53_01_Si_01_No.sAdvertencia = "Control_advertencia_P53_01"
+        Me.Radio_P53_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_01_Si_01_No.TabIndex = 1
+        Me.Radio_P53_01_Si_01_No.Tag = "2"
+        Me.Radio_P53_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P53_01
         '
@@ -483,8 +483,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb255.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb255.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb255.Controls.Add(Me.Label172)
-        Me.Groupb255.Controls.Add(Me.Quavirix_P53_03_Si)
-        Me.Groupb255.Controls.Add(Me.Quavirix_P53_03_No)
+        Me.Groupb255.Controls.Add(Me.Radio_P53_03_Si)
+        Me.Groupb255.Controls.Add(Me.Radio_P53_03_No)
         Me.Groupb255.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb255.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb255.Name = "Groupb255"
@@ -502,36 +502,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label172.TabIndex = 73
         Me.Label172.Text = "¿Existen uniones tubo-accesorio?"
         '
-        'Quavirix_P53_03_Si
+        'Radio_P53_03_Si
         '
-        Me.Quavirix_P53_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_03_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P53_03_Si.Name = "Quavirix_P53_03_Si"
-        Me.Quavirix_P53_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_03_Si.sPanel = "TPanel_P53_03_01"
-        Me.Quavirix_P53_03_Si.TabIndex = 0
-        Me.Quavirix_P53_03_Si.Tag = "1"
-        Me.Quavirix_P53_03_Si.Text = "Si"
+        Me.Radio_P53_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_03_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P53_03_Si.Name = "Radio_P53_03_Si"
+        Me.Radio_P53_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_03_Si.sPanel = "TPanel_P53_03_01"
+        Me.Radio_P53_03_Si.TabIndex = 0
+        Me.Radio_P53_03_Si.Tag = "1"
+        Me.Radio_P53_03_Si.Text = "Si"
         '
-        'Quavirix_P53_03_No
+        'Radio_P53_03_No
         '
-        Me.Quavirix_P53_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_03_No.Checked = True
-        Me.Quavirix_P53_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_03_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P53_03_No.Name = "Quavirix_P53_03_No"
-        Me.Quavirix_P53_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_03_No.TabIndex = 1
-        Me.Quavirix_P53_03_No.TabStop = True
-        Me.Quavirix_P53_03_No.Tag = "2"
-        Me.Quavirix_P53_03_No.Text = "No"
+        Me.Radio_P53_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_03_No.Checked = True
+        Me.Radio_P53_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_03_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P53_03_No.Name = "Radio_P53_03_No"
+        Me.Radio_P53_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_03_No.TabIndex = 1
+        Me.Radio_P53_03_No.TabStop = True
+        Me.Radio_P53_03_No.Tag = "2"
+        Me.Radio_P53_03_No.Text = "No"
         '
         'TPanel_P53_02
         '
@@ -560,8 +560,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb253.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb253.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb253.Controls.Add(Me.Label169)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P53_02_Si)
-        Me.Groupb253.Controls.Add(Me.Quavirix_P53_02_No)
+        Me.Groupb253.Controls.Add(Me.Radio_P53_02_Si)
+        Me.Groupb253.Controls.Add(Me.Radio_P53_02_No)
         Me.Groupb253.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb253.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb253.Name = "Groupb253"
@@ -579,36 +579,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label169.TabIndex = 73
         Me.Label169.Text = "¿Se curvarán los tubos?"
         '
-        'Quavirix_P53_02_Si
+        'Radio_P53_02_Si
         '
-        Me.Quavirix_P53_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P53_02_Si.Name = "Quavirix_P53_02_Si"
-        Me.Quavirix_P53_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_02_Si.sPanel = "TPanel_P53_02_01"
-        Me.Quavirix_P53_02_Si.TabIndex = 0
-        Me.Quavirix_P53_02_Si.Tag = "1"
-        Me.Quavirix_P53_02_Si.Text = "Si"
+        Me.Radio_P53_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P53_02_Si.Name = "Radio_P53_02_Si"
+        Me.Radio_P53_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_02_Si.sPanel = "TPanel_P53_02_01"
+        Me.Radio_P53_02_Si.TabIndex = 0
+        Me.Radio_P53_02_Si.Tag = "1"
+        Me.Radio_P53_02_Si.Text = "Si"
         '
-        'Quavirix_P53_02_No
+        'Radio_P53_02_No
         '
-        Me.Quavirix_P53_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_02_No.Checked = True
-        Me.Quavirix_P53_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P53_02_No.Name = "Quavirix_P53_02_No"
-        Me.Quavirix_P53_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_02_No.TabIndex = 1
-        Me.Quavirix_P53_02_No.TabStop = True
-        Me.Quavirix_P53_02_No.Tag = "2"
-        Me.Quavirix_P53_02_No.Text = "No"
+        Me.Radio_P53_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_02_No.Checked = True
+        Me.Radio_P53_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P53_02_No.Name = "Radio_P53_02_No"
+        Me.Radio_P53_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_02_No.TabIndex = 1
+        Me.Radio_P53_02_No.TabStop = True
+        Me.Radio_P53_02_No.Tag = "2"
+        Me.Radio_P53_02_No.Text = "No"
         '
         'TPanel_P53_03_01
         '
@@ -638,8 +638,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb250.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb250.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb250.Controls.Add(Me.Label166)
-        Me.Groupb250.Controls.Add(Me.Quavirix_P53_03_Si_01_Si)
-        Me.Groupb250.Controls.Add(Me.Quavirix_P53_03_Si_01_No)
+        Me.Groupb250.Controls.Add(Me.Radio_P53_03_Si_01_Si)
+        Me.Groupb250.Controls.Add(Me.Radio_P53_03_Si_01_No)
         Me.Groupb250.Controls.Add(Me.Control_advertencia_P53_04)
         Me.Groupb250.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb250.Location = New System.Drawing.Point(-1, -8)
@@ -658,36 +658,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label166.TabIndex = 73
         Me.Label166.Text = "¿Se seguirán las instrucciones del fabricante?"
         '
-        'Quavirix_P53_03_Si_01_Si
+        'Radio_P53_03_Si_01_Si
         '
-        Me.Quavirix_P53_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_03_Si_01_Si.Checked = True
-        Me.Quavirix_P53_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_03_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P53_03_Si_01_Si.Name = "Quavirix_P53_03_Si_01_Si"
-        Me.Quavirix_P53_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P53_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P53_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P53_03_Si_01_Si.Text = "Si"
+        Me.Radio_P53_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_03_Si_01_Si.Checked = True
+        Me.Radio_P53_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_03_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P53_03_Si_01_Si.Name = "Radio_P53_03_Si_01_Si"
+        Me.Radio_P53_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P53_03_Si_01_Si.TabStop = True
+        Me.Radio_P53_03_Si_01_Si.Tag = "1"
+        Me.Radio_P53_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P53_03_Si_01_No
+        'Radio_P53_03_Si_01_No
         '
-        Me.Quavirix_P53_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P53_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P53_03_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P53_03_Si_01_No.Name = "Quavirix_P53_03_Si_01_No"
-        Me.Quavirix_P53_03_Si_01_No.sAdvertencia = "Control_advertencia_P53_04"
-        Me.Quavirix_P53_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P53_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P53_03_Si_01_No.Text = "No"
+        Me.Radio_P53_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P53_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P53_03_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P53_03_Si_01_No.Name = "Radio_P53_03_Si_01_No"
+        Me.Radio_P53_03_Si_01_No.sAdvertencia = "Control_advertencia_P53_04"
+        Me.Radio_P53_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_03_Si_01_No.TabIndex = 1
+        Me.Radio_P53_03_Si_01_No.Tag = "2"
+        Me.Radio_P53_03_Si_01_No.Text = "No"
         '
         'Control_advertencia_P53_04
         '
@@ -731,8 +731,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb254.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb254.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb254.Controls.Add(Me.Label170)
-        Me.Groupb254.Controls.Add(Me.Quavirix_P53_02_Si_01_Si)
-        Me.Groupb254.Controls.Add(Me.Quavirix_P53_02_Si_01_No)
+        Me.Groupb254.Controls.Add(Me.Radio_P53_02_Si_01_Si)
+        Me.Groupb254.Controls.Add(Me.Radio_P53_02_Si_01_No)
         Me.Groupb254.Controls.Add(Me.Control_advertencia_P53_03)
         Me.Groupb254.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb254.Location = New System.Drawing.Point(-1, -8)

@@ -12,36 +12,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label170.TabIndex = 73
         Me.Label170.Text = "¿En ese curvado se verificarán los criterios de la norma UNE EN 10 240:1998?  "
         '
-        'Quavirix_P53_02_Si_01_Si
+        'Radio_P53_02_Si_01_Si
         '
-        Me.Quavirix_P53_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P53_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_02_Si_01_Si.Checked = true
-        Me.Quavirix_P53_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P53_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P53_02_Si_01_Si.Name = "Quavirix_P53_02_Si_01_Si"
-        Me.Quavirix_P53_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P53_02_Si_01_Si.TabStop = true
-        Me.Quavirix_P53_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P53_02_Si_01_Si.Text = "Si"
+        Me.Radio_P53_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P53_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_02_Si_01_Si.Checked = true
+        Me.Radio_P53_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P53_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P53_02_Si_01_Si.Name = "Radio_P53_02_Si_01_Si"
+        Me.Radio_P53_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P53_02_Si_01_Si.TabStop = true
+        Me.Radio_P53_02_Si_01_Si.Tag = "1"
+        Me.Radio_P53_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P53_02_Si_01_No
+        'Radio_P53_02_Si_01_No
         '
-        Me.Quavirix_P53_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P53_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P53_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P53_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P53_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P53_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P53_02_Si_01_No.Name = "Quavirix_P53_02_Si_01_No"
-        Me.Quavirix_P53_02_Si_01_No.sAdvertencia = "Control_advertencia_P53_03"
-        Me.Quavirix_P53_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P53_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P53_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P53_02_Si_01_No.Text = "No"
+        Me.Radio_P53_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P53_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P53_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P53_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P53_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P53_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P53_02_Si_01_No.Name = "Radio_P53_02_Si_01_No"
+        Me.Radio_P53_02_Si_01_No.sAdvertencia = "Control_advertencia_P53_03"
+        Me.Radio_P53_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P53_02_Si_01_No.TabIndex = 1
+        Me.Radio_P53_02_Si_01_No.Tag = "2"
+        Me.Radio_P53_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P53_03
         '
@@ -232,8 +232,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb264.BackColor = System.Drawing.Color.White
         Me.Groupb264.BorderColor = System.Drawing.Color.Black
-        Me.Groupb264.Controls.Add(Me.Quavirix_P54_01_Si)
-        Me.Groupb264.Controls.Add(Me.Quavirix_P54_01_No)
+        Me.Groupb264.Controls.Add(Me.Radio_P54_01_Si)
+        Me.Groupb264.Controls.Add(Me.Radio_P54_01_No)
         Me.Groupb264.Controls.Add(Me.Label179)
         Me.Groupb264.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.Groupb264.Location = New System.Drawing.Point(4, 20)
@@ -243,36 +243,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb264.TabStop = false
         Me.Groupb264.Text = Nothing
         '
-        'Quavirix_P54_01_Si
+        'Radio_P54_01_Si
         '
-        Me.Quavirix_P54_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P54_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P54_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P54_01_Si.Location = New System.Drawing.Point(16, 116)
-        Me.Quavirix_P54_01_Si.Name = "Quavirix_P54_01_Si"
-        Me.Quavirix_P54_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_01_Si.sPanel = "TPanel_P54_01"
-        Me.Quavirix_P54_01_Si.TabIndex = 0
-        Me.Quavirix_P54_01_Si.Tag = "1"
-        Me.Quavirix_P54_01_Si.Text = "Si"
+        Me.Radio_P54_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P54_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P54_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P54_01_Si.Location = New System.Drawing.Point(16, 116)
+        Me.Radio_P54_01_Si.Name = "Radio_P54_01_Si"
+        Me.Radio_P54_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_01_Si.sPanel = "TPanel_P54_01"
+        Me.Radio_P54_01_Si.TabIndex = 0
+        Me.Radio_P54_01_Si.Tag = "1"
+        Me.Radio_P54_01_Si.Text = "Si"
         '
-        'Quavirix_P54_01_No
+        'Radio_P54_01_No
         '
-        Me.Quavirix_P54_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P54_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P54_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_01_No.Checked = true
-        Me.Quavirix_P54_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P54_01_No.Location = New System.Drawing.Point(16, 132)
-        Me.Quavirix_P54_01_No.Name = "Quavirix_P54_01_No"
-        Me.Quavirix_P54_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_01_No.TabIndex = 1
-        Me.Quavirix_P54_01_No.TabStop = true
-        Me.Quavirix_P54_01_No.Tag = "2"
-        Me.Quavirix_P54_01_No.Text = "No"
+        Me.Radio_P54_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P54_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P54_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_01_No.Checked = true
+        Me.Radio_P54_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P54_01_No.Location = New System.Drawing.Point(16, 132)
+        Me.Radio_P54_01_No.Name = "Radio_P54_01_No"
+        Me.Radio_P54_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_01_No.TabIndex = 1
+        Me.Radio_P54_01_No.TabStop = true
+        Me.Radio_P54_01_No.Tag = "2"
+        Me.Radio_P54_01_No.Text = "No"
         '
         'Label179
         '
@@ -287,8 +287,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb265.BackColor = System.Drawing.Color.White
         Me.Groupb265.BorderColor = System.Drawing.Color.Black
-        Me.Groupb265.Controls.Add(Me.Quavirix_P54_02_Si)
-        Me.Groupb265.Controls.Add(Me.Quavirix_P54_02_No)
+        Me.Groupb265.Controls.Add(Me.Radio_P54_02_Si)
+        Me.Groupb265.Controls.Add(Me.Radio_P54_02_No)
         Me.Groupb265.Controls.Add(Me.Label180)
         Me.Groupb265.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.Groupb265.Location = New System.Drawing.Point(4, 172)
@@ -298,36 +298,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb265.TabStop = false
         Me.Groupb265.Text = Nothing
         '
-        'Quavirix_P54_02_Si
+        'Radio_P54_02_Si
         '
-        Me.Quavirix_P54_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P54_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P54_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_02_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P54_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P54_02_Si.Name = "Quavirix_P54_02_Si"
-        Me.Quavirix_P54_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_02_Si.sPanel = "TPanel_P54_02"
-        Me.Quavirix_P54_02_Si.TabIndex = 0
-        Me.Quavirix_P54_02_Si.Tag = "1"
-        Me.Quavirix_P54_02_Si.Text = "Si"
+        Me.Radio_P54_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P54_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P54_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_02_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P54_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P54_02_Si.Name = "Radio_P54_02_Si"
+        Me.Radio_P54_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_02_Si.sPanel = "TPanel_P54_02"
+        Me.Radio_P54_02_Si.TabIndex = 0
+        Me.Radio_P54_02_Si.Tag = "1"
+        Me.Radio_P54_02_Si.Text = "Si"
         '
-        'Quavirix_P54_02_No
+        'Radio_P54_02_No
         '
-        Me.Quavirix_P54_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P54_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P54_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_02_No.Checked = true
-        Me.Quavirix_P54_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_02_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P54_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P54_02_No.Name = "Quavirix_P54_02_No"
-        Me.Quavirix_P54_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_02_No.TabIndex = 1
-        Me.Quavirix_P54_02_No.TabStop = true
-        Me.Quavirix_P54_02_No.Tag = "2"
-        Me.Quavirix_P54_02_No.Text = "No"
+        Me.Radio_P54_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P54_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P54_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_02_No.Checked = true
+        Me.Radio_P54_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_02_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P54_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P54_02_No.Name = "Radio_P54_02_No"
+        Me.Radio_P54_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_02_No.TabIndex = 1
+        Me.Radio_P54_02_No.TabStop = true
+        Me.Radio_P54_02_No.Tag = "2"
+        Me.Radio_P54_02_No.Text = "No"
         '
         'Label180
         '
@@ -363,8 +363,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb266.BackColor = System.Drawing.Color.FromArgb(CType(CType(226,Byte),Integer), CType(CType(236,Byte),Integer), CType(CType(242,Byte),Integer))
         Me.Groupb266.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92,Byte),Integer), CType(CType(120,Byte),Integer), CType(CType(143,Byte),Integer))
         Me.Groupb266.Controls.Add(Me.Label181)
-        Me.Groupb266.Controls.Add(Me.Quavirix_P54_02_Si_01_Si)
-        Me.Groupb266.Controls.Add(Me.Quavirix_P54_02_Si_01_No)
+        Me.Groupb266.Controls.Add(Me.Radio_P54_02_Si_01_Si)
+        Me.Groupb266.Controls.Add(Me.Radio_P54_02_Si_01_No)
         Me.Groupb266.Controls.Add(Me.Control_advertencia_P54_02)
         Me.Groupb266.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.Groupb266.Location = New System.Drawing.Point(-1, -8)
@@ -384,36 +384,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label181.Text = "¿En las uniones de tubos de plástico se observarán las indicaciones del fabricante"& _ 
     "?"
         '
-        'Quavirix_P54_02_Si_01_Si
+        'Radio_P54_02_Si_01_Si
         '
-        Me.Quavirix_P54_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P54_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P54_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_02_Si_01_Si.Checked = true
-        Me.Quavirix_P54_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P54_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P54_02_Si_01_Si.Name = "Quavirix_P54_02_Si_01_Si"
-        Me.Quavirix_P54_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P54_02_Si_01_Si.TabStop = true
-        Me.Quavirix_P54_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P54_02_Si_01_Si.Text = "Si"
+        Me.Radio_P54_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P54_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P54_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_02_Si_01_Si.Checked = true
+        Me.Radio_P54_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P54_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P54_02_Si_01_Si.Name = "Radio_P54_02_Si_01_Si"
+        Me.Radio_P54_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P54_02_Si_01_Si.TabStop = true
+        Me.Radio_P54_02_Si_01_Si.Tag = "1"
+        Me.Radio_P54_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P54_02_Si_01_No
+        'Radio_P54_02_Si_01_No
         '
-        Me.Quavirix_P54_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P54_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P54_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P54_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P54_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P54_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P54_02_Si_01_No.Name = "Quavirix_P54_02_Si_01_No"
-        Me.Quavirix_P54_02_Si_01_No.sAdvertencia = "Control_advertencia_P54_02"
-        Me.Quavirix_P54_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P54_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P54_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P54_02_Si_01_No.Text = "No"
+        Me.Radio_P54_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P54_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P54_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P54_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P54_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P54_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P54_02_Si_01_No.Name = "Radio_P54_02_Si_01_No"
+        Me.Radio_P54_02_Si_01_No.sAdvertencia = "Control_advertencia_P54_02"
+        Me.Radio_P54_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P54_02_Si_01_No.TabIndex = 1
+        Me.Radio_P54_02_Si_01_No.Tag = "2"
+        Me.Radio_P54_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P54_02
         '
@@ -486,8 +486,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb268.BackColor = System.Drawing.Color.White
         Me.Groupb268.BorderColor = System.Drawing.Color.Black
-        Me.Groupb268.Controls.Add(Me.Quavirix_P55_01_Si)
-        Me.Groupb268.Controls.Add(Me.Quavirix_P55_01_No)
+        Me.Groupb268.Controls.Add(Me.Radio_P55_01_Si)
+        Me.Groupb268.Controls.Add(Me.Radio_P55_01_No)
         Me.Groupb268.Controls.Add(Me.Label191)
         Me.Groupb268.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.Groupb268.Location = New System.Drawing.Point(4, 20)
@@ -497,36 +497,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb268.TabStop = false
         Me.Groupb268.Text = Nothing
         '
-        'Quavirix_P55_01_Si
+        'Radio_P55_01_Si
         '
-        Me.Quavirix_P55_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P55_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P55_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P55_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P55_01_Si.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P55_01_Si.Name = "Quavirix_P55_01_Si"
-        Me.Quavirix_P55_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P55_01_Si.sPanel = "TPanel_P55_01"
-        Me.Quavirix_P55_01_Si.TabIndex = 0
-        Me.Quavirix_P55_01_Si.Tag = "1"
-        Me.Quavirix_P55_01_Si.Text = "Si"
+        Me.Radio_P55_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P55_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P55_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P55_01_Si.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P55_01_Si.Name = "Radio_P55_01_Si"
+        Me.Radio_P55_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_01_Si.sPanel = "TPanel_P55_01"
+        Me.Radio_P55_01_Si.TabIndex = 0
+        Me.Radio_P55_01_Si.Tag = "1"
+        Me.Radio_P55_01_Si.Text = "Si"
         '
-        'Quavirix_P55_01_No
+        'Radio_P55_01_No
         '
-        Me.Quavirix_P55_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P55_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P55_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P55_01_No.Checked = true
-        Me.Quavirix_P55_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P55_01_No.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P55_01_No.Name = "Quavirix_P55_01_No"
-        Me.Quavirix_P55_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P55_01_No.TabIndex = 1
-        Me.Quavirix_P55_01_No.TabStop = true
-        Me.Quavirix_P55_01_No.Tag = "2"
-        Me.Quavirix_P55_01_No.Text = "No"
+        Me.Radio_P55_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P55_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P55_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_01_No.Checked = true
+        Me.Radio_P55_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P55_01_No.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P55_01_No.Name = "Radio_P55_01_No"
+        Me.Radio_P55_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_01_No.TabIndex = 1
+        Me.Radio_P55_01_No.TabStop = true
+        Me.Radio_P55_01_No.Tag = "2"
+        Me.Radio_P55_01_No.Text = "No"
         '
         'Label191
         '
@@ -562,8 +562,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb269.BackColor = System.Drawing.Color.FromArgb(CType(CType(226,Byte),Integer), CType(CType(236,Byte),Integer), CType(CType(242,Byte),Integer))
         Me.Groupb269.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92,Byte),Integer), CType(CType(120,Byte),Integer), CType(CType(143,Byte),Integer))
         Me.Groupb269.Controls.Add(Me.Label192)
-        Me.Groupb269.Controls.Add(Me.Quavirix_P55_01_Si_01_Si)
-        Me.Groupb269.Controls.Add(Me.Quavirix_P55_01_Si_01_No)
+        Me.Groupb269.Controls.Add(Me.Radio_P55_01_Si_01_Si)
+        Me.Groupb269.Controls.Add(Me.Radio_P55_01_Si_01_No)
         Me.Groupb269.Controls.Add(Me.Control_advertencia_P55_01)
         Me.Groupb269.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.Groupb269.Location = New System.Drawing.Point(-1, -8)
@@ -588,36 +588,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     "lándolo igualmente en todas las piezas especiales de la red, tales como codos, cu"& _ 
     "rvas?  "
         '
-        'Quavirix_P55_01_Si_01_Si
+        'Radio_P55_01_Si_01_Si
         '
-        Me.Quavirix_P55_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P55_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P55_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P55_01_Si_01_Si.Checked = true
-        Me.Quavirix_P55_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P55_01_Si_01_Si.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P55_01_Si_01_Si.Name = "Quavirix_P55_01_Si_01_Si"
-        Me.Quavirix_P55_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P55_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P55_01_Si_01_Si.TabStop = true
-        Me.Quavirix_P55_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P55_01_Si_01_Si.Text = "Si"
+        Me.Radio_P55_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P55_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P55_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_01_Si_01_Si.Checked = true
+        Me.Radio_P55_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P55_01_Si_01_Si.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P55_01_Si_01_Si.Name = "Radio_P55_01_Si_01_Si"
+        Me.Radio_P55_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P55_01_Si_01_Si.TabStop = true
+        Me.Radio_P55_01_Si_01_Si.Tag = "1"
+        Me.Radio_P55_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P55_01_Si_01_No
+        'Radio_P55_01_Si_01_No
         '
-        Me.Quavirix_P55_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P55_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
-        Me.Quavirix_P55_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P55_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P55_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.Quavirix_P55_01_Si_01_No.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P55_01_Si_01_No.Name = "Quavirix_P55_01_Si_01_No"
-        Me.Quavirix_P55_01_Si_01_No.sAdvertencia = "Control_advertencia_P55_01"
-        Me.Quavirix_P55_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P55_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P55_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P55_01_Si_01_No.Text = "No"
+        Me.Radio_P55_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left),System.Windows.Forms.AnchorStyles)
+        Me.Radio_P55_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46,Byte),Integer), CType(CType(94,Byte),Integer), CType(CType(124,Byte),Integer))
+        Me.Radio_P55_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P55_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P55_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+        Me.Radio_P55_01_Si_01_No.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P55_01_Si_01_No.Name = "Radio_P55_01_Si_01_No"
+        Me.Radio_P55_01_Si_01_No.sAdvertencia = "Control_advertencia_P55_01"
+        Me.Radio_P55_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P55_01_Si_01_No.TabIndex = 1
+        Me.Radio_P55_01_Si_01_No.Tag = "2"
+        Me.Radio_P55_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P55_01
         '
@@ -716,8 +716,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb270.BackColor = System.Drawing.Color.FromArgb(CType(CType(226,Byte),Integer), CType(CType(236,Byte),Integer), CType(CType(242,Byte),Integer))
         Me.Groupb270.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92,Byte),Integer), CType(CType(120,Byte),Integer), CType(CType(143,Byte),Integer))
         Me.Groupb270.Controls.Add(Me.Label185)
-        Me.Groupb270.Controls.Add(Me.Quavirix_P56_04_Si)
-        Me.Groupb270.Controls.Add(Me.Quavirix_P56_04_No)
+        Me.Groupb270.Controls.Add(Me.Radio_P56_04_Si)
+        Me.Groupb270.Controls.Add(Me.Radio_P56_04_No)
         Me.Groupb270.Font = New System.Drawing.Font("Tahoma", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.Groupb270.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb270.Name = "Groupb270"

@@ -6,32 +6,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart30()
-        Me.Quavirix_P57_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_04_Si.Location = New System.Drawing.Point(16, 31)
-        Me.Quavirix_P57_04_Si.Name = "Quavirix_P57_04_Si"
-        Me.Quavirix_P57_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_04_Si.TabIndex = 0
-        Me.Quavirix_P57_04_Si.Tag = "1"
-        Me.Quavirix_P57_04_Si.Text = "Si"
+        Me.Radio_P57_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_04_Si.Location = New System.Drawing.Point(16, 31)
+        Me.Radio_P57_04_Si.Name = "Radio_P57_04_Si"
+        Me.Radio_P57_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_04_Si.TabIndex = 0
+        Me.Radio_P57_04_Si.Tag = "1"
+        Me.Radio_P57_04_Si.Text = "Si"
         '
-        'Quavirix_P57_04_No
+        'Radio_P57_04_No
         '
-        Me.Quavirix_P57_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_04_No.Checked = True
-        Me.Quavirix_P57_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_04_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P57_04_No.Name = "Quavirix_P57_04_No"
-        Me.Quavirix_P57_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_04_No.TabIndex = 1
-        Me.Quavirix_P57_04_No.TabStop = True
-        Me.Quavirix_P57_04_No.Tag = "2"
-        Me.Quavirix_P57_04_No.Text = "No"
+        Me.Radio_P57_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_04_No.Checked = True
+        Me.Radio_P57_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_04_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P57_04_No.Name = "Radio_P57_04_No"
+        Me.Radio_P57_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_04_No.TabIndex = 1
+        Me.Radio_P57_04_No.TabStop = True
+        Me.Radio_P57_04_No.Tag = "2"
+        Me.Radio_P57_04_No.Text = "No"
         '
         'TPanel_P57_03
         '
@@ -57,8 +57,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb282.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb282.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb282.Controls.Add(Me.Label199)
-        Me.Groupb282.Controls.Add(Me.Quavirix_P57_03_Si)
-        Me.Groupb282.Controls.Add(Me.Quavirix_P57_03_No)
+        Me.Groupb282.Controls.Add(Me.Radio_P57_03_Si)
+        Me.Groupb282.Controls.Add(Me.Radio_P57_03_No)
         Me.Groupb282.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb282.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb282.Name = "Groupb282"
@@ -76,36 +76,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label199.TabIndex = 73
         Me.Label199.Text = "¿Existen tubos de fundición enterrados o empotrados?"
         '
-        'Quavirix_P57_03_Si
+        'Radio_P57_03_Si
         '
-        Me.Quavirix_P57_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_03_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P57_03_Si.Name = "Quavirix_P57_03_Si"
-        Me.Quavirix_P57_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_03_Si.sPanel = "TPanel_P57_03_01"
-        Me.Quavirix_P57_03_Si.TabIndex = 0
-        Me.Quavirix_P57_03_Si.Tag = "1"
-        Me.Quavirix_P57_03_Si.Text = "Si"
+        Me.Radio_P57_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_03_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P57_03_Si.Name = "Radio_P57_03_Si"
+        Me.Radio_P57_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_03_Si.sPanel = "TPanel_P57_03_01"
+        Me.Radio_P57_03_Si.TabIndex = 0
+        Me.Radio_P57_03_Si.Tag = "1"
+        Me.Radio_P57_03_Si.Text = "Si"
         '
-        'Quavirix_P57_03_No
+        'Radio_P57_03_No
         '
-        Me.Quavirix_P57_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_03_No.Checked = True
-        Me.Quavirix_P57_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_03_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P57_03_No.Name = "Quavirix_P57_03_No"
-        Me.Quavirix_P57_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_03_No.TabIndex = 1
-        Me.Quavirix_P57_03_No.TabStop = True
-        Me.Quavirix_P57_03_No.Tag = "2"
-        Me.Quavirix_P57_03_No.Text = "No"
+        Me.Radio_P57_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_03_No.Checked = True
+        Me.Radio_P57_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_03_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P57_03_No.Name = "Radio_P57_03_No"
+        Me.Radio_P57_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_03_No.TabIndex = 1
+        Me.Radio_P57_03_No.TabStop = True
+        Me.Radio_P57_03_No.Tag = "2"
+        Me.Radio_P57_03_No.Text = "No"
         '
         'TPanel_P57_03_01
         '
@@ -132,8 +132,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb283.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb283.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb283.Controls.Add(Me.Label200)
-        Me.Groupb283.Controls.Add(Me.Quavirix_P57_03_Si_01_Si)
-        Me.Groupb283.Controls.Add(Me.Quavirix_P57_03_Si_01_No)
+        Me.Groupb283.Controls.Add(Me.Radio_P57_03_Si_01_Si)
+        Me.Groupb283.Controls.Add(Me.Radio_P57_03_Si_01_No)
         Me.Groupb283.Controls.Add(Me.Control_advertencia_P57_03)
         Me.Groupb283.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb283.Location = New System.Drawing.Point(-1, -8)
@@ -154,36 +154,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             ", de resina epoxídica, con betún, con láminas de poliuretano o con zincado con r" & _
             "ecubrimiento de cobertura?  (apartado 5.1.1.3.1.2.c)"
         '
-        'Quavirix_P57_03_Si_01_Si
+        'Radio_P57_03_Si_01_Si
         '
-        Me.Quavirix_P57_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_03_Si_01_Si.Checked = True
-        Me.Quavirix_P57_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_03_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P57_03_Si_01_Si.Name = "Quavirix_P57_03_Si_01_Si"
-        Me.Quavirix_P57_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P57_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P57_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P57_03_Si_01_Si.Text = "Si"
+        Me.Radio_P57_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_03_Si_01_Si.Checked = True
+        Me.Radio_P57_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_03_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P57_03_Si_01_Si.Name = "Radio_P57_03_Si_01_Si"
+        Me.Radio_P57_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P57_03_Si_01_Si.TabStop = True
+        Me.Radio_P57_03_Si_01_Si.Tag = "1"
+        Me.Radio_P57_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P57_03_Si_01_No
+        'Radio_P57_03_Si_01_No
         '
-        Me.Quavirix_P57_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_03_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P57_03_Si_01_No.Name = "Quavirix_P57_03_Si_01_No"
-        Me.Quavirix_P57_03_Si_01_No.sAdvertencia = "Control_advertencia_P57_03"
-        Me.Quavirix_P57_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P57_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P57_03_Si_01_No.Text = "No"
+        Me.Radio_P57_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_03_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P57_03_Si_01_No.Name = "Radio_P57_03_Si_01_No"
+        Me.Radio_P57_03_Si_01_No.sAdvertencia = "Control_advertencia_P57_03"
+        Me.Radio_P57_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_03_Si_01_No.TabIndex = 1
+        Me.Radio_P57_03_Si_01_No.Tag = "2"
+        Me.Radio_P57_03_Si_01_No.Text = "No"
         '
         'Control_advertencia_P57_03
         '
@@ -223,8 +223,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb284.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb284.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb284.Controls.Add(Me.Label201)
-        Me.Groupb284.Controls.Add(Me.Quavirix_P57_02_Si)
-        Me.Groupb284.Controls.Add(Me.Quavirix_P57_02_No)
+        Me.Groupb284.Controls.Add(Me.Radio_P57_02_Si)
+        Me.Groupb284.Controls.Add(Me.Radio_P57_02_No)
         Me.Groupb284.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb284.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb284.Name = "Groupb284"
@@ -242,36 +242,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label201.TabIndex = 73
         Me.Label201.Text = "¿Existen tubos de cobre enterrados o empotrados?"
         '
-        'Quavirix_P57_02_Si
+        'Radio_P57_02_Si
         '
-        Me.Quavirix_P57_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P57_02_Si.Name = "Quavirix_P57_02_Si"
-        Me.Quavirix_P57_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_02_Si.sPanel = "TPanel_P57_02_01"
-        Me.Quavirix_P57_02_Si.TabIndex = 0
-        Me.Quavirix_P57_02_Si.Tag = "1"
-        Me.Quavirix_P57_02_Si.Text = "Si"
+        Me.Radio_P57_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P57_02_Si.Name = "Radio_P57_02_Si"
+        Me.Radio_P57_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_02_Si.sPanel = "TPanel_P57_02_01"
+        Me.Radio_P57_02_Si.TabIndex = 0
+        Me.Radio_P57_02_Si.Tag = "1"
+        Me.Radio_P57_02_Si.Text = "Si"
         '
-        'Quavirix_P57_02_No
+        'Radio_P57_02_No
         '
-        Me.Quavirix_P57_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_02_No.Checked = True
-        Me.Quavirix_P57_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P57_02_No.Name = "Quavirix_P57_02_No"
-        Me.Quavirix_P57_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_02_No.TabIndex = 1
-        Me.Quavirix_P57_02_No.TabStop = True
-        Me.Quavirix_P57_02_No.Tag = "2"
-        Me.Quavirix_P57_02_No.Text = "No"
+        Me.Radio_P57_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_02_No.Checked = True
+        Me.Radio_P57_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P57_02_No.Name = "Radio_P57_02_No"
+        Me.Radio_P57_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_02_No.TabIndex = 1
+        Me.Radio_P57_02_No.TabStop = True
+        Me.Radio_P57_02_No.Tag = "2"
+        Me.Radio_P57_02_No.Text = "No"
         '
         'TPanel_P57_01
         '
@@ -297,8 +297,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb285.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb285.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb285.Controls.Add(Me.Label202)
-        Me.Groupb285.Controls.Add(Me.Quavirix_P57_01_Si)
-        Me.Groupb285.Controls.Add(Me.Quavirix_P57_01_No)
+        Me.Groupb285.Controls.Add(Me.Radio_P57_01_Si)
+        Me.Groupb285.Controls.Add(Me.Radio_P57_01_No)
         Me.Groupb285.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb285.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb285.Name = "Groupb285"
@@ -316,36 +316,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label202.TabIndex = 73
         Me.Label202.Text = "¿Existen tubos de acero galvanizado empotrados para transporte de agua Fría?"
         '
-        'Quavirix_P57_01_Si
+        'Radio_P57_01_Si
         '
-        Me.Quavirix_P57_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P57_01_Si.Name = "Quavirix_P57_01_Si"
-        Me.Quavirix_P57_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si.sPanel = "TPanel_P57_01_01"
-        Me.Quavirix_P57_01_Si.TabIndex = 0
-        Me.Quavirix_P57_01_Si.Tag = "1"
-        Me.Quavirix_P57_01_Si.Text = "Si"
+        Me.Radio_P57_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P57_01_Si.Name = "Radio_P57_01_Si"
+        Me.Radio_P57_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si.sPanel = "TPanel_P57_01_01"
+        Me.Radio_P57_01_Si.TabIndex = 0
+        Me.Radio_P57_01_Si.Tag = "1"
+        Me.Radio_P57_01_Si.Text = "Si"
         '
-        'Quavirix_P57_01_No
+        'Radio_P57_01_No
         '
-        Me.Quavirix_P57_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_No.Checked = True
-        Me.Quavirix_P57_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P57_01_No.Name = "Quavirix_P57_01_No"
-        Me.Quavirix_P57_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_No.TabIndex = 1
-        Me.Quavirix_P57_01_No.TabStop = True
-        Me.Quavirix_P57_01_No.Tag = "2"
-        Me.Quavirix_P57_01_No.Text = "No"
+        Me.Radio_P57_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_No.Checked = True
+        Me.Radio_P57_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P57_01_No.Name = "Radio_P57_01_No"
+        Me.Radio_P57_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_No.TabIndex = 1
+        Me.Radio_P57_01_No.TabStop = True
+        Me.Radio_P57_01_No.Tag = "2"
+        Me.Radio_P57_01_No.Text = "No"
         '
         'TPanel_P57_02_01
         '
@@ -373,8 +373,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb286.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb286.Controls.Add(Me.Control_advertencia_P57_02)
         Me.Groupb286.Controls.Add(Me.Label203)
-        Me.Groupb286.Controls.Add(Me.Quavirix_P57_02_Si_01_Si)
-        Me.Groupb286.Controls.Add(Me.Quavirix_P57_02_Si_01_No)
+        Me.Groupb286.Controls.Add(Me.Radio_P57_02_Si_01_Si)
+        Me.Groupb286.Controls.Add(Me.Radio_P57_02_Si_01_No)
         Me.Groupb286.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb286.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb286.Name = "Groupb286"
@@ -407,36 +407,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label203.Text = "¿Se protegerá la corrosión con revestimiento de plástico?  (apartado 5.1.1.3.1.2.b" & _
             ")"
         '
-        'Quavirix_P57_02_Si_01_Si
+        'Radio_P57_02_Si_01_Si
         '
-        Me.Quavirix_P57_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_02_Si_01_Si.Checked = True
-        Me.Quavirix_P57_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P57_02_Si_01_Si.Name = "Quavirix_P57_02_Si_01_Si"
-        Me.Quavirix_P57_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P57_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P57_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P57_02_Si_01_Si.Text = "Si"
+        Me.Radio_P57_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_02_Si_01_Si.Checked = True
+        Me.Radio_P57_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P57_02_Si_01_Si.Name = "Radio_P57_02_Si_01_Si"
+        Me.Radio_P57_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P57_02_Si_01_Si.TabStop = True
+        Me.Radio_P57_02_Si_01_Si.Tag = "1"
+        Me.Radio_P57_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P57_02_Si_01_No
+        'Radio_P57_02_Si_01_No
         '
-        Me.Quavirix_P57_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P57_02_Si_01_No.Name = "Quavirix_P57_02_Si_01_No"
-        Me.Quavirix_P57_02_Si_01_No.sAdvertencia = "Control_advertencia_P57_02"
-        Me.Quavirix_P57_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P57_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P57_02_Si_01_No.Text = "No"
+        Me.Radio_P57_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P57_02_Si_01_No.Name = "Radio_P57_02_Si_01_No"
+        Me.Radio_P57_02_Si_01_No.sAdvertencia = "Control_advertencia_P57_02"
+        Me.Radio_P57_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_02_Si_01_No.TabIndex = 1
+        Me.Radio_P57_02_Si_01_No.Tag = "2"
+        Me.Radio_P57_02_Si_01_No.Text = "No"
         '
         'TPanel_P57_01_01
         '
@@ -463,8 +463,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb287.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb287.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb287.Controls.Add(Me.Label204)
-        Me.Groupb287.Controls.Add(Me.Quavirix_P57_01_Si_01_Si)
-        Me.Groupb287.Controls.Add(Me.Quavirix_P57_01_Si_01_No)
+        Me.Groupb287.Controls.Add(Me.Radio_P57_01_Si_01_Si)
+        Me.Groupb287.Controls.Add(Me.Radio_P57_01_Si_01_No)
         Me.Groupb287.Controls.Add(Me.Control_advertencia_P57_01)
         Me.Groupb287.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb287.Location = New System.Drawing.Point(-1, -8)
@@ -483,36 +483,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label204.TabIndex = 73
         Me.Label204.Text = "¿Se recubrirán con una lechada de cemento? (apartado 5.1.1.3.1.3 HS4)"
         '
-        'Quavirix_P57_01_Si_01_Si
+        'Radio_P57_01_Si_01_Si
         '
-        Me.Quavirix_P57_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_Si_01_Si.Checked = True
-        Me.Quavirix_P57_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P57_01_Si_01_Si.Name = "Quavirix_P57_01_Si_01_Si"
-        Me.Quavirix_P57_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P57_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P57_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P57_01_Si_01_Si.Text = "Si"
+        Me.Radio_P57_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si_01_Si.Checked = True
+        Me.Radio_P57_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P57_01_Si_01_Si.Name = "Radio_P57_01_Si_01_Si"
+        Me.Radio_P57_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P57_01_Si_01_Si.TabStop = True
+        Me.Radio_P57_01_Si_01_Si.Tag = "1"
+        Me.Radio_P57_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P57_01_Si_01_No
+        'Radio_P57_01_Si_01_No
         '
-        Me.Quavirix_P57_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P57_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P57_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P57_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P57_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P57_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P57_01_Si_01_No.Name = "Quavirix_P57_01_Si_01_No"
-        Me.Quavirix_P57_01_Si_01_No.sAdvertencia = "Control_advertencia_P57_01"
-        Me.Quavirix_P57_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P57_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P57_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P57_01_Si_01_No.Text = "No"
+        Me.Radio_P57_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P57_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P57_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P57_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P57_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P57_01_Si_01_No.Name = "Radio_P57_01_Si_01_No"
+        Me.Radio_P57_01_Si_01_No.sAdvertencia = "Control_advertencia_P57_01"
+        Me.Radio_P57_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P57_01_Si_01_No.TabIndex = 1
+        Me.Radio_P57_01_Si_01_No.Tag = "2"
+        Me.Radio_P57_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P57_01
         '
@@ -613,8 +613,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb289.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb289.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb289.Controls.Add(Me.Label198)
-        Me.Groupb289.Controls.Add(Me.Quavirix_P58_01_Si)
-        Me.Groupb289.Controls.Add(Me.Quavirix_P58_01_No)
+        Me.Groupb289.Controls.Add(Me.Radio_P58_01_Si)
+        Me.Groupb289.Controls.Add(Me.Radio_P58_01_No)
         Me.Groupb289.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb289.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb289.Name = "Groupb289"
@@ -632,35 +632,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label198.TabIndex = 73
         Me.Label198.Text = "¿Existen elementos contenidos en el agua de suministro? (apartado 5.1.1.3.1.6)"
         '
-        'Quavirix_P58_01_Si
+        'Radio_P58_01_Si
         '
-        Me.Quavirix_P58_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_01_Si.Location = New System.Drawing.Point(16, 31)
-        Me.Quavirix_P58_01_Si.Name = "Quavirix_P58_01_Si"
-        Me.Quavirix_P58_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_01_Si.TabIndex = 0
-        Me.Quavirix_P58_01_Si.Tag = "1"
-        Me.Quavirix_P58_01_Si.Text = "Si"
+        Me.Radio_P58_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_01_Si.Location = New System.Drawing.Point(16, 31)
+        Me.Radio_P58_01_Si.Name = "Radio_P58_01_Si"
+        Me.Radio_P58_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_01_Si.TabIndex = 0
+        Me.Radio_P58_01_Si.Tag = "1"
+        Me.Radio_P58_01_Si.Text = "Si"
         '
-        'Quavirix_P58_01_No
+        'Radio_P58_01_No
         '
-        Me.Quavirix_P58_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_01_No.Checked = True
-        Me.Quavirix_P58_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_01_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P58_01_No.Name = "Quavirix_P58_01_No"
-        Me.Quavirix_P58_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_01_No.TabIndex = 1
-        Me.Quavirix_P58_01_No.TabStop = True
-        Me.Quavirix_P58_01_No.Tag = "2"
-        Me.Quavirix_P58_01_No.Text = "No"
+        Me.Radio_P58_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_01_No.Checked = True
+        Me.Radio_P58_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_01_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P58_01_No.Name = "Radio_P58_01_No"
+        Me.Radio_P58_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_01_No.TabIndex = 1
+        Me.Radio_P58_01_No.TabStop = True
+        Me.Radio_P58_01_No.Tag = "2"
+        Me.Radio_P58_01_No.Text = "No"
         '
         'TPanel_P58_04
         '
@@ -686,8 +686,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb290.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb290.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb290.Controls.Add(Me.Label206)
-        Me.Groupb290.Controls.Add(Me.Quavirix_P58_04_Si)
-        Me.Groupb290.Controls.Add(Me.Quavirix_P58_04_No)
+        Me.Groupb290.Controls.Add(Me.Radio_P58_04_Si)
+        Me.Groupb290.Controls.Add(Me.Radio_P58_04_No)
         Me.Groupb290.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb290.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb290.Name = "Groupb290"
@@ -705,26 +705,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label206.TabIndex = 73
         Me.Label206.Text = "¿Existe conducción exterior y al aire libre? (apartado 5.1.1.3.1.4)"
         '
-        'Quavirix_P58_04_Si
+        'Radio_P58_04_Si
         '
-        Me.Quavirix_P58_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P58_04_Si.Name = "Quavirix_P58_04_Si"
-        Me.Quavirix_P58_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_04_Si.sPanel = "TPanel_P58_04_01"
-        Me.Quavirix_P58_04_Si.TabIndex = 0
-        Me.Quavirix_P58_04_Si.Tag = "1"
-        Me.Quavirix_P58_04_Si.Text = "Si"
+        Me.Radio_P58_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P58_04_Si.Name = "Radio_P58_04_Si"
+        Me.Radio_P58_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_04_Si.sPanel = "TPanel_P58_04_01"
+        Me.Radio_P58_04_Si.TabIndex = 0
+        Me.Radio_P58_04_Si.Tag = "1"
+        Me.Radio_P58_04_Si.Text = "Si"
         '
-        'Quavirix_P58_04_No
+        'Radio_P58_04_No
         '
-        Me.Quavirix_P58_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_04_No.Checked = True
+        Me.Radio_P58_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_04_No.Checked = True
     End Sub
 End Class

@@ -3,17 +3,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart31()
         '
-        'Quavirix_P58_04_No
+        'Radio_P58_04_No
         '
-        Me.Quavirix_P58_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P58_04_No.Name = "Quavirix_P58_04_No"
-        Me.Quavirix_P58_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_04_No.TabIndex = 1
-        Me.Quavirix_P58_04_No.TabStop = True
-        Me.Quavirix_P58_04_No.Tag = "2"
-        Me.Quavirix_P58_04_No.Text = "No"
+        Me.Radio_P58_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P58_04_No.Name = "Radio_P58_04_No"
+        Me.Radio_P58_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_04_No.TabIndex = 1
+        Me.Radio_P58_04_No.TabStop = True
+        Me.Radio_P58_04_No.Tag = "2"
+        Me.Radio_P58_04_No.Text = "No"
         '
         'TPanel_P58_04_01
         '
@@ -40,8 +40,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb291.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb291.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb291.Controls.Add(Me.Label207)
-        Me.Groupb291.Controls.Add(Me.Quavirix_P58_04_Si_01_Si)
-        Me.Groupb291.Controls.Add(Me.Quavirix_P58_04_Si_01_No)
+        Me.Groupb291.Controls.Add(Me.Radio_P58_04_Si_01_Si)
+        Me.Groupb291.Controls.Add(Me.Radio_P58_04_Si_01_No)
         Me.Groupb291.Controls.Add(Me.Control_advertencia_P58_03)
         Me.Groupb291.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb291.Location = New System.Drawing.Point(-1, -8)
@@ -61,36 +61,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label207.Text = "¿Toda conducción exterior y al aire libre, se protegerá igualmente? (apartado 5.1." & _
             "1.3.1.4)"
         '
-        'Quavirix_P58_04_Si_01_Si
+        'Radio_P58_04_Si_01_Si
         '
-        Me.Quavirix_P58_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_04_Si_01_Si.Checked = True
-        Me.Quavirix_P58_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_04_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P58_04_Si_01_Si.Name = "Quavirix_P58_04_Si_01_Si"
-        Me.Quavirix_P58_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_04_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P58_04_Si_01_Si.TabStop = True
-        Me.Quavirix_P58_04_Si_01_Si.Tag = "1"
-        Me.Quavirix_P58_04_Si_01_Si.Text = "Si"
+        Me.Radio_P58_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_04_Si_01_Si.Checked = True
+        Me.Radio_P58_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_04_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P58_04_Si_01_Si.Name = "Radio_P58_04_Si_01_Si"
+        Me.Radio_P58_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_04_Si_01_Si.TabIndex = 0
+        Me.Radio_P58_04_Si_01_Si.TabStop = True
+        Me.Radio_P58_04_Si_01_Si.Tag = "1"
+        Me.Radio_P58_04_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P58_04_Si_01_No
+        'Radio_P58_04_Si_01_No
         '
-        Me.Quavirix_P58_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_04_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P58_04_Si_01_No.Name = "Quavirix_P58_04_Si_01_No"
-        Me.Quavirix_P58_04_Si_01_No.sAdvertencia = "Control_advertencia_P58_03"
-        Me.Quavirix_P58_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_04_Si_01_No.TabIndex = 1
-        Me.Quavirix_P58_04_Si_01_No.Tag = "2"
-        Me.Quavirix_P58_04_Si_01_No.Text = "No"
+        Me.Radio_P58_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_04_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P58_04_Si_01_No.Name = "Radio_P58_04_Si_01_No"
+        Me.Radio_P58_04_Si_01_No.sAdvertencia = "Control_advertencia_P58_03"
+        Me.Radio_P58_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_04_Si_01_No.TabIndex = 1
+        Me.Radio_P58_04_Si_01_No.Tag = "2"
+        Me.Radio_P58_04_Si_01_No.Text = "No"
         '
         'Control_advertencia_P58_03
         '
@@ -130,8 +130,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb292.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb292.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb292.Controls.Add(Me.Label208)
-        Me.Groupb292.Controls.Add(Me.Quavirix_P58_03_Si)
-        Me.Groupb292.Controls.Add(Me.Quavirix_P58_03_No)
+        Me.Groupb292.Controls.Add(Me.Radio_P58_03_Si)
+        Me.Groupb292.Controls.Add(Me.Radio_P58_03_No)
         Me.Groupb292.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb292.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb292.Name = "Groupb292"
@@ -149,36 +149,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label208.TabIndex = 73
         Me.Label208.Text = "¿Existen redes metálicas enterradas? (apartado 5.1.1.3.1.4)"
         '
-        'Quavirix_P58_03_Si
+        'Radio_P58_03_Si
         '
-        Me.Quavirix_P58_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P58_03_Si.Name = "Quavirix_P58_03_Si"
-        Me.Quavirix_P58_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_03_Si.sPanel = "TPanel_P58_03_01"
-        Me.Quavirix_P58_03_Si.TabIndex = 0
-        Me.Quavirix_P58_03_Si.Tag = "1"
-        Me.Quavirix_P58_03_Si.Text = "Si"
+        Me.Radio_P58_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P58_03_Si.Name = "Radio_P58_03_Si"
+        Me.Radio_P58_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_03_Si.sPanel = "TPanel_P58_03_01"
+        Me.Radio_P58_03_Si.TabIndex = 0
+        Me.Radio_P58_03_Si.Tag = "1"
+        Me.Radio_P58_03_Si.Text = "Si"
         '
-        'Quavirix_P58_03_No
+        'Radio_P58_03_No
         '
-        Me.Quavirix_P58_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_03_No.Checked = True
-        Me.Quavirix_P58_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P58_03_No.Name = "Quavirix_P58_03_No"
-        Me.Quavirix_P58_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_03_No.TabIndex = 1
-        Me.Quavirix_P58_03_No.TabStop = True
-        Me.Quavirix_P58_03_No.Tag = "2"
-        Me.Quavirix_P58_03_No.Text = "No"
+        Me.Radio_P58_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_03_No.Checked = True
+        Me.Radio_P58_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P58_03_No.Name = "Radio_P58_03_No"
+        Me.Radio_P58_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_03_No.TabIndex = 1
+        Me.Radio_P58_03_No.TabStop = True
+        Me.Radio_P58_03_No.Tag = "2"
+        Me.Radio_P58_03_No.Text = "No"
         '
         'TPanel_P58_02
         '
@@ -204,8 +204,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb293.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb293.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb293.Controls.Add(Me.Label209)
-        Me.Groupb293.Controls.Add(Me.Quavirix_P58_02_Si)
-        Me.Groupb293.Controls.Add(Me.Quavirix_P58_02_No)
+        Me.Groupb293.Controls.Add(Me.Radio_P58_02_Si)
+        Me.Groupb293.Controls.Add(Me.Radio_P58_02_No)
         Me.Groupb293.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb293.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb293.Name = "Groupb293"
@@ -223,36 +223,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label209.TabIndex = 73
         Me.Label209.Text = "¿Existen tubos que discurren por canales de suelo? (apartado 5.1.1.3.1.4)"
         '
-        'Quavirix_P58_02_Si
+        'Radio_P58_02_Si
         '
-        Me.Quavirix_P58_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P58_02_Si.Name = "Quavirix_P58_02_Si"
-        Me.Quavirix_P58_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_02_Si.sPanel = "TPanel_P58_02_01"
-        Me.Quavirix_P58_02_Si.TabIndex = 0
-        Me.Quavirix_P58_02_Si.Tag = "1"
-        Me.Quavirix_P58_02_Si.Text = "Si"
+        Me.Radio_P58_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P58_02_Si.Name = "Radio_P58_02_Si"
+        Me.Radio_P58_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_02_Si.sPanel = "TPanel_P58_02_01"
+        Me.Radio_P58_02_Si.TabIndex = 0
+        Me.Radio_P58_02_Si.Tag = "1"
+        Me.Radio_P58_02_Si.Text = "Si"
         '
-        'Quavirix_P58_02_No
+        'Radio_P58_02_No
         '
-        Me.Quavirix_P58_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_02_No.Checked = True
-        Me.Quavirix_P58_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P58_02_No.Name = "Quavirix_P58_02_No"
-        Me.Quavirix_P58_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_02_No.TabIndex = 1
-        Me.Quavirix_P58_02_No.TabStop = True
-        Me.Quavirix_P58_02_No.Tag = "2"
-        Me.Quavirix_P58_02_No.Text = "No"
+        Me.Radio_P58_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_02_No.Checked = True
+        Me.Radio_P58_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P58_02_No.Name = "Radio_P58_02_No"
+        Me.Radio_P58_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_02_No.TabIndex = 1
+        Me.Radio_P58_02_No.TabStop = True
+        Me.Radio_P58_02_No.Tag = "2"
+        Me.Radio_P58_02_No.Text = "No"
         '
         'TPanel_P58_03_01
         '
@@ -280,8 +280,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb294.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb294.Controls.Add(Me.Control_advertencia_P58_02)
         Me.Groupb294.Controls.Add(Me.Label210)
-        Me.Groupb294.Controls.Add(Me.Quavirix_P58_03_Si_01_Si)
-        Me.Groupb294.Controls.Add(Me.Quavirix_P58_03_Si_01_No)
+        Me.Groupb294.Controls.Add(Me.Radio_P58_03_Si_01_Si)
+        Me.Groupb294.Controls.Add(Me.Radio_P58_03_Si_01_No)
         Me.Groupb294.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb294.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb294.Name = "Groupb294"
@@ -315,36 +315,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label210.Text = "¿Se instalará una junta dieléctrica después de la entrada al edificio y antes de l" & _
             "a salida? (apartado 5.1.1.3.1.4)"
         '
-        'Quavirix_P58_03_Si_01_Si
+        'Radio_P58_03_Si_01_Si
         '
-        Me.Quavirix_P58_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_03_Si_01_Si.Checked = True
-        Me.Quavirix_P58_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P58_03_Si_01_Si.Name = "Quavirix_P58_03_Si_01_Si"
-        Me.Quavirix_P58_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P58_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P58_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P58_03_Si_01_Si.Text = "Si"
+        Me.Radio_P58_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_03_Si_01_Si.Checked = True
+        Me.Radio_P58_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P58_03_Si_01_Si.Name = "Radio_P58_03_Si_01_Si"
+        Me.Radio_P58_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P58_03_Si_01_Si.TabStop = True
+        Me.Radio_P58_03_Si_01_Si.Tag = "1"
+        Me.Radio_P58_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P58_03_Si_01_No
+        'Radio_P58_03_Si_01_No
         '
-        Me.Quavirix_P58_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P58_03_Si_01_No.Name = "Quavirix_P58_03_Si_01_No"
-        Me.Quavirix_P58_03_Si_01_No.sAdvertencia = "Control_advertencia_P58_02"
-        Me.Quavirix_P58_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P58_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P58_03_Si_01_No.Text = "No"
+        Me.Radio_P58_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P58_03_Si_01_No.Name = "Radio_P58_03_Si_01_No"
+        Me.Radio_P58_03_Si_01_No.sAdvertencia = "Control_advertencia_P58_02"
+        Me.Radio_P58_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_03_Si_01_No.TabIndex = 1
+        Me.Radio_P58_03_Si_01_No.Tag = "2"
+        Me.Radio_P58_03_Si_01_No.Text = "No"
         '
         'TPanel_P58_02_01
         '
@@ -371,8 +371,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb295.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb295.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb295.Controls.Add(Me.Label211)
-        Me.Groupb295.Controls.Add(Me.Quavirix_P58_02_Si_01_Si)
-        Me.Groupb295.Controls.Add(Me.Quavirix_P58_02_Si_01_No)
+        Me.Groupb295.Controls.Add(Me.Radio_P58_02_Si_01_Si)
+        Me.Groupb295.Controls.Add(Me.Radio_P58_02_Si_01_No)
         Me.Groupb295.Controls.Add(Me.Control_advertencia_P58_01)
         Me.Groupb295.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb295.Location = New System.Drawing.Point(-1, -8)
@@ -392,36 +392,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label211.Text = "¿Estos son impermeables o bien que disponen de adecuada ventilación y drenaje?  (" & _
             "apartado 5.1.1.3.1.4)"
         '
-        'Quavirix_P58_02_Si_01_Si
+        'Radio_P58_02_Si_01_Si
         '
-        Me.Quavirix_P58_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_02_Si_01_Si.Checked = True
-        Me.Quavirix_P58_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P58_02_Si_01_Si.Name = "Quavirix_P58_02_Si_01_Si"
-        Me.Quavirix_P58_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P58_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P58_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P58_02_Si_01_Si.Text = "Si"
+        Me.Radio_P58_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_02_Si_01_Si.Checked = True
+        Me.Radio_P58_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P58_02_Si_01_Si.Name = "Radio_P58_02_Si_01_Si"
+        Me.Radio_P58_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P58_02_Si_01_Si.TabStop = True
+        Me.Radio_P58_02_Si_01_Si.Tag = "1"
+        Me.Radio_P58_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P58_02_Si_01_No
+        'Radio_P58_02_Si_01_No
         '
-        Me.Quavirix_P58_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P58_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P58_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P58_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P58_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P58_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P58_02_Si_01_No.Name = "Quavirix_P58_02_Si_01_No"
-        Me.Quavirix_P58_02_Si_01_No.sAdvertencia = "Control_advertencia_P58_01"
-        Me.Quavirix_P58_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P58_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P58_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P58_02_Si_01_No.Text = "No"
+        Me.Radio_P58_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P58_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P58_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P58_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P58_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P58_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P58_02_Si_01_No.Name = "Radio_P58_02_Si_01_No"
+        Me.Radio_P58_02_Si_01_No.sAdvertencia = "Control_advertencia_P58_01"
+        Me.Radio_P58_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P58_02_Si_01_No.TabIndex = 1
+        Me.Radio_P58_02_Si_01_No.Tag = "2"
+        Me.Radio_P58_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P58_01
         '
@@ -497,8 +497,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb300.BackColor = System.Drawing.Color.White
         Me.Groupb300.BorderColor = System.Drawing.Color.Black
         Me.Groupb300.Controls.Add(Me.Control_advertencia_P59_03)
-        Me.Groupb300.Controls.Add(Me.Quavirix_P59_02_Si)
-        Me.Groupb300.Controls.Add(Me.Quavirix_P59_02_No)
+        Me.Groupb300.Controls.Add(Me.Radio_P59_02_Si)
+        Me.Groupb300.Controls.Add(Me.Radio_P59_02_No)
         Me.Groupb300.Controls.Add(Me.Label216)
         Me.Groupb300.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb300.Location = New System.Drawing.Point(4, 20)
@@ -523,36 +523,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P59_03.TabIndex = 75
         Me.Control_advertencia_P59_03.Visible = False
         '
-        'Quavirix_P59_02_Si
+        'Radio_P59_02_Si
         '
-        Me.Quavirix_P59_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P59_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_02_Si.Checked = True
-        Me.Quavirix_P59_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_02_Si.Location = New System.Drawing.Point(16, 31)
-        Me.Quavirix_P59_02_Si.Name = "Quavirix_P59_02_Si"
-        Me.Quavirix_P59_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_02_Si.TabIndex = 0
-        Me.Quavirix_P59_02_Si.TabStop = True
-        Me.Quavirix_P59_02_Si.Tag = "1"
-        Me.Quavirix_P59_02_Si.Text = "Si"
+        Me.Radio_P59_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P59_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_02_Si.Checked = True
+        Me.Radio_P59_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_02_Si.Location = New System.Drawing.Point(16, 31)
+        Me.Radio_P59_02_Si.Name = "Radio_P59_02_Si"
+        Me.Radio_P59_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_02_Si.TabIndex = 0
+        Me.Radio_P59_02_Si.TabStop = True
+        Me.Radio_P59_02_Si.Tag = "1"
+        Me.Radio_P59_02_Si.Text = "Si"
         '
-        'Quavirix_P59_02_No
+        'Radio_P59_02_No
         '
-        Me.Quavirix_P59_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P59_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_02_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P59_02_No.Name = "Quavirix_P59_02_No"
-        Me.Quavirix_P59_02_No.sAdvertencia = "Control_advertencia_P59_03"
-        Me.Quavirix_P59_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_02_No.TabIndex = 1
-        Me.Quavirix_P59_02_No.Tag = "2"
-        Me.Quavirix_P59_02_No.Text = "No"
+        Me.Radio_P59_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P59_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_02_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P59_02_No.Name = "Radio_P59_02_No"
+        Me.Radio_P59_02_No.sAdvertencia = "Control_advertencia_P59_03"
+        Me.Radio_P59_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_02_No.TabIndex = 1
+        Me.Radio_P59_02_No.Tag = "2"
+        Me.Radio_P59_02_No.Text = "No"
         '
         'Label216
         '
@@ -569,8 +569,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb298.BackColor = System.Drawing.Color.White
         Me.Groupb298.BorderColor = System.Drawing.Color.Black
         Me.Groupb298.Controls.Add(Me.Control_advertencia_P59_01)
-        Me.Groupb298.Controls.Add(Me.Quavirix_P59_01_Si)
-        Me.Groupb298.Controls.Add(Me.Quavirix_P59_01_No)
+        Me.Groupb298.Controls.Add(Me.Radio_P59_01_Si)
+        Me.Groupb298.Controls.Add(Me.Radio_P59_01_No)
         Me.Groupb298.Controls.Add(Me.Label213)
         Me.Groupb298.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb298.Location = New System.Drawing.Point(4, 88)
@@ -593,37 +593,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P59_01.TabIndex = 75
         Me.Control_advertencia_P59_01.Visible = False
         '
-        'Quavirix_P59_01_Si
+        'Radio_P59_01_Si
         '
-        Me.Quavirix_P59_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P59_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_Si.Checked = True
-        Me.Quavirix_P59_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_Si.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P59_01_Si.Name = "Quavirix_P59_01_Si"
-        Me.Quavirix_P59_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_Si.sPanel = "TPanel_P59_01"
-        Me.Quavirix_P59_01_Si.TabIndex = 0
-        Me.Quavirix_P59_01_Si.TabStop = True
-        Me.Quavirix_P59_01_Si.Tag = "1"
-        Me.Quavirix_P59_01_Si.Text = "Si"
+        Me.Radio_P59_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P59_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_Si.Checked = True
+        Me.Radio_P59_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_Si.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P59_01_Si.Name = "Radio_P59_01_Si"
+        Me.Radio_P59_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_Si.sPanel = "TPanel_P59_01"
+        Me.Radio_P59_01_Si.TabIndex = 0
+        Me.Radio_P59_01_Si.TabStop = True
+        Me.Radio_P59_01_Si.Tag = "1"
+        Me.Radio_P59_01_Si.Text = "Si"
         '
-        'Quavirix_P59_01_No
+        'Radio_P59_01_No
         '
-        Me.Quavirix_P59_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P59_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_No.Location = New System.Drawing.Point(16, 136)
-        Me.Quavirix_P59_01_No.Name = "Quavirix_P59_01_No"
-        Me.Quavirix_P59_01_No.sAdvertencia = "Control_advertencia_P59_01"
-        Me.Quavirix_P59_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_No.TabIndex = 1
-        Me.Quavirix_P59_01_No.Tag = "2"
-        Me.Quavirix_P59_01_No.Text = "No"
+        Me.Radio_P59_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P59_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_No.Location = New System.Drawing.Point(16, 136)
+        Me.Radio_P59_01_No.Name = "Radio_P59_01_No"
+        Me.Radio_P59_01_No.sAdvertencia = "Control_advertencia_P59_01"
+        Me.Radio_P59_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_No.TabIndex = 1
+        Me.Radio_P59_01_No.Tag = "2"
+        Me.Radio_P59_01_No.Text = "No"
         '
         'Label213
         '
@@ -662,8 +662,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb299.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb299.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb299.Controls.Add(Me.Label214)
-        Me.Groupb299.Controls.Add(Me.Quavirix_P59_01_Si_01_Si)
-        Me.Groupb299.Controls.Add(Me.Quavirix_P59_01_Si_01_No)
+        Me.Groupb299.Controls.Add(Me.Radio_P59_01_Si_01_Si)
+        Me.Groupb299.Controls.Add(Me.Radio_P59_01_Si_01_No)
         Me.Groupb299.Controls.Add(Me.Control_advertencia_P59_02)
         Me.Groupb299.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb299.Location = New System.Drawing.Point(-1, -8)
@@ -684,36 +684,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "o de protección contra los agentes externos, pudiendo en cualquier caso utilizars" & _
             "e el mismo para ambas protecciones?  (apartado 5.1.1.3.2.2 HS4)"
         '
-        'Quavirix_P59_01_Si_01_Si
+        'Radio_P59_01_Si_01_Si
         '
-        Me.Quavirix_P59_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P59_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_Si_01_Si.Checked = True
-        Me.Quavirix_P59_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_Si_01_Si.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P59_01_Si_01_Si.Name = "Quavirix_P59_01_Si_01_Si"
-        Me.Quavirix_P59_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P59_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P59_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P59_01_Si_01_Si.Text = "Si"
+        Me.Radio_P59_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P59_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_Si_01_Si.Checked = True
+        Me.Radio_P59_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_Si_01_Si.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P59_01_Si_01_Si.Name = "Radio_P59_01_Si_01_Si"
+        Me.Radio_P59_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P59_01_Si_01_Si.TabStop = True
+        Me.Radio_P59_01_Si_01_Si.Tag = "1"
+        Me.Radio_P59_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P59_01_Si_01_No
+        'Radio_P59_01_Si_01_No
         '
-        Me.Quavirix_P59_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P59_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P59_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P59_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P59_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P59_01_Si_01_No.Location = New System.Drawing.Point(16, 136)
-        Me.Quavirix_P59_01_Si_01_No.Name = "Quavirix_P59_01_Si_01_No"
-        Me.Quavirix_P59_01_Si_01_No.sAdvertencia = "Control_advertencia_P59_02"
-        Me.Quavirix_P59_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P59_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P59_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P59_01_Si_01_No.Text = "No"
+        Me.Radio_P59_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P59_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P59_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P59_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P59_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P59_01_Si_01_No.Location = New System.Drawing.Point(16, 136)
+        Me.Radio_P59_01_Si_01_No.Name = "Radio_P59_01_Si_01_No"
+        Me.Radio_P59_01_Si_01_No.sAdvertencia = "Control_advertencia_P59_02"
+        Me.Radio_P59_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P59_01_Si_01_No.TabIndex = 1
+        Me.Radio_P59_01_Si_01_No.Tag = "2"
+        Me.Radio_P59_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P59_02
         '

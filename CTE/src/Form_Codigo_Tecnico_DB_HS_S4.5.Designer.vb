@@ -4,11 +4,11 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Groupb9 As Groupb
-    Friend WithEvents Quavirix_P05_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P05_01_No As control_radio_flat
+    Friend WithEvents Radio_P05_01_Si As control_radio_flat
+    Friend WithEvents Radio_P05_01_No As control_radio_flat
     Friend WithEvents Lbl_P05_01 As Label
-    Friend WithEvents Quavirix_P05_02_Si As control_radio_flat
-    Friend WithEvents Quavirix_P05_02_No As control_radio_flat
+    Friend WithEvents Radio_P05_02_Si As control_radio_flat
+    Friend WithEvents Radio_P05_02_No As control_radio_flat
     Friend WithEvents Panel_DB_HS4_06 As Panel
     Friend WithEvents Lbl_P06_titulo As Label
     Friend WithEvents Groupb7 As Groupb
@@ -24,40 +24,40 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label22 As Label
     Friend WithEvents Lbl_P06_02 As Label
     Friend WithEvents Label26 As Label
-    Friend WithEvents Quavirix_P06_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P06_01_No As control_radio_flat
+    Friend WithEvents Radio_P06_01_Si As control_radio_flat
+    Friend WithEvents Radio_P06_01_No As control_radio_flat
     Friend WithEvents Lbl_P06_01 As Label
     Friend WithEvents Groupb12 As Groupb
-    Friend WithEvents Quavirix_P06_02_Si As control_radio_flat
-    Friend WithEvents Quavirix_P06_02_No As control_radio_flat
+    Friend WithEvents Radio_P06_02_Si As control_radio_flat
+    Friend WithEvents Radio_P06_02_No As control_radio_flat
     Friend WithEvents Lbl_P06_08 As Label
     Friend WithEvents Panel_DB_HS4_07 As Panel
     Friend WithEvents Lbl_P07_titulo As Label
     Friend WithEvents Groupb13 As Groupb
     Friend WithEvents Groupb14 As Groupb
     Friend WithEvents Groupb15 As Groupb
-    Friend WithEvents Quavirix_P07_02_Si As control_radio_flat
-    Friend WithEvents Quavirix_P07_02_No As control_radio_flat
+    Friend WithEvents Radio_P07_02_Si As control_radio_flat
+    Friend WithEvents Radio_P07_02_No As control_radio_flat
     Friend WithEvents Lbl_P07_02 As Label
     Friend WithEvents Groupb16 As Groupb
-    Friend WithEvents Quavirix_P07_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P07_01_No As control_radio_flat
+    Friend WithEvents Radio_P07_01_Si As control_radio_flat
+    Friend WithEvents Radio_P07_01_No As control_radio_flat
     Friend WithEvents Lbl_P07_01 As Label
     Friend WithEvents Panel_DB_HS4_08 As Panel
     Friend WithEvents Lbl_P08_titulo As Label
     Friend WithEvents Groupb17 As Groupb
     Friend WithEvents Groupb18 As Groupb
     Friend WithEvents Groupb19 As Groupb
-    Friend WithEvents Quavirix_P08_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P08_01_No As control_radio_flat
+    Friend WithEvents Radio_P08_01_Si As control_radio_flat
+    Friend WithEvents Radio_P08_01_No As control_radio_flat
     Friend WithEvents Lbl_P08_01 As Label
     Friend WithEvents Panel_DB_HS4_09 As Panel
     Friend WithEvents Lbl_P09_titulo As Label
     Friend WithEvents Groupb20 As Groupb
     Friend WithEvents Groupb21 As Groupb
     Friend WithEvents Groupb22 As Groupb
-    Friend WithEvents Quavirix_P09_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P09_01_No As control_radio_flat
+    Friend WithEvents Radio_P09_01_Si As control_radio_flat
+    Friend WithEvents Radio_P09_01_No As control_radio_flat
     Friend WithEvents Lbl_P09_01 As Label
     Friend WithEvents Lbl_P09_01b As Label
     Friend WithEvents Label3 As Label
@@ -71,11 +71,11 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Lbl_P10_titulo As Label
     Friend WithEvents Groupb25 As Groupb
     Friend WithEvents Groupb26 As Groupb
-    Friend WithEvents Quavirix_P10_02_Si As control_radio_flat
-    Friend WithEvents Quavirix_P10_02_No As control_radio_flat
+    Friend WithEvents Radio_P10_02_Si As control_radio_flat
+    Friend WithEvents Radio_P10_02_No As control_radio_flat
     Friend WithEvents Lbl_P10_02 As Label
-    Friend WithEvents Quavirix_P10_01_Si As control_radio_flat
-    Friend WithEvents Quavirix_P10_01_No As control_radio_flat
+    Friend WithEvents Radio_P10_01_Si As control_radio_flat
+    Friend WithEvents Radio_P10_01_No As control_radio_flat
     Friend WithEvents Lbl_P10_01 As Label
     Friend WithEvents Panel_DB_HS4_11 As Panel
     Friend WithEvents Lbl_P11_titulo As Label

@@ -16,8 +16,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb151.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb151.Controls.Add(Me.Control_advertencia_P35_01)
         Me.Groupb151.Controls.Add(Me.Label80)
-        Me.Groupb151.Controls.Add(Me.Quavirix_P35_01_No_01_Si)
-        Me.Groupb151.Controls.Add(Me.Quavirix_P35_01_No_01_No)
+        Me.Groupb151.Controls.Add(Me.Radio_P35_01_No_01_Si)
+        Me.Groupb151.Controls.Add(Me.Radio_P35_01_No_01_No)
         Me.Groupb151.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb151.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb151.Name = "Groupb151"
@@ -51,36 +51,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "e agua fría Pudiendo estar en el caso de las instalaciones individuales incorpora" & _
             "da al equipo de producción? (apartado 3.2.2.1.7 HS4)"
         '
-        'Quavirix_P35_01_No_01_Si
+        'Radio_P35_01_No_01_Si
         '
-        Me.Quavirix_P35_01_No_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P35_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_No_01_Si.Checked = True
-        Me.Quavirix_P35_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_No_01_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P35_01_No_01_Si.Name = "Quavirix_P35_01_No_01_Si"
-        Me.Quavirix_P35_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P35_01_No_01_Si.TabStop = True
-        Me.Quavirix_P35_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_No_01_Si.Text = "Si"
+        Me.Radio_P35_01_No_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P35_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_No_01_Si.Checked = True
+        Me.Radio_P35_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_No_01_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P35_01_No_01_Si.Name = "Radio_P35_01_No_01_Si"
+        Me.Radio_P35_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_No_01_Si.TabIndex = 0
+        Me.Radio_P35_01_No_01_Si.TabStop = True
+        Me.Radio_P35_01_No_01_Si.Tag = "1"
+        Me.Radio_P35_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P35_01_No_01_No
+        'Radio_P35_01_No_01_No
         '
-        Me.Quavirix_P35_01_No_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P35_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P35_01_No_01_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P35_01_No_01_No.Name = "Quavirix_P35_01_No_01_No"
-        Me.Quavirix_P35_01_No_01_No.sAdvertencia = "Control_advertencia_P35_01"
-        Me.Quavirix_P35_01_No_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P35_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P35_01_No_01_No.Tag = "2"
-        Me.Quavirix_P35_01_No_01_No.Text = "No"
+        Me.Radio_P35_01_No_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P35_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P35_01_No_01_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P35_01_No_01_No.Name = "Radio_P35_01_No_01_No"
+        Me.Radio_P35_01_No_01_No.sAdvertencia = "Control_advertencia_P35_01"
+        Me.Radio_P35_01_No_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P35_01_No_01_No.TabIndex = 1
+        Me.Radio_P35_01_No_01_No.Tag = "2"
+        Me.Radio_P35_01_No_01_No.Text = "No"
         '
         'Label82
         '
@@ -173,8 +173,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb156.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb156.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb156.Controls.Add(Me.Control_advertencia_P36_02)
-        Me.Groupb156.Controls.Add(Me.Quavirix_P36_02_Si)
-        Me.Groupb156.Controls.Add(Me.Quavirix_P36_02_No)
+        Me.Groupb156.Controls.Add(Me.Radio_P36_02_Si)
+        Me.Groupb156.Controls.Add(Me.Radio_P36_02_No)
         Me.Groupb156.Controls.Add(Me.Label85)
         Me.Groupb156.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb156.Location = New System.Drawing.Point(-1, -8)
@@ -197,36 +197,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P36_02.TabIndex = 75
         Me.Control_advertencia_P36_02.Visible = False
         '
-        'Quavirix_P36_02_Si
+        'Radio_P36_02_Si
         '
-        Me.Quavirix_P36_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P36_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_02_Si.Checked = True
-        Me.Quavirix_P36_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P36_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P36_02_Si.Name = "Quavirix_P36_02_Si"
-        Me.Quavirix_P36_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P36_02_Si.TabIndex = 0
-        Me.Quavirix_P36_02_Si.TabStop = True
-        Me.Quavirix_P36_02_Si.Tag = "1"
-        Me.Quavirix_P36_02_Si.Text = "Si"
+        Me.Radio_P36_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P36_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_02_Si.Checked = True
+        Me.Radio_P36_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P36_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P36_02_Si.Name = "Radio_P36_02_Si"
+        Me.Radio_P36_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P36_02_Si.TabIndex = 0
+        Me.Radio_P36_02_Si.TabStop = True
+        Me.Radio_P36_02_Si.Tag = "1"
+        Me.Radio_P36_02_Si.Text = "Si"
         '
-        'Quavirix_P36_02_No
+        'Radio_P36_02_No
         '
-        Me.Quavirix_P36_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P36_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P36_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P36_02_No.Name = "Quavirix_P36_02_No"
-        Me.Quavirix_P36_02_No.sAdvertencia = "Control_advertencia_P36_02"
-        Me.Quavirix_P36_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P36_02_No.TabIndex = 1
-        Me.Quavirix_P36_02_No.Tag = "2"
-        Me.Quavirix_P36_02_No.Text = "No"
+        Me.Radio_P36_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P36_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P36_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P36_02_No.Name = "Radio_P36_02_No"
+        Me.Radio_P36_02_No.sAdvertencia = "Control_advertencia_P36_02"
+        Me.Radio_P36_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P36_02_No.TabIndex = 1
+        Me.Radio_P36_02_No.Tag = "2"
+        Me.Radio_P36_02_No.Text = "No"
         '
         'Label85
         '
@@ -267,8 +267,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb157.Controls.Add(Me.Label88)
         Me.Groupb157.Controls.Add(Me.Label89)
         Me.Groupb157.Controls.Add(Me.Control_advertencia_P36_01)
-        Me.Groupb157.Controls.Add(Me.Quavirix_P36_01_Si)
-        Me.Groupb157.Controls.Add(Me.Quavirix_P36_01_No)
+        Me.Groupb157.Controls.Add(Me.Radio_P36_01_Si)
+        Me.Groupb157.Controls.Add(Me.Radio_P36_01_No)
         Me.Groupb157.Controls.Add(Me.Label86)
         Me.Groupb157.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb157.Location = New System.Drawing.Point(-1, -8)
@@ -332,36 +332,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P36_01.TabIndex = 75
         Me.Control_advertencia_P36_01.Visible = False
         '
-        'Quavirix_P36_01_Si
+        'Radio_P36_01_Si
         '
-        Me.Quavirix_P36_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P36_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_01_Si.Checked = True
-        Me.Quavirix_P36_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P36_01_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P36_01_Si.Name = "Quavirix_P36_01_Si"
-        Me.Quavirix_P36_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P36_01_Si.TabIndex = 0
-        Me.Quavirix_P36_01_Si.TabStop = True
-        Me.Quavirix_P36_01_Si.Tag = "1"
-        Me.Quavirix_P36_01_Si.Text = "Si"
+        Me.Radio_P36_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P36_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_01_Si.Checked = True
+        Me.Radio_P36_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P36_01_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P36_01_Si.Name = "Radio_P36_01_Si"
+        Me.Radio_P36_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P36_01_Si.TabIndex = 0
+        Me.Radio_P36_01_Si.TabStop = True
+        Me.Radio_P36_01_Si.Tag = "1"
+        Me.Radio_P36_01_Si.Text = "Si"
         '
-        'Quavirix_P36_01_No
+        'Radio_P36_01_No
         '
-        Me.Quavirix_P36_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P36_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P36_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P36_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P36_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P36_01_No.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P36_01_No.Name = "Quavirix_P36_01_No"
-        Me.Quavirix_P36_01_No.sAdvertencia = "Control_advertencia_P36_01"
-        Me.Quavirix_P36_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P36_01_No.TabIndex = 1
-        Me.Quavirix_P36_01_No.Tag = "2"
-        Me.Quavirix_P36_01_No.Text = "No"
+        Me.Radio_P36_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P36_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P36_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P36_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P36_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P36_01_No.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P36_01_No.Name = "Radio_P36_01_No"
+        Me.Radio_P36_01_No.sAdvertencia = "Control_advertencia_P36_01"
+        Me.Radio_P36_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P36_01_No.TabIndex = 1
+        Me.Radio_P36_01_No.Tag = "2"
+        Me.Radio_P36_01_No.Text = "No"
         '
         'Label86
         '
@@ -450,8 +450,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb160.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb160.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb160.Controls.Add(Me.Quavirix_P37_03_Si)
-        Me.Groupb160.Controls.Add(Me.Quavirix_P37_03_No)
+        Me.Groupb160.Controls.Add(Me.Radio_P37_03_Si)
+        Me.Groupb160.Controls.Add(Me.Radio_P37_03_No)
         Me.Groupb160.Controls.Add(Me.Label93)
         Me.Groupb160.Controls.Add(Me.Control_advertencia_P37_03)
         Me.Groupb160.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -462,36 +462,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb160.TabStop = False
         Me.Groupb160.Text = Nothing
         '
-        'Quavirix_P37_03_Si
+        'Radio_P37_03_Si
         '
-        Me.Quavirix_P37_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P37_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_03_Si.Checked = True
-        Me.Quavirix_P37_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P37_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P37_03_Si.Name = "Quavirix_P37_03_Si"
-        Me.Quavirix_P37_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P37_03_Si.TabIndex = 0
-        Me.Quavirix_P37_03_Si.TabStop = True
-        Me.Quavirix_P37_03_Si.Tag = "1"
-        Me.Quavirix_P37_03_Si.Text = "Si"
+        Me.Radio_P37_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P37_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_03_Si.Checked = True
+        Me.Radio_P37_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P37_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P37_03_Si.Name = "Radio_P37_03_Si"
+        Me.Radio_P37_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P37_03_Si.TabIndex = 0
+        Me.Radio_P37_03_Si.TabStop = True
+        Me.Radio_P37_03_Si.Tag = "1"
+        Me.Radio_P37_03_Si.Text = "Si"
         '
-        'Quavirix_P37_03_No
+        'Radio_P37_03_No
         '
-        Me.Quavirix_P37_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P37_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P37_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P37_03_No.Name = "Quavirix_P37_03_No"
-        Me.Quavirix_P37_03_No.sAdvertencia = "Control_advertencia_P37_03"
-        Me.Quavirix_P37_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P37_03_No.TabIndex = 1
-        Me.Quavirix_P37_03_No.Tag = "2"
-        Me.Quavirix_P37_03_No.Text = "No"
+        Me.Radio_P37_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P37_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P37_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P37_03_No.Name = "Radio_P37_03_No"
+        Me.Radio_P37_03_No.sAdvertencia = "Control_advertencia_P37_03"
+        Me.Radio_P37_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P37_03_No.TabIndex = 1
+        Me.Radio_P37_03_No.Tag = "2"
+        Me.Radio_P37_03_No.Text = "No"
         '
         'Label93
         '
@@ -541,8 +541,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb158.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb158.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb158.Controls.Add(Me.Label91)
-        Me.Groupb158.Controls.Add(Me.Quavirix_P37_02_Si)
-        Me.Groupb158.Controls.Add(Me.Quavirix_P37_02_No)
+        Me.Groupb158.Controls.Add(Me.Radio_P37_02_Si)
+        Me.Groupb158.Controls.Add(Me.Radio_P37_02_No)
         Me.Groupb158.Controls.Add(Me.Control_advertencia_P37_02)
         Me.Groupb158.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb158.Location = New System.Drawing.Point(-1, -8)
@@ -563,36 +563,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "temperatura estarán incorporados a los equipos de producción y preparación? (apa" & _
             "rtado 3.2.2.2.2 HS4)"
         '
-        'Quavirix_P37_02_Si
+        'Radio_P37_02_Si
         '
-        Me.Quavirix_P37_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P37_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_02_Si.Checked = True
-        Me.Quavirix_P37_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P37_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P37_02_Si.Name = "Quavirix_P37_02_Si"
-        Me.Quavirix_P37_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P37_02_Si.TabIndex = 0
-        Me.Quavirix_P37_02_Si.TabStop = True
-        Me.Quavirix_P37_02_Si.Tag = "1"
-        Me.Quavirix_P37_02_Si.Text = "Si"
+        Me.Radio_P37_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P37_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_02_Si.Checked = True
+        Me.Radio_P37_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P37_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P37_02_Si.Name = "Radio_P37_02_Si"
+        Me.Radio_P37_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P37_02_Si.TabIndex = 0
+        Me.Radio_P37_02_Si.TabStop = True
+        Me.Radio_P37_02_Si.Tag = "1"
+        Me.Radio_P37_02_Si.Text = "Si"
         '
-        'Quavirix_P37_02_No
+        'Radio_P37_02_No
         '
-        Me.Quavirix_P37_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P37_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P37_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P37_02_No.Name = "Quavirix_P37_02_No"
-        Me.Quavirix_P37_02_No.sAdvertencia = "Control_advertencia_P37_02"
-        Me.Quavirix_P37_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P37_02_No.TabIndex = 1
-        Me.Quavirix_P37_02_No.Tag = "2"
-        Me.Quavirix_P37_02_No.Text = "No"
+        Me.Radio_P37_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P37_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P37_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P37_02_No.Name = "Radio_P37_02_No"
+        Me.Radio_P37_02_No.sAdvertencia = "Control_advertencia_P37_02"
+        Me.Radio_P37_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P37_02_No.TabIndex = 1
+        Me.Radio_P37_02_No.Tag = "2"
+        Me.Radio_P37_02_No.Text = "No"
         '
         'Control_advertencia_P37_02
         '
@@ -630,8 +630,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb159.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb159.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb159.Controls.Add(Me.Quavirix_P37_01_Si)
-        Me.Groupb159.Controls.Add(Me.Quavirix_P37_01_No)
+        Me.Groupb159.Controls.Add(Me.Radio_P37_01_Si)
+        Me.Groupb159.Controls.Add(Me.Radio_P37_01_No)
         Me.Groupb159.Controls.Add(Me.Label92)
         Me.Groupb159.Controls.Add(Me.Control_advertencia_P37_01)
         Me.Groupb159.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -642,36 +642,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb159.TabStop = False
         Me.Groupb159.Text = Nothing
         '
-        'Quavirix_P37_01_Si
+        'Radio_P37_01_Si
         '
-        Me.Quavirix_P37_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P37_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_Si.Checked = True
-        Me.Quavirix_P37_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P37_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P37_01_Si.Name = "Quavirix_P37_01_Si"
-        Me.Quavirix_P37_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P37_01_Si.TabIndex = 0
-        Me.Quavirix_P37_01_Si.TabStop = True
-        Me.Quavirix_P37_01_Si.Tag = "1"
-        Me.Quavirix_P37_01_Si.Text = "Si"
+        Me.Radio_P37_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P37_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_Si.Checked = True
+        Me.Radio_P37_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P37_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P37_01_Si.Name = "Radio_P37_01_Si"
+        Me.Radio_P37_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P37_01_Si.TabIndex = 0
+        Me.Radio_P37_01_Si.TabStop = True
+        Me.Radio_P37_01_Si.Tag = "1"
+        Me.Radio_P37_01_Si.Text = "Si"
         '
-        'Quavirix_P37_01_No
+        'Radio_P37_01_No
         '
-        Me.Quavirix_P37_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P37_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P37_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P37_01_No.Name = "Quavirix_P37_01_No"
-        Me.Quavirix_P37_01_No.sAdvertencia = "Control_advertencia_P37_01"
-        Me.Quavirix_P37_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P37_01_No.TabIndex = 1
-        Me.Quavirix_P37_01_No.Tag = "2"
-        Me.Quavirix_P37_01_No.Text = "No"
+        Me.Radio_P37_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P37_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P37_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P37_01_No.Name = "Radio_P37_01_No"
+        Me.Radio_P37_01_No.sAdvertencia = "Control_advertencia_P37_01"
+        Me.Radio_P37_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P37_01_No.TabIndex = 1
+        Me.Radio_P37_01_No.Tag = "2"
+        Me.Radio_P37_01_No.Text = "No"
         '
         'Label92
         '

@@ -77,8 +77,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb303.BackColor = System.Drawing.Color.White
         Me.Groupb303.BorderColor = System.Drawing.Color.Black
         Me.Groupb303.Controls.Add(Me.Control_advertencia_P60_01)
-        Me.Groupb303.Controls.Add(Me.Quavirix_P60_01_Si)
-        Me.Groupb303.Controls.Add(Me.Quavirix_P60_01_No)
+        Me.Groupb303.Controls.Add(Me.Radio_P60_01_Si)
+        Me.Groupb303.Controls.Add(Me.Radio_P60_01_No)
         Me.Groupb303.Controls.Add(Me.Label217)
         Me.Groupb303.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb303.Location = New System.Drawing.Point(4, 20)
@@ -103,36 +103,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P60_01.TabIndex = 75
         Me.Control_advertencia_P60_01.Visible = False
         '
-        'Quavirix_P60_01_Si
+        'Radio_P60_01_Si
         '
-        Me.Quavirix_P60_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P60_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P60_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P60_01_Si.Checked = True
-        Me.Quavirix_P60_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P60_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P60_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P60_01_Si.Name = "Quavirix_P60_01_Si"
-        Me.Quavirix_P60_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P60_01_Si.TabIndex = 0
-        Me.Quavirix_P60_01_Si.TabStop = True
-        Me.Quavirix_P60_01_Si.Tag = "1"
-        Me.Quavirix_P60_01_Si.Text = "Si"
+        Me.Radio_P60_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P60_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P60_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P60_01_Si.Checked = True
+        Me.Radio_P60_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P60_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P60_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P60_01_Si.Name = "Radio_P60_01_Si"
+        Me.Radio_P60_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P60_01_Si.TabIndex = 0
+        Me.Radio_P60_01_Si.TabStop = True
+        Me.Radio_P60_01_Si.Tag = "1"
+        Me.Radio_P60_01_Si.Text = "Si"
         '
-        'Quavirix_P60_01_No
+        'Radio_P60_01_No
         '
-        Me.Quavirix_P60_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P60_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P60_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P60_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P60_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P60_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P60_01_No.Name = "Quavirix_P60_01_No"
-        Me.Quavirix_P60_01_No.sAdvertencia = "Control_advertencia_P60_01"
-        Me.Quavirix_P60_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P60_01_No.TabIndex = 1
-        Me.Quavirix_P60_01_No.Tag = "2"
-        Me.Quavirix_P60_01_No.Text = "No"
+        Me.Radio_P60_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P60_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P60_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P60_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P60_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P60_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P60_01_No.Name = "Radio_P60_01_No"
+        Me.Radio_P60_01_No.sAdvertencia = "Control_advertencia_P60_01"
+        Me.Radio_P60_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P60_01_No.TabIndex = 1
+        Me.Radio_P60_01_No.Tag = "2"
+        Me.Radio_P60_01_No.Text = "No"
         '
         'Label217
         '
@@ -149,8 +149,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb304.BackColor = System.Drawing.Color.White
         Me.Groupb304.BorderColor = System.Drawing.Color.Black
-        Me.Groupb304.Controls.Add(Me.Quavirix_P60_02_Si)
-        Me.Groupb304.Controls.Add(Me.Quavirix_P60_02_No)
+        Me.Groupb304.Controls.Add(Me.Radio_P60_02_Si)
+        Me.Groupb304.Controls.Add(Me.Radio_P60_02_No)
         Me.Groupb304.Controls.Add(Me.Label218)
         Me.Groupb304.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb304.Location = New System.Drawing.Point(4, 102)
@@ -160,36 +160,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb304.TabStop = False
         Me.Groupb304.Text = Nothing
         '
-        'Quavirix_P60_02_Si
+        'Radio_P60_02_Si
         '
-        Me.Quavirix_P60_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P60_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P60_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P60_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P60_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P60_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P60_02_Si.Name = "Quavirix_P60_02_Si"
-        Me.Quavirix_P60_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P60_02_Si.sPanel = "TPanel_P60_01"
-        Me.Quavirix_P60_02_Si.TabIndex = 0
-        Me.Quavirix_P60_02_Si.Tag = "1"
-        Me.Quavirix_P60_02_Si.Text = "Si"
+        Me.Radio_P60_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P60_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P60_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P60_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P60_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P60_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P60_02_Si.Name = "Radio_P60_02_Si"
+        Me.Radio_P60_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P60_02_Si.sPanel = "TPanel_P60_01"
+        Me.Radio_P60_02_Si.TabIndex = 0
+        Me.Radio_P60_02_Si.Tag = "1"
+        Me.Radio_P60_02_Si.Text = "Si"
         '
-        'Quavirix_P60_02_No
+        'Radio_P60_02_No
         '
-        Me.Quavirix_P60_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P60_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P60_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P60_02_No.Checked = True
-        Me.Quavirix_P60_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P60_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P60_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P60_02_No.Name = "Quavirix_P60_02_No"
-        Me.Quavirix_P60_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P60_02_No.TabIndex = 1
-        Me.Quavirix_P60_02_No.TabStop = True
-        Me.Quavirix_P60_02_No.Tag = "2"
-        Me.Quavirix_P60_02_No.Text = "No"
+        Me.Radio_P60_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P60_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P60_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P60_02_No.Checked = True
+        Me.Radio_P60_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P60_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P60_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P60_02_No.Name = "Radio_P60_02_No"
+        Me.Radio_P60_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P60_02_No.TabIndex = 1
+        Me.Radio_P60_02_No.TabStop = True
+        Me.Radio_P60_02_No.Tag = "2"
+        Me.Radio_P60_02_No.Text = "No"
         '
         'Label218
         '
@@ -226,8 +226,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb305.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb305.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb305.Controls.Add(Me.Label219)
-        Me.Groupb305.Controls.Add(Me.Quavirix_P60_02_Si_01_Si)
-        Me.Groupb305.Controls.Add(Me.Quavirix_P60_02_Si_01_No)
+        Me.Groupb305.Controls.Add(Me.Radio_P60_02_Si_01_Si)
+        Me.Groupb305.Controls.Add(Me.Radio_P60_02_Si_01_No)
         Me.Groupb305.Controls.Add(Me.Control_advertencia_P60_02)
         Me.Groupb305.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb305.Location = New System.Drawing.Point(-1, -8)
@@ -248,36 +248,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "tución y al diámetro de cada tramo afectado, considerándose adecuado el que indi" & _
             "ca la norma UNE EN ISO 12 241:1999? (apartado 5.1.1.3.3.2 HS4)"
         '
-        'Quavirix_P60_02_Si_01_Si
+        'Radio_P60_02_Si_01_Si
         '
-        Me.Quavirix_P60_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P60_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P60_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P60_02_Si_01_Si.Checked = True
-        Me.Quavirix_P60_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P60_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P60_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P60_02_Si_01_Si.Name = "Quavirix_P60_02_Si_01_Si"
-        Me.Quavirix_P60_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P60_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P60_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P60_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P60_02_Si_01_Si.Text = "Si"
+        Me.Radio_P60_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P60_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P60_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P60_02_Si_01_Si.Checked = True
+        Me.Radio_P60_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P60_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P60_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P60_02_Si_01_Si.Name = "Radio_P60_02_Si_01_Si"
+        Me.Radio_P60_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P60_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P60_02_Si_01_Si.TabStop = True
+        Me.Radio_P60_02_Si_01_Si.Tag = "1"
+        Me.Radio_P60_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P60_02_Si_01_No
+        'Radio_P60_02_Si_01_No
         '
-        Me.Quavirix_P60_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P60_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P60_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P60_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P60_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P60_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P60_02_Si_01_No.Name = "Quavirix_P60_02_Si_01_No"
-        Me.Quavirix_P60_02_Si_01_No.sAdvertencia = "Control_advertencia_P60_02"
-        Me.Quavirix_P60_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P60_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P60_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P60_02_Si_01_No.Text = "No"
+        Me.Radio_P60_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P60_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P60_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P60_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P60_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P60_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P60_02_Si_01_No.Name = "Radio_P60_02_Si_01_No"
+        Me.Radio_P60_02_Si_01_No.sAdvertencia = "Control_advertencia_P60_02"
+        Me.Radio_P60_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P60_02_Si_01_No.TabIndex = 1
+        Me.Radio_P60_02_Si_01_No.Tag = "2"
+        Me.Radio_P60_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P60_02
         '
@@ -352,8 +352,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb309.BackColor = System.Drawing.Color.White
         Me.Groupb309.BorderColor = System.Drawing.Color.Black
-        Me.Groupb309.Controls.Add(Me.Quavirix_P61_01_Si)
-        Me.Groupb309.Controls.Add(Me.Quavirix_P61_01_No)
+        Me.Groupb309.Controls.Add(Me.Radio_P61_01_Si)
+        Me.Groupb309.Controls.Add(Me.Radio_P61_01_No)
         Me.Groupb309.Controls.Add(Me.Label222)
         Me.Groupb309.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb309.Location = New System.Drawing.Point(4, 20)
@@ -363,36 +363,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb309.TabStop = False
         Me.Groupb309.Text = Nothing
         '
-        'Quavirix_P61_01_Si
+        'Radio_P61_01_Si
         '
-        Me.Quavirix_P61_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P61_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P61_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P61_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P61_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P61_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P61_01_Si.Name = "Quavirix_P61_01_Si"
-        Me.Quavirix_P61_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P61_01_Si.sPanel = Nothing
-        Me.Quavirix_P61_01_Si.TabIndex = 0
-        Me.Quavirix_P61_01_Si.Tag = "1"
-        Me.Quavirix_P61_01_Si.Text = "Si"
+        Me.Radio_P61_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P61_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P61_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P61_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P61_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P61_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P61_01_Si.Name = "Radio_P61_01_Si"
+        Me.Radio_P61_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P61_01_Si.sPanel = Nothing
+        Me.Radio_P61_01_Si.TabIndex = 0
+        Me.Radio_P61_01_Si.Tag = "1"
+        Me.Radio_P61_01_Si.Text = "Si"
         '
-        'Quavirix_P61_01_No
+        'Radio_P61_01_No
         '
-        Me.Quavirix_P61_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P61_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P61_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P61_01_No.Checked = True
-        Me.Quavirix_P61_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P61_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P61_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P61_01_No.Name = "Quavirix_P61_01_No"
-        Me.Quavirix_P61_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P61_01_No.TabIndex = 1
-        Me.Quavirix_P61_01_No.TabStop = True
-        Me.Quavirix_P61_01_No.Tag = "2"
-        Me.Quavirix_P61_01_No.Text = "No"
+        Me.Radio_P61_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P61_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P61_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P61_01_No.Checked = True
+        Me.Radio_P61_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P61_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P61_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P61_01_No.Name = "Radio_P61_01_No"
+        Me.Radio_P61_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P61_01_No.TabIndex = 1
+        Me.Radio_P61_01_No.TabStop = True
+        Me.Radio_P61_01_No.Tag = "2"
+        Me.Radio_P61_01_No.Text = "No"
         '
         'Label222
         '
@@ -485,8 +485,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb311.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb311.Controls.Add(Me.Control_advertencia_P62_01)
         Me.Groupb311.Controls.Add(Me.Label221)
-        Me.Groupb311.Controls.Add(Me.Quavirix_P62_01_Si)
-        Me.Groupb311.Controls.Add(Me.Quavirix_P62_01_No)
+        Me.Groupb311.Controls.Add(Me.Radio_P62_01_Si)
+        Me.Groupb311.Controls.Add(Me.Radio_P62_01_No)
         Me.Groupb311.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb311.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb311.Name = "Groupb311"
@@ -518,36 +518,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label221.Text = "¿Lo hará dentro de una funda, también de sección circular, de mayor diámetro y sufi" & _
             "cientemente resistente? (apartado 5.1.1.3.4.1 HS4)"
         '
-        'Quavirix_P62_01_Si
+        'Radio_P62_01_Si
         '
-        Me.Quavirix_P62_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_Si.Checked = True
-        Me.Quavirix_P62_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_Si.Location = New System.Drawing.Point(16, 31)
-        Me.Quavirix_P62_01_Si.Name = "Quavirix_P62_01_Si"
-        Me.Quavirix_P62_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_Si.TabIndex = 0
-        Me.Quavirix_P62_01_Si.TabStop = True
-        Me.Quavirix_P62_01_Si.Tag = "1"
-        Me.Quavirix_P62_01_Si.Text = "Si"
+        Me.Radio_P62_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_Si.Checked = True
+        Me.Radio_P62_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_Si.Location = New System.Drawing.Point(16, 31)
+        Me.Radio_P62_01_Si.Name = "Radio_P62_01_Si"
+        Me.Radio_P62_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_Si.TabIndex = 0
+        Me.Radio_P62_01_Si.TabStop = True
+        Me.Radio_P62_01_Si.Tag = "1"
+        Me.Radio_P62_01_Si.Text = "Si"
         '
-        'Quavirix_P62_01_No
+        'Radio_P62_01_No
         '
-        Me.Quavirix_P62_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_01_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P62_01_No.Name = "Quavirix_P62_01_No"
-        Me.Quavirix_P62_01_No.sAdvertencia = "Control_advertencia_P62_01"
-        Me.Quavirix_P62_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_01_No.TabIndex = 1
-        Me.Quavirix_P62_01_No.Tag = "2"
-        Me.Quavirix_P62_01_No.Text = "No"
+        Me.Radio_P62_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_01_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P62_01_No.Name = "Radio_P62_01_No"
+        Me.Radio_P62_01_No.sAdvertencia = "Control_advertencia_P62_01"
+        Me.Radio_P62_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_01_No.TabIndex = 1
+        Me.Radio_P62_01_No.Tag = "2"
+        Me.Radio_P62_01_No.Text = "No"
         '
         'TPanel_P62_03
         '
@@ -573,8 +573,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb314.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb314.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb314.Controls.Add(Me.Label226)
-        Me.Groupb314.Controls.Add(Me.Quavirix_P62_03_Si)
-        Me.Groupb314.Controls.Add(Me.Quavirix_P62_03_No)
+        Me.Groupb314.Controls.Add(Me.Radio_P62_03_Si)
+        Me.Groupb314.Controls.Add(Me.Radio_P62_03_No)
         Me.Groupb314.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb314.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb314.Name = "Groupb314"
@@ -593,36 +593,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label226.Text = "¿Existen instalaciones vistas en los que se produzca un cambio de sentido? (apartad" & _
             "o 5.1.1.3.4.1 HS4)"
         '
-        'Quavirix_P62_03_Si
+        'Radio_P62_03_Si
         '
-        Me.Quavirix_P62_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P62_03_Si.Name = "Quavirix_P62_03_Si"
-        Me.Quavirix_P62_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_03_Si.sPanel = "TPanel_P62_03_01"
-        Me.Quavirix_P62_03_Si.TabIndex = 0
-        Me.Quavirix_P62_03_Si.Tag = "1"
-        Me.Quavirix_P62_03_Si.Text = "Si"
+        Me.Radio_P62_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P62_03_Si.Name = "Radio_P62_03_Si"
+        Me.Radio_P62_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_03_Si.sPanel = "TPanel_P62_03_01"
+        Me.Radio_P62_03_Si.TabIndex = 0
+        Me.Radio_P62_03_Si.Tag = "1"
+        Me.Radio_P62_03_Si.Text = "Si"
         '
-        'Quavirix_P62_03_No
+        'Radio_P62_03_No
         '
-        Me.Quavirix_P62_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_03_No.Checked = True
-        Me.Quavirix_P62_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P62_03_No.Name = "Quavirix_P62_03_No"
-        Me.Quavirix_P62_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_03_No.TabIndex = 1
-        Me.Quavirix_P62_03_No.TabStop = True
-        Me.Quavirix_P62_03_No.Tag = "2"
-        Me.Quavirix_P62_03_No.Text = "No"
+        Me.Radio_P62_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_03_No.Checked = True
+        Me.Radio_P62_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P62_03_No.Name = "Radio_P62_03_No"
+        Me.Radio_P62_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_03_No.TabIndex = 1
+        Me.Radio_P62_03_No.TabStop = True
+        Me.Radio_P62_03_No.Tag = "2"
+        Me.Radio_P62_03_No.Text = "No"
         '
         'TPanel_P62_02
         '
@@ -648,8 +648,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb315.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb315.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb315.Controls.Add(Me.Label227)
-        Me.Groupb315.Controls.Add(Me.Quavirix_P62_02_Si)
-        Me.Groupb315.Controls.Add(Me.Quavirix_P62_02_No)
+        Me.Groupb315.Controls.Add(Me.Radio_P62_02_Si)
+        Me.Groupb315.Controls.Add(Me.Radio_P62_02_No)
         Me.Groupb315.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb315.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb315.Name = "Groupb315"
@@ -668,36 +668,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label227.Text = "¿Existen instalaciones vistas con paso que se produzca en sentido vertical? (apart" & _
             "ado 5.1.1.3.4.1 HS4)"
         '
-        'Quavirix_P62_02_Si
+        'Radio_P62_02_Si
         '
-        Me.Quavirix_P62_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P62_02_Si.Name = "Quavirix_P62_02_Si"
-        Me.Quavirix_P62_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_02_Si.sPanel = "TPanel_P62_02_01"
-        Me.Quavirix_P62_02_Si.TabIndex = 0
-        Me.Quavirix_P62_02_Si.Tag = "1"
-        Me.Quavirix_P62_02_Si.Text = "Si"
+        Me.Radio_P62_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P62_02_Si.Name = "Radio_P62_02_Si"
+        Me.Radio_P62_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_02_Si.sPanel = "TPanel_P62_02_01"
+        Me.Radio_P62_02_Si.TabIndex = 0
+        Me.Radio_P62_02_Si.Tag = "1"
+        Me.Radio_P62_02_Si.Text = "Si"
         '
-        'Quavirix_P62_02_No
+        'Radio_P62_02_No
         '
-        Me.Quavirix_P62_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_02_No.Checked = True
-        Me.Quavirix_P62_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P62_02_No.Name = "Quavirix_P62_02_No"
-        Me.Quavirix_P62_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_02_No.TabIndex = 1
-        Me.Quavirix_P62_02_No.TabStop = True
-        Me.Quavirix_P62_02_No.Tag = "2"
-        Me.Quavirix_P62_02_No.Text = "No"
+        Me.Radio_P62_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_02_No.Checked = True
+        Me.Radio_P62_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P62_02_No.Name = "Radio_P62_02_No"
+        Me.Radio_P62_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_02_No.TabIndex = 1
+        Me.Radio_P62_02_No.TabStop = True
+        Me.Radio_P62_02_No.Tag = "2"
+        Me.Radio_P62_02_No.Text = "No"
         '
         'TPanel_P62_03_01
         '
@@ -725,8 +725,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb316.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb316.Controls.Add(Me.Control_advertencia_P62_03)
         Me.Groupb316.Controls.Add(Me.Label228)
-        Me.Groupb316.Controls.Add(Me.Quavirix_P62_03_Si_01_Si)
-        Me.Groupb316.Controls.Add(Me.Quavirix_P62_03_Si_01_No)
+        Me.Groupb316.Controls.Add(Me.Radio_P62_03_Si_01_Si)
+        Me.Groupb316.Controls.Add(Me.Radio_P62_03_Si_01_No)
         Me.Groupb316.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     End Sub
 

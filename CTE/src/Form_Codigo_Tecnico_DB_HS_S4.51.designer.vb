@@ -36,36 +36,36 @@ Inherits formulario_resx.form_resx
         Me.Label228.Text = "¿El cambio de sentido sobresaldrá como mínimo una longitud igual al diámetro de l" & _
             "a tubería más1centímetro? (apartado 5.1.1.3.4.1 HS4)"
         '
-        'Quavirix_P62_03_Si_01_Si
+        'Radio_P62_03_Si_01_Si
         '
-        Me.Quavirix_P62_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_03_Si_01_Si.Checked = True
-        Me.Quavirix_P62_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P62_03_Si_01_Si.Name = "Quavirix_P62_03_Si_01_Si"
-        Me.Quavirix_P62_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P62_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P62_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P62_03_Si_01_Si.Text = "Si"
+        Me.Radio_P62_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_03_Si_01_Si.Checked = True
+        Me.Radio_P62_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P62_03_Si_01_Si.Name = "Radio_P62_03_Si_01_Si"
+        Me.Radio_P62_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P62_03_Si_01_Si.TabStop = True
+        Me.Radio_P62_03_Si_01_Si.Tag = "1"
+        Me.Radio_P62_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P62_03_Si_01_No
+        'Radio_P62_03_Si_01_No
         '
-        Me.Quavirix_P62_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P62_03_Si_01_No.Name = "Quavirix_P62_03_Si_01_No"
-        Me.Quavirix_P62_03_Si_01_No.sAdvertencia = "Control_advertencia_P62_03"
-        Me.Quavirix_P62_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P62_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P62_03_Si_01_No.Text = "No"
+        Me.Radio_P62_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P62_03_Si_01_No.Name = "Radio_P62_03_Si_01_No"
+        Me.Radio_P62_03_Si_01_No.sAdvertencia = "Control_advertencia_P62_03"
+        Me.Radio_P62_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_03_Si_01_No.TabIndex = 1
+        Me.Radio_P62_03_Si_01_No.Tag = "2"
+        Me.Radio_P62_03_Si_01_No.Text = "No"
         '
         'TPanel_P62_02_01
         '
@@ -92,8 +92,8 @@ Inherits formulario_resx.form_resx
         Me.Groupb317.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb317.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb317.Controls.Add(Me.Label229)
-        Me.Groupb317.Controls.Add(Me.Quavirix_P62_02_Si_01_Si)
-        Me.Groupb317.Controls.Add(Me.Quavirix_P62_02_Si_01_No)
+        Me.Groupb317.Controls.Add(Me.Radio_P62_02_Si_01_Si)
+        Me.Groupb317.Controls.Add(Me.Radio_P62_02_Si_01_No)
         Me.Groupb317.Controls.Add(Me.Control_advertencia_P62_02)
         Me.Groupb317.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb317.Location = New System.Drawing.Point(-1, -8)
@@ -114,36 +114,36 @@ Inherits formulario_resx.form_resx
             "ucirse golpes ocasionales, con el fin de proteger al tubo? (apartado 5.1.1.3.4.1" & _
             " HS4)"
         '
-        'Quavirix_P62_02_Si_01_Si
+        'Radio_P62_02_Si_01_Si
         '
-        Me.Quavirix_P62_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_02_Si_01_Si.Checked = True
-        Me.Quavirix_P62_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P62_02_Si_01_Si.Name = "Quavirix_P62_02_Si_01_Si"
-        Me.Quavirix_P62_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P62_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P62_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P62_02_Si_01_Si.Text = "Si"
+        Me.Radio_P62_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_02_Si_01_Si.Checked = True
+        Me.Radio_P62_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P62_02_Si_01_Si.Name = "Radio_P62_02_Si_01_Si"
+        Me.Radio_P62_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P62_02_Si_01_Si.TabStop = True
+        Me.Radio_P62_02_Si_01_Si.Tag = "1"
+        Me.Radio_P62_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P62_02_Si_01_No
+        'Radio_P62_02_Si_01_No
         '
-        Me.Quavirix_P62_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P62_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P62_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P62_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P62_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P62_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P62_02_Si_01_No.Name = "Quavirix_P62_02_Si_01_No"
-        Me.Quavirix_P62_02_Si_01_No.sAdvertencia = "Control_advertencia_P62_02"
-        Me.Quavirix_P62_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P62_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P62_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P62_02_Si_01_No.Text = "No"
+        Me.Radio_P62_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P62_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P62_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P62_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P62_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P62_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P62_02_Si_01_No.Name = "Radio_P62_02_Si_01_No"
+        Me.Radio_P62_02_Si_01_No.sAdvertencia = "Control_advertencia_P62_02"
+        Me.Radio_P62_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P62_02_Si_01_No.TabIndex = 1
+        Me.Radio_P62_02_Si_01_No.Tag = "2"
+        Me.Radio_P62_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P62_02
         '
@@ -219,8 +219,8 @@ Inherits formulario_resx.form_resx
         Me.Groupb318.BackColor = System.Drawing.Color.White
         Me.Groupb318.BorderColor = System.Drawing.Color.Black
         Me.Groupb318.Controls.Add(Me.Control_advertencia_P63_01)
-        Me.Groupb318.Controls.Add(Me.Quavirix_P63_02_Si)
-        Me.Groupb318.Controls.Add(Me.Quavirix_P63_02_No)
+        Me.Groupb318.Controls.Add(Me.Radio_P63_02_Si)
+        Me.Groupb318.Controls.Add(Me.Radio_P63_02_No)
         Me.Groupb318.Controls.Add(Me.Label223)
         Me.Groupb318.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb318.Location = New System.Drawing.Point(4, 20)
@@ -244,36 +244,36 @@ Inherits formulario_resx.form_resx
         Me.Control_advertencia_P63_01.TabIndex = 75
         Me.Control_advertencia_P63_01.Visible = False
         '
-        'Quavirix_P63_02_Si
+        'Radio_P63_02_Si
         '
-        Me.Quavirix_P63_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_02_Si.Checked = True
-        Me.Quavirix_P63_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P63_02_Si.Name = "Quavirix_P63_02_Si"
-        Me.Quavirix_P63_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_02_Si.TabIndex = 0
-        Me.Quavirix_P63_02_Si.TabStop = True
-        Me.Quavirix_P63_02_Si.Tag = "1"
-        Me.Quavirix_P63_02_Si.Text = "Si"
+        Me.Radio_P63_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_02_Si.Checked = True
+        Me.Radio_P63_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P63_02_Si.Name = "Radio_P63_02_Si"
+        Me.Radio_P63_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_02_Si.TabIndex = 0
+        Me.Radio_P63_02_Si.TabStop = True
+        Me.Radio_P63_02_Si.Tag = "1"
+        Me.Radio_P63_02_Si.Text = "Si"
         '
-        'Quavirix_P63_02_No
+        'Radio_P63_02_No
         '
-        Me.Quavirix_P63_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P63_02_No.Name = "Quavirix_P63_02_No"
-        Me.Quavirix_P63_02_No.sAdvertencia = "Control_advertencia_P63_01"
-        Me.Quavirix_P63_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_02_No.TabIndex = 1
-        Me.Quavirix_P63_02_No.Tag = "2"
-        Me.Quavirix_P63_02_No.Text = "No"
+        Me.Radio_P63_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P63_02_No.Name = "Radio_P63_02_No"
+        Me.Radio_P63_02_No.sAdvertencia = "Control_advertencia_P63_01"
+        Me.Radio_P63_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_02_No.TabIndex = 1
+        Me.Radio_P63_02_No.Tag = "2"
+        Me.Radio_P63_02_No.Text = "No"
         '
         'Label223
         '
@@ -290,8 +290,8 @@ Inherits formulario_resx.form_resx
         Me.Groupb321.BackColor = System.Drawing.Color.White
         Me.Groupb321.BorderColor = System.Drawing.Color.Black
         Me.Groupb321.Controls.Add(Me.Control_advertencia_P63_02)
-        Me.Groupb321.Controls.Add(Me.Quavirix_P63_03_Si)
-        Me.Groupb321.Controls.Add(Me.Quavirix_P63_03_No)
+        Me.Groupb321.Controls.Add(Me.Radio_P63_03_Si)
+        Me.Groupb321.Controls.Add(Me.Radio_P63_03_No)
         Me.Groupb321.Controls.Add(Me.Label233)
         Me.Groupb321.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb321.Location = New System.Drawing.Point(4, 88)
@@ -316,36 +316,36 @@ Inherits formulario_resx.form_resx
         Me.Control_advertencia_P63_02.TabIndex = 75
         Me.Control_advertencia_P63_02.Visible = False
         '
-        'Quavirix_P63_03_Si
+        'Radio_P63_03_Si
         '
-        Me.Quavirix_P63_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_03_Si.Checked = True
-        Me.Quavirix_P63_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_03_Si.Location = New System.Drawing.Point(16, 45)
-        Me.Quavirix_P63_03_Si.Name = "Quavirix_P63_03_Si"
-        Me.Quavirix_P63_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_03_Si.TabIndex = 0
-        Me.Quavirix_P63_03_Si.TabStop = True
-        Me.Quavirix_P63_03_Si.Tag = "1"
-        Me.Quavirix_P63_03_Si.Text = "Si"
+        Me.Radio_P63_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_03_Si.Checked = True
+        Me.Radio_P63_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_03_Si.Location = New System.Drawing.Point(16, 45)
+        Me.Radio_P63_03_Si.Name = "Radio_P63_03_Si"
+        Me.Radio_P63_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_03_Si.TabIndex = 0
+        Me.Radio_P63_03_Si.TabStop = True
+        Me.Radio_P63_03_Si.Tag = "1"
+        Me.Radio_P63_03_Si.Text = "Si"
         '
-        'Quavirix_P63_03_No
+        'Radio_P63_03_No
         '
-        Me.Quavirix_P63_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_03_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P63_03_No.Name = "Quavirix_P63_03_No"
-        Me.Quavirix_P63_03_No.sAdvertencia = "Control_advertencia_P63_02"
-        Me.Quavirix_P63_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_03_No.TabIndex = 1
-        Me.Quavirix_P63_03_No.Tag = "2"
-        Me.Quavirix_P63_03_No.Text = "No"
+        Me.Radio_P63_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_03_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P63_03_No.Name = "Radio_P63_03_No"
+        Me.Radio_P63_03_No.sAdvertencia = "Control_advertencia_P63_02"
+        Me.Radio_P63_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_03_No.TabIndex = 1
+        Me.Radio_P63_03_No.Tag = "2"
+        Me.Radio_P63_03_No.Text = "No"
         '
         'Label233
         '
@@ -363,8 +363,8 @@ Inherits formulario_resx.form_resx
         Me.Groupb322.BackColor = System.Drawing.Color.White
         Me.Groupb322.BorderColor = System.Drawing.Color.Black
         Me.Groupb322.Controls.Add(Me.Control_advertencia_P63_03)
-        Me.Groupb322.Controls.Add(Me.Quavirix_P63_04_Si)
-        Me.Groupb322.Controls.Add(Me.Quavirix_P63_04_No)
+        Me.Groupb322.Controls.Add(Me.Radio_P63_04_Si)
+        Me.Groupb322.Controls.Add(Me.Radio_P63_04_No)
         Me.Groupb322.Controls.Add(Me.Label234)
         Me.Groupb322.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb322.Location = New System.Drawing.Point(4, 170)
@@ -388,36 +388,36 @@ Inherits formulario_resx.form_resx
         Me.Control_advertencia_P63_03.TabIndex = 75
         Me.Control_advertencia_P63_03.Visible = False
         '
-        'Quavirix_P63_04_Si
+        'Radio_P63_04_Si
         '
-        Me.Quavirix_P63_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_04_Si.Checked = True
-        Me.Quavirix_P63_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_04_Si.Location = New System.Drawing.Point(16, 31)
-        Me.Quavirix_P63_04_Si.Name = "Quavirix_P63_04_Si"
-        Me.Quavirix_P63_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_04_Si.TabIndex = 0
-        Me.Quavirix_P63_04_Si.TabStop = True
-        Me.Quavirix_P63_04_Si.Tag = "1"
-        Me.Quavirix_P63_04_Si.Text = "Si"
+        Me.Radio_P63_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_04_Si.Checked = True
+        Me.Radio_P63_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_04_Si.Location = New System.Drawing.Point(16, 31)
+        Me.Radio_P63_04_Si.Name = "Radio_P63_04_Si"
+        Me.Radio_P63_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_04_Si.TabIndex = 0
+        Me.Radio_P63_04_Si.TabStop = True
+        Me.Radio_P63_04_Si.Tag = "1"
+        Me.Radio_P63_04_Si.Text = "Si"
         '
-        'Quavirix_P63_04_No
+        'Radio_P63_04_No
         '
-        Me.Quavirix_P63_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_04_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P63_04_No.Name = "Quavirix_P63_04_No"
-        Me.Quavirix_P63_04_No.sAdvertencia = "Control_advertencia_P63_03"
-        Me.Quavirix_P63_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_04_No.TabIndex = 1
-        Me.Quavirix_P63_04_No.Tag = "2"
-        Me.Quavirix_P63_04_No.Text = "No"
+        Me.Radio_P63_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_04_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P63_04_No.Name = "Radio_P63_04_No"
+        Me.Radio_P63_04_No.sAdvertencia = "Control_advertencia_P63_03"
+        Me.Radio_P63_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_04_No.TabIndex = 1
+        Me.Radio_P63_04_No.Tag = "2"
+        Me.Radio_P63_04_No.Text = "No"
         '
         'Label234
         '
@@ -433,8 +433,8 @@ Inherits formulario_resx.form_resx
         '
         Me.Groupb319.BackColor = System.Drawing.Color.White
         Me.Groupb319.BorderColor = System.Drawing.Color.Black
-        Me.Groupb319.Controls.Add(Me.Quavirix_P63_01_Si)
-        Me.Groupb319.Controls.Add(Me.Quavirix_P63_01_No)
+        Me.Groupb319.Controls.Add(Me.Radio_P63_01_Si)
+        Me.Groupb319.Controls.Add(Me.Radio_P63_01_No)
         Me.Groupb319.Controls.Add(Me.Label225)
         Me.Groupb319.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb319.Location = New System.Drawing.Point(4, 238)
@@ -444,36 +444,36 @@ Inherits formulario_resx.form_resx
         Me.Groupb319.TabStop = False
         Me.Groupb319.Text = Nothing
         '
-        'Quavirix_P63_01_Si
+        'Radio_P63_01_Si
         '
-        Me.Quavirix_P63_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P63_01_Si.Name = "Quavirix_P63_01_Si"
-        Me.Quavirix_P63_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_01_Si.sPanel = "TPanel_P63_01"
-        Me.Quavirix_P63_01_Si.TabIndex = 0
-        Me.Quavirix_P63_01_Si.Tag = "1"
-        Me.Quavirix_P63_01_Si.Text = "Si"
+        Me.Radio_P63_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P63_01_Si.Name = "Radio_P63_01_Si"
+        Me.Radio_P63_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_01_Si.sPanel = "TPanel_P63_01"
+        Me.Radio_P63_01_Si.TabIndex = 0
+        Me.Radio_P63_01_Si.Tag = "1"
+        Me.Radio_P63_01_Si.Text = "Si"
         '
-        'Quavirix_P63_01_No
+        'Radio_P63_01_No
         '
-        Me.Quavirix_P63_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_01_No.Checked = True
-        Me.Quavirix_P63_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P63_01_No.Name = "Quavirix_P63_01_No"
-        Me.Quavirix_P63_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_01_No.TabIndex = 1
-        Me.Quavirix_P63_01_No.TabStop = True
-        Me.Quavirix_P63_01_No.Tag = "2"
-        Me.Quavirix_P63_01_No.Text = "No"
+        Me.Radio_P63_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_01_No.Checked = True
+        Me.Radio_P63_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P63_01_No.Name = "Radio_P63_01_No"
+        Me.Radio_P63_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_01_No.TabIndex = 1
+        Me.Radio_P63_01_No.TabStop = True
+        Me.Radio_P63_01_No.Tag = "2"
+        Me.Radio_P63_01_No.Text = "No"
         '
         'Label225
         '
@@ -510,8 +510,8 @@ Inherits formulario_resx.form_resx
         Me.Groupb320.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb320.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb320.Controls.Add(Me.Label231)
-        Me.Groupb320.Controls.Add(Me.Quavirix_P63_01_Si_01_Si)
-        Me.Groupb320.Controls.Add(Me.Quavirix_P63_01_Si_01_No)
+        Me.Groupb320.Controls.Add(Me.Radio_P63_01_Si_01_Si)
+        Me.Groupb320.Controls.Add(Me.Radio_P63_01_Si_01_No)
         Me.Groupb320.Controls.Add(Me.Control_advertencia_P63_04)
         Me.Groupb320.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb320.Location = New System.Drawing.Point(-1, -8)
@@ -532,36 +532,36 @@ Inherits formulario_resx.form_resx
             "mientos estructurales no le transmitan esfuerzos de tipo mecánico? (apartado 5.1" & _
             ".1.3.4.2 HS4)"
         '
-        'Quavirix_P63_01_Si_01_Si
+        'Radio_P63_01_Si_01_Si
         '
-        Me.Quavirix_P63_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_01_Si_01_Si.Checked = True
-        Me.Quavirix_P63_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P63_01_Si_01_Si.Name = "Quavirix_P63_01_Si_01_Si"
-        Me.Quavirix_P63_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P63_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P63_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P63_01_Si_01_Si.Text = "Si"
+        Me.Radio_P63_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_01_Si_01_Si.Checked = True
+        Me.Radio_P63_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P63_01_Si_01_Si.Name = "Radio_P63_01_Si_01_Si"
+        Me.Radio_P63_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P63_01_Si_01_Si.TabStop = True
+        Me.Radio_P63_01_Si_01_Si.Tag = "1"
+        Me.Radio_P63_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P63_01_Si_01_No
+        'Radio_P63_01_Si_01_No
         '
-        Me.Quavirix_P63_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P63_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P63_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P63_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P63_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P63_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P63_01_Si_01_No.Name = "Quavirix_P63_01_Si_01_No"
-        Me.Quavirix_P63_01_Si_01_No.sAdvertencia = "Control_advertencia_P63_04"
-        Me.Quavirix_P63_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P63_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P63_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P63_01_Si_01_No.Text = "No"
+        Me.Radio_P63_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P63_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P63_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P63_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P63_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P63_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P63_01_Si_01_No.Name = "Radio_P63_01_Si_01_No"
+        Me.Radio_P63_01_Si_01_No.sAdvertencia = "Control_advertencia_P63_04"
+        Me.Radio_P63_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P63_01_Si_01_No.TabIndex = 1
+        Me.Radio_P63_01_Si_01_No.Tag = "2"
+        Me.Radio_P63_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P63_04
         '
@@ -671,8 +671,8 @@ Inherits formulario_resx.form_resx
         Me.Groupb327.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb327.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb327.Controls.Add(Me.Label243)
-        Me.Groupb327.Controls.Add(Me.Quavirix_P64_02_Si_01_Si)
-        Me.Groupb327.Controls.Add(Me.Quavirix_P64_02_Si_01_No)
+        Me.Groupb327.Controls.Add(Me.Radio_P64_02_Si_01_Si)
+        Me.Groupb327.Controls.Add(Me.Radio_P64_02_Si_01_No)
         Me.Groupb327.Controls.Add(Me.Control_advertencia_P64_02)
         Me.Groupb327.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb327.Location = New System.Drawing.Point(-1, -8)
@@ -693,29 +693,29 @@ Inherits formulario_resx.form_resx
             " vayan a estar rígidamente unidos a la estructura del edificio? (apartado 5.1.1." & _
             "3.5.2 HS4)"
         '
-        'Quavirix_P64_02_Si_01_Si
+        'Radio_P64_02_Si_01_Si
         '
-        Me.Quavirix_P64_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P64_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P64_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P64_02_Si_01_Si.Checked = True
-        Me.Quavirix_P64_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P64_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P64_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P64_02_Si_01_Si.Name = "Quavirix_P64_02_Si_01_Si"
-        Me.Quavirix_P64_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P64_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P64_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P64_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P64_02_Si_01_Si.Text = "Si"
+        Me.Radio_P64_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P64_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P64_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P64_02_Si_01_Si.Checked = True
+        Me.Radio_P64_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P64_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P64_02_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P64_02_Si_01_Si.Name = "Radio_P64_02_Si_01_Si"
+        Me.Radio_P64_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P64_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P64_02_Si_01_Si.TabStop = True
+        Me.Radio_P64_02_Si_01_Si.Tag = "1"
+        Me.Radio_P64_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P64_02_Si_01_No
+        'Radio_P64_02_Si_01_No
         '
-        Me.Quavirix_P64_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P64_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P64_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P64_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P64_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P64_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P64_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P64_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P64_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P64_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     End Sub
 
 End Class

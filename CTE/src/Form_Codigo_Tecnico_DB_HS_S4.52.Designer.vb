@@ -7,15 +7,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart34()
         '
-        'Quavirix_P64_02_Si_01_No
+        'Radio_P64_02_Si_01_No
         '
-        Me.Quavirix_P64_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P64_02_Si_01_No.Name = "Quavirix_P64_02_Si_01_No"
-        Me.Quavirix_P64_02_Si_01_No.sAdvertencia = "Control_advertencia_P64_02"
-        Me.Quavirix_P64_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P64_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P64_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P64_02_Si_01_No.Text = "No"
+        Me.Radio_P64_02_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P64_02_Si_01_No.Name = "Radio_P64_02_Si_01_No"
+        Me.Radio_P64_02_Si_01_No.sAdvertencia = "Control_advertencia_P64_02"
+        Me.Radio_P64_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P64_02_Si_01_No.TabIndex = 1
+        Me.Radio_P64_02_Si_01_No.Tag = "2"
+        Me.Radio_P64_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P64_02
         '
@@ -38,8 +38,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb326.Controls.Add(Me.Label239)
         Me.Groupb326.Controls.Add(Me.Label240)
         Me.Groupb326.Controls.Add(Me.Label241)
-        Me.Groupb326.Controls.Add(Me.Quavirix_P64_01_Si)
-        Me.Groupb326.Controls.Add(Me.Quavirix_P64_01_No)
+        Me.Groupb326.Controls.Add(Me.Radio_P64_01_Si)
+        Me.Groupb326.Controls.Add(Me.Radio_P64_01_No)
         Me.Groupb326.Controls.Add(Me.Control_advertencia_P64_01)
         Me.Groupb326.Controls.Add(Me.Label242)
         Me.Groupb326.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -89,36 +89,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label241.TabIndex = 84
         Me.Label241.Text = "a)"
         '
-        'Quavirix_P64_01_Si
+        'Radio_P64_01_Si
         '
-        Me.Quavirix_P64_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P64_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P64_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P64_01_Si.Checked = True
-        Me.Quavirix_P64_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P64_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P64_01_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P64_01_Si.Name = "Quavirix_P64_01_Si"
-        Me.Quavirix_P64_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P64_01_Si.TabIndex = 0
-        Me.Quavirix_P64_01_Si.TabStop = True
-        Me.Quavirix_P64_01_Si.Tag = "1"
-        Me.Quavirix_P64_01_Si.Text = "Si"
+        Me.Radio_P64_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P64_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P64_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P64_01_Si.Checked = True
+        Me.Radio_P64_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P64_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P64_01_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P64_01_Si.Name = "Radio_P64_01_Si"
+        Me.Radio_P64_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P64_01_Si.TabIndex = 0
+        Me.Radio_P64_01_Si.TabStop = True
+        Me.Radio_P64_01_Si.Tag = "1"
+        Me.Radio_P64_01_Si.Text = "Si"
         '
-        'Quavirix_P64_01_No
+        'Radio_P64_01_No
         '
-        Me.Quavirix_P64_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P64_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P64_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P64_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P64_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P64_01_No.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P64_01_No.Name = "Quavirix_P64_01_No"
-        Me.Quavirix_P64_01_No.sAdvertencia = "Control_advertencia_P64_01"
-        Me.Quavirix_P64_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P64_01_No.TabIndex = 1
-        Me.Quavirix_P64_01_No.Tag = "2"
-        Me.Quavirix_P64_01_No.Text = "No"
+        Me.Radio_P64_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P64_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P64_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P64_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P64_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P64_01_No.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P64_01_No.Name = "Radio_P64_01_No"
+        Me.Radio_P64_01_No.sAdvertencia = "Control_advertencia_P64_01"
+        Me.Radio_P64_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P64_01_No.TabIndex = 1
+        Me.Radio_P64_01_No.Tag = "2"
+        Me.Radio_P64_01_No.Text = "No"
         '
         'Control_advertencia_P64_01
         '
@@ -147,8 +147,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb325.BackColor = System.Drawing.Color.White
         Me.Groupb325.BorderColor = System.Drawing.Color.Black
-        Me.Groupb325.Controls.Add(Me.Quavirix_P64_02_Si)
-        Me.Groupb325.Controls.Add(Me.Quavirix_P64_02_No)
+        Me.Groupb325.Controls.Add(Me.Radio_P64_02_Si)
+        Me.Groupb325.Controls.Add(Me.Radio_P64_02_No)
         Me.Groupb325.Controls.Add(Me.Label237)
         Me.Groupb325.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb325.Location = New System.Drawing.Point(4, 168)
@@ -158,36 +158,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb325.TabStop = False
         Me.Groupb325.Text = Nothing
         '
-        'Quavirix_P64_02_Si
+        'Radio_P64_02_Si
         '
-        Me.Quavirix_P64_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P64_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P64_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P64_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P64_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P64_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P64_02_Si.Name = "Quavirix_P64_02_Si"
-        Me.Quavirix_P64_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P64_02_Si.sPanel = "TPanel_P64_01"
-        Me.Quavirix_P64_02_Si.TabIndex = 0
-        Me.Quavirix_P64_02_Si.Tag = "1"
-        Me.Quavirix_P64_02_Si.Text = "Si"
+        Me.Radio_P64_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P64_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P64_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P64_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P64_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P64_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P64_02_Si.Name = "Radio_P64_02_Si"
+        Me.Radio_P64_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P64_02_Si.sPanel = "TPanel_P64_01"
+        Me.Radio_P64_02_Si.TabIndex = 0
+        Me.Radio_P64_02_Si.Tag = "1"
+        Me.Radio_P64_02_Si.Text = "Si"
         '
-        'Quavirix_P64_02_No
+        'Radio_P64_02_No
         '
-        Me.Quavirix_P64_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P64_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P64_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P64_02_No.Checked = True
-        Me.Quavirix_P64_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P64_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P64_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P64_02_No.Name = "Quavirix_P64_02_No"
-        Me.Quavirix_P64_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P64_02_No.TabIndex = 1
-        Me.Quavirix_P64_02_No.TabStop = True
-        Me.Quavirix_P64_02_No.Tag = "2"
-        Me.Quavirix_P64_02_No.Text = "No"
+        Me.Radio_P64_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P64_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P64_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P64_02_No.Checked = True
+        Me.Radio_P64_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P64_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P64_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P64_02_No.Name = "Radio_P64_02_No"
+        Me.Radio_P64_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P64_02_No.TabIndex = 1
+        Me.Radio_P64_02_No.TabStop = True
+        Me.Radio_P64_02_No.Tag = "2"
+        Me.Radio_P64_02_No.Text = "No"
         '
         'Label237
         '
@@ -279,8 +279,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb333.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb333.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb333.Controls.Add(Me.TPanel_P65_03_01)
-        Me.Groupb333.Controls.Add(Me.Quavirix_P65_01_Si_03_Si)
-        Me.Groupb333.Controls.Add(Me.Quavirix_P65_01_Si_03_No)
+        Me.Groupb333.Controls.Add(Me.Radio_P65_01_Si_03_Si)
+        Me.Groupb333.Controls.Add(Me.Radio_P65_01_Si_03_No)
         Me.Groupb333.Controls.Add(Me.Label248)
         Me.Groupb333.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb333.ForeColor = System.Drawing.Color.Black
@@ -317,8 +317,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb334.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb334.Controls.Add(Me.Control_advertencia_P65_03)
         Me.Groupb334.Controls.Add(Me.Label247)
-        Me.Groupb334.Controls.Add(Me.Quavirix_P65_01_Si_03_Si_01_Si)
-        Me.Groupb334.Controls.Add(Me.Quavirix_P65_01_Si_03_Si_01_No)
+        Me.Groupb334.Controls.Add(Me.Radio_P65_01_Si_03_Si_01_Si)
+        Me.Groupb334.Controls.Add(Me.Radio_P65_01_Si_03_Si_01_No)
         Me.Groupb334.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb334.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb334.Name = "Groupb334"
@@ -350,66 +350,66 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label247.Text = "¿Se interpondrá un elemento de tipo elástico semirrígido entre la abrazadera y el" & _
             " tubo? (apartado 5.1.1.4.1.3 HS4)"
         '
-        'Quavirix_P65_01_Si_03_Si_01_Si
+        'Radio_P65_01_Si_03_Si_01_Si
         '
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Checked = True
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Name = "Quavirix_P65_01_Si_03_Si_01_Si"
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P65_01_Si_03_Si_01_Si.Text = "Si"
+        Me.Radio_P65_01_Si_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_03_Si_01_Si.Checked = True
+        Me.Radio_P65_01_Si_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_03_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P65_01_Si_03_Si_01_Si.Name = "Radio_P65_01_Si_03_Si_01_Si"
+        Me.Radio_P65_01_Si_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P65_01_Si_03_Si_01_Si.TabStop = True
+        Me.Radio_P65_01_Si_03_Si_01_Si.Tag = "1"
+        Me.Radio_P65_01_Si_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P65_01_Si_03_Si_01_No
+        'Radio_P65_01_Si_03_Si_01_No
         '
-        Me.Quavirix_P65_01_Si_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P65_01_Si_03_Si_01_No.Name = "Quavirix_P65_01_Si_03_Si_01_No"
-        Me.Quavirix_P65_01_Si_03_Si_01_No.sAdvertencia = "Control_advertencia_P65_03"
-        Me.Quavirix_P65_01_Si_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P65_01_Si_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P65_01_Si_03_Si_01_No.Text = "No"
+        Me.Radio_P65_01_Si_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_03_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P65_01_Si_03_Si_01_No.Name = "Radio_P65_01_Si_03_Si_01_No"
+        Me.Radio_P65_01_Si_03_Si_01_No.sAdvertencia = "Control_advertencia_P65_03"
+        Me.Radio_P65_01_Si_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_03_Si_01_No.TabIndex = 1
+        Me.Radio_P65_01_Si_03_Si_01_No.Tag = "2"
+        Me.Radio_P65_01_Si_03_Si_01_No.Text = "No"
         '
-        'Quavirix_P65_01_Si_03_Si
+        'Radio_P65_01_Si_03_Si
         '
-        Me.Quavirix_P65_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_03_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P65_01_Si_03_Si.Name = "Quavirix_P65_01_Si_03_Si"
-        Me.Quavirix_P65_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_03_Si.sPanel = "TPanel_P65_03_01"
-        Me.Quavirix_P65_01_Si_03_Si.TabIndex = 74
-        Me.Quavirix_P65_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P65_01_Si_03_Si.Text = "Si"
+        Me.Radio_P65_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_03_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P65_01_Si_03_Si.Name = "Radio_P65_01_Si_03_Si"
+        Me.Radio_P65_01_Si_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_03_Si.sPanel = "TPanel_P65_03_01"
+        Me.Radio_P65_01_Si_03_Si.TabIndex = 74
+        Me.Radio_P65_01_Si_03_Si.Tag = "1"
+        Me.Radio_P65_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P65_01_Si_03_No
+        'Radio_P65_01_Si_03_No
         '
-        Me.Quavirix_P65_01_Si_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_03_No.Checked = True
-        Me.Quavirix_P65_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_03_No.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P65_01_Si_03_No.Name = "Quavirix_P65_01_Si_03_No"
-        Me.Quavirix_P65_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_03_No.TabIndex = 75
-        Me.Quavirix_P65_01_Si_03_No.TabStop = True
-        Me.Quavirix_P65_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P65_01_Si_03_No.Text = "No"
+        Me.Radio_P65_01_Si_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_03_No.Checked = True
+        Me.Radio_P65_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_03_No.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P65_01_Si_03_No.Name = "Radio_P65_01_Si_03_No"
+        Me.Radio_P65_01_Si_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_03_No.TabIndex = 75
+        Me.Radio_P65_01_Si_03_No.TabStop = True
+        Me.Radio_P65_01_Si_03_No.Tag = "2"
+        Me.Radio_P65_01_Si_03_No.Text = "No"
         '
         'Label248
         '
@@ -446,8 +446,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb331.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb331.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb331.Controls.Add(Me.Label246)
-        Me.Groupb331.Controls.Add(Me.Quavirix_P65_01_Si_01_Si)
-        Me.Groupb331.Controls.Add(Me.Quavirix_P65_01_Si_01_No)
+        Me.Groupb331.Controls.Add(Me.Radio_P65_01_Si_01_Si)
+        Me.Groupb331.Controls.Add(Me.Radio_P65_01_Si_01_No)
         Me.Groupb331.Controls.Add(Me.Control_advertencia_P65_01)
         Me.Groupb331.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb331.Location = New System.Drawing.Point(-1, -8)
@@ -469,36 +469,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "s paramentos, guarden las distancias exigidas y no transmitan ruidos y/o vibraci" & _
             "ones al edificio? (apartado 5.1.1.4.1.1 HS4)"
         '
-        'Quavirix_P65_01_Si_01_Si
+        'Radio_P65_01_Si_01_Si
         '
-        Me.Quavirix_P65_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_01_Si.Checked = True
-        Me.Quavirix_P65_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P65_01_Si_01_Si.Name = "Quavirix_P65_01_Si_01_Si"
-        Me.Quavirix_P65_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P65_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P65_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P65_01_Si_01_Si.Text = "Si"
+        Me.Radio_P65_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_01_Si.Checked = True
+        Me.Radio_P65_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P65_01_Si_01_Si.Name = "Radio_P65_01_Si_01_Si"
+        Me.Radio_P65_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P65_01_Si_01_Si.TabStop = True
+        Me.Radio_P65_01_Si_01_Si.Tag = "1"
+        Me.Radio_P65_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P65_01_Si_01_No
+        'Radio_P65_01_Si_01_No
         '
-        Me.Quavirix_P65_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P65_01_Si_01_No.Name = "Quavirix_P65_01_Si_01_No"
-        Me.Quavirix_P65_01_Si_01_No.sAdvertencia = "Control_advertencia_P65_01"
-        Me.Quavirix_P65_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P65_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P65_01_Si_01_No.Text = "No"
+        Me.Radio_P65_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P65_01_Si_01_No.Name = "Radio_P65_01_Si_01_No"
+        Me.Radio_P65_01_Si_01_No.sAdvertencia = "Control_advertencia_P65_01"
+        Me.Radio_P65_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_01_No.TabIndex = 1
+        Me.Radio_P65_01_Si_01_No.Tag = "2"
+        Me.Radio_P65_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P65_01
         '
@@ -538,8 +538,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb330.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb330.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb330.Controls.Add(Me.Label245)
-        Me.Groupb330.Controls.Add(Me.Quavirix_P65_01_Si_02_Si)
-        Me.Groupb330.Controls.Add(Me.Quavirix_P65_01_Si_02_No)
+        Me.Groupb330.Controls.Add(Me.Radio_P65_01_Si_02_Si)
+        Me.Groupb330.Controls.Add(Me.Radio_P65_01_Si_02_No)
         Me.Groupb330.Controls.Add(Me.Control_advertencia_P65_02)
         Me.Groupb330.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb330.Location = New System.Drawing.Point(-1, -8)
@@ -559,36 +559,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label245.Text = "¿El tipo de grapa o abrazadera será siempre de fácil montaje y desmontaje, así com" & _
             "o aislante eléctrico?: (apartado 5.1.1.4.1 HS4)"
         '
-        'Quavirix_P65_01_Si_02_Si
+        'Radio_P65_01_Si_02_Si
         '
-        Me.Quavirix_P65_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_02_Si.Checked = True
-        Me.Quavirix_P65_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P65_01_Si_02_Si.Name = "Quavirix_P65_01_Si_02_Si"
-        Me.Quavirix_P65_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P65_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P65_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P65_01_Si_02_Si.Text = "Si"
+        Me.Radio_P65_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_02_Si.Checked = True
+        Me.Radio_P65_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P65_01_Si_02_Si.Name = "Radio_P65_01_Si_02_Si"
+        Me.Radio_P65_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P65_01_Si_02_Si.TabStop = True
+        Me.Radio_P65_01_Si_02_Si.Tag = "1"
+        Me.Radio_P65_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P65_01_Si_02_No
+        'Radio_P65_01_Si_02_No
         '
-        Me.Quavirix_P65_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P65_01_Si_02_No.Name = "Quavirix_P65_01_Si_02_No"
-        Me.Quavirix_P65_01_Si_02_No.sAdvertencia = "Control_advertencia_P65_02"
-        Me.Quavirix_P65_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P65_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P65_01_Si_02_No.Text = "No"
+        Me.Radio_P65_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P65_01_Si_02_No.Name = "Radio_P65_01_Si_02_No"
+        Me.Radio_P65_01_Si_02_No.sAdvertencia = "Control_advertencia_P65_02"
+        Me.Radio_P65_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si_02_No.TabIndex = 1
+        Me.Radio_P65_01_Si_02_No.Tag = "2"
+        Me.Radio_P65_01_Si_02_No.Text = "No"
         '
         'Control_advertencia_P65_02
         '
@@ -607,8 +607,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb332.BackColor = System.Drawing.Color.White
         Me.Groupb332.BorderColor = System.Drawing.Color.Black
-        Me.Groupb332.Controls.Add(Me.Quavirix_P65_01_Si)
-        Me.Groupb332.Controls.Add(Me.Quavirix_P65_01_No)
+        Me.Groupb332.Controls.Add(Me.Radio_P65_01_Si)
+        Me.Groupb332.Controls.Add(Me.Radio_P65_01_No)
         Me.Groupb332.Controls.Add(Me.Label251)
         Me.Groupb332.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb332.Location = New System.Drawing.Point(4, 20)
@@ -618,35 +618,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb332.TabStop = False
         Me.Groupb332.Text = Nothing
         '
-        'Quavirix_P65_01_Si
+        'Radio_P65_01_Si
         '
-        Me.Quavirix_P65_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P65_01_Si.Name = "Quavirix_P65_01_Si"
-        Me.Quavirix_P65_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_Si.TabIndex = 0
-        Me.Quavirix_P65_01_Si.Tag = "1"
-        Me.Quavirix_P65_01_Si.Text = "Si"
+        Me.Radio_P65_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P65_01_Si.Name = "Radio_P65_01_Si"
+        Me.Radio_P65_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_Si.TabIndex = 0
+        Me.Radio_P65_01_Si.Tag = "1"
+        Me.Radio_P65_01_Si.Text = "Si"
         '
-        'Quavirix_P65_01_No
+        'Radio_P65_01_No
         '
-        Me.Quavirix_P65_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P65_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P65_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P65_01_No.Checked = True
-        Me.Quavirix_P65_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P65_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P65_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P65_01_No.Name = "Quavirix_P65_01_No"
-        Me.Quavirix_P65_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P65_01_No.TabIndex = 1
-        Me.Quavirix_P65_01_No.TabStop = True
-        Me.Quavirix_P65_01_No.Tag = "2"
-        Me.Quavirix_P65_01_No.Text = "No"
+        Me.Radio_P65_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P65_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P65_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P65_01_No.Checked = True
+        Me.Radio_P65_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P65_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P65_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P65_01_No.Name = "Radio_P65_01_No"
+        Me.Radio_P65_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P65_01_No.TabIndex = 1
+        Me.Radio_P65_01_No.TabStop = True
+        Me.Radio_P65_01_No.Tag = "2"
+        Me.Radio_P65_01_No.Text = "No"
         '
         'Label251
         '

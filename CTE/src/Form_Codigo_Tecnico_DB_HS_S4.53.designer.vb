@@ -30,8 +30,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb337.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb337.Controls.Add(Me.Control_advertencia_P66_02)
         Me.Groupb337.Controls.Add(Me.TPanel_P66_01_01)
-        Me.Groupb337.Controls.Add(Me.Quavirix_P66_02_Si_01_Si)
-        Me.Groupb337.Controls.Add(Me.Quavirix_P66_02_Si_01_No)
+        Me.Groupb337.Controls.Add(Me.Radio_P66_02_Si_01_Si)
+        Me.Groupb337.Controls.Add(Me.Radio_P66_02_Si_01_No)
         Me.Groupb337.Controls.Add(Me.Label256)
         Me.Groupb337.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb337.ForeColor = System.Drawing.Color.Black
@@ -81,8 +81,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb342.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb342.Controls.Add(Me.Control_advertencia_P66_03)
         Me.Groupb342.Controls.Add(Me.Label250)
-        Me.Groupb342.Controls.Add(Me.Quavirix_P66_02_Si_01_No_01_Si)
-        Me.Groupb342.Controls.Add(Me.Quavirix_P66_02_Si_01_No_01_No)
+        Me.Groupb342.Controls.Add(Me.Radio_P66_02_Si_01_No_01_Si)
+        Me.Groupb342.Controls.Add(Me.Radio_P66_02_Si_01_No_01_No)
         Me.Groupb342.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb342.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb342.Name = "Groupb342"
@@ -117,67 +117,67 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     "erá tal que garantice una perfecta fijación de la red sin posibles desprendimien" &
     "tos?"
         '
-        'Quavirix_P66_02_Si_01_No_01_Si
+        'Radio_P66_02_Si_01_No_01_Si
         '
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_02_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_02_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Checked = True
-        Me.Quavirix_P66_02_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Name = "Quavirix_P66_02_Si_01_No_01_Si"
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_02_Si_01_No_01_Si.TabIndex = 0
-        Me.Quavirix_P66_02_Si_01_No_01_Si.TabStop = True
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P66_02_Si_01_No_01_Si.Text = "Si"
+        Me.Radio_P66_02_Si_01_No_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_02_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_02_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_02_Si_01_No_01_Si.Checked = True
+        Me.Radio_P66_02_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_02_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_02_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P66_02_Si_01_No_01_Si.Name = "Radio_P66_02_Si_01_No_01_Si"
+        Me.Radio_P66_02_Si_01_No_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_02_Si_01_No_01_Si.TabIndex = 0
+        Me.Radio_P66_02_Si_01_No_01_Si.TabStop = True
+        Me.Radio_P66_02_Si_01_No_01_Si.Tag = "1"
+        Me.Radio_P66_02_Si_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P66_02_Si_01_No_01_No
+        'Radio_P66_02_Si_01_No_01_No
         '
-        Me.Quavirix_P66_02_Si_01_No_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_02_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_02_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_02_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_02_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_02_Si_01_No_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P66_02_Si_01_No_01_No.Name = "Quavirix_P66_02_Si_01_No_01_No"
-        Me.Quavirix_P66_02_Si_01_No_01_No.sAdvertencia = "Control_advertencia_P66_03"
-        Me.Quavirix_P66_02_Si_01_No_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_02_Si_01_No_01_No.TabIndex = 1
-        Me.Quavirix_P66_02_Si_01_No_01_No.Tag = "2"
-        Me.Quavirix_P66_02_Si_01_No_01_No.Text = "No"
+        Me.Radio_P66_02_Si_01_No_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_02_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_02_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_02_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_02_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_02_Si_01_No_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P66_02_Si_01_No_01_No.Name = "Radio_P66_02_Si_01_No_01_No"
+        Me.Radio_P66_02_Si_01_No_01_No.sAdvertencia = "Control_advertencia_P66_03"
+        Me.Radio_P66_02_Si_01_No_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_02_Si_01_No_01_No.TabIndex = 1
+        Me.Radio_P66_02_Si_01_No_01_No.Tag = "2"
+        Me.Radio_P66_02_Si_01_No_01_No.Text = "No"
         '
-        'Quavirix_P66_02_Si_01_Si
+        'Radio_P66_02_Si_01_Si
         '
-        Me.Quavirix_P66_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P66_02_Si_01_Si.Name = "Quavirix_P66_02_Si_01_Si"
-        Me.Quavirix_P66_02_Si_01_Si.sAdvertencia = "Control_advertencia_P66_02"
-        Me.Quavirix_P66_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_02_Si_01_Si.TabIndex = 74
-        Me.Quavirix_P66_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P66_02_Si_01_Si.Text = "Si"
+        Me.Radio_P66_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P66_02_Si_01_Si.Name = "Radio_P66_02_Si_01_Si"
+        Me.Radio_P66_02_Si_01_Si.sAdvertencia = "Control_advertencia_P66_02"
+        Me.Radio_P66_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_02_Si_01_Si.TabIndex = 74
+        Me.Radio_P66_02_Si_01_Si.Tag = "1"
+        Me.Radio_P66_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P66_02_Si_01_No
+        'Radio_P66_02_Si_01_No
         '
-        Me.Quavirix_P66_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_02_Si_01_No.Checked = True
-        Me.Quavirix_P66_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P66_02_Si_01_No.Name = "Quavirix_P66_02_Si_01_No"
-        Me.Quavirix_P66_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_02_Si_01_No.sPanel = "TPanel_P66_01_01"
-        Me.Quavirix_P66_02_Si_01_No.TabIndex = 75
-        Me.Quavirix_P66_02_Si_01_No.TabStop = True
-        Me.Quavirix_P66_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P66_02_Si_01_No.Text = "No"
+        Me.Radio_P66_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_02_Si_01_No.Checked = True
+        Me.Radio_P66_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P66_02_Si_01_No.Name = "Radio_P66_02_Si_01_No"
+        Me.Radio_P66_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_02_Si_01_No.sPanel = "TPanel_P66_01_01"
+        Me.Radio_P66_02_Si_01_No.TabIndex = 75
+        Me.Radio_P66_02_Si_01_No.TabStop = True
+        Me.Radio_P66_02_Si_01_No.Tag = "2"
+        Me.Radio_P66_02_Si_01_No.Text = "No"
         '
         'Label256
         '
@@ -192,8 +192,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb338.BackColor = System.Drawing.Color.White
         Me.Groupb338.BorderColor = System.Drawing.Color.Black
-        Me.Groupb338.Controls.Add(Me.Quavirix_P66_01_Si)
-        Me.Groupb338.Controls.Add(Me.Quavirix_P66_01_No)
+        Me.Groupb338.Controls.Add(Me.Radio_P66_01_Si)
+        Me.Groupb338.Controls.Add(Me.Radio_P66_01_No)
         Me.Groupb338.Controls.Add(Me.Control_advertencia_P66_01)
         Me.Groupb338.Controls.Add(Me.Label258)
         Me.Groupb338.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -204,36 +204,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb338.TabStop = False
         Me.Groupb338.Text = Nothing
         '
-        'Quavirix_P66_01_Si
+        'Radio_P66_01_Si
         '
-        Me.Quavirix_P66_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_01_Si.Checked = True
-        Me.Quavirix_P66_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_01_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P66_01_Si.Name = "Quavirix_P66_01_Si"
-        Me.Quavirix_P66_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P66_01_Si.TabIndex = 0
-        Me.Quavirix_P66_01_Si.TabStop = True
-        Me.Quavirix_P66_01_Si.Tag = "1"
-        Me.Quavirix_P66_01_Si.Text = "Si"
+        Me.Radio_P66_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_01_Si.Checked = True
+        Me.Radio_P66_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_01_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P66_01_Si.Name = "Radio_P66_01_Si"
+        Me.Radio_P66_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P66_01_Si.TabIndex = 0
+        Me.Radio_P66_01_Si.TabStop = True
+        Me.Radio_P66_01_Si.Tag = "1"
+        Me.Radio_P66_01_Si.Text = "Si"
         '
-        'Quavirix_P66_01_No
+        'Radio_P66_01_No
         '
-        Me.Quavirix_P66_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_01_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P66_01_No.Name = "Quavirix_P66_01_No"
-        Me.Quavirix_P66_01_No.sAdvertencia = "Control_advertencia_P66_01"
-        Me.Quavirix_P66_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P66_01_No.TabIndex = 1
-        Me.Quavirix_P66_01_No.Tag = "2"
-        Me.Quavirix_P66_01_No.Text = "No"
+        Me.Radio_P66_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_01_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P66_01_No.Name = "Radio_P66_01_No"
+        Me.Radio_P66_01_No.sAdvertencia = "Control_advertencia_P66_01"
+        Me.Radio_P66_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P66_01_No.TabIndex = 1
+        Me.Radio_P66_01_No.Tag = "2"
+        Me.Radio_P66_01_No.Text = "No"
         '
         'Control_advertencia_P66_01
         '
@@ -262,8 +262,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb340.BackColor = System.Drawing.Color.White
         Me.Groupb340.BorderColor = System.Drawing.Color.Black
-        Me.Groupb340.Controls.Add(Me.Quavirix_P66_03_Si)
-        Me.Groupb340.Controls.Add(Me.Quavirix_P66_03_No)
+        Me.Groupb340.Controls.Add(Me.Radio_P66_03_Si)
+        Me.Groupb340.Controls.Add(Me.Radio_P66_03_No)
         Me.Groupb340.Controls.Add(Me.Control_advertencia_P66_04)
         Me.Groupb340.Controls.Add(Me.Label252)
         Me.Groupb340.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -274,36 +274,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb340.TabStop = False
         Me.Groupb340.Text = Nothing
         '
-        'Quavirix_P66_03_Si
+        'Radio_P66_03_Si
         '
-        Me.Quavirix_P66_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_03_Si.Checked = True
-        Me.Quavirix_P66_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_03_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P66_03_Si.Name = "Quavirix_P66_03_Si"
-        Me.Quavirix_P66_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P66_03_Si.TabIndex = 0
-        Me.Quavirix_P66_03_Si.TabStop = True
-        Me.Quavirix_P66_03_Si.Tag = "1"
-        Me.Quavirix_P66_03_Si.Text = "Si"
+        Me.Radio_P66_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_03_Si.Checked = True
+        Me.Radio_P66_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_03_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P66_03_Si.Name = "Radio_P66_03_Si"
+        Me.Radio_P66_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P66_03_Si.TabIndex = 0
+        Me.Radio_P66_03_Si.TabStop = True
+        Me.Radio_P66_03_Si.Tag = "1"
+        Me.Radio_P66_03_Si.Text = "Si"
         '
-        'Quavirix_P66_03_No
+        'Radio_P66_03_No
         '
-        Me.Quavirix_P66_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_03_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P66_03_No.Name = "Quavirix_P66_03_No"
-        Me.Quavirix_P66_03_No.sAdvertencia = "Control_advertencia_P66_04"
-        Me.Quavirix_P66_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P66_03_No.TabIndex = 1
-        Me.Quavirix_P66_03_No.Tag = "2"
-        Me.Quavirix_P66_03_No.Text = "No"
+        Me.Radio_P66_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_03_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P66_03_No.Name = "Radio_P66_03_No"
+        Me.Radio_P66_03_No.sAdvertencia = "Control_advertencia_P66_04"
+        Me.Radio_P66_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P66_03_No.TabIndex = 1
+        Me.Radio_P66_03_No.Tag = "2"
+        Me.Radio_P66_03_No.Text = "No"
         '
         'Control_advertencia_P66_04
         '
@@ -333,8 +333,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb341.BackColor = System.Drawing.Color.White
         Me.Groupb341.BorderColor = System.Drawing.Color.Black
-        Me.Groupb341.Controls.Add(Me.Quavirix_P66_04_Si)
-        Me.Groupb341.Controls.Add(Me.Quavirix_P66_04_No)
+        Me.Groupb341.Controls.Add(Me.Radio_P66_04_Si)
+        Me.Groupb341.Controls.Add(Me.Radio_P66_04_No)
         Me.Groupb341.Controls.Add(Me.Control_advertencia_P66_05)
         Me.Groupb341.Controls.Add(Me.Label253)
         Me.Groupb341.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -345,36 +345,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb341.TabStop = False
         Me.Groupb341.Text = Nothing
         '
-        'Quavirix_P66_04_Si
+        'Radio_P66_04_Si
         '
-        Me.Quavirix_P66_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_04_Si.Checked = True
-        Me.Quavirix_P66_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_04_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P66_04_Si.Name = "Quavirix_P66_04_Si"
-        Me.Quavirix_P66_04_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P66_04_Si.TabIndex = 0
-        Me.Quavirix_P66_04_Si.TabStop = True
-        Me.Quavirix_P66_04_Si.Tag = "1"
-        Me.Quavirix_P66_04_Si.Text = "Si"
+        Me.Radio_P66_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_04_Si.Checked = True
+        Me.Radio_P66_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_04_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P66_04_Si.Name = "Radio_P66_04_Si"
+        Me.Radio_P66_04_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P66_04_Si.TabIndex = 0
+        Me.Radio_P66_04_Si.TabStop = True
+        Me.Radio_P66_04_Si.Tag = "1"
+        Me.Radio_P66_04_Si.Text = "Si"
         '
-        'Quavirix_P66_04_No
+        'Radio_P66_04_No
         '
-        Me.Quavirix_P66_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_04_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P66_04_No.Name = "Quavirix_P66_04_No"
-        Me.Quavirix_P66_04_No.sAdvertencia = "Control_advertencia_P66_05"
-        Me.Quavirix_P66_04_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P66_04_No.TabIndex = 1
-        Me.Quavirix_P66_04_No.Tag = "2"
-        Me.Quavirix_P66_04_No.Text = "No"
+        Me.Radio_P66_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_04_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P66_04_No.Name = "Radio_P66_04_No"
+        Me.Radio_P66_04_No.sAdvertencia = "Control_advertencia_P66_05"
+        Me.Radio_P66_04_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P66_04_No.TabIndex = 1
+        Me.Radio_P66_04_No.Tag = "2"
+        Me.Radio_P66_04_No.Text = "No"
         '
         'Control_advertencia_P66_05
         '
@@ -403,8 +403,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb339.BackColor = System.Drawing.Color.White
         Me.Groupb339.BorderColor = System.Drawing.Color.Black
-        Me.Groupb339.Controls.Add(Me.Quavirix_P66_02_Si)
-        Me.Groupb339.Controls.Add(Me.Quavirix_P66_02_No)
+        Me.Groupb339.Controls.Add(Me.Radio_P66_02_Si)
+        Me.Groupb339.Controls.Add(Me.Radio_P66_02_No)
         Me.Groupb339.Controls.Add(Me.Label259)
         Me.Groupb339.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb339.Location = New System.Drawing.Point(6, 260)
@@ -414,36 +414,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb339.TabStop = False
         Me.Groupb339.Text = Nothing
         '
-        'Quavirix_P66_02_Si
+        'Radio_P66_02_Si
         '
-        Me.Quavirix_P66_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_02_Si.Location = New System.Drawing.Point(16, 126)
-        Me.Quavirix_P66_02_Si.Name = "Quavirix_P66_02_Si"
-        Me.Quavirix_P66_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_02_Si.sPanel = "TPanel_P66_01"
-        Me.Quavirix_P66_02_Si.TabIndex = 0
-        Me.Quavirix_P66_02_Si.Tag = "1"
-        Me.Quavirix_P66_02_Si.Text = "Si"
+        Me.Radio_P66_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_02_Si.Location = New System.Drawing.Point(16, 126)
+        Me.Radio_P66_02_Si.Name = "Radio_P66_02_Si"
+        Me.Radio_P66_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_02_Si.sPanel = "TPanel_P66_01"
+        Me.Radio_P66_02_Si.TabIndex = 0
+        Me.Radio_P66_02_Si.Tag = "1"
+        Me.Radio_P66_02_Si.Text = "Si"
         '
-        'Quavirix_P66_02_No
+        'Radio_P66_02_No
         '
-        Me.Quavirix_P66_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P66_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P66_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P66_02_No.Checked = True
-        Me.Quavirix_P66_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P66_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P66_02_No.Location = New System.Drawing.Point(16, 142)
-        Me.Quavirix_P66_02_No.Name = "Quavirix_P66_02_No"
-        Me.Quavirix_P66_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P66_02_No.TabIndex = 1
-        Me.Quavirix_P66_02_No.TabStop = True
-        Me.Quavirix_P66_02_No.Tag = "2"
-        Me.Quavirix_P66_02_No.Text = "No"
+        Me.Radio_P66_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P66_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P66_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P66_02_No.Checked = True
+        Me.Radio_P66_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P66_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P66_02_No.Location = New System.Drawing.Point(16, 142)
+        Me.Radio_P66_02_No.Name = "Radio_P66_02_No"
+        Me.Radio_P66_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P66_02_No.TabIndex = 1
+        Me.Radio_P66_02_No.TabStop = True
+        Me.Radio_P66_02_No.Tag = "2"
+        Me.Radio_P66_02_No.Text = "No"
         '
         'Label259
         '
@@ -514,8 +514,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb347.BackColor = System.Drawing.Color.White
         Me.Groupb347.BorderColor = System.Drawing.Color.Black
-        Me.Groupb347.Controls.Add(Me.Quavirix_P67_01_Si)
-        Me.Groupb347.Controls.Add(Me.Quavirix_P67_01_No)
+        Me.Groupb347.Controls.Add(Me.Radio_P67_01_Si)
+        Me.Groupb347.Controls.Add(Me.Radio_P67_01_No)
         Me.Groupb347.Controls.Add(Me.Control_advertencia_P67_01)
         Me.Groupb347.Controls.Add(Me.Label262)
         Me.Groupb347.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -526,36 +526,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb347.TabStop = False
         Me.Groupb347.Text = Nothing
         '
-        'Quavirix_P67_01_Si
+        'Radio_P67_01_Si
         '
-        Me.Quavirix_P67_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_01_Si.Checked = True
-        Me.Quavirix_P67_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P67_01_Si.Name = "Quavirix_P67_01_Si"
-        Me.Quavirix_P67_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_01_Si.TabIndex = 0
-        Me.Quavirix_P67_01_Si.TabStop = True
-        Me.Quavirix_P67_01_Si.Tag = "1"
-        Me.Quavirix_P67_01_Si.Text = "Si"
+        Me.Radio_P67_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_01_Si.Checked = True
+        Me.Radio_P67_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P67_01_Si.Name = "Radio_P67_01_Si"
+        Me.Radio_P67_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_01_Si.TabIndex = 0
+        Me.Radio_P67_01_Si.TabStop = True
+        Me.Radio_P67_01_Si.Tag = "1"
+        Me.Radio_P67_01_Si.Text = "Si"
         '
-        'Quavirix_P67_01_No
+        'Radio_P67_01_No
         '
-        Me.Quavirix_P67_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P67_01_No.Name = "Quavirix_P67_01_No"
-        Me.Quavirix_P67_01_No.sAdvertencia = "Control_advertencia_P67_01"
-        Me.Quavirix_P67_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_01_No.TabIndex = 1
-        Me.Quavirix_P67_01_No.Tag = "2"
-        Me.Quavirix_P67_01_No.Text = "No"
+        Me.Radio_P67_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P67_01_No.Name = "Radio_P67_01_No"
+        Me.Radio_P67_01_No.sAdvertencia = "Control_advertencia_P67_01"
+        Me.Radio_P67_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_01_No.TabIndex = 1
+        Me.Radio_P67_01_No.Tag = "2"
+        Me.Radio_P67_01_No.Text = "No"
         '
         'Control_advertencia_P67_01
         '
@@ -587,8 +587,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb348.BackColor = System.Drawing.Color.White
         Me.Groupb348.BorderColor = System.Drawing.Color.Black
-        Me.Groupb348.Controls.Add(Me.Quavirix_P67_02_Si)
-        Me.Groupb348.Controls.Add(Me.Quavirix_P67_02_No)
+        Me.Groupb348.Controls.Add(Me.Radio_P67_02_Si)
+        Me.Groupb348.Controls.Add(Me.Radio_P67_02_No)
         Me.Groupb348.Controls.Add(Me.Control_advertencia_P67_02)
         Me.Groupb348.Controls.Add(Me.Label263)
         Me.Groupb348.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -599,36 +599,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb348.TabStop = False
         Me.Groupb348.Text = Nothing
         '
-        'Quavirix_P67_02_Si
+        'Radio_P67_02_Si
         '
-        Me.Quavirix_P67_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_02_Si.Checked = True
-        Me.Quavirix_P67_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_02_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P67_02_Si.Name = "Quavirix_P67_02_Si"
-        Me.Quavirix_P67_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_02_Si.TabIndex = 0
-        Me.Quavirix_P67_02_Si.TabStop = True
-        Me.Quavirix_P67_02_Si.Tag = "1"
-        Me.Quavirix_P67_02_Si.Text = "Si"
+        Me.Radio_P67_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_02_Si.Checked = True
+        Me.Radio_P67_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_02_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P67_02_Si.Name = "Radio_P67_02_Si"
+        Me.Radio_P67_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_02_Si.TabIndex = 0
+        Me.Radio_P67_02_Si.TabStop = True
+        Me.Radio_P67_02_Si.Tag = "1"
+        Me.Radio_P67_02_Si.Text = "Si"
         '
-        'Quavirix_P67_02_No
+        'Radio_P67_02_No
         '
-        Me.Quavirix_P67_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_02_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P67_02_No.Name = "Quavirix_P67_02_No"
-        Me.Quavirix_P67_02_No.sAdvertencia = "Control_advertencia_P67_02"
-        Me.Quavirix_P67_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_02_No.TabIndex = 1
-        Me.Quavirix_P67_02_No.Tag = "2"
-        Me.Quavirix_P67_02_No.Text = "No"
+        Me.Radio_P67_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_02_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P67_02_No.Name = "Radio_P67_02_No"
+        Me.Radio_P67_02_No.sAdvertencia = "Control_advertencia_P67_02"
+        Me.Radio_P67_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_02_No.TabIndex = 1
+        Me.Radio_P67_02_No.Tag = "2"
+        Me.Radio_P67_02_No.Text = "No"
         '
         'Control_advertencia_P67_02
         '
@@ -658,8 +658,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb349.BackColor = System.Drawing.Color.White
         Me.Groupb349.BorderColor = System.Drawing.Color.Black
-        Me.Groupb349.Controls.Add(Me.Quavirix_P67_03_Si)
-        Me.Groupb349.Controls.Add(Me.Quavirix_P67_03_No)
+        Me.Groupb349.Controls.Add(Me.Radio_P67_03_Si)
+        Me.Groupb349.Controls.Add(Me.Radio_P67_03_No)
         Me.Groupb349.Controls.Add(Me.Control_advertencia_P67_03)
         Me.Groupb349.Controls.Add(Me.Label264)
         Me.Groupb349.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -670,36 +670,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb349.TabStop = False
         Me.Groupb349.Text = Nothing
         '
-        'Quavirix_P67_03_Si
+        'Radio_P67_03_Si
         '
-        Me.Quavirix_P67_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_03_Si.Checked = True
-        Me.Quavirix_P67_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_03_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P67_03_Si.Name = "Quavirix_P67_03_Si"
-        Me.Quavirix_P67_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_03_Si.TabIndex = 0
-        Me.Quavirix_P67_03_Si.TabStop = True
-        Me.Quavirix_P67_03_Si.Tag = "1"
-        Me.Quavirix_P67_03_Si.Text = "Si"
+        Me.Radio_P67_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_03_Si.Checked = True
+        Me.Radio_P67_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_03_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P67_03_Si.Name = "Radio_P67_03_Si"
+        Me.Radio_P67_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_03_Si.TabIndex = 0
+        Me.Radio_P67_03_Si.TabStop = True
+        Me.Radio_P67_03_Si.Tag = "1"
+        Me.Radio_P67_03_Si.Text = "Si"
         '
-        'Quavirix_P67_03_No
+        'Radio_P67_03_No
         '
-        Me.Quavirix_P67_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_03_No.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P67_03_No.Name = "Quavirix_P67_03_No"
-        Me.Quavirix_P67_03_No.sAdvertencia = "Control_advertencia_P67_03"
-        Me.Quavirix_P67_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_03_No.TabIndex = 1
-        Me.Quavirix_P67_03_No.Tag = "2"
-        Me.Quavirix_P67_03_No.Text = "No"
+        Me.Radio_P67_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_03_No.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P67_03_No.Name = "Radio_P67_03_No"
+        Me.Radio_P67_03_No.sAdvertencia = "Control_advertencia_P67_03"
+        Me.Radio_P67_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_03_No.TabIndex = 1
+        Me.Radio_P67_03_No.Tag = "2"
+        Me.Radio_P67_03_No.Text = "No"
         '
         'Control_advertencia_P67_03
         '

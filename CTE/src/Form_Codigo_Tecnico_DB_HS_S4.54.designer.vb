@@ -21,8 +21,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb345.BackColor = System.Drawing.Color.White
         Me.Groupb345.BorderColor = System.Drawing.Color.Black
-        Me.Groupb345.Controls.Add(Me.Quavirix_P67_04_Si)
-        Me.Groupb345.Controls.Add(Me.Quavirix_P67_04_No)
+        Me.Groupb345.Controls.Add(Me.Radio_P67_04_Si)
+        Me.Groupb345.Controls.Add(Me.Radio_P67_04_No)
         Me.Groupb345.Controls.Add(Me.Control_advertencia_P67_04)
         Me.Groupb345.Controls.Add(Me.Label260)
         Me.Groupb345.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -33,36 +33,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb345.TabStop = False
         Me.Groupb345.Text = Nothing
         '
-        'Quavirix_P67_04_Si
+        'Radio_P67_04_Si
         '
-        Me.Quavirix_P67_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_04_Si.Checked = True
-        Me.Quavirix_P67_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_04_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P67_04_Si.Name = "Quavirix_P67_04_Si"
-        Me.Quavirix_P67_04_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_04_Si.TabIndex = 0
-        Me.Quavirix_P67_04_Si.TabStop = True
-        Me.Quavirix_P67_04_Si.Tag = "1"
-        Me.Quavirix_P67_04_Si.Text = "Si"
+        Me.Radio_P67_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_04_Si.Checked = True
+        Me.Radio_P67_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_04_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P67_04_Si.Name = "Radio_P67_04_Si"
+        Me.Radio_P67_04_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_04_Si.TabIndex = 0
+        Me.Radio_P67_04_Si.TabStop = True
+        Me.Radio_P67_04_Si.Tag = "1"
+        Me.Radio_P67_04_Si.Text = "Si"
         '
-        'Quavirix_P67_04_No
+        'Radio_P67_04_No
         '
-        Me.Quavirix_P67_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P67_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P67_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P67_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P67_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P67_04_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P67_04_No.Name = "Quavirix_P67_04_No"
-        Me.Quavirix_P67_04_No.sAdvertencia = "Control_advertencia_P67_04"
-        Me.Quavirix_P67_04_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P67_04_No.TabIndex = 1
-        Me.Quavirix_P67_04_No.Tag = "2"
-        Me.Quavirix_P67_04_No.Text = "No"
+        Me.Radio_P67_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P67_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P67_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P67_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P67_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P67_04_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P67_04_No.Name = "Radio_P67_04_No"
+        Me.Radio_P67_04_No.sAdvertencia = "Control_advertencia_P67_04"
+        Me.Radio_P67_04_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P67_04_No.TabIndex = 1
+        Me.Radio_P67_04_No.Tag = "2"
+        Me.Radio_P67_04_No.Text = "No"
         '
         'Control_advertencia_P67_04
         '
@@ -147,8 +147,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb351.BackColor = System.Drawing.Color.White
         Me.Groupb351.BorderColor = System.Drawing.Color.Black
-        Me.Groupb351.Controls.Add(Me.Quavirix_P68_01_Si)
-        Me.Groupb351.Controls.Add(Me.Quavirix_P68_01_No)
+        Me.Groupb351.Controls.Add(Me.Radio_P68_01_Si)
+        Me.Groupb351.Controls.Add(Me.Radio_P68_01_No)
         Me.Groupb351.Controls.Add(Me.Control_advertencia_P68_01)
         Me.Groupb351.Controls.Add(Me.Label265)
         Me.Groupb351.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -159,36 +159,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb351.TabStop = False
         Me.Groupb351.Text = Nothing
         '
-        'Quavirix_P68_01_Si
+        'Radio_P68_01_Si
         '
-        Me.Quavirix_P68_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P68_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_01_Si.Checked = True
-        Me.Quavirix_P68_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P68_01_Si.Name = "Quavirix_P68_01_Si"
-        Me.Quavirix_P68_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P68_01_Si.TabIndex = 0
-        Me.Quavirix_P68_01_Si.TabStop = True
-        Me.Quavirix_P68_01_Si.Tag = "1"
-        Me.Quavirix_P68_01_Si.Text = "Si"
+        Me.Radio_P68_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P68_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_01_Si.Checked = True
+        Me.Radio_P68_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P68_01_Si.Name = "Radio_P68_01_Si"
+        Me.Radio_P68_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P68_01_Si.TabIndex = 0
+        Me.Radio_P68_01_Si.TabStop = True
+        Me.Radio_P68_01_Si.Tag = "1"
+        Me.Radio_P68_01_Si.Text = "Si"
         '
-        'Quavirix_P68_01_No
+        'Radio_P68_01_No
         '
-        Me.Quavirix_P68_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P68_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P68_01_No.Name = "Quavirix_P68_01_No"
-        Me.Quavirix_P68_01_No.sAdvertencia = "Control_advertencia_P68_01"
-        Me.Quavirix_P68_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P68_01_No.TabIndex = 1
-        Me.Quavirix_P68_01_No.Tag = "2"
-        Me.Quavirix_P68_01_No.Text = "No"
+        Me.Radio_P68_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P68_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P68_01_No.Name = "Radio_P68_01_No"
+        Me.Radio_P68_01_No.sAdvertencia = "Control_advertencia_P68_01"
+        Me.Radio_P68_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P68_01_No.TabIndex = 1
+        Me.Radio_P68_01_No.Tag = "2"
+        Me.Radio_P68_01_No.Text = "No"
         '
         'Control_advertencia_P68_01
         '
@@ -218,8 +218,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb352.BackColor = System.Drawing.Color.White
         Me.Groupb352.BorderColor = System.Drawing.Color.Black
-        Me.Groupb352.Controls.Add(Me.Quavirix_P68_02_Si)
-        Me.Groupb352.Controls.Add(Me.Quavirix_P68_02_No)
+        Me.Groupb352.Controls.Add(Me.Radio_P68_02_Si)
+        Me.Groupb352.Controls.Add(Me.Radio_P68_02_No)
         Me.Groupb352.Controls.Add(Me.Control_advertencia_P68_02)
         Me.Groupb352.Controls.Add(Me.Label266)
         Me.Groupb352.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -230,36 +230,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb352.TabStop = False
         Me.Groupb352.Text = Nothing
         '
-        'Quavirix_P68_02_Si
+        'Radio_P68_02_Si
         '
-        Me.Quavirix_P68_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P68_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_02_Si.Checked = True
-        Me.Quavirix_P68_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P68_02_Si.Name = "Quavirix_P68_02_Si"
-        Me.Quavirix_P68_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P68_02_Si.TabIndex = 0
-        Me.Quavirix_P68_02_Si.TabStop = True
-        Me.Quavirix_P68_02_Si.Tag = "1"
-        Me.Quavirix_P68_02_Si.Text = "Si"
+        Me.Radio_P68_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P68_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_02_Si.Checked = True
+        Me.Radio_P68_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P68_02_Si.Name = "Radio_P68_02_Si"
+        Me.Radio_P68_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P68_02_Si.TabIndex = 0
+        Me.Radio_P68_02_Si.TabStop = True
+        Me.Radio_P68_02_Si.Tag = "1"
+        Me.Radio_P68_02_Si.Text = "Si"
         '
-        'Quavirix_P68_02_No
+        'Radio_P68_02_No
         '
-        Me.Quavirix_P68_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P68_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P68_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P68_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P68_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P68_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P68_02_No.Name = "Quavirix_P68_02_No"
-        Me.Quavirix_P68_02_No.sAdvertencia = "Control_advertencia_P68_02"
-        Me.Quavirix_P68_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P68_02_No.TabIndex = 1
-        Me.Quavirix_P68_02_No.Tag = "2"
-        Me.Quavirix_P68_02_No.Text = "No"
+        Me.Radio_P68_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P68_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P68_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P68_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P68_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P68_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P68_02_No.Name = "Radio_P68_02_No"
+        Me.Radio_P68_02_No.sAdvertencia = "Control_advertencia_P68_02"
+        Me.Radio_P68_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P68_02_No.TabIndex = 1
+        Me.Radio_P68_02_No.Tag = "2"
+        Me.Radio_P68_02_No.Text = "No"
         '
         'Control_advertencia_P68_02
         '
@@ -367,8 +367,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb357.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb357.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb357.Controls.Add(Me.Label270)
-        Me.Groupb357.Controls.Add(Me.Quavirix_P69_01_Si_02_Si)
-        Me.Groupb357.Controls.Add(Me.Quavirix_P69_01_Si_02_No)
+        Me.Groupb357.Controls.Add(Me.Radio_P69_01_Si_02_Si)
+        Me.Groupb357.Controls.Add(Me.Radio_P69_01_Si_02_No)
         Me.Groupb357.Controls.Add(Me.Control_advertencia_P69_02)
         Me.Groupb357.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb357.Location = New System.Drawing.Point(-1, -8)
@@ -390,36 +390,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "l de evacuación del edificio, o bien con una red independiente que recoja todos " & _
             "ellos y la conecte con dicha red general? (apartado 5.1.2.2.1 HS4)"
         '
-        'Quavirix_P69_01_Si_02_Si
+        'Radio_P69_01_Si_02_Si
         '
-        Me.Quavirix_P69_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P69_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_Si_02_Si.Checked = True
-        Me.Quavirix_P69_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si_02_Si.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_P69_01_Si_02_Si.Name = "Quavirix_P69_01_Si_02_Si"
-        Me.Quavirix_P69_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P69_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P69_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P69_01_Si_02_Si.Text = "Si"
+        Me.Radio_P69_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P69_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si_02_Si.Checked = True
+        Me.Radio_P69_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si_02_Si.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_P69_01_Si_02_Si.Name = "Radio_P69_01_Si_02_Si"
+        Me.Radio_P69_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si_02_Si.TabIndex = 0
+        Me.Radio_P69_01_Si_02_Si.TabStop = True
+        Me.Radio_P69_01_Si_02_Si.Tag = "1"
+        Me.Radio_P69_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P69_01_Si_02_No
+        'Radio_P69_01_Si_02_No
         '
-        Me.Quavirix_P69_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P69_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si_02_No.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P69_01_Si_02_No.Name = "Quavirix_P69_01_Si_02_No"
-        Me.Quavirix_P69_01_Si_02_No.sAdvertencia = "Control_advertencia_P69_02"
-        Me.Quavirix_P69_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_Si_02_No.TabIndex = 1
-        Me.Quavirix_P69_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P69_01_Si_02_No.Text = "No"
+        Me.Radio_P69_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P69_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si_02_No.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P69_01_Si_02_No.Name = "Radio_P69_01_Si_02_No"
+        Me.Radio_P69_01_Si_02_No.sAdvertencia = "Control_advertencia_P69_02"
+        Me.Radio_P69_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si_02_No.TabIndex = 1
+        Me.Radio_P69_01_Si_02_No.Tag = "2"
+        Me.Radio_P69_01_Si_02_No.Text = "No"
         '
         'Control_advertencia_P69_02
         '
@@ -459,8 +459,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb358.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb358.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb358.Controls.Add(Me.Label271)
-        Me.Groupb358.Controls.Add(Me.Quavirix_P69_01_Si_01_Si)
-        Me.Groupb358.Controls.Add(Me.Quavirix_P69_01_Si_01_No)
+        Me.Groupb358.Controls.Add(Me.Radio_P69_01_Si_01_Si)
+        Me.Groupb358.Controls.Add(Me.Radio_P69_01_Si_01_No)
         Me.Groupb358.Controls.Add(Me.Control_advertencia_P69_01)
         Me.Groupb358.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb358.Location = New System.Drawing.Point(-1, -8)
@@ -481,36 +481,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "stalación y cumpliendo los requisitos establecidos en el apartado anterior en cu" & _
             "anto a sus condiciones de ejecución? (apartado 5.1.2.2.1 HS4)"
         '
-        'Quavirix_P69_01_Si_01_Si
+        'Radio_P69_01_Si_01_Si
         '
-        Me.Quavirix_P69_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P69_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_Si_01_Si.Checked = True
-        Me.Quavirix_P69_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P69_01_Si_01_Si.Name = "Quavirix_P69_01_Si_01_Si"
-        Me.Quavirix_P69_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P69_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P69_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P69_01_Si_01_Si.Text = "Si"
+        Me.Radio_P69_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P69_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si_01_Si.Checked = True
+        Me.Radio_P69_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P69_01_Si_01_Si.Name = "Radio_P69_01_Si_01_Si"
+        Me.Radio_P69_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P69_01_Si_01_Si.TabStop = True
+        Me.Radio_P69_01_Si_01_Si.Tag = "1"
+        Me.Radio_P69_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P69_01_Si_01_No
+        'Radio_P69_01_Si_01_No
         '
-        Me.Quavirix_P69_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P69_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P69_01_Si_01_No.Name = "Quavirix_P69_01_Si_01_No"
-        Me.Quavirix_P69_01_Si_01_No.sAdvertencia = "Control_advertencia_P69_01"
-        Me.Quavirix_P69_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P69_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P69_01_Si_01_No.Text = "No"
+        Me.Radio_P69_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P69_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P69_01_Si_01_No.Name = "Radio_P69_01_Si_01_No"
+        Me.Radio_P69_01_Si_01_No.sAdvertencia = "Control_advertencia_P69_01"
+        Me.Radio_P69_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si_01_No.TabIndex = 1
+        Me.Radio_P69_01_Si_01_No.Tag = "2"
+        Me.Radio_P69_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P69_01
         '
@@ -529,8 +529,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb359.BackColor = System.Drawing.Color.White
         Me.Groupb359.BorderColor = System.Drawing.Color.Black
-        Me.Groupb359.Controls.Add(Me.Quavirix_P69_01_Si)
-        Me.Groupb359.Controls.Add(Me.Quavirix_P69_01_No)
+        Me.Groupb359.Controls.Add(Me.Radio_P69_01_Si)
+        Me.Groupb359.Controls.Add(Me.Radio_P69_01_No)
         Me.Groupb359.Controls.Add(Me.Label272)
         Me.Groupb359.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb359.Location = New System.Drawing.Point(4, 20)
@@ -540,35 +540,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb359.TabStop = False
         Me.Groupb359.Text = Nothing
         '
-        'Quavirix_P69_01_Si
+        'Radio_P69_01_Si
         '
-        Me.Quavirix_P69_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P69_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P69_01_Si.Name = "Quavirix_P69_01_Si"
-        Me.Quavirix_P69_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_Si.TabIndex = 0
-        Me.Quavirix_P69_01_Si.Tag = "1"
-        Me.Quavirix_P69_01_Si.Text = "Si"
+        Me.Radio_P69_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P69_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P69_01_Si.Name = "Radio_P69_01_Si"
+        Me.Radio_P69_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_Si.TabIndex = 0
+        Me.Radio_P69_01_Si.Tag = "1"
+        Me.Radio_P69_01_Si.Text = "Si"
         '
-        'Quavirix_P69_01_No
+        'Radio_P69_01_No
         '
-        Me.Quavirix_P69_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P69_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P69_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P69_01_No.Checked = True
-        Me.Quavirix_P69_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P69_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P69_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P69_01_No.Name = "Quavirix_P69_01_No"
-        Me.Quavirix_P69_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P69_01_No.TabIndex = 1
-        Me.Quavirix_P69_01_No.TabStop = True
-        Me.Quavirix_P69_01_No.Tag = "2"
-        Me.Quavirix_P69_01_No.Text = "No"
+        Me.Radio_P69_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P69_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P69_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P69_01_No.Checked = True
+        Me.Radio_P69_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P69_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P69_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P69_01_No.Name = "Radio_P69_01_No"
+        Me.Radio_P69_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P69_01_No.TabIndex = 1
+        Me.Radio_P69_01_No.TabStop = True
+        Me.Radio_P69_01_No.Tag = "2"
+        Me.Radio_P69_01_No.Text = "No"
         '
         'Label272
         '
@@ -635,8 +635,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb362.BackColor = System.Drawing.Color.White
         Me.Groupb362.BorderColor = System.Drawing.Color.Black
-        Me.Groupb362.Controls.Add(Me.Quavirix_P70_01_Si)
-        Me.Groupb362.Controls.Add(Me.Quavirix_P70_01_No)
+        Me.Groupb362.Controls.Add(Me.Radio_P70_01_Si)
+        Me.Groupb362.Controls.Add(Me.Radio_P70_01_No)
         Me.Groupb362.Controls.Add(Me.Label274)
         Me.Groupb362.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb362.Location = New System.Drawing.Point(4, 20)
@@ -646,35 +646,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb362.TabStop = False
         Me.Groupb362.Text = Nothing
         '
-        'Quavirix_P70_01_Si
+        'Radio_P70_01_Si
         '
-        Me.Quavirix_P70_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P70_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P70_01_Si.Name = "Quavirix_P70_01_Si"
-        Me.Quavirix_P70_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_01_Si.TabIndex = 0
-        Me.Quavirix_P70_01_Si.Tag = "1"
-        Me.Quavirix_P70_01_Si.Text = "Si"
+        Me.Radio_P70_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P70_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P70_01_Si.Name = "Radio_P70_01_Si"
+        Me.Radio_P70_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_01_Si.TabIndex = 0
+        Me.Radio_P70_01_Si.Tag = "1"
+        Me.Radio_P70_01_Si.Text = "Si"
         '
-        'Quavirix_P70_01_No
+        'Radio_P70_01_No
         '
-        Me.Quavirix_P70_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P70_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P70_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P70_01_No.Checked = True
-        Me.Quavirix_P70_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P70_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P70_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P70_01_No.Name = "Quavirix_P70_01_No"
-        Me.Quavirix_P70_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P70_01_No.TabIndex = 1
-        Me.Quavirix_P70_01_No.TabStop = True
-        Me.Quavirix_P70_01_No.Tag = "2"
-        Me.Quavirix_P70_01_No.Text = "No"
+        Me.Radio_P70_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P70_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P70_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P70_01_No.Checked = True
+        Me.Radio_P70_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P70_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P70_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P70_01_No.Name = "Radio_P70_01_No"
+        Me.Radio_P70_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P70_01_No.TabIndex = 1
+        Me.Radio_P70_01_No.TabStop = True
+        Me.Radio_P70_01_No.Tag = "2"
+        Me.Radio_P70_01_No.Text = "No"
         '
         'Label274
         '

@@ -4,26 +4,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart38()
         '
-        'Quavirix_P72_04_Si
+        'Radio_P72_04_Si
         '
-        Me.Quavirix_P72_04_Si.TabStop = True
-        Me.Quavirix_P72_04_Si.Tag = "1"
-        Me.Quavirix_P72_04_Si.Text = "Si"
+        Me.Radio_P72_04_Si.TabStop = True
+        Me.Radio_P72_04_Si.Tag = "1"
+        Me.Radio_P72_04_Si.Text = "Si"
         '
-        'Quavirix_P72_04_No
+        'Radio_P72_04_No
         '
-        Me.Quavirix_P72_04_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P72_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P72_04_No.Name = "Quavirix_P72_04_No"
-        Me.Quavirix_P72_04_No.sAdvertencia = "Control_advertencia_P72_04"
-        Me.Quavirix_P72_04_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P72_04_No.TabIndex = 1
-        Me.Quavirix_P72_04_No.Tag = "2"
-        Me.Quavirix_P72_04_No.Text = "No"
+        Me.Radio_P72_04_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P72_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P72_04_No.Name = "Radio_P72_04_No"
+        Me.Radio_P72_04_No.sAdvertencia = "Control_advertencia_P72_04"
+        Me.Radio_P72_04_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P72_04_No.TabIndex = 1
+        Me.Radio_P72_04_No.Tag = "2"
+        Me.Radio_P72_04_No.Text = "No"
         '
         'Label286
         '
@@ -60,8 +60,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb373.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb373.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb373.Controls.Add(Me.Control_advertencia_P72_03)
-        Me.Groupb373.Controls.Add(Me.Quavirix_P72_03_Si)
-        Me.Groupb373.Controls.Add(Me.Quavirix_P72_03_No)
+        Me.Groupb373.Controls.Add(Me.Radio_P72_03_Si)
+        Me.Groupb373.Controls.Add(Me.Radio_P72_03_No)
         Me.Groupb373.Controls.Add(Me.Label287)
         Me.Groupb373.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb373.Location = New System.Drawing.Point(-1, -8)
@@ -84,36 +84,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P72_03.TabIndex = 75
         Me.Control_advertencia_P72_03.Visible = False
         '
-        'Quavirix_P72_03_Si
+        'Radio_P72_03_Si
         '
-        Me.Quavirix_P72_03_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P72_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_03_Si.Checked = True
-        Me.Quavirix_P72_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P72_03_Si.Name = "Quavirix_P72_03_Si"
-        Me.Quavirix_P72_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P72_03_Si.TabIndex = 0
-        Me.Quavirix_P72_03_Si.TabStop = True
-        Me.Quavirix_P72_03_Si.Tag = "1"
-        Me.Quavirix_P72_03_Si.Text = "Si"
+        Me.Radio_P72_03_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P72_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_03_Si.Checked = True
+        Me.Radio_P72_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P72_03_Si.Name = "Radio_P72_03_Si"
+        Me.Radio_P72_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P72_03_Si.TabIndex = 0
+        Me.Radio_P72_03_Si.TabStop = True
+        Me.Radio_P72_03_Si.Tag = "1"
+        Me.Radio_P72_03_Si.Text = "Si"
         '
-        'Quavirix_P72_03_No
+        'Radio_P72_03_No
         '
-        Me.Quavirix_P72_03_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P72_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P72_03_No.Name = "Quavirix_P72_03_No"
-        Me.Quavirix_P72_03_No.sAdvertencia = "Control_advertencia_P72_03"
-        Me.Quavirix_P72_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P72_03_No.TabIndex = 1
-        Me.Quavirix_P72_03_No.Tag = "2"
-        Me.Quavirix_P72_03_No.Text = "No"
+        Me.Radio_P72_03_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P72_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P72_03_No.Name = "Radio_P72_03_No"
+        Me.Radio_P72_03_No.sAdvertencia = "Control_advertencia_P72_03"
+        Me.Radio_P72_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P72_03_No.TabIndex = 1
+        Me.Radio_P72_03_No.Tag = "2"
+        Me.Radio_P72_03_No.Text = "No"
         '
         'Label287
         '
@@ -150,8 +150,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb374.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb374.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb374.Controls.Add(Me.Control_advertencia_P72_02)
-        Me.Groupb374.Controls.Add(Me.Quavirix_P72_02_Si)
-        Me.Groupb374.Controls.Add(Me.Quavirix_P72_02_No)
+        Me.Groupb374.Controls.Add(Me.Radio_P72_02_Si)
+        Me.Groupb374.Controls.Add(Me.Radio_P72_02_No)
         Me.Groupb374.Controls.Add(Me.Label288)
         Me.Groupb374.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb374.Location = New System.Drawing.Point(-1, -8)
@@ -174,36 +174,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P72_02.TabIndex = 75
         Me.Control_advertencia_P72_02.Visible = False
         '
-        'Quavirix_P72_02_Si
+        'Radio_P72_02_Si
         '
-        Me.Quavirix_P72_02_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P72_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_02_Si.Checked = True
-        Me.Quavirix_P72_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P72_02_Si.Name = "Quavirix_P72_02_Si"
-        Me.Quavirix_P72_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P72_02_Si.TabIndex = 0
-        Me.Quavirix_P72_02_Si.TabStop = True
-        Me.Quavirix_P72_02_Si.Tag = "1"
-        Me.Quavirix_P72_02_Si.Text = "Si"
+        Me.Radio_P72_02_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P72_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_02_Si.Checked = True
+        Me.Radio_P72_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P72_02_Si.Name = "Radio_P72_02_Si"
+        Me.Radio_P72_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P72_02_Si.TabIndex = 0
+        Me.Radio_P72_02_Si.TabStop = True
+        Me.Radio_P72_02_Si.Tag = "1"
+        Me.Radio_P72_02_Si.Text = "Si"
         '
-        'Quavirix_P72_02_No
+        'Radio_P72_02_No
         '
-        Me.Quavirix_P72_02_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P72_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P72_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P72_02_No.Name = "Quavirix_P72_02_No"
-        Me.Quavirix_P72_02_No.sAdvertencia = "Control_advertencia_P72_02"
-        Me.Quavirix_P72_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P72_02_No.TabIndex = 1
-        Me.Quavirix_P72_02_No.Tag = "2"
-        Me.Quavirix_P72_02_No.Text = "No"
+        Me.Radio_P72_02_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P72_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P72_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P72_02_No.Name = "Radio_P72_02_No"
+        Me.Radio_P72_02_No.sAdvertencia = "Control_advertencia_P72_02"
+        Me.Radio_P72_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P72_02_No.TabIndex = 1
+        Me.Radio_P72_02_No.Tag = "2"
+        Me.Radio_P72_02_No.Text = "No"
         '
         'Label288
         '
@@ -272,8 +272,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb376.BackColor = System.Drawing.Color.White
         Me.Groupb376.BorderColor = System.Drawing.Color.Black
-        Me.Groupb376.Controls.Add(Me.Quavirix_P73_01_Si)
-        Me.Groupb376.Controls.Add(Me.Quavirix_P73_01_No)
+        Me.Groupb376.Controls.Add(Me.Radio_P73_01_Si)
+        Me.Groupb376.Controls.Add(Me.Radio_P73_01_No)
         Me.Groupb376.Controls.Add(Me.Label289)
         Me.Groupb376.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb376.Location = New System.Drawing.Point(4, 20)
@@ -283,35 +283,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb376.TabStop = False
         Me.Groupb376.Text = Nothing
         '
-        'Quavirix_P73_01_Si
+        'Radio_P73_01_Si
         '
-        Me.Quavirix_P73_01_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P73_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P73_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P73_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P73_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P73_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P73_01_Si.Name = "Quavirix_P73_01_Si"
-        Me.Quavirix_P73_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P73_01_Si.TabIndex = 0
-        Me.Quavirix_P73_01_Si.Tag = "1"
-        Me.Quavirix_P73_01_Si.Text = "Si"
+        Me.Radio_P73_01_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P73_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P73_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P73_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P73_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P73_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P73_01_Si.Name = "Radio_P73_01_Si"
+        Me.Radio_P73_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P73_01_Si.TabIndex = 0
+        Me.Radio_P73_01_Si.Tag = "1"
+        Me.Radio_P73_01_Si.Text = "Si"
         '
-        'Quavirix_P73_01_No
+        'Radio_P73_01_No
         '
-        Me.Quavirix_P73_01_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P73_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P73_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P73_01_No.Checked = True
-        Me.Quavirix_P73_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P73_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P73_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P73_01_No.Name = "Quavirix_P73_01_No"
-        Me.Quavirix_P73_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P73_01_No.TabIndex = 1
-        Me.Quavirix_P73_01_No.TabStop = True
-        Me.Quavirix_P73_01_No.Tag = "2"
-        Me.Quavirix_P73_01_No.Text = "No"
+        Me.Radio_P73_01_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P73_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P73_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P73_01_No.Checked = True
+        Me.Radio_P73_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P73_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P73_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P73_01_No.Name = "Radio_P73_01_No"
+        Me.Radio_P73_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P73_01_No.TabIndex = 1
+        Me.Radio_P73_01_No.TabStop = True
+        Me.Radio_P73_01_No.Tag = "2"
+        Me.Radio_P73_01_No.Text = "No"
         '
         'Label289
         '
@@ -401,8 +401,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb379.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb379.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb379.Controls.Add(Me.Control_advertencia_P74_04)
-        Me.Groupb379.Controls.Add(Me.Quavirix_P74_04_Si)
-        Me.Groupb379.Controls.Add(Me.Quavirix_P74_04_No)
+        Me.Groupb379.Controls.Add(Me.Radio_P74_04_Si)
+        Me.Groupb379.Controls.Add(Me.Radio_P74_04_No)
         Me.Groupb379.Controls.Add(Me.Label291)
         Me.Groupb379.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb379.Location = New System.Drawing.Point(-1, -8)
@@ -425,36 +425,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P74_04.TabIndex = 75
         Me.Control_advertencia_P74_04.Visible = False
         '
-        'Quavirix_P74_04_Si
+        'Radio_P74_04_Si
         '
-        Me.Quavirix_P74_04_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_04_Si.Checked = True
-        Me.Quavirix_P74_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P74_04_Si.Name = "Quavirix_P74_04_Si"
-        Me.Quavirix_P74_04_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_04_Si.TabIndex = 0
-        Me.Quavirix_P74_04_Si.TabStop = True
-        Me.Quavirix_P74_04_Si.Tag = "1"
-        Me.Quavirix_P74_04_Si.Text = "Si"
+        Me.Radio_P74_04_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_04_Si.Checked = True
+        Me.Radio_P74_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P74_04_Si.Name = "Radio_P74_04_Si"
+        Me.Radio_P74_04_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_04_Si.TabIndex = 0
+        Me.Radio_P74_04_Si.TabStop = True
+        Me.Radio_P74_04_Si.Tag = "1"
+        Me.Radio_P74_04_Si.Text = "Si"
         '
-        'Quavirix_P74_04_No
+        'Radio_P74_04_No
         '
-        Me.Quavirix_P74_04_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P74_04_No.Name = "Quavirix_P74_04_No"
-        Me.Quavirix_P74_04_No.sAdvertencia = "Control_advertencia_P74_04"
-        Me.Quavirix_P74_04_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_04_No.TabIndex = 1
-        Me.Quavirix_P74_04_No.Tag = "2"
-        Me.Quavirix_P74_04_No.Text = "No"
+        Me.Radio_P74_04_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P74_04_No.Name = "Radio_P74_04_No"
+        Me.Radio_P74_04_No.sAdvertencia = "Control_advertencia_P74_04"
+        Me.Radio_P74_04_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_04_No.TabIndex = 1
+        Me.Radio_P74_04_No.Tag = "2"
+        Me.Radio_P74_04_No.Text = "No"
         '
         'Label291
         '
@@ -491,8 +491,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb380.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb380.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb380.Controls.Add(Me.Control_advertencia_P74_03)
-        Me.Groupb380.Controls.Add(Me.Quavirix_P74_03_Si)
-        Me.Groupb380.Controls.Add(Me.Quavirix_P74_03_No)
+        Me.Groupb380.Controls.Add(Me.Radio_P74_03_Si)
+        Me.Groupb380.Controls.Add(Me.Radio_P74_03_No)
         Me.Groupb380.Controls.Add(Me.Label292)
         Me.Groupb380.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb380.Location = New System.Drawing.Point(-1, -8)
@@ -515,36 +515,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P74_03.TabIndex = 75
         Me.Control_advertencia_P74_03.Visible = False
         '
-        'Quavirix_P74_03_Si
+        'Radio_P74_03_Si
         '
-        Me.Quavirix_P74_03_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_03_Si.Checked = True
-        Me.Quavirix_P74_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P74_03_Si.Name = "Quavirix_P74_03_Si"
-        Me.Quavirix_P74_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_03_Si.TabIndex = 0
-        Me.Quavirix_P74_03_Si.TabStop = True
-        Me.Quavirix_P74_03_Si.Tag = "1"
-        Me.Quavirix_P74_03_Si.Text = "Si"
+        Me.Radio_P74_03_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_03_Si.Checked = True
+        Me.Radio_P74_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P74_03_Si.Name = "Radio_P74_03_Si"
+        Me.Radio_P74_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_03_Si.TabIndex = 0
+        Me.Radio_P74_03_Si.TabStop = True
+        Me.Radio_P74_03_Si.Tag = "1"
+        Me.Radio_P74_03_Si.Text = "Si"
         '
-        'Quavirix_P74_03_No
+        'Radio_P74_03_No
         '
-        Me.Quavirix_P74_03_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P74_03_No.Name = "Quavirix_P74_03_No"
-        Me.Quavirix_P74_03_No.sAdvertencia = "Control_advertencia_P74_03"
-        Me.Quavirix_P74_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_03_No.TabIndex = 1
-        Me.Quavirix_P74_03_No.Tag = "2"
-        Me.Quavirix_P74_03_No.Text = "No"
+        Me.Radio_P74_03_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P74_03_No.Name = "Radio_P74_03_No"
+        Me.Radio_P74_03_No.sAdvertencia = "Control_advertencia_P74_03"
+        Me.Radio_P74_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_03_No.TabIndex = 1
+        Me.Radio_P74_03_No.Tag = "2"
+        Me.Radio_P74_03_No.Text = "No"
         '
         'Label292
         '
@@ -580,8 +580,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb381.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb381.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb381.Controls.Add(Me.Control_advertencia_P74_02)
-        Me.Groupb381.Controls.Add(Me.Quavirix_P74_02_Si)
-        Me.Groupb381.Controls.Add(Me.Quavirix_P74_02_No)
+        Me.Groupb381.Controls.Add(Me.Radio_P74_02_Si)
+        Me.Groupb381.Controls.Add(Me.Radio_P74_02_No)
         Me.Groupb381.Controls.Add(Me.Label293)
         Me.Groupb381.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb381.Location = New System.Drawing.Point(-1, -8)
@@ -604,36 +604,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P74_02.TabIndex = 75
         Me.Control_advertencia_P74_02.Visible = False
         '
-        'Quavirix_P74_02_Si
+        'Radio_P74_02_Si
         '
-        Me.Quavirix_P74_02_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_02_Si.Checked = True
-        Me.Quavirix_P74_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P74_02_Si.Name = "Quavirix_P74_02_Si"
-        Me.Quavirix_P74_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_02_Si.TabIndex = 0
-        Me.Quavirix_P74_02_Si.TabStop = True
-        Me.Quavirix_P74_02_Si.Tag = "1"
-        Me.Quavirix_P74_02_Si.Text = "Si"
+        Me.Radio_P74_02_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_02_Si.Checked = True
+        Me.Radio_P74_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P74_02_Si.Name = "Radio_P74_02_Si"
+        Me.Radio_P74_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_02_Si.TabIndex = 0
+        Me.Radio_P74_02_Si.TabStop = True
+        Me.Radio_P74_02_Si.Tag = "1"
+        Me.Radio_P74_02_Si.Text = "Si"
         '
-        'Quavirix_P74_02_No
+        'Radio_P74_02_No
         '
-        Me.Quavirix_P74_02_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P74_02_No.Name = "Quavirix_P74_02_No"
-        Me.Quavirix_P74_02_No.sAdvertencia = "Control_advertencia_P74_02"
-        Me.Quavirix_P74_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_02_No.TabIndex = 1
-        Me.Quavirix_P74_02_No.Tag = "2"
-        Me.Quavirix_P74_02_No.Text = "No"
+        Me.Radio_P74_02_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P74_02_No.Name = "Radio_P74_02_No"
+        Me.Radio_P74_02_No.sAdvertencia = "Control_advertencia_P74_02"
+        Me.Radio_P74_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_02_No.TabIndex = 1
+        Me.Radio_P74_02_No.Tag = "2"
+        Me.Radio_P74_02_No.Text = "No"
         '
         'Label293
         '
@@ -669,8 +669,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb382.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb382.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb382.Controls.Add(Me.Quavirix_P74_01_Si)
-        Me.Groupb382.Controls.Add(Me.Quavirix_P74_01_No)
+        Me.Groupb382.Controls.Add(Me.Radio_P74_01_Si)
+        Me.Groupb382.Controls.Add(Me.Radio_P74_01_No)
         Me.Groupb382.Controls.Add(Me.Control_advertencia_P74_01)
         Me.Groupb382.Controls.Add(Me.Label298)
         Me.Groupb382.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -681,36 +681,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb382.TabStop = False
         Me.Groupb382.Text = Nothing
         '
-        'Quavirix_P74_01_Si
+        'Radio_P74_01_Si
         '
-        Me.Quavirix_P74_01_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_01_Si.Checked = True
-        Me.Quavirix_P74_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P74_01_Si.Name = "Quavirix_P74_01_Si"
-        Me.Quavirix_P74_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_01_Si.TabIndex = 0
-        Me.Quavirix_P74_01_Si.TabStop = True
-        Me.Quavirix_P74_01_Si.Tag = "1"
-        Me.Quavirix_P74_01_Si.Text = "Si"
+        Me.Radio_P74_01_Si.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_01_Si.Checked = True
+        Me.Radio_P74_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P74_01_Si.Name = "Radio_P74_01_Si"
+        Me.Radio_P74_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_01_Si.TabIndex = 0
+        Me.Radio_P74_01_Si.TabStop = True
+        Me.Radio_P74_01_Si.Tag = "1"
+        Me.Radio_P74_01_Si.Text = "Si"
         '
-        'Quavirix_P74_01_No
+        'Radio_P74_01_No
         '
-        Me.Quavirix_P74_01_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.Quavirix_P74_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P74_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P74_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P74_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P74_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P74_01_No.Name = "Quavirix_P74_01_No"
-        Me.Quavirix_P74_01_No.sAdvertencia = "Control_advertencia_P74_01"
-        Me.Quavirix_P74_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P74_01_No.TabIndex = 1
-        Me.Quavirix_P74_01_No.Tag = "2"
-        Me.Quavirix_P74_01_No.Text = "No"
+        Me.Radio_P74_01_No.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
+        Me.Radio_P74_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P74_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P74_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P74_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P74_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P74_01_No.Name = "Radio_P74_01_No"
+        Me.Radio_P74_01_No.sAdvertencia = "Control_advertencia_P74_01"
+        Me.Radio_P74_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P74_01_No.TabIndex = 1
+        Me.Radio_P74_01_No.Tag = "2"
+        Me.Radio_P74_01_No.Text = "No"
         '
         'Control_advertencia_P74_01
         '

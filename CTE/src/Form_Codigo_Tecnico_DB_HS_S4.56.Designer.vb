@@ -93,8 +93,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb385.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb385.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb385.Controls.Add(Me.Label295)
-        Me.Groupb385.Controls.Add(Me.Quavirix_P75_04_Si)
-        Me.Groupb385.Controls.Add(Me.Quavirix_P75_04_No)
+        Me.Groupb385.Controls.Add(Me.Radio_P75_04_Si)
+        Me.Groupb385.Controls.Add(Me.Radio_P75_04_No)
         Me.Groupb385.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb385.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb385.Name = "Groupb385"
@@ -112,36 +112,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label295.TabIndex = 73
         Me.Label295.Text = "¿Existen bombas de impulsión? (apartado 5.1.3.1.2.7 HS4)"
         '
-        'Quavirix_P75_04_Si
+        'Radio_P75_04_Si
         '
-        Me.Quavirix_P75_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_04_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P75_04_Si.Name = "Quavirix_P75_04_Si"
-        Me.Quavirix_P75_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P75_04_Si.sPanel = "TPanel_P75_04_01"
-        Me.Quavirix_P75_04_Si.TabIndex = 0
-        Me.Quavirix_P75_04_Si.Tag = "1"
-        Me.Quavirix_P75_04_Si.Text = "Si"
+        Me.Radio_P75_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_04_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P75_04_Si.Name = "Radio_P75_04_Si"
+        Me.Radio_P75_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P75_04_Si.sPanel = "TPanel_P75_04_01"
+        Me.Radio_P75_04_Si.TabIndex = 0
+        Me.Radio_P75_04_Si.Tag = "1"
+        Me.Radio_P75_04_Si.Text = "Si"
         '
-        'Quavirix_P75_04_No
+        'Radio_P75_04_No
         '
-        Me.Quavirix_P75_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_04_No.Checked = True
-        Me.Quavirix_P75_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_04_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P75_04_No.Name = "Quavirix_P75_04_No"
-        Me.Quavirix_P75_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P75_04_No.TabIndex = 1
-        Me.Quavirix_P75_04_No.TabStop = True
-        Me.Quavirix_P75_04_No.Tag = "2"
-        Me.Quavirix_P75_04_No.Text = "No"
+        Me.Radio_P75_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_04_No.Checked = True
+        Me.Radio_P75_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_04_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P75_04_No.Name = "Radio_P75_04_No"
+        Me.Radio_P75_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P75_04_No.TabIndex = 1
+        Me.Radio_P75_04_No.TabStop = True
+        Me.Radio_P75_04_No.Tag = "2"
+        Me.Radio_P75_04_No.Text = "No"
         '
         'TPanel_P75_04_01
         '
@@ -168,8 +168,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb386.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb386.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb386.Controls.Add(Me.Label296)
-        Me.Groupb386.Controls.Add(Me.Quavirix_P75_04_Si_01_Si)
-        Me.Groupb386.Controls.Add(Me.Quavirix_P75_04_Si_01_No)
+        Me.Groupb386.Controls.Add(Me.Radio_P75_04_Si_01_Si)
+        Me.Groupb386.Controls.Add(Me.Radio_P75_04_Si_01_No)
         Me.Groupb386.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb386.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb386.Name = "Groupb386"
@@ -187,35 +187,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label296.TabIndex = 73
         Me.Label296.Text = "¿Se instalarán sumergidas? (aconsejable)"
         '
-        'Quavirix_P75_04_Si_01_Si
+        'Radio_P75_04_Si_01_Si
         '
-        Me.Quavirix_P75_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_04_Si_01_Si.Checked = True
-        Me.Quavirix_P75_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_04_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P75_04_Si_01_Si.Name = "Quavirix_P75_04_Si_01_Si"
-        Me.Quavirix_P75_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P75_04_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P75_04_Si_01_Si.TabStop = True
-        Me.Quavirix_P75_04_Si_01_Si.Tag = "1"
-        Me.Quavirix_P75_04_Si_01_Si.Text = "Si"
+        Me.Radio_P75_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_04_Si_01_Si.Checked = True
+        Me.Radio_P75_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_04_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P75_04_Si_01_Si.Name = "Radio_P75_04_Si_01_Si"
+        Me.Radio_P75_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P75_04_Si_01_Si.TabIndex = 0
+        Me.Radio_P75_04_Si_01_Si.TabStop = True
+        Me.Radio_P75_04_Si_01_Si.Tag = "1"
+        Me.Radio_P75_04_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P75_04_Si_01_No
+        'Radio_P75_04_Si_01_No
         '
-        Me.Quavirix_P75_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_04_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P75_04_Si_01_No.Name = "Quavirix_P75_04_Si_01_No"
-        Me.Quavirix_P75_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P75_04_Si_01_No.TabIndex = 1
-        Me.Quavirix_P75_04_Si_01_No.Tag = "2"
-        Me.Quavirix_P75_04_Si_01_No.Text = "No"
+        Me.Radio_P75_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_04_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P75_04_Si_01_No.Name = "Radio_P75_04_Si_01_No"
+        Me.Radio_P75_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P75_04_Si_01_No.TabIndex = 1
+        Me.Radio_P75_04_Si_01_No.Tag = "2"
+        Me.Radio_P75_04_Si_01_No.Text = "No"
         '
         'TPanel_P75_03
         '
@@ -241,8 +241,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb387.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb387.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb387.Controls.Add(Me.Control_advertencia_P75_03)
-        Me.Groupb387.Controls.Add(Me.Quavirix_P75_03_Si)
-        Me.Groupb387.Controls.Add(Me.Quavirix_P75_03_No)
+        Me.Groupb387.Controls.Add(Me.Radio_P75_03_Si)
+        Me.Groupb387.Controls.Add(Me.Radio_P75_03_No)
         Me.Groupb387.Controls.Add(Me.Label297)
         Me.Groupb387.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb387.Location = New System.Drawing.Point(-1, -8)
@@ -265,36 +265,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P75_03.TabIndex = 75
         Me.Control_advertencia_P75_03.Visible = False
         '
-        'Quavirix_P75_03_Si
+        'Radio_P75_03_Si
         '
-        Me.Quavirix_P75_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_03_Si.Checked = True
-        Me.Quavirix_P75_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_03_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P75_03_Si.Name = "Quavirix_P75_03_Si"
-        Me.Quavirix_P75_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P75_03_Si.TabIndex = 0
-        Me.Quavirix_P75_03_Si.TabStop = True
-        Me.Quavirix_P75_03_Si.Tag = "1"
-        Me.Quavirix_P75_03_Si.Text = "Si"
+        Me.Radio_P75_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_03_Si.Checked = True
+        Me.Radio_P75_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_03_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P75_03_Si.Name = "Radio_P75_03_Si"
+        Me.Radio_P75_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P75_03_Si.TabIndex = 0
+        Me.Radio_P75_03_Si.TabStop = True
+        Me.Radio_P75_03_Si.Tag = "1"
+        Me.Radio_P75_03_Si.Text = "Si"
         '
-        'Quavirix_P75_03_No
+        'Radio_P75_03_No
         '
-        Me.Quavirix_P75_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_03_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P75_03_No.Name = "Quavirix_P75_03_No"
-        Me.Quavirix_P75_03_No.sAdvertencia = "Control_advertencia_P75_03"
-        Me.Quavirix_P75_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P75_03_No.TabIndex = 1
-        Me.Quavirix_P75_03_No.Tag = "2"
-        Me.Quavirix_P75_03_No.Text = "No"
+        Me.Radio_P75_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_03_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P75_03_No.Name = "Radio_P75_03_No"
+        Me.Radio_P75_03_No.sAdvertencia = "Control_advertencia_P75_03"
+        Me.Radio_P75_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P75_03_No.TabIndex = 1
+        Me.Radio_P75_03_No.Tag = "2"
+        Me.Radio_P75_03_No.Text = "No"
         '
         'Label297
         '
@@ -329,8 +329,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb388.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb388.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb388.Controls.Add(Me.Control_advertencia_P75_02)
-        Me.Groupb388.Controls.Add(Me.Quavirix_P75_02_Si)
-        Me.Groupb388.Controls.Add(Me.Quavirix_P75_02_No)
+        Me.Groupb388.Controls.Add(Me.Radio_P75_02_Si)
+        Me.Groupb388.Controls.Add(Me.Radio_P75_02_No)
         Me.Groupb388.Controls.Add(Me.Label299)
         Me.Groupb388.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb388.Location = New System.Drawing.Point(-1, -8)
@@ -353,36 +353,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P75_02.TabIndex = 75
         Me.Control_advertencia_P75_02.Visible = False
         '
-        'Quavirix_P75_02_Si
+        'Radio_P75_02_Si
         '
-        Me.Quavirix_P75_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_02_Si.Checked = True
-        Me.Quavirix_P75_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P75_02_Si.Name = "Quavirix_P75_02_Si"
-        Me.Quavirix_P75_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P75_02_Si.TabIndex = 0
-        Me.Quavirix_P75_02_Si.TabStop = True
-        Me.Quavirix_P75_02_Si.Tag = "1"
-        Me.Quavirix_P75_02_Si.Text = "Si"
+        Me.Radio_P75_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_02_Si.Checked = True
+        Me.Radio_P75_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P75_02_Si.Name = "Radio_P75_02_Si"
+        Me.Radio_P75_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P75_02_Si.TabIndex = 0
+        Me.Radio_P75_02_Si.TabStop = True
+        Me.Radio_P75_02_Si.Tag = "1"
+        Me.Radio_P75_02_Si.Text = "Si"
         '
-        'Quavirix_P75_02_No
+        'Radio_P75_02_No
         '
-        Me.Quavirix_P75_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P75_02_No.Name = "Quavirix_P75_02_No"
-        Me.Quavirix_P75_02_No.sAdvertencia = "Control_advertencia_P75_02"
-        Me.Quavirix_P75_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P75_02_No.TabIndex = 1
-        Me.Quavirix_P75_02_No.Tag = "2"
-        Me.Quavirix_P75_02_No.Text = "No"
+        Me.Radio_P75_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P75_02_No.Name = "Radio_P75_02_No"
+        Me.Radio_P75_02_No.sAdvertencia = "Control_advertencia_P75_02"
+        Me.Radio_P75_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P75_02_No.TabIndex = 1
+        Me.Radio_P75_02_No.Tag = "2"
+        Me.Radio_P75_02_No.Text = "No"
         '
         'Label299
         '
@@ -418,8 +418,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb389.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb389.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb389.Controls.Add(Me.Control_advertencia_P75_01)
-        Me.Groupb389.Controls.Add(Me.Quavirix_P75_01_Si)
-        Me.Groupb389.Controls.Add(Me.Quavirix_P75_01_No)
+        Me.Groupb389.Controls.Add(Me.Radio_P75_01_Si)
+        Me.Groupb389.Controls.Add(Me.Radio_P75_01_No)
         Me.Groupb389.Controls.Add(Me.Label300)
         Me.Groupb389.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb389.Location = New System.Drawing.Point(-1, -8)
@@ -442,36 +442,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P75_01.TabIndex = 75
         Me.Control_advertencia_P75_01.Visible = False
         '
-        'Quavirix_P75_01_Si
+        'Radio_P75_01_Si
         '
-        Me.Quavirix_P75_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_01_Si.Checked = True
-        Me.Quavirix_P75_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P75_01_Si.Name = "Quavirix_P75_01_Si"
-        Me.Quavirix_P75_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P75_01_Si.TabIndex = 0
-        Me.Quavirix_P75_01_Si.TabStop = True
-        Me.Quavirix_P75_01_Si.Tag = "1"
-        Me.Quavirix_P75_01_Si.Text = "Si"
+        Me.Radio_P75_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_01_Si.Checked = True
+        Me.Radio_P75_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P75_01_Si.Name = "Radio_P75_01_Si"
+        Me.Radio_P75_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P75_01_Si.TabIndex = 0
+        Me.Radio_P75_01_Si.TabStop = True
+        Me.Radio_P75_01_Si.Tag = "1"
+        Me.Radio_P75_01_Si.Text = "Si"
         '
-        'Quavirix_P75_01_No
+        'Radio_P75_01_No
         '
-        Me.Quavirix_P75_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P75_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P75_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P75_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P75_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P75_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P75_01_No.Name = "Quavirix_P75_01_No"
-        Me.Quavirix_P75_01_No.sAdvertencia = "Control_advertencia_P75_01"
-        Me.Quavirix_P75_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P75_01_No.TabIndex = 1
-        Me.Quavirix_P75_01_No.Tag = "2"
-        Me.Quavirix_P75_01_No.Text = "No"
+        Me.Radio_P75_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P75_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P75_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P75_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P75_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P75_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P75_01_No.Name = "Radio_P75_01_No"
+        Me.Radio_P75_01_No.sAdvertencia = "Control_advertencia_P75_01"
+        Me.Radio_P75_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P75_01_No.TabIndex = 1
+        Me.Radio_P75_01_No.Tag = "2"
+        Me.Radio_P75_01_No.Text = "No"
         '
         'Label300
         '
@@ -540,8 +540,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb392.BackColor = System.Drawing.Color.White
         Me.Groupb392.BorderColor = System.Drawing.Color.Black
-        Me.Groupb392.Controls.Add(Me.Quavirix_P76_01_Si)
-        Me.Groupb392.Controls.Add(Me.Quavirix_P76_01_No)
+        Me.Groupb392.Controls.Add(Me.Radio_P76_01_Si)
+        Me.Groupb392.Controls.Add(Me.Radio_P76_01_No)
         Me.Groupb392.Controls.Add(Me.Label302)
         Me.Groupb392.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb392.Location = New System.Drawing.Point(4, 20)
@@ -551,35 +551,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb392.TabStop = False
         Me.Groupb392.Text = Nothing
         '
-        'Quavirix_P76_01_Si
+        'Radio_P76_01_Si
         '
-        Me.Quavirix_P76_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P76_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P76_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P76_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P76_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P76_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P76_01_Si.Name = "Quavirix_P76_01_Si"
-        Me.Quavirix_P76_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P76_01_Si.TabIndex = 0
-        Me.Quavirix_P76_01_Si.Tag = "1"
-        Me.Quavirix_P76_01_Si.Text = "Si"
+        Me.Radio_P76_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P76_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P76_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P76_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P76_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P76_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P76_01_Si.Name = "Radio_P76_01_Si"
+        Me.Radio_P76_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P76_01_Si.TabIndex = 0
+        Me.Radio_P76_01_Si.Tag = "1"
+        Me.Radio_P76_01_Si.Text = "Si"
         '
-        'Quavirix_P76_01_No
+        'Radio_P76_01_No
         '
-        Me.Quavirix_P76_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P76_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P76_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P76_01_No.Checked = True
-        Me.Quavirix_P76_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P76_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P76_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P76_01_No.Name = "Quavirix_P76_01_No"
-        Me.Quavirix_P76_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P76_01_No.TabIndex = 1
-        Me.Quavirix_P76_01_No.TabStop = True
-        Me.Quavirix_P76_01_No.Tag = "2"
-        Me.Quavirix_P76_01_No.Text = "No"
+        Me.Radio_P76_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P76_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P76_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P76_01_No.Checked = True
+        Me.Radio_P76_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P76_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P76_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P76_01_No.Name = "Radio_P76_01_No"
+        Me.Radio_P76_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P76_01_No.TabIndex = 1
+        Me.Radio_P76_01_No.TabStop = True
+        Me.Radio_P76_01_No.Tag = "2"
+        Me.Radio_P76_01_No.Text = "No"
         '
         'Label302
         '
@@ -669,8 +669,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb395.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb395.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb395.Controls.Add(Me.Control_advertencia_P77_04)
-        Me.Groupb395.Controls.Add(Me.Quavirix_P77_04_Si)
-        Me.Groupb395.Controls.Add(Me.Quavirix_P77_04_No)
+        Me.Groupb395.Controls.Add(Me.Radio_P77_04_Si)
+        Me.Groupb395.Controls.Add(Me.Radio_P77_04_No)
         Me.Groupb395.Controls.Add(Me.Label304)
         Me.Groupb395.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb395.Location = New System.Drawing.Point(-1, -8)
@@ -693,34 +693,34 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P77_04.TabIndex = 75
         Me.Control_advertencia_P77_04.Visible = False
         '
-        'Quavirix_P77_04_Si
+        'Radio_P77_04_Si
         '
-        Me.Quavirix_P77_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P77_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P77_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P77_04_Si.Checked = True
-        Me.Quavirix_P77_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P77_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P77_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P77_04_Si.Name = "Quavirix_P77_04_Si"
-        Me.Quavirix_P77_04_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P77_04_Si.TabIndex = 0
-        Me.Quavirix_P77_04_Si.TabStop = True
-        Me.Quavirix_P77_04_Si.Tag = "1"
-        Me.Quavirix_P77_04_Si.Text = "Si"
+        Me.Radio_P77_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P77_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P77_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P77_04_Si.Checked = True
+        Me.Radio_P77_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P77_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P77_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P77_04_Si.Name = "Radio_P77_04_Si"
+        Me.Radio_P77_04_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P77_04_Si.TabIndex = 0
+        Me.Radio_P77_04_Si.TabStop = True
+        Me.Radio_P77_04_Si.Tag = "1"
+        Me.Radio_P77_04_Si.Text = "Si"
         '
-        'Quavirix_P77_04_No
+        'Radio_P77_04_No
         '
-        Me.Quavirix_P77_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P77_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P77_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P77_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P77_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P77_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P77_04_No.Name = "Quavirix_P77_04_No"
-        Me.Quavirix_P77_04_No.sAdvertencia = "Control_advertencia_P77_04"
-        Me.Quavirix_P77_04_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P77_04_No.TabIndex = 1
-        Me.Quavirix_P77_04_No.Tag = "2"
+        Me.Radio_P77_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P77_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P77_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P77_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P77_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P77_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P77_04_No.Name = "Radio_P77_04_No"
+        Me.Radio_P77_04_No.sAdvertencia = "Control_advertencia_P77_04"
+        Me.Radio_P77_04_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P77_04_No.TabIndex = 1
+        Me.Radio_P77_04_No.Tag = "2"
     End Sub
 End Class

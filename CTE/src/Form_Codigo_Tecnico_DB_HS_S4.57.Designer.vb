@@ -9,7 +9,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart40()
 
-        Quavirix_P77_04_No.Text = "No"
+        Radio_P77_04_No.Text = "No"
 
         Label304.Font = New Font("Tahoma", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
         Label304.Location = New System.Drawing.Point(8, 12)
@@ -43,8 +43,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb396.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb396.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb396.Controls.Add(Control_advertencia_P77_03)
-        Groupb396.Controls.Add(Quavirix_P77_03_Si)
-        Groupb396.Controls.Add(Quavirix_P77_03_No)
+        Groupb396.Controls.Add(Radio_P77_03_Si)
+        Groupb396.Controls.Add(Radio_P77_03_No)
         Groupb396.Controls.Add(Label305)
         Groupb396.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb396.Location = New System.Drawing.Point(-1, -8)
@@ -67,36 +67,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_advertencia_P77_03.TabIndex = 75
         Control_advertencia_P77_03.Visible = False
         '
-        'Quavirix_P77_03_Si
+        'Radio_P77_03_Si
         '
-        Quavirix_P77_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P77_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P77_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P77_03_Si.Checked = True
-        Quavirix_P77_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P77_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P77_03_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P77_03_Si.Name = "Quavirix_P77_03_Si"
-        Quavirix_P77_03_Si.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P77_03_Si.TabIndex = 0
-        Quavirix_P77_03_Si.TabStop = True
-        Quavirix_P77_03_Si.Tag = "1"
-        Quavirix_P77_03_Si.Text = "Si"
+        Radio_P77_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P77_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P77_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P77_03_Si.Checked = True
+        Radio_P77_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P77_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P77_03_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P77_03_Si.Name = "Radio_P77_03_Si"
+        Radio_P77_03_Si.Size = New System.Drawing.Size(324, 19)
+        Radio_P77_03_Si.TabIndex = 0
+        Radio_P77_03_Si.TabStop = True
+        Radio_P77_03_Si.Tag = "1"
+        Radio_P77_03_Si.Text = "Si"
         '
-        'Quavirix_P77_03_No
+        'Radio_P77_03_No
         '
-        Quavirix_P77_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P77_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P77_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P77_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P77_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P77_03_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P77_03_No.Name = "Quavirix_P77_03_No"
-        Quavirix_P77_03_No.sAdvertencia = "Control_advertencia_P77_03"
-        Quavirix_P77_03_No.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P77_03_No.TabIndex = 1
-        Quavirix_P77_03_No.Tag = "2"
-        Quavirix_P77_03_No.Text = "No"
+        Radio_P77_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P77_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P77_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P77_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P77_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P77_03_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P77_03_No.Name = "Radio_P77_03_No"
+        Radio_P77_03_No.sAdvertencia = "Control_advertencia_P77_03"
+        Radio_P77_03_No.Size = New System.Drawing.Size(324, 19)
+        Radio_P77_03_No.TabIndex = 1
+        Radio_P77_03_No.Tag = "2"
+        Radio_P77_03_No.Text = "No"
         '
         'Label305
         '
@@ -131,8 +131,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb397.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb397.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb397.Controls.Add(Control_advertencia_P77_02)
-        Groupb397.Controls.Add(Quavirix_P77_02_Si)
-        Groupb397.Controls.Add(Quavirix_P77_02_No)
+        Groupb397.Controls.Add(Radio_P77_02_Si)
+        Groupb397.Controls.Add(Radio_P77_02_No)
         Groupb397.Controls.Add(Label306)
         Groupb397.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb397.Location = New System.Drawing.Point(-1, -8)
@@ -155,36 +155,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_advertencia_P77_02.TabIndex = 75
         Control_advertencia_P77_02.Visible = False
         '
-        'Quavirix_P77_02_Si
+        'Radio_P77_02_Si
         '
-        Quavirix_P77_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P77_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P77_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P77_02_Si.Checked = True
-        Quavirix_P77_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P77_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P77_02_Si.Location = New System.Drawing.Point(16, 32)
-        Quavirix_P77_02_Si.Name = "Quavirix_P77_02_Si"
-        Quavirix_P77_02_Si.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P77_02_Si.TabIndex = 0
-        Quavirix_P77_02_Si.TabStop = True
-        Quavirix_P77_02_Si.Tag = "1"
-        Quavirix_P77_02_Si.Text = "Si"
+        Radio_P77_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P77_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P77_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P77_02_Si.Checked = True
+        Radio_P77_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P77_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P77_02_Si.Location = New System.Drawing.Point(16, 32)
+        Radio_P77_02_Si.Name = "Radio_P77_02_Si"
+        Radio_P77_02_Si.Size = New System.Drawing.Size(324, 19)
+        Radio_P77_02_Si.TabIndex = 0
+        Radio_P77_02_Si.TabStop = True
+        Radio_P77_02_Si.Tag = "1"
+        Radio_P77_02_Si.Text = "Si"
         '
-        'Quavirix_P77_02_No
+        'Radio_P77_02_No
         '
-        Quavirix_P77_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P77_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P77_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P77_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P77_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P77_02_No.Location = New System.Drawing.Point(16, 48)
-        Quavirix_P77_02_No.Name = "Quavirix_P77_02_No"
-        Quavirix_P77_02_No.sAdvertencia = "Control_advertencia_P77_02"
-        Quavirix_P77_02_No.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P77_02_No.TabIndex = 1
-        Quavirix_P77_02_No.Tag = "2"
-        Quavirix_P77_02_No.Text = "No"
+        Radio_P77_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P77_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P77_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P77_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P77_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P77_02_No.Location = New System.Drawing.Point(16, 48)
+        Radio_P77_02_No.Name = "Radio_P77_02_No"
+        Radio_P77_02_No.sAdvertencia = "Control_advertencia_P77_02"
+        Radio_P77_02_No.Size = New System.Drawing.Size(324, 19)
+        Radio_P77_02_No.TabIndex = 1
+        Radio_P77_02_No.Tag = "2"
+        Radio_P77_02_No.Text = "No"
         '
         'Label306
         '
@@ -217,8 +217,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Groupb398.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb398.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb398.Controls.Add(Quavirix_P77_01_Si)
-        Groupb398.Controls.Add(Quavirix_P77_01_No)
+        Groupb398.Controls.Add(Radio_P77_01_Si)
+        Groupb398.Controls.Add(Radio_P77_01_No)
         Groupb398.Controls.Add(Control_advertencia_P77_01)
         Groupb398.Controls.Add(Label307)
         Groupb398.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -229,36 +229,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb398.TabStop = False
         Groupb398.Text = Nothing
         '
-        'Quavirix_P77_01_Si
+        'Radio_P77_01_Si
         '
-        Quavirix_P77_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P77_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P77_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P77_01_Si.Checked = True
-        Quavirix_P77_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P77_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P77_01_Si.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P77_01_Si.Name = "Quavirix_P77_01_Si"
-        Quavirix_P77_01_Si.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P77_01_Si.TabIndex = 0
-        Quavirix_P77_01_Si.TabStop = True
-        Quavirix_P77_01_Si.Tag = "1"
-        Quavirix_P77_01_Si.Text = "Si"
+        Radio_P77_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P77_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P77_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P77_01_Si.Checked = True
+        Radio_P77_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P77_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P77_01_Si.Location = New System.Drawing.Point(16, 76)
+        Radio_P77_01_Si.Name = "Radio_P77_01_Si"
+        Radio_P77_01_Si.Size = New System.Drawing.Size(324, 19)
+        Radio_P77_01_Si.TabIndex = 0
+        Radio_P77_01_Si.TabStop = True
+        Radio_P77_01_Si.Tag = "1"
+        Radio_P77_01_Si.Text = "Si"
         '
-        'Quavirix_P77_01_No
+        'Radio_P77_01_No
         '
-        Quavirix_P77_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P77_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P77_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P77_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P77_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P77_01_No.Location = New System.Drawing.Point(16, 92)
-        Quavirix_P77_01_No.Name = "Quavirix_P77_01_No"
-        Quavirix_P77_01_No.sAdvertencia = "Control_advertencia_P77_01"
-        Quavirix_P77_01_No.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P77_01_No.TabIndex = 1
-        Quavirix_P77_01_No.Tag = "2"
-        Quavirix_P77_01_No.Text = "No"
+        Radio_P77_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P77_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P77_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P77_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P77_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P77_01_No.Location = New System.Drawing.Point(16, 92)
+        Radio_P77_01_No.Name = "Radio_P77_01_No"
+        Radio_P77_01_No.sAdvertencia = "Control_advertencia_P77_01"
+        Radio_P77_01_No.Size = New System.Drawing.Size(324, 19)
+        Radio_P77_01_No.TabIndex = 1
+        Radio_P77_01_No.Tag = "2"
+        Radio_P77_01_No.Text = "No"
         '
         'Control_advertencia_P77_01
         '
@@ -364,8 +364,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Groupb401.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb401.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb401.Controls.Add(Quavirix_P78_04_Si)
-        Groupb401.Controls.Add(Quavirix_P78_04_No)
+        Groupb401.Controls.Add(Radio_P78_04_Si)
+        Groupb401.Controls.Add(Radio_P78_04_No)
         Groupb401.Controls.Add(Control_advertencia_P78_04)
         Groupb401.Controls.Add(Label309)
         Groupb401.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -376,36 +376,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb401.TabStop = False
         Groupb401.Text = Nothing
         '
-        'Quavirix_P78_04_Si
+        'Radio_P78_04_Si
         '
-        Quavirix_P78_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_04_Si.Checked = True
-        Quavirix_P78_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_04_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P78_04_Si.Name = "Quavirix_P78_04_Si"
-        Quavirix_P78_04_Si.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_04_Si.TabIndex = 0
-        Quavirix_P78_04_Si.TabStop = True
-        Quavirix_P78_04_Si.Tag = "1"
-        Quavirix_P78_04_Si.Text = "Si"
+        Radio_P78_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_04_Si.Checked = True
+        Radio_P78_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_04_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P78_04_Si.Name = "Radio_P78_04_Si"
+        Radio_P78_04_Si.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_04_Si.TabIndex = 0
+        Radio_P78_04_Si.TabStop = True
+        Radio_P78_04_Si.Tag = "1"
+        Radio_P78_04_Si.Text = "Si"
         '
-        'Quavirix_P78_04_No
+        'Radio_P78_04_No
         '
-        Quavirix_P78_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_04_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P78_04_No.Name = "Quavirix_P78_04_No"
-        Quavirix_P78_04_No.sAdvertencia = "Control_advertencia_P78_04"
-        Quavirix_P78_04_No.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_04_No.TabIndex = 1
-        Quavirix_P78_04_No.Tag = "2"
-        Quavirix_P78_04_No.Text = "No"
+        Radio_P78_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_04_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P78_04_No.Name = "Radio_P78_04_No"
+        Radio_P78_04_No.sAdvertencia = "Control_advertencia_P78_04"
+        Radio_P78_04_No.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_04_No.TabIndex = 1
+        Radio_P78_04_No.Tag = "2"
+        Radio_P78_04_No.Text = "No"
         '
         'Control_advertencia_P78_04
         '
@@ -453,8 +453,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb402.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb402.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb402.Controls.Add(Control_advertencia_P78_03)
-        Groupb402.Controls.Add(Quavirix_P78_03_Si)
-        Groupb402.Controls.Add(Quavirix_P78_03_No)
+        Groupb402.Controls.Add(Radio_P78_03_Si)
+        Groupb402.Controls.Add(Radio_P78_03_No)
         Groupb402.Controls.Add(Label310)
         Groupb402.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb402.Location = New System.Drawing.Point(-1, -8)
@@ -477,36 +477,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_advertencia_P78_03.TabIndex = 75
         Control_advertencia_P78_03.Visible = False
         '
-        'Quavirix_P78_03_Si
+        'Radio_P78_03_Si
         '
-        Quavirix_P78_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_03_Si.Checked = True
-        Quavirix_P78_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_03_Si.Location = New System.Drawing.Point(16, 60)
-        Quavirix_P78_03_Si.Name = "Quavirix_P78_03_Si"
-        Quavirix_P78_03_Si.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_03_Si.TabIndex = 0
-        Quavirix_P78_03_Si.TabStop = True
-        Quavirix_P78_03_Si.Tag = "1"
-        Quavirix_P78_03_Si.Text = "Si"
+        Radio_P78_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_03_Si.Checked = True
+        Radio_P78_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_03_Si.Location = New System.Drawing.Point(16, 60)
+        Radio_P78_03_Si.Name = "Radio_P78_03_Si"
+        Radio_P78_03_Si.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_03_Si.TabIndex = 0
+        Radio_P78_03_Si.TabStop = True
+        Radio_P78_03_Si.Tag = "1"
+        Radio_P78_03_Si.Text = "Si"
         '
-        'Quavirix_P78_03_No
+        'Radio_P78_03_No
         '
-        Quavirix_P78_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_03_No.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P78_03_No.Name = "Quavirix_P78_03_No"
-        Quavirix_P78_03_No.sAdvertencia = "Control_advertencia_P78_03"
-        Quavirix_P78_03_No.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_03_No.TabIndex = 1
-        Quavirix_P78_03_No.Tag = "2"
-        Quavirix_P78_03_No.Text = "No"
+        Radio_P78_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_03_No.Location = New System.Drawing.Point(16, 76)
+        Radio_P78_03_No.Name = "Radio_P78_03_No"
+        Radio_P78_03_No.sAdvertencia = "Control_advertencia_P78_03"
+        Radio_P78_03_No.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_03_No.TabIndex = 1
+        Radio_P78_03_No.Tag = "2"
+        Radio_P78_03_No.Text = "No"
         '
         'Label310
         '
@@ -543,8 +543,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb403.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb403.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb403.Controls.Add(Control_advertencia_P78_02)
-        Groupb403.Controls.Add(Quavirix_P78_02_Si)
-        Groupb403.Controls.Add(Quavirix_P78_02_No)
+        Groupb403.Controls.Add(Radio_P78_02_Si)
+        Groupb403.Controls.Add(Radio_P78_02_No)
         Groupb403.Controls.Add(Label311)
         Groupb403.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb403.Location = New System.Drawing.Point(-1, -8)
@@ -567,36 +567,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Control_advertencia_P78_02.TabIndex = 75
         Control_advertencia_P78_02.Visible = False
         '
-        'Quavirix_P78_02_Si
+        'Radio_P78_02_Si
         '
-        Quavirix_P78_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_02_Si.Checked = True
-        Quavirix_P78_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_02_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P78_02_Si.Name = "Quavirix_P78_02_Si"
-        Quavirix_P78_02_Si.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_02_Si.TabIndex = 0
-        Quavirix_P78_02_Si.TabStop = True
-        Quavirix_P78_02_Si.Tag = "1"
-        Quavirix_P78_02_Si.Text = "Si"
+        Radio_P78_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_02_Si.Checked = True
+        Radio_P78_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_02_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P78_02_Si.Name = "Radio_P78_02_Si"
+        Radio_P78_02_Si.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_02_Si.TabIndex = 0
+        Radio_P78_02_Si.TabStop = True
+        Radio_P78_02_Si.Tag = "1"
+        Radio_P78_02_Si.Text = "Si"
         '
-        'Quavirix_P78_02_No
+        'Radio_P78_02_No
         '
-        Quavirix_P78_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_02_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P78_02_No.Name = "Quavirix_P78_02_No"
-        Quavirix_P78_02_No.sAdvertencia = "Control_advertencia_P78_02"
-        Quavirix_P78_02_No.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_02_No.TabIndex = 1
-        Quavirix_P78_02_No.Tag = "2"
-        Quavirix_P78_02_No.Text = "No"
+        Radio_P78_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_02_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P78_02_No.Name = "Radio_P78_02_No"
+        Radio_P78_02_No.sAdvertencia = "Control_advertencia_P78_02"
+        Radio_P78_02_No.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_02_No.TabIndex = 1
+        Radio_P78_02_No.Tag = "2"
+        Radio_P78_02_No.Text = "No"
         '
         'Label311
         '
@@ -630,8 +630,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Groupb404.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb404.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb404.Controls.Add(Quavirix_P78_01_Si)
-        Groupb404.Controls.Add(Quavirix_P78_01_No)
+        Groupb404.Controls.Add(Radio_P78_01_Si)
+        Groupb404.Controls.Add(Radio_P78_01_No)
         Groupb404.Controls.Add(Control_advertencia_P78_01)
         Groupb404.Controls.Add(Label312)
         Groupb404.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -642,36 +642,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb404.TabStop = False
         Groupb404.Text = Nothing
         '
-        'Quavirix_P78_01_Si
+        'Radio_P78_01_Si
         '
-        Quavirix_P78_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_01_Si.Checked = True
-        Quavirix_P78_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_01_Si.Location = New System.Drawing.Point(16, 46)
-        Quavirix_P78_01_Si.Name = "Quavirix_P78_01_Si"
-        Quavirix_P78_01_Si.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_01_Si.TabIndex = 0
-        Quavirix_P78_01_Si.TabStop = True
-        Quavirix_P78_01_Si.Tag = "1"
-        Quavirix_P78_01_Si.Text = "Si"
+        Radio_P78_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_01_Si.Checked = True
+        Radio_P78_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_01_Si.Location = New System.Drawing.Point(16, 46)
+        Radio_P78_01_Si.Name = "Radio_P78_01_Si"
+        Radio_P78_01_Si.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_01_Si.TabIndex = 0
+        Radio_P78_01_Si.TabStop = True
+        Radio_P78_01_Si.Tag = "1"
+        Radio_P78_01_Si.Text = "Si"
         '
-        'Quavirix_P78_01_No
+        'Radio_P78_01_No
         '
-        Quavirix_P78_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P78_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P78_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P78_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P78_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P78_01_No.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P78_01_No.Name = "Quavirix_P78_01_No"
-        Quavirix_P78_01_No.sAdvertencia = "Control_advertencia_P78_01"
-        Quavirix_P78_01_No.Size = New System.Drawing.Size(324, 19)
-        Quavirix_P78_01_No.TabIndex = 1
-        Quavirix_P78_01_No.Tag = "2"
-        Quavirix_P78_01_No.Text = "No"
+        Radio_P78_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P78_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P78_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P78_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P78_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P78_01_No.Location = New System.Drawing.Point(16, 62)
+        Radio_P78_01_No.Name = "Radio_P78_01_No"
+        Radio_P78_01_No.sAdvertencia = "Control_advertencia_P78_01"
+        Radio_P78_01_No.Size = New System.Drawing.Size(324, 19)
+        Radio_P78_01_No.TabIndex = 1
+        Radio_P78_01_No.Tag = "2"
+        Radio_P78_01_No.Text = "No"
         '
         'Control_advertencia_P78_01
         '

@@ -69,8 +69,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb409.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb409.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb409.Controls.Add(Me.Label316)
-        Me.Groupb409.Controls.Add(Me.Quavirix_P79_02_Si)
-        Me.Groupb409.Controls.Add(Me.Quavirix_P79_02_No)
+        Me.Groupb409.Controls.Add(Me.Radio_P79_02_Si)
+        Me.Groupb409.Controls.Add(Me.Radio_P79_02_No)
         Me.Groupb409.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb409.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb409.Name = "Groupb409"
@@ -88,36 +88,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label316.TabIndex = 73
         Me.Label316.Text = "¿Se instalarán varios depósitos? (apartado 5.1.3.1.3.7  HS4)"
         '
-        'Quavirix_P79_02_Si
+        'Radio_P79_02_Si
         '
-        Me.Quavirix_P79_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P79_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P79_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P79_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P79_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P79_02_Si.Location = New System.Drawing.Point(16, 34)
-        Me.Quavirix_P79_02_Si.Name = "Quavirix_P79_02_Si"
-        Me.Quavirix_P79_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P79_02_Si.sPanel = "TPanel_P79_02_01"
-        Me.Quavirix_P79_02_Si.TabIndex = 0
-        Me.Quavirix_P79_02_Si.Tag = "1"
-        Me.Quavirix_P79_02_Si.Text = "Si"
+        Me.Radio_P79_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P79_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P79_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P79_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P79_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P79_02_Si.Location = New System.Drawing.Point(16, 34)
+        Me.Radio_P79_02_Si.Name = "Radio_P79_02_Si"
+        Me.Radio_P79_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P79_02_Si.sPanel = "TPanel_P79_02_01"
+        Me.Radio_P79_02_Si.TabIndex = 0
+        Me.Radio_P79_02_Si.Tag = "1"
+        Me.Radio_P79_02_Si.Text = "Si"
         '
-        'Quavirix_P79_02_No
+        'Radio_P79_02_No
         '
-        Me.Quavirix_P79_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P79_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P79_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P79_02_No.Checked = True
-        Me.Quavirix_P79_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P79_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P79_02_No.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P79_02_No.Name = "Quavirix_P79_02_No"
-        Me.Quavirix_P79_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P79_02_No.TabIndex = 1
-        Me.Quavirix_P79_02_No.TabStop = True
-        Me.Quavirix_P79_02_No.Tag = "2"
-        Me.Quavirix_P79_02_No.Text = "No"
+        Me.Radio_P79_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P79_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P79_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P79_02_No.Checked = True
+        Me.Radio_P79_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P79_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P79_02_No.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P79_02_No.Name = "Radio_P79_02_No"
+        Me.Radio_P79_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P79_02_No.TabIndex = 1
+        Me.Radio_P79_02_No.TabStop = True
+        Me.Radio_P79_02_No.Tag = "2"
+        Me.Radio_P79_02_No.Text = "No"
         '
         'TPanel_P79_01
         '
@@ -143,8 +143,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb407.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb407.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb407.Controls.Add(Me.Label314)
-        Me.Groupb407.Controls.Add(Me.Quavirix_P79_01_Si)
-        Me.Groupb407.Controls.Add(Me.Quavirix_P79_01_No)
+        Me.Groupb407.Controls.Add(Me.Radio_P79_01_Si)
+        Me.Groupb407.Controls.Add(Me.Radio_P79_01_No)
         Me.Groupb407.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb407.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb407.Name = "Groupb407"
@@ -163,36 +163,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label314.Text = "¿Existen equipos con varias bombas de funcionamiento en cascada? (apartado 5.1.3.1" & _
             ".2 HS4)"
         '
-        'Quavirix_P79_01_Si
+        'Radio_P79_01_Si
         '
-        Me.Quavirix_P79_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P79_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P79_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P79_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P79_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P79_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P79_01_Si.Name = "Quavirix_P79_01_Si"
-        Me.Quavirix_P79_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P79_01_Si.sPanel = "TPanel_P79_01_01"
-        Me.Quavirix_P79_01_Si.TabIndex = 0
-        Me.Quavirix_P79_01_Si.Tag = "1"
-        Me.Quavirix_P79_01_Si.Text = "Si"
+        Me.Radio_P79_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P79_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P79_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P79_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P79_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P79_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P79_01_Si.Name = "Radio_P79_01_Si"
+        Me.Radio_P79_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P79_01_Si.sPanel = "TPanel_P79_01_01"
+        Me.Radio_P79_01_Si.TabIndex = 0
+        Me.Radio_P79_01_Si.Tag = "1"
+        Me.Radio_P79_01_Si.Text = "Si"
         '
-        'Quavirix_P79_01_No
+        'Radio_P79_01_No
         '
-        Me.Quavirix_P79_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P79_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P79_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P79_01_No.Checked = True
-        Me.Quavirix_P79_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P79_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P79_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P79_01_No.Name = "Quavirix_P79_01_No"
-        Me.Quavirix_P79_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P79_01_No.TabIndex = 1
-        Me.Quavirix_P79_01_No.TabStop = True
-        Me.Quavirix_P79_01_No.Tag = "2"
-        Me.Quavirix_P79_01_No.Text = "No"
+        Me.Radio_P79_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P79_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P79_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P79_01_No.Checked = True
+        Me.Radio_P79_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P79_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P79_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P79_01_No.Name = "Radio_P79_01_No"
+        Me.Radio_P79_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P79_01_No.TabIndex = 1
+        Me.Radio_P79_01_No.TabStop = True
+        Me.Radio_P79_01_No.Tag = "2"
+        Me.Radio_P79_01_No.Text = "No"
         '
         'TPanel_P79_01_01
         '
@@ -219,8 +219,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb408.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb408.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb408.Controls.Add(Me.Label315)
-        Me.Groupb408.Controls.Add(Me.Quavirix_P79_01_Si_01_Si)
-        Me.Groupb408.Controls.Add(Me.Quavirix_P79_01_Si_01_No)
+        Me.Groupb408.Controls.Add(Me.Radio_P79_01_Si_01_Si)
+        Me.Groupb408.Controls.Add(Me.Radio_P79_01_Si_01_No)
         Me.Groupb408.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb408.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb408.Name = "Groupb408"
@@ -240,35 +240,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "nto y dichos presostatos, se tararán mediante un valor de presión diferencial pa" & _
             "ra que las bombas entren en funcionamiento consecutivo para ahorrar energía?"
         '
-        'Quavirix_P79_01_Si_01_Si
+        'Radio_P79_01_Si_01_Si
         '
-        Me.Quavirix_P79_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P79_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P79_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P79_01_Si_01_Si.Checked = True
-        Me.Quavirix_P79_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P79_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P79_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P79_01_Si_01_Si.Name = "Quavirix_P79_01_Si_01_Si"
-        Me.Quavirix_P79_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P79_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P79_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P79_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P79_01_Si_01_Si.Text = "Si"
+        Me.Radio_P79_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P79_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P79_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P79_01_Si_01_Si.Checked = True
+        Me.Radio_P79_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P79_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P79_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P79_01_Si_01_Si.Name = "Radio_P79_01_Si_01_Si"
+        Me.Radio_P79_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P79_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P79_01_Si_01_Si.TabStop = True
+        Me.Radio_P79_01_Si_01_Si.Tag = "1"
+        Me.Radio_P79_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P79_01_Si_01_No
+        'Radio_P79_01_Si_01_No
         '
-        Me.Quavirix_P79_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P79_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P79_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P79_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P79_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P79_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P79_01_Si_01_No.Name = "Quavirix_P79_01_Si_01_No"
-        Me.Quavirix_P79_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P79_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P79_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P79_01_Si_01_No.Text = "No"
+        Me.Radio_P79_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P79_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P79_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P79_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P79_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P79_01_Si_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P79_01_Si_01_No.Name = "Radio_P79_01_Si_01_No"
+        Me.Radio_P79_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P79_01_Si_01_No.TabIndex = 1
+        Me.Radio_P79_01_Si_01_No.Tag = "2"
+        Me.Radio_P79_01_Si_01_No.Text = "No"
         '
         'TPanel_P79_02_01
         '

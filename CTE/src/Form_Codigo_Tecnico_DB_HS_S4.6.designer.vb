@@ -3,21 +3,21 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
 
     Friend WithEvents Lbl_P11_02 As System.Windows.Forms.Label
     Friend WithEvents Groupb32 As controles.Groupb
-    Friend WithEvents Quavirix_P11_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P11_01 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_12 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P12_titulo As System.Windows.Forms.Label
     Friend WithEvents Groupb30 As controles.Groupb
     Friend WithEvents Groupb34 As controles.Groupb
-    Friend WithEvents Quavirix_P12_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P12_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb35 As controles.Groupb
     Friend WithEvents Lbl_P12_03 As System.Windows.Forms.Label
     Friend WithEvents Groupb36 As controles.Groupb
-    Friend WithEvents Quavirix_P12_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_No As controles.control_radio_flat
     Friend WithEvents Lbl_P12_02 As System.Windows.Forms.Label
     Friend WithEvents Groupb37 As controles.Groupb
     Friend WithEvents Lbl_P12_05 As System.Windows.Forms.Label
@@ -28,18 +28,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb33 As controles.Groupb
     Friend WithEvents TPanel_P13_01_multiple As controles.TransPanel
     Friend WithEvents Groupb41 As controles.Groupb
-    Friend WithEvents Quavirix_P13_01_Multiple_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Multiple_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Multiple_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Multiple_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P13_01_unica As controles.TransPanel
     Friend WithEvents Groupb42 As controles.Groupb
-    Friend WithEvents Quavirix_P13_01_Unica_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Unica_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Unica_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Unica_01_No As controles.control_radio_flat
     Friend WithEvents Groupb43 As controles.Groupb
-    Friend WithEvents Quavirix_P13_01_Unica As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Unica As controles.control_radio_flat
     Friend WithEvents Lbl_P13_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb39 As controles.Groupb
-    Friend WithEvents Quavirix_P13_02_a As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_02_b As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_a As controles.control_radio_flat
+    Friend WithEvents Radio_P13_02_b As controles.control_radio_flat
     Friend WithEvents Lbl_P13_03 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P13_01_multiple As System.Windows.Forms.Label
     Friend WithEvents Lbl_P13_01_unica As System.Windows.Forms.Label
@@ -48,8 +48,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb47 As controles.Groupb
     Friend WithEvents Lbl_P14_01 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_14_RED As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P14_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_No As controles.control_radio_flat
     Friend WithEvents Groupb40 As controles.Groupb
     Friend WithEvents Panel_DB_HS4_15 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P15_titulo As System.Windows.Forms.Label
@@ -57,13 +57,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb46 As controles.Groupb
     Friend WithEvents TPanel_P15_02 As controles.TransPanel
     Friend WithEvents Groupb48 As controles.Groupb
-    Friend WithEvents Quavirix_P15_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_02_No As controles.control_radio_flat
     Friend WithEvents Lbl_P15_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P15_01 As controles.TransPanel
     Friend WithEvents Groupb49 As controles.Groupb
-    Friend WithEvents Quavirix_P15_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P15_01 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P15_01c As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
@@ -72,6 +72,6 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Lbl_P15_01a As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Groupb50 As controles.Groupb
-    Friend WithEvents Quavirix_P15_02_Si_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_02_Si_no As controles.control_radio_flat
+    Friend WithEvents Radio_P15_02_Si_si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_02_Si_no As controles.control_radio_flat
 End Class

@@ -75,8 +75,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb241.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb241.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb241.Controls.Add(Me.Label159)
-        Me.Groupb241.Controls.Add(Me.Quavirix_P51_02_Si_02_Si)
-        Me.Groupb241.Controls.Add(Me.Quavirix_P51_02_Si_02_No)
+        Me.Groupb241.Controls.Add(Me.Radio_P51_02_Si_02_Si)
+        Me.Groupb241.Controls.Add(Me.Radio_P51_02_Si_02_No)
         Me.Groupb241.Controls.Add(Me.Control_advertencia_P51_03)
         Me.Groupb241.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb241.Location = New System.Drawing.Point(-1, -8)
@@ -99,36 +99,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "nodos de sacrificio y, si fuera el caso, con corriente impresa?  (apartado 5.1.1" & _
             ".1.4 HS4) "
         '
-        'Quavirix_P51_02_Si_02_Si
+        'Radio_P51_02_Si_02_Si
         '
-        Me.Quavirix_P51_02_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_02_Si_02_Si.Checked = True
-        Me.Quavirix_P51_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_02_Si_02_Si.Location = New System.Drawing.Point(16, 108)
-        Me.Quavirix_P51_02_Si_02_Si.Name = "Quavirix_P51_02_Si_02_Si"
-        Me.Quavirix_P51_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_02_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P51_02_Si_02_Si.TabStop = True
-        Me.Quavirix_P51_02_Si_02_Si.Tag = "1"
-        Me.Quavirix_P51_02_Si_02_Si.Text = "Si"
+        Me.Radio_P51_02_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_02_Si_02_Si.Checked = True
+        Me.Radio_P51_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_02_Si_02_Si.Location = New System.Drawing.Point(16, 108)
+        Me.Radio_P51_02_Si_02_Si.Name = "Radio_P51_02_Si_02_Si"
+        Me.Radio_P51_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_02_Si_02_Si.TabIndex = 0
+        Me.Radio_P51_02_Si_02_Si.TabStop = True
+        Me.Radio_P51_02_Si_02_Si.Tag = "1"
+        Me.Radio_P51_02_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P51_02_Si_02_No
+        'Radio_P51_02_Si_02_No
         '
-        Me.Quavirix_P51_02_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_02_Si_02_No.Location = New System.Drawing.Point(16, 124)
-        Me.Quavirix_P51_02_Si_02_No.Name = "Quavirix_P51_02_Si_02_No"
-        Me.Quavirix_P51_02_Si_02_No.sAdvertencia = "Control_advertencia_P51_03"
-        Me.Quavirix_P51_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_02_Si_02_No.TabIndex = 1
-        Me.Quavirix_P51_02_Si_02_No.Tag = "2"
-        Me.Quavirix_P51_02_Si_02_No.Text = "No"
+        Me.Radio_P51_02_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_02_Si_02_No.Location = New System.Drawing.Point(16, 124)
+        Me.Radio_P51_02_Si_02_No.Name = "Radio_P51_02_Si_02_No"
+        Me.Radio_P51_02_Si_02_No.sAdvertencia = "Control_advertencia_P51_03"
+        Me.Radio_P51_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_02_Si_02_No.TabIndex = 1
+        Me.Radio_P51_02_Si_02_No.Tag = "2"
+        Me.Radio_P51_02_Si_02_No.Text = "No"
         '
         'Control_advertencia_P51_03
         '
@@ -147,8 +147,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb242.BackColor = System.Drawing.Color.White
         Me.Groupb242.BorderColor = System.Drawing.Color.Black
-        Me.Groupb242.Controls.Add(Me.Quavirix_P51_01_Si)
-        Me.Groupb242.Controls.Add(Me.Quavirix_P51_01_No)
+        Me.Groupb242.Controls.Add(Me.Radio_P51_01_Si)
+        Me.Groupb242.Controls.Add(Me.Radio_P51_01_No)
         Me.Groupb242.Controls.Add(Me.Label160)
         Me.Groupb242.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb242.Location = New System.Drawing.Point(4, 20)
@@ -158,36 +158,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb242.TabStop = False
         Me.Groupb242.Text = Nothing
         '
-        'Quavirix_P51_01_Si
+        'Radio_P51_01_Si
         '
-        Me.Quavirix_P51_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P51_01_Si.Name = "Quavirix_P51_01_Si"
-        Me.Quavirix_P51_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_01_Si.sPanel = "TPanel_P51_01"
-        Me.Quavirix_P51_01_Si.TabIndex = 0
-        Me.Quavirix_P51_01_Si.Tag = "1"
-        Me.Quavirix_P51_01_Si.Text = "Si"
+        Me.Radio_P51_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P51_01_Si.Name = "Radio_P51_01_Si"
+        Me.Radio_P51_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_01_Si.sPanel = "TPanel_P51_01"
+        Me.Radio_P51_01_Si.TabIndex = 0
+        Me.Radio_P51_01_Si.Tag = "1"
+        Me.Radio_P51_01_Si.Text = "Si"
         '
-        'Quavirix_P51_01_No
+        'Radio_P51_01_No
         '
-        Me.Quavirix_P51_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_01_No.Checked = True
-        Me.Quavirix_P51_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P51_01_No.Name = "Quavirix_P51_01_No"
-        Me.Quavirix_P51_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_01_No.TabIndex = 1
-        Me.Quavirix_P51_01_No.TabStop = True
-        Me.Quavirix_P51_01_No.Tag = "2"
-        Me.Quavirix_P51_01_No.Text = "No"
+        Me.Radio_P51_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_01_No.Checked = True
+        Me.Radio_P51_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P51_01_No.Name = "Radio_P51_01_No"
+        Me.Radio_P51_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_01_No.TabIndex = 1
+        Me.Radio_P51_01_No.TabStop = True
+        Me.Radio_P51_01_No.Tag = "2"
+        Me.Radio_P51_01_No.Text = "No"
         '
         'Label160
         '
@@ -223,8 +223,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb243.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb243.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb243.Controls.Add(Me.Label161)
-        Me.Groupb243.Controls.Add(Me.Quavirix_P51_01_Si_01_Si)
-        Me.Groupb243.Controls.Add(Me.Quavirix_P51_01_Si_01_No)
+        Me.Groupb243.Controls.Add(Me.Radio_P51_01_Si_01_Si)
+        Me.Groupb243.Controls.Add(Me.Radio_P51_01_Si_01_No)
         Me.Groupb243.Controls.Add(Me.Control_advertencia_P51_01)
         Me.Groupb243.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb243.Location = New System.Drawing.Point(-1, -8)
@@ -245,36 +245,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "stuvieran expuestas a cualquier tipo de deterioro por golpes o choques fortuitos" & _
             " se protegerán adecuadamente?  (apartado 5.1.1.1.3 HS4) "
         '
-        'Quavirix_P51_01_Si_01_Si
+        'Radio_P51_01_Si_01_Si
         '
-        Me.Quavirix_P51_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_01_Si_01_Si.Checked = True
-        Me.Quavirix_P51_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P51_01_Si_01_Si.Name = "Quavirix_P51_01_Si_01_Si"
-        Me.Quavirix_P51_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P51_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P51_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P51_01_Si_01_Si.Text = "Si"
+        Me.Radio_P51_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_01_Si_01_Si.Checked = True
+        Me.Radio_P51_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P51_01_Si_01_Si.Name = "Radio_P51_01_Si_01_Si"
+        Me.Radio_P51_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P51_01_Si_01_Si.TabStop = True
+        Me.Radio_P51_01_Si_01_Si.Tag = "1"
+        Me.Radio_P51_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P51_01_Si_01_No
+        'Radio_P51_01_Si_01_No
         '
-        Me.Quavirix_P51_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P51_01_Si_01_No.Name = "Quavirix_P51_01_Si_01_No"
-        Me.Quavirix_P51_01_Si_01_No.sAdvertencia = "Control_advertencia_P51_01"
-        Me.Quavirix_P51_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P51_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P51_01_Si_01_No.Text = "No"
+        Me.Radio_P51_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P51_01_Si_01_No.Name = "Radio_P51_01_Si_01_No"
+        Me.Radio_P51_01_Si_01_No.sAdvertencia = "Control_advertencia_P51_01"
+        Me.Radio_P51_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_01_Si_01_No.TabIndex = 1
+        Me.Radio_P51_01_Si_01_No.Tag = "2"
+        Me.Radio_P51_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P51_01
         '
@@ -293,8 +293,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb239.BackColor = System.Drawing.Color.White
         Me.Groupb239.BorderColor = System.Drawing.Color.Black
-        Me.Groupb239.Controls.Add(Me.Quavirix_P51_02_Si)
-        Me.Groupb239.Controls.Add(Me.Quavirix_P51_02_No)
+        Me.Groupb239.Controls.Add(Me.Radio_P51_02_Si)
+        Me.Groupb239.Controls.Add(Me.Radio_P51_02_No)
         Me.Groupb239.Controls.Add(Me.Label157)
         Me.Groupb239.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb239.Location = New System.Drawing.Point(4, 132)
@@ -304,35 +304,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb239.TabStop = False
         Me.Groupb239.Text = Nothing
         '
-        'Quavirix_P51_02_Si
+        'Radio_P51_02_Si
         '
-        Me.Quavirix_P51_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_02_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P51_02_Si.Name = "Quavirix_P51_02_Si"
-        Me.Quavirix_P51_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_02_Si.TabIndex = 0
-        Me.Quavirix_P51_02_Si.Tag = "1"
-        Me.Quavirix_P51_02_Si.Text = "Si"
+        Me.Radio_P51_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_02_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P51_02_Si.Name = "Radio_P51_02_Si"
+        Me.Radio_P51_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_02_Si.TabIndex = 0
+        Me.Radio_P51_02_Si.Tag = "1"
+        Me.Radio_P51_02_Si.Text = "Si"
         '
-        'Quavirix_P51_02_No
+        'Radio_P51_02_No
         '
-        Me.Quavirix_P51_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_02_No.Checked = True
-        Me.Quavirix_P51_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_02_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P51_02_No.Name = "Quavirix_P51_02_No"
-        Me.Quavirix_P51_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_02_No.TabIndex = 1
-        Me.Quavirix_P51_02_No.TabStop = True
-        Me.Quavirix_P51_02_No.Tag = "2"
-        Me.Quavirix_P51_02_No.Text = "No"
+        Me.Radio_P51_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_02_No.Checked = True
+        Me.Radio_P51_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_02_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P51_02_No.Name = "Radio_P51_02_No"
+        Me.Radio_P51_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_02_No.TabIndex = 1
+        Me.Radio_P51_02_No.TabStop = True
+        Me.Radio_P51_02_No.Tag = "2"
+        Me.Radio_P51_02_No.Text = "No"
         '
         'Label157
         '
@@ -368,8 +368,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb240.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb240.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb240.Controls.Add(Me.Label158)
-        Me.Groupb240.Controls.Add(Me.Quavirix_P51_02_Si_01_Si)
-        Me.Groupb240.Controls.Add(Me.Quavirix_P51_02_Si_01_No)
+        Me.Groupb240.Controls.Add(Me.Radio_P51_02_Si_01_Si)
+        Me.Groupb240.Controls.Add(Me.Radio_P51_02_Si_01_No)
         Me.Groupb240.Controls.Add(Me.Control_advertencia_P51_02)
         Me.Groupb240.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb240.Location = New System.Drawing.Point(-1, -8)
@@ -390,36 +390,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             " a fenómenos de corrosión, esfuerzos mecánicos y daños por la formación de hielo" & _
             " en su interior?  (apartado 5.1.1.1.4 HS4) "
         '
-        'Quavirix_P51_02_Si_01_Si
+        'Radio_P51_02_Si_01_Si
         '
-        Me.Quavirix_P51_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_02_Si_01_Si.Checked = True
-        Me.Quavirix_P51_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P51_02_Si_01_Si.Name = "Quavirix_P51_02_Si_01_Si"
-        Me.Quavirix_P51_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P51_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P51_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P51_02_Si_01_Si.Text = "Si"
+        Me.Radio_P51_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_02_Si_01_Si.Checked = True
+        Me.Radio_P51_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_02_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P51_02_Si_01_Si.Name = "Radio_P51_02_Si_01_Si"
+        Me.Radio_P51_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P51_02_Si_01_Si.TabStop = True
+        Me.Radio_P51_02_Si_01_Si.Tag = "1"
+        Me.Radio_P51_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P51_02_Si_01_No
+        'Radio_P51_02_Si_01_No
         '
-        Me.Quavirix_P51_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P51_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P51_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P51_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P51_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P51_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P51_02_Si_01_No.Name = "Quavirix_P51_02_Si_01_No"
-        Me.Quavirix_P51_02_Si_01_No.sAdvertencia = "Control_advertencia_P51_02"
-        Me.Quavirix_P51_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P51_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P51_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P51_02_Si_01_No.Text = "No"
+        Me.Radio_P51_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P51_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P51_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P51_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P51_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P51_02_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P51_02_Si_01_No.Name = "Radio_P51_02_Si_01_No"
+        Me.Radio_P51_02_Si_01_No.sAdvertencia = "Control_advertencia_P51_02"
+        Me.Radio_P51_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P51_02_Si_01_No.TabIndex = 1
+        Me.Radio_P51_02_Si_01_No.Tag = "2"
+        Me.Radio_P51_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P51_02
         '
@@ -495,8 +495,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb244.BackColor = System.Drawing.Color.White
         Me.Groupb244.BorderColor = System.Drawing.Color.Black
         Me.Groupb244.Controls.Add(Me.Control_advertencia_P52_01)
-        Me.Groupb244.Controls.Add(Me.Quavirix_P52_01_Si)
-        Me.Groupb244.Controls.Add(Me.Quavirix_P52_01_No)
+        Me.Groupb244.Controls.Add(Me.Radio_P52_01_Si)
+        Me.Groupb244.Controls.Add(Me.Radio_P52_01_No)
         Me.Groupb244.Controls.Add(Me.Label145)
         Me.Groupb244.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb244.Location = New System.Drawing.Point(4, 20)
@@ -519,36 +519,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P52_01.TabIndex = 74
         Me.Control_advertencia_P52_01.Visible = False
         '
-        'Quavirix_P52_01_Si
+        'Radio_P52_01_Si
         '
-        Me.Quavirix_P52_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P52_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_Si.Checked = True
-        Me.Quavirix_P52_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P52_01_Si.Name = "Quavirix_P52_01_Si"
-        Me.Quavirix_P52_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_Si.TabIndex = 0
-        Me.Quavirix_P52_01_Si.TabStop = True
-        Me.Quavirix_P52_01_Si.Tag = "1"
-        Me.Quavirix_P52_01_Si.Text = "Si"
+        Me.Radio_P52_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P52_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_Si.Checked = True
+        Me.Radio_P52_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P52_01_Si.Name = "Radio_P52_01_Si"
+        Me.Radio_P52_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_Si.TabIndex = 0
+        Me.Radio_P52_01_Si.TabStop = True
+        Me.Radio_P52_01_Si.Tag = "1"
+        Me.Radio_P52_01_Si.Text = "Si"
         '
-        'Quavirix_P52_01_No
+        'Radio_P52_01_No
         '
-        Me.Quavirix_P52_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P52_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P52_01_No.Name = "Quavirix_P52_01_No"
-        Me.Quavirix_P52_01_No.sAdvertencia = "Control_advertencia_P52_01"
-        Me.Quavirix_P52_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_01_No.TabIndex = 1
-        Me.Quavirix_P52_01_No.Tag = "2"
-        Me.Quavirix_P52_01_No.Text = "No"
+        Me.Radio_P52_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P52_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P52_01_No.Name = "Radio_P52_01_No"
+        Me.Radio_P52_01_No.sAdvertencia = "Control_advertencia_P52_01"
+        Me.Radio_P52_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_01_No.TabIndex = 1
+        Me.Radio_P52_01_No.Tag = "2"
+        Me.Radio_P52_01_No.Text = "No"
         '
         'Label145
         '
@@ -563,8 +563,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb245.BackColor = System.Drawing.Color.White
         Me.Groupb245.BorderColor = System.Drawing.Color.Black
-        Me.Groupb245.Controls.Add(Me.Quavirix_P52_03_Si)
-        Me.Groupb245.Controls.Add(Me.Quavirix_P52_03_No)
+        Me.Groupb245.Controls.Add(Me.Radio_P52_03_Si)
+        Me.Groupb245.Controls.Add(Me.Radio_P52_03_No)
         Me.Groupb245.Controls.Add(Me.Label156)
         Me.Groupb245.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb245.Location = New System.Drawing.Point(4, 178)
@@ -574,35 +574,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb245.TabStop = False
         Me.Groupb245.Text = Nothing
         '
-        'Quavirix_P52_03_Si
+        'Radio_P52_03_Si
         '
-        Me.Quavirix_P52_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P52_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P52_03_Si.Name = "Quavirix_P52_03_Si"
-        Me.Quavirix_P52_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_03_Si.TabIndex = 0
-        Me.Quavirix_P52_03_Si.Tag = "1"
-        Me.Quavirix_P52_03_Si.Text = "Si"
+        Me.Radio_P52_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P52_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P52_03_Si.Name = "Radio_P52_03_Si"
+        Me.Radio_P52_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_03_Si.TabIndex = 0
+        Me.Radio_P52_03_Si.Tag = "1"
+        Me.Radio_P52_03_Si.Text = "Si"
         '
-        'Quavirix_P52_03_No
+        'Radio_P52_03_No
         '
-        Me.Quavirix_P52_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P52_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_03_No.Checked = True
-        Me.Quavirix_P52_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P52_03_No.Name = "Quavirix_P52_03_No"
-        Me.Quavirix_P52_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_03_No.TabIndex = 1
-        Me.Quavirix_P52_03_No.TabStop = True
-        Me.Quavirix_P52_03_No.Tag = "2"
-        Me.Quavirix_P52_03_No.Text = "No"
+        Me.Radio_P52_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P52_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_03_No.Checked = True
+        Me.Radio_P52_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P52_03_No.Name = "Radio_P52_03_No"
+        Me.Radio_P52_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_03_No.TabIndex = 1
+        Me.Radio_P52_03_No.TabStop = True
+        Me.Radio_P52_03_No.Tag = "2"
+        Me.Radio_P52_03_No.Text = "No"
         '
         'Label156
         '
@@ -638,8 +638,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb246.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb246.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb246.Controls.Add(Me.Label163)
-        Me.Groupb246.Controls.Add(Me.Quavirix_P52_03_Si_01_Si)
-        Me.Groupb246.Controls.Add(Me.Quavirix_P52_03_Si_01_No)
+        Me.Groupb246.Controls.Add(Me.Radio_P52_03_Si_01_Si)
+        Me.Groupb246.Controls.Add(Me.Radio_P52_03_Si_01_No)
         Me.Groupb246.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb246.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb246.Name = "Groupb246"
@@ -658,43 +658,43 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label163.Text = "¿En las uniones de tubos de acero galvanizado o zincado las roscas de los tubos s" & _
             "erán del tipo cónico, de acuerdo a la norma UNE 10 242:1995?"
         '
-        'Quavirix_P52_03_Si_01_Si
+        'Radio_P52_03_Si_01_Si
         '
-        Me.Quavirix_P52_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P52_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P52_03_Si_01_Si.Name = "Quavirix_P52_03_Si_01_Si"
-        Me.Quavirix_P52_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P52_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P52_03_Si_01_Si.Text = "Si"
+        Me.Radio_P52_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P52_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P52_03_Si_01_Si.Name = "Radio_P52_03_Si_01_Si"
+        Me.Radio_P52_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P52_03_Si_01_Si.Tag = "1"
+        Me.Radio_P52_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P52_03_Si_01_No
+        'Radio_P52_03_Si_01_No
         '
-        Me.Quavirix_P52_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P52_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P52_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P52_03_Si_01_No.Checked = True
-        Me.Quavirix_P52_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P52_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P52_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P52_03_Si_01_No.Name = "Quavirix_P52_03_Si_01_No"
-        Me.Quavirix_P52_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P52_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P52_03_Si_01_No.TabStop = True
-        Me.Quavirix_P52_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P52_03_Si_01_No.Text = "No"
+        Me.Radio_P52_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P52_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P52_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P52_03_Si_01_No.Checked = True
+        Me.Radio_P52_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P52_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P52_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P52_03_Si_01_No.Name = "Radio_P52_03_Si_01_No"
+        Me.Radio_P52_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P52_03_Si_01_No.TabIndex = 1
+        Me.Radio_P52_03_Si_01_No.TabStop = True
+        Me.Radio_P52_03_Si_01_No.Tag = "2"
+        Me.Radio_P52_03_Si_01_No.Text = "No"
         '
         'Groupb247
         '
         Me.Groupb247.BackColor = System.Drawing.Color.White
         Me.Groupb247.BorderColor = System.Drawing.Color.Black
         Me.Groupb247.Controls.Add(Me.Control_advertencia_P52_02)
-        Me.Groupb247.Controls.Add(Me.Quavirix_P52_02_Si)
-        Me.Groupb247.Controls.Add(Me.Quavirix_P52_02_No)
+        Me.Groupb247.Controls.Add(Me.Radio_P52_02_Si)
+        Me.Groupb247.Controls.Add(Me.Radio_P52_02_No)
         Me.Groupb247.Controls.Add(Me.Label165)
         Me.Groupb247.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb247.Location = New System.Drawing.Point(4, 88)

@@ -15,20 +15,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P80_01 As controles.TransPanel
     Friend WithEvents Groupb416 As controles.Groupb
     Friend WithEvents Label322 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P80_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P80_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P80_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P80_03_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb413 As controles.Groupb
     Friend WithEvents Control_advertencia_P80_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P80_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P80_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P80_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P80_01_No As controles.control_radio_flat
     Friend WithEvents Label319 As System.Windows.Forms.Label
     Friend WithEvents Groupb414 As controles.Groupb
-    Friend WithEvents Quavirix_P80_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P80_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P80_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P80_02_No As controles.control_radio_flat
     Friend WithEvents Label320 As System.Windows.Forms.Label
     Friend WithEvents Groupb415 As controles.Groupb
-    Friend WithEvents Quavirix_P80_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P80_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P80_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P80_03_No As controles.control_radio_flat
     Friend WithEvents Label321 As System.Windows.Forms.Label
 
 
@@ -41,20 +41,20 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P80_01 = New controles.TransPanel(Me.components)
         Me.Groupb416 = New controles.Groupb
         Me.Label322 = New System.Windows.Forms.Label
-        Me.Quavirix_P80_03_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P80_03_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P80_03_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P80_03_Si_01_No = New controles.control_radio_flat
         Me.Groupb413 = New controles.Groupb
         Me.Control_advertencia_P80_01 = New controles.control_advertencia
-        Me.Quavirix_P80_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P80_01_No = New controles.control_radio_flat
+        Me.Radio_P80_01_Si = New controles.control_radio_flat
+        Me.Radio_P80_01_No = New controles.control_radio_flat
         Me.Label319 = New System.Windows.Forms.Label
         Me.Groupb414 = New controles.Groupb
-        Me.Quavirix_P80_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P80_02_No = New controles.control_radio_flat
+        Me.Radio_P80_02_Si = New controles.control_radio_flat
+        Me.Radio_P80_02_No = New controles.control_radio_flat
         Me.Label320 = New System.Windows.Forms.Label
         Me.Groupb415 = New controles.Groupb
-        Me.Quavirix_P80_03_Si = New controles.control_radio_flat
-        Me.Quavirix_P80_03_No = New controles.control_radio_flat
+        Me.Radio_P80_03_Si = New controles.control_radio_flat
+        Me.Radio_P80_03_No = New controles.control_radio_flat
         Me.Label321 = New System.Windows.Forms.Label
         Me.Panel_DB_HS4_80.SuspendLayout()
         Me.Groupb410.SuspendLayout()
@@ -146,8 +146,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb416.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb416.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb416.Controls.Add(Me.Label322)
-        Me.Groupb416.Controls.Add(Me.Quavirix_P80_03_Si_01_Si)
-        Me.Groupb416.Controls.Add(Me.Quavirix_P80_03_Si_01_No)
+        Me.Groupb416.Controls.Add(Me.Radio_P80_03_Si_01_Si)
+        Me.Groupb416.Controls.Add(Me.Radio_P80_03_Si_01_No)
         Me.Groupb416.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb416.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb416.Name = "Groupb416"
@@ -166,43 +166,43 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label322.Text = "¿Se optará por no duplicar dicho distribuidor y hacer funcionar la válvula de tre" & _
             "s vías con presiones máxima y/o mínima para cada situación? "
         '
-        'Quavirix_P80_03_Si_01_Si
+        'Radio_P80_03_Si_01_Si
         '
-        Me.Quavirix_P80_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_03_Si_01_Si.Checked = True
-        Me.Quavirix_P80_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_03_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P80_03_Si_01_Si.Name = "Quavirix_P80_03_Si_01_Si"
-        Me.Quavirix_P80_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P80_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P80_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P80_03_Si_01_Si.Text = "Si"
+        Me.Radio_P80_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_03_Si_01_Si.Checked = True
+        Me.Radio_P80_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_03_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P80_03_Si_01_Si.Name = "Radio_P80_03_Si_01_Si"
+        Me.Radio_P80_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P80_03_Si_01_Si.TabStop = True
+        Me.Radio_P80_03_Si_01_Si.Tag = "1"
+        Me.Radio_P80_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P80_03_Si_01_No
+        'Radio_P80_03_Si_01_No
         '
-        Me.Quavirix_P80_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_03_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P80_03_Si_01_No.Name = "Quavirix_P80_03_Si_01_No"
-        Me.Quavirix_P80_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P80_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P80_03_Si_01_No.Text = "No"
+        Me.Radio_P80_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_03_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P80_03_Si_01_No.Name = "Radio_P80_03_Si_01_No"
+        Me.Radio_P80_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_03_Si_01_No.TabIndex = 1
+        Me.Radio_P80_03_Si_01_No.Tag = "2"
+        Me.Radio_P80_03_Si_01_No.Text = "No"
         '
         'Groupb413
         '
         Me.Groupb413.BackColor = System.Drawing.Color.White
         Me.Groupb413.BorderColor = System.Drawing.Color.Black
         Me.Groupb413.Controls.Add(Me.Control_advertencia_P80_01)
-        Me.Groupb413.Controls.Add(Me.Quavirix_P80_01_Si)
-        Me.Groupb413.Controls.Add(Me.Quavirix_P80_01_No)
+        Me.Groupb413.Controls.Add(Me.Radio_P80_01_Si)
+        Me.Groupb413.Controls.Add(Me.Radio_P80_01_No)
         Me.Groupb413.Controls.Add(Me.Label319)
         Me.Groupb413.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb413.Location = New System.Drawing.Point(4, 20)
@@ -225,36 +225,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P80_01.TabIndex = 77
         Me.Control_advertencia_P80_01.Visible = False
         '
-        'Quavirix_P80_01_Si
+        'Radio_P80_01_Si
         '
-        Me.Quavirix_P80_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_01_Si.Checked = True
-        Me.Quavirix_P80_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P80_01_Si.Name = "Quavirix_P80_01_Si"
-        Me.Quavirix_P80_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_01_Si.TabIndex = 0
-        Me.Quavirix_P80_01_Si.TabStop = True
-        Me.Quavirix_P80_01_Si.Tag = "1"
-        Me.Quavirix_P80_01_Si.Text = "Si"
+        Me.Radio_P80_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_01_Si.Checked = True
+        Me.Radio_P80_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P80_01_Si.Name = "Radio_P80_01_Si"
+        Me.Radio_P80_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_01_Si.TabIndex = 0
+        Me.Radio_P80_01_Si.TabStop = True
+        Me.Radio_P80_01_Si.Tag = "1"
+        Me.Radio_P80_01_Si.Text = "Si"
         '
-        'Quavirix_P80_01_No
+        'Radio_P80_01_No
         '
-        Me.Quavirix_P80_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P80_01_No.Name = "Quavirix_P80_01_No"
-        Me.Quavirix_P80_01_No.sAdvertencia = "Control_advertencia_P80_01"
-        Me.Quavirix_P80_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_01_No.TabIndex = 1
-        Me.Quavirix_P80_01_No.Tag = "2"
-        Me.Quavirix_P80_01_No.Text = "No"
+        Me.Radio_P80_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P80_01_No.Name = "Radio_P80_01_No"
+        Me.Radio_P80_01_No.sAdvertencia = "Control_advertencia_P80_01"
+        Me.Radio_P80_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_01_No.TabIndex = 1
+        Me.Radio_P80_01_No.Tag = "2"
+        Me.Radio_P80_01_No.Text = "No"
         '
         'Label319
         '
@@ -274,8 +274,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb414.BackColor = System.Drawing.Color.White
         Me.Groupb414.BorderColor = System.Drawing.Color.Black
-        Me.Groupb414.Controls.Add(Me.Quavirix_P80_02_Si)
-        Me.Groupb414.Controls.Add(Me.Quavirix_P80_02_No)
+        Me.Groupb414.Controls.Add(Me.Radio_P80_02_Si)
+        Me.Groupb414.Controls.Add(Me.Radio_P80_02_No)
         Me.Groupb414.Controls.Add(Me.Label320)
         Me.Groupb414.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb414.Location = New System.Drawing.Point(4, 132)
@@ -285,35 +285,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb414.TabStop = False
         Me.Groupb414.Text = Nothing
         '
-        'Quavirix_P80_02_Si
+        'Radio_P80_02_Si
         '
-        Me.Quavirix_P80_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_02_Si.Location = New System.Drawing.Point(16, 45)
-        Me.Quavirix_P80_02_Si.Name = "Quavirix_P80_02_Si"
-        Me.Quavirix_P80_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_02_Si.TabIndex = 0
-        Me.Quavirix_P80_02_Si.Tag = "1"
-        Me.Quavirix_P80_02_Si.Text = "Si"
+        Me.Radio_P80_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_02_Si.Location = New System.Drawing.Point(16, 45)
+        Me.Radio_P80_02_Si.Name = "Radio_P80_02_Si"
+        Me.Radio_P80_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_02_Si.TabIndex = 0
+        Me.Radio_P80_02_Si.Tag = "1"
+        Me.Radio_P80_02_Si.Text = "Si"
         '
-        'Quavirix_P80_02_No
+        'Radio_P80_02_No
         '
-        Me.Quavirix_P80_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_02_No.Checked = True
-        Me.Quavirix_P80_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_02_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P80_02_No.Name = "Quavirix_P80_02_No"
-        Me.Quavirix_P80_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_02_No.TabIndex = 1
-        Me.Quavirix_P80_02_No.TabStop = True
-        Me.Quavirix_P80_02_No.Tag = "2"
-        Me.Quavirix_P80_02_No.Text = "No"
+        Me.Radio_P80_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_02_No.Checked = True
+        Me.Radio_P80_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_02_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P80_02_No.Name = "Radio_P80_02_No"
+        Me.Radio_P80_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_02_No.TabIndex = 1
+        Me.Radio_P80_02_No.TabStop = True
+        Me.Radio_P80_02_No.Tag = "2"
+        Me.Radio_P80_02_No.Text = "No"
         '
         'Label320
         '
@@ -330,8 +330,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb415.BackColor = System.Drawing.Color.White
         Me.Groupb415.BorderColor = System.Drawing.Color.Black
-        Me.Groupb415.Controls.Add(Me.Quavirix_P80_03_Si)
-        Me.Groupb415.Controls.Add(Me.Quavirix_P80_03_No)
+        Me.Groupb415.Controls.Add(Me.Radio_P80_03_Si)
+        Me.Groupb415.Controls.Add(Me.Radio_P80_03_No)
         Me.Groupb415.Controls.Add(Me.Label321)
         Me.Groupb415.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb415.Location = New System.Drawing.Point(4, 214)
@@ -341,36 +341,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb415.TabStop = False
         Me.Groupb415.Text = Nothing
         '
-        'Quavirix_P80_03_Si
+        'Radio_P80_03_Si
         '
-        Me.Quavirix_P80_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_03_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P80_03_Si.Name = "Quavirix_P80_03_Si"
-        Me.Quavirix_P80_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_03_Si.sPanel = "TPanel_P80_01"
-        Me.Quavirix_P80_03_Si.TabIndex = 0
-        Me.Quavirix_P80_03_Si.Tag = "1"
-        Me.Quavirix_P80_03_Si.Text = "Si"
+        Me.Radio_P80_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_03_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P80_03_Si.Name = "Radio_P80_03_Si"
+        Me.Radio_P80_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_03_Si.sPanel = "TPanel_P80_01"
+        Me.Radio_P80_03_Si.TabIndex = 0
+        Me.Radio_P80_03_Si.Tag = "1"
+        Me.Radio_P80_03_Si.Text = "Si"
         '
-        'Quavirix_P80_03_No
+        'Radio_P80_03_No
         '
-        Me.Quavirix_P80_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P80_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P80_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P80_03_No.Checked = True
-        Me.Quavirix_P80_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P80_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P80_03_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P80_03_No.Name = "Quavirix_P80_03_No"
-        Me.Quavirix_P80_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P80_03_No.TabIndex = 1
-        Me.Quavirix_P80_03_No.TabStop = True
-        Me.Quavirix_P80_03_No.Tag = "2"
-        Me.Quavirix_P80_03_No.Text = "No"
+        Me.Radio_P80_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P80_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P80_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P80_03_No.Checked = True
+        Me.Radio_P80_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P80_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P80_03_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P80_03_No.Name = "Radio_P80_03_No"
+        Me.Radio_P80_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P80_03_No.TabIndex = 1
+        Me.Radio_P80_03_No.TabStop = True
+        Me.Radio_P80_03_No.Tag = "2"
+        Me.Radio_P80_03_No.Text = "No"
         '
         'Label321
         '

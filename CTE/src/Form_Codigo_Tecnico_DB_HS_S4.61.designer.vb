@@ -9,14 +9,14 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P81_02 = New controles.TransPanel(Me.components)
         Me.Groupb420 = New controles.Groupb
         Me.Label325 = New System.Windows.Forms.Label
-        Me.Quavirix_P81_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P81_02_No = New controles.control_radio_flat
+        Me.Radio_P81_02_Si = New controles.control_radio_flat
+        Me.Radio_P81_02_No = New controles.control_radio_flat
         Me.Control_advertencia_P81_02 = New controles.control_advertencia
         Me.TPanel_P81_01 = New controles.TransPanel(Me.components)
         Me.Groupb419 = New controles.Groupb
         Me.Label324 = New System.Windows.Forms.Label
-        Me.Quavirix_P81_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P81_01_No = New controles.control_radio_flat
+        Me.Radio_P81_01_Si = New controles.control_radio_flat
+        Me.Radio_P81_01_No = New controles.control_radio_flat
         Me.Control_advertencia_P81_01 = New controles.control_advertencia
         Me.Panel_DB_HS4_81.SuspendLayout()
         Me.Groupb417.SuspendLayout()
@@ -104,8 +104,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb420.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb420.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb420.Controls.Add(Me.Label325)
-        Me.Groupb420.Controls.Add(Me.Quavirix_P81_02_Si)
-        Me.Groupb420.Controls.Add(Me.Quavirix_P81_02_No)
+        Me.Groupb420.Controls.Add(Me.Radio_P81_02_Si)
+        Me.Groupb420.Controls.Add(Me.Radio_P81_02_No)
         Me.Groupb420.Controls.Add(Me.Control_advertencia_P81_02)
         Me.Groupb420.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb420.Location = New System.Drawing.Point(-1, -8)
@@ -125,36 +125,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label325.Text = "¿Esta derivación llevará incluidas una válvula de tres vías motorizada y " & _
             "una válvula antirretorno posterior a ésta? (apartado 5.1.3.2.2  HS4)"
         '
-        'Quavirix_P81_02_Si
+        'Radio_P81_02_Si
         '
-        Me.Quavirix_P81_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P81_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P81_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P81_02_Si.Checked = True
-        Me.Quavirix_P81_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P81_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P81_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P81_02_Si.Name = "Quavirix_P81_02_Si"
-        Me.Quavirix_P81_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P81_02_Si.TabIndex = 0
-        Me.Quavirix_P81_02_Si.TabStop = True
-        Me.Quavirix_P81_02_Si.Tag = "1"
-        Me.Quavirix_P81_02_Si.Text = "Si"
+        Me.Radio_P81_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P81_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P81_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P81_02_Si.Checked = True
+        Me.Radio_P81_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P81_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P81_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P81_02_Si.Name = "Radio_P81_02_Si"
+        Me.Radio_P81_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P81_02_Si.TabIndex = 0
+        Me.Radio_P81_02_Si.TabStop = True
+        Me.Radio_P81_02_Si.Tag = "1"
+        Me.Radio_P81_02_Si.Text = "Si"
         '
-        'Quavirix_P81_02_No
+        'Radio_P81_02_No
         '
-        Me.Quavirix_P81_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P81_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P81_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P81_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P81_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P81_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P81_02_No.Name = "Quavirix_P81_02_No"
-        Me.Quavirix_P81_02_No.sAdvertencia = "Control_advertencia_P81_02"
-        Me.Quavirix_P81_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P81_02_No.TabIndex = 1
-        Me.Quavirix_P81_02_No.Tag = "2"
-        Me.Quavirix_P81_02_No.Text = "No"
+        Me.Radio_P81_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P81_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P81_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P81_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P81_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P81_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P81_02_No.Name = "Radio_P81_02_No"
+        Me.Radio_P81_02_No.sAdvertencia = "Control_advertencia_P81_02"
+        Me.Radio_P81_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P81_02_No.TabIndex = 1
+        Me.Radio_P81_02_No.Tag = "2"
+        Me.Radio_P81_02_No.Text = "No"
         '
         'Control_advertencia_P81_02
         '
@@ -193,8 +193,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb419.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb419.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb419.Controls.Add(Me.Label324)
-        Me.Groupb419.Controls.Add(Me.Quavirix_P81_01_Si)
-        Me.Groupb419.Controls.Add(Me.Quavirix_P81_01_No)
+        Me.Groupb419.Controls.Add(Me.Radio_P81_01_Si)
+        Me.Groupb419.Controls.Add(Me.Radio_P81_01_No)
         Me.Groupb419.Controls.Add(Me.Control_advertencia_P81_01)
         Me.Groupb419.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb419.Location = New System.Drawing.Point(-1, -8)
@@ -219,36 +219,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "o de circulación del agua en base a otras causas tales cómo avería, interrupción" & _
             " del suministro eléctrico, etc? (apartado 5.1.3.2.2  HS4)"
         '
-        'Quavirix_P81_01_Si
+        'Radio_P81_01_Si
         '
-        Me.Quavirix_P81_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P81_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P81_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P81_01_Si.Checked = True
-        Me.Quavirix_P81_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P81_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P81_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P81_01_Si.Name = "Quavirix_P81_01_Si"
-        Me.Quavirix_P81_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P81_01_Si.TabIndex = 0
-        Me.Quavirix_P81_01_Si.TabStop = True
-        Me.Quavirix_P81_01_Si.Tag = "1"
-        Me.Quavirix_P81_01_Si.Text = "Si"
+        Me.Radio_P81_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P81_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P81_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P81_01_Si.Checked = True
+        Me.Radio_P81_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P81_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P81_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P81_01_Si.Name = "Radio_P81_01_Si"
+        Me.Radio_P81_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P81_01_Si.TabIndex = 0
+        Me.Radio_P81_01_Si.TabStop = True
+        Me.Radio_P81_01_Si.Tag = "1"
+        Me.Radio_P81_01_Si.Text = "Si"
         '
-        'Quavirix_P81_01_No
+        'Radio_P81_01_No
         '
-        Me.Quavirix_P81_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P81_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P81_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P81_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P81_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P81_01_No.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P81_01_No.Name = "Quavirix_P81_01_No"
-        Me.Quavirix_P81_01_No.sAdvertencia = "Control_advertencia_P81_01"
-        Me.Quavirix_P81_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P81_01_No.TabIndex = 1
-        Me.Quavirix_P81_01_No.Tag = "2"
-        Me.Quavirix_P81_01_No.Text = "No"
+        Me.Radio_P81_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P81_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P81_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P81_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P81_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P81_01_No.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P81_01_No.Name = "Radio_P81_01_No"
+        Me.Radio_P81_01_No.sAdvertencia = "Control_advertencia_P81_01"
+        Me.Radio_P81_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P81_01_No.TabIndex = 1
+        Me.Radio_P81_01_No.Tag = "2"
+        Me.Radio_P81_01_No.Text = "No"
         '
         'Control_advertencia_P81_01
         '
@@ -275,13 +275,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P81_02 As controles.TransPanel
     Friend WithEvents Groupb420 As controles.Groupb
     Friend WithEvents Label325 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P81_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P81_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P81_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P81_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P81_02 As controles.control_advertencia
     Friend WithEvents TPanel_P81_01 As controles.TransPanel
     Friend WithEvents Groupb419 As controles.Groupb
     Friend WithEvents Label324 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P81_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P81_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P81_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P81_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P81_01 As controles.control_advertencia
 End Class

@@ -10,18 +10,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P82_02 As controles.TransPanel
     Friend WithEvents Groupb425 As controles.Groupb
     Friend WithEvents Label329 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P82_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P82_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P82_02 As controles.control_advertencia
     Friend WithEvents TPanel_P82_01 As controles.TransPanel
     Friend WithEvents Groupb426 As controles.Groupb
     Friend WithEvents Label330 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P82_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P82_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P82_01 As controles.control_advertencia
     Friend WithEvents Groupb424 As controles.Groupb
-    Friend WithEvents Quavirix_P82_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P82_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P82_01_No As controles.control_radio_flat
     Friend WithEvents Label328 As System.Windows.Forms.Label
 
     Private Sub Definicion_panel_DB_HS4_82()
@@ -33,18 +33,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         TPanel_P82_02 = New controles.TransPanel(components)
         Groupb425 = New controles.Groupb
         Label329 = New System.Windows.Forms.Label
-        Quavirix_P82_01_Si_02_Si = New controles.control_radio_flat
-        Quavirix_P82_01_Si_02_No = New controles.control_radio_flat
+        Radio_P82_01_Si_02_Si = New controles.control_radio_flat
+        Radio_P82_01_Si_02_No = New controles.control_radio_flat
         Control_advertencia_P82_02 = New controles.control_advertencia
         TPanel_P82_01 = New controles.TransPanel(components)
         Groupb426 = New controles.Groupb
         Label330 = New System.Windows.Forms.Label
-        Quavirix_P82_01_Si_01_Si = New controles.control_radio_flat
-        Quavirix_P82_01_Si_01_No = New controles.control_radio_flat
+        Radio_P82_01_Si_01_Si = New controles.control_radio_flat
+        Radio_P82_01_Si_01_No = New controles.control_radio_flat
         Control_advertencia_P82_01 = New controles.control_advertencia
         Groupb424 = New controles.Groupb
-        Quavirix_P82_01_Si = New controles.control_radio_flat
-        Quavirix_P82_01_No = New controles.control_radio_flat
+        Radio_P82_01_Si = New controles.control_radio_flat
+        Radio_P82_01_No = New controles.control_radio_flat
         Label328 = New System.Windows.Forms.Label
         Panel_DB_HS4_82.SuspendLayout()
         Groupb421.SuspendLayout()
@@ -135,8 +135,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb425.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb425.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb425.Controls.Add(Label329)
-        Groupb425.Controls.Add(Quavirix_P82_01_Si_02_Si)
-        Groupb425.Controls.Add(Quavirix_P82_01_Si_02_No)
+        Groupb425.Controls.Add(Radio_P82_01_Si_02_Si)
+        Groupb425.Controls.Add(Radio_P82_01_Si_02_No)
         Groupb425.Controls.Add(Control_advertencia_P82_02)
         Groupb425.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb425.Location = New System.Drawing.Point(-1, -8)
@@ -157,36 +157,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "salida como tramo de retardo con la misma medida nominal, un tramo de tubo de un" & _
             "a longitud mínima de cinco veces el diámetro interior? (apartado 5.1.3.3.4  HS4)"
         '
-        'Quavirix_P82_01_Si_02_Si
+        'Radio_P82_01_Si_02_Si
         '
-        Quavirix_P82_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P82_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P82_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P82_01_Si_02_Si.Checked = True
-        Quavirix_P82_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P82_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P82_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
-        Quavirix_P82_01_Si_02_Si.Name = "Quavirix_P82_01_Si_02_Si"
-        Quavirix_P82_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P82_01_Si_02_Si.TabIndex = 0
-        Quavirix_P82_01_Si_02_Si.TabStop = True
-        Quavirix_P82_01_Si_02_Si.Tag = "1"
-        Quavirix_P82_01_Si_02_Si.Text = "Si"
+        Radio_P82_01_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P82_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P82_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P82_01_Si_02_Si.Checked = True
+        Radio_P82_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P82_01_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P82_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
+        Radio_P82_01_Si_02_Si.Name = "Radio_P82_01_Si_02_Si"
+        Radio_P82_01_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P82_01_Si_02_Si.TabIndex = 0
+        Radio_P82_01_Si_02_Si.TabStop = True
+        Radio_P82_01_Si_02_Si.Tag = "1"
+        Radio_P82_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P82_01_Si_02_No
+        'Radio_P82_01_Si_02_No
         '
-        Quavirix_P82_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P82_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P82_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P82_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P82_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P82_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
-        Quavirix_P82_01_Si_02_No.Name = "Quavirix_P82_01_Si_02_No"
-        Quavirix_P82_01_Si_02_No.sAdvertencia = "Control_advertencia_P82_02"
-        Quavirix_P82_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P82_01_Si_02_No.TabIndex = 1
-        Quavirix_P82_01_Si_02_No.Tag = "2"
-        Quavirix_P82_01_Si_02_No.Text = "No"
+        Radio_P82_01_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P82_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P82_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P82_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P82_01_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P82_01_Si_02_No.Location = New System.Drawing.Point(16, 106)
+        Radio_P82_01_Si_02_No.Name = "Radio_P82_01_Si_02_No"
+        Radio_P82_01_Si_02_No.sAdvertencia = "Control_advertencia_P82_02"
+        Radio_P82_01_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P82_01_Si_02_No.TabIndex = 1
+        Radio_P82_01_Si_02_No.Tag = "2"
+        Radio_P82_01_Si_02_No.Text = "No"
         '
         'Control_advertencia_P82_02
         '
@@ -226,8 +226,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb426.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Groupb426.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb426.Controls.Add(Label330)
-        Groupb426.Controls.Add(Quavirix_P82_01_Si_01_Si)
-        Groupb426.Controls.Add(Quavirix_P82_01_Si_01_No)
+        Groupb426.Controls.Add(Radio_P82_01_Si_01_Si)
+        Groupb426.Controls.Add(Radio_P82_01_Si_01_No)
         Groupb426.Controls.Add(Control_advertencia_P82_01)
         Groupb426.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb426.Location = New System.Drawing.Point(-1, -8)
@@ -247,36 +247,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Label330.Text = "¿Se dispondrá de un racor de conexión para la instalación de un aparato de medici" & _
             "ón de presión o un puente de presión diferencial? (apartado 5.1.3.3.4  HS4)"
         '
-        'Quavirix_P82_01_Si_01_Si
+        'Radio_P82_01_Si_01_Si
         '
-        Quavirix_P82_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P82_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P82_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P82_01_Si_01_Si.Checked = True
-        Quavirix_P82_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P82_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P82_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Quavirix_P82_01_Si_01_Si.Name = "Quavirix_P82_01_Si_01_Si"
-        Quavirix_P82_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P82_01_Si_01_Si.TabIndex = 0
-        Quavirix_P82_01_Si_01_Si.TabStop = True
-        Quavirix_P82_01_Si_01_Si.Tag = "1"
-        Quavirix_P82_01_Si_01_Si.Text = "Si"
+        Radio_P82_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P82_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P82_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P82_01_Si_01_Si.Checked = True
+        Radio_P82_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P82_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P82_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Radio_P82_01_Si_01_Si.Name = "Radio_P82_01_Si_01_Si"
+        Radio_P82_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P82_01_Si_01_Si.TabIndex = 0
+        Radio_P82_01_Si_01_Si.TabStop = True
+        Radio_P82_01_Si_01_Si.Tag = "1"
+        Radio_P82_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P82_01_Si_01_No
+        'Radio_P82_01_Si_01_No
         '
-        Quavirix_P82_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P82_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P82_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P82_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P82_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P82_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P82_01_Si_01_No.Name = "Quavirix_P82_01_Si_01_No"
-        Quavirix_P82_01_Si_01_No.sAdvertencia = "Control_advertencia_P82_01"
-        Quavirix_P82_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P82_01_Si_01_No.TabIndex = 1
-        Quavirix_P82_01_Si_01_No.Tag = "2"
-        Quavirix_P82_01_Si_01_No.Text = "No"
+        Radio_P82_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P82_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P82_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P82_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P82_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P82_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Radio_P82_01_Si_01_No.Name = "Radio_P82_01_Si_01_No"
+        Radio_P82_01_Si_01_No.sAdvertencia = "Control_advertencia_P82_01"
+        Radio_P82_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P82_01_Si_01_No.TabIndex = 1
+        Radio_P82_01_Si_01_No.Tag = "2"
+        Radio_P82_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P82_01
         '
@@ -295,8 +295,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Groupb424.BackColor = System.Drawing.Color.White
         Groupb424.BorderColor = System.Drawing.Color.Black
-        Groupb424.Controls.Add(Quavirix_P82_01_Si)
-        Groupb424.Controls.Add(Quavirix_P82_01_No)
+        Groupb424.Controls.Add(Radio_P82_01_Si)
+        Groupb424.Controls.Add(Radio_P82_01_No)
         Groupb424.Controls.Add(Label328)
         Groupb424.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb424.Location = New System.Drawing.Point(4, 20)
@@ -306,35 +306,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Groupb424.TabStop = False
         Groupb424.Text = Nothing
         '
-        'Quavirix_P82_01_Si
+        'Radio_P82_01_Si
         '
-        Quavirix_P82_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P82_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P82_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P82_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P82_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P82_01_Si.Location = New System.Drawing.Point(16, 60)
-        Quavirix_P82_01_Si.Name = "Quavirix_P82_01_Si"
-        Quavirix_P82_01_Si.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P82_01_Si.TabIndex = 0
-        Quavirix_P82_01_Si.Tag = "1"
-        Quavirix_P82_01_Si.Text = "Si"
+        Radio_P82_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P82_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P82_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P82_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P82_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P82_01_Si.Location = New System.Drawing.Point(16, 60)
+        Radio_P82_01_Si.Name = "Radio_P82_01_Si"
+        Radio_P82_01_Si.Size = New System.Drawing.Size(305, 19)
+        Radio_P82_01_Si.TabIndex = 0
+        Radio_P82_01_Si.Tag = "1"
+        Radio_P82_01_Si.Text = "Si"
         '
-        'Quavirix_P82_01_No
+        'Radio_P82_01_No
         '
-        Quavirix_P82_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Quavirix_P82_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P82_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P82_01_No.Checked = True
-        Quavirix_P82_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P82_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P82_01_No.Location = New System.Drawing.Point(16, 76)
-        Quavirix_P82_01_No.Name = "Quavirix_P82_01_No"
-        Quavirix_P82_01_No.Size = New System.Drawing.Size(305, 19)
-        Quavirix_P82_01_No.TabIndex = 1
-        Quavirix_P82_01_No.TabStop = True
-        Quavirix_P82_01_No.Tag = "2"
-        Quavirix_P82_01_No.Text = "No"
+        Radio_P82_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Radio_P82_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P82_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P82_01_No.Checked = True
+        Radio_P82_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P82_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P82_01_No.Location = New System.Drawing.Point(16, 76)
+        Radio_P82_01_No.Name = "Radio_P82_01_No"
+        Radio_P82_01_No.Size = New System.Drawing.Size(305, 19)
+        Radio_P82_01_No.TabIndex = 1
+        Radio_P82_01_No.TabStop = True
+        Radio_P82_01_No.Tag = "2"
+        Radio_P82_01_No.Text = "No"
         '
         'Label328
         '

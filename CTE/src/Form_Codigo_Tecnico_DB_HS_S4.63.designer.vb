@@ -11,30 +11,30 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb433 = New controles.Groupb()
         Me.Control_advertencia_P83_03 = New controles.control_advertencia()
         Me.Label336 = New System.Windows.Forms.Label()
-        Me.Quavirix_P83_02_Si_02_Si = New controles.control_radio_flat()
-        Me.Quavirix_P83_02_Si_02_No = New controles.control_radio_flat()
+        Me.Radio_P83_02_Si_02_Si = New controles.control_radio_flat()
+        Me.Radio_P83_02_Si_02_No = New controles.control_radio_flat()
         Me.TPanel_P83_02 = New controles.TransPanel(Me.components)
         Me.Groupb429 = New controles.Groupb()
         Me.Label332 = New System.Windows.Forms.Label()
-        Me.Quavirix_P83_02_Si = New controles.control_radio_flat()
-        Me.Quavirix_P83_02_No = New controles.control_radio_flat()
+        Me.Radio_P83_02_Si = New controles.control_radio_flat()
+        Me.Radio_P83_02_No = New controles.control_radio_flat()
         Me.TPanel_P83_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb432 = New controles.Groupb()
         Me.Control_advertencia_P83_02 = New controles.control_advertencia()
         Me.Label335 = New System.Windows.Forms.Label()
-        Me.Quavirix_P83_02_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P83_02_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P83_02_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P83_02_Si_01_No = New controles.control_radio_flat()
         Me.TPanel_P83_01 = New controles.TransPanel(Me.components)
         Me.Groupb430 = New controles.Groupb()
         Me.Label333 = New System.Windows.Forms.Label()
-        Me.Quavirix_P83_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P83_01_No = New controles.control_radio_flat()
+        Me.Radio_P83_01_Si = New controles.control_radio_flat()
+        Me.Radio_P83_01_No = New controles.control_radio_flat()
         Me.TPanel_P83_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb431 = New controles.Groupb()
         Me.Control_advertencia_P83_01 = New controles.control_advertencia()
         Me.Label334 = New System.Windows.Forms.Label()
-        Me.Quavirix_P83_01_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P83_01_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P83_01_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P83_01_Si_01_No = New controles.control_radio_flat()
         Me.Panel_DB_HS4_83.SuspendLayout()
         Me.Groupb427.SuspendLayout()
         Me.Groupb428.SuspendLayout()
@@ -132,8 +132,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb433.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb433.Controls.Add(Me.Control_advertencia_P83_03)
         Me.Groupb433.Controls.Add(Me.Label336)
-        Me.Groupb433.Controls.Add(Me.Quavirix_P83_02_Si_02_Si)
-        Me.Groupb433.Controls.Add(Me.Quavirix_P83_02_Si_02_No)
+        Me.Groupb433.Controls.Add(Me.Radio_P83_02_Si_02_Si)
+        Me.Groupb433.Controls.Add(Me.Radio_P83_02_Si_02_No)
         Me.Groupb433.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb433.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb433.Name = "Groupb433"
@@ -165,36 +165,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label336.Text = "¿Se instalarán libres de presiones y preferentemente con la caperuza de muelle di" & _
         "spuesta en vertical? (apartado 5.1.3.3.2  HS4)"
         '
-        'Quavirix_P83_02_Si_02_Si
+        'Radio_P83_02_Si_02_Si
         '
-        Me.Quavirix_P83_02_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_02_Si_02_Si.Checked = True
-        Me.Quavirix_P83_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P83_02_Si_02_Si.Name = "Quavirix_P83_02_Si_02_Si"
-        Me.Quavirix_P83_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_02_Si_02_Si.TabIndex = 0
-        Me.Quavirix_P83_02_Si_02_Si.TabStop = True
-        Me.Quavirix_P83_02_Si_02_Si.Tag = "1"
-        Me.Quavirix_P83_02_Si_02_Si.Text = "Si"
+        Me.Radio_P83_02_Si_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_02_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_02_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_02_Si_02_Si.Checked = True
+        Me.Radio_P83_02_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_02_Si_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_02_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P83_02_Si_02_Si.Name = "Radio_P83_02_Si_02_Si"
+        Me.Radio_P83_02_Si_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_02_Si_02_Si.TabIndex = 0
+        Me.Radio_P83_02_Si_02_Si.TabStop = True
+        Me.Radio_P83_02_Si_02_Si.Tag = "1"
+        Me.Radio_P83_02_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P83_02_Si_02_No
+        'Radio_P83_02_Si_02_No
         '
-        Me.Quavirix_P83_02_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P83_02_Si_02_No.Name = "Quavirix_P83_02_Si_02_No"
-        Me.Quavirix_P83_02_Si_02_No.sAdvertencia = "Control_advertencia_P83_03"
-        Me.Quavirix_P83_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_02_Si_02_No.TabIndex = 1
-        Me.Quavirix_P83_02_Si_02_No.Tag = "2"
-        Me.Quavirix_P83_02_Si_02_No.Text = "No"
+        Me.Radio_P83_02_Si_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_02_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_02_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_02_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_02_Si_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_02_Si_02_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P83_02_Si_02_No.Name = "Radio_P83_02_Si_02_No"
+        Me.Radio_P83_02_Si_02_No.sAdvertencia = "Control_advertencia_P83_03"
+        Me.Radio_P83_02_Si_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_02_Si_02_No.TabIndex = 1
+        Me.Radio_P83_02_Si_02_No.Tag = "2"
+        Me.Radio_P83_02_Si_02_No.Text = "No"
         '
         'TPanel_P83_02
         '
@@ -220,8 +220,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb429.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb429.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb429.Controls.Add(Me.Label332)
-        Me.Groupb429.Controls.Add(Me.Quavirix_P83_02_Si)
-        Me.Groupb429.Controls.Add(Me.Quavirix_P83_02_No)
+        Me.Groupb429.Controls.Add(Me.Radio_P83_02_Si)
+        Me.Groupb429.Controls.Add(Me.Radio_P83_02_No)
         Me.Groupb429.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb429.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb429.Name = "Groupb429"
@@ -239,35 +239,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label332.TabIndex = 73
         Me.Label332.Text = "¿Existen baterías mezcladoras? (apartado 5.1.3.3.1  HS4)"
         '
-        'Quavirix_P83_02_Si
+        'Radio_P83_02_Si
         '
-        Me.Quavirix_P83_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_02_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P83_02_Si.Name = "Quavirix_P83_02_Si"
-        Me.Quavirix_P83_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_02_Si.TabIndex = 0
-        Me.Quavirix_P83_02_Si.Tag = "1"
-        Me.Quavirix_P83_02_Si.Text = "Si"
+        Me.Radio_P83_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_02_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P83_02_Si.Name = "Radio_P83_02_Si"
+        Me.Radio_P83_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_02_Si.TabIndex = 0
+        Me.Radio_P83_02_Si.Tag = "1"
+        Me.Radio_P83_02_Si.Text = "Si"
         '
-        'Quavirix_P83_02_No
+        'Radio_P83_02_No
         '
-        Me.Quavirix_P83_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_02_No.Checked = True
-        Me.Quavirix_P83_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_02_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P83_02_No.Name = "Quavirix_P83_02_No"
-        Me.Quavirix_P83_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_02_No.TabIndex = 1
-        Me.Quavirix_P83_02_No.TabStop = True
-        Me.Quavirix_P83_02_No.Tag = "2"
-        Me.Quavirix_P83_02_No.Text = "No"
+        Me.Radio_P83_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_02_No.Checked = True
+        Me.Radio_P83_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_02_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P83_02_No.Name = "Radio_P83_02_No"
+        Me.Radio_P83_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_02_No.TabIndex = 1
+        Me.Radio_P83_02_No.TabStop = True
+        Me.Radio_P83_02_No.Tag = "2"
+        Me.Radio_P83_02_No.Text = "No"
         '
         'TPanel_P83_02_01
         '
@@ -295,8 +295,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb432.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb432.Controls.Add(Me.Control_advertencia_P83_02)
         Me.Groupb432.Controls.Add(Me.Label335)
-        Me.Groupb432.Controls.Add(Me.Quavirix_P83_02_Si_01_Si)
-        Me.Groupb432.Controls.Add(Me.Quavirix_P83_02_Si_01_No)
+        Me.Groupb432.Controls.Add(Me.Radio_P83_02_Si_01_Si)
+        Me.Groupb432.Controls.Add(Me.Radio_P83_02_Si_01_No)
         Me.Groupb432.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb432.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb432.Name = "Groupb432"
@@ -327,36 +327,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label335.TabIndex = 73
         Me.Label335.Text = "¿Se instalará una reducción de presión centralizada?"
         '
-        'Quavirix_P83_02_Si_01_Si
+        'Radio_P83_02_Si_01_Si
         '
-        Me.Quavirix_P83_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_02_Si_01_Si.Checked = True
-        Me.Quavirix_P83_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P83_02_Si_01_Si.Name = "Quavirix_P83_02_Si_01_Si"
-        Me.Quavirix_P83_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P83_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P83_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P83_02_Si_01_Si.Text = "Si"
+        Me.Radio_P83_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_02_Si_01_Si.Checked = True
+        Me.Radio_P83_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_02_Si_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P83_02_Si_01_Si.Name = "Radio_P83_02_Si_01_Si"
+        Me.Radio_P83_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P83_02_Si_01_Si.TabStop = True
+        Me.Radio_P83_02_Si_01_Si.Tag = "1"
+        Me.Radio_P83_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P83_02_Si_01_No
+        'Radio_P83_02_Si_01_No
         '
-        Me.Quavirix_P83_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P83_02_Si_01_No.Name = "Quavirix_P83_02_Si_01_No"
-        Me.Quavirix_P83_02_Si_01_No.sAdvertencia = "Control_advertencia_P83_02"
-        Me.Quavirix_P83_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P83_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P83_02_Si_01_No.Text = "No"
+        Me.Radio_P83_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_02_Si_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P83_02_Si_01_No.Name = "Radio_P83_02_Si_01_No"
+        Me.Radio_P83_02_Si_01_No.sAdvertencia = "Control_advertencia_P83_02"
+        Me.Radio_P83_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_02_Si_01_No.TabIndex = 1
+        Me.Radio_P83_02_Si_01_No.Tag = "2"
+        Me.Radio_P83_02_Si_01_No.Text = "No"
         '
         'TPanel_P83_01
         '
@@ -382,8 +382,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb430.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb430.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb430.Controls.Add(Me.Label333)
-        Me.Groupb430.Controls.Add(Me.Quavirix_P83_01_Si)
-        Me.Groupb430.Controls.Add(Me.Quavirix_P83_01_No)
+        Me.Groupb430.Controls.Add(Me.Radio_P83_01_Si)
+        Me.Groupb430.Controls.Add(Me.Radio_P83_01_No)
         Me.Groupb430.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb430.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb430.Name = "Groupb430"
@@ -403,36 +403,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         "erre incompleto del reductor serán sobrecargadas con una presión no admisible? (" & _
         "apartado 5.1.3.3.5  HS4)"
         '
-        'Quavirix_P83_01_Si
+        'Radio_P83_01_Si
         '
-        Me.Quavirix_P83_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P83_01_Si.Name = "Quavirix_P83_01_Si"
-        Me.Quavirix_P83_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_01_Si.sPanel = "TPanel_P83_01_01"
-        Me.Quavirix_P83_01_Si.TabIndex = 0
-        Me.Quavirix_P83_01_Si.Tag = "1"
-        Me.Quavirix_P83_01_Si.Text = "Si"
+        Me.Radio_P83_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P83_01_Si.Name = "Radio_P83_01_Si"
+        Me.Radio_P83_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_01_Si.sPanel = "TPanel_P83_01_01"
+        Me.Radio_P83_01_Si.TabIndex = 0
+        Me.Radio_P83_01_Si.Tag = "1"
+        Me.Radio_P83_01_Si.Text = "Si"
         '
-        'Quavirix_P83_01_No
+        'Radio_P83_01_No
         '
-        Me.Quavirix_P83_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_01_No.Checked = True
-        Me.Quavirix_P83_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P83_01_No.Name = "Quavirix_P83_01_No"
-        Me.Quavirix_P83_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_01_No.TabIndex = 1
-        Me.Quavirix_P83_01_No.TabStop = True
-        Me.Quavirix_P83_01_No.Tag = "2"
-        Me.Quavirix_P83_01_No.Text = "No"
+        Me.Radio_P83_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_01_No.Checked = True
+        Me.Radio_P83_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P83_01_No.Name = "Radio_P83_01_No"
+        Me.Radio_P83_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_01_No.TabIndex = 1
+        Me.Radio_P83_01_No.TabStop = True
+        Me.Radio_P83_01_No.Tag = "2"
+        Me.Radio_P83_01_No.Text = "No"
         '
         'TPanel_P83_01_01
         '
@@ -460,8 +460,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb431.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb431.Controls.Add(Me.Control_advertencia_P83_01)
         Me.Groupb431.Controls.Add(Me.Label334)
-        Me.Groupb431.Controls.Add(Me.Quavirix_P83_01_Si_01_Si)
-        Me.Groupb431.Controls.Add(Me.Quavirix_P83_01_Si_01_No)
+        Me.Groupb431.Controls.Add(Me.Radio_P83_01_Si_01_Si)
+        Me.Groupb431.Controls.Add(Me.Radio_P83_01_Si_01_No)
         Me.Groupb431.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb431.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb431.Name = "Groupb431"
@@ -494,36 +494,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         "os casos ha de ajustarse como mínimo un 20 % por debajo de la presión de reacció" & _
         "n de la válvula de seguridad?"
         '
-        'Quavirix_P83_01_Si_01_Si
+        'Radio_P83_01_Si_01_Si
         '
-        Me.Quavirix_P83_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_01_Si_01_Si.Checked = True
-        Me.Quavirix_P83_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P83_01_Si_01_Si.Name = "Quavirix_P83_01_Si_01_Si"
-        Me.Quavirix_P83_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P83_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P83_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P83_01_Si_01_Si.Text = "Si"
+        Me.Radio_P83_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_01_Si_01_Si.Checked = True
+        Me.Radio_P83_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P83_01_Si_01_Si.Name = "Radio_P83_01_Si_01_Si"
+        Me.Radio_P83_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P83_01_Si_01_Si.TabStop = True
+        Me.Radio_P83_01_Si_01_Si.Tag = "1"
+        Me.Radio_P83_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P83_01_Si_01_No
+        'Radio_P83_01_Si_01_No
         '
-        Me.Quavirix_P83_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P83_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P83_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P83_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P83_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P83_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P83_01_Si_01_No.Name = "Quavirix_P83_01_Si_01_No"
-        Me.Quavirix_P83_01_Si_01_No.sAdvertencia = "Control_advertencia_P83_01"
-        Me.Quavirix_P83_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P83_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P83_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P83_01_Si_01_No.Text = "No"
+        Me.Radio_P83_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P83_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P83_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P83_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P83_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P83_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P83_01_Si_01_No.Name = "Radio_P83_01_Si_01_No"
+        Me.Radio_P83_01_Si_01_No.sAdvertencia = "Control_advertencia_P83_01"
+        Me.Radio_P83_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P83_01_Si_01_No.TabIndex = 1
+        Me.Radio_P83_01_Si_01_No.Tag = "2"
+        Me.Radio_P83_01_Si_01_No.Text = "No"
         '
         'Form_Codigo_Tecnico_DB_HS_S4
         '

@@ -9,27 +9,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P84_01 = New controles.TransPanel(Me.components)
         Me.Groupb436 = New controles.Groupb()
         Me.Label338 = New System.Windows.Forms.Label()
-        Me.Quavirix_P84_04_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P84_04_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P84_04_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P84_04_Si_01_No = New controles.control_radio_flat()
         Me.Groupb437 = New controles.Groupb()
         Me.Control_interrogacion_P84_01 = New controles.Control_interrogacion()
-        Me.Quavirix_P84_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P84_01_No = New controles.control_radio_flat()
+        Me.Radio_P84_01_Si = New controles.control_radio_flat()
+        Me.Radio_P84_01_No = New controles.control_radio_flat()
         Me.Control_advertencia_P84_01 = New controles.control_advertencia()
         Me.Label339 = New System.Windows.Forms.Label()
         Me.Groupb438 = New controles.Groupb()
         Me.Control_advertencia_P84_02 = New controles.control_advertencia()
-        Me.Quavirix_P84_02_Si = New controles.control_radio_flat()
-        Me.Quavirix_P84_02_No = New controles.control_radio_flat()
+        Me.Radio_P84_02_Si = New controles.control_radio_flat()
+        Me.Radio_P84_02_No = New controles.control_radio_flat()
         Me.Label340 = New System.Windows.Forms.Label()
         Me.Groupb440 = New controles.Groupb()
         Me.Control_advertencia_P84_03 = New controles.control_advertencia()
-        Me.Quavirix_P84_03_Si = New controles.control_radio_flat()
-        Me.Quavirix_P84_03_No = New controles.control_radio_flat()
+        Me.Radio_P84_03_Si = New controles.control_radio_flat()
+        Me.Radio_P84_03_No = New controles.control_radio_flat()
         Me.Label342 = New System.Windows.Forms.Label()
         Me.Groupb439 = New controles.Groupb()
-        Me.Quavirix_P84_04_Si = New controles.control_radio_flat()
-        Me.Quavirix_P84_04_No = New controles.control_radio_flat()
+        Me.Radio_P84_04_Si = New controles.control_radio_flat()
+        Me.Radio_P84_04_No = New controles.control_radio_flat()
         Me.Label341 = New System.Windows.Forms.Label()
         Me.Panel_DB_HS4_84.SuspendLayout()
         Me.Groupb434.SuspendLayout()
@@ -122,8 +122,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb436.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb436.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb436.Controls.Add(Me.Label338)
-        Me.Groupb436.Controls.Add(Me.Quavirix_P84_04_Si_01_Si)
-        Me.Groupb436.Controls.Add(Me.Quavirix_P84_04_Si_01_No)
+        Me.Groupb436.Controls.Add(Me.Radio_P84_04_Si_01_Si)
+        Me.Groupb436.Controls.Add(Me.Radio_P84_04_Si_01_No)
         Me.Groupb436.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb436.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb436.Name = "Groupb436"
@@ -143,43 +143,43 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "erencia de materias sólidas de los tramos de conducción existentes? (apartado 5." & _
             "1.4.2  HS4)"
         '
-        'Quavirix_P84_04_Si_01_Si
+        'Radio_P84_04_Si_01_Si
         '
-        Me.Quavirix_P84_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_04_Si_01_Si.Checked = True
-        Me.Quavirix_P84_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_04_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P84_04_Si_01_Si.Name = "Quavirix_P84_04_Si_01_Si"
-        Me.Quavirix_P84_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_04_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P84_04_Si_01_Si.TabStop = True
-        Me.Quavirix_P84_04_Si_01_Si.Tag = "1"
-        Me.Quavirix_P84_04_Si_01_Si.Text = "Si"
+        Me.Radio_P84_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_04_Si_01_Si.Checked = True
+        Me.Radio_P84_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_04_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P84_04_Si_01_Si.Name = "Radio_P84_04_Si_01_Si"
+        Me.Radio_P84_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_04_Si_01_Si.TabIndex = 0
+        Me.Radio_P84_04_Si_01_Si.TabStop = True
+        Me.Radio_P84_04_Si_01_Si.Tag = "1"
+        Me.Radio_P84_04_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P84_04_Si_01_No
+        'Radio_P84_04_Si_01_No
         '
-        Me.Quavirix_P84_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_04_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P84_04_Si_01_No.Name = "Quavirix_P84_04_Si_01_No"
-        Me.Quavirix_P84_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_04_Si_01_No.TabIndex = 1
-        Me.Quavirix_P84_04_Si_01_No.Tag = "2"
-        Me.Quavirix_P84_04_Si_01_No.Text = "No"
+        Me.Radio_P84_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_04_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P84_04_Si_01_No.Name = "Radio_P84_04_Si_01_No"
+        Me.Radio_P84_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_04_Si_01_No.TabIndex = 1
+        Me.Radio_P84_04_Si_01_No.Tag = "2"
+        Me.Radio_P84_04_Si_01_No.Text = "No"
         '
         'Groupb437
         '
         Me.Groupb437.BackColor = System.Drawing.Color.White
         Me.Groupb437.BorderColor = System.Drawing.Color.Black
         Me.Groupb437.Controls.Add(Me.Control_interrogacion_P84_01)
-        Me.Groupb437.Controls.Add(Me.Quavirix_P84_01_Si)
-        Me.Groupb437.Controls.Add(Me.Quavirix_P84_01_No)
+        Me.Groupb437.Controls.Add(Me.Radio_P84_01_Si)
+        Me.Groupb437.Controls.Add(Me.Radio_P84_01_No)
         Me.Groupb437.Controls.Add(Me.Control_advertencia_P84_01)
         Me.Groupb437.Controls.Add(Me.Label339)
         Me.Groupb437.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -203,36 +203,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_interrogacion_P84_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_interrogacion_P84_01.TabIndex = 78
         '
-        'Quavirix_P84_01_Si
+        'Radio_P84_01_Si
         '
-        Me.Quavirix_P84_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_01_Si.Checked = True
-        Me.Quavirix_P84_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P84_01_Si.Name = "Quavirix_P84_01_Si"
-        Me.Quavirix_P84_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_01_Si.TabIndex = 0
-        Me.Quavirix_P84_01_Si.TabStop = True
-        Me.Quavirix_P84_01_Si.Tag = "1"
-        Me.Quavirix_P84_01_Si.Text = "Si"
+        Me.Radio_P84_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_01_Si.Checked = True
+        Me.Radio_P84_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P84_01_Si.Name = "Radio_P84_01_Si"
+        Me.Radio_P84_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_01_Si.TabIndex = 0
+        Me.Radio_P84_01_Si.TabStop = True
+        Me.Radio_P84_01_Si.Tag = "1"
+        Me.Radio_P84_01_Si.Text = "Si"
         '
-        'Quavirix_P84_01_No
+        'Radio_P84_01_No
         '
-        Me.Quavirix_P84_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P84_01_No.Name = "Quavirix_P84_01_No"
-        Me.Quavirix_P84_01_No.sAdvertencia = "Control_advertencia_P84_01"
-        Me.Quavirix_P84_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_01_No.TabIndex = 1
-        Me.Quavirix_P84_01_No.Tag = "2"
-        Me.Quavirix_P84_01_No.Text = "No"
+        Me.Radio_P84_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P84_01_No.Name = "Radio_P84_01_No"
+        Me.Radio_P84_01_No.sAdvertencia = "Control_advertencia_P84_01"
+        Me.Radio_P84_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_01_No.TabIndex = 1
+        Me.Radio_P84_01_No.Tag = "2"
+        Me.Radio_P84_01_No.Text = "No"
         '
         'Control_advertencia_P84_01
         '
@@ -263,8 +263,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb438.BackColor = System.Drawing.Color.White
         Me.Groupb438.BorderColor = System.Drawing.Color.Black
         Me.Groupb438.Controls.Add(Me.Control_advertencia_P84_02)
-        Me.Groupb438.Controls.Add(Me.Quavirix_P84_02_Si)
-        Me.Groupb438.Controls.Add(Me.Quavirix_P84_02_No)
+        Me.Groupb438.Controls.Add(Me.Radio_P84_02_Si)
+        Me.Groupb438.Controls.Add(Me.Radio_P84_02_No)
         Me.Groupb438.Controls.Add(Me.Label340)
         Me.Groupb438.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb438.Location = New System.Drawing.Point(4, 103)
@@ -287,36 +287,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P84_02.TabIndex = 79
         Me.Control_advertencia_P84_02.Visible = False
         '
-        'Quavirix_P84_02_Si
+        'Radio_P84_02_Si
         '
-        Me.Quavirix_P84_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_02_Si.Checked = True
-        Me.Quavirix_P84_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_02_Si.Location = New System.Drawing.Point(16, 45)
-        Me.Quavirix_P84_02_Si.Name = "Quavirix_P84_02_Si"
-        Me.Quavirix_P84_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_02_Si.TabIndex = 0
-        Me.Quavirix_P84_02_Si.TabStop = True
-        Me.Quavirix_P84_02_Si.Tag = "1"
-        Me.Quavirix_P84_02_Si.Text = "Si"
+        Me.Radio_P84_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_02_Si.Checked = True
+        Me.Radio_P84_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_02_Si.Location = New System.Drawing.Point(16, 45)
+        Me.Radio_P84_02_Si.Name = "Radio_P84_02_Si"
+        Me.Radio_P84_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_02_Si.TabIndex = 0
+        Me.Radio_P84_02_Si.TabStop = True
+        Me.Radio_P84_02_Si.Tag = "1"
+        Me.Radio_P84_02_Si.Text = "Si"
         '
-        'Quavirix_P84_02_No
+        'Radio_P84_02_No
         '
-        Me.Quavirix_P84_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_02_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P84_02_No.Name = "Quavirix_P84_02_No"
-        Me.Quavirix_P84_02_No.sAdvertencia = "Control_advertencia_P84_02"
-        Me.Quavirix_P84_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_02_No.TabIndex = 1
-        Me.Quavirix_P84_02_No.Tag = "2"
-        Me.Quavirix_P84_02_No.Text = "No"
+        Me.Radio_P84_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_02_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P84_02_No.Name = "Radio_P84_02_No"
+        Me.Radio_P84_02_No.sAdvertencia = "Control_advertencia_P84_02"
+        Me.Radio_P84_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_02_No.TabIndex = 1
+        Me.Radio_P84_02_No.Tag = "2"
+        Me.Radio_P84_02_No.Text = "No"
         '
         'Label340
         '
@@ -334,8 +334,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb440.BackColor = System.Drawing.Color.White
         Me.Groupb440.BorderColor = System.Drawing.Color.Black
         Me.Groupb440.Controls.Add(Me.Control_advertencia_P84_03)
-        Me.Groupb440.Controls.Add(Me.Quavirix_P84_03_Si)
-        Me.Groupb440.Controls.Add(Me.Quavirix_P84_03_No)
+        Me.Groupb440.Controls.Add(Me.Radio_P84_03_Si)
+        Me.Groupb440.Controls.Add(Me.Radio_P84_03_No)
         Me.Groupb440.Controls.Add(Me.Label342)
         Me.Groupb440.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb440.Location = New System.Drawing.Point(4, 186)
@@ -358,36 +358,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P84_03.TabIndex = 78
         Me.Control_advertencia_P84_03.Visible = False
         '
-        'Quavirix_P84_03_Si
+        'Radio_P84_03_Si
         '
-        Me.Quavirix_P84_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_03_Si.Checked = True
-        Me.Quavirix_P84_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_03_Si.Location = New System.Drawing.Point(16, 45)
-        Me.Quavirix_P84_03_Si.Name = "Quavirix_P84_03_Si"
-        Me.Quavirix_P84_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_03_Si.TabIndex = 0
-        Me.Quavirix_P84_03_Si.TabStop = True
-        Me.Quavirix_P84_03_Si.Tag = "1"
-        Me.Quavirix_P84_03_Si.Text = "Si"
+        Me.Radio_P84_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_03_Si.Checked = True
+        Me.Radio_P84_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_03_Si.Location = New System.Drawing.Point(16, 45)
+        Me.Radio_P84_03_Si.Name = "Radio_P84_03_Si"
+        Me.Radio_P84_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_03_Si.TabIndex = 0
+        Me.Radio_P84_03_Si.TabStop = True
+        Me.Radio_P84_03_Si.Tag = "1"
+        Me.Radio_P84_03_Si.Text = "Si"
         '
-        'Quavirix_P84_03_No
+        'Radio_P84_03_No
         '
-        Me.Quavirix_P84_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_03_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P84_03_No.Name = "Quavirix_P84_03_No"
-        Me.Quavirix_P84_03_No.sAdvertencia = "Control_advertencia_P84_03"
-        Me.Quavirix_P84_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_03_No.TabIndex = 1
-        Me.Quavirix_P84_03_No.Tag = "2"
-        Me.Quavirix_P84_03_No.Text = "No"
+        Me.Radio_P84_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_03_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P84_03_No.Name = "Radio_P84_03_No"
+        Me.Radio_P84_03_No.sAdvertencia = "Control_advertencia_P84_03"
+        Me.Radio_P84_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_03_No.TabIndex = 1
+        Me.Radio_P84_03_No.Tag = "2"
+        Me.Radio_P84_03_No.Text = "No"
         '
         'Label342
         '
@@ -403,8 +403,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb439.BackColor = System.Drawing.Color.White
         Me.Groupb439.BorderColor = System.Drawing.Color.Black
-        Me.Groupb439.Controls.Add(Me.Quavirix_P84_04_Si)
-        Me.Groupb439.Controls.Add(Me.Quavirix_P84_04_No)
+        Me.Groupb439.Controls.Add(Me.Radio_P84_04_Si)
+        Me.Groupb439.Controls.Add(Me.Radio_P84_04_No)
         Me.Groupb439.Controls.Add(Me.Label341)
         Me.Groupb439.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb439.Location = New System.Drawing.Point(4, 268)
@@ -414,36 +414,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb439.TabStop = False
         Me.Groupb439.Text = Nothing
         '
-        'Quavirix_P84_04_Si
+        'Radio_P84_04_Si
         '
-        Me.Quavirix_P84_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_04_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P84_04_Si.Name = "Quavirix_P84_04_Si"
-        Me.Quavirix_P84_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_04_Si.sPanel = "TPanel_P84_01"
-        Me.Quavirix_P84_04_Si.TabIndex = 0
-        Me.Quavirix_P84_04_Si.Tag = "1"
-        Me.Quavirix_P84_04_Si.Text = "Si"
+        Me.Radio_P84_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_04_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P84_04_Si.Name = "Radio_P84_04_Si"
+        Me.Radio_P84_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_04_Si.sPanel = "TPanel_P84_01"
+        Me.Radio_P84_04_Si.TabIndex = 0
+        Me.Radio_P84_04_Si.Tag = "1"
+        Me.Radio_P84_04_Si.Text = "Si"
         '
-        'Quavirix_P84_04_No
+        'Radio_P84_04_No
         '
-        Me.Quavirix_P84_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P84_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P84_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P84_04_No.Checked = True
-        Me.Quavirix_P84_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P84_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P84_04_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P84_04_No.Name = "Quavirix_P84_04_No"
-        Me.Quavirix_P84_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P84_04_No.TabIndex = 1
-        Me.Quavirix_P84_04_No.TabStop = True
-        Me.Quavirix_P84_04_No.Tag = "2"
-        Me.Quavirix_P84_04_No.Text = "No"
+        Me.Radio_P84_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P84_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P84_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P84_04_No.Checked = True
+        Me.Radio_P84_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P84_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P84_04_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P84_04_No.Name = "Radio_P84_04_No"
+        Me.Radio_P84_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P84_04_No.TabIndex = 1
+        Me.Radio_P84_04_No.TabStop = True
+        Me.Radio_P84_04_No.Tag = "2"
+        Me.Radio_P84_04_No.Text = "No"
         '
         'Label341
         '

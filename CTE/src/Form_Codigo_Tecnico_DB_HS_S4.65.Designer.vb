@@ -14,27 +14,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb447 = New controles.Groupb()
         Me.Control_advertencia_P85_03 = New controles.control_advertencia()
         Me.Label348 = New System.Windows.Forms.Label()
-        Me.Quavirix_P85_01_Si_02_C_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P85_01_Si_02_C_01_No = New controles.control_radio_flat()
-        Me.Quavirix_P85_01_Si_02_C = New controles.control_radio_flat()
-        Me.Quavirix_P85_01_Si_02_A = New controles.control_radio_flat()
-        Me.Quavirix_P85_01_Si_02_B = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_02_C_01_Si = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_02_C_01_No = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_02_C = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_02_A = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_02_B = New controles.control_radio_flat()
         Me.TPanel_P85_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb446 = New controles.Groupb()
         Me.Control_advertencia_P85_02 = New controles.control_advertencia()
         Me.Label344 = New System.Windows.Forms.Label()
-        Me.Quavirix_P85_01_Si_02_B_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P85_01_Si_02_B_01_No = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_02_B_01_Si = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_02_B_01_No = New controles.control_radio_flat()
         Me.Label347 = New System.Windows.Forms.Label()
         Me.TPanel_P85_01 = New controles.TransPanel(Me.components)
         Me.Groupb444 = New controles.Groupb()
         Me.Label345 = New System.Windows.Forms.Label()
-        Me.Quavirix_P85_01_Si_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P85_01_Si_01_No = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_01_Si = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si_01_No = New controles.control_radio_flat()
         Me.Control_advertencia_P85_01 = New controles.control_advertencia()
         Me.Groupb445 = New controles.Groupb()
-        Me.Quavirix_P85_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P85_01_No = New controles.control_radio_flat()
+        Me.Radio_P85_01_Si = New controles.control_radio_flat()
+        Me.Radio_P85_01_No = New controles.control_radio_flat()
         Me.Label346 = New System.Windows.Forms.Label()
         Me.Panel_DB_HS4_85.SuspendLayout()
         Me.Groupb441.SuspendLayout()
@@ -129,9 +129,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb443.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb443.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb443.Controls.Add(Me.TPanel_P85_02_02)
-        Me.Groupb443.Controls.Add(Me.Quavirix_P85_01_Si_02_C)
-        Me.Groupb443.Controls.Add(Me.Quavirix_P85_01_Si_02_A)
-        Me.Groupb443.Controls.Add(Me.Quavirix_P85_01_Si_02_B)
+        Me.Groupb443.Controls.Add(Me.Radio_P85_01_Si_02_C)
+        Me.Groupb443.Controls.Add(Me.Radio_P85_01_Si_02_A)
+        Me.Groupb443.Controls.Add(Me.Radio_P85_01_Si_02_B)
         Me.Groupb443.Controls.Add(Me.TPanel_P85_02_01)
         Me.Groupb443.Controls.Add(Me.Label347)
         Me.Groupb443.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -169,8 +169,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb447.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb447.Controls.Add(Me.Control_advertencia_P85_03)
         Me.Groupb447.Controls.Add(Me.Label348)
-        Me.Groupb447.Controls.Add(Me.Quavirix_P85_01_Si_02_C_01_Si)
-        Me.Groupb447.Controls.Add(Me.Quavirix_P85_01_Si_02_C_01_No)
+        Me.Groupb447.Controls.Add(Me.Radio_P85_01_Si_02_C_01_Si)
+        Me.Groupb447.Controls.Add(Me.Radio_P85_01_Si_02_C_01_No)
         Me.Groupb447.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb447.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb447.Name = "Groupb447"
@@ -202,81 +202,81 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label348.Text = "¿Se instala el aparato de dosificación delante del grupo de válvulas en la alimen" & _
             "tación de agua fría al generador de ACS? (apartado 5.1.4.1.3  HS4)"
         '
-        'Quavirix_P85_01_Si_02_C_01_Si
+        'Radio_P85_01_Si_02_C_01_Si
         '
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_Si_02_C_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_02_C_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Checked = True
-        Me.Quavirix_P85_01_Si_02_C_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Name = "Quavirix_P85_01_Si_02_C_01_Si"
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_02_C_01_Si.TabIndex = 0
-        Me.Quavirix_P85_01_Si_02_C_01_Si.TabStop = True
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Tag = "1"
-        Me.Quavirix_P85_01_Si_02_C_01_Si.Text = "Si"
+        Me.Radio_P85_01_Si_02_C_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_Si_02_C_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_02_C_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_02_C_01_Si.Checked = True
+        Me.Radio_P85_01_Si_02_C_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_02_C_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_02_C_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P85_01_Si_02_C_01_Si.Name = "Radio_P85_01_Si_02_C_01_Si"
+        Me.Radio_P85_01_Si_02_C_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_02_C_01_Si.TabIndex = 0
+        Me.Radio_P85_01_Si_02_C_01_Si.TabStop = True
+        Me.Radio_P85_01_Si_02_C_01_Si.Tag = "1"
+        Me.Radio_P85_01_Si_02_C_01_Si.Text = "Si"
         '
-        'Quavirix_P85_01_Si_02_C_01_No
+        'Radio_P85_01_Si_02_C_01_No
         '
-        Me.Quavirix_P85_01_Si_02_C_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_Si_02_C_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_02_C_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_02_C_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_02_C_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_02_C_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P85_01_Si_02_C_01_No.Name = "Quavirix_P85_01_Si_02_C_01_No"
-        Me.Quavirix_P85_01_Si_02_C_01_No.sAdvertencia = "Control_advertencia_P85_03"
-        Me.Quavirix_P85_01_Si_02_C_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_02_C_01_No.TabIndex = 1
-        Me.Quavirix_P85_01_Si_02_C_01_No.Tag = "2"
-        Me.Quavirix_P85_01_Si_02_C_01_No.Text = "No"
+        Me.Radio_P85_01_Si_02_C_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_Si_02_C_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_02_C_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_02_C_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_02_C_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_02_C_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P85_01_Si_02_C_01_No.Name = "Radio_P85_01_Si_02_C_01_No"
+        Me.Radio_P85_01_Si_02_C_01_No.sAdvertencia = "Control_advertencia_P85_03"
+        Me.Radio_P85_01_Si_02_C_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_02_C_01_No.TabIndex = 1
+        Me.Radio_P85_01_Si_02_C_01_No.Tag = "2"
+        Me.Radio_P85_01_Si_02_C_01_No.Text = "No"
         '
-        'Quavirix_P85_01_Si_02_C
+        'Radio_P85_01_Si_02_C
         '
-        Me.Quavirix_P85_01_Si_02_C.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Quavirix_P85_01_Si_02_C.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_02_C.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_02_C.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_02_C.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_02_C.Location = New System.Drawing.Point(16, 170)
-        Me.Quavirix_P85_01_Si_02_C.Name = "Quavirix_P85_01_Si_02_C"
-        Me.Quavirix_P85_01_Si_02_C.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_02_C.sPanel = "TPanel_P85_02_02"
-        Me.Quavirix_P85_01_Si_02_C.TabIndex = 179
-        Me.Quavirix_P85_01_Si_02_C.Tag = "2"
-        Me.Quavirix_P85_01_Si_02_C.Text = "Sólo el agua potable para la producción de ACS"
+        Me.Radio_P85_01_Si_02_C.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Radio_P85_01_Si_02_C.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_02_C.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_02_C.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_02_C.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_02_C.Location = New System.Drawing.Point(16, 170)
+        Me.Radio_P85_01_Si_02_C.Name = "Radio_P85_01_Si_02_C"
+        Me.Radio_P85_01_Si_02_C.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_02_C.sPanel = "TPanel_P85_02_02"
+        Me.Radio_P85_01_Si_02_C.TabIndex = 179
+        Me.Radio_P85_01_Si_02_C.Tag = "2"
+        Me.Radio_P85_01_Si_02_C.Text = "Sólo el agua potable para la producción de ACS"
         '
-        'Quavirix_P85_01_Si_02_A
+        'Radio_P85_01_Si_02_A
         '
-        Me.Quavirix_P85_01_Si_02_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_02_A.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_02_A.Checked = True
-        Me.Quavirix_P85_01_Si_02_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_02_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_02_A.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P85_01_Si_02_A.Name = "Quavirix_P85_01_Si_02_A"
-        Me.Quavirix_P85_01_Si_02_A.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_02_A.TabIndex = 74
-        Me.Quavirix_P85_01_Si_02_A.TabStop = True
-        Me.Quavirix_P85_01_Si_02_A.Tag = "1"
-        Me.Quavirix_P85_01_Si_02_A.Text = "No es necesario tratar el agua."
+        Me.Radio_P85_01_Si_02_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_02_A.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_02_A.Checked = True
+        Me.Radio_P85_01_Si_02_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_02_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_02_A.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P85_01_Si_02_A.Name = "Radio_P85_01_Si_02_A"
+        Me.Radio_P85_01_Si_02_A.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_02_A.TabIndex = 74
+        Me.Radio_P85_01_Si_02_A.TabStop = True
+        Me.Radio_P85_01_Si_02_A.Tag = "1"
+        Me.Radio_P85_01_Si_02_A.Text = "No es necesario tratar el agua."
         '
-        'Quavirix_P85_01_Si_02_B
+        'Radio_P85_01_Si_02_B
         '
-        Me.Quavirix_P85_01_Si_02_B.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Quavirix_P85_01_Si_02_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_02_B.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_02_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_02_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_02_B.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P85_01_Si_02_B.Name = "Quavirix_P85_01_Si_02_B"
-        Me.Quavirix_P85_01_Si_02_B.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_02_B.sPanel = "TPanel_P85_02_01"
-        Me.Quavirix_P85_01_Si_02_B.TabIndex = 75
-        Me.Quavirix_P85_01_Si_02_B.Tag = "2"
-        Me.Quavirix_P85_01_Si_02_B.Text = "Toda el agua potable dentro de la instalación"
+        Me.Radio_P85_01_Si_02_B.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Radio_P85_01_Si_02_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_02_B.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_02_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_02_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_02_B.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P85_01_Si_02_B.Name = "Radio_P85_01_Si_02_B"
+        Me.Radio_P85_01_Si_02_B.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_02_B.sPanel = "TPanel_P85_02_01"
+        Me.Radio_P85_01_Si_02_B.TabIndex = 75
+        Me.Radio_P85_01_Si_02_B.Tag = "2"
+        Me.Radio_P85_01_Si_02_B.Text = "Toda el agua potable dentro de la instalación"
         '
         'TPanel_P85_02_01
         '
@@ -304,8 +304,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb446.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb446.Controls.Add(Me.Control_advertencia_P85_02)
         Me.Groupb446.Controls.Add(Me.Label344)
-        Me.Groupb446.Controls.Add(Me.Quavirix_P85_01_Si_02_B_01_Si)
-        Me.Groupb446.Controls.Add(Me.Quavirix_P85_01_Si_02_B_01_No)
+        Me.Groupb446.Controls.Add(Me.Radio_P85_01_Si_02_B_01_Si)
+        Me.Groupb446.Controls.Add(Me.Radio_P85_01_Si_02_B_01_No)
         Me.Groupb446.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb446.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb446.Name = "Groupb446"
@@ -339,36 +339,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
             "en caso de existir, detrás del filtro y del reductor de presión? (apartado 5.1.4" & _
             ".1.2  HS4)"
         '
-        'Quavirix_P85_01_Si_02_B_01_Si
+        'Radio_P85_01_Si_02_B_01_Si
         '
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_Si_02_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_02_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Checked = True
-        Me.Quavirix_P85_01_Si_02_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Name = "Quavirix_P85_01_Si_02_B_01_Si"
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_02_B_01_Si.TabIndex = 0
-        Me.Quavirix_P85_01_Si_02_B_01_Si.TabStop = True
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Tag = "1"
-        Me.Quavirix_P85_01_Si_02_B_01_Si.Text = "Si"
+        Me.Radio_P85_01_Si_02_B_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_Si_02_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_02_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_02_B_01_Si.Checked = True
+        Me.Radio_P85_01_Si_02_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_02_B_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_02_B_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P85_01_Si_02_B_01_Si.Name = "Radio_P85_01_Si_02_B_01_Si"
+        Me.Radio_P85_01_Si_02_B_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_02_B_01_Si.TabIndex = 0
+        Me.Radio_P85_01_Si_02_B_01_Si.TabStop = True
+        Me.Radio_P85_01_Si_02_B_01_Si.Tag = "1"
+        Me.Radio_P85_01_Si_02_B_01_Si.Text = "Si"
         '
-        'Quavirix_P85_01_Si_02_B_01_No
+        'Radio_P85_01_Si_02_B_01_No
         '
-        Me.Quavirix_P85_01_Si_02_B_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_Si_02_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_02_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_02_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_02_B_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_02_B_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P85_01_Si_02_B_01_No.Name = "Quavirix_P85_01_Si_02_B_01_No"
-        Me.Quavirix_P85_01_Si_02_B_01_No.sAdvertencia = "Control_advertencia_P85_02"
-        Me.Quavirix_P85_01_Si_02_B_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_02_B_01_No.TabIndex = 1
-        Me.Quavirix_P85_01_Si_02_B_01_No.Tag = "2"
-        Me.Quavirix_P85_01_Si_02_B_01_No.Text = "No"
+        Me.Radio_P85_01_Si_02_B_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_Si_02_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_02_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_02_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_02_B_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_02_B_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P85_01_Si_02_B_01_No.Name = "Radio_P85_01_Si_02_B_01_No"
+        Me.Radio_P85_01_Si_02_B_01_No.sAdvertencia = "Control_advertencia_P85_02"
+        Me.Radio_P85_01_Si_02_B_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_02_B_01_No.TabIndex = 1
+        Me.Radio_P85_01_Si_02_B_01_No.Tag = "2"
+        Me.Radio_P85_01_Si_02_B_01_No.Text = "No"
         '
         'Label347
         '
@@ -404,8 +404,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb444.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb444.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb444.Controls.Add(Me.Label345)
-        Me.Groupb444.Controls.Add(Me.Quavirix_P85_01_Si_01_Si)
-        Me.Groupb444.Controls.Add(Me.Quavirix_P85_01_Si_01_No)
+        Me.Groupb444.Controls.Add(Me.Radio_P85_01_Si_01_Si)
+        Me.Groupb444.Controls.Add(Me.Radio_P85_01_Si_01_No)
         Me.Groupb444.Controls.Add(Me.Control_advertencia_P85_01)
         Me.Groupb444.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb444.Location = New System.Drawing.Point(-1, -8)
@@ -425,36 +425,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label345.Text = "¿Se instalarán conformes con la reglamentación vigente? (apartado 5.1.4.1.1  HS4)" & _
             ""
         '
-        'Quavirix_P85_01_Si_01_Si
+        'Radio_P85_01_Si_01_Si
         '
-        Me.Quavirix_P85_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_01_Si.Checked = True
-        Me.Quavirix_P85_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P85_01_Si_01_Si.Name = "Quavirix_P85_01_Si_01_Si"
-        Me.Quavirix_P85_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P85_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P85_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P85_01_Si_01_Si.Text = "Si"
+        Me.Radio_P85_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_01_Si.Checked = True
+        Me.Radio_P85_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P85_01_Si_01_Si.Name = "Radio_P85_01_Si_01_Si"
+        Me.Radio_P85_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P85_01_Si_01_Si.TabStop = True
+        Me.Radio_P85_01_Si_01_Si.Tag = "1"
+        Me.Radio_P85_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P85_01_Si_01_No
+        'Radio_P85_01_Si_01_No
         '
-        Me.Quavirix_P85_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P85_01_Si_01_No.Name = "Quavirix_P85_01_Si_01_No"
-        Me.Quavirix_P85_01_Si_01_No.sAdvertencia = "Control_advertencia_P85_01"
-        Me.Quavirix_P85_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P85_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P85_01_Si_01_No.Text = "No"
+        Me.Radio_P85_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P85_01_Si_01_No.Name = "Radio_P85_01_Si_01_No"
+        Me.Radio_P85_01_Si_01_No.sAdvertencia = "Control_advertencia_P85_01"
+        Me.Radio_P85_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si_01_No.TabIndex = 1
+        Me.Radio_P85_01_Si_01_No.Tag = "2"
+        Me.Radio_P85_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P85_01
         '
@@ -474,8 +474,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb445.BackColor = System.Drawing.Color.White
         Me.Groupb445.BorderColor = System.Drawing.Color.Black
-        Me.Groupb445.Controls.Add(Me.Quavirix_P85_01_Si)
-        Me.Groupb445.Controls.Add(Me.Quavirix_P85_01_No)
+        Me.Groupb445.Controls.Add(Me.Radio_P85_01_Si)
+        Me.Groupb445.Controls.Add(Me.Radio_P85_01_No)
         Me.Groupb445.Controls.Add(Me.Label346)
         Me.Groupb445.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb445.Location = New System.Drawing.Point(4, 20)
@@ -485,35 +485,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb445.TabStop = False
         Me.Groupb445.Text = Nothing
         '
-        'Quavirix_P85_01_Si
+        'Radio_P85_01_Si
         '
-        Me.Quavirix_P85_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P85_01_Si.Name = "Quavirix_P85_01_Si"
-        Me.Quavirix_P85_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_Si.TabIndex = 0
-        Me.Quavirix_P85_01_Si.Tag = "1"
-        Me.Quavirix_P85_01_Si.Text = "Si"
+        Me.Radio_P85_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P85_01_Si.Name = "Radio_P85_01_Si"
+        Me.Radio_P85_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_Si.TabIndex = 0
+        Me.Radio_P85_01_Si.Tag = "1"
+        Me.Radio_P85_01_Si.Text = "Si"
         '
-        'Quavirix_P85_01_No
+        'Radio_P85_01_No
         '
-        Me.Quavirix_P85_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P85_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P85_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P85_01_No.Checked = True
-        Me.Quavirix_P85_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P85_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P85_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P85_01_No.Name = "Quavirix_P85_01_No"
-        Me.Quavirix_P85_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P85_01_No.TabIndex = 1
-        Me.Quavirix_P85_01_No.TabStop = True
-        Me.Quavirix_P85_01_No.Tag = "2"
-        Me.Quavirix_P85_01_No.Text = "No"
+        Me.Radio_P85_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P85_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P85_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P85_01_No.Checked = True
+        Me.Radio_P85_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P85_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P85_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P85_01_No.Name = "Radio_P85_01_No"
+        Me.Radio_P85_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P85_01_No.TabIndex = 1
+        Me.Radio_P85_01_No.TabStop = True
+        Me.Radio_P85_01_No.Tag = "2"
+        Me.Radio_P85_01_No.Text = "No"
         '
         'Label346
         '

@@ -15,27 +15,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb451 = New controles.Groupb
         Me.Control_advertencia_P86_03 = New controles.control_advertencia
         Me.Label350 = New System.Windows.Forms.Label
-        Me.Quavirix_P86_01_Si_02_C_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P86_01_Si_02_C_01_No = New controles.control_radio_flat
-        Me.Quavirix_P86_01_Si_02_C = New controles.control_radio_flat
-        Me.Quavirix_P86_01_Si_02_A = New controles.control_radio_flat
-        Me.Quavirix_P86_01_Si_02_B = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_02_C_01_Si = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_02_C_01_No = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_02_C = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_02_A = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_02_B = New controles.control_radio_flat
         Me.TPanel_P86_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb452 = New controles.Groupb
         Me.Control_advertencia_P86_02 = New controles.control_advertencia
         Me.Label351 = New System.Windows.Forms.Label
-        Me.Quavirix_P86_01_Si_02_B_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P86_01_Si_02_B_01_No = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_02_B_01_Si = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_02_B_01_No = New controles.control_radio_flat
         Me.Label352 = New System.Windows.Forms.Label
         Me.TPanel_P86_01 = New controles.TransPanel(Me.components)
         Me.Groupb453 = New controles.Groupb
         Me.Label353 = New System.Windows.Forms.Label
-        Me.Quavirix_P86_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P86_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P86_01_Si_01_No = New controles.control_radio_flat
         Me.Control_advertencia_P86_01 = New controles.control_advertencia
         Me.Groupb454 = New controles.Groupb
-        Me.Quavirix_P86_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P86_01_No = New controles.control_radio_flat
+        Me.Radio_P86_01_Si = New controles.control_radio_flat
+        Me.Radio_P86_01_No = New controles.control_radio_flat
         Me.Label354 = New System.Windows.Forms.Label
         Me.Panel_DB_HS4_86.SuspendLayout()
         Me.Groupb448.SuspendLayout()
@@ -130,9 +130,9 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb450.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb450.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb450.Controls.Add(Me.TPanel_P86_02_02)
-        Me.Groupb450.Controls.Add(Me.Quavirix_P86_01_Si_02_C)
-        Me.Groupb450.Controls.Add(Me.Quavirix_P86_01_Si_02_A)
-        Me.Groupb450.Controls.Add(Me.Quavirix_P86_01_Si_02_B)
+        Me.Groupb450.Controls.Add(Me.Radio_P86_01_Si_02_C)
+        Me.Groupb450.Controls.Add(Me.Radio_P86_01_Si_02_A)
+        Me.Groupb450.Controls.Add(Me.Radio_P86_01_Si_02_B)
         Me.Groupb450.Controls.Add(Me.TPanel_P86_02_01)
         Me.Groupb450.Controls.Add(Me.Label352)
         Me.Groupb450.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -170,8 +170,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb451.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb451.Controls.Add(Me.Control_advertencia_P86_03)
         Me.Groupb451.Controls.Add(Me.Label350)
-        Me.Groupb451.Controls.Add(Me.Quavirix_P86_01_Si_02_C_01_Si)
-        Me.Groupb451.Controls.Add(Me.Quavirix_P86_01_Si_02_C_01_No)
+        Me.Groupb451.Controls.Add(Me.Radio_P86_01_Si_02_C_01_Si)
+        Me.Groupb451.Controls.Add(Me.Radio_P86_01_Si_02_C_01_No)
         Me.Groupb451.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb451.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb451.Name = "Groupb451"
@@ -203,81 +203,81 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label350.Text = "¿Se instala el aparato de dosificación delante del grupo de válvulas en la alimen" & _
         "tación de agua fría al generador de ACS? (apartado 5.1.4.1.3  HS4)"
         '
-        'Quavirix_P86_01_Si_02_C_01_Si
+        'Radio_P86_01_Si_02_C_01_Si
         '
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_Si_02_C_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_02_C_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Checked = True
-        Me.Quavirix_P86_01_Si_02_C_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Name = "Quavirix_P86_01_Si_02_C_01_Si"
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_02_C_01_Si.TabIndex = 0
-        Me.Quavirix_P86_01_Si_02_C_01_Si.TabStop = True
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Tag = "1"
-        Me.Quavirix_P86_01_Si_02_C_01_Si.Text = "Si"
+        Me.Radio_P86_01_Si_02_C_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_Si_02_C_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_02_C_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_02_C_01_Si.Checked = True
+        Me.Radio_P86_01_Si_02_C_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_02_C_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_02_C_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P86_01_Si_02_C_01_Si.Name = "Radio_P86_01_Si_02_C_01_Si"
+        Me.Radio_P86_01_Si_02_C_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_02_C_01_Si.TabIndex = 0
+        Me.Radio_P86_01_Si_02_C_01_Si.TabStop = True
+        Me.Radio_P86_01_Si_02_C_01_Si.Tag = "1"
+        Me.Radio_P86_01_Si_02_C_01_Si.Text = "Si"
         '
-        'Quavirix_P86_01_Si_02_C_01_No
+        'Radio_P86_01_Si_02_C_01_No
         '
-        Me.Quavirix_P86_01_Si_02_C_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_Si_02_C_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_02_C_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_02_C_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_02_C_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_02_C_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P86_01_Si_02_C_01_No.Name = "Quavirix_P86_01_Si_02_C_01_No"
-        Me.Quavirix_P86_01_Si_02_C_01_No.sAdvertencia = "Control_advertencia_P86_03"
-        Me.Quavirix_P86_01_Si_02_C_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_02_C_01_No.TabIndex = 1
-        Me.Quavirix_P86_01_Si_02_C_01_No.Tag = "2"
-        Me.Quavirix_P86_01_Si_02_C_01_No.Text = "No"
+        Me.Radio_P86_01_Si_02_C_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_Si_02_C_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_02_C_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_02_C_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_02_C_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_02_C_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P86_01_Si_02_C_01_No.Name = "Radio_P86_01_Si_02_C_01_No"
+        Me.Radio_P86_01_Si_02_C_01_No.sAdvertencia = "Control_advertencia_P86_03"
+        Me.Radio_P86_01_Si_02_C_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_02_C_01_No.TabIndex = 1
+        Me.Radio_P86_01_Si_02_C_01_No.Tag = "2"
+        Me.Radio_P86_01_Si_02_C_01_No.Text = "No"
         '
-        'Quavirix_P86_01_Si_02_C
+        'Radio_P86_01_Si_02_C
         '
-        Me.Quavirix_P86_01_Si_02_C.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Quavirix_P86_01_Si_02_C.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_02_C.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_02_C.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_02_C.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_02_C.Location = New System.Drawing.Point(16, 170)
-        Me.Quavirix_P86_01_Si_02_C.Name = "Quavirix_P86_01_Si_02_C"
-        Me.Quavirix_P86_01_Si_02_C.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_02_C.sPanel = "TPanel_P86_02_02"
-        Me.Quavirix_P86_01_Si_02_C.TabIndex = 179
-        Me.Quavirix_P86_01_Si_02_C.Tag = "2"
-        Me.Quavirix_P86_01_Si_02_C.Text = "Sólo el agua para la producción de ACS"
+        Me.Radio_P86_01_Si_02_C.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Radio_P86_01_Si_02_C.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_02_C.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_02_C.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_02_C.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_02_C.Location = New System.Drawing.Point(16, 170)
+        Me.Radio_P86_01_Si_02_C.Name = "Radio_P86_01_Si_02_C"
+        Me.Radio_P86_01_Si_02_C.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_02_C.sPanel = "TPanel_P86_02_02"
+        Me.Radio_P86_01_Si_02_C.TabIndex = 179
+        Me.Radio_P86_01_Si_02_C.Tag = "2"
+        Me.Radio_P86_01_Si_02_C.Text = "Sólo el agua para la producción de ACS"
         '
-        'Quavirix_P86_01_Si_02_A
+        'Radio_P86_01_Si_02_A
         '
-        Me.Quavirix_P86_01_Si_02_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_02_A.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_02_A.Checked = True
-        Me.Quavirix_P86_01_Si_02_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_02_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_02_A.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P86_01_Si_02_A.Name = "Quavirix_P86_01_Si_02_A"
-        Me.Quavirix_P86_01_Si_02_A.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_02_A.TabIndex = 74
-        Me.Quavirix_P86_01_Si_02_A.TabStop = True
-        Me.Quavirix_P86_01_Si_02_A.Tag = "1"
-        Me.Quavirix_P86_01_Si_02_A.Text = "No es necesario tratar el agua."
+        Me.Radio_P86_01_Si_02_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_02_A.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_02_A.Checked = True
+        Me.Radio_P86_01_Si_02_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_02_A.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_02_A.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P86_01_Si_02_A.Name = "Radio_P86_01_Si_02_A"
+        Me.Radio_P86_01_Si_02_A.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_02_A.TabIndex = 74
+        Me.Radio_P86_01_Si_02_A.TabStop = True
+        Me.Radio_P86_01_Si_02_A.Tag = "1"
+        Me.Radio_P86_01_Si_02_A.Text = "No es necesario tratar el agua."
         '
-        'Quavirix_P86_01_Si_02_B
+        'Radio_P86_01_Si_02_B
         '
-        Me.Quavirix_P86_01_Si_02_B.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Quavirix_P86_01_Si_02_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_02_B.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_02_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_02_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_02_B.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P86_01_Si_02_B.Name = "Quavirix_P86_01_Si_02_B"
-        Me.Quavirix_P86_01_Si_02_B.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_02_B.sPanel = "TPanel_P86_02_01"
-        Me.Quavirix_P86_01_Si_02_B.TabIndex = 75
-        Me.Quavirix_P86_01_Si_02_B.Tag = "2"
-        Me.Quavirix_P86_01_Si_02_B.Text = "Toda el agua potable dentro de la instalación"
+        Me.Radio_P86_01_Si_02_B.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Radio_P86_01_Si_02_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_02_B.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_02_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_02_B.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_02_B.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P86_01_Si_02_B.Name = "Radio_P86_01_Si_02_B"
+        Me.Radio_P86_01_Si_02_B.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_02_B.sPanel = "TPanel_P86_02_01"
+        Me.Radio_P86_01_Si_02_B.TabIndex = 75
+        Me.Radio_P86_01_Si_02_B.Tag = "2"
+        Me.Radio_P86_01_Si_02_B.Text = "Toda el agua potable dentro de la instalación"
         '
         'TPanel_P86_02_01
         '
@@ -305,8 +305,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb452.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb452.Controls.Add(Me.Control_advertencia_P86_02)
         Me.Groupb452.Controls.Add(Me.Label351)
-        Me.Groupb452.Controls.Add(Me.Quavirix_P86_01_Si_02_B_01_Si)
-        Me.Groupb452.Controls.Add(Me.Quavirix_P86_01_Si_02_B_01_No)
+        Me.Groupb452.Controls.Add(Me.Radio_P86_01_Si_02_B_01_Si)
+        Me.Groupb452.Controls.Add(Me.Radio_P86_01_Si_02_B_01_No)
         Me.Groupb452.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb452.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb452.Name = "Groupb452"
@@ -340,36 +340,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         "en caso de existir, detrás del filtro y del reductor de presión? (apartado 5.1.4" & _
         ".1.2  HS4)"
         '
-        'Quavirix_P86_01_Si_02_B_01_Si
+        'Radio_P86_01_Si_02_B_01_Si
         '
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_Si_02_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_02_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Checked = True
-        Me.Quavirix_P86_01_Si_02_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Name = "Quavirix_P86_01_Si_02_B_01_Si"
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_02_B_01_Si.TabIndex = 0
-        Me.Quavirix_P86_01_Si_02_B_01_Si.TabStop = True
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Tag = "1"
-        Me.Quavirix_P86_01_Si_02_B_01_Si.Text = "Si"
+        Me.Radio_P86_01_Si_02_B_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_Si_02_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_02_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_02_B_01_Si.Checked = True
+        Me.Radio_P86_01_Si_02_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_02_B_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_02_B_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P86_01_Si_02_B_01_Si.Name = "Radio_P86_01_Si_02_B_01_Si"
+        Me.Radio_P86_01_Si_02_B_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_02_B_01_Si.TabIndex = 0
+        Me.Radio_P86_01_Si_02_B_01_Si.TabStop = True
+        Me.Radio_P86_01_Si_02_B_01_Si.Tag = "1"
+        Me.Radio_P86_01_Si_02_B_01_Si.Text = "Si"
         '
-        'Quavirix_P86_01_Si_02_B_01_No
+        'Radio_P86_01_Si_02_B_01_No
         '
-        Me.Quavirix_P86_01_Si_02_B_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_Si_02_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_02_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_02_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_02_B_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_02_B_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P86_01_Si_02_B_01_No.Name = "Quavirix_P86_01_Si_02_B_01_No"
-        Me.Quavirix_P86_01_Si_02_B_01_No.sAdvertencia = "Control_advertencia_P86_02"
-        Me.Quavirix_P86_01_Si_02_B_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_02_B_01_No.TabIndex = 1
-        Me.Quavirix_P86_01_Si_02_B_01_No.Tag = "2"
-        Me.Quavirix_P86_01_Si_02_B_01_No.Text = "No"
+        Me.Radio_P86_01_Si_02_B_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_Si_02_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_02_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_02_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_02_B_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_02_B_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P86_01_Si_02_B_01_No.Name = "Radio_P86_01_Si_02_B_01_No"
+        Me.Radio_P86_01_Si_02_B_01_No.sAdvertencia = "Control_advertencia_P86_02"
+        Me.Radio_P86_01_Si_02_B_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_02_B_01_No.TabIndex = 1
+        Me.Radio_P86_01_Si_02_B_01_No.Tag = "2"
+        Me.Radio_P86_01_Si_02_B_01_No.Text = "No"
         '
         'Label352
         '
@@ -405,8 +405,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb453.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb453.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb453.Controls.Add(Me.Label353)
-        Me.Groupb453.Controls.Add(Me.Quavirix_P86_01_Si_01_Si)
-        Me.Groupb453.Controls.Add(Me.Quavirix_P86_01_Si_01_No)
+        Me.Groupb453.Controls.Add(Me.Radio_P86_01_Si_01_Si)
+        Me.Groupb453.Controls.Add(Me.Radio_P86_01_Si_01_No)
         Me.Groupb453.Controls.Add(Me.Control_advertencia_P86_01)
         Me.Groupb453.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb453.Location = New System.Drawing.Point(-1, -8)
@@ -426,36 +426,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label353.Text = "¿La tubería para la evacuación del agua de enjuagado y regeneración se conectará " & _
         "con salida libre? (apartado 5.1.4.2.1  HS4)"
         '
-        'Quavirix_P86_01_Si_01_Si
+        'Radio_P86_01_Si_01_Si
         '
-        Me.Quavirix_P86_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_01_Si.Checked = True
-        Me.Quavirix_P86_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P86_01_Si_01_Si.Name = "Quavirix_P86_01_Si_01_Si"
-        Me.Quavirix_P86_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P86_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P86_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P86_01_Si_01_Si.Text = "Si"
+        Me.Radio_P86_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_01_Si.Checked = True
+        Me.Radio_P86_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P86_01_Si_01_Si.Name = "Radio_P86_01_Si_01_Si"
+        Me.Radio_P86_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P86_01_Si_01_Si.TabStop = True
+        Me.Radio_P86_01_Si_01_Si.Tag = "1"
+        Me.Radio_P86_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P86_01_Si_01_No
+        'Radio_P86_01_Si_01_No
         '
-        Me.Quavirix_P86_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P86_01_Si_01_No.Name = "Quavirix_P86_01_Si_01_No"
-        Me.Quavirix_P86_01_Si_01_No.sAdvertencia = "Control_advertencia_P86_01"
-        Me.Quavirix_P86_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P86_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P86_01_Si_01_No.Text = "No"
+        Me.Radio_P86_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P86_01_Si_01_No.Name = "Radio_P86_01_Si_01_No"
+        Me.Radio_P86_01_Si_01_No.sAdvertencia = "Control_advertencia_P86_01"
+        Me.Radio_P86_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si_01_No.TabIndex = 1
+        Me.Radio_P86_01_Si_01_No.Tag = "2"
+        Me.Radio_P86_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P86_01
         '
@@ -475,8 +475,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb454.BackColor = System.Drawing.Color.White
         Me.Groupb454.BorderColor = System.Drawing.Color.Black
-        Me.Groupb454.Controls.Add(Me.Quavirix_P86_01_Si)
-        Me.Groupb454.Controls.Add(Me.Quavirix_P86_01_No)
+        Me.Groupb454.Controls.Add(Me.Radio_P86_01_Si)
+        Me.Groupb454.Controls.Add(Me.Radio_P86_01_No)
         Me.Groupb454.Controls.Add(Me.Label354)
         Me.Groupb454.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb454.Location = New System.Drawing.Point(4, 20)
@@ -486,35 +486,35 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb454.TabStop = False
         Me.Groupb454.Text = Nothing
         '
-        'Quavirix_P86_01_Si
+        'Radio_P86_01_Si
         '
-        Me.Quavirix_P86_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P86_01_Si.Name = "Quavirix_P86_01_Si"
-        Me.Quavirix_P86_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_Si.TabIndex = 0
-        Me.Quavirix_P86_01_Si.Tag = "1"
-        Me.Quavirix_P86_01_Si.Text = "Si"
+        Me.Radio_P86_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P86_01_Si.Name = "Radio_P86_01_Si"
+        Me.Radio_P86_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_Si.TabIndex = 0
+        Me.Radio_P86_01_Si.Tag = "1"
+        Me.Radio_P86_01_Si.Text = "Si"
         '
-        'Quavirix_P86_01_No
+        'Radio_P86_01_No
         '
-        Me.Quavirix_P86_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P86_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P86_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P86_01_No.Checked = True
-        Me.Quavirix_P86_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P86_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P86_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P86_01_No.Name = "Quavirix_P86_01_No"
-        Me.Quavirix_P86_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P86_01_No.TabIndex = 1
-        Me.Quavirix_P86_01_No.TabStop = True
-        Me.Quavirix_P86_01_No.Tag = "2"
-        Me.Quavirix_P86_01_No.Text = "No"
+        Me.Radio_P86_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P86_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P86_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P86_01_No.Checked = True
+        Me.Radio_P86_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P86_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P86_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P86_01_No.Name = "Radio_P86_01_No"
+        Me.Radio_P86_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P86_01_No.TabIndex = 1
+        Me.Radio_P86_01_No.TabStop = True
+        Me.Radio_P86_01_No.Tag = "2"
+        Me.Radio_P86_01_No.Text = "No"
         '
         'Label354
         '

@@ -9,25 +9,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.TPanel_P87_02 = New controles.TransPanel(Me.components)
         Me.Groupb458 = New controles.Groupb
         Me.Label357 = New System.Windows.Forms.Label
-        Me.Quavirix_P87_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P87_02_No = New controles.control_radio_flat
+        Me.Radio_P87_02_Si = New controles.control_radio_flat
+        Me.Radio_P87_02_No = New controles.control_radio_flat
         Me.TPanel_P87_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb459 = New controles.Groupb
         Me.Control_advertencia_P87_02 = New controles.control_advertencia
         Me.Label358 = New System.Windows.Forms.Label
-        Me.Quavirix_P87_02_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P87_02_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P87_02_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P87_02_Si_01_No = New controles.control_radio_flat
         Me.TPanel_P87_01 = New controles.TransPanel(Me.components)
         Me.Groupb460 = New controles.Groupb
         Me.Label359 = New System.Windows.Forms.Label
-        Me.Quavirix_P87_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P87_01_No = New controles.control_radio_flat
+        Me.Radio_P87_01_Si = New controles.control_radio_flat
+        Me.Radio_P87_01_No = New controles.control_radio_flat
         Me.TPanel_P87_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb461 = New controles.Groupb
         Me.Control_advertencia_P87_01 = New controles.control_advertencia
         Me.Label360 = New System.Windows.Forms.Label
-        Me.Quavirix_P87_01_Si_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P87_01_Si_01_No = New controles.control_radio_flat
+        Me.Radio_P87_01_Si_01_Si = New controles.control_radio_flat
+        Me.Radio_P87_01_Si_01_No = New controles.control_radio_flat
         Me.Panel_DB_HS4_87.SuspendLayout()
         Me.Groupb455.SuspendLayout()
         Me.Groupb456.SuspendLayout()
@@ -120,8 +120,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb458.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb458.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb458.Controls.Add(Me.Label357)
-        Me.Groupb458.Controls.Add(Me.Quavirix_P87_02_Si)
-        Me.Groupb458.Controls.Add(Me.Quavirix_P87_02_No)
+        Me.Groupb458.Controls.Add(Me.Radio_P87_02_Si)
+        Me.Groupb458.Controls.Add(Me.Radio_P87_02_No)
         Me.Groupb458.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb458.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb458.Name = "Groupb458"
@@ -140,36 +140,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label357.Text = "¿Se montará un sistema de tratamiento electrolítico del agua mediante ánodos de a" & _
             "luminio? (apartado 5.1.4.2.5  HS4)"
         '
-        'Quavirix_P87_02_Si
+        'Radio_P87_02_Si
         '
-        Me.Quavirix_P87_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P87_02_Si.Name = "Quavirix_P87_02_Si"
-        Me.Quavirix_P87_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_02_Si.sPanel = "TPanel_P87_02_01"
-        Me.Quavirix_P87_02_Si.TabIndex = 0
-        Me.Quavirix_P87_02_Si.Tag = "1"
-        Me.Quavirix_P87_02_Si.Text = "Si"
+        Me.Radio_P87_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P87_02_Si.Name = "Radio_P87_02_Si"
+        Me.Radio_P87_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_02_Si.sPanel = "TPanel_P87_02_01"
+        Me.Radio_P87_02_Si.TabIndex = 0
+        Me.Radio_P87_02_Si.Tag = "1"
+        Me.Radio_P87_02_Si.Text = "Si"
         '
-        'Quavirix_P87_02_No
+        'Radio_P87_02_No
         '
-        Me.Quavirix_P87_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_02_No.Checked = True
-        Me.Quavirix_P87_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P87_02_No.Name = "Quavirix_P87_02_No"
-        Me.Quavirix_P87_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_02_No.TabIndex = 1
-        Me.Quavirix_P87_02_No.TabStop = True
-        Me.Quavirix_P87_02_No.Tag = "2"
-        Me.Quavirix_P87_02_No.Text = "No"
+        Me.Radio_P87_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_02_No.Checked = True
+        Me.Radio_P87_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P87_02_No.Name = "Radio_P87_02_No"
+        Me.Radio_P87_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_02_No.TabIndex = 1
+        Me.Radio_P87_02_No.TabStop = True
+        Me.Radio_P87_02_No.Tag = "2"
+        Me.Radio_P87_02_No.Text = "No"
         '
         'TPanel_P87_02_01
         '
@@ -197,8 +197,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb459.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb459.Controls.Add(Me.Control_advertencia_P87_02)
         Me.Groupb459.Controls.Add(Me.Label358)
-        Me.Groupb459.Controls.Add(Me.Quavirix_P87_02_Si_01_Si)
-        Me.Groupb459.Controls.Add(Me.Quavirix_P87_02_Si_01_No)
+        Me.Groupb459.Controls.Add(Me.Radio_P87_02_Si_01_Si)
+        Me.Groupb459.Controls.Add(Me.Radio_P87_02_Si_01_No)
         Me.Groupb459.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb459.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb459.Name = "Groupb459"
@@ -231,36 +231,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label358.Text = "¿Se instalará en el último acumulador de ACS de la serie, como especifica la norma" & _
             " UNE 100 050:2000? "
         '
-        'Quavirix_P87_02_Si_01_Si
+        'Radio_P87_02_Si_01_Si
         '
-        Me.Quavirix_P87_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_02_Si_01_Si.Checked = True
-        Me.Quavirix_P87_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P87_02_Si_01_Si.Name = "Quavirix_P87_02_Si_01_Si"
-        Me.Quavirix_P87_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P87_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P87_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P87_02_Si_01_Si.Text = "Si"
+        Me.Radio_P87_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_02_Si_01_Si.Checked = True
+        Me.Radio_P87_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P87_02_Si_01_Si.Name = "Radio_P87_02_Si_01_Si"
+        Me.Radio_P87_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P87_02_Si_01_Si.TabStop = True
+        Me.Radio_P87_02_Si_01_Si.Tag = "1"
+        Me.Radio_P87_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P87_02_Si_01_No
+        'Radio_P87_02_Si_01_No
         '
-        Me.Quavirix_P87_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P87_02_Si_01_No.Name = "Quavirix_P87_02_Si_01_No"
-        Me.Quavirix_P87_02_Si_01_No.sAdvertencia = "Control_advertencia_P87_02"
-        Me.Quavirix_P87_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P87_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P87_02_Si_01_No.Text = "No"
+        Me.Radio_P87_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P87_02_Si_01_No.Name = "Radio_P87_02_Si_01_No"
+        Me.Radio_P87_02_Si_01_No.sAdvertencia = "Control_advertencia_P87_02"
+        Me.Radio_P87_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_02_Si_01_No.TabIndex = 1
+        Me.Radio_P87_02_Si_01_No.Tag = "2"
+        Me.Radio_P87_02_Si_01_No.Text = "No"
         '
         'TPanel_P87_01
         '
@@ -286,8 +286,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb460.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb460.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb460.Controls.Add(Me.Label359)
-        Me.Groupb460.Controls.Add(Me.Quavirix_P87_01_Si)
-        Me.Groupb460.Controls.Add(Me.Quavirix_P87_01_No)
+        Me.Groupb460.Controls.Add(Me.Radio_P87_01_Si)
+        Me.Groupb460.Controls.Add(Me.Radio_P87_01_No)
         Me.Groupb460.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb460.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb460.Name = "Groupb460"
@@ -305,36 +305,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label359.TabIndex = 73
         Me.Label359.Text = "¿Debe corregirse la dureza del agua? (apartado 5.1.4.2.4  HS4)"
         '
-        'Quavirix_P87_01_Si
+        'Radio_P87_01_Si
         '
-        Me.Quavirix_P87_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P87_01_Si.Name = "Quavirix_P87_01_Si"
-        Me.Quavirix_P87_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_01_Si.sPanel = "TPanel_P87_01_01"
-        Me.Quavirix_P87_01_Si.TabIndex = 0
-        Me.Quavirix_P87_01_Si.Tag = "1"
-        Me.Quavirix_P87_01_Si.Text = "Si"
+        Me.Radio_P87_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P87_01_Si.Name = "Radio_P87_01_Si"
+        Me.Radio_P87_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_01_Si.sPanel = "TPanel_P87_01_01"
+        Me.Radio_P87_01_Si.TabIndex = 0
+        Me.Radio_P87_01_Si.Tag = "1"
+        Me.Radio_P87_01_Si.Text = "Si"
         '
-        'Quavirix_P87_01_No
+        'Radio_P87_01_No
         '
-        Me.Quavirix_P87_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_01_No.Checked = True
-        Me.Quavirix_P87_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P87_01_No.Name = "Quavirix_P87_01_No"
-        Me.Quavirix_P87_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_01_No.TabIndex = 1
-        Me.Quavirix_P87_01_No.TabStop = True
-        Me.Quavirix_P87_01_No.Tag = "2"
-        Me.Quavirix_P87_01_No.Text = "No"
+        Me.Radio_P87_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_01_No.Checked = True
+        Me.Radio_P87_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P87_01_No.Name = "Radio_P87_01_No"
+        Me.Radio_P87_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_01_No.TabIndex = 1
+        Me.Radio_P87_01_No.TabStop = True
+        Me.Radio_P87_01_No.Tag = "2"
+        Me.Radio_P87_01_No.Text = "No"
         '
         'TPanel_P87_01_01
         '
@@ -362,8 +362,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb461.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb461.Controls.Add(Me.Control_advertencia_P87_01)
         Me.Groupb461.Controls.Add(Me.Label360)
-        Me.Groupb461.Controls.Add(Me.Quavirix_P87_01_Si_01_Si)
-        Me.Groupb461.Controls.Add(Me.Quavirix_P87_01_Si_01_No)
+        Me.Groupb461.Controls.Add(Me.Radio_P87_01_Si_01_Si)
+        Me.Groupb461.Controls.Add(Me.Radio_P87_01_Si_01_No)
         Me.Groupb461.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb461.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb461.Name = "Groupb461"
@@ -396,36 +396,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label360.Text = "¿Se mezclará el agua descalcificada con agua dura para obtener la adecuada durez" & _
             "a de la misma? (apartado 5.1.4.2.4  HS4)"
         '
-        'Quavirix_P87_01_Si_01_Si
+        'Radio_P87_01_Si_01_Si
         '
-        Me.Quavirix_P87_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_01_Si_01_Si.Checked = True
-        Me.Quavirix_P87_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P87_01_Si_01_Si.Name = "Quavirix_P87_01_Si_01_Si"
-        Me.Quavirix_P87_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P87_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P87_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P87_01_Si_01_Si.Text = "Si"
+        Me.Radio_P87_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_01_Si_01_Si.Checked = True
+        Me.Radio_P87_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P87_01_Si_01_Si.Name = "Radio_P87_01_Si_01_Si"
+        Me.Radio_P87_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P87_01_Si_01_Si.TabStop = True
+        Me.Radio_P87_01_Si_01_Si.Tag = "1"
+        Me.Radio_P87_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P87_01_Si_01_No
+        'Radio_P87_01_Si_01_No
         '
-        Me.Quavirix_P87_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P87_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P87_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P87_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P87_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P87_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P87_01_Si_01_No.Name = "Quavirix_P87_01_Si_01_No"
-        Me.Quavirix_P87_01_Si_01_No.sAdvertencia = "Control_advertencia_P87_01"
-        Me.Quavirix_P87_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P87_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P87_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P87_01_Si_01_No.Text = "No"
+        Me.Radio_P87_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P87_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P87_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P87_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P87_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P87_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P87_01_Si_01_No.Name = "Radio_P87_01_Si_01_No"
+        Me.Radio_P87_01_Si_01_No.sAdvertencia = "Control_advertencia_P87_01"
+        Me.Radio_P87_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P87_01_Si_01_No.TabIndex = 1
+        Me.Radio_P87_01_Si_01_No.Tag = "2"
+        Me.Radio_P87_01_Si_01_No.Text = "No"
         '
         'Form_Codigo_Tecnico_DB_HS_S4
         '

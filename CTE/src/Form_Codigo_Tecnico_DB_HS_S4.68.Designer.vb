@@ -8,15 +8,15 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb457 = New controles.Groupb
         Me.Groupb464 = New controles.Groupb
         Me.Groupb465 = New controles.Groupb
-        Me.Quavirix_P88_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P88_02_No = New controles.control_radio_flat
+        Me.Radio_P88_02_Si = New controles.control_radio_flat
+        Me.Radio_P88_02_No = New controles.control_radio_flat
         Me.Label362 = New System.Windows.Forms.Label
         Me.Control_advertencia_P88_02 = New controles.control_advertencia
         Me.Groupb462 = New controles.Groupb
         Me.Groupb463 = New controles.Groupb
         Me.Control_advertencia_P88_01 = New controles.control_advertencia
-        Me.Quavirix_P88_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P88_01_No = New controles.control_radio_flat
+        Me.Radio_P88_01_Si = New controles.control_radio_flat
+        Me.Radio_P88_01_No = New controles.control_radio_flat
         Me.Label361 = New System.Windows.Forms.Label
         Me.Control_informacion_P88_01 = New controles.Control_informacion
         Me.Control_informacion_P88_02 = New controles.Control_informacion
@@ -76,8 +76,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb465.BackColor = System.Drawing.Color.White
         Me.Groupb465.BorderColor = System.Drawing.Color.Black
         Me.Groupb465.Controls.Add(Me.Control_informacion_P88_02)
-        Me.Groupb465.Controls.Add(Me.Quavirix_P88_02_Si)
-        Me.Groupb465.Controls.Add(Me.Quavirix_P88_02_No)
+        Me.Groupb465.Controls.Add(Me.Radio_P88_02_Si)
+        Me.Groupb465.Controls.Add(Me.Radio_P88_02_No)
         Me.Groupb465.Controls.Add(Me.Label362)
         Me.Groupb465.Controls.Add(Me.Control_advertencia_P88_02)
         Me.Groupb465.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -87,33 +87,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb465.TabIndex = 187
         Me.Groupb465.TabStop = False
         Me.Groupb465.Text = Nothing
-        'Quavirix_P88_02_Si
-        Me.Quavirix_P88_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P88_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P88_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P88_02_Si.Checked = True
-        Me.Quavirix_P88_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P88_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P88_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P88_02_Si.Name = "Quavirix_P88_02_Si"
-        Me.Quavirix_P88_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P88_02_Si.TabIndex = 0
-        Me.Quavirix_P88_02_Si.TabStop = True
-        Me.Quavirix_P88_02_Si.Tag = "1"
-        Me.Quavirix_P88_02_Si.Text = "Si"
-        'Quavirix_P88_02_No
-        Me.Quavirix_P88_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P88_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P88_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P88_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P88_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P88_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P88_02_No.Name = "Quavirix_P88_02_No"
-        Me.Quavirix_P88_02_No.sAdvertencia = "Control_advertencia_P88_02"
-        Me.Quavirix_P88_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P88_02_No.TabIndex = 1
-        Me.Quavirix_P88_02_No.Tag = "2"
-        Me.Quavirix_P88_02_No.Text = "No"
+        'Radio_P88_02_Si
+        Me.Radio_P88_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P88_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P88_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P88_02_Si.Checked = True
+        Me.Radio_P88_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P88_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P88_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P88_02_Si.Name = "Radio_P88_02_Si"
+        Me.Radio_P88_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P88_02_Si.TabIndex = 0
+        Me.Radio_P88_02_Si.TabStop = True
+        Me.Radio_P88_02_Si.Tag = "1"
+        Me.Radio_P88_02_Si.Text = "Si"
+        'Radio_P88_02_No
+        Me.Radio_P88_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P88_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P88_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P88_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P88_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P88_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P88_02_No.Name = "Radio_P88_02_No"
+        Me.Radio_P88_02_No.sAdvertencia = "Control_advertencia_P88_02"
+        Me.Radio_P88_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P88_02_No.TabIndex = 1
+        Me.Radio_P88_02_No.Tag = "2"
+        Me.Radio_P88_02_No.Text = "No"
         'Label362
         Me.Label362.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label362.Location = New System.Drawing.Point(8, 12)
@@ -152,8 +152,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb463.BorderColor = System.Drawing.Color.Black
         Me.Groupb463.Controls.Add(Me.Control_informacion_P88_01)
         Me.Groupb463.Controls.Add(Me.Control_advertencia_P88_01)
-        Me.Groupb463.Controls.Add(Me.Quavirix_P88_01_Si)
-        Me.Groupb463.Controls.Add(Me.Quavirix_P88_01_No)
+        Me.Groupb463.Controls.Add(Me.Radio_P88_01_Si)
+        Me.Groupb463.Controls.Add(Me.Radio_P88_01_No)
         Me.Groupb463.Controls.Add(Me.Label361)
         Me.Groupb463.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb463.Location = New System.Drawing.Point(4, 20)
@@ -174,33 +174,33 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P88_01.Size = New System.Drawing.Size(25, 25)
         Me.Control_advertencia_P88_01.TabIndex = 88
         Me.Control_advertencia_P88_01.Visible = False
-        'Quavirix_P88_01_Si
-        Me.Quavirix_P88_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P88_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P88_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P88_01_Si.Checked = True
-        Me.Quavirix_P88_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P88_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P88_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P88_01_Si.Name = "Quavirix_P88_01_Si"
-        Me.Quavirix_P88_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P88_01_Si.TabIndex = 0
-        Me.Quavirix_P88_01_Si.TabStop = True
-        Me.Quavirix_P88_01_Si.Tag = "1"
-        Me.Quavirix_P88_01_Si.Text = "Si"
-        'Quavirix_P88_01_No
-        Me.Quavirix_P88_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P88_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P88_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P88_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P88_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P88_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P88_01_No.Name = "Quavirix_P88_01_No"
-        Me.Quavirix_P88_01_No.sAdvertencia = "Control_advertencia_P88_01"
-        Me.Quavirix_P88_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P88_01_No.TabIndex = 1
-        Me.Quavirix_P88_01_No.Tag = "2"
-        Me.Quavirix_P88_01_No.Text = "No"
+        'Radio_P88_01_Si
+        Me.Radio_P88_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P88_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P88_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P88_01_Si.Checked = True
+        Me.Radio_P88_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P88_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P88_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P88_01_Si.Name = "Radio_P88_01_Si"
+        Me.Radio_P88_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P88_01_Si.TabIndex = 0
+        Me.Radio_P88_01_Si.TabStop = True
+        Me.Radio_P88_01_Si.Tag = "1"
+        Me.Radio_P88_01_Si.Text = "Si"
+        'Radio_P88_01_No
+        Me.Radio_P88_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P88_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P88_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P88_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P88_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P88_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P88_01_No.Name = "Radio_P88_01_No"
+        Me.Radio_P88_01_No.sAdvertencia = "Control_advertencia_P88_01"
+        Me.Radio_P88_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P88_01_No.TabIndex = 1
+        Me.Radio_P88_01_No.Tag = "2"
+        Me.Radio_P88_01_No.Text = "No"
         'Label361
         Me.Label361.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label361.Location = New System.Drawing.Point(8, 12)

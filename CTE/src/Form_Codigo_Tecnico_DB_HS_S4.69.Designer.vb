@@ -7,26 +7,26 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb473 = New controles.Groupb
         Me.Groupb474 = New controles.Groupb
         Me.Control_advertencia_P89_03 = New controles.control_advertencia
-        Me.Quavirix_P89_03_Si = New controles.control_radio_flat
-        Me.Quavirix_P89_03_No = New controles.control_radio_flat
+        Me.Radio_P89_03_Si = New controles.control_radio_flat
+        Me.Radio_P89_03_No = New controles.control_radio_flat
         Me.Label366 = New System.Windows.Forms.Label
         Me.Groupb468 = New controles.Groupb
         Me.Control_advertencia_P89_04 = New controles.control_advertencia
-        Me.Quavirix_P89_04_Si = New controles.control_radio_flat
-        Me.Quavirix_P89_04_No = New controles.control_radio_flat
+        Me.Radio_P89_04_Si = New controles.control_radio_flat
+        Me.Radio_P89_04_No = New controles.control_radio_flat
         Me.Label367 = New System.Windows.Forms.Label
         Me.Groupb467 = New controles.Groupb
         Me.Groupb471 = New controles.Groupb
         Me.Control_advertencia_P89_02 = New controles.control_advertencia
-        Me.Quavirix_P89_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P89_02_No = New controles.control_radio_flat
+        Me.Radio_P89_02_Si = New controles.control_radio_flat
+        Me.Radio_P89_02_No = New controles.control_radio_flat
         Me.Label364 = New System.Windows.Forms.Label
         Me.Label363 = New System.Windows.Forms.Label
         Me.Groupb466 = New controles.Groupb
         Me.Groupb470 = New controles.Groupb
         Me.Control_advertencia_P89_01 = New controles.control_advertencia
-        Me.Quavirix_P89_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P89_01_No = New controles.control_radio_flat
+        Me.Radio_P89_01_Si = New controles.control_radio_flat
+        Me.Radio_P89_01_No = New controles.control_radio_flat
         Me.Label365 = New System.Windows.Forms.Label
         Me.Control_informacion_P89_01 = New controles.Control_informacion
         Me.Control_informacion_P89_02 = New controles.Control_informacion
@@ -90,8 +90,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb474.BorderColor = System.Drawing.Color.Black
         Me.Groupb474.Controls.Add(Me.Control_informacion_P89_03)
         Me.Groupb474.Controls.Add(Me.Control_advertencia_P89_03)
-        Me.Groupb474.Controls.Add(Me.Quavirix_P89_03_Si)
-        Me.Groupb474.Controls.Add(Me.Quavirix_P89_03_No)
+        Me.Groupb474.Controls.Add(Me.Radio_P89_03_Si)
+        Me.Groupb474.Controls.Add(Me.Radio_P89_03_No)
         Me.Groupb474.Controls.Add(Me.Label366)
         Me.Groupb474.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb474.Location = New System.Drawing.Point(4, 20)
@@ -115,36 +115,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P89_03.TabIndex = 88
         Me.Control_advertencia_P89_03.Visible = False
         '
-        'Quavirix_P89_03_Si
+        'Radio_P89_03_Si
         '
-        Me.Quavirix_P89_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_03_Si.Checked = True
-        Me.Quavirix_P89_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P89_03_Si.Name = "Quavirix_P89_03_Si"
-        Me.Quavirix_P89_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_03_Si.TabIndex = 0
-        Me.Quavirix_P89_03_Si.TabStop = True
-        Me.Quavirix_P89_03_Si.Tag = "1"
-        Me.Quavirix_P89_03_Si.Text = "Si"
+        Me.Radio_P89_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_03_Si.Checked = True
+        Me.Radio_P89_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P89_03_Si.Name = "Radio_P89_03_Si"
+        Me.Radio_P89_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_03_Si.TabIndex = 0
+        Me.Radio_P89_03_Si.TabStop = True
+        Me.Radio_P89_03_Si.Tag = "1"
+        Me.Radio_P89_03_Si.Text = "Si"
         '
-        'Quavirix_P89_03_No
+        'Radio_P89_03_No
         '
-        Me.Quavirix_P89_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P89_03_No.Name = "Quavirix_P89_03_No"
-        Me.Quavirix_P89_03_No.sAdvertencia = "Control_advertencia_P89_03"
-        Me.Quavirix_P89_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_03_No.TabIndex = 1
-        Me.Quavirix_P89_03_No.Tag = "2"
-        Me.Quavirix_P89_03_No.Text = "No"
+        Me.Radio_P89_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P89_03_No.Name = "Radio_P89_03_No"
+        Me.Radio_P89_03_No.sAdvertencia = "Control_advertencia_P89_03"
+        Me.Radio_P89_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_03_No.TabIndex = 1
+        Me.Radio_P89_03_No.Tag = "2"
+        Me.Radio_P89_03_No.Text = "No"
         '
         'Label366
         '
@@ -163,8 +163,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb468.BorderColor = System.Drawing.Color.Black
         Me.Groupb468.Controls.Add(Me.Control_informacion_P89_04)
         Me.Groupb468.Controls.Add(Me.Control_advertencia_P89_04)
-        Me.Groupb468.Controls.Add(Me.Quavirix_P89_04_Si)
-        Me.Groupb468.Controls.Add(Me.Quavirix_P89_04_No)
+        Me.Groupb468.Controls.Add(Me.Radio_P89_04_Si)
+        Me.Groupb468.Controls.Add(Me.Radio_P89_04_No)
         Me.Groupb468.Controls.Add(Me.Label367)
         Me.Groupb468.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb468.Location = New System.Drawing.Point(4, 101)
@@ -188,36 +188,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P89_04.TabIndex = 88
         Me.Control_advertencia_P89_04.Visible = False
         '
-        'Quavirix_P89_04_Si
+        'Radio_P89_04_Si
         '
-        Me.Quavirix_P89_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_04_Si.Checked = True
-        Me.Quavirix_P89_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P89_04_Si.Name = "Quavirix_P89_04_Si"
-        Me.Quavirix_P89_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_04_Si.TabIndex = 0
-        Me.Quavirix_P89_04_Si.TabStop = True
-        Me.Quavirix_P89_04_Si.Tag = "1"
-        Me.Quavirix_P89_04_Si.Text = "Si"
+        Me.Radio_P89_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_04_Si.Checked = True
+        Me.Radio_P89_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P89_04_Si.Name = "Radio_P89_04_Si"
+        Me.Radio_P89_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_04_Si.TabIndex = 0
+        Me.Radio_P89_04_Si.TabStop = True
+        Me.Radio_P89_04_Si.Tag = "1"
+        Me.Radio_P89_04_Si.Text = "Si"
         '
-        'Quavirix_P89_04_No
+        'Radio_P89_04_No
         '
-        Me.Quavirix_P89_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P89_04_No.Name = "Quavirix_P89_04_No"
-        Me.Quavirix_P89_04_No.sAdvertencia = "Control_advertencia_P89_04"
-        Me.Quavirix_P89_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_04_No.TabIndex = 1
-        Me.Quavirix_P89_04_No.Tag = "2"
-        Me.Quavirix_P89_04_No.Text = "No"
+        Me.Radio_P89_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P89_04_No.Name = "Radio_P89_04_No"
+        Me.Radio_P89_04_No.sAdvertencia = "Control_advertencia_P89_04"
+        Me.Radio_P89_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_04_No.TabIndex = 1
+        Me.Radio_P89_04_No.Tag = "2"
+        Me.Radio_P89_04_No.Text = "No"
         '
         'Label367
         '
@@ -249,8 +249,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb471.BorderColor = System.Drawing.Color.Black
         Me.Groupb471.Controls.Add(Me.Control_informacion_P89_02)
         Me.Groupb471.Controls.Add(Me.Control_advertencia_P89_02)
-        Me.Groupb471.Controls.Add(Me.Quavirix_P89_02_Si)
-        Me.Groupb471.Controls.Add(Me.Quavirix_P89_02_No)
+        Me.Groupb471.Controls.Add(Me.Radio_P89_02_Si)
+        Me.Groupb471.Controls.Add(Me.Radio_P89_02_No)
         Me.Groupb471.Controls.Add(Me.Label364)
         Me.Groupb471.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb471.Location = New System.Drawing.Point(8, 20)
@@ -274,36 +274,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P89_02.TabIndex = 88
         Me.Control_advertencia_P89_02.Visible = False
         '
-        'Quavirix_P89_02_Si
+        'Radio_P89_02_Si
         '
-        Me.Quavirix_P89_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_02_Si.Checked = True
-        Me.Quavirix_P89_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P89_02_Si.Name = "Quavirix_P89_02_Si"
-        Me.Quavirix_P89_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_02_Si.TabIndex = 0
-        Me.Quavirix_P89_02_Si.TabStop = True
-        Me.Quavirix_P89_02_Si.Tag = "1"
-        Me.Quavirix_P89_02_Si.Text = "Si"
+        Me.Radio_P89_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_02_Si.Checked = True
+        Me.Radio_P89_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P89_02_Si.Name = "Radio_P89_02_Si"
+        Me.Radio_P89_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_02_Si.TabIndex = 0
+        Me.Radio_P89_02_Si.TabStop = True
+        Me.Radio_P89_02_Si.Tag = "1"
+        Me.Radio_P89_02_Si.Text = "Si"
         '
-        'Quavirix_P89_02_No
+        'Radio_P89_02_No
         '
-        Me.Quavirix_P89_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P89_02_No.Name = "Quavirix_P89_02_No"
-        Me.Quavirix_P89_02_No.sAdvertencia = "Control_advertencia_P89_02"
-        Me.Quavirix_P89_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_02_No.TabIndex = 1
-        Me.Quavirix_P89_02_No.Tag = "2"
-        Me.Quavirix_P89_02_No.Text = "No"
+        Me.Radio_P89_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P89_02_No.Name = "Radio_P89_02_No"
+        Me.Radio_P89_02_No.sAdvertencia = "Control_advertencia_P89_02"
+        Me.Radio_P89_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_02_No.TabIndex = 1
+        Me.Radio_P89_02_No.Tag = "2"
+        Me.Radio_P89_02_No.Text = "No"
         '
         'Label364
         '
@@ -348,8 +348,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb470.BorderColor = System.Drawing.Color.Black
         Me.Groupb470.Controls.Add(Me.Control_informacion_P89_01)
         Me.Groupb470.Controls.Add(Me.Control_advertencia_P89_01)
-        Me.Groupb470.Controls.Add(Me.Quavirix_P89_01_Si)
-        Me.Groupb470.Controls.Add(Me.Quavirix_P89_01_No)
+        Me.Groupb470.Controls.Add(Me.Radio_P89_01_Si)
+        Me.Groupb470.Controls.Add(Me.Radio_P89_01_No)
         Me.Groupb470.Controls.Add(Me.Label365)
         Me.Groupb470.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb470.Location = New System.Drawing.Point(8, 20)
@@ -373,36 +373,36 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P89_01.TabIndex = 88
         Me.Control_advertencia_P89_01.Visible = False
         '
-        'Quavirix_P89_01_Si
+        'Radio_P89_01_Si
         '
-        Me.Quavirix_P89_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_01_Si.Checked = True
-        Me.Quavirix_P89_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P89_01_Si.Name = "Quavirix_P89_01_Si"
-        Me.Quavirix_P89_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_01_Si.TabIndex = 0
-        Me.Quavirix_P89_01_Si.TabStop = True
-        Me.Quavirix_P89_01_Si.Tag = "1"
-        Me.Quavirix_P89_01_Si.Text = "Si"
+        Me.Radio_P89_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_01_Si.Checked = True
+        Me.Radio_P89_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P89_01_Si.Name = "Radio_P89_01_Si"
+        Me.Radio_P89_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_01_Si.TabIndex = 0
+        Me.Radio_P89_01_Si.TabStop = True
+        Me.Radio_P89_01_Si.Tag = "1"
+        Me.Radio_P89_01_Si.Text = "Si"
         '
-        'Quavirix_P89_01_No
+        'Radio_P89_01_No
         '
-        Me.Quavirix_P89_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P89_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P89_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P89_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P89_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P89_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P89_01_No.Name = "Quavirix_P89_01_No"
-        Me.Quavirix_P89_01_No.sAdvertencia = "Control_advertencia_P89_01"
-        Me.Quavirix_P89_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P89_01_No.TabIndex = 1
-        Me.Quavirix_P89_01_No.Tag = "2"
-        Me.Quavirix_P89_01_No.Text = "No"
+        Me.Radio_P89_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P89_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P89_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P89_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P89_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P89_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P89_01_No.Name = "Radio_P89_01_No"
+        Me.Radio_P89_01_No.sAdvertencia = "Control_advertencia_P89_01"
+        Me.Radio_P89_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P89_01_No.TabIndex = 1
+        Me.Radio_P89_01_No.Tag = "2"
+        Me.Radio_P89_01_No.Text = "No"
         '
         'Label365
         '

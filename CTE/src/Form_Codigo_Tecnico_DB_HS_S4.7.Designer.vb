@@ -18,23 +18,23 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Lbl_P17_02c As System.Windows.Forms.Label
     Friend WithEvents Lbl_P17_02a As System.Windows.Forms.Label
     Friend WithEvents Lbl_P17_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P17_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb57 As controles.Groupb
-    Friend WithEvents Quavirix_P17_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P17_01 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P17_02e As System.Windows.Forms.Label
     Friend WithEvents Lbl_P17_02f As System.Windows.Forms.Label
     Friend WithEvents Lbl_P17_02d As System.Windows.Forms.Label
     Friend WithEvents Lbl_P17_02g As System.Windows.Forms.Label
     Friend WithEvents Groupb58 As controles.Groupb
-    Friend WithEvents Quavirix_P17_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents Lbl_P17_03 As System.Windows.Forms.Label
     Friend WithEvents Groupb59 As controles.Groupb
-    Friend WithEvents Quavirix_P17_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents Lbl_P17_04 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P18_titulo As System.Windows.Forms.Label
     Friend WithEvents Groupb60 As controles.Groupb
@@ -58,16 +58,16 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb71 As controles.Groupb
     Friend WithEvents Groupb72 As controles.Groupb
     Friend WithEvents Groupb74 As controles.Groupb
-    Friend WithEvents Quavirix_P20_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P20_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb73 As controles.Groupb
-    Friend WithEvents Quavirix_P20_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_No As controles.control_radio_flat
     Friend WithEvents Lbl_P20_02 As System.Windows.Forms.Label
     Friend WithEvents Groupb75 As controles.Groupb
-    Friend WithEvents Quavirix_P20_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P20_03 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P20_titulo As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_21 As System.Windows.Forms.Panel

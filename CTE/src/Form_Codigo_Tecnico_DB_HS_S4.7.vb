@@ -12,36 +12,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label185.TabIndex = 73
         Me.Label185.Text = "¿Existen tubos de acero galvanizado empotrados para transporte de agua Caliente?"
         '
-        'Quavirix_P56_04_Si
+        'Radio_P56_04_Si
         '
-        Me.Quavirix_P56_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_04_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_04_Si.Name = "Quavirix_P56_04_Si"
-        Me.Quavirix_P56_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_04_Si.sPanel = "TPanel_P56_04_01"
-        Me.Quavirix_P56_04_Si.TabIndex = 0
-        Me.Quavirix_P56_04_Si.Tag = "1"
-        Me.Quavirix_P56_04_Si.Text = "Si"
+        Me.Radio_P56_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_04_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_04_Si.Name = "Radio_P56_04_Si"
+        Me.Radio_P56_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_04_Si.sPanel = "TPanel_P56_04_01"
+        Me.Radio_P56_04_Si.TabIndex = 0
+        Me.Radio_P56_04_Si.Tag = "1"
+        Me.Radio_P56_04_Si.Text = "Si"
         '
-        'Quavirix_P56_04_No
+        'Radio_P56_04_No
         '
-        Me.Quavirix_P56_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_04_No.Checked = True
-        Me.Quavirix_P56_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_04_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P56_04_No.Name = "Quavirix_P56_04_No"
-        Me.Quavirix_P56_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_04_No.TabIndex = 1
-        Me.Quavirix_P56_04_No.TabStop = True
-        Me.Quavirix_P56_04_No.Tag = "2"
-        Me.Quavirix_P56_04_No.Text = "No"
+        Me.Radio_P56_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_04_No.Checked = True
+        Me.Radio_P56_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_04_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P56_04_No.Name = "Radio_P56_04_No"
+        Me.Radio_P56_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_04_No.TabIndex = 1
+        Me.Radio_P56_04_No.TabStop = True
+        Me.Radio_P56_04_No.Tag = "2"
+        Me.Radio_P56_04_No.Text = "No"
         '
         'TPanel_P56_04_01
         '
@@ -68,8 +68,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb271.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb271.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb271.Controls.Add(Me.Label186)
-        Me.Groupb271.Controls.Add(Me.Quavirix_P56_04_Si_01_Si)
-        Me.Groupb271.Controls.Add(Me.Quavirix_P56_04_Si_01_No)
+        Me.Groupb271.Controls.Add(Me.Radio_P56_04_Si_01_Si)
+        Me.Groupb271.Controls.Add(Me.Radio_P56_04_Si_01_No)
         Me.Groupb271.Controls.Add(Me.Control_advertencia_P56_03)
         Me.Groupb271.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb271.Location = New System.Drawing.Point(-1, -8)
@@ -90,36 +90,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             "de un material que no absorba humedad y que permita las dilataciones y contraccio" & _
             "nes provocadas por las variaciones de temperatura?  (apartado 5.1.1.3.1.3)   "
         '
-        'Quavirix_P56_04_Si_01_Si
+        'Radio_P56_04_Si_01_Si
         '
-        Me.Quavirix_P56_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_04_Si_01_Si.Checked = True
-        Me.Quavirix_P56_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_04_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_04_Si_01_Si.Name = "Quavirix_P56_04_Si_01_Si"
-        Me.Quavirix_P56_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_04_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P56_04_Si_01_Si.TabStop = True
-        Me.Quavirix_P56_04_Si_01_Si.Tag = "1"
-        Me.Quavirix_P56_04_Si_01_Si.Text = "Si"
+        Me.Radio_P56_04_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_04_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_04_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_04_Si_01_Si.Checked = True
+        Me.Radio_P56_04_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_04_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_04_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_04_Si_01_Si.Name = "Radio_P56_04_Si_01_Si"
+        Me.Radio_P56_04_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_04_Si_01_Si.TabIndex = 0
+        Me.Radio_P56_04_Si_01_Si.TabStop = True
+        Me.Radio_P56_04_Si_01_Si.Tag = "1"
+        Me.Radio_P56_04_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P56_04_Si_01_No
+        'Radio_P56_04_Si_01_No
         '
-        Me.Quavirix_P56_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_04_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P56_04_Si_01_No.Name = "Quavirix_P56_04_Si_01_No"
-        Me.Quavirix_P56_04_Si_01_No.sAdvertencia = "Control_advertencia_P56_03"
-        Me.Quavirix_P56_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_04_Si_01_No.TabIndex = 1
-        Me.Quavirix_P56_04_Si_01_No.Tag = "2"
-        Me.Quavirix_P56_04_Si_01_No.Text = "No"
+        Me.Radio_P56_04_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_04_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_04_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_04_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_04_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_04_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P56_04_Si_01_No.Name = "Radio_P56_04_Si_01_No"
+        Me.Radio_P56_04_Si_01_No.sAdvertencia = "Control_advertencia_P56_03"
+        Me.Radio_P56_04_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_04_Si_01_No.TabIndex = 1
+        Me.Radio_P56_04_Si_01_No.Tag = "2"
+        Me.Radio_P56_04_Si_01_No.Text = "No"
         '
         'Control_advertencia_P56_03
         '
@@ -159,8 +159,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb272.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb272.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb272.Controls.Add(Me.Label187)
-        Me.Groupb272.Controls.Add(Me.Quavirix_P56_03_Si)
-        Me.Groupb272.Controls.Add(Me.Quavirix_P56_03_No)
+        Me.Groupb272.Controls.Add(Me.Radio_P56_03_Si)
+        Me.Groupb272.Controls.Add(Me.Radio_P56_03_No)
         Me.Groupb272.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb272.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb272.Name = "Groupb272"
@@ -179,36 +179,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label187.Text = "¿Existen tubos de acero enterrados o empotrado que discurran por cubiertas de horm" & _
             "igón?"
         '
-        'Quavirix_P56_03_Si
+        'Radio_P56_03_Si
         '
-        Me.Quavirix_P56_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P56_03_Si.Name = "Quavirix_P56_03_Si"
-        Me.Quavirix_P56_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_03_Si.sPanel = "TPanel_P56_03_01"
-        Me.Quavirix_P56_03_Si.TabIndex = 0
-        Me.Quavirix_P56_03_Si.Tag = "1"
-        Me.Quavirix_P56_03_Si.Text = "Si"
+        Me.Radio_P56_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P56_03_Si.Name = "Radio_P56_03_Si"
+        Me.Radio_P56_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_03_Si.sPanel = "TPanel_P56_03_01"
+        Me.Radio_P56_03_Si.TabIndex = 0
+        Me.Radio_P56_03_Si.Tag = "1"
+        Me.Radio_P56_03_Si.Text = "Si"
         '
-        'Quavirix_P56_03_No
+        'Radio_P56_03_No
         '
-        Me.Quavirix_P56_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_03_No.Checked = True
-        Me.Quavirix_P56_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_03_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_03_No.Name = "Quavirix_P56_03_No"
-        Me.Quavirix_P56_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_03_No.TabIndex = 1
-        Me.Quavirix_P56_03_No.TabStop = True
-        Me.Quavirix_P56_03_No.Tag = "2"
-        Me.Quavirix_P56_03_No.Text = "No"
+        Me.Radio_P56_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_03_No.Checked = True
+        Me.Radio_P56_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_03_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_03_No.Name = "Radio_P56_03_No"
+        Me.Radio_P56_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_03_No.TabIndex = 1
+        Me.Radio_P56_03_No.TabStop = True
+        Me.Radio_P56_03_No.Tag = "2"
+        Me.Radio_P56_03_No.Text = "No"
         '
         'TPanel_P56_03_01
         '
@@ -235,8 +235,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb273.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb273.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb273.Controls.Add(Me.Label188)
-        Me.Groupb273.Controls.Add(Me.Quavirix_P56_03_Si_01_Si)
-        Me.Groupb273.Controls.Add(Me.Quavirix_P56_03_Si_01_No)
+        Me.Groupb273.Controls.Add(Me.Radio_P56_03_Si_01_Si)
+        Me.Groupb273.Controls.Add(Me.Radio_P56_03_Si_01_No)
         Me.Groupb273.Controls.Add(Me.Control_advertencia_P56_02)
         Me.Groupb273.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb273.Location = New System.Drawing.Point(-1, -8)
@@ -257,36 +257,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             " de una lámina de retención de 1 m de ancho entre éstos y el hormigón? (apartado" & _
             " 5.1.1.3.1.2.a)"
         '
-        'Quavirix_P56_03_Si_01_Si
+        'Radio_P56_03_Si_01_Si
         '
-        Me.Quavirix_P56_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_03_Si_01_Si.Checked = True
-        Me.Quavirix_P56_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P56_03_Si_01_Si.Name = "Quavirix_P56_03_Si_01_Si"
-        Me.Quavirix_P56_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_03_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P56_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P56_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P56_03_Si_01_Si.Text = "Si"
+        Me.Radio_P56_03_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_03_Si_01_Si.Checked = True
+        Me.Radio_P56_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_03_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_03_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P56_03_Si_01_Si.Name = "Radio_P56_03_Si_01_Si"
+        Me.Radio_P56_03_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_03_Si_01_Si.TabIndex = 0
+        Me.Radio_P56_03_Si_01_Si.TabStop = True
+        Me.Radio_P56_03_Si_01_Si.Tag = "1"
+        Me.Radio_P56_03_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P56_03_Si_01_No
+        'Radio_P56_03_Si_01_No
         '
-        Me.Quavirix_P56_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_03_Si_01_No.Name = "Quavirix_P56_03_Si_01_No"
-        Me.Quavirix_P56_03_Si_01_No.sAdvertencia = "Control_advertencia_P56_02"
-        Me.Quavirix_P56_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_03_Si_01_No.TabIndex = 1
-        Me.Quavirix_P56_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P56_03_Si_01_No.Text = "No"
+        Me.Radio_P56_03_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_03_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_03_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_03_Si_01_No.Name = "Radio_P56_03_Si_01_No"
+        Me.Radio_P56_03_Si_01_No.sAdvertencia = "Control_advertencia_P56_02"
+        Me.Radio_P56_03_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_03_Si_01_No.TabIndex = 1
+        Me.Radio_P56_03_Si_01_No.Tag = "2"
+        Me.Radio_P56_03_Si_01_No.Text = "No"
         '
         'Control_advertencia_P56_02
         '
@@ -327,8 +327,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb274.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb274.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb274.Controls.Add(Me.Label189)
-        Me.Groupb274.Controls.Add(Me.Quavirix_P56_02_Si)
-        Me.Groupb274.Controls.Add(Me.Quavirix_P56_02_No)
+        Me.Groupb274.Controls.Add(Me.Radio_P56_02_Si)
+        Me.Groupb274.Controls.Add(Me.Radio_P56_02_No)
         Me.Groupb274.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb274.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb274.Name = "Groupb274"
@@ -346,36 +346,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label189.TabIndex = 73
         Me.Label189.Text = "¿Existen tubos de acero al exterior y al aire libre?"
         '
-        'Quavirix_P56_02_Si
+        'Radio_P56_02_Si
         '
-        Me.Quavirix_P56_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P56_02_Si.Name = "Quavirix_P56_02_Si"
-        Me.Quavirix_P56_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_Si.sPanel = "TPanel_P56_02_01"
-        Me.Quavirix_P56_02_Si.TabIndex = 0
-        Me.Quavirix_P56_02_Si.Tag = "1"
-        Me.Quavirix_P56_02_Si.Text = "Si"
+        Me.Radio_P56_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P56_02_Si.Name = "Radio_P56_02_Si"
+        Me.Radio_P56_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_Si.sPanel = "TPanel_P56_02_01"
+        Me.Radio_P56_02_Si.TabIndex = 0
+        Me.Radio_P56_02_Si.Tag = "1"
+        Me.Radio_P56_02_Si.Text = "Si"
         '
-        'Quavirix_P56_02_No
+        'Radio_P56_02_No
         '
-        Me.Quavirix_P56_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_No.Checked = True
-        Me.Quavirix_P56_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P56_02_No.Name = "Quavirix_P56_02_No"
-        Me.Quavirix_P56_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_No.TabIndex = 1
-        Me.Quavirix_P56_02_No.TabStop = True
-        Me.Quavirix_P56_02_No.Tag = "2"
-        Me.Quavirix_P56_02_No.Text = "No"
+        Me.Radio_P56_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_No.Checked = True
+        Me.Radio_P56_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P56_02_No.Name = "Radio_P56_02_No"
+        Me.Radio_P56_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_No.TabIndex = 1
+        Me.Radio_P56_02_No.TabStop = True
+        Me.Radio_P56_02_No.Tag = "2"
+        Me.Radio_P56_02_No.Text = "No"
         '
         'TPanel_P56_01
         '
@@ -401,8 +401,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb275.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb275.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb275.Controls.Add(Me.Label190)
-        Me.Groupb275.Controls.Add(Me.Quavirix_P56_01_Si)
-        Me.Groupb275.Controls.Add(Me.Quavirix_P56_01_No)
+        Me.Groupb275.Controls.Add(Me.Radio_P56_01_Si)
+        Me.Groupb275.Controls.Add(Me.Radio_P56_01_No)
         Me.Groupb275.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb275.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb275.Name = "Groupb275"
@@ -420,36 +420,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label190.TabIndex = 73
         Me.Label190.Text = "¿Existen tubos de acero enterrados o empotrados?"
         '
-        'Quavirix_P56_01_Si
+        'Radio_P56_01_Si
         '
-        Me.Quavirix_P56_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P56_01_Si.Name = "Quavirix_P56_01_Si"
-        Me.Quavirix_P56_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_Si.sPanel = "TPanel_P56_01_01"
-        Me.Quavirix_P56_01_Si.TabIndex = 0
-        Me.Quavirix_P56_01_Si.Tag = "1"
-        Me.Quavirix_P56_01_Si.Text = "Si"
+        Me.Radio_P56_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P56_01_Si.Name = "Radio_P56_01_Si"
+        Me.Radio_P56_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_Si.sPanel = "TPanel_P56_01_01"
+        Me.Radio_P56_01_Si.TabIndex = 0
+        Me.Radio_P56_01_Si.Tag = "1"
+        Me.Radio_P56_01_Si.Text = "Si"
         '
-        'Quavirix_P56_01_No
+        'Radio_P56_01_No
         '
-        Me.Quavirix_P56_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_No.Checked = True
-        Me.Quavirix_P56_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_01_No.Name = "Quavirix_P56_01_No"
-        Me.Quavirix_P56_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_No.TabIndex = 1
-        Me.Quavirix_P56_01_No.TabStop = True
-        Me.Quavirix_P56_01_No.Tag = "2"
-        Me.Quavirix_P56_01_No.Text = "No"
+        Me.Radio_P56_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_No.Checked = True
+        Me.Radio_P56_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_01_No.Name = "Radio_P56_01_No"
+        Me.Radio_P56_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_No.TabIndex = 1
+        Me.Radio_P56_01_No.TabStop = True
+        Me.Radio_P56_01_No.Tag = "2"
+        Me.Radio_P56_01_No.Text = "No"
         '
         'TPanel_P56_02_01
         '
@@ -476,8 +476,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb276.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb276.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb276.Controls.Add(Me.Label194)
-        Me.Groupb276.Controls.Add(Me.Quavirix_P56_02_Si_01_Si)
-        Me.Groupb276.Controls.Add(Me.Quavirix_P56_02_Si_01_No)
+        Me.Groupb276.Controls.Add(Me.Radio_P56_02_Si_01_Si)
+        Me.Groupb276.Controls.Add(Me.Radio_P56_02_Si_01_No)
         Me.Groupb276.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb276.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb276.Name = "Groupb276"
@@ -496,35 +496,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label194.Text = "¿Los tubos de acero al exterior y al aire libre irán protegidos, además, con recu" & _
             "brimientos de cinc? (apartado 5.1.1.3.1.4)"
         '
-        'Quavirix_P56_02_Si_01_Si
+        'Radio_P56_02_Si_01_Si
         '
-        Me.Quavirix_P56_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_Si_01_Si.Checked = True
-        Me.Quavirix_P56_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P56_02_Si_01_Si.Name = "Quavirix_P56_02_Si_01_Si"
-        Me.Quavirix_P56_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P56_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P56_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P56_02_Si_01_Si.Text = "Si"
+        Me.Radio_P56_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_Si_01_Si.Checked = True
+        Me.Radio_P56_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P56_02_Si_01_Si.Name = "Radio_P56_02_Si_01_Si"
+        Me.Radio_P56_02_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P56_02_Si_01_Si.TabStop = True
+        Me.Radio_P56_02_Si_01_Si.Tag = "1"
+        Me.Radio_P56_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P56_02_Si_01_No
+        'Radio_P56_02_Si_01_No
         '
-        Me.Quavirix_P56_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P56_02_Si_01_No.Name = "Quavirix_P56_02_Si_01_No"
-        Me.Quavirix_P56_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P56_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P56_02_Si_01_No.Text = "No"
+        Me.Radio_P56_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_02_Si_01_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P56_02_Si_01_No.Name = "Radio_P56_02_Si_01_No"
+        Me.Radio_P56_02_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_02_Si_01_No.TabIndex = 1
+        Me.Radio_P56_02_Si_01_No.Tag = "2"
+        Me.Radio_P56_02_Si_01_No.Text = "No"
         '
         'TPanel_P56_01_01
         '
@@ -551,8 +551,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb277.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb277.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb277.Controls.Add(Me.Label195)
-        Me.Groupb277.Controls.Add(Me.Quavirix_P56_01_Si_01_Si)
-        Me.Groupb277.Controls.Add(Me.Quavirix_P56_01_Si_01_No)
+        Me.Groupb277.Controls.Add(Me.Radio_P56_01_Si_01_Si)
+        Me.Groupb277.Controls.Add(Me.Radio_P56_01_Si_01_No)
         Me.Groupb277.Controls.Add(Me.Control_advertencia_P56_01)
         Me.Groupb277.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb277.Location = New System.Drawing.Point(-1, -8)
@@ -572,36 +572,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label195.Text = "¿Se protegerá la corrosión con revestimiento de polietileno, bituminoso, de resina" & _
             " epoxídica o con alquitrán de poliuretano?  (apartado 5.1.1.3.1.2.a)"
         '
-        'Quavirix_P56_01_Si_01_Si
+        'Radio_P56_01_Si_01_Si
         '
-        Me.Quavirix_P56_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_Si_01_Si.Checked = True
-        Me.Quavirix_P56_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P56_01_Si_01_Si.Name = "Quavirix_P56_01_Si_01_Si"
-        Me.Quavirix_P56_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P56_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P56_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P56_01_Si_01_Si.Text = "Si"
+        Me.Radio_P56_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_Si_01_Si.Checked = True
+        Me.Radio_P56_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P56_01_Si_01_Si.Name = "Radio_P56_01_Si_01_Si"
+        Me.Radio_P56_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P56_01_Si_01_Si.TabStop = True
+        Me.Radio_P56_01_Si_01_Si.Tag = "1"
+        Me.Radio_P56_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P56_01_Si_01_No
+        'Radio_P56_01_Si_01_No
         '
-        Me.Quavirix_P56_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P56_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P56_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P56_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P56_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P56_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P56_01_Si_01_No.Name = "Quavirix_P56_01_Si_01_No"
-        Me.Quavirix_P56_01_Si_01_No.sAdvertencia = "Control_advertencia_P56_01"
-        Me.Quavirix_P56_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P56_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P56_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P56_01_Si_01_No.Text = "No"
+        Me.Radio_P56_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P56_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P56_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P56_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P56_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P56_01_Si_01_No.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P56_01_Si_01_No.Name = "Radio_P56_01_Si_01_No"
+        Me.Radio_P56_01_Si_01_No.sAdvertencia = "Control_advertencia_P56_01"
+        Me.Radio_P56_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P56_01_Si_01_No.TabIndex = 1
+        Me.Radio_P56_01_Si_01_No.Tag = "2"
+        Me.Radio_P56_01_Si_01_No.Text = "No"
         '
         'Control_advertencia_P56_01
         '
@@ -699,8 +699,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb280.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb280.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb280.Controls.Add(Me.Label197)
-        Me.Groupb280.Controls.Add(Me.Quavirix_P57_04_Si)
-        Me.Groupb280.Controls.Add(Me.Quavirix_P57_04_No)
+        Me.Groupb280.Controls.Add(Me.Radio_P57_04_Si)
+        Me.Groupb280.Controls.Add(Me.Radio_P57_04_No)
         Me.Groupb280.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb280.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb280.Name = "Groupb280"
@@ -718,8 +718,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label197.TabIndex = 73
         Me.Label197.Text = "¿Existen tubos con otros materiales metálicos? (apartado 5.1.1.3.1.5)"
         '
-        'Quavirix_P57_04_Si
+        'Radio_P57_04_Si
         '
-        Me.Quavirix_P57_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P57_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
     End Sub
 End Class

@@ -2,55 +2,55 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Groupb80 As controles.Groupb
-    Friend WithEvents Quavirix_P21_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P21_01 As System.Windows.Forms.Label
     Friend WithEvents Groupb81 As controles.Groupb
     Friend WithEvents Groupb82 As controles.Groupb
     Friend WithEvents TPanel_P21_03_Si_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P21_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_03_Si_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P21_03_Si_01 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P21_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P21_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_03_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P21_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P21_02_Si_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P21_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P21_02_Si_01 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P21_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P21_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P21_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P21_04 As controles.TransPanel
     Friend WithEvents Groupb83 As controles.Groupb
-    Friend WithEvents Quavirix_P21_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_04_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P21_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P21_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_22 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P22_titulo As System.Windows.Forms.Label
     Friend WithEvents Groupb84 As controles.Groupb
     Friend WithEvents Groupb85 As controles.Groupb
     Friend WithEvents TPanel_P22_04 As controles.TransPanel
     Friend WithEvents Groupb86 As controles.Groupb
-    Friend WithEvents Quavirix_P22_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_04_No As controles.control_radio_flat
     Friend WithEvents Lbl_P22_04 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P22_03 As controles.TransPanel
     Friend WithEvents Groupb88 As controles.Groupb
-    Friend WithEvents Quavirix_P22_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_03_No As controles.control_radio_flat
     Friend WithEvents Lbl_P22_03 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P22_02 As controles.TransPanel
     Friend WithEvents Groupb90 As controles.Groupb
-    Friend WithEvents Quavirix_P22_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_02_No As controles.control_radio_flat
     Friend WithEvents Lbl_P22_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P22_01 As controles.TransPanel
     Friend WithEvents Groupb91 As controles.Groupb
-    Friend WithEvents Quavirix_P22_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P22_01 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_23 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P23_titulo As System.Windows.Forms.Label
@@ -58,18 +58,18 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb89 As controles.Groupb
     Friend WithEvents TPanel_P23_01 As controles.TransPanel
     Friend WithEvents Groupb93 As controles.Groupb
-    Friend WithEvents Quavirix_P23_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P23_01 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P23_02 As controles.TransPanel
     Friend WithEvents Groupb92 As controles.Groupb
-    Friend WithEvents Quavirix_P23_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_02_No As controles.control_radio_flat
     Friend WithEvents Lbl_P23_02 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P23_03 As controles.TransPanel
     Friend WithEvents Groupb94 As controles.Groupb
-    Friend WithEvents Quavirix_P23_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_03_No As controles.control_radio_flat
     Friend WithEvents Lbl_P23_03 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_24 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P24_titulo As System.Windows.Forms.Label

@@ -35,8 +35,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb369.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Groupb369.BorderColor = System.Drawing.Color.FromArgb(92, 120, 143)
         Me.Groupb369.Controls.Add(Me.Control_advertencia_P71_04)
-        Me.Groupb369.Controls.Add(Me.Quavirix_P71_04_Si)
-        Me.Groupb369.Controls.Add(Me.Quavirix_P71_04_No)
+        Me.Groupb369.Controls.Add(Me.Radio_P71_04_Si)
+        Me.Groupb369.Controls.Add(Me.Radio_P71_04_No)
         Me.Groupb369.Controls.Add(Me.Label284)
         Me.Groupb369.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb369.Location = New System.Drawing.Point(-1, -8)
@@ -55,31 +55,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P71_04.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P71_04.TabIndex = 75
         Me.Control_advertencia_P71_04.Visible = False
-        Me.Quavirix_P71_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_04_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_04_Si.Checked = True
-        Me.Quavirix_P71_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P71_04_Si.Name = "Quavirix_P71_04_Si"
-        Me.Quavirix_P71_04_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_04_Si.TabIndex = 0
-        Me.Quavirix_P71_04_Si.TabStop = True
-        Me.Quavirix_P71_04_Si.Tag = "1"
-        Me.Quavirix_P71_04_Si.Text = "Si"
-        Me.Quavirix_P71_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_04_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P71_04_No.Name = "Quavirix_P71_04_No"
-        Me.Quavirix_P71_04_No.sAdvertencia = "Control_advertencia_P71_04"
-        Me.Quavirix_P71_04_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_04_No.TabIndex = 1
-        Me.Quavirix_P71_04_No.Tag = "2"
-        Me.Quavirix_P71_04_No.Text = "No"
+        Me.Radio_P71_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_04_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_04_Si.Checked = True
+        Me.Radio_P71_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P71_04_Si.Name = "Radio_P71_04_Si"
+        Me.Radio_P71_04_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_04_Si.TabIndex = 0
+        Me.Radio_P71_04_Si.TabStop = True
+        Me.Radio_P71_04_Si.Tag = "1"
+        Me.Radio_P71_04_Si.Text = "Si"
+        Me.Radio_P71_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_04_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P71_04_No.Name = "Radio_P71_04_No"
+        Me.Radio_P71_04_No.sAdvertencia = "Control_advertencia_P71_04"
+        Me.Radio_P71_04_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_04_No.TabIndex = 1
+        Me.Radio_P71_04_No.Tag = "2"
+        Me.Radio_P71_04_No.Text = "No"
         Me.Label284.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label284.Location = New System.Drawing.Point(8, 12)
         Me.Label284.Name = "Label284"
@@ -106,8 +106,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb368.BorderColor = System.Drawing.Color.FromArgb(92, 120, 143)
         Me.Groupb368.Controls.Add(Me.Control_informacion_P71_01)
         Me.Groupb368.Controls.Add(Me.Control_advertencia_P71_03)
-        Me.Groupb368.Controls.Add(Me.Quavirix_P71_03_Si)
-        Me.Groupb368.Controls.Add(Me.Quavirix_P71_03_No)
+        Me.Groupb368.Controls.Add(Me.Radio_P71_03_Si)
+        Me.Groupb368.Controls.Add(Me.Radio_P71_03_No)
         Me.Groupb368.Controls.Add(Me.Label283)
         Me.Groupb368.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb368.Location = New System.Drawing.Point(-1, -8)
@@ -133,31 +133,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P71_03.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P71_03.TabIndex = 75
         Me.Control_advertencia_P71_03.Visible = False
-        Me.Quavirix_P71_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_03_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_03_Si.Checked = True
-        Me.Quavirix_P71_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P71_03_Si.Name = "Quavirix_P71_03_Si"
-        Me.Quavirix_P71_03_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_03_Si.TabIndex = 0
-        Me.Quavirix_P71_03_Si.TabStop = True
-        Me.Quavirix_P71_03_Si.Tag = "1"
-        Me.Quavirix_P71_03_Si.Text = "Si"
-        Me.Quavirix_P71_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_03_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P71_03_No.Name = "Quavirix_P71_03_No"
-        Me.Quavirix_P71_03_No.sAdvertencia = "Control_advertencia_P71_03"
-        Me.Quavirix_P71_03_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_03_No.TabIndex = 1
-        Me.Quavirix_P71_03_No.Tag = "2"
-        Me.Quavirix_P71_03_No.Text = "No"
+        Me.Radio_P71_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_03_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_03_Si.Checked = True
+        Me.Radio_P71_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P71_03_Si.Name = "Radio_P71_03_Si"
+        Me.Radio_P71_03_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_03_Si.TabIndex = 0
+        Me.Radio_P71_03_Si.TabStop = True
+        Me.Radio_P71_03_Si.Tag = "1"
+        Me.Radio_P71_03_Si.Text = "Si"
+        Me.Radio_P71_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_03_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P71_03_No.Name = "Radio_P71_03_No"
+        Me.Radio_P71_03_No.sAdvertencia = "Control_advertencia_P71_03"
+        Me.Radio_P71_03_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_03_No.TabIndex = 1
+        Me.Radio_P71_03_No.Tag = "2"
+        Me.Radio_P71_03_No.Text = "No"
         Me.Label283.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label283.Location = New System.Drawing.Point(8, 12)
         Me.Label283.Name = "Label283"
@@ -183,8 +183,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb366.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Groupb366.BorderColor = System.Drawing.Color.FromArgb(92, 120, 143)
         Me.Groupb366.Controls.Add(Me.Control_advertencia_P71_02)
-        Me.Groupb366.Controls.Add(Me.Quavirix_P71_02_Si)
-        Me.Groupb366.Controls.Add(Me.Quavirix_P71_02_No)
+        Me.Groupb366.Controls.Add(Me.Radio_P71_02_Si)
+        Me.Groupb366.Controls.Add(Me.Radio_P71_02_No)
         Me.Groupb366.Controls.Add(Me.Label277)
         Me.Groupb366.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb366.Location = New System.Drawing.Point(-1, -8)
@@ -203,31 +203,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P71_02.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P71_02.TabIndex = 75
         Me.Control_advertencia_P71_02.Visible = False
-        Me.Quavirix_P71_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_02_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_02_Si.Checked = True
-        Me.Quavirix_P71_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P71_02_Si.Name = "Quavirix_P71_02_Si"
-        Me.Quavirix_P71_02_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_02_Si.TabIndex = 0
-        Me.Quavirix_P71_02_Si.TabStop = True
-        Me.Quavirix_P71_02_Si.Tag = "1"
-        Me.Quavirix_P71_02_Si.Text = "Si"
-        Me.Quavirix_P71_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_02_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P71_02_No.Name = "Quavirix_P71_02_No"
-        Me.Quavirix_P71_02_No.sAdvertencia = "Control_advertencia_P71_02"
-        Me.Quavirix_P71_02_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_02_No.TabIndex = 1
-        Me.Quavirix_P71_02_No.Tag = "2"
-        Me.Quavirix_P71_02_No.Text = "No"
+        Me.Radio_P71_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_02_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_02_Si.Checked = True
+        Me.Radio_P71_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P71_02_Si.Name = "Radio_P71_02_Si"
+        Me.Radio_P71_02_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_02_Si.TabIndex = 0
+        Me.Radio_P71_02_Si.TabStop = True
+        Me.Radio_P71_02_Si.Tag = "1"
+        Me.Radio_P71_02_Si.Text = "Si"
+        Me.Radio_P71_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_02_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P71_02_No.Name = "Radio_P71_02_No"
+        Me.Radio_P71_02_No.sAdvertencia = "Control_advertencia_P71_02"
+        Me.Radio_P71_02_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_02_No.TabIndex = 1
+        Me.Radio_P71_02_No.Tag = "2"
+        Me.Radio_P71_02_No.Text = "No"
         Me.Label277.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label277.Location = New System.Drawing.Point(8, 12)
         Me.Label277.Name = "Label277"
@@ -256,8 +256,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb367.Controls.Add(Me.Label279)
         Me.Groupb367.Controls.Add(Me.Label280)
         Me.Groupb367.Controls.Add(Me.Label281)
-        Me.Groupb367.Controls.Add(Me.Quavirix_P71_01_Si)
-        Me.Groupb367.Controls.Add(Me.Quavirix_P71_01_No)
+        Me.Groupb367.Controls.Add(Me.Radio_P71_01_Si)
+        Me.Groupb367.Controls.Add(Me.Radio_P71_01_No)
         Me.Groupb367.Controls.Add(Me.Control_advertencia_P71_01)
         Me.Groupb367.Controls.Add(Me.Label282)
         Me.Groupb367.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -291,31 +291,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label281.Size = New System.Drawing.Size(16, 16)
         Me.Label281.TabIndex = 84
         Me.Label281.Text = "a)"
-        Me.Quavirix_P71_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_01_Si.Checked = True
-        Me.Quavirix_P71_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_01_Si.Location = New System.Drawing.Point(16, 98)
-        Me.Quavirix_P71_01_Si.Name = "Quavirix_P71_01_Si"
-        Me.Quavirix_P71_01_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_01_Si.TabIndex = 0
-        Me.Quavirix_P71_01_Si.TabStop = True
-        Me.Quavirix_P71_01_Si.Tag = "1"
-        Me.Quavirix_P71_01_Si.Text = "Si"
-        Me.Quavirix_P71_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P71_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P71_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P71_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P71_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P71_01_No.Location = New System.Drawing.Point(16, 114)
-        Me.Quavirix_P71_01_No.Name = "Quavirix_P71_01_No"
-        Me.Quavirix_P71_01_No.sAdvertencia = "Control_advertencia_P71_01"
-        Me.Quavirix_P71_01_No.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P71_01_No.TabIndex = 1
-        Me.Quavirix_P71_01_No.Tag = "2"
-        Me.Quavirix_P71_01_No.Text = "No"
+        Me.Radio_P71_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_01_Si.Checked = True
+        Me.Radio_P71_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_01_Si.Location = New System.Drawing.Point(16, 98)
+        Me.Radio_P71_01_Si.Name = "Radio_P71_01_Si"
+        Me.Radio_P71_01_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_01_Si.TabIndex = 0
+        Me.Radio_P71_01_Si.TabStop = True
+        Me.Radio_P71_01_Si.Tag = "1"
+        Me.Radio_P71_01_Si.Text = "Si"
+        Me.Radio_P71_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P71_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P71_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P71_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P71_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P71_01_No.Location = New System.Drawing.Point(16, 114)
+        Me.Radio_P71_01_No.Name = "Radio_P71_01_No"
+        Me.Radio_P71_01_No.sAdvertencia = "Control_advertencia_P71_01"
+        Me.Radio_P71_01_No.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P71_01_No.TabIndex = 1
+        Me.Radio_P71_01_No.Tag = "2"
+        Me.Radio_P71_01_No.Text = "No"
         Me.Control_advertencia_P71_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P71_01.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Control_advertencia_P71_01.CorDeFondo = System.Drawing.Color.FromArgb(226, 236, 242)
@@ -394,8 +394,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb360.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Groupb360.BorderColor = System.Drawing.Color.FromArgb(92, 120, 143)
         Me.Groupb360.Controls.Add(Me.Label269)
-        Me.Groupb360.Controls.Add(Me.Quavirix_P72_01_Si)
-        Me.Groupb360.Controls.Add(Me.Quavirix_P72_01_No)
+        Me.Groupb360.Controls.Add(Me.Radio_P72_01_Si)
+        Me.Groupb360.Controls.Add(Me.Radio_P72_01_No)
         Me.Groupb360.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb360.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb360.Name = "Groupb360"
@@ -409,31 +409,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label269.Size = New System.Drawing.Size(342, 44)
         Me.Label269.TabIndex = 73
         Me.Label269.Text = "¿Existe exceso de presión? (apartado 5.1.3.1.1.4 HS4)"
-        Me.Quavirix_P72_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P72_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P72_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P72_01_Si.Name = "Quavirix_P72_01_Si"
-        Me.Quavirix_P72_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_01_Si.sPanel = "TPanel_P72_01_01"
-        Me.Quavirix_P72_01_Si.TabIndex = 0
-        Me.Quavirix_P72_01_Si.Tag = "1"
-        Me.Quavirix_P72_01_Si.Text = "Si"
-        Me.Quavirix_P72_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P72_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P72_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_01_No.Checked = True
-        Me.Quavirix_P72_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P72_01_No.Name = "Quavirix_P72_01_No"
-        Me.Quavirix_P72_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_01_No.TabIndex = 1
-        Me.Quavirix_P72_01_No.TabStop = True
-        Me.Quavirix_P72_01_No.Tag = "2"
-        Me.Quavirix_P72_01_No.Text = "No"
+        Me.Radio_P72_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P72_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P72_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P72_01_Si.Name = "Radio_P72_01_Si"
+        Me.Radio_P72_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_Si.sPanel = "TPanel_P72_01_01"
+        Me.Radio_P72_01_Si.TabIndex = 0
+        Me.Radio_P72_01_Si.Tag = "1"
+        Me.Radio_P72_01_Si.Text = "Si"
+        Me.Radio_P72_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P72_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P72_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_No.Checked = True
+        Me.Radio_P72_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P72_01_No.Name = "Radio_P72_01_No"
+        Me.Radio_P72_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_No.TabIndex = 1
+        Me.Radio_P72_01_No.TabStop = True
+        Me.Radio_P72_01_No.Tag = "2"
+        Me.Radio_P72_01_No.Text = "No"
         Me.TPanel_P72_01_01.Alto_fijo = 107
         Me.TPanel_P72_01_01.Ancho_fijo = 378
         Me.TPanel_P72_01_01.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
@@ -454,8 +454,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb361.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Groupb361.BorderColor = System.Drawing.Color.FromArgb(92, 120, 143)
         Me.Groupb361.Controls.Add(Me.Label273)
-        Me.Groupb361.Controls.Add(Me.Quavirix_P72_01_Si_01_Si)
-        Me.Groupb361.Controls.Add(Me.Quavirix_P72_01_Si_01_No)
+        Me.Groupb361.Controls.Add(Me.Radio_P72_01_Si_01_Si)
+        Me.Groupb361.Controls.Add(Me.Radio_P72_01_Si_01_No)
         Me.Groupb361.Controls.Add(Me.Control_advertencia_P72_01)
         Me.Groupb361.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb361.Location = New System.Drawing.Point(-1, -8)
@@ -470,31 +470,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Label273.Size = New System.Drawing.Size(342, 60)
         Me.Label273.TabIndex = 73
         Me.Label273.Text = "¿Se interpondrá , antes de las válvulas pilotadas descritas en la pregunta previa, una que limite dicha presión con el fin de no producir el deterioro de las anteriores? (apartado 5.1.3.1.1.4 HS4)"
-        Me.Quavirix_P72_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P72_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P72_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_01_Si_01_Si.Checked = True
-        Me.Quavirix_P72_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P72_01_Si_01_Si.Name = "Quavirix_P72_01_Si_01_Si"
-        Me.Quavirix_P72_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_01_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P72_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P72_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P72_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P72_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P72_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P72_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P72_01_Si_01_No.Name = "Quavirix_P72_01_Si_01_No"
-        Me.Quavirix_P72_01_Si_01_No.sAdvertencia = "Control_advertencia_P72_01"
-        Me.Quavirix_P72_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P72_01_Si_01_No.TabIndex = 1
-        Me.Quavirix_P72_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P72_01_Si_01_No.Text = "No"
+        Me.Radio_P72_01_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P72_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P72_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_Si_01_Si.Checked = True
+        Me.Radio_P72_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P72_01_Si_01_Si.Name = "Radio_P72_01_Si_01_Si"
+        Me.Radio_P72_01_Si_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_Si_01_Si.TabIndex = 0
+        Me.Radio_P72_01_Si_01_Si.TabStop = True
+        Me.Radio_P72_01_Si_01_Si.Tag = "1"
+        Me.Radio_P72_01_Si_01_Si.Text = "Si"
+        Me.Radio_P72_01_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P72_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P72_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_01_Si_01_No.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P72_01_Si_01_No.Name = "Radio_P72_01_Si_01_No"
+        Me.Radio_P72_01_Si_01_No.sAdvertencia = "Control_advertencia_P72_01"
+        Me.Radio_P72_01_Si_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P72_01_Si_01_No.TabIndex = 1
+        Me.Radio_P72_01_Si_01_No.Tag = "2"
+        Me.Radio_P72_01_Si_01_No.Text = "No"
         Me.Control_advertencia_P72_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Control_advertencia_P72_01.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Control_advertencia_P72_01.CorDeFondo = System.Drawing.Color.FromArgb(226, 236, 242)
@@ -524,8 +524,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb372.BackColor = System.Drawing.Color.FromArgb(226, 236, 242)
         Me.Groupb372.BorderColor = System.Drawing.Color.FromArgb(92, 120, 143)
         Me.Groupb372.Controls.Add(Me.Control_advertencia_P72_04)
-        Me.Groupb372.Controls.Add(Me.Quavirix_P72_04_Si)
-        Me.Groupb372.Controls.Add(Me.Quavirix_P72_04_No)
+        Me.Groupb372.Controls.Add(Me.Radio_P72_04_Si)
+        Me.Groupb372.Controls.Add(Me.Radio_P72_04_No)
         Me.Groupb372.Controls.Add(Me.Label286)
         Me.Groupb372.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb372.Location = New System.Drawing.Point(-1, -8)
@@ -544,15 +544,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P72_04.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia_P72_04.TabIndex = 75
         Me.Control_advertencia_P72_04.Visible = False
-        Me.Quavirix_P72_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P72_04_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P72_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P72_04_Si.Checked = True
-        Me.Quavirix_P72_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P72_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P72_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P72_04_Si.Name = "Quavirix_P72_04_Si"
-        Me.Quavirix_P72_04_Si.Size = New System.Drawing.Size(324, 19)
-        Me.Quavirix_P72_04_Si.TabIndex = 0
+        Me.Radio_P72_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P72_04_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P72_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P72_04_Si.Checked = True
+        Me.Radio_P72_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P72_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P72_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P72_04_Si.Name = "Radio_P72_04_Si"
+        Me.Radio_P72_04_Si.Size = New System.Drawing.Size(324, 19)
+        Me.Radio_P72_04_Si.TabIndex = 0
     End Sub
 End Class

@@ -4,13 +4,13 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Label36 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P24_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P24_01 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P24_01 As controles.TransPanel
     Friend WithEvents Lbl_P24_01c As System.Windows.Forms.Label
     Friend WithEvents Lbl_P24_01b As System.Windows.Forms.Label
     Friend WithEvents Lbl_P24_01a As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P24_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_No As controles.control_radio_flat
     Friend WithEvents Lbl_P24_01d As System.Windows.Forms.Label
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_25 As System.Windows.Forms.Panel
@@ -18,12 +18,12 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb97 As controles.Groupb
     Friend WithEvents Groupb98 As controles.Groupb
     Friend WithEvents Groupb100 As controles.Groupb
-    Friend WithEvents Quavirix_P25_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P25_01 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P25_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_No As controles.control_radio_flat
     Friend WithEvents Groupb101 As controles.Groupb
     Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P13_01_Multiple As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Multiple As controles.control_radio_flat
     Friend WithEvents Ctrl_imagen_P08_01 As controles.Ctrl_imagen
     Friend WithEvents Ctrl_imagen_P13_01 As controles.Ctrl_imagen
     Friend WithEvents Ctrl_imagen_P13_02 As controles.Ctrl_imagen
@@ -39,8 +39,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P17_01_01 As controles.TransPanel
     Friend WithEvents TPanel_P17_01 As controles.TransPanel
     Friend WithEvents TPanel_P25_01_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P25_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P25_01 As controles.control_advertencia
     Friend WithEvents TPanel_P25_01 As controles.TransPanel
     Friend WithEvents TPanel_P15_02_01 As controles.TransPanel
@@ -70,7 +70,7 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Control_interrogacion_P03_01 As controles.Control_interrogacion
     Friend WithEvents Control_interrogacion_P03_02 As controles.Control_interrogacion
     Friend WithEvents Control_advertencia_P05_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P09_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P09_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P09_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P09_03_Si As controles.control_radio_flat
 End Class

@@ -154,18 +154,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Cargar_idioma_Panel_DB_HS4_91(idiomaToInt)
     End Sub
 
-    Private Sub Quavirix_P01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged, Quavirix_P01_01_No.CheckedChanged
+    Private Sub Radio_P01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_01_Si.CheckedChanged, Radio_P01_01_No.CheckedChanged
         Colocacion_Aplicacion_DB_HS4()
     End Sub
 
     ' Si puts the justification panel after the applicability one; No takes every later panel out.
     Private Sub Colocacion_Aplicacion_DB_HS4()
-        If Quavirix_P01_01_Si.Checked Then
+        If Radio_P01_01_Si.Checked Then
             Es_de_aplicacion = True
             Poner_Panel(Panel_DB_HS4_02, Panel_DB_HS4_01)
             Colocacion_Asistencia_programa()
             RaiseEvent Evento_HS_e_de_aplicacion()
-        ElseIf Quavirix_P01_01_No.Checked Then
+        ElseIf Radio_P01_01_No.Checked Then
             Es_de_aplicacion = False
             ReDim Preserve Paneles(1)
             progressCaracteristicas.PasosTotales = Paneles.Length

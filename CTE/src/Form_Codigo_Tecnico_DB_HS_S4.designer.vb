@@ -3,25 +3,25 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
 
     Friend WithEvents Groupb429 As controles.Groupb
     Friend WithEvents Label332 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P83_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P83_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P83_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P83_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P83_02_01 As controles.TransPanel
     Friend WithEvents Groupb432 As controles.Groupb
     Friend WithEvents Control_advertencia_P83_02 As controles.control_advertencia
     Friend WithEvents Label335 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P83_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P83_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P83_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P83_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P83_01 As controles.TransPanel
     Friend WithEvents Groupb430 As controles.Groupb
     Friend WithEvents Label333 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P83_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P83_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P83_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P83_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P83_01_01 As controles.TransPanel
     Friend WithEvents Groupb431 As controles.Groupb
     Friend WithEvents Control_advertencia_P83_01 As controles.control_advertencia
     Friend WithEvents Label334 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P83_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P83_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P83_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P83_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_HS4_84 As System.Windows.Forms.Panel
     Friend WithEvents Label337 As System.Windows.Forms.Label
     Friend WithEvents Groupb434 As controles.Groupb
@@ -29,27 +29,27 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents TPanel_P84_01 As controles.TransPanel
     Friend WithEvents Groupb436 As controles.Groupb
     Friend WithEvents Label338 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P84_04_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P84_04_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P84_04_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P84_04_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb437 As controles.Groupb
     Friend WithEvents Control_interrogacion_P84_01 As controles.Control_interrogacion
-    Friend WithEvents Quavirix_P84_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P84_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P84_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P84_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P84_01 As controles.control_advertencia
     Friend WithEvents Label339 As System.Windows.Forms.Label
     Friend WithEvents Groupb438 As controles.Groupb
     Friend WithEvents Control_advertencia_P84_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P84_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P84_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P84_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P84_02_No As controles.control_radio_flat
     Friend WithEvents Label340 As System.Windows.Forms.Label
     Friend WithEvents Groupb440 As controles.Groupb
     Friend WithEvents Control_advertencia_P84_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P84_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P84_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P84_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P84_03_No As controles.control_radio_flat
     Friend WithEvents Label342 As System.Windows.Forms.Label
     Friend WithEvents Groupb439 As controles.Groupb
-    Friend WithEvents Quavirix_P84_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P84_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P84_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P84_04_No As controles.control_radio_flat
     Friend WithEvents Label341 As System.Windows.Forms.Label
     Friend WithEvents Panel_DB_HS4_85 As System.Windows.Forms.Panel
     Friend WithEvents Label343 As System.Windows.Forms.Label
@@ -61,17 +61,17 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Groupb447 As controles.Groupb
     Friend WithEvents Control_advertencia_P85_03 As controles.control_advertencia
     Friend WithEvents Label348 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P85_01_Si_02_C_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P85_01_Si_02_C_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P85_01_Si_02_C As controles.control_radio_flat
-    Friend WithEvents Quavirix_P85_01_Si_02_A As controles.control_radio_flat
-    Friend WithEvents Quavirix_P85_01_Si_02_B As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_02_C_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_02_C_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_02_C As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_02_A As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_02_B As controles.control_radio_flat
     Friend WithEvents TPanel_P85_02_01 As controles.TransPanel
     Friend WithEvents Groupb446 As controles.Groupb
     Friend WithEvents Control_advertencia_P85_02 As controles.control_advertencia
     Friend WithEvents Label344 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P85_01_Si_02_B_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P85_01_Si_02_B_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_02_B_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P85_01_Si_02_B_01_No As controles.control_radio_flat
     Friend WithEvents Label347 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P85_01 As controles.TransPanel
     Friend WithEvents Groupb444 As controles.Groupb
@@ -181,48 +181,48 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
     Friend WithEvents Panel_DB_HS4_68 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS4_69 As System.Windows.Forms.Panel
     Friend WithEvents Panel_DB_HS4_70 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P64_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P64_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P65_01_Si_03_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_02_Si_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_02_Si_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P66_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P67_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P68_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P68_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P68_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P68_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P69_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P69_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P70_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P70_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P64_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P64_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P64_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P64_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P65_01_Si_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_02_Si_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_02_Si_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P66_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P66_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P67_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P67_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P68_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P68_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P68_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P68_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P69_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P70_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P70_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P64_01 As controles.TransPanel
     Friend WithEvents TPanel_P65_01 As controles.TransPanel
     Friend WithEvents TPanel_P65_02 As controles.TransPanel

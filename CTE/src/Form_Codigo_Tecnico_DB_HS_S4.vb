@@ -83,8 +83,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 	Friend WithEvents Groupb433 As controles.Groupb
 	Friend WithEvents Control_advertencia_P83_03 As controles.control_advertencia
 	Friend WithEvents Label336 As System.Windows.Forms.Label
-	Friend WithEvents Quavirix_P83_02_Si_02_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P83_02_Si_02_No As controles.control_radio_flat
+	Friend WithEvents Radio_P83_02_Si_02_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P83_02_Si_02_No As controles.control_radio_flat
 	Friend WithEvents TPanel_P83_02 As controles.TransPanel
 #End Region 
 #Region "Propiedades Publicas"

@@ -763,8 +763,8 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb_P78_01_01.BackColor = System.Drawing.Color.White
         Me.Groupb_P78_01_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P78_01_01.Controls.Add(Me.Lbl_P1_01)
-        Me.Groupb_P78_01_01.Controls.Add(Me.Quavirix_P01_01_No)
-        Me.Groupb_P78_01_01.Controls.Add(Me.Quavirix_P01_01_Si)
+        Me.Groupb_P78_01_01.Controls.Add(Me.Radio_P01_01_No)
+        Me.Groupb_P78_01_01.Controls.Add(Me.Radio_P01_01_Si)
         Me.Groupb_P78_01_01.Controls.Add(Me.Control_informacion_P01_01)
         Me.Groupb_P78_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P78_01_01.ForeColor = System.Drawing.Color.Black
@@ -786,30 +786,30 @@ Partial Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Lbl_P1_01.TabIndex = 46
         Me.Lbl_P1_01.Text = "¿Es de aplicación la sección HS 4 (""Suministro de agua"")? (Ver información)"
         '
-        'Quavirix_P01_01_No
+        'Radio_P01_01_No
         '
-        Me.Quavirix_P01_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_No.Checked = True
-        Me.Quavirix_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_No.Location = New System.Drawing.Point(8, 50)
-        Me.Quavirix_P01_01_No.Name = "Quavirix_P01_01_No"
-        Me.Quavirix_P01_01_No.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P01_01_No.TabIndex = 1
-        Me.Quavirix_P01_01_No.TabStop = True
-        Me.Quavirix_P01_01_No.Tag = "2"
-        Me.Quavirix_P01_01_No.Text = "No"
+        Me.Radio_P01_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_No.Checked = True
+        Me.Radio_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_No.Location = New System.Drawing.Point(8, 50)
+        Me.Radio_P01_01_No.Name = "Radio_P01_01_No"
+        Me.Radio_P01_01_No.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_01_No.TabIndex = 1
+        Me.Radio_P01_01_No.TabStop = True
+        Me.Radio_P01_01_No.Tag = "2"
+        Me.Radio_P01_01_No.Text = "No"
         '
-        'Quavirix_P01_01_Si
+        'Radio_P01_01_Si
         '
-        Me.Quavirix_P01_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_Si.Location = New System.Drawing.Point(8, 34)
-        Me.Quavirix_P01_01_Si.Name = "Quavirix_P01_01_Si"
-        Me.Quavirix_P01_01_Si.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_Si.Location = New System.Drawing.Point(8, 34)
+        Me.Radio_P01_01_Si.Name = "Radio_P01_01_Si"
+        Me.Radio_P01_01_Si.Size = New System.Drawing.Size(288, 17)
     End Sub
 
 End Class

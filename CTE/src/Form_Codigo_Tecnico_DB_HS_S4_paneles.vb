@@ -20,11 +20,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     ''' Both radio buttons share one handler body, because the routine reads both buttons' states
     ''' itself.
     ''' </summary>
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
 
@@ -34,7 +34,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     ''' which button raised the event. If neither button is checked, nothing changes.
     ''' </summary>
     Private Sub Colocacion_Asistencia_programa()
-        If Quavirix_01_asistencia.Checked = True Then
+        If Radio_01_asistencia.Checked = True Then
             TPanel_P01_01_01.ocultar_des()
             TPanel_P01_01_01.Visible = False
             ' Each call's second argument is the panel placed by the call before it, so these
@@ -98,20 +98,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             ' Replays each nested question's current answer, so its dependent panels reappear
             ' after the chain exists. This must come after the chain, because those panels are
             ' anchored on chain members.
-            Sub_Quavirix_P14_01_Si()
-            Sub_Quavirix_P32_01_Si()
-            Sub_Quavirix_P52_03_Si()
-            Sub_Quavirix_P55_01_Si()
-            Sub_Quavirix_P61_01_Si()
-            Sub_Quavirix_P70_01_Si()
-            Sub_Quavirix_P73_01_Si()
+            Sub_Radio_P14_01_Si()
+            Sub_Radio_P32_01_Si()
+            Sub_Radio_P52_03_Si()
+            Sub_Radio_P55_01_Si()
+            Sub_Radio_P61_01_Si()
+            Sub_Radio_P70_01_Si()
+            Sub_Radio_P73_01_Si()
 
-            Sub_Quavirix_P76_01_Si()
-            Sub_Quavirix_P80_01_Si()
-            Sub_Quavirix_P82_01_Si()
+            Sub_Radio_P76_01_Si()
+            Sub_Radio_P80_01_Si()
+            Sub_Radio_P82_01_Si()
 
 
-        ElseIf Quavirix_01_texto.Checked = True Then
+        ElseIf Radio_01_texto.Checked = True Then
             ' Text mode shows the free-text sub-panel and drops the whole guided questionnaire.
             TPanel_P01_01_01.mostrar_des()
             TPanel_P01_01_01.Visible = True
@@ -213,26 +213,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "Panel_DB_HS4_04"
 
-    Private Sub Quavirix_P13_01_Unica_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_Unica.CheckedChanged
-        Sub_Quavirix_P13_01_Unica()
+    Private Sub Radio_P13_01_Unica_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P13_01_Unica.CheckedChanged
+        Sub_Radio_P13_01_Unica()
     End Sub
 
-    Private Sub Quavirix_P13_01_Multiple_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_Multiple.CheckedChanged
-        Sub_Quavirix_P13_01_Unica()
+    Private Sub Radio_P13_01_Multiple_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P13_01_Multiple.CheckedChanged
+        Sub_Radio_P13_01_Unica()
     End Sub
 
     ''' <summary>
     ''' The single and multiple sub-panels are mutually exclusive. Each switch hides one before
     ''' showing the other.
     ''' </summary>
-    Private Sub Sub_Quavirix_P13_01_Unica()
-        If Quavirix_P13_01_Unica.Checked = True Then
+    Private Sub Sub_Radio_P13_01_Unica()
+        If Radio_P13_01_Unica.Checked = True Then
             TPanel_P13_01_multiple.ocultar_des()
             TPanel_P13_01_multiple.Visible = False
             TPanel_P13_01_unica.mostrar_des()
             TPanel_P13_01_unica.Visible = True
 
-        ElseIf Quavirix_P13_01_Multiple.Checked = True Then
+        ElseIf Radio_P13_01_Multiple.Checked = True Then
             TPanel_P13_01_unica.ocultar_des()
             TPanel_P13_01_unica.Visible = False
             TPanel_P13_01_multiple.mostrar_des()
@@ -244,12 +244,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "P13_02"
 
-    Private Sub Quavirix_P13_02_a_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_a.CheckedChanged
-        Colocar_paneles_Quavirix_P13_02()
+    Private Sub Radio_P13_02_a_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P13_02_a.CheckedChanged
+        Colocar_paneles_Radio_P13_02()
     End Sub
 
-    Private Sub Quavirix_P13_02_b_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P13_02_b.CheckedChanged
-        Colocar_paneles_Quavirix_P13_02()
+    Private Sub Radio_P13_02_b_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P13_02_b.CheckedChanged
+        Colocar_paneles_Radio_P13_02()
     End Sub
 
     ''' <summary>
@@ -257,15 +257,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
     ''' panel is only placed while P14 is Si, because its anchors 16 and 22 exist only in that
     ''' branch. If neither option is checked, nothing changes.
     ''' </summary>
-    Private Sub Colocar_paneles_Quavirix_P13_02()
-        If Quavirix_P13_02_a.Checked Then
+    Private Sub Colocar_paneles_Radio_P13_02()
+        If Radio_P13_02_a.Checked Then
             Quitar_Panel(Panel_DB_HS4_23)
-            If Quavirix_P14_01_Si.Checked Then
+            If Radio_P14_01_Si.Checked Then
                 Poner_Panel(Panel_DB_HS4_17, Panel_DB_HS4_16)
             End If
-        ElseIf Quavirix_P13_02_b.Checked Then
+        ElseIf Radio_P13_02_b.Checked Then
             Quitar_Panel(Panel_DB_HS4_17)
-            If Quavirix_P14_01_Si.Checked Then
+            If Radio_P14_01_Si.Checked Then
                 Poner_Panel(Panel_DB_HS4_23, Panel_DB_HS4_22)
             End If
         End If
@@ -275,20 +275,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "Rama_de_P14"
 
-    Private Sub Quavirix_P14_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P14_01_Si.CheckedChanged
-        Sub_Quavirix_P14_01_Si()
+    Private Sub Radio_P14_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P14_01_Si.CheckedChanged
+        Sub_Radio_P14_01_Si()
     End Sub
 
-    Private Sub Quavirix_P14_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P14_01_No.CheckedChanged
-        Sub_Quavirix_P14_01_Si()
+    Private Sub Radio_P14_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P14_01_No.CheckedChanged
+        Sub_Radio_P14_01_Si()
     End Sub
 
     ''' <summary>
     ''' With Si, panels 15-29 are chained after Panel_DB_HS4_14_RED. Panel 17 is skipped here (18 is
     ''' anchored on 16) because it depends on the P13_02 answer.
     ''' </summary>
-    Private Sub Sub_Quavirix_P14_01_Si()
-        If Quavirix_P14_01_Si.Checked Then
+    Private Sub Sub_Radio_P14_01_Si()
+        If Radio_P14_01_Si.Checked Then
             Poner_Panel(Panel_DB_HS4_15, Panel_DB_HS4_14_RED)
             Poner_Panel(Panel_DB_HS4_16, Panel_DB_HS4_15)
             Poner_Panel(Panel_DB_HS4_18, Panel_DB_HS4_16)
@@ -297,22 +297,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             Poner_Panel(Panel_DB_HS4_21, Panel_DB_HS4_20)
             Poner_Panel(Panel_DB_HS4_22, Panel_DB_HS4_21)
             ' Panel 23 is placed unconditionally so that 24 has an anchor.
-            ' Colocar_paneles_Quavirix_P13_02 then takes it out again when option a is chosen.
+            ' Colocar_paneles_Radio_P13_02 then takes it out again when option a is chosen.
             Poner_Panel(Panel_DB_HS4_23, Panel_DB_HS4_22)
             Poner_Panel(Panel_DB_HS4_24, Panel_DB_HS4_23)
             Poner_Panel(Panel_DB_HS4_25, Panel_DB_HS4_24)
             Poner_Panel(Panel_DB_HS4_28, Panel_DB_HS4_25)
             Poner_Panel(Panel_DB_HS4_29, Panel_DB_HS4_28)
             ' Must run after 16 and 22 are placed, since 17 and 23 are anchored on them.
-            Colocar_paneles_Quavirix_P13_02()
+            Colocar_paneles_Radio_P13_02()
 
             ' Restores the nested panels 26, 27, 30, 31 and the sub-panels of 28 and 29 to match
             ' their own answers.
-            Sub_Quavirix_P25_02_Si()
-            Sub_Quavirix_P28_01_Si()
-            Sub_Quavirix_P29_01_Si()
+            Sub_Radio_P25_02_Si()
+            Sub_Radio_P28_01_Si()
+            Sub_Radio_P29_01_Si()
 
-        ElseIf Quavirix_P14_01_No.Checked = True Then
+        ElseIf Radio_P14_01_No.Checked = True Then
             ' Also removes 17, 26, 27, 30 and 31, which only nested answers place. Otherwise they
             ' would survive when the parent is answered No.
             Quitar_Panel(Panel_DB_HS4_15)
@@ -351,21 +351,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "rama_de_P17_01"
 
-    Private Sub Quavirix_P17_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_Si.CheckedChanged
-        Sub_Quavirix_P17_01_Si()
+    Private Sub Radio_P17_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P17_01_Si.CheckedChanged
+        Sub_Radio_P17_01_Si()
     End Sub
 
-    Private Sub Quavirix_P17_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P17_01_No.CheckedChanged
-        Sub_Quavirix_P17_01_Si()
+    Private Sub Radio_P17_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P17_01_No.CheckedChanged
+        Sub_Radio_P17_01_Si()
     End Sub
 
     ''' <summary>
     ''' This answer also shows or hides sub-panels that sit in panels 18 and 19 (TPanel_P18_02,
     ''' TPanel_P19_05), not only its own.
     ''' </summary>
-    Private Sub Sub_Quavirix_P17_01_Si()
+    Private Sub Sub_Radio_P17_01_Si()
 
-        If Quavirix_P17_01_Si.Checked = True Then
+        If Radio_P17_01_Si.Checked = True Then
             TPanel_P17_01_01.mostrar_des()
             TPanel_P17_01_01.Visible = True
             TPanel_P17_01_02.mostrar_des()
@@ -377,7 +377,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             TPanel_P19_05.mostrar_des()
             TPanel_P19_05.Visible = True
 
-        ElseIf Quavirix_P17_01_No.Checked = True Then
+        ElseIf Radio_P17_01_No.Checked = True Then
             TPanel_P17_01_01.ocultar_des()
             TPanel_P17_01_01.Visible = False
             TPanel_P17_01_02.ocultar_des()
@@ -408,24 +408,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "P21_03"
 
-    Private Sub Quavirix_P21_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P21_03_Si.CheckedChanged
-        Sub_Quavirix_P21_03_Si()
+    Private Sub Radio_P21_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P21_03_Si.CheckedChanged
+        Sub_Radio_P21_03_Si()
     End Sub
 
-    Private Sub Quavirix_P21_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P21_03_No.CheckedChanged
-        Sub_Quavirix_P21_03_Si()
+    Private Sub Radio_P21_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P21_03_No.CheckedChanged
+        Sub_Radio_P21_03_Si()
     End Sub
 
     ''' <summary>
     ''' Si always hides the P21_04 warning. If neither button is checked, the warning keeps its last
     ''' state.
     ''' </summary>
-    Private Sub Sub_Quavirix_P21_03_Si()
-        If Quavirix_P21_03_Si.Checked Then
+    Private Sub Sub_Radio_P21_03_Si()
+        If Radio_P21_03_Si.Checked Then
             Control_advertencia_P21_04.Visible = False
             TPanel_P21_03_Si_01.mostrar_des()
             TPanel_P21_03_Si_01.Visible = True
-        ElseIf Quavirix_P21_03_No.Checked Then
+        ElseIf Radio_P21_03_No.Checked Then
             ' The warning appears only for No on a Refoma_mayor work type. For any other type, No
             ' just hides the follow-up sub-panel.
             If Me.Tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Refoma_mayor Then
@@ -479,22 +479,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "P25_02"
 
-    Private Sub Quavirix_P25_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_02_Si.CheckedChanged
-        Sub_Quavirix_P25_02_Si()
+    Private Sub Radio_P25_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_02_Si.CheckedChanged
+        Sub_Radio_P25_02_Si()
     End Sub
 
-    Private Sub Quavirix_P25_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_02_No.CheckedChanged
-        Sub_Quavirix_P25_02_Si()
+    Private Sub Radio_P25_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_02_No.CheckedChanged
+        Sub_Radio_P25_02_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P25_02_Si()
-        If Quavirix_P25_02_Si.Checked Then
+    Private Sub Sub_Radio_P25_02_Si()
+        If Radio_P25_02_Si.Checked Then
             ' Panel 26 is anchored on 25, which the P14 chain already links to 28. That puts 26
             ' and 27 between 25 and 28.
             Poner_Panel(Panel_DB_HS4_26, Panel_DB_HS4_25)
             Poner_Panel(Panel_DB_HS4_27, Panel_DB_HS4_26)
 
-        ElseIf Quavirix_P25_02_No.Checked Then
+        ElseIf Radio_P25_02_No.Checked Then
             Quitar_Panel(Panel_DB_HS4_26)
             Quitar_Panel(Panel_DB_HS4_27)
 
@@ -539,21 +539,21 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "Panel_DB_HS4_28"
 
-    Private Sub Quavirix_P28_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Si.CheckedChanged
-        Sub_Quavirix_P28_01_Si()
+    Private Sub Radio_P28_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P28_01_Si.CheckedChanged
+        Sub_Radio_P28_01_Si()
     End Sub
 
-    Private Sub Quavirix_P28_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_No.CheckedChanged
-        Sub_Quavirix_P28_01_Si()
+    Private Sub Radio_P28_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P28_01_No.CheckedChanged
+        Sub_Radio_P28_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P28_01_Si()
-        If Quavirix_P28_01_Si.Checked Then
+    Private Sub Sub_Radio_P28_01_Si()
+        If Radio_P28_01_Si.Checked Then
             TPanel_P28_01_01.mostrar_des()
             TPanel_P28_01_01.Visible = True
             TPanel_P28_01_02.mostrar_des()
             TPanel_P28_01_02.Visible = True
-        ElseIf Quavirix_P28_01_No.Checked Then
+        ElseIf Radio_P28_01_No.Checked Then
             TPanel_P28_01_01.ocultar_des()
             TPanel_P28_01_01.Visible = False
             TPanel_P28_01_02.ocultar_des()
@@ -564,20 +564,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 #End Region
 
 #Region "P29_01_Si"
-    Private Sub Quavirix_P29_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P29_01_Si.CheckedChanged
-        Sub_Quavirix_P29_01_Si()
+    Private Sub Radio_P29_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P29_01_Si.CheckedChanged
+        Sub_Radio_P29_01_Si()
     End Sub
 
-    Private Sub Quavirix_P29_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P29_01_No.CheckedChanged
-        Sub_Quavirix_P29_01_Si()
+    Private Sub Radio_P29_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P29_01_No.CheckedChanged
+        Sub_Radio_P29_01_Si()
     End Sub
 
     ''' <summary>
     ''' Every show or hide pairs mostrar_des/ocultar_des with Visible. Keep both when adding
     ''' sub-panels, as the rest of this file does.
     ''' </summary>
-    Private Sub Sub_Quavirix_P29_01_Si()
-        If Quavirix_P29_01_Si.Checked = True Then
+    Private Sub Sub_Radio_P29_01_Si()
+        If Radio_P29_01_Si.Checked = True Then
             TPanel_P29_01_01.mostrar_des()
             TPanel_P29_01_01.Visible = True
             TPanel_P29_01_02.mostrar_des()
@@ -588,7 +588,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             Poner_Panel(Panel_DB_HS4_30, Panel_DB_HS4_29)
             Poner_Panel(Panel_DB_HS4_31, Panel_DB_HS4_30)
 
-        ElseIf Quavirix_P29_01_No.Checked = True Then
+        ElseIf Radio_P29_01_No.Checked = True Then
             TPanel_P29_01_01.ocultar_des()
             TPanel_P29_01_01.Visible = False
             TPanel_P29_01_02.ocultar_des()
@@ -617,31 +617,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "Panel_DB_HS4_32"
 
-    Private Sub Quavirix_P32_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P32_01_Si.CheckedChanged
-        Sub_Quavirix_P32_01_Si()
+    Private Sub Radio_P32_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P32_01_Si.CheckedChanged
+        Sub_Radio_P32_01_Si()
     End Sub
 
-    Private Sub Quavirix_P32_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P32_01_No.CheckedChanged
-        Sub_Quavirix_P32_01_Si()
+    Private Sub Radio_P32_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P32_01_No.CheckedChanged
+        Sub_Radio_P32_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P32_01_Si()
-        If Quavirix_P32_01_Si.Checked = True Then
+    Private Sub Sub_Radio_P32_01_Si()
+        If Radio_P32_01_Si.Checked = True Then
             TPanel_P32_01.mostrar_des()
             TPanel_P32_01.Visible = True
             TPanel_P32_02.mostrar_des()
             TPanel_P32_02.Visible = True
             ' Panel 34 is skipped (35 is anchored on 33) because only the P33 answer places it.
-            ' Sub_Quavirix_P33_01_Si below inserts it after 33 when that answer is Si.
+            ' Sub_Radio_P33_01_Si below inserts it after 33 when that answer is Si.
             Poner_Panel(Panel_DB_HS4_33, Panel_DB_HS4_32)
             Poner_Panel(Panel_DB_HS4_35, Panel_DB_HS4_33)
             Poner_Panel(Panel_DB_HS4_36, Panel_DB_HS4_35)
             Poner_Panel(Panel_DB_HS4_37, Panel_DB_HS4_36)
 
             ' Must run after 33 is placed, since 34 is anchored on it.
-            Sub_Quavirix_P33_01_Si()
+            Sub_Radio_P33_01_Si()
 
-        ElseIf Quavirix_P32_01_No.Checked = True Then
+        ElseIf Radio_P32_01_No.Checked = True Then
             TPanel_P32_01.ocultar_des()
             TPanel_P32_01.Visible = False
             TPanel_P32_02.ocultar_des()
@@ -660,23 +660,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
 #Region "P33_01"
 
-    Private Sub Quavirix_P33_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P33_01_Si.CheckedChanged
-        Sub_Quavirix_P33_01_Si()
+    Private Sub Radio_P33_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P33_01_Si.CheckedChanged
+        Sub_Radio_P33_01_Si()
     End Sub
 
-    Private Sub Quavirix_P33_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P33_01_No.CheckedChanged
-        Sub_Quavirix_P33_01_Si()
+    Private Sub Radio_P33_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P33_01_No.CheckedChanged
+        Sub_Radio_P33_01_Si()
     End Sub
 
-    Private Sub Sub_Quavirix_P33_01_Si()
-        If Quavirix_P33_01_Si.Checked = True Then
+    Private Sub Sub_Radio_P33_01_Si()
+        If Radio_P33_01_Si.Checked = True Then
             TPanel_P33_01_01.mostrar_des()
             TPanel_P33_01_01.Visible = True
             TPanel_P33_01_02.mostrar_des()
             TPanel_P33_01_02.Visible = True
             ' Panel 34 goes between 33 and 35, which the P32 chain leaves unlinked for it.
             Poner_Panel(Panel_DB_HS4_34, Panel_DB_HS4_33)
-        ElseIf Quavirix_P33_01_No.Checked = True Then
+        ElseIf Radio_P33_01_No.Checked = True Then
             TPanel_P33_01_01.ocultar_des()
             TPanel_P33_01_01.Visible = False
             TPanel_P33_01_02.ocultar_des()

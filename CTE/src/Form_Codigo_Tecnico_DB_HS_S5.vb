@@ -8,8 +8,8 @@ Public Class Form_Codigo_Tecnico_DB_HS_S5
     Public Es_de_aplicacion As Boolean = False
     Public _conexionP As OleDb.OleDbConnection
     Dim modificado As Boolean = False
-    Friend WithEvents Quavirix_P01_01_Si As New controles.control_radio_flat With {.Name = "Quavirix_P01_01_Si", .Tag = "1", .Text = "Si", .Location = New Point(48, 88)}
-    Friend WithEvents Quavirix_P01_01_No As New controles.control_radio_flat With {.Name = "Quavirix_P01_01_No", .Tag = "2", .Text = "No", .Location = New Point(48, 112)}
+    Friend WithEvents Radio_P01_01_Si As New controles.control_radio_flat With {.Name = "Radio_P01_01_Si", .Tag = "1", .Text = "Si", .Location = New Point(48, 88)}
+    Friend WithEvents Radio_P01_01_No As New controles.control_radio_flat With {.Name = "Radio_P01_01_No", .Tag = "2", .Text = "No", .Location = New Point(48, 112)}
     Friend WithEvents btn_grabar_datos As New Button With {.Name = "btn_grabar_datos", .Text = "grabar datos", .Location = New Point(694, 598), .Size = New Size(120, 24), .FlatStyle = FlatStyle.Flat}
 
     Public Sub New()
@@ -20,7 +20,7 @@ Public Class Form_Codigo_Tecnico_DB_HS_S5
         ShowInTaskbar = False
         Controls.Add(New Label With {.Name = "lbl_titulo", .Text = "Sección HS 5 Evacuación de aguas", .Location = New Point(4, 8), .Size = New Size(825, 24), .BackColor = Color.FromArgb(92, 120, 143), .ForeColor = Color.White})
         Controls.Add(New Label With {.Name = "Label_P01_01", .Text = "¿Es de aplicación la sección HS 5 Evacuación de aguas?", .Location = New Point(48, 56), .Size = New Size(725, 24)})
-        Controls.AddRange(New Control() {Quavirix_P01_01_Si, Quavirix_P01_01_No, btn_grabar_datos})
+        Controls.AddRange(New Control() {Radio_P01_01_Si, Radio_P01_01_No, btn_grabar_datos})
     End Sub
 
     Private Sub Form_Codigo_Tecnico_DB_HS_S5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -28,8 +28,8 @@ Public Class Form_Codigo_Tecnico_DB_HS_S5
         modificado = False
     End Sub
 
-    Private Sub Quavirix_P01_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged, Quavirix_P01_01_No.CheckedChanged
-        Es_de_aplicacion = Quavirix_P01_01_Si.Checked
+    Private Sub Radio_P01_01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_01_Si.CheckedChanged, Radio_P01_01_No.CheckedChanged
+        Es_de_aplicacion = Radio_P01_01_Si.Checked
         modificado = True
     End Sub
 

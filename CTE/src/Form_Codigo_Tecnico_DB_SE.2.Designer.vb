@@ -2,33 +2,33 @@ Partial Class Form_Codigo_Tecnico_DB_SE
     Inherits formulario_resx.form_resx
 
     Friend WithEvents CAdvertencia_P03_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P03_02_Si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_02_Si_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_02_no As controles.control_radio_flat
+    Friend WithEvents Radio_P03_02_Si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_02_Si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P03_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_02_no As controles.control_radio_flat
     Friend WithEvents Groupb17 As controles.Groupb
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents Groupb19 As controles.Groupb
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P02_01_Si_02_si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_02_si_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_02_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_02_no As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_02_si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_02_si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_02_si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_02_no As controles.control_radio_flat
     Friend WithEvents TPanel_P02_01_03_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P02_01_Si_03_si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_03_si_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_03_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_03_no As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_03_si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_03_si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_03_si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_03_no As controles.control_radio_flat
     Friend WithEvents TPanel_P02_01_02_01 As controles.TransPanel
     Friend WithEvents CAdvertencia_P02_04 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P02_03 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P03_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P05_03_si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_si_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_03_no As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_03_no As controles.control_radio_flat
     Friend WithEvents TPanel_P5_03_01 As controles.TransPanel
     Friend WithEvents TPanel_P5_03 As controles.TransPanel
     Friend WithEvents CAdvertencia_P05_03 As controles.control_advertencia
@@ -50,14 +50,14 @@ Partial Class Form_Codigo_Tecnico_DB_SE
     Friend WithEvents Groupb164 As controles.Groupb
     Friend WithEvents Groupb165 As controles.Groupb
     Friend WithEvents Label337 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P01_Si As controles.control_radio_flat
     Friend WithEvents Panel0 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P06_01 As System.Windows.Forms.Label
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label32 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Pnl_08_invisible As System.Windows.Forms.Panel

@@ -14,29 +14,29 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb83 = New controles.Groupb
         Me.CAdvertencia_P01_04 = New controles.control_advertencia
         Me.Label141 = New System.Windows.Forms.Label
-        Me.Quavirix_P01_04_si = New controles.control_radio_flat
-        Me.Quavirix_P01_04_no = New controles.control_radio_flat
+        Me.Radio_P01_04_si = New controles.control_radio_flat
+        Me.Radio_P01_04_no = New controles.control_radio_flat
         Me.Groupb1_panel1 = New controles.Groupb
         Me.TPanel_P01_03 = New controles.TransPanel(Me.components)
         Me.Groupb7 = New controles.Groupb
         Me.Control_informacion_pnl01_03 = New controles.Control_informacion
         Me.Label5 = New System.Windows.Forms.Label
-        Me.Quavirix_P01_03_Si = New controles.control_radio_flat
-        Me.Quavirix_P01_03_no = New controles.control_radio_flat
+        Me.Radio_P01_03_Si = New controles.control_radio_flat
+        Me.Radio_P01_03_no = New controles.control_radio_flat
         Me.CAdvertencia_P01_03 = New controles.control_advertencia
         Me.TPanel_P01_02 = New controles.TransPanel(Me.components)
         Me.Groupb6 = New controles.Groupb
         Me.Control_informacion_pnl01_02 = New controles.Control_informacion
         Me.Label4 = New System.Windows.Forms.Label
-        Me.Quavirix_P01_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P01_02_no = New controles.control_radio_flat
+        Me.Radio_P01_02_Si = New controles.control_radio_flat
+        Me.Radio_P01_02_no = New controles.control_radio_flat
         Me.CAdvertencia_P01_02 = New controles.control_advertencia
         Me.TPanel_P01_01 = New controles.TransPanel(Me.components)
         Me.Groupb80 = New controles.Groupb
         Me.Control_informacion_pnl01_01 = New controles.Control_informacion
         Me.Label138 = New System.Windows.Forms.Label
-        Me.Quavirix_P01_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P01_01_no = New controles.control_radio_flat
+        Me.Radio_P01_01_Si = New controles.control_radio_flat
+        Me.Radio_P01_01_no = New controles.control_radio_flat
         Me.CAdvertencia_P01_01 = New controles.control_advertencia
         Me.WinRoundPanel1 = New controles.PanelRedondeado
         Me.btn_Rematar = New System.Windows.Forms.Button
@@ -52,38 +52,38 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.GB_P02_01_03 = New controles.Groupb
         Me.TPanel_P02_01_03_01 = New controles.TransPanel(Me.components)
         Me.Groupb19 = New controles.Groupb
-        Me.Quavirix_P02_01_Si_03_si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P02_01_Si_03_si_01_no = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_03_si_01_si = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_03_si_01_no = New controles.control_radio_flat
         Me.Label30 = New System.Windows.Forms.Label
         Me.Control_informacion_pnl02_04 = New controles.Control_informacion
         Me.CAdvertencia_P02_04 = New controles.control_advertencia
-        Me.Quavirix_P02_01_Si_03_si = New controles.control_radio_flat
-        Me.Quavirix_P02_01_Si_03_no = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_03_si = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_03_no = New controles.control_radio_flat
         Me.Label31 = New System.Windows.Forms.Label
         Me.TPanel_P02_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb1 = New controles.Groupb
-        Me.Quavirix_P02_01_Si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P02_01_Si_01_no = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_01_si = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_01_no = New controles.control_radio_flat
         Me.Label2 = New System.Windows.Forms.Label
         Me.Control_informacion_pnl02_02 = New controles.Control_informacion
         Me.CAdvertencia_P02_01 = New controles.control_advertencia
         Me.TPanel_P02_01 = New controles.TransPanel(Me.components)
         Me.Groupb4 = New controles.Groupb
         Me.Label3 = New System.Windows.Forms.Label
-        Me.Quavirix_P02_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P02_01_no = New controles.control_radio_flat
+        Me.Radio_P02_01_Si = New controles.control_radio_flat
+        Me.Radio_P02_01_no = New controles.control_radio_flat
         Me.Control_informacion_pnl02_01 = New controles.Control_informacion
         Me.TPanel_P02_01_02 = New controles.TransPanel(Me.components)
         Me.GB_P02_01_02 = New controles.Groupb
         Me.TPanel_P02_01_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb17 = New controles.Groupb
-        Me.Quavirix_P02_01_Si_02_si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P02_01_Si_02_si_01_no = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_02_si_01_si = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_02_si_01_no = New controles.control_radio_flat
         Me.Label28 = New System.Windows.Forms.Label
         Me.Control_informacion_pnl02_03 = New controles.Control_informacion
         Me.CAdvertencia_P02_03 = New controles.control_advertencia
-        Me.Quavirix_P02_01_Si_02_si = New controles.control_radio_flat
-        Me.Quavirix_P02_01_Si_02_no = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_02_si = New controles.control_radio_flat
+        Me.Radio_P02_01_Si_02_no = New controles.control_radio_flat
         Me.Label29 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
@@ -96,25 +96,25 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.GB_P3_02 = New controles.Groupb
         Me.TPanel_P3_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb15 = New controles.Groupb
-        Me.Quavirix_P03_02_Si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P03_02_Si_01_no = New controles.control_radio_flat
+        Me.Radio_P03_02_Si_01_si = New controles.control_radio_flat
+        Me.Radio_P03_02_Si_01_no = New controles.control_radio_flat
         Me.Label26 = New System.Windows.Forms.Label
         Me.Control_informacion_pnl03_02 = New controles.Control_informacion
         Me.CAdvertencia_P03_02 = New controles.control_advertencia
-        Me.Quavirix_P03_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P03_02_no = New controles.control_radio_flat
+        Me.Radio_P03_02_Si = New controles.control_radio_flat
+        Me.Radio_P03_02_no = New controles.control_radio_flat
         Me.Label27 = New System.Windows.Forms.Label
         Me.TPanel_P3_01 = New controles.TransPanel(Me.components)
         Me.GB_P3_01 = New controles.Groupb
         Me.TPanel_P3_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb12 = New controles.Groupb
-        Me.Quavirix_P03_01_Si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P03_01_Si_01_no = New controles.control_radio_flat
+        Me.Radio_P03_01_Si_01_si = New controles.control_radio_flat
+        Me.Radio_P03_01_Si_01_no = New controles.control_radio_flat
         Me.Label25 = New System.Windows.Forms.Label
         Me.Control_informacion_pnl03_01 = New controles.Control_informacion
         Me.CAdvertencia_P03_01 = New controles.control_advertencia
-        Me.Quavirix_P03_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P03_01_no = New controles.control_radio_flat
+        Me.Radio_P03_01_Si = New controles.control_radio_flat
+        Me.Radio_P03_01_no = New controles.control_radio_flat
         Me.Label13 = New System.Windows.Forms.Label
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label10 = New System.Windows.Forms.Label
@@ -123,68 +123,68 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb14 = New controles.Groupb
         Me.TPanel_P4_02 = New controles.TransPanel(Me.components)
         Me.GB_P4_02 = New controles.Groupb
-        Me.Quavirix_P04_02_si = New controles.control_radio_flat
-        Me.Quavirix_P04_02_no = New controles.control_radio_flat
+        Me.Radio_P04_02_si = New controles.control_radio_flat
+        Me.Radio_P04_02_no = New controles.control_radio_flat
         Me.Label11 = New System.Windows.Forms.Label
         Me.TPanel_P4_02_01 = New controles.TransPanel(Me.components)
         Me.GB_P4_02_01 = New controles.Groupb
-        Me.Quavirix_P04_02_si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P04_02_si_01_no = New controles.control_radio_flat
+        Me.Radio_P04_02_si_01_si = New controles.control_radio_flat
+        Me.Radio_P04_02_si_01_no = New controles.control_radio_flat
         Me.Label12 = New System.Windows.Forms.Label
         Me.Control_informacion_pnl04_02 = New controles.Control_informacion
         Me.CAdvertencia_P04_02 = New controles.control_advertencia
         Me.TPanel_P4_01 = New controles.TransPanel(Me.components)
         Me.GB_P4_01 = New controles.Groupb
-        Me.Quavirix_P04_01_si = New controles.control_radio_flat
-        Me.Quavirix_P04_01_no = New controles.control_radio_flat
+        Me.Radio_P04_01_si = New controles.control_radio_flat
+        Me.Radio_P04_01_no = New controles.control_radio_flat
         Me.Label15 = New System.Windows.Forms.Label
         Me.TPanel_P4_01_01 = New controles.TransPanel(Me.components)
         Me.GB_P4_01_01 = New controles.Groupb
         Me.Control_informacion_pnl04_01 = New controles.Control_informacion
-        Me.Quavirix_P04_01_si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P04_01_si_01_no = New controles.control_radio_flat
+        Me.Radio_P04_01_si_01_si = New controles.control_radio_flat
+        Me.Radio_P04_01_si_01_no = New controles.control_radio_flat
         Me.Label16 = New System.Windows.Forms.Label
         Me.CAdvertencia_P04_01 = New controles.control_advertencia
         Me.Panel_DB_SE_5 = New System.Windows.Forms.Panel
         Me.Groupb22 = New controles.Groupb
         Me.TPanel_P5_02_01 = New controles.TransPanel(Me.components)
         Me.Groupb23 = New controles.Groupb
-        Me.Quavirix_P05_02_si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P05_02_si_01_no = New controles.control_radio_flat
+        Me.Radio_P05_02_si_01_si = New controles.control_radio_flat
+        Me.Radio_P05_02_si_01_no = New controles.control_radio_flat
         Me.Label17 = New System.Windows.Forms.Label
         Me.CAdvertencia_P05_02 = New controles.control_advertencia
         Me.Control_informacion_pnl05_02 = New controles.Control_informacion
         Me.TPanel_P5_02 = New controles.TransPanel(Me.components)
         Me.Groupb26 = New controles.Groupb
         Me.Label18 = New System.Windows.Forms.Label
-        Me.Quavirix_P05_02_si = New controles.control_radio_flat
-        Me.Quavirix_P05_02_no = New controles.control_radio_flat
+        Me.Radio_P05_02_si = New controles.control_radio_flat
+        Me.Radio_P05_02_no = New controles.control_radio_flat
         Me.Groupb21 = New controles.Groupb
         Me.TPanel_P5_01_01 = New controles.TransPanel(Me.components)
         Me.Groupb24 = New controles.Groupb
-        Me.Quavirix_P05_01_si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P05_01_si_01_no = New controles.control_radio_flat
+        Me.Radio_P05_01_si_01_si = New controles.control_radio_flat
+        Me.Radio_P05_01_si_01_no = New controles.control_radio_flat
         Me.Label19 = New System.Windows.Forms.Label
         Me.CAdvertencia_P05_01 = New controles.control_advertencia
         Me.Control_informacion_pnl05_01 = New controles.Control_informacion
         Me.TPanel_P5_01 = New controles.TransPanel(Me.components)
         Me.Groupb25 = New controles.Groupb
         Me.Label20 = New System.Windows.Forms.Label
-        Me.Quavirix_P05_01_si = New controles.control_radio_flat
-        Me.Quavirix_P05_01_no = New controles.control_radio_flat
+        Me.Radio_P05_01_si = New controles.control_radio_flat
+        Me.Radio_P05_01_no = New controles.control_radio_flat
         Me.Groupb27 = New controles.Groupb
         Me.TPanel_P5_03_01 = New controles.TransPanel(Me.components)
         Me.Groupb5 = New controles.Groupb
-        Me.Quavirix_P05_03_si_01_si = New controles.control_radio_flat
-        Me.Quavirix_P05_03_si_01_no = New controles.control_radio_flat
+        Me.Radio_P05_03_si_01_si = New controles.control_radio_flat
+        Me.Radio_P05_03_si_01_no = New controles.control_radio_flat
         Me.Label23 = New System.Windows.Forms.Label
         Me.CAdvertencia_P05_03 = New controles.control_advertencia
         Me.Control_informacion_pnl05_03 = New controles.Control_informacion
         Me.TPanel_P5_03 = New controles.TransPanel(Me.components)
         Me.Groupb9 = New controles.Groupb
         Me.Label24 = New System.Windows.Forms.Label
-        Me.Quavirix_P05_03_si = New controles.control_radio_flat
-        Me.Quavirix_P05_03_no = New controles.control_radio_flat
+        Me.Radio_P05_03_si = New controles.control_radio_flat
+        Me.Radio_P05_03_no = New controles.control_radio_flat
         Me.Label21 = New System.Windows.Forms.Label
         Me.Control_informacion15 = New controles.Control_informacion
         Me.Label22 = New System.Windows.Forms.Label
@@ -196,14 +196,14 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb165 = New controles.Groupb
         Me.Control_informacion_P01_01 = New controles.Control_informacion
         Me.Label337 = New System.Windows.Forms.Label
-        Me.Quavirix_P01_No = New controles.control_radio_flat
-        Me.Quavirix_P01_Si = New controles.control_radio_flat
+        Me.Radio_P01_No = New controles.control_radio_flat
+        Me.Radio_P01_Si = New controles.control_radio_flat
         Me.Panel0 = New System.Windows.Forms.Panel
         Me.Lbl_P06_01 = New System.Windows.Forms.Label
         Me.Gbx_tipo_justificacion = New controles.Groupb
         Me.Label32 = New System.Windows.Forms.Label
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat
-        Me.Quavirix_01_texto = New controles.control_radio_flat
+        Me.Radio_01_asistencia = New controles.control_radio_flat
+        Me.Radio_01_texto = New controles.control_radio_flat
         Me.TPanel = New controles.TransPanel(Me.components)
         Me.TextControl_011 = New controles.TextControl_01
         Me.Pnl_08_invisible = New System.Windows.Forms.Panel
@@ -328,8 +328,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb83.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb83.Controls.Add(Me.CAdvertencia_P01_04)
         Me.Groupb83.Controls.Add(Me.Label141)
-        Me.Groupb83.Controls.Add(Me.Quavirix_P01_04_si)
-        Me.Groupb83.Controls.Add(Me.Quavirix_P01_04_no)
+        Me.Groupb83.Controls.Add(Me.Radio_P01_04_si)
+        Me.Groupb83.Controls.Add(Me.Radio_P01_04_no)
         Me.Groupb83.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb83.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb83.Name = "Groupb83"
@@ -362,32 +362,32 @@ Partial Class Form_Codigo_Tecnico_DB_SE
             "itud al servicio, establecidos en el DB-SE se han determinado con los valores da" & _
             "dos en el DB-SE-AE.?"
         '
-        'Quavirix_P01_04_si
+        'Radio_P01_04_si
         '
-        Me.Quavirix_P01_04_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_04_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_04_si.Checked = True
-        Me.Quavirix_P01_04_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_04_si.Location = New System.Drawing.Point(16, 96)
-        Me.Quavirix_P01_04_si.Name = "Quavirix_P01_04_si"
-        Me.Quavirix_P01_04_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_04_si.TabIndex = 3
-        Me.Quavirix_P01_04_si.TabStop = True
-        Me.Quavirix_P01_04_si.Tag = "1"
-        Me.Quavirix_P01_04_si.Text = "Si"
+        Me.Radio_P01_04_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_04_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_04_si.Checked = True
+        Me.Radio_P01_04_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_04_si.Location = New System.Drawing.Point(16, 96)
+        Me.Radio_P01_04_si.Name = "Radio_P01_04_si"
+        Me.Radio_P01_04_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_04_si.TabIndex = 3
+        Me.Radio_P01_04_si.TabStop = True
+        Me.Radio_P01_04_si.Tag = "1"
+        Me.Radio_P01_04_si.Text = "Si"
         '
-        'Quavirix_P01_04_no
+        'Radio_P01_04_no
         '
-        Me.Quavirix_P01_04_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_04_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_04_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_04_no.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P01_04_no.Name = "Quavirix_P01_04_no"
-        Me.Quavirix_P01_04_no.sAdvertencia = "CAdvertencia_P01_04"
-        Me.Quavirix_P01_04_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_04_no.TabIndex = 2
-        Me.Quavirix_P01_04_no.Tag = "2"
-        Me.Quavirix_P01_04_no.Text = "No"
+        Me.Radio_P01_04_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_04_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_04_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_04_no.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P01_04_no.Name = "Radio_P01_04_no"
+        Me.Radio_P01_04_no.sAdvertencia = "CAdvertencia_P01_04"
+        Me.Radio_P01_04_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_04_no.TabIndex = 2
+        Me.Radio_P01_04_no.Tag = "2"
+        Me.Radio_P01_04_no.Text = "No"
         '
         'Groupb1_panel1
         '
@@ -430,8 +430,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb7.Controls.Add(Me.Control_informacion_pnl01_03)
         Me.Groupb7.Controls.Add(Me.Label5)
-        Me.Groupb7.Controls.Add(Me.Quavirix_P01_03_Si)
-        Me.Groupb7.Controls.Add(Me.Quavirix_P01_03_no)
+        Me.Groupb7.Controls.Add(Me.Radio_P01_03_Si)
+        Me.Groupb7.Controls.Add(Me.Radio_P01_03_no)
         Me.Groupb7.Controls.Add(Me.CAdvertencia_P01_03)
         Me.Groupb7.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb7.Location = New System.Drawing.Point(-1, -8)
@@ -462,33 +462,33 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Label5.TabIndex = 0
         Me.Label5.Text = "¿Se cumplen los criterios de aptitud al servicio (SE2)?"
         '
-        'Quavirix_P01_03_Si
+        'Radio_P01_03_Si
         '
-        Me.Quavirix_P01_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_03_Si.Checked = True
-        Me.Quavirix_P01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_03_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P01_03_Si.Name = "Quavirix_P01_03_Si"
-        Me.Quavirix_P01_03_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P01_03_Si.sPanel = "TPanel_P01_01_01"
-        Me.Quavirix_P01_03_Si.TabIndex = 3
-        Me.Quavirix_P01_03_Si.TabStop = True
-        Me.Quavirix_P01_03_Si.Tag = "1"
-        Me.Quavirix_P01_03_Si.Text = "Si"
+        Me.Radio_P01_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_03_Si.Checked = True
+        Me.Radio_P01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_03_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P01_03_Si.Name = "Radio_P01_03_Si"
+        Me.Radio_P01_03_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P01_03_Si.sPanel = "TPanel_P01_01_01"
+        Me.Radio_P01_03_Si.TabIndex = 3
+        Me.Radio_P01_03_Si.TabStop = True
+        Me.Radio_P01_03_Si.Tag = "1"
+        Me.Radio_P01_03_Si.Text = "Si"
         '
-        'Quavirix_P01_03_no
+        'Radio_P01_03_no
         '
-        Me.Quavirix_P01_03_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_03_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_03_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_03_no.Location = New System.Drawing.Point(16, 59)
-        Me.Quavirix_P01_03_no.Name = "Quavirix_P01_03_no"
-        Me.Quavirix_P01_03_no.sAdvertencia = "CAdvertencia_P01_03"
-        Me.Quavirix_P01_03_no.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P01_03_no.TabIndex = 2
-        Me.Quavirix_P01_03_no.Tag = "2"
-        Me.Quavirix_P01_03_no.Text = "No"
+        Me.Radio_P01_03_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_03_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_03_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_03_no.Location = New System.Drawing.Point(16, 59)
+        Me.Radio_P01_03_no.Name = "Radio_P01_03_no"
+        Me.Radio_P01_03_no.sAdvertencia = "CAdvertencia_P01_03"
+        Me.Radio_P01_03_no.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P01_03_no.TabIndex = 2
+        Me.Radio_P01_03_no.Tag = "2"
+        Me.Radio_P01_03_no.Text = "No"
         '
         'CAdvertencia_P01_03
         '
@@ -527,8 +527,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb6.Controls.Add(Me.Control_informacion_pnl01_02)
         Me.Groupb6.Controls.Add(Me.Label4)
-        Me.Groupb6.Controls.Add(Me.Quavirix_P01_02_Si)
-        Me.Groupb6.Controls.Add(Me.Quavirix_P01_02_no)
+        Me.Groupb6.Controls.Add(Me.Radio_P01_02_Si)
+        Me.Groupb6.Controls.Add(Me.Radio_P01_02_no)
         Me.Groupb6.Controls.Add(Me.CAdvertencia_P01_02)
         Me.Groupb6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb6.Location = New System.Drawing.Point(-1, -8)
@@ -559,33 +559,33 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Label4.TabIndex = 0
         Me.Label4.Text = "¿Se cumplen los criterios de resistencia y estabilidad (SE1)?"
         '
-        'Quavirix_P01_02_Si
+        'Radio_P01_02_Si
         '
-        Me.Quavirix_P01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_02_Si.Checked = True
-        Me.Quavirix_P01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_02_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P01_02_Si.Name = "Quavirix_P01_02_Si"
-        Me.Quavirix_P01_02_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P01_02_Si.sPanel = "TPanel_P01_01_01"
-        Me.Quavirix_P01_02_Si.TabIndex = 3
-        Me.Quavirix_P01_02_Si.TabStop = True
-        Me.Quavirix_P01_02_Si.Tag = "1"
-        Me.Quavirix_P01_02_Si.Text = "Si"
+        Me.Radio_P01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_02_Si.Checked = True
+        Me.Radio_P01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_02_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P01_02_Si.Name = "Radio_P01_02_Si"
+        Me.Radio_P01_02_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P01_02_Si.sPanel = "TPanel_P01_01_01"
+        Me.Radio_P01_02_Si.TabIndex = 3
+        Me.Radio_P01_02_Si.TabStop = True
+        Me.Radio_P01_02_Si.Tag = "1"
+        Me.Radio_P01_02_Si.Text = "Si"
         '
-        'Quavirix_P01_02_no
+        'Radio_P01_02_no
         '
-        Me.Quavirix_P01_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_02_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_02_no.Location = New System.Drawing.Point(16, 59)
-        Me.Quavirix_P01_02_no.Name = "Quavirix_P01_02_no"
-        Me.Quavirix_P01_02_no.sAdvertencia = "CAdvertencia_P01_02"
-        Me.Quavirix_P01_02_no.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P01_02_no.TabIndex = 2
-        Me.Quavirix_P01_02_no.Tag = "2"
-        Me.Quavirix_P01_02_no.Text = "No"
+        Me.Radio_P01_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_02_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_02_no.Location = New System.Drawing.Point(16, 59)
+        Me.Radio_P01_02_no.Name = "Radio_P01_02_no"
+        Me.Radio_P01_02_no.sAdvertencia = "CAdvertencia_P01_02"
+        Me.Radio_P01_02_no.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P01_02_no.TabIndex = 2
+        Me.Radio_P01_02_no.Tag = "2"
+        Me.Radio_P01_02_no.Text = "No"
         '
         'CAdvertencia_P01_02
         '
@@ -624,8 +624,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb80.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb80.Controls.Add(Me.Control_informacion_pnl01_01)
         Me.Groupb80.Controls.Add(Me.Label138)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P01_01_Si)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P01_01_no)
+        Me.Groupb80.Controls.Add(Me.Radio_P01_01_Si)
+        Me.Groupb80.Controls.Add(Me.Radio_P01_01_no)
         Me.Groupb80.Controls.Add(Me.CAdvertencia_P01_01)
         Me.Groupb80.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb80.Location = New System.Drawing.Point(-1, -8)
@@ -656,33 +656,33 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Label138.TabIndex = 0
         Me.Label138.Text = "¿La estructura se ha analizado y dimensionado frente a los estados límite?"
         '
-        'Quavirix_P01_01_Si
+        'Radio_P01_01_Si
         '
-        Me.Quavirix_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_Si.Checked = True
-        Me.Quavirix_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P01_01_Si.Name = "Quavirix_P01_01_Si"
-        Me.Quavirix_P01_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P01_01_Si.sPanel = "TPanel_P01_01_01"
-        Me.Quavirix_P01_01_Si.TabIndex = 3
-        Me.Quavirix_P01_01_Si.TabStop = True
-        Me.Quavirix_P01_01_Si.Tag = "1"
-        Me.Quavirix_P01_01_Si.Text = "Si"
+        Me.Radio_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_Si.Checked = True
+        Me.Radio_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P01_01_Si.Name = "Radio_P01_01_Si"
+        Me.Radio_P01_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P01_01_Si.sPanel = "TPanel_P01_01_01"
+        Me.Radio_P01_01_Si.TabIndex = 3
+        Me.Radio_P01_01_Si.TabStop = True
+        Me.Radio_P01_01_Si.Tag = "1"
+        Me.Radio_P01_01_Si.Text = "Si"
         '
-        'Quavirix_P01_01_no
+        'Radio_P01_01_no
         '
-        Me.Quavirix_P01_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_no.Location = New System.Drawing.Point(16, 59)
-        Me.Quavirix_P01_01_no.Name = "Quavirix_P01_01_no"
-        Me.Quavirix_P01_01_no.sAdvertencia = "CAdvertencia_P01_01"
-        Me.Quavirix_P01_01_no.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P01_01_no.TabIndex = 2
-        Me.Quavirix_P01_01_no.Tag = "2"
-        Me.Quavirix_P01_01_no.Text = "No"
+        Me.Radio_P01_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_no.Location = New System.Drawing.Point(16, 59)
+        Me.Radio_P01_01_no.Name = "Radio_P01_01_no"
+        Me.Radio_P01_01_no.sAdvertencia = "CAdvertencia_P01_01"
+        Me.Radio_P01_01_no.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P01_01_no.TabIndex = 2
+        Me.Radio_P01_01_no.Tag = "2"
+        Me.Radio_P01_01_no.Text = "No"
         '
         'CAdvertencia_P01_01
         '

@@ -145,12 +145,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
     Private Sub coloca_paneis()
 
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
 
-            If Quavirix_P01_Si.Checked Then
+            If Radio_P01_Si.Checked Then
 
 
-                If Quavirix_P02_01_Si.Checked Then
+                If Radio_P02_01_Si.Checked Then
 
                     ' PasosTotales must always match paneles.Length. Navigation bounds use the
                     ' array, while the progress bar and link visibility use PasosTotales.
@@ -183,8 +183,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
                 End If
             Else
-                ' Three pages when Quavirix_P01_Si is not checked, and two pages below when
-                ' Quavirix_01_asistencia is not checked.
+                ' Three pages when Radio_P01_Si is not checked, and two pages below when
+                ' Radio_01_asistencia is not checked.
                 ReDim paneles(2)
                 paneles(0) = Panel_DB_SE_00
                 paneles(1) = Panel0
@@ -226,11 +226,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         modificado = True
     End Sub
 
-    Private Sub Quavirix_P01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_Si.CheckedChanged
+    Private Sub Radio_P01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_Si.CheckedChanged
         coloca_paneis()
     End Sub
 
-    Private Sub Quavirix_P01_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_no.CheckedChanged
+    Private Sub Radio_P01_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_01_no.CheckedChanged
         ' The warning is shown only while the "no" answer is checked.
         If sender.checked Then
             CAdvertencia_P01_01.Visible = True
@@ -239,7 +239,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P01_02_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_02_no.CheckedChanged
+    Private Sub Radio_P01_02_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_02_no.CheckedChanged
         If sender.checked Then
             CAdvertencia_P01_02.Visible = True
         Else
@@ -247,7 +247,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P01_03_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_03_no.CheckedChanged
+    Private Sub Radio_P01_03_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_03_no.CheckedChanged
         If sender.checked Then
             CAdvertencia_P01_03.Visible = True
         Else
@@ -255,7 +255,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P01_04_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_04_no.CheckedChanged
+    Private Sub Radio_P01_04_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_04_no.CheckedChanged
         If sender.checked Then
             CAdvertencia_P01_04.Visible = True
         Else
@@ -289,8 +289,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     ''' Acts only when this option becomes checked. The paired "no" handler below covers the
     ''' opposite answer.
     ''' </summary>
-    Private Sub Quavirix_P02_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si.CheckedChanged
-        If Quavirix_P02_01_Si.Checked Then
+    Private Sub Radio_P02_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si.CheckedChanged
+        If Radio_P02_01_Si.Checked Then
             TPanel_P02_01_01.mostrar_des()
             TPanel_P02_01_01.Visible = True
             TPanel_P02_01_02.mostrar_des()
@@ -302,8 +302,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P02_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_no.CheckedChanged
-        If Quavirix_P02_01_no.Checked Then
+    Private Sub Radio_P02_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P02_01_no.CheckedChanged
+        If Radio_P02_01_no.Checked Then
             TPanel_P02_01_01.ocultar_des()
             TPanel_P02_01_01.Visible = False
             TPanel_P02_01_02.ocultar_des()
@@ -314,7 +314,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P02_01_Si_02_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si_02_si.CheckedChanged
+    Private Sub Radio_P02_01_Si_02_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si_02_si.CheckedChanged
         If sender.checked Then
             ' The expanded height is 174. The group box is always 8 px taller than the panel it
             ' contains.
@@ -336,7 +336,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
     End Sub
 
-    Private Sub Quavirix_P02_01_Si_03_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si_03_si.CheckedChanged
+    Private Sub Radio_P02_01_Si_03_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si_03_si.CheckedChanged
         If sender.checked Then
             TPanel_P02_01_03.Alto_fijo = 174
             TPanel_P02_01_03.Height = 174
@@ -357,7 +357,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     ''' <summary>
     ''' Runs on Click, so only user clicks update the warning. Setting Checked in code does not.
     ''' </summary>
-    Private Sub Quavirix_P02_01_Si_02_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si_02_si_01_no.Click
+    Private Sub Radio_P02_01_Si_02_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si_02_si_01_no.Click
         If sender.checked Then
             CAdvertencia_P02_03.Visible = True
         Else
@@ -365,7 +365,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P02_01_Si_03_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si_03_si_01_no.Click
+    Private Sub Radio_P02_01_Si_03_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si_03_si_01_no.Click
         If sender.checked Then
             CAdvertencia_P02_04.Visible = True
         Else
@@ -389,7 +389,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 #End Region
 
 #Region " Paneis panel 3 "
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_Si.CheckedChanged
+    Private Sub Radio_P03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P03_01_Si.CheckedChanged
 
         If sender.Checked Then
             ' The expanded height is 164 and the collapsed height is 80. The group box stays 8 px
@@ -410,7 +410,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         coloca_paneis_P3()
     End Sub
 
-    Private Sub Quavirix_P03_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P03_02_Si.CheckedChanged
+    Private Sub Radio_P03_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P03_02_Si.CheckedChanged
 
 
         If sender.Checked Then
@@ -430,7 +430,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     ''' <summary>
     ''' Runs on Click, so the warning follows only user clicks on this option.
     ''' </summary>
-    Private Sub Quavirix_P03_01_Si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_Si_01_no.Click
+    Private Sub Radio_P03_01_Si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P03_01_Si_01_no.Click
         If sender.checked Then
             CAdvertencia_P03_01.Visible = True
         Else
@@ -439,7 +439,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
     End Sub
 
-    Private Sub Quavirix_P03_02_Si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P03_02_Si_01_no.Click
+    Private Sub Radio_P03_02_Si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P03_02_Si_01_no.Click
         If sender.checked Then
             CAdvertencia_P03_02.Visible = True
         Else
@@ -463,7 +463,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     End Sub
 #End Region
 #Region " Paneis panel 4 "
-    Private Sub Quavirix_P04_01_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_si.CheckedChanged
+    Private Sub Radio_P04_01_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P04_01_si.CheckedChanged
 
         If sender.Checked Then
             ' Same sizes as page 3: 164 when expanded and 80 when collapsed, with the group box 8
@@ -485,7 +485,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
     End Sub
 
-    Private Sub Quavirix_P04_02_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_si.CheckedChanged
+    Private Sub Radio_P04_02_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P04_02_si.CheckedChanged
         If sender.Checked Then
             TPanel_P4_02.Alto_fijo = 164
             TPanel_P4_02.Height = 164
@@ -504,7 +504,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     ''' <summary>
     ''' Runs on Click, so changing Checked in code leaves the warning as it was.
     ''' </summary>
-    Private Sub Quavirix_P04_01_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_si_01_no.Click
+    Private Sub Radio_P04_01_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P04_01_si_01_no.Click
         If sender.checked Then
             CAdvertencia_P04_01.Visible = True
         Else
@@ -512,7 +512,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P04_02_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_si_01_no.Click
+    Private Sub Radio_P04_02_si_01_no_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P04_02_si_01_no.Click
         If sender.checked Then
             CAdvertencia_P04_02.Visible = True
         Else
@@ -536,7 +536,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
 #Region " Paneles 05 "
 
-    Private Sub Quavirix_P05_01_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_si.CheckedChanged
+    Private Sub Radio_P05_01_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_01_si.CheckedChanged
         If sender.checked Then
             TPanel_P5_01_01.mostrar_des()
             TPanel_P5_01_01.Visible = True
@@ -546,7 +546,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P05_02_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_si.CheckedChanged
+    Private Sub Radio_P05_02_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_si.CheckedChanged
         If sender.checked Then
             TPanel_P5_02_01.mostrar_des()
             TPanel_P5_02_01.Visible = True
@@ -556,7 +556,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         End If
     End Sub
 
-    Private Sub Quavirix_P05_03_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_03_si.CheckedChanged
+    Private Sub Radio_P05_03_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_03_si.CheckedChanged
         If sender.checked Then
             TPanel_P5_03_01.mostrar_des()
             TPanel_P5_03_01.Visible = True

@@ -40,8 +40,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         '
         Me.GB_P02_01_03.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GB_P02_01_03.Controls.Add(Me.TPanel_P02_01_03_01)
-        Me.GB_P02_01_03.Controls.Add(Me.Quavirix_P02_01_Si_03_si)
-        Me.GB_P02_01_03.Controls.Add(Me.Quavirix_P02_01_Si_03_no)
+        Me.GB_P02_01_03.Controls.Add(Me.Radio_P02_01_Si_03_si)
+        Me.GB_P02_01_03.Controls.Add(Me.Radio_P02_01_Si_03_no)
         Me.GB_P02_01_03.Controls.Add(Me.Label31)
         Me.GB_P02_01_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GB_P02_01_03.Location = New System.Drawing.Point(-1, -8)
@@ -74,8 +74,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         'Groupb19
         '
         Me.Groupb19.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb19.Controls.Add(Me.Quavirix_P02_01_Si_03_si_01_si)
-        Me.Groupb19.Controls.Add(Me.Quavirix_P02_01_Si_03_si_01_no)
+        Me.Groupb19.Controls.Add(Me.Radio_P02_01_Si_03_si_01_si)
+        Me.Groupb19.Controls.Add(Me.Radio_P02_01_Si_03_si_01_no)
         Me.Groupb19.Controls.Add(Me.Label30)
         Me.Groupb19.Controls.Add(Me.Control_informacion_pnl02_04)
         Me.Groupb19.Controls.Add(Me.CAdvertencia_P02_04)
@@ -87,32 +87,32 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb19.TabStop = False
         Me.Groupb19.Text = Nothing
         '
-        'Quavirix_P02_01_Si_03_si_01_si
+        'Radio_P02_01_Si_03_si_01_si
         '
-        Me.Quavirix_P02_01_Si_03_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_03_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_03_si_01_si.Checked = True
-        Me.Quavirix_P02_01_Si_03_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_03_si_01_si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P02_01_Si_03_si_01_si.Name = "Quavirix_P02_01_Si_03_si_01_si"
-        Me.Quavirix_P02_01_Si_03_si_01_si.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P02_01_Si_03_si_01_si.TabIndex = 68
-        Me.Quavirix_P02_01_Si_03_si_01_si.TabStop = True
-        Me.Quavirix_P02_01_Si_03_si_01_si.Tag = "1"
-        Me.Quavirix_P02_01_Si_03_si_01_si.Text = "Si"
+        Me.Radio_P02_01_Si_03_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_03_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_03_si_01_si.Checked = True
+        Me.Radio_P02_01_Si_03_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_03_si_01_si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P02_01_Si_03_si_01_si.Name = "Radio_P02_01_Si_03_si_01_si"
+        Me.Radio_P02_01_Si_03_si_01_si.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P02_01_Si_03_si_01_si.TabIndex = 68
+        Me.Radio_P02_01_Si_03_si_01_si.TabStop = True
+        Me.Radio_P02_01_Si_03_si_01_si.Tag = "1"
+        Me.Radio_P02_01_Si_03_si_01_si.Text = "Si"
         '
-        'Quavirix_P02_01_Si_03_si_01_no
+        'Radio_P02_01_Si_03_si_01_no
         '
-        Me.Quavirix_P02_01_Si_03_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_03_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_03_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_03_si_01_no.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P02_01_Si_03_si_01_no.Name = "Quavirix_P02_01_Si_03_si_01_no"
-        Me.Quavirix_P02_01_Si_03_si_01_no.sAdvertencia = "CAdvertencia_P02_04"
-        Me.Quavirix_P02_01_Si_03_si_01_no.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P02_01_Si_03_si_01_no.TabIndex = 67
-        Me.Quavirix_P02_01_Si_03_si_01_no.Tag = "2"
-        Me.Quavirix_P02_01_Si_03_si_01_no.Text = "No"
+        Me.Radio_P02_01_Si_03_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_03_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_03_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_03_si_01_no.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P02_01_Si_03_si_01_no.Name = "Radio_P02_01_Si_03_si_01_no"
+        Me.Radio_P02_01_Si_03_si_01_no.sAdvertencia = "CAdvertencia_P02_04"
+        Me.Radio_P02_01_Si_03_si_01_no.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P02_01_Si_03_si_01_no.TabIndex = 67
+        Me.Radio_P02_01_Si_03_si_01_no.Tag = "2"
+        Me.Radio_P02_01_Si_03_si_01_no.Text = "No"
         '
         'Label30
         '
@@ -145,33 +145,33 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.CAdvertencia_P02_04.TabIndex = 4
         Me.CAdvertencia_P02_04.Visible = False
         '
-        'Quavirix_P02_01_Si_03_si
+        'Radio_P02_01_Si_03_si
         '
-        Me.Quavirix_P02_01_Si_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_03_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_03_si.Location = New System.Drawing.Point(22, 32)
-        Me.Quavirix_P02_01_Si_03_si.Name = "Quavirix_P02_01_Si_03_si"
-        Me.Quavirix_P02_01_Si_03_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_03_si.TabIndex = 71
-        Me.Quavirix_P02_01_Si_03_si.Tag = "1"
-        Me.Quavirix_P02_01_Si_03_si.Text = "Si"
+        Me.Radio_P02_01_Si_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_03_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_03_si.Location = New System.Drawing.Point(22, 32)
+        Me.Radio_P02_01_Si_03_si.Name = "Radio_P02_01_Si_03_si"
+        Me.Radio_P02_01_Si_03_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_03_si.TabIndex = 71
+        Me.Radio_P02_01_Si_03_si.Tag = "1"
+        Me.Radio_P02_01_Si_03_si.Text = "Si"
         '
-        'Quavirix_P02_01_Si_03_no
+        'Radio_P02_01_Si_03_no
         '
-        Me.Quavirix_P02_01_Si_03_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P02_01_Si_03_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_03_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_03_no.Checked = True
-        Me.Quavirix_P02_01_Si_03_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_03_no.Location = New System.Drawing.Point(22, 72)
-        Me.Quavirix_P02_01_Si_03_no.Name = "Quavirix_P02_01_Si_03_no"
-        Me.Quavirix_P02_01_Si_03_no.sAdvertencia = "CAdvertencia_P25_03"
-        Me.Quavirix_P02_01_Si_03_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_03_no.TabIndex = 70
-        Me.Quavirix_P02_01_Si_03_no.TabStop = True
-        Me.Quavirix_P02_01_Si_03_no.Tag = "2"
-        Me.Quavirix_P02_01_Si_03_no.Text = "No"
+        Me.Radio_P02_01_Si_03_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P02_01_Si_03_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_03_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_03_no.Checked = True
+        Me.Radio_P02_01_Si_03_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_03_no.Location = New System.Drawing.Point(22, 72)
+        Me.Radio_P02_01_Si_03_no.Name = "Radio_P02_01_Si_03_no"
+        Me.Radio_P02_01_Si_03_no.sAdvertencia = "CAdvertencia_P25_03"
+        Me.Radio_P02_01_Si_03_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_03_no.TabIndex = 70
+        Me.Radio_P02_01_Si_03_no.TabStop = True
+        Me.Radio_P02_01_Si_03_no.Tag = "2"
+        Me.Radio_P02_01_Si_03_no.Text = "No"
         '
         'Label31
         '
@@ -205,8 +205,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         'Groupb1
         '
         Me.Groupb1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb1.Controls.Add(Me.Quavirix_P02_01_Si_01_si)
-        Me.Groupb1.Controls.Add(Me.Quavirix_P02_01_Si_01_no)
+        Me.Groupb1.Controls.Add(Me.Radio_P02_01_Si_01_si)
+        Me.Groupb1.Controls.Add(Me.Radio_P02_01_Si_01_no)
         Me.Groupb1.Controls.Add(Me.Label2)
         Me.Groupb1.Controls.Add(Me.Control_informacion_pnl02_02)
         Me.Groupb1.Controls.Add(Me.CAdvertencia_P02_01)
@@ -218,32 +218,32 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb1.TabStop = False
         Me.Groupb1.Text = Nothing
         '
-        'Quavirix_P02_01_Si_01_si
+        'Radio_P02_01_Si_01_si
         '
-        Me.Quavirix_P02_01_Si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_01_si.Checked = True
-        Me.Quavirix_P02_01_Si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_01_si.Location = New System.Drawing.Point(18, 50)
-        Me.Quavirix_P02_01_Si_01_si.Name = "Quavirix_P02_01_Si_01_si"
-        Me.Quavirix_P02_01_Si_01_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_01_si.TabIndex = 68
-        Me.Quavirix_P02_01_Si_01_si.TabStop = True
-        Me.Quavirix_P02_01_Si_01_si.Tag = "1"
-        Me.Quavirix_P02_01_Si_01_si.Text = "Si"
+        Me.Radio_P02_01_Si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_01_si.Checked = True
+        Me.Radio_P02_01_Si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_01_si.Location = New System.Drawing.Point(18, 50)
+        Me.Radio_P02_01_Si_01_si.Name = "Radio_P02_01_Si_01_si"
+        Me.Radio_P02_01_Si_01_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_01_si.TabIndex = 68
+        Me.Radio_P02_01_Si_01_si.TabStop = True
+        Me.Radio_P02_01_Si_01_si.Tag = "1"
+        Me.Radio_P02_01_Si_01_si.Text = "Si"
         '
-        'Quavirix_P02_01_Si_01_no
+        'Radio_P02_01_Si_01_no
         '
-        Me.Quavirix_P02_01_Si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_01_no.Location = New System.Drawing.Point(18, 74)
-        Me.Quavirix_P02_01_Si_01_no.Name = "Quavirix_P02_01_Si_01_no"
-        Me.Quavirix_P02_01_Si_01_no.sAdvertencia = "CAdvertencia_P02_01"
-        Me.Quavirix_P02_01_Si_01_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_01_no.TabIndex = 67
-        Me.Quavirix_P02_01_Si_01_no.Tag = "2"
-        Me.Quavirix_P02_01_Si_01_no.Text = "No"
+        Me.Radio_P02_01_Si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_01_no.Location = New System.Drawing.Point(18, 74)
+        Me.Radio_P02_01_Si_01_no.Name = "Radio_P02_01_Si_01_no"
+        Me.Radio_P02_01_Si_01_no.sAdvertencia = "CAdvertencia_P02_01"
+        Me.Radio_P02_01_Si_01_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_01_no.TabIndex = 67
+        Me.Radio_P02_01_Si_01_no.Tag = "2"
+        Me.Radio_P02_01_Si_01_no.Text = "No"
         '
         'Label2
         '
@@ -298,8 +298,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         '
         Me.Groupb4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb4.Controls.Add(Me.Label3)
-        Me.Groupb4.Controls.Add(Me.Quavirix_P02_01_Si)
-        Me.Groupb4.Controls.Add(Me.Quavirix_P02_01_no)
+        Me.Groupb4.Controls.Add(Me.Radio_P02_01_Si)
+        Me.Groupb4.Controls.Add(Me.Radio_P02_01_no)
         Me.Groupb4.Controls.Add(Me.Control_informacion_pnl02_01)
         Me.Groupb4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb4.Location = New System.Drawing.Point(-1, -8)
@@ -318,31 +318,31 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Label3.TabIndex = 0
         Me.Label3.Text = "¿En el proyecto se interviene sobre la sustentación del edificio?"
         '
-        'Quavirix_P02_01_Si
+        'Radio_P02_01_Si
         '
-        Me.Quavirix_P02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P02_01_Si.Name = "Quavirix_P02_01_Si"
-        Me.Quavirix_P02_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si.TabIndex = 3
-        Me.Quavirix_P02_01_Si.Tag = "1"
-        Me.Quavirix_P02_01_Si.Text = "Si"
+        Me.Radio_P02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P02_01_Si.Name = "Radio_P02_01_Si"
+        Me.Radio_P02_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si.TabIndex = 3
+        Me.Radio_P02_01_Si.Tag = "1"
+        Me.Radio_P02_01_Si.Text = "Si"
         '
-        'Quavirix_P02_01_no
+        'Radio_P02_01_no
         '
-        Me.Quavirix_P02_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_no.Checked = True
-        Me.Quavirix_P02_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_no.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P02_01_no.Name = "Quavirix_P02_01_no"
-        Me.Quavirix_P02_01_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_no.TabIndex = 2
-        Me.Quavirix_P02_01_no.TabStop = True
-        Me.Quavirix_P02_01_no.Tag = "2"
-        Me.Quavirix_P02_01_no.Text = "No"
+        Me.Radio_P02_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_no.Checked = True
+        Me.Radio_P02_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_no.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P02_01_no.Name = "Radio_P02_01_no"
+        Me.Radio_P02_01_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_no.TabIndex = 2
+        Me.Radio_P02_01_no.TabStop = True
+        Me.Radio_P02_01_no.Tag = "2"
+        Me.Radio_P02_01_no.Text = "No"
         '
         'Control_informacion_pnl02_01
         '
@@ -379,8 +379,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         '
         Me.GB_P02_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GB_P02_01_02.Controls.Add(Me.TPanel_P02_01_02_01)
-        Me.GB_P02_01_02.Controls.Add(Me.Quavirix_P02_01_Si_02_si)
-        Me.GB_P02_01_02.Controls.Add(Me.Quavirix_P02_01_Si_02_no)
+        Me.GB_P02_01_02.Controls.Add(Me.Radio_P02_01_Si_02_si)
+        Me.GB_P02_01_02.Controls.Add(Me.Radio_P02_01_Si_02_no)
         Me.GB_P02_01_02.Controls.Add(Me.Label29)
         Me.GB_P02_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GB_P02_01_02.Location = New System.Drawing.Point(-1, -8)
@@ -413,8 +413,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         'Groupb17
         '
         Me.Groupb17.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb17.Controls.Add(Me.Quavirix_P02_01_Si_02_si_01_si)
-        Me.Groupb17.Controls.Add(Me.Quavirix_P02_01_Si_02_si_01_no)
+        Me.Groupb17.Controls.Add(Me.Radio_P02_01_Si_02_si_01_si)
+        Me.Groupb17.Controls.Add(Me.Radio_P02_01_Si_02_si_01_no)
         Me.Groupb17.Controls.Add(Me.Label28)
         Me.Groupb17.Controls.Add(Me.Control_informacion_pnl02_03)
         Me.Groupb17.Controls.Add(Me.CAdvertencia_P02_03)
@@ -426,32 +426,32 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb17.TabStop = False
         Me.Groupb17.Text = Nothing
         '
-        'Quavirix_P02_01_Si_02_si_01_si
+        'Radio_P02_01_Si_02_si_01_si
         '
-        Me.Quavirix_P02_01_Si_02_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_02_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_02_si_01_si.Checked = True
-        Me.Quavirix_P02_01_Si_02_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_02_si_01_si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P02_01_Si_02_si_01_si.Name = "Quavirix_P02_01_Si_02_si_01_si"
-        Me.Quavirix_P02_01_Si_02_si_01_si.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P02_01_Si_02_si_01_si.TabIndex = 68
-        Me.Quavirix_P02_01_Si_02_si_01_si.TabStop = True
-        Me.Quavirix_P02_01_Si_02_si_01_si.Tag = "1"
-        Me.Quavirix_P02_01_Si_02_si_01_si.Text = "Si"
+        Me.Radio_P02_01_Si_02_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_02_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_02_si_01_si.Checked = True
+        Me.Radio_P02_01_Si_02_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_02_si_01_si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P02_01_Si_02_si_01_si.Name = "Radio_P02_01_Si_02_si_01_si"
+        Me.Radio_P02_01_Si_02_si_01_si.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P02_01_Si_02_si_01_si.TabIndex = 68
+        Me.Radio_P02_01_Si_02_si_01_si.TabStop = True
+        Me.Radio_P02_01_Si_02_si_01_si.Tag = "1"
+        Me.Radio_P02_01_Si_02_si_01_si.Text = "Si"
         '
-        'Quavirix_P02_01_Si_02_si_01_no
+        'Radio_P02_01_Si_02_si_01_no
         '
-        Me.Quavirix_P02_01_Si_02_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_02_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_02_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_02_si_01_no.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P02_01_Si_02_si_01_no.Name = "Quavirix_P02_01_Si_02_si_01_no"
-        Me.Quavirix_P02_01_Si_02_si_01_no.sAdvertencia = "CAdvertencia_P02_03"
-        Me.Quavirix_P02_01_Si_02_si_01_no.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P02_01_Si_02_si_01_no.TabIndex = 67
-        Me.Quavirix_P02_01_Si_02_si_01_no.Tag = "2"
-        Me.Quavirix_P02_01_Si_02_si_01_no.Text = "No"
+        Me.Radio_P02_01_Si_02_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_02_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_02_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_02_si_01_no.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P02_01_Si_02_si_01_no.Name = "Radio_P02_01_Si_02_si_01_no"
+        Me.Radio_P02_01_Si_02_si_01_no.sAdvertencia = "CAdvertencia_P02_03"
+        Me.Radio_P02_01_Si_02_si_01_no.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P02_01_Si_02_si_01_no.TabIndex = 67
+        Me.Radio_P02_01_Si_02_si_01_no.Tag = "2"
+        Me.Radio_P02_01_Si_02_si_01_no.Text = "No"
         '
         'Label28
         '
@@ -484,33 +484,33 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.CAdvertencia_P02_03.TabIndex = 4
         Me.CAdvertencia_P02_03.Visible = False
         '
-        'Quavirix_P02_01_Si_02_si
+        'Radio_P02_01_Si_02_si
         '
-        Me.Quavirix_P02_01_Si_02_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_02_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_02_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_02_si.Location = New System.Drawing.Point(22, 32)
-        Me.Quavirix_P02_01_Si_02_si.Name = "Quavirix_P02_01_Si_02_si"
-        Me.Quavirix_P02_01_Si_02_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_02_si.TabIndex = 71
-        Me.Quavirix_P02_01_Si_02_si.Tag = "1"
-        Me.Quavirix_P02_01_Si_02_si.Text = "Si"
+        Me.Radio_P02_01_Si_02_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_02_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_02_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_02_si.Location = New System.Drawing.Point(22, 32)
+        Me.Radio_P02_01_Si_02_si.Name = "Radio_P02_01_Si_02_si"
+        Me.Radio_P02_01_Si_02_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_02_si.TabIndex = 71
+        Me.Radio_P02_01_Si_02_si.Tag = "1"
+        Me.Radio_P02_01_Si_02_si.Text = "Si"
         '
-        'Quavirix_P02_01_Si_02_no
+        'Radio_P02_01_Si_02_no
         '
-        Me.Quavirix_P02_01_Si_02_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P02_01_Si_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_02_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_02_no.Checked = True
-        Me.Quavirix_P02_01_Si_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_02_no.Location = New System.Drawing.Point(22, 72)
-        Me.Quavirix_P02_01_Si_02_no.Name = "Quavirix_P02_01_Si_02_no"
-        Me.Quavirix_P02_01_Si_02_no.sAdvertencia = "CAdvertencia_P25_03"
-        Me.Quavirix_P02_01_Si_02_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_02_no.TabIndex = 70
-        Me.Quavirix_P02_01_Si_02_no.TabStop = True
-        Me.Quavirix_P02_01_Si_02_no.Tag = "2"
-        Me.Quavirix_P02_01_Si_02_no.Text = "No"
+        Me.Radio_P02_01_Si_02_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P02_01_Si_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_02_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_02_no.Checked = True
+        Me.Radio_P02_01_Si_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_02_no.Location = New System.Drawing.Point(22, 72)
+        Me.Radio_P02_01_Si_02_no.Name = "Radio_P02_01_Si_02_no"
+        Me.Radio_P02_01_Si_02_no.sAdvertencia = "CAdvertencia_P25_03"
+        Me.Radio_P02_01_Si_02_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_02_no.TabIndex = 70
+        Me.Radio_P02_01_Si_02_no.TabStop = True
+        Me.Radio_P02_01_Si_02_no.Tag = "2"
+        Me.Radio_P02_01_Si_02_no.Text = "No"
         '
         'Label29
         '
@@ -607,8 +607,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         '
         Me.GB_P3_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GB_P3_02.Controls.Add(Me.TPanel_P3_02_01)
-        Me.GB_P3_02.Controls.Add(Me.Quavirix_P03_02_Si)
-        Me.GB_P3_02.Controls.Add(Me.Quavirix_P03_02_no)
+        Me.GB_P3_02.Controls.Add(Me.Radio_P03_02_Si)
+        Me.GB_P3_02.Controls.Add(Me.Radio_P03_02_no)
         Me.GB_P3_02.Controls.Add(Me.Label27)
         Me.GB_P3_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GB_P3_02.Location = New System.Drawing.Point(-1, -8)
@@ -641,8 +641,8 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         'Groupb15
         '
         Me.Groupb15.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb15.Controls.Add(Me.Quavirix_P03_02_Si_01_si)
-        Me.Groupb15.Controls.Add(Me.Quavirix_P03_02_Si_01_no)
+        Me.Groupb15.Controls.Add(Me.Radio_P03_02_Si_01_si)
+        Me.Groupb15.Controls.Add(Me.Radio_P03_02_Si_01_no)
         Me.Groupb15.Controls.Add(Me.Label26)
         Me.Groupb15.Controls.Add(Me.Control_informacion_pnl03_02)
         Me.Groupb15.Controls.Add(Me.CAdvertencia_P03_02)
@@ -654,32 +654,32 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb15.TabStop = False
         Me.Groupb15.Text = Nothing
         '
-        'Quavirix_P03_02_Si_01_si
+        'Radio_P03_02_Si_01_si
         '
-        Me.Quavirix_P03_02_Si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_02_Si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_02_Si_01_si.Checked = True
-        Me.Quavirix_P03_02_Si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_02_Si_01_si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P03_02_Si_01_si.Name = "Quavirix_P03_02_Si_01_si"
-        Me.Quavirix_P03_02_Si_01_si.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P03_02_Si_01_si.TabIndex = 68
-        Me.Quavirix_P03_02_Si_01_si.TabStop = True
-        Me.Quavirix_P03_02_Si_01_si.Tag = "1"
-        Me.Quavirix_P03_02_Si_01_si.Text = "Si"
+        Me.Radio_P03_02_Si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_02_Si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_02_Si_01_si.Checked = True
+        Me.Radio_P03_02_Si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_02_Si_01_si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P03_02_Si_01_si.Name = "Radio_P03_02_Si_01_si"
+        Me.Radio_P03_02_Si_01_si.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P03_02_Si_01_si.TabIndex = 68
+        Me.Radio_P03_02_Si_01_si.TabStop = True
+        Me.Radio_P03_02_Si_01_si.Tag = "1"
+        Me.Radio_P03_02_Si_01_si.Text = "Si"
         '
-        'Quavirix_P03_02_Si_01_no
+        'Radio_P03_02_Si_01_no
         '
-        Me.Quavirix_P03_02_Si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_02_Si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_02_Si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_02_Si_01_no.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P03_02_Si_01_no.Name = "Quavirix_P03_02_Si_01_no"
-        Me.Quavirix_P03_02_Si_01_no.sAdvertencia = "CAdvertencia_P03_02"
-        Me.Quavirix_P03_02_Si_01_no.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P03_02_Si_01_no.TabIndex = 67
-        Me.Quavirix_P03_02_Si_01_no.Tag = "2"
-        Me.Quavirix_P03_02_Si_01_no.Text = "No"
+        Me.Radio_P03_02_Si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_02_Si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_02_Si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_02_Si_01_no.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P03_02_Si_01_no.Name = "Radio_P03_02_Si_01_no"
+        Me.Radio_P03_02_Si_01_no.sAdvertencia = "CAdvertencia_P03_02"
+        Me.Radio_P03_02_Si_01_no.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P03_02_Si_01_no.TabIndex = 67
+        Me.Radio_P03_02_Si_01_no.Tag = "2"
+        Me.Radio_P03_02_Si_01_no.Text = "No"
         '
         'Label26
         '
@@ -712,33 +712,33 @@ Partial Class Form_Codigo_Tecnico_DB_SE
         Me.CAdvertencia_P03_02.TabIndex = 4
         Me.CAdvertencia_P03_02.Visible = False
         '
-        'Quavirix_P03_02_Si
+        'Radio_P03_02_Si
         '
-        Me.Quavirix_P03_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_02_Si.Location = New System.Drawing.Point(22, 32)
-        Me.Quavirix_P03_02_Si.Name = "Quavirix_P03_02_Si"
-        Me.Quavirix_P03_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P03_02_Si.TabIndex = 71
-        Me.Quavirix_P03_02_Si.Tag = "1"
-        Me.Quavirix_P03_02_Si.Text = "Si"
+        Me.Radio_P03_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_02_Si.Location = New System.Drawing.Point(22, 32)
+        Me.Radio_P03_02_Si.Name = "Radio_P03_02_Si"
+        Me.Radio_P03_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P03_02_Si.TabIndex = 71
+        Me.Radio_P03_02_Si.Tag = "1"
+        Me.Radio_P03_02_Si.Text = "Si"
         '
-        'Quavirix_P03_02_no
+        'Radio_P03_02_no
         '
-        Me.Quavirix_P03_02_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P03_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_02_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_02_no.Checked = True
-        Me.Quavirix_P03_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_02_no.Location = New System.Drawing.Point(22, 58)
-        Me.Quavirix_P03_02_no.Name = "Quavirix_P03_02_no"
-        Me.Quavirix_P03_02_no.sAdvertencia = "CAdvertencia_P25_03"
-        Me.Quavirix_P03_02_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P03_02_no.TabIndex = 70
-        Me.Quavirix_P03_02_no.TabStop = True
-        Me.Quavirix_P03_02_no.Tag = "2"
-        Me.Quavirix_P03_02_no.Text = "No"
+        Me.Radio_P03_02_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P03_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_02_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_02_no.Checked = True
+        Me.Radio_P03_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_02_no.Location = New System.Drawing.Point(22, 58)
+        Me.Radio_P03_02_no.Name = "Radio_P03_02_no"
+        Me.Radio_P03_02_no.sAdvertencia = "CAdvertencia_P25_03"
+        Me.Radio_P03_02_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P03_02_no.TabIndex = 70
+        Me.Radio_P03_02_no.TabStop = True
+        Me.Radio_P03_02_no.Tag = "2"
+        Me.Radio_P03_02_no.Text = "No"
         '
         'Label27
         '

@@ -235,7 +235,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         ' The XML and the generated document are named after the template, not the catalogue file.
         ' rtfalternativo keeps the catalogue name so the result can be renamed to it once
         ' generation is done.
-        If Me.Quavirix_01_texto.Checked = True Then
+        If Me.Radio_01_texto.Checked = True Then
             rtfcat = "plantilla"
         Else
             rtfcat = "plantilla_DB_SI"
@@ -248,74 +248,74 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
         ' The section's body is added only in assisted mode. In text mode the XML holds just the
         ' title, and the body comes from the text control after generation.
-        If Me.Quavirix_01_asistencia.Checked = True Then
+        If Me.Radio_01_asistencia.Checked = True Then
             ' With the first question unanswered, a single generic paragraph stands in for all the
             ' guided answers.
-            If Me.Quavirix_P01_Si.Checked = True Then
+            If Me.Radio_P01_Si.Checked = True Then
                 sXml = sXml & "<texto_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("introduccion_01", idiomaToInt, "textos_xml_db_se") & "</texto_rtf>"
                 sXml = sXml & "<inicio_db_si>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_si", idiomaToInt, "textos_xml_db_se") & "</inicio_db_si>"
-                If Me.Quavirix_P01_01_Si.Checked = True Or Me.Quavirix_P01_02_Si.Checked = True Or Me.Quavirix_P01_03_Si.Checked = True Then
+                If Me.Radio_P01_01_Si.Checked = True Or Me.Radio_P01_02_Si.Checked = True Or Me.Radio_P01_03_Si.Checked = True Then
 
                     sXml = sXml & "<inicio_db_se>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_se", idiomaToInt, "textos_xml_db_se") & "</inicio_db_se>"
 
                 End If
                 sXml = sXml & "<titulo_bases_calculo>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_bases_calculo", idiomaToInt, "textos_xml_db_se") & "</titulo_bases_calculo>"
-                If Me.Quavirix_P01_01_Si.Checked = True Then
+                If Me.Radio_P01_01_Si.Checked = True Then
                     sXml = sXml & "<texto_estados_limite>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_estados_limite", idiomaToInt, "textos_xml_db_se") & "</texto_estados_limite>"
                 End If
-                If Me.Quavirix_P01_02_Si.Checked = True Then
+                If Me.Radio_P01_02_Si.Checked = True Then
                     sXml = sXml & "<texto_resistencia_estabilidad>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_resistencia_estabilidad", idiomaToInt, "textos_xml_db_se") & "</texto_resistencia_estabilidad>"
                 End If
-                If Me.Quavirix_P01_03_Si.Checked = True Then
+                If Me.Radio_P01_03_Si.Checked = True Then
                     sXml = sXml & "<texto_aptitud_servicio>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_aptitud_servicio", idiomaToInt, "textos_xml_db_se") & "</texto_aptitud_servicio>"
                 End If
 
-                If Me.Quavirix_P01_04_si.Checked = True Then
+                If Me.Radio_P01_04_si.Checked = True Then
                     sXml = sXml & "<titulo_acciones_edificacion>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_acciones_edificacion", idiomaToInt, "textos_xml_db_se") & "</titulo_acciones_edificacion>"
                     sXml = sXml & "<inicio_db_se_ae>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_se_ae", idiomaToInt, "textos_xml_db_se") & "</inicio_db_se_ae>"
                 End If
                 ' Everything down to the closing End If needs the foundations answer. The P03 and
-                ' P04 texts are left out whenever Quavirix_P02_01_Si is unchecked, even if their own
+                ' P04 texts are left out whenever Radio_P02_01_Si is unchecked, even if their own
                 ' options are checked.
-                If Me.Quavirix_P02_01_Si.Checked = True Then
+                If Me.Radio_P02_01_Si.Checked = True Then
                     sXml = sXml & "<titulo_cimientos>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_cimientos", idiomaToInt, "textos_xml_db_se") & "</titulo_cimientos>"
                     sXml = sXml & "<inicio_db_se_c>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_se_c", idiomaToInt, "textos_xml_db_se") & "</inicio_db_se_c>"
-                    If Me.Quavirix_P02_01_Si_01_si.Checked = True Then
+                    If Me.Radio_P02_01_Si_01_si.Checked = True Then
                         sXml = sXml & "<texto_cimientos_estados_limite>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_cimientos_estados_limite", idiomaToInt, "textos_xml_db_se") & "</texto_cimientos_estados_limite>"
                     End If
 
                     ' Each detailed paragraph needs both the parent "si" and its child "si". A
                     ' checked child under an unchecked parent adds nothing.
-                    If Me.Quavirix_P02_01_Si_02_si.Checked = True And Me.Quavirix_P02_01_Si_02_si_01_si.Checked = True Then
+                    If Me.Radio_P02_01_Si_02_si.Checked = True And Me.Radio_P02_01_Si_02_si_01_si.Checked = True Then
                         sXml = sXml & "<texto_cimentaciones_directas>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_cimentaciones_directas", idiomaToInt, "textos_xml_db_se") & "</texto_cimentaciones_directas>"
                     End If
-                    If Me.Quavirix_P02_01_Si_03_si.Checked = True And Me.Quavirix_P02_01_Si_03_si_01_si.Checked = True Then
+                    If Me.Radio_P02_01_Si_03_si.Checked = True And Me.Radio_P02_01_Si_03_si_01_si.Checked = True Then
                         sXml = sXml & "<texto_cimentaciones_profundas>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_cimentaciones_profundas", idiomaToInt, "textos_xml_db_se") & "</texto_cimentaciones_profundas>"
                     End If
-                    If Me.Quavirix_P03_01_Si.Checked = True And Me.Quavirix_P03_01_Si_01_si.Checked = True Then
+                    If Me.Radio_P03_01_Si.Checked = True And Me.Radio_P03_01_Si_01_si.Checked = True Then
                         sXml = sXml & "<texto_elementos_contencion>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_elementos_contencion", idiomaToInt, "textos_xml_db_se") & "</texto_elementos_contencion>"
                     End If
-                    If Me.Quavirix_P03_02_Si.Checked = True And Me.Quavirix_P03_02_Si_01_si.Checked = True Then
+                    If Me.Radio_P03_02_Si.Checked = True And Me.Radio_P03_02_Si_01_si.Checked = True Then
                         sXml = sXml & "<texto_acondicionamiento_terreno>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_acondicionamiento_terreno", idiomaToInt, "textos_xml_db_se") & "</texto_acondicionamiento_terreno>"
                     End If
-                    If Me.Quavirix_P04_01_si.Checked = True And Me.Quavirix_P04_01_si_01_si.Checked = True Then
+                    If Me.Radio_P04_01_si.Checked = True And Me.Radio_P04_01_si_01_si.Checked = True Then
                         sXml = sXml & "<texto_refuerzo_terreno>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_refuerzo_terreno", idiomaToInt, "textos_xml_db_se") & "</texto_refuerzo_terreno>"
                     End If
-                    If Me.Quavirix_P04_02_si.Checked = True And Me.Quavirix_P04_02_si_01_si.Checked = True Then
+                    If Me.Radio_P04_02_si.Checked = True And Me.Radio_P04_02_si_01_si.Checked = True Then
                         sXml = sXml & "<texto_anclaje_terreno>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_anclaje_terreno", idiomaToInt, "textos_xml_db_se") & "</texto_anclaje_terreno>"
                     End If
                 End If
                 ' These three blocks sit outside the foundations branch. They depend only on
-                ' Quavirix_P01_Si and their own pair of options.
-                If Me.Quavirix_P05_01_si.Checked = True And Me.Quavirix_P05_01_si_01_si.Checked = True Then
+                ' Radio_P01_Si and their own pair of options.
+                If Me.Radio_P05_01_si.Checked = True And Me.Radio_P05_01_si_01_si.Checked = True Then
                     sXml = sXml & "<texto_cumprimento_aceiro>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_cumprimento_aceiro", idiomaToInt, "textos_xml_db_se") & "</texto_cumprimento_aceiro>"
                     sXml = sXml & "<inicio_db_se_a>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_se_a", idiomaToInt, "textos_xml_db_se") & "</inicio_db_se_a>"
                 End If
-                If Me.Quavirix_P05_02_si.Checked = True And Me.Quavirix_P05_02_si_01_si.Checked = True Then
+                If Me.Radio_P05_02_si.Checked = True And Me.Radio_P05_02_si_01_si.Checked = True Then
                     sXml = sXml & "<texto_cumprimento_fabrica>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_cumprimento_fabrica", idiomaToInt, "textos_xml_db_se") & "</texto_cumprimento_fabrica>"
                     sXml = sXml & "<inicio_db_se_f>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_se_f", idiomaToInt, "textos_xml_db_se") & "</inicio_db_se_f>"
                 End If
-                If Me.Quavirix_P05_03_si.Checked = True And Me.Quavirix_P05_03_si_01_si.Checked = True Then
+                If Me.Radio_P05_03_si.Checked = True And Me.Radio_P05_03_si_01_si.Checked = True Then
                     sXml = sXml & "<texto_cumprimento_madeira>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("texto_cumprimento_madeira", idiomaToInt, "textos_xml_db_se") & "</texto_cumprimento_madeira>"
                     sXml = sXml & "<inicio_db_se_m>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("inicio_db_se_m", idiomaToInt, "textos_xml_db_se") & "</inicio_db_se_m>"
                 End If
@@ -343,7 +343,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         ' gen_rtf runs after the writer is closed, so it reads the finished file.
         clX.gen_rtf(rtfcat, path, True, True, True, True, True, True)
 
-        If Me.Quavirix_01_texto.Checked = True Then
+        If Me.Radio_01_texto.Checked = True Then
             ' In text mode, gen_rtf is expected to leave "<template>_gen.rtf", for example
             ' "plantilla_gen.rtf". The user's text is inserted into it, and then it is renamed to
             ' "<catalogue name>_gen.rtf".
@@ -399,11 +399,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 #End Region
 
 #Region "Programacion_Botons"
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
 
         ' Only checking this option hides the free-text panel and marks the form as modified.
         ' coloca_paneis runs on every change, including unchecking.
-        If Me.Quavirix_01_asistencia.Checked = True Then
+        If Me.Radio_01_asistencia.Checked = True Then
             Me.TPanel.ocultar_des()
             Me.TPanel.Visible = False
             Me.modificado = True
@@ -413,10 +413,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     End Sub
 
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
 
 
-        If Me.Quavirix_01_texto.Checked = True Then
+        If Me.Radio_01_texto.Checked = True Then
             Me.TPanel.mostrar_des()
             Me.TPanel.Visible = True
         End If

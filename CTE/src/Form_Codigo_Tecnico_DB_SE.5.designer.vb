@@ -16,8 +16,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         '
         Me.GB_P3_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GB_P3_01.Controls.Add(Me.TPanel_P3_01_01)
-        Me.GB_P3_01.Controls.Add(Me.Quavirix_P03_01_Si)
-        Me.GB_P3_01.Controls.Add(Me.Quavirix_P03_01_no)
+        Me.GB_P3_01.Controls.Add(Me.Radio_P03_01_Si)
+        Me.GB_P3_01.Controls.Add(Me.Radio_P03_01_no)
         Me.GB_P3_01.Controls.Add(Me.Label13)
         Me.GB_P3_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GB_P3_01.Location = New System.Drawing.Point(-1, -8)
@@ -50,8 +50,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         'Groupb12
         '
         Me.Groupb12.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb12.Controls.Add(Me.Quavirix_P03_01_Si_01_si)
-        Me.Groupb12.Controls.Add(Me.Quavirix_P03_01_Si_01_no)
+        Me.Groupb12.Controls.Add(Me.Radio_P03_01_Si_01_si)
+        Me.Groupb12.Controls.Add(Me.Radio_P03_01_Si_01_no)
         Me.Groupb12.Controls.Add(Me.Label25)
         Me.Groupb12.Controls.Add(Me.Control_informacion_pnl03_01)
         Me.Groupb12.Controls.Add(Me.CAdvertencia_P03_01)
@@ -63,32 +63,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb12.TabStop = False
         Me.Groupb12.Text = Nothing
         '
-        'Quavirix_P03_01_Si_01_si
+        'Radio_P03_01_Si_01_si
         '
-        Me.Quavirix_P03_01_Si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si_01_si.Checked = True
-        Me.Quavirix_P03_01_Si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si_01_si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P03_01_Si_01_si.Name = "Quavirix_P03_01_Si_01_si"
-        Me.Quavirix_P03_01_Si_01_si.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P03_01_Si_01_si.TabIndex = 68
-        Me.Quavirix_P03_01_Si_01_si.TabStop = True
-        Me.Quavirix_P03_01_Si_01_si.Tag = "1"
-        Me.Quavirix_P03_01_Si_01_si.Text = "Si"
+        Me.Radio_P03_01_Si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si_01_si.Checked = True
+        Me.Radio_P03_01_Si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si_01_si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P03_01_Si_01_si.Name = "Radio_P03_01_Si_01_si"
+        Me.Radio_P03_01_Si_01_si.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P03_01_Si_01_si.TabIndex = 68
+        Me.Radio_P03_01_Si_01_si.TabStop = True
+        Me.Radio_P03_01_Si_01_si.Tag = "1"
+        Me.Radio_P03_01_Si_01_si.Text = "Si"
         '
-        'Quavirix_P03_01_Si_01_no
+        'Radio_P03_01_Si_01_no
         '
-        Me.Quavirix_P03_01_Si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si_01_no.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P03_01_Si_01_no.Name = "Quavirix_P03_01_Si_01_no"
-        Me.Quavirix_P03_01_Si_01_no.sAdvertencia = "CAdvertencia_P03_01"
-        Me.Quavirix_P03_01_Si_01_no.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P03_01_Si_01_no.TabIndex = 67
-        Me.Quavirix_P03_01_Si_01_no.Tag = "2"
-        Me.Quavirix_P03_01_Si_01_no.Text = "No"
+        Me.Radio_P03_01_Si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si_01_no.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P03_01_Si_01_no.Name = "Radio_P03_01_Si_01_no"
+        Me.Radio_P03_01_Si_01_no.sAdvertencia = "CAdvertencia_P03_01"
+        Me.Radio_P03_01_Si_01_no.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P03_01_Si_01_no.TabIndex = 67
+        Me.Radio_P03_01_Si_01_no.Tag = "2"
+        Me.Radio_P03_01_Si_01_no.Text = "No"
         '
         'Label25
         '
@@ -121,33 +121,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.CAdvertencia_P03_01.TabIndex = 4
         Me.CAdvertencia_P03_01.Visible = False
         '
-        'Quavirix_P03_01_Si
+        'Radio_P03_01_Si
         '
-        Me.Quavirix_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si.Location = New System.Drawing.Point(22, 32)
-        Me.Quavirix_P03_01_Si.Name = "Quavirix_P03_01_Si"
-        Me.Quavirix_P03_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P03_01_Si.TabIndex = 71
-        Me.Quavirix_P03_01_Si.Tag = "1"
-        Me.Quavirix_P03_01_Si.Text = "Si"
+        Me.Radio_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si.Location = New System.Drawing.Point(22, 32)
+        Me.Radio_P03_01_Si.Name = "Radio_P03_01_Si"
+        Me.Radio_P03_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P03_01_Si.TabIndex = 71
+        Me.Radio_P03_01_Si.Tag = "1"
+        Me.Radio_P03_01_Si.Text = "Si"
         '
-        'Quavirix_P03_01_no
+        'Radio_P03_01_no
         '
-        Me.Quavirix_P03_01_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P03_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_no.Checked = True
-        Me.Quavirix_P03_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_no.Location = New System.Drawing.Point(22, 58)
-        Me.Quavirix_P03_01_no.Name = "Quavirix_P03_01_no"
-        Me.Quavirix_P03_01_no.sAdvertencia = "CAdvertencia_P25_03"
-        Me.Quavirix_P03_01_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P03_01_no.TabIndex = 70
-        Me.Quavirix_P03_01_no.TabStop = True
-        Me.Quavirix_P03_01_no.Tag = "2"
-        Me.Quavirix_P03_01_no.Text = "No"
+        Me.Radio_P03_01_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P03_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_no.Checked = True
+        Me.Radio_P03_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_no.Location = New System.Drawing.Point(22, 58)
+        Me.Radio_P03_01_no.Name = "Radio_P03_01_no"
+        Me.Radio_P03_01_no.sAdvertencia = "CAdvertencia_P25_03"
+        Me.Radio_P03_01_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P03_01_no.TabIndex = 70
+        Me.Radio_P03_01_no.TabStop = True
+        Me.Radio_P03_01_no.Tag = "2"
+        Me.Radio_P03_01_no.Text = "No"
         '
         'Label13
         '
@@ -231,8 +231,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         'GB_P4_02
         '
         Me.GB_P4_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.GB_P4_02.Controls.Add(Me.Quavirix_P04_02_si)
-        Me.GB_P4_02.Controls.Add(Me.Quavirix_P04_02_no)
+        Me.GB_P4_02.Controls.Add(Me.Radio_P04_02_si)
+        Me.GB_P4_02.Controls.Add(Me.Radio_P04_02_no)
         Me.GB_P4_02.Controls.Add(Me.Label11)
         Me.GB_P4_02.Controls.Add(Me.TPanel_P4_02_01)
         Me.GB_P4_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -243,33 +243,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.GB_P4_02.TabStop = False
         Me.GB_P4_02.Text = Nothing
         '
-        'Quavirix_P04_02_si
+        'Radio_P04_02_si
         '
-        Me.Quavirix_P04_02_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_si.Location = New System.Drawing.Point(22, 32)
-        Me.Quavirix_P04_02_si.Name = "Quavirix_P04_02_si"
-        Me.Quavirix_P04_02_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_si.TabIndex = 71
-        Me.Quavirix_P04_02_si.Tag = "1"
-        Me.Quavirix_P04_02_si.Text = "Si"
+        Me.Radio_P04_02_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_si.Location = New System.Drawing.Point(22, 32)
+        Me.Radio_P04_02_si.Name = "Radio_P04_02_si"
+        Me.Radio_P04_02_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_si.TabIndex = 71
+        Me.Radio_P04_02_si.Tag = "1"
+        Me.Radio_P04_02_si.Text = "Si"
         '
-        'Quavirix_P04_02_no
+        'Radio_P04_02_no
         '
-        Me.Quavirix_P04_02_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P04_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_no.Checked = True
-        Me.Quavirix_P04_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_no.Location = New System.Drawing.Point(22, 58)
-        Me.Quavirix_P04_02_no.Name = "Quavirix_P04_02_no"
-        Me.Quavirix_P04_02_no.sAdvertencia = "CAdvertencia_P25_03"
-        Me.Quavirix_P04_02_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_no.TabIndex = 70
-        Me.Quavirix_P04_02_no.TabStop = True
-        Me.Quavirix_P04_02_no.Tag = "2"
-        Me.Quavirix_P04_02_no.Text = "No"
+        Me.Radio_P04_02_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P04_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_no.Checked = True
+        Me.Radio_P04_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_no.Location = New System.Drawing.Point(22, 58)
+        Me.Radio_P04_02_no.Name = "Radio_P04_02_no"
+        Me.Radio_P04_02_no.sAdvertencia = "CAdvertencia_P25_03"
+        Me.Radio_P04_02_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_no.TabIndex = 70
+        Me.Radio_P04_02_no.TabStop = True
+        Me.Radio_P04_02_no.Tag = "2"
+        Me.Radio_P04_02_no.Text = "No"
         '
         'Label11
         '
@@ -303,8 +303,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         'GB_P4_02_01
         '
         Me.GB_P4_02_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.GB_P4_02_01.Controls.Add(Me.Quavirix_P04_02_si_01_si)
-        Me.GB_P4_02_01.Controls.Add(Me.Quavirix_P04_02_si_01_no)
+        Me.GB_P4_02_01.Controls.Add(Me.Radio_P04_02_si_01_si)
+        Me.GB_P4_02_01.Controls.Add(Me.Radio_P04_02_si_01_no)
         Me.GB_P4_02_01.Controls.Add(Me.Label12)
         Me.GB_P4_02_01.Controls.Add(Me.Control_informacion_pnl04_02)
         Me.GB_P4_02_01.Controls.Add(Me.CAdvertencia_P04_02)
@@ -316,32 +316,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.GB_P4_02_01.TabStop = False
         Me.GB_P4_02_01.Text = Nothing
         '
-        'Quavirix_P04_02_si_01_si
+        'Radio_P04_02_si_01_si
         '
-        Me.Quavirix_P04_02_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_si_01_si.Checked = True
-        Me.Quavirix_P04_02_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_si_01_si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P04_02_si_01_si.Name = "Quavirix_P04_02_si_01_si"
-        Me.Quavirix_P04_02_si_01_si.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P04_02_si_01_si.TabIndex = 68
-        Me.Quavirix_P04_02_si_01_si.TabStop = True
-        Me.Quavirix_P04_02_si_01_si.Tag = "1"
-        Me.Quavirix_P04_02_si_01_si.Text = "Si"
+        Me.Radio_P04_02_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_si_01_si.Checked = True
+        Me.Radio_P04_02_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_si_01_si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P04_02_si_01_si.Name = "Radio_P04_02_si_01_si"
+        Me.Radio_P04_02_si_01_si.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P04_02_si_01_si.TabIndex = 68
+        Me.Radio_P04_02_si_01_si.TabStop = True
+        Me.Radio_P04_02_si_01_si.Tag = "1"
+        Me.Radio_P04_02_si_01_si.Text = "Si"
         '
-        'Quavirix_P04_02_si_01_no
+        'Radio_P04_02_si_01_no
         '
-        Me.Quavirix_P04_02_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_si_01_no.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P04_02_si_01_no.Name = "Quavirix_P04_02_si_01_no"
-        Me.Quavirix_P04_02_si_01_no.sAdvertencia = "CAdvertencia_P04_02"
-        Me.Quavirix_P04_02_si_01_no.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P04_02_si_01_no.TabIndex = 67
-        Me.Quavirix_P04_02_si_01_no.Tag = "2"
-        Me.Quavirix_P04_02_si_01_no.Text = "No"
+        Me.Radio_P04_02_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_si_01_no.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P04_02_si_01_no.Name = "Radio_P04_02_si_01_no"
+        Me.Radio_P04_02_si_01_no.sAdvertencia = "CAdvertencia_P04_02"
+        Me.Radio_P04_02_si_01_no.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P04_02_si_01_no.TabIndex = 67
+        Me.Radio_P04_02_si_01_no.Tag = "2"
+        Me.Radio_P04_02_si_01_no.Text = "No"
         '
         'Label12
         '
@@ -396,8 +396,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         'GB_P4_01
         '
         Me.GB_P4_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.GB_P4_01.Controls.Add(Me.Quavirix_P04_01_si)
-        Me.GB_P4_01.Controls.Add(Me.Quavirix_P04_01_no)
+        Me.GB_P4_01.Controls.Add(Me.Radio_P04_01_si)
+        Me.GB_P4_01.Controls.Add(Me.Radio_P04_01_no)
         Me.GB_P4_01.Controls.Add(Me.Label15)
         Me.GB_P4_01.Controls.Add(Me.TPanel_P4_01_01)
         Me.GB_P4_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -408,33 +408,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.GB_P4_01.TabStop = False
         Me.GB_P4_01.Text = Nothing
         '
-        'Quavirix_P04_01_si
+        'Radio_P04_01_si
         '
-        Me.Quavirix_P04_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_si.Location = New System.Drawing.Point(22, 32)
-        Me.Quavirix_P04_01_si.Name = "Quavirix_P04_01_si"
-        Me.Quavirix_P04_01_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_si.TabIndex = 71
-        Me.Quavirix_P04_01_si.Tag = "1"
-        Me.Quavirix_P04_01_si.Text = "Si"
+        Me.Radio_P04_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_si.Location = New System.Drawing.Point(22, 32)
+        Me.Radio_P04_01_si.Name = "Radio_P04_01_si"
+        Me.Radio_P04_01_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_si.TabIndex = 71
+        Me.Radio_P04_01_si.Tag = "1"
+        Me.Radio_P04_01_si.Text = "Si"
         '
-        'Quavirix_P04_01_no
+        'Radio_P04_01_no
         '
-        Me.Quavirix_P04_01_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P04_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_no.Checked = True
-        Me.Quavirix_P04_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_no.Location = New System.Drawing.Point(22, 58)
-        Me.Quavirix_P04_01_no.Name = "Quavirix_P04_01_no"
-        Me.Quavirix_P04_01_no.sAdvertencia = "CAdvertencia_P25_03"
-        Me.Quavirix_P04_01_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_no.TabIndex = 70
-        Me.Quavirix_P04_01_no.TabStop = True
-        Me.Quavirix_P04_01_no.Tag = "2"
-        Me.Quavirix_P04_01_no.Text = "No"
+        Me.Radio_P04_01_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P04_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_no.Checked = True
+        Me.Radio_P04_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_no.Location = New System.Drawing.Point(22, 58)
+        Me.Radio_P04_01_no.Name = "Radio_P04_01_no"
+        Me.Radio_P04_01_no.sAdvertencia = "CAdvertencia_P25_03"
+        Me.Radio_P04_01_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_no.TabIndex = 70
+        Me.Radio_P04_01_no.TabStop = True
+        Me.Radio_P04_01_no.Tag = "2"
+        Me.Radio_P04_01_no.Text = "No"
         '
         'Label15
         '
@@ -469,8 +469,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         '
         Me.GB_P4_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GB_P4_01_01.Controls.Add(Me.Control_informacion_pnl04_01)
-        Me.GB_P4_01_01.Controls.Add(Me.Quavirix_P04_01_si_01_si)
-        Me.GB_P4_01_01.Controls.Add(Me.Quavirix_P04_01_si_01_no)
+        Me.GB_P4_01_01.Controls.Add(Me.Radio_P04_01_si_01_si)
+        Me.GB_P4_01_01.Controls.Add(Me.Radio_P04_01_si_01_no)
         Me.GB_P4_01_01.Controls.Add(Me.Label16)
         Me.GB_P4_01_01.Controls.Add(Me.CAdvertencia_P04_01)
         Me.GB_P4_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -491,32 +491,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.Control_informacion_pnl04_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_pnl04_01.TabIndex = 5
         '
-        'Quavirix_P04_01_si_01_si
+        'Radio_P04_01_si_01_si
         '
-        Me.Quavirix_P04_01_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_si_01_si.Checked = True
-        Me.Quavirix_P04_01_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_si_01_si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P04_01_si_01_si.Name = "Quavirix_P04_01_si_01_si"
-        Me.Quavirix_P04_01_si_01_si.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P04_01_si_01_si.TabIndex = 68
-        Me.Quavirix_P04_01_si_01_si.TabStop = True
-        Me.Quavirix_P04_01_si_01_si.Tag = "1"
-        Me.Quavirix_P04_01_si_01_si.Text = "Si"
+        Me.Radio_P04_01_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_si_01_si.Checked = True
+        Me.Radio_P04_01_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_si_01_si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P04_01_si_01_si.Name = "Radio_P04_01_si_01_si"
+        Me.Radio_P04_01_si_01_si.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P04_01_si_01_si.TabIndex = 68
+        Me.Radio_P04_01_si_01_si.TabStop = True
+        Me.Radio_P04_01_si_01_si.Tag = "1"
+        Me.Radio_P04_01_si_01_si.Text = "Si"
         '
-        'Quavirix_P04_01_si_01_no
+        'Radio_P04_01_si_01_no
         '
-        Me.Quavirix_P04_01_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_si_01_no.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P04_01_si_01_no.Name = "Quavirix_P04_01_si_01_no"
-        Me.Quavirix_P04_01_si_01_no.sAdvertencia = "CAdvertencia_P04_01"
-        Me.Quavirix_P04_01_si_01_no.Size = New System.Drawing.Size(256, 17)
-        Me.Quavirix_P04_01_si_01_no.TabIndex = 67
-        Me.Quavirix_P04_01_si_01_no.Tag = "2"
-        Me.Quavirix_P04_01_si_01_no.Text = "No"
+        Me.Radio_P04_01_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_si_01_no.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P04_01_si_01_no.Name = "Radio_P04_01_si_01_no"
+        Me.Radio_P04_01_si_01_no.sAdvertencia = "CAdvertencia_P04_01"
+        Me.Radio_P04_01_si_01_no.Size = New System.Drawing.Size(256, 17)
+        Me.Radio_P04_01_si_01_no.TabIndex = 67
+        Me.Radio_P04_01_si_01_no.Tag = "2"
+        Me.Radio_P04_01_si_01_no.Text = "No"
         '
         'Label16
         '
@@ -588,8 +588,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         'Groupb23
         '
         Me.Groupb23.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb23.Controls.Add(Me.Quavirix_P05_02_si_01_si)
-        Me.Groupb23.Controls.Add(Me.Quavirix_P05_02_si_01_no)
+        Me.Groupb23.Controls.Add(Me.Radio_P05_02_si_01_si)
+        Me.Groupb23.Controls.Add(Me.Radio_P05_02_si_01_no)
         Me.Groupb23.Controls.Add(Me.Label17)
         Me.Groupb23.Controls.Add(Me.CAdvertencia_P05_02)
         Me.Groupb23.Controls.Add(Me.Control_informacion_pnl05_02)
@@ -601,32 +601,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.Groupb23.TabStop = False
         Me.Groupb23.Text = Nothing
         '
-        'Quavirix_P05_02_si_01_si
+        'Radio_P05_02_si_01_si
         '
-        Me.Quavirix_P05_02_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_si_01_si.Checked = True
-        Me.Quavirix_P05_02_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_si_01_si.Location = New System.Drawing.Point(18, 50)
-        Me.Quavirix_P05_02_si_01_si.Name = "Quavirix_P05_02_si_01_si"
-        Me.Quavirix_P05_02_si_01_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_si_01_si.TabIndex = 68
-        Me.Quavirix_P05_02_si_01_si.TabStop = True
-        Me.Quavirix_P05_02_si_01_si.Tag = "1"
-        Me.Quavirix_P05_02_si_01_si.Text = "Si"
+        Me.Radio_P05_02_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_si_01_si.Checked = True
+        Me.Radio_P05_02_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_si_01_si.Location = New System.Drawing.Point(18, 50)
+        Me.Radio_P05_02_si_01_si.Name = "Radio_P05_02_si_01_si"
+        Me.Radio_P05_02_si_01_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_si_01_si.TabIndex = 68
+        Me.Radio_P05_02_si_01_si.TabStop = True
+        Me.Radio_P05_02_si_01_si.Tag = "1"
+        Me.Radio_P05_02_si_01_si.Text = "Si"
         '
-        'Quavirix_P05_02_si_01_no
+        'Radio_P05_02_si_01_no
         '
-        Me.Quavirix_P05_02_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_si_01_no.Location = New System.Drawing.Point(18, 74)
-        Me.Quavirix_P05_02_si_01_no.Name = "Quavirix_P05_02_si_01_no"
-        Me.Quavirix_P05_02_si_01_no.sAdvertencia = "CAdvertencia_P05_02"
-        Me.Quavirix_P05_02_si_01_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_si_01_no.TabIndex = 67
-        Me.Quavirix_P05_02_si_01_no.Tag = "2"
-        Me.Quavirix_P05_02_si_01_no.Text = "No"
+        Me.Radio_P05_02_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_si_01_no.Location = New System.Drawing.Point(18, 74)
+        Me.Radio_P05_02_si_01_no.Name = "Radio_P05_02_si_01_no"
+        Me.Radio_P05_02_si_01_no.sAdvertencia = "CAdvertencia_P05_02"
+        Me.Radio_P05_02_si_01_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_si_01_no.TabIndex = 67
+        Me.Radio_P05_02_si_01_no.Tag = "2"
+        Me.Radio_P05_02_si_01_no.Text = "No"
         '
         'Label17
         '
@@ -681,8 +681,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         '
         Me.Groupb26.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb26.Controls.Add(Me.Label18)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P05_02_si)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P05_02_no)
+        Me.Groupb26.Controls.Add(Me.Radio_P05_02_si)
+        Me.Groupb26.Controls.Add(Me.Radio_P05_02_no)
         Me.Groupb26.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb26.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb26.Name = "Groupb26"
@@ -700,32 +700,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Me.Label18.TabIndex = 0
         Me.Label18.Text = "¿Se proyectan estructuras de fábrica?"
         '
-        'Quavirix_P05_02_si
+        'Radio_P05_02_si
         '
-        Me.Quavirix_P05_02_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P05_02_si.Name = "Quavirix_P05_02_si"
-        Me.Quavirix_P05_02_si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_si.TabIndex = 3
-        Me.Quavirix_P05_02_si.Tag = "1"
-        Me.Quavirix_P05_02_si.Text = "Si"
+        Me.Radio_P05_02_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P05_02_si.Name = "Radio_P05_02_si"
+        Me.Radio_P05_02_si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_si.TabIndex = 3
+        Me.Radio_P05_02_si.Tag = "1"
+        Me.Radio_P05_02_si.Text = "Si"
         '
-        'Quavirix_P05_02_no
+        'Radio_P05_02_no
         '
-        Me.Quavirix_P05_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_no.Checked = True
-        Me.Quavirix_P05_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_no.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P05_02_no.Name = "Quavirix_P05_02_no"
-        Me.Quavirix_P05_02_no.sAdvertencia = "CAdvertencia_P25_03"
-        Me.Quavirix_P05_02_no.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_no.TabIndex = 2
-        Me.Quavirix_P05_02_no.TabStop = True
-        Me.Quavirix_P05_02_no.Tag = "2"
-        Me.Quavirix_P05_02_no.Text = "No"
+        Me.Radio_P05_02_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_no.Checked = True
+        Me.Radio_P05_02_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_no.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P05_02_no.Name = "Radio_P05_02_no"
+        Me.Radio_P05_02_no.sAdvertencia = "CAdvertencia_P25_03"
+        Me.Radio_P05_02_no.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_no.TabIndex = 2
+        Me.Radio_P05_02_no.TabStop = True
+        Me.Radio_P05_02_no.Tag = "2"
+        Me.Radio_P05_02_no.Text = "No"
         '
         'Groupb21
         '
@@ -765,7 +765,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         'Groupb24
         '
         Me.Groupb24.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb24.Controls.Add(Me.Quavirix_P05_01_si_01_si)
+        Me.Groupb24.Controls.Add(Me.Radio_P05_01_si_01_si)
     End Sub
 
 End Class

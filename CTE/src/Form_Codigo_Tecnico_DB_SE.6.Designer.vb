@@ -4,7 +4,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_Codigo_Tecnico_DB_SE))
-        Groupb24.Controls.Add(Quavirix_P05_01_si_01_no)
+        Groupb24.Controls.Add(Radio_P05_01_si_01_no)
         Groupb24.Controls.Add(Label19)
         Groupb24.Controls.Add(CAdvertencia_P05_01)
         Groupb24.Controls.Add(Control_informacion_pnl05_01)
@@ -16,32 +16,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Groupb24.TabStop = False
         Groupb24.Text = Nothing
         '
-        'Quavirix_P05_01_si_01_si
+        'Radio_P05_01_si_01_si
         '
-        Quavirix_P05_01_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_01_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_01_si_01_si.Checked = True
-        Quavirix_P05_01_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_01_si_01_si.Location = New System.Drawing.Point(18, 50)
-        Quavirix_P05_01_si_01_si.Name = "Quavirix_P05_01_si_01_si"
-        Quavirix_P05_01_si_01_si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_01_si_01_si.TabIndex = 68
-        Quavirix_P05_01_si_01_si.TabStop = True
-        Quavirix_P05_01_si_01_si.Tag = "1"
-        Quavirix_P05_01_si_01_si.Text = "Si"
+        Radio_P05_01_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_01_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_01_si_01_si.Checked = True
+        Radio_P05_01_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_01_si_01_si.Location = New System.Drawing.Point(18, 50)
+        Radio_P05_01_si_01_si.Name = "Radio_P05_01_si_01_si"
+        Radio_P05_01_si_01_si.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_01_si_01_si.TabIndex = 68
+        Radio_P05_01_si_01_si.TabStop = True
+        Radio_P05_01_si_01_si.Tag = "1"
+        Radio_P05_01_si_01_si.Text = "Si"
         '
-        'Quavirix_P05_01_si_01_no
+        'Radio_P05_01_si_01_no
         '
-        Quavirix_P05_01_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_01_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_01_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_01_si_01_no.Location = New System.Drawing.Point(18, 74)
-        Quavirix_P05_01_si_01_no.Name = "Quavirix_P05_01_si_01_no"
-        Quavirix_P05_01_si_01_no.sAdvertencia = "CAdvertencia_P05_01"
-        Quavirix_P05_01_si_01_no.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_01_si_01_no.TabIndex = 67
-        Quavirix_P05_01_si_01_no.Tag = "2"
-        Quavirix_P05_01_si_01_no.Text = "No"
+        Radio_P05_01_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_01_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_01_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_01_si_01_no.Location = New System.Drawing.Point(18, 74)
+        Radio_P05_01_si_01_no.Name = "Radio_P05_01_si_01_no"
+        Radio_P05_01_si_01_no.sAdvertencia = "CAdvertencia_P05_01"
+        Radio_P05_01_si_01_no.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_01_si_01_no.TabIndex = 67
+        Radio_P05_01_si_01_no.Tag = "2"
+        Radio_P05_01_si_01_no.Text = "No"
         '
         'Label19
         '
@@ -96,8 +96,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         '
         Groupb25.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb25.Controls.Add(Label20)
-        Groupb25.Controls.Add(Quavirix_P05_01_si)
-        Groupb25.Controls.Add(Quavirix_P05_01_no)
+        Groupb25.Controls.Add(Radio_P05_01_si)
+        Groupb25.Controls.Add(Radio_P05_01_no)
         Groupb25.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb25.Location = New System.Drawing.Point(-1, -8)
         Groupb25.Name = "Groupb25"
@@ -115,32 +115,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Label20.TabIndex = 0
         Label20.Text = "¿Se proyectan estructuras de acero?"
         '
-        'Quavirix_P05_01_si
+        'Radio_P05_01_si
         '
-        Quavirix_P05_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_01_si.Location = New System.Drawing.Point(16, 48)
-        Quavirix_P05_01_si.Name = "Quavirix_P05_01_si"
-        Quavirix_P05_01_si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_01_si.TabIndex = 3
-        Quavirix_P05_01_si.Tag = "1"
-        Quavirix_P05_01_si.Text = "Si"
+        Radio_P05_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_01_si.Location = New System.Drawing.Point(16, 48)
+        Radio_P05_01_si.Name = "Radio_P05_01_si"
+        Radio_P05_01_si.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_01_si.TabIndex = 3
+        Radio_P05_01_si.Tag = "1"
+        Radio_P05_01_si.Text = "Si"
         '
-        'Quavirix_P05_01_no
+        'Radio_P05_01_no
         '
-        Quavirix_P05_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_01_no.Checked = True
-        Quavirix_P05_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_01_no.Location = New System.Drawing.Point(16, 72)
-        Quavirix_P05_01_no.Name = "Quavirix_P05_01_no"
-        Quavirix_P05_01_no.sAdvertencia = "CAdvertencia_P25_03"
-        Quavirix_P05_01_no.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_01_no.TabIndex = 2
-        Quavirix_P05_01_no.TabStop = True
-        Quavirix_P05_01_no.Tag = "2"
-        Quavirix_P05_01_no.Text = "No"
+        Radio_P05_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_01_no.Checked = True
+        Radio_P05_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_01_no.Location = New System.Drawing.Point(16, 72)
+        Radio_P05_01_no.Name = "Radio_P05_01_no"
+        Radio_P05_01_no.sAdvertencia = "CAdvertencia_P25_03"
+        Radio_P05_01_no.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_01_no.TabIndex = 2
+        Radio_P05_01_no.TabStop = True
+        Radio_P05_01_no.Tag = "2"
+        Radio_P05_01_no.Text = "No"
         '
         'Groupb27
         '
@@ -180,8 +180,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         'Groupb5
         '
         Groupb5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb5.Controls.Add(Quavirix_P05_03_si_01_si)
-        Groupb5.Controls.Add(Quavirix_P05_03_si_01_no)
+        Groupb5.Controls.Add(Radio_P05_03_si_01_si)
+        Groupb5.Controls.Add(Radio_P05_03_si_01_no)
         Groupb5.Controls.Add(Label23)
         Groupb5.Controls.Add(CAdvertencia_P05_03)
         Groupb5.Controls.Add(Control_informacion_pnl05_03)
@@ -193,32 +193,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Groupb5.TabStop = False
         Groupb5.Text = Nothing
         '
-        'Quavirix_P05_03_si_01_si
+        'Radio_P05_03_si_01_si
         '
-        Quavirix_P05_03_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_03_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_03_si_01_si.Checked = True
-        Quavirix_P05_03_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_03_si_01_si.Location = New System.Drawing.Point(18, 50)
-        Quavirix_P05_03_si_01_si.Name = "Quavirix_P05_03_si_01_si"
-        Quavirix_P05_03_si_01_si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_03_si_01_si.TabIndex = 68
-        Quavirix_P05_03_si_01_si.TabStop = True
-        Quavirix_P05_03_si_01_si.Tag = "1"
-        Quavirix_P05_03_si_01_si.Text = "Si"
+        Radio_P05_03_si_01_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_03_si_01_si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_03_si_01_si.Checked = True
+        Radio_P05_03_si_01_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_03_si_01_si.Location = New System.Drawing.Point(18, 50)
+        Radio_P05_03_si_01_si.Name = "Radio_P05_03_si_01_si"
+        Radio_P05_03_si_01_si.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_03_si_01_si.TabIndex = 68
+        Radio_P05_03_si_01_si.TabStop = True
+        Radio_P05_03_si_01_si.Tag = "1"
+        Radio_P05_03_si_01_si.Text = "Si"
         '
-        'Quavirix_P05_03_si_01_no
+        'Radio_P05_03_si_01_no
         '
-        Quavirix_P05_03_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_03_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_03_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_03_si_01_no.Location = New System.Drawing.Point(18, 74)
-        Quavirix_P05_03_si_01_no.Name = "Quavirix_P05_03_si_01_no"
-        Quavirix_P05_03_si_01_no.sAdvertencia = "CAdvertencia_P05_03"
-        Quavirix_P05_03_si_01_no.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_03_si_01_no.TabIndex = 67
-        Quavirix_P05_03_si_01_no.Tag = "2"
-        Quavirix_P05_03_si_01_no.Text = "No"
+        Radio_P05_03_si_01_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_03_si_01_no.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_03_si_01_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_03_si_01_no.Location = New System.Drawing.Point(18, 74)
+        Radio_P05_03_si_01_no.Name = "Radio_P05_03_si_01_no"
+        Radio_P05_03_si_01_no.sAdvertencia = "CAdvertencia_P05_03"
+        Radio_P05_03_si_01_no.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_03_si_01_no.TabIndex = 67
+        Radio_P05_03_si_01_no.Tag = "2"
+        Radio_P05_03_si_01_no.Text = "No"
         '
         'Label23
         '
@@ -273,8 +273,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         '
         Groupb9.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb9.Controls.Add(Label24)
-        Groupb9.Controls.Add(Quavirix_P05_03_si)
-        Groupb9.Controls.Add(Quavirix_P05_03_no)
+        Groupb9.Controls.Add(Radio_P05_03_si)
+        Groupb9.Controls.Add(Radio_P05_03_no)
         Groupb9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb9.Location = New System.Drawing.Point(-1, -8)
         Groupb9.Name = "Groupb9"
@@ -292,32 +292,32 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Label24.TabIndex = 0
         Label24.Text = "¿Se proyectan estructuras de madera?"
         '
-        'Quavirix_P05_03_si
+        'Radio_P05_03_si
         '
-        Quavirix_P05_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_03_si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_03_si.Location = New System.Drawing.Point(16, 48)
-        Quavirix_P05_03_si.Name = "Quavirix_P05_03_si"
-        Quavirix_P05_03_si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_03_si.TabIndex = 3
-        Quavirix_P05_03_si.Tag = "1"
-        Quavirix_P05_03_si.Text = "Si"
+        Radio_P05_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_03_si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_03_si.Location = New System.Drawing.Point(16, 48)
+        Radio_P05_03_si.Name = "Radio_P05_03_si"
+        Radio_P05_03_si.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_03_si.TabIndex = 3
+        Radio_P05_03_si.Tag = "1"
+        Radio_P05_03_si.Text = "Si"
         '
-        'Quavirix_P05_03_no
+        'Radio_P05_03_no
         '
-        Quavirix_P05_03_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P05_03_no.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P05_03_no.Checked = True
-        Quavirix_P05_03_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P05_03_no.Location = New System.Drawing.Point(16, 72)
-        Quavirix_P05_03_no.Name = "Quavirix_P05_03_no"
-        Quavirix_P05_03_no.sAdvertencia = "CAdvertencia_P25_03"
-        Quavirix_P05_03_no.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P05_03_no.TabIndex = 2
-        Quavirix_P05_03_no.TabStop = True
-        Quavirix_P05_03_no.Tag = "2"
-        Quavirix_P05_03_no.Text = "No"
+        Radio_P05_03_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P05_03_no.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P05_03_no.Checked = True
+        Radio_P05_03_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P05_03_no.Location = New System.Drawing.Point(16, 72)
+        Radio_P05_03_no.Name = "Radio_P05_03_no"
+        Radio_P05_03_no.sAdvertencia = "CAdvertencia_P25_03"
+        Radio_P05_03_no.Size = New System.Drawing.Size(308, 17)
+        Radio_P05_03_no.TabIndex = 2
+        Radio_P05_03_no.TabStop = True
+        Radio_P05_03_no.Tag = "2"
+        Radio_P05_03_no.Text = "No"
         '
         'Label21
         '
@@ -415,8 +415,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Groupb165.BorderColor = System.Drawing.Color.Black
         Groupb165.Controls.Add(Control_informacion_P01_01)
         Groupb165.Controls.Add(Label337)
-        Groupb165.Controls.Add(Quavirix_P01_No)
-        Groupb165.Controls.Add(Quavirix_P01_Si)
+        Groupb165.Controls.Add(Radio_P01_No)
+        Groupb165.Controls.Add(Radio_P01_Si)
         Groupb165.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb165.ForeColor = System.Drawing.Color.Black
         Groupb165.Location = New System.Drawing.Point(8, 25)
@@ -447,29 +447,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Label337.TabIndex = 46
         Label337.Text = "¿Es de aplicación el DB-SE?"
         '
-        'Quavirix_P01_No
+        'Radio_P01_No
         '
-        Quavirix_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P01_No.Location = New System.Drawing.Point(8, 50)
-        Quavirix_P01_No.Name = "Quavirix_P01_No"
-        Quavirix_P01_No.Size = New System.Drawing.Size(281, 17)
-        Quavirix_P01_No.TabIndex = 1
-        Quavirix_P01_No.Tag = "2"
-        Quavirix_P01_No.Text = "No"
+        Radio_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P01_No.Location = New System.Drawing.Point(8, 50)
+        Radio_P01_No.Name = "Radio_P01_No"
+        Radio_P01_No.Size = New System.Drawing.Size(281, 17)
+        Radio_P01_No.TabIndex = 1
+        Radio_P01_No.Tag = "2"
+        Radio_P01_No.Text = "No"
         '
-        'Quavirix_P01_Si
+        'Radio_P01_Si
         '
-        Quavirix_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P01_Si.Location = New System.Drawing.Point(8, 32)
-        Quavirix_P01_Si.Name = "Quavirix_P01_Si"
-        Quavirix_P01_Si.Size = New System.Drawing.Size(288, 17)
-        Quavirix_P01_Si.TabIndex = 0
-        Quavirix_P01_Si.Tag = "1"
-        Quavirix_P01_Si.Text = "Si"
+        Radio_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P01_Si.Location = New System.Drawing.Point(8, 32)
+        Radio_P01_Si.Name = "Radio_P01_Si"
+        Radio_P01_Si.Size = New System.Drawing.Size(288, 17)
+        Radio_P01_Si.TabIndex = 0
+        Radio_P01_Si.Tag = "1"
+        Radio_P01_Si.Text = "Si"
         '
         'Panel0
         '
@@ -500,8 +500,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         '
         Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Gbx_tipo_justificacion.Controls.Add(Label32)
-        Gbx_tipo_justificacion.Controls.Add(Quavirix_01_asistencia)
-        Gbx_tipo_justificacion.Controls.Add(Quavirix_01_texto)
+        Gbx_tipo_justificacion.Controls.Add(Radio_01_asistencia)
+        Gbx_tipo_justificacion.Controls.Add(Radio_01_texto)
         Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 42)
         Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -519,31 +519,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
         Label32.TabIndex = 17
         Label32.Text = "¿De que manera desea describir y justificar el cumplimiento del DB-SE?"
         '
-        'Quavirix_01_asistencia
+        'Radio_01_asistencia
         '
-        Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 30)
-        Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-        Quavirix_01_asistencia.TabIndex = 16
-        Quavirix_01_asistencia.Tag = "1"
-        Quavirix_01_asistencia.Text = "Mediante asistencia del programa"
+        Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_01_asistencia.Location = New System.Drawing.Point(16, 30)
+        Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+        Radio_01_asistencia.TabIndex = 16
+        Radio_01_asistencia.Tag = "1"
+        Radio_01_asistencia.Text = "Mediante asistencia del programa"
         '
-        'Quavirix_01_texto
+        'Radio_01_texto
         '
-        Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_01_texto.Location = New System.Drawing.Point(16, 47)
-        Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Quavirix_01_texto.Size = New System.Drawing.Size(656, 20)
-        Quavirix_01_texto.TabIndex = 15
-        Quavirix_01_texto.Tag = "2"
-        Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_01_texto.Location = New System.Drawing.Point(16, 47)
+        Radio_01_texto.Name = "Radio_01_texto"
+        Radio_01_texto.Size = New System.Drawing.Size(656, 20)
+        Radio_01_texto.TabIndex = 15
+        Radio_01_texto.Tag = "2"
+        Radio_01_texto.Text = "Mediante texto personalizado"
         '
         'TPanel
         '

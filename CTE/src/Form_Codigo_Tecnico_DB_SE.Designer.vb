@@ -1,35 +1,35 @@
 Partial Class Form_Codigo_Tecnico_DB_SE
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P02_01_Si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_no As controles.control_radio_flat
     Friend WithEvents Control_informacion_pnl02_01 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P02_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_no As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_si_01_no As controles.control_radio_flat
     Friend WithEvents Control_informacion_pnl04_02 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P04_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P04_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_si_01_no As controles.control_radio_flat
     Friend WithEvents Control_informacion_pnl04_01 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P04_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P05_02_si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_si_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_no As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_no As controles.control_radio_flat
     Friend WithEvents Control_informacion_pnl05_02 As controles.Control_informacion
-    Friend WithEvents Quavirix_P05_01_si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_si_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_no As controles.control_radio_flat
     Friend WithEvents Control_informacion_pnl05_01 As controles.Control_informacion
     Friend WithEvents TPanel_P02_01_03 As controles.TransPanel
     Friend WithEvents TPanel_P02_01_01 As controles.TransPanel
@@ -66,6 +66,6 @@ Partial Class Form_Codigo_Tecnico_DB_SE
     Friend WithEvents Groupb15 As controles.Groupb
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P03_01_Si_01_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_Si_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si_01_si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si_01_no As controles.control_radio_flat
 End Class

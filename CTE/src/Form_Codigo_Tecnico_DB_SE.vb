@@ -14,23 +14,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents CAdvertencia_P01_02 As controles.control_advertencia
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_02_no As controles.control_radio_flat
+    Friend WithEvents Radio_P01_02_no As controles.control_radio_flat
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_02_Si As controles.control_radio_flat
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_pnl01_02 As controles.Control_informacion
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents CAdvertencia_P01_03 As controles.control_advertencia
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_03_no As controles.control_radio_flat
+    Friend WithEvents Radio_P01_03_no As controles.control_radio_flat
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_03_Si As controles.control_radio_flat
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_pnl01_03 As controles.Control_informacion
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_04_no As controles.control_radio_flat
+    Friend WithEvents Radio_P01_04_no As controles.control_radio_flat
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_04_si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_04_si As controles.control_radio_flat
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents CAdvertencia_P01_04 As controles.control_advertencia
     Friend WithEvents Label7 As System.Windows.Forms.Label
@@ -59,8 +59,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     Friend WithEvents Lkl_seguinte As System.Windows.Forms.LinkLabel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Lkl_anterior As System.Windows.Forms.LinkLabel
-    Friend WithEvents Quavirix_P01_01_no As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_no As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P01_01 As controles.TransPanel
     Friend WithEvents Groupb83 As controles.Groupb
     Friend WithEvents Groupb80 As controles.Groupb

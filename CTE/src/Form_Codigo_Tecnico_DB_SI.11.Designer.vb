@@ -63,8 +63,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 		Me.Groupb11.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
 		Me.Groupb11.BorderColor = System.Drawing.Color.Black
 		Me.Groupb11.Controls.Add(Me.Label12)
-		Me.Groupb11.Controls.Add(Me.Quavirix_P02_B_01_No)
-		Me.Groupb11.Controls.Add(Me.Quavirix_P02_B_01_Si)
+		Me.Groupb11.Controls.Add(Me.Radio_P02_B_01_No)
+		Me.Groupb11.Controls.Add(Me.Radio_P02_B_01_Si)
 		Me.Groupb11.Controls.Add(Me.Control_advertencia_P02_B_01)
 		Me.Groupb11.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb11.ForeColor = System.Drawing.Color.Black
@@ -86,33 +86,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 		Me.Label12.TabIndex = 78
 		Me.Label12.Text = "¿Resistencia al fuego de las puertas que delimitan los sectores de incendio?"
 		'
-		'Quavirix_P02_B_01_No
+		'Radio_P02_B_01_No
 		'
-		Me.Quavirix_P02_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P02_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P02_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P02_B_01_No.Location = New System.Drawing.Point(16, 135)
-		Me.Quavirix_P02_B_01_No.Name = "Quavirix_P02_B_01_No"
-		Me.Quavirix_P02_B_01_No.Size = New System.Drawing.Size(330, 56)
-		Me.Quavirix_P02_B_01_No.TabIndex = 1
-		Me.Quavirix_P02_B_01_No.Tag = "2"
-		Me.Quavirix_P02_B_01_No.Text = "Inferior a EI2 t-C5 siendo t la mitad del tiempo de resistencia al fuego requerido" & _
+		Me.Radio_P02_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P02_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P02_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P02_B_01_No.Location = New System.Drawing.Point(16, 135)
+		Me.Radio_P02_B_01_No.Name = "Radio_P02_B_01_No"
+		Me.Radio_P02_B_01_No.Size = New System.Drawing.Size(330, 56)
+		Me.Radio_P02_B_01_No.TabIndex = 1
+		Me.Radio_P02_B_01_No.Tag = "2"
+		Me.Radio_P02_B_01_No.Text = "Inferior a EI2 t-C5 siendo t la mitad del tiempo de resistencia al fuego requerido" & _
        " a la pared en la que se encuentre, o bien la cuarta parte cuando el paso se rea" & _
        "lice a través de un vestíbulo de independencia y de dos puertas."
 		'
-		'Quavirix_P02_B_01_Si
+		'Radio_P02_B_01_Si
 		'
-		Me.Quavirix_P02_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P02_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P02_B_01_Si.Checked = True
-		Me.Quavirix_P02_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P02_B_01_Si.Location = New System.Drawing.Point(16, 50)
-		Me.Quavirix_P02_B_01_Si.Name = "Quavirix_P02_B_01_Si"
-		Me.Quavirix_P02_B_01_Si.Size = New System.Drawing.Size(330, 56)
-		Me.Quavirix_P02_B_01_Si.TabIndex = 0
-		Me.Quavirix_P02_B_01_Si.TabStop = True
-		Me.Quavirix_P02_B_01_Si.Tag = "1"
-		Me.Quavirix_P02_B_01_Si.Text = "Superior a EI2 t-C5 siendo t la mitad del tiempo de resistencia al fuego requerido" & _
+		Me.Radio_P02_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P02_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P02_B_01_Si.Checked = True
+		Me.Radio_P02_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P02_B_01_Si.Location = New System.Drawing.Point(16, 50)
+		Me.Radio_P02_B_01_Si.Name = "Radio_P02_B_01_Si"
+		Me.Radio_P02_B_01_Si.Size = New System.Drawing.Size(330, 56)
+		Me.Radio_P02_B_01_Si.TabIndex = 0
+		Me.Radio_P02_B_01_Si.TabStop = True
+		Me.Radio_P02_B_01_Si.Tag = "1"
+		Me.Radio_P02_B_01_Si.Text = "Superior a EI2 t-C5 siendo t la mitad del tiempo de resistencia al fuego requerido" & _
        " a la pared en la que se encuentre, o bien la cuarta parte cuando el paso se rea" & _
        "lice a través de un vestíbulo de independencia y de dos puertas."
 		'
@@ -134,8 +134,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 		Me.Groupb39.BackColor = System.Drawing.Color.White
 		Me.Groupb39.BorderColor = System.Drawing.Color.Black
 		Me.Groupb39.Controls.Add(Me.Label9)
-		Me.Groupb39.Controls.Add(Me.Quavirix_P02_B_02_No)
-		Me.Groupb39.Controls.Add(Me.Quavirix_P02_B_02_Si)
+		Me.Groupb39.Controls.Add(Me.Radio_P02_B_02_No)
+		Me.Groupb39.Controls.Add(Me.Radio_P02_B_02_Si)
 		Me.Groupb39.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb39.ForeColor = System.Drawing.Color.Black
 		Me.Groupb39.Location = New System.Drawing.Point(8, 20)
@@ -156,31 +156,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 		Me.Label9.TabIndex = 46
 		Me.Label9.Text = "¿Existen puertas que delimiten los sectores de incendio?"
 		'
-		'Quavirix_P02_B_02_No
+		'Radio_P02_B_02_No
 		'
-		Me.Quavirix_P02_B_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P02_B_02_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P02_B_02_No.Checked = True
-		Me.Quavirix_P02_B_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P02_B_02_No.Location = New System.Drawing.Point(16, FIN_VALORES_RESISTENCIA_SECTOR)
-		Me.Quavirix_P02_B_02_No.Name = "Quavirix_P02_B_02_No"
-		Me.Quavirix_P02_B_02_No.Size = New System.Drawing.Size(281, 17)
-		Me.Quavirix_P02_B_02_No.TabIndex = 1
-		Me.Quavirix_P02_B_02_No.TabStop = True
-		Me.Quavirix_P02_B_02_No.Tag = "2"
-		Me.Quavirix_P02_B_02_No.Text = "No"
+		Me.Radio_P02_B_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P02_B_02_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P02_B_02_No.Checked = True
+		Me.Radio_P02_B_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P02_B_02_No.Location = New System.Drawing.Point(16, FIN_VALORES_RESISTENCIA_SECTOR)
+		Me.Radio_P02_B_02_No.Name = "Radio_P02_B_02_No"
+		Me.Radio_P02_B_02_No.Size = New System.Drawing.Size(281, 17)
+		Me.Radio_P02_B_02_No.TabIndex = 1
+		Me.Radio_P02_B_02_No.TabStop = True
+		Me.Radio_P02_B_02_No.Tag = "2"
+		Me.Radio_P02_B_02_No.Text = "No"
 		'
-		'Quavirix_P02_B_02_Si
+		'Radio_P02_B_02_Si
 		'
-		Me.Quavirix_P02_B_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P02_B_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P02_B_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P02_B_02_Si.Location = New System.Drawing.Point(16, 181)
-		Me.Quavirix_P02_B_02_Si.Name = "Quavirix_P02_B_02_Si"
-		Me.Quavirix_P02_B_02_Si.Size = New System.Drawing.Size(288, 17)
-		Me.Quavirix_P02_B_02_Si.TabIndex = 0
-		Me.Quavirix_P02_B_02_Si.Tag = "1"
-		Me.Quavirix_P02_B_02_Si.Text = "Si"
+		Me.Radio_P02_B_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P02_B_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P02_B_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P02_B_02_Si.Location = New System.Drawing.Point(16, 181)
+		Me.Radio_P02_B_02_Si.Name = "Radio_P02_B_02_Si"
+		Me.Radio_P02_B_02_Si.Size = New System.Drawing.Size(288, 17)
+		Me.Radio_P02_B_02_Si.TabIndex = 0
+		Me.Radio_P02_B_02_Si.Tag = "1"
+		Me.Radio_P02_B_02_Si.Text = "Si"
 		'
 		'Label13
 		'
@@ -295,8 +295,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 		'
 		Me.Groupb104.BackColor = System.Drawing.Color.White
 		Me.Groupb104.BorderColor = System.Drawing.Color.Black
-		Me.Groupb104.Controls.Add(Me.Quavirix_P03_01_Si)
-		Me.Groupb104.Controls.Add(Me.Quavirix_P03_01_No)
+		Me.Groupb104.Controls.Add(Me.Radio_P03_01_Si)
+		Me.Groupb104.Controls.Add(Me.Radio_P03_01_No)
 		Me.Groupb104.Controls.Add(Me.Lkl_P03_01)
 		Me.Groupb104.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Groupb104.ForeColor = System.Drawing.Color.Black
@@ -307,31 +307,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 		Me.Groupb104.TabStop = False
 		Me.Groupb104.Text = Nothing
 		'
-		'Quavirix_P03_01_Si
+		'Radio_P03_01_Si
 		'
-		Me.Quavirix_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P03_01_Si.Location = New System.Drawing.Point(16, 36)
-		Me.Quavirix_P03_01_Si.Name = "Quavirix_P03_01_Si"
-		Me.Quavirix_P03_01_Si.Size = New System.Drawing.Size(300, 17)
-		Me.Quavirix_P03_01_Si.TabIndex = 2
-		Me.Quavirix_P03_01_Si.Tag = "1"
-		Me.Quavirix_P03_01_Si.Text = "Si"
+		Me.Radio_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P03_01_Si.Location = New System.Drawing.Point(16, 36)
+		Me.Radio_P03_01_Si.Name = "Radio_P03_01_Si"
+		Me.Radio_P03_01_Si.Size = New System.Drawing.Size(300, 17)
+		Me.Radio_P03_01_Si.TabIndex = 2
+		Me.Radio_P03_01_Si.Tag = "1"
+		Me.Radio_P03_01_Si.Text = "Si"
 		'
-		'Quavirix_P03_01_No
+		'Radio_P03_01_No
 		'
-		Me.Quavirix_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-		Me.Quavirix_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-		Me.Quavirix_P03_01_No.Checked = True
-		Me.Quavirix_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-		Me.Quavirix_P03_01_No.Location = New System.Drawing.Point(16, 53)
-		Me.Quavirix_P03_01_No.Name = "Quavirix_P03_01_No"
-		Me.Quavirix_P03_01_No.Size = New System.Drawing.Size(300, 17)
-		Me.Quavirix_P03_01_No.TabIndex = 3
-		Me.Quavirix_P03_01_No.TabStop = True
-		Me.Quavirix_P03_01_No.Tag = "2"
-		Me.Quavirix_P03_01_No.Text = "No"
+		Me.Radio_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+		Me.Radio_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+		Me.Radio_P03_01_No.Checked = True
+		Me.Radio_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Radio_P03_01_No.Location = New System.Drawing.Point(16, 53)
+		Me.Radio_P03_01_No.Name = "Radio_P03_01_No"
+		Me.Radio_P03_01_No.Size = New System.Drawing.Size(300, 17)
+		Me.Radio_P03_01_No.TabIndex = 3
+		Me.Radio_P03_01_No.TabStop = True
+		Me.Radio_P03_01_No.Tag = "2"
+		Me.Radio_P03_01_No.Text = "No"
 		'
 		'Lkl_P03_01
 		'

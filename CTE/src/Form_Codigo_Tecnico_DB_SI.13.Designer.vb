@@ -429,8 +429,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb33.BackColor = System.Drawing.Color.White
         Me.Groupb33.BorderColor = System.Drawing.Color.Black
         Me.Groupb33.Controls.Add(Me.Label63)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P15_03_Si)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P15_03_No)
+        Me.Groupb33.Controls.Add(Me.Radio_P15_03_Si)
+        Me.Groupb33.Controls.Add(Me.Radio_P15_03_No)
         Me.Groupb33.Controls.Add(Me.Control_advertencia_P15_03)
         Me.Groupb33.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb33.ForeColor = System.Drawing.Color.Black
@@ -455,31 +455,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     " sus señales indicativas y, en particular, frente a toda salida de un recinto con" &
     " ocupación mayor que 100 personas que acceda lateralmente a un pasillo?  "
         '
-        'Quavirix_P15_03_Si
+        'Radio_P15_03_Si
         '
-        Me.Quavirix_P15_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_03_Si.Checked = True
-        Me.Quavirix_P15_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_03_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P15_03_Si.Name = "Quavirix_P15_03_Si"
-        Me.Quavirix_P15_03_Si.Size = New System.Drawing.Size(306, 17)
-        Me.Quavirix_P15_03_Si.TabIndex = 0
-        Me.Quavirix_P15_03_Si.TabStop = True
-        Me.Quavirix_P15_03_Si.Tag = "1"
-        Me.Quavirix_P15_03_Si.Text = "Si"
+        Me.Radio_P15_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_03_Si.Checked = True
+        Me.Radio_P15_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_03_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P15_03_Si.Name = "Radio_P15_03_Si"
+        Me.Radio_P15_03_Si.Size = New System.Drawing.Size(306, 17)
+        Me.Radio_P15_03_Si.TabIndex = 0
+        Me.Radio_P15_03_Si.TabStop = True
+        Me.Radio_P15_03_Si.Tag = "1"
+        Me.Radio_P15_03_Si.Text = "Si"
         '
-        'Quavirix_P15_03_No
+        'Radio_P15_03_No
         '
-        Me.Quavirix_P15_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_03_No.Location = New System.Drawing.Point(16, 129)
-        Me.Quavirix_P15_03_No.Name = "Quavirix_P15_03_No"
-        Me.Quavirix_P15_03_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P15_03_No.TabIndex = 1
-        Me.Quavirix_P15_03_No.Tag = "2"
-        Me.Quavirix_P15_03_No.Text = "No"
+        Me.Radio_P15_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_03_No.Location = New System.Drawing.Point(16, 129)
+        Me.Radio_P15_03_No.Name = "Radio_P15_03_No"
+        Me.Radio_P15_03_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P15_03_No.TabIndex = 1
+        Me.Radio_P15_03_No.Tag = "2"
+        Me.Radio_P15_03_No.Text = "No"
         '
         'Control_advertencia_P15_03
         '
@@ -498,9 +498,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb30.BackColor = System.Drawing.Color.White
         Me.Groupb30.BorderColor = System.Drawing.Color.Black
         Me.Groupb30.Controls.Add(Me.Label64)
-        Me.Groupb30.Controls.Add(Me.Quavirix_P15_05_Si)
+        Me.Groupb30.Controls.Add(Me.Radio_P15_05_Si)
         Me.Groupb30.Controls.Add(Me.Control_advertencia_P15_05)
-        Me.Groupb30.Controls.Add(Me.Quavirix_P15_05_No)
+        Me.Groupb30.Controls.Add(Me.Radio_P15_05_No)
         Me.Groupb30.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb30.ForeColor = System.Drawing.Color.Black
         Me.Groupb30.Location = New System.Drawing.Point(421, 20)
@@ -523,19 +523,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     "se pretenda hacer a cada salida, conforme a lo establecido en el capítulo de ""Di" &
     "mensionado de los medios de evacuación""?"
         '
-        'Quavirix_P15_05_Si
+        'Radio_P15_05_Si
         '
-        Me.Quavirix_P15_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_05_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_05_Si.Checked = True
-        Me.Quavirix_P15_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_05_Si.Location = New System.Drawing.Point(16, 80)
-        Me.Quavirix_P15_05_Si.Name = "Quavirix_P15_05_Si"
-        Me.Quavirix_P15_05_Si.Size = New System.Drawing.Size(304, 17)
-        Me.Quavirix_P15_05_Si.TabIndex = 0
-        Me.Quavirix_P15_05_Si.TabStop = True
-        Me.Quavirix_P15_05_Si.Tag = "1"
-        Me.Quavirix_P15_05_Si.Text = "Si"
+        Me.Radio_P15_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_05_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_05_Si.Checked = True
+        Me.Radio_P15_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_05_Si.Location = New System.Drawing.Point(16, 80)
+        Me.Radio_P15_05_Si.Name = "Radio_P15_05_Si"
+        Me.Radio_P15_05_Si.Size = New System.Drawing.Size(304, 17)
+        Me.Radio_P15_05_Si.TabIndex = 0
+        Me.Radio_P15_05_Si.TabStop = True
+        Me.Radio_P15_05_Si.Tag = "1"
+        Me.Radio_P15_05_Si.Text = "Si"
         '
         'Control_advertencia_P15_05
         '
@@ -550,26 +550,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Control_advertencia_P15_05.TabIndex = 346
         Me.Control_advertencia_P15_05.Visible = False
         '
-        'Quavirix_P15_05_No
+        'Radio_P15_05_No
         '
-        Me.Quavirix_P15_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_05_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_05_No.Location = New System.Drawing.Point(16, 97)
-        Me.Quavirix_P15_05_No.Name = "Quavirix_P15_05_No"
-        Me.Quavirix_P15_05_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P15_05_No.TabIndex = 1
-        Me.Quavirix_P15_05_No.Tag = "2"
-        Me.Quavirix_P15_05_No.Text = "No"
+        Me.Radio_P15_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_05_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_05_No.Location = New System.Drawing.Point(16, 97)
+        Me.Radio_P15_05_No.Name = "Radio_P15_05_No"
+        Me.Radio_P15_05_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P15_05_No.TabIndex = 1
+        Me.Radio_P15_05_No.Tag = "2"
+        Me.Radio_P15_05_No.Text = "No"
         '
         'Groupb31
         '
         Me.Groupb31.BackColor = System.Drawing.Color.White
         Me.Groupb31.BorderColor = System.Drawing.Color.Black
         Me.Groupb31.Controls.Add(Me.Label62)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P15_02_Si)
+        Me.Groupb31.Controls.Add(Me.Radio_P15_02_Si)
         Me.Groupb31.Controls.Add(Me.Control_advertencia_P15_02)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P15_02_No)
+        Me.Groupb31.Controls.Add(Me.Radio_P15_02_No)
         Me.Groupb31.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb31.ForeColor = System.Drawing.Color.Black
         Me.Groupb31.Location = New System.Drawing.Point(8, 20)
@@ -591,19 +591,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Label62.Text = "¿Se utilizará en toda salida prevista para uso exclusivo en caso de emergencia la" &
     " señal con el rótulo ""Salida de emergencia""?"
         '
-        'Quavirix_P15_02_Si
+        'Radio_P15_02_Si
         '
-        Me.Quavirix_P15_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_02_Si.Checked = True
-        Me.Quavirix_P15_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_02_Si.Location = New System.Drawing.Point(16, 80)
-        Me.Quavirix_P15_02_Si.Name = "Quavirix_P15_02_Si"
-        Me.Quavirix_P15_02_Si.Size = New System.Drawing.Size(304, 17)
-        Me.Quavirix_P15_02_Si.TabIndex = 0
-        Me.Quavirix_P15_02_Si.TabStop = True
-        Me.Quavirix_P15_02_Si.Tag = "1"
-        Me.Quavirix_P15_02_Si.Text = "Si"
+        Me.Radio_P15_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_02_Si.Checked = True
+        Me.Radio_P15_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_02_Si.Location = New System.Drawing.Point(16, 80)
+        Me.Radio_P15_02_Si.Name = "Radio_P15_02_Si"
+        Me.Radio_P15_02_Si.Size = New System.Drawing.Size(304, 17)
+        Me.Radio_P15_02_Si.TabIndex = 0
+        Me.Radio_P15_02_Si.TabStop = True
+        Me.Radio_P15_02_Si.Tag = "1"
+        Me.Radio_P15_02_Si.Text = "Si"
         '
         'Control_advertencia_P15_02
         '
@@ -617,25 +617,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Control_advertencia_P15_02.TabIndex = 346
         Me.Control_advertencia_P15_02.Visible = False
         '
-        'Quavirix_P15_02_No
+        'Radio_P15_02_No
         '
-        Me.Quavirix_P15_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_02_No.Location = New System.Drawing.Point(16, 97)
-        Me.Quavirix_P15_02_No.Name = "Quavirix_P15_02_No"
-        Me.Quavirix_P15_02_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P15_02_No.TabIndex = 1
-        Me.Quavirix_P15_02_No.Tag = "2"
-        Me.Quavirix_P15_02_No.Text = "No"
+        Me.Radio_P15_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_02_No.Location = New System.Drawing.Point(16, 97)
+        Me.Radio_P15_02_No.Name = "Radio_P15_02_No"
+        Me.Radio_P15_02_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P15_02_No.TabIndex = 1
+        Me.Radio_P15_02_No.Tag = "2"
+        Me.Radio_P15_02_No.Text = "No"
         '
         'Groupb29
         '
         Me.Groupb29.BackColor = System.Drawing.Color.White
         Me.Groupb29.BorderColor = System.Drawing.Color.Black
         Me.Groupb29.Controls.Add(Me.Label71)
-        Me.Groupb29.Controls.Add(Me.Quavirix_P15_04_Si)
-        Me.Groupb29.Controls.Add(Me.Quavirix_P15_04_No)
+        Me.Groupb29.Controls.Add(Me.Radio_P15_04_Si)
+        Me.Groupb29.Controls.Add(Me.Radio_P15_04_No)
         Me.Groupb29.Controls.Add(Me.Control_advertencia_P15_04)
         Me.Groupb29.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb29.ForeColor = System.Drawing.Color.Black
@@ -659,31 +659,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     " normal?. Cuando sean fotoluminiscentes, sus características de emisión luminosa" &
     " deben cumplir lo establecido en la norma UNE 23035-4:2003."
         '
-        'Quavirix_P15_04_Si
+        'Radio_P15_04_Si
         '
-        Me.Quavirix_P15_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_04_Si.Checked = True
-        Me.Quavirix_P15_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_04_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P15_04_Si.Name = "Quavirix_P15_04_Si"
-        Me.Quavirix_P15_04_Si.Size = New System.Drawing.Size(306, 17)
-        Me.Quavirix_P15_04_Si.TabIndex = 0
-        Me.Quavirix_P15_04_Si.TabStop = True
-        Me.Quavirix_P15_04_Si.Tag = "1"
-        Me.Quavirix_P15_04_Si.Text = "Si"
+        Me.Radio_P15_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_04_Si.Checked = True
+        Me.Radio_P15_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_04_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P15_04_Si.Name = "Radio_P15_04_Si"
+        Me.Radio_P15_04_Si.Size = New System.Drawing.Size(306, 17)
+        Me.Radio_P15_04_Si.TabIndex = 0
+        Me.Radio_P15_04_Si.TabStop = True
+        Me.Radio_P15_04_Si.Tag = "1"
+        Me.Radio_P15_04_Si.Text = "Si"
         '
-        'Quavirix_P15_04_No
+        'Radio_P15_04_No
         '
-        Me.Quavirix_P15_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_04_No.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P15_04_No.Name = "Quavirix_P15_04_No"
-        Me.Quavirix_P15_04_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P15_04_No.TabIndex = 1
-        Me.Quavirix_P15_04_No.Tag = "2"
-        Me.Quavirix_P15_04_No.Text = "No"
+        Me.Radio_P15_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_04_No.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P15_04_No.Name = "Radio_P15_04_No"
+        Me.Radio_P15_04_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P15_04_No.TabIndex = 1
+        Me.Radio_P15_04_No.Tag = "2"
+        Me.Radio_P15_04_No.Text = "No"
         '
         'Control_advertencia_P15_04
         '
@@ -704,8 +704,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb28.BackColor = System.Drawing.Color.White
         Me.Groupb28.BorderColor = System.Drawing.Color.Black
         Me.Groupb28.Controls.Add(Me.Label11)
-        Me.Groupb28.Controls.Add(Me.Quavirix_P15_01_Si)
-        Me.Groupb28.Controls.Add(Me.Quavirix_P15_01_No)
+        Me.Groupb28.Controls.Add(Me.Radio_P15_01_Si)
+        Me.Groupb28.Controls.Add(Me.Radio_P15_01_No)
         Me.Groupb28.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb28.ForeColor = System.Drawing.Color.Black
         Me.Groupb28.Location = New System.Drawing.Point(8, 296)
@@ -727,23 +727,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Label11.Text = "¿Las salidas de recinto, planta o edificio tendrán una señal con el rótulo ""SALID" &
     "A""?  "
         '
-        'Quavirix_P15_01_Si
+        'Radio_P15_01_Si
         '
-        Me.Quavirix_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si.Checked = True
-        Me.Quavirix_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P15_01_Si.Name = "Quavirix_P15_01_Si"
-        Me.Quavirix_P15_01_Si.Size = New System.Drawing.Size(306, 17)
-        Me.Quavirix_P15_01_Si.TabIndex = 0
-        Me.Quavirix_P15_01_Si.TabStop = True
-        Me.Quavirix_P15_01_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si.Text = "Si"
+        Me.Radio_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si.Checked = True
+        Me.Radio_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P15_01_Si.Name = "Radio_P15_01_Si"
+        Me.Radio_P15_01_Si.Size = New System.Drawing.Size(306, 17)
+        Me.Radio_P15_01_Si.TabIndex = 0
+        Me.Radio_P15_01_Si.TabStop = True
+        Me.Radio_P15_01_Si.Tag = "1"
+        Me.Radio_P15_01_Si.Text = "Si"
         '
-        'Quavirix_P15_01_No
+        'Radio_P15_01_No
         '
-        Me.Quavirix_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
     End Sub
 
 End Class

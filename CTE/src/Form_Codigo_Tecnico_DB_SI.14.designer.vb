@@ -7,16 +7,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
         '
-        'Quavirix_P15_01_No
+        'Radio_P15_01_No
         '
-        Me.Quavirix_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_No.Location = New System.Drawing.Point(16, 67)
-        Me.Quavirix_P15_01_No.Name = "Quavirix_P15_01_No"
-        Me.Quavirix_P15_01_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P15_01_No.TabIndex = 1
-        Me.Quavirix_P15_01_No.Tag = "2"
-        Me.Quavirix_P15_01_No.Text = "No"
+        Me.Radio_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_No.Location = New System.Drawing.Point(16, 67)
+        Me.Radio_P15_01_No.Name = "Radio_P15_01_No"
+        Me.Radio_P15_01_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P15_01_No.TabIndex = 1
+        Me.Radio_P15_01_No.Tag = "2"
+        Me.Radio_P15_01_No.Text = "No"
         '
         'Label43
         '
@@ -63,8 +63,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb32.BackColor = System.Drawing.Color.White
         Me.Groupb32.BorderColor = System.Drawing.Color.Black
         Me.Groupb32.Controls.Add(Me.Label67)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P16_02_Si)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P16_02_No)
+        Me.Groupb32.Controls.Add(Me.Radio_P16_02_Si)
+        Me.Groupb32.Controls.Add(Me.Radio_P16_02_No)
         Me.Groupb32.Controls.Add(Me.Control_advertencia_P15_06)
         Me.Groupb32.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb32.ForeColor = System.Drawing.Color.Black
@@ -89,31 +89,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             "ción de los recorridos, de forma que quede claramente indicada la alternativa co" & _
             "rrecta?"
         '
-        'Quavirix_P16_02_Si
+        'Radio_P16_02_Si
         '
-        Me.Quavirix_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_Si.Checked = True
-        Me.Quavirix_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_Si.Location = New System.Drawing.Point(16, 96)
-        Me.Quavirix_P16_02_Si.Name = "Quavirix_P16_02_Si"
-        Me.Quavirix_P16_02_Si.Size = New System.Drawing.Size(306, 17)
-        Me.Quavirix_P16_02_Si.TabIndex = 0
-        Me.Quavirix_P16_02_Si.TabStop = True
-        Me.Quavirix_P16_02_Si.Tag = "1"
-        Me.Quavirix_P16_02_Si.Text = "Si"
+        Me.Radio_P16_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_Si.Checked = True
+        Me.Radio_P16_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_Si.Location = New System.Drawing.Point(16, 96)
+        Me.Radio_P16_02_Si.Name = "Radio_P16_02_Si"
+        Me.Radio_P16_02_Si.Size = New System.Drawing.Size(306, 17)
+        Me.Radio_P16_02_Si.TabIndex = 0
+        Me.Radio_P16_02_Si.TabStop = True
+        Me.Radio_P16_02_Si.Tag = "1"
+        Me.Radio_P16_02_Si.Text = "Si"
         '
-        'Quavirix_P16_02_No
+        'Radio_P16_02_No
         '
-        Me.Quavirix_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_02_No.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P16_02_No.Name = "Quavirix_P16_02_No"
-        Me.Quavirix_P16_02_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P16_02_No.TabIndex = 1
-        Me.Quavirix_P16_02_No.Tag = "2"
-        Me.Quavirix_P16_02_No.Text = "No"
+        Me.Radio_P16_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_02_No.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P16_02_No.Name = "Radio_P16_02_No"
+        Me.Radio_P16_02_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P16_02_No.TabIndex = 1
+        Me.Radio_P16_02_No.Tag = "2"
+        Me.Radio_P16_02_No.Text = "No"
         '
         'Control_advertencia_P15_06
         '
@@ -132,8 +132,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb40.BackColor = System.Drawing.Color.White
         Me.Groupb40.BorderColor = System.Drawing.Color.Black
         Me.Groupb40.Controls.Add(Me.Label66)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P16_01_Si)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P16_01_No)
+        Me.Groupb40.Controls.Add(Me.Radio_P16_01_Si)
+        Me.Groupb40.Controls.Add(Me.Radio_P16_01_No)
         Me.Groupb40.Controls.Add(Me.Control_advertencia_P16_01)
         Me.Groupb40.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb40.ForeColor = System.Drawing.Color.Black
@@ -158,31 +158,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             "alida"" en lugar fácilmente visible pero en ningún caso sobre las hojas de las pu" & _
             "ertas?"
         '
-        'Quavirix_P16_01_Si
+        'Radio_P16_01_Si
         '
-        Me.Quavirix_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_Si.Checked = True
-        Me.Quavirix_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_Si.Location = New System.Drawing.Point(16, 96)
-        Me.Quavirix_P16_01_Si.Name = "Quavirix_P16_01_Si"
-        Me.Quavirix_P16_01_Si.Size = New System.Drawing.Size(306, 17)
-        Me.Quavirix_P16_01_Si.TabIndex = 0
-        Me.Quavirix_P16_01_Si.TabStop = True
-        Me.Quavirix_P16_01_Si.Tag = "1"
-        Me.Quavirix_P16_01_Si.Text = "Si"
+        Me.Radio_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_Si.Checked = True
+        Me.Radio_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_Si.Location = New System.Drawing.Point(16, 96)
+        Me.Radio_P16_01_Si.Name = "Radio_P16_01_Si"
+        Me.Radio_P16_01_Si.Size = New System.Drawing.Size(306, 17)
+        Me.Radio_P16_01_Si.TabIndex = 0
+        Me.Radio_P16_01_Si.TabStop = True
+        Me.Radio_P16_01_Si.Tag = "1"
+        Me.Radio_P16_01_Si.Text = "Si"
         '
-        'Quavirix_P16_01_No
+        'Radio_P16_01_No
         '
-        Me.Quavirix_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_No.Location = New System.Drawing.Point(16, 113)
-        Me.Quavirix_P16_01_No.Name = "Quavirix_P16_01_No"
-        Me.Quavirix_P16_01_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P16_01_No.TabIndex = 1
-        Me.Quavirix_P16_01_No.Tag = "2"
-        Me.Quavirix_P16_01_No.Text = "No"
+        Me.Radio_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_No.Location = New System.Drawing.Point(16, 113)
+        Me.Radio_P16_01_No.Name = "Radio_P16_01_No"
+        Me.Radio_P16_01_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P16_01_No.TabIndex = 1
+        Me.Radio_P16_01_No.Tag = "2"
+        Me.Radio_P16_01_No.Text = "No"
         '
         'Control_advertencia_P16_01
         '
@@ -658,8 +658,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb80.BackColor = System.Drawing.Color.White
         Me.Groupb80.BorderColor = System.Drawing.Color.Black
         Me.Groupb80.Controls.Add(Me.Lbl_P23_02)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P23_02_Si)
-        Me.Groupb80.Controls.Add(Me.Quavirix_P23_02_No)
+        Me.Groupb80.Controls.Add(Me.Radio_P23_02_Si)
+        Me.Groupb80.Controls.Add(Me.Radio_P23_02_No)
         Me.Groupb80.Controls.Add(Me.Control_advertencia_P23_02)
         Me.Groupb80.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb80.Location = New System.Drawing.Point(8, 278)
@@ -680,31 +680,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             "alumbrado normal ycuando son fotoluminiscentes, sus características de emisión l" & _
             "uminosa cumplen lo establecido en la norma UNE 23035-4:2003?"
         '
-        'Quavirix_P23_02_Si
+        'Radio_P23_02_Si
         '
-        Me.Quavirix_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_Si.Checked = True
-        Me.Quavirix_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_Si.Location = New System.Drawing.Point(16, 84)
-        Me.Quavirix_P23_02_Si.Name = "Quavirix_P23_02_Si"
-        Me.Quavirix_P23_02_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P23_02_Si.TabIndex = 0
-        Me.Quavirix_P23_02_Si.TabStop = True
-        Me.Quavirix_P23_02_Si.Tag = "1"
-        Me.Quavirix_P23_02_Si.Text = "Si"
+        Me.Radio_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_Si.Checked = True
+        Me.Radio_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_Si.Location = New System.Drawing.Point(16, 84)
+        Me.Radio_P23_02_Si.Name = "Radio_P23_02_Si"
+        Me.Radio_P23_02_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P23_02_Si.TabIndex = 0
+        Me.Radio_P23_02_Si.TabStop = True
+        Me.Radio_P23_02_Si.Tag = "1"
+        Me.Radio_P23_02_Si.Text = "Si"
         '
-        'Quavirix_P23_02_No
+        'Radio_P23_02_No
         '
-        Me.Quavirix_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_No.Location = New System.Drawing.Point(16, 100)
-        Me.Quavirix_P23_02_No.Name = "Quavirix_P23_02_No"
-        Me.Quavirix_P23_02_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P23_02_No.TabIndex = 1
-        Me.Quavirix_P23_02_No.Tag = "2"
-        Me.Quavirix_P23_02_No.Text = "No"
+        Me.Radio_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_No.Location = New System.Drawing.Point(16, 100)
+        Me.Radio_P23_02_No.Name = "Radio_P23_02_No"
+        Me.Radio_P23_02_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P23_02_No.TabIndex = 1
+        Me.Radio_P23_02_No.Tag = "2"
+        Me.Radio_P23_02_No.Text = "No"
         '
         'Control_advertencia_P23_02
         '
@@ -730,8 +730,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb79.Controls.Add(Me.Lbl_P23_03)
         Me.Groupb79.Controls.Add(Me.Lbl_P23_06)
         Me.Groupb79.Controls.Add(Me.Lbl_P23_01)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P23_01_Si)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P23_01_No)
+        Me.Groupb79.Controls.Add(Me.Radio_P23_01_Si)
+        Me.Groupb79.Controls.Add(Me.Radio_P23_01_No)
         Me.Groupb79.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb79.Location = New System.Drawing.Point(8, 20)
         Me.Groupb79.Name = "Groupb79"

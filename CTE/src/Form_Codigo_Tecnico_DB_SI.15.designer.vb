@@ -79,33 +79,33 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             " dispositivos de disparo de sistemas de extinción) se señalizan mediante señales" & _
             " definidas en la norma UNE 23033-1 con este tamaño? "
         '
-        'Quavirix_P23_01_Si
+        'Radio_P23_01_Si
         '
-        Me.Quavirix_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_Si.Checked = True
-        Me.Quavirix_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_Si.Location = New System.Drawing.Point(16, 218)
-        Me.Quavirix_P23_01_Si.Name = "Quavirix_P23_01_Si"
-        Me.Quavirix_P23_01_Si.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P23_01_Si.TabIndex = 0
-        Me.Quavirix_P23_01_Si.TabStop = True
-        Me.Quavirix_P23_01_Si.Tag = "1"
-        Me.Quavirix_P23_01_Si.Text = "Si"
+        Me.Radio_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_Si.Checked = True
+        Me.Radio_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_Si.Location = New System.Drawing.Point(16, 218)
+        Me.Radio_P23_01_Si.Name = "Radio_P23_01_Si"
+        Me.Radio_P23_01_Si.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P23_01_Si.TabIndex = 0
+        Me.Radio_P23_01_Si.TabStop = True
+        Me.Radio_P23_01_Si.Tag = "1"
+        Me.Radio_P23_01_Si.Text = "Si"
         '
-        'Quavirix_P23_01_No
+        'Radio_P23_01_No
         '
-        Me.Quavirix_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_No.Location = New System.Drawing.Point(16, 234)
-        Me.Quavirix_P23_01_No.Name = "Quavirix_P23_01_No"
-        Me.Quavirix_P23_01_No.Size = New System.Drawing.Size(305, 20)
-        Me.Quavirix_P23_01_No.TabIndex = 1
-        Me.Quavirix_P23_01_No.Tag = "2"
-        Me.Quavirix_P23_01_No.Text = "No"
+        Me.Radio_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_No.Location = New System.Drawing.Point(16, 234)
+        Me.Radio_P23_01_No.Name = "Radio_P23_01_No"
+        Me.Radio_P23_01_No.Size = New System.Drawing.Size(305, 20)
+        Me.Radio_P23_01_No.TabIndex = 1
+        Me.Radio_P23_01_No.Tag = "2"
+        Me.Radio_P23_01_No.Text = "No"
         '
         'Lbl_P23_titulo
         '
@@ -174,8 +174,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb90.Controls.Add(Me.Control_radio_flat43)
         Me.Groupb90.Controls.Add(Me.Control_advertencia24)
         Me.Groupb90.Controls.Add(Me.Lbl_P24_04)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P24_03_Si)
-        Me.Groupb90.Controls.Add(Me.Quavirix_P24_03_No)
+        Me.Groupb90.Controls.Add(Me.Radio_P24_03_Si)
+        Me.Groupb90.Controls.Add(Me.Radio_P24_03_No)
         Me.Groupb90.Controls.Add(Me.Control_advertencia_P24_02)
         Me.Groupb90.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb90.Location = New System.Drawing.Point(-1, -8)
@@ -240,31 +240,31 @@ Partial Class Form_Codigo_Tecnico_DB_SI
             "na corona circular cuyos radios mínimos deben ser 5,30 m y 12,50 m, con una anch" & _
             "ura libre para circulación de 7,20 m?"
         '
-        'Quavirix_P24_03_Si
+        'Radio_P24_03_Si
         '
-        Me.Quavirix_P24_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_03_Si.Checked = True
-        Me.Quavirix_P24_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_03_Si.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P24_03_Si.Name = "Quavirix_P24_03_Si"
-        Me.Quavirix_P24_03_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P24_03_Si.TabIndex = 80
-        Me.Quavirix_P24_03_Si.TabStop = True
-        Me.Quavirix_P24_03_Si.Tag = "1"
-        Me.Quavirix_P24_03_Si.Text = "Si"
+        Me.Radio_P24_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_03_Si.Checked = True
+        Me.Radio_P24_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_03_Si.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P24_03_Si.Name = "Radio_P24_03_Si"
+        Me.Radio_P24_03_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P24_03_Si.TabIndex = 80
+        Me.Radio_P24_03_Si.TabStop = True
+        Me.Radio_P24_03_Si.Tag = "1"
+        Me.Radio_P24_03_Si.Text = "Si"
         '
-        'Quavirix_P24_03_No
+        'Radio_P24_03_No
         '
-        Me.Quavirix_P24_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_03_No.Location = New System.Drawing.Point(16, 95)
-        Me.Quavirix_P24_03_No.Name = "Quavirix_P24_03_No"
-        Me.Quavirix_P24_03_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P24_03_No.TabIndex = 81
-        Me.Quavirix_P24_03_No.Tag = "2"
-        Me.Quavirix_P24_03_No.Text = "No"
+        Me.Radio_P24_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_03_No.Location = New System.Drawing.Point(16, 95)
+        Me.Radio_P24_03_No.Name = "Radio_P24_03_No"
+        Me.Radio_P24_03_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P24_03_No.TabIndex = 81
+        Me.Radio_P24_03_No.Tag = "2"
+        Me.Radio_P24_03_No.Text = "No"
         '
         'Control_advertencia_P24_02
         '
@@ -282,8 +282,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb89.BackColor = System.Drawing.Color.White
         Me.Groupb89.BorderColor = System.Drawing.Color.Black
         Me.Groupb89.Controls.Add(Me.Lkl_P24_01)
-        Me.Groupb89.Controls.Add(Me.Quavirix_P24_01_Si)
-        Me.Groupb89.Controls.Add(Me.Quavirix_P24_01_No)
+        Me.Groupb89.Controls.Add(Me.Radio_P24_01_Si)
+        Me.Groupb89.Controls.Add(Me.Radio_P24_01_No)
         Me.Groupb89.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb89.Location = New System.Drawing.Point(8, 20)
         Me.Groupb89.Name = "Groupb89"
@@ -304,31 +304,31 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Lkl_P24_01.TabStop = True
         Me.Lkl_P24_01.Text = "¿La altura de evacuación descendente es mayor de 9 m?"
         '
-        'Quavirix_P24_01_Si
+        'Radio_P24_01_Si
         '
-        Me.Quavirix_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P24_01_Si.Name = "Quavirix_P24_01_Si"
-        Me.Quavirix_P24_01_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P24_01_Si.TabIndex = 0
-        Me.Quavirix_P24_01_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si.Text = "Si"
+        Me.Radio_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P24_01_Si.Name = "Radio_P24_01_Si"
+        Me.Radio_P24_01_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P24_01_Si.TabIndex = 0
+        Me.Radio_P24_01_Si.Tag = "1"
+        Me.Radio_P24_01_Si.Text = "Si"
         '
-        'Quavirix_P24_01_No
+        'Radio_P24_01_No
         '
-        Me.Quavirix_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_No.Checked = True
-        Me.Quavirix_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_No.Location = New System.Drawing.Point(16, 129)
-        Me.Quavirix_P24_01_No.Name = "Quavirix_P24_01_No"
-        Me.Quavirix_P24_01_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P24_01_No.TabIndex = 1
-        Me.Quavirix_P24_01_No.TabStop = True
-        Me.Quavirix_P24_01_No.Tag = "2"
-        Me.Quavirix_P24_01_No.Text = "No"
+        Me.Radio_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_No.Checked = True
+        Me.Radio_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_No.Location = New System.Drawing.Point(16, 129)
+        Me.Radio_P24_01_No.Name = "Radio_P24_01_No"
+        Me.Radio_P24_01_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P24_01_No.TabIndex = 1
+        Me.Radio_P24_01_No.TabStop = True
+        Me.Radio_P24_01_No.Tag = "2"
+        Me.Radio_P24_01_No.Text = "No"
         '
         'Pnl_Jus_Inc_Int_Con_Apr_Si_Via_P24
         '
@@ -362,8 +362,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb88.Controls.Add(Me.Control_radio_flat31)
         Me.Groupb88.Controls.Add(Me.Control_advertencia1)
         Me.Groupb88.Controls.Add(Me.Lbl_P24_03)
-        Me.Groupb88.Controls.Add(Me.Quavirix_P24_02_Si)
-        Me.Groupb88.Controls.Add(Me.Quavirix_P24_02_No)
+        Me.Groupb88.Controls.Add(Me.Radio_P24_02_Si)
+        Me.Groupb88.Controls.Add(Me.Radio_P24_02_No)
         Me.Groupb88.Controls.Add(Me.Control_advertencia_P24_01)
         Me.Groupb88.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb88.Location = New System.Drawing.Point(-1, -8)
@@ -482,31 +482,31 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P24_03.Text = "¿Los viales de aproximación de los vehículos de los bomberos a los espacios de ma" & _
             "niobra cumplen las condiciones siguientes?"
         '
-        'Quavirix_P24_02_Si
+        'Radio_P24_02_Si
         '
-        Me.Quavirix_P24_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_02_Si.Checked = True
-        Me.Quavirix_P24_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_02_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P24_02_Si.Name = "Quavirix_P24_02_Si"
-        Me.Quavirix_P24_02_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P24_02_Si.TabIndex = 80
-        Me.Quavirix_P24_02_Si.TabStop = True
-        Me.Quavirix_P24_02_Si.Tag = "1"
-        Me.Quavirix_P24_02_Si.Text = "Si"
+        Me.Radio_P24_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_02_Si.Checked = True
+        Me.Radio_P24_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_02_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P24_02_Si.Name = "Radio_P24_02_Si"
+        Me.Radio_P24_02_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P24_02_Si.TabIndex = 80
+        Me.Radio_P24_02_Si.TabStop = True
+        Me.Radio_P24_02_Si.Tag = "1"
+        Me.Radio_P24_02_Si.Text = "Si"
         '
-        'Quavirix_P24_02_No
+        'Radio_P24_02_No
         '
-        Me.Quavirix_P24_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_02_No.Location = New System.Drawing.Point(16, 129)
-        Me.Quavirix_P24_02_No.Name = "Quavirix_P24_02_No"
-        Me.Quavirix_P24_02_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P24_02_No.TabIndex = 81
-        Me.Quavirix_P24_02_No.Tag = "2"
-        Me.Quavirix_P24_02_No.Text = "No"
+        Me.Radio_P24_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_02_No.Location = New System.Drawing.Point(16, 129)
+        Me.Radio_P24_02_No.Name = "Radio_P24_02_No"
+        Me.Radio_P24_02_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P24_02_No.TabIndex = 81
+        Me.Radio_P24_02_No.Tag = "2"
+        Me.Radio_P24_02_No.Text = "No"
         '
         'Control_advertencia_P24_01
         '
@@ -566,8 +566,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Controls.Add(Me.Lbl_P25_03)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Controls.Add(Me.Quavirix_P25_02_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Controls.Add(Me.Quavirix_P25_02_No)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Controls.Add(Me.Radio_P25_02_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Controls.Add(Me.Radio_P25_02_No)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Location = New System.Drawing.Point(8, 110)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Zon_P2.Name = "Pnl_Jus_Inc_Int_Con_Ent_Zon_P2"
@@ -584,31 +584,31 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P25_03.TabIndex = 135
         Me.Lbl_P25_03.Text = "¿Existen zonas edificadas limítrofes o interiores a áreas forestales?"
         '
-        'Quavirix_P25_02_Si
+        'Radio_P25_02_Si
         '
-        Me.Quavirix_P25_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P25_02_Si.Name = "Quavirix_P25_02_Si"
-        Me.Quavirix_P25_02_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_02_Si.TabIndex = 0
-        Me.Quavirix_P25_02_Si.Tag = "1"
-        Me.Quavirix_P25_02_Si.Text = "Si"
+        Me.Radio_P25_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P25_02_Si.Name = "Radio_P25_02_Si"
+        Me.Radio_P25_02_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_02_Si.TabIndex = 0
+        Me.Radio_P25_02_Si.Tag = "1"
+        Me.Radio_P25_02_Si.Text = "Si"
         '
-        'Quavirix_P25_02_No
+        'Radio_P25_02_No
         '
-        Me.Quavirix_P25_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_02_No.Checked = True
-        Me.Quavirix_P25_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_02_No.Location = New System.Drawing.Point(16, 65)
-        Me.Quavirix_P25_02_No.Name = "Quavirix_P25_02_No"
-        Me.Quavirix_P25_02_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_02_No.TabIndex = 1
-        Me.Quavirix_P25_02_No.TabStop = True
-        Me.Quavirix_P25_02_No.Tag = "2"
-        Me.Quavirix_P25_02_No.Text = "No"
+        Me.Radio_P25_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_02_No.Checked = True
+        Me.Radio_P25_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_02_No.Location = New System.Drawing.Point(16, 65)
+        Me.Radio_P25_02_No.Name = "Radio_P25_02_No"
+        Me.Radio_P25_02_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_02_No.TabIndex = 1
+        Me.Radio_P25_02_No.TabStop = True
+        Me.Radio_P25_02_No.Tag = "2"
+        Me.Radio_P25_02_No.Text = "No"
         '
         'Pnl_Jus_Inc_Int_Con_Ent_Zon_Si_P25
         '
@@ -632,12 +632,12 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Groupb93.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb93.BorderColor = System.Drawing.Color.Black
-        Me.Groupb93.Controls.Add(Me.Quavirix_P25_04_SiI)
+        Me.Groupb93.Controls.Add(Me.Radio_P25_04_SiI)
         Me.Groupb93.Controls.Add(Me.Control_radio_flat48)
         Me.Groupb93.Controls.Add(Me.Control_radio_flat49)
         Me.Groupb93.Controls.Add(Me.Control_advertencia25)
         Me.Groupb93.Controls.Add(Me.Lbl_P25_05)
-        Me.Groupb93.Controls.Add(Me.Quavirix_P25_04_No)
+        Me.Groupb93.Controls.Add(Me.Radio_P25_04_No)
         Me.Groupb93.Controls.Add(Me.Control_advertencia_P25_02)
         Me.Groupb93.Controls.Add(Me.Control_informacion_P25_01)
         Me.Groupb93.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -648,19 +648,19 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb93.TabStop = False
         Me.Groupb93.Text = Nothing
         '
-        'Quavirix_P25_04_SiI
+        'Radio_P25_04_SiI
         '
-        Me.Quavirix_P25_04_SiI.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_04_SiI.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_04_SiI.Checked = True
-        Me.Quavirix_P25_04_SiI.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_04_SiI.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P25_04_SiI.Name = "Quavirix_P25_04_SiI"
-        Me.Quavirix_P25_04_SiI.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_04_SiI.TabIndex = 137
-        Me.Quavirix_P25_04_SiI.TabStop = True
-        Me.Quavirix_P25_04_SiI.Tag = "1"
-        Me.Quavirix_P25_04_SiI.Text = "Si"
+        Me.Radio_P25_04_SiI.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_04_SiI.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_04_SiI.Checked = True
+        Me.Radio_P25_04_SiI.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_04_SiI.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P25_04_SiI.Name = "Radio_P25_04_SiI"
+        Me.Radio_P25_04_SiI.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_04_SiI.TabIndex = 137
+        Me.Radio_P25_04_SiI.TabStop = True
+        Me.Radio_P25_04_SiI.Tag = "1"
+        Me.Radio_P25_04_SiI.Text = "Si"
         '
         'Control_radio_flat48
         '
@@ -710,15 +710,15 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P25_05.TabIndex = 130
         Me.Lbl_P25_05.Text = "¿Se cumplen estas condiciones? (Ver información)"
         '
-        'Quavirix_P25_04_No
+        'Radio_P25_04_No
         '
-        Me.Quavirix_P25_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_04_No.Location = New System.Drawing.Point(16, 65)
-        Me.Quavirix_P25_04_No.Name = "Quavirix_P25_04_No"
-        Me.Quavirix_P25_04_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_04_No.TabIndex = 81
+        Me.Radio_P25_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_04_No.Location = New System.Drawing.Point(16, 65)
+        Me.Radio_P25_04_No.Name = "Radio_P25_04_No"
+        Me.Radio_P25_04_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_04_No.TabIndex = 81
     End Sub
 
 End Class

@@ -52,7 +52,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
                 ' The table option also fills the special-risk zones from the local rooms. The
                 ' equivalent-time option below only handles sectors.
-                If Me.Quavirix_P28_01_Taboa_3_1_e_3_2.Checked Then
+                If Me.Radio_P28_01_Taboa_3_1_e_3_2.Checked Then
 
                     If Me.Ctrl_sectores.Elementos.sectores IsNot Nothing Then
 
@@ -186,7 +186,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
                     End With
 
-                ElseIf Me.Quavirix_P28_02_tempo_equivalente.Checked Then
+                ElseIf Me.Radio_P28_02_tempo_equivalente.Checked Then
 
                     esta_baleira = True
                     num_I_resistencia = 0
@@ -249,16 +249,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         texto_xml += "<existen_estructuras_lixeiras>"
         ' Only "Si" adds text. Any other state leaves <existen_estructuras_lixeiras> empty.
-        If Me.Quavirix_P30_01_Si.Checked Then
+        If Me.Radio_P30_01_Si.Checked Then
             texto_xml += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_05", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
         End If
         texto_xml += "</existen_estructuras_lixeiras>"
 
         texto_xml += "<corredor_ou_escaleira_protexidas_r_30>"
         ' Text 06 is used for "Si" and 07 for "No". With neither checked, the element is empty.
-        If Me.Quavirix_P30_02_Si.Checked Then
+        If Me.Radio_P30_02_Si.Checked Then
             texto_xml += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_06", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
-        ElseIf Me.Quavirix_P30_02_No.Checked Then
+        ElseIf Me.Radio_P30_02_No.Checked Then
             texto_xml += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_07", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
         End If
         texto_xml += "</corredor_ou_escaleira_protexidas_r_30>"
@@ -273,14 +273,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         ' Both answers start with text 09. "Si" adds 10 and "No" adds 08. With neither checked,
         ' <SI_6_4> is empty.
-        If Me.Quavirix_P30_03_Si.Checked Then
+        If Me.Radio_P30_03_Si.Checked Then
 
 
             texto_xml_auxiliar += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_09", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
 
             texto_xml_auxiliar += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_10", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
 
-        ElseIf Me.Quavirix_P30_03_No.Checked Then
+        ElseIf Me.Radio_P30_03_No.Checked Then
 
             texto_xml_auxiliar += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_09", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
 
@@ -298,7 +298,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         texto_xml_auxiliar = "<SI_6_5>"
 
         ' Text is added only for "Si". Otherwise <SI_6_5> is empty.
-        If Me.Quavirix_P31_01_Si.Checked Then
+        If Me.Radio_P31_01_Si.Checked Then
 
             texto_xml_auxiliar += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_11", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
 
@@ -319,7 +319,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Dim texto_xml_Chequeo_da_coordinacion_dos_medios_activos_no_apartado As String = ""
 
         ' Text is added only for "Si". Otherwise <SI_6_6> is empty.
-        If Me.Quavirix_P31_02_Si.Checked Then
+        If Me.Radio_P31_02_Si.Checked Then
 
             texto_xml_auxiliar += Idiomas.IdiomasUtilidades.leer_arquivo_resx("Elementos_estructurais_principais_13", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "textos_xml", True)
 
@@ -339,7 +339,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         texto_xml_auxiliar = "<anexo>"
 
-        If Me.Quavirix_P31_03_Si.Checked Then
+        If Me.Radio_P31_03_Si.Checked Then
 
             ' The annex is an embedded resource whose name is "Anexo" plus the extension for the
             ' current language. So each language needs its own resource.

@@ -27,8 +27,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.BackColor = System.Drawing.Color.White
             Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.BorderColor = System.Drawing.Color.Black
             Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Controls.Add(Me.Lbl_P30_05)
-            Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Controls.Add(Me.Quavirix_P30_03_Si)
-            Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Controls.Add(Me.Quavirix_P30_03_No)
+            Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Controls.Add(Me.Radio_P30_03_Si)
+            Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Controls.Add(Me.Radio_P30_03_No)
             Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Controls.Add(Me.Control_advertencia_P30_02)
             Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             Me.Pnl_Jus_Inc_Res_Ele_Cum_P30.Location = New System.Drawing.Point(8, 20)
@@ -46,31 +46,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Lbl_P30_05.TabIndex = 142
             Me.Lbl_P30_05.Text = "¿Se cumplen las condiciones exigibles a los elementos secundarios?"
             '
-            'Quavirix_P30_03_Si
+            'Radio_P30_03_Si
             '
-            Me.Quavirix_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P30_03_Si.Checked = True
-            Me.Quavirix_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P30_03_Si.Location = New System.Drawing.Point(16, 48)
-            Me.Quavirix_P30_03_Si.Name = "Quavirix_P30_03_Si"
-            Me.Quavirix_P30_03_Si.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P30_03_Si.TabIndex = 0
-            Me.Quavirix_P30_03_Si.TabStop = True
-            Me.Quavirix_P30_03_Si.Tag = "1"
-            Me.Quavirix_P30_03_Si.Text = "Si"
+            Me.Radio_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P30_03_Si.Checked = True
+            Me.Radio_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P30_03_Si.Location = New System.Drawing.Point(16, 48)
+            Me.Radio_P30_03_Si.Name = "Radio_P30_03_Si"
+            Me.Radio_P30_03_Si.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P30_03_Si.TabIndex = 0
+            Me.Radio_P30_03_Si.TabStop = True
+            Me.Radio_P30_03_Si.Tag = "1"
+            Me.Radio_P30_03_Si.Text = "Si"
             '
-            'Quavirix_P30_03_No
+            'Radio_P30_03_No
             '
-            Me.Quavirix_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P30_03_No.Location = New System.Drawing.Point(16, 65)
-            Me.Quavirix_P30_03_No.Name = "Quavirix_P30_03_No"
-            Me.Quavirix_P30_03_No.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P30_03_No.TabIndex = 1
-            Me.Quavirix_P30_03_No.Tag = "2"
-            Me.Quavirix_P30_03_No.Text = "No"
+            Me.Radio_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P30_03_No.Location = New System.Drawing.Point(16, 65)
+            Me.Radio_P30_03_No.Name = "Radio_P30_03_No"
+            Me.Radio_P30_03_No.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P30_03_No.TabIndex = 1
+            Me.Radio_P30_03_No.Tag = "2"
+            Me.Radio_P30_03_No.Text = "No"
             '
             'Control_advertencia_P30_02
             '
@@ -103,8 +103,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.BorderColor = System.Drawing.Color.Black
             Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Controls.Add(Me.Lbl_P30_03)
             Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Controls.Add(Me.Control_informacion_P30_01)
-            Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Controls.Add(Me.Quavirix_P30_02_Si)
-            Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Controls.Add(Me.Quavirix_P30_02_No)
+            Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Controls.Add(Me.Radio_P30_02_Si)
+            Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Controls.Add(Me.Radio_P30_02_No)
             Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Controls.Add(Me.Control_advertencia_P30_01)
             Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             Me.Pnl_Jus_Inc_Res_Ele_Ele_P30.Location = New System.Drawing.Point(421, 20)
@@ -135,31 +135,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Control_informacion_P30_01.Size = New System.Drawing.Size(26, 26)
             Me.Control_informacion_P30_01.TabIndex = 139
             '
-            'Quavirix_P30_02_Si
+            'Radio_P30_02_Si
             '
-            Me.Quavirix_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P30_02_Si.Checked = True
-            Me.Quavirix_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P30_02_Si.Location = New System.Drawing.Point(16, 96)
-            Me.Quavirix_P30_02_Si.Name = "Quavirix_P30_02_Si"
-            Me.Quavirix_P30_02_Si.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P30_02_Si.TabIndex = 0
-            Me.Quavirix_P30_02_Si.TabStop = True
-            Me.Quavirix_P30_02_Si.Tag = "1"
-            Me.Quavirix_P30_02_Si.Text = "Si"
+            Me.Radio_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P30_02_Si.Checked = True
+            Me.Radio_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P30_02_Si.Location = New System.Drawing.Point(16, 96)
+            Me.Radio_P30_02_Si.Name = "Radio_P30_02_Si"
+            Me.Radio_P30_02_Si.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P30_02_Si.TabIndex = 0
+            Me.Radio_P30_02_Si.TabStop = True
+            Me.Radio_P30_02_Si.Tag = "1"
+            Me.Radio_P30_02_Si.Text = "Si"
             '
-            'Quavirix_P30_02_No
+            'Radio_P30_02_No
             '
-            Me.Quavirix_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P30_02_No.Location = New System.Drawing.Point(16, 113)
-            Me.Quavirix_P30_02_No.Name = "Quavirix_P30_02_No"
-            Me.Quavirix_P30_02_No.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P30_02_No.TabIndex = 1
-            Me.Quavirix_P30_02_No.Tag = "2"
-            Me.Quavirix_P30_02_No.Text = "No"
+            Me.Radio_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P30_02_No.Location = New System.Drawing.Point(16, 113)
+            Me.Radio_P30_02_No.Name = "Radio_P30_02_No"
+            Me.Radio_P30_02_No.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P30_02_No.TabIndex = 1
+            Me.Radio_P30_02_No.Tag = "2"
+            Me.Radio_P30_02_No.Text = "No"
             '
             'Control_advertencia_P30_01
             '
@@ -177,8 +177,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Pnl_Jus_Inc_Res_Ele_Est_P30.BackColor = System.Drawing.Color.White
             Me.Pnl_Jus_Inc_Res_Ele_Est_P30.BorderColor = System.Drawing.Color.Black
             Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Controls.Add(Me.Lbl_P30_02)
-            Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Controls.Add(Me.Quavirix_P30_01_Si)
-            Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Controls.Add(Me.Quavirix_P30_01_No)
+            Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Controls.Add(Me.Radio_P30_01_Si)
+            Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Controls.Add(Me.Radio_P30_01_No)
             Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Location = New System.Drawing.Point(8, 20)
             Me.Pnl_Jus_Inc_Res_Ele_Est_P30.Name = "Pnl_Jus_Inc_Res_Ele_Est_P30"
@@ -195,31 +195,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Lbl_P30_02.TabIndex = 138
             Me.Lbl_P30_02.Text = "¿Existen estructuras de cubiertas ligeras?"
             '
-            'Quavirix_P30_01_Si
+            'Radio_P30_01_Si
             '
-            Me.Quavirix_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P30_01_Si.Checked = True
-            Me.Quavirix_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P30_01_Si.Location = New System.Drawing.Point(16, 96)
-            Me.Quavirix_P30_01_Si.Name = "Quavirix_P30_01_Si"
-            Me.Quavirix_P30_01_Si.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P30_01_Si.TabIndex = 0
-            Me.Quavirix_P30_01_Si.TabStop = True
-            Me.Quavirix_P30_01_Si.Tag = "1"
-            Me.Quavirix_P30_01_Si.Text = "Si"
+            Me.Radio_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P30_01_Si.Checked = True
+            Me.Radio_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P30_01_Si.Location = New System.Drawing.Point(16, 96)
+            Me.Radio_P30_01_Si.Name = "Radio_P30_01_Si"
+            Me.Radio_P30_01_Si.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P30_01_Si.TabIndex = 0
+            Me.Radio_P30_01_Si.TabStop = True
+            Me.Radio_P30_01_Si.Tag = "1"
+            Me.Radio_P30_01_Si.Text = "Si"
             '
-            'Quavirix_P30_01_No
+            'Radio_P30_01_No
             '
-            Me.Quavirix_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P30_01_No.Location = New System.Drawing.Point(16, 113)
-            Me.Quavirix_P30_01_No.Name = "Quavirix_P30_01_No"
-            Me.Quavirix_P30_01_No.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P30_01_No.TabIndex = 1
-            Me.Quavirix_P30_01_No.Tag = "2"
-            Me.Quavirix_P30_01_No.Text = "No"
+            Me.Radio_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P30_01_No.Location = New System.Drawing.Point(16, 113)
+            Me.Radio_P30_01_No.Name = "Radio_P30_01_No"
+            Me.Radio_P30_01_No.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P30_01_No.TabIndex = 1
+            Me.Radio_P30_01_No.Tag = "2"
+            Me.Radio_P30_01_No.Text = "No"
             '
             'Control_informacion_P30_02
             '
@@ -287,8 +287,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Pnl_Jus_Inc_Res_Res_Cum_P31.BackColor = System.Drawing.Color.White
             Me.Pnl_Jus_Inc_Res_Res_Cum_P31.BorderColor = System.Drawing.Color.Black
             Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Controls.Add(Me.Lbl_P31_02)
-            Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Controls.Add(Me.Quavirix_P31_02_Si)
-            Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Controls.Add(Me.Quavirix_P31_02_No)
+            Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Controls.Add(Me.Radio_P31_02_Si)
+            Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Controls.Add(Me.Radio_P31_02_No)
             Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Location = New System.Drawing.Point(8, 20)
             Me.Pnl_Jus_Inc_Res_Res_Cum_P31.Name = "Pnl_Jus_Inc_Res_Res_Cum_P31"
@@ -306,31 +306,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Lbl_P31_02.Text = "¿Cumple y desea incorporar a la memoria el texto de la Determinación de la resist" & _
                 "encia al fuego?"
             '
-            'Quavirix_P31_02_Si
+            'Radio_P31_02_Si
             '
-            Me.Quavirix_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P31_02_Si.Checked = True
-            Me.Quavirix_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P31_02_Si.Location = New System.Drawing.Point(16, 48)
-            Me.Quavirix_P31_02_Si.Name = "Quavirix_P31_02_Si"
-            Me.Quavirix_P31_02_Si.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P31_02_Si.TabIndex = 0
-            Me.Quavirix_P31_02_Si.TabStop = True
-            Me.Quavirix_P31_02_Si.Tag = "1"
-            Me.Quavirix_P31_02_Si.Text = "Si"
+            Me.Radio_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P31_02_Si.Checked = True
+            Me.Radio_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P31_02_Si.Location = New System.Drawing.Point(16, 48)
+            Me.Radio_P31_02_Si.Name = "Radio_P31_02_Si"
+            Me.Radio_P31_02_Si.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P31_02_Si.TabIndex = 0
+            Me.Radio_P31_02_Si.TabStop = True
+            Me.Radio_P31_02_Si.Tag = "1"
+            Me.Radio_P31_02_Si.Text = "Si"
             '
-            'Quavirix_P31_02_No
+            'Radio_P31_02_No
             '
-            Me.Quavirix_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P31_02_No.Location = New System.Drawing.Point(16, 65)
-            Me.Quavirix_P31_02_No.Name = "Quavirix_P31_02_No"
-            Me.Quavirix_P31_02_No.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P31_02_No.TabIndex = 1
-            Me.Quavirix_P31_02_No.Tag = "2"
-            Me.Quavirix_P31_02_No.Text = "No"
+            Me.Radio_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P31_02_No.Location = New System.Drawing.Point(16, 65)
+            Me.Radio_P31_02_No.Name = "Radio_P31_02_No"
+            Me.Radio_P31_02_No.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P31_02_No.TabIndex = 1
+            Me.Radio_P31_02_No.Tag = "2"
+            Me.Radio_P31_02_No.Text = "No"
             '
             'Groupb99
             '
@@ -361,8 +361,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.BackColor = System.Drawing.Color.White
             Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.BorderColor = System.Drawing.Color.Black
             Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Controls.Add(Me.Lbl_P31_01)
-            Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Controls.Add(Me.Quavirix_P31_01_Si)
-            Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Controls.Add(Me.Quavirix_P31_01_No)
+            Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Controls.Add(Me.Radio_P31_01_Si)
+            Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Controls.Add(Me.Radio_P31_01_No)
             Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Location = New System.Drawing.Point(8, 20)
             Me.Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31.Name = "Pnl_Jus_Inc_Res_Efe_CumPnl_Jus_Inc_Res_Ele_Est_P31"
@@ -380,31 +380,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Me.Lbl_P31_01.Text = "¿Cumple y desea incorporar a la memoria el texto de la determinación de los efecto" & _
                 "s de las acciones durante el incendio?"
             '
-            'Quavirix_P31_01_Si
+            'Radio_P31_01_Si
             '
-            Me.Quavirix_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P31_01_Si.Checked = True
-            Me.Quavirix_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P31_01_Si.Location = New System.Drawing.Point(16, 64)
-            Me.Quavirix_P31_01_Si.Name = "Quavirix_P31_01_Si"
-            Me.Quavirix_P31_01_Si.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P31_01_Si.TabIndex = 0
-            Me.Quavirix_P31_01_Si.TabStop = True
-            Me.Quavirix_P31_01_Si.Tag = "1"
-            Me.Quavirix_P31_01_Si.Text = "Si"
+            Me.Radio_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P31_01_Si.Checked = True
+            Me.Radio_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P31_01_Si.Location = New System.Drawing.Point(16, 64)
+            Me.Radio_P31_01_Si.Name = "Radio_P31_01_Si"
+            Me.Radio_P31_01_Si.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P31_01_Si.TabIndex = 0
+            Me.Radio_P31_01_Si.TabStop = True
+            Me.Radio_P31_01_Si.Tag = "1"
+            Me.Radio_P31_01_Si.Text = "Si"
             '
-            'Quavirix_P31_01_No
+            'Radio_P31_01_No
             '
-            Me.Quavirix_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.Quavirix_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
-            Me.Quavirix_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.Quavirix_P31_01_No.Location = New System.Drawing.Point(16, 81)
-            Me.Quavirix_P31_01_No.Name = "Quavirix_P31_01_No"
-            Me.Quavirix_P31_01_No.Size = New System.Drawing.Size(305, 17)
-            Me.Quavirix_P31_01_No.TabIndex = 1
-            Me.Quavirix_P31_01_No.Tag = "2"
-            Me.Quavirix_P31_01_No.Text = "No"
+            Me.Radio_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.Radio_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
+            Me.Radio_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.Radio_P31_01_No.Location = New System.Drawing.Point(16, 81)
+            Me.Radio_P31_01_No.Name = "Radio_P31_01_No"
+            Me.Radio_P31_01_No.Size = New System.Drawing.Size(305, 17)
+            Me.Radio_P31_01_No.TabIndex = 1
+            Me.Radio_P31_01_No.Tag = "2"
+            Me.Radio_P31_01_No.Text = "No"
             '
             'Lbl_P31_titulo
             '

@@ -77,8 +77,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Res_Ele_Met_P28.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Controls.Add(Me.Lkl_P29_01)
         Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Controls.Add(Me.Lbl_P28_02)
-        Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Controls.Add(Me.Quavirix_P28_01_Taboa_3_1_e_3_2)
-        Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Controls.Add(Me.Quavirix_P28_02_tempo_equivalente)
+        Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Controls.Add(Me.Radio_P28_01_Taboa_3_1_e_3_2)
+        Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Controls.Add(Me.Radio_P28_02_tempo_equivalente)
         Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Location = New System.Drawing.Point(8, 20)
         Me.Pnl_Jus_Inc_Res_Ele_Met_P28.Name = "Pnl_Jus_Inc_Res_Ele_Met_P28"
@@ -107,29 +107,29 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P28_02.Text = "¿Qué método de justificación de la resistencia al fuego de los elementos estructu" & _
             "rales desea utilizar?"
         '
-        'Quavirix_P28_01_Taboa_3_1_e_3_2
+        'Radio_P28_01_Taboa_3_1_e_3_2
         '
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.Location = New System.Drawing.Point(16, 50)
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.Name = "Quavirix_P28_01_Taboa_3_1_e_3_2"
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.Size = New System.Drawing.Size(320, 17)
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.TabIndex = 0
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.Tag = "1"
-        Me.Quavirix_P28_01_Taboa_3_1_e_3_2.Text = "              jkhkjhlkjh"
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.Location = New System.Drawing.Point(16, 50)
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.Name = "Radio_P28_01_Taboa_3_1_e_3_2"
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.Size = New System.Drawing.Size(320, 17)
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.TabIndex = 0
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.Tag = "1"
+        Me.Radio_P28_01_Taboa_3_1_e_3_2.Text = "              jkhkjhlkjh"
         '
-        'Quavirix_P28_02_tempo_equivalente
+        'Radio_P28_02_tempo_equivalente
         '
-        Me.Quavirix_P28_02_tempo_equivalente.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_02_tempo_equivalente.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_02_tempo_equivalente.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_02_tempo_equivalente.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P28_02_tempo_equivalente.Name = "Quavirix_P28_02_tempo_equivalente"
-        Me.Quavirix_P28_02_tempo_equivalente.Size = New System.Drawing.Size(344, 17)
-        Me.Quavirix_P28_02_tempo_equivalente.TabIndex = 1
-        Me.Quavirix_P28_02_tempo_equivalente.Tag = "2"
-        Me.Quavirix_P28_02_tempo_equivalente.Text = "Calculando el tiempo equivalente de exposición al fuego."
+        Me.Radio_P28_02_tempo_equivalente.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_02_tempo_equivalente.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_02_tempo_equivalente.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_02_tempo_equivalente.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P28_02_tempo_equivalente.Name = "Radio_P28_02_tempo_equivalente"
+        Me.Radio_P28_02_tempo_equivalente.Size = New System.Drawing.Size(344, 17)
+        Me.Radio_P28_02_tempo_equivalente.TabIndex = 1
+        Me.Radio_P28_02_tempo_equivalente.Tag = "2"
+        Me.Radio_P28_02_tempo_equivalente.Text = "Calculando el tiempo equivalente de exposición al fuego."
         '
         'Pnl_Jus_Inc_Res_Ele_Met_Scs
         '
@@ -636,8 +636,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         '
         Me.Pnl_Jus_Inc_Res_Ane_P31.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Res_Ane_P31.BorderColor = System.Drawing.Color.Black
-        Me.Pnl_Jus_Inc_Res_Ane_P31.Controls.Add(Me.Quavirix_P31_03_Si)
-        Me.Pnl_Jus_Inc_Res_Ane_P31.Controls.Add(Me.Quavirix_P31_03_No)
+        Me.Pnl_Jus_Inc_Res_Ane_P31.Controls.Add(Me.Radio_P31_03_Si)
+        Me.Pnl_Jus_Inc_Res_Ane_P31.Controls.Add(Me.Radio_P31_03_No)
         Me.Pnl_Jus_Inc_Res_Ane_P31.Controls.Add(Me.Lkl_P32_01)
         Me.Pnl_Jus_Inc_Res_Ane_P31.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Res_Ane_P31.Location = New System.Drawing.Point(8, 20)
@@ -647,31 +647,31 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Res_Ane_P31.TabStop = False
         Me.Pnl_Jus_Inc_Res_Ane_P31.Text = Nothing
         '
-        'Quavirix_P31_03_Si
+        'Radio_P31_03_Si
         '
-        Me.Quavirix_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_Si.Checked = True
-        Me.Quavirix_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_Si.Location = New System.Drawing.Point(16, 34)
-        Me.Quavirix_P31_03_Si.Name = "Quavirix_P31_03_Si"
-        Me.Quavirix_P31_03_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P31_03_Si.TabIndex = 0
-        Me.Quavirix_P31_03_Si.TabStop = True
-        Me.Quavirix_P31_03_Si.Tag = "1"
-        Me.Quavirix_P31_03_Si.Text = "Si"
+        Me.Radio_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_Si.Checked = True
+        Me.Radio_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_Si.Location = New System.Drawing.Point(16, 34)
+        Me.Radio_P31_03_Si.Name = "Radio_P31_03_Si"
+        Me.Radio_P31_03_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P31_03_Si.TabIndex = 0
+        Me.Radio_P31_03_Si.TabStop = True
+        Me.Radio_P31_03_Si.Tag = "1"
+        Me.Radio_P31_03_Si.Text = "Si"
         '
-        'Quavirix_P31_03_No
+        'Radio_P31_03_No
         '
-        Me.Quavirix_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_No.Location = New System.Drawing.Point(16, 51)
-        Me.Quavirix_P31_03_No.Name = "Quavirix_P31_03_No"
-        Me.Quavirix_P31_03_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P31_03_No.TabIndex = 1
-        Me.Quavirix_P31_03_No.Tag = "2"
-        Me.Quavirix_P31_03_No.Text = "No"
+        Me.Radio_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_No.Location = New System.Drawing.Point(16, 51)
+        Me.Radio_P31_03_No.Name = "Radio_P31_03_No"
+        Me.Radio_P31_03_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P31_03_No.TabIndex = 1
+        Me.Radio_P31_03_No.Tag = "2"
+        Me.Radio_P31_03_No.Text = "No"
         '
         'Lkl_P32_01
         '

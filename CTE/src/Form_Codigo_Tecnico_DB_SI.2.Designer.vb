@@ -1,25 +1,25 @@
 Partial Class Form_Codigo_Tecnico_DB_SI
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P24_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_03_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P24_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P24_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si As controles.control_radio_flat
     Friend WithEvents Panel25 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P25_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_03_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P25_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P25_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_04_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P25_02 As controles.control_advertencia
     Friend WithEvents Lbl_P25_05 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P25_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si As controles.control_radio_flat
     Friend WithEvents Label84 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P25_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P25_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P25_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_02_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P25_03 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P25_01 As controles.Control_informacion
     Friend WithEvents Panel26 As System.Windows.Forms.Panel
@@ -28,35 +28,35 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Lbl_P26_03 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P26_05 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P26_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P26_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_02_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P26_04 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P26_01 As controles.control_advertencia
     Friend WithEvents Control_informacion_P26_01 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P26_03 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P26_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P26_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_03_No As controles.control_radio_flat
     Friend WithEvents Panel27 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P27_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P27_01 As controles.control_advertencia
     Friend WithEvents Lbl_P27_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P27_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_02_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P27_02 As controles.control_advertencia
     Friend WithEvents Lbl_P27_titulo As System.Windows.Forms.Label
     Friend WithEvents Lbl_P27_03 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P27_01 As controles.Control_informacion
     Friend WithEvents Panel30 As System.Windows.Forms.Panel
     Friend WithEvents Control_informacion_P30_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P30_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_Si As controles.control_radio_flat
 
 End Class

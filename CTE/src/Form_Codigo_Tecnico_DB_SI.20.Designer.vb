@@ -54,8 +54,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb43.BorderColor = System.Drawing.Color.Black
         Me.Groupb43.Controls.Add(Me.Control_informacion_P01)
         Me.Groupb43.Controls.Add(Me.Label15)
-        Me.Groupb43.Controls.Add(Me.Quavirix_P01_No)
-        Me.Groupb43.Controls.Add(Me.Quavirix_P01_Si)
+        Me.Groupb43.Controls.Add(Me.Radio_P01_No)
+        Me.Groupb43.Controls.Add(Me.Radio_P01_Si)
         Me.Groupb43.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb43.ForeColor = System.Drawing.Color.Black
         Me.Groupb43.Location = New System.Drawing.Point(8, 20)
@@ -86,31 +86,31 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         Me.Label15.TabIndex = 46
         Me.Label15.Text = "¿Es de aplicación el DB-SI? (Ver información)"
         '
-        'Quavirix_P01_No
+        'Radio_P01_No
         '
-        Me.Quavirix_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_No.Location = New System.Drawing.Point(8, 50)
-        Me.Quavirix_P01_No.Name = "Quavirix_P01_No"
-        Me.Quavirix_P01_No.Size = New System.Drawing.Size(281, 17)
-        Me.Quavirix_P01_No.TabIndex = 1
-        Me.Quavirix_P01_No.Tag = "2"
-        Me.Quavirix_P01_No.Text = "No"
+        Me.Radio_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_No.Location = New System.Drawing.Point(8, 50)
+        Me.Radio_P01_No.Name = "Radio_P01_No"
+        Me.Radio_P01_No.Size = New System.Drawing.Size(281, 17)
+        Me.Radio_P01_No.TabIndex = 1
+        Me.Radio_P01_No.Tag = "2"
+        Me.Radio_P01_No.Text = "No"
         '
-        'Quavirix_P01_Si
+        'Radio_P01_Si
         '
-        Me.Quavirix_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_Si.Checked = True
-        Me.Quavirix_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_Si.Location = New System.Drawing.Point(8, 32)
-        Me.Quavirix_P01_Si.Name = "Quavirix_P01_Si"
-        Me.Quavirix_P01_Si.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P01_Si.TabIndex = 0
-        Me.Quavirix_P01_Si.TabStop = True
-        Me.Quavirix_P01_Si.Tag = "1"
-        Me.Quavirix_P01_Si.Text = "Si"
+        Me.Radio_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_Si.Checked = True
+        Me.Radio_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_Si.Location = New System.Drawing.Point(8, 32)
+        Me.Radio_P01_Si.Name = "Radio_P01_Si"
+        Me.Radio_P01_Si.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_Si.TabIndex = 0
+        Me.Radio_P01_Si.TabStop = True
+        Me.Radio_P01_Si.Tag = "1"
+        Me.Radio_P01_Si.Text = "Si"
         '
         'Panel06_C
         '

@@ -242,9 +242,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' <summary>
     ''' No to the protected stairs' structure R 30 (P30_02) or to the secondary elements (P30_03) shows the warning beside it, as in panels 24 to 27.
     ''' </summary>
-    Private Sub Quavirix_P30_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P30_02_No.CheckedChanged, Quavirix_P30_03_No.CheckedChanged
-        Control_advertencia_P30_01.Visible = Quavirix_P30_02_No.Checked
-        Control_advertencia_P30_02.Visible = Quavirix_P30_03_No.Checked
+    Private Sub Radio_P30_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P30_02_No.CheckedChanged, Radio_P30_03_No.CheckedChanged
+        Control_advertencia_P30_01.Visible = Radio_P30_02_No.Checked
+        Control_advertencia_P30_02.Visible = Radio_P30_03_No.Checked
     End Sub
 #End Region
 

@@ -5,22 +5,22 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Lbl_P30_titulo As System.Windows.Forms.Label
     Friend WithEvents Lbl_P30_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P30_03 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P30_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P30_05 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_P30_02 As controles.Control_informacion
     Friend WithEvents Control_advertencia_P30_02 As controles.control_advertencia
     Friend WithEvents Panel31 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P31_titulo As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P31_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_Si As controles.control_radio_flat
     Friend WithEvents Panel28 As System.Windows.Forms.Panel
     Friend WithEvents Label94 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P28_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P28_02_tempo_equivalente As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Taboa_3_1_e_3_2 As controles.control_radio_flat
+    Friend WithEvents Radio_P28_02_tempo_equivalente As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Taboa_3_1_e_3_2 As controles.control_radio_flat
     Friend WithEvents Ctrl_listado_sectores As Control_listado_sectores
     Friend WithEvents Control_interrogacion2 As controles.Control_interrogacion
     Friend WithEvents Pnl_Jus_Inc_Res_Ele_Met_Scs As controles.TransPanel

@@ -3,10 +3,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart7()
         '
-        'Quavirix_P25_04_No
+        'Radio_P25_04_No
         '
-        Me.Quavirix_P25_04_No.Tag = "2"
-        Me.Quavirix_P25_04_No.Text = "No"
+        Me.Radio_P25_04_No.Tag = "2"
+        Me.Radio_P25_04_No.Text = "No"
         '
         'Control_advertencia_P25_02
         '
@@ -35,8 +35,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Controls.Add(Me.Lbl_P25_02)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Controls.Add(Me.Quavirix_P25_01_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Controls.Add(Me.Quavirix_P25_01_No)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Controls.Add(Me.Radio_P25_01_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Controls.Add(Me.Radio_P25_01_No)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Location = New System.Drawing.Point(8, 20)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Via_P25.Name = "Pnl_Jus_Inc_Int_Con_Ent_Via_P25"
@@ -53,31 +53,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P25_02.TabIndex = 73
         Me.Lbl_P25_02.Text = "¿Existen vías de acceso sin salida de más de 20 m de largo?"
         '
-        'Quavirix_P25_01_Si
+        'Radio_P25_01_Si
         '
-        Me.Quavirix_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P25_01_Si.Name = "Quavirix_P25_01_Si"
-        Me.Quavirix_P25_01_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_01_Si.TabIndex = 0
-        Me.Quavirix_P25_01_Si.Tag = "1"
-        Me.Quavirix_P25_01_Si.Text = "Si"
+        Me.Radio_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P25_01_Si.Name = "Radio_P25_01_Si"
+        Me.Radio_P25_01_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_01_Si.TabIndex = 0
+        Me.Radio_P25_01_Si.Tag = "1"
+        Me.Radio_P25_01_Si.Text = "Si"
         '
-        'Quavirix_P25_01_No
+        'Radio_P25_01_No
         '
-        Me.Quavirix_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_No.Checked = True
-        Me.Quavirix_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_No.Location = New System.Drawing.Point(16, 65)
-        Me.Quavirix_P25_01_No.Name = "Quavirix_P25_01_No"
-        Me.Quavirix_P25_01_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_01_No.TabIndex = 1
-        Me.Quavirix_P25_01_No.TabStop = True
-        Me.Quavirix_P25_01_No.Tag = "2"
-        Me.Quavirix_P25_01_No.Text = "No"
+        Me.Radio_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_No.Checked = True
+        Me.Radio_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_No.Location = New System.Drawing.Point(16, 65)
+        Me.Radio_P25_01_No.Name = "Radio_P25_01_No"
+        Me.Radio_P25_01_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_01_No.TabIndex = 1
+        Me.Radio_P25_01_No.TabStop = True
+        Me.Radio_P25_01_No.Tag = "2"
+        Me.Radio_P25_01_No.Text = "No"
         '
         'Pnl_Jus_Inc_Int_Con_Ent_Via_Si_P25
         '
@@ -105,8 +105,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Groupb94.Controls.Add(Me.Control_radio_flat53)
         Me.Groupb94.Controls.Add(Me.Control_advertencia27)
         Me.Groupb94.Controls.Add(Me.Lbl_P25_04)
-        Me.Groupb94.Controls.Add(Me.Quavirix_P25_03_Si)
-        Me.Groupb94.Controls.Add(Me.Quavirix_P25_03_No)
+        Me.Groupb94.Controls.Add(Me.Radio_P25_03_Si)
+        Me.Groupb94.Controls.Add(Me.Radio_P25_03_No)
         Me.Groupb94.Controls.Add(Me.Control_advertencia_P25_01)
         Me.Groupb94.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb94.Location = New System.Drawing.Point(-1, -8)
@@ -165,31 +165,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P25_04.Text = "¿Se dispondrá de un espacio suficiente para la maniobra de los vehículos del serv" & _
             "icio de extinción de incendios?"
         '
-        'Quavirix_P25_03_Si
+        'Radio_P25_03_Si
         '
-        Me.Quavirix_P25_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_03_Si.Checked = True
-        Me.Quavirix_P25_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_03_Si.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P25_03_Si.Name = "Quavirix_P25_03_Si"
-        Me.Quavirix_P25_03_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_03_Si.TabIndex = 80
-        Me.Quavirix_P25_03_Si.TabStop = True
-        Me.Quavirix_P25_03_Si.Tag = "1"
-        Me.Quavirix_P25_03_Si.Text = "Si"
+        Me.Radio_P25_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_03_Si.Checked = True
+        Me.Radio_P25_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_03_Si.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P25_03_Si.Name = "Radio_P25_03_Si"
+        Me.Radio_P25_03_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_03_Si.TabIndex = 80
+        Me.Radio_P25_03_Si.TabStop = True
+        Me.Radio_P25_03_Si.Tag = "1"
+        Me.Radio_P25_03_Si.Text = "Si"
         '
-        'Quavirix_P25_03_No
+        'Radio_P25_03_No
         '
-        Me.Quavirix_P25_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_03_No.Location = New System.Drawing.Point(16, 65)
-        Me.Quavirix_P25_03_No.Name = "Quavirix_P25_03_No"
-        Me.Quavirix_P25_03_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P25_03_No.TabIndex = 81
-        Me.Quavirix_P25_03_No.Tag = "2"
-        Me.Quavirix_P25_03_No.Text = "No"
+        Me.Radio_P25_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_03_No.Location = New System.Drawing.Point(16, 65)
+        Me.Radio_P25_03_No.Name = "Radio_P25_03_No"
+        Me.Radio_P25_03_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P25_03_No.TabIndex = 81
+        Me.Radio_P25_03_No.Tag = "2"
+        Me.Radio_P25_03_No.Text = "No"
         '
         'Control_advertencia_P25_01
         '
@@ -250,8 +250,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Controls.Add(Me.Lbl_P26_05)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Controls.Add(Me.Quavirix_P26_04_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Controls.Add(Me.Quavirix_P26_04_No)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Controls.Add(Me.Radio_P26_04_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Controls.Add(Me.Radio_P26_04_No)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Controls.Add(Me.Control_advertencia_P26_04)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Int_Con_Ent_Exi_P26.Location = New System.Drawing.Point(421, 172)
@@ -270,31 +270,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P26_05.Text = "¿Existirá acceso para un equipo de bombeo a menos de 18 m de cada punto de conexi" & _
             "ón a ella y el punto de conexión será visible desde el camión de bombeo?"
         '
-        'Quavirix_P26_04_Si
+        'Radio_P26_04_Si
         '
-        Me.Quavirix_P26_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_04_Si.Checked = True
-        Me.Quavirix_P26_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_04_Si.Location = New System.Drawing.Point(16, 80)
-        Me.Quavirix_P26_04_Si.Name = "Quavirix_P26_04_Si"
-        Me.Quavirix_P26_04_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_04_Si.TabIndex = 0
-        Me.Quavirix_P26_04_Si.TabStop = True
-        Me.Quavirix_P26_04_Si.Tag = "1"
-        Me.Quavirix_P26_04_Si.Text = "Si"
+        Me.Radio_P26_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_04_Si.Checked = True
+        Me.Radio_P26_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_04_Si.Location = New System.Drawing.Point(16, 80)
+        Me.Radio_P26_04_Si.Name = "Radio_P26_04_Si"
+        Me.Radio_P26_04_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_04_Si.TabIndex = 0
+        Me.Radio_P26_04_Si.TabStop = True
+        Me.Radio_P26_04_Si.Tag = "1"
+        Me.Radio_P26_04_Si.Text = "Si"
         '
-        'Quavirix_P26_04_No
+        'Radio_P26_04_No
         '
-        Me.Quavirix_P26_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_04_No.Location = New System.Drawing.Point(16, 97)
-        Me.Quavirix_P26_04_No.Name = "Quavirix_P26_04_No"
-        Me.Quavirix_P26_04_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_04_No.TabIndex = 1
-        Me.Quavirix_P26_04_No.Tag = "2"
-        Me.Quavirix_P26_04_No.Text = "No"
+        Me.Radio_P26_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_04_No.Location = New System.Drawing.Point(16, 97)
+        Me.Radio_P26_04_No.Name = "Radio_P26_04_No"
+        Me.Radio_P26_04_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_04_No.TabIndex = 1
+        Me.Radio_P26_04_No.Tag = "2"
+        Me.Radio_P26_04_No.Text = "No"
         '
         'Control_advertencia_P26_04
         '
@@ -312,8 +312,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Controls.Add(Me.Lbl_P26_03)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Controls.Add(Me.Quavirix_P26_02_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Controls.Add(Me.Quavirix_P26_02_No)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Controls.Add(Me.Radio_P26_02_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Controls.Add(Me.Radio_P26_02_No)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Controls.Add(Me.Control_informacion_P26_01)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Controls.Add(Me.Control_advertencia_P26_02)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Edi_P26.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -334,31 +334,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             "es a lo largo de las fachadas en las que estén situados los accesos principales?" & _
             " (Ver información)"
         '
-        'Quavirix_P26_02_Si
+        'Radio_P26_02_Si
         '
-        Me.Quavirix_P26_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_Si.Checked = True
-        Me.Quavirix_P26_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_Si.Location = New System.Drawing.Point(16, 80)
-        Me.Quavirix_P26_02_Si.Name = "Quavirix_P26_02_Si"
-        Me.Quavirix_P26_02_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_02_Si.TabIndex = 0
-        Me.Quavirix_P26_02_Si.TabStop = True
-        Me.Quavirix_P26_02_Si.Tag = "1"
-        Me.Quavirix_P26_02_Si.Text = "Si"
+        Me.Radio_P26_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_Si.Checked = True
+        Me.Radio_P26_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_Si.Location = New System.Drawing.Point(16, 80)
+        Me.Radio_P26_02_Si.Name = "Radio_P26_02_Si"
+        Me.Radio_P26_02_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_02_Si.TabIndex = 0
+        Me.Radio_P26_02_Si.TabStop = True
+        Me.Radio_P26_02_Si.Tag = "1"
+        Me.Radio_P26_02_Si.Text = "Si"
         '
-        'Quavirix_P26_02_No
+        'Radio_P26_02_No
         '
-        Me.Quavirix_P26_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_02_No.Location = New System.Drawing.Point(16, 97)
-        Me.Quavirix_P26_02_No.Name = "Quavirix_P26_02_No"
-        Me.Quavirix_P26_02_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_02_No.TabIndex = 1
-        Me.Quavirix_P26_02_No.Tag = "2"
-        Me.Quavirix_P26_02_No.Text = "No"
+        Me.Radio_P26_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_02_No.Location = New System.Drawing.Point(16, 97)
+        Me.Radio_P26_02_No.Name = "Radio_P26_02_No"
+        Me.Radio_P26_02_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_02_No.TabIndex = 1
+        Me.Radio_P26_02_No.Tag = "2"
+        Me.Radio_P26_02_No.Text = "No"
         '
         'Control_informacion_P26_01
         '
@@ -387,8 +387,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Controls.Add(Me.Lbl_P26_04)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Controls.Add(Me.Quavirix_P26_03_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Controls.Add(Me.Quavirix_P26_03_No)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Controls.Add(Me.Radio_P26_03_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Controls.Add(Me.Radio_P26_03_No)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Controls.Add(Me.Control_advertencia_P26_03)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Int_Con_Ent_Con_P26.Location = New System.Drawing.Point(421, 20)
@@ -409,31 +409,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             " sus dimensiones son mayores que 0,15m x 0,15m, debiendo ceñirse a las especifica" & _
             "ciones de la norma UNE-EN 124:1995?"
         '
-        'Quavirix_P26_03_Si
+        'Radio_P26_03_Si
         '
-        Me.Quavirix_P26_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_03_Si.Checked = True
-        Me.Quavirix_P26_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_03_Si.Location = New System.Drawing.Point(16, 110)
-        Me.Quavirix_P26_03_Si.Name = "Quavirix_P26_03_Si"
-        Me.Quavirix_P26_03_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_03_Si.TabIndex = 0
-        Me.Quavirix_P26_03_Si.TabStop = True
-        Me.Quavirix_P26_03_Si.Tag = "1"
-        Me.Quavirix_P26_03_Si.Text = "Si"
+        Me.Radio_P26_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_03_Si.Checked = True
+        Me.Radio_P26_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_03_Si.Location = New System.Drawing.Point(16, 110)
+        Me.Radio_P26_03_Si.Name = "Radio_P26_03_Si"
+        Me.Radio_P26_03_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_03_Si.TabIndex = 0
+        Me.Radio_P26_03_Si.TabStop = True
+        Me.Radio_P26_03_Si.Tag = "1"
+        Me.Radio_P26_03_Si.Text = "Si"
         '
-        'Quavirix_P26_03_No
+        'Radio_P26_03_No
         '
-        Me.Quavirix_P26_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_03_No.Location = New System.Drawing.Point(16, 127)
-        Me.Quavirix_P26_03_No.Name = "Quavirix_P26_03_No"
-        Me.Quavirix_P26_03_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_03_No.TabIndex = 1
-        Me.Quavirix_P26_03_No.Tag = "2"
-        Me.Quavirix_P26_03_No.Text = "No"
+        Me.Radio_P26_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_03_No.Location = New System.Drawing.Point(16, 127)
+        Me.Radio_P26_03_No.Name = "Radio_P26_03_No"
+        Me.Radio_P26_03_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_03_No.TabIndex = 1
+        Me.Radio_P26_03_No.Tag = "2"
+        Me.Radio_P26_03_No.Text = "No"
         '
         'Control_advertencia_P26_03
         '
@@ -451,8 +451,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Controls.Add(Me.Lbl_P26_02)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Controls.Add(Me.Quavirix_P26_01_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Controls.Add(Me.Quavirix_P26_01_No)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Controls.Add(Me.Radio_P26_01_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Controls.Add(Me.Radio_P26_01_No)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Controls.Add(Me.Control_advertencia_P26_01)
         Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Int_Con_Ent_Esp_P26.Location = New System.Drawing.Point(8, 20)
@@ -474,31 +474,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             "cables eléctricos aéreos o ramas de árboles que puedan interferir con las escaler" & _
             "as, etc.?"
         '
-        'Quavirix_P26_01_Si
+        'Radio_P26_01_Si
         '
-        Me.Quavirix_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_01_Si.Checked = True
-        Me.Quavirix_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_01_Si.Location = New System.Drawing.Point(16, 110)
-        Me.Quavirix_P26_01_Si.Name = "Quavirix_P26_01_Si"
-        Me.Quavirix_P26_01_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_01_Si.TabIndex = 0
-        Me.Quavirix_P26_01_Si.TabStop = True
-        Me.Quavirix_P26_01_Si.Tag = "1"
-        Me.Quavirix_P26_01_Si.Text = "Si"
+        Me.Radio_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_01_Si.Checked = True
+        Me.Radio_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_01_Si.Location = New System.Drawing.Point(16, 110)
+        Me.Radio_P26_01_Si.Name = "Radio_P26_01_Si"
+        Me.Radio_P26_01_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_01_Si.TabIndex = 0
+        Me.Radio_P26_01_Si.TabStop = True
+        Me.Radio_P26_01_Si.Tag = "1"
+        Me.Radio_P26_01_Si.Text = "Si"
         '
-        'Quavirix_P26_01_No
+        'Radio_P26_01_No
         '
-        Me.Quavirix_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P26_01_No.Location = New System.Drawing.Point(16, 127)
-        Me.Quavirix_P26_01_No.Name = "Quavirix_P26_01_No"
-        Me.Quavirix_P26_01_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P26_01_No.TabIndex = 1
-        Me.Quavirix_P26_01_No.Tag = "2"
-        Me.Quavirix_P26_01_No.Text = "No"
+        Me.Radio_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P26_01_No.Location = New System.Drawing.Point(16, 127)
+        Me.Radio_P26_01_No.Name = "Radio_P26_01_No"
+        Me.Radio_P26_01_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P26_01_No.TabIndex = 1
+        Me.Radio_P26_01_No.Tag = "2"
+        Me.Radio_P26_01_No.Text = "No"
         '
         'Control_advertencia_P26_01
         '
@@ -556,8 +556,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Controls.Add(Me.Lbl_P27_03)
-        Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Controls.Add(Me.Quavirix_P27_02_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Controls.Add(Me.Quavirix_P27_02_No)
+        Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Controls.Add(Me.Radio_P27_02_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Controls.Add(Me.Radio_P27_02_No)
         Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Controls.Add(Me.Control_advertencia_P27_02)
         Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Pnl_Jus_Inc_Int_Con_Acc_Apa_P27.Location = New System.Drawing.Point(8, 196)
@@ -578,31 +578,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             "60-C5 que permite el acceso de los bomberos hasta cada nivel existente, así como " & _
             "de un sistema mecánico de extracción de humo capaz realizar 3 renovaciones/hora?"
         '
-        'Quavirix_P27_02_Si
+        'Radio_P27_02_Si
         '
-        Me.Quavirix_P27_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_02_Si.Checked = True
-        Me.Quavirix_P27_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_02_Si.Location = New System.Drawing.Point(16, 114)
-        Me.Quavirix_P27_02_Si.Name = "Quavirix_P27_02_Si"
-        Me.Quavirix_P27_02_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P27_02_Si.TabIndex = 0
-        Me.Quavirix_P27_02_Si.TabStop = True
-        Me.Quavirix_P27_02_Si.Tag = "1"
-        Me.Quavirix_P27_02_Si.Text = "Si"
+        Me.Radio_P27_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_02_Si.Checked = True
+        Me.Radio_P27_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_02_Si.Location = New System.Drawing.Point(16, 114)
+        Me.Radio_P27_02_Si.Name = "Radio_P27_02_Si"
+        Me.Radio_P27_02_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P27_02_Si.TabIndex = 0
+        Me.Radio_P27_02_Si.TabStop = True
+        Me.Radio_P27_02_Si.Tag = "1"
+        Me.Radio_P27_02_Si.Text = "Si"
         '
-        'Quavirix_P27_02_No
+        'Radio_P27_02_No
         '
-        Me.Quavirix_P27_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_02_No.Location = New System.Drawing.Point(16, 131)
-        Me.Quavirix_P27_02_No.Name = "Quavirix_P27_02_No"
-        Me.Quavirix_P27_02_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P27_02_No.TabIndex = 1
-        Me.Quavirix_P27_02_No.Tag = "2"
-        Me.Quavirix_P27_02_No.Text = "No"
+        Me.Radio_P27_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_02_No.Location = New System.Drawing.Point(16, 131)
+        Me.Radio_P27_02_No.Name = "Radio_P27_02_No"
+        Me.Radio_P27_02_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P27_02_No.TabIndex = 1
+        Me.Radio_P27_02_No.Tag = "2"
+        Me.Radio_P27_02_No.Text = "No"
         '
         'Control_advertencia_P27_02
         '
@@ -620,8 +620,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.BackColor = System.Drawing.Color.White
         Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.BorderColor = System.Drawing.Color.Black
         Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Controls.Add(Me.Lbl_P27_02)
-        Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Controls.Add(Me.Quavirix_P27_01_Si)
-        Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Controls.Add(Me.Quavirix_P27_01_No)
+        Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Controls.Add(Me.Radio_P27_01_Si)
+        Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Controls.Add(Me.Radio_P27_01_No)
         Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Controls.Add(Me.Control_advertencia_P27_01)
         Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Controls.Add(Me.Control_informacion_P27_01)
         Me.Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -644,31 +644,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             "personal del servicio de extinción de incendios y que cumplen las siguientes cond" & _
             "iciones? (Ver información)"
         '
-        'Quavirix_P27_01_Si
+        'Radio_P27_01_Si
         '
-        Me.Quavirix_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_Si.Checked = True
-        Me.Quavirix_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_Si.Location = New System.Drawing.Point(16, 130)
-        Me.Quavirix_P27_01_Si.Name = "Quavirix_P27_01_Si"
-        Me.Quavirix_P27_01_Si.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P27_01_Si.TabIndex = 0
-        Me.Quavirix_P27_01_Si.TabStop = True
-        Me.Quavirix_P27_01_Si.Tag = "1"
-        Me.Quavirix_P27_01_Si.Text = "Si"
+        Me.Radio_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_Si.Checked = True
+        Me.Radio_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_Si.Location = New System.Drawing.Point(16, 130)
+        Me.Radio_P27_01_Si.Name = "Radio_P27_01_Si"
+        Me.Radio_P27_01_Si.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P27_01_Si.TabIndex = 0
+        Me.Radio_P27_01_Si.TabStop = True
+        Me.Radio_P27_01_Si.Tag = "1"
+        Me.Radio_P27_01_Si.Text = "Si"
         '
-        'Quavirix_P27_01_No
+        'Radio_P27_01_No
         '
-        Me.Quavirix_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_No.Location = New System.Drawing.Point(16, 147)
-        Me.Quavirix_P27_01_No.Name = "Quavirix_P27_01_No"
-        Me.Quavirix_P27_01_No.Size = New System.Drawing.Size(305, 17)
-        Me.Quavirix_P27_01_No.TabIndex = 1
-        Me.Quavirix_P27_01_No.Tag = "2"
-        Me.Quavirix_P27_01_No.Text = "No"
+        Me.Radio_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_No.Location = New System.Drawing.Point(16, 147)
+        Me.Radio_P27_01_No.Name = "Radio_P27_01_No"
+        Me.Radio_P27_01_No.Size = New System.Drawing.Size(305, 17)
+        Me.Radio_P27_01_No.TabIndex = 1
+        Me.Radio_P27_01_No.Tag = "2"
+        Me.Radio_P27_01_No.Text = "No"
         '
         'Control_advertencia_P27_01
         '

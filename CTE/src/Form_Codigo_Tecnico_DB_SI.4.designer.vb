@@ -16,25 +16,25 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Pnl_Jus_Inc_Ext_Cub_Rie_P08_Exi As controles.TransPanel
     Friend WithEvents Panel32 As System.Windows.Forms.Panel
     Friend WithEvents Label79 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P31_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_Si As controles.control_radio_flat
     Friend WithEvents Lkl_P03_01 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Quavirix_P15_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_04_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_05_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_05_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_05_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_05_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_02_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P15_02 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P15_04 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P15_05 As controles.control_advertencia
     Friend WithEvents Control_advertencia_P15_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P16_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P16_01 As controles.control_advertencia
     Friend WithEvents Groupb1 As controles.Groupb
     Friend WithEvents Groupb2 As controles.Groupb

@@ -391,9 +391,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
         ' Answering Si shows every panel in the array; answering No limits the wizard to the first
         ' two steps. If neither option is checked, PasosTotales keeps the 26 or 32 set above.
-        If Me.Quavirix_P01_Si.Checked Then
+        If Me.Radio_P01_Si.Checked Then
             Me.progressCaracteristicas.PasosTotales = Me.paneles.Length()
-        ElseIf Me.Quavirix_P01_No.Checked Then
+        ElseIf Me.Radio_P01_No.Checked Then
             Me.progressCaracteristicas.PasosTotales = 2
         End If
         comprobar_lb_siguiente_y_anterior()
@@ -580,7 +580,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                 'Facer o panel 06B visíbel
                 Me.Gbx_P06_B_01.Visible = True
                 'Cargar o mensxae 06_B_01, de advertencia de chemineas
-                If Me.Quavirix_P06_B_01_No.Checked Then
+                If Me.Radio_P06_B_01_No.Checked Then
                     Me.Control_advertencia_P06_B_01.Visible = True
                 Else
                     Me.Control_advertencia_P06_B_01.Visible = False

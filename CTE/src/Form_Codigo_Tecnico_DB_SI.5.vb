@@ -420,22 +420,22 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     '/////////////////////////////////////////////// Panel 02 ///////////////////////////////////////////////////
 
 
-    Private Sub Quavirix_P28_B_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_B_01_Si.CheckedChanged
+    Private Sub Radio_P28_B_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_B_01_Si.CheckedChanged
         ' Each handler acts only when its own radio becomes checked. Hiding and showing are split
         ' across the pair, so both handlers must stay wired.
-        If Quavirix_P02_B_01_Si.Checked Then
+        If Radio_P02_B_01_Si.Checked Then
             Control_advertencia_P02_B_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P02_B_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_B_01_No.CheckedChanged
-        If Quavirix_P02_B_01_No.Checked Then
+    Private Sub Radio_P02_B_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_B_01_No.CheckedChanged
+        If Radio_P02_B_01_No.Checked Then
             Control_advertencia_P02_B_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P02_B_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_B_02_Si.CheckedChanged
-        If Quavirix_P02_B_02_Si.Checked Then
+    Private Sub Radio_P02_B_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_B_02_Si.CheckedChanged
+        If Radio_P02_B_02_Si.Checked Then
             ' The panel's content and its visibility are toggled together here and in the matching
             ' handler below.
             TPanel_P02_B_01.mostrar_des()
@@ -443,8 +443,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         End If
     End Sub
 
-    Private Sub Quavirix_P02_B_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_B_02_No.CheckedChanged
-        If Quavirix_P02_B_02_No.Checked Then
+    Private Sub Radio_P02_B_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_B_02_No.CheckedChanged
+        If Radio_P02_B_02_No.Checked Then
             TPanel_P02_B_01.ocultar_des()
             TPanel_P02_B_01.Visible = False
         End If
@@ -457,15 +457,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Mostrar_informacion(RTF_TABOA_2_1, "", "484", "")
     End Sub
 
-    Private Sub Quavirix_P03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_No.CheckedChanged
-        If Quavirix_P03_01_No.Checked Then
+    Private Sub Radio_P03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_01_No.CheckedChanged
+        If Radio_P03_01_No.Checked Then
             TPanel_P03_01.ocultar_des()
             TPanel_P03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_Si.CheckedChanged
-        If Quavirix_P03_01_Si.Checked Then
+    Private Sub Radio_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_01_Si.CheckedChanged
+        If Radio_P03_01_Si.Checked Then
             TPanel_P03_01.mostrar_des()
             TPanel_P03_01.Visible = True
         End If
@@ -573,8 +573,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 #Region "Panel 06"
 #Region "06_1"
 
-    Private Sub Control_radio_flat10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P06_B_01_No.CheckedChanged
-        If Quavirix_P06_B_01_No.Checked Then
+    Private Sub Control_radio_flat10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P06_B_01_No.CheckedChanged
+        If Radio_P06_B_01_No.Checked Then
             Control_advertencia_P06_B_01.Visible = True
         Else
             Control_advertencia_P06_B_01.Visible = False

@@ -25,8 +25,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Groupb103 As controles.Groupb
     Friend WithEvents Rtb_P00_01 As System.Windows.Forms.RichTextBox
     Friend WithEvents Groupb104 As controles.Groupb
-    Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P03_01 As controles.TransPanel
     Friend WithEvents Ctrl_locais As CTE.Control_Locais
     Friend WithEvents TransPanel1 As controles.TransPanel
@@ -59,8 +59,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Lbl_P06_B_titulo_fachada As System.Windows.Forms.Label
     Friend WithEvents Gbx_P06_B_01 As controles.Groupb
     Friend WithEvents Lbl_P06_B_01 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_B_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_B_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_B_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_B_01_No As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P06_B_01 As controles.control_advertencia
     Friend WithEvents Lbl_P06_B_grafico As System.Windows.Forms.Label
     Friend WithEvents Lbl_P06_B_supera As System.Windows.Forms.Label

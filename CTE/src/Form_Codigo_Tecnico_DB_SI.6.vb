@@ -40,43 +40,43 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' when it is unchecked. Which notice state remains depends on which handler of the pair runs
     ''' last.
     ''' </summary>
-    Private Sub Quavirix_P15_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_02_Si.CheckedChanged
+    Private Sub Radio_P15_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_02_Si.CheckedChanged
         Control_advertencia_P15_02.Visible = False
     End Sub
-    Private Sub Quavirix_P15_02_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_02_No.CheckedChanged
+    Private Sub Radio_P15_02_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_02_No.CheckedChanged
         Control_advertencia_P15_02.Visible = True
     End Sub
-    Private Sub Quavirix_P15_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_03_Si.CheckedChanged
+    Private Sub Radio_P15_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_03_Si.CheckedChanged
         Control_advertencia_P15_03.Visible = False
     End Sub
-    Private Sub Quavirix_P15_03_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_03_No.CheckedChanged
+    Private Sub Radio_P15_03_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_03_No.CheckedChanged
         Control_advertencia_P15_03.Visible = True
     End Sub
-    Private Sub Quavirix_P15_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_04_Si.CheckedChanged
+    Private Sub Radio_P15_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_04_Si.CheckedChanged
         Control_advertencia_P15_04.Visible = False
     End Sub
-    Private Sub Quavirix_P15_04_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_04_No.CheckedChanged
+    Private Sub Radio_P15_04_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_04_No.CheckedChanged
         Control_advertencia_P15_04.Visible = True
     End Sub
-    Private Sub Quavirix_P15_05_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_05_Si.CheckedChanged
+    Private Sub Radio_P15_05_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_05_Si.CheckedChanged
         ' Unlike the P15_02 to P15_04 handlers, this tests Checked, so only the control that
         ' becomes checked sets the notice.
-        If Quavirix_P15_05_Si.Checked Then
+        If Radio_P15_05_Si.Checked Then
             Control_advertencia_P15_05.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P15_05_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P15_05_No.CheckedChanged
-        If Quavirix_P15_05_No.Checked Then
+    Private Sub Radio_P15_05_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P15_05_No.CheckedChanged
+        If Radio_P15_05_No.Checked Then
             Control_advertencia_P15_05.Visible = True
         End If
     End Sub
     ''' <summary>
     ''' The P16_02 answer sets the P15_06 notice, whose text is loaded in Cargar_idioma_panel15.
     ''' </summary>
-    Private Sub Quavirix_P16_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_Si.CheckedChanged
+    Private Sub Radio_P16_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P16_02_Si.CheckedChanged
         Control_advertencia_P15_06.Visible = False
     End Sub
-    Private Sub Quavirix_P16_02_No_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P16_02_No.CheckedChanged
+    Private Sub Radio_P16_02_No_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P16_02_No.CheckedChanged
         Control_advertencia_P15_06.Visible = True
     End Sub
 
@@ -85,10 +85,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     Private Sub Cargar_idioma_panel16(ByVal idioma As IdiomasUtilidades.Idiomas)
         Control_advertencia_P16_01.mensaxe = cargar_mensaxe("texto_sinalizacion_10", idioma)
     End Sub
-    Private Sub Quavirix_P16_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P16_01_Si.CheckedChanged
+    Private Sub Radio_P16_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P16_01_Si.CheckedChanged
         Control_advertencia_P16_01.Visible = False
     End Sub
-    Private Sub Quavirix_P16_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P16_01_No.CheckedChanged
+    Private Sub Radio_P16_01_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P16_01_No.CheckedChanged
         Control_advertencia_P16_01.Visible = True
     End Sub
 
@@ -178,24 +178,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Control_advertencia_P23_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P23_01, False, MsgBoxStyle.Information, "")
     End Sub
 
-    Private Sub Quavirix_p23_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_Si.CheckedChanged
-        If Quavirix_P23_01_Si.Checked Then
+    Private Sub Radio_p23_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P23_01_Si.CheckedChanged
+        If Radio_P23_01_Si.Checked Then
             Control_advertencia_P23_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_p23_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_No.CheckedChanged
-        If Quavirix_P23_01_No.Checked Then
+    Private Sub Radio_p23_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P23_01_No.CheckedChanged
+        If Radio_P23_01_No.Checked Then
             Control_advertencia_P23_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_p23_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P23_02_Si.CheckedChanged
-        If Quavirix_P23_02_Si.Checked Then
+    Private Sub Radio_p23_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P23_02_Si.CheckedChanged
+        If Radio_P23_02_Si.Checked Then
             Control_advertencia_P23_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_p23_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P23_02_No.CheckedChanged
-        If Quavirix_P23_02_No.Checked Then
+    Private Sub Radio_p23_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P23_02_No.CheckedChanged
+        If Radio_P23_02_No.Checked Then
             Control_advertencia_P23_02.Visible = True
         End If
     End Sub
@@ -234,8 +234,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     Private Sub Lkl_P24_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P24_01.LinkClicked
         Mostrar_informacion("", "texto_altura_de_evacuacion", "343", "")
     End Sub
-    Private Sub Quavirix_P24_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_01_Si.CheckedChanged
-        If Quavirix_P24_01_Si.Checked Then
+    Private Sub Radio_P24_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_01_Si.CheckedChanged
+        If Radio_P24_01_Si.Checked Then
             Lbl_P24_03.Visible = True
 
 
@@ -247,10 +247,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Pnl_Jus_Inc_Int_Con_Apr_Si_Tra_P24.Visible = True
             ' The sub-answers may have been set while this section was hidden, so their warnings
             ' are brought back here only where "No" is already selected.
-            If Quavirix_P24_02_No.Checked Then
+            If Radio_P24_02_No.Checked Then
                 Control_advertencia_P24_01.Visible = True
             End If
-            If Quavirix_P24_03_No.Checked Then
+            If Radio_P24_03_No.Checked Then
                 Control_advertencia_P24_02.Visible = True
             End If
             Pnl_Jus_Inc_Int_Con_Acc_Fac_P27.Visible = True
@@ -267,8 +267,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 
     End Sub
 
-    Private Sub Quavirix_P24_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_01_No.CheckedChanged
-        If Quavirix_P24_01_No.Checked Then
+    Private Sub Radio_P24_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_01_No.CheckedChanged
+        If Radio_P24_01_No.Checked Then
 
             Lbl_P24_03.Visible = False
 
@@ -299,24 +299,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         End If
     End Sub
 
-    Private Sub Quavirix_P24_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_02_Si.CheckedChanged
-        If Quavirix_P24_02_Si.Checked Then
+    Private Sub Radio_P24_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_02_Si.CheckedChanged
+        If Radio_P24_02_Si.Checked Then
             Control_advertencia_P24_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P24_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_02_No.CheckedChanged
-        If Quavirix_P24_02_No.Checked Then
+    Private Sub Radio_P24_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_02_No.CheckedChanged
+        If Radio_P24_02_No.Checked Then
             Control_advertencia_P24_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P24_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_03_Si.CheckedChanged
-        If Quavirix_P24_03_Si.Checked Then
+    Private Sub Radio_P24_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_03_Si.CheckedChanged
+        If Radio_P24_03_Si.Checked Then
             Control_advertencia_P24_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P24_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P24_03_No.CheckedChanged
-        If Quavirix_P24_03_No.Checked Then
+    Private Sub Radio_P24_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P24_03_No.CheckedChanged
+        If Radio_P24_03_No.Checked Then
             Control_advertencia_P24_02.Visible = True
         End If
     End Sub
@@ -347,42 +347,42 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Control_advertencia_P25_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P25_02, False, MsgBoxStyle.Information, "")
     End Sub
 
-    Private Sub Quavirix_P25_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si.CheckedChanged
+    Private Sub Radio_P25_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si.CheckedChanged
         ' Opening this section shows the P25_01 warning only if P25_03 is already "No". A "Si"
         ' here does not hide it.
-        If Quavirix_P25_01_Si.Checked Then
+        If Radio_P25_01_Si.Checked Then
 
             Pnl_Jus_Inc_Int_Con_Ent_Via_Si_P25.mostrar_des()
             Pnl_Jus_Inc_Int_Con_Ent_Via_Si_P25.Visible = True
 
-            If Quavirix_P25_03_No.Checked Then
+            If Radio_P25_03_No.Checked Then
                 Control_advertencia_P25_01.Visible = True
             End If
         End If
     End Sub
 
-    Private Sub Quavirix_P25_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_No.CheckedChanged
-        If Quavirix_P25_01_No.Checked Then
+    Private Sub Radio_P25_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_01_No.CheckedChanged
+        If Radio_P25_01_No.Checked Then
             Pnl_Jus_Inc_Int_Con_Ent_Via_Si_P25.ocultar_des()
             Pnl_Jus_Inc_Int_Con_Ent_Via_Si_P25.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P25_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_02_Si.CheckedChanged
-        If Quavirix_P25_02_Si.Checked Then
+    Private Sub Radio_P25_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_02_Si.CheckedChanged
+        If Radio_P25_02_Si.Checked Then
             Pnl_Jus_Inc_Int_Con_Ent_Zon_Si_P25.mostrar_des()
             Pnl_Jus_Inc_Int_Con_Ent_Zon_Si_P25.Visible = True
             ' The information control is tied to this section and is hidden again by the "No"
             ' handler below.
             Control_informacion_P25_01.Visible = True
-            If Quavirix_P25_04_No.Checked Then
+            If Radio_P25_04_No.Checked Then
                 Control_advertencia_P25_02.Visible = True
             End If
         End If
     End Sub
 
-    Private Sub Quavirix_P25_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_02_No.CheckedChanged
-        If Quavirix_P25_02_No.Checked Then
+    Private Sub Radio_P25_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_02_No.CheckedChanged
+        If Radio_P25_02_No.Checked Then
 
             Pnl_Jus_Inc_Int_Con_Ent_Zon_Si_P25.ocultar_des()
             Pnl_Jus_Inc_Int_Con_Ent_Zon_Si_P25.Visible = False
@@ -391,30 +391,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         End If
     End Sub
 
-    Private Sub Quavirix_P25_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_03_Si.CheckedChanged
-        If Quavirix_P25_03_Si.Checked Then
+    Private Sub Radio_P25_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_03_Si.CheckedChanged
+        If Radio_P25_03_Si.Checked Then
             Control_advertencia_P25_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P25_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_03_No.CheckedChanged
-        If Quavirix_P25_03_No.Checked Then
+    Private Sub Radio_P25_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_03_No.CheckedChanged
+        If Radio_P25_03_No.Checked Then
             Control_advertencia_P25_01.Visible = True
         End If
     End Sub
 
     ''' <summary>
-    ''' The control name has a doubled I (Quavirix_P25_04_SiI), and the Handles clause must match it
+    ''' The control name has a doubled I (Radio_P25_04_SiI), and the Handles clause must match it
     ''' exactly.
     ''' </summary>
-    Private Sub Quavirix_P25_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_04_SiI.CheckedChanged
-        If Quavirix_P25_04_SiI.Checked Then
+    Private Sub Radio_P25_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_04_SiI.CheckedChanged
+        If Radio_P25_04_SiI.Checked Then
             Control_advertencia_P25_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P25_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P25_04_No.CheckedChanged
-        If Quavirix_P25_04_No.Checked Then
+    Private Sub Radio_P25_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P25_04_No.CheckedChanged
+        If Radio_P25_04_No.Checked Then
             Control_advertencia_P25_02.Visible = True
         End If
     End Sub
@@ -445,52 +445,52 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Control_advertencia_P26_04.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P26_02, False, MsgBoxStyle.Information, "")
 
     End Sub
-    Private Sub Quavirix_P26_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_01_Si.CheckedChanged
-        If Quavirix_P26_01_Si.Checked Then
+    Private Sub Radio_P26_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_01_Si.CheckedChanged
+        If Radio_P26_01_Si.Checked Then
             Control_advertencia_P26_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P26_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_01_No.CheckedChanged
-        If Quavirix_P26_01_No.Checked Then
+    Private Sub Radio_P26_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_01_No.CheckedChanged
+        If Radio_P26_01_No.Checked Then
             Control_advertencia_P26_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P26_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_02_Si.CheckedChanged
-        If Quavirix_P26_02_Si.Checked Then
+    Private Sub Radio_P26_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_02_Si.CheckedChanged
+        If Radio_P26_02_Si.Checked Then
             Control_advertencia_P26_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P26_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_02_No.CheckedChanged
-        If Quavirix_P26_02_No.Checked Then
+    Private Sub Radio_P26_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_02_No.CheckedChanged
+        If Radio_P26_02_No.Checked Then
             Control_advertencia_P26_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P26_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_03_Si.CheckedChanged
+    Private Sub Radio_P26_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_03_Si.CheckedChanged
 
-        If Quavirix_P26_03_Si.Checked Then
+        If Radio_P26_03_Si.Checked Then
             Control_advertencia_P26_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P26_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_03_No.CheckedChanged
-        If Quavirix_P26_03_No.Checked Then
+    Private Sub Radio_P26_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_03_No.CheckedChanged
+        If Radio_P26_03_No.Checked Then
             Control_advertencia_P26_03.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P26_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_04_Si.CheckedChanged
+    Private Sub Radio_P26_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_04_Si.CheckedChanged
 
-        If Quavirix_P26_04_Si.Checked Then
+        If Radio_P26_04_Si.Checked Then
             Control_advertencia_P26_04.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P26_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P26_04_No.CheckedChanged
-        If Quavirix_P26_04_No.Checked Then
+    Private Sub Radio_P26_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P26_04_No.CheckedChanged
+        If Radio_P26_04_No.Checked Then
             Control_advertencia_P26_04.Visible = True
         End If
     End Sub
@@ -537,23 +537,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Control_advertencia_P27_02.mensaxe = mostrar_mensaje(VALOR_MENSAXE_ADVERTENCIA_P23_01, False, MsgBoxStyle.Information, "")
     End Sub
 
-    Private Sub Quavirix_P27_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P27_01_Si.CheckedChanged
-        If Quavirix_P27_01_Si.Checked Then
+    Private Sub Radio_P27_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P27_01_Si.CheckedChanged
+        If Radio_P27_01_Si.Checked Then
             Control_advertencia_P27_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P27_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P27_01_No.CheckedChanged
-        If Quavirix_P27_01_No.Checked Then
+    Private Sub Radio_P27_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P27_01_No.CheckedChanged
+        If Radio_P27_01_No.Checked Then
             Control_advertencia_P27_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P27_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P27_02_Si.CheckedChanged
-        If Quavirix_P27_02_Si.Checked Then
+    Private Sub Radio_P27_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P27_02_Si.CheckedChanged
+        If Radio_P27_02_Si.Checked Then
             Control_advertencia_P27_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P27_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P27_02_No.CheckedChanged
-        If Quavirix_P27_02_No.Checked Then
+    Private Sub Radio_P27_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P27_02_No.CheckedChanged
+        If Radio_P27_02_No.Checked Then
             Control_advertencia_P27_02.Visible = True
         End If
     End Sub
@@ -622,9 +622,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' The method chosen shows the sectors list and its own panel: the tables' panel, or the calculation panel with its
     ''' two equivalent-time boxes; the other method's is hidden.
     ''' </summary>
-    Private Sub Metodo_P28_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Taboa_3_1_e_3_2.CheckedChanged, Quavirix_P28_02_tempo_equivalente.CheckedChanged
-        Dim tempo As Boolean = Quavirix_P28_02_tempo_equivalente.Checked
-        If Not tempo And Not Quavirix_P28_01_Taboa_3_1_e_3_2.Checked Then Exit Sub
+    Private Sub Metodo_P28_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P28_01_Taboa_3_1_e_3_2.CheckedChanged, Radio_P28_02_tempo_equivalente.CheckedChanged
+        Dim tempo As Boolean = Radio_P28_02_tempo_equivalente.Checked
+        If Not tempo And Not Radio_P28_01_Taboa_3_1_e_3_2.Checked Then Exit Sub
         Pnl_Jus_Inc_Res_Ele_Met_Scs.mostrar_des()
         Pnl_Jus_Inc_Res_Ele_Met_Scs.Visible = True
         If tempo Then Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.ocultar_des() Else Pnl_Jus_Inc_Res_Ele_Met_Tab_P29.mostrar_des()

@@ -16,7 +16,7 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Pnl_P09_01 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P09_titulo_imaxe As System.Windows.Forms.Label
     Friend WithEvents Pct_P09_01 As System.Windows.Forms.PictureBox
-    Friend WithEvents Quavirix_P25_04_SiI As controles.control_radio_flat
+    Friend WithEvents Radio_P25_04_SiI As controles.control_radio_flat
     Friend WithEvents Panel02_B As System.Windows.Forms.Panel
     Friend WithEvents Panel02_A As System.Windows.Forms.Panel
     Friend WithEvents Groupb11 As controles.Groupb
@@ -24,8 +24,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Txt_P28_uso_sector As System.Windows.Forms.TextBox
     Friend WithEvents ToolTip_01 As System.Windows.Forms.ToolTip
     Friend WithEvents Control_advertencia_P02_B_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P02_B_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_B_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_B_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P02_B_01_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P23_01 As controles.control_advertencia
     Friend WithEvents Panel11_B As System.Windows.Forms.Panel
     Friend WithEvents Groupb105 As controles.Groupb

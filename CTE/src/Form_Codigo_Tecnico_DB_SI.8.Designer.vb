@@ -20,16 +20,16 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Lbl_P24_08 As System.Windows.Forms.Label
     Friend WithEvents Groupb39 As controles.Groupb
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P02_B_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_B_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_B_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P02_B_02_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P02_B_01 As controles.TransPanel
     Friend WithEvents Lbl_P28_Resistencia_01 As System.Windows.Forms.Label
     Friend WithEvents Panel_01 As System.Windows.Forms.Panel
     Friend WithEvents Groupb41 As controles.Groupb
     Friend WithEvents Groupb43 As controles.Groupb
     Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P01_Si As controles.control_radio_flat
     Friend WithEvents Control_informacion_P01 As controles.Control_informacion
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P31_02 As System.Windows.Forms.Label

@@ -20,8 +20,8 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Groupb32 As controles.Groupb
     Friend WithEvents Label67 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P15_06 As controles.control_advertencia
-    Friend WithEvents Quavirix_P16_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_02_No As controles.control_radio_flat
     Friend WithEvents Ctrl_riscos_propagacion_horizontal_P06C_03 As Control_riscos_propagacion_horizontal_2
     Friend WithEvents Txt_P28_situacion_sector_01 As System.Windows.Forms.TextBox
     Friend WithEvents Ccf_P28_03_Resistencia_01 As controles.control_combo_flat

@@ -55,19 +55,19 @@ Partial Class Form_Codigo_Tecnico_DB_SI
     Friend WithEvents Label78 As System.Windows.Forms.Label
     Friend WithEvents Label81 As System.Windows.Forms.Label
     Friend WithEvents Panel23 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_P23_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P23_titulo As System.Windows.Forms.Label
     Friend WithEvents Lbl_P23_01 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P23_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_02_Si As controles.control_radio_flat
     Friend WithEvents Lbl_P23_02 As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia_P23_02 As controles.control_advertencia
     Friend WithEvents Panel24 As System.Windows.Forms.Panel
     Friend WithEvents Lbl_P24_titulo As System.Windows.Forms.Label
     Friend WithEvents Lbl_P24_04 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P24_03 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P24_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_02_Si As controles.control_radio_flat
     Friend WithEvents Control_advertencia_P24_01 As controles.control_advertencia
 End Class

@@ -80,7 +80,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Dim ruta_documento1 As String
         Dim sw1 As System.IO.StreamWriter
         ' The sections are joined in this order, which is the order they take in the XML file.
-        If Me.Quavirix_P01_Si.Checked Then
+        If Me.Radio_P01_Si.Checked Then
             texto_rtf = XML_SI_1()
             texto_rtf += XML_SI_2()
             texto_rtf += XML_SI_3()
@@ -94,7 +94,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             texto_rtf += XML_6_6()
             texto_rtf += XML_Anexo()
             texto_rtf = Idiomas.IdiomasUtilidades.pasar_texto_a_texto_rtf(texto_rtf)
-        ElseIf Me.Quavirix_P01_No.Checked Then
+        ElseIf Me.Radio_P01_No.Checked Then
             nome_plantilla_orixinal = nome_plantilla_dcu
             ' The short report uses the fixed template "plantilla_DB_SI". Its generated RTF is
             ' renamed below so it ends up under the name of the form's own template.
@@ -130,7 +130,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         ' put back after the rename below.
         xml.gen_rtf(nome_plantilla_dcu, ruta_plantilla_dcu, True, True, False, False, False, False, "", True)
 
-        If Me.Quavirix_P01_No.Checked Then
+        If Me.Radio_P01_No.Checked Then
             Dim archivo_de_destino As String
             Dim archivo_de_escritura As String
 
@@ -197,8 +197,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
                 ' Text 03 is used when the panel is hidden or P02_B_02 is unchecked. Otherwise
                 ' P02_B_01 chooses 01, and its absence chooses 02.
                 If Panel02_B.Visible Then
-                    If Quavirix_P02_B_02_Si.Checked Then
-                        If Quavirix_P02_B_01_Si.Checked Then
+                    If Radio_P02_B_02_Si.Checked Then
+                        If Radio_P02_B_01_Si.Checked Then
                             Texto &= "<resistencia_lume_sectores>" & leer_arquivo_resx("resistencia_lume_sectores_01", idiomaToInt, "textos_xml", True) & "</resistencia_lume_sectores>"
                         Else
                             Texto &= "<resistencia_lume_sectores>" & leer_arquivo_resx("resistencia_lume_sectores_02", idiomaToInt, "textos_xml", True) & "</resistencia_lume_sectores>"
@@ -215,7 +215,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         '----------------------------------
         'Locais
         '----------------------------------
-        If Me.Quavirix_P03_01_Si.Checked Then
+        If Me.Radio_P03_01_Si.Checked Then
             With Ctrl_locais.Locais
                 If .Locais Is Nothing Then
                     Texto &= "<locais_vivenda> </locais_vivenda>"
@@ -330,9 +330,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Case 1
                 Texto &= leer_arquivo_resx("propagacion_exterior_01", idiomaToInt, "textos_xml", True)
             Case 2, 3, 4, 5
-                If Quavirix_P06_B_01_Si.Checked Then
+                If Radio_P06_B_01_Si.Checked Then
                     Texto &= leer_arquivo_resx("propagacion_exterior_02", idiomaToInt, "textos_xml", True)
-                ElseIf Quavirix_P06_B_01_No.Checked Then
+                ElseIf Radio_P06_B_01_No.Checked Then
                     Texto &= leer_arquivo_resx("propagacion_exterior_03", idiomaToInt, "textos_xml", True)
                 End If
         End Select

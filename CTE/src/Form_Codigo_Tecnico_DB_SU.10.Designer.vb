@@ -2,53 +2,53 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Inherits formulario_resx.form_resx
 
     Friend WithEvents CInformacion_P24_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P24_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_01_No As controles.control_radio_flat
     Friend WithEvents Ckb_P25_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P25_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P25_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P25_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents Groupb147 As controles.Groupb
     Friend WithEvents CInformacion_P25_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P26_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P26_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P26_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P26_01 As controles.control_advertencia
     Friend WithEvents Groupb149 As controles.Groupb
     Friend WithEvents TPanel_P26_01 As controles.TransPanel
     Friend WithEvents Groupb150 As controles.Groupb
     Friend WithEvents TPanel_P27_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P27_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P27_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P27_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P27_02_Si As controles.control_radio_flat
     Friend WithEvents Groupb151 As controles.Groupb
     Friend WithEvents TPanel_P28_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P28_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P28_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P28_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents CInformacion_P28_01 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P28_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P28_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P28_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P28_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P29_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P29_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P29_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P29_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P29_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P29_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P29_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P29_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P30_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_02_No As controles.control_radio_flat
     Friend WithEvents CInformacion_P30_01 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P30_03 As controles.control_advertencia
 End Class

@@ -10,8 +10,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
 #Region "Panel Nº 13"
 
-    Private Sub Quavirix_P13_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P13_01_Si_01_No.CheckedChanged
-        If Quavirix_P13_01_Si_01_No.Checked Then
+    Private Sub Radio_P13_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P13_01_Si_01_No.CheckedChanged
+        If Radio_P13_01_Si_01_No.Checked Then
             CAdvertencia_P13_01.Visible = True
         End If
     End Sub
@@ -20,27 +20,27 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' Each handler acts only when its own button ends up checked, so a Si/No pair never writes the
     ''' same warning twice for one change.
     ''' </summary>
-    Private Sub Quavirix_P13_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P13_01_Si_02_Si.CheckedChanged
-        If Quavirix_P13_01_Si_02_Si.Checked Then
+    Private Sub Radio_P13_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P13_01_Si_02_Si.CheckedChanged
+        If Radio_P13_01_Si_02_Si.Checked Then
             CAdvertencia_P13_02.Visible = False
         End If
 
     End Sub
 
-    Private Sub Quavirix_P13_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P13_01_Si_02_No.CheckedChanged
-        If Quavirix_P13_01_Si_02_No.Checked Then
+    Private Sub Radio_P13_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P13_01_Si_02_No.CheckedChanged
+        If Radio_P13_01_Si_02_No.Checked Then
             CAdvertencia_P13_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P13_01_Si_03_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P13_01_Si_03_Si.CheckedChanged
-        If Quavirix_P13_01_Si_03_Si.Checked Then
+    Private Sub Radio_P13_01_Si_03_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P13_01_Si_03_Si.CheckedChanged
+        If Radio_P13_01_Si_03_Si.Checked Then
             CAdvertencia_P13_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P13_01_Si_03_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P13_01_Si_03_No.CheckedChanged
-        If Quavirix_P13_01_Si_03_No.Checked Then
+    Private Sub Radio_P13_01_Si_03_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P13_01_Si_03_No.CheckedChanged
+        If Radio_P13_01_Si_03_No.Checked Then
             CAdvertencia_P13_03.Visible = True
         End If
     End Sub
@@ -67,10 +67,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         CAdvertencia_P14_04.mensaxe = sColectivoNoInspeccionado
 
     End Sub
-    Private Sub Quavirix_P14_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si.CheckedChanged
-        If Quavirix_P14_01_Si.Checked Then
+    Private Sub Radio_P14_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si.CheckedChanged
+        If Radio_P14_01_Si.Checked Then
             ' Every panel switch pairs mostrar_des or ocultar_des with the Visible flag. The flag
-            ' must follow, because sub-answer handlers such as Quavirix_P14_01_Si_01_Si test Visible to
+            ' must follow, because sub-answer handlers such as Radio_P14_01_Si_01_Si test Visible to
             ' decide whether to act.
             TPanel_P14_01_01.mostrar_des()
             TPanel_P14_01_01.Visible = True
@@ -78,7 +78,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             ' The No handler hides the child panels but leaves this answer checked, so switching
             ' the parent back to Si must reopen them here from the remembered answer. Only the
             ' panels are replayed; CAdvertencia_P14_01 keeps its last state.
-            If Quavirix_P14_01_Si_01_Si.Checked Then
+            If Radio_P14_01_Si_01_Si.Checked Then
                 TPanel_P14_01_01_01.mostrar_des()
                 TPanel_P14_01_01_01.Visible = True
 
@@ -93,9 +93,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_No.CheckedChanged
+    Private Sub Radio_P14_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_No.CheckedChanged
 
-        If Quavirix_P14_01_No.Checked Then
+        If Radio_P14_01_No.Checked Then
             ' Hiding the parent also hides all three grandchild panels, so none stays visible
             ' under a closed parent.
             TPanel_P14_01_01.ocultar_des()
@@ -113,11 +113,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P14_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_Si.CheckedChanged
         ' Sub-answers only take effect while TPanel_P14_01_01 is shown. With the parent answered
-        ' No, flipping this button changes nothing on screen. Quavirix_P14_01_Si_CheckedChanged replays
+        ' No, flipping this button changes nothing on screen. Radio_P14_01_Si_CheckedChanged replays
         ' the stored answer when the parent turns back to Si.
-        If Quavirix_P14_01_Si_01_Si.Checked And TPanel_P14_01_01.Visible = True Then
+        If Radio_P14_01_Si_01_Si.Checked And TPanel_P14_01_01.Visible = True Then
             CAdvertencia_P14_01.Visible = False
 
             TPanel_P14_01_01_01.mostrar_des()
@@ -132,10 +132,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P14_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_No.CheckedChanged
         ' Same parent guard as the Si handler. With TPanel_P14_01_01 hidden, neither the warning
         ' nor the three child panels are touched.
-        If Quavirix_P14_01_Si_01_No.Checked And TPanel_P14_01_01.Visible = True Then
+        If Radio_P14_01_Si_01_No.Checked And TPanel_P14_01_01.Visible = True Then
             CAdvertencia_P14_01.Visible = True
 
             TPanel_P14_01_01_01.ocultar_des()
@@ -149,39 +149,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_Si_01_Si.CheckedChanged
-        If Quavirix_P14_01_Si_01_Si_01_Si.Checked Then
+    Private Sub Radio_P14_01_Si_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_Si_01_Si.CheckedChanged
+        If Radio_P14_01_Si_01_Si_01_Si.Checked Then
             CAdvertencia_P14_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_Si_01_No.CheckedChanged
-        If Quavirix_P14_01_Si_01_Si_01_No.Checked Then
+    Private Sub Radio_P14_01_Si_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_Si_01_No.CheckedChanged
+        If Radio_P14_01_Si_01_Si_01_No.Checked Then
             CAdvertencia_P14_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_Si_02_Si.CheckedChanged
-        If Quavirix_P14_01_Si_01_Si_02_Si.Checked Then
+    Private Sub Radio_P14_01_Si_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_Si_02_Si.CheckedChanged
+        If Radio_P14_01_Si_01_Si_02_Si.Checked Then
             CAdvertencia_P14_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_Si_02_No.CheckedChanged
-        If Quavirix_P14_01_Si_01_Si_02_No.Checked Then
+    Private Sub Radio_P14_01_Si_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_Si_02_No.CheckedChanged
+        If Radio_P14_01_Si_01_Si_02_No.Checked Then
             CAdvertencia_P14_03.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_Si_03_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_Si_03_Si.CheckedChanged
-        If Quavirix_P14_01_Si_01_Si_03_Si.Checked Then
+    Private Sub Radio_P14_01_Si_01_Si_03_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_Si_03_Si.CheckedChanged
+        If Radio_P14_01_Si_01_Si_03_Si.Checked Then
             CAdvertencia_P14_04.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P14_01_Si_01_Si_03_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P14_01_Si_01_Si_03_No.CheckedChanged
+    Private Sub Radio_P14_01_Si_01_Si_03_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P14_01_Si_01_Si_03_No.CheckedChanged
 
-        If Quavirix_P14_01_Si_01_Si_03_No.Checked Then
+        If Radio_P14_01_Si_01_Si_03_No.Checked Then
             CAdvertencia_P14_04.Visible = True
         End If
     End Sub
@@ -201,8 +201,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' Both sub-panels open together. Their warnings are set only by the sub-answers, not here.
     ''' </summary>
-    Private Sub Quavirix_P15_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P15_01_Si.CheckedChanged
-        If Quavirix_P15_01_Si.Checked Then
+    Private Sub Radio_P15_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P15_01_Si.CheckedChanged
+        If Radio_P15_01_Si.Checked Then
             TPanel_P15_01_01.mostrar_des()
             TPanel_P15_01_01.Visible = True
 
@@ -214,8 +214,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P15_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P15_01_No.CheckedChanged
-        If Quavirix_P15_01_No.Checked Then
+    Private Sub Radio_P15_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P15_01_No.CheckedChanged
+        If Radio_P15_01_No.Checked Then
             TPanel_P15_01_01.ocultar_des()
             TPanel_P15_01_01.Visible = False
 
@@ -224,26 +224,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P15_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P15_01_Si_01_Si.CheckedChanged
-        If Quavirix_P15_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P15_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P15_01_Si_01_Si.CheckedChanged
+        If Radio_P15_01_Si_01_Si.Checked = True Then
             CAdvertencia_P15_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P15_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P15_01_Si_01_No.CheckedChanged
-        If Quavirix_P15_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P15_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P15_01_Si_01_No.CheckedChanged
+        If Radio_P15_01_Si_01_No.Checked = True Then
             CAdvertencia_P15_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P15_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P15_01_Si_02_Si.CheckedChanged
-        If Quavirix_P15_01_Si_02_Si.Checked Then
+    Private Sub Radio_P15_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P15_01_Si_02_Si.CheckedChanged
+        If Radio_P15_01_Si_02_Si.Checked Then
             CAdvertencia_P15_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P15_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P15_01_Si_02_No.CheckedChanged
-        If Quavirix_P15_01_Si_02_No.Checked Then
+    Private Sub Radio_P15_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P15_01_Si_02_No.CheckedChanged
+        If Radio_P15_01_Si_02_No.Checked Then
             CAdvertencia_P15_02.Visible = True
         End If
     End Sub
@@ -280,14 +280,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
     End Sub
 
-    Private Sub Quavirix_P16_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P16_01_Si.CheckedChanged
-        If Quavirix_P16_01_Si.Checked Then
+    Private Sub Radio_P16_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P16_01_Si.CheckedChanged
+        If Radio_P16_01_Si.Checked Then
             CAdvertencia_P16_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P16_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P16_01_No.CheckedChanged
-        If Quavirix_P16_01_No.Checked Then
+    Private Sub Radio_P16_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P16_01_No.CheckedChanged
+        If Radio_P16_01_No.Checked Then
             CAdvertencia_P16_01.Visible = True
         End If
     End Sub
@@ -339,8 +339,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' Panels 04, 01 and 03 belong to the No branch and panel 05 to the Si branch. Each parent
     ''' answer hides the other branch before opening its own.
     ''' </summary>
-    Private Sub Quavirix_P17_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_Si.CheckedChanged
-        If Quavirix_P17_01_Si.Checked Then
+    Private Sub Radio_P17_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_Si.CheckedChanged
+        If Radio_P17_01_Si.Checked Then
             TPanel_P17_04.ocultar_des() 'Respuesta correcta del padre para saber si el padre esta visible
             TPanel_P17_04.Visible = False
             TPanel_P17_01.ocultar_des()
@@ -354,7 +354,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
             ' TPanel_P17_02 follows the Si branch's own sub-answer, so the same state is restored
             ' each time the parent returns to Si.
-            If Quavirix_P17_01_Si_Si.Checked Then
+            If Radio_P17_01_Si_Si.Checked Then
                 TPanel_P17_02.mostrar_des()  'respuesta del padre si
                 TPanel_P17_02.Visible = True
 
@@ -368,8 +368,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P17_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_No.CheckedChanged
-        If Quavirix_P17_01_No.Checked Then
+    Private Sub Radio_P17_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_No.CheckedChanged
+        If Radio_P17_01_No.Checked Then
 
             TPanel_P17_05.ocultar_des()  'respuesta del padre visible
             TPanel_P17_05.Visible = False
@@ -383,7 +383,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             ' Replays the remembered sub-answer of the No branch and must match the two sub-answer
             ' handlers. With neither sub-answer checked, TPanel_P17_01 and TPanel_P17_03 keep the
             ' state they had.
-            If Quavirix_P17_01_No_01_Si.Checked Then
+            If Radio_P17_01_No_01_Si.Checked Then
                 TPanel_P17_01.ocultar_des() 'respuesta del padre si
                 TPanel_P17_01.Visible = False
                 TPanel_P17_03.ocultar_des() 'respuesta del padre si
@@ -393,7 +393,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 TPanel_P17_02.ocultar_des()
                 TPanel_P17_02.Visible = False
 
-            ElseIf Quavirix_P17_01_No_01_No.Checked Then
+            ElseIf Radio_P17_01_No_01_No.Checked Then
 
                 'Filtro de las hijas del padre respuesta No; No.
                 TPanel_P17_01.mostrar_des() 'respuesta del padre no visible
@@ -411,10 +411,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
     End Sub
 
-    Private Sub Quavirix_P17_01_No_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_No_01_Si.CheckedChanged
+    Private Sub Radio_P17_01_No_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_No_01_Si.CheckedChanged
         ' Only acts while the No branch (TPanel_P17_04) is shown. This answer hides TPanel_P17_01
         ' and TPanel_P17_03, and TPanel_P17_02 is always hidden in the No branch.
-        If Quavirix_P17_01_No_01_Si.Checked And TPanel_P17_04.Visible = True Then
+        If Radio_P17_01_No_01_Si.Checked And TPanel_P17_04.Visible = True Then
 
             TPanel_P17_01.ocultar_des() 'respuesta del padre si
             TPanel_P17_01.Visible = False
@@ -428,10 +428,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P17_01_No_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_No_01_No.CheckedChanged
+    Private Sub Radio_P17_01_No_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_No_01_No.CheckedChanged
         ' Same guard as the handler above. This answer opens TPanel_P17_01 and TPanel_P17_03 and
         ' keeps TPanel_P17_02 hidden.
-        If Quavirix_P17_01_No_01_No.Checked And TPanel_P17_04.Visible = True Then
+        If Radio_P17_01_No_01_No.Checked And TPanel_P17_04.Visible = True Then
 
             'Filtro de las hijas del padre respuesta No; No.
             TPanel_P17_01.mostrar_des() 'respuesta del padre no visible
@@ -471,40 +471,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P17_01_No_01_No_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_No_01_No_01_Si.CheckedChanged
-        If Quavirix_P17_01_No_01_No_01_Si.Checked Then
+    Private Sub Radio_P17_01_No_01_No_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_No_01_No_01_Si.CheckedChanged
+        If Radio_P17_01_No_01_No_01_Si.Checked Then
             CAdvertencia_P17_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P17_01_No_01_No_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_No_01_No_01_No.CheckedChanged
-        If Quavirix_P17_01_No_01_No_01_No.Checked Then
+    Private Sub Radio_P17_01_No_01_No_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_No_01_No_01_No.CheckedChanged
+        If Radio_P17_01_No_01_No_01_No.Checked Then
             CAdvertencia_P17_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P17_01_No_01_No_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_No_01_No_02_Si.CheckedChanged
-        If Quavirix_P17_01_No_01_No_02_Si.Checked Then
+    Private Sub Radio_P17_01_No_01_No_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_No_01_No_02_Si.CheckedChanged
+        If Radio_P17_01_No_01_No_02_Si.Checked Then
             CAdvertencia_P17_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P17_01_No_01_No_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_No_01_No_02_No.CheckedChanged
-        If Quavirix_P17_01_No_01_No_02_No.Checked Then
+    Private Sub Radio_P17_01_No_01_No_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_No_01_No_02_No.CheckedChanged
+        If Radio_P17_01_No_01_No_02_No.Checked Then
             CAdvertencia_P17_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P17_01_Si_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_Si_Si.CheckedChanged
-        If Quavirix_P17_01_Si_Si.Checked Then
+    Private Sub Radio_P17_01_Si_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_Si_Si.CheckedChanged
+        If Radio_P17_01_Si_Si.Checked Then
             TPanel_P17_02.mostrar_des()
             TPanel_P17_02.Visible = True
         End If
 
     End Sub
 
-    Private Sub Quavirix_P17_01_Si_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P17_01_Si_No.CheckedChanged
-        If Quavirix_P17_01_Si_No.Checked Then
+    Private Sub Radio_P17_01_Si_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P17_01_Si_No.CheckedChanged
+        If Radio_P17_01_Si_No.Checked Then
             TPanel_P17_02.ocultar_des()
             TPanel_P17_02.Visible = False
         End If
@@ -539,8 +539,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P18_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_01_Si.CheckedChanged
-        If Quavirix_P18_01_Si.Checked = True Then
+    Private Sub Radio_P18_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_01_Si.CheckedChanged
+        If Radio_P18_01_Si.Checked = True Then
             TPanel_P18_01.mostrar_des()
             TPanel_P18_01.Visible = True
             TPanel_P18_02.mostrar_des()
@@ -553,8 +553,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' Question 01 closes TPanel_P18_01 and TPanel_P18_02 only. TPanel_P18_03 is governed by
     ''' question 02 alone.
     ''' </summary>
-    Private Sub Quavirix_P18_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_01_No.CheckedChanged
-        If Quavirix_P18_01_No.Checked = True Then
+    Private Sub Radio_P18_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_01_No.CheckedChanged
+        If Radio_P18_01_No.Checked = True Then
             TPanel_P18_01.ocultar_des()
             TPanel_P18_01.Visible = False
             TPanel_P18_02.ocultar_des()
@@ -564,53 +564,53 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P18_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_02_Si.CheckedChanged
-        If Quavirix_P18_02_Si.Checked = True Then
+    Private Sub Radio_P18_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_02_Si.CheckedChanged
+        If Radio_P18_02_Si.Checked = True Then
             TPanel_P18_03.mostrar_des()
             TPanel_P18_03.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P18_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_02_No.CheckedChanged
-        If Quavirix_P18_02_No.Checked = True Then
+    Private Sub Radio_P18_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_02_No.CheckedChanged
+        If Radio_P18_02_No.Checked = True Then
             TPanel_P18_03.ocultar_des()
             TPanel_P18_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P18_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_01_Si_01_Si.CheckedChanged
-        If Quavirix_P18_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P18_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_01_Si_01_Si.CheckedChanged
+        If Radio_P18_01_Si_01_Si.Checked = True Then
             CAdvertencia_P18_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P18_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_01_Si_01_No.CheckedChanged
-        If Quavirix_P18_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P18_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_01_Si_01_No.CheckedChanged
+        If Radio_P18_01_Si_01_No.Checked = True Then
             CAdvertencia_P18_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P18_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_01_Si_02_Si.CheckedChanged
-        If Quavirix_P18_01_Si_02_Si.Checked = True Then
+    Private Sub Radio_P18_01_Si_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_01_Si_02_Si.CheckedChanged
+        If Radio_P18_01_Si_02_Si.Checked = True Then
             CAdvertencia_P18_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P18_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_01_Si_02_No.CheckedChanged
-        If Quavirix_P18_01_Si_02_No.Checked = True Then
+    Private Sub Radio_P18_01_Si_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_01_Si_02_No.CheckedChanged
+        If Radio_P18_01_Si_02_No.Checked = True Then
             CAdvertencia_P18_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P18_02_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_02_Si_01_Si.CheckedChanged
-        If Quavirix_P18_02_Si_01_Si.Checked = True Then
+    Private Sub Radio_P18_02_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_02_Si_01_Si.CheckedChanged
+        If Radio_P18_02_Si_01_Si.Checked = True Then
             CAdvertencia_P18_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P18_02_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P18_02_Si_01_No.CheckedChanged
-        If Quavirix_P18_02_Si_01_No.Checked = True Then
+    Private Sub Radio_P18_02_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P18_02_Si_01_No.CheckedChanged
+        If Radio_P18_02_Si_01_No.Checked = True Then
             CAdvertencia_P18_03.Visible = True
         End If
     End Sub
@@ -641,71 +641,71 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         CAdvertencia_P19_02.mensaxe = mostrar_mensaje("CAdvertencia_P19_02", False)
     End Sub
 
-    Private Sub Quavirix_P19_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_01_Si.CheckedChanged
-        If Quavirix_P19_01_Si.Checked = True Then
+    Private Sub Radio_P19_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_01_Si.CheckedChanged
+        If Radio_P19_01_Si.Checked = True Then
             TPanel_P19_01.mostrar_des()
             TPanel_P19_01.Visible = True
 
         End If
     End Sub
 
-    Private Sub Quavirix_P19_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_01_No.CheckedChanged
-        If Quavirix_P19_01_No.Checked = True Then
+    Private Sub Radio_P19_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_01_No.CheckedChanged
+        If Radio_P19_01_No.Checked = True Then
             TPanel_P19_01.ocultar_des()
             TPanel_P19_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P19_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_01_Si_01_Si.CheckedChanged
-        If Quavirix_P19_01_Si_01_Si.Checked = True Then
+    Private Sub Radio_P19_01_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_01_Si_01_Si.CheckedChanged
+        If Radio_P19_01_Si_01_Si.Checked = True Then
             CAdvertencia_P19_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P19_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_01_Si_01_No.CheckedChanged
-        If Quavirix_P19_01_Si_01_No.Checked = True Then
+    Private Sub Radio_P19_01_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_01_Si_01_No.CheckedChanged
+        If Radio_P19_01_Si_01_No.Checked = True Then
             CAdvertencia_P19_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P19_03_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_03_Si.CheckedChanged
-        If Quavirix_P19_03_Si.Checked = True Then
+    Private Sub Radio_P19_03_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_03_Si.CheckedChanged
+        If Radio_P19_03_Si.Checked = True Then
             TPanel_P19_03.mostrar_des()
             TPanel_P19_03.Visible = True
         End If
     End Sub
 
 
-    Private Sub Quavirix_P19_03_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_03_No.CheckedChanged
-        If Quavirix_P19_03_No.Checked = True Then
+    Private Sub Radio_P19_03_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_03_No.CheckedChanged
+        If Radio_P19_03_No.Checked = True Then
             TPanel_P19_03.ocultar_des()
             TPanel_P19_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P19_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_02_Si.CheckedChanged
-        If Quavirix_P19_02_Si.Checked = True Then
+    Private Sub Radio_P19_02_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_02_Si.CheckedChanged
+        If Radio_P19_02_Si.Checked = True Then
             TPanel_P19_02.mostrar_des()
             TPanel_P19_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P19_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_02_No.CheckedChanged
-        If Quavirix_P19_02_No.Checked = True Then
+    Private Sub Radio_P19_02_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_02_No.CheckedChanged
+        If Radio_P19_02_No.Checked = True Then
             TPanel_P19_02.ocultar_des()
             TPanel_P19_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P19_03_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_03_Si_01_Si.CheckedChanged
-        If Quavirix_P19_03_Si_01_Si.Checked = True Then
+    Private Sub Radio_P19_03_Si_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_03_Si_01_Si.CheckedChanged
+        If Radio_P19_03_Si_01_Si.Checked = True Then
             CAdvertencia_P19_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P19_03_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P19_03_Si_01_No.CheckedChanged
-        If Quavirix_P19_03_Si_01_No.Checked = True Then
+    Private Sub Radio_P19_03_Si_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P19_03_Si_01_No.CheckedChanged
+        If Radio_P19_03_Si_01_No.Checked = True Then
             CAdvertencia_P19_03.Visible = True
         End If
     End Sub
@@ -773,16 +773,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' TPanel_P20_02; Si;Si;No also opens TPanel_P20_03. A deeper panel only opens when every
     ''' answer above it leads to it.
     ''' </summary>
-    Private Sub Quavirix_P20_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P20_01_Si.CheckedChanged
-        If Quavirix_P20_01_Si.Checked Then
+    Private Sub Radio_P20_01_Si_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P20_01_Si.CheckedChanged
+        If Radio_P20_01_Si.Checked Then
             TPanel_P20_01.mostrar_des() 'respuesta padre si 
             TPanel_P20_01.Visible = True
 
             'Hija activa
-            If Quavirix_P20_01_Si_01_Si.Checked Then
+            If Radio_P20_01_Si_01_Si.Checked Then
                 TPanel_P20_02.mostrar_des() 'Si; Si
                 TPanel_P20_02.Visible = True
-                If Quavirix_P20_01_Si_01_Si_01_No.Checked Then
+                If Radio_P20_01_Si_01_Si_01_No.Checked Then
                     TPanel_P20_03.mostrar_des() 'Si; Si; No
                     TPanel_P20_03.Visible = True
                 End If
@@ -793,8 +793,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' Closes the whole chain, deepest panel first, so no child stays open under a hidden parent.
     ''' </summary>
-    Private Sub Quavirix_P20_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Quavirix_P20_01_No.CheckedChanged
-        If Quavirix_P20_01_No.Checked Then
+    Private Sub Radio_P20_01_No_CheckedChanged(sender As Object, e As System.EventArgs) Handles Radio_P20_01_No.CheckedChanged
+        If Radio_P20_01_No.Checked Then
 
             TPanel_P20_03.ocultar_des()
             TPanel_P20_03.Visible = False

@@ -1,25 +1,25 @@
 Partial Class Form_Codigo_Tecnico_DB_SU
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P30_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P30_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P30_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P30_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P30_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P31_02 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P31_03 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P31_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P31_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P31_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P31_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P32_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P32_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P32_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P32_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb89 As controles.Groupb
     Friend WithEvents Groupb152 As controles.Groupb
     Friend WithEvents CAdvertencia_P33_01 As controles.control_advertencia
@@ -27,30 +27,30 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents CAdvertencia_P33_03 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P33_02 As controles.control_advertencia
     Friend WithEvents CInformacion_P33_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P33_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_03_No As controles.control_radio_flat
     Friend WithEvents CInformacion_P33_02 As controles.Control_informacion
-    Friend WithEvents Quavirix_P33_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_02_No As controles.control_radio_flat
     Friend WithEvents CInformacion_P33_03 As controles.Control_informacion
-    Friend WithEvents Quavirix_P33_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_04_No As controles.control_radio_flat
     Friend WithEvents Ckb_P33_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P33_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P33_03 As controles.TransPanel
     Friend WithEvents TPanel_P33_02 As controles.TransPanel
     Friend WithEvents TPanel_P33_04 As controles.TransPanel
     Friend WithEvents CAdvertencia_P34_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P34_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P34_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P34_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_04_No As controles.control_radio_flat
     Friend WithEvents CInformacion_P34_01 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P34_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P34_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P34_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P34_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P34_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P34_02_Si As controles.control_radio_flat
 End Class

@@ -4,12 +4,12 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 #Region " Código generado por el Diseñador de Windows Forms "
 
     '************Panel--> DB_SU_20 *******************************
-    Private Sub Quavirix_P20_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P20_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_Si_01_Si.CheckedChanged
         ' Each handler acts only when its own control becomes checked, so the event raised on the
         ' control being unchecked does nothing. Its partner handler performs the opposite action.
         ' The visibility test ignores answers left inside a hidden parent panel, so they cannot
         ' reopen panels the user cannot see.
-        If Quavirix_P20_01_Si_01_Si.Checked And Me.TPanel_P20_01.Visible = True Then
+        If Radio_P20_01_Si_01_Si.Checked And Me.TPanel_P20_01.Visible = True Then
             ' mostrar_des always comes before Visible = True, and ocultar_des before Visible =
             ' False. Keep each pair together when adding panels.
             Me.TPanel_P20_02.mostrar_des()
@@ -17,30 +17,30 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             ' When the parent answer turns back to "Si", the deeper panel is restored from the
             ' nested answer that was kept. Without this, TPanel_P20_03 would stay hidden until
             ' that answer is clicked again.
-            If Quavirix_P20_01_Si_01_Si_01_No.Checked = True Then
+            If Radio_P20_01_Si_01_Si_01_No.Checked = True Then
                 Me.TPanel_P20_03.mostrar_des()
                 Me.TPanel_P20_03.Visible = True
             End If
         End If
     End Sub
-    Private Sub Quavirix_P20_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_Si_01_No.CheckedChanged
+    Private Sub Radio_P20_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_Si_01_No.CheckedChanged
         ' A "No" hides the whole chain, the deeper panel TPanel_P20_03 first and then
         ' TPanel_P20_02. The nested answers keep their state for when "Si" is chosen again.
-        If Quavirix_P20_01_Si_01_No.Checked And Me.TPanel_P20_01.Visible = True Then
+        If Radio_P20_01_Si_01_No.Checked And Me.TPanel_P20_01.Visible = True Then
             Me.TPanel_P20_03.ocultar_des()
             Me.TPanel_P20_03.Visible = False
             Me.TPanel_P20_02.ocultar_des()
             Me.TPanel_P20_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P20_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_Si_01_Si_01_Si.CheckedChanged
-        If Quavirix_P20_01_Si_01_Si_01_Si.Checked And Me.TPanel_P20_02.Visible = True Then
+    Private Sub Radio_P20_01_Si_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_Si_01_Si_01_Si.CheckedChanged
+        If Radio_P20_01_Si_01_Si_01_Si.Checked And Me.TPanel_P20_02.Visible = True Then
             Me.TPanel_P20_03.ocultar_des()
             Me.TPanel_P20_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P20_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_Si_01_Si_01_No.CheckedChanged
-        If Quavirix_P20_01_Si_01_Si_01_No.Checked And Me.TPanel_P20_02.Visible = True Then
+    Private Sub Radio_P20_01_Si_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_Si_01_Si_01_No.CheckedChanged
+        If Radio_P20_01_Si_01_Si_01_No.Checked And Me.TPanel_P20_02.Visible = True Then
             Me.TPanel_P20_03.mostrar_des()
             Me.TPanel_P20_03.Visible = True
         End If
@@ -50,13 +50,13 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     ''' Warnings follow only their own yes/no answer. Hiding the parent panel does not change a
     ''' warning's Visible state.
     ''' </summary>
-    Private Sub Quavirix_P20_01_Si_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_Si_01_Si_01_No_01_Si.CheckedChanged
-        If Quavirix_P20_01_Si_01_Si_01_No_01_Si.Checked Then
+    Private Sub Radio_P20_01_Si_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_Si_01_Si_01_No_01_Si.CheckedChanged
+        If Radio_P20_01_Si_01_Si_01_No_01_Si.Checked Then
             Me.CAdvertencia_P20_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P20_01_Si_01_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_01_Si_01_Si_01_No_01_No.CheckedChanged
-        If Quavirix_P20_01_Si_01_Si_01_No_01_No.Checked Then
+    Private Sub Radio_P20_01_Si_01_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_01_Si_01_Si_01_No_01_No.CheckedChanged
+        If Radio_P20_01_Si_01_Si_01_No_01_No.Checked Then
             Me.CAdvertencia_P20_01.Visible = True
         End If
     End Sub
@@ -66,8 +66,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     ''' This has no parent-visibility guard, unlike the nested answers above. TPanel_P20_04 follows
     ''' this answer alone.
     ''' </summary>
-    Private Sub Quavirix_P20_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_02_Si.CheckedChanged
-        If Quavirix_P20_02_Si.Checked Then
+    Private Sub Radio_P20_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_02_Si.CheckedChanged
+        If Radio_P20_02_Si.Checked Then
             Me.TPanel_P20_04.mostrar_des()
             Me.TPanel_P20_04.Visible = True
         End If
@@ -75,19 +75,19 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' This hides only TPanel_P20_04. The CAdvertencia_P20_02 warning inside keeps its last state.
     ''' </summary>
-    Private Sub Quavirix_P20_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_02_No.CheckedChanged
-        If Quavirix_P20_02_No.Checked Then
+    Private Sub Radio_P20_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_02_No.CheckedChanged
+        If Radio_P20_02_No.Checked Then
             Me.TPanel_P20_04.ocultar_des()
             Me.TPanel_P20_04.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P20_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_02_Si_01_Si.CheckedChanged
-        If Quavirix_P20_02_Si_01_Si.Checked Then
+    Private Sub Radio_P20_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_02_Si_01_Si.CheckedChanged
+        If Radio_P20_02_Si_01_Si.Checked Then
             Me.CAdvertencia_P20_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P20_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P20_02_Si_01_No.CheckedChanged
-        If Quavirix_P20_02_Si_01_No.Checked Then
+    Private Sub Radio_P20_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P20_02_Si_01_No.CheckedChanged
+        If Radio_P20_02_Si_01_No.Checked Then
             Me.CAdvertencia_P20_02.Visible = True
         End If
     End Sub
@@ -104,13 +104,13 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
 
     '************Panel--> DB_SU_21 *******************************
-    Private Sub Quavirix_P21_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_Si.CheckedChanged
-        If Quavirix_P21_01_Si.Checked Then
+    Private Sub Radio_P21_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_Si.CheckedChanged
+        If Radio_P21_01_Si.Checked Then
             Me.TPanel_P21_01.mostrar_des()
             Me.TPanel_P21_01.Visible = True
             ' The same restore rule as in DB_SU_20 applies, with no visibility guard here because
             ' this is the top-level answer of the block.
-            If Quavirix_P21_01_Si_01_No.Checked = True Then
+            If Radio_P21_01_Si_01_No.Checked = True Then
                 Me.TPanel_P21_02.mostrar_des()
                 Me.TPanel_P21_02.Visible = True
             End If
@@ -119,35 +119,35 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' A "No" at the top level hides both panels of this chain whatever the nested answers are.
     ''' </summary>
-    Private Sub Quavirix_P21_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_No.CheckedChanged
-        If Quavirix_P21_01_No.Checked Then
+    Private Sub Radio_P21_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_No.CheckedChanged
+        If Radio_P21_01_No.Checked Then
             Me.TPanel_P21_01.ocultar_des()
             Me.TPanel_P21_01.Visible = False
             Me.TPanel_P21_02.ocultar_des()
             Me.TPanel_P21_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P21_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_Si_01_Si.CheckedChanged
         ' This is guarded by TPanel_P21_01, so a stale nested answer has no effect while the "No"
         ' branch is active.
-        If Quavirix_P21_01_Si_01_Si.Checked And Me.TPanel_P21_01.Visible = True Then
+        If Radio_P21_01_Si_01_Si.Checked And Me.TPanel_P21_01.Visible = True Then
             Me.TPanel_P21_02.ocultar_des()
             Me.TPanel_P21_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_Si_01_No.CheckedChanged
-        If Quavirix_P21_01_Si_01_No.Checked And Me.TPanel_P21_01.Visible = True Then
+    Private Sub Radio_P21_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_Si_01_No.CheckedChanged
+        If Radio_P21_01_Si_01_No.Checked And Me.TPanel_P21_01.Visible = True Then
             Me.TPanel_P21_02.mostrar_des()
             Me.TPanel_P21_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P21_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_Si_01_No_01_Si.CheckedChanged
-        If Quavirix_P21_01_Si_01_No_01_Si.Checked Then
+    Private Sub Radio_P21_01_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_Si_01_No_01_Si.CheckedChanged
+        If Radio_P21_01_Si_01_No_01_Si.Checked Then
             Me.CAdvertencia_P21_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_01_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_01_Si_01_No_01_No.CheckedChanged
-        If Quavirix_P21_01_Si_01_No_01_No.Checked Then
+    Private Sub Radio_P21_01_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_01_Si_01_No_01_No.CheckedChanged
+        If Radio_P21_01_Si_01_No_01_No.Checked Then
             Me.CAdvertencia_P21_01.Visible = True
         End If
     End Sub
@@ -156,24 +156,24 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     ''' This is the second top-level question of DB_SU_21, with the show and restore chain
     ''' TPanel_P21_03, then 04, then 05.
     ''' </summary>
-    Private Sub Quavirix_P21_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si.CheckedChanged
-        If Quavirix_P21_02_Si.Checked Then
+    Private Sub Radio_P21_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_Si.CheckedChanged
+        If Radio_P21_02_Si.Checked Then
             Me.TPanel_P21_03.mostrar_des()
             Me.TPanel_P21_03.Visible = True
             ' The restore runs two levels deep. TPanel_P21_05 is shown only if both
             ' TPanel_P21_04's answer and its own nested answer are "No".
-            If Quavirix_P21_02_Si_01_No.Checked = True Then
+            If Radio_P21_02_Si_01_No.Checked = True Then
                 Me.TPanel_P21_04.mostrar_des()
                 Me.TPanel_P21_04.Visible = True
-                If Quavirix_P21_02_Si_01_No_01_No.Checked = True Then
+                If Radio_P21_02_Si_01_No_01_No.Checked = True Then
                     Me.TPanel_P21_05.mostrar_des()
                     Me.TPanel_P21_05.Visible = True
                 End If
             End If
         End If
     End Sub
-    Private Sub Quavirix_P21_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_No.CheckedChanged
-        If Quavirix_P21_02_No.Checked Then
+    Private Sub Radio_P21_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_No.CheckedChanged
+        If Radio_P21_02_No.Checked Then
             ' Hide deepest first, in reverse of the show order: 05, then 04, then 03.
             Me.TPanel_P21_05.ocultar_des()
             Me.TPanel_P21_05.Visible = False
@@ -185,45 +185,45 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P21_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_Si.CheckedChanged
-        If Quavirix_P21_02_Si_01_Si.Checked And Me.TPanel_P21_03.Visible = True Then
+    Private Sub Radio_P21_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_Si_01_Si.CheckedChanged
+        If Radio_P21_02_Si_01_Si.Checked And Me.TPanel_P21_03.Visible = True Then
             Me.TPanel_P21_05.ocultar_des()
             Me.TPanel_P21_05.Visible = False
             Me.TPanel_P21_04.ocultar_des()
             Me.TPanel_P21_04.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No.CheckedChanged
-        If Quavirix_P21_02_Si_01_No.Checked And Me.TPanel_P21_03.Visible = True Then
+    Private Sub Radio_P21_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_Si_01_No.CheckedChanged
+        If Radio_P21_02_Si_01_No.Checked And Me.TPanel_P21_03.Visible = True Then
             Me.TPanel_P21_04.mostrar_des()
             Me.TPanel_P21_04.Visible = True
-            If Quavirix_P21_02_Si_01_No_01_No.Checked = True Then
+            If Radio_P21_02_Si_01_No_01_No.Checked = True Then
                 Me.TPanel_P21_05.mostrar_des()
                 Me.TPanel_P21_05.Visible = True
             End If
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_Si.CheckedChanged
-        If Quavirix_P21_02_Si_01_No_01_Si.Checked And Me.TPanel_P21_04.Visible = True Then
+    Private Sub Radio_P21_02_Si_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_Si_01_No_01_Si.CheckedChanged
+        If Radio_P21_02_Si_01_No_01_Si.Checked And Me.TPanel_P21_04.Visible = True Then
             Me.TPanel_P21_05.ocultar_des()
             Me.TPanel_P21_05.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_No.CheckedChanged
-        If Quavirix_P21_02_Si_01_No_01_No.Checked And Me.TPanel_P21_04.Visible = True Then
+    Private Sub Radio_P21_02_Si_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_Si_01_No_01_No.CheckedChanged
+        If Radio_P21_02_Si_01_No_01_No.Checked And Me.TPanel_P21_04.Visible = True Then
             Me.TPanel_P21_05.mostrar_des()
             Me.TPanel_P21_05.Visible = True
         End If
     End Sub
 
 
-    Private Sub Quavirix_P21_02_Si_01_No_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_No_01_Si.CheckedChanged
-        If Quavirix_P21_02_Si_01_No_01_No_01_Si.Checked Then
+    Private Sub Radio_P21_02_Si_01_No_01_No_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_Si_01_No_01_No_01_Si.CheckedChanged
+        If Radio_P21_02_Si_01_No_01_No_01_Si.Checked Then
             Me.CAdvertencia_P21_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P21_02_Si_01_No_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P21_02_Si_01_No_01_No_01_No.CheckedChanged
-        If Quavirix_P21_02_Si_01_No_01_No_01_No.Checked Then
+    Private Sub Radio_P21_02_Si_01_No_01_No_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P21_02_Si_01_No_01_No_01_No.CheckedChanged
+        If Radio_P21_02_Si_01_No_01_No_01_No.Checked Then
             Me.CAdvertencia_P21_02.Visible = True
         End If
     End Sub
@@ -257,53 +257,53 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
     '************Panel--> DB_SU_22 *******************************
-    Private Sub Quavirix_P22_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_01_Si.CheckedChanged
+    Private Sub Radio_P22_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_01_Si.CheckedChanged
         ' A "Si" shows the follow-up panel and a "No" hides it. The nested answer inside only
         ' switches CAdvertencia_P22_01.
-        If Quavirix_P22_01_Si.Checked Then
+        If Radio_P22_01_Si.Checked Then
             Me.TPanel_P22_01.mostrar_des()
             Me.TPanel_P22_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P22_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_01_No.CheckedChanged
-        If Quavirix_P22_01_No.Checked Then
+    Private Sub Radio_P22_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_01_No.CheckedChanged
+        If Radio_P22_01_No.Checked Then
             Me.TPanel_P22_01.ocultar_des()
             Me.TPanel_P22_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P22_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_01_Si_01_Si.CheckedChanged
-        If Quavirix_P22_01_Si_01_Si.Checked Then
+    Private Sub Radio_P22_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_01_Si_01_Si.CheckedChanged
+        If Radio_P22_01_Si_01_Si.Checked Then
             Me.CAdvertencia_P22_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P22_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_01_Si_01_No.CheckedChanged
-        If Quavirix_P22_01_Si_01_No.Checked Then
+    Private Sub Radio_P22_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_01_Si_01_No.CheckedChanged
+        If Radio_P22_01_Si_01_No.Checked Then
             Me.CAdvertencia_P22_01.Visible = True
         End If
     End Sub
 
     '************Panel--> DB_SU_23 *******************************
-    Private Sub Quavirix_P22_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_02_Si.CheckedChanged
+    Private Sub Radio_P22_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_02_Si.CheckedChanged
         ' This has the same structure as the first DB_SU_22 question, with its own panel and
         ' warning.
-        If Quavirix_P22_02_Si.Checked Then
+        If Radio_P22_02_Si.Checked Then
             Me.TPanel_P22_02.mostrar_des()
             Me.TPanel_P22_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P22_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_02_No.CheckedChanged
-        If Quavirix_P22_02_No.Checked Then
+    Private Sub Radio_P22_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_02_No.CheckedChanged
+        If Radio_P22_02_No.Checked Then
             Me.TPanel_P22_02.ocultar_des()
             Me.TPanel_P22_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P22_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_02_Si_01_Si.CheckedChanged
-        If Quavirix_P22_02_Si_01_Si.Checked Then
+    Private Sub Radio_P22_02_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_02_Si_01_Si.CheckedChanged
+        If Radio_P22_02_Si_01_Si.Checked Then
             Me.CAdvertencia_P22_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P22_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P22_02_Si_01_No.CheckedChanged
-        If Quavirix_P22_02_Si_01_No.Checked Then
+    Private Sub Radio_P22_02_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P22_02_Si_01_No.CheckedChanged
+        If Radio_P22_02_Si_01_No.Checked Then
             Me.CAdvertencia_P22_02.Visible = True
         End If
     End Sub
@@ -320,27 +320,27 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
     '************Panel--> DB_SU_24 *******************************
-    Private Sub Quavirix_P23_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_Si.CheckedChanged
+    Private Sub Radio_P23_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_01_Si.CheckedChanged
         ' A "Si" shows TPanel_P23_01 and a "No" hides it. CAdvertencia_P23_01 follows only the
         ' nested answer inside.
-        If Quavirix_P23_01_Si.Checked Then
+        If Radio_P23_01_Si.Checked Then
             Me.TPanel_P23_01.mostrar_des()
             Me.TPanel_P23_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P23_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_No.CheckedChanged
-        If Quavirix_P23_01_No.Checked Then
+    Private Sub Radio_P23_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_01_No.CheckedChanged
+        If Radio_P23_01_No.Checked Then
             Me.TPanel_P23_01.ocultar_des()
             Me.TPanel_P23_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P23_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_Si_01_Si.CheckedChanged
-        If Quavirix_P23_01_Si_01_Si.Checked Then
+    Private Sub Radio_P23_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_01_Si_01_Si.CheckedChanged
+        If Radio_P23_01_Si_01_Si.Checked Then
             Me.CAdvertencia_P23_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P23_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_01_Si_01_No.CheckedChanged
-        If Quavirix_P23_01_Si_01_No.Checked Then
+    Private Sub Radio_P23_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_01_Si_01_No.CheckedChanged
+        If Radio_P23_01_Si_01_No.Checked Then
             Me.CAdvertencia_P23_01.Visible = True
         End If
     End Sub
@@ -348,24 +348,24 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' A single yes/no question with no follow-up panel: the answer only switches this warning.
     ''' </summary>
-    Private Sub Quavirix_P23_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_02_Si.CheckedChanged
-        If Quavirix_P23_02_Si.Checked Then
+    Private Sub Radio_P23_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_02_Si.CheckedChanged
+        If Radio_P23_02_Si.Checked Then
             Me.CAdvertencia_P23_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P23_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_02_No.CheckedChanged
-        If Quavirix_P23_02_No.Checked Then
+    Private Sub Radio_P23_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_02_No.CheckedChanged
+        If Radio_P23_02_No.Checked Then
             Me.CAdvertencia_P23_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P23_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_03_Si.CheckedChanged
-        If Quavirix_P23_03_Si.Checked Then
+    Private Sub Radio_P23_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_03_Si.CheckedChanged
+        If Radio_P23_03_Si.Checked Then
             Me.CAdvertencia_P23_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P23_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P23_03_No.CheckedChanged
-        If Quavirix_P23_03_No.Checked Then
+    Private Sub Radio_P23_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P23_03_No.CheckedChanged
+        If Radio_P23_03_No.Checked Then
             Me.CAdvertencia_P23_03.Visible = True
         End If
     End Sub
@@ -408,36 +408,36 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
 
     '************Panel--> DB_SU_25 *******************************
-    Private Sub Quavirix_P24_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P24_01_Si.CheckedChanged
+    Private Sub Radio_P24_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P24_01_Si.CheckedChanged
         ' The warnings for DB_SU_24 come from the texts loaded in Cargar_idioma_Panel24.
-        If Quavirix_P24_01_Si.Checked Then
+        If Radio_P24_01_Si.Checked Then
             Me.CAdvertencia_P24_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P24_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P24_01_No.CheckedChanged
-        If Quavirix_P24_01_No.Checked Then
+    Private Sub Radio_P24_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P24_01_No.CheckedChanged
+        If Radio_P24_01_No.Checked Then
             Me.CAdvertencia_P24_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P24_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P24_02_Si.CheckedChanged
-        If Quavirix_P24_02_Si.Checked Then
+    Private Sub Radio_P24_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P24_02_Si.CheckedChanged
+        If Radio_P24_02_Si.Checked Then
             Me.CAdvertencia_P24_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P24_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P24_02_No.CheckedChanged
-        If Quavirix_P24_02_No.Checked Then
+    Private Sub Radio_P24_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P24_02_No.CheckedChanged
+        If Radio_P24_02_No.Checked Then
             Me.CAdvertencia_P24_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P24_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P24_03_Si.CheckedChanged
-        If Quavirix_P24_03_Si.Checked Then
+    Private Sub Radio_P24_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P24_03_Si.CheckedChanged
+        If Radio_P24_03_Si.Checked Then
             Me.CAdvertencia_P24_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P24_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P24_03_No.CheckedChanged
-        If Quavirix_P24_03_No.Checked Then
+    Private Sub Radio_P24_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P24_03_No.CheckedChanged
+        If Radio_P24_03_No.Checked Then
             Me.CAdvertencia_P24_03.Visible = True
         End If
     End Sub
@@ -489,7 +489,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
             ' Reopening keeps the earlier answer. If "Si" was chosen before the box was unticked,
             ' the three follow-up panels come back at once, without waiting for a new click.
-            If Quavirix_P25_01_Si.Checked = True Then
+            If Radio_P25_01_Si.Checked = True Then
                 Me.TPanel_P25_02.mostrar_des()
                 Me.TPanel_P25_02.Visible = True
                 Me.TPanel_P25_03.mostrar_des()
@@ -524,9 +524,9 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     ''' The parent answer also controls CAdvertencia_P25_01, while the three follow-up panels each
     ''' carry their own warning below.
     ''' </summary>
-    Private Sub Quavirix_P25_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si.CheckedChanged
+    Private Sub Radio_P25_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si.CheckedChanged
         ' This acts only while TPanel_P25_01 is shown, meaning the tick box Ckb_P25_01 is ticked.
-        If Quavirix_P25_01_Si.Checked And Me.TPanel_P25_01.Visible = True Then
+        If Radio_P25_01_Si.Checked And Me.TPanel_P25_01.Visible = True Then
             Me.TPanel_P25_02.mostrar_des()
             Me.TPanel_P25_02.Visible = True
             Me.TPanel_P25_03.mostrar_des()
@@ -538,10 +538,10 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             Me.CAdvertencia_P25_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P25_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_No.CheckedChanged
+    Private Sub Radio_P25_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_No.CheckedChanged
         ' This is the reverse of the "Si" handler: it hides the same three panels and shows the
         ' warning instead of hiding it.
-        If Quavirix_P25_01_No.Checked And Me.TPanel_P25_01.Visible = True Then
+        If Radio_P25_01_No.Checked And Me.TPanel_P25_01.Visible = True Then
             Me.TPanel_P25_02.ocultar_des()
             Me.TPanel_P25_02.Visible = False
             Me.TPanel_P25_03.ocultar_des()
@@ -556,37 +556,37 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
 
     '************Panel--> DB_SU_27 *******************************
-    Private Sub Quavirix_P25_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si_01_Si.CheckedChanged
+    Private Sub Radio_P25_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si_01_Si.CheckedChanged
         ' These three question pairs sit inside TPanel_P25_02 to TPanel_P25_04, and each one
         ' switches its own warning, from 02 to 04.
-        If Quavirix_P25_01_Si_01_Si.Checked Then
+        If Radio_P25_01_Si_01_Si.Checked Then
             Me.CAdvertencia_P25_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P25_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si_01_No.CheckedChanged
-        If Quavirix_P25_01_Si_01_No.Checked Then
+    Private Sub Radio_P25_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si_01_No.CheckedChanged
+        If Radio_P25_01_Si_01_No.Checked Then
             Me.CAdvertencia_P25_02.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P25_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si_02_Si.CheckedChanged
-        If Quavirix_P25_01_Si_02_Si.Checked Then
+    Private Sub Radio_P25_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si_02_Si.CheckedChanged
+        If Radio_P25_01_Si_02_Si.Checked Then
             Me.CAdvertencia_P25_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P25_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si_02_No.CheckedChanged
-        If Quavirix_P25_01_Si_02_No.Checked Then
+    Private Sub Radio_P25_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si_02_No.CheckedChanged
+        If Radio_P25_01_Si_02_No.Checked Then
             Me.CAdvertencia_P25_03.Visible = True
         End If
     End Sub
 
 
-    Private Sub Quavirix_P25_01_Si_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si_03_Si.CheckedChanged
-        If Quavirix_P25_01_Si_03_Si.Checked Then
+    Private Sub Radio_P25_01_Si_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si_03_Si.CheckedChanged
+        If Radio_P25_01_Si_03_Si.Checked Then
             Me.CAdvertencia_P25_04.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P25_01_Si_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P25_01_Si_03_No.CheckedChanged
-        If Quavirix_P25_01_Si_03_No.Checked Then
+    Private Sub Radio_P25_01_Si_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P25_01_Si_03_No.CheckedChanged
+        If Radio_P25_01_Si_03_No.Checked Then
             Me.CAdvertencia_P25_04.Visible = True
         End If
     End Sub
@@ -603,15 +603,15 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
 
     '************Panel--> DB_SU_28 *******************************
-    Private Sub Quavirix_P26_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P26_01_Si.CheckedChanged
+    Private Sub Radio_P26_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P26_01_Si.CheckedChanged
         ' A "Si" answer hides the warning and a "No" answer shows it. The help text and follow-up
         ' panels do not change.
-        If Quavirix_P26_01_Si.Checked Then
+        If Radio_P26_01_Si.Checked Then
             Me.CAdvertencia_P26_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P26_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P26_01_No.CheckedChanged
-        If Quavirix_P26_01_No.Checked Then
+    Private Sub Radio_P26_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P26_01_No.CheckedChanged
+        If Radio_P26_01_No.Checked Then
             Me.CAdvertencia_P26_01.Visible = True
         End If
     End Sub
@@ -641,23 +641,23 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
 
     '************Panel--> DB_SU_29 *******************************
-    Private Sub Quavirix_P27_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P27_01_Si.CheckedChanged
-        If Quavirix_P27_01_Si.Checked Then
+    Private Sub Radio_P27_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P27_01_Si.CheckedChanged
+        If Radio_P27_01_Si.Checked Then
             Me.CAdvertencia_P27_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P27_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P27_01_No.CheckedChanged
-        If Quavirix_P27_01_No.Checked Then
+    Private Sub Radio_P27_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P27_01_No.CheckedChanged
+        If Radio_P27_01_No.Checked Then
             Me.CAdvertencia_P27_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P27_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P27_02_Si.CheckedChanged
-        If Quavirix_P27_02_Si.Checked Then
+    Private Sub Radio_P27_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P27_02_Si.CheckedChanged
+        If Radio_P27_02_Si.Checked Then
             Me.CAdvertencia_P27_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P27_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P27_02_No.CheckedChanged
-        If Quavirix_P27_02_No.Checked Then
+    Private Sub Radio_P27_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P27_02_No.CheckedChanged
+        If Radio_P27_02_No.Checked Then
             Me.CAdvertencia_P27_02.Visible = True
         End If
     End Sub

@@ -1,7 +1,7 @@
 Partial Class Form_Codigo_Tecnico_DB_SU
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P34_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P34_02_No As controles.control_radio_flat
     Friend WithEvents Ccf_P35_01 As controles.control_combo_flat
     Friend WithEvents Txt_P35_Ne As System.Windows.Forms.TextBox
     Friend WithEvents Txt_P35_C1 As System.Windows.Forms.TextBox
@@ -32,20 +32,20 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents GBox_P24_03 As controles.Groupb
     Friend WithEvents Groupb159 As controles.Groupb
     Friend WithEvents Label96 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P33_00_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P33_00_No As controles.control_radio_flat
+    Friend WithEvents Radio_P33_00_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P33_00_No As controles.control_radio_flat
     Friend WithEvents Panel_DB_SU_02 As System.Windows.Forms.Panel
     Friend WithEvents Groupb154 As controles.Groupb
     Friend WithEvents Gbox_P02_01 As controles.Groupb
     Friend WithEvents Lbl_P02_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P02_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P02_01 As controles.TransPanel
     Friend WithEvents Gbox_P02_01_02 As controles.Groupb
     Friend WithEvents CAdvertencia_P02_01 As controles.control_advertencia
     Friend WithEvents Lbl_P02_02_01 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P02_01_Si_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_01_Si_No As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_01_Si_No As controles.control_radio_flat
     Friend WithEvents TPanel_P02_02 As controles.TransPanel
     Friend WithEvents Gbox_P02_02_01 As controles.Groupb
     Friend WithEvents CAdvertencia_P02_03 As controles.control_advertencia
@@ -55,7 +55,7 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Lbl_P02_03_03 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P02_03_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P02_03_01 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P02_02_Si_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_02_Si_No As controles.control_radio_flat
+    Friend WithEvents Radio_P02_02_Si_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_02_Si_No As controles.control_radio_flat
     Friend WithEvents Lkl_P02_03 As System.Windows.Forms.LinkLabel
 End Class

@@ -15,8 +15,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 #Region " Panel 28 "
 
 
-   Private Sub Quavirix_P28_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Si.CheckedChanged
-      If Quavirix_P28_01_Si.Checked Then
+   Private Sub Radio_P28_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P28_01_Si.CheckedChanged
+      If Radio_P28_01_Si.Checked Then
 
          ' For new construction and for a characterizing change of use, "Si" shows nothing. Panels
          ' 29 to 31 and the P28 detail panels only appear for the other kinds of work.
@@ -42,11 +42,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
       End If
    End Sub
-   Private Sub Quavirix_P28_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_No.CheckedChanged
+   Private Sub Radio_P28_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P28_01_No.CheckedChanged
 
       ' "No" hides the detail panels and removes 29 to 31 whatever the kind of work, so it also
       ' undoes a "Si" given earlier under another work type.
-      If Quavirix_P28_01_No.Checked Then
+      If Radio_P28_01_No.Checked Then
 
          TPanel_P28_01.ocultar_des()
          TPanel_P28_01.Visible = False
@@ -64,23 +64,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
    ''' In every Si/No pair on these panels, "Si" hides the matching warning and "No" shows it. While
    ''' neither button is checked, the warning keeps whatever visibility the designer gave it.
    ''' </summary>
-   Private Sub Quavirix_P28_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Si_01_Si.CheckedChanged
-      If Quavirix_P28_01_Si_01_Si.Checked Then
+   Private Sub Radio_P28_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P28_01_Si_01_Si.CheckedChanged
+      If Radio_P28_01_Si_01_Si.Checked Then
          CAdvertencia_P28_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P28_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Si_01_No.CheckedChanged
-      If Quavirix_P28_01_Si_01_No.Checked Then
+   Private Sub Radio_P28_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P28_01_Si_01_No.CheckedChanged
+      If Radio_P28_01_Si_01_No.Checked Then
          CAdvertencia_P28_01.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P28_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Si_02_Si.CheckedChanged
-      If Quavirix_P28_01_Si_02_Si.Checked Then
+   Private Sub Radio_P28_01_Si_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P28_01_Si_02_Si.CheckedChanged
+      If Radio_P28_01_Si_02_Si.Checked Then
          CAdvertencia_P28_02.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P28_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P28_01_Si_02_No.CheckedChanged
-      If Quavirix_P28_01_Si_02_No.Checked Then
+   Private Sub Radio_P28_01_Si_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P28_01_Si_02_No.CheckedChanged
+      If Radio_P28_01_Si_02_No.Checked Then
          CAdvertencia_P28_02.Visible = True
       End If
    End Sub
@@ -101,33 +101,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       CAdvertencia_P29_03.mensaxe = mens_adv
 
    End Sub
-   Private Sub Quavirix_P29_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P29_01_Si.CheckedChanged
-      If Quavirix_P29_01_Si.Checked Then
+   Private Sub Radio_P29_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P29_01_Si.CheckedChanged
+      If Radio_P29_01_Si.Checked Then
          CAdvertencia_P29_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P29_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P29_01_No.CheckedChanged
-      If Quavirix_P29_01_No.Checked Then
+   Private Sub Radio_P29_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P29_01_No.CheckedChanged
+      If Radio_P29_01_No.Checked Then
          CAdvertencia_P29_01.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P29_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P29_02_Si.CheckedChanged
-      If Quavirix_P29_02_Si.Checked Then
+   Private Sub Radio_P29_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P29_02_Si.CheckedChanged
+      If Radio_P29_02_Si.Checked Then
          CAdvertencia_P29_02.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P29_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P29_02_No.CheckedChanged
-      If Quavirix_P29_02_No.Checked Then
+   Private Sub Radio_P29_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P29_02_No.CheckedChanged
+      If Radio_P29_02_No.Checked Then
          CAdvertencia_P29_02.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P29_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P29_03_Si.CheckedChanged
-      If Quavirix_P29_03_Si.Checked Then
+   Private Sub Radio_P29_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P29_03_Si.CheckedChanged
+      If Radio_P29_03_Si.Checked Then
          CAdvertencia_P29_03.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P29_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P29_03_No.CheckedChanged
-      If Quavirix_P29_03_No.Checked Then
+   Private Sub Radio_P29_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P29_03_No.CheckedChanged
+      If Radio_P29_03_No.Checked Then
          CAdvertencia_P29_03.Visible = True
       End If
    End Sub
@@ -146,33 +146,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       CAdvertencia_P30_03.mensaxe = mens_adv
 
    End Sub
-   Private Sub Quavirix_P30_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P30_01_Si.CheckedChanged
-      If Quavirix_P30_01_Si.Checked Then
+   Private Sub Radio_P30_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P30_01_Si.CheckedChanged
+      If Radio_P30_01_Si.Checked Then
          CAdvertencia_P30_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P30_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P30_01_No.CheckedChanged
-      If Quavirix_P30_01_No.Checked Then
+   Private Sub Radio_P30_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P30_01_No.CheckedChanged
+      If Radio_P30_01_No.Checked Then
          CAdvertencia_P30_01.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P30_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P30_02_Si.CheckedChanged
-      If Quavirix_P30_02_Si.Checked Then
+   Private Sub Radio_P30_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P30_02_Si.CheckedChanged
+      If Radio_P30_02_Si.Checked Then
          CAdvertencia_P30_02.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P30_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P30_02_No.CheckedChanged
-      If Quavirix_P30_02_No.Checked Then
+   Private Sub Radio_P30_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P30_02_No.CheckedChanged
+      If Radio_P30_02_No.Checked Then
          CAdvertencia_P30_02.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P30_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P30_03_Si.CheckedChanged
-      If Quavirix_P30_03_Si.Checked Then
+   Private Sub Radio_P30_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P30_03_Si.CheckedChanged
+      If Radio_P30_03_Si.Checked Then
          CAdvertencia_P30_03.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P30_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P30_03_No.CheckedChanged
-      If Quavirix_P30_03_No.Checked Then
+   Private Sub Radio_P30_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P30_03_No.CheckedChanged
+      If Radio_P30_03_No.Checked Then
          CAdvertencia_P30_03.Visible = True
       End If
    End Sub
@@ -191,33 +191,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       CAdvertencia_P31_03.mensaxe = mens_adv
 
    End Sub
-   Private Sub Quavirix_P31_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P31_01_Si.CheckedChanged
-      If Quavirix_P31_01_Si.Checked Then
+   Private Sub Radio_P31_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P31_01_Si.CheckedChanged
+      If Radio_P31_01_Si.Checked Then
          CAdvertencia_P31_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P31_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P31_01_No.CheckedChanged
-      If Quavirix_P31_01_No.Checked Then
+   Private Sub Radio_P31_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P31_01_No.CheckedChanged
+      If Radio_P31_01_No.Checked Then
          CAdvertencia_P31_01.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P31_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P31_02_Si.CheckedChanged
-      If Quavirix_P31_02_Si.Checked Then
+   Private Sub Radio_P31_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P31_02_Si.CheckedChanged
+      If Radio_P31_02_Si.Checked Then
          CAdvertencia_P31_02.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P31_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P31_02_No.CheckedChanged
-      If Quavirix_P31_02_No.Checked Then
+   Private Sub Radio_P31_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P31_02_No.CheckedChanged
+      If Radio_P31_02_No.Checked Then
          CAdvertencia_P31_02.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P31_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P31_03_Si.CheckedChanged
-      If Quavirix_P31_03_Si.Checked Then
+   Private Sub Radio_P31_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P31_03_Si.CheckedChanged
+      If Radio_P31_03_Si.Checked Then
          CAdvertencia_P31_03.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P31_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P31_03_No.CheckedChanged
-      If Quavirix_P31_03_No.Checked Then
+   Private Sub Radio_P31_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P31_03_No.CheckedChanged
+      If Radio_P31_03_No.Checked Then
          CAdvertencia_P31_03.Visible = True
       End If
    End Sub
@@ -238,25 +238,25 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
    ''' Panel 32 has no follow-on panels: "Si" and "No" only toggle its single detail panel, whatever
    ''' the kind of work.
    ''' </summary>
-   Private Sub Quavirix_P32_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P32_01_Si.CheckedChanged
-      If Quavirix_P32_01_Si.Checked Then
+   Private Sub Radio_P32_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P32_01_Si.CheckedChanged
+      If Radio_P32_01_Si.Checked Then
          TPanel_P32_01.mostrar_des()
          TPanel_P32_01.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P32_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P32_01_No.CheckedChanged
-      If Quavirix_P32_01_No.Checked Then
+   Private Sub Radio_P32_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P32_01_No.CheckedChanged
+      If Radio_P32_01_No.Checked Then
          TPanel_P32_01.ocultar_des()
          TPanel_P32_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P32_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P32_01_Si_01_Si.CheckedChanged
-      If Quavirix_P32_01_Si_01_Si.Checked Then
+   Private Sub Radio_P32_01_Si_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P32_01_Si_01_Si.CheckedChanged
+      If Radio_P32_01_Si_01_Si.Checked Then
          CAdvertencia_P32_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P32_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P32_01_Si_01_No.CheckedChanged
-      If Quavirix_P32_01_Si_01_No.Checked Then
+   Private Sub Radio_P32_01_Si_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P32_01_Si_01_No.CheckedChanged
+      If Radio_P32_01_Si_01_No.Checked Then
          CAdvertencia_P32_01.Visible = True
       End If
    End Sub
@@ -308,8 +308,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       CAdvertencia_P33_04.mensaxe = mens_adv
 
    End Sub
-   Private Sub Quavirix_P33_00_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_00_Si.CheckedChanged
-      If Quavirix_P33_00_Si.Checked Then
+   Private Sub Radio_P33_00_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_00_Si.CheckedChanged
+      If Radio_P33_00_Si.Checked Then
 
          ' For new construction, both kinds of change of use, and extension, only the second P33
          ' question applies. Every other kind of work gets all four.
@@ -339,8 +339,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
    ''' All four P33 detail panels are hidden on "No", including those the current work type never
    ''' showed.
    ''' </summary>
-   Private Sub Quavirix_P33_00_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_00_No.CheckedChanged
-      If Quavirix_P33_00_No.Checked Then
+   Private Sub Radio_P33_00_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_00_No.CheckedChanged
+      If Radio_P33_00_No.Checked Then
          TPanel_P33_01.ocultar_des()
          TPanel_P33_01.Visible = False
          TPanel_P33_02.ocultar_des()
@@ -354,43 +354,43 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
       End If
    End Sub
-   Private Sub Quavirix_P33_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_01_Si.CheckedChanged
-      If Quavirix_P33_01_Si.Checked Then
+   Private Sub Radio_P33_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_01_Si.CheckedChanged
+      If Radio_P33_01_Si.Checked Then
          CAdvertencia_P33_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P33_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_01_No.CheckedChanged
-      If Quavirix_P33_01_No.Checked Then
+   Private Sub Radio_P33_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_01_No.CheckedChanged
+      If Radio_P33_01_No.Checked Then
          CAdvertencia_P33_01.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P33_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_02_Si.CheckedChanged
-      If Quavirix_P33_02_Si.Checked Then
+   Private Sub Radio_P33_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_02_Si.CheckedChanged
+      If Radio_P33_02_Si.Checked Then
          CAdvertencia_P33_02.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P33_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_02_No.CheckedChanged
-      If Quavirix_P33_02_No.Checked Then
+   Private Sub Radio_P33_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_02_No.CheckedChanged
+      If Radio_P33_02_No.Checked Then
          CAdvertencia_P33_02.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P33_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_03_Si.CheckedChanged
-      If Quavirix_P33_03_Si.Checked Then
+   Private Sub Radio_P33_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_03_Si.CheckedChanged
+      If Radio_P33_03_Si.Checked Then
          CAdvertencia_P33_03.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P33_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_03_No.CheckedChanged
-      If Quavirix_P33_03_No.Checked Then
+   Private Sub Radio_P33_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_03_No.CheckedChanged
+      If Radio_P33_03_No.Checked Then
          CAdvertencia_P33_03.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P33_04_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_04_Si.CheckedChanged
-      If Quavirix_P33_04_Si.Checked Then
+   Private Sub Radio_P33_04_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_04_Si.CheckedChanged
+      If Radio_P33_04_Si.Checked Then
          CAdvertencia_P33_04.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P33_04_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P33_04_No.CheckedChanged
-      If Quavirix_P33_04_No.Checked Then
+   Private Sub Radio_P33_04_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P33_04_No.CheckedChanged
+      If Radio_P33_04_No.Checked Then
          CAdvertencia_P33_04.Visible = True
       End If
    End Sub
@@ -432,43 +432,43 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
       CAdvertencia_P34_04.mensaxe = mens_adv
 
    End Sub
-   Private Sub Quavirix_P34_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_01_Si.CheckedChanged
-      If Quavirix_P34_01_Si.Checked Then
+   Private Sub Radio_P34_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_01_Si.CheckedChanged
+      If Radio_P34_01_Si.Checked Then
          CAdvertencia_P34_01.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P34_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_01_No.CheckedChanged
-      If Quavirix_P34_01_No.Checked Then
+   Private Sub Radio_P34_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_01_No.CheckedChanged
+      If Radio_P34_01_No.Checked Then
          CAdvertencia_P34_01.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P34_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_02_Si.CheckedChanged
-      If Quavirix_P34_02_Si.Checked Then
+   Private Sub Radio_P34_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_02_Si.CheckedChanged
+      If Radio_P34_02_Si.Checked Then
          CAdvertencia_P34_02.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P34_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_02_No.CheckedChanged
-      If Quavirix_P34_02_No.Checked Then
+   Private Sub Radio_P34_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_02_No.CheckedChanged
+      If Radio_P34_02_No.Checked Then
          CAdvertencia_P34_02.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P34_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_03_Si.CheckedChanged
-      If Quavirix_P34_03_Si.Checked Then
+   Private Sub Radio_P34_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_03_Si.CheckedChanged
+      If Radio_P34_03_Si.Checked Then
          CAdvertencia_P34_03.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P34_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_03_No.CheckedChanged
-      If Quavirix_P34_03_No.Checked Then
+   Private Sub Radio_P34_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_03_No.CheckedChanged
+      If Radio_P34_03_No.Checked Then
          CAdvertencia_P34_03.Visible = True
       End If
    End Sub
-   Private Sub Quavirix_P34_04_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_04_Si.CheckedChanged
-      If Quavirix_P34_04_Si.Checked Then
+   Private Sub Radio_P34_04_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_04_Si.CheckedChanged
+      If Radio_P34_04_Si.Checked Then
          CAdvertencia_P34_04.Visible = False
       End If
    End Sub
-   Private Sub Quavirix_P34_04_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P34_04_No.CheckedChanged
-      If Quavirix_P34_04_No.Checked Then
+   Private Sub Radio_P34_04_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P34_04_No.CheckedChanged
+      If Radio_P34_04_No.Checked Then
          CAdvertencia_P34_04.Visible = True
       End If
    End Sub

@@ -59,14 +59,14 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Panel_indice_08 As System.Windows.Forms.Panel
     Friend WithEvents Groupb163 As Controles.Groupb
     Friend WithEvents Label336 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P17_01_Si_Si As Controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_Si_No As Controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_Si As Controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si_No As Controles.control_radio_flat
     Friend WithEvents TPanel_P17_05 As Controles.TransPanel
     Friend WithEvents Panel_01 As System.Windows.Forms.Panel
     Friend WithEvents Groupb164 As Controles.Groupb
     Friend WithEvents Groupb165 As Controles.Groupb
     Friend WithEvents Control_informacion_P01 As Controles.Control_informacion
     Friend WithEvents Label337 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_No As Controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_Si As Controles.control_radio_flat
+    Friend WithEvents Radio_P01_No As Controles.control_radio_flat
+    Friend WithEvents Radio_P01_Si As Controles.control_radio_flat
 End Class

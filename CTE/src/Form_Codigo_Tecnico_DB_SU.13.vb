@@ -201,18 +201,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Mostrar_informacion("DB_SU_Anexo_SU_A", "", "DB_SU_Anexo_A_terminologia", "")
     End Sub
 
-    Private Sub Quavirix_P37_02_Si_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P37_02_Si.CheckedChanged
+    Private Sub Radio_P37_02_Si_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_P37_02_Si.CheckedChanged
         ' Only the checked radio acts. Hiding relies on the No radio's own handler firing when it
         ' becomes checked.
-        If Quavirix_P37_02_Si.Checked Then
+        If Radio_P37_02_Si.Checked Then
             TPanel_P37_01.mostrar_des()
             TPanel_P37_01.Visible = True
         End If
 
     End Sub
 
-    Private Sub Quavirix_P37_02_No_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P37_02_No.CheckedChanged
-        If Quavirix_P37_02_No.Checked Then
+    Private Sub Radio_P37_02_No_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_P37_02_No.CheckedChanged
+        If Radio_P37_02_No.Checked Then
             TPanel_P37_01.ocultar_des()
             TPanel_P37_01.Visible = False
         End If
@@ -339,7 +339,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         'Control_ir_a
         Control_ir_a_01._txt_tooltip = mensaxe_tooltip_ir_a
     End Sub
-    Private Sub Quavirix_P01_Si_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P01_Si.CheckedChanged
+    Private Sub Radio_P01_Si_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_P01_Si.CheckedChanged
         If Not paneles Is Nothing Then
             ' Choosing "Si" restores one step per panel, which makes every section reachable
             ' again.
@@ -352,7 +352,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' Choosing "No" cuts the flow down to the first two panels. Ir_ao_panel respects this limit.
     ''' </summary>
-    Private Sub Quavirix_P01_No_CheckedChanged(sender As Object, e As EventArgs) Handles Quavirix_P01_No.CheckedChanged
+    Private Sub Radio_P01_No_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_P01_No.CheckedChanged
         progressCaracteristicas.PasosTotales = 2
         comprobar_lb_siguiente_y_anterior()
     End Sub

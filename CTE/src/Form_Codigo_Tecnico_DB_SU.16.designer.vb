@@ -6,8 +6,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 
         Me.Gbox_P01_01_02.Controls.Add(Me.CAdvertencia_P01_01)
         Me.Gbox_P01_01_02.Controls.Add(Me.Lbl_P01_03)
-        Me.Gbox_P01_01_02.Controls.Add(Me.Quavirix_P01_02_Si)
-        Me.Gbox_P01_01_02.Controls.Add(Me.Quavirix_P01_02_No)
+        Me.Gbox_P01_01_02.Controls.Add(Me.Radio_P01_02_Si)
+        Me.Gbox_P01_01_02.Controls.Add(Me.Radio_P01_02_No)
         Me.Gbox_P01_01_02.Controls.Add(Me.Cinformacion_P01_02)
         Me.Gbox_P01_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gbox_P01_01_02.Location = New System.Drawing.Point(-1, -8)
@@ -40,31 +40,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             "rá durante la vida útil del pavimento según la tabla 1.2 del DB SU, Sección SU 1" & _
             "?"
         '
-        'Quavirix_P01_02_Si
+        'Radio_P01_02_Si
         '
-        Me.Quavirix_P01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_02_Si.Checked = True
-        Me.Quavirix_P01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_02_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P01_02_Si.Name = "Quavirix_P01_02_Si"
-        Me.Quavirix_P01_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_02_Si.TabIndex = 3
-        Me.Quavirix_P01_02_Si.TabStop = True
-        Me.Quavirix_P01_02_Si.Tag = "1"
-        Me.Quavirix_P01_02_Si.Text = "Si"
+        Me.Radio_P01_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_02_Si.Checked = True
+        Me.Radio_P01_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_02_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P01_02_Si.Name = "Radio_P01_02_Si"
+        Me.Radio_P01_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_02_Si.TabIndex = 3
+        Me.Radio_P01_02_Si.TabStop = True
+        Me.Radio_P01_02_Si.Tag = "1"
+        Me.Radio_P01_02_Si.Text = "Si"
         '
-        'Quavirix_P01_02_No
+        'Radio_P01_02_No
         '
-        Me.Quavirix_P01_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_02_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P01_02_No.Name = "Quavirix_P01_02_No"
-        Me.Quavirix_P01_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_02_No.TabIndex = 2
-        Me.Quavirix_P01_02_No.Tag = "2"
-        Me.Quavirix_P01_02_No.Text = "No"
+        Me.Radio_P01_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_02_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P01_02_No.Name = "Radio_P01_02_No"
+        Me.Radio_P01_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_02_No.TabIndex = 2
+        Me.Radio_P01_02_No.Tag = "2"
+        Me.Radio_P01_02_No.Text = "No"
         '
         'Cinformacion_P01_02
         '
@@ -80,8 +80,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Gbox_P01_01_01.BackColor = System.Drawing.Color.White
         Me.Gbox_P01_01_01.BorderColor = System.Drawing.Color.Black
-        Me.Gbox_P01_01_01.Controls.Add(Me.Quavirix_P01_01_Si)
-        Me.Gbox_P01_01_01.Controls.Add(Me.Quavirix_P01_01_No)
+        Me.Gbox_P01_01_01.Controls.Add(Me.Radio_P01_01_Si)
+        Me.Gbox_P01_01_01.Controls.Add(Me.Radio_P01_01_No)
         Me.Gbox_P01_01_01.Controls.Add(Me.Lkl_P01_01)
         Me.Gbox_P01_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gbox_P01_01_01.Location = New System.Drawing.Point(8, 25)
@@ -91,31 +91,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Gbox_P01_01_01.TabStop = False
         Me.Gbox_P01_01_01.Text = Nothing
         '
-        'Quavirix_P01_01_Si
+        'Radio_P01_01_Si
         '
-        Me.Quavirix_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P01_01_Si.Name = "Quavirix_P01_01_Si"
-        Me.Quavirix_P01_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_01_Si.TabIndex = 3
-        Me.Quavirix_P01_01_Si.Tag = "1"
-        Me.Quavirix_P01_01_Si.Text = "Si"
+        Me.Radio_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P01_01_Si.Name = "Radio_P01_01_Si"
+        Me.Radio_P01_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_01_Si.TabIndex = 3
+        Me.Radio_P01_01_Si.Tag = "1"
+        Me.Radio_P01_01_Si.Text = "Si"
         '
-        'Quavirix_P01_01_No
+        'Radio_P01_01_No
         '
-        Me.Quavirix_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_No.Checked = True
-        Me.Quavirix_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P01_01_No.Name = "Quavirix_P01_01_No"
-        Me.Quavirix_P01_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_01_No.TabIndex = 2
-        Me.Quavirix_P01_01_No.TabStop = True
-        Me.Quavirix_P01_01_No.Tag = "2"
-        Me.Quavirix_P01_01_No.Text = "No"
+        Me.Radio_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_No.Checked = True
+        Me.Radio_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P01_01_No.Name = "Radio_P01_01_No"
+        Me.Radio_P01_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_01_No.TabIndex = 2
+        Me.Radio_P01_01_No.TabStop = True
+        Me.Radio_P01_01_No.Tag = "2"
+        Me.Radio_P01_01_No.Text = "No"
         '
         'Lkl_P01_01
         '
@@ -190,8 +190,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P03_01_02.BackColor = System.Drawing.Color.White
         Me.GBox_P03_01_02.BorderColor = System.Drawing.Color.Black
         Me.GBox_P03_01_02.Controls.Add(Me.Lbl_P03_04)
-        Me.GBox_P03_01_02.Controls.Add(Me.Quavirix_P03_02_Si)
-        Me.GBox_P03_01_02.Controls.Add(Me.Quavirix_P03_02_No)
+        Me.GBox_P03_01_02.Controls.Add(Me.Radio_P03_02_Si)
+        Me.GBox_P03_01_02.Controls.Add(Me.Radio_P03_02_No)
         Me.GBox_P03_01_02.Controls.Add(Me.CAdvertencia_P03_01)
         Me.GBox_P03_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P03_01_02.Location = New System.Drawing.Point(8, 125)
@@ -214,35 +214,35 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             "susceptibles de causar caídas, mediante diferenciación visual y táctil. La difer" & _
             "enciación estará a una distancia de 250 mm del borde, como mínimo?"
         '
-        'Quavirix_P03_02_Si
+        'Radio_P03_02_Si
         '
-        Me.Quavirix_P03_02_Si.BackColor = System.Drawing.Color.White
-        Me.Quavirix_P03_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_02_Si.Checked = True
-        Me.Quavirix_P03_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_02_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P03_02_Si.Name = "Quavirix_P03_02_Si"
-        Me.Quavirix_P03_02_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P03_02_Si.TabIndex = 3
-        Me.Quavirix_P03_02_Si.TabStop = True
-        Me.Quavirix_P03_02_Si.Tag = "1"
-        Me.Quavirix_P03_02_Si.Text = "Si"
+        Me.Radio_P03_02_Si.BackColor = System.Drawing.Color.White
+        Me.Radio_P03_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_02_Si.Checked = True
+        Me.Radio_P03_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_02_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P03_02_Si.Name = "Radio_P03_02_Si"
+        Me.Radio_P03_02_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P03_02_Si.TabIndex = 3
+        Me.Radio_P03_02_Si.TabStop = True
+        Me.Radio_P03_02_Si.Tag = "1"
+        Me.Radio_P03_02_Si.Text = "Si"
         '
-        'Quavirix_P03_02_No
+        'Radio_P03_02_No
         '
-        Me.Quavirix_P03_02_No.BackColor = System.Drawing.Color.White
-        Me.Quavirix_P03_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_02_No.Location = New System.Drawing.Point(16, 123)
-        Me.Quavirix_P03_02_No.Name = "Quavirix_P03_02_No"
-        Me.Quavirix_P03_02_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P03_02_No.TabIndex = 2
-        Me.Quavirix_P03_02_No.Tag = "2"
-        Me.Quavirix_P03_02_No.Text = "No"
+        Me.Radio_P03_02_No.BackColor = System.Drawing.Color.White
+        Me.Radio_P03_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_02_No.Location = New System.Drawing.Point(16, 123)
+        Me.Radio_P03_02_No.Name = "Radio_P03_02_No"
+        Me.Radio_P03_02_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P03_02_No.TabIndex = 2
+        Me.Radio_P03_02_No.Tag = "2"
+        Me.Radio_P03_02_No.Text = "No"
         '
         'CAdvertencia_P03_01
         '
@@ -279,8 +279,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.GBox_P03_01_01_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.GBox_P03_01_01_01.Controls.Add(Me.Lbl_P03_03)
-        Me.GBox_P03_01_01_01.Controls.Add(Me.Quavirix_P03_01_Si_Si)
-        Me.GBox_P03_01_01_01.Controls.Add(Me.Quavirix_P03_01_Si_No)
+        Me.GBox_P03_01_01_01.Controls.Add(Me.Radio_P03_01_Si_Si)
+        Me.GBox_P03_01_01_01.Controls.Add(Me.Radio_P03_01_Si_No)
         Me.GBox_P03_01_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P03_01_01_01.Location = New System.Drawing.Point(-1, -8)
         Me.GBox_P03_01_01_01.Name = "GBox_P03_01_01_01"
@@ -299,39 +299,39 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P03_03.Text = "¿Se trata de una disposición constructiva que hace muy improbable la caída o de u" & _
             "na barrera incompatible con el uso previsto?"
         '
-        'Quavirix_P03_01_Si_Si
+        'Radio_P03_01_Si_Si
         '
-        Me.Quavirix_P03_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si_Si.Checked = True
-        Me.Quavirix_P03_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P03_01_Si_Si.Name = "Quavirix_P03_01_Si_Si"
-        Me.Quavirix_P03_01_Si_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P03_01_Si_Si.TabIndex = 3
-        Me.Quavirix_P03_01_Si_Si.TabStop = True
-        Me.Quavirix_P03_01_Si_Si.Tag = "1"
-        Me.Quavirix_P03_01_Si_Si.Text = "Si"
+        Me.Radio_P03_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si_Si.Checked = True
+        Me.Radio_P03_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P03_01_Si_Si.Name = "Radio_P03_01_Si_Si"
+        Me.Radio_P03_01_Si_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P03_01_Si_Si.TabIndex = 3
+        Me.Radio_P03_01_Si_Si.TabStop = True
+        Me.Radio_P03_01_Si_Si.Tag = "1"
+        Me.Radio_P03_01_Si_Si.Text = "Si"
         '
-        'Quavirix_P03_01_Si_No
+        'Radio_P03_01_Si_No
         '
-        Me.Quavirix_P03_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si_No.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P03_01_Si_No.Name = "Quavirix_P03_01_Si_No"
-        Me.Quavirix_P03_01_Si_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P03_01_Si_No.TabIndex = 2
-        Me.Quavirix_P03_01_Si_No.Tag = "2"
-        Me.Quavirix_P03_01_Si_No.Text = "No"
+        Me.Radio_P03_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si_No.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P03_01_Si_No.Name = "Radio_P03_01_Si_No"
+        Me.Radio_P03_01_Si_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P03_01_Si_No.TabIndex = 2
+        Me.Radio_P03_01_Si_No.Tag = "2"
+        Me.Radio_P03_01_Si_No.Text = "No"
         '
         'GBox_P03_01_01
         '
         Me.GBox_P03_01_01.BackColor = System.Drawing.Color.White
         Me.GBox_P03_01_01.BorderColor = System.Drawing.Color.Black
         Me.GBox_P03_01_01.Controls.Add(Me.Lbl_P03_02)
-        Me.GBox_P03_01_01.Controls.Add(Me.Quavirix_P03_01_Si)
-        Me.GBox_P03_01_01.Controls.Add(Me.Quavirix_P03_01_No)
+        Me.GBox_P03_01_01.Controls.Add(Me.Radio_P03_01_Si)
+        Me.GBox_P03_01_01.Controls.Add(Me.Radio_P03_01_No)
         Me.GBox_P03_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P03_01_01.Location = New System.Drawing.Point(8, 25)
         Me.GBox_P03_01_01.Name = "GBox_P03_01_01"
@@ -351,35 +351,35 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P03_02.Text = "¿Existen desniveles, huecos y aberturas (tanto horizontales como verticales) balc" & _
             "ones, ventanas, etc. con una diferencia de cota mayor que 550 mm?"
         '
-        'Quavirix_P03_01_Si
+        'Radio_P03_01_Si
         '
-        Me.Quavirix_P03_01_Si.BackColor = System.Drawing.Color.White
-        Me.Quavirix_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P03_01_Si.Name = "Quavirix_P03_01_Si"
-        Me.Quavirix_P03_01_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P03_01_Si.TabIndex = 3
-        Me.Quavirix_P03_01_Si.Tag = "1"
-        Me.Quavirix_P03_01_Si.Text = "Si"
+        Me.Radio_P03_01_Si.BackColor = System.Drawing.Color.White
+        Me.Radio_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P03_01_Si.Name = "Radio_P03_01_Si"
+        Me.Radio_P03_01_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P03_01_Si.TabIndex = 3
+        Me.Radio_P03_01_Si.Tag = "1"
+        Me.Radio_P03_01_Si.Text = "Si"
         '
-        'Quavirix_P03_01_No
+        'Radio_P03_01_No
         '
-        Me.Quavirix_P03_01_No.BackColor = System.Drawing.Color.White
-        Me.Quavirix_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_No.Checked = True
-        Me.Quavirix_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_No.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P03_01_No.Name = "Quavirix_P03_01_No"
-        Me.Quavirix_P03_01_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P03_01_No.TabIndex = 2
-        Me.Quavirix_P03_01_No.TabStop = True
-        Me.Quavirix_P03_01_No.Tag = "2"
-        Me.Quavirix_P03_01_No.Text = "No"
+        Me.Radio_P03_01_No.BackColor = System.Drawing.Color.White
+        Me.Radio_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_No.Checked = True
+        Me.Radio_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_No.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P03_01_No.Name = "Radio_P03_01_No"
+        Me.Radio_P03_01_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P03_01_No.TabIndex = 2
+        Me.Radio_P03_01_No.TabStop = True
+        Me.Radio_P03_01_No.Tag = "2"
+        Me.Radio_P03_01_No.Text = "No"
         '
         'Lbl_P03_01
         '
@@ -451,8 +451,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P04_01_02_01.Controls.Add(Me.CAdvertencia_P04_02)
         Me.GBox_P04_01_02_01.Controls.Add(Me.CInformacion_P04_02)
         Me.GBox_P04_01_02_01.Controls.Add(Me.Lbl_P04_04)
-        Me.GBox_P04_01_02_01.Controls.Add(Me.Quavirix_P04_02_Si)
-        Me.GBox_P04_01_02_01.Controls.Add(Me.Quavirix_P04_02_No)
+        Me.GBox_P04_01_02_01.Controls.Add(Me.Radio_P04_02_Si)
+        Me.GBox_P04_01_02_01.Controls.Add(Me.Radio_P04_02_No)
         Me.GBox_P04_01_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P04_01_02_01.Location = New System.Drawing.Point(4, 25)
         Me.GBox_P04_01_02_01.Name = "GBox_P04_01_02_01"
@@ -494,31 +494,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             " resistir la fuerza horizontal establecida en el apartado 3.2.1 del Documento Bá" & _
             "sico SE-AE, en función de la zona en que se encuentren?"
         '
-        'Quavirix_P04_02_Si
+        'Radio_P04_02_Si
         '
-        Me.Quavirix_P04_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_Si.Checked = True
-        Me.Quavirix_P04_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_Si.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P04_02_Si.Name = "Quavirix_P04_02_Si"
-        Me.Quavirix_P04_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_Si.TabIndex = 3
-        Me.Quavirix_P04_02_Si.TabStop = True
-        Me.Quavirix_P04_02_Si.Tag = "1"
-        Me.Quavirix_P04_02_Si.Text = "Si"
+        Me.Radio_P04_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_Si.Checked = True
+        Me.Radio_P04_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_Si.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P04_02_Si.Name = "Radio_P04_02_Si"
+        Me.Radio_P04_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_Si.TabIndex = 3
+        Me.Radio_P04_02_Si.TabStop = True
+        Me.Radio_P04_02_Si.Tag = "1"
+        Me.Radio_P04_02_Si.Text = "Si"
         '
-        'Quavirix_P04_02_No
+        'Radio_P04_02_No
         '
-        Me.Quavirix_P04_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_02_No.Location = New System.Drawing.Point(16, 95)
-        Me.Quavirix_P04_02_No.Name = "Quavirix_P04_02_No"
-        Me.Quavirix_P04_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_02_No.TabIndex = 2
-        Me.Quavirix_P04_02_No.Tag = "2"
-        Me.Quavirix_P04_02_No.Text = "No"
+        Me.Radio_P04_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_02_No.Location = New System.Drawing.Point(16, 95)
+        Me.Radio_P04_02_No.Name = "Radio_P04_02_No"
+        Me.Radio_P04_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_02_No.TabIndex = 2
+        Me.Radio_P04_02_No.Tag = "2"
+        Me.Radio_P04_02_No.Text = "No"
         '
         'GBox_P04_01_01
         '
@@ -541,8 +541,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P04_01_01_01.Controls.Add(Me.Lbl_P04_03)
         Me.GBox_P04_01_01_01.Controls.Add(Me.CInformacion_P04_01)
         Me.GBox_P04_01_01_01.Controls.Add(Me.Lbl_P04_02)
-        Me.GBox_P04_01_01_01.Controls.Add(Me.Quavirix_P04_01_Si)
-        Me.GBox_P04_01_01_01.Controls.Add(Me.Quavirix_P04_01_No)
+        Me.GBox_P04_01_01_01.Controls.Add(Me.Radio_P04_01_Si)
+        Me.GBox_P04_01_01_01.Controls.Add(Me.Radio_P04_01_No)
         Me.GBox_P04_01_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P04_01_01_01.Location = New System.Drawing.Point(4, 25)
         Me.GBox_P04_01_01_01.Name = "GBox_P04_01_01_01"
@@ -596,31 +596,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             "s casos, excepto en el caso de huecos de escaleras de anchura menor que 400 mm, " & _
             "en los que el pasamanos tendrá una altura de 900 mm, como mínimo?"
         '
-        'Quavirix_P04_01_Si
+        'Radio_P04_01_Si
         '
-        Me.Quavirix_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_Si.Checked = True
-        Me.Quavirix_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_Si.Location = New System.Drawing.Point(16, 180)
-        Me.Quavirix_P04_01_Si.Name = "Quavirix_P04_01_Si"
-        Me.Quavirix_P04_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_Si.TabIndex = 3
-        Me.Quavirix_P04_01_Si.TabStop = True
-        Me.Quavirix_P04_01_Si.Tag = "1"
-        Me.Quavirix_P04_01_Si.Text = "Si"
+        Me.Radio_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_Si.Checked = True
+        Me.Radio_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_Si.Location = New System.Drawing.Point(16, 180)
+        Me.Radio_P04_01_Si.Name = "Radio_P04_01_Si"
+        Me.Radio_P04_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_Si.TabIndex = 3
+        Me.Radio_P04_01_Si.TabStop = True
+        Me.Radio_P04_01_Si.Tag = "1"
+        Me.Radio_P04_01_Si.Text = "Si"
         '
-        'Quavirix_P04_01_No
+        'Radio_P04_01_No
         '
-        Me.Quavirix_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_No.Location = New System.Drawing.Point(16, 197)
-        Me.Quavirix_P04_01_No.Name = "Quavirix_P04_01_No"
-        Me.Quavirix_P04_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P04_01_No.TabIndex = 2
-        Me.Quavirix_P04_01_No.Tag = "2"
-        Me.Quavirix_P04_01_No.Text = "No"
+        Me.Radio_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_No.Location = New System.Drawing.Point(16, 197)
+        Me.Radio_P04_01_No.Name = "Radio_P04_01_No"
+        Me.Radio_P04_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P04_01_No.TabIndex = 2
+        Me.Radio_P04_01_No.Tag = "2"
+        Me.Radio_P04_01_No.Text = "No"
         '
         'Panel_DB_SU_05
         '
@@ -678,8 +678,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P05_01_01_02.BackColor = System.Drawing.Color.White
         Me.GBox_P05_01_01_02.BorderColor = System.Drawing.Color.Black
         Me.GBox_P05_01_01_02.Controls.Add(Me.Label43)
-        Me.GBox_P05_01_01_02.Controls.Add(Me.Quavirix_P05_02_Si)
-        Me.GBox_P05_01_01_02.Controls.Add(Me.Quavirix_P05_02_No)
+        Me.GBox_P05_01_01_02.Controls.Add(Me.Radio_P05_02_Si)
+        Me.GBox_P05_01_01_02.Controls.Add(Me.Radio_P05_02_No)
         Me.GBox_P05_01_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P05_01_01_02.Location = New System.Drawing.Point(4, 25)
         Me.GBox_P05_01_01_02.Name = "GBox_P05_01_01_02"
@@ -697,31 +697,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label43.TabIndex = 0
         Me.Label43.Text = "¿Existen barreras de protección situadas delante de una fila de asientos fijos?"
         '
-        'Quavirix_P05_02_Si
+        'Radio_P05_02_Si
         '
-        Me.Quavirix_P05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P05_02_Si.Name = "Quavirix_P05_02_Si"
-        Me.Quavirix_P05_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_Si.TabIndex = 3
-        Me.Quavirix_P05_02_Si.Tag = "1"
-        Me.Quavirix_P05_02_Si.Text = "Si"
+        Me.Radio_P05_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P05_02_Si.Name = "Radio_P05_02_Si"
+        Me.Radio_P05_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_Si.TabIndex = 3
+        Me.Radio_P05_02_Si.Tag = "1"
+        Me.Radio_P05_02_Si.Text = "Si"
         '
-        'Quavirix_P05_02_No
+        'Radio_P05_02_No
         '
-        Me.Quavirix_P05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_No.Checked = True
-        Me.Quavirix_P05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_No.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P05_02_No.Name = "Quavirix_P05_02_No"
-        Me.Quavirix_P05_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_No.TabIndex = 2
-        Me.Quavirix_P05_02_No.TabStop = True
-        Me.Quavirix_P05_02_No.Tag = "2"
-        Me.Quavirix_P05_02_No.Text = "No"
+        Me.Radio_P05_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_No.Checked = True
+        Me.Radio_P05_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_No.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P05_02_No.Name = "Radio_P05_02_No"
+        Me.Radio_P05_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_No.TabIndex = 2
+        Me.Radio_P05_02_No.TabStop = True
+        Me.Radio_P05_02_No.Tag = "2"
+        Me.Radio_P05_02_No.Text = "No"
         '
         'TPanel_P05_03
         '

@@ -11,8 +11,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P05_01_01_02_01.Controls.Add(Me.CInformacion_P05_04)
         Me.GBox_P05_01_01_02_01.Controls.Add(Me.CAdvertencia_P05_03)
         Me.GBox_P05_01_01_02_01.Controls.Add(Me.Label1)
-        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Quavirix_P05_02_Si_Si)
-        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Quavirix_P05_02_Si_No)
+        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Radio_P05_02_Si_Si)
+        Me.GBox_P05_01_01_02_01.Controls.Add(Me.Radio_P05_02_Si_No)
         Me.GBox_P05_01_01_02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P05_01_01_02_01.Location = New System.Drawing.Point(-1, -8)
         Me.GBox_P05_01_01_02_01.Name = "GBox_P05_01_01_02_01"
@@ -53,31 +53,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label1.Text = "¿Se cumplen las condiciones de las barreras de protección situadas delante de una" & _
             " fila de asientos fijos que se exponen en el DB-SU?:"
         '
-        'Quavirix_P05_02_Si_Si
+        'Radio_P05_02_Si_Si
         '
-        Me.Quavirix_P05_02_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_Si_Si.Checked = True
-        Me.Quavirix_P05_02_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_Si_Si.Location = New System.Drawing.Point(16, 58)
-        Me.Quavirix_P05_02_Si_Si.Name = "Quavirix_P05_02_Si_Si"
-        Me.Quavirix_P05_02_Si_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_Si_Si.TabIndex = 3
-        Me.Quavirix_P05_02_Si_Si.TabStop = True
-        Me.Quavirix_P05_02_Si_Si.Tag = "1"
-        Me.Quavirix_P05_02_Si_Si.Text = "Si"
+        Me.Radio_P05_02_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_Si_Si.Checked = True
+        Me.Radio_P05_02_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_Si_Si.Location = New System.Drawing.Point(16, 58)
+        Me.Radio_P05_02_Si_Si.Name = "Radio_P05_02_Si_Si"
+        Me.Radio_P05_02_Si_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_Si_Si.TabIndex = 3
+        Me.Radio_P05_02_Si_Si.TabStop = True
+        Me.Radio_P05_02_Si_Si.Tag = "1"
+        Me.Radio_P05_02_Si_Si.Text = "Si"
         '
-        'Quavirix_P05_02_Si_No
+        'Radio_P05_02_Si_No
         '
-        Me.Quavirix_P05_02_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_02_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_02_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_02_Si_No.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P05_02_Si_No.Name = "Quavirix_P05_02_Si_No"
-        Me.Quavirix_P05_02_Si_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_02_Si_No.TabIndex = 2
-        Me.Quavirix_P05_02_Si_No.Tag = "2"
-        Me.Quavirix_P05_02_Si_No.Text = "No"
+        Me.Radio_P05_02_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_02_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_02_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_02_Si_No.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P05_02_Si_No.Name = "Radio_P05_02_Si_No"
+        Me.Radio_P05_02_Si_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_02_Si_No.TabIndex = 2
+        Me.Radio_P05_02_Si_No.Tag = "2"
+        Me.Radio_P05_02_Si_No.Text = "No"
         '
         'GBox_P05_01_01
         '
@@ -100,8 +100,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P05_01_01_01.BorderColor = System.Drawing.Color.Black
         Me.GBox_P05_01_01_01.Controls.Add(Me.CInformacion_P05_01)
         Me.GBox_P05_01_01_01.Controls.Add(Me.Label3)
-        Me.GBox_P05_01_01_01.Controls.Add(Me.Quavirix_P05_01_Si)
-        Me.GBox_P05_01_01_01.Controls.Add(Me.Quavirix_P05_01_No)
+        Me.GBox_P05_01_01_01.Controls.Add(Me.Radio_P05_01_Si)
+        Me.GBox_P05_01_01_01.Controls.Add(Me.Radio_P05_01_No)
         Me.GBox_P05_01_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P05_01_01_01.Location = New System.Drawing.Point(4, 25)
         Me.GBox_P05_01_01_01.Name = "GBox_P05_01_01_01"
@@ -131,31 +131,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "o Comercial o de uso Pública Concurrencia, en zonas comunes de edificios de uso " & _
             "Residencial Vivienda o en escuelas infantiles?"
         '
-        'Quavirix_P05_01_Si
+        'Radio_P05_01_Si
         '
-        Me.Quavirix_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si.Checked = True
-        Me.Quavirix_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si.Location = New System.Drawing.Point(16, 196)
-        Me.Quavirix_P05_01_Si.Name = "Quavirix_P05_01_Si"
-        Me.Quavirix_P05_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_Si.TabIndex = 3
-        Me.Quavirix_P05_01_Si.TabStop = True
-        Me.Quavirix_P05_01_Si.Tag = "1"
-        Me.Quavirix_P05_01_Si.Text = "Si"
+        Me.Radio_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si.Checked = True
+        Me.Radio_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si.Location = New System.Drawing.Point(16, 196)
+        Me.Radio_P05_01_Si.Name = "Radio_P05_01_Si"
+        Me.Radio_P05_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_Si.TabIndex = 3
+        Me.Radio_P05_01_Si.TabStop = True
+        Me.Radio_P05_01_Si.Tag = "1"
+        Me.Radio_P05_01_Si.Text = "Si"
         '
-        'Quavirix_P05_01_No
+        'Radio_P05_01_No
         '
-        Me.Quavirix_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_No.Location = New System.Drawing.Point(16, 213)
-        Me.Quavirix_P05_01_No.Name = "Quavirix_P05_01_No"
-        Me.Quavirix_P05_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_No.TabIndex = 2
-        Me.Quavirix_P05_01_No.Tag = "2"
-        Me.Quavirix_P05_01_No.Text = "No"
+        Me.Radio_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_No.Location = New System.Drawing.Point(16, 213)
+        Me.Radio_P05_01_No.Name = "Radio_P05_01_No"
+        Me.Radio_P05_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_No.TabIndex = 2
+        Me.Radio_P05_01_No.Tag = "2"
+        Me.Radio_P05_01_No.Text = "No"
         '
         'TPanel_P05_01
         '
@@ -183,8 +183,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P05_01_01_01_01.Controls.Add(Me.Label220)
         Me.GBox_P05_01_01_01_01.Controls.Add(Me.Label221)
         Me.GBox_P05_01_01_01_01.Controls.Add(Me.Label222)
-        Me.GBox_P05_01_01_01_01.Controls.Add(Me.Quavirix_P05_01_Si_Si)
-        Me.GBox_P05_01_01_01_01.Controls.Add(Me.Quavirix_P05_01_Si_No)
+        Me.GBox_P05_01_01_01_01.Controls.Add(Me.Radio_P05_01_Si_Si)
+        Me.GBox_P05_01_01_01_01.Controls.Add(Me.Radio_P05_01_Si_No)
         Me.GBox_P05_01_01_01_01.Controls.Add(Me.LinkLabel30)
         Me.GBox_P05_01_01_01_01.Controls.Add(Me.LinkLabel34)
         Me.GBox_P05_01_01_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -245,31 +245,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label222.Text = "¿Las barreras de protección están diseñadas de forma que cumplan las siguientes c" & _
             "ondiciones?"
         '
-        'Quavirix_P05_01_Si_Si
+        'Radio_P05_01_Si_Si
         '
-        Me.Quavirix_P05_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si_Si.Checked = True
-        Me.Quavirix_P05_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si_Si.Location = New System.Drawing.Point(16, 196)
-        Me.Quavirix_P05_01_Si_Si.Name = "Quavirix_P05_01_Si_Si"
-        Me.Quavirix_P05_01_Si_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_Si_Si.TabIndex = 3
-        Me.Quavirix_P05_01_Si_Si.TabStop = True
-        Me.Quavirix_P05_01_Si_Si.Tag = "1"
-        Me.Quavirix_P05_01_Si_Si.Text = "Si"
+        Me.Radio_P05_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si_Si.Checked = True
+        Me.Radio_P05_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si_Si.Location = New System.Drawing.Point(16, 196)
+        Me.Radio_P05_01_Si_Si.Name = "Radio_P05_01_Si_Si"
+        Me.Radio_P05_01_Si_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_Si_Si.TabIndex = 3
+        Me.Radio_P05_01_Si_Si.TabStop = True
+        Me.Radio_P05_01_Si_Si.Tag = "1"
+        Me.Radio_P05_01_Si_Si.Text = "Si"
         '
-        'Quavirix_P05_01_Si_No
+        'Radio_P05_01_Si_No
         '
-        Me.Quavirix_P05_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si_No.Location = New System.Drawing.Point(16, 213)
-        Me.Quavirix_P05_01_Si_No.Name = "Quavirix_P05_01_Si_No"
-        Me.Quavirix_P05_01_Si_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_Si_No.TabIndex = 2
-        Me.Quavirix_P05_01_Si_No.Tag = "2"
-        Me.Quavirix_P05_01_Si_No.Text = "No"
+        Me.Radio_P05_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si_No.Location = New System.Drawing.Point(16, 213)
+        Me.Radio_P05_01_Si_No.Name = "Radio_P05_01_Si_No"
+        Me.Radio_P05_01_Si_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_Si_No.TabIndex = 2
+        Me.Radio_P05_01_Si_No.Tag = "2"
+        Me.Radio_P05_01_Si_No.Text = "No"
         '
         'LinkLabel30
         '
@@ -324,8 +324,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P05_01_01_01_02.Controls.Add(Me.CInformacion_P05_03)
         Me.GBox_P05_01_01_01_02.Controls.Add(Me.CAdvertencia_P05_02)
         Me.GBox_P05_01_01_01_02.Controls.Add(Me.Label4)
-        Me.GBox_P05_01_01_01_02.Controls.Add(Me.Quavirix_P05_01_No_Si)
-        Me.GBox_P05_01_01_01_02.Controls.Add(Me.Quavirix_P05_01_No_No)
+        Me.GBox_P05_01_01_01_02.Controls.Add(Me.Radio_P05_01_No_Si)
+        Me.GBox_P05_01_01_01_02.Controls.Add(Me.Radio_P05_01_No_No)
         Me.GBox_P05_01_01_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P05_01_01_01_02.Location = New System.Drawing.Point(-1, -8)
         Me.GBox_P05_01_01_01_02.Name = "GBox_P05_01_01_01_02"
@@ -369,31 +369,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             " el límite inferior de la barandilla, siempre que la distancia entre este límite" & _
             " y la línea de inclinación de la escalera no exceda de 50 mm?"
         '
-        'Quavirix_P05_01_No_Si
+        'Radio_P05_01_No_Si
         '
-        Me.Quavirix_P05_01_No_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_No_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_No_Si.Checked = True
-        Me.Quavirix_P05_01_No_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_No_Si.Location = New System.Drawing.Point(16, 196)
-        Me.Quavirix_P05_01_No_Si.Name = "Quavirix_P05_01_No_Si"
-        Me.Quavirix_P05_01_No_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_No_Si.TabIndex = 3
-        Me.Quavirix_P05_01_No_Si.TabStop = True
-        Me.Quavirix_P05_01_No_Si.Tag = "1"
-        Me.Quavirix_P05_01_No_Si.Text = "Si"
+        Me.Radio_P05_01_No_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_No_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_No_Si.Checked = True
+        Me.Radio_P05_01_No_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_No_Si.Location = New System.Drawing.Point(16, 196)
+        Me.Radio_P05_01_No_Si.Name = "Radio_P05_01_No_Si"
+        Me.Radio_P05_01_No_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_No_Si.TabIndex = 3
+        Me.Radio_P05_01_No_Si.TabStop = True
+        Me.Radio_P05_01_No_Si.Tag = "1"
+        Me.Radio_P05_01_No_Si.Text = "Si"
         '
-        'Quavirix_P05_01_No_No
+        'Radio_P05_01_No_No
         '
-        Me.Quavirix_P05_01_No_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_No_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_No_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_No_No.Location = New System.Drawing.Point(16, 213)
-        Me.Quavirix_P05_01_No_No.Name = "Quavirix_P05_01_No_No"
-        Me.Quavirix_P05_01_No_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P05_01_No_No.TabIndex = 2
-        Me.Quavirix_P05_01_No_No.Tag = "2"
-        Me.Quavirix_P05_01_No_No.Text = "No"
+        Me.Radio_P05_01_No_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_No_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_No_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_No_No.Location = New System.Drawing.Point(16, 213)
+        Me.Radio_P05_01_No_No.Name = "Radio_P05_01_No_No"
+        Me.Radio_P05_01_No_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P05_01_No_No.TabIndex = 2
+        Me.Radio_P05_01_No_No.Tag = "2"
+        Me.Radio_P05_01_No_No.Text = "No"
         '
         'Panel_DB_SU_06
         '
@@ -447,8 +447,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb166.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb166.BorderColor = System.Drawing.Color.Black
         Me.Groupb166.Controls.Add(Me.Label338)
-        Me.Groupb166.Controls.Add(Me.Quavirix_P06_04_Si)
-        Me.Groupb166.Controls.Add(Me.Quavirix_P06_04_No)
+        Me.Groupb166.Controls.Add(Me.Radio_P06_04_Si)
+        Me.Groupb166.Controls.Add(Me.Radio_P06_04_No)
         Me.Groupb166.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb166.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb166.Name = "Groupb166"
@@ -466,31 +466,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label338.TabIndex = 0
         Me.Label338.Text = "¿Dispondrá de barnadilla en sus lados abiertos?"
         '
-        'Quavirix_P06_04_Si
+        'Radio_P06_04_Si
         '
-        Me.Quavirix_P06_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_Si.Checked = True
-        Me.Quavirix_P06_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_Si.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P06_04_Si.Name = "Quavirix_P06_04_Si"
-        Me.Quavirix_P06_04_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_04_Si.TabIndex = 3
-        Me.Quavirix_P06_04_Si.TabStop = True
-        Me.Quavirix_P06_04_Si.Tag = "1"
-        Me.Quavirix_P06_04_Si.Text = "Si"
+        Me.Radio_P06_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_Si.Checked = True
+        Me.Radio_P06_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_Si.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P06_04_Si.Name = "Radio_P06_04_Si"
+        Me.Radio_P06_04_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_04_Si.TabIndex = 3
+        Me.Radio_P06_04_Si.TabStop = True
+        Me.Radio_P06_04_Si.Tag = "1"
+        Me.Radio_P06_04_Si.Text = "Si"
         '
-        'Quavirix_P06_04_No
+        'Radio_P06_04_No
         '
-        Me.Quavirix_P06_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_04_No.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P06_04_No.Name = "Quavirix_P06_04_No"
-        Me.Quavirix_P06_04_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_04_No.TabIndex = 2
-        Me.Quavirix_P06_04_No.Tag = "2"
-        Me.Quavirix_P06_04_No.Text = "No"
+        Me.Radio_P06_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_04_No.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P06_04_No.Name = "Radio_P06_04_No"
+        Me.Radio_P06_04_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_04_No.TabIndex = 2
+        Me.Radio_P06_04_No.Tag = "2"
+        Me.Radio_P06_04_No.Text = "No"
         '
         'TPanel_P06_03
         '
@@ -518,8 +518,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb123.Controls.Add(Me.CInformacion_P06_02)
         Me.Groupb123.Controls.Add(Me.Label224)
         Me.Groupb123.Controls.Add(Me.Label225)
-        Me.Groupb123.Controls.Add(Me.Quavirix_P06_03_Si)
-        Me.Groupb123.Controls.Add(Me.Quavirix_P06_03_No)
+        Me.Groupb123.Controls.Add(Me.Radio_P06_03_Si)
+        Me.Groupb123.Controls.Add(Me.Radio_P06_03_No)
         Me.Groupb123.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb123.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb123.Name = "Groupb123"
@@ -559,31 +559,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label225.TabIndex = 0
         Me.Label225.Text = "¿Desea incluir la siguiente aclaración?:"
         '
-        'Quavirix_P06_03_Si
+        'Radio_P06_03_Si
         '
-        Me.Quavirix_P06_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_Si.Checked = True
-        Me.Quavirix_P06_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_Si.Location = New System.Drawing.Point(16, 140)
-        Me.Quavirix_P06_03_Si.Name = "Quavirix_P06_03_Si"
-        Me.Quavirix_P06_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_03_Si.TabIndex = 3
-        Me.Quavirix_P06_03_Si.TabStop = True
-        Me.Quavirix_P06_03_Si.Tag = "1"
-        Me.Quavirix_P06_03_Si.Text = "Si"
+        Me.Radio_P06_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_Si.Checked = True
+        Me.Radio_P06_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_Si.Location = New System.Drawing.Point(16, 140)
+        Me.Radio_P06_03_Si.Name = "Radio_P06_03_Si"
+        Me.Radio_P06_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_03_Si.TabIndex = 3
+        Me.Radio_P06_03_Si.TabStop = True
+        Me.Radio_P06_03_Si.Tag = "1"
+        Me.Radio_P06_03_Si.Text = "Si"
         '
-        'Quavirix_P06_03_No
+        'Radio_P06_03_No
         '
-        Me.Quavirix_P06_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_03_No.Location = New System.Drawing.Point(16, 158)
-        Me.Quavirix_P06_03_No.Name = "Quavirix_P06_03_No"
-        Me.Quavirix_P06_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_03_No.TabIndex = 2
-        Me.Quavirix_P06_03_No.Tag = "2"
-        Me.Quavirix_P06_03_No.Text = "No"
+        Me.Radio_P06_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_03_No.Location = New System.Drawing.Point(16, 158)
+        Me.Radio_P06_03_No.Name = "Radio_P06_03_No"
+        Me.Radio_P06_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_03_No.TabIndex = 2
+        Me.Radio_P06_03_No.Tag = "2"
+        Me.Radio_P06_03_No.Text = "No"
         '
         'TPanel_P06_02
         '
@@ -612,8 +612,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb122.Controls.Add(Me.Label9)
         Me.Groupb122.Controls.Add(Me.Label7)
         Me.Groupb122.Controls.Add(Me.Label5)
-        Me.Groupb122.Controls.Add(Me.Quavirix_P06_02_Si)
-        Me.Groupb122.Controls.Add(Me.Quavirix_P06_02_No)
+        Me.Groupb122.Controls.Add(Me.Radio_P06_02_Si)
+        Me.Groupb122.Controls.Add(Me.Radio_P06_02_No)
         Me.Groupb122.Controls.Add(Me.CAdvertencia_P06_02)
         Me.Groupb122.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb122.Location = New System.Drawing.Point(-1, -8)
@@ -665,31 +665,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label5.Text = "¿Se cumple que la contrahuella será de 200 mm, como máximo, y la huella de 220 mm" & _
             ", como mínimo?"
         '
-        'Quavirix_P06_02_Si
+        'Radio_P06_02_Si
         '
-        Me.Quavirix_P06_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_Si.Checked = True
-        Me.Quavirix_P06_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_Si.Location = New System.Drawing.Point(16, 140)
-        Me.Quavirix_P06_02_Si.Name = "Quavirix_P06_02_Si"
-        Me.Quavirix_P06_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_02_Si.TabIndex = 3
-        Me.Quavirix_P06_02_Si.TabStop = True
-        Me.Quavirix_P06_02_Si.Tag = "1"
-        Me.Quavirix_P06_02_Si.Text = "Si"
+        Me.Radio_P06_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_Si.Checked = True
+        Me.Radio_P06_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_Si.Location = New System.Drawing.Point(16, 140)
+        Me.Radio_P06_02_Si.Name = "Radio_P06_02_Si"
+        Me.Radio_P06_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_02_Si.TabIndex = 3
+        Me.Radio_P06_02_Si.TabStop = True
+        Me.Radio_P06_02_Si.Tag = "1"
+        Me.Radio_P06_02_Si.Text = "Si"
         '
-        'Quavirix_P06_02_No
+        'Radio_P06_02_No
         '
-        Me.Quavirix_P06_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_02_No.Location = New System.Drawing.Point(16, 157)
-        Me.Quavirix_P06_02_No.Name = "Quavirix_P06_02_No"
-        Me.Quavirix_P06_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P06_02_No.TabIndex = 2
-        Me.Quavirix_P06_02_No.Tag = "2"
-        Me.Quavirix_P06_02_No.Text = "No"
+        Me.Radio_P06_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_02_No.Location = New System.Drawing.Point(16, 157)
+        Me.Radio_P06_02_No.Name = "Radio_P06_02_No"
+        Me.Radio_P06_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P06_02_No.TabIndex = 2
+        Me.Radio_P06_02_No.Tag = "2"
+        Me.Radio_P06_02_No.Text = "No"
         '
         'CAdvertencia_P06_02
         '
@@ -747,8 +747,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb120.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb120.BorderColor = System.Drawing.Color.Black
         Me.Groupb120.Controls.Add(Me.Label2)
-        Me.Groupb120.Controls.Add(Me.Quavirix_P06_01_Si)
-        Me.Groupb120.Controls.Add(Me.Quavirix_P06_01_No)
+        Me.Groupb120.Controls.Add(Me.Radio_P06_01_Si)
+        Me.Groupb120.Controls.Add(Me.Radio_P06_01_No)
         Me.Groupb120.Controls.Add(Me.CAdvertencia_P06_01)
         Me.Groupb120.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb120.Location = New System.Drawing.Point(-1, -8)

@@ -13,28 +13,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Label2.Size = New System.Drawing.Size(360, 46)
         Label2.TabIndex = 0
         Label2.Text = "¿La anchura de cada tramo será de 800 mm, como mínimo?"
-        'Quavirix_P06_01_Si
-        Quavirix_P06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_01_Si.Checked = True
-        Quavirix_P06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P06_01_Si.Location = New System.Drawing.Point(16, 62)
-        Quavirix_P06_01_Si.Name = "Quavirix_P06_01_Si"
-        Quavirix_P06_01_Si.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_01_Si.TabIndex = 3
-        Quavirix_P06_01_Si.TabStop = True
-        Quavirix_P06_01_Si.Tag = "1"
-        Quavirix_P06_01_Si.Text = "Si"
-        'Quavirix_P06_01_No
-        Quavirix_P06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P06_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P06_01_No.Location = New System.Drawing.Point(16, 78)
-        Quavirix_P06_01_No.Name = "Quavirix_P06_01_No"
-        Quavirix_P06_01_No.Size = New System.Drawing.Size(308, 17)
-        Quavirix_P06_01_No.TabIndex = 2
-        Quavirix_P06_01_No.Tag = "2"
-        Quavirix_P06_01_No.Text = "No"
+        'Radio_P06_01_Si
+        Radio_P06_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_01_Si.Checked = True
+        Radio_P06_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P06_01_Si.Location = New System.Drawing.Point(16, 62)
+        Radio_P06_01_Si.Name = "Radio_P06_01_Si"
+        Radio_P06_01_Si.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_01_Si.TabIndex = 3
+        Radio_P06_01_Si.TabStop = True
+        Radio_P06_01_Si.Tag = "1"
+        Radio_P06_01_Si.Text = "Si"
+        'Radio_P06_01_No
+        Radio_P06_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P06_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P06_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P06_01_No.Location = New System.Drawing.Point(16, 78)
+        Radio_P06_01_No.Name = "Radio_P06_01_No"
+        Radio_P06_01_No.Size = New System.Drawing.Size(308, 17)
+        Radio_P06_01_No.TabIndex = 2
+        Radio_P06_01_No.Tag = "2"
+        Radio_P06_01_No.Text = "No"
         'CAdvertencia_P06_01
         CAdvertencia_P06_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         CAdvertencia_P06_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -144,8 +144,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Groupb4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb4.Controls.Add(Me.CInformacion_P07_04)
         Groupb4.Controls.Add(Me.lb_escaleras_uso_general_escalones)
-        Groupb4.Controls.Add(Me.Quavirix_P07_04_Si)
-        Groupb4.Controls.Add(Me.Quavirix_P07_04_No)
+        Groupb4.Controls.Add(Me.Radio_P07_04_Si)
+        Groupb4.Controls.Add(Me.Radio_P07_04_No)
         Groupb4.Controls.Add(Me.CAdvertencia_P07_04)
         Groupb4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb4.Location = New System.Drawing.Point(-1, -8)
@@ -172,30 +172,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "entemente por niños, ancianos o personas con discapacidad existen escalones sin " & _
             "tabica o con bocel y las tabicas serán verticales o inclinadas formando un ángulo" & _
             " que no exceda de 15º con la vertical?"
-        'Quavirix_P07_04_Si
-        Quavirix_P07_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_04_Si.Checked = True
-        Quavirix_P07_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_04_Si.Location = New System.Drawing.Point(16, 88)
-        Quavirix_P07_04_Si.Name = "Quavirix_P07_04_Si"
-        Quavirix_P07_04_Si.Size = New System.Drawing.Size(308, 19)
-        Quavirix_P07_04_Si.TabIndex = 59
-        Quavirix_P07_04_Si.TabStop = True
-        Quavirix_P07_04_Si.Tag = "1"
-        Quavirix_P07_04_Si.Text = "Si"
-        'Quavirix_P07_04_No
-        Quavirix_P07_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_04_No.Location = New System.Drawing.Point(16, 105)
-        Quavirix_P07_04_No.Name = "Quavirix_P07_04_No"
-        Quavirix_P07_04_No.Size = New System.Drawing.Size(308, 19)
-        Quavirix_P07_04_No.TabIndex = 58
-        Quavirix_P07_04_No.Tag = "2"
-        Quavirix_P07_04_No.Text = "No"
+        'Radio_P07_04_Si
+        Radio_P07_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_04_Si.Checked = True
+        Radio_P07_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_04_Si.Location = New System.Drawing.Point(16, 88)
+        Radio_P07_04_Si.Name = "Radio_P07_04_Si"
+        Radio_P07_04_Si.Size = New System.Drawing.Size(308, 19)
+        Radio_P07_04_Si.TabIndex = 59
+        Radio_P07_04_Si.TabStop = True
+        Radio_P07_04_Si.Tag = "1"
+        Radio_P07_04_Si.Text = "Si"
+        'Radio_P07_04_No
+        Radio_P07_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_04_No.Location = New System.Drawing.Point(16, 105)
+        Radio_P07_04_No.Name = "Radio_P07_04_No"
+        Radio_P07_04_No.Size = New System.Drawing.Size(308, 19)
+        Radio_P07_04_No.TabIndex = 58
+        Radio_P07_04_No.Tag = "2"
+        Radio_P07_04_No.Text = "No"
         'CAdvertencia_P07_04
         CAdvertencia_P07_04.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         CAdvertencia_P07_04.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -229,8 +229,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Groupb9.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Groupb9.Controls.Add(Me.lb_escaleras_uso_general_huella)
         Groupb9.Controls.Add(Me.CAdvertencia_P07_02)
-        Groupb9.Controls.Add(Me.Quavirix_P07_02_Si)
-        Groupb9.Controls.Add(Me.Quavirix_P07_02_No)
+        Groupb9.Controls.Add(Me.Radio_P07_02_Si)
+        Groupb9.Controls.Add(Me.Radio_P07_02_No)
         Groupb9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb9.Location = New System.Drawing.Point(-1, -8)
         Groupb9.Name = "Groupb9"
@@ -257,30 +257,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         CAdvertencia_P07_02.Size = New System.Drawing.Size(24, 24)
         CAdvertencia_P07_02.TabIndex = 4
         CAdvertencia_P07_02.Visible = False
-        'Quavirix_P07_02_Si
-        Quavirix_P07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_02_Si.Checked = True
-        Quavirix_P07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_02_Si.Location = New System.Drawing.Point(16, 44)
-        Quavirix_P07_02_Si.Name = "Quavirix_P07_02_Si"
-        Quavirix_P07_02_Si.Size = New System.Drawing.Size(302, 19)
-        Quavirix_P07_02_Si.TabIndex = 65
-        Quavirix_P07_02_Si.TabStop = True
-        Quavirix_P07_02_Si.Tag = "1"
-        Quavirix_P07_02_Si.Text = "Si"
-        'Quavirix_P07_02_No
-        Quavirix_P07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_02_No.Location = New System.Drawing.Point(16, 61)
-        Quavirix_P07_02_No.Name = "Quavirix_P07_02_No"
-        Quavirix_P07_02_No.Size = New System.Drawing.Size(302, 19)
-        Quavirix_P07_02_No.TabIndex = 64
-        Quavirix_P07_02_No.Tag = "2"
-        Quavirix_P07_02_No.Text = "No"
+        'Radio_P07_02_Si
+        Radio_P07_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_02_Si.Checked = True
+        Radio_P07_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_02_Si.Location = New System.Drawing.Point(16, 44)
+        Radio_P07_02_Si.Name = "Radio_P07_02_Si"
+        Radio_P07_02_Si.Size = New System.Drawing.Size(302, 19)
+        Radio_P07_02_Si.TabIndex = 65
+        Radio_P07_02_Si.TabStop = True
+        Radio_P07_02_Si.Tag = "1"
+        Radio_P07_02_Si.Text = "Si"
+        'Radio_P07_02_No
+        Radio_P07_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_02_No.Location = New System.Drawing.Point(16, 61)
+        Radio_P07_02_No.Name = "Radio_P07_02_No"
+        Radio_P07_02_No.Size = New System.Drawing.Size(302, 19)
+        Radio_P07_02_No.TabIndex = 64
+        Radio_P07_02_No.Tag = "2"
+        Radio_P07_02_No.Text = "No"
         'TPanel_P07_01_A
         TPanel_P07_01_A.Alto_fijo = 162
         TPanel_P07_01_A.Ancho_fijo = 379
@@ -310,8 +310,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Groupb3.Controls.Add(Me.Label235)
         Groupb3.Controls.Add(Me.CAdvertencia_P07_01_B)
         Groupb3.Controls.Add(Me.Label237)
-        Groupb3.Controls.Add(Me.Quavirix_P07_01_B_No)
-        Groupb3.Controls.Add(Me.Quavirix_P07_01_B_Si)
+        Groupb3.Controls.Add(Me.Radio_P07_01_B_No)
+        Groupb3.Controls.Add(Me.Radio_P07_01_B_Si)
         Groupb3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb3.Location = New System.Drawing.Point(-1, -8)
         Groupb3.Name = "Groupb3"
@@ -388,30 +388,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Label237.Size = New System.Drawing.Size(330, 16)
         Label237.TabIndex = 0
         Label237.Text = "¿Se cumplen estas condiciones en los peldaños?"
-        'Quavirix_P07_01_B_No
-        Quavirix_P07_01_B_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_01_B_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_01_B_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_01_B_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_01_B_No.Location = New System.Drawing.Point(16, 145)
-        Quavirix_P07_01_B_No.Name = "Quavirix_P07_01_B_No"
-        Quavirix_P07_01_B_No.Size = New System.Drawing.Size(328, 19)
-        Quavirix_P07_01_B_No.TabIndex = 2
-        Quavirix_P07_01_B_No.Tag = "2"
-        Quavirix_P07_01_B_No.Text = "No"
-        'Quavirix_P07_01_B_Si
-        Quavirix_P07_01_B_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_01_B_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_01_B_Si.Checked = True
-        Quavirix_P07_01_B_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_01_B_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_01_B_Si.Location = New System.Drawing.Point(16, 128)
-        Quavirix_P07_01_B_Si.Name = "Quavirix_P07_01_B_Si"
-        Quavirix_P07_01_B_Si.Size = New System.Drawing.Size(328, 19)
-        Quavirix_P07_01_B_Si.TabIndex = 3
-        Quavirix_P07_01_B_Si.TabStop = True
-        Quavirix_P07_01_B_Si.Tag = "1"
-        Quavirix_P07_01_B_Si.Text = "Si"
+        'Radio_P07_01_B_No
+        Radio_P07_01_B_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_01_B_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_01_B_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_01_B_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_01_B_No.Location = New System.Drawing.Point(16, 145)
+        Radio_P07_01_B_No.Name = "Radio_P07_01_B_No"
+        Radio_P07_01_B_No.Size = New System.Drawing.Size(328, 19)
+        Radio_P07_01_B_No.TabIndex = 2
+        Radio_P07_01_B_No.Tag = "2"
+        Radio_P07_01_B_No.Text = "No"
+        'Radio_P07_01_B_Si
+        Radio_P07_01_B_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_01_B_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_01_B_Si.Checked = True
+        Radio_P07_01_B_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_01_B_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_01_B_Si.Location = New System.Drawing.Point(16, 128)
+        Radio_P07_01_B_Si.Name = "Radio_P07_01_B_Si"
+        Radio_P07_01_B_Si.Size = New System.Drawing.Size(328, 19)
+        Radio_P07_01_B_Si.TabIndex = 3
+        Radio_P07_01_B_Si.TabStop = True
+        Radio_P07_01_B_Si.Tag = "1"
+        Radio_P07_01_B_Si.Text = "Si"
         'TPanel_P07_01_B
         TPanel_P07_01_B.Alto_fijo = 162
         TPanel_P07_01_B.Ancho_fijo = 379
@@ -441,8 +441,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Gb_escaleras_uso_general_escuelas_si_peldaños.Controls.Add(Me.Label10)
         Gb_escaleras_uso_general_escuelas_si_peldaños.Controls.Add(Me.CAdvertencia_P07_01_A)
         Gb_escaleras_uso_general_escuelas_si_peldaños.Controls.Add(Me.lb_escaleras_uso_general_escuelas_si_peldaños)
-        Gb_escaleras_uso_general_escuelas_si_peldaños.Controls.Add(Me.Quavirix_P07_01_A_No)
-        Gb_escaleras_uso_general_escuelas_si_peldaños.Controls.Add(Me.Quavirix_P07_01_A_Si)
+        Gb_escaleras_uso_general_escuelas_si_peldaños.Controls.Add(Me.Radio_P07_01_A_No)
+        Gb_escaleras_uso_general_escuelas_si_peldaños.Controls.Add(Me.Radio_P07_01_A_Si)
         Gb_escaleras_uso_general_escuelas_si_peldaños.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Gb_escaleras_uso_general_escuelas_si_peldaños.Location = New System.Drawing.Point(-1, -8)
         Gb_escaleras_uso_general_escuelas_si_peldaños.Name = "Gb_escaleras_uso_general_escuelas_si_peldaños"
@@ -519,30 +519,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         lb_escaleras_uso_general_escuelas_si_peldaños.Size = New System.Drawing.Size(330, 16)
         lb_escaleras_uso_general_escuelas_si_peldaños.TabIndex = 0
         lb_escaleras_uso_general_escuelas_si_peldaños.Text = "¿Se cumplen estas condiciones en los peldaños?"
-        'Quavirix_P07_01_A_No
-        Quavirix_P07_01_A_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_01_A_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_01_A_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_01_A_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_01_A_No.Location = New System.Drawing.Point(16, 145)
-        Quavirix_P07_01_A_No.Name = "Quavirix_P07_01_A_No"
-        Quavirix_P07_01_A_No.Size = New System.Drawing.Size(328, 19)
-        Quavirix_P07_01_A_No.TabIndex = 2
-        Quavirix_P07_01_A_No.Tag = "2"
-        Quavirix_P07_01_A_No.Text = "No"
-        'Quavirix_P07_01_A_Si
-        Quavirix_P07_01_A_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_01_A_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_01_A_Si.Checked = True
-        Quavirix_P07_01_A_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_01_A_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Quavirix_P07_01_A_Si.Location = New System.Drawing.Point(16, 128)
-        Quavirix_P07_01_A_Si.Name = "Quavirix_P07_01_A_Si"
-        Quavirix_P07_01_A_Si.Size = New System.Drawing.Size(328, 19)
-        Quavirix_P07_01_A_Si.TabIndex = 3
-        Quavirix_P07_01_A_Si.TabStop = True
-        Quavirix_P07_01_A_Si.Tag = "1"
-        Quavirix_P07_01_A_Si.Text = "Si"
+        'Radio_P07_01_A_No
+        Radio_P07_01_A_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_01_A_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_01_A_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_01_A_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_01_A_No.Location = New System.Drawing.Point(16, 145)
+        Radio_P07_01_A_No.Name = "Radio_P07_01_A_No"
+        Radio_P07_01_A_No.Size = New System.Drawing.Size(328, 19)
+        Radio_P07_01_A_No.TabIndex = 2
+        Radio_P07_01_A_No.Tag = "2"
+        Radio_P07_01_A_No.Text = "No"
+        'Radio_P07_01_A_Si
+        Radio_P07_01_A_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_01_A_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_01_A_Si.Checked = True
+        Radio_P07_01_A_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_01_A_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Radio_P07_01_A_Si.Location = New System.Drawing.Point(16, 128)
+        Radio_P07_01_A_Si.Name = "Radio_P07_01_A_Si"
+        Radio_P07_01_A_Si.Size = New System.Drawing.Size(328, 19)
+        Radio_P07_01_A_Si.TabIndex = 3
+        Radio_P07_01_A_Si.TabStop = True
+        Radio_P07_01_A_Si.Tag = "1"
+        Radio_P07_01_A_Si.Text = "Si"
         'TPanel_P07_tramos
         TPanel_P07_tramos.Alto_fijo = 402
         TPanel_P07_tramos.Ancho_fijo = 387
@@ -592,8 +592,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         TPanel_P07_03.Visible = False
         'Groupb11
         Groupb11.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Groupb11.Controls.Add(Me.Quavirix_P07_03_Si)
-        Groupb11.Controls.Add(Me.Quavirix_P07_03_No)
+        Groupb11.Controls.Add(Me.Radio_P07_03_Si)
+        Groupb11.Controls.Add(Me.Radio_P07_03_No)
         Groupb11.Controls.Add(Me.Label20)
         Groupb11.Controls.Add(Me.TPanel_P07_03_01)
         Groupb11.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -603,24 +603,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Groupb11.TabIndex = 137
         Groupb11.TabStop = False
         Groupb11.Text = Nothing
-        'Quavirix_P07_03_Si
-        Quavirix_P07_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_03_Si.Location = New System.Drawing.Point(16, 30)
-        Quavirix_P07_03_Si.Name = "Quavirix_P07_03_Si"
-        Quavirix_P07_03_Si.Size = New System.Drawing.Size(328, 17)
-        Quavirix_P07_03_Si.TabIndex = 65
-        Quavirix_P07_03_Si.Tag = "1"
-        Quavirix_P07_03_Si.Text = "Si"
-        'Quavirix_P07_03_No
-        Quavirix_P07_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P07_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P07_03_No.Checked = True
-        Quavirix_P07_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P07_03_No.Location = New System.Drawing.Point(16, 225)
-        Quavirix_P07_03_No.Name = "Quavirix_P07_03_No"
-        Quavirix_P07_03_No.Size = New System.Drawing.Size(328, 17)
-        Quavirix_P07_03_No.TabIndex = 64
+        'Radio_P07_03_Si
+        Radio_P07_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_03_Si.Location = New System.Drawing.Point(16, 30)
+        Radio_P07_03_Si.Name = "Radio_P07_03_Si"
+        Radio_P07_03_Si.Size = New System.Drawing.Size(328, 17)
+        Radio_P07_03_Si.TabIndex = 65
+        Radio_P07_03_Si.Tag = "1"
+        Radio_P07_03_Si.Text = "Si"
+        'Radio_P07_03_No
+        Radio_P07_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P07_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P07_03_No.Checked = True
+        Radio_P07_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P07_03_No.Location = New System.Drawing.Point(16, 225)
+        Radio_P07_03_No.Name = "Radio_P07_03_No"
+        Radio_P07_03_No.Size = New System.Drawing.Size(328, 17)
+        Radio_P07_03_No.TabIndex = 64
     End Sub
 End Class

@@ -3,11 +3,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
         '
-        'Quavirix_P07_03_No
+        'Radio_P07_03_No
         '
-        Me.Quavirix_P07_03_No.TabStop = True
-        Me.Quavirix_P07_03_No.Tag = "2"
-        Me.Quavirix_P07_03_No.Text = "No"
+        Me.Radio_P07_03_No.TabStop = True
+        Me.Radio_P07_03_No.Tag = "2"
+        Me.Radio_P07_03_No.Text = "No"
         '
         'Label20
         '
@@ -41,8 +41,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb12.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb12.Controls.Add(Me.CInformacion_P07_03)
         Me.Groupb12.Controls.Add(Me.CAdvertencia_P07_03)
-        Me.Groupb12.Controls.Add(Me.Quavirix_P07_03_Si_No)
-        Me.Groupb12.Controls.Add(Me.Quavirix_P07_03_Si_Si)
+        Me.Groupb12.Controls.Add(Me.Radio_P07_03_Si_No)
+        Me.Groupb12.Controls.Add(Me.Radio_P07_03_Si_Si)
         Me.Groupb12.Controls.Add(Me.Label19)
         Me.Groupb12.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb12.Name = "Groupb12"
@@ -73,33 +73,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P07_03.TabIndex = 125
         Me.CAdvertencia_P07_03.Visible = False
         '
-        'Quavirix_P07_03_Si_No
+        'Radio_P07_03_Si_No
         '
-        Me.Quavirix_P07_03_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_03_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_03_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_03_Si_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_03_Si_No.Location = New System.Drawing.Point(16, 113)
-        Me.Quavirix_P07_03_Si_No.Name = "Quavirix_P07_03_Si_No"
-        Me.Quavirix_P07_03_Si_No.Size = New System.Drawing.Size(294, 19)
-        Me.Quavirix_P07_03_Si_No.TabIndex = 57
-        Me.Quavirix_P07_03_Si_No.Tag = "2"
-        Me.Quavirix_P07_03_Si_No.Text = "No"
+        Me.Radio_P07_03_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_03_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_03_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_03_Si_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_03_Si_No.Location = New System.Drawing.Point(16, 113)
+        Me.Radio_P07_03_Si_No.Name = "Radio_P07_03_Si_No"
+        Me.Radio_P07_03_Si_No.Size = New System.Drawing.Size(294, 19)
+        Me.Radio_P07_03_Si_No.TabIndex = 57
+        Me.Radio_P07_03_Si_No.Tag = "2"
+        Me.Radio_P07_03_Si_No.Text = "No"
         '
-        'Quavirix_P07_03_Si_Si
+        'Radio_P07_03_Si_Si
         '
-        Me.Quavirix_P07_03_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P07_03_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P07_03_Si_Si.Checked = True
-        Me.Quavirix_P07_03_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P07_03_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P07_03_Si_Si.Location = New System.Drawing.Point(16, 96)
-        Me.Quavirix_P07_03_Si_Si.Name = "Quavirix_P07_03_Si_Si"
-        Me.Quavirix_P07_03_Si_Si.Size = New System.Drawing.Size(294, 19)
-        Me.Quavirix_P07_03_Si_Si.TabIndex = 58
-        Me.Quavirix_P07_03_Si_Si.TabStop = True
-        Me.Quavirix_P07_03_Si_Si.Tag = "1"
-        Me.Quavirix_P07_03_Si_Si.Text = "Si"
+        Me.Radio_P07_03_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P07_03_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P07_03_Si_Si.Checked = True
+        Me.Radio_P07_03_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P07_03_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P07_03_Si_Si.Location = New System.Drawing.Point(16, 96)
+        Me.Radio_P07_03_Si_Si.Name = "Radio_P07_03_Si_Si"
+        Me.Radio_P07_03_Si_Si.Size = New System.Drawing.Size(294, 19)
+        Me.Radio_P07_03_Si_Si.TabIndex = 58
+        Me.Radio_P07_03_Si_Si.TabStop = True
+        Me.Radio_P07_03_Si_Si.Tag = "1"
+        Me.Radio_P07_03_Si_Si.Text = "Si"
         '
         'Label19
         '
@@ -215,8 +215,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb5.Controls.Add(Me.LinkLabel8)
         Me.Groupb5.Controls.Add(Me.LinkLabel9)
         Me.Groupb5.Controls.Add(Me.Label17)
-        Me.Groupb5.Controls.Add(Me.Quavirix_P08_04_Si)
-        Me.Groupb5.Controls.Add(Me.Quavirix_P08_04_No)
+        Me.Groupb5.Controls.Add(Me.Radio_P08_04_Si)
+        Me.Groupb5.Controls.Add(Me.Radio_P08_04_No)
         Me.Groupb5.Controls.Add(Me.CAdvertencia_P08_04)
         Me.Groupb5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb5.Location = New System.Drawing.Point(-1, -8)
@@ -300,33 +300,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label17.TabIndex = 126
         Me.Label17.Text = "¿Se cumplen estas condiciones?: "
         '
-        'Quavirix_P08_04_Si
+        'Radio_P08_04_Si
         '
-        Me.Quavirix_P08_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_04_Si.Checked = True
-        Me.Quavirix_P08_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_04_Si.Location = New System.Drawing.Point(16, 144)
-        Me.Quavirix_P08_04_Si.Name = "Quavirix_P08_04_Si"
-        Me.Quavirix_P08_04_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P08_04_Si.TabIndex = 66
-        Me.Quavirix_P08_04_Si.TabStop = True
-        Me.Quavirix_P08_04_Si.Tag = "1"
-        Me.Quavirix_P08_04_Si.Text = "Si"
+        Me.Radio_P08_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_04_Si.Checked = True
+        Me.Radio_P08_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_04_Si.Location = New System.Drawing.Point(16, 144)
+        Me.Radio_P08_04_Si.Name = "Radio_P08_04_Si"
+        Me.Radio_P08_04_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P08_04_Si.TabIndex = 66
+        Me.Radio_P08_04_Si.TabStop = True
+        Me.Radio_P08_04_Si.Tag = "1"
+        Me.Radio_P08_04_Si.Text = "Si"
         '
-        'Quavirix_P08_04_No
+        'Radio_P08_04_No
         '
-        Me.Quavirix_P08_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_04_No.Location = New System.Drawing.Point(16, 161)
-        Me.Quavirix_P08_04_No.Name = "Quavirix_P08_04_No"
-        Me.Quavirix_P08_04_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P08_04_No.TabIndex = 64
-        Me.Quavirix_P08_04_No.Tag = "2"
-        Me.Quavirix_P08_04_No.Text = "No"
+        Me.Radio_P08_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_04_No.Location = New System.Drawing.Point(16, 161)
+        Me.Radio_P08_04_No.Name = "Radio_P08_04_No"
+        Me.Radio_P08_04_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P08_04_No.TabIndex = 64
+        Me.Radio_P08_04_No.Tag = "2"
+        Me.Radio_P08_04_No.Text = "No"
         '
         'CAdvertencia_P08_04
         '
@@ -368,8 +368,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb1.Controls.Add(Me.LinkLabel4)
         Me.Groupb1.Controls.Add(Me.LinkLabel6)
         Me.Groupb1.Controls.Add(Me.Label21)
-        Me.Groupb1.Controls.Add(Me.Quavirix_P08_03_Si)
-        Me.Groupb1.Controls.Add(Me.Quavirix_P08_03_No)
+        Me.Groupb1.Controls.Add(Me.Radio_P08_03_Si)
+        Me.Groupb1.Controls.Add(Me.Radio_P08_03_No)
         Me.Groupb1.Controls.Add(Me.CAdvertencia_P08_03)
         Me.Groupb1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb1.Location = New System.Drawing.Point(-1, -7)
@@ -432,33 +432,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label21.TabIndex = 126
         Me.Label21.Text = "¿Se cumplen estas condiciones?: "
         '
-        'Quavirix_P08_03_Si
+        'Radio_P08_03_Si
         '
-        Me.Quavirix_P08_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_03_Si.Checked = True
-        Me.Quavirix_P08_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_03_Si.Location = New System.Drawing.Point(16, 168)
-        Me.Quavirix_P08_03_Si.Name = "Quavirix_P08_03_Si"
-        Me.Quavirix_P08_03_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P08_03_Si.TabIndex = 66
-        Me.Quavirix_P08_03_Si.TabStop = True
-        Me.Quavirix_P08_03_Si.Tag = "1"
-        Me.Quavirix_P08_03_Si.Text = "Si"
+        Me.Radio_P08_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_03_Si.Checked = True
+        Me.Radio_P08_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_03_Si.Location = New System.Drawing.Point(16, 168)
+        Me.Radio_P08_03_Si.Name = "Radio_P08_03_Si"
+        Me.Radio_P08_03_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P08_03_Si.TabIndex = 66
+        Me.Radio_P08_03_Si.TabStop = True
+        Me.Radio_P08_03_Si.Tag = "1"
+        Me.Radio_P08_03_Si.Text = "Si"
         '
-        'Quavirix_P08_03_No
+        'Radio_P08_03_No
         '
-        Me.Quavirix_P08_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_03_No.Location = New System.Drawing.Point(16, 185)
-        Me.Quavirix_P08_03_No.Name = "Quavirix_P08_03_No"
-        Me.Quavirix_P08_03_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P08_03_No.TabIndex = 64
-        Me.Quavirix_P08_03_No.Tag = "2"
-        Me.Quavirix_P08_03_No.Text = "No"
+        Me.Radio_P08_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_03_No.Location = New System.Drawing.Point(16, 185)
+        Me.Radio_P08_03_No.Name = "Radio_P08_03_No"
+        Me.Radio_P08_03_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P08_03_No.TabIndex = 64
+        Me.Radio_P08_03_No.Tag = "2"
+        Me.Radio_P08_03_No.Text = "No"
         '
         'CAdvertencia_P08_03
         '
@@ -497,8 +497,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb2.Controls.Add(Me.CInformacion_P08_01)
         Me.Groupb2.Controls.Add(Me.CAdvertencia_P08_02)
-        Me.Groupb2.Controls.Add(Me.Quavirix_P08_02_No)
-        Me.Groupb2.Controls.Add(Me.Quavirix_P08_02_Si)
+        Me.Groupb2.Controls.Add(Me.Radio_P08_02_No)
+        Me.Groupb2.Controls.Add(Me.Radio_P08_02_Si)
         Me.Groupb2.Controls.Add(Me.Label18)
         Me.Groupb2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb2.Location = New System.Drawing.Point(-1, -8)
@@ -530,33 +530,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P08_02.TabIndex = 128
         Me.CAdvertencia_P08_02.Visible = False
         '
-        'Quavirix_P08_02_No
+        'Radio_P08_02_No
         '
-        Me.Quavirix_P08_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_No.Location = New System.Drawing.Point(16, 161)
-        Me.Quavirix_P08_02_No.Name = "Quavirix_P08_02_No"
-        Me.Quavirix_P08_02_No.Size = New System.Drawing.Size(312, 19)
-        Me.Quavirix_P08_02_No.TabIndex = 126
-        Me.Quavirix_P08_02_No.Tag = "2"
-        Me.Quavirix_P08_02_No.Text = "No"
+        Me.Radio_P08_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_No.Location = New System.Drawing.Point(16, 161)
+        Me.Radio_P08_02_No.Name = "Radio_P08_02_No"
+        Me.Radio_P08_02_No.Size = New System.Drawing.Size(312, 19)
+        Me.Radio_P08_02_No.TabIndex = 126
+        Me.Radio_P08_02_No.Tag = "2"
+        Me.Radio_P08_02_No.Text = "No"
         '
-        'Quavirix_P08_02_Si
+        'Radio_P08_02_Si
         '
-        Me.Quavirix_P08_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_02_Si.Checked = True
-        Me.Quavirix_P08_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_02_Si.Location = New System.Drawing.Point(16, 144)
-        Me.Quavirix_P08_02_Si.Name = "Quavirix_P08_02_Si"
-        Me.Quavirix_P08_02_Si.Size = New System.Drawing.Size(304, 19)
-        Me.Quavirix_P08_02_Si.TabIndex = 127
-        Me.Quavirix_P08_02_Si.TabStop = True
-        Me.Quavirix_P08_02_Si.Tag = "1"
-        Me.Quavirix_P08_02_Si.Text = "Si"
+        Me.Radio_P08_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_02_Si.Checked = True
+        Me.Radio_P08_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_02_Si.Location = New System.Drawing.Point(16, 144)
+        Me.Radio_P08_02_Si.Name = "Radio_P08_02_Si"
+        Me.Radio_P08_02_Si.Size = New System.Drawing.Size(304, 19)
+        Me.Radio_P08_02_Si.TabIndex = 127
+        Me.Radio_P08_02_Si.TabStop = True
+        Me.Radio_P08_02_Si.Tag = "1"
+        Me.Radio_P08_02_Si.Text = "Si"
         '
         'Label18
         '
@@ -602,8 +602,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb13.Controls.Add(Me.Label23)
         Me.Groupb13.Controls.Add(Me.Label16)
         Me.Groupb13.Controls.Add(Me.Label14)
-        Me.Groupb13.Controls.Add(Me.Quavirix_P08_01_Si)
-        Me.Groupb13.Controls.Add(Me.Quavirix_P08_01_No)
+        Me.Groupb13.Controls.Add(Me.Radio_P08_01_Si)
+        Me.Groupb13.Controls.Add(Me.Radio_P08_01_No)
         Me.Groupb13.Controls.Add(Me.CAdvertencia_P08_01)
         Me.Groupb13.Controls.Add(Me.Label22)
         Me.Groupb13.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -724,29 +724,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label14.TabIndex = 126
         Me.Label14.Text = "Excepto en estos casos:"
         '
-        'Quavirix_P08_01_Si
+        'Radio_P08_01_Si
         '
-        Me.Quavirix_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_Si.Checked = True
-        Me.Quavirix_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_Si.Location = New System.Drawing.Point(16, 168)
-        Me.Quavirix_P08_01_Si.Name = "Quavirix_P08_01_Si"
-        Me.Quavirix_P08_01_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P08_01_Si.TabIndex = 66
-        Me.Quavirix_P08_01_Si.TabStop = True
-        Me.Quavirix_P08_01_Si.Tag = "1"
-        Me.Quavirix_P08_01_Si.Text = "Si"
+        Me.Radio_P08_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_Si.Checked = True
+        Me.Radio_P08_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_Si.Location = New System.Drawing.Point(16, 168)
+        Me.Radio_P08_01_Si.Name = "Radio_P08_01_Si"
+        Me.Radio_P08_01_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P08_01_Si.TabIndex = 66
+        Me.Radio_P08_01_Si.TabStop = True
+        Me.Radio_P08_01_Si.Tag = "1"
+        Me.Radio_P08_01_Si.Text = "Si"
         '
-        'Quavirix_P08_01_No
+        'Radio_P08_01_No
         '
-        Me.Quavirix_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P08_01_No.Location = New System.Drawing.Point(16, 185)
-        Me.Quavirix_P08_01_No.Name = "Quavirix_P08_01_No"
+        Me.Radio_P08_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P08_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P08_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P08_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P08_01_No.Location = New System.Drawing.Point(16, 185)
+        Me.Radio_P08_01_No.Name = "Radio_P08_01_No"
     End Sub
 
 End Class

@@ -7,12 +7,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart7()
         
-        'Quavirix_P08_01_No
+        'Radio_P08_01_No
         '
-        Me.Quavirix_P08_01_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P08_01_No.TabIndex = 64
-        Me.Quavirix_P08_01_No.Tag = "2"
-        Me.Quavirix_P08_01_No.Text = "No"
+        Me.Radio_P08_01_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P08_01_No.TabIndex = 64
+        Me.Radio_P08_01_No.Tag = "2"
+        Me.Radio_P08_01_No.Text = "No"
         '
         'CAdvertencia_P08_01
         '
@@ -116,8 +116,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb14.Controls.Add(Me.LinkLabel13)
         Me.Groupb14.Controls.Add(Me.Label45)
         Me.Groupb14.Controls.Add(Me.CAdvertencia_P09_02)
-        Me.Groupb14.Controls.Add(Me.Quavirix_P09_02_Si_Si)
-        Me.Groupb14.Controls.Add(Me.Quavirix_P09_02_Si_No)
+        Me.Groupb14.Controls.Add(Me.Radio_P09_02_Si_Si)
+        Me.Groupb14.Controls.Add(Me.Radio_P09_02_Si_No)
         Me.Groupb14.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb14.Name = "Groupb14"
         Me.Groupb14.Size = New System.Drawing.Size(380, 175)
@@ -201,33 +201,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P09_02.TabIndex = 4
         Me.CAdvertencia_P09_02.Visible = False
         '
-        'Quavirix_P09_02_Si_Si
+        'Radio_P09_02_Si_Si
         '
-        Me.Quavirix_P09_02_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_02_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_02_Si_Si.Checked = True
-        Me.Quavirix_P09_02_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_02_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_02_Si_Si.Location = New System.Drawing.Point(16, 133)
-        Me.Quavirix_P09_02_Si_Si.Name = "Quavirix_P09_02_Si_Si"
-        Me.Quavirix_P09_02_Si_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P09_02_Si_Si.TabIndex = 3
-        Me.Quavirix_P09_02_Si_Si.TabStop = True
-        Me.Quavirix_P09_02_Si_Si.Tag = "1"
-        Me.Quavirix_P09_02_Si_Si.Text = "Si"
+        Me.Radio_P09_02_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_02_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_02_Si_Si.Checked = True
+        Me.Radio_P09_02_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_02_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_02_Si_Si.Location = New System.Drawing.Point(16, 133)
+        Me.Radio_P09_02_Si_Si.Name = "Radio_P09_02_Si_Si"
+        Me.Radio_P09_02_Si_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P09_02_Si_Si.TabIndex = 3
+        Me.Radio_P09_02_Si_Si.TabStop = True
+        Me.Radio_P09_02_Si_Si.Tag = "1"
+        Me.Radio_P09_02_Si_Si.Text = "Si"
         '
-        'Quavirix_P09_02_Si_No
+        'Radio_P09_02_Si_No
         '
-        Me.Quavirix_P09_02_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_02_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_02_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_02_Si_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_02_Si_No.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P09_02_Si_No.Name = "Quavirix_P09_02_Si_No"
-        Me.Quavirix_P09_02_Si_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P09_02_Si_No.TabIndex = 2
-        Me.Quavirix_P09_02_Si_No.Tag = "2"
-        Me.Quavirix_P09_02_Si_No.Text = "No"
+        Me.Radio_P09_02_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_02_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_02_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_02_Si_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_02_Si_No.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P09_02_Si_No.Name = "Radio_P09_02_Si_No"
+        Me.Radio_P09_02_Si_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P09_02_Si_No.TabIndex = 2
+        Me.Radio_P09_02_Si_No.Tag = "2"
+        Me.Radio_P09_02_Si_No.Text = "No"
         '
         'TPanel_P09_01_01
         '
@@ -256,8 +256,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb16.Controls.Add(Me.LinkLabel12)
         Me.Groupb16.Controls.Add(Me.Label44)
         Me.Groupb16.Controls.Add(Me.CAdvertencia_P09_01)
-        Me.Groupb16.Controls.Add(Me.Quavirix_P09_01_Si_Si)
-        Me.Groupb16.Controls.Add(Me.Quavirix_P09_01_Si_No)
+        Me.Groupb16.Controls.Add(Me.Radio_P09_01_Si_Si)
+        Me.Groupb16.Controls.Add(Me.Radio_P09_01_Si_No)
         Me.Groupb16.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb16.Name = "Groupb16"
         Me.Groupb16.Size = New System.Drawing.Size(380, 218)
@@ -341,33 +341,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P09_01.TabIndex = 4
         Me.CAdvertencia_P09_01.Visible = False
         '
-        'Quavirix_P09_01_Si_Si
+        'Radio_P09_01_Si_Si
         '
-        Me.Quavirix_P09_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_Si_Si.Checked = True
-        Me.Quavirix_P09_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_Si_Si.Location = New System.Drawing.Point(16, 176)
-        Me.Quavirix_P09_01_Si_Si.Name = "Quavirix_P09_01_Si_Si"
-        Me.Quavirix_P09_01_Si_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P09_01_Si_Si.TabIndex = 3
-        Me.Quavirix_P09_01_Si_Si.TabStop = True
-        Me.Quavirix_P09_01_Si_Si.Tag = "1"
-        Me.Quavirix_P09_01_Si_Si.Text = "Si"
+        Me.Radio_P09_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_Si_Si.Checked = True
+        Me.Radio_P09_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_Si_Si.Location = New System.Drawing.Point(16, 176)
+        Me.Radio_P09_01_Si_Si.Name = "Radio_P09_01_Si_Si"
+        Me.Radio_P09_01_Si_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P09_01_Si_Si.TabIndex = 3
+        Me.Radio_P09_01_Si_Si.TabStop = True
+        Me.Radio_P09_01_Si_Si.Tag = "1"
+        Me.Radio_P09_01_Si_Si.Text = "Si"
         '
-        'Quavirix_P09_01_Si_No
+        'Radio_P09_01_Si_No
         '
-        Me.Quavirix_P09_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_Si_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_Si_No.Location = New System.Drawing.Point(16, 193)
-        Me.Quavirix_P09_01_Si_No.Name = "Quavirix_P09_01_Si_No"
-        Me.Quavirix_P09_01_Si_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P09_01_Si_No.TabIndex = 2
-        Me.Quavirix_P09_01_Si_No.Tag = "2"
-        Me.Quavirix_P09_01_Si_No.Text = "No"
+        Me.Radio_P09_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_Si_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_Si_No.Location = New System.Drawing.Point(16, 193)
+        Me.Radio_P09_01_Si_No.Name = "Radio_P09_01_Si_No"
+        Me.Radio_P09_01_Si_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P09_01_Si_No.TabIndex = 2
+        Me.Radio_P09_01_Si_No.Tag = "2"
+        Me.Radio_P09_01_Si_No.Text = "No"
         '
         'TPanel_P09_02
         '
@@ -392,8 +392,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb7.Controls.Add(Me.Label37)
-        Me.Groupb7.Controls.Add(Me.Quavirix_P09_02_Si)
-        Me.Groupb7.Controls.Add(Me.Quavirix_P09_02_No)
+        Me.Groupb7.Controls.Add(Me.Radio_P09_02_Si)
+        Me.Groupb7.Controls.Add(Me.Radio_P09_02_No)
         Me.Groupb7.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb7.Name = "Groupb7"
         Me.Groupb7.Size = New System.Drawing.Size(380, 175)
@@ -410,33 +410,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label37.TabIndex = 55
         Me.Label37.Text = "¿Existe cambio de dirección entre dos tramos en alguna escalera?"
         '
-        'Quavirix_P09_02_Si
+        'Radio_P09_02_Si
         '
-        Me.Quavirix_P09_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_02_Si.Checked = True
-        Me.Quavirix_P09_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_02_Si.Location = New System.Drawing.Point(16, 133)
-        Me.Quavirix_P09_02_Si.Name = "Quavirix_P09_02_Si"
-        Me.Quavirix_P09_02_Si.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P09_02_Si.TabIndex = 59
-        Me.Quavirix_P09_02_Si.TabStop = True
-        Me.Quavirix_P09_02_Si.Tag = "1"
-        Me.Quavirix_P09_02_Si.Text = "Si"
+        Me.Radio_P09_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_02_Si.Checked = True
+        Me.Radio_P09_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_02_Si.Location = New System.Drawing.Point(16, 133)
+        Me.Radio_P09_02_Si.Name = "Radio_P09_02_Si"
+        Me.Radio_P09_02_Si.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P09_02_Si.TabIndex = 59
+        Me.Radio_P09_02_Si.TabStop = True
+        Me.Radio_P09_02_Si.Tag = "1"
+        Me.Radio_P09_02_Si.Text = "Si"
         '
-        'Quavirix_P09_02_No
+        'Radio_P09_02_No
         '
-        Me.Quavirix_P09_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_02_No.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P09_02_No.Name = "Quavirix_P09_02_No"
-        Me.Quavirix_P09_02_No.Size = New System.Drawing.Size(308, 19)
-        Me.Quavirix_P09_02_No.TabIndex = 58
-        Me.Quavirix_P09_02_No.Tag = "2"
-        Me.Quavirix_P09_02_No.Text = "No"
+        Me.Radio_P09_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_02_No.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P09_02_No.Name = "Radio_P09_02_No"
+        Me.Radio_P09_02_No.Size = New System.Drawing.Size(308, 19)
+        Me.Radio_P09_02_No.TabIndex = 58
+        Me.Radio_P09_02_No.Tag = "2"
+        Me.Radio_P09_02_No.Text = "No"
         '
         'TPanel_P09_01
         '
@@ -461,8 +461,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb8.Controls.Add(Me.Label38)
-        Me.Groupb8.Controls.Add(Me.Quavirix_P09_01_Si)
-        Me.Groupb8.Controls.Add(Me.Quavirix_P09_01_No)
+        Me.Groupb8.Controls.Add(Me.Radio_P09_01_Si)
+        Me.Groupb8.Controls.Add(Me.Radio_P09_01_No)
         Me.Groupb8.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb8.Name = "Groupb8"
         Me.Groupb8.Size = New System.Drawing.Size(380, 218)
@@ -480,33 +480,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label38.TabIndex = 0
         Me.Label38.Text = "¿Existen mesetas en tramos de escalera?"
         '
-        'Quavirix_P09_01_Si
+        'Radio_P09_01_Si
         '
-        Me.Quavirix_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_Si.Checked = True
-        Me.Quavirix_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_Si.Location = New System.Drawing.Point(16, 176)
-        Me.Quavirix_P09_01_Si.Name = "Quavirix_P09_01_Si"
-        Me.Quavirix_P09_01_Si.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P09_01_Si.TabIndex = 3
-        Me.Quavirix_P09_01_Si.TabStop = True
-        Me.Quavirix_P09_01_Si.Tag = "1"
-        Me.Quavirix_P09_01_Si.Text = "Si"
+        Me.Radio_P09_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_Si.Checked = True
+        Me.Radio_P09_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_Si.Location = New System.Drawing.Point(16, 176)
+        Me.Radio_P09_01_Si.Name = "Radio_P09_01_Si"
+        Me.Radio_P09_01_Si.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P09_01_Si.TabIndex = 3
+        Me.Radio_P09_01_Si.TabStop = True
+        Me.Radio_P09_01_Si.Tag = "1"
+        Me.Radio_P09_01_Si.Text = "Si"
         '
-        'Quavirix_P09_01_No
+        'Radio_P09_01_No
         '
-        Me.Quavirix_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P09_01_No.Location = New System.Drawing.Point(16, 193)
-        Me.Quavirix_P09_01_No.Name = "Quavirix_P09_01_No"
-        Me.Quavirix_P09_01_No.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P09_01_No.TabIndex = 2
-        Me.Quavirix_P09_01_No.Tag = "2"
-        Me.Quavirix_P09_01_No.Text = "No"
+        Me.Radio_P09_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P09_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P09_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P09_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P09_01_No.Location = New System.Drawing.Point(16, 193)
+        Me.Radio_P09_01_No.Name = "Radio_P09_01_No"
+        Me.Radio_P09_01_No.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P09_01_No.TabIndex = 2
+        Me.Radio_P09_01_No.Tag = "2"
+        Me.Radio_P09_01_No.Text = "No"
         '
         'Panel_DB_SU_10
         '
@@ -536,8 +536,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb17.BorderColor = System.Drawing.Color.Black
         Me.Groupb17.Controls.Add(Me.Label49)
-        Me.Groupb17.Controls.Add(Me.Quavirix_P10_01_Si)
-        Me.Groupb17.Controls.Add(Me.Quavirix_P10_01_No)
+        Me.Groupb17.Controls.Add(Me.Radio_P10_01_Si)
+        Me.Groupb17.Controls.Add(Me.Radio_P10_01_No)
         Me.Groupb17.Location = New System.Drawing.Point(8, 50)
         Me.Groupb17.Name = "Groupb17"
         Me.Groupb17.Size = New System.Drawing.Size(380, 124)
@@ -555,33 +555,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label49.TabIndex = 0
         Me.Label49.Text = "¿Existen rampas cuya pendiente excede el 6%?"
         '
-        'Quavirix_P10_01_Si
+        'Radio_P10_01_Si
         '
-        Me.Quavirix_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_Si.Location = New System.Drawing.Point(16, 78)
-        Me.Quavirix_P10_01_Si.Name = "Quavirix_P10_01_Si"
-        Me.Quavirix_P10_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P10_01_Si.TabIndex = 3
-        Me.Quavirix_P10_01_Si.Tag = "1"
-        Me.Quavirix_P10_01_Si.Text = "Si"
+        Me.Radio_P10_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_Si.Location = New System.Drawing.Point(16, 78)
+        Me.Radio_P10_01_Si.Name = "Radio_P10_01_Si"
+        Me.Radio_P10_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P10_01_Si.TabIndex = 3
+        Me.Radio_P10_01_Si.Tag = "1"
+        Me.Radio_P10_01_Si.Text = "Si"
         '
-        'Quavirix_P10_01_No
+        'Radio_P10_01_No
         '
-        Me.Quavirix_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P10_01_No.Checked = True
-        Me.Quavirix_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P10_01_No.Location = New System.Drawing.Point(16, 95)
-        Me.Quavirix_P10_01_No.Name = "Quavirix_P10_01_No"
-        Me.Quavirix_P10_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P10_01_No.TabIndex = 2
-        Me.Quavirix_P10_01_No.TabStop = True
-        Me.Quavirix_P10_01_No.Tag = "2"
-        Me.Quavirix_P10_01_No.Text = "No"
+        Me.Radio_P10_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P10_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P10_01_No.Checked = True
+        Me.Radio_P10_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P10_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P10_01_No.Location = New System.Drawing.Point(16, 95)
+        Me.Radio_P10_01_No.Name = "Radio_P10_01_No"
+        Me.Radio_P10_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P10_01_No.TabIndex = 2
+        Me.Radio_P10_01_No.TabStop = True
+        Me.Radio_P10_01_No.Tag = "2"
+        Me.Radio_P10_01_No.Text = "No"
         '
         'TPanel_P10_01
         '

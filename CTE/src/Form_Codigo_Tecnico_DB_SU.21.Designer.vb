@@ -14,8 +14,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb18.Controls.Add(Me.LinkLabel1)
         Me.Groupb18.Controls.Add(Me.CAdvertencia_P11_01)
         Me.Groupb18.Controls.Add(Me.Label47)
-        Me.Groupb18.Controls.Add(Me.Quavirix_P11_01_Si)
-        Me.Groupb18.Controls.Add(Me.Quavirix_P11_01_No)
+        Me.Groupb18.Controls.Add(Me.Radio_P11_01_Si)
+        Me.Groupb18.Controls.Add(Me.Radio_P11_01_No)
         Me.Groupb18.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb18.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb18.Name = "Groupb18"
@@ -96,31 +96,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label47.TabIndex = 0
         Me.Label47.Text = "¿Las rampas tendrán una pendiente del 12%, como máximo, excepto:?"
         '
-        'Quavirix_P11_01_Si
+        'Radio_P11_01_Si
         '
-        Me.Quavirix_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_Si.Checked = True
-        Me.Quavirix_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_Si.Location = New System.Drawing.Point(16, 158)
-        Me.Quavirix_P11_01_Si.Name = "Quavirix_P11_01_Si"
-        Me.Quavirix_P11_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P11_01_Si.TabIndex = 3
-        Me.Quavirix_P11_01_Si.TabStop = True
-        Me.Quavirix_P11_01_Si.Tag = "1"
-        Me.Quavirix_P11_01_Si.Text = "Si"
+        Me.Radio_P11_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_Si.Checked = True
+        Me.Radio_P11_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_Si.Location = New System.Drawing.Point(16, 158)
+        Me.Radio_P11_01_Si.Name = "Radio_P11_01_Si"
+        Me.Radio_P11_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P11_01_Si.TabIndex = 3
+        Me.Radio_P11_01_Si.TabStop = True
+        Me.Radio_P11_01_Si.Tag = "1"
+        Me.Radio_P11_01_Si.Text = "Si"
         '
-        'Quavirix_P11_01_No
+        'Radio_P11_01_No
         '
-        Me.Quavirix_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P11_01_No.Location = New System.Drawing.Point(16, 174)
-        Me.Quavirix_P11_01_No.Name = "Quavirix_P11_01_No"
-        Me.Quavirix_P11_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P11_01_No.TabIndex = 2
-        Me.Quavirix_P11_01_No.Tag = "2"
-        Me.Quavirix_P11_01_No.Text = "No"
+        Me.Radio_P11_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P11_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P11_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P11_01_No.Location = New System.Drawing.Point(16, 174)
+        Me.Radio_P11_01_No.Name = "Radio_P11_01_No"
+        Me.Radio_P11_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P11_01_No.TabIndex = 2
+        Me.Radio_P11_01_No.Tag = "2"
+        Me.Radio_P11_01_No.Text = "No"
         '
         'Label58
         '
@@ -198,8 +198,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb22.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb22.Controls.Add(Me.CAdvertencia_P12_03)
         Me.Groupb22.Controls.Add(Me.Label50)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P12_03_Si)
-        Me.Groupb22.Controls.Add(Me.Quavirix_P12_03_No)
+        Me.Groupb22.Controls.Add(Me.Radio_P12_03_Si)
+        Me.Groupb22.Controls.Add(Me.Radio_P12_03_No)
         Me.Groupb22.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb22.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb22.Name = "Groupb22"
@@ -233,31 +233,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "libres, éstos contarán con un zócalo o elemento de protección lateral de 100 mm " & _
             "de altura, como mínimo?"
         '
-        'Quavirix_P12_03_Si
+        'Radio_P12_03_Si
         '
-        Me.Quavirix_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_Si.Checked = True
-        Me.Quavirix_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_Si.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P12_03_Si.Name = "Quavirix_P12_03_Si"
-        Me.Quavirix_P12_03_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P12_03_Si.TabIndex = 3
-        Me.Quavirix_P12_03_Si.TabStop = True
-        Me.Quavirix_P12_03_Si.Tag = "1"
-        Me.Quavirix_P12_03_Si.Text = "Si"
+        Me.Radio_P12_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_Si.Checked = True
+        Me.Radio_P12_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_Si.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P12_03_Si.Name = "Radio_P12_03_Si"
+        Me.Radio_P12_03_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P12_03_Si.TabIndex = 3
+        Me.Radio_P12_03_Si.TabStop = True
+        Me.Radio_P12_03_Si.Tag = "1"
+        Me.Radio_P12_03_Si.Text = "Si"
         '
-        'Quavirix_P12_03_No
+        'Radio_P12_03_No
         '
-        Me.Quavirix_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_03_No.Location = New System.Drawing.Point(16, 170)
-        Me.Quavirix_P12_03_No.Name = "Quavirix_P12_03_No"
-        Me.Quavirix_P12_03_No.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P12_03_No.TabIndex = 2
-        Me.Quavirix_P12_03_No.Tag = "2"
-        Me.Quavirix_P12_03_No.Text = "No"
+        Me.Radio_P12_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_03_No.Location = New System.Drawing.Point(16, 170)
+        Me.Radio_P12_03_No.Name = "Radio_P12_03_No"
+        Me.Radio_P12_03_No.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P12_03_No.TabIndex = 2
+        Me.Radio_P12_03_No.Tag = "2"
+        Me.Radio_P12_03_No.Text = "No"
         '
         'TransPanel3
         '
@@ -283,8 +283,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb23.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb23.Controls.Add(Me.CAdvertencia_P12_02)
         Me.Groupb23.Controls.Add(Me.Label51)
-        Me.Groupb23.Controls.Add(Me.Quavirix_P12_02_Si)
-        Me.Groupb23.Controls.Add(Me.Quavirix_P12_02_No)
+        Me.Groupb23.Controls.Add(Me.Radio_P12_02_Si)
+        Me.Groupb23.Controls.Add(Me.Radio_P12_02_No)
         Me.Groupb23.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb23.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb23.Name = "Groupb23"
@@ -318,31 +318,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             " los pasamanos, siempre que estos no sobresalgan más de 120 mm de la pared o bar" & _
             "rera de protección?"
         '
-        'Quavirix_P12_02_Si
+        'Radio_P12_02_Si
         '
-        Me.Quavirix_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_Si.Checked = True
-        Me.Quavirix_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P12_02_Si.Name = "Quavirix_P12_02_Si"
-        Me.Quavirix_P12_02_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P12_02_Si.TabIndex = 3
-        Me.Quavirix_P12_02_Si.TabStop = True
-        Me.Quavirix_P12_02_Si.Tag = "1"
-        Me.Quavirix_P12_02_Si.Text = "Si"
+        Me.Radio_P12_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_Si.Checked = True
+        Me.Radio_P12_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P12_02_Si.Name = "Radio_P12_02_Si"
+        Me.Radio_P12_02_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P12_02_Si.TabIndex = 3
+        Me.Radio_P12_02_Si.TabStop = True
+        Me.Radio_P12_02_Si.Tag = "1"
+        Me.Radio_P12_02_Si.Text = "Si"
         '
-        'Quavirix_P12_02_No
+        'Radio_P12_02_No
         '
-        Me.Quavirix_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_02_No.Location = New System.Drawing.Point(16, 107)
-        Me.Quavirix_P12_02_No.Name = "Quavirix_P12_02_No"
-        Me.Quavirix_P12_02_No.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P12_02_No.TabIndex = 2
-        Me.Quavirix_P12_02_No.Tag = "2"
-        Me.Quavirix_P12_02_No.Text = "No"
+        Me.Radio_P12_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_02_No.Location = New System.Drawing.Point(16, 107)
+        Me.Radio_P12_02_No.Name = "Radio_P12_02_No"
+        Me.Radio_P12_02_No.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P12_02_No.TabIndex = 2
+        Me.Radio_P12_02_No.Tag = "2"
+        Me.Radio_P12_02_No.Text = "No"
         '
         'TransPanel2
         '
@@ -368,8 +368,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb21.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb21.Controls.Add(Me.CAdvertencia_P12_01)
         Me.Groupb21.Controls.Add(Me.Label48)
-        Me.Groupb21.Controls.Add(Me.Quavirix_P12_01_Si)
-        Me.Groupb21.Controls.Add(Me.Quavirix_P12_01_No)
+        Me.Groupb21.Controls.Add(Me.Radio_P12_01_Si)
+        Me.Groupb21.Controls.Add(Me.Radio_P12_01_No)
         Me.Groupb21.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb21.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb21.Name = "Groupb21"
@@ -406,31 +406,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "vacuación establecidas en el apartado 4 de la Sección SI 3 del DB-SI y será, com" & _
             "o mínimo, la indicada para escaleras en la tabla 4.1."
         '
-        'Quavirix_P12_01_Si
+        'Radio_P12_01_Si
         '
-        Me.Quavirix_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_Si.Checked = True
-        Me.Quavirix_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_Si.Location = New System.Drawing.Point(16, 154)
-        Me.Quavirix_P12_01_Si.Name = "Quavirix_P12_01_Si"
-        Me.Quavirix_P12_01_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P12_01_Si.TabIndex = 3
-        Me.Quavirix_P12_01_Si.TabStop = True
-        Me.Quavirix_P12_01_Si.Tag = "1"
-        Me.Quavirix_P12_01_Si.Text = "Si"
+        Me.Radio_P12_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_Si.Checked = True
+        Me.Radio_P12_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_Si.Location = New System.Drawing.Point(16, 154)
+        Me.Radio_P12_01_Si.Name = "Radio_P12_01_Si"
+        Me.Radio_P12_01_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P12_01_Si.TabIndex = 3
+        Me.Radio_P12_01_Si.TabStop = True
+        Me.Radio_P12_01_Si.Tag = "1"
+        Me.Radio_P12_01_Si.Text = "Si"
         '
-        'Quavirix_P12_01_No
+        'Radio_P12_01_No
         '
-        Me.Quavirix_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P12_01_No.Location = New System.Drawing.Point(16, 170)
-        Me.Quavirix_P12_01_No.Name = "Quavirix_P12_01_No"
-        Me.Quavirix_P12_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P12_01_No.TabIndex = 2
-        Me.Quavirix_P12_01_No.Tag = "2"
-        Me.Quavirix_P12_01_No.Text = "No"
+        Me.Radio_P12_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P12_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P12_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P12_01_No.Location = New System.Drawing.Point(16, 170)
+        Me.Radio_P12_01_No.Name = "Radio_P12_01_No"
+        Me.Radio_P12_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P12_01_No.TabIndex = 2
+        Me.Radio_P12_01_No.Tag = "2"
+        Me.Radio_P12_01_No.Text = "No"
         '
         'Label56
         '
@@ -510,8 +510,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb26.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb26.Controls.Add(Me.CAdvertencia_P13_02)
         Me.Groupb26.Controls.Add(Me.Label54)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P13_01_Si_02_Si)
-        Me.Groupb26.Controls.Add(Me.Quavirix_P13_01_Si_02_No)
+        Me.Groupb26.Controls.Add(Me.Radio_P13_01_Si_02_Si)
+        Me.Groupb26.Controls.Add(Me.Radio_P13_01_Si_02_No)
         Me.Groupb26.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb26.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb26.Name = "Groupb26"
@@ -545,31 +545,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "á libre de obstáculos y sobre ella no barrerá el giro de apertura de ninguna puer" & _
             "ta, excepto las de zonas de ocupación nula definidas en el anejo SI A del DB SI?"
         '
-        'Quavirix_P13_01_Si_02_Si
+        'Radio_P13_01_Si_02_Si
         '
-        Me.Quavirix_P13_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_02_Si.Checked = True
-        Me.Quavirix_P13_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_02_Si.Location = New System.Drawing.Point(16, 98)
-        Me.Quavirix_P13_01_Si_02_Si.Name = "Quavirix_P13_01_Si_02_Si"
-        Me.Quavirix_P13_01_Si_02_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P13_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P13_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P13_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si_02_Si.Text = "Si"
+        Me.Radio_P13_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_02_Si.Checked = True
+        Me.Radio_P13_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_02_Si.Location = New System.Drawing.Point(16, 98)
+        Me.Radio_P13_01_Si_02_Si.Name = "Radio_P13_01_Si_02_Si"
+        Me.Radio_P13_01_Si_02_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P13_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P13_01_Si_02_Si.TabStop = True
+        Me.Radio_P13_01_Si_02_Si.Tag = "1"
+        Me.Radio_P13_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P13_01_Si_02_No
+        'Radio_P13_01_Si_02_No
         '
-        Me.Quavirix_P13_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_02_No.Location = New System.Drawing.Point(16, 115)
-        Me.Quavirix_P13_01_Si_02_No.Name = "Quavirix_P13_01_Si_02_No"
-        Me.Quavirix_P13_01_Si_02_No.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P13_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P13_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P13_01_Si_02_No.Text = "No"
+        Me.Radio_P13_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_02_No.Location = New System.Drawing.Point(16, 115)
+        Me.Radio_P13_01_Si_02_No.Name = "Radio_P13_01_Si_02_No"
+        Me.Radio_P13_01_Si_02_No.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P13_01_Si_02_No.TabIndex = 2
+        Me.Radio_P13_01_Si_02_No.Tag = "2"
+        Me.Radio_P13_01_Si_02_No.Text = "No"
         '
         'TPanel_P13_01_03
         '
@@ -596,8 +596,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb25.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb25.Controls.Add(Me.CAdvertencia_P13_03)
         Me.Groupb25.Controls.Add(Me.Label53)
-        Me.Groupb25.Controls.Add(Me.Quavirix_P13_01_Si_03_Si)
-        Me.Groupb25.Controls.Add(Me.Quavirix_P13_01_Si_03_No)
+        Me.Groupb25.Controls.Add(Me.Radio_P13_01_Si_03_Si)
+        Me.Groupb25.Controls.Add(Me.Radio_P13_01_Si_03_No)
         Me.Groupb25.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb25.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb25.Name = "Groupb25"
@@ -630,31 +630,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "400 mm de distancia del arranque de un tramo. Si la rampa está prevista para usu" & _
             "arios en sillas de ruedas, dicha distancia será de 1.500 mm como mínimo?"
         '
-        'Quavirix_P13_01_Si_03_Si
+        'Radio_P13_01_Si_03_Si
         '
-        Me.Quavirix_P13_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_03_Si.Checked = True
-        Me.Quavirix_P13_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_03_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P13_01_Si_03_Si.Name = "Quavirix_P13_01_Si_03_Si"
-        Me.Quavirix_P13_01_Si_03_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P13_01_Si_03_Si.TabIndex = 3
-        Me.Quavirix_P13_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P13_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si_03_Si.Text = "Si"
+        Me.Radio_P13_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_03_Si.Checked = True
+        Me.Radio_P13_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_03_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P13_01_Si_03_Si.Name = "Radio_P13_01_Si_03_Si"
+        Me.Radio_P13_01_Si_03_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P13_01_Si_03_Si.TabIndex = 3
+        Me.Radio_P13_01_Si_03_Si.TabStop = True
+        Me.Radio_P13_01_Si_03_Si.Tag = "1"
+        Me.Radio_P13_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P13_01_Si_03_No
+        'Radio_P13_01_Si_03_No
         '
-        Me.Quavirix_P13_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_03_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P13_01_Si_03_No.Name = "Quavirix_P13_01_Si_03_No"
-        Me.Quavirix_P13_01_Si_03_No.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P13_01_Si_03_No.TabIndex = 2
-        Me.Quavirix_P13_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P13_01_Si_03_No.Text = "No"
+        Me.Radio_P13_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_03_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P13_01_Si_03_No.Name = "Radio_P13_01_Si_03_No"
+        Me.Radio_P13_01_Si_03_No.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P13_01_Si_03_No.TabIndex = 2
+        Me.Radio_P13_01_Si_03_No.Tag = "2"
+        Me.Radio_P13_01_Si_03_No.Text = "No"
         '
         'TPanel_P13_01_01
         '
@@ -681,8 +681,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb27.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb27.Controls.Add(Me.CAdvertencia_P13_01)
         Me.Groupb27.Controls.Add(Me.Label59)
-        Me.Groupb27.Controls.Add(Me.Quavirix_P13_01_Si_01_Si)
-        Me.Groupb27.Controls.Add(Me.Quavirix_P13_01_Si_01_No)
+        Me.Groupb27.Controls.Add(Me.Radio_P13_01_Si_01_Si)
+        Me.Groupb27.Controls.Add(Me.Radio_P13_01_Si_01_No)
         Me.Groupb27.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb27.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb27.Name = "Groupb27"
@@ -715,31 +715,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "án al menos la anchura de la rampa y una longitud, medida en su eje, de 1.500 mm" & _
             " como mínimo?"
         '
-        'Quavirix_P13_01_Si_01_Si
+        'Radio_P13_01_Si_01_Si
         '
-        Me.Quavirix_P13_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_01_Si.Checked = True
-        Me.Quavirix_P13_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P13_01_Si_01_Si.Name = "Quavirix_P13_01_Si_01_Si"
-        Me.Quavirix_P13_01_Si_01_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P13_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P13_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P13_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si_01_Si.Text = "Si"
+        Me.Radio_P13_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_01_Si.Checked = True
+        Me.Radio_P13_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P13_01_Si_01_Si.Name = "Radio_P13_01_Si_01_Si"
+        Me.Radio_P13_01_Si_01_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P13_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P13_01_Si_01_Si.TabStop = True
+        Me.Radio_P13_01_Si_01_Si.Tag = "1"
+        Me.Radio_P13_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P13_01_Si_01_No
+        'Radio_P13_01_Si_01_No
         '
-        Me.Quavirix_P13_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si_01_No.Location = New System.Drawing.Point(16, 77)
-        Me.Quavirix_P13_01_Si_01_No.Name = "Quavirix_P13_01_Si_01_No"
-        Me.Quavirix_P13_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P13_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P13_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P13_01_Si_01_No.Text = "No"
+        Me.Radio_P13_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si_01_No.Location = New System.Drawing.Point(16, 77)
+        Me.Radio_P13_01_Si_01_No.Name = "Radio_P13_01_Si_01_No"
+        Me.Radio_P13_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P13_01_Si_01_No.TabIndex = 2
+        Me.Radio_P13_01_Si_01_No.Tag = "2"
+        Me.Radio_P13_01_Si_01_No.Text = "No"
         '
         'TPanel_P13_01
         '

@@ -9,8 +9,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P13_01.TabIndex = 131
         Me.Groupb28.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb28.Controls.Add(Me.Label62)
-        Me.Groupb28.Controls.Add(Me.Quavirix_P13_01_Si)
-        Me.Groupb28.Controls.Add(Me.Quavirix_P13_01_No)
+        Me.Groupb28.Controls.Add(Me.Radio_P13_01_Si)
+        Me.Groupb28.Controls.Add(Me.Radio_P13_01_No)
         Me.Groupb28.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb28.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb28.Name = "Groupb28"
@@ -25,26 +25,26 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label62.Size = New System.Drawing.Size(352, 16)
         Me.Label62.TabIndex = 0
         Me.Label62.Text = "¿Existen mesetas?"
-        Me.Quavirix_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P13_01_Si.Name = "Quavirix_P13_01_Si"
-        Me.Quavirix_P13_01_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P13_01_Si.TabIndex = 3
-        Me.Quavirix_P13_01_Si.Tag = "1"
-        Me.Quavirix_P13_01_Si.Text = "Si"
-        Me.Quavirix_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P13_01_No.Checked = True
-        Me.Quavirix_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P13_01_No.Location = New System.Drawing.Point(16, 77)
-        Me.Quavirix_P13_01_No.Name = "Quavirix_P13_01_No"
-        Me.Quavirix_P13_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P13_01_No.TabIndex = 2
-        Me.Quavirix_P13_01_No.TabStop = True
-        Me.Quavirix_P13_01_No.Tag = "2"
-        Me.Quavirix_P13_01_No.Text = "No"
+        Me.Radio_P13_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P13_01_Si.Name = "Radio_P13_01_Si"
+        Me.Radio_P13_01_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P13_01_Si.TabIndex = 3
+        Me.Radio_P13_01_Si.Tag = "1"
+        Me.Radio_P13_01_Si.Text = "Si"
+        Me.Radio_P13_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P13_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P13_01_No.Checked = True
+        Me.Radio_P13_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P13_01_No.Location = New System.Drawing.Point(16, 77)
+        Me.Radio_P13_01_No.Name = "Radio_P13_01_No"
+        Me.Radio_P13_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P13_01_No.TabIndex = 2
+        Me.Radio_P13_01_No.TabStop = True
+        Me.Radio_P13_01_No.Tag = "2"
+        Me.Radio_P13_01_No.Text = "No"
         Me.Label61.BackColor = System.Drawing.Color.White
         Me.Label61.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label61.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -117,8 +117,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb32.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb32.Controls.Add(Me.CAdvertencia_P14_03)
         Me.Groupb32.Controls.Add(Me.Label65)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_02_Si)
-        Me.Groupb32.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_02_No)
+        Me.Groupb32.Controls.Add(Me.Radio_P14_01_Si_01_Si_02_Si)
+        Me.Groupb32.Controls.Add(Me.Radio_P14_01_Si_01_Si_02_No)
         Me.Groupb32.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb32.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb32.Name = "Groupb32"
@@ -145,26 +145,26 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     "pa esté prevista para usuarios en sillas de ruedas o usos en los que se dé presen" &
     "cia habitual de niños, tales como docente infantil y primaria, se dispondrá otro" &
     " pasamanos a una altura comprendida entre 650 y 750 mm?"
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.Location = New System.Drawing.Point(16, 84)
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.Name = "Quavirix_P14_01_Si_01_Si_02_Si"
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_Si_02_Si.Text = "Si"
-        Me.Quavirix_P14_01_Si_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_02_No.Location = New System.Drawing.Point(16, 101)
-        Me.Quavirix_P14_01_Si_01_Si_02_No.Name = "Quavirix_P14_01_Si_01_Si_02_No"
-        Me.Quavirix_P14_01_Si_01_Si_02_No.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P14_01_Si_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P14_01_Si_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_Si_02_No.Text = "No"
+        Me.Radio_P14_01_Si_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_02_Si.Checked = True
+        Me.Radio_P14_01_Si_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_02_Si.Location = New System.Drawing.Point(16, 84)
+        Me.Radio_P14_01_Si_01_Si_02_Si.Name = "Radio_P14_01_Si_01_Si_02_Si"
+        Me.Radio_P14_01_Si_01_Si_02_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P14_01_Si_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P14_01_Si_01_Si_02_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_Si_02_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_Si_02_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_02_No.Location = New System.Drawing.Point(16, 101)
+        Me.Radio_P14_01_Si_01_Si_02_No.Name = "Radio_P14_01_Si_01_Si_02_No"
+        Me.Radio_P14_01_Si_01_Si_02_No.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P14_01_Si_01_Si_02_No.TabIndex = 2
+        Me.Radio_P14_01_Si_01_Si_02_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_Si_02_No.Text = "No"
         Me.TPanel_P14_01_01_03.Alto_fijo = 94
         Me.TPanel_P14_01_01_03.Ancho_fijo = 379
         Me.TPanel_P14_01_01_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -185,8 +185,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb31.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb31.Controls.Add(Me.CAdvertencia_P14_04)
         Me.Groupb31.Controls.Add(Me.Label64)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_03_Si)
-        Me.Groupb31.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_03_No)
+        Me.Groupb31.Controls.Add(Me.Radio_P14_01_Si_01_Si_03_Si)
+        Me.Groupb31.Controls.Add(Me.Radio_P14_01_Si_01_Si_03_No)
         Me.Groupb31.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb31.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb31.Name = "Groupb31"
@@ -211,26 +211,26 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label64.TabIndex = 0
         Me.Label64.Text = "¿El pasamanos será firme y fácil de asir, estará separado del paramento al menos " &
     "40 mm y su sistema de sujeción no interferirá el paso continuo de la mano?"
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.Name = "Quavirix_P14_01_Si_01_Si_03_Si"
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.TabIndex = 3
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_Si_03_Si.Text = "Si"
-        Me.Quavirix_P14_01_Si_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_03_No.Location = New System.Drawing.Point(16, 77)
-        Me.Quavirix_P14_01_Si_01_Si_03_No.Name = "Quavirix_P14_01_Si_01_Si_03_No"
-        Me.Quavirix_P14_01_Si_01_Si_03_No.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P14_01_Si_01_Si_03_No.TabIndex = 2
-        Me.Quavirix_P14_01_Si_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_Si_03_No.Text = "No"
+        Me.Radio_P14_01_Si_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_03_Si.Checked = True
+        Me.Radio_P14_01_Si_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_03_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P14_01_Si_01_Si_03_Si.Name = "Radio_P14_01_Si_01_Si_03_Si"
+        Me.Radio_P14_01_Si_01_Si_03_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P14_01_Si_01_Si_03_Si.TabIndex = 3
+        Me.Radio_P14_01_Si_01_Si_03_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_Si_03_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_Si_03_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_03_No.Location = New System.Drawing.Point(16, 77)
+        Me.Radio_P14_01_Si_01_Si_03_No.Name = "Radio_P14_01_Si_01_Si_03_No"
+        Me.Radio_P14_01_Si_01_Si_03_No.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P14_01_Si_01_Si_03_No.TabIndex = 2
+        Me.Radio_P14_01_Si_01_Si_03_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_Si_03_No.Text = "No"
         Me.TPanel_P14_01_01_01.Alto_fijo = 163
         Me.TPanel_P14_01_01_01.Ancho_fijo = 379
         Me.TPanel_P14_01_01_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -250,8 +250,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P14_01_01_01.Visible = False
         Me.Groupb33.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb33.Controls.Add(Me.CAdvertencia_P14_02)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_01_Si)
-        Me.Groupb33.Controls.Add(Me.Quavirix_P14_01_Si_01_Si_01_No)
+        Me.Groupb33.Controls.Add(Me.Radio_P14_01_Si_01_Si_01_Si)
+        Me.Groupb33.Controls.Add(Me.Radio_P14_01_Si_01_Si_01_No)
         Me.Groupb33.Controls.Add(Me.Label66)
         Me.Groupb33.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb33.Location = New System.Drawing.Point(-1, -8)
@@ -269,26 +269,26 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P14_02.Size = New System.Drawing.Size(24, 24)
         Me.CAdvertencia_P14_02.TabIndex = 5
         Me.CAdvertencia_P14_02.Visible = False
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 129)
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Name = "Quavirix_P14_01_Si_01_Si_01_Si"
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(296, 17)
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P14_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 146)
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Name = "Quavirix_P14_01_Si_01_Si_01_No"
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P14_01_Si_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P14_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P14_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 129)
+        Me.Radio_P14_01_Si_01_Si_01_Si.Name = "Radio_P14_01_Si_01_Si_01_Si"
+        Me.Radio_P14_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(296, 17)
+        Me.Radio_P14_01_Si_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P14_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 146)
+        Me.Radio_P14_01_Si_01_Si_01_No.Name = "Radio_P14_01_Si_01_Si_01_No"
+        Me.Radio_P14_01_Si_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P14_01_Si_01_Si_01_No.TabIndex = 2
+        Me.Radio_P14_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_Si_01_No.Text = "No"
         Me.Label66.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Label66.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label66.Location = New System.Drawing.Point(8, 16)
@@ -316,10 +316,10 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P14_01.Size = New System.Drawing.Size(379, 163)
         Me.TPanel_P14_01.TabIndex = 131
         Me.Groupb34.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb34.Controls.Add(Me.Quavirix_P14_01_No)
+        Me.Groupb34.Controls.Add(Me.Radio_P14_01_No)
         Me.Groupb34.Controls.Add(Me.Label70)
         Me.Groupb34.Controls.Add(Me.TPanel_P14_01_01)
-        Me.Groupb34.Controls.Add(Me.Quavirix_P14_01_Si)
+        Me.Groupb34.Controls.Add(Me.Radio_P14_01_Si)
         Me.Groupb34.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb34.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb34.Name = "Groupb34"
@@ -327,17 +327,17 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb34.TabIndex = 138
         Me.Groupb34.TabStop = False
         Me.Groupb34.Text = Nothing
-        Me.Quavirix_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_No.Checked = True
-        Me.Quavirix_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_No.Location = New System.Drawing.Point(16, 146)
-        Me.Quavirix_P14_01_No.Name = "Quavirix_P14_01_No"
-        Me.Quavirix_P14_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P14_01_No.TabIndex = 64
-        Me.Quavirix_P14_01_No.TabStop = True
-        Me.Quavirix_P14_01_No.Tag = "2"
-        Me.Quavirix_P14_01_No.Text = "No"
+        Me.Radio_P14_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_No.Checked = True
+        Me.Radio_P14_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_No.Location = New System.Drawing.Point(16, 146)
+        Me.Radio_P14_01_No.Name = "Radio_P14_01_No"
+        Me.Radio_P14_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P14_01_No.TabIndex = 64
+        Me.Radio_P14_01_No.TabStop = True
+        Me.Radio_P14_01_No.Tag = "2"
+        Me.Radio_P14_01_No.Text = "No"
         Me.Label70.Location = New System.Drawing.Point(8, 12)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(356, 45)
@@ -362,8 +362,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P14_01_01.Visible = False
         Me.Groupb35.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb35.Controls.Add(Me.CAdvertencia_P14_01)
-        Me.Groupb35.Controls.Add(Me.Quavirix_P14_01_Si_01_No)
-        Me.Groupb35.Controls.Add(Me.Quavirix_P14_01_Si_01_Si)
+        Me.Groupb35.Controls.Add(Me.Radio_P14_01_Si_01_No)
+        Me.Groupb35.Controls.Add(Me.Radio_P14_01_Si_01_Si)
         Me.Groupb35.Controls.Add(Me.Label69)
         Me.Groupb35.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb35.Name = "Groupb35"
@@ -380,41 +380,41 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P14_01.Size = New System.Drawing.Size(24, 24)
         Me.CAdvertencia_P14_01.TabIndex = 125
         Me.CAdvertencia_P14_01.Visible = False
-        Me.Quavirix_P14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_No.Location = New System.Drawing.Point(16, 45)
-        Me.Quavirix_P14_01_Si_01_No.Name = "Quavirix_P14_01_Si_01_No"
-        Me.Quavirix_P14_01_Si_01_No.Size = New System.Drawing.Size(294, 17)
-        Me.Quavirix_P14_01_Si_01_No.TabIndex = 57
-        Me.Quavirix_P14_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P14_01_Si_01_No.Text = "No"
-        Me.Quavirix_P14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si_01_Si.Checked = True
-        Me.Quavirix_P14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si_01_Si.Location = New System.Drawing.Point(16, 28)
-        Me.Quavirix_P14_01_Si_01_Si.Name = "Quavirix_P14_01_Si_01_Si"
-        Me.Quavirix_P14_01_Si_01_Si.Size = New System.Drawing.Size(294, 17)
-        Me.Quavirix_P14_01_Si_01_Si.TabIndex = 58
-        Me.Quavirix_P14_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P14_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_No.Location = New System.Drawing.Point(16, 45)
+        Me.Radio_P14_01_Si_01_No.Name = "Radio_P14_01_Si_01_No"
+        Me.Radio_P14_01_Si_01_No.Size = New System.Drawing.Size(294, 17)
+        Me.Radio_P14_01_Si_01_No.TabIndex = 57
+        Me.Radio_P14_01_Si_01_No.Tag = "2"
+        Me.Radio_P14_01_Si_01_No.Text = "No"
+        Me.Radio_P14_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si_01_Si.Checked = True
+        Me.Radio_P14_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si_01_Si.Location = New System.Drawing.Point(16, 28)
+        Me.Radio_P14_01_Si_01_Si.Name = "Radio_P14_01_Si_01_Si"
+        Me.Radio_P14_01_Si_01_Si.Size = New System.Drawing.Size(294, 17)
+        Me.Radio_P14_01_Si_01_Si.TabIndex = 58
+        Me.Radio_P14_01_Si_01_Si.TabStop = True
+        Me.Radio_P14_01_Si_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si_01_Si.Text = "Si"
         Me.Label69.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label69.Location = New System.Drawing.Point(8, 12)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(336, 14)
         Me.Label69.TabIndex = 56
         Me.Label69.Text = "¿Existirán pasamanos?"
-        Me.Quavirix_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P14_01_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P14_01_Si.Name = "Quavirix_P14_01_Si"
-        Me.Quavirix_P14_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P14_01_Si.TabIndex = 65
-        Me.Quavirix_P14_01_Si.Tag = "1"
-        Me.Quavirix_P14_01_Si.Text = "Si"
+        Me.Radio_P14_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P14_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P14_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P14_01_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P14_01_Si.Name = "Radio_P14_01_Si"
+        Me.Radio_P14_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P14_01_Si.TabIndex = 65
+        Me.Radio_P14_01_Si.Tag = "1"
+        Me.Radio_P14_01_Si.Text = "Si"
         Me.Panel_DB_SU_15.Controls.Add(Me.Groupb132)
         Me.Panel_DB_SU_15.Controls.Add(Me.Label71)
         Me.Panel_DB_SU_15.Font = New System.Drawing.Font("Tahoma", 10.0!)
@@ -453,8 +453,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P15_01.TabIndex = 131
         Me.Groupb143.BackColor = System.Drawing.Color.White
         Me.Groupb143.BorderColor = System.Drawing.Color.Black
-        Me.Groupb143.Controls.Add(Me.Quavirix_P15_01_Si)
-        Me.Groupb143.Controls.Add(Me.Quavirix_P15_01_No)
+        Me.Groupb143.Controls.Add(Me.Radio_P15_01_Si)
+        Me.Groupb143.Controls.Add(Me.Radio_P15_01_No)
         Me.Groupb143.Controls.Add(Me.Label55)
         Me.Groupb143.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb143.Location = New System.Drawing.Point(-1, -8)
@@ -463,26 +463,26 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb143.TabIndex = 138
         Me.Groupb143.TabStop = False
         Me.Groupb143.Text = Nothing
-        Me.Quavirix_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P15_01_Si.Name = "Quavirix_P15_01_Si"
-        Me.Quavirix_P15_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P15_01_Si.TabIndex = 65
-        Me.Quavirix_P15_01_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si.Text = "Si"
-        Me.Quavirix_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_No.Checked = True
-        Me.Quavirix_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_No.Location = New System.Drawing.Point(16, 119)
-        Me.Quavirix_P15_01_No.Name = "Quavirix_P15_01_No"
-        Me.Quavirix_P15_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P15_01_No.TabIndex = 64
-        Me.Quavirix_P15_01_No.TabStop = True
-        Me.Quavirix_P15_01_No.Tag = "2"
-        Me.Quavirix_P15_01_No.Text = "No"
+        Me.Radio_P15_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P15_01_Si.Name = "Radio_P15_01_Si"
+        Me.Radio_P15_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P15_01_Si.TabIndex = 65
+        Me.Radio_P15_01_Si.Tag = "1"
+        Me.Radio_P15_01_Si.Text = "Si"
+        Me.Radio_P15_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_No.Checked = True
+        Me.Radio_P15_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_No.Location = New System.Drawing.Point(16, 119)
+        Me.Radio_P15_01_No.Name = "Radio_P15_01_No"
+        Me.Radio_P15_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P15_01_No.TabIndex = 64
+        Me.Radio_P15_01_No.TabStop = True
+        Me.Radio_P15_01_No.Tag = "2"
+        Me.Radio_P15_01_No.Text = "No"
         Me.Label55.Location = New System.Drawing.Point(8, 12)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(356, 68)
@@ -507,8 +507,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P15_01_01.Visible = False
         Me.Groupb37.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb37.Controls.Add(Me.Label74)
-        Me.Groupb37.Controls.Add(Me.Quavirix_P15_01_Si_01_Si)
-        Me.Groupb37.Controls.Add(Me.Quavirix_P15_01_Si_01_No)
+        Me.Groupb37.Controls.Add(Me.Radio_P15_01_Si_01_Si)
+        Me.Groupb37.Controls.Add(Me.Radio_P15_01_Si_01_No)
         Me.Groupb37.Controls.Add(Me.CAdvertencia_P15_01)
         Me.Groupb37.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb37.Location = New System.Drawing.Point(-1, -8)
@@ -528,26 +528,26 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     "n una dimensión constante de contrahuella?. Las huellas podrán tener dos dimensi" &
     "ones que se repitan en peldaños alternativos, con el fin de permitir el acceso a" &
     " nivel a las filas de espectadores."
-        Me.Quavirix_P15_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si_01_Si.Checked = True
-        Me.Quavirix_P15_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si_01_Si.Location = New System.Drawing.Point(16, 102)
-        Me.Quavirix_P15_01_Si_01_Si.Name = "Quavirix_P15_01_Si_01_Si"
-        Me.Quavirix_P15_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P15_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P15_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P15_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P15_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si_01_No.Location = New System.Drawing.Point(16, 119)
-        Me.Quavirix_P15_01_Si_01_No.Name = "Quavirix_P15_01_Si_01_No"
-        Me.Quavirix_P15_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P15_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P15_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P15_01_Si_01_No.Text = "No"
+        Me.Radio_P15_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si_01_Si.Checked = True
+        Me.Radio_P15_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si_01_Si.Location = New System.Drawing.Point(16, 102)
+        Me.Radio_P15_01_Si_01_Si.Name = "Radio_P15_01_Si_01_Si"
+        Me.Radio_P15_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P15_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P15_01_Si_01_Si.TabStop = True
+        Me.Radio_P15_01_Si_01_Si.Tag = "1"
+        Me.Radio_P15_01_Si_01_Si.Text = "Si"
+        Me.Radio_P15_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si_01_No.Location = New System.Drawing.Point(16, 119)
+        Me.Radio_P15_01_Si_01_No.Name = "Radio_P15_01_Si_01_No"
+        Me.Radio_P15_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P15_01_Si_01_No.TabIndex = 2
+        Me.Radio_P15_01_Si_01_No.Tag = "2"
+        Me.Radio_P15_01_Si_01_No.Text = "No"
         Me.CAdvertencia_P15_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.CAdvertencia_P15_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.CAdvertencia_P15_01.Cursor = System.Windows.Forms.Cursors.Hand
@@ -577,8 +577,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb29.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb29.Controls.Add(Me.Label72)
         Me.Groupb29.Controls.Add(Me.CAdvertencia_P15_02)
-        Me.Groupb29.Controls.Add(Me.Quavirix_P15_01_Si_02_Si)
-        Me.Groupb29.Controls.Add(Me.Quavirix_P15_01_Si_02_No)
+        Me.Groupb29.Controls.Add(Me.Radio_P15_01_Si_02_Si)
+        Me.Groupb29.Controls.Add(Me.Radio_P15_01_Si_02_No)
         Me.Groupb29.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb29.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb29.Name = "Groupb29"

@@ -25,31 +25,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P15_02.TabIndex = 4
         Me.CAdvertencia_P15_02.Visible = False
         '
-        'Quavirix_P15_01_Si_02_Si
+        'Radio_P15_01_Si_02_Si
         '
-        Me.Quavirix_P15_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si_02_Si.Checked = True
-        Me.Quavirix_P15_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P15_01_Si_02_Si.Name = "Quavirix_P15_01_Si_02_Si"
-        Me.Quavirix_P15_01_Si_02_Si.Size = New System.Drawing.Size(302, 17)
-        Me.Quavirix_P15_01_Si_02_Si.TabIndex = 65
-        Me.Quavirix_P15_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P15_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P15_01_Si_02_Si.Text = "Si"
+        Me.Radio_P15_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si_02_Si.Checked = True
+        Me.Radio_P15_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P15_01_Si_02_Si.Name = "Radio_P15_01_Si_02_Si"
+        Me.Radio_P15_01_Si_02_Si.Size = New System.Drawing.Size(302, 17)
+        Me.Radio_P15_01_Si_02_Si.TabIndex = 65
+        Me.Radio_P15_01_Si_02_Si.TabStop = True
+        Me.Radio_P15_01_Si_02_Si.Tag = "1"
+        Me.Radio_P15_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P15_01_Si_02_No
+        'Radio_P15_01_Si_02_No
         '
-        Me.Quavirix_P15_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P15_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P15_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P15_01_Si_02_No.Location = New System.Drawing.Point(16, 77)
-        Me.Quavirix_P15_01_Si_02_No.Name = "Quavirix_P15_01_Si_02_No"
-        Me.Quavirix_P15_01_Si_02_No.Size = New System.Drawing.Size(302, 17)
-        Me.Quavirix_P15_01_Si_02_No.TabIndex = 64
-        Me.Quavirix_P15_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P15_01_Si_02_No.Text = "No"
+        Me.Radio_P15_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P15_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P15_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P15_01_Si_02_No.Location = New System.Drawing.Point(16, 77)
+        Me.Radio_P15_01_Si_02_No.Name = "Radio_P15_01_Si_02_No"
+        Me.Radio_P15_01_Si_02_No.Size = New System.Drawing.Size(302, 17)
+        Me.Radio_P15_01_Si_02_No.TabIndex = 64
+        Me.Radio_P15_01_Si_02_No.Tag = "2"
+        Me.Radio_P15_01_Si_02_No.Text = "No"
         '
         'Label71
         '
@@ -122,8 +122,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb39.Controls.Add(Me.LinkLabel17)
         Me.Groupb39.Controls.Add(Me.LinkLabel18)
         Me.Groupb39.Controls.Add(Me.Label78)
-        Me.Groupb39.Controls.Add(Me.Quavirix_P16_01_Si)
-        Me.Groupb39.Controls.Add(Me.Quavirix_P16_01_No)
+        Me.Groupb39.Controls.Add(Me.Radio_P16_01_Si)
+        Me.Groupb39.Controls.Add(Me.Radio_P16_01_No)
         Me.Groupb39.Controls.Add(Me.CAdvertencia_P16_01)
         Me.Groupb39.Controls.Add(Me.Label80)
         Me.Groupb39.Controls.Add(Me.Label79)
@@ -262,31 +262,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label78.TabIndex = 0
         Me.Label78.Text = "¿Se cumplen estas condiciones?:"
         '
-        'Quavirix_P16_01_Si
+        'Radio_P16_01_Si
         '
-        Me.Quavirix_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_Si.Checked = True
-        Me.Quavirix_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_Si.Location = New System.Drawing.Point(16, 180)
-        Me.Quavirix_P16_01_Si.Name = "Quavirix_P16_01_Si"
-        Me.Quavirix_P16_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P16_01_Si.TabIndex = 3
-        Me.Quavirix_P16_01_Si.TabStop = True
-        Me.Quavirix_P16_01_Si.Tag = "1"
-        Me.Quavirix_P16_01_Si.Text = "Si"
+        Me.Radio_P16_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_Si.Checked = True
+        Me.Radio_P16_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_Si.Location = New System.Drawing.Point(16, 180)
+        Me.Radio_P16_01_Si.Name = "Radio_P16_01_Si"
+        Me.Radio_P16_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P16_01_Si.TabIndex = 3
+        Me.Radio_P16_01_Si.TabStop = True
+        Me.Radio_P16_01_Si.Tag = "1"
+        Me.Radio_P16_01_Si.Text = "Si"
         '
-        'Quavirix_P16_01_No
+        'Radio_P16_01_No
         '
-        Me.Quavirix_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P16_01_No.Location = New System.Drawing.Point(16, 199)
-        Me.Quavirix_P16_01_No.Name = "Quavirix_P16_01_No"
-        Me.Quavirix_P16_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P16_01_No.TabIndex = 2
-        Me.Quavirix_P16_01_No.Tag = "2"
-        Me.Quavirix_P16_01_No.Text = "No"
+        Me.Radio_P16_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P16_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P16_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P16_01_No.Location = New System.Drawing.Point(16, 199)
+        Me.Radio_P16_01_No.Name = "Radio_P16_01_No"
+        Me.Radio_P16_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P16_01_No.TabIndex = 2
+        Me.Radio_P16_01_No.Tag = "2"
+        Me.Radio_P16_01_No.Text = "No"
         '
         'CAdvertencia_P16_01
         '
@@ -420,8 +420,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb46.Controls.Add(Me.CInformacion_P17_01)
         Me.Groupb46.Controls.Add(Me.CAdvertencia_P17_01)
         Me.Groupb46.Controls.Add(Me.Label92)
-        Me.Groupb46.Controls.Add(Me.Quavirix_P17_01_No_01_No_01_No)
-        Me.Groupb46.Controls.Add(Me.Quavirix_P17_01_No_01_No_01_Si)
+        Me.Groupb46.Controls.Add(Me.Radio_P17_01_No_01_No_01_No)
+        Me.Groupb46.Controls.Add(Me.Radio_P17_01_No_01_No_01_Si)
         Me.Groupb46.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb46.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb46.Name = "Groupb46"
@@ -463,33 +463,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "radio de 850 mm desde algún punto del borde de la zona practicable situado a una" & _
             " altura no mayor de 1.300 mm?"
         '
-        'Quavirix_P17_01_No_01_No_01_No
+        'Radio_P17_01_No_01_No_01_No
         '
-        Me.Quavirix_P17_01_No_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_No_01_No_01_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P17_01_No_01_No_01_No.Name = "Quavirix_P17_01_No_01_No_01_No"
-        Me.Quavirix_P17_01_No_01_No_01_No.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P17_01_No_01_No_01_No.TabIndex = 2
-        Me.Quavirix_P17_01_No_01_No_01_No.Tag = "2"
-        Me.Quavirix_P17_01_No_01_No_01_No.Text = "No"
+        Me.Radio_P17_01_No_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_No_01_No_01_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P17_01_No_01_No_01_No.Name = "Radio_P17_01_No_01_No_01_No"
+        Me.Radio_P17_01_No_01_No_01_No.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P17_01_No_01_No_01_No.TabIndex = 2
+        Me.Radio_P17_01_No_01_No_01_No.Tag = "2"
+        Me.Radio_P17_01_No_01_No_01_No.Text = "No"
         '
-        'Quavirix_P17_01_No_01_No_01_Si
+        'Radio_P17_01_No_01_No_01_Si
         '
-        Me.Quavirix_P17_01_No_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No_01_No_01_Si.Checked = True
-        Me.Quavirix_P17_01_No_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_No_01_No_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P17_01_No_01_No_01_Si.Name = "Quavirix_P17_01_No_01_No_01_Si"
-        Me.Quavirix_P17_01_No_01_No_01_Si.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P17_01_No_01_No_01_Si.TabIndex = 3
-        Me.Quavirix_P17_01_No_01_No_01_Si.TabStop = True
-        Me.Quavirix_P17_01_No_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P17_01_No_01_No_01_Si.Text = "Si"
+        Me.Radio_P17_01_No_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No_01_No_01_Si.Checked = True
+        Me.Radio_P17_01_No_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_No_01_No_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P17_01_No_01_No_01_Si.Name = "Radio_P17_01_No_01_No_01_Si"
+        Me.Radio_P17_01_No_01_No_01_Si.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P17_01_No_01_No_01_Si.TabIndex = 3
+        Me.Radio_P17_01_No_01_No_01_Si.TabStop = True
+        Me.Radio_P17_01_No_01_No_01_Si.Tag = "1"
+        Me.Radio_P17_01_No_01_No_01_Si.Text = "Si"
         '
         'TPanel_P17_03
         '
@@ -516,8 +516,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb38.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb38.Controls.Add(Me.CAdvertencia_P17_02)
         Me.Groupb38.Controls.Add(Me.Label85)
-        Me.Groupb38.Controls.Add(Me.Quavirix_P17_01_No_01_No_02_No)
-        Me.Groupb38.Controls.Add(Me.Quavirix_P17_01_No_01_No_02_Si)
+        Me.Groupb38.Controls.Add(Me.Radio_P17_01_No_01_No_02_No)
+        Me.Groupb38.Controls.Add(Me.Radio_P17_01_No_01_No_02_Si)
         Me.Groupb38.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb38.Name = "Groupb38"
         Me.Groupb38.Size = New System.Drawing.Size(380, 102)
@@ -547,40 +547,40 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label85.Text = "¿Los acristalamientos reversibles estarán equipados con un dispositivo que los ma" & _
             "ntenga bloqueados en la posición invertida durante su limpieza?"
         '
-        'Quavirix_P17_01_No_01_No_02_No
+        'Radio_P17_01_No_01_No_02_No
         '
-        Me.Quavirix_P17_01_No_01_No_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No_01_No_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No_01_No_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No_01_No_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_No_01_No_02_No.Location = New System.Drawing.Point(16, 77)
-        Me.Quavirix_P17_01_No_01_No_02_No.Name = "Quavirix_P17_01_No_01_No_02_No"
-        Me.Quavirix_P17_01_No_01_No_02_No.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P17_01_No_01_No_02_No.TabIndex = 2
-        Me.Quavirix_P17_01_No_01_No_02_No.Tag = "2"
-        Me.Quavirix_P17_01_No_01_No_02_No.Text = "No"
+        Me.Radio_P17_01_No_01_No_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No_01_No_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No_01_No_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No_01_No_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_No_01_No_02_No.Location = New System.Drawing.Point(16, 77)
+        Me.Radio_P17_01_No_01_No_02_No.Name = "Radio_P17_01_No_01_No_02_No"
+        Me.Radio_P17_01_No_01_No_02_No.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P17_01_No_01_No_02_No.TabIndex = 2
+        Me.Radio_P17_01_No_01_No_02_No.Tag = "2"
+        Me.Radio_P17_01_No_01_No_02_No.Text = "No"
         '
-        'Quavirix_P17_01_No_01_No_02_Si
+        'Radio_P17_01_No_01_No_02_Si
         '
-        Me.Quavirix_P17_01_No_01_No_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No_01_No_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No_01_No_02_Si.Checked = True
-        Me.Quavirix_P17_01_No_01_No_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No_01_No_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_No_01_No_02_Si.Location = New System.Drawing.Point(16, 60)
-        Me.Quavirix_P17_01_No_01_No_02_Si.Name = "Quavirix_P17_01_No_01_No_02_Si"
-        Me.Quavirix_P17_01_No_01_No_02_Si.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P17_01_No_01_No_02_Si.TabIndex = 3
-        Me.Quavirix_P17_01_No_01_No_02_Si.TabStop = True
-        Me.Quavirix_P17_01_No_01_No_02_Si.Tag = "1"
-        Me.Quavirix_P17_01_No_01_No_02_Si.Text = "Si"
+        Me.Radio_P17_01_No_01_No_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No_01_No_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No_01_No_02_Si.Checked = True
+        Me.Radio_P17_01_No_01_No_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No_01_No_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_No_01_No_02_Si.Location = New System.Drawing.Point(16, 60)
+        Me.Radio_P17_01_No_01_No_02_Si.Name = "Radio_P17_01_No_01_No_02_Si"
+        Me.Radio_P17_01_No_01_No_02_Si.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P17_01_No_01_No_02_Si.TabIndex = 3
+        Me.Radio_P17_01_No_01_No_02_Si.TabStop = True
+        Me.Radio_P17_01_No_01_No_02_Si.Tag = "1"
+        Me.Radio_P17_01_No_01_No_02_Si.Text = "Si"
         '
         'Groupb40
         '
         Me.Groupb40.BorderColor = System.Drawing.Color.Black
         Me.Groupb40.Controls.Add(Me.Label86)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P17_01_Si)
-        Me.Groupb40.Controls.Add(Me.Quavirix_P17_01_No)
+        Me.Groupb40.Controls.Add(Me.Radio_P17_01_Si)
+        Me.Groupb40.Controls.Add(Me.Radio_P17_01_No)
         Me.Groupb40.Controls.Add(Me.TPanel_P17_04)
         Me.Groupb40.Location = New System.Drawing.Point(8, 50)
         Me.Groupb40.Name = "Groupb40"
@@ -599,33 +599,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label86.TabIndex = 0
         Me.Label86.Text = "¿Se prevé limpieza desde el exterior? "
         '
-        'Quavirix_P17_01_Si
+        'Radio_P17_01_Si
         '
-        Me.Quavirix_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si.Checked = True
-        Me.Quavirix_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P17_01_Si.Name = "Quavirix_P17_01_Si"
-        Me.Quavirix_P17_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P17_01_Si.TabIndex = 3
-        Me.Quavirix_P17_01_Si.TabStop = True
-        Me.Quavirix_P17_01_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si.Text = "Si"
+        Me.Radio_P17_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si.Checked = True
+        Me.Radio_P17_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P17_01_Si.Name = "Radio_P17_01_Si"
+        Me.Radio_P17_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P17_01_Si.TabIndex = 3
+        Me.Radio_P17_01_Si.TabStop = True
+        Me.Radio_P17_01_Si.Tag = "1"
+        Me.Radio_P17_01_Si.Text = "Si"
         '
-        'Quavirix_P17_01_No
+        'Radio_P17_01_No
         '
-        Me.Quavirix_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P17_01_No.Name = "Quavirix_P17_01_No"
-        Me.Quavirix_P17_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P17_01_No.TabIndex = 2
-        Me.Quavirix_P17_01_No.Tag = "2"
-        Me.Quavirix_P17_01_No.Text = "No"
+        Me.Radio_P17_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P17_01_No.Name = "Radio_P17_01_No"
+        Me.Radio_P17_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P17_01_No.TabIndex = 2
+        Me.Radio_P17_01_No.Tag = "2"
+        Me.Radio_P17_01_No.Text = "No"
         '
         'TPanel_P17_04
         '
@@ -650,8 +650,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb36.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb36.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb36.Controls.Add(Me.Quavirix_P17_01_No_01_No)
-        Me.Groupb36.Controls.Add(Me.Quavirix_P17_01_No_01_Si)
+        Me.Groupb36.Controls.Add(Me.Radio_P17_01_No_01_No)
+        Me.Groupb36.Controls.Add(Me.Radio_P17_01_No_01_Si)
         Me.Groupb36.Controls.Add(Me.Label84)
         Me.Groupb36.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb36.Location = New System.Drawing.Point(-1, -8)
@@ -661,33 +661,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb36.TabStop = False
         Me.Groupb36.Text = Nothing
         '
-        'Quavirix_P17_01_No_01_No
+        'Radio_P17_01_No_01_No
         '
-        Me.Quavirix_P17_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P17_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_P17_01_No_01_No.Location = New System.Drawing.Point(16, 49)
-        Me.Quavirix_P17_01_No_01_No.Name = "Quavirix_P17_01_No_01_No"
-        Me.Quavirix_P17_01_No_01_No.Size = New System.Drawing.Size(294, 21)
-        Me.Quavirix_P17_01_No_01_No.TabIndex = 57
-        Me.Quavirix_P17_01_No_01_No.Tag = "2"
-        Me.Quavirix_P17_01_No_01_No.Text = "No"
+        Me.Radio_P17_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P17_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_P17_01_No_01_No.Location = New System.Drawing.Point(16, 49)
+        Me.Radio_P17_01_No_01_No.Name = "Radio_P17_01_No_01_No"
+        Me.Radio_P17_01_No_01_No.Size = New System.Drawing.Size(294, 21)
+        Me.Radio_P17_01_No_01_No.TabIndex = 57
+        Me.Radio_P17_01_No_01_No.Tag = "2"
+        Me.Radio_P17_01_No_01_No.Text = "No"
         '
-        'Quavirix_P17_01_No_01_Si
+        'Radio_P17_01_No_01_Si
         '
-        Me.Quavirix_P17_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_No_01_Si.Checked = True
-        Me.Quavirix_P17_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_No_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P17_01_No_01_Si.Name = "Quavirix_P17_01_No_01_Si"
-        Me.Quavirix_P17_01_No_01_Si.Size = New System.Drawing.Size(294, 17)
-        Me.Quavirix_P17_01_No_01_Si.TabIndex = 58
-        Me.Quavirix_P17_01_No_01_Si.TabStop = True
-        Me.Quavirix_P17_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P17_01_No_01_Si.Text = "Si"
+        Me.Radio_P17_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_No_01_Si.Checked = True
+        Me.Radio_P17_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_No_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P17_01_No_01_Si.Name = "Radio_P17_01_No_01_Si"
+        Me.Radio_P17_01_No_01_Si.Size = New System.Drawing.Size(294, 17)
+        Me.Radio_P17_01_No_01_Si.TabIndex = 58
+        Me.Radio_P17_01_No_01_Si.TabStop = True
+        Me.Radio_P17_01_No_01_Si.Tag = "1"
+        Me.Radio_P17_01_No_01_Si.Text = "Si"
         '
         'Label84
         '
@@ -721,8 +721,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb163.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb163.Controls.Add(Me.Label336)
-        Me.Groupb163.Controls.Add(Me.Quavirix_P17_01_Si_Si)
-        Me.Groupb163.Controls.Add(Me.Quavirix_P17_01_Si_No)
+        Me.Groupb163.Controls.Add(Me.Radio_P17_01_Si_Si)
+        Me.Groupb163.Controls.Add(Me.Radio_P17_01_Si_No)
         Me.Groupb163.Controls.Add(Me.TPanel_P17_02)
         Me.Groupb163.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb163.Name = "Groupb163"
@@ -741,12 +741,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label336.TabIndex = 0
         Me.Label336.Text = "¿La altura de los acristalamientos es superior a 6 m? "
         '
-        'Quavirix_P17_01_Si_Si
+        'Radio_P17_01_Si_Si
         '
-        Me.Quavirix_P17_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     End Sub
 
 End Class

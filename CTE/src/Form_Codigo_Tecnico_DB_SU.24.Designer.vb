@@ -3,24 +3,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart11()
-        Me.Quavirix_P17_01_Si_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P17_01_Si_Si.Name = "Quavirix_P17_01_Si_Si"
-        Me.Quavirix_P17_01_Si_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P17_01_Si_Si.TabIndex = 3
-        Me.Quavirix_P17_01_Si_Si.Tag = "1"
-        Me.Quavirix_P17_01_Si_Si.Text = "Si"
-        Me.Quavirix_P17_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P17_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P17_01_Si_No.Checked = True
-        Me.Quavirix_P17_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P17_01_Si_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P17_01_Si_No.Location = New System.Drawing.Point(16, 272)
-        Me.Quavirix_P17_01_Si_No.Name = "Quavirix_P17_01_Si_No"
-        Me.Quavirix_P17_01_Si_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P17_01_Si_No.TabIndex = 2
-        Me.Quavirix_P17_01_Si_No.TabStop = True
-        Me.Quavirix_P17_01_Si_No.Tag = "2"
-        Me.Quavirix_P17_01_Si_No.Text = "No"
+        Me.Radio_P17_01_Si_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P17_01_Si_Si.Name = "Radio_P17_01_Si_Si"
+        Me.Radio_P17_01_Si_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P17_01_Si_Si.TabIndex = 3
+        Me.Radio_P17_01_Si_Si.Tag = "1"
+        Me.Radio_P17_01_Si_Si.Text = "Si"
+        Me.Radio_P17_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P17_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P17_01_Si_No.Checked = True
+        Me.Radio_P17_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P17_01_Si_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P17_01_Si_No.Location = New System.Drawing.Point(16, 272)
+        Me.Radio_P17_01_Si_No.Name = "Radio_P17_01_Si_No"
+        Me.Radio_P17_01_Si_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P17_01_Si_No.TabIndex = 2
+        Me.Radio_P17_01_Si_No.TabStop = True
+        Me.Radio_P17_01_Si_No.Tag = "2"
+        Me.Radio_P17_01_Si_No.Text = "No"
         'TPanel_P17_02
         Me.TPanel_P17_02.Alto_fijo = 208
         Me.TPanel_P17_02.Ancho_fijo = 358
@@ -130,8 +130,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb42.Controls.Add(Me.CInformacion_P18_01)
         Me.Groupb42.Controls.Add(Me.CAdvertencia_P18_01)
         Me.Groupb42.Controls.Add(Me.Label90)
-        Me.Groupb42.Controls.Add(Me.Quavirix_P18_01_Si_01_No)
-        Me.Groupb42.Controls.Add(Me.Quavirix_P18_01_Si_01_Si)
+        Me.Groupb42.Controls.Add(Me.Radio_P18_01_Si_01_No)
+        Me.Groupb42.Controls.Add(Me.Radio_P18_01_Si_01_Si)
         Me.Groupb42.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb42.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb42.Name = "Groupb42"
@@ -166,28 +166,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label90.Text = "¿La altura libre de paso en zonas de circulación será, como mínimo, 2.100 mm en z" & _
             "onas de uso restringido y 2.200 mm en el resto de las zonas. En los umbrales de " & _
             "las puertas la altura libre será 2.000 mm, como mínimo?"
-        'Quavirix_P18_01_Si_01_No
-        Me.Quavirix_P18_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si_01_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P18_01_Si_01_No.Name = "Quavirix_P18_01_Si_01_No"
-        Me.Quavirix_P18_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P18_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P18_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P18_01_Si_01_No.Text = "No"
-        'Quavirix_P18_01_Si_01_Si
-        Me.Quavirix_P18_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si_01_Si.Checked = True
-        Me.Quavirix_P18_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P18_01_Si_01_Si.Name = "Quavirix_P18_01_Si_01_Si"
-        Me.Quavirix_P18_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P18_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P18_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P18_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P18_01_Si_01_Si.Text = "Si"
+        'Radio_P18_01_Si_01_No
+        Me.Radio_P18_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si_01_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P18_01_Si_01_No.Name = "Radio_P18_01_Si_01_No"
+        Me.Radio_P18_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P18_01_Si_01_No.TabIndex = 2
+        Me.Radio_P18_01_Si_01_No.Tag = "2"
+        Me.Radio_P18_01_Si_01_No.Text = "No"
+        'Radio_P18_01_Si_01_Si
+        Me.Radio_P18_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si_01_Si.Checked = True
+        Me.Radio_P18_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P18_01_Si_01_Si.Name = "Radio_P18_01_Si_01_Si"
+        Me.Radio_P18_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P18_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P18_01_Si_01_Si.TabStop = True
+        Me.Radio_P18_01_Si_01_Si.Tag = "1"
+        Me.Radio_P18_01_Si_01_Si.Text = "Si"
         'TPanel_P18_03
         Me.TPanel_P18_03.Alto_fijo = 88
         Me.TPanel_P18_03.Ancho_fijo = 379
@@ -209,8 +209,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb47.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb47.Controls.Add(Me.CAdvertencia_P18_03)
         Me.Groupb47.Controls.Add(Me.Label94)
-        Me.Groupb47.Controls.Add(Me.Quavirix_P18_02_Si_01_No)
-        Me.Groupb47.Controls.Add(Me.Quavirix_P18_02_Si_01_Si)
+        Me.Groupb47.Controls.Add(Me.Radio_P18_02_Si_01_No)
+        Me.Groupb47.Controls.Add(Me.Radio_P18_02_Si_01_Si)
         Me.Groupb47.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb47.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb47.Name = "Groupb47"
@@ -236,28 +236,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label94.TabIndex = 0
         Me.Label94.Text = "¿Los elementos fijos que sobresalgan de las fachadas y que estén situados sobre z" & _
             "onas de circulación estarán a una altura de 2.200 mm, como mínimo?"
-        'Quavirix_P18_02_Si_01_No
-        Me.Quavirix_P18_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_Si_01_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P18_02_Si_01_No.Name = "Quavirix_P18_02_Si_01_No"
-        Me.Quavirix_P18_02_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P18_02_Si_01_No.TabIndex = 2
-        Me.Quavirix_P18_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P18_02_Si_01_No.Text = "No"
-        'Quavirix_P18_02_Si_01_Si
-        Me.Quavirix_P18_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_Si_01_Si.Checked = True
-        Me.Quavirix_P18_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P18_02_Si_01_Si.Name = "Quavirix_P18_02_Si_01_Si"
-        Me.Quavirix_P18_02_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P18_02_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P18_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P18_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P18_02_Si_01_Si.Text = "Si"
+        'Radio_P18_02_Si_01_No
+        Me.Radio_P18_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_Si_01_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P18_02_Si_01_No.Name = "Radio_P18_02_Si_01_No"
+        Me.Radio_P18_02_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P18_02_Si_01_No.TabIndex = 2
+        Me.Radio_P18_02_Si_01_No.Tag = "2"
+        Me.Radio_P18_02_Si_01_No.Text = "No"
+        'Radio_P18_02_Si_01_Si
+        Me.Radio_P18_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_Si_01_Si.Checked = True
+        Me.Radio_P18_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P18_02_Si_01_Si.Name = "Radio_P18_02_Si_01_Si"
+        Me.Radio_P18_02_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P18_02_Si_01_Si.TabIndex = 3
+        Me.Radio_P18_02_Si_01_Si.TabStop = True
+        Me.Radio_P18_02_Si_01_Si.Tag = "1"
+        Me.Radio_P18_02_Si_01_Si.Text = "Si"
         'TPanel_P18_02
         Me.TPanel_P18_02.Alto_fijo = 126
         Me.TPanel_P18_02.Ancho_fijo = 379
@@ -279,8 +279,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb41.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb41.Controls.Add(Me.CAdvertencia_P18_02)
         Me.Groupb41.Controls.Add(Me.Label89)
-        Me.Groupb41.Controls.Add(Me.Quavirix_P18_01_Si_02_No)
-        Me.Groupb41.Controls.Add(Me.Quavirix_P18_01_Si_02_Si)
+        Me.Groupb41.Controls.Add(Me.Radio_P18_01_Si_02_No)
+        Me.Groupb41.Controls.Add(Me.Radio_P18_01_Si_02_Si)
         Me.Groupb41.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb41.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb41.Name = "Groupb41"
@@ -307,33 +307,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label89.Text = "¿En zonas de circulación, las paredes carecerán de elementos salientes que no arr" & _
             "anquen del suelo, que vuelen más de 150 mm en la zona de altura comprendida entr" & _
             "e 150 mm y 2.200 mm medida a partir del suelo y que presenten riesgo de impacto?"
-        'Quavirix_P18_01_Si_02_No
-        Me.Quavirix_P18_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si_02_No.Location = New System.Drawing.Point(16, 108)
-        Me.Quavirix_P18_01_Si_02_No.Name = "Quavirix_P18_01_Si_02_No"
-        Me.Quavirix_P18_01_Si_02_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P18_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P18_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P18_01_Si_02_No.Text = "No"
-        'Quavirix_P18_01_Si_02_Si
-        Me.Quavirix_P18_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si_02_Si.Checked = True
-        Me.Quavirix_P18_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si_02_Si.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P18_01_Si_02_Si.Name = "Quavirix_P18_01_Si_02_Si"
-        Me.Quavirix_P18_01_Si_02_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P18_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P18_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P18_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P18_01_Si_02_Si.Text = "Si"
+        'Radio_P18_01_Si_02_No
+        Me.Radio_P18_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si_02_No.Location = New System.Drawing.Point(16, 108)
+        Me.Radio_P18_01_Si_02_No.Name = "Radio_P18_01_Si_02_No"
+        Me.Radio_P18_01_Si_02_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P18_01_Si_02_No.TabIndex = 2
+        Me.Radio_P18_01_Si_02_No.Tag = "2"
+        Me.Radio_P18_01_Si_02_No.Text = "No"
+        'Radio_P18_01_Si_02_Si
+        Me.Radio_P18_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si_02_Si.Checked = True
+        Me.Radio_P18_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si_02_Si.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P18_01_Si_02_Si.Name = "Radio_P18_01_Si_02_Si"
+        Me.Radio_P18_01_Si_02_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P18_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P18_01_Si_02_Si.TabStop = True
+        Me.Radio_P18_01_Si_02_Si.Tag = "1"
+        Me.Radio_P18_01_Si_02_Si.Text = "Si"
         'Groupb45
         Me.Groupb45.BorderColor = System.Drawing.Color.Black
         Me.Groupb45.Controls.Add(Me.Label91)
-        Me.Groupb45.Controls.Add(Me.Quavirix_P18_01_Si)
-        Me.Groupb45.Controls.Add(Me.Quavirix_P18_01_No)
+        Me.Groupb45.Controls.Add(Me.Radio_P18_01_Si)
+        Me.Groupb45.Controls.Add(Me.Radio_P18_01_No)
         Me.Groupb45.Location = New System.Drawing.Point(8, 50)
         Me.Groupb45.Name = "Groupb45"
         Me.Groupb45.Size = New System.Drawing.Size(380, 245)
@@ -348,35 +348,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label91.Size = New System.Drawing.Size(332, 16)
         Me.Label91.TabIndex = 0
         Me.Label91.Text = "¿Existen zonas de circulación?"
-        'Quavirix_P18_01_Si
-        Me.Quavirix_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P18_01_Si.Name = "Quavirix_P18_01_Si"
-        Me.Quavirix_P18_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P18_01_Si.TabIndex = 3
-        Me.Quavirix_P18_01_Si.Tag = "1"
-        Me.Quavirix_P18_01_Si.Text = "Si"
-        'Quavirix_P18_01_No
-        Me.Quavirix_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_01_No.Checked = True
-        Me.Quavirix_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_01_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P18_01_No.Name = "Quavirix_P18_01_No"
-        Me.Quavirix_P18_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P18_01_No.TabIndex = 2
-        Me.Quavirix_P18_01_No.TabStop = True
-        Me.Quavirix_P18_01_No.Tag = "2"
-        Me.Quavirix_P18_01_No.Text = "No"
+        'Radio_P18_01_Si
+        Me.Radio_P18_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P18_01_Si.Name = "Radio_P18_01_Si"
+        Me.Radio_P18_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P18_01_Si.TabIndex = 3
+        Me.Radio_P18_01_Si.Tag = "1"
+        Me.Radio_P18_01_Si.Text = "Si"
+        'Radio_P18_01_No
+        Me.Radio_P18_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_01_No.Checked = True
+        Me.Radio_P18_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_01_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P18_01_No.Name = "Radio_P18_01_No"
+        Me.Radio_P18_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P18_01_No.TabIndex = 2
+        Me.Radio_P18_01_No.TabStop = True
+        Me.Radio_P18_01_No.Tag = "2"
+        Me.Radio_P18_01_No.Text = "No"
         'Groupb48
         Me.Groupb48.BorderColor = System.Drawing.Color.Black
         Me.Groupb48.Controls.Add(Me.Label95)
-        Me.Groupb48.Controls.Add(Me.Quavirix_P18_02_Si)
-        Me.Groupb48.Controls.Add(Me.Quavirix_P18_02_No)
+        Me.Groupb48.Controls.Add(Me.Radio_P18_02_Si)
+        Me.Groupb48.Controls.Add(Me.Radio_P18_02_No)
         Me.Groupb48.Location = New System.Drawing.Point(8, 292)
         Me.Groupb48.Name = "Groupb48"
         Me.Groupb48.Size = New System.Drawing.Size(380, 96)
@@ -392,30 +392,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label95.TabIndex = 0
         Me.Label95.Text = "¿Existen elementos fijos que sobresalgan de las fachadas y que estén situados sobr" & _
             "e zonas de circulación?"
-        'Quavirix_P18_02_Si
-        Me.Quavirix_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_02_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P18_02_Si.Name = "Quavirix_P18_02_Si"
-        Me.Quavirix_P18_02_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P18_02_Si.TabIndex = 3
-        Me.Quavirix_P18_02_Si.Tag = "1"
-        Me.Quavirix_P18_02_Si.Text = "Si"
-        'Quavirix_P18_02_No
-        Me.Quavirix_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P18_02_No.Checked = True
-        Me.Quavirix_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P18_02_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P18_02_No.Name = "Quavirix_P18_02_No"
-        Me.Quavirix_P18_02_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P18_02_No.TabIndex = 2
-        Me.Quavirix_P18_02_No.TabStop = True
-        Me.Quavirix_P18_02_No.Tag = "2"
-        Me.Quavirix_P18_02_No.Text = "No"
+        'Radio_P18_02_Si
+        Me.Radio_P18_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_02_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P18_02_Si.Name = "Radio_P18_02_Si"
+        Me.Radio_P18_02_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P18_02_Si.TabIndex = 3
+        Me.Radio_P18_02_Si.Tag = "1"
+        Me.Radio_P18_02_Si.Text = "Si"
+        'Radio_P18_02_No
+        Me.Radio_P18_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P18_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P18_02_No.Checked = True
+        Me.Radio_P18_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P18_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P18_02_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P18_02_No.Name = "Radio_P18_02_No"
+        Me.Radio_P18_02_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P18_02_No.TabIndex = 2
+        Me.Radio_P18_02_No.TabStop = True
+        Me.Radio_P18_02_No.Tag = "2"
+        Me.Radio_P18_02_No.Text = "No"
         'Label88
         Me.Label88.BackColor = System.Drawing.Color.White
         Me.Label88.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -454,8 +454,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         'Groupb55
         Me.Groupb55.BorderColor = System.Drawing.Color.Black
         Me.Groupb55.Controls.Add(Me.Label104)
-        Me.Groupb55.Controls.Add(Me.Quavirix_P19_02_Si)
-        Me.Groupb55.Controls.Add(Me.Quavirix_P19_02_No)
+        Me.Groupb55.Controls.Add(Me.Radio_P19_02_Si)
+        Me.Groupb55.Controls.Add(Me.Radio_P19_02_No)
         Me.Groupb55.Location = New System.Drawing.Point(8, 25)
         Me.Groupb55.Name = "Groupb55"
         Me.Groupb55.Size = New System.Drawing.Size(380, 153)
@@ -471,30 +471,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label104.TabIndex = 0
         Me.Label104.Text = "¿En zonas que no sean de uso restringido existen puertas de paso situadas en el l" & _
             "ateral de pasillos?"
-        'Quavirix_P19_02_Si
-        Me.Quavirix_P19_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_02_Si.Location = New System.Drawing.Point(16, 112)
-        Me.Quavirix_P19_02_Si.Name = "Quavirix_P19_02_Si"
-        Me.Quavirix_P19_02_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P19_02_Si.TabIndex = 3
-        Me.Quavirix_P19_02_Si.Tag = "1"
-        Me.Quavirix_P19_02_Si.Text = "Si"
-        'Quavirix_P19_02_No
-        Me.Quavirix_P19_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_02_No.Checked = True
-        Me.Quavirix_P19_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_02_No.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_P19_02_No.Name = "Quavirix_P19_02_No"
-        Me.Quavirix_P19_02_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P19_02_No.TabIndex = 2
-        Me.Quavirix_P19_02_No.TabStop = True
-        Me.Quavirix_P19_02_No.Tag = "2"
-        Me.Quavirix_P19_02_No.Text = "No"
+        'Radio_P19_02_Si
+        Me.Radio_P19_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_02_Si.Location = New System.Drawing.Point(16, 112)
+        Me.Radio_P19_02_Si.Name = "Radio_P19_02_Si"
+        Me.Radio_P19_02_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P19_02_Si.TabIndex = 3
+        Me.Radio_P19_02_Si.Tag = "1"
+        Me.Radio_P19_02_Si.Text = "Si"
+        'Radio_P19_02_No
+        Me.Radio_P19_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_02_No.Checked = True
+        Me.Radio_P19_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_02_No.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_P19_02_No.Name = "Radio_P19_02_No"
+        Me.Radio_P19_02_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P19_02_No.TabIndex = 2
+        Me.Radio_P19_02_No.TabStop = True
+        Me.Radio_P19_02_No.Tag = "2"
+        Me.Radio_P19_02_No.Text = "No"
         'TPanel_P19_02
         Me.TPanel_P19_02.Alto_fijo = 143
         Me.TPanel_P19_02.Ancho_fijo = 379
@@ -564,8 +564,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         'Groupb54
         Me.Groupb54.BorderColor = System.Drawing.Color.Black
         Me.Groupb54.Controls.Add(Me.Label102)
-        Me.Groupb54.Controls.Add(Me.Quavirix_P19_03_Si)
-        Me.Groupb54.Controls.Add(Me.Quavirix_P19_03_No)
+        Me.Groupb54.Controls.Add(Me.Radio_P19_03_Si)
+        Me.Groupb54.Controls.Add(Me.Radio_P19_03_No)
         Me.Groupb54.Location = New System.Drawing.Point(8, 176)
         Me.Groupb54.Name = "Groupb54"
         Me.Groupb54.Size = New System.Drawing.Size(380, 112)
@@ -580,30 +580,30 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label102.Size = New System.Drawing.Size(352, 52)
         Me.Label102.TabIndex = 0
         Me.Label102.Text = "¿Existen puertas de vaivén situadas entre zonas de circulación?"
-        'Quavirix_P19_03_Si
-        Me.Quavirix_P19_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_03_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P19_03_Si.Name = "Quavirix_P19_03_Si"
-        Me.Quavirix_P19_03_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P19_03_Si.TabIndex = 3
-        Me.Quavirix_P19_03_Si.Tag = "1"
-        Me.Quavirix_P19_03_Si.Text = "Si"
-        'Quavirix_P19_03_No
-        Me.Quavirix_P19_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_03_No.Checked = True
-        Me.Quavirix_P19_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_03_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P19_03_No.Name = "Quavirix_P19_03_No"
-        Me.Quavirix_P19_03_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P19_03_No.TabIndex = 2
-        Me.Quavirix_P19_03_No.TabStop = True
-        Me.Quavirix_P19_03_No.Tag = "2"
-        Me.Quavirix_P19_03_No.Text = "No"
+        'Radio_P19_03_Si
+        Me.Radio_P19_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_03_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P19_03_Si.Name = "Radio_P19_03_Si"
+        Me.Radio_P19_03_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P19_03_Si.TabIndex = 3
+        Me.Radio_P19_03_Si.Tag = "1"
+        Me.Radio_P19_03_Si.Text = "Si"
+        'Radio_P19_03_No
+        Me.Radio_P19_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_03_No.Checked = True
+        Me.Radio_P19_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_03_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P19_03_No.Name = "Radio_P19_03_No"
+        Me.Radio_P19_03_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P19_03_No.TabIndex = 2
+        Me.Radio_P19_03_No.TabStop = True
+        Me.Radio_P19_03_No.Tag = "2"
+        Me.Radio_P19_03_No.Text = "No"
         'TPanel_P19_03
         Me.TPanel_P19_03.Alto_fijo = 104
         Me.TPanel_P19_03.Ancho_fijo = 379
@@ -625,8 +625,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb53.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb53.Controls.Add(Me.CAdvertencia_P19_03)
         Me.Groupb53.Controls.Add(Me.Label101)
-        Me.Groupb53.Controls.Add(Me.Quavirix_P19_03_Si_01_No)
-        Me.Groupb53.Controls.Add(Me.Quavirix_P19_03_Si_01_Si)
+        Me.Groupb53.Controls.Add(Me.Radio_P19_03_Si_01_No)
+        Me.Groupb53.Controls.Add(Me.Radio_P19_03_Si_01_Si)
         Me.Groupb53.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb53.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb53.Name = "Groupb53"

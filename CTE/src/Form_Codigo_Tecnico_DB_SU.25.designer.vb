@@ -15,26 +15,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label101.Text = "¿Las puertas de vaivén situadas entre zonas de circulación tendrán partes transpa" & _
             "rentes o translucidas que permitan percibir la aproximación de las personas y qu" & _
             "e cubran la altura comprendida entre 0,7 m y 1,5 m, como mínimo?"
-        Me.Quavirix_P19_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_03_Si_01_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P19_03_Si_01_No.Name = "Quavirix_P19_03_Si_01_No"
-        Me.Quavirix_P19_03_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P19_03_Si_01_No.TabIndex = 2
-        Me.Quavirix_P19_03_Si_01_No.Tag = "2"
-        Me.Quavirix_P19_03_Si_01_No.Text = "No"
-        Me.Quavirix_P19_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_03_Si_01_Si.Checked = True
-        Me.Quavirix_P19_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_03_Si_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P19_03_Si_01_Si.Name = "Quavirix_P19_03_Si_01_Si"
-        Me.Quavirix_P19_03_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P19_03_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P19_03_Si_01_Si.TabStop = True
-        Me.Quavirix_P19_03_Si_01_Si.Tag = "1"
-        Me.Quavirix_P19_03_Si_01_Si.Text = "Si"
+        Me.Radio_P19_03_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_03_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_03_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_03_Si_01_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P19_03_Si_01_No.Name = "Radio_P19_03_Si_01_No"
+        Me.Radio_P19_03_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P19_03_Si_01_No.TabIndex = 2
+        Me.Radio_P19_03_Si_01_No.Tag = "2"
+        Me.Radio_P19_03_Si_01_No.Text = "No"
+        Me.Radio_P19_03_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_03_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_03_Si_01_Si.Checked = True
+        Me.Radio_P19_03_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_03_Si_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P19_03_Si_01_Si.Name = "Radio_P19_03_Si_01_Si"
+        Me.Radio_P19_03_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P19_03_Si_01_Si.TabIndex = 3
+        Me.Radio_P19_03_Si_01_Si.TabStop = True
+        Me.Radio_P19_03_Si_01_Si.Tag = "1"
+        Me.Radio_P19_03_Si_01_Si.Text = "Si"
         Me.Label103.BackColor = System.Drawing.Color.White
         Me.Label103.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label103.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -59,8 +59,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb140.Text = "Impacto con elementos fijos (artículo 1.1)"
         Me.Groupb141.BorderColor = System.Drawing.Color.Black
         Me.Groupb141.Controls.Add(Me.Label12)
-        Me.Groupb141.Controls.Add(Me.Quavirix_P19_01_Si)
-        Me.Groupb141.Controls.Add(Me.Quavirix_P19_01_No)
+        Me.Groupb141.Controls.Add(Me.Radio_P19_01_Si)
+        Me.Groupb141.Controls.Add(Me.Radio_P19_01_No)
         Me.Groupb141.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb141.Location = New System.Drawing.Point(8, 25)
         Me.Groupb141.Name = "Groupb141"
@@ -75,28 +75,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label12.Size = New System.Drawing.Size(352, 30)
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "¿Existen elementos volados cuya altura sea menor que 2.000 mm?"
-        Me.Quavirix_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P19_01_Si.Name = "Quavirix_P19_01_Si"
-        Me.Quavirix_P19_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P19_01_Si.TabIndex = 3
-        Me.Quavirix_P19_01_Si.Tag = "1"
-        Me.Quavirix_P19_01_Si.Text = "Si"
-        Me.Quavirix_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_No.Checked = True
-        Me.Quavirix_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P19_01_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P19_01_No.Name = "Quavirix_P19_01_No"
-        Me.Quavirix_P19_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P19_01_No.TabIndex = 2
-        Me.Quavirix_P19_01_No.TabStop = True
-        Me.Quavirix_P19_01_No.Tag = "2"
-        Me.Quavirix_P19_01_No.Text = "No"
+        Me.Radio_P19_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P19_01_Si.Name = "Radio_P19_01_Si"
+        Me.Radio_P19_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P19_01_Si.TabIndex = 3
+        Me.Radio_P19_01_Si.Tag = "1"
+        Me.Radio_P19_01_Si.Text = "Si"
+        Me.Radio_P19_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_No.Checked = True
+        Me.Radio_P19_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P19_01_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P19_01_No.Name = "Radio_P19_01_No"
+        Me.Radio_P19_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P19_01_No.TabIndex = 2
+        Me.Radio_P19_01_No.TabStop = True
+        Me.Radio_P19_01_No.Tag = "2"
+        Me.Radio_P19_01_No.Text = "No"
         Me.TPanel_P19_01.Alto_fijo = 106
         Me.TPanel_P19_01.Ancho_fijo = 379
         Me.TPanel_P19_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -117,8 +117,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb148.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb148.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb148.Controls.Add(Me.CAdvertencia_P19_01)
-        Me.Groupb148.Controls.Add(Me.Quavirix_P19_01_Si_01_No)
-        Me.Groupb148.Controls.Add(Me.Quavirix_P19_01_Si_01_Si)
+        Me.Groupb148.Controls.Add(Me.Radio_P19_01_Si_01_No)
+        Me.Groupb148.Controls.Add(Me.Radio_P19_01_Si_01_Si)
         Me.Groupb148.Controls.Add(Me.Label67)
         Me.Groupb148.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb148.Location = New System.Drawing.Point(-1, -8)
@@ -136,26 +136,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P19_01.Size = New System.Drawing.Size(24, 24)
         Me.CAdvertencia_P19_01.TabIndex = 124
         Me.CAdvertencia_P19_01.Visible = False
-        Me.Quavirix_P19_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si_01_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P19_01_Si_01_No.Name = "Quavirix_P19_01_Si_01_No"
-        Me.Quavirix_P19_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P19_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P19_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P19_01_Si_01_No.Text = "No"
-        Me.Quavirix_P19_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P19_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P19_01_Si_01_Si.Checked = True
-        Me.Quavirix_P19_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P19_01_Si_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P19_01_Si_01_Si.Name = "Quavirix_P19_01_Si_01_Si"
-        Me.Quavirix_P19_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P19_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P19_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P19_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P19_01_Si_01_Si.Text = "Si"
+        Me.Radio_P19_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si_01_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P19_01_Si_01_No.Name = "Radio_P19_01_Si_01_No"
+        Me.Radio_P19_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P19_01_Si_01_No.TabIndex = 2
+        Me.Radio_P19_01_Si_01_No.Tag = "2"
+        Me.Radio_P19_01_Si_01_No.Text = "No"
+        Me.Radio_P19_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P19_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P19_01_Si_01_Si.Checked = True
+        Me.Radio_P19_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P19_01_Si_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P19_01_Si_01_Si.Name = "Radio_P19_01_Si_01_Si"
+        Me.Radio_P19_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P19_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P19_01_Si_01_Si.TabStop = True
+        Me.Radio_P19_01_Si_01_Si.Tag = "1"
+        Me.Radio_P19_01_Si_01_Si.Text = "Si"
         Me.Label67.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label67.Location = New System.Drawing.Point(8, 12)
         Me.Label67.Name = "Label67"
@@ -186,8 +186,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb44.Text = "Impacto con elementos frágiles (artículo 1.3)"
         Me.Groupb51.BorderColor = System.Drawing.Color.Black
         Me.Groupb51.Controls.Add(Me.Label100)
-        Me.Groupb51.Controls.Add(Me.Quavirix_P20_02_Si)
-        Me.Groupb51.Controls.Add(Me.Quavirix_P20_02_No)
+        Me.Groupb51.Controls.Add(Me.Radio_P20_02_Si)
+        Me.Groupb51.Controls.Add(Me.Radio_P20_02_No)
         Me.Groupb51.Location = New System.Drawing.Point(8, 197)
         Me.Groupb51.Name = "Groupb51"
         Me.Groupb51.Size = New System.Drawing.Size(380, 130)
@@ -201,28 +201,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label100.Size = New System.Drawing.Size(332, 44)
         Me.Label100.TabIndex = 0
         Me.Label100.Text = "¿Existen partes vidriadas de puertas y de cerramientos de duchas y bañeras?"
-        Me.Quavirix_P20_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_Si.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P20_02_Si.Name = "Quavirix_P20_02_Si"
-        Me.Quavirix_P20_02_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P20_02_Si.TabIndex = 3
-        Me.Quavirix_P20_02_Si.Tag = "1"
-        Me.Quavirix_P20_02_Si.Text = "Si"
-        Me.Quavirix_P20_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_No.Checked = True
-        Me.Quavirix_P20_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_No.Location = New System.Drawing.Point(16, 105)
-        Me.Quavirix_P20_02_No.Name = "Quavirix_P20_02_No"
-        Me.Quavirix_P20_02_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P20_02_No.TabIndex = 2
-        Me.Quavirix_P20_02_No.TabStop = True
-        Me.Quavirix_P20_02_No.Tag = "2"
-        Me.Quavirix_P20_02_No.Text = "No"
+        Me.Radio_P20_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_Si.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P20_02_Si.Name = "Radio_P20_02_Si"
+        Me.Radio_P20_02_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P20_02_Si.TabIndex = 3
+        Me.Radio_P20_02_Si.Tag = "1"
+        Me.Radio_P20_02_Si.Text = "Si"
+        Me.Radio_P20_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_No.Checked = True
+        Me.Radio_P20_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_No.Location = New System.Drawing.Point(16, 105)
+        Me.Radio_P20_02_No.Name = "Radio_P20_02_No"
+        Me.Radio_P20_02_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P20_02_No.TabIndex = 2
+        Me.Radio_P20_02_No.TabStop = True
+        Me.Radio_P20_02_No.Tag = "2"
+        Me.Radio_P20_02_No.Text = "No"
         Me.TPanel_P20_02.Alto_fijo = 164
         Me.TPanel_P20_02.Ancho_fijo = 379
         Me.TPanel_P20_02.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -240,8 +240,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P20_02.TabIndex = 136
         Me.TPanel_P20_02.Visible = False
         Me.Groupb58.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb58.Controls.Add(Me.Quavirix_P20_01_Si_01_Si_01_Si)
-        Me.Groupb58.Controls.Add(Me.Quavirix_P20_01_Si_01_Si_01_No)
+        Me.Groupb58.Controls.Add(Me.Radio_P20_01_Si_01_Si_01_Si)
+        Me.Groupb58.Controls.Add(Me.Radio_P20_01_Si_01_Si_01_No)
         Me.Groupb58.Controls.Add(Me.TPanel_P20_03)
         Me.Groupb58.Controls.Add(Me.Label109)
         Me.Groupb58.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -251,28 +251,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb58.TabIndex = 136
         Me.Groupb58.TabStop = False
         Me.Groupb58.Text = Nothing
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.Checked = True
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.Name = "Quavirix_P20_01_Si_01_Si_01_Si"
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P20_01_Si_01_Si_01_Si.Text = "Si"
-        Me.Quavirix_P20_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 59)
-        Me.Quavirix_P20_01_Si_01_Si_01_No.Name = "Quavirix_P20_01_Si_01_Si_01_No"
-        Me.Quavirix_P20_01_Si_01_Si_01_No.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P20_01_Si_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P20_01_Si_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P20_01_Si_01_Si_01_No.Text = "No"
+        Me.Radio_P20_01_Si_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si_01_Si_01_Si.Checked = True
+        Me.Radio_P20_01_Si_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P20_01_Si_01_Si_01_Si.Name = "Radio_P20_01_Si_01_Si_01_Si"
+        Me.Radio_P20_01_Si_01_Si_01_Si.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P20_01_Si_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P20_01_Si_01_Si_01_Si.TabStop = True
+        Me.Radio_P20_01_Si_01_Si_01_Si.Tag = "1"
+        Me.Radio_P20_01_Si_01_Si_01_Si.Text = "Si"
+        Me.Radio_P20_01_Si_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si_01_Si_01_No.Location = New System.Drawing.Point(16, 59)
+        Me.Radio_P20_01_Si_01_Si_01_No.Name = "Radio_P20_01_Si_01_Si_01_No"
+        Me.Radio_P20_01_Si_01_Si_01_No.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P20_01_Si_01_Si_01_No.TabIndex = 2
+        Me.Radio_P20_01_Si_01_Si_01_No.Tag = "2"
+        Me.Radio_P20_01_Si_01_Si_01_No.Text = "No"
         Me.TPanel_P20_03.Alto_fijo = 80
         Me.TPanel_P20_03.Ancho_fijo = 358
         Me.TPanel_P20_03.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -293,8 +293,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb59.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb59.Controls.Add(Me.CInformacion_P20_02)
         Me.Groupb59.Controls.Add(Me.CAdvertencia_P20_01)
-        Me.Groupb59.Controls.Add(Me.Quavirix_P20_01_Si_01_Si_01_No_01_No)
-        Me.Groupb59.Controls.Add(Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si)
+        Me.Groupb59.Controls.Add(Me.Radio_P20_01_Si_01_Si_01_No_01_No)
+        Me.Groupb59.Controls.Add(Me.Radio_P20_01_Si_01_Si_01_No_01_Si)
         Me.Groupb59.Controls.Add(Me.Label110)
         Me.Groupb59.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb59.Name = "Groupb59"
@@ -318,29 +318,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P20_01.Size = New System.Drawing.Size(24, 24)
         Me.CAdvertencia_P20_01.TabIndex = 125
         Me.CAdvertencia_P20_01.Visible = False
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 63)
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.Name = "Quavirix_P20_01_Si_01_Si_01_No_01_No"
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.Size = New System.Drawing.Size(294, 19)
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.TabIndex = 57
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.Tag = "2"
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_No.Text = "No"
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.Checked = True
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.Name = "Quavirix_P20_01_Si_01_Si_01_No_01_Si"
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.Size = New System.Drawing.Size(294, 19)
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.TabIndex = 58
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.TabStop = True
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P20_01_Si_01_Si_01_No_01_Si.Text = "Si"
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 63)
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.Name = "Radio_P20_01_Si_01_Si_01_No_01_No"
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.Size = New System.Drawing.Size(294, 19)
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.TabIndex = 57
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.Tag = "2"
+        Me.Radio_P20_01_Si_01_Si_01_No_01_No.Text = "No"
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.Checked = True
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.Name = "Radio_P20_01_Si_01_Si_01_No_01_Si"
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.Size = New System.Drawing.Size(294, 19)
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.TabIndex = 58
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.TabStop = True
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.Tag = "1"
+        Me.Radio_P20_01_Si_01_Si_01_No_01_Si.Text = "Si"
         Me.Label110.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label110.Location = New System.Drawing.Point(8, 12)
         Me.Label110.Name = "Label110"
@@ -358,8 +358,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb52.BorderColor = System.Drawing.Color.Black
         Me.Groupb52.Controls.Add(Me.CInformacion_P20_01)
         Me.Groupb52.Controls.Add(Me.Label105)
-        Me.Groupb52.Controls.Add(Me.Quavirix_P20_01_Si)
-        Me.Groupb52.Controls.Add(Me.Quavirix_P20_01_No)
+        Me.Groupb52.Controls.Add(Me.Radio_P20_01_Si)
+        Me.Groupb52.Controls.Add(Me.Radio_P20_01_No)
         Me.Groupb52.Controls.Add(Me.TPanel_P20_01)
         Me.Groupb52.Location = New System.Drawing.Point(8, 25)
         Me.Groupb52.Name = "Groupb52"
@@ -381,28 +381,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label105.Size = New System.Drawing.Size(332, 16)
         Me.Label105.TabIndex = 0
         Me.Label105.Text = "¿Existen áreas con riesgo de impacto?"
-        Me.Quavirix_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_P20_01_Si.Name = "Quavirix_P20_01_Si"
-        Me.Quavirix_P20_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P20_01_Si.TabIndex = 3
-        Me.Quavirix_P20_01_Si.Tag = "1"
-        Me.Quavirix_P20_01_Si.Text = "Si"
-        Me.Quavirix_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_No.Checked = True
-        Me.Quavirix_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_No.Location = New System.Drawing.Point(16, 147)
-        Me.Quavirix_P20_01_No.Name = "Quavirix_P20_01_No"
-        Me.Quavirix_P20_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P20_01_No.TabIndex = 2
-        Me.Quavirix_P20_01_No.TabStop = True
-        Me.Quavirix_P20_01_No.Tag = "2"
-        Me.Quavirix_P20_01_No.Text = "No"
+        Me.Radio_P20_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_P20_01_Si.Name = "Radio_P20_01_Si"
+        Me.Radio_P20_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P20_01_Si.TabIndex = 3
+        Me.Radio_P20_01_Si.Tag = "1"
+        Me.Radio_P20_01_Si.Text = "Si"
+        Me.Radio_P20_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_No.Checked = True
+        Me.Radio_P20_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_No.Location = New System.Drawing.Point(16, 147)
+        Me.Radio_P20_01_No.Name = "Radio_P20_01_No"
+        Me.Radio_P20_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P20_01_No.TabIndex = 2
+        Me.Radio_P20_01_No.TabStop = True
+        Me.Radio_P20_01_No.Tag = "2"
+        Me.Radio_P20_01_No.Text = "No"
         Me.TPanel_P20_01.Alto_fijo = 80
         Me.TPanel_P20_01.Ancho_fijo = 358
         Me.TPanel_P20_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
@@ -421,8 +421,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.TPanel_P20_01.Visible = False
         Me.Groupb56.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb56.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb56.Controls.Add(Me.Quavirix_P20_01_Si_01_No)
-        Me.Groupb56.Controls.Add(Me.Quavirix_P20_01_Si_01_Si)
+        Me.Groupb56.Controls.Add(Me.Radio_P20_01_Si_01_No)
+        Me.Groupb56.Controls.Add(Me.Radio_P20_01_Si_01_Si)
         Me.Groupb56.Controls.Add(Me.Label106)
         Me.Groupb56.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb56.Location = New System.Drawing.Point(-1, -8)
@@ -431,29 +431,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb56.TabIndex = 132
         Me.Groupb56.TabStop = False
         Me.Groupb56.Text = Nothing
-        Me.Quavirix_P20_01_Si_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si_01_No.Checked = True
-        Me.Quavirix_P20_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si_01_No.Location = New System.Drawing.Point(16, 63)
-        Me.Quavirix_P20_01_Si_01_No.Name = "Quavirix_P20_01_Si_01_No"
-        Me.Quavirix_P20_01_Si_01_No.Size = New System.Drawing.Size(294, 19)
-        Me.Quavirix_P20_01_Si_01_No.TabIndex = 57
-        Me.Quavirix_P20_01_Si_01_No.TabStop = True
-        Me.Quavirix_P20_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P20_01_Si_01_No.Text = "No"
-        Me.Quavirix_P20_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P20_01_Si_01_Si.Name = "Quavirix_P20_01_Si_01_Si"
-        Me.Quavirix_P20_01_Si_01_Si.Size = New System.Drawing.Size(294, 19)
-        Me.Quavirix_P20_01_Si_01_Si.TabIndex = 58
-        Me.Quavirix_P20_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P20_01_Si_01_Si.Text = "Si"
+        Me.Radio_P20_01_Si_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P20_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si_01_No.Checked = True
+        Me.Radio_P20_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si_01_No.Location = New System.Drawing.Point(16, 63)
+        Me.Radio_P20_01_Si_01_No.Name = "Radio_P20_01_Si_01_No"
+        Me.Radio_P20_01_Si_01_No.Size = New System.Drawing.Size(294, 19)
+        Me.Radio_P20_01_Si_01_No.TabIndex = 57
+        Me.Radio_P20_01_Si_01_No.TabStop = True
+        Me.Radio_P20_01_Si_01_No.Tag = "2"
+        Me.Radio_P20_01_Si_01_No.Text = "No"
+        Me.Radio_P20_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_01_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_01_Si_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P20_01_Si_01_Si.Name = "Radio_P20_01_Si_01_Si"
+        Me.Radio_P20_01_Si_01_Si.Size = New System.Drawing.Size(294, 19)
+        Me.Radio_P20_01_Si_01_Si.TabIndex = 58
+        Me.Radio_P20_01_Si_01_Si.Tag = "1"
+        Me.Radio_P20_01_Si_01_Si.Text = "Si"
         Me.Label106.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label106.Location = New System.Drawing.Point(8, 12)
         Me.Label106.Name = "Label106"
@@ -479,8 +479,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb57.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb57.Controls.Add(Me.CAdvertencia_P20_02)
         Me.Groupb57.Controls.Add(Me.Label108)
-        Me.Groupb57.Controls.Add(Me.Quavirix_P20_02_Si_01_No)
-        Me.Groupb57.Controls.Add(Me.Quavirix_P20_02_Si_01_Si)
+        Me.Groupb57.Controls.Add(Me.Radio_P20_02_Si_01_No)
+        Me.Groupb57.Controls.Add(Me.Radio_P20_02_Si_01_Si)
         Me.Groupb57.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb57.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb57.Name = "Groupb57"
@@ -505,28 +505,28 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label108.Text = "¿Las partes vidriadas de puertas y de cerramientos de duchas y bañeras estarán co" & _
             "nstituidas por elementos laminados o templados que resistan sin rotura un impact" & _
             "o de nivel 3, conforme al procedimiento descrito en la norma UNE EN 12600:2003?"
-        Me.Quavirix_P20_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_Si_01_No.Location = New System.Drawing.Point(16, 105)
-        Me.Quavirix_P20_02_Si_01_No.Name = "Quavirix_P20_02_Si_01_No"
-        Me.Quavirix_P20_02_Si_01_No.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P20_02_Si_01_No.TabIndex = 2
-        Me.Quavirix_P20_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P20_02_Si_01_No.Text = "No"
-        Me.Quavirix_P20_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P20_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P20_02_Si_01_Si.Checked = True
-        Me.Quavirix_P20_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P20_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P20_02_Si_01_Si.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P20_02_Si_01_Si.Name = "Quavirix_P20_02_Si_01_Si"
-        Me.Quavirix_P20_02_Si_01_Si.Size = New System.Drawing.Size(328, 19)
-        Me.Quavirix_P20_02_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P20_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P20_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P20_02_Si_01_Si.Text = "Si"
+        Me.Radio_P20_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_Si_01_No.Location = New System.Drawing.Point(16, 105)
+        Me.Radio_P20_02_Si_01_No.Name = "Radio_P20_02_Si_01_No"
+        Me.Radio_P20_02_Si_01_No.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P20_02_Si_01_No.TabIndex = 2
+        Me.Radio_P20_02_Si_01_No.Tag = "2"
+        Me.Radio_P20_02_Si_01_No.Text = "No"
+        Me.Radio_P20_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P20_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P20_02_Si_01_Si.Checked = True
+        Me.Radio_P20_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P20_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P20_02_Si_01_Si.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P20_02_Si_01_Si.Name = "Radio_P20_02_Si_01_Si"
+        Me.Radio_P20_02_Si_01_Si.Size = New System.Drawing.Size(328, 19)
+        Me.Radio_P20_02_Si_01_Si.TabIndex = 3
+        Me.Radio_P20_02_Si_01_Si.TabStop = True
+        Me.Radio_P20_02_Si_01_Si.Tag = "1"
+        Me.Radio_P20_02_Si_01_Si.Text = "Si"
         Me.Label107.BackColor = System.Drawing.Color.White
         Me.Label107.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label107.Font = New System.Drawing.Font("Century Gothic", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -560,8 +560,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb49.Text = "Impacto con elementos insuficientemente perceptibles (artículo 1.4)"
         Me.Groupb62.BorderColor = System.Drawing.Color.Black
         Me.Groupb62.Controls.Add(Me.Label113)
-        Me.Groupb62.Controls.Add(Me.Quavirix_P21_01_Si)
-        Me.Groupb62.Controls.Add(Me.Quavirix_P21_01_No)
+        Me.Groupb62.Controls.Add(Me.Radio_P21_01_Si)
+        Me.Groupb62.Controls.Add(Me.Radio_P21_01_No)
         Me.Groupb62.Location = New System.Drawing.Point(8, 25)
         Me.Groupb62.Name = "Groupb62"
         Me.Groupb62.Size = New System.Drawing.Size(380, 212)
@@ -576,9 +576,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label113.TabIndex = 0
         Me.Label113.Text = "¿Existen grandes superficies acristaladas que se puedan confundir con puertas o a" & _
             "berturas? (lo que excluye el interior de viviendas)"
-        Me.Quavirix_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
     End Sub
 
 End Class

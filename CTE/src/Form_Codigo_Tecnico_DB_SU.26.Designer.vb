@@ -5,36 +5,36 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart13()
-        Me.Quavirix_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P21_01_Si.Name = "Quavirix_P21_01_Si"
-        Me.Quavirix_P21_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P21_01_Si.TabIndex = 3
-        Me.Quavirix_P21_01_Si.Tag = "1"
-        Me.Quavirix_P21_01_Si.Text = "Si"
+        Me.Radio_P21_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P21_01_Si.Name = "Radio_P21_01_Si"
+        Me.Radio_P21_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P21_01_Si.TabIndex = 3
+        Me.Radio_P21_01_Si.Tag = "1"
+        Me.Radio_P21_01_Si.Text = "Si"
         '
-        'Quavirix_P21_01_No
+        'Radio_P21_01_No
         '
-        Me.Quavirix_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_No.Checked = True
-        Me.Quavirix_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_01_No.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P21_01_No.Name = "Quavirix_P21_01_No"
-        Me.Quavirix_P21_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P21_01_No.TabIndex = 2
-        Me.Quavirix_P21_01_No.TabStop = True
-        Me.Quavirix_P21_01_No.Tag = "2"
-        Me.Quavirix_P21_01_No.Text = "No"
+        Me.Radio_P21_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_No.Checked = True
+        Me.Radio_P21_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_01_No.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P21_01_No.Name = "Radio_P21_01_No"
+        Me.Radio_P21_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P21_01_No.TabIndex = 2
+        Me.Radio_P21_01_No.TabStop = True
+        Me.Radio_P21_01_No.Tag = "2"
+        Me.Radio_P21_01_No.Text = "No"
         '
         'Groupb65
         '
         Me.Groupb65.BorderColor = System.Drawing.Color.Black
         Me.Groupb65.Controls.Add(Me.TPanel_P21_03)
         Me.Groupb65.Controls.Add(Me.Label118)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P21_02_Si)
-        Me.Groupb65.Controls.Add(Me.Quavirix_P21_02_No)
+        Me.Groupb65.Controls.Add(Me.Radio_P21_02_Si)
+        Me.Groupb65.Controls.Add(Me.Radio_P21_02_No)
         Me.Groupb65.Location = New System.Drawing.Point(8, 237)
         Me.Groupb65.Name = "Groupb65"
         Me.Groupb65.Size = New System.Drawing.Size(380, 214)
@@ -65,8 +65,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb66.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb66.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb66.Controls.Add(Me.Quavirix_P21_02_Si_01_No)
-        Me.Groupb66.Controls.Add(Me.Quavirix_P21_02_Si_01_Si)
+        Me.Groupb66.Controls.Add(Me.Radio_P21_02_Si_01_No)
+        Me.Groupb66.Controls.Add(Me.Radio_P21_02_Si_01_Si)
         Me.Groupb66.Controls.Add(Me.Label119)
         Me.Groupb66.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb66.Location = New System.Drawing.Point(-1, -8)
@@ -76,33 +76,33 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb66.TabStop = False
         Me.Groupb66.Text = Nothing
         '
-        'Quavirix_P21_02_Si_01_No
+        'Radio_P21_02_Si_01_No
         '
-        Me.Quavirix_P21_02_Si_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_P21_02_Si_01_No.Location = New System.Drawing.Point(16, 59)
-        Me.Quavirix_P21_02_Si_01_No.Name = "Quavirix_P21_02_Si_01_No"
-        Me.Quavirix_P21_02_Si_01_No.Size = New System.Drawing.Size(294, 21)
-        Me.Quavirix_P21_02_Si_01_No.TabIndex = 57
-        Me.Quavirix_P21_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P21_02_Si_01_No.Text = "No"
+        Me.Radio_P21_02_Si_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_P21_02_Si_01_No.Location = New System.Drawing.Point(16, 59)
+        Me.Radio_P21_02_Si_01_No.Name = "Radio_P21_02_Si_01_No"
+        Me.Radio_P21_02_Si_01_No.Size = New System.Drawing.Size(294, 21)
+        Me.Radio_P21_02_Si_01_No.TabIndex = 57
+        Me.Radio_P21_02_Si_01_No.Tag = "2"
+        Me.Radio_P21_02_Si_01_No.Text = "No"
         '
-        'Quavirix_P21_02_Si_01_Si
+        'Radio_P21_02_Si_01_Si
         '
-        Me.Quavirix_P21_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_Si.Checked = True
-        Me.Quavirix_P21_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-        Me.Quavirix_P21_02_Si_01_Si.Name = "Quavirix_P21_02_Si_01_Si"
-        Me.Quavirix_P21_02_Si_01_Si.Size = New System.Drawing.Size(294, 17)
-        Me.Quavirix_P21_02_Si_01_Si.TabIndex = 58
-        Me.Quavirix_P21_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P21_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P21_02_Si_01_Si.Text = "Si"
+        Me.Radio_P21_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_Si.Checked = True
+        Me.Radio_P21_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+        Me.Radio_P21_02_Si_01_Si.Name = "Radio_P21_02_Si_01_Si"
+        Me.Radio_P21_02_Si_01_Si.Size = New System.Drawing.Size(294, 17)
+        Me.Radio_P21_02_Si_01_Si.TabIndex = 58
+        Me.Radio_P21_02_Si_01_Si.TabStop = True
+        Me.Radio_P21_02_Si_01_Si.Tag = "1"
+        Me.Radio_P21_02_Si_01_Si.Text = "Si"
         '
         'Label119
         '
@@ -124,33 +124,33 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label118.TabIndex = 0
         Me.Label118.Text = "¿Existen puertas de vidrio?"
         '
-        'Quavirix_P21_02_Si
+        'Radio_P21_02_Si
         '
-        Me.Quavirix_P21_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_02_Si.Location = New System.Drawing.Point(16, 28)
-        Me.Quavirix_P21_02_Si.Name = "Quavirix_P21_02_Si"
-        Me.Quavirix_P21_02_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P21_02_Si.TabIndex = 3
-        Me.Quavirix_P21_02_Si.Tag = "1"
-        Me.Quavirix_P21_02_Si.Text = "Si"
+        Me.Radio_P21_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_02_Si.Location = New System.Drawing.Point(16, 28)
+        Me.Radio_P21_02_Si.Name = "Radio_P21_02_Si"
+        Me.Radio_P21_02_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P21_02_Si.TabIndex = 3
+        Me.Radio_P21_02_Si.Tag = "1"
+        Me.Radio_P21_02_Si.Text = "Si"
         '
-        'Quavirix_P21_02_No
+        'Radio_P21_02_No
         '
-        Me.Quavirix_P21_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_No.Checked = True
-        Me.Quavirix_P21_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P21_02_No.Location = New System.Drawing.Point(16, 132)
-        Me.Quavirix_P21_02_No.Name = "Quavirix_P21_02_No"
-        Me.Quavirix_P21_02_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P21_02_No.TabIndex = 2
-        Me.Quavirix_P21_02_No.TabStop = True
-        Me.Quavirix_P21_02_No.Tag = "2"
-        Me.Quavirix_P21_02_No.Text = "No"
+        Me.Radio_P21_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_No.Checked = True
+        Me.Radio_P21_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P21_02_No.Location = New System.Drawing.Point(16, 132)
+        Me.Radio_P21_02_No.Name = "Radio_P21_02_No"
+        Me.Radio_P21_02_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P21_02_No.TabIndex = 2
+        Me.Radio_P21_02_No.TabStop = True
+        Me.Radio_P21_02_No.Tag = "2"
+        Me.Radio_P21_02_No.Text = "No"
         '
         'TPanel_P21_01
         '
@@ -174,8 +174,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         'Groupb60
         '
         Me.Groupb60.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb60.Controls.Add(Me.Quavirix_P21_01_Si_01_Si)
-        Me.Groupb60.Controls.Add(Me.Quavirix_P21_01_Si_01_No)
+        Me.Groupb60.Controls.Add(Me.Radio_P21_01_Si_01_Si)
+        Me.Groupb60.Controls.Add(Me.Radio_P21_01_Si_01_No)
         Me.Groupb60.Controls.Add(Me.TPanel_P21_02)
         Me.Groupb60.Controls.Add(Me.Label112)
         Me.Groupb60.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -186,31 +186,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb60.TabStop = False
         Me.Groupb60.Text = Nothing
         '
-        'Quavirix_P21_01_Si_01_Si
+        'Radio_P21_01_Si_01_Si
         '
-        Me.Quavirix_P21_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si_01_Si.Checked = True
-        Me.Quavirix_P21_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P21_01_Si_01_Si.Name = "Quavirix_P21_01_Si_01_Si"
-        Me.Quavirix_P21_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P21_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P21_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P21_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P21_01_Si_01_Si.Text = "Si"
+        Me.Radio_P21_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si_01_Si.Checked = True
+        Me.Radio_P21_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P21_01_Si_01_Si.Name = "Radio_P21_01_Si_01_Si"
+        Me.Radio_P21_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P21_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P21_01_Si_01_Si.TabStop = True
+        Me.Radio_P21_01_Si_01_Si.Tag = "1"
+        Me.Radio_P21_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P21_01_Si_01_No
+        'Radio_P21_01_Si_01_No
         '
-        Me.Quavirix_P21_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si_01_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P21_01_Si_01_No.Name = "Quavirix_P21_01_Si_01_No"
-        Me.Quavirix_P21_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P21_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P21_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P21_01_Si_01_No.Text = "No"
+        Me.Radio_P21_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si_01_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P21_01_Si_01_No.Name = "Radio_P21_01_Si_01_No"
+        Me.Radio_P21_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P21_01_Si_01_No.TabIndex = 2
+        Me.Radio_P21_01_Si_01_No.Tag = "2"
+        Me.Radio_P21_01_Si_01_No.Text = "No"
         '
         'TPanel_P21_02
         '
@@ -236,8 +236,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb61.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb61.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb61.Controls.Add(Me.CAdvertencia_P21_01)
-        Me.Groupb61.Controls.Add(Me.Quavirix_P21_01_Si_01_No_01_No)
-        Me.Groupb61.Controls.Add(Me.Quavirix_P21_01_Si_01_No_01_Si)
+        Me.Groupb61.Controls.Add(Me.Radio_P21_01_Si_01_No_01_No)
+        Me.Groupb61.Controls.Add(Me.Radio_P21_01_Si_01_No_01_Si)
         Me.Groupb61.Controls.Add(Me.Label111)
         Me.Groupb61.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb61.Name = "Groupb61"
@@ -258,33 +258,33 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P21_01.TabIndex = 125
         Me.CAdvertencia_P21_01.Visible = False
         '
-        'Quavirix_P21_01_Si_01_No_01_No
+        'Radio_P21_01_Si_01_No_01_No
         '
-        Me.Quavirix_P21_01_Si_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P21_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_P21_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P21_01_Si_01_No_01_No.Name = "Quavirix_P21_01_Si_01_No_01_No"
-        Me.Quavirix_P21_01_Si_01_No_01_No.Size = New System.Drawing.Size(294, 21)
-        Me.Quavirix_P21_01_Si_01_No_01_No.TabIndex = 57
-        Me.Quavirix_P21_01_Si_01_No_01_No.Tag = "2"
-        Me.Quavirix_P21_01_Si_01_No_01_No.Text = "No"
+        Me.Radio_P21_01_Si_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P21_01_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_P21_01_Si_01_No_01_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P21_01_Si_01_No_01_No.Name = "Radio_P21_01_Si_01_No_01_No"
+        Me.Radio_P21_01_Si_01_No_01_No.Size = New System.Drawing.Size(294, 21)
+        Me.Radio_P21_01_Si_01_No_01_No.TabIndex = 57
+        Me.Radio_P21_01_Si_01_No_01_No.Tag = "2"
+        Me.Radio_P21_01_Si_01_No_01_No.Text = "No"
         '
-        'Quavirix_P21_01_Si_01_No_01_Si
+        'Radio_P21_01_Si_01_No_01_Si
         '
-        Me.Quavirix_P21_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_01_Si_01_No_01_Si.Checked = True
-        Me.Quavirix_P21_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P21_01_Si_01_No_01_Si.Name = "Quavirix_P21_01_Si_01_No_01_Si"
-        Me.Quavirix_P21_01_Si_01_No_01_Si.Size = New System.Drawing.Size(294, 17)
-        Me.Quavirix_P21_01_Si_01_No_01_Si.TabIndex = 58
-        Me.Quavirix_P21_01_Si_01_No_01_Si.TabStop = True
-        Me.Quavirix_P21_01_Si_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P21_01_Si_01_No_01_Si.Text = "Si"
+        Me.Radio_P21_01_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_01_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_01_Si_01_No_01_Si.Checked = True
+        Me.Radio_P21_01_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_01_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P21_01_Si_01_No_01_Si.Name = "Radio_P21_01_Si_01_No_01_Si"
+        Me.Radio_P21_01_Si_01_No_01_Si.Size = New System.Drawing.Size(294, 17)
+        Me.Radio_P21_01_Si_01_No_01_Si.TabIndex = 58
+        Me.Radio_P21_01_Si_01_No_01_Si.TabStop = True
+        Me.Radio_P21_01_Si_01_No_01_Si.Tag = "1"
+        Me.Radio_P21_01_Si_01_No_01_Si.Text = "Si"
         '
         'Label111
         '
@@ -331,8 +331,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         'Groupb63
         '
         Me.Groupb63.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb63.Controls.Add(Me.Quavirix_P21_02_Si_01_No_01_Si)
-        Me.Groupb63.Controls.Add(Me.Quavirix_P21_02_Si_01_No_01_No)
+        Me.Groupb63.Controls.Add(Me.Radio_P21_02_Si_01_No_01_Si)
+        Me.Groupb63.Controls.Add(Me.Radio_P21_02_Si_01_No_01_No)
         Me.Groupb63.Controls.Add(Me.TPanel_P21_05)
         Me.Groupb63.Controls.Add(Me.Label116)
         Me.Groupb63.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -343,31 +343,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb63.TabStop = False
         Me.Groupb63.Text = Nothing
         '
-        'Quavirix_P21_02_Si_01_No_01_Si
+        'Radio_P21_02_Si_01_No_01_Si
         '
-        Me.Quavirix_P21_02_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_No_01_Si.Checked = True
-        Me.Quavirix_P21_02_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P21_02_Si_01_No_01_Si.Name = "Quavirix_P21_02_Si_01_No_01_Si"
-        Me.Quavirix_P21_02_Si_01_No_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P21_02_Si_01_No_01_Si.TabIndex = 3
-        Me.Quavirix_P21_02_Si_01_No_01_Si.TabStop = True
-        Me.Quavirix_P21_02_Si_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P21_02_Si_01_No_01_Si.Text = "Si"
+        Me.Radio_P21_02_Si_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_No_01_Si.Checked = True
+        Me.Radio_P21_02_Si_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_No_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P21_02_Si_01_No_01_Si.Name = "Radio_P21_02_Si_01_No_01_Si"
+        Me.Radio_P21_02_Si_01_No_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P21_02_Si_01_No_01_Si.TabIndex = 3
+        Me.Radio_P21_02_Si_01_No_01_Si.TabStop = True
+        Me.Radio_P21_02_Si_01_No_01_Si.Tag = "1"
+        Me.Radio_P21_02_Si_01_No_01_Si.Text = "Si"
         '
-        'Quavirix_P21_02_Si_01_No_01_No
+        'Radio_P21_02_Si_01_No_01_No
         '
-        Me.Quavirix_P21_02_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_No_01_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P21_02_Si_01_No_01_No.Name = "Quavirix_P21_02_Si_01_No_01_No"
-        Me.Quavirix_P21_02_Si_01_No_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P21_02_Si_01_No_01_No.TabIndex = 2
-        Me.Quavirix_P21_02_Si_01_No_01_No.Tag = "2"
-        Me.Quavirix_P21_02_Si_01_No_01_No.Text = "No"
+        Me.Radio_P21_02_Si_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_No_01_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P21_02_Si_01_No_01_No.Name = "Radio_P21_02_Si_01_No_01_No"
+        Me.Radio_P21_02_Si_01_No_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P21_02_Si_01_No_01_No.TabIndex = 2
+        Me.Radio_P21_02_Si_01_No_01_No.Tag = "2"
+        Me.Radio_P21_02_Si_01_No_01_No.Text = "No"
         '
         'TPanel_P21_05
         '
@@ -393,8 +393,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb64.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb64.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb64.Controls.Add(Me.CAdvertencia_P21_02)
-        Me.Groupb64.Controls.Add(Me.Quavirix_P21_02_Si_01_No_01_No_01_No)
-        Me.Groupb64.Controls.Add(Me.Quavirix_P21_02_Si_01_No_01_No_01_Si)
+        Me.Groupb64.Controls.Add(Me.Radio_P21_02_Si_01_No_01_No_01_No)
+        Me.Groupb64.Controls.Add(Me.Radio_P21_02_Si_01_No_01_No_01_Si)
         Me.Groupb64.Controls.Add(Me.Label114)
         Me.Groupb64.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb64.Name = "Groupb64"
@@ -415,33 +415,33 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P21_02.TabIndex = 125
         Me.CAdvertencia_P21_02.Visible = False
         '
-        'Quavirix_P21_02_Si_01_No_01_No_01_No
+        'Radio_P21_02_Si_01_No_01_No_01_No
         '
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.Name = "Quavirix_P21_02_Si_01_No_01_No_01_No"
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.Size = New System.Drawing.Size(294, 21)
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.TabIndex = 57
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.Tag = "2"
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_No.Text = "No"
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.Name = "Radio_P21_02_Si_01_No_01_No_01_No"
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.Size = New System.Drawing.Size(294, 21)
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.TabIndex = 57
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.Tag = "2"
+        Me.Radio_P21_02_Si_01_No_01_No_01_No.Text = "No"
         '
-        'Quavirix_P21_02_Si_01_No_01_No_01_Si
+        'Radio_P21_02_Si_01_No_01_No_01_Si
         '
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.Checked = True
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.Name = "Quavirix_P21_02_Si_01_No_01_No_01_Si"
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.Size = New System.Drawing.Size(294, 17)
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.TabIndex = 58
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.TabStop = True
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.Tag = "1"
-        Me.Quavirix_P21_02_Si_01_No_01_No_01_Si.Text = "Si"
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.Checked = True
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.Name = "Radio_P21_02_Si_01_No_01_No_01_Si"
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.Size = New System.Drawing.Size(294, 17)
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.TabIndex = 58
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.TabStop = True
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.Tag = "1"
+        Me.Radio_P21_02_Si_01_No_01_No_01_Si.Text = "Si"
         '
         'Label114
         '
@@ -530,8 +530,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb71.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb71.Controls.Add(Me.CInformacion_P22_01)
         Me.Groupb71.Controls.Add(Me.CAdvertencia_P22_01)
-        Me.Groupb71.Controls.Add(Me.Quavirix_P22_01_Si_01_Si)
-        Me.Groupb71.Controls.Add(Me.Quavirix_P22_01_Si_01_No)
+        Me.Groupb71.Controls.Add(Me.Radio_P22_01_Si_01_Si)
+        Me.Groupb71.Controls.Add(Me.Radio_P22_01_Si_01_No)
         Me.Groupb71.Controls.Add(Me.Label126)
         Me.Groupb71.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb71.Location = New System.Drawing.Point(-1, -8)
@@ -563,31 +563,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P22_01.TabIndex = 126
         Me.CAdvertencia_P22_01.Visible = False
         '
-        'Quavirix_P22_01_Si_01_Si
+        'Radio_P22_01_Si_01_Si
         '
-        Me.Quavirix_P22_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_01_Si.Checked = True
-        Me.Quavirix_P22_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P22_01_Si_01_Si.Name = "Quavirix_P22_01_Si_01_Si"
-        Me.Quavirix_P22_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P22_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P22_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P22_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si_01_Si.Text = "Si"
+        Me.Radio_P22_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_01_Si.Checked = True
+        Me.Radio_P22_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P22_01_Si_01_Si.Name = "Radio_P22_01_Si_01_Si"
+        Me.Radio_P22_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P22_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P22_01_Si_01_Si.TabStop = True
+        Me.Radio_P22_01_Si_01_Si.Tag = "1"
+        Me.Radio_P22_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P22_01_Si_01_No
+        'Radio_P22_01_Si_01_No
         '
-        Me.Quavirix_P22_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si_01_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P22_01_Si_01_No.Name = "Quavirix_P22_01_Si_01_No"
-        Me.Quavirix_P22_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P22_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P22_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P22_01_Si_01_No.Text = "No"
+        Me.Radio_P22_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si_01_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P22_01_Si_01_No.Name = "Radio_P22_01_Si_01_No"
+        Me.Radio_P22_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P22_01_Si_01_No.TabIndex = 2
+        Me.Radio_P22_01_Si_01_No.Tag = "2"
+        Me.Radio_P22_01_Si_01_No.Text = "No"
         '
         'Label126
         '
@@ -604,8 +604,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb73.BorderColor = System.Drawing.Color.Black
         Me.Groupb73.Controls.Add(Me.Label127)
-        Me.Groupb73.Controls.Add(Me.Quavirix_P22_01_Si)
-        Me.Groupb73.Controls.Add(Me.Quavirix_P22_01_No)
+        Me.Groupb73.Controls.Add(Me.Radio_P22_01_Si)
+        Me.Groupb73.Controls.Add(Me.Radio_P22_01_No)
         Me.Groupb73.Location = New System.Drawing.Point(8, 25)
         Me.Groupb73.Name = "Groupb73"
         Me.Groupb73.Size = New System.Drawing.Size(380, 98)
@@ -623,33 +623,33 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label127.TabIndex = 0
         Me.Label127.Text = "¿Existen puertas correderas de accionamiento manual?"
         '
-        'Quavirix_P22_01_Si
+        'Radio_P22_01_Si
         '
-        Me.Quavirix_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P22_01_Si.Name = "Quavirix_P22_01_Si"
-        Me.Quavirix_P22_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P22_01_Si.TabIndex = 3
-        Me.Quavirix_P22_01_Si.Tag = "1"
-        Me.Quavirix_P22_01_Si.Text = "Si"
+        Me.Radio_P22_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P22_01_Si.Name = "Radio_P22_01_Si"
+        Me.Radio_P22_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P22_01_Si.TabIndex = 3
+        Me.Radio_P22_01_Si.Tag = "1"
+        Me.Radio_P22_01_Si.Text = "Si"
         '
-        'Quavirix_P22_01_No
+        'Radio_P22_01_No
         '
-        Me.Quavirix_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_01_No.Checked = True
-        Me.Quavirix_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_01_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P22_01_No.Name = "Quavirix_P22_01_No"
-        Me.Quavirix_P22_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P22_01_No.TabIndex = 2
-        Me.Quavirix_P22_01_No.TabStop = True
-        Me.Quavirix_P22_01_No.Tag = "2"
-        Me.Quavirix_P22_01_No.Text = "No"
+        Me.Radio_P22_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_01_No.Checked = True
+        Me.Radio_P22_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_01_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P22_01_No.Name = "Radio_P22_01_No"
+        Me.Radio_P22_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P22_01_No.TabIndex = 2
+        Me.Radio_P22_01_No.TabStop = True
+        Me.Radio_P22_01_No.Tag = "2"
+        Me.Radio_P22_01_No.Text = "No"
         '
         'TPanel_P22_02
         '
@@ -674,8 +674,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb72.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb72.Controls.Add(Me.CAdvertencia_P22_02)
-        Me.Groupb72.Controls.Add(Me.Quavirix_P22_02_Si_01_Si)
-        Me.Groupb72.Controls.Add(Me.Quavirix_P22_02_Si_01_No)
+        Me.Groupb72.Controls.Add(Me.Radio_P22_02_Si_01_Si)
+        Me.Groupb72.Controls.Add(Me.Radio_P22_02_Si_01_No)
         Me.Groupb72.Controls.Add(Me.Label124)
         Me.Groupb72.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb72.Location = New System.Drawing.Point(-1, -8)
@@ -697,31 +697,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P22_02.TabIndex = 126
         Me.CAdvertencia_P22_02.Visible = False
         '
-        'Quavirix_P22_02_Si_01_Si
+        'Radio_P22_02_Si_01_Si
         '
-        Me.Quavirix_P22_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_02_Si_01_Si.Checked = True
-        Me.Quavirix_P22_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P22_02_Si_01_Si.Name = "Quavirix_P22_02_Si_01_Si"
-        Me.Quavirix_P22_02_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P22_02_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P22_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P22_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P22_02_Si_01_Si.Text = "Si"
+        Me.Radio_P22_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_02_Si_01_Si.Checked = True
+        Me.Radio_P22_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_02_Si_01_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P22_02_Si_01_Si.Name = "Radio_P22_02_Si_01_Si"
+        Me.Radio_P22_02_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P22_02_Si_01_Si.TabIndex = 3
+        Me.Radio_P22_02_Si_01_Si.TabStop = True
+        Me.Radio_P22_02_Si_01_Si.Tag = "1"
+        Me.Radio_P22_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P22_02_Si_01_No
+        'Radio_P22_02_Si_01_No
         '
-        Me.Quavirix_P22_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_02_Si_01_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P22_02_Si_01_No.Name = "Quavirix_P22_02_Si_01_No"
-        Me.Quavirix_P22_02_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P22_02_Si_01_No.TabIndex = 2
-        Me.Quavirix_P22_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P22_02_Si_01_No.Text = "No"
+        Me.Radio_P22_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_02_Si_01_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P22_02_Si_01_No.Name = "Radio_P22_02_Si_01_No"
+        Me.Radio_P22_02_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P22_02_Si_01_No.TabIndex = 2
+        Me.Radio_P22_02_Si_01_No.Tag = "2"
+        Me.Radio_P22_02_Si_01_No.Text = "No"
         '
         'Label124
         '
@@ -739,8 +739,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb74.BorderColor = System.Drawing.Color.Black
         Me.Groupb74.Controls.Add(Me.Label125)
-        Me.Groupb74.Controls.Add(Me.Quavirix_P22_02_Si)
-        Me.Groupb74.Controls.Add(Me.Quavirix_P22_02_No)
+        Me.Groupb74.Controls.Add(Me.Radio_P22_02_Si)
+        Me.Groupb74.Controls.Add(Me.Radio_P22_02_No)
         Me.Groupb74.Location = New System.Drawing.Point(8, 123)
         Me.Groupb74.Name = "Groupb74"
         Me.Groupb74.Size = New System.Drawing.Size(380, 98)

@@ -9,33 +9,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label125.TabIndex = 0
         Me.Label125.Text = "¿Existen elementos de apertura y cierre automáticos?"
         '
-        'Quavirix_P22_02_Si 
+        'Radio_P22_02_Si 
         '
-        Me.Quavirix_P22_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_02_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P22_02_Si.Name = "Quavirix_P22_02_Si"
-        Me.Quavirix_P22_02_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P22_02_Si.TabIndex = 3
-        Me.Quavirix_P22_02_Si.Tag = "1"
-        Me.Quavirix_P22_02_Si.Text = "Si"
+        Me.Radio_P22_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_02_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P22_02_Si.Name = "Radio_P22_02_Si"
+        Me.Radio_P22_02_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P22_02_Si.TabIndex = 3
+        Me.Radio_P22_02_Si.Tag = "1"
+        Me.Radio_P22_02_Si.Text = "Si"
         '
-        'Quavirix_P22_02_No 
+        'Radio_P22_02_No 
         '
-        Me.Quavirix_P22_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P22_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P22_02_No.Checked = True
-        Me.Quavirix_P22_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P22_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P22_02_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P22_02_No.Name = "Quavirix_P22_02_No"
-        Me.Quavirix_P22_02_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P22_02_No.TabIndex = 2
-        Me.Quavirix_P22_02_No.TabStop = True
-        Me.Quavirix_P22_02_No.Tag = "2"
-        Me.Quavirix_P22_02_No.Text = "No"
+        Me.Radio_P22_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P22_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P22_02_No.Checked = True
+        Me.Radio_P22_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P22_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P22_02_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P22_02_No.Name = "Radio_P22_02_No"
+        Me.Radio_P22_02_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P22_02_No.TabIndex = 2
+        Me.Radio_P22_02_No.TabStop = True
+        Me.Radio_P22_02_No.Tag = "2"
+        Me.Radio_P22_02_No.Text = "No"
         '
         'Label128 
         '
@@ -114,8 +114,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb69.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb69.Controls.Add(Me.CAdvertencia_P23_01)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P23_01_Si_01_Si)
-        Me.Groupb69.Controls.Add(Me.Quavirix_P23_01_Si_01_No)
+        Me.Groupb69.Controls.Add(Me.Radio_P23_01_Si_01_Si)
+        Me.Groupb69.Controls.Add(Me.Radio_P23_01_Si_01_No)
         Me.Groupb69.Controls.Add(Me.Label122)
         Me.Groupb69.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb69.Location = New System.Drawing.Point(-1, -8)
@@ -137,31 +137,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P23_01.TabIndex = 126
         Me.CAdvertencia_P23_01.Visible = False
         '
-        'Quavirix_P23_01_Si_01_Si 
+        'Radio_P23_01_Si_01_Si 
         '
-        Me.Quavirix_P23_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_Si_01_Si.Checked = True
-        Me.Quavirix_P23_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P23_01_Si_01_Si.Name = "Quavirix_P23_01_Si_01_Si"
-        Me.Quavirix_P23_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P23_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P23_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P23_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P23_01_Si_01_Si.Text = "Si"
+        Me.Radio_P23_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_Si_01_Si.Checked = True
+        Me.Radio_P23_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_Si_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P23_01_Si_01_Si.Name = "Radio_P23_01_Si_01_Si"
+        Me.Radio_P23_01_Si_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P23_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P23_01_Si_01_Si.TabStop = True
+        Me.Radio_P23_01_Si_01_Si.Tag = "1"
+        Me.Radio_P23_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P23_01_Si_01_No 
+        'Radio_P23_01_Si_01_No 
         '
-        Me.Quavirix_P23_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_Si_01_No.Location = New System.Drawing.Point(16, 93)
-        Me.Quavirix_P23_01_Si_01_No.Name = "Quavirix_P23_01_Si_01_No"
-        Me.Quavirix_P23_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P23_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P23_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P23_01_Si_01_No.Text = "No"
+        Me.Radio_P23_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_Si_01_No.Location = New System.Drawing.Point(16, 93)
+        Me.Radio_P23_01_Si_01_No.Name = "Radio_P23_01_Si_01_No"
+        Me.Radio_P23_01_Si_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P23_01_Si_01_No.TabIndex = 2
+        Me.Radio_P23_01_Si_01_No.Tag = "2"
+        Me.Radio_P23_01_Si_01_No.Text = "No"
         '
         'Label122 
         '
@@ -178,8 +178,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         'Groupb70 
         '
         Me.Groupb70.BorderColor = System.Drawing.Color.Black
-        Me.Groupb70.Controls.Add(Me.Quavirix_P23_01_Si)
-        Me.Groupb70.Controls.Add(Me.Quavirix_P23_01_No)
+        Me.Groupb70.Controls.Add(Me.Radio_P23_01_Si)
+        Me.Groupb70.Controls.Add(Me.Radio_P23_01_No)
         Me.Groupb70.Controls.Add(Me.Label123)
         Me.Groupb70.Location = New System.Drawing.Point(8, 25)
         Me.Groupb70.Name = "Groupb70"
@@ -188,33 +188,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb70.TabStop = False
         Me.Groupb70.Text = Nothing
         '
-        'Quavirix_P23_01_Si 
+        'Radio_P23_01_Si 
         '
-        Me.Quavirix_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_Si.Location = New System.Drawing.Point(16, 76)
-        Me.Quavirix_P23_01_Si.Name = "Quavirix_P23_01_Si"
-        Me.Quavirix_P23_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P23_01_Si.TabIndex = 3
-        Me.Quavirix_P23_01_Si.Tag = "1"
-        Me.Quavirix_P23_01_Si.Text = "Si"
+        Me.Radio_P23_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_Si.Location = New System.Drawing.Point(16, 76)
+        Me.Radio_P23_01_Si.Name = "Radio_P23_01_Si"
+        Me.Radio_P23_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P23_01_Si.TabIndex = 3
+        Me.Radio_P23_01_Si.Tag = "1"
+        Me.Radio_P23_01_Si.Text = "Si"
         '
-        'Quavirix_P23_01_No 
+        'Radio_P23_01_No 
         '
-        Me.Quavirix_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_01_No.Checked = True
-        Me.Quavirix_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_01_No.Location = New System.Drawing.Point(16, 93)
-        Me.Quavirix_P23_01_No.Name = "Quavirix_P23_01_No"
-        Me.Quavirix_P23_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P23_01_No.TabIndex = 2
-        Me.Quavirix_P23_01_No.TabStop = True
-        Me.Quavirix_P23_01_No.Tag = "2"
-        Me.Quavirix_P23_01_No.Text = "No"
+        Me.Radio_P23_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_01_No.Checked = True
+        Me.Radio_P23_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_01_No.Location = New System.Drawing.Point(16, 93)
+        Me.Radio_P23_01_No.Name = "Radio_P23_01_No"
+        Me.Radio_P23_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P23_01_No.TabIndex = 2
+        Me.Radio_P23_01_No.TabStop = True
+        Me.Radio_P23_01_No.Tag = "2"
+        Me.Radio_P23_01_No.Text = "No"
         '
         'Label123 
         '
@@ -232,8 +232,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb68.BorderColor = System.Drawing.Color.Black
         Me.Groupb68.Controls.Add(Me.CAdvertencia_P23_02)
-        Me.Groupb68.Controls.Add(Me.Quavirix_P23_02_Si)
-        Me.Groupb68.Controls.Add(Me.Quavirix_P23_02_No)
+        Me.Groupb68.Controls.Add(Me.Radio_P23_02_Si)
+        Me.Groupb68.Controls.Add(Me.Radio_P23_02_No)
         Me.Groupb68.Controls.Add(Me.Label121)
         Me.Groupb68.Location = New System.Drawing.Point(8, 143)
         Me.Groupb68.Name = "Groupb68"
@@ -254,33 +254,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P23_02.TabIndex = 127
         Me.CAdvertencia_P23_02.Visible = False
         '
-        'Quavirix_P23_02_Si 
+        'Radio_P23_02_Si 
         '
-        Me.Quavirix_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_Si.Checked = True
-        Me.Quavirix_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_02_Si.Location = New System.Drawing.Point(16, 92)
-        Me.Quavirix_P23_02_Si.Name = "Quavirix_P23_02_Si"
-        Me.Quavirix_P23_02_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P23_02_Si.TabIndex = 3
-        Me.Quavirix_P23_02_Si.TabStop = True
-        Me.Quavirix_P23_02_Si.Tag = "1"
-        Me.Quavirix_P23_02_Si.Text = "Si"
+        Me.Radio_P23_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_Si.Checked = True
+        Me.Radio_P23_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_02_Si.Location = New System.Drawing.Point(16, 92)
+        Me.Radio_P23_02_Si.Name = "Radio_P23_02_Si"
+        Me.Radio_P23_02_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P23_02_Si.TabIndex = 3
+        Me.Radio_P23_02_Si.TabStop = True
+        Me.Radio_P23_02_Si.Tag = "1"
+        Me.Radio_P23_02_Si.Text = "Si"
         '
-        'Quavirix_P23_02_No 
+        'Radio_P23_02_No 
         '
-        Me.Quavirix_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_02_No.Location = New System.Drawing.Point(16, 109)
-        Me.Quavirix_P23_02_No.Name = "Quavirix_P23_02_No"
-        Me.Quavirix_P23_02_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P23_02_No.TabIndex = 2
-        Me.Quavirix_P23_02_No.Tag = "2"
-        Me.Quavirix_P23_02_No.Text = "No"
+        Me.Radio_P23_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_02_No.Location = New System.Drawing.Point(16, 109)
+        Me.Radio_P23_02_No.Name = "Radio_P23_02_No"
+        Me.Radio_P23_02_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P23_02_No.TabIndex = 2
+        Me.Radio_P23_02_No.Tag = "2"
+        Me.Radio_P23_02_No.Text = "No"
         '
         'Label121 
         '
@@ -299,8 +299,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb67.BorderColor = System.Drawing.Color.Black
         Me.Groupb67.Controls.Add(Me.CAdvertencia_P23_03)
-        Me.Groupb67.Controls.Add(Me.Quavirix_P23_03_Si)
-        Me.Groupb67.Controls.Add(Me.Quavirix_P23_03_No)
+        Me.Groupb67.Controls.Add(Me.Radio_P23_03_Si)
+        Me.Groupb67.Controls.Add(Me.Radio_P23_03_No)
         Me.Groupb67.Controls.Add(Me.Label120)
         Me.Groupb67.Location = New System.Drawing.Point(8, 277)
         Me.Groupb67.Name = "Groupb67"
@@ -321,33 +321,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P23_03.TabIndex = 127
         Me.CAdvertencia_P23_03.Visible = False
         '
-        'Quavirix_P23_03_Si 
+        'Radio_P23_03_Si 
         '
-        Me.Quavirix_P23_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_03_Si.Checked = True
-        Me.Quavirix_P23_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_03_Si.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P23_03_Si.Name = "Quavirix_P23_03_Si"
-        Me.Quavirix_P23_03_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P23_03_Si.TabIndex = 3
-        Me.Quavirix_P23_03_Si.TabStop = True
-        Me.Quavirix_P23_03_Si.Tag = "1"
-        Me.Quavirix_P23_03_Si.Text = "Si"
+        Me.Radio_P23_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_03_Si.Checked = True
+        Me.Radio_P23_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_03_Si.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P23_03_Si.Name = "Radio_P23_03_Si"
+        Me.Radio_P23_03_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P23_03_Si.TabIndex = 3
+        Me.Radio_P23_03_Si.TabStop = True
+        Me.Radio_P23_03_Si.Tag = "1"
+        Me.Radio_P23_03_Si.Text = "Si"
         '
-        'Quavirix_P23_03_No 
+        'Radio_P23_03_No 
         '
-        Me.Quavirix_P23_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P23_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P23_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P23_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P23_03_No.Location = New System.Drawing.Point(16, 79)
-        Me.Quavirix_P23_03_No.Name = "Quavirix_P23_03_No"
-        Me.Quavirix_P23_03_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P23_03_No.TabIndex = 2
-        Me.Quavirix_P23_03_No.Tag = "2"
-        Me.Quavirix_P23_03_No.Text = "No"
+        Me.Radio_P23_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P23_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P23_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P23_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P23_03_No.Location = New System.Drawing.Point(16, 79)
+        Me.Radio_P23_03_No.Name = "Radio_P23_03_No"
+        Me.Radio_P23_03_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P23_03_No.TabIndex = 2
+        Me.Radio_P23_03_No.Tag = "2"
+        Me.Radio_P23_03_No.Text = "No"
         '
         'Label120 
         '
@@ -390,8 +390,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb75.BorderColor = System.Drawing.Color.Black
         Me.Groupb75.Controls.Add(Me.CAdvertencia_P24_02)
-        Me.Groupb75.Controls.Add(Me.Quavirix_P24_02_Si)
-        Me.Groupb75.Controls.Add(Me.Quavirix_P24_02_No)
+        Me.Groupb75.Controls.Add(Me.Radio_P24_02_Si)
+        Me.Groupb75.Controls.Add(Me.Radio_P24_02_No)
         Me.Groupb75.Controls.Add(Me.Label130)
         Me.Groupb75.Location = New System.Drawing.Point(8, 113)
         Me.Groupb75.Name = "Groupb75"
@@ -412,33 +412,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P24_02.TabIndex = 127
         Me.CAdvertencia_P24_02.Visible = False
         '
-        'Quavirix_P24_02_Si 
+        'Radio_P24_02_Si 
         '
-        Me.Quavirix_P24_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_02_Si.Checked = True
-        Me.Quavirix_P24_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_02_Si.Location = New System.Drawing.Point(16, 45)
-        Me.Quavirix_P24_02_Si.Name = "Quavirix_P24_02_Si"
-        Me.Quavirix_P24_02_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P24_02_Si.TabIndex = 3
-        Me.Quavirix_P24_02_Si.TabStop = True
-        Me.Quavirix_P24_02_Si.Tag = "1"
-        Me.Quavirix_P24_02_Si.Text = "Si"
+        Me.Radio_P24_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_02_Si.Checked = True
+        Me.Radio_P24_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_02_Si.Location = New System.Drawing.Point(16, 45)
+        Me.Radio_P24_02_Si.Name = "Radio_P24_02_Si"
+        Me.Radio_P24_02_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P24_02_Si.TabIndex = 3
+        Me.Radio_P24_02_Si.TabStop = True
+        Me.Radio_P24_02_Si.Tag = "1"
+        Me.Radio_P24_02_Si.Text = "Si"
         '
-        'Quavirix_P24_02_No 
+        'Radio_P24_02_No 
         '
-        Me.Quavirix_P24_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_02_No.Location = New System.Drawing.Point(16, 63)
-        Me.Quavirix_P24_02_No.Name = "Quavirix_P24_02_No"
-        Me.Quavirix_P24_02_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P24_02_No.TabIndex = 2
-        Me.Quavirix_P24_02_No.Tag = "2"
-        Me.Quavirix_P24_02_No.Text = "No"
+        Me.Radio_P24_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_02_No.Location = New System.Drawing.Point(16, 63)
+        Me.Radio_P24_02_No.Name = "Radio_P24_02_No"
+        Me.Radio_P24_02_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P24_02_No.TabIndex = 2
+        Me.Radio_P24_02_No.Tag = "2"
+        Me.Radio_P24_02_No.Text = "No"
         '
         'Label130 
         '
@@ -455,8 +455,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb78.BorderColor = System.Drawing.Color.Black
         Me.Groupb78.Controls.Add(Me.CAdvertencia_P24_01)
         Me.Groupb78.Controls.Add(Me.CInformacion_P24_01)
-        Me.Groupb78.Controls.Add(Me.Quavirix_P24_01_Si)
-        Me.Groupb78.Controls.Add(Me.Quavirix_P24_01_No)
+        Me.Groupb78.Controls.Add(Me.Radio_P24_01_Si)
+        Me.Groupb78.Controls.Add(Me.Radio_P24_01_No)
         Me.Groupb78.Controls.Add(Me.Label133)
         Me.Groupb78.Location = New System.Drawing.Point(8, 25)
         Me.Groupb78.Name = "Groupb78"
@@ -487,33 +487,33 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CInformacion_P24_01.Size = New System.Drawing.Size(26, 26)
         Me.CInformacion_P24_01.TabIndex = 4
         '
-        'Quavirix_P24_01_Si 
+        'Radio_P24_01_Si 
         '
-        Me.Quavirix_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_Si.Checked = True
-        Me.Quavirix_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P24_01_Si.Name = "Quavirix_P24_01_Si"
-        Me.Quavirix_P24_01_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P24_01_Si.TabIndex = 3
-        Me.Quavirix_P24_01_Si.TabStop = True
-        Me.Quavirix_P24_01_Si.Tag = "1"
-        Me.Quavirix_P24_01_Si.Text = "Si"
+        Me.Radio_P24_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_Si.Checked = True
+        Me.Radio_P24_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P24_01_Si.Name = "Radio_P24_01_Si"
+        Me.Radio_P24_01_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P24_01_Si.TabIndex = 3
+        Me.Radio_P24_01_Si.TabStop = True
+        Me.Radio_P24_01_Si.Tag = "1"
+        Me.Radio_P24_01_Si.Text = "Si"
         '
-        'Quavirix_P24_01_No 
+        'Radio_P24_01_No 
         '
-        Me.Quavirix_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_01_No.Location = New System.Drawing.Point(16, 63)
-        Me.Quavirix_P24_01_No.Name = "Quavirix_P24_01_No"
-        Me.Quavirix_P24_01_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P24_01_No.TabIndex = 2
-        Me.Quavirix_P24_01_No.Tag = "2"
-        Me.Quavirix_P24_01_No.Text = "No"
+        Me.Radio_P24_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_01_No.Location = New System.Drawing.Point(16, 63)
+        Me.Radio_P24_01_No.Name = "Radio_P24_01_No"
+        Me.Radio_P24_01_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P24_01_No.TabIndex = 2
+        Me.Radio_P24_01_No.Tag = "2"
+        Me.Radio_P24_01_No.Text = "No"
         '
         'Label133 
         '
@@ -531,9 +531,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.GBox_P24_03.BorderColor = System.Drawing.Color.Black
         Me.GBox_P24_03.Controls.Add(Me.CInformacion_P24_02)
         Me.GBox_P24_03.Controls.Add(Me.CAdvertencia_P24_03)
-        Me.GBox_P24_03.Controls.Add(Me.Quavirix_P24_03_No)
+        Me.GBox_P24_03.Controls.Add(Me.Radio_P24_03_No)
         Me.GBox_P24_03.Controls.Add(Me.Label132)
-        Me.GBox_P24_03.Controls.Add(Me.Quavirix_P24_03_Si)
+        Me.GBox_P24_03.Controls.Add(Me.Radio_P24_03_Si)
         Me.GBox_P24_03.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GBox_P24_03.Location = New System.Drawing.Point(8, 201)
         Me.GBox_P24_03.Name = "GBox_P24_03"
@@ -564,18 +564,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P24_03.TabIndex = 126
         Me.CAdvertencia_P24_03.Visible = False
         '
-        'Quavirix_P24_03_No 
+        'Radio_P24_03_No 
         '
-        Me.Quavirix_P24_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_03_No.Location = New System.Drawing.Point(16, 148)
-        Me.Quavirix_P24_03_No.Name = "Quavirix_P24_03_No"
-        Me.Quavirix_P24_03_No.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P24_03_No.TabIndex = 2
-        Me.Quavirix_P24_03_No.Tag = "2"
-        Me.Quavirix_P24_03_No.Text = "No"
+        Me.Radio_P24_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_03_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_03_No.Location = New System.Drawing.Point(16, 148)
+        Me.Radio_P24_03_No.Name = "Radio_P24_03_No"
+        Me.Radio_P24_03_No.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P24_03_No.TabIndex = 2
+        Me.Radio_P24_03_No.Tag = "2"
+        Me.Radio_P24_03_No.Text = "No"
         '
         'Label132 
         '
@@ -590,20 +590,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "cines, teatros, auditorios, discotecas, etc., se dispondrá una iluminación de b" & _
             "alizamiento en las rampas y en cada uno de los peldaños de las escaleras?"
         '
-        'Quavirix_P24_03_Si 
+        'Radio_P24_03_Si 
         '
-        Me.Quavirix_P24_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P24_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P24_03_Si.Checked = True
-        Me.Quavirix_P24_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P24_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P24_03_Si.Location = New System.Drawing.Point(16, 130)
-        Me.Quavirix_P24_03_Si.Name = "Quavirix_P24_03_Si"
-        Me.Quavirix_P24_03_Si.Size = New System.Drawing.Size(328, 20)
-        Me.Quavirix_P24_03_Si.TabIndex = 3
-        Me.Quavirix_P24_03_Si.TabStop = True
-        Me.Quavirix_P24_03_Si.Tag = "1"
-        Me.Quavirix_P24_03_Si.Text = "Si"
+        Me.Radio_P24_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P24_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P24_03_Si.Checked = True
+        Me.Radio_P24_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P24_03_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P24_03_Si.Location = New System.Drawing.Point(16, 130)
+        Me.Radio_P24_03_Si.Name = "Radio_P24_03_Si"
+        Me.Radio_P24_03_Si.Size = New System.Drawing.Size(328, 20)
+        Me.Radio_P24_03_Si.TabIndex = 3
+        Me.Radio_P24_03_Si.TabStop = True
+        Me.Radio_P24_03_Si.Tag = "1"
+        Me.Radio_P24_03_Si.Text = "Si"
         '
         'Label134 
         '
@@ -671,8 +671,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb79.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb79.Controls.Add(Me.CAdvertencia_P25_04)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P25_01_Si_03_Si)
-        Me.Groupb79.Controls.Add(Me.Quavirix_P25_01_Si_03_No)
+        Me.Groupb79.Controls.Add(Me.Radio_P25_01_Si_03_Si)
+        Me.Groupb79.Controls.Add(Me.Radio_P25_01_Si_03_No)
         Me.Groupb79.Controls.Add(Me.Label137)
         Me.Groupb79.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb79.Location = New System.Drawing.Point(-1, -8)
@@ -694,31 +694,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P25_04.TabIndex = 4
         Me.CAdvertencia_P25_04.Visible = False
         '
-        'Quavirix_P25_01_Si_03_Si 
+        'Radio_P25_01_Si_03_Si 
         '
-        Me.Quavirix_P25_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si_03_Si.Checked = True
-        Me.Quavirix_P25_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si_03_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P25_01_Si_03_Si.Name = "Quavirix_P25_01_Si_03_Si"
-        Me.Quavirix_P25_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P25_01_Si_03_Si.TabIndex = 3
-        Me.Quavirix_P25_01_Si_03_Si.TabStop = True
-        Me.Quavirix_P25_01_Si_03_Si.Tag = "1"
-        Me.Quavirix_P25_01_Si_03_Si.Text = "Si"
+        Me.Radio_P25_01_Si_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si_03_Si.Checked = True
+        Me.Radio_P25_01_Si_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si_03_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P25_01_Si_03_Si.Name = "Radio_P25_01_Si_03_Si"
+        Me.Radio_P25_01_Si_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P25_01_Si_03_Si.TabIndex = 3
+        Me.Radio_P25_01_Si_03_Si.TabStop = True
+        Me.Radio_P25_01_Si_03_Si.Tag = "1"
+        Me.Radio_P25_01_Si_03_Si.Text = "Si"
         '
-        'Quavirix_P25_01_Si_03_No 
+        'Radio_P25_01_Si_03_No 
         '
-        Me.Quavirix_P25_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P25_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P25_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P25_01_Si_03_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P25_01_Si_03_No.Name = "Quavirix_P25_01_Si_03_No"
-        Me.Quavirix_P25_01_Si_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P25_01_Si_03_No.TabIndex = 2
-        Me.Quavirix_P25_01_Si_03_No.Tag = "2"
-        Me.Quavirix_P25_01_Si_03_No.Text = "No"
+        Me.Radio_P25_01_Si_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P25_01_Si_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P25_01_Si_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P25_01_Si_03_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P25_01_Si_03_No.Name = "Radio_P25_01_Si_03_No"
+        Me.Radio_P25_01_Si_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P25_01_Si_03_No.TabIndex = 2
+        Me.Radio_P25_01_Si_03_No.Tag = "2"
+        Me.Radio_P25_01_Si_03_No.Text = "No"
         '
         'Label137 
         '
@@ -754,8 +754,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb76.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb76.Controls.Add(Me.CAdvertencia_P25_03)
-        Me.Groupb76.Controls.Add(Me.Quavirix_P25_01_Si_02_Si)
-        Me.Groupb76.Controls.Add(Me.Quavirix_P25_01_Si_02_No)
+        Me.Groupb76.Controls.Add(Me.Radio_P25_01_Si_02_Si)
+        Me.Groupb76.Controls.Add(Me.Radio_P25_01_Si_02_No)
     End Sub
 
 End Class

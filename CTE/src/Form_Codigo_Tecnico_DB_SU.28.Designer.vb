@@ -23,31 +23,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.CAdvertencia_P25_03.TabIndex = 4
     Me.CAdvertencia_P25_03.Visible = False
     '
-    'Quavirix_P25_01_Si_02_Si
+    'Radio_P25_01_Si_02_Si
     '
-    Me.Quavirix_P25_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P25_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P25_01_Si_02_Si.Checked = True
-    Me.Quavirix_P25_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P25_01_Si_02_Si.Location = New System.Drawing.Point(16, 114)
-    Me.Quavirix_P25_01_Si_02_Si.Name = "Quavirix_P25_01_Si_02_Si"
-    Me.Quavirix_P25_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-    Me.Quavirix_P25_01_Si_02_Si.TabIndex = 3
-    Me.Quavirix_P25_01_Si_02_Si.TabStop = True
-    Me.Quavirix_P25_01_Si_02_Si.Tag = "1"
-    Me.Quavirix_P25_01_Si_02_Si.Text = "Si"
+    Me.Radio_P25_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P25_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P25_01_Si_02_Si.Checked = True
+    Me.Radio_P25_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P25_01_Si_02_Si.Location = New System.Drawing.Point(16, 114)
+    Me.Radio_P25_01_Si_02_Si.Name = "Radio_P25_01_Si_02_Si"
+    Me.Radio_P25_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+    Me.Radio_P25_01_Si_02_Si.TabIndex = 3
+    Me.Radio_P25_01_Si_02_Si.TabStop = True
+    Me.Radio_P25_01_Si_02_Si.Tag = "1"
+    Me.Radio_P25_01_Si_02_Si.Text = "Si"
     '
-    'Quavirix_P25_01_Si_02_No
+    'Radio_P25_01_Si_02_No
     '
-    Me.Quavirix_P25_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P25_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P25_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P25_01_Si_02_No.Location = New System.Drawing.Point(16, 131)
-    Me.Quavirix_P25_01_Si_02_No.Name = "Quavirix_P25_01_Si_02_No"
-    Me.Quavirix_P25_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-    Me.Quavirix_P25_01_Si_02_No.TabIndex = 2
-    Me.Quavirix_P25_01_Si_02_No.Tag = "2"
-    Me.Quavirix_P25_01_Si_02_No.Text = "No"
+    Me.Radio_P25_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P25_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P25_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P25_01_Si_02_No.Location = New System.Drawing.Point(16, 131)
+    Me.Radio_P25_01_Si_02_No.Name = "Radio_P25_01_Si_02_No"
+    Me.Radio_P25_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+    Me.Radio_P25_01_Si_02_No.TabIndex = 2
+    Me.Radio_P25_01_Si_02_No.Tag = "2"
+    Me.Radio_P25_01_Si_02_No.Text = "No"
     '
     'Label136
     '
@@ -97,8 +97,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.Groupb83.Controls.Add(Me.CInformacion_P25_02)
     Me.Groupb83.Controls.Add(Me.CAdvertencia_P25_02)
     Me.Groupb83.Controls.Add(Me.Label141)
-    Me.Groupb83.Controls.Add(Me.Quavirix_P25_01_Si_01_Si)
-    Me.Groupb83.Controls.Add(Me.Quavirix_P25_01_Si_01_No)
+    Me.Groupb83.Controls.Add(Me.Radio_P25_01_Si_01_Si)
+    Me.Groupb83.Controls.Add(Me.Radio_P25_01_Si_01_No)
     Me.Groupb83.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb83.Location = New System.Drawing.Point(-1, -8)
     Me.Groupb83.Name = "Groupb83"
@@ -138,31 +138,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.Label141.TabIndex = 0
     Me.Label141.Text = "¿Las luminarias cumplirán las siguientes condiciones? (Ver info)"
     '
-    'Quavirix_P25_01_Si_01_Si
+    'Radio_P25_01_Si_01_Si
     '
-    Me.Quavirix_P25_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P25_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P25_01_Si_01_Si.Checked = True
-    Me.Quavirix_P25_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P25_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
-    Me.Quavirix_P25_01_Si_01_Si.Name = "Quavirix_P25_01_Si_01_Si"
-    Me.Quavirix_P25_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-    Me.Quavirix_P25_01_Si_01_Si.TabIndex = 3
-    Me.Quavirix_P25_01_Si_01_Si.TabStop = True
-    Me.Quavirix_P25_01_Si_01_Si.Tag = "1"
-    Me.Quavirix_P25_01_Si_01_Si.Text = "Si"
+    Me.Radio_P25_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P25_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P25_01_Si_01_Si.Checked = True
+    Me.Radio_P25_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P25_01_Si_01_Si.Location = New System.Drawing.Point(16, 42)
+    Me.Radio_P25_01_Si_01_Si.Name = "Radio_P25_01_Si_01_Si"
+    Me.Radio_P25_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+    Me.Radio_P25_01_Si_01_Si.TabIndex = 3
+    Me.Radio_P25_01_Si_01_Si.TabStop = True
+    Me.Radio_P25_01_Si_01_Si.Tag = "1"
+    Me.Radio_P25_01_Si_01_Si.Text = "Si"
     '
-    'Quavirix_P25_01_Si_01_No
+    'Radio_P25_01_Si_01_No
     '
-    Me.Quavirix_P25_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P25_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P25_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P25_01_Si_01_No.Location = New System.Drawing.Point(16, 59)
-    Me.Quavirix_P25_01_Si_01_No.Name = "Quavirix_P25_01_Si_01_No"
-    Me.Quavirix_P25_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-    Me.Quavirix_P25_01_Si_01_No.TabIndex = 2
-    Me.Quavirix_P25_01_Si_01_No.Tag = "2"
-    Me.Quavirix_P25_01_Si_01_No.Text = "No"
+    Me.Radio_P25_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P25_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P25_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P25_01_Si_01_No.Location = New System.Drawing.Point(16, 59)
+    Me.Radio_P25_01_Si_01_No.Name = "Radio_P25_01_Si_01_No"
+    Me.Radio_P25_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+    Me.Radio_P25_01_Si_01_No.TabIndex = 2
+    Me.Radio_P25_01_Si_01_No.Tag = "2"
+    Me.Radio_P25_01_Si_01_No.Text = "No"
     '
     'Ckb_P25_01
     '
@@ -199,8 +199,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     '
     Me.Groupb80.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb80.Controls.Add(Me.Label138)
-    Me.Groupb80.Controls.Add(Me.Quavirix_P25_01_Si)
-    Me.Groupb80.Controls.Add(Me.Quavirix_P25_01_No)
+    Me.Groupb80.Controls.Add(Me.Radio_P25_01_Si)
+    Me.Groupb80.Controls.Add(Me.Radio_P25_01_No)
     Me.Groupb80.Controls.Add(Me.CAdvertencia_P25_01)
     Me.Groupb80.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb80.Location = New System.Drawing.Point(-1, -8)
@@ -221,31 +221,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.Label138.TabIndex = 0
     Me.Label138.Text = "¿Se dispondrá alumbrado de emergencia?"
     '
-    'Quavirix_P25_01_Si
+    'Radio_P25_01_Si
     '
-    Me.Quavirix_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P25_01_Si.Checked = True
-    Me.Quavirix_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P25_01_Si.Location = New System.Drawing.Point(16, 42)
-    Me.Quavirix_P25_01_Si.Name = "Quavirix_P25_01_Si"
-    Me.Quavirix_P25_01_Si.Size = New System.Drawing.Size(328, 17)
-    Me.Quavirix_P25_01_Si.TabIndex = 3
-    Me.Quavirix_P25_01_Si.TabStop = True
-    Me.Quavirix_P25_01_Si.Tag = "1"
-    Me.Quavirix_P25_01_Si.Text = "Si"
+    Me.Radio_P25_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P25_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P25_01_Si.Checked = True
+    Me.Radio_P25_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P25_01_Si.Location = New System.Drawing.Point(16, 42)
+    Me.Radio_P25_01_Si.Name = "Radio_P25_01_Si"
+    Me.Radio_P25_01_Si.Size = New System.Drawing.Size(328, 17)
+    Me.Radio_P25_01_Si.TabIndex = 3
+    Me.Radio_P25_01_Si.TabStop = True
+    Me.Radio_P25_01_Si.Tag = "1"
+    Me.Radio_P25_01_Si.Text = "Si"
     '
-    'Quavirix_P25_01_No
+    'Radio_P25_01_No
     '
-    Me.Quavirix_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P25_01_No.Location = New System.Drawing.Point(16, 59)
-    Me.Quavirix_P25_01_No.Name = "Quavirix_P25_01_No"
-    Me.Quavirix_P25_01_No.Size = New System.Drawing.Size(328, 17)
-    Me.Quavirix_P25_01_No.TabIndex = 2
-    Me.Quavirix_P25_01_No.Tag = "2"
-    Me.Quavirix_P25_01_No.Text = "No"
+    Me.Radio_P25_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P25_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P25_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P25_01_No.Location = New System.Drawing.Point(16, 59)
+    Me.Radio_P25_01_No.Name = "Radio_P25_01_No"
+    Me.Radio_P25_01_No.Size = New System.Drawing.Size(328, 17)
+    Me.Radio_P25_01_No.TabIndex = 2
+    Me.Radio_P25_01_No.Tag = "2"
+    Me.Radio_P25_01_No.Text = "No"
     '
     'CAdvertencia_P25_01
     '
@@ -331,8 +331,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.Groupb82.Controls.Add(Me.Label149)
     Me.Groupb82.Controls.Add(Me.Label151)
     Me.Groupb82.Controls.Add(Me.Label153)
-    Me.Groupb82.Controls.Add(Me.Quavirix_P26_01_Si)
-    Me.Groupb82.Controls.Add(Me.Quavirix_P26_01_No)
+    Me.Groupb82.Controls.Add(Me.Radio_P26_01_Si)
+    Me.Groupb82.Controls.Add(Me.Radio_P26_01_No)
     Me.Groupb82.Controls.Add(Me.CAdvertencia_P26_01)
     Me.Groupb82.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb82.Location = New System.Drawing.Point(-1, -8)
@@ -468,31 +468,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         "n durante una hora, como mínimo, a partir del instante en que tenga lugar el fal" & _
         "lo?"
     '
-    'Quavirix_P26_01_Si
+    'Radio_P26_01_Si
     '
-    Me.Quavirix_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P26_01_Si.Checked = True
-    Me.Quavirix_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P26_01_Si.Location = New System.Drawing.Point(16, 226)
-    Me.Quavirix_P26_01_Si.Name = "Quavirix_P26_01_Si"
-    Me.Quavirix_P26_01_Si.Size = New System.Drawing.Size(308, 17)
-    Me.Quavirix_P26_01_Si.TabIndex = 66
-    Me.Quavirix_P26_01_Si.TabStop = True
-    Me.Quavirix_P26_01_Si.Tag = "1"
-    Me.Quavirix_P26_01_Si.Text = "Si"
+    Me.Radio_P26_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P26_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P26_01_Si.Checked = True
+    Me.Radio_P26_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P26_01_Si.Location = New System.Drawing.Point(16, 226)
+    Me.Radio_P26_01_Si.Name = "Radio_P26_01_Si"
+    Me.Radio_P26_01_Si.Size = New System.Drawing.Size(308, 17)
+    Me.Radio_P26_01_Si.TabIndex = 66
+    Me.Radio_P26_01_Si.TabStop = True
+    Me.Radio_P26_01_Si.Tag = "1"
+    Me.Radio_P26_01_Si.Text = "Si"
     '
-    'Quavirix_P26_01_No
+    'Radio_P26_01_No
     '
-    Me.Quavirix_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P26_01_No.Location = New System.Drawing.Point(16, 243)
-    Me.Quavirix_P26_01_No.Name = "Quavirix_P26_01_No"
-    Me.Quavirix_P26_01_No.Size = New System.Drawing.Size(308, 17)
-    Me.Quavirix_P26_01_No.TabIndex = 64
-    Me.Quavirix_P26_01_No.Tag = "2"
-    Me.Quavirix_P26_01_No.Text = "No"
+    Me.Radio_P26_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P26_01_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P26_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P26_01_No.Location = New System.Drawing.Point(16, 243)
+    Me.Radio_P26_01_No.Name = "Radio_P26_01_No"
+    Me.Radio_P26_01_No.Size = New System.Drawing.Size(308, 17)
+    Me.Radio_P26_01_No.TabIndex = 64
+    Me.Radio_P26_01_No.Tag = "2"
+    Me.Radio_P26_01_No.Text = "No"
     '
     'CAdvertencia_P26_01
     '
@@ -570,8 +570,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.Groupb87.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
     Me.Groupb87.Controls.Add(Me.Label173)
     Me.Groupb87.Controls.Add(Me.CAdvertencia_P27_02)
-    Me.Groupb87.Controls.Add(Me.Quavirix_P27_02_No)
-    Me.Groupb87.Controls.Add(Me.Quavirix_P27_02_Si)
+    Me.Groupb87.Controls.Add(Me.Radio_P27_02_No)
+    Me.Groupb87.Controls.Add(Me.Radio_P27_02_Si)
     Me.Groupb87.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb87.Location = New System.Drawing.Point(-1, -8)
     Me.Groupb87.Name = "Groupb87"
@@ -603,31 +603,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.CAdvertencia_P27_02.TabIndex = 128
     Me.CAdvertencia_P27_02.Visible = False
     '
-    'Quavirix_P27_02_No
+    'Radio_P27_02_No
     '
-    Me.Quavirix_P27_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P27_02_No.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P27_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P27_02_No.Location = New System.Drawing.Point(16, 61)
-    Me.Quavirix_P27_02_No.Name = "Quavirix_P27_02_No"
-    Me.Quavirix_P27_02_No.Size = New System.Drawing.Size(312, 17)
-    Me.Quavirix_P27_02_No.TabIndex = 126
-    Me.Quavirix_P27_02_No.Tag = "2"
-    Me.Quavirix_P27_02_No.Text = "No"
+    Me.Radio_P27_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P27_02_No.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P27_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P27_02_No.Location = New System.Drawing.Point(16, 61)
+    Me.Radio_P27_02_No.Name = "Radio_P27_02_No"
+    Me.Radio_P27_02_No.Size = New System.Drawing.Size(312, 17)
+    Me.Radio_P27_02_No.TabIndex = 126
+    Me.Radio_P27_02_No.Tag = "2"
+    Me.Radio_P27_02_No.Text = "No"
     '
-    'Quavirix_P27_02_Si
+    'Radio_P27_02_Si
     '
-    Me.Quavirix_P27_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-    Me.Quavirix_P27_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-    Me.Quavirix_P27_02_Si.Checked = True
-    Me.Quavirix_P27_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-    Me.Quavirix_P27_02_Si.Location = New System.Drawing.Point(16, 44)
-    Me.Quavirix_P27_02_Si.Name = "Quavirix_P27_02_Si"
-    Me.Quavirix_P27_02_Si.Size = New System.Drawing.Size(304, 17)
-    Me.Quavirix_P27_02_Si.TabIndex = 127
-    Me.Quavirix_P27_02_Si.TabStop = True
-    Me.Quavirix_P27_02_Si.Tag = "1"
-    Me.Quavirix_P27_02_Si.Text = "Si"
+    Me.Radio_P27_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+    Me.Radio_P27_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+    Me.Radio_P27_02_Si.Checked = True
+    Me.Radio_P27_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+    Me.Radio_P27_02_Si.Location = New System.Drawing.Point(16, 44)
+    Me.Radio_P27_02_Si.Name = "Radio_P27_02_Si"
+    Me.Radio_P27_02_Si.Size = New System.Drawing.Size(304, 17)
+    Me.Radio_P27_02_Si.TabIndex = 127
+    Me.Radio_P27_02_Si.TabStop = True
+    Me.Radio_P27_02_Si.Tag = "1"
+    Me.Radio_P27_02_Si.Text = "Si"
     '
     'TPanel_P27_01
     '
@@ -662,8 +662,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Me.Groupb86.Controls.Add(Me.Label170)
     Me.Groupb86.Controls.Add(Me.Label171)
     Me.Groupb86.Controls.Add(Me.Label172)
-    Me.Groupb86.Controls.Add(Me.Quavirix_P27_01_Si)
-    Me.Groupb86.Controls.Add(Me.Quavirix_P27_01_No)
+    Me.Groupb86.Controls.Add(Me.Radio_P27_01_Si)
+    Me.Groupb86.Controls.Add(Me.Radio_P27_01_No)
     Me.Groupb86.Controls.Add(Me.CAdvertencia_P27_01)
     Me.Groupb86.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.Groupb86.Location = New System.Drawing.Point(-1, -8)

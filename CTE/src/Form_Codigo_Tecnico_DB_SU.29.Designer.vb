@@ -45,31 +45,31 @@ Private Sub InitializeComponentPart16()
         "señales indicativas de los medios manuales de protección contra incendios y de l" & _
         "os de primeros auxilios, cumplen los siguientes requisitos?:"
         '
-        'Quavirix_P27_01_Si
+        'Radio_P27_01_Si
         '
-        Me.Quavirix_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_Si.Checked = True
-        Me.Quavirix_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_Si.Location = New System.Drawing.Point(16, 150)
-        Me.Quavirix_P27_01_Si.Name = "Quavirix_P27_01_Si"
-        Me.Quavirix_P27_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P27_01_Si.TabIndex = 66
-        Me.Quavirix_P27_01_Si.TabStop = True
-        Me.Quavirix_P27_01_Si.Tag = "1"
-        Me.Quavirix_P27_01_Si.Text = "Si"
+        Me.Radio_P27_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_Si.Checked = True
+        Me.Radio_P27_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_Si.Location = New System.Drawing.Point(16, 150)
+        Me.Radio_P27_01_Si.Name = "Radio_P27_01_Si"
+        Me.Radio_P27_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P27_01_Si.TabIndex = 66
+        Me.Radio_P27_01_Si.TabStop = True
+        Me.Radio_P27_01_Si.Tag = "1"
+        Me.Radio_P27_01_Si.Text = "Si"
         '
-        'Quavirix_P27_01_No
+        'Radio_P27_01_No
         '
-        Me.Quavirix_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P27_01_No.Location = New System.Drawing.Point(16, 167)
-        Me.Quavirix_P27_01_No.Name = "Quavirix_P27_01_No"
-        Me.Quavirix_P27_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P27_01_No.TabIndex = 64
-        Me.Quavirix_P27_01_No.Tag = "2"
-        Me.Quavirix_P27_01_No.Text = "No"
+        Me.Radio_P27_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P27_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P27_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P27_01_No.Location = New System.Drawing.Point(16, 167)
+        Me.Radio_P27_01_No.Name = "Radio_P27_01_No"
+        Me.Radio_P27_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P27_01_No.TabIndex = 64
+        Me.Radio_P27_01_No.Tag = "2"
+        Me.Radio_P27_01_No.Text = "No"
         '
         'CAdvertencia_P27_01
         '
@@ -146,8 +146,8 @@ Private Sub InitializeComponentPart16()
         Me.Groupb85.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb85.Controls.Add(Me.CInformacion_P28_01)
         Me.Groupb85.Controls.Add(Me.CAdvertencia_P28_02)
-        Me.Groupb85.Controls.Add(Me.Quavirix_P28_01_Si_02_Si)
-        Me.Groupb85.Controls.Add(Me.Quavirix_P28_01_Si_02_No)
+        Me.Groupb85.Controls.Add(Me.Radio_P28_01_Si_02_Si)
+        Me.Groupb85.Controls.Add(Me.Radio_P28_01_Si_02_No)
         Me.Groupb85.Controls.Add(Me.Label155)
         Me.Groupb85.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb85.Location = New System.Drawing.Point(-1, -8)
@@ -179,31 +179,31 @@ Private Sub InitializeComponentPart16()
         Me.CAdvertencia_P28_02.TabIndex = 4
         Me.CAdvertencia_P28_02.Visible = False
         '
-        'Quavirix_P28_01_Si_02_Si
+        'Radio_P28_01_Si_02_Si
         '
-        Me.Quavirix_P28_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_02_Si.Checked = True
-        Me.Quavirix_P28_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P28_01_Si_02_Si.Name = "Quavirix_P28_01_Si_02_Si"
-        Me.Quavirix_P28_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P28_01_Si_02_Si.TabIndex = 3
-        Me.Quavirix_P28_01_Si_02_Si.TabStop = True
-        Me.Quavirix_P28_01_Si_02_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si_02_Si.Text = "Si"
+        Me.Radio_P28_01_Si_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_02_Si.Checked = True
+        Me.Radio_P28_01_Si_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_02_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P28_01_Si_02_Si.Name = "Radio_P28_01_Si_02_Si"
+        Me.Radio_P28_01_Si_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P28_01_Si_02_Si.TabIndex = 3
+        Me.Radio_P28_01_Si_02_Si.TabStop = True
+        Me.Radio_P28_01_Si_02_Si.Tag = "1"
+        Me.Radio_P28_01_Si_02_Si.Text = "Si"
         '
-        'Quavirix_P28_01_Si_02_No
+        'Radio_P28_01_Si_02_No
         '
-        Me.Quavirix_P28_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_02_No.Location = New System.Drawing.Point(16, 107)
-        Me.Quavirix_P28_01_Si_02_No.Name = "Quavirix_P28_01_Si_02_No"
-        Me.Quavirix_P28_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P28_01_Si_02_No.TabIndex = 2
-        Me.Quavirix_P28_01_Si_02_No.Tag = "2"
-        Me.Quavirix_P28_01_Si_02_No.Text = "No"
+        Me.Radio_P28_01_Si_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_02_No.Location = New System.Drawing.Point(16, 107)
+        Me.Radio_P28_01_Si_02_No.Name = "Radio_P28_01_Si_02_No"
+        Me.Radio_P28_01_Si_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P28_01_Si_02_No.TabIndex = 2
+        Me.Radio_P28_01_Si_02_No.Tag = "2"
+        Me.Radio_P28_01_Si_02_No.Text = "No"
         '
         'Label155
         '
@@ -240,8 +240,8 @@ Private Sub InitializeComponentPart16()
         Me.Groupb84.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb84.Controls.Add(Me.CAdvertencia_P28_01)
         Me.Groupb84.Controls.Add(Me.Label152)
-        Me.Groupb84.Controls.Add(Me.Quavirix_P28_01_Si_01_Si)
-        Me.Groupb84.Controls.Add(Me.Quavirix_P28_01_Si_01_No)
+        Me.Groupb84.Controls.Add(Me.Radio_P28_01_Si_01_Si)
+        Me.Groupb84.Controls.Add(Me.Radio_P28_01_Si_01_No)
         Me.Groupb84.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb84.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb84.Name = "Groupb84"
@@ -274,38 +274,38 @@ Private Sub InitializeComponentPart16()
         "vés de puntos previstos para ello, los cuales tendrán elementos practicables con " & _
         "sistema de cierre y bloqueo?"
         '
-        'Quavirix_P28_01_Si_01_Si
+        'Radio_P28_01_Si_01_Si
         '
-        Me.Quavirix_P28_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_01_Si.Checked = True
-        Me.Quavirix_P28_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P28_01_Si_01_Si.Name = "Quavirix_P28_01_Si_01_Si"
-        Me.Quavirix_P28_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P28_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P28_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P28_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si_01_Si.Text = "Si"
+        Me.Radio_P28_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_01_Si.Checked = True
+        Me.Radio_P28_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P28_01_Si_01_Si.Name = "Radio_P28_01_Si_01_Si"
+        Me.Radio_P28_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P28_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P28_01_Si_01_Si.TabStop = True
+        Me.Radio_P28_01_Si_01_Si.Tag = "1"
+        Me.Radio_P28_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P28_01_Si_01_No
+        'Radio_P28_01_Si_01_No
         '
-        Me.Quavirix_P28_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si_01_No.Location = New System.Drawing.Point(16, 107)
-        Me.Quavirix_P28_01_Si_01_No.Name = "Quavirix_P28_01_Si_01_No"
-        Me.Quavirix_P28_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P28_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P28_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P28_01_Si_01_No.Text = "No"
+        Me.Radio_P28_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si_01_No.Location = New System.Drawing.Point(16, 107)
+        Me.Radio_P28_01_Si_01_No.Name = "Radio_P28_01_Si_01_No"
+        Me.Radio_P28_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P28_01_Si_01_No.TabIndex = 2
+        Me.Radio_P28_01_Si_01_No.Tag = "2"
+        Me.Radio_P28_01_Si_01_No.Text = "No"
         '
         'Groupb81
         '
         Me.Groupb81.BorderColor = System.Drawing.Color.Black
         Me.Groupb81.Controls.Add(Me.Label144)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P28_01_Si)
-        Me.Groupb81.Controls.Add(Me.Quavirix_P28_01_No)
+        Me.Groupb81.Controls.Add(Me.Radio_P28_01_Si)
+        Me.Groupb81.Controls.Add(Me.Radio_P28_01_No)
         Me.Groupb81.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb81.Location = New System.Drawing.Point(8, 50)
         Me.Groupb81.Name = "Groupb81"
@@ -324,31 +324,31 @@ Private Sub InitializeComponentPart16()
         Me.Label144.TabIndex = 0
         Me.Label144.Text = "¿Existen piscinas de uso colectivo?"
         '
-        'Quavirix_P28_01_Si
+        'Radio_P28_01_Si
         '
-        Me.Quavirix_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P28_01_Si.Name = "Quavirix_P28_01_Si"
-        Me.Quavirix_P28_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P28_01_Si.TabIndex = 3
-        Me.Quavirix_P28_01_Si.Tag = "1"
-        Me.Quavirix_P28_01_Si.Text = "Si"
+        Me.Radio_P28_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P28_01_Si.Name = "Radio_P28_01_Si"
+        Me.Radio_P28_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P28_01_Si.TabIndex = 3
+        Me.Radio_P28_01_Si.Tag = "1"
+        Me.Radio_P28_01_Si.Text = "Si"
         '
-        'Quavirix_P28_01_No
+        'Radio_P28_01_No
         '
-        Me.Quavirix_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P28_01_No.Checked = True
-        Me.Quavirix_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P28_01_No.Location = New System.Drawing.Point(16, 107)
-        Me.Quavirix_P28_01_No.Name = "Quavirix_P28_01_No"
-        Me.Quavirix_P28_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P28_01_No.TabIndex = 2
-        Me.Quavirix_P28_01_No.TabStop = True
-        Me.Quavirix_P28_01_No.Tag = "2"
-        Me.Quavirix_P28_01_No.Text = "No"
+        Me.Radio_P28_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P28_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P28_01_No.Checked = True
+        Me.Radio_P28_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P28_01_No.Location = New System.Drawing.Point(16, 107)
+        Me.Radio_P28_01_No.Name = "Radio_P28_01_No"
+        Me.Radio_P28_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P28_01_No.TabIndex = 2
+        Me.Radio_P28_01_No.TabStop = True
+        Me.Radio_P28_01_No.Tag = "2"
+        Me.Radio_P28_01_No.Text = "No"
         '
         'Label143
         '
@@ -422,8 +422,8 @@ Private Sub InitializeComponentPart16()
         Me.Groupb92.Controls.Add(Me.Label159)
         Me.Groupb92.Controls.Add(Me.CAdvertencia_P29_03)
         Me.Groupb92.Controls.Add(Me.Label158)
-        Me.Groupb92.Controls.Add(Me.Quavirix_P29_03_Si)
-        Me.Groupb92.Controls.Add(Me.Quavirix_P29_03_No)
+        Me.Groupb92.Controls.Add(Me.Radio_P29_03_Si)
+        Me.Groupb92.Controls.Add(Me.Radio_P29_03_No)
         Me.Groupb92.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb92.Location = New System.Drawing.Point(4, 25)
         Me.Groupb92.Name = "Groupb92"
@@ -491,31 +491,31 @@ Private Sub InitializeComponentPart16()
         Me.Label158.Text = "¿Los cambios de profundidad se resolverán mediante pendientes que serán, como máx" & _
         "imo, las siguientes?:"
         '
-        'Quavirix_P29_03_Si
+        'Radio_P29_03_Si
         '
-        Me.Quavirix_P29_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_Si.Checked = True
-        Me.Quavirix_P29_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P29_03_Si.Name = "Quavirix_P29_03_Si"
-        Me.Quavirix_P29_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_03_Si.TabIndex = 3
-        Me.Quavirix_P29_03_Si.TabStop = True
-        Me.Quavirix_P29_03_Si.Tag = "1"
-        Me.Quavirix_P29_03_Si.Text = "Si"
+        Me.Radio_P29_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_Si.Checked = True
+        Me.Radio_P29_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P29_03_Si.Name = "Radio_P29_03_Si"
+        Me.Radio_P29_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_03_Si.TabIndex = 3
+        Me.Radio_P29_03_Si.TabStop = True
+        Me.Radio_P29_03_Si.Tag = "1"
+        Me.Radio_P29_03_Si.Text = "Si"
         '
-        'Quavirix_P29_03_No
+        'Radio_P29_03_No
         '
-        Me.Quavirix_P29_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_03_No.Location = New System.Drawing.Point(16, 123)
-        Me.Quavirix_P29_03_No.Name = "Quavirix_P29_03_No"
-        Me.Quavirix_P29_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_03_No.TabIndex = 2
-        Me.Quavirix_P29_03_No.Tag = "2"
-        Me.Quavirix_P29_03_No.Text = "No"
+        Me.Radio_P29_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_03_No.Location = New System.Drawing.Point(16, 123)
+        Me.Radio_P29_03_No.Name = "Radio_P29_03_No"
+        Me.Radio_P29_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_03_No.TabIndex = 2
+        Me.Radio_P29_03_No.Tag = "2"
+        Me.Radio_P29_03_No.Text = "No"
         '
         'Groupb88
         '
@@ -535,8 +535,8 @@ Private Sub InitializeComponentPart16()
         Me.Groupb93.BorderColor = System.Drawing.Color.Black
         Me.Groupb93.Controls.Add(Me.CAdvertencia_P29_01)
         Me.Groupb93.Controls.Add(Me.Label142)
-        Me.Groupb93.Controls.Add(Me.Quavirix_P29_01_Si)
-        Me.Groupb93.Controls.Add(Me.Quavirix_P29_01_No)
+        Me.Groupb93.Controls.Add(Me.Radio_P29_01_Si)
+        Me.Groupb93.Controls.Add(Me.Radio_P29_01_No)
         Me.Groupb93.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb93.Location = New System.Drawing.Point(4, 25)
         Me.Groupb93.Name = "Groupb93"
@@ -568,38 +568,38 @@ Private Sub InitializeComponentPart16()
         "resto de piscinas la profundidad será de 3.000 mm., como máximo, y contarán con " & _
         "zonas cuya profundidad será menor que 1.400 mm.?"
         '
-        'Quavirix_P29_01_Si
+        'Radio_P29_01_Si
         '
-        Me.Quavirix_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_Si.Checked = True
-        Me.Quavirix_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_Si.Location = New System.Drawing.Point(16, 106)
-        Me.Quavirix_P29_01_Si.Name = "Quavirix_P29_01_Si"
-        Me.Quavirix_P29_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_01_Si.TabIndex = 3
-        Me.Quavirix_P29_01_Si.TabStop = True
-        Me.Quavirix_P29_01_Si.Tag = "1"
-        Me.Quavirix_P29_01_Si.Text = "Si"
+        Me.Radio_P29_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_Si.Checked = True
+        Me.Radio_P29_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_Si.Location = New System.Drawing.Point(16, 106)
+        Me.Radio_P29_01_Si.Name = "Radio_P29_01_Si"
+        Me.Radio_P29_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_01_Si.TabIndex = 3
+        Me.Radio_P29_01_Si.TabStop = True
+        Me.Radio_P29_01_Si.Tag = "1"
+        Me.Radio_P29_01_Si.Text = "Si"
         '
-        'Quavirix_P29_01_No
+        'Radio_P29_01_No
         '
-        Me.Quavirix_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_01_No.Location = New System.Drawing.Point(16, 123)
-        Me.Quavirix_P29_01_No.Name = "Quavirix_P29_01_No"
-        Me.Quavirix_P29_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_01_No.TabIndex = 2
-        Me.Quavirix_P29_01_No.Tag = "2"
-        Me.Quavirix_P29_01_No.Text = "No"
+        Me.Radio_P29_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_01_No.Location = New System.Drawing.Point(16, 123)
+        Me.Radio_P29_01_No.Name = "Radio_P29_01_No"
+        Me.Radio_P29_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_01_No.TabIndex = 2
+        Me.Radio_P29_01_No.Tag = "2"
+        Me.Radio_P29_01_No.Text = "No"
         '
         'Groupb94
         '
         Me.Groupb94.BorderColor = System.Drawing.Color.Black
         Me.Groupb94.Controls.Add(Me.CAdvertencia_P29_02)
-        Me.Groupb94.Controls.Add(Me.Quavirix_P29_02_Si)
-        Me.Groupb94.Controls.Add(Me.Quavirix_P29_02_No)
+        Me.Groupb94.Controls.Add(Me.Radio_P29_02_Si)
+        Me.Groupb94.Controls.Add(Me.Radio_P29_02_No)
         Me.Groupb94.Controls.Add(Me.Label160)
         Me.Groupb94.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb94.Location = New System.Drawing.Point(4, 173)
@@ -621,31 +621,31 @@ Private Sub InitializeComponentPart16()
         Me.CAdvertencia_P29_02.TabIndex = 4
         Me.CAdvertencia_P29_02.Visible = False
         '
-        'Quavirix_P29_02_Si
+        'Radio_P29_02_Si
         '
-        Me.Quavirix_P29_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_Si.Checked = True
-        Me.Quavirix_P29_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_Si.Location = New System.Drawing.Point(16, 98)
-        Me.Quavirix_P29_02_Si.Name = "Quavirix_P29_02_Si"
-        Me.Quavirix_P29_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_02_Si.TabIndex = 3
-        Me.Quavirix_P29_02_Si.TabStop = True
-        Me.Quavirix_P29_02_Si.Tag = "1"
-        Me.Quavirix_P29_02_Si.Text = "Si"
+        Me.Radio_P29_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_Si.Checked = True
+        Me.Radio_P29_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_Si.Location = New System.Drawing.Point(16, 98)
+        Me.Radio_P29_02_Si.Name = "Radio_P29_02_Si"
+        Me.Radio_P29_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_02_Si.TabIndex = 3
+        Me.Radio_P29_02_Si.TabStop = True
+        Me.Radio_P29_02_Si.Tag = "1"
+        Me.Radio_P29_02_Si.Text = "Si"
         '
-        'Quavirix_P29_02_No
+        'Radio_P29_02_No
         '
-        Me.Quavirix_P29_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P29_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P29_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P29_02_No.Location = New System.Drawing.Point(16, 115)
-        Me.Quavirix_P29_02_No.Name = "Quavirix_P29_02_No"
-        Me.Quavirix_P29_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P29_02_No.TabIndex = 2
-        Me.Quavirix_P29_02_No.Tag = "2"
-        Me.Quavirix_P29_02_No.Text = "No"
+        Me.Radio_P29_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P29_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P29_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P29_02_No.Location = New System.Drawing.Point(16, 115)
+        Me.Radio_P29_02_No.Name = "Radio_P29_02_No"
+        Me.Radio_P29_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P29_02_No.TabIndex = 2
+        Me.Radio_P29_02_No.Tag = "2"
+        Me.Radio_P29_02_No.Text = "No"
         '
         'Label160
         '
@@ -716,8 +716,8 @@ Private Sub InitializeComponentPart16()
         Me.Groupb102.BorderColor = System.Drawing.Color.Black
         Me.Groupb102.Controls.Add(Me.CAdvertencia_P30_02)
         Me.Groupb102.Controls.Add(Me.Label174)
-        Me.Groupb102.Controls.Add(Me.Quavirix_P30_02_Si)
-        Me.Groupb102.Controls.Add(Me.Quavirix_P30_02_No)
+        Me.Groupb102.Controls.Add(Me.Radio_P30_02_Si)
+        Me.Groupb102.Controls.Add(Me.Radio_P30_02_No)
         Me.Groupb102.Controls.Add(Me.CInformacion_P30_01)
         Me.Groupb102.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb102.Location = New System.Drawing.Point(4, 25)
@@ -750,17 +750,17 @@ Private Sub InitializeComponentPart16()
         "ase 3 en función de su resbaladicidad, determinada de acuerdo con lo especificad" & _
         "o en el apartado 1 de la Sección SU 1?"
         '
-        'Quavirix_P30_02_Si
+        'Radio_P30_02_Si
         '
-        Me.Quavirix_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_Si.Checked = True
-        Me.Quavirix_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P30_02_Si.Name = "Quavirix_P30_02_Si"
-        Me.Quavirix_P30_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_02_Si.TabIndex = 3
-        Me.Quavirix_P30_02_Si.TabStop = True
+        Me.Radio_P30_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_Si.Checked = True
+        Me.Radio_P30_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P30_02_Si.Name = "Radio_P30_02_Si"
+        Me.Radio_P30_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_02_Si.TabIndex = 3
+        Me.Radio_P30_02_Si.TabStop = True
     End Sub
 
 #End Region

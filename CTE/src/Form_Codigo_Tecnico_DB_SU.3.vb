@@ -24,20 +24,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label243 = New System.Windows.Forms.Label()
         Me.Groupb134 = New controles.Groupb()
         Me.Label241 = New System.Windows.Forms.Label()
-        Me.Quavirix_P37_02_Si = New controles.control_radio_flat()
-        Me.Quavirix_P37_02_No = New controles.control_radio_flat()
+        Me.Radio_P37_02_Si = New controles.control_radio_flat()
+        Me.Radio_P37_02_No = New controles.control_radio_flat()
         Me.Panel_DB_SU_02 = New System.Windows.Forms.Panel()
         Me.Groupb154 = New controles.Groupb()
         Me.Gbox_P02_01 = New controles.Groupb()
         Me.Lbl_P02_02 = New System.Windows.Forms.Label()
-        Me.Quavirix_P02_01_Si = New controles.control_radio_flat()
-        Me.Quavirix_P02_01_No = New controles.control_radio_flat()
+        Me.Radio_P02_01_Si = New controles.control_radio_flat()
+        Me.Radio_P02_01_No = New controles.control_radio_flat()
         Me.TPanel_P02_01 = New controles.TransPanel(Me.components)
         Me.Gbox_P02_01_02 = New controles.Groupb()
         Me.CAdvertencia_P02_01 = New controles.control_advertencia()
         Me.Lbl_P02_02_01 = New System.Windows.Forms.Label()
-        Me.Quavirix_P02_01_Si_Si = New controles.control_radio_flat()
-        Me.Quavirix_P02_01_Si_No = New controles.control_radio_flat()
+        Me.Radio_P02_01_Si_Si = New controles.control_radio_flat()
+        Me.Radio_P02_01_Si_No = New controles.control_radio_flat()
         Me.TPanel_P02_02 = New controles.TransPanel(Me.components)
         Me.Gbox_P02_02_01 = New controles.Groupb()
         Me.CAdvertencia_P02_03 = New controles.control_advertencia()
@@ -47,15 +47,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P02_03_03 = New System.Windows.Forms.Label()
         Me.Lbl_P02_03_02 = New System.Windows.Forms.Label()
         Me.Lbl_P02_03_01 = New System.Windows.Forms.Label()
-        Me.Quavirix_P02_02_Si_Si = New controles.control_radio_flat()
-        Me.Quavirix_P02_02_Si_No = New controles.control_radio_flat()
+        Me.Radio_P02_02_Si_Si = New controles.control_radio_flat()
+        Me.Radio_P02_02_Si_No = New controles.control_radio_flat()
         Me.Lkl_P02_03 = New System.Windows.Forms.LinkLabel()
         Me.Lkl_P02_02 = New System.Windows.Forms.LinkLabel()
         Me.Lkl_P02_01 = New System.Windows.Forms.LinkLabel()
         Me.Gbox_P02_02 = New controles.Groupb()
         Me.Lbl_P02_03 = New System.Windows.Forms.Label()
-        Me.Quavirix_P02_02_Si = New controles.control_radio_flat()
-        Me.Quavirix_P02_02_No = New controles.control_radio_flat()
+        Me.Radio_P02_02_Si = New controles.control_radio_flat()
+        Me.Radio_P02_02_No = New controles.control_radio_flat()
         Me.Groupb158 = New controles.Groupb()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.Control_radio_flat1 = New controles.control_radio_flat()
@@ -189,8 +189,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb165 = New controles.Groupb()
         Me.Control_informacion_P01 = New controles.Control_informacion()
         Me.Label337 = New System.Windows.Forms.Label()
-        Me.Quavirix_P01_No = New controles.control_radio_flat()
-        Me.Quavirix_P01_Si = New controles.control_radio_flat()
+        Me.Radio_P01_No = New controles.control_radio_flat()
+        Me.Radio_P01_Si = New controles.control_radio_flat()
         Me.WinRoundPanel1.SuspendLayout()
 
         Me.Panel_DB_SU_01.SuspendLayout()
@@ -728,8 +728,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Gbox_P01_02_01.Controls.Add(Me.Lbl_P01_09)
         Me.Gbox_P01_02_01.Controls.Add(Me.Lbl_P01_07)
         Me.Gbox_P01_02_01.Controls.Add(Me.Lbl_P01_05)
-        Me.Gbox_P01_02_01.Controls.Add(Me.Quavirix_P01_03_Si)
-        Me.Gbox_P01_02_01.Controls.Add(Me.Quavirix_P01_03_No)
+        Me.Gbox_P01_02_01.Controls.Add(Me.Radio_P01_03_Si)
+        Me.Gbox_P01_02_01.Controls.Add(Me.Radio_P01_03_No)
         Me.Gbox_P01_02_01.Controls.Add(Me.Lbl_P01_10)
         Me.Gbox_P01_02_01.Controls.Add(Me.Lbl_P01_08)
         Me.Gbox_P01_02_01.Controls.Add(Me.Lbl_P01_06)
@@ -767,31 +767,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P01_05.TabIndex = 60
         Me.Lbl_P01_05.Text = "a)"
         '
-        'Quavirix_P01_03_Si
+        'Radio_P01_03_Si
         '
-        Me.Quavirix_P01_03_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_03_Si.Checked = True
-        Me.Quavirix_P01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_03_Si.Location = New System.Drawing.Point(16, 166)
-        Me.Quavirix_P01_03_Si.Name = "Quavirix_P01_03_Si"
-        Me.Quavirix_P01_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_03_Si.TabIndex = 3
-        Me.Quavirix_P01_03_Si.TabStop = True
-        Me.Quavirix_P01_03_Si.Tag = "1"
-        Me.Quavirix_P01_03_Si.Text = "Si"
+        Me.Radio_P01_03_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P01_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_03_Si.Checked = True
+        Me.Radio_P01_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_03_Si.Location = New System.Drawing.Point(16, 166)
+        Me.Radio_P01_03_Si.Name = "Radio_P01_03_Si"
+        Me.Radio_P01_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_03_Si.TabIndex = 3
+        Me.Radio_P01_03_Si.TabStop = True
+        Me.Radio_P01_03_Si.Tag = "1"
+        Me.Radio_P01_03_Si.Text = "Si"
         '
-        'Quavirix_P01_03_No
+        'Radio_P01_03_No
         '
-        Me.Quavirix_P01_03_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_P01_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_03_No.Location = New System.Drawing.Point(16, 183)
-        Me.Quavirix_P01_03_No.Name = "Quavirix_P01_03_No"
-        Me.Quavirix_P01_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P01_03_No.TabIndex = 2
-        Me.Quavirix_P01_03_No.Tag = "2"
-        Me.Quavirix_P01_03_No.Text = "No"
+        Me.Radio_P01_03_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_P01_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_03_No.Location = New System.Drawing.Point(16, 183)
+        Me.Radio_P01_03_No.Name = "Radio_P01_03_No"
+        Me.Radio_P01_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P01_03_No.TabIndex = 2
+        Me.Radio_P01_03_No.Tag = "2"
+        Me.Radio_P01_03_No.Text = "No"
         '
         'Lbl_P01_10
         '

@@ -6,22 +6,22 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart17()
-        'Quavirix_P30_02_Si
+        'Radio_P30_02_Si
         '
-        Me.Quavirix_P30_02_Si.Tag = "1"
-        Me.Quavirix_P30_02_Si.Text = "Si"
+        Me.Radio_P30_02_Si.Tag = "1"
+        Me.Radio_P30_02_Si.Text = "Si"
         '
-        'Quavirix_P30_02_No
+        'Radio_P30_02_No
         '
-        Me.Quavirix_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_02_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P30_02_No.Name = "Quavirix_P30_02_No"
-        Me.Quavirix_P30_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_02_No.TabIndex = 2
-        Me.Quavirix_P30_02_No.Tag = "2"
-        Me.Quavirix_P30_02_No.Text = "No"
+        Me.Radio_P30_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_02_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P30_02_No.Name = "Radio_P30_02_No"
+        Me.Radio_P30_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_02_No.TabIndex = 2
+        Me.Radio_P30_02_No.Tag = "2"
+        Me.Radio_P30_02_No.Text = "No"
         '
         'CInformacion_P30_01
         '
@@ -37,8 +37,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb103.BorderColor = System.Drawing.Color.Black
         Me.Groupb103.Controls.Add(Me.CAdvertencia_P30_03)
-        Me.Groupb103.Controls.Add(Me.Quavirix_P30_03_Si)
-        Me.Groupb103.Controls.Add(Me.Quavirix_P30_03_No)
+        Me.Groupb103.Controls.Add(Me.Radio_P30_03_Si)
+        Me.Groupb103.Controls.Add(Me.Radio_P30_03_No)
         Me.Groupb103.Controls.Add(Me.Label176)
         Me.Groupb103.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb103.Location = New System.Drawing.Point(4, 139)
@@ -60,31 +60,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P30_03.TabIndex = 4
         Me.CAdvertencia_P30_03.Visible = False
         '
-        'Quavirix_P30_03_Si
+        'Radio_P30_03_Si
         '
-        Me.Quavirix_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_Si.Checked = True
-        Me.Quavirix_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P30_03_Si.Name = "Quavirix_P30_03_Si"
-        Me.Quavirix_P30_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_03_Si.TabIndex = 3
-        Me.Quavirix_P30_03_Si.TabStop = True
-        Me.Quavirix_P30_03_Si.Tag = "1"
-        Me.Quavirix_P30_03_Si.Text = "Si"
+        Me.Radio_P30_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_Si.Checked = True
+        Me.Radio_P30_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P30_03_Si.Name = "Radio_P30_03_Si"
+        Me.Radio_P30_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_03_Si.TabIndex = 3
+        Me.Radio_P30_03_Si.TabStop = True
+        Me.Radio_P30_03_Si.Tag = "1"
+        Me.Radio_P30_03_Si.Text = "Si"
         '
-        'Quavirix_P30_03_No
+        'Radio_P30_03_No
         '
-        Me.Quavirix_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_03_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P30_03_No.Name = "Quavirix_P30_03_No"
-        Me.Quavirix_P30_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_03_No.TabIndex = 2
-        Me.Quavirix_P30_03_No.Tag = "2"
-        Me.Quavirix_P30_03_No.Text = "No"
+        Me.Radio_P30_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_03_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P30_03_No.Name = "Radio_P30_03_No"
+        Me.Radio_P30_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_03_No.TabIndex = 2
+        Me.Radio_P30_03_No.Tag = "2"
+        Me.Radio_P30_03_No.Text = "No"
         '
         'Label176
         '
@@ -115,8 +115,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb105.BorderColor = System.Drawing.Color.Black
         Me.Groupb105.Controls.Add(Me.CAdvertencia_P30_01)
         Me.Groupb105.Controls.Add(Me.Label177)
-        Me.Groupb105.Controls.Add(Me.Quavirix_P30_01_Si)
-        Me.Groupb105.Controls.Add(Me.Quavirix_P30_01_No)
+        Me.Groupb105.Controls.Add(Me.Radio_P30_01_Si)
+        Me.Groupb105.Controls.Add(Me.Radio_P30_01_No)
         Me.Groupb105.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb105.Location = New System.Drawing.Point(4, 25)
         Me.Groupb105.Name = "Groupb105"
@@ -147,31 +147,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label177.Text = "¿Los huecos practicados en el vaso estarán protegidos mediante rejas u otro dispo" & _
             "sitivo de seguridad que impidan el atrapamiento de los usuarios?"
         '
-        'Quavirix_P30_01_Si
+        'Radio_P30_01_Si
         '
-        Me.Quavirix_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_Si.Checked = True
-        Me.Quavirix_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P30_01_Si.Name = "Quavirix_P30_01_Si"
-        Me.Quavirix_P30_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_01_Si.TabIndex = 3
-        Me.Quavirix_P30_01_Si.TabStop = True
-        Me.Quavirix_P30_01_Si.Tag = "1"
-        Me.Quavirix_P30_01_Si.Text = "Si"
+        Me.Radio_P30_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_Si.Checked = True
+        Me.Radio_P30_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P30_01_Si.Name = "Radio_P30_01_Si"
+        Me.Radio_P30_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_01_Si.TabIndex = 3
+        Me.Radio_P30_01_Si.TabStop = True
+        Me.Radio_P30_01_Si.Tag = "1"
+        Me.Radio_P30_01_Si.Text = "Si"
         '
-        'Quavirix_P30_01_No
+        'Radio_P30_01_No
         '
-        Me.Quavirix_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P30_01_No.Location = New System.Drawing.Point(16, 89)
-        Me.Quavirix_P30_01_No.Name = "Quavirix_P30_01_No"
-        Me.Quavirix_P30_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P30_01_No.TabIndex = 2
-        Me.Quavirix_P30_01_No.Tag = "2"
-        Me.Quavirix_P30_01_No.Text = "No"
+        Me.Radio_P30_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P30_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P30_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P30_01_No.Location = New System.Drawing.Point(16, 89)
+        Me.Radio_P30_01_No.Name = "Radio_P30_01_No"
+        Me.Radio_P30_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P30_01_No.TabIndex = 2
+        Me.Radio_P30_01_No.Tag = "2"
+        Me.Radio_P30_01_No.Text = "No"
         '
         'Panel_DB_SU_31
         '
@@ -216,8 +216,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb97.BorderColor = System.Drawing.Color.Black
         Me.Groupb97.Controls.Add(Me.CAdvertencia_P31_01)
         Me.Groupb97.Controls.Add(Me.Label180)
-        Me.Groupb97.Controls.Add(Me.Quavirix_P31_01_Si)
-        Me.Groupb97.Controls.Add(Me.Quavirix_P31_01_No)
+        Me.Groupb97.Controls.Add(Me.Radio_P31_01_Si)
+        Me.Groupb97.Controls.Add(Me.Radio_P31_01_No)
         Me.Groupb97.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb97.Location = New System.Drawing.Point(8, 25)
         Me.Groupb97.Name = "Groupb97"
@@ -249,31 +249,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             "tablecido en el apartado 1 de la Sección SU 1, tendrá una anchura de 1200 mm, co" & _
             "mo mínimo, y su construcción evitará el encharcamiento?"
         '
-        'Quavirix_P31_01_Si
+        'Radio_P31_01_Si
         '
-        Me.Quavirix_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_Si.Checked = True
-        Me.Quavirix_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_Si.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P31_01_Si.Name = "Quavirix_P31_01_Si"
-        Me.Quavirix_P31_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_01_Si.TabIndex = 3
-        Me.Quavirix_P31_01_Si.TabStop = True
-        Me.Quavirix_P31_01_Si.Tag = "1"
-        Me.Quavirix_P31_01_Si.Text = "Si"
+        Me.Radio_P31_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_Si.Checked = True
+        Me.Radio_P31_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_Si.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P31_01_Si.Name = "Radio_P31_01_Si"
+        Me.Radio_P31_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_01_Si.TabIndex = 3
+        Me.Radio_P31_01_Si.TabStop = True
+        Me.Radio_P31_01_Si.Tag = "1"
+        Me.Radio_P31_01_Si.Text = "Si"
         '
-        'Quavirix_P31_01_No
+        'Radio_P31_01_No
         '
-        Me.Quavirix_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_01_No.Location = New System.Drawing.Point(16, 103)
-        Me.Quavirix_P31_01_No.Name = "Quavirix_P31_01_No"
-        Me.Quavirix_P31_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_01_No.TabIndex = 2
-        Me.Quavirix_P31_01_No.Tag = "2"
-        Me.Quavirix_P31_01_No.Text = "No"
+        Me.Radio_P31_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_01_No.Location = New System.Drawing.Point(16, 103)
+        Me.Radio_P31_01_No.Name = "Radio_P31_01_No"
+        Me.Radio_P31_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_01_No.TabIndex = 2
+        Me.Radio_P31_01_No.Tag = "2"
+        Me.Radio_P31_01_No.Text = "No"
         '
         'Groupb96
         '
@@ -294,8 +294,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb99.BorderColor = System.Drawing.Color.Black
         Me.Groupb99.Controls.Add(Me.CAdvertencia_P31_02)
         Me.Groupb99.Controls.Add(Me.Label175)
-        Me.Groupb99.Controls.Add(Me.Quavirix_P31_02_Si)
-        Me.Groupb99.Controls.Add(Me.Quavirix_P31_02_No)
+        Me.Groupb99.Controls.Add(Me.Radio_P31_02_Si)
+        Me.Groupb99.Controls.Add(Me.Radio_P31_02_No)
         Me.Groupb99.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb99.Location = New System.Drawing.Point(8, 25)
         Me.Groupb99.Name = "Groupb99"
@@ -328,39 +328,39 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             "os antideslizantes, carecerán de aristas vivas y no deben sobresalir del plano de" & _
             " la pared del vaso?"
         '
-        'Quavirix_P31_02_Si
+        'Radio_P31_02_Si
         '
-        Me.Quavirix_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_Si.Checked = True
-        Me.Quavirix_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_Si.Location = New System.Drawing.Point(16, 86)
-        Me.Quavirix_P31_02_Si.Name = "Quavirix_P31_02_Si"
-        Me.Quavirix_P31_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_02_Si.TabIndex = 3
-        Me.Quavirix_P31_02_Si.TabStop = True
-        Me.Quavirix_P31_02_Si.Tag = "1"
-        Me.Quavirix_P31_02_Si.Text = "Si"
+        Me.Radio_P31_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_Si.Checked = True
+        Me.Radio_P31_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_Si.Location = New System.Drawing.Point(16, 86)
+        Me.Radio_P31_02_Si.Name = "Radio_P31_02_Si"
+        Me.Radio_P31_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_02_Si.TabIndex = 3
+        Me.Radio_P31_02_Si.TabStop = True
+        Me.Radio_P31_02_Si.Tag = "1"
+        Me.Radio_P31_02_Si.Text = "Si"
         '
-        'Quavirix_P31_02_No
+        'Radio_P31_02_No
         '
-        Me.Quavirix_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_02_No.Location = New System.Drawing.Point(16, 103)
-        Me.Quavirix_P31_02_No.Name = "Quavirix_P31_02_No"
-        Me.Quavirix_P31_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_02_No.TabIndex = 2
-        Me.Quavirix_P31_02_No.Tag = "2"
-        Me.Quavirix_P31_02_No.Text = "No"
+        Me.Radio_P31_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_02_No.Location = New System.Drawing.Point(16, 103)
+        Me.Radio_P31_02_No.Name = "Radio_P31_02_No"
+        Me.Radio_P31_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_02_No.TabIndex = 2
+        Me.Radio_P31_02_No.Tag = "2"
+        Me.Radio_P31_02_No.Text = "No"
         '
         'Groupb98
         '
         Me.Groupb98.BorderColor = System.Drawing.Color.Black
         Me.Groupb98.Controls.Add(Me.CAdvertencia_P31_03)
         Me.Groupb98.Controls.Add(Me.Label165)
-        Me.Groupb98.Controls.Add(Me.Quavirix_P31_03_Si)
-        Me.Groupb98.Controls.Add(Me.Quavirix_P31_03_No)
+        Me.Groupb98.Controls.Add(Me.Radio_P31_03_Si)
+        Me.Groupb98.Controls.Add(Me.Radio_P31_03_No)
         Me.Groupb98.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb98.Location = New System.Drawing.Point(8, 153)
         Me.Groupb98.Name = "Groupb98"
@@ -392,31 +392,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
             "o el agua de 1.000 mm, como mínimo, o bien hasta 300 mm. por encima del suelo de" & _
             "l vaso?"
         '
-        'Quavirix_P31_03_Si
+        'Radio_P31_03_Si
         '
-        Me.Quavirix_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_Si.Checked = True
-        Me.Quavirix_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P31_03_Si.Name = "Quavirix_P31_03_Si"
-        Me.Quavirix_P31_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_03_Si.TabIndex = 3
-        Me.Quavirix_P31_03_Si.TabStop = True
-        Me.Quavirix_P31_03_Si.Tag = "1"
-        Me.Quavirix_P31_03_Si.Text = "Si"
+        Me.Radio_P31_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_Si.Checked = True
+        Me.Radio_P31_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P31_03_Si.Name = "Radio_P31_03_Si"
+        Me.Radio_P31_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_03_Si.TabIndex = 3
+        Me.Radio_P31_03_Si.TabStop = True
+        Me.Radio_P31_03_Si.Tag = "1"
+        Me.Radio_P31_03_Si.Text = "Si"
         '
-        'Quavirix_P31_03_No
+        'Radio_P31_03_No
         '
-        Me.Quavirix_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P31_03_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P31_03_No.Name = "Quavirix_P31_03_No"
-        Me.Quavirix_P31_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P31_03_No.TabIndex = 2
-        Me.Quavirix_P31_03_No.Tag = "2"
-        Me.Quavirix_P31_03_No.Text = "No"
+        Me.Radio_P31_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P31_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P31_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P31_03_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P31_03_No.Name = "Radio_P31_03_No"
+        Me.Radio_P31_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P31_03_No.TabIndex = 2
+        Me.Radio_P31_03_No.Tag = "2"
+        Me.Radio_P31_03_No.Text = "No"
         '
         'Panel_DB_SU_32
         '
@@ -446,8 +446,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb106.BorderColor = System.Drawing.Color.Black
         Me.Groupb106.Controls.Add(Me.Label178)
-        Me.Groupb106.Controls.Add(Me.Quavirix_P32_01_Si)
-        Me.Groupb106.Controls.Add(Me.Quavirix_P32_01_No)
+        Me.Groupb106.Controls.Add(Me.Radio_P32_01_Si)
+        Me.Groupb106.Controls.Add(Me.Radio_P32_01_No)
         Me.Groupb106.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb106.Location = New System.Drawing.Point(8, 50)
         Me.Groupb106.Name = "Groupb106"
@@ -467,31 +467,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label178.Text = "¿Existen Pozos o depósitos o conducciones abiertas que sean accesibles a persona" & _
             "s y presenten riesgo de ahogamiento?"
         '
-        'Quavirix_P32_01_Si
+        'Radio_P32_01_Si
         '
-        Me.Quavirix_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P32_01_Si.Name = "Quavirix_P32_01_Si"
-        Me.Quavirix_P32_01_Si.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P32_01_Si.TabIndex = 3
-        Me.Quavirix_P32_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P32_01_Si.Name = "Radio_P32_01_Si"
+        Me.Radio_P32_01_Si.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P32_01_Si.TabIndex = 3
+        Me.Radio_P32_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_No
+        'Radio_P32_01_No
         '
-        Me.Quavirix_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_No.Checked = True
-        Me.Quavirix_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_No.Location = New System.Drawing.Point(16, 107)
-        Me.Quavirix_P32_01_No.Name = "Quavirix_P32_01_No"
-        Me.Quavirix_P32_01_No.Size = New System.Drawing.Size(328, 17)
-        Me.Quavirix_P32_01_No.TabIndex = 2
-        Me.Quavirix_P32_01_No.TabStop = True
-        Me.Quavirix_P32_01_No.Tag = "2"
-        Me.Quavirix_P32_01_No.Text = "No"
+        Me.Radio_P32_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_No.Checked = True
+        Me.Radio_P32_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_No.Location = New System.Drawing.Point(16, 107)
+        Me.Radio_P32_01_No.Name = "Radio_P32_01_No"
+        Me.Radio_P32_01_No.Size = New System.Drawing.Size(328, 17)
+        Me.Radio_P32_01_No.TabIndex = 2
+        Me.Radio_P32_01_No.TabStop = True
+        Me.Radio_P32_01_No.Tag = "2"
+        Me.Radio_P32_01_No.Text = "No"
         '
         'TPanel_P32_01
         '
@@ -516,8 +516,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb109.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb109.Controls.Add(Me.CAdvertencia_P32_01)
-        Me.Groupb109.Controls.Add(Me.Quavirix_P32_01_Si_01_Si)
-        Me.Groupb109.Controls.Add(Me.Quavirix_P32_01_Si_01_No)
+        Me.Groupb109.Controls.Add(Me.Radio_P32_01_Si_01_Si)
+        Me.Groupb109.Controls.Add(Me.Radio_P32_01_Si_01_No)
         Me.Groupb109.Controls.Add(Me.Label182)
         Me.Groupb109.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb109.Location = New System.Drawing.Point(-1, -8)
@@ -539,31 +539,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P32_01.TabIndex = 4
         Me.CAdvertencia_P32_01.Visible = False
         '
-        'Quavirix_P32_01_Si_01_Si
+        'Radio_P32_01_Si_01_Si
         '
-        Me.Quavirix_P32_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_01_Si.Checked = True
-        Me.Quavirix_P32_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P32_01_Si_01_Si.Name = "Quavirix_P32_01_Si_01_Si"
-        Me.Quavirix_P32_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P32_01_Si_01_Si.TabIndex = 3
-        Me.Quavirix_P32_01_Si_01_Si.TabStop = True
-        Me.Quavirix_P32_01_Si_01_Si.Tag = "1"
-        Me.Quavirix_P32_01_Si_01_Si.Text = "Si"
+        Me.Radio_P32_01_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_01_Si.Checked = True
+        Me.Radio_P32_01_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_01_Si.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P32_01_Si_01_Si.Name = "Radio_P32_01_Si_01_Si"
+        Me.Radio_P32_01_Si_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P32_01_Si_01_Si.TabIndex = 3
+        Me.Radio_P32_01_Si_01_Si.TabStop = True
+        Me.Radio_P32_01_Si_01_Si.Tag = "1"
+        Me.Radio_P32_01_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P32_01_Si_01_No
+        'Radio_P32_01_Si_01_No
         '
-        Me.Quavirix_P32_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P32_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P32_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P32_01_Si_01_No.Location = New System.Drawing.Point(16, 107)
-        Me.Quavirix_P32_01_Si_01_No.Name = "Quavirix_P32_01_Si_01_No"
-        Me.Quavirix_P32_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P32_01_Si_01_No.TabIndex = 2
-        Me.Quavirix_P32_01_Si_01_No.Tag = "2"
-        Me.Quavirix_P32_01_Si_01_No.Text = "No"
+        Me.Radio_P32_01_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P32_01_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P32_01_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P32_01_Si_01_No.Location = New System.Drawing.Point(16, 107)
+        Me.Radio_P32_01_Si_01_No.Name = "Radio_P32_01_Si_01_No"
+        Me.Radio_P32_01_Si_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P32_01_Si_01_No.TabIndex = 2
+        Me.Radio_P32_01_Si_01_No.Tag = "2"
+        Me.Radio_P32_01_Si_01_No.Text = "No"
         '
         'Label182
         '
@@ -625,8 +625,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb159.BackColor = System.Drawing.Color.White
         Me.Groupb159.BorderColor = System.Drawing.Color.Black
         Me.Groupb159.Controls.Add(Me.Label96)
-        Me.Groupb159.Controls.Add(Me.Quavirix_P33_00_Si)
-        Me.Groupb159.Controls.Add(Me.Quavirix_P33_00_No)
+        Me.Groupb159.Controls.Add(Me.Radio_P33_00_Si)
+        Me.Groupb159.Controls.Add(Me.Radio_P33_00_No)
         Me.Groupb159.Controls.Add(Me.CInformacion_P33_01)
         Me.Groupb159.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb159.Location = New System.Drawing.Point(4, 25)
@@ -645,31 +645,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label96.TabIndex = 0
         Me.Label96.Text = "¿Existe aparcamiento?"
         '
-        'Quavirix_P33_00_Si
+        'Radio_P33_00_Si
         '
-        Me.Quavirix_P33_00_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_00_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_00_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_00_Si.Location = New System.Drawing.Point(16, 34)
-        Me.Quavirix_P33_00_Si.Name = "Quavirix_P33_00_Si"
-        Me.Quavirix_P33_00_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_00_Si.TabIndex = 3
-        Me.Quavirix_P33_00_Si.Tag = "1"
-        Me.Quavirix_P33_00_Si.Text = "Si"
+        Me.Radio_P33_00_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_00_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_00_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_00_Si.Location = New System.Drawing.Point(16, 34)
+        Me.Radio_P33_00_Si.Name = "Radio_P33_00_Si"
+        Me.Radio_P33_00_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_00_Si.TabIndex = 3
+        Me.Radio_P33_00_Si.Tag = "1"
+        Me.Radio_P33_00_Si.Text = "Si"
         '
-        'Quavirix_P33_00_No
+        'Radio_P33_00_No
         '
-        Me.Quavirix_P33_00_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_00_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_00_No.Checked = True
-        Me.Quavirix_P33_00_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_00_No.Location = New System.Drawing.Point(16, 51)
-        Me.Quavirix_P33_00_No.Name = "Quavirix_P33_00_No"
-        Me.Quavirix_P33_00_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_00_No.TabIndex = 2
-        Me.Quavirix_P33_00_No.TabStop = True
-        Me.Quavirix_P33_00_No.Tag = "2"
-        Me.Quavirix_P33_00_No.Text = "No"
+        Me.Radio_P33_00_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_00_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_00_No.Checked = True
+        Me.Radio_P33_00_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_00_No.Location = New System.Drawing.Point(16, 51)
+        Me.Radio_P33_00_No.Name = "Radio_P33_00_No"
+        Me.Radio_P33_00_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_00_No.TabIndex = 2
+        Me.Radio_P33_00_No.TabStop = True
+        Me.Radio_P33_00_No.Tag = "2"
+        Me.Radio_P33_00_No.Text = "No"
         '
         'CInformacion_P33_01
         '
@@ -705,8 +705,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb113.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb113.Controls.Add(Me.CAdvertencia_P33_03)
-        Me.Groupb113.Controls.Add(Me.Quavirix_P33_03_Si)
-        Me.Groupb113.Controls.Add(Me.Quavirix_P33_03_No)
+        Me.Groupb113.Controls.Add(Me.Radio_P33_03_Si)
+        Me.Groupb113.Controls.Add(Me.Radio_P33_03_No)
         Me.Groupb113.Controls.Add(Me.Label189)
         Me.Groupb113.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb113.Location = New System.Drawing.Point(-1, -8)
@@ -728,31 +728,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P33_03.TabIndex = 4
         Me.CAdvertencia_P33_03.Visible = False
         '
-        'Quavirix_P33_03_Si
+        'Radio_P33_03_Si
         '
-        Me.Quavirix_P33_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_03_Si.Checked = True
-        Me.Quavirix_P33_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_03_Si.Location = New System.Drawing.Point(16, 56)
-        Me.Quavirix_P33_03_Si.Name = "Quavirix_P33_03_Si"
-        Me.Quavirix_P33_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_03_Si.TabIndex = 3
-        Me.Quavirix_P33_03_Si.TabStop = True
-        Me.Quavirix_P33_03_Si.Tag = "1"
-        Me.Quavirix_P33_03_Si.Text = "Si"
+        Me.Radio_P33_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_03_Si.Checked = True
+        Me.Radio_P33_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_03_Si.Location = New System.Drawing.Point(16, 56)
+        Me.Radio_P33_03_Si.Name = "Radio_P33_03_Si"
+        Me.Radio_P33_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_03_Si.TabIndex = 3
+        Me.Radio_P33_03_Si.TabStop = True
+        Me.Radio_P33_03_Si.Tag = "1"
+        Me.Radio_P33_03_Si.Text = "Si"
         '
-        'Quavirix_P33_03_No
+        'Radio_P33_03_No
         '
-        Me.Quavirix_P33_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_03_No.Location = New System.Drawing.Point(16, 73)
-        Me.Quavirix_P33_03_No.Name = "Quavirix_P33_03_No"
-        Me.Quavirix_P33_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_03_No.TabIndex = 2
-        Me.Quavirix_P33_03_No.Tag = "2"
-        Me.Quavirix_P33_03_No.Text = "No"
+        Me.Radio_P33_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_03_No.Location = New System.Drawing.Point(16, 73)
+        Me.Radio_P33_03_No.Name = "Radio_P33_03_No"
+        Me.Radio_P33_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_03_No.TabIndex = 2
+        Me.Radio_P33_03_No.Tag = "2"
+        Me.Radio_P33_03_No.Text = "No"
         '
         'Label189
         '

@@ -21,8 +21,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb110.Controls.Add(Me.CInformacion_P33_02)
         Me.Groupb110.Controls.Add(Me.CAdvertencia_P33_02)
         Me.Groupb110.Controls.Add(Me.Label190)
-        Me.Groupb110.Controls.Add(Me.Quavirix_P33_02_Si)
-        Me.Groupb110.Controls.Add(Me.Quavirix_P33_02_No)
+        Me.Groupb110.Controls.Add(Me.Radio_P33_02_Si)
+        Me.Groupb110.Controls.Add(Me.Radio_P33_02_No)
         Me.Groupb110.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb110.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb110.Name = "Groupb110"
@@ -64,31 +64,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "serán de Clase 3 en función de su resbaladicidad, determinada de acuerdo con lo " & _
             "especificado en el apartado 1 de la Sección SU 1?"
         '
-        'Quavirix_P33_02_Si
+        'Radio_P33_02_Si
         '
-        Me.Quavirix_P33_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_02_Si.Checked = True
-        Me.Quavirix_P33_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_02_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P33_02_Si.Name = "Quavirix_P33_02_Si"
-        Me.Quavirix_P33_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_02_Si.TabIndex = 3
-        Me.Quavirix_P33_02_Si.TabStop = True
-        Me.Quavirix_P33_02_Si.Tag = "1"
-        Me.Quavirix_P33_02_Si.Text = "Si"
+        Me.Radio_P33_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_02_Si.Checked = True
+        Me.Radio_P33_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_02_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P33_02_Si.Name = "Radio_P33_02_Si"
+        Me.Radio_P33_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_02_Si.TabIndex = 3
+        Me.Radio_P33_02_Si.TabStop = True
+        Me.Radio_P33_02_Si.Tag = "1"
+        Me.Radio_P33_02_Si.Text = "Si"
         '
-        'Quavirix_P33_02_No
+        'Radio_P33_02_No
         '
-        Me.Quavirix_P33_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_02_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P33_02_No.Name = "Quavirix_P33_02_No"
-        Me.Quavirix_P33_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_02_No.TabIndex = 2
-        Me.Quavirix_P33_02_No.Tag = "2"
-        Me.Quavirix_P33_02_No.Text = "No"
+        Me.Radio_P33_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_02_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P33_02_No.Name = "Radio_P33_02_No"
+        Me.Radio_P33_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_02_No.TabIndex = 2
+        Me.Radio_P33_02_No.Tag = "2"
+        Me.Radio_P33_02_No.Text = "No"
         '
         'TPanel_P33_04
         '
@@ -120,8 +120,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb108.Controls.Add(Me.Label186)
         Me.Groupb108.Controls.Add(Me.CAdvertencia_P33_04)
         Me.Groupb108.Controls.Add(Me.Label187)
-        Me.Groupb108.Controls.Add(Me.Quavirix_P33_04_Si)
-        Me.Groupb108.Controls.Add(Me.Quavirix_P33_04_No)
+        Me.Groupb108.Controls.Add(Me.Radio_P33_04_Si)
+        Me.Groupb108.Controls.Add(Me.Radio_P33_04_No)
         Me.Groupb108.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb108.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb108.Name = "Groupb108"
@@ -202,31 +202,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "corridos hacia dichas salidas transcurran por una rampa para vehículos deberán c" & _
             "umplir las siguientes condiciones?:"
         '
-        'Quavirix_P33_04_Si
+        'Radio_P33_04_Si
         '
-        Me.Quavirix_P33_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_04_Si.Checked = True
-        Me.Quavirix_P33_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_04_Si.Location = New System.Drawing.Point(16, 279)
-        Me.Quavirix_P33_04_Si.Name = "Quavirix_P33_04_Si"
-        Me.Quavirix_P33_04_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_04_Si.TabIndex = 3
-        Me.Quavirix_P33_04_Si.TabStop = True
-        Me.Quavirix_P33_04_Si.Tag = "1"
-        Me.Quavirix_P33_04_Si.Text = "Si"
+        Me.Radio_P33_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_04_Si.Checked = True
+        Me.Radio_P33_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_04_Si.Location = New System.Drawing.Point(16, 279)
+        Me.Radio_P33_04_Si.Name = "Radio_P33_04_Si"
+        Me.Radio_P33_04_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_04_Si.TabIndex = 3
+        Me.Radio_P33_04_Si.TabStop = True
+        Me.Radio_P33_04_Si.Tag = "1"
+        Me.Radio_P33_04_Si.Text = "Si"
         '
-        'Quavirix_P33_04_No
+        'Radio_P33_04_No
         '
-        Me.Quavirix_P33_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_04_No.Location = New System.Drawing.Point(16, 296)
-        Me.Quavirix_P33_04_No.Name = "Quavirix_P33_04_No"
-        Me.Quavirix_P33_04_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_04_No.TabIndex = 2
-        Me.Quavirix_P33_04_No.Tag = "2"
-        Me.Quavirix_P33_04_No.Text = "No"
+        Me.Radio_P33_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_04_No.Location = New System.Drawing.Point(16, 296)
+        Me.Radio_P33_04_No.Name = "Radio_P33_04_No"
+        Me.Radio_P33_04_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_04_No.TabIndex = 2
+        Me.Radio_P33_04_No.Tag = "2"
+        Me.Radio_P33_04_No.Text = "No"
         '
         'Ckb_P33_01
         '
@@ -263,8 +263,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb112.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb112.Controls.Add(Me.CAdvertencia_P33_01)
         Me.Groupb112.Controls.Add(Me.Label188)
-        Me.Groupb112.Controls.Add(Me.Quavirix_P33_01_Si)
-        Me.Groupb112.Controls.Add(Me.Quavirix_P33_01_No)
+        Me.Groupb112.Controls.Add(Me.Radio_P33_01_Si)
+        Me.Groupb112.Controls.Add(Me.Radio_P33_01_No)
         Me.Groupb112.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb112.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb112.Name = "Groupb112"
@@ -296,31 +296,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "incorporación al exterior, con una profundidad adecuada a la longitud del tipo d" & _
             "e vehículo y de 4,5 m como mínimo y una pendiente del 5% como máximo?"
         '
-        'Quavirix_P33_01_Si
+        'Radio_P33_01_Si
         '
-        Me.Quavirix_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_Si.Checked = True
-        Me.Quavirix_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_Si.Location = New System.Drawing.Point(16, 70)
-        Me.Quavirix_P33_01_Si.Name = "Quavirix_P33_01_Si"
-        Me.Quavirix_P33_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_01_Si.TabIndex = 3
-        Me.Quavirix_P33_01_Si.TabStop = True
-        Me.Quavirix_P33_01_Si.Tag = "1"
-        Me.Quavirix_P33_01_Si.Text = "Si"
+        Me.Radio_P33_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_Si.Checked = True
+        Me.Radio_P33_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_Si.Location = New System.Drawing.Point(16, 70)
+        Me.Radio_P33_01_Si.Name = "Radio_P33_01_Si"
+        Me.Radio_P33_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_01_Si.TabIndex = 3
+        Me.Radio_P33_01_Si.TabStop = True
+        Me.Radio_P33_01_Si.Tag = "1"
+        Me.Radio_P33_01_Si.Text = "Si"
         '
-        'Quavirix_P33_01_No
+        'Radio_P33_01_No
         '
-        Me.Quavirix_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P33_01_No.Location = New System.Drawing.Point(16, 87)
-        Me.Quavirix_P33_01_No.Name = "Quavirix_P33_01_No"
-        Me.Quavirix_P33_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P33_01_No.TabIndex = 2
-        Me.Quavirix_P33_01_No.Tag = "2"
-        Me.Quavirix_P33_01_No.Text = "No"
+        Me.Radio_P33_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P33_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P33_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P33_01_No.Location = New System.Drawing.Point(16, 87)
+        Me.Radio_P33_01_No.Name = "Radio_P33_01_No"
+        Me.Radio_P33_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P33_01_No.TabIndex = 2
+        Me.Radio_P33_01_No.Tag = "2"
+        Me.Radio_P33_01_No.Text = "No"
         '
         'Label181
         '
@@ -402,8 +402,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb114.Controls.Add(Me.CInformacion_P34_01)
         Me.Groupb114.Controls.Add(Me.CAdvertencia_P34_01)
         Me.Groupb114.Controls.Add(Me.Label192)
-        Me.Groupb114.Controls.Add(Me.Quavirix_P34_01_Si)
-        Me.Groupb114.Controls.Add(Me.Quavirix_P34_01_No)
+        Me.Groupb114.Controls.Add(Me.Radio_P34_01_Si)
+        Me.Groupb114.Controls.Add(Me.Radio_P34_01_No)
         Me.Groupb114.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb114.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb114.Name = "Groupb114"
@@ -448,31 +448,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "levado. Cuando dicho desnivel exceda de 550 mm, se protegerá conforme a lo que s" & _
             "e establece en el apartado 3.2 de la sección SU 1?"
         '
-        'Quavirix_P34_01_Si
+        'Radio_P34_01_Si
         '
-        Me.Quavirix_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_Si.Checked = True
-        Me.Quavirix_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_Si.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P34_01_Si.Name = "Quavirix_P34_01_Si"
-        Me.Quavirix_P34_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_01_Si.TabIndex = 3
-        Me.Quavirix_P34_01_Si.TabStop = True
-        Me.Quavirix_P34_01_Si.Tag = "1"
-        Me.Quavirix_P34_01_Si.Text = "Si"
+        Me.Radio_P34_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_Si.Checked = True
+        Me.Radio_P34_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_Si.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P34_01_Si.Name = "Radio_P34_01_Si"
+        Me.Radio_P34_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_01_Si.TabIndex = 3
+        Me.Radio_P34_01_Si.TabStop = True
+        Me.Radio_P34_01_Si.Tag = "1"
+        Me.Radio_P34_01_Si.Text = "Si"
         '
-        'Quavirix_P34_01_No
+        'Radio_P34_01_No
         '
-        Me.Quavirix_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_01_No.Location = New System.Drawing.Point(16, 181)
-        Me.Quavirix_P34_01_No.Name = "Quavirix_P34_01_No"
-        Me.Quavirix_P34_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_01_No.TabIndex = 2
-        Me.Quavirix_P34_01_No.Tag = "2"
-        Me.Quavirix_P34_01_No.Text = "No"
+        Me.Radio_P34_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_01_No.Location = New System.Drawing.Point(16, 181)
+        Me.Radio_P34_01_No.Name = "Radio_P34_01_No"
+        Me.Radio_P34_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_01_No.TabIndex = 2
+        Me.Radio_P34_01_No.Tag = "2"
+        Me.Radio_P34_01_No.Text = "No"
         '
         'TransPanel5
         '
@@ -499,8 +499,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb117.BorderColor = System.Drawing.Color.Black
         Me.Groupb117.Controls.Add(Me.CAdvertencia_P34_02)
         Me.Groupb117.Controls.Add(Me.Label199)
-        Me.Groupb117.Controls.Add(Me.Quavirix_P34_02_Si)
-        Me.Groupb117.Controls.Add(Me.Quavirix_P34_02_No)
+        Me.Groupb117.Controls.Add(Me.Radio_P34_02_Si)
+        Me.Groupb117.Controls.Add(Me.Radio_P34_02_No)
         Me.Groupb117.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb117.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb117.Name = "Groupb117"
@@ -533,31 +533,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             "a de las puertas de 1.200 mm, como mínimo, y con una altura de 800 mm, como míni" & _
             "mo?"
         '
-        'Quavirix_P34_02_Si
+        'Radio_P34_02_Si
         '
-        Me.Quavirix_P34_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_02_Si.Checked = True
-        Me.Quavirix_P34_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_02_Si.Location = New System.Drawing.Point(16, 84)
-        Me.Quavirix_P34_02_Si.Name = "Quavirix_P34_02_Si"
-        Me.Quavirix_P34_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_02_Si.TabIndex = 3
-        Me.Quavirix_P34_02_Si.TabStop = True
-        Me.Quavirix_P34_02_Si.Tag = "1"
-        Me.Quavirix_P34_02_Si.Text = "Si"
+        Me.Radio_P34_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_02_Si.Checked = True
+        Me.Radio_P34_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_02_Si.Location = New System.Drawing.Point(16, 84)
+        Me.Radio_P34_02_Si.Name = "Radio_P34_02_Si"
+        Me.Radio_P34_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_02_Si.TabIndex = 3
+        Me.Radio_P34_02_Si.TabStop = True
+        Me.Radio_P34_02_Si.Tag = "1"
+        Me.Radio_P34_02_Si.Text = "Si"
         '
-        'Quavirix_P34_02_No
+        'Radio_P34_02_No
         '
-        Me.Quavirix_P34_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_02_No.Location = New System.Drawing.Point(16, 101)
-        Me.Quavirix_P34_02_No.Name = "Quavirix_P34_02_No"
-        Me.Quavirix_P34_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_02_No.TabIndex = 2
-        Me.Quavirix_P34_02_No.Tag = "2"
-        Me.Quavirix_P34_02_No.Text = "No"
+        Me.Radio_P34_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_02_No.Location = New System.Drawing.Point(16, 101)
+        Me.Radio_P34_02_No.Name = "Radio_P34_02_No"
+        Me.Radio_P34_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_02_No.TabIndex = 2
+        Me.Radio_P34_02_No.Tag = "2"
+        Me.Radio_P34_02_No.Text = "No"
         '
         'Groupb107
         '
@@ -598,8 +598,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb116.BorderColor = System.Drawing.Color.Black
         Me.Groupb116.Controls.Add(Me.CAdvertencia_P34_04)
         Me.Groupb116.Controls.Add(Me.Label194)
-        Me.Groupb116.Controls.Add(Me.Quavirix_P34_04_Si)
-        Me.Groupb116.Controls.Add(Me.Quavirix_P34_04_No)
+        Me.Groupb116.Controls.Add(Me.Radio_P34_04_Si)
+        Me.Groupb116.Controls.Add(Me.Radio_P34_04_No)
         Me.Groupb116.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb116.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb116.Name = "Groupb116"
@@ -630,31 +630,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label194.Text = "¿Las zonas destinadas a almacenamiento y a carga o descarga estarán señalizadas y" & _
             " delimitadas mediante marcas viales o pinturas en el pavimento?"
         '
-        'Quavirix_P34_04_Si
+        'Radio_P34_04_Si
         '
-        Me.Quavirix_P34_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_04_Si.Checked = True
-        Me.Quavirix_P34_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_04_Si.Location = New System.Drawing.Point(16, 84)
-        Me.Quavirix_P34_04_Si.Name = "Quavirix_P34_04_Si"
-        Me.Quavirix_P34_04_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_04_Si.TabIndex = 3
-        Me.Quavirix_P34_04_Si.TabStop = True
-        Me.Quavirix_P34_04_Si.Tag = "1"
-        Me.Quavirix_P34_04_Si.Text = "Si"
+        Me.Radio_P34_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_04_Si.Checked = True
+        Me.Radio_P34_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_04_Si.Location = New System.Drawing.Point(16, 84)
+        Me.Radio_P34_04_Si.Name = "Radio_P34_04_Si"
+        Me.Radio_P34_04_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_04_Si.TabIndex = 3
+        Me.Radio_P34_04_Si.TabStop = True
+        Me.Radio_P34_04_Si.Tag = "1"
+        Me.Radio_P34_04_Si.Text = "Si"
         '
-        'Quavirix_P34_04_No
+        'Radio_P34_04_No
         '
-        Me.Quavirix_P34_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_04_No.Location = New System.Drawing.Point(16, 101)
-        Me.Quavirix_P34_04_No.Name = "Quavirix_P34_04_No"
-        Me.Quavirix_P34_04_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_04_No.TabIndex = 2
-        Me.Quavirix_P34_04_No.Tag = "2"
-        Me.Quavirix_P34_04_No.Text = "No"
+        Me.Radio_P34_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_04_No.Location = New System.Drawing.Point(16, 101)
+        Me.Radio_P34_04_No.Name = "Radio_P34_04_No"
+        Me.Radio_P34_04_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_04_No.TabIndex = 2
+        Me.Radio_P34_04_No.Tag = "2"
+        Me.Radio_P34_04_No.Text = "No"
         '
         'TransPanel7
         '
@@ -688,8 +688,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb115.Controls.Add(Me.Label197)
         Me.Groupb115.Controls.Add(Me.CAdvertencia_P34_03)
         Me.Groupb115.Controls.Add(Me.Label198)
-        Me.Groupb115.Controls.Add(Me.Quavirix_P34_03_Si)
-        Me.Groupb115.Controls.Add(Me.Quavirix_P34_03_No)
+        Me.Groupb115.Controls.Add(Me.Radio_P34_03_Si)
+        Me.Groupb115.Controls.Add(Me.Radio_P34_03_No)
         Me.Groupb115.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb115.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb115.Name = "Groupb115"

@@ -30,26 +30,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label198.Size = New System.Drawing.Size(352, 30)
         Me.Label198.TabIndex = 0
         Me.Label198.Text = "¿Se señalizarán conforme a lo establecido en el código de la circulación?:"
-        Me.Quavirix_P34_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_03_Si.Checked = True
-        Me.Quavirix_P34_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_03_Si.Location = New System.Drawing.Point(16, 164)
-        Me.Quavirix_P34_03_Si.Name = "Quavirix_P34_03_Si"
-        Me.Quavirix_P34_03_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_03_Si.TabIndex = 3
-        Me.Quavirix_P34_03_Si.TabStop = True
-        Me.Quavirix_P34_03_Si.Tag = "1"
-        Me.Quavirix_P34_03_Si.Text = "Si"
-        Me.Quavirix_P34_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P34_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P34_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P34_03_No.Location = New System.Drawing.Point(16, 181)
-        Me.Quavirix_P34_03_No.Name = "Quavirix_P34_03_No"
-        Me.Quavirix_P34_03_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P34_03_No.TabIndex = 2
-        Me.Quavirix_P34_03_No.Tag = "2"
-        Me.Quavirix_P34_03_No.Text = "No"
+        Me.Radio_P34_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_03_Si.Checked = True
+        Me.Radio_P34_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_03_Si.Location = New System.Drawing.Point(16, 164)
+        Me.Radio_P34_03_Si.Name = "Radio_P34_03_Si"
+        Me.Radio_P34_03_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_03_Si.TabIndex = 3
+        Me.Radio_P34_03_Si.TabStop = True
+        Me.Radio_P34_03_Si.Tag = "1"
+        Me.Radio_P34_03_Si.Text = "Si"
+        Me.Radio_P34_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P34_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P34_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P34_03_No.Location = New System.Drawing.Point(16, 181)
+        Me.Radio_P34_03_No.Name = "Radio_P34_03_No"
+        Me.Radio_P34_03_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P34_03_No.TabIndex = 2
+        Me.Radio_P34_03_No.Tag = "2"
+        Me.Radio_P34_03_No.Text = "No"
         Me.Panel_DB_SU_35.BackColor = System.Drawing.Color.White
         Me.Panel_DB_SU_35.Controls.Add(Me.Txt_P35_Na_02)
         Me.Panel_DB_SU_35.Controls.Add(Me.Txt_P35_Ne_02)
@@ -445,8 +445,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label57.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Gbx_P35_01.BorderColor = System.Drawing.Color.Black
         Me.Gbx_P35_01.Controls.Add(Me.Label98)
-        Me.Gbx_P35_01.Controls.Add(Me.Quavirix_P35_01_Si)
-        Me.Gbx_P35_01.Controls.Add(Me.Quavirix_P35_01_No)
+        Me.Gbx_P35_01.Controls.Add(Me.Radio_P35_01_Si)
+        Me.Gbx_P35_01.Controls.Add(Me.Radio_P35_01_No)
         Me.Gbx_P35_01.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gbx_P35_01.Location = New System.Drawing.Point(576, 10)
         Me.Gbx_P35_01.Name = "Gbx_P35_01"
@@ -460,26 +460,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Label98.Size = New System.Drawing.Size(184, 30)
         Me.Label98.TabIndex = 0
         Me.Label98.Text = "¿Desea la instalación de un sistema de protecctión contra el rayo?"
-        Me.Quavirix_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P35_01_Si.Name = "Quavirix_P35_01_Si"
-        Me.Quavirix_P35_01_Si.Size = New System.Drawing.Size(106, 17)
-        Me.Quavirix_P35_01_Si.TabIndex = 3
-        Me.Quavirix_P35_01_Si.Tag = "1"
-        Me.Quavirix_P35_01_Si.Text = "Si"
-        Me.Quavirix_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P35_01_No.Checked = True
-        Me.Quavirix_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P35_01_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P35_01_No.Name = "Quavirix_P35_01_No"
-        Me.Quavirix_P35_01_No.Size = New System.Drawing.Size(106, 17)
-        Me.Quavirix_P35_01_No.TabIndex = 2
-        Me.Quavirix_P35_01_No.TabStop = True
-        Me.Quavirix_P35_01_No.Tag = "2"
-        Me.Quavirix_P35_01_No.Text = "No"
+        Me.Radio_P35_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P35_01_Si.Name = "Radio_P35_01_Si"
+        Me.Radio_P35_01_Si.Size = New System.Drawing.Size(106, 17)
+        Me.Radio_P35_01_Si.TabIndex = 3
+        Me.Radio_P35_01_Si.Tag = "1"
+        Me.Radio_P35_01_Si.Text = "Si"
+        Me.Radio_P35_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P35_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P35_01_No.Checked = True
+        Me.Radio_P35_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P35_01_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P35_01_No.Name = "Radio_P35_01_No"
+        Me.Radio_P35_01_No.Size = New System.Drawing.Size(106, 17)
+        Me.Radio_P35_01_No.TabIndex = 2
+        Me.Radio_P35_01_No.TabStop = True
+        Me.Radio_P35_01_No.Tag = "2"
+        Me.Radio_P35_01_No.Text = "No"
         Me.CInformacion_P35_01.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.CInformacion_P35_01.CorDeFondo = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.CInformacion_P35_01.Cursor = System.Windows.Forms.Cursors.Hand

@@ -230,8 +230,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         'Groupb136
         '
         Me.Groupb136.BorderColor = System.Drawing.Color.Black
-        Me.Groupb136.Controls.Add(Me.Quavirix_P37_01_Si)
-        Me.Groupb136.Controls.Add(Me.Quavirix_P37_01_No)
+        Me.Groupb136.Controls.Add(Me.Radio_P37_01_Si)
+        Me.Groupb136.Controls.Add(Me.Radio_P37_01_No)
         Me.Groupb136.Controls.Add(Me.Lkl_P37_04)
         Me.Groupb136.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb136.Location = New System.Drawing.Point(4, 25)
@@ -241,31 +241,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Groupb136.TabStop = False
         Me.Groupb136.Text = Nothing
         '
-        'Quavirix_P37_01_Si
+        'Radio_P37_01_Si
         '
-        Me.Quavirix_P37_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_Si.Checked = True
-        Me.Quavirix_P37_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P37_01_Si.Name = "Quavirix_P37_01_Si"
-        Me.Quavirix_P37_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_01_Si.TabIndex = 3
-        Me.Quavirix_P37_01_Si.TabStop = True
-        Me.Quavirix_P37_01_Si.Tag = "1"
-        Me.Quavirix_P37_01_Si.Text = "Si"
+        Me.Radio_P37_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_Si.Checked = True
+        Me.Radio_P37_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P37_01_Si.Name = "Radio_P37_01_Si"
+        Me.Radio_P37_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_01_Si.TabIndex = 3
+        Me.Radio_P37_01_Si.TabStop = True
+        Me.Radio_P37_01_Si.Tag = "1"
+        Me.Radio_P37_01_Si.Text = "Si"
         '
-        'Quavirix_P37_01_No
+        'Radio_P37_01_No
         '
-        Me.Quavirix_P37_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_01_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P37_01_No.Name = "Quavirix_P37_01_No"
-        Me.Quavirix_P37_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_01_No.TabIndex = 2
-        Me.Quavirix_P37_01_No.Tag = "2"
-        Me.Quavirix_P37_01_No.Text = "No"
+        Me.Radio_P37_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_01_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P37_01_No.Name = "Radio_P37_01_No"
+        Me.Radio_P37_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_01_No.TabIndex = 2
+        Me.Radio_P37_01_No.Tag = "2"
+        Me.Radio_P37_01_No.Text = "No"
         '
         'Lkl_P37_04
         '
@@ -430,8 +430,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         '
         Me.Groupb134.BorderColor = System.Drawing.Color.Black
         Me.Groupb134.Controls.Add(Me.Label241)
-        Me.Groupb134.Controls.Add(Me.Quavirix_P37_02_Si)
-        Me.Groupb134.Controls.Add(Me.Quavirix_P37_02_No)
+        Me.Groupb134.Controls.Add(Me.Radio_P37_02_Si)
+        Me.Groupb134.Controls.Add(Me.Radio_P37_02_No)
         Me.Groupb134.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb134.Location = New System.Drawing.Point(4, 25)
         Me.Groupb134.Name = "Groupb134"
@@ -450,31 +450,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Label241.Text = "¿Desea incorporar el contenido del anexo B del DB SU?(características del sistema" & _
             " para cada nivel de protección)"
         '
-        'Quavirix_P37_02_Si
+        'Radio_P37_02_Si
         '
-        Me.Quavirix_P37_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_02_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P37_02_Si.Name = "Quavirix_P37_02_Si"
-        Me.Quavirix_P37_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_02_Si.TabIndex = 3
-        Me.Quavirix_P37_02_Si.Tag = "1"
-        Me.Quavirix_P37_02_Si.Text = "Si"
+        Me.Radio_P37_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_02_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P37_02_Si.Name = "Radio_P37_02_Si"
+        Me.Radio_P37_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_02_Si.TabIndex = 3
+        Me.Radio_P37_02_Si.Tag = "1"
+        Me.Radio_P37_02_Si.Text = "Si"
         '
-        'Quavirix_P37_02_No
+        'Radio_P37_02_No
         '
-        Me.Quavirix_P37_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P37_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P37_02_No.Checked = True
-        Me.Quavirix_P37_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P37_02_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P37_02_No.Name = "Quavirix_P37_02_No"
-        Me.Quavirix_P37_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P37_02_No.TabIndex = 2
-        Me.Quavirix_P37_02_No.TabStop = True
-        Me.Quavirix_P37_02_No.Tag = "2"
-        Me.Quavirix_P37_02_No.Text = "No"
+        Me.Radio_P37_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P37_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P37_02_No.Checked = True
+        Me.Radio_P37_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P37_02_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P37_02_No.Name = "Radio_P37_02_No"
+        Me.Radio_P37_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P37_02_No.TabIndex = 2
+        Me.Radio_P37_02_No.TabStop = True
+        Me.Radio_P37_02_No.Tag = "2"
+        Me.Radio_P37_02_No.Text = "No"
         '
         'Panel_DB_SU_02
         '
@@ -508,8 +508,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Gbox_P02_01.BackColor = System.Drawing.Color.White
         Me.Gbox_P02_01.BorderColor = System.Drawing.Color.Black
         Me.Gbox_P02_01.Controls.Add(Me.Lbl_P02_02)
-        Me.Gbox_P02_01.Controls.Add(Me.Quavirix_P02_01_Si)
-        Me.Gbox_P02_01.Controls.Add(Me.Quavirix_P02_01_No)
+        Me.Gbox_P02_01.Controls.Add(Me.Radio_P02_01_Si)
+        Me.Gbox_P02_01.Controls.Add(Me.Radio_P02_01_No)
         Me.Gbox_P02_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gbox_P02_01.Location = New System.Drawing.Point(8, 25)
         Me.Gbox_P02_01.Name = "Gbox_P02_01"
@@ -527,31 +527,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P02_02.TabIndex = 0
         Me.Lbl_P02_02.Text = "¿Existen barreras que delimitan zonas de circulación?"
         '
-        'Quavirix_P02_01_Si
+        'Radio_P02_01_Si
         '
-        Me.Quavirix_P02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P02_01_Si.Name = "Quavirix_P02_01_Si"
-        Me.Quavirix_P02_01_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si.TabIndex = 3
-        Me.Quavirix_P02_01_Si.Tag = "1"
-        Me.Quavirix_P02_01_Si.Text = "Si"
+        Me.Radio_P02_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P02_01_Si.Name = "Radio_P02_01_Si"
+        Me.Radio_P02_01_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si.TabIndex = 3
+        Me.Radio_P02_01_Si.Tag = "1"
+        Me.Radio_P02_01_Si.Text = "Si"
         '
-        'Quavirix_P02_01_No
+        'Radio_P02_01_No
         '
-        Me.Quavirix_P02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_No.Checked = True
-        Me.Quavirix_P02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P02_01_No.Name = "Quavirix_P02_01_No"
-        Me.Quavirix_P02_01_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_No.TabIndex = 2
-        Me.Quavirix_P02_01_No.TabStop = True
-        Me.Quavirix_P02_01_No.Tag = "2"
-        Me.Quavirix_P02_01_No.Text = "No"
+        Me.Radio_P02_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_No.Checked = True
+        Me.Radio_P02_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P02_01_No.Name = "Radio_P02_01_No"
+        Me.Radio_P02_01_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_No.TabIndex = 2
+        Me.Radio_P02_01_No.TabStop = True
+        Me.Radio_P02_01_No.Tag = "2"
+        Me.Radio_P02_01_No.Text = "No"
         '
         'TPanel_P02_01
         '
@@ -577,8 +577,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Gbox_P02_01_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Gbox_P02_01_02.Controls.Add(Me.CAdvertencia_P02_01)
         Me.Gbox_P02_01_02.Controls.Add(Me.Lbl_P02_02_01)
-        Me.Gbox_P02_01_02.Controls.Add(Me.Quavirix_P02_01_Si_Si)
-        Me.Gbox_P02_01_02.Controls.Add(Me.Quavirix_P02_01_Si_No)
+        Me.Gbox_P02_01_02.Controls.Add(Me.Radio_P02_01_Si_Si)
+        Me.Gbox_P02_01_02.Controls.Add(Me.Radio_P02_01_Si_No)
         Me.Gbox_P02_01_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gbox_P02_01_02.Location = New System.Drawing.Point(-1, -8)
         Me.Gbox_P02_01_02.Name = "Gbox_P02_01_02"
@@ -609,31 +609,31 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P02_02_01.Text = "¿Las barreras que delimitan zonas de circulación tendrán una altura de 800 mm com" & _
             "o mínimo?"
         '
-        'Quavirix_P02_01_Si_Si
+        'Radio_P02_01_Si_Si
         '
-        Me.Quavirix_P02_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_Si.Checked = True
-        Me.Quavirix_P02_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_Si.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_P02_01_Si_Si.Name = "Quavirix_P02_01_Si_Si"
-        Me.Quavirix_P02_01_Si_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_Si.TabIndex = 3
-        Me.Quavirix_P02_01_Si_Si.TabStop = True
-        Me.Quavirix_P02_01_Si_Si.Tag = "1"
-        Me.Quavirix_P02_01_Si_Si.Text = "Si"
+        Me.Radio_P02_01_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_Si.Checked = True
+        Me.Radio_P02_01_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_Si.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_P02_01_Si_Si.Name = "Radio_P02_01_Si_Si"
+        Me.Radio_P02_01_Si_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_Si.TabIndex = 3
+        Me.Radio_P02_01_Si_Si.TabStop = True
+        Me.Radio_P02_01_Si_Si.Tag = "1"
+        Me.Radio_P02_01_Si_Si.Text = "Si"
         '
-        'Quavirix_P02_01_Si_No
+        'Radio_P02_01_Si_No
         '
-        Me.Quavirix_P02_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_01_Si_No.Location = New System.Drawing.Point(16, 61)
-        Me.Quavirix_P02_01_Si_No.Name = "Quavirix_P02_01_Si_No"
-        Me.Quavirix_P02_01_Si_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_01_Si_No.TabIndex = 2
-        Me.Quavirix_P02_01_Si_No.Tag = "2"
-        Me.Quavirix_P02_01_Si_No.Text = "No"
+        Me.Radio_P02_01_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_01_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_01_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_01_Si_No.Location = New System.Drawing.Point(16, 61)
+        Me.Radio_P02_01_Si_No.Name = "Radio_P02_01_Si_No"
+        Me.Radio_P02_01_Si_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_01_Si_No.TabIndex = 2
+        Me.Radio_P02_01_Si_No.Tag = "2"
+        Me.Radio_P02_01_Si_No.Text = "No"
         '
         'TPanel_P02_02
         '
@@ -664,8 +664,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Gbox_P02_02_01.Controls.Add(Me.Lbl_P02_03_03)
         Me.Gbox_P02_02_01.Controls.Add(Me.Lbl_P02_03_02)
         Me.Gbox_P02_02_01.Controls.Add(Me.Lbl_P02_03_01)
-        Me.Gbox_P02_02_01.Controls.Add(Me.Quavirix_P02_02_Si_Si)
-        Me.Gbox_P02_02_01.Controls.Add(Me.Quavirix_P02_02_Si_No)
+        Me.Gbox_P02_02_01.Controls.Add(Me.Radio_P02_02_Si_Si)
+        Me.Gbox_P02_02_01.Controls.Add(Me.Radio_P02_02_Si_No)
         Me.Gbox_P02_02_01.Controls.Add(Me.Lkl_P02_03)
         Me.Gbox_P02_02_01.Controls.Add(Me.Lkl_P02_02)
         Me.Gbox_P02_02_01.Controls.Add(Me.Lkl_P02_01)
@@ -744,28 +744,28 @@ Partial Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P02_03_01.TabIndex = 0
         Me.Lbl_P02_03_01.Text = "¿Se encuentra en alguno de los siguientes casos?:"
         '
-        'Quavirix_P02_02_Si_Si
+        'Radio_P02_02_Si_Si
         '
-        Me.Quavirix_P02_02_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_02_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_02_Si_Si.Checked = True
-        Me.Quavirix_P02_02_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_02_Si_Si.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P02_02_Si_Si.Name = "Quavirix_P02_02_Si_Si"
-        Me.Quavirix_P02_02_Si_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_02_Si_Si.TabIndex = 3
-        Me.Quavirix_P02_02_Si_Si.TabStop = True
-        Me.Quavirix_P02_02_Si_Si.Tag = "1"
-        Me.Quavirix_P02_02_Si_Si.Text = "Si"
+        Me.Radio_P02_02_Si_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_02_Si_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_02_Si_Si.Checked = True
+        Me.Radio_P02_02_Si_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_02_Si_Si.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P02_02_Si_Si.Name = "Radio_P02_02_Si_Si"
+        Me.Radio_P02_02_Si_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_02_Si_Si.TabIndex = 3
+        Me.Radio_P02_02_Si_Si.TabStop = True
+        Me.Radio_P02_02_Si_Si.Tag = "1"
+        Me.Radio_P02_02_Si_Si.Text = "Si"
         '
-        'Quavirix_P02_02_Si_No
+        'Radio_P02_02_Si_No
         '
-        Me.Quavirix_P02_02_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_02_Si_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_02_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_02_Si_No.Location = New System.Drawing.Point(16, 138)
-        Me.Quavirix_P02_02_Si_No.Name = "Quavirix_P02_02_Si_No"
-        Me.Quavirix_P02_02_Si_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_02_Si_No.TabIndex = 2
+        Me.Radio_P02_02_Si_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_02_Si_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_02_Si_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_02_Si_No.Location = New System.Drawing.Point(16, 138)
+        Me.Radio_P02_02_Si_No.Name = "Radio_P02_02_Si_No"
+        Me.Radio_P02_02_Si_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_02_Si_No.TabIndex = 2
     End Sub
 End Class

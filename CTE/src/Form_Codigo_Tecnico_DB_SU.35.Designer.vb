@@ -70,8 +70,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Groupb165.BorderColor = System.Drawing.Color.Black
         Groupb165.Controls.Add(Control_informacion_P01)
         Groupb165.Controls.Add(Label337)
-        Groupb165.Controls.Add(Quavirix_P01_No)
-        Groupb165.Controls.Add(Quavirix_P01_Si)
+        Groupb165.Controls.Add(Radio_P01_No)
+        Groupb165.Controls.Add(Radio_P01_Si)
         Groupb165.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Groupb165.ForeColor = System.Drawing.Color.Black
         Groupb165.Location = New System.Drawing.Point(8, 25)
@@ -95,26 +95,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Label337.Size = New System.Drawing.Size(324, 20)
         Label337.TabIndex = 46
         Label337.Text = "¿Es de aplicación el DB-SU? (Ver información)"
-        Quavirix_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P01_No.Location = New System.Drawing.Point(8, 50)
-        Quavirix_P01_No.Name = "Quavirix_P01_No"
-        Quavirix_P01_No.Size = New System.Drawing.Size(288, 17)
-        Quavirix_P01_No.TabIndex = 1
-        Quavirix_P01_No.Tag = "2"
-        Quavirix_P01_No.Text = "No"
-        Quavirix_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Quavirix_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Quavirix_P01_Si.Checked = True
-        Quavirix_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Quavirix_P01_Si.Location = New System.Drawing.Point(8, 32)
-        Quavirix_P01_Si.Name = "Quavirix_P01_Si"
-        Quavirix_P01_Si.Size = New System.Drawing.Size(288, 17)
-        Quavirix_P01_Si.TabIndex = 0
-        Quavirix_P01_Si.TabStop = True
-        Quavirix_P01_Si.Tag = "1"
-        Quavirix_P01_Si.Text = "Si"
+        Radio_P01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P01_No.Location = New System.Drawing.Point(8, 50)
+        Radio_P01_No.Name = "Radio_P01_No"
+        Radio_P01_No.Size = New System.Drawing.Size(288, 17)
+        Radio_P01_No.TabIndex = 1
+        Radio_P01_No.Tag = "2"
+        Radio_P01_No.Text = "No"
+        Radio_P01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Radio_P01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Radio_P01_Si.Checked = True
+        Radio_P01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Radio_P01_Si.Location = New System.Drawing.Point(8, 32)
+        Radio_P01_Si.Name = "Radio_P01_Si"
+        Radio_P01_Si.Size = New System.Drawing.Size(288, 17)
+        Radio_P01_Si.TabIndex = 0
+        Radio_P01_Si.TabStop = True
+        Radio_P01_Si.Tag = "1"
+        Radio_P01_Si.Text = "Si"
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(833, 632)

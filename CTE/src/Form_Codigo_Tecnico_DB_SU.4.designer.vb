@@ -13,12 +13,12 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 	Friend WithEvents Gbox_P01_01_02 As controles.Groupb
 	Friend WithEvents CAdvertencia_P01_01 As controles.control_advertencia
 	Friend WithEvents Lbl_P01_03 As System.Windows.Forms.Label
-	Friend WithEvents Quavirix_P01_02_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P01_02_No As controles.control_radio_flat
+	Friend WithEvents Radio_P01_02_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P01_02_No As controles.control_radio_flat
 	Friend WithEvents Cinformacion_P01_02 As controles.Control_informacion
 	Friend WithEvents Gbox_P01_01_01 As controles.Groupb
-	Friend WithEvents Quavirix_P01_01_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P01_01_No As controles.control_radio_flat
+	Friend WithEvents Radio_P01_01_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P01_01_No As controles.control_radio_flat
 	Friend WithEvents Lbl_P01_10 As System.Windows.Forms.Label
 	Friend WithEvents Lbl_P01_08 As System.Windows.Forms.Label
 	Friend WithEvents Lbl_P01_06 As System.Windows.Forms.Label
@@ -27,8 +27,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 	Friend WithEvents TPanel_P01_01 As controles.TransPanel
 	Friend WithEvents Gbox_P01_02 As controles.Groupb
 	Friend WithEvents Gbox_P01_02_01 As controles.Groupb
-	Friend WithEvents Quavirix_P01_03_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P01_03_No As controles.control_radio_flat
+	Friend WithEvents Radio_P01_03_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P01_03_No As controles.control_radio_flat
 	Friend WithEvents Lbl_P01_05 As System.Windows.Forms.Label
 	Friend WithEvents Lbl_P01_07 As System.Windows.Forms.Label
 	Friend WithEvents Lbl_P01_09 As System.Windows.Forms.Label
@@ -44,24 +44,24 @@ Partial Class Form_Codigo_Tecnico_DB_SU
 	Friend WithEvents TPanel_P03_01 As controles.TransPanel
 	Friend WithEvents GBox_P03_01_01_01 As controles.Groupb
 	Friend WithEvents Lbl_P03_03 As System.Windows.Forms.Label
-	Friend WithEvents Quavirix_P03_01_Si_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P03_01_Si_No As controles.control_radio_flat
+	Friend WithEvents Radio_P03_01_Si_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P03_01_Si_No As controles.control_radio_flat
 	Friend WithEvents Lbl_P03_02 As System.Windows.Forms.Label
-	Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P03_01_No As controles.control_radio_flat
+	Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P03_01_No As controles.control_radio_flat
 	Friend WithEvents GBox_P03_01_01 As controles.Groupb
 	Friend WithEvents GBox_P03_01_02 As controles.Groupb
 	Friend WithEvents Lbl_P03_04 As System.Windows.Forms.Label
-	Friend WithEvents Quavirix_P03_02_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P03_02_No As controles.control_radio_flat
+	Friend WithEvents Radio_P03_02_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P03_02_No As controles.control_radio_flat
 	Friend WithEvents Panel_DB_SU_04 As System.Windows.Forms.Panel
 	Friend WithEvents Lbl_P04_01 As System.Windows.Forms.Label
 	Friend WithEvents GBox_P04_01 As controles.Groupb
 	Friend WithEvents GBox_P04_01_01_01 As controles.Groupb
 	Friend WithEvents CInformacion_P04_01 As controles.Control_informacion
 	Friend WithEvents Lbl_P04_02 As System.Windows.Forms.Label
-	Friend WithEvents Quavirix_P04_01_Si As controles.control_radio_flat
-	Friend WithEvents Quavirix_P04_01_No As controles.control_radio_flat
+	Friend WithEvents Radio_P04_01_Si As controles.control_radio_flat
+	Friend WithEvents Radio_P04_01_No As controles.control_radio_flat
 	Friend WithEvents Lbl_P04_03 As System.Windows.Forms.Label
 	Friend WithEvents CAdvertencia_P04_01 As controles.control_advertencia
 	Friend WithEvents GBox_P04_01_01 As controles.Groupb

@@ -8,10 +8,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Private Sub InitializeComponentPart21()
 
         '
-        'Quavirix_P02_02_Si_No
+        'Radio_P02_02_Si_No
         '
-        Me.Quavirix_P02_02_Si_No.Tag = "2"
-        Me.Quavirix_P02_02_Si_No.Text = "No"
+        Me.Radio_P02_02_Si_No.Tag = "2"
+        Me.Radio_P02_02_Si_No.Text = "No"
         '
         'Lkl_P02_03: LinkLabel
         '
@@ -51,8 +51,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Gbox_P02_02.BackColor = System.Drawing.Color.White
         Me.Gbox_P02_02.BorderColor = System.Drawing.Color.Black
         Me.Gbox_P02_02.Controls.Add(Me.Lbl_P02_03)
-        Me.Gbox_P02_02.Controls.Add(Me.Quavirix_P02_02_Si)
-        Me.Gbox_P02_02.Controls.Add(Me.Quavirix_P02_02_No)
+        Me.Gbox_P02_02.Controls.Add(Me.Radio_P02_02_Si)
+        Me.Gbox_P02_02.Controls.Add(Me.Radio_P02_02_No)
         Me.Gbox_P02_02.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gbox_P02_02.Location = New System.Drawing.Point(8, 111)
         Me.Gbox_P02_02.Name = "Gbox_P02_02"
@@ -70,31 +70,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.Lbl_P02_03.TabIndex = 0
         Me.Lbl_P02_03.Text = "¿En alguna zona de circulación existe un escalón aislado, o dos consecutivos?"
         '
-        'Quavirix_P02_02_Si: control_radio_flat
+        'Radio_P02_02_Si: control_radio_flat
         '
-        Me.Quavirix_P02_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_02_Si.Location = New System.Drawing.Point(16, 120)
-        Me.Quavirix_P02_02_Si.Name = "Quavirix_P02_02_Si"
-        Me.Quavirix_P02_02_Si.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_02_Si.TabIndex = 3
-        Me.Quavirix_P02_02_Si.Tag = "1"
-        Me.Quavirix_P02_02_Si.Text = "Si"
+        Me.Radio_P02_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_02_Si.Location = New System.Drawing.Point(16, 120)
+        Me.Radio_P02_02_Si.Name = "Radio_P02_02_Si"
+        Me.Radio_P02_02_Si.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_02_Si.TabIndex = 3
+        Me.Radio_P02_02_Si.Tag = "1"
+        Me.Radio_P02_02_Si.Text = "Si"
         '
-        'Quavirix_P02_02_No: control_radio_flat
+        'Radio_P02_02_No: control_radio_flat
         '
-        Me.Quavirix_P02_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P02_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P02_02_No.Checked = True
-        Me.Quavirix_P02_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P02_02_No.Location = New System.Drawing.Point(16, 138)
-        Me.Quavirix_P02_02_No.Name = "Quavirix_P02_02_No"
-        Me.Quavirix_P02_02_No.Size = New System.Drawing.Size(308, 17)
-        Me.Quavirix_P02_02_No.TabIndex = 2
-        Me.Quavirix_P02_02_No.TabStop = True
-        Me.Quavirix_P02_02_No.Tag = "2"
-        Me.Quavirix_P02_02_No.Text = "No"
+        Me.Radio_P02_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P02_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P02_02_No.Checked = True
+        Me.Radio_P02_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P02_02_No.Location = New System.Drawing.Point(16, 138)
+        Me.Radio_P02_02_No.Name = "Radio_P02_02_No"
+        Me.Radio_P02_02_No.Size = New System.Drawing.Size(308, 17)
+        Me.Radio_P02_02_No.TabIndex = 2
+        Me.Radio_P02_02_No.TabStop = True
+        Me.Radio_P02_02_No.Tag = "2"
+        Me.Radio_P02_02_No.Text = "No"
         '
         'Groupb158: Groupb
         '

@@ -4,8 +4,8 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents CAdvertencia_P04_02 As controles.control_advertencia
     Friend WithEvents CInformacion_P04_02 As controles.Control_informacion
     Friend WithEvents Lbl_P04_04 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P04_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P04_02_No As controles.control_radio_flat
     Friend WithEvents GBox_P05_01 As controles.Groupb
     Friend WithEvents GBox_P05_01_01 As controles.Groupb
     Friend WithEvents GBox_P05_01_01_01 As controles.Groupb
@@ -31,16 +31,16 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents CAdvertencia_P05_03 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P05_01 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P05_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P05_02_Si_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_Si_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_No_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_No_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_Si_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_Si_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_Si_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_Si_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_No_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_No_No As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_Si_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_Si_No As controles.control_radio_flat
     Friend WithEvents TPanel_P05_03 As controles.TransPanel
     Friend WithEvents Groupb119 As controles.Groupb
     Friend WithEvents CAdvertencia_P06_01 As controles.control_advertencia
@@ -56,13 +56,13 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents CInformacion_P06_02 As controles.Control_informacion
     Friend WithEvents Label224 As System.Windows.Forms.Label
     Friend WithEvents Label225 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P06_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_02_No As controles.control_radio_flat
     Friend WithEvents Ckb_P06_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P06_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P06_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P06_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P06_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P06_03 As controles.TransPanel
     Friend WithEvents TPanel_P06_02 As controles.TransPanel
 

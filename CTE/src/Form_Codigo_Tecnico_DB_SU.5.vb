@@ -275,7 +275,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         paneles(0).BringToFront()
         panel_actual = 0
         'Comprobación do tipo de obra proxectada, e configuración do formulario para ocultar certos paneles
-        If Quavirix_P28_01_Si.Checked Then
+        If Radio_P28_01_Si.Checked Then
             Select Case _tipo_de_obra
                 Case Tipos_de_datos.Enumerados.Tipo_de_obras.Obra_Nova, Tipos_de_datos.Enumerados.Tipo_de_obras.Rehabilitacion
                     TPanel_P28_01.ocultar_des()
@@ -310,9 +310,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         ' form as modified. The reset at the end clears anything set during the steps above.
         asigna_eventos(Me.Controls)
         ' If neither answer is checked, PasosTotales keeps the value it already had.
-        If Quavirix_P01_Si.Checked Then
+        If Radio_P01_Si.Checked Then
             progressCaracteristicas.PasosTotales = paneles.Length
-        ElseIf Quavirix_P01_No.Checked Then
+        ElseIf Radio_P01_No.Checked Then
             progressCaracteristicas.PasosTotales = 2
         End If
         modificado = False
@@ -375,7 +375,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
         ' t_rtf starts as Nothing, which & treats as empty text. If neither answer is checked, the
         ' report body is empty.
-        If Quavirix_P01_Si.Checked Then
+        If Radio_P01_Si.Checked Then
             t_rtf = t_rtf & "<titulo_rtf>" & pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_SU", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
             t_rtf = t_rtf & "<texto_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("DB_SU", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</texto_rtf>"
 
@@ -390,7 +390,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             t_rtf = t_rtf & XML_DB_SU_Seccion_7()
             t_rtf = t_rtf & XML_DB_SU_Seccion_8()
 
-        ElseIf Quavirix_P01_No.Checked Then
+        ElseIf Radio_P01_No.Checked Then
             ruta_documento = get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
 
             t_rtf = t_rtf & "<titulo_rtf>" & pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_SU", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"

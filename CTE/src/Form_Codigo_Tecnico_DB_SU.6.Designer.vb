@@ -2,12 +2,12 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Lkl_P10_01 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Quavirix_P10_01_Si As CONTROLES.control_radio_flat
-    Friend WithEvents Quavirix_P10_01_No As CONTROLES.control_radio_flat
+    Friend WithEvents Radio_P10_01_Si As CONTROLES.control_radio_flat
+    Friend WithEvents Radio_P10_01_No As CONTROLES.control_radio_flat
     Friend WithEvents Groupb126 As CONTROLES.Groupb
     Friend WithEvents CAdvertencia_P11_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P11_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P11_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P11_01_No As controles.control_radio_flat
     Friend WithEvents Groupb127 As controles.Groupb
     Friend WithEvents Groupb128 As controles.Groupb
     Friend WithEvents Groupb129 As controles.Groupb
@@ -15,25 +15,25 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents TransPanel3 As controles.TransPanel
     Friend WithEvents TransPanel4 As controles.TransPanel
     Friend WithEvents CAdvertencia_P12_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P12_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P12_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P12_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P12_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P12_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P12_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P12_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P13_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P13_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P13_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P13_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P13_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P13_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P13_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P13_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb19 As controles.Groupb
     Friend WithEvents Groupb130 As controles.Groupb
     Friend WithEvents TPanel_P13_01_01 As controles.TransPanel
@@ -43,14 +43,14 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Ckb_P10_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P10_03 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P10_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P14_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P14_01_01 As controles.TransPanel
     Friend WithEvents CAdvertencia_P14_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P14_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P14_04 As controles.control_advertencia
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P14_03 As controles.control_advertencia
 End Class

@@ -1,11 +1,11 @@
 Partial Class Form_Codigo_Tecnico_DB_SU
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P14_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P14_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P14_01_Si_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents Groupb24 As controles.Groupb
     Friend WithEvents Groupb131 As controles.Groupb
     Friend WithEvents TPanel_P14_01_01_02 As controles.TransPanel
@@ -13,16 +13,16 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents TPanel_P14_01_01_01 As controles.TransPanel
     Friend WithEvents TPanel_P14_01 As controles.TransPanel
     Friend WithEvents CAdvertencia_P15_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P15_01_Si_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P15_01_01 As controles.TransPanel
     Friend WithEvents TPanel_P15_01_02 As controles.TransPanel
     Friend WithEvents Groupb132 As controles.Groupb
     Friend WithEvents Groupb143 As controles.Groupb
-    Friend WithEvents Quavirix_P15_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P15_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P15_01_No As controles.control_radio_flat
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P15_01 As controles.TransPanel
     Friend WithEvents CAdvertencia_P15_01 As controles.control_advertencia
@@ -31,22 +31,22 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents CAdvertencia_P16_01 As controles.control_advertencia
     Friend WithEvents CInformacion_P16_01 As controles.Control_informacion
     Friend WithEvents Groupb30 As controles.Groupb
-    Friend WithEvents Quavirix_P16_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P16_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P16_01_No As controles.control_radio_flat
     Friend WithEvents Groupb138 As controles.Groupb
     Friend WithEvents TPanel_P17_03 As controles.TransPanel
     Friend WithEvents CAdvertencia_P17_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P17_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P17_04 As controles.TransPanel
     Friend WithEvents CInformacion_P17_01 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P17_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P17_01_No_01_No_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No_01_No_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P17_01_No_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No_01_No_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No_01_No_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P17_01_No_01_No_01_Si As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P17_03 As controles.control_advertencia
     Friend WithEvents Ckb_P17_02 As System.Windows.Forms.CheckBox
     Friend WithEvents Ckb_P17_01 As System.Windows.Forms.CheckBox

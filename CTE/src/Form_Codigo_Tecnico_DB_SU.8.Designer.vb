@@ -5,48 +5,48 @@ Partial Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents TPanel_P19_01 As controles.TransPanel
     Friend WithEvents Groupb142 As controles.Groupb
     Friend WithEvents TPanel_P18_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P18_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P18_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P18_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_02_Si_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P18_02 As controles.TransPanel
-    Friend WithEvents Quavirix_P18_01_Si_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P18_01_Si_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P18_01_Si_02_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P19_03 As controles.TransPanel
     Friend WithEvents CAdvertencia_P18_01 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P18_03 As controles.control_advertencia
     Friend WithEvents CAdvertencia_P18_02 As controles.control_advertencia
     Friend WithEvents CInformacion_P18_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P19_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P19_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P19_03_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_03_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_03_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_03_Si_01_Si As controles.control_radio_flat
     Friend WithEvents CInformacion_P19_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P19_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P19_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P19_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P19_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_Si_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_Si_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P19_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents CInformacion_P20_02 As controles.Control_informacion
     Friend WithEvents CAdvertencia_P20_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P20_01_Si_01_Si_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_Si_01_Si_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si_01_Si_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si_01_Si_01_No_01_Si As controles.control_radio_flat
     Friend WithEvents CInformacion_P20_01 As controles.Control_informacion
-    Friend WithEvents Quavirix_P20_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P20_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P20_02 As controles.control_advertencia
     Friend WithEvents Groupb44 As controles.Groupb
-    Friend WithEvents Quavirix_P20_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_Si_01_No As controles.control_radio_flat
 End Class

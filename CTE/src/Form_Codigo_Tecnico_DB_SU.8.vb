@@ -105,12 +105,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             xml = xml & "<" & "DB_SU_comparar_Ne_y_Na" & ">"
             xml = xml & IdiomasUtilidades.leer_arquivo_resx("DB_SU_instalacion_exigida_01", idiomaToInt, "Textos_xml_DB_SU", False)
             xml = xml & "</" & "DB_SU_comparar_Ne_y_Na" & ">"
-        ElseIf nivel_proteccion = 4 And Quavirix_P35_01_No.Checked Then
+        ElseIf nivel_proteccion = 4 And Radio_P35_01_No.Checked Then
             xml = xml & "<" & "DB_SU_comparar_Ne_y_Na" & ">"
             xml = xml & IdiomasUtilidades.leer_arquivo_resx("DB_SU_instalacion_exigida_03", idiomaToInt, "Textos_xml_DB_SU", False)
             xml = xml & "</" & "DB_SU_comparar_Ne_y_Na" & ">"
 
-        ElseIf nivel_proteccion = 4 And Quavirix_P35_01_Si.Checked Then
+        ElseIf nivel_proteccion = 4 And Radio_P35_01_Si.Checked Then
             xml = xml & "<" & "DB_SU_comparar_Ne_y_Na" & ">"
             xml = xml & IdiomasUtilidades.leer_arquivo_resx("DB_SU_instalacion_exigida_04", idiomaToInt, "Textos_xml_DB_SU", False)
             xml = xml & "</" & "DB_SU_comparar_Ne_y_Na" & ">"
@@ -141,7 +141,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
             ' The three annex B checkboxes are read only inside this block. Their state is ignored
             ' unless P37_02 is answered yes.
-            If Quavirix_P37_02_Si.Checked Then
+            If Radio_P37_02_Si.Checked Then
 
                 entrada = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SU_seccion_8_B_1_1_1" & get_extension_del_idioma(idiomaToInt)))
                 Try
@@ -188,7 +188,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
 
         'se comprueba si se tiene que meter la terminoloxia
-        If Quavirix_P37_01_Si.Checked Then
+        If Radio_P37_01_Si.Checked Then
             entrada = New IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_SU_seccion_8_anejo_A_terminologia" & get_extension_del_idioma(idiomaToInt)))
             Try
                 texto_intervalo = entrada.ReadToEnd()
@@ -281,39 +281,39 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' handler acts only for its own button turning on, so each Si/No pair sets the panel state
     ''' exactly once per change.
     ''' </summary>
-    Private Sub Quavirix_P01_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged
-        If Quavirix_P01_01_Si.Checked = True Then
+    Private Sub Radio_P01_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P01_01_Si.CheckedChanged
+        If Radio_P01_01_Si.Checked = True Then
             Me.TPanel_P01_01.mostrar_des()
             Me.TPanel_P01_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P01_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_No.CheckedChanged
-        If Quavirix_P01_01_No.Checked = True Then
+    Private Sub Radio_P01_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P01_01_No.CheckedChanged
+        If Radio_P01_01_No.Checked = True Then
             Me.TPanel_P01_01.ocultar_des()
             Me.TPanel_P01_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P01_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_02_Si.CheckedChanged
-        If Quavirix_P01_02_Si.Checked = True Then
+    Private Sub Radio_P01_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P01_02_Si.CheckedChanged
+        If Radio_P01_02_Si.Checked = True Then
             Me.CAdvertencia_P01_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P01_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_02_No.CheckedChanged
-        If Quavirix_P01_02_No.Checked = True Then
+    Private Sub Radio_P01_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P01_02_No.CheckedChanged
+        If Radio_P01_02_No.Checked = True Then
             Me.CAdvertencia_P01_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P01_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_03_Si.CheckedChanged
-        If Quavirix_P01_03_Si.Checked = True Then
+    Private Sub Radio_P01_03_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P01_03_Si.CheckedChanged
+        If Radio_P01_03_Si.Checked = True Then
             Me.CAdvertencia_P01_02.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P01_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P01_03_No.CheckedChanged
-        If Quavirix_P01_03_No.Checked = True Then
+    Private Sub Radio_P01_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P01_03_No.CheckedChanged
+        If Radio_P01_03_No.Checked = True Then
             Me.CAdvertencia_P01_02.Visible = True
         End If
     End Sub
@@ -332,42 +332,42 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Me.CAdvertencia_P02_03.mensaxe = mostrar_mensaje("CAdvertencia_P02_03", False, MsgBoxStyle.Information, "")
     End Sub
 
-    Private Sub Quavirix_P02_01_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si.CheckedChanged
-        If Quavirix_P02_01_Si.Checked = True Then
+    Private Sub Radio_P02_01_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si.CheckedChanged
+        If Radio_P02_01_Si.Checked = True Then
             Me.TPanel_P02_01.mostrar_des()
             Me.TPanel_P02_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P02_01_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_No.CheckedChanged
-        If Quavirix_P02_01_No.Checked = True Then
+    Private Sub Radio_P02_01_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_01_No.CheckedChanged
+        If Radio_P02_01_No.Checked = True Then
             Me.TPanel_P02_01.ocultar_des()
             Me.TPanel_P02_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P02_01_Si_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si_Si.CheckedChanged
-        If Quavirix_P02_01_Si_Si.Checked = True Then
+    Private Sub Radio_P02_01_Si_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si_Si.CheckedChanged
+        If Radio_P02_01_Si_Si.Checked = True Then
             Me.CAdvertencia_P02_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P02_01_Si_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_01_Si_No.CheckedChanged
-        If Quavirix_P02_01_Si_No.Checked = True Then
+    Private Sub Radio_P02_01_Si_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_01_Si_No.CheckedChanged
+        If Radio_P02_01_Si_No.Checked = True Then
             Me.CAdvertencia_P02_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P02_02_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_02_Si.CheckedChanged
-        If Quavirix_P02_02_Si.Checked = True Then
+    Private Sub Radio_P02_02_Si_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_02_Si.CheckedChanged
+        If Radio_P02_02_Si.Checked = True Then
             Me.TPanel_P02_02.mostrar_des()
             Me.TPanel_P02_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P02_02_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_02_No.CheckedChanged
+    Private Sub Radio_P02_02_No_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_02_No.CheckedChanged
         ' The Visible test skips ocultar_des when the panel is already hidden.
-        If Me.TPanel_P02_02.Visible And Quavirix_P02_02_No.Checked = True Then
+        If Me.TPanel_P02_02.Visible And Radio_P02_02_No.Checked = True Then
             Me.TPanel_P02_02.ocultar_des()
             Me.TPanel_P02_02.Visible = False
         End If
@@ -413,14 +413,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Mostrar_informacion("DB_SU_Info_P02_01", "", "492", "")
     End Sub
 
-    Private Sub Quavirix_P02_02_Si_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_02_Si_Si.CheckedChanged
-        If Quavirix_P02_02_Si_Si.Checked = True Then
+    Private Sub Radio_P02_02_Si_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_02_Si_Si.CheckedChanged
+        If Radio_P02_02_Si_Si.Checked = True Then
             Me.CAdvertencia_P02_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P02_02_Si_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P02_02_Si_No.CheckedChanged
-        If Quavirix_P02_02_Si_No.Checked = True Then
+    Private Sub Radio_P02_02_Si_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P02_02_Si_No.CheckedChanged
+        If Radio_P02_02_Si_No.Checked = True Then
             Me.CAdvertencia_P02_03.Visible = True
         End If
     End Sub
@@ -434,31 +434,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_Si.CheckedChanged
+    Private Sub Radio_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_01_Si.CheckedChanged
         ' Acting only when visibility actually changes avoids repeating mostrar_des or ocultar_des
         ' on a panel already in that state.
-        If Quavirix_P03_01_Si.Checked = True And Me.TPanel_P03_01.Visible = False Then
+        If Radio_P03_01_Si.Checked = True And Me.TPanel_P03_01.Visible = False Then
             Me.TPanel_P03_01.mostrar_des()
             Me.TPanel_P03_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_No.CheckedChanged
-        If Quavirix_P03_01_No.Checked = True And Me.TPanel_P03_01.Visible = True Then
+    Private Sub Radio_P03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_01_No.CheckedChanged
+        If Radio_P03_01_No.Checked = True And Me.TPanel_P03_01.Visible = True Then
             Me.TPanel_P03_01.ocultar_des()
             Me.TPanel_P03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P03_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_02_Si.CheckedChanged
+    Private Sub Radio_P03_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_02_Si.CheckedChanged
         ' The Visible tests mean a warning is changed only when its state differs from the answer.
-        If Quavirix_P03_02_Si.Checked = True And Me.CAdvertencia_P03_01.Visible Then
+        If Radio_P03_02_Si.Checked = True And Me.CAdvertencia_P03_01.Visible Then
             Me.CAdvertencia_P03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P03_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_02_No.CheckedChanged
-        If Quavirix_P03_02_No.Checked = True And Me.CAdvertencia_P03_01.Visible = False Then
+    Private Sub Radio_P03_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_02_No.CheckedChanged
+        If Radio_P03_02_No.Checked = True And Me.CAdvertencia_P03_01.Visible = False Then
             Me.CAdvertencia_P03_01.Visible = True
         End If
     End Sub
@@ -487,26 +487,26 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     End Sub
 
 
-    Private Sub Quavirix_P04_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_Si.CheckedChanged
-        If Quavirix_P04_01_Si.Checked = True And Me.CAdvertencia_P04_01.Visible = True Then
+    Private Sub Radio_P04_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_Si.CheckedChanged
+        If Radio_P04_01_Si.Checked = True And Me.CAdvertencia_P04_01.Visible = True Then
             Me.CAdvertencia_P04_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_No.CheckedChanged
-        If Quavirix_P04_01_No.Checked = True And Me.CAdvertencia_P04_01.Visible = False Then
+    Private Sub Radio_P04_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_No.CheckedChanged
+        If Radio_P04_01_No.Checked = True And Me.CAdvertencia_P04_01.Visible = False Then
             Me.CAdvertencia_P04_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P04_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_Si.CheckedChanged
-        If Quavirix_P04_02_Si.Checked = True Then
+    Private Sub Radio_P04_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_02_Si.CheckedChanged
+        If Radio_P04_02_Si.Checked = True Then
             Me.CAdvertencia_P04_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_02_No.CheckedChanged
-        If Quavirix_P04_02_No.Checked = True Then
+    Private Sub Radio_P04_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_02_No.CheckedChanged
+        If Radio_P04_02_No.Checked = True Then
             Me.CAdvertencia_P04_02.Visible = True
         End If
     End Sub
@@ -544,8 +544,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' The two P05 panels are mutually exclusive. The one being left is hidden before the other is
     ''' shown, so both are never visible at once.
     ''' </summary>
-    Private Sub Quavirix_P05_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_Si.CheckedChanged
-        If Quavirix_P05_01_Si.Checked = True Then
+    Private Sub Radio_P05_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P05_01_Si.CheckedChanged
+        If Radio_P05_01_Si.Checked = True Then
             Me.TPanel_P05_02.ocultar_des()
             Me.TPanel_P05_02.Visible = False
 
@@ -554,8 +554,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
     End Sub
 
-    Private Sub Quavirix_P05_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_No.CheckedChanged
-        If Quavirix_P05_01_No.Checked = True Then
+    Private Sub Radio_P05_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P05_01_No.CheckedChanged
+        If Radio_P05_01_No.Checked = True Then
             Me.TPanel_P05_01.ocultar_des()
             Me.TPanel_P05_01.Visible = False
 
@@ -568,8 +568,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' This handler only hides the warning, and only while it is visible.
     ''' </summary>
-    Private Sub Quavirix_P05_01_Si_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_Si_Si.CheckedChanged
-        If Quavirix_P05_01_Si_Si.Checked = True And Me.CAdvertencia_P05_01.Visible = True Then
+    Private Sub Radio_P05_01_Si_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P05_01_Si_Si.CheckedChanged
+        If Radio_P05_01_Si_Si.Checked = True And Me.CAdvertencia_P05_01.Visible = True Then
             Me.CAdvertencia_P05_01.Visible = False
         End If
     End Sub

@@ -1,55 +1,55 @@
 Partial Class Form_Codigo_Tecnico_DB_SU
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P20_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P20_02_Si_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P21_01 As controles.TransPanel
     Friend WithEvents Groupb49 As controles.Groupb
-    Friend WithEvents Quavirix_P21_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P21_03 As controles.TransPanel
-    Friend WithEvents Quavirix_P21_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P21_02 As controles.TransPanel
     Friend WithEvents CAdvertencia_P21_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P21_01_Si_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_01_Si_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_01_Si_01_No_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P21_04 As controles.TransPanel
     Friend WithEvents TPanel_P21_05 As controles.TransPanel
     Friend WithEvents CAdvertencia_P21_02 As controles.control_advertencia
     Friend WithEvents TPanel_P22_02 As controles.TransPanel
     Friend WithEvents CAdvertencia_P22_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P22_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_02_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P22_01 As controles.TransPanel
     Friend WithEvents CAdvertencia_P22_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P22_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P22_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P22_01_No As controles.control_radio_flat
     Friend WithEvents CInformacion_P22_01 As controles.Control_informacion
     Friend WithEvents Groupb144 As controles.Groupb
     Friend WithEvents CAdvertencia_P23_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P23_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P23_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P23_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P23_01 As controles.control_advertencia
-    Friend WithEvents Quavirix_P23_01_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_01_Si_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P23_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P23_01_No As controles.control_radio_flat
     Friend WithEvents Groupb145 As controles.Groupb
     Friend WithEvents Groupb146 As controles.Groupb
     Friend WithEvents CAdvertencia_P24_02 As controles.control_advertencia
-    Friend WithEvents Quavirix_P24_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_02_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P24_03 As controles.control_advertencia
-    Friend WithEvents Quavirix_P24_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P24_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P24_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P24_03_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P24_01 As controles.control_advertencia
 End Class

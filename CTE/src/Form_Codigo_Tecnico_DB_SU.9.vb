@@ -11,31 +11,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' Each handler in this file tests its own Checked value, so it acts only for the button that
     ''' became selected.
     ''' </summary>
-    Private Sub Quavirix_P05_01_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_Si_No.CheckedChanged
+    Private Sub Radio_P05_01_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_01_Si_No.CheckedChanged
         ' Choosing Si here only shows the P05_01 warning.
-        If Quavirix_P05_01_Si_No.Checked And Me.CAdvertencia_P05_01.Visible = False Then Me.CAdvertencia_P05_01.Visible = True
+        If Radio_P05_01_Si_No.Checked And Me.CAdvertencia_P05_01.Visible = False Then Me.CAdvertencia_P05_01.Visible = True
     End Sub
     ''' <summary>
     ''' Both answers under the No branch of P05_01 control the P05_02 warning: No_Si hides it and
     ''' No_No shows it.
     ''' </summary>
-    Private Sub Quavirix_P05_01_No_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_No_Si.CheckedChanged
-        If Quavirix_P05_01_No_Si.Checked And Me.CAdvertencia_P05_02.Visible = True Then Me.CAdvertencia_P05_02.Visible = False
+    Private Sub Radio_P05_01_No_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_01_No_Si.CheckedChanged
+        If Radio_P05_01_No_Si.Checked And Me.CAdvertencia_P05_02.Visible = True Then Me.CAdvertencia_P05_02.Visible = False
     End Sub
-    Private Sub Quavirix_P05_01_No_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_No_No.CheckedChanged
-        If Quavirix_P05_01_No_No.Checked And Me.CAdvertencia_P05_02.Visible = False Then Me.CAdvertencia_P05_02.Visible = True
+    Private Sub Radio_P05_01_No_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_01_No_No.CheckedChanged
+        If Radio_P05_01_No_No.Checked And Me.CAdvertencia_P05_02.Visible = False Then Me.CAdvertencia_P05_02.Visible = True
     End Sub
     ''' <summary>
     ''' Si opens follow-up panel P05_03, and No hides it (see the next handler).
     ''' </summary>
-    Private Sub Quavirix_P05_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_Si.CheckedChanged
-        If Quavirix_P05_02_Si.Checked Then
+    Private Sub Radio_P05_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_Si.CheckedChanged
+        If Radio_P05_02_Si.Checked Then
             Me.TPanel_P05_03.mostrar_des()
             Me.TPanel_P05_03.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P05_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_No.CheckedChanged
-        If Quavirix_P05_02_No.Checked Then
+    Private Sub Radio_P05_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_No.CheckedChanged
+        If Radio_P05_02_No.Checked Then
             Me.TPanel_P05_03.ocultar_des()
             Me.TPanel_P05_03.Visible = False
         End If
@@ -43,11 +43,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' The P05_03 warning follows the answer to the nested question inside TPanel_P05_03.
     ''' </summary>
-    Private Sub Quavirix_P05_02_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_Si_Si.CheckedChanged
-        If Quavirix_P05_02_Si_Si.Checked Then Me.CAdvertencia_P05_03.Visible = False
+    Private Sub Radio_P05_02_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_Si_Si.CheckedChanged
+        If Radio_P05_02_Si_Si.Checked Then Me.CAdvertencia_P05_03.Visible = False
     End Sub
-    Private Sub Quavirix_P05_02_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P05_02_Si_No.CheckedChanged
-        If Quavirix_P05_02_Si_No.Checked Then Me.CAdvertencia_P05_03.Visible = True
+    Private Sub Radio_P05_02_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P05_02_Si_No.CheckedChanged
+        If Radio_P05_02_Si_No.Checked Then Me.CAdvertencia_P05_03.Visible = True
     End Sub
 
     ''' <summary>
@@ -101,19 +101,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             TPanel_P06_04.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P06_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_01_Si.CheckedChanged
+    Private Sub Radio_P06_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_01_Si.CheckedChanged
         ' The Visible test only skips a redundant assignment. The result is the same as setting
         ' Visible directly.
-        If Quavirix_P06_01_Si.Checked And CAdvertencia_P06_01.Visible = True Then CAdvertencia_P06_01.Visible = False
+        If Radio_P06_01_Si.Checked And CAdvertencia_P06_01.Visible = True Then CAdvertencia_P06_01.Visible = False
     End Sub
-    Private Sub Quavirix_P06_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_01_No.CheckedChanged
-        If Quavirix_P06_01_No.Checked And CAdvertencia_P06_01.Visible = False Then CAdvertencia_P06_01.Visible = True
+    Private Sub Radio_P06_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_01_No.CheckedChanged
+        If Radio_P06_01_No.Checked And CAdvertencia_P06_01.Visible = False Then CAdvertencia_P06_01.Visible = True
     End Sub
-    Private Sub Quavirix_P06_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_Si.CheckedChanged
-        If Quavirix_P06_02_Si.Checked And CAdvertencia_P06_02.Visible = True Then CAdvertencia_P06_02.Visible = False
+    Private Sub Radio_P06_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_Si.CheckedChanged
+        If Radio_P06_02_Si.Checked And CAdvertencia_P06_02.Visible = True Then CAdvertencia_P06_02.Visible = False
     End Sub
-    Private Sub Quavirix_P06_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P06_02_No.CheckedChanged
-        If Quavirix_P06_02_No.Checked And CAdvertencia_P06_02.Visible = False Then CAdvertencia_P06_02.Visible = True
+    Private Sub Radio_P06_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P06_02_No.CheckedChanged
+        If Radio_P06_02_No.Checked And CAdvertencia_P06_02.Visible = False Then CAdvertencia_P06_02.Visible = True
     End Sub
 
     ''' <summary>
@@ -182,7 +182,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             ' The sub-panel's own handler runs only when the P07_03 answer changes. When the
             ' section is ticked again, this reads the current answer so the sub-panel matches a Si
             ' that was picked before.
-            If Quavirix_P07_03_Si.Checked Then
+            If Radio_P07_03_Si.Checked Then
                 Me.TPanel_P07_03_01.mostrar_des()
                 TPanel_P07_03_01.Visible = True
             Else
@@ -216,55 +216,55 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
 
         End If
     End Sub
-    Private Sub Quavirix_P07_01_A_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_A_Si.CheckedChanged
-        If Quavirix_P07_01_A_Si.Checked Then Me.CAdvertencia_P07_01_A.Visible = False
+    Private Sub Radio_P07_01_A_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_A_Si.CheckedChanged
+        If Radio_P07_01_A_Si.Checked Then Me.CAdvertencia_P07_01_A.Visible = False
     End Sub
-    Private Sub Quavirix_P07_01_A_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_A_No.CheckedChanged
-        If Quavirix_P07_01_A_No.Checked Then Me.CAdvertencia_P07_01_A.Visible = True
+    Private Sub Radio_P07_01_A_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_A_No.CheckedChanged
+        If Radio_P07_01_A_No.Checked Then Me.CAdvertencia_P07_01_A.Visible = True
     End Sub
-    Private Sub Quavirix_P07_01_B_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_B_Si.CheckedChanged
-        If Quavirix_P07_01_B_Si.Checked Then Me.CAdvertencia_P07_01_B.Visible = False
+    Private Sub Radio_P07_01_B_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_B_Si.CheckedChanged
+        If Radio_P07_01_B_Si.Checked Then Me.CAdvertencia_P07_01_B.Visible = False
     End Sub
-    Private Sub Quavirix_P07_01_B_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_01_B_No.CheckedChanged
-        If Quavirix_P07_01_B_No.Checked Then Me.CAdvertencia_P07_01_B.Visible = True
+    Private Sub Radio_P07_01_B_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_01_B_No.CheckedChanged
+        If Radio_P07_01_B_No.Checked Then Me.CAdvertencia_P07_01_B.Visible = True
     End Sub
     ''' <summary>
     ''' For P07_02 the warning appears on Si and is hidden on No. This is the reverse of most
     ''' questions on this page, so keep it that way when copying handlers.
     ''' </summary>
-    Private Sub Quavirix_P07_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_02_Si.CheckedChanged
-        If Quavirix_P07_02_Si.Checked Then Me.CAdvertencia_P07_02.Visible = True
+    Private Sub Radio_P07_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_02_Si.CheckedChanged
+        If Radio_P07_02_Si.Checked Then Me.CAdvertencia_P07_02.Visible = True
     End Sub
-    Private Sub Quavirix_P07_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_02_No.CheckedChanged
-        If Quavirix_P07_02_No.Checked Then Me.CAdvertencia_P07_02.Visible = False
+    Private Sub Radio_P07_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_02_No.CheckedChanged
+        If Radio_P07_02_No.Checked Then Me.CAdvertencia_P07_02.Visible = False
     End Sub
-    Private Sub Quavirix_P07_03_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_03_Si_Si.CheckedChanged
-        If Quavirix_P07_03_Si_Si.Checked Then Me.CAdvertencia_P07_03.Visible = False
+    Private Sub Radio_P07_03_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_03_Si_Si.CheckedChanged
+        If Radio_P07_03_Si_Si.Checked Then Me.CAdvertencia_P07_03.Visible = False
     End Sub
-    Private Sub Quavirix_P07_03_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_03_Si_No.CheckedChanged
-        If Quavirix_P07_03_Si_No.Checked Then Me.CAdvertencia_P07_03.Visible = True
+    Private Sub Radio_P07_03_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_03_Si_No.CheckedChanged
+        If Radio_P07_03_Si_No.Checked Then Me.CAdvertencia_P07_03.Visible = True
     End Sub
     ''' <summary>
     ''' Like P07_02, question P07_04 shows its warning on Si.
     ''' </summary>
-    Private Sub Quavirix_P07_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_04_Si.CheckedChanged
-        If Quavirix_P07_04_Si.Checked Then Me.CAdvertencia_P07_04.Visible = True
+    Private Sub Radio_P07_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_04_Si.CheckedChanged
+        If Radio_P07_04_Si.Checked Then Me.CAdvertencia_P07_04.Visible = True
     End Sub
-    Private Sub Quavirix_P07_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_04_No.CheckedChanged
-        If Quavirix_P07_04_No.Checked Then Me.CAdvertencia_P07_04.Visible = False
+    Private Sub Radio_P07_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_04_No.CheckedChanged
+        If Radio_P07_04_No.Checked Then Me.CAdvertencia_P07_04.Visible = False
     End Sub
     ''' <summary>
     ''' Si opens sub-panel P07_03_01 and No closes it. The section checkbox handler above re-applies
     ''' the same rule when the section is ticked.
     ''' </summary>
-    Private Sub Quavirix_P07_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_03_Si.CheckedChanged
-        If Quavirix_P07_03_Si.Checked Then
+    Private Sub Radio_P07_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_03_Si.CheckedChanged
+        If Radio_P07_03_Si.Checked Then
             Me.TPanel_P07_03_01.mostrar_des()
             Me.TPanel_P07_03_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P07_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P07_03_No.CheckedChanged
-        If Quavirix_P07_03_No.Checked Then
+    Private Sub Radio_P07_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P07_03_No.CheckedChanged
+        If Radio_P07_03_No.Checked Then
             Me.TPanel_P07_03_01.ocultar_des()
             Me.TPanel_P07_03_01.Visible = False
         End If
@@ -304,29 +304,29 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Private Sub Lkl_P08_03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lkl_P08_03.LinkClicked
         Mostrar_informacion("DB_SU_Info_P02_01", "", "492", "")
     End Sub
-    Private Sub Quavirix_P08_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_Si.CheckedChanged
-        If Quavirix_P08_01_Si.Checked Then Me.CAdvertencia_P08_01.Visible = False
+    Private Sub Radio_P08_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_Si.CheckedChanged
+        If Radio_P08_01_Si.Checked Then Me.CAdvertencia_P08_01.Visible = False
     End Sub
-    Private Sub Quavirix_P08_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_01_No.CheckedChanged
-        If Quavirix_P08_01_No.Checked Then Me.CAdvertencia_P08_01.Visible = True
+    Private Sub Radio_P08_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_01_No.CheckedChanged
+        If Radio_P08_01_No.Checked Then Me.CAdvertencia_P08_01.Visible = True
     End Sub
-    Private Sub Quavirix_P08_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_02_Si.CheckedChanged
-        If Quavirix_P08_02_Si.Checked Then Me.CAdvertencia_P08_02.Visible = False
+    Private Sub Radio_P08_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_02_Si.CheckedChanged
+        If Radio_P08_02_Si.Checked Then Me.CAdvertencia_P08_02.Visible = False
     End Sub
-    Private Sub Quavirix_P08_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_02_No.CheckedChanged
-        If Quavirix_P08_02_No.Checked Then Me.CAdvertencia_P08_02.Visible = True
+    Private Sub Radio_P08_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_02_No.CheckedChanged
+        If Radio_P08_02_No.Checked Then Me.CAdvertencia_P08_02.Visible = True
     End Sub
-    Private Sub Quavirix_P08_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_03_Si.CheckedChanged
-        If Quavirix_P08_03_Si.Checked Then Me.CAdvertencia_P08_03.Visible = False
+    Private Sub Radio_P08_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_03_Si.CheckedChanged
+        If Radio_P08_03_Si.Checked Then Me.CAdvertencia_P08_03.Visible = False
     End Sub
-    Private Sub Quavirix_P08_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_03_No.CheckedChanged
-        If Quavirix_P08_03_No.Checked Then Me.CAdvertencia_P08_03.Visible = True
+    Private Sub Radio_P08_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_03_No.CheckedChanged
+        If Radio_P08_03_No.Checked Then Me.CAdvertencia_P08_03.Visible = True
     End Sub
-    Private Sub Quavirix_P08_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_04_Si.CheckedChanged
-        If Quavirix_P08_04_Si.Checked Then Me.CAdvertencia_P08_04.Visible = False
+    Private Sub Radio_P08_04_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_04_Si.CheckedChanged
+        If Radio_P08_04_Si.Checked Then Me.CAdvertencia_P08_04.Visible = False
     End Sub
-    Private Sub Quavirix_P08_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P08_04_No.CheckedChanged
-        If Quavirix_P08_04_No.Checked Then Me.CAdvertencia_P08_04.Visible = True
+    Private Sub Radio_P08_04_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P08_04_No.CheckedChanged
+        If Radio_P08_04_No.Checked Then Me.CAdvertencia_P08_04.Visible = True
     End Sub
 
     ''' <summary>
@@ -350,14 +350,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' Si opens sub-panel P09_01_01, which holds the nested question whose answer drives the
     ''' CAdvertencia_P09_01 warning.
     ''' </summary>
-    Private Sub Quavirix_P09_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_Si.CheckedChanged
-        If Quavirix_P09_01_Si.Checked Then
+    Private Sub Radio_P09_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_Si.CheckedChanged
+        If Radio_P09_01_Si.Checked Then
             Me.TPanel_P09_01_01.mostrar_des()
             Me.TPanel_P09_01_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P09_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_No.CheckedChanged
-        If Quavirix_P09_01_No.Checked Then
+    Private Sub Radio_P09_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_No.CheckedChanged
+        If Radio_P09_01_No.Checked Then
             Me.TPanel_P09_01_01.ocultar_des()
             Me.TPanel_P09_01_01.Visible = False
         End If
@@ -366,47 +366,47 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' Si opens sub-panel P09_02_01, which holds the nested question whose answer drives the
     ''' CAdvertencia_P09_02 warning.
     ''' </summary>
-    Private Sub Quavirix_P09_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_02_Si.CheckedChanged
-        If Quavirix_P09_02_Si.Checked Then
+    Private Sub Radio_P09_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_02_Si.CheckedChanged
+        If Radio_P09_02_Si.Checked Then
             Me.TPanel_P09_02_01.mostrar_des()
             Me.TPanel_P09_02_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P09_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_02_No.CheckedChanged
-        If Quavirix_P09_02_No.Checked Then
+    Private Sub Radio_P09_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_02_No.CheckedChanged
+        If Radio_P09_02_No.Checked Then
             Me.TPanel_P09_02_01.ocultar_des()
             Me.TPanel_P09_02_01.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P09_01_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_Si_Si.CheckedChanged
-        If Quavirix_P09_01_Si_Si.Checked Then Me.CAdvertencia_P09_01.Visible = False
+    Private Sub Radio_P09_01_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_Si_Si.CheckedChanged
+        If Radio_P09_01_Si_Si.Checked Then Me.CAdvertencia_P09_01.Visible = False
     End Sub
-    Private Sub Quavirix_P09_01_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_01_Si_No.CheckedChanged
-        If Quavirix_P09_01_Si_No.Checked Then Me.CAdvertencia_P09_01.Visible = True
+    Private Sub Radio_P09_01_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_01_Si_No.CheckedChanged
+        If Radio_P09_01_Si_No.Checked Then Me.CAdvertencia_P09_01.Visible = True
     End Sub
-    Private Sub Quavirix_P09_02_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_02_Si_Si.CheckedChanged
-        If Quavirix_P09_02_Si_Si.Checked Then Me.CAdvertencia_P09_02.Visible = False
+    Private Sub Radio_P09_02_Si_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_02_Si_Si.CheckedChanged
+        If Radio_P09_02_Si_Si.Checked Then Me.CAdvertencia_P09_02.Visible = False
     End Sub
-    Private Sub Quavirix_P09_02_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P09_02_Si_No.CheckedChanged
-        If Quavirix_P09_02_Si_No.Checked Then Me.CAdvertencia_P09_02.Visible = True
+    Private Sub Radio_P09_02_Si_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P09_02_Si_No.CheckedChanged
+        If Radio_P09_02_Si_No.Checked Then Me.CAdvertencia_P09_02.Visible = True
     End Sub
 
     Private Sub Cargar_idioma_Panel10(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
 
     End Sub
-    Private Sub Quavirix_P10_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_Si.CheckedChanged
+    Private Sub Radio_P10_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_01_Si.CheckedChanged
         ' The Visible test stops the sub-panel from being shown again when Si is picked while it
         ' is already open.
-        If Quavirix_P10_01_Si.Checked And TPanel_P10_01.Visible = False Then
+        If Radio_P10_01_Si.Checked And TPanel_P10_01.Visible = False Then
             Me.TPanel_P10_01.mostrar_des()
             Me.TPanel_P10_01.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P10_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P10_01_No.CheckedChanged
+    Private Sub Radio_P10_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P10_01_No.CheckedChanged
         ' Unticking the three boxes raises their own CheckedChanged handlers. Ckb_P10_01 then
         ' removes pages 11 to 14. A CheckBox raises the event only when its value really changes,
         ' so a box that was already clear does nothing.
-        If Quavirix_P10_01_No.Checked And TPanel_P10_01.Visible = True Then
+        If Radio_P10_01_No.Checked And TPanel_P10_01.Visible = True Then
             Me.TPanel_P10_01.ocultar_des()
             Me.TPanel_P10_01.Visible = False
             Ckb_P10_01.Checked = False
@@ -455,11 +455,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         '##### Advertencias panel 11 #####
         CAdvertencia_P11_01.mensaxe = mostrar_mensaje("465", False)
     End Sub
-    Private Sub Quavirix_P11_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_Si.CheckedChanged
-        If Quavirix_P11_01_Si.Checked And Me.CAdvertencia_P11_01.Visible = True Then Me.CAdvertencia_P11_01.Visible = False
+    Private Sub Radio_P11_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P11_01_Si.CheckedChanged
+        If Radio_P11_01_Si.Checked And Me.CAdvertencia_P11_01.Visible = True Then Me.CAdvertencia_P11_01.Visible = False
     End Sub
-    Private Sub Quavirix_P11_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P11_01_No.CheckedChanged
-        If Quavirix_P11_01_No.Checked And Me.CAdvertencia_P11_01.Visible = False Then Me.CAdvertencia_P11_01.Visible = True
+    Private Sub Radio_P11_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P11_01_No.CheckedChanged
+        If Radio_P11_01_No.Checked And Me.CAdvertencia_P11_01.Visible = False Then Me.CAdvertencia_P11_01.Visible = True
     End Sub
 
     ''' <summary>
@@ -472,24 +472,24 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         CAdvertencia_P12_02.mensaxe = mensaxe
         CAdvertencia_P12_03.mensaxe = mensaxe
     End Sub
-    Private Sub Quavirix_P12_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_Si.CheckedChanged
-        If Quavirix_P12_01_Si.Checked And Me.CAdvertencia_P12_01.Visible = True Then Me.CAdvertencia_P12_01.Visible = False
+    Private Sub Radio_P12_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P12_01_Si.CheckedChanged
+        If Radio_P12_01_Si.Checked And Me.CAdvertencia_P12_01.Visible = True Then Me.CAdvertencia_P12_01.Visible = False
     End Sub
-    Private Sub Quavirix_P12_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P12_01_No.CheckedChanged
-        If Quavirix_P12_01_No.Checked And Me.CAdvertencia_P12_01.Visible = False Then Me.CAdvertencia_P12_01.Visible = True
+    Private Sub Radio_P12_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P12_01_No.CheckedChanged
+        If Radio_P12_01_No.Checked And Me.CAdvertencia_P12_01.Visible = False Then Me.CAdvertencia_P12_01.Visible = True
     End Sub
 
-    Private Sub Quavirix_P12_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P12_02_Si.CheckedChanged
-        If Quavirix_P12_02_Si.Checked And Me.CAdvertencia_P12_02.Visible = True Then Me.CAdvertencia_P12_02.Visible = False
+    Private Sub Radio_P12_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P12_02_Si.CheckedChanged
+        If Radio_P12_02_Si.Checked And Me.CAdvertencia_P12_02.Visible = True Then Me.CAdvertencia_P12_02.Visible = False
     End Sub
-    Private Sub Quavirix_P12_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P12_02_No.CheckedChanged
-        If Quavirix_P12_02_No.Checked And Me.CAdvertencia_P12_02.Visible = False Then Me.CAdvertencia_P12_02.Visible = True
+    Private Sub Radio_P12_02_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P12_02_No.CheckedChanged
+        If Radio_P12_02_No.Checked And Me.CAdvertencia_P12_02.Visible = False Then Me.CAdvertencia_P12_02.Visible = True
     End Sub
-    Private Sub Quavirix_P12_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P12_03_Si.CheckedChanged
-        If Quavirix_P12_03_Si.Checked And Me.CAdvertencia_P12_03.Visible = True Then Me.CAdvertencia_P12_03.Visible = False
+    Private Sub Radio_P12_03_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P12_03_Si.CheckedChanged
+        If Radio_P12_03_Si.Checked And Me.CAdvertencia_P12_03.Visible = True Then Me.CAdvertencia_P12_03.Visible = False
     End Sub
-    Private Sub Quavirix_P12_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P12_03_No.CheckedChanged
-        If Quavirix_P12_03_No.Checked And Me.CAdvertencia_P12_03.Visible = False Then Me.CAdvertencia_P12_03.Visible = True
+    Private Sub Radio_P12_03_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P12_03_No.CheckedChanged
+        If Radio_P12_03_No.Checked And Me.CAdvertencia_P12_03.Visible = False Then Me.CAdvertencia_P12_03.Visible = True
     End Sub
 
     ''' <summary>
@@ -504,8 +504,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     ''' <summary>
     ''' Si opens all three page-13 sub-panels together, and No closes all three.
     ''' </summary>
-    Private Sub Quavirix_P13_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_Si.CheckedChanged
-        If Quavirix_P13_01_Si.Checked Then
+    Private Sub Radio_P13_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P13_01_Si.CheckedChanged
+        If Radio_P13_01_Si.Checked Then
             Me.TPanel_P13_01_01.mostrar_des()
             Me.TPanel_P13_01_01.Visible = True
             Me.TPanel_P13_01_02.mostrar_des()
@@ -514,8 +514,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Me.TPanel_P13_01_03.Visible = True
         End If
     End Sub
-    Private Sub Quavirix_P13_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_No.CheckedChanged
-        If Quavirix_P13_01_No.Checked Then
+    Private Sub Radio_P13_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P13_01_No.CheckedChanged
+        If Radio_P13_01_No.Checked Then
             Me.TPanel_P13_01_01.ocultar_des()
             Me.TPanel_P13_01_01.Visible = False
             Me.TPanel_P13_01_02.ocultar_des()
@@ -524,8 +524,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Me.TPanel_P13_01_03.Visible = False
         End If
     End Sub
-    Private Sub Quavirix_P13_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P13_01_Si_01_Si.CheckedChanged
-        If Quavirix_P13_01_Si_01_Si.Checked Then Me.CAdvertencia_P13_01.Visible = False
+    Private Sub Radio_P13_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P13_01_Si_01_Si.CheckedChanged
+        If Radio_P13_01_Si_01_Si.Checked Then Me.CAdvertencia_P13_01.Visible = False
     End Sub
 
 End Class

@@ -19,18 +19,18 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents CAdvertencia_P07_01_A As controles.control_advertencia
     Friend WithEvents Groupb160 As controles.Groupb
     Friend WithEvents CInformacion_P07_02_A As controles.Control_informacion
-    Friend WithEvents Quavirix_P07_01_B_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_01_B_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_B_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_B_No As controles.control_radio_flat
     Friend WithEvents Groupb157 As controles.Groupb
     Friend WithEvents TPanel_P07_01_B As controles.TransPanel
     Friend WithEvents Groupb156 As controles.Groupb
-    Friend WithEvents Quavirix_P07_03_Si_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_03_Si_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_03_Si_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_03_Si_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P07_03 As controles.control_advertencia
     Friend WithEvents CInformacion_P07_03 As controles.Control_informacion
-    Friend WithEvents Quavirix_P07_01_A_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_A_Si As controles.control_radio_flat
     Friend WithEvents TransPanel6 As controles.TransPanel
-    Friend WithEvents Quavirix_P07_01_A_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_01_A_No As controles.control_radio_flat
     Friend WithEvents CAdvertencia_P07_04 As controles.control_advertencia
     Friend WithEvents Label78 As System.Windows.Forms.Label
     Friend WithEvents CInformacion_P07_04 As controles.Control_informacion
@@ -42,16 +42,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Gbox_P02_02 As controles.Groupb
     Friend WithEvents Label64 As System.Windows.Forms.Label
     Friend WithEvents Lbl_P02_03 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P02_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P02_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P02_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P02_02_No As controles.control_radio_flat
     Friend WithEvents TPanel_P07_tramos As controles.TransPanel
     Friend WithEvents TPanel_P07_pedanhos As controles.TransPanel
     Friend WithEvents Ckb_P07_01 As System.Windows.Forms.CheckBox
-    Friend WithEvents Quavirix_P21_02_Si_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_No_01_Si As controles.control_radio_flat
     Friend WithEvents Lkl_P01_01 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Quavirix_P21_02_Si_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_02_Si_01_No_01_No_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_02_Si_01_No_01_No_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_No_01_No_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_No_01_No_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P25_03 As controles.TransPanel
     Friend WithEvents TPanel_P25_04 As controles.TransPanel
     Friend WithEvents Lkl_P01_03 As System.Windows.Forms.LinkLabel
@@ -132,8 +132,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Groupb25 As controles.Groupb
     Friend WithEvents Groupb22 As controles.Groupb
     Friend WithEvents Groupb21 As controles.Groupb
-    Friend WithEvents Quavirix_P37_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P37_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P37_01_Si As controles.control_radio_flat
     Friend WithEvents TPanel_P37_01 As controles.TransPanel
     ''' <summary>
     ''' Declared with an explicit delegate type, so every handler attached to evento_estado must
@@ -155,8 +155,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Label256 As System.Windows.Forms.Label
     Friend WithEvents Label255 As System.Windows.Forms.Label
     Friend WithEvents Groupb11 As controles.Groupb
-    Friend WithEvents Quavirix_P21_02_Si_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P21_02_Si_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P21_02_Si_01_No As controles.control_radio_flat
     Friend WithEvents Label254 As System.Windows.Forms.Label
     Friend WithEvents Groupb10 As controles.Groupb
     Friend WithEvents Label253 As System.Windows.Forms.Label
@@ -193,10 +193,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents TPanel_P06_01 As controles.TransPanel
     Friend WithEvents Groupb2 As controles.Groupb
     Friend WithEvents Groupb31 As controles.Groupb
-    Friend WithEvents Quavirix_P07_03_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_03_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_02_No As controles.control_radio_flat
     Friend WithEvents Label228 As System.Windows.Forms.Label
     Friend WithEvents Label227 As System.Windows.Forms.Label
     Friend WithEvents Label226 As System.Windows.Forms.Label
@@ -206,8 +206,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Label53 As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
     Friend WithEvents TPanel_P07_04 As controles.TransPanel
-    Friend WithEvents Quavirix_P07_04_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P07_04_No As controles.control_radio_flat
+    Friend WithEvents Radio_P07_04_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P07_04_No As controles.control_radio_flat
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents Groupb1 As controles.Groupb
     Friend WithEvents Label50 As System.Windows.Forms.Label
@@ -253,8 +253,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P37_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P37_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P37_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P37_02_Si As controles.control_radio_flat
     Friend WithEvents Lbl_pecha_DB_SU As System.Windows.Forms.Label
     Friend WithEvents Groupb158 As controles.Groupb
     Friend WithEvents WinRoundPanel1 As controles.PanelRedondeado

@@ -471,8 +471,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Gbx_P06_B_01.BackColor = System.Drawing.Color.White
         Me.Gbx_P06_B_01.BorderColor = System.Drawing.Color.Black
         Me.Gbx_P06_B_01.Controls.Add(Me.Lbl_P06_B_01)
-        Me.Gbx_P06_B_01.Controls.Add(Me.Quavirix_P06_B_01_Si)
-        Me.Gbx_P06_B_01.Controls.Add(Me.Quavirix_P06_B_01_No)
+        Me.Gbx_P06_B_01.Controls.Add(Me.Radio_P06_B_01_Si)
+        Me.Gbx_P06_B_01.Controls.Add(Me.Radio_P06_B_01_No)
         Me.Gbx_P06_B_01.Controls.Add(Me.Control_advertencia_P06_B_01)
         Me.Gbx_P06_B_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gbx_P06_B_01.ForeColor = System.Drawing.Color.Black
@@ -493,31 +493,31 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
         Me.Lbl_P06_B_01.TabIndex = 68
         Me.Lbl_P06_B_01.Text = "¿Las medianerías o muros colindantes con otro edificio son al menos EF - 120?"
         '
-        'Quavirix_P06_B_01_Si
+        'Radio_P06_B_01_Si
         '
-        Me.Quavirix_P06_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_B_01_Si.Checked = True
-        Me.Quavirix_P06_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_B_01_Si.Location = New System.Drawing.Point(16, 72)
-        Me.Quavirix_P06_B_01_Si.Name = "Quavirix_P06_B_01_Si"
-        Me.Quavirix_P06_B_01_Si.Size = New System.Drawing.Size(300, 17)
-        Me.Quavirix_P06_B_01_Si.TabIndex = 2
-        Me.Quavirix_P06_B_01_Si.TabStop = True
-        Me.Quavirix_P06_B_01_Si.Tag = "1"
-        Me.Quavirix_P06_B_01_Si.Text = "Si"
+        Me.Radio_P06_B_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_B_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_B_01_Si.Checked = True
+        Me.Radio_P06_B_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_B_01_Si.Location = New System.Drawing.Point(16, 72)
+        Me.Radio_P06_B_01_Si.Name = "Radio_P06_B_01_Si"
+        Me.Radio_P06_B_01_Si.Size = New System.Drawing.Size(300, 17)
+        Me.Radio_P06_B_01_Si.TabIndex = 2
+        Me.Radio_P06_B_01_Si.TabStop = True
+        Me.Radio_P06_B_01_Si.Tag = "1"
+        Me.Radio_P06_B_01_Si.Text = "Si"
         '
-        'Quavirix_P06_B_01_No
+        'Radio_P06_B_01_No
         '
-        Me.Quavirix_P06_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P06_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P06_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P06_B_01_No.Location = New System.Drawing.Point(16, 88)
-        Me.Quavirix_P06_B_01_No.Name = "Quavirix_P06_B_01_No"
-        Me.Quavirix_P06_B_01_No.Size = New System.Drawing.Size(300, 17)
-        Me.Quavirix_P06_B_01_No.TabIndex = 3
-        Me.Quavirix_P06_B_01_No.Tag = "2"
-        Me.Quavirix_P06_B_01_No.Text = "No"
+        Me.Radio_P06_B_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P06_B_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P06_B_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P06_B_01_No.Location = New System.Drawing.Point(16, 88)
+        Me.Radio_P06_B_01_No.Name = "Radio_P06_B_01_No"
+        Me.Radio_P06_B_01_No.Size = New System.Drawing.Size(300, 17)
+        Me.Radio_P06_B_01_No.TabIndex = 3
+        Me.Radio_P06_B_01_No.Tag = "2"
+        Me.Radio_P06_B_01_No.Text = "No"
         '
         'Control_advertencia_P06_B_01
         '

@@ -2,13 +2,13 @@ Partial Class Form_DB_HE
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Label707 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_bombas_materiales_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_bombas_materiales_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_materiales_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_materiales_si As controles.control_radio_flat
     Friend WithEvents Groupb104 As controles.Groupb
     Friend WithEvents Control_advertencia86 As controles.control_advertencia
     Friend WithEvents Label708 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_bombas_caudal_nominal_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_bombas_caudal_nominal_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_caudal_nominal_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_caudal_nominal_si As controles.control_radio_flat
     Friend WithEvents Groupb106 As controles.Groupb
     Friend WithEvents Control_advertencia87 As controles.control_advertencia
     Friend WithEvents Label711 As System.Windows.Forms.Label
@@ -16,55 +16,55 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_radio_flat298 As controles.control_radio_flat
     Friend WithEvents Groupb108 As controles.Groupb
     Friend WithEvents Label713 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_bombas_grande As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_bombas_pequenho As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_grande As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_pequenho As controles.control_radio_flat
     Friend WithEvents Groupb111 As controles.Groupb
     Friend WithEvents Control_advertencia90 As controles.control_advertencia
     Friend WithEvents Label716 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_bombas_purga_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_bombas_purga_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_purga_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_purga_si As controles.control_radio_flat
     Friend WithEvents TransPanel_bombas_sistema_pequeno As controles.TransPanel
     Friend WithEvents Groupb109 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_componentes_bombas_pequenho As controles.Control_informacion
     Friend WithEvents Control_advertencia88 As controles.control_advertencia
     Friend WithEvents Label714 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_bombas_pequenho_potencia_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_bombas_pequenho_potencia_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_pequenho_potencia_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_pequenho_potencia_si As controles.control_radio_flat
     Friend WithEvents TransPanel_bombas_sistema_grande As controles.TransPanel
     Friend WithEvents Groupb110 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_componentes_bombas_grande As controles.Control_informacion
     Friend WithEvents Control_advertencia89 As controles.control_advertencia
     Friend WithEvents Label715 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_bombas_grande_potencia_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_bombas_grande_potencia_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_grande_potencia_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_bombas_grande_potencia_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_36 As System.Windows.Forms.Panel
     Friend WithEvents Groupb95 As controles.Groupb
     Friend WithEvents Label696 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_intercambiador_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_intercambiador_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_si As controles.control_radio_flat
     Friend WithEvents Label631 As System.Windows.Forms.Label
     Friend WithEvents TransPanel115 As controles.TransPanel
     Friend WithEvents Groupb105 As controles.Groupb
     Friend WithEvents Control_advertencia83 As controles.control_advertencia
     Friend WithEvents Label710 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_intercambiador_transferencia_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_intercambiador_transferencia_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_transferencia_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_transferencia_si As controles.control_radio_flat
     Friend WithEvents Groupb96 As controles.Groupb
     Friend WithEvents Control_advertencia82 As controles.control_advertencia
     Friend WithEvents Label698 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_intercambiador_calor_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_intercambiador_calor_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_calor_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_calor_si As controles.control_radio_flat
     Friend WithEvents TransPanel130 As controles.TransPanel
     Friend WithEvents Groupb107 As controles.Groupb
     Friend WithEvents Control_advertencia84 As controles.control_advertencia
     Friend WithEvents Label712 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_intercambiador_algun_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_intercambiador_algun_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_algun_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_intercambiador_algun_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_35 As System.Windows.Forms.Panel
     Friend WithEvents Groupb93 As controles.Groupb
     Friend WithEvents Control_advertencia81 As controles.control_advertencia
     Friend WithEvents Control_radio_flat202 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_lugar_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_lugar_si As controles.control_radio_flat
     Friend WithEvents Label635 As System.Windows.Forms.Label
     Friend WithEvents Groupb94 As controles.Groupb
     Friend WithEvents ck_acumuladores_6 As System.Windows.Forms.CheckBox

@@ -339,9 +339,9 @@ Partial Public Class Form_DB_HE
         ' In a provincial capital the climate-records option is disabled; otherwise it is enabled
         ' again.
         If boolCapitalProvincia = True Then
-            quavirix_zona_climatica_registros_climaticos.Enabled = False
+            radio_zona_climatica_registros_climaticos.Enabled = False
         Else
-            quavirix_zona_climatica_registros_climaticos.Enabled = True
+            radio_zona_climatica_registros_climaticos.Enabled = True
         End If
         ' The step count follows the array length, which is 11 with the slots filled above.
         progressCaracteristicas.PasosTotales = paneles.Length

@@ -5,16 +5,16 @@ Partial Class Form_DB_HE
     Friend WithEvents Groupb91 As controles.Groupb
     Friend WithEvents Label693 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat275 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_proteccion_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_proteccion_si As controles.control_radio_flat
     Friend WithEvents Groupb90 As controles.Groupb
     Friend WithEvents Control_advertencia80 As controles.control_advertencia
     Friend WithEvents Label692 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat273 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_aislante_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_aislante_si As controles.control_radio_flat
     Friend WithEvents Groupb88 As controles.Groupb
     Friend WithEvents Label637 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat203 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_depositos750_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_depositos750_si As controles.control_radio_flat
     Friend WithEvents Label638 As System.Windows.Forms.Label
     Friend WithEvents TransPanel120 As controles.TransPanel
     Friend WithEvents Groupb92 As controles.Groupb
@@ -25,13 +25,13 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_advertencia79 As controles.control_advertencia
     Friend WithEvents Label694 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat271 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_depositos750_boca_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_depositos750_boca_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_33 As System.Windows.Forms.Panel
     Friend WithEvents Groupb87 As controles.Groupb
     Friend WithEvents Control_advertencia78 As controles.control_advertencia
     Friend WithEvents Label639 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat269 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_placa_perdida_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_placa_perdida_si As controles.control_radio_flat
     Friend WithEvents Groupb86 As controles.Groupb
     Friend WithEvents Label691 As System.Windows.Forms.Label
     Friend WithEvents Label690 As System.Windows.Forms.Label
@@ -40,12 +40,12 @@ Partial Class Form_DB_HE
     Friend WithEvents Label687 As System.Windows.Forms.Label
     Friend WithEvents Label688 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat205 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_manguitos_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_manguitos_si As controles.control_radio_flat
     Friend WithEvents Control_advertencia77 As controles.control_advertencia
     Friend WithEvents Groupb84 As controles.Groupb
     Friend WithEvents Label682 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat265 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_intercambiador_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_intercambiador_si As controles.control_radio_flat
     Friend WithEvents Label640 As System.Windows.Forms.Label
     Friend WithEvents TransPanel117 As controles.TransPanel
     Friend WithEvents Groupb85 As controles.Groupb
@@ -53,7 +53,7 @@ Partial Class Form_DB_HE
     Friend WithEvents Label684 As System.Windows.Forms.Label
     Friend WithEvents Label683 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat267 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_acumuladores_intercambiador_placa_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_acumuladores_intercambiador_placa_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_32 As System.Windows.Forms.Panel
     Friend WithEvents Groupb82 As controles.Groupb
     Friend WithEvents Control_advertencia76 As controles.control_advertencia
@@ -65,16 +65,16 @@ Partial Class Form_DB_HE
     Friend WithEvents Label675 As System.Windows.Forms.Label
     Friend WithEvents Label641 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat207 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_captores_placa_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_placa_si As controles.control_radio_flat
     Friend WithEvents Groupb80 As controles.Groupb
     Friend WithEvents Control_advertencia74 As controles.control_advertencia
     Friend WithEvents Label673 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat259 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_captores_carcasa_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_carcasa_si As controles.control_radio_flat
     Friend WithEvents Groupb81 As controles.Groupb
     Friend WithEvents Control_advertencia73 As controles.control_advertencia
     Friend WithEvents Label674 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_captores_caract_opticas_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_caract_opticas_no As controles.control_radio_flat
     Friend WithEvents Control_radio_flat262 As controles.control_radio_flat
     Friend WithEvents Label642 As System.Windows.Forms.Label
     Friend WithEvents TransPanel118 As controles.TransPanel

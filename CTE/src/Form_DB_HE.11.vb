@@ -71,34 +71,34 @@ Partial Public Class Form_DB_HE
     ''' 28 and 20 slots.
     ''' </summary>
     Private Sub asignar_controles()
-        Controles_radio(0).quavirix = Me.quavirix_apartado5_no
-        Controles_radio(1).quavirix = Me.quavirix_apartado5_si
-        Controles_radio(2).quavirix = Me.quavirix_apendice_terminologia_HE1_no
-        Controles_radio(3).quavirix = Me.quavirix_apendice_terminologia_HE1_si
-        Controles_radio(4).quavirix = Me.quavirix_apendice_terminologia_HE3_no
-        Controles_radio(5).quavirix = Me.quavirix_apendice_terminologia_HE3_si
-        Controles_radio(6).quavirix = Me.quavirix_aplicacion_limitacion_demanda_energetica_no
-        Controles_radio(7).quavirix = Me.quavirix_aplicacion_limitacion_demanda_energetica_si
-        Controles_radio(8).quavirix = Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no
-        Controles_radio(9).quavirix = Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si
-        Controles_radio(10).quavirix = Me.quavirix_caracteristicas_productos_construccion_no
-        Controles_radio(11).quavirix = Me.quavirix_caracteristicas_productos_construccion_si
-        Controles_radio(12).quavirix = Me.quavirix_comprobacion_general
-        Controles_radio(13).quavirix = Me.quavirix_comprobacion_simplificada
-        Controles_radio(14).quavirix = Me.quavirix_comprobacion_simplificada_no
-        Controles_radio(15).quavirix = Me.quavirix_comprobacion_simplificada_si
-        Controles_radio(16).quavirix = Me.quavirix_condensaciones_intersticiales_no
-        Controles_radio(17).quavirix = Me.quavirix_condensaciones_intersticiales_si
-        Controles_radio(18).quavirix = Me.quavirix_condensaciones_superficiales_no
-        Controles_radio(19).quavirix = Me.quavirix_condensaciones_superficiales_si
-        Controles_radio(20).quavirix = Me.quavirix_permeabilidad_aire_no
-        Controles_radio(21).quavirix = Me.quavirix_permeabilidad_aire_si
-        Controles_radio(22).quavirix = Me.quavirix_productos_construccion_no
-        Controles_radio(23).quavirix = Me.quavirix_productos_construccion_si
-        Controles_radio(24).quavirix = Me.quavirix_zona_climatica_registros_climaticos
-        Controles_radio(25).quavirix = Me.quavirix_zona_climatica_valores_tabulados
-        Controles_radio(26).quavirix = Me.quavirix_ZonaNoRepresentacion
-        Controles_radio(27).quavirix = Me.quavirix_ZonaRepresentacion
+        Controles_radio(0).radio = Me.radio_apartado5_no
+        Controles_radio(1).radio = Me.radio_apartado5_si
+        Controles_radio(2).radio = Me.radio_apendice_terminologia_HE1_no
+        Controles_radio(3).radio = Me.radio_apendice_terminologia_HE1_si
+        Controles_radio(4).radio = Me.radio_apendice_terminologia_HE3_no
+        Controles_radio(5).radio = Me.radio_apendice_terminologia_HE3_si
+        Controles_radio(6).radio = Me.radio_aplicacion_limitacion_demanda_energetica_no
+        Controles_radio(7).radio = Me.radio_aplicacion_limitacion_demanda_energetica_si
+        Controles_radio(8).radio = Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no
+        Controles_radio(9).radio = Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si
+        Controles_radio(10).radio = Me.radio_caracteristicas_productos_construccion_no
+        Controles_radio(11).radio = Me.radio_caracteristicas_productos_construccion_si
+        Controles_radio(12).radio = Me.radio_comprobacion_general
+        Controles_radio(13).radio = Me.radio_comprobacion_simplificada
+        Controles_radio(14).radio = Me.radio_comprobacion_simplificada_no
+        Controles_radio(15).radio = Me.radio_comprobacion_simplificada_si
+        Controles_radio(16).radio = Me.radio_condensaciones_intersticiales_no
+        Controles_radio(17).radio = Me.radio_condensaciones_intersticiales_si
+        Controles_radio(18).radio = Me.radio_condensaciones_superficiales_no
+        Controles_radio(19).radio = Me.radio_condensaciones_superficiales_si
+        Controles_radio(20).radio = Me.radio_permeabilidad_aire_no
+        Controles_radio(21).radio = Me.radio_permeabilidad_aire_si
+        Controles_radio(22).radio = Me.radio_productos_construccion_no
+        Controles_radio(23).radio = Me.radio_productos_construccion_si
+        Controles_radio(24).radio = Me.radio_zona_climatica_registros_climaticos
+        Controles_radio(25).radio = Me.radio_zona_climatica_valores_tabulados
+        Controles_radio(26).radio = Me.radio_ZonaNoRepresentacion
+        Controles_radio(27).radio = Me.radio_ZonaRepresentacion
 
         Controles_check(0) = Me.ck_espacio_habitable_alta_carga
         Controles_check(1) = Me.ck_espacio_habitable_baja_carga
@@ -124,7 +124,7 @@ Partial Public Class Form_DB_HE
     End Sub
     ''' <summary>
     ''' cargar_valores_radio must run before cargar_valores_xerais, because cargar_valores_xerais
-    ''' reads the checked state of quavirix_zona_climatica_registros_climaticos to decide whether to fill
+    ''' reads the checked state of radio_zona_climatica_registros_climaticos to decide whether to fill
     ''' the climate-record combo.
     ''' </summary>
     Private Sub cargar_valores()
@@ -159,8 +159,8 @@ Partial Public Class Form_DB_HE
                         ' A stale or renumbered row is skipped instead of setting the wrong
                         ' control, and rows with any other Tipo are ignored.
                         If .Rows(i)("id") >= 0 And .Rows(i)("id") < Controles_radio.Length Then
-                            If Controles_radio(.Rows(i)("id")).quavirix.Name = ds.Tables(0).Rows(i).Item("Nome") Then
-                                Controles_radio(.Rows(i)("id")).quavirix.Checked = True
+                            If Controles_radio(.Rows(i)("id")).radio.Name = ds.Tables(0).Rows(i).Item("Nome") Then
+                                Controles_radio(.Rows(i)("id")).radio.Checked = True
                             End If
                         End If
                     ElseIf t = "R4" Then
@@ -241,7 +241,7 @@ Partial Public Class Form_DB_HE
 
         ' The combo is filled only when the climate-records option is selected. With tabulated
         ' values chosen, the stored registros_climaticos text is read but not shown.
-        If quavirix_zona_climatica_registros_climaticos.Checked Then
+        If radio_zona_climatica_registros_climaticos.Checked Then
             ccf_zona_climatica_registros_climaticos.Text = registros_climaticos
         End If
 
@@ -343,7 +343,7 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Sub GrabarDatos()
         grabar_valores_xerais()
-        grabar_quavirix()
+        grabar_radio()
         grabar_porcentaxe_ocos()
         grabar_estructuras_ficha1()
         grabar_condensaciones()
@@ -351,7 +351,7 @@ Partial Public Class Form_DB_HE
         ' The lighting room structure and the lighting maintenance data are written only when the
         ' lighting-efficiency requirement is marked as applicable. Otherwise that data is not
         ' saved on this pass.
-        If quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
+        If radio_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
             grabar_estructura_locales()
             grabar_mantenimiento_iluminacion()
         End If

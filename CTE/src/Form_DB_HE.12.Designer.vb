@@ -2,26 +2,26 @@ Partial Class Form_DB_HE
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Control_radio_flat263 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_captores_placa_castellano_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_placa_castellano_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_31 As System.Windows.Forms.Panel
     Friend WithEvents Groupb79 As controles.Groupb
     Friend WithEvents Control_advertencia72 As controles.control_advertencia
     Friend WithEvents Label672 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat257 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_captores_tipos_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_tipos_si As controles.control_radio_flat
     Friend WithEvents Groupb78 As controles.Groupb
     Friend WithEvents Control_advertencia71 As controles.control_advertencia
     Friend WithEvents Label671 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat255 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_captores_ventilacion_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_ventilacion_si As controles.control_radio_flat
     Friend WithEvents Groupb76 As controles.Groupb
     Friend WithEvents Label669 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat251 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_captores_absorvente_aluminio_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_absorvente_aluminio_si As controles.control_radio_flat
     Friend WithEvents Groupb75 As controles.Groupb
     Friend WithEvents Control_advertencia69 As controles.control_advertencia
     Friend WithEvents Label643 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_captores_absorvente_hierro_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_absorvente_hierro_no As controles.control_radio_flat
     Friend WithEvents Control_radio_flat210 As controles.control_radio_flat
     Friend WithEvents Label644 As System.Windows.Forms.Label
     Friend WithEvents TransPanel119 As controles.TransPanel
@@ -29,48 +29,48 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_advertencia70 As controles.control_advertencia
     Friend WithEvents Label670 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat253 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_captores_absorvente_aluminio_si_iones_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_captores_absorvente_aluminio_si_iones_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_30 As System.Windows.Forms.Panel
     Friend WithEvents Label646 As System.Windows.Forms.Label
     Friend WithEvents TransPanel_sistema_medida_paneles_superior_20 As controles.TransPanel
     Friend WithEvents Groupb73 As controles.Groupb
     Friend WithEvents Control_advertencia68 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_medida_sup20_tratamiento_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_medida_sup20_tratamiento_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_medida_sup20_tratamiento_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_medida_sup20_tratamiento_si As controles.control_radio_flat
     Friend WithEvents Label664 As System.Windows.Forms.Label
     Friend WithEvents Groupb72 As controles.Groupb
     Friend WithEvents Control_advertencia67 As controles.control_advertencia
     Friend WithEvents Label667 As System.Windows.Forms.Label
     Friend WithEvents Label666 As System.Windows.Forms.Label
     Friend WithEvents Label665 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_medida_sup20_analogico_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_medida_sup20_analogico_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_medida_sup20_analogico_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_medida_sup20_analogico_si As controles.control_radio_flat
     Friend WithEvents Label645 As System.Windows.Forms.Label
     Friend WithEvents TransPanel_sistema_medida_paneles_inferior_20 As controles.TransPanel
     Friend WithEvents Groupb74 As controles.Groupb
     Friend WithEvents Control_advertencia66 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_medida_inf20_aparatos_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_medida_inf20_aparatos_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_medida_inf20_aparatos_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_medida_inf20_aparatos_si As controles.control_radio_flat
     Friend WithEvents Label668 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_29 As System.Windows.Forms.Panel
     Friend WithEvents Groupb69 As controles.Groupb
-    Friend WithEvents quavirix_sistema_control_aplicaciones_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_aplicaciones_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_aplicaciones_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_aplicaciones_no As controles.control_radio_flat
     Friend WithEvents Label661 As System.Windows.Forms.Label
     Friend WithEvents Groupb68 As controles.Groupb
-    Friend WithEvents quavirix_sistema_control_temp_minima_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_temp_minima_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_temp_minima_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_temp_minima_no As controles.control_radio_flat
     Friend WithEvents Control_advertencia65 As controles.control_advertencia
     Friend WithEvents Label647 As System.Windows.Forms.Label
     Friend WithEvents Groupb67 As controles.Groupb
     Friend WithEvents Control_advertencia64 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_control_temp_maxima_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_temp_maxima_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_temp_maxima_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_temp_maxima_no As controles.control_radio_flat
     Friend WithEvents Label648 As System.Windows.Forms.Label
     Friend WithEvents TransPanel121 As controles.TransPanel
     Friend WithEvents Groupb70 As controles.Groupb
-    Friend WithEvents quavirix_sistema_control_aplicaciones_sistema_individual_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_aplicaciones_sistema_individual_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_aplicaciones_sistema_individual_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_aplicaciones_sistema_individual_no As controles.control_radio_flat
     Friend WithEvents Label662 As System.Windows.Forms.Label
     Friend WithEvents TransPanel122 As controles.TransPanel
     Friend WithEvents Groupb71 As controles.Groupb

@@ -281,7 +281,7 @@ Partial Public Class Form_DB_HE
         Dim estructura_informe As String
         ' Per-load sections are built only when both radio options are checked. Each load also
         ' needs its own checkbox.
-        If quavirix_comprobacion_simplificada.Checked And quavirix_comprobacion_simplificada_si.Checked Then
+        If radio_comprobacion_simplificada.Checked And radio_comprobacion_simplificada_si.Checked Then
             If ck_espacio_habitable_baja_carga.Checked Then
                 estructura_informe = estructura_informe & xml_estructura_ficha2_carga("baja")
             End If

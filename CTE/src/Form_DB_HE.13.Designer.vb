@@ -4,66 +4,66 @@ Partial Class Form_DB_HE
     Friend WithEvents pnl_HE_Seccion4_28 As System.Windows.Forms.Panel
     Friend WithEvents Groupb65 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_sistema_control_tipo_diferencial As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_control_diferencial As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_radiacion As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_diferencial As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_radiacion As controles.control_radio_flat
     Friend WithEvents Label650 As System.Windows.Forms.Label
     Friend WithEvents TransPanel_he4_tipo_control As controles.TransPanel
     Friend WithEvents Label649 As System.Windows.Forms.Label
     Friend WithEvents Groupb66 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_sistema_control_sensor_temperatura As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_control_diferencial_sensor_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_diferencial_sensor_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_diferencial_sensor_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_diferencial_sensor_si As controles.control_radio_flat
     Friend WithEvents Label660 As System.Windows.Forms.Label
     Friend WithEvents Groupb64 As controles.Groupb
     Friend WithEvents Control_advertencia63 As controles.control_advertencia
     Friend WithEvents Control_advertencia62 As controles.control_advertencia
     Friend WithEvents Control_radio_flat237 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_diferencial_sondas_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_diferencial_sondas_si As controles.control_radio_flat
     Friend WithEvents Label659 As System.Windows.Forms.Label
     Friend WithEvents Groupb63 As controles.Groupb
     Friend WithEvents Control_advertencia61 As controles.control_advertencia
     Friend WithEvents Control_radio_flat233 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_diferencial_flujo_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_diferencial_flujo_si As controles.control_radio_flat
     Friend WithEvents Label658 As System.Windows.Forms.Label
     Friend WithEvents Groupb62 As controles.Groupb
     Friend WithEvents Control_advertencia60 As controles.control_advertencia
     Friend WithEvents Control_radio_flat235 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_diferencial_bombas_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_diferencial_bombas_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_27 As System.Windows.Forms.Panel
     Friend WithEvents TransPanel123 As controles.TransPanel
     Friend WithEvents Label655 As System.Windows.Forms.Label
     Friend WithEvents Groupb58 As controles.Groupb
     Friend WithEvents Control_advertencia57 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_energia_convencional_acumulacion_no_termostato_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_acumulacion_no_termostato_si As controles.control_radio_flat
     Friend WithEvents Control_radio_flat228 As controles.control_radio_flat
     Friend WithEvents Label656 As System.Windows.Forms.Label
     Friend WithEvents Groupb59 As controles.Groupb
     Friend WithEvents Control_advertencia58 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_energia_convencional_acumulacion_no_modulante_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_acumulacion_no_modulante_si As controles.control_radio_flat
     Friend WithEvents Control_radio_flat230 As controles.control_radio_flat
     Friend WithEvents TransPanel124 As controles.TransPanel
     Friend WithEvents lb_Piscinas_enerxia_auxiliar As System.Windows.Forms.Label
     Friend WithEvents Label654 As System.Windows.Forms.Label
     Friend WithEvents Groupb54 As controles.Groupb
-    Friend WithEvents quavirix_sistema_energia_convencional_auxiliar_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_energia_convencional_auxiliar_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_auxiliar_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_auxiliar_no As controles.control_radio_flat
     Friend WithEvents Control_advertencia54 As controles.control_advertencia
     Friend WithEvents Groupb55 As controles.Groupb
-    Friend WithEvents quavirix_sistema_energia_convencional_necesario_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_energia_convencional_necesario_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_necesario_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_necesario_no As controles.control_radio_flat
     Friend WithEvents Control_advertencia55 As controles.control_advertencia
     Friend WithEvents Groupb56 As controles.Groupb
-    Friend WithEvents quavirix_sistema_energia_convencional_acumulacion_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_energia_convencional_acumulacion_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_acumulacion_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_acumulacion_no As controles.control_radio_flat
     Friend WithEvents Gb_Piscinas_enerxia_auxiliar As controles.Groupb
-    Friend WithEvents quavirix_sistema_energia_piscinas_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_energia_piscinas_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_piscinas_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_piscinas_no As controles.control_radio_flat
     Friend WithEvents Control_advertencia59 As controles.control_advertencia
     Friend WithEvents Label651 As System.Windows.Forms.Label
     Friend WithEvents Label652 As System.Windows.Forms.Label
     Friend WithEvents Groupb60 As controles.Groupb
     Friend WithEvents Control_radio_flat217 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_energia_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_si As controles.control_radio_flat
     Friend WithEvents TransPanel125 As controles.TransPanel
     Friend WithEvents Label657 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_26 As System.Windows.Forms.Panel
@@ -72,6 +72,6 @@ Partial Class Form_DB_HE
     Friend WithEvents TransPanel114 As controles.TransPanel
     Friend WithEvents Control_advertencia53 As controles.control_advertencia
     Friend WithEvents Control_radio_flat193 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_16_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_16_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_25 As System.Windows.Forms.Panel
 End Class

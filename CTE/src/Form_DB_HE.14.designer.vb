@@ -5,20 +5,20 @@ Partial Class Form_DB_HE
     Friend WithEvents TransPanel106 As controles.TransPanel
     Friend WithEvents Control_advertencia50 As controles.control_advertencia
     Friend WithEvents Control_radio_flat179 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_15_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_15_si As controles.control_radio_flat
     Friend WithEvents Label602 As System.Windows.Forms.Label
     Friend WithEvents TransPanel107 As controles.TransPanel
     Friend WithEvents Label605 As System.Windows.Forms.Label
     Friend WithEvents Groupb46 As controles.Groupb
-    Friend WithEvents quavirix_circuito_hidraulico_desaireador_si As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_desaireador_no As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_desaireador_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_desaireador_no As controles.control_radio_flat
     Friend WithEvents Groupb45 As controles.Groupb
-    Friend WithEvents quavirix_circuito_hidraulico_purgador_automatico As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_purgador_manual As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_purgador_automatico As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_purgador_manual As controles.control_radio_flat
     Friend WithEvents TransPanel108 As controles.TransPanel
     Friend WithEvents Control_advertencia51 As controles.control_advertencia
     Friend WithEvents Control_radio_flat183 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_purgador_automatico_purga_manual As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_purgador_automatico_purga_manual As controles.control_radio_flat
     Friend WithEvents Label604 As System.Windows.Forms.Label
     Friend WithEvents TransPanel112 As controles.TransPanel
     Friend WithEvents Control_advertencia52 As controles.control_advertencia
@@ -28,12 +28,12 @@ Partial Class Form_DB_HE
     Friend WithEvents TransPanel109 As controles.TransPanel
     Friend WithEvents Control_advertencia49 As controles.control_advertencia
     Friend WithEvents Control_radio_flat185 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_14_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_14_si As controles.control_radio_flat
     Friend WithEvents Label607 As System.Windows.Forms.Label
     Friend WithEvents TransPanel110 As controles.TransPanel
     Friend WithEvents Control_informacion_HE4_circuito_hidraulico_vasos_expansion As controles.Control_informacion
-    Friend WithEvents quavirix_circuito_hidraulico_13_no As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_13_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_13_no As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_13_si As controles.control_radio_flat
     Friend WithEvents Label608 As System.Windows.Forms.Label
     Friend WithEvents Label609 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_24 As System.Windows.Forms.Panel
@@ -43,26 +43,26 @@ Partial Class Form_DB_HE
     Friend WithEvents Label601 As System.Windows.Forms.Label
     Friend WithEvents Label600 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat177 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_12_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_12_si As controles.control_radio_flat
     Friend WithEvents Label597 As System.Windows.Forms.Label
     Friend WithEvents TransPanel39 As controles.TransPanel
     Friend WithEvents Control_advertencia47 As controles.control_advertencia
     Friend WithEvents Control_radio_flat55 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_11_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_11_si As controles.control_radio_flat
     Friend WithEvents Label514 As System.Windows.Forms.Label
     Friend WithEvents TransPanel101 As controles.TransPanel
     Friend WithEvents Control_informacion_circuito_hidraulico_bombas_linea As controles.Control_informacion
     Friend WithEvents Control_radio_flat57 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_10_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_10_si As controles.control_radio_flat
     Friend WithEvents Label516 As System.Windows.Forms.Label
     Friend WithEvents TransPanel104 As controles.TransPanel
-    Friend WithEvents quavirix_circuito_hidraulico_8_no As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_8_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_8_no As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_8_si As controles.control_radio_flat
     Friend WithEvents Label520 As System.Windows.Forms.Label
     Friend WithEvents TransPanel40 As controles.TransPanel
     Friend WithEvents Control_advertencia46 As controles.control_advertencia
     Friend WithEvents Control_radio_flat175 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_9_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_9_si As controles.control_radio_flat
     Friend WithEvents Label515 As System.Windows.Forms.Label
     Friend WithEvents Label596 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_23 As System.Windows.Forms.Panel
@@ -70,10 +70,10 @@ Partial Class Form_DB_HE
     Friend WithEvents TransPanel100 As controles.TransPanel
     Friend WithEvents Control_advertencia45 As controles.control_advertencia
     Friend WithEvents Control_radio_flat69 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_7_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_7_si As controles.control_radio_flat
     Friend WithEvents Label528 As System.Windows.Forms.Label
     Friend WithEvents TransPanel41 As controles.TransPanel
     Friend WithEvents Control_advertencia44 As controles.control_advertencia
     Friend WithEvents Control_radio_flat59 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_6_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_6_si As controles.control_radio_flat
 End Class

@@ -190,8 +190,8 @@ Partial Public Class Form_DB_HE
 
 #Region "XML TEXTOS CONDENSACIONES"
 
-    'quavirix_condensaciones_superficiales_si
-    'quavirix_condensaciones_intersticiales_si
+    'radio_condensaciones_superficiales_si
+    'radio_condensaciones_intersticiales_si
 
     Private Function xml_texto_condensaciones() As String
         Dim strXML As String = ""
@@ -199,8 +199,8 @@ Partial Public Class Form_DB_HE
 
         ' Either option brings in the shared condensation text once, ahead of the specific
         ' sections below, so it never appears twice when both are checked.
-        If CType(quavirix_condensaciones_superficiales_si, RadioButton).Checked Or _
-            CType(quavirix_condensaciones_intersticiales_si, RadioButton).Checked Then
+        If CType(radio_condensaciones_superficiales_si, RadioButton).Checked Or _
+            CType(radio_condensaciones_intersticiales_si, RadioButton).Checked Then
 
             strXML = strXML & "<condensaciones>"
             ' The resource name is the base name plus the extension for the user's language, so
@@ -211,7 +211,7 @@ Partial Public Class Form_DB_HE
             objReader.Close()
             strXML = strXML & "</condensaciones>"
 
-            If CType(quavirix_condensaciones_superficiales_si, RadioButton).Checked Then
+            If CType(radio_condensaciones_superficiales_si, RadioButton).Checked Then
                 strXML = strXML & "<limitacion_condensaciones_superficiales>"
                 objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_condensaciones_superficiales" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 strXML = strXML & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -219,7 +219,7 @@ Partial Public Class Form_DB_HE
                 strXML = strXML & "</limitacion_condensaciones_superficiales>"
             End If
 
-            If CType(quavirix_condensaciones_intersticiales_si, RadioButton).Checked Then
+            If CType(radio_condensaciones_intersticiales_si, RadioButton).Checked Then
                 strXML = strXML & "<limitacion_condensaciones_intersticiales>"
                 objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_condensaciones_intersticiales" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 strXML = strXML & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -235,15 +235,15 @@ Partial Public Class Form_DB_HE
 
 
 #Region "XML TEXTOS PERMEABILIDAD"
-    'quavirix_permeabilidad_aire_si
-    'quavirix_permeabilidad_aire_no
+    'radio_permeabilidad_aire_si
+    'radio_permeabilidad_aire_no
     Private Function xml_texto_permeabilidad() As String
         Dim strXML As String = ""
         Dim objReader As IO.StreamReader
         Dim strValor As String
 
         ' The "no" option writes no text, but the value below is still written when a zone is set.
-        If CType(quavirix_permeabilidad_aire_si, RadioButton).Checked Then
+        If CType(radio_permeabilidad_aire_si, RadioButton).Checked Then
             strXML = strXML & "<permeabilidad_carpinterias>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_permeabilidad" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             strXML = strXML & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -283,15 +283,15 @@ Partial Public Class Form_DB_HE
 
 
 #Region "XML DATOS GENERALES"
-    'quavirix_aplicacion_limitacion_demanda_energetica_no
-    'quavirix_aplicacion_limitacion_demanda_energetica_si
+    'radio_aplicacion_limitacion_demanda_energetica_no
+    'radio_aplicacion_limitacion_demanda_energetica_si
 
     Private Function xml_generales() As String
         Dim xml As String = ""
         Dim objReader As IO.StreamReader
 
         ' The "si" branch also appends the permeability description from xml_desc_peches.
-        If CType(quavirix_aplicacion_limitacion_demanda_energetica_si, RadioButton).Checked Then
+        If CType(radio_aplicacion_limitacion_demanda_energetica_si, RadioButton).Checked Then
             xml = xml & "<aplicacion_HE1>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE1_si" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -307,7 +307,7 @@ Partial Public Class Form_DB_HE
             Catch ex As Exception
             End Try
 
-        ElseIf CType(quavirix_aplicacion_limitacion_demanda_energetica_no, RadioButton).Checked Then
+        ElseIf CType(radio_aplicacion_limitacion_demanda_energetica_no, RadioButton).Checked Then
             xml = xml & "<aplicacion_HE1>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE1" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -343,10 +343,10 @@ Partial Public Class Form_DB_HE
 
 
 #Region "XML OPCIÓN DE CÁLCULO"
-    'quavirix_comprobacion_simplificada
-    'quavirix_comprobacion_simplificada_si
-    'quavirix_comprobacion_simplificada_no
-    'quavirix_comprobacion_general
+    'radio_comprobacion_simplificada
+    'radio_comprobacion_simplificada_si
+    'radio_comprobacion_simplificada_no
+    'radio_comprobacion_general
     Private Function xml_texto_opcion_calculo() As String
         Dim xml As String = ""
         Dim objReader As IO.StreamReader
@@ -355,15 +355,15 @@ Partial Public Class Form_DB_HE
         ' The simplified text needs both the simplified option and its "si" option. Simplified
         ' with "no" writes nothing. If the general option is also checked, the simplified branch
         ' still wins.
-        If CType(quavirix_comprobacion_simplificada, RadioButton).Checked And _
-           CType(quavirix_comprobacion_simplificada_si, RadioButton).Checked Then
+        If CType(radio_comprobacion_simplificada, RadioButton).Checked And _
+           CType(radio_comprobacion_simplificada_si, RadioButton).Checked Then
             xml = xml & "<procedimiento_comprobacion>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_opcion_simplificada" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
             objReader.Close()
             xml = xml & "</procedimiento_comprobacion>"
 
-        ElseIf CType(quavirix_comprobacion_general, RadioButton).Checked Then
+        ElseIf CType(radio_comprobacion_general, RadioButton).Checked Then
             xml = xml & "<procedimiento_comprobacion>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_opcion_general" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -378,15 +378,15 @@ Partial Public Class Form_DB_HE
 
 
 #Region "XML APENDICE TERMINOLOGÍA"
-    'quavirix_apendice_terminologia_HE1_no
-    'quavirix_apendice_terminologia_HE1_si
+    'radio_apendice_terminologia_HE1_no
+    'radio_apendice_terminologia_HE1_si
 
     Private Function xml_texto_apendice_terminologia() As String
         Dim xml As String = ""
         Dim objReader As IO.StreamReader
 
         ' Only the "si" option adds the appendix. Otherwise the result is empty.
-        If CType(quavirix_apendice_terminologia_HE1_si, RadioButton).Checked Then
+        If CType(radio_apendice_terminologia_HE1_si, RadioButton).Checked Then
             xml = xml & "<apendice_terminologia>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_apendice_terminologia" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -399,15 +399,15 @@ Partial Public Class Form_DB_HE
 
 
 #Region "XML CARACTERÍSTICAS PRODUCTOS"
-    'quavirix_productos_construccion_no
-    'quavirix_productos_construccion_si
+    'radio_productos_construccion_no
+    'radio_productos_construccion_si
 
     Private Function xml_texto_caracteristicas_productos() As String
         Dim xml As String = ""
         Dim objReader As IO.StreamReader
 
         ' Only the "si" option adds the text. Otherwise the result is empty.
-        If CType(quavirix_productos_construccion_si, RadioButton).Checked Then
+        If CType(radio_productos_construccion_si, RadioButton).Checked Then
             xml = xml & "<caracteristicas_productos>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_caracteristicas_productos" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -422,15 +422,15 @@ Partial Public Class Form_DB_HE
 
 
 #Region "XML ARTICULO 5"
-    'quavirix_apartado5_no 
-    'quavirix_apartado5_si
+    'radio_apartado5_no 
+    'radio_apartado5_si
 
     Private Function xml_texto_articulo5() As String
         Dim xml As String = ""
         Dim objReader As IO.StreamReader
 
         ' Only the "si" option adds the text. Otherwise the result is empty.
-        If CType(quavirix_apartado5_si, RadioButton).Checked Then
+        If CType(radio_apartado5_si, RadioButton).Checked Then
             xml = xml & "<apartado5>"
             objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_articulo5" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
             xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
@@ -444,8 +444,8 @@ Partial Public Class Form_DB_HE
 
 
 #Region "XML APLICACIÓN HE3"
-    'quavirix_aplicacion_limitacion_eficiencia_iluminacion_no
-    'quavirix_aplicacion_limitacion_eficiencia_iluminacion_si
+    'radio_aplicacion_limitacion_eficiencia_iluminacion_no
+    'radio_aplicacion_limitacion_eficiencia_iluminacion_si
 
     Private Function xml_texto_aplcacion_HE3() As String
         Dim xml As String = ""
@@ -461,13 +461,13 @@ Partial Public Class Form_DB_HE
             Case Else
 
                 ' Neither option checked gives an empty string.
-                If CType(quavirix_aplicacion_limitacion_eficiencia_iluminacion_si, RadioButton).Checked Then
+                If CType(radio_aplicacion_limitacion_eficiencia_iluminacion_si, RadioButton).Checked Then
                     xml = xml & "<aplica_HE3>"
                     objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE3_si" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                     xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)
                     objReader.Close()
                     xml = xml & "</aplica_HE3>"
-                ElseIf CType(quavirix_aplicacion_limitacion_eficiencia_iluminacion_no, RadioButton).Checked Then
+                ElseIf CType(radio_aplicacion_limitacion_eficiencia_iluminacion_no, RadioButton).Checked Then
                     xml = xml & "<aplica_HE3>"
                     objReader = New IO.StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE_aplica_HE3_no" + IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                     xml = xml & funciones.clase_xml.pasar_texto_a_texto_xml(objReader.ReadToEnd)

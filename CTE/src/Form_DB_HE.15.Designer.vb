@@ -5,7 +5,7 @@ Partial Class Form_DB_HE
     Friend WithEvents TransPanel42 As controles.TransPanel
     Friend WithEvents Control_advertencia43 As controles.control_advertencia
     Friend WithEvents Control_radio_flat61 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_5_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_5_si As controles.control_radio_flat
     Friend WithEvents Label522 As System.Windows.Forms.Label
     Friend WithEvents TransPanel47 As controles.TransPanel
     Friend WithEvents ck_circuito_hidraulico_proteccion_pinturas As System.Windows.Forms.CheckBox
@@ -18,22 +18,22 @@ Partial Class Form_DB_HE
     Friend WithEvents TransPanel102 As controles.TransPanel
     Friend WithEvents Control_advertencia42 As controles.control_advertencia
     Friend WithEvents Control_radio_flat169 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_4_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_4_si As controles.control_radio_flat
     Friend WithEvents Label598 As System.Windows.Forms.Label
     Friend WithEvents TransPanel103 As controles.TransPanel
     Friend WithEvents Control_advertencia41 As controles.control_advertencia
     Friend WithEvents Control_radio_flat171 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_3_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_3_si As controles.control_radio_flat
     Friend WithEvents Label599 As System.Windows.Forms.Label
     Friend WithEvents Label525 As System.Windows.Forms.Label
     Friend WithEvents Groupb38 As controles.Groupb
     Friend WithEvents TransPanel48 As controles.TransPanel
-    Friend WithEvents quavirix_circuito_hidraulico_valores_caracteristicos As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_especificaciones_fabricantes As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_valores_caracteristicos As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_especificaciones_fabricantes As controles.control_radio_flat
     Friend WithEvents Label530 As System.Windows.Forms.Label
     Friend WithEvents TransPanel98 As controles.TransPanel
-    Friend WithEvents quavirix_circuito_hidraulico_1_no As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_1_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_1_no As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_1_si As controles.control_radio_flat
     Friend WithEvents Label531 As System.Windows.Forms.Label
     Friend WithEvents TransPanel99 As controles.TransPanel
     Friend WithEvents tb_caudal_fluido_portador_fabricante As controles.Textbox_num
@@ -45,29 +45,29 @@ Partial Class Form_DB_HE
     Friend WithEvents TransPanel46 As controles.TransPanel
     Friend WithEvents Control_advertencia40 As controles.control_advertencia
     Friend WithEvents Control_radio_flat67 As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_hidraulico_2_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_hidraulico_2_si As controles.control_radio_flat
     Friend WithEvents Label527 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_21 As System.Windows.Forms.Panel
     Friend WithEvents Label529 As System.Windows.Forms.Label
     Friend WithEvents Groupb37 As controles.Groupb
     Friend WithEvents Groupb186 As controles.Groupb
     Friend WithEvents Control_informacion_sistema_intercambio_potencia As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_intercambiador_incorporado As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_intercambiador_independiente As controles.control_radio_flat
+    Friend WithEvents radio_sistema_intercambiador_incorporado As controles.control_radio_flat
+    Friend WithEvents radio_sistema_intercambiador_independiente As controles.control_radio_flat
     Friend WithEvents Label592 As System.Windows.Forms.Label
     Friend WithEvents Groupb188 As controles.Groupb
     Friend WithEvents Control_advertencia39 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_intercambiador_1_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_intercambiador_1_si As controles.control_radio_flat
     Friend WithEvents Label591 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_intercambiador_1_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_intercambiador_1_no As controles.control_radio_flat
     Friend WithEvents Groupb189 As controles.Groupb
-    Friend WithEvents quavirix_sistema_intercambiador_2_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_intercambiador_2_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_intercambiador_2_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_intercambiador_2_si As controles.control_radio_flat
     Friend WithEvents Label532 As System.Windows.Forms.Label
     Friend WithEvents TransPanel97 As controles.TransPanel
     Friend WithEvents Groupb190 As controles.Groupb
     Friend WithEvents Control_advertencia38 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_intercambiador_incorporado_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_intercambiador_incorporado_si As controles.control_radio_flat
     Friend WithEvents Label594 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat167 As controles.control_radio_flat
     Friend WithEvents TransPanel96 As controles.TransPanel

@@ -52,10 +52,10 @@ Partial Public Class Form_DB_HE
             ' The room name and its typed activity go through the XML/RTF conversion; the zone is its radio's caption.
             sRes += "<nombre_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(oLocais_iluminacion(iLocal).Nombre) & "</nombre_local>"
             If estruct_locais(iIndice).boolTipoZona = True Then
-                sRes += "<zona_local>" & quavirix_ZonaRepresentacion.Text & "</zona_local>"
+                sRes += "<zona_local>" & radio_ZonaRepresentacion.Text & "</zona_local>"
 
             Else
-                sRes += "<zona_local>" & quavirix_ZonaNoRepresentacion.Text & "</zona_local>"
+                sRes += "<zona_local>" & radio_ZonaNoRepresentacion.Text & "</zona_local>"
             End If
             sRes += "<actividad_local>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(estruct_locais(iIndice).sActividade) & "</actividad_local>"
             sRes += "<longitud_local>" & estruct_locais(iIndice).dLonxitude & "</longitud_local>"
@@ -149,7 +149,7 @@ Partial Public Class Form_DB_HE
     Private Function xml_texto_productos_construccion() As String
         Dim sRes As String = ""
 
-        If quavirix_caracteristicas_productos_construccion_si.Checked Then
+        If radio_caracteristicas_productos_construccion_si.Checked Then
             sRes += "<productos_construccion>"
             ' The embedded resource name is the base name plus the extension for the current
             ' language, so each language needs its own resource.
@@ -167,7 +167,7 @@ Partial Public Class Form_DB_HE
     Private Function xml_texto_apendice_HE3() As String
         Dim sRes As String = ""
 
-        If quavirix_apendice_terminologia_HE3_si.Checked Then
+        If radio_apendice_terminologia_HE3_si.Checked Then
             sRes += "<apendice_he3>"
             Using sr As New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_apendice_terminologia_HE3" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
                 sRes += clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd())
@@ -181,16 +181,16 @@ Partial Public Class Form_DB_HE
 
     Private Function Rtf_RecursoIncrustado_Zona_climatica() As String
         Dim sRes As String = ""
-        If quavirix_aplicacion_limitacion_demanda_energetica_si.Checked Then
+        If radio_aplicacion_limitacion_demanda_energetica_si.Checked Then
             Dim oStreamReader As StreamReader
             ' Each checked option adds its own block. Both blocks use the same element name.
-            If quavirix_zona_climatica_valores_tabulados.Checked Then
+            If radio_zona_climatica_valores_tabulados.Checked Then
                 oStreamReader = New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_zona_climatica_valores_tabulados" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
                 sRes += "<zonificacion_zona_climatica>"
                 sRes += clase_xml.pasar_texto_a_texto_xml(oStreamReader.ReadToEnd)
                 sRes += "</zonificacion_zona_climatica>"
             End If
-            If quavirix_zona_climatica_registros_climaticos.Checked Then
+            If radio_zona_climatica_registros_climaticos.Checked Then
                 oStreamReader = New System.IO.StreamReader(Get_Stream_Recurso_Incrustado("DB_HE_zona_climatica_registros_climaticos" & get_extension_del_idioma(CType(idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas))))
                 sRes += "<zonificacion_zona_climatica>"
                 sRes += clase_xml.pasar_texto_a_texto_xml(oStreamReader.ReadToEnd)

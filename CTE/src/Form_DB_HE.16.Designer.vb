@@ -3,29 +3,29 @@ Partial Class Form_DB_HE
 
     Friend WithEvents Groupb194 As controles.Groupb
     Friend WithEvents Control_informacion_acumulacion_solar_sistema_auxiliar As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_acumulacion_solar_17_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_17_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_17_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_17_si As controles.control_radio_flat
     Friend WithEvents Label534 As System.Windows.Forms.Label
     Friend WithEvents Groupb193 As controles.Groupb
     Friend WithEvents Control_advertencia36 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_acumulacion_solar_16_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_16_si As controles.control_radio_flat
     Friend WithEvents Label535 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat77 As controles.control_radio_flat
     Friend WithEvents Groupb192 As controles.Groupb
     Friend WithEvents Control_radio_flat153 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_15_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_15_si As controles.control_radio_flat
     Friend WithEvents Label536 As System.Windows.Forms.Label
     Friend WithEvents Groupb191 As controles.Groupb
     Friend WithEvents Control_advertencia35 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_acumulacion_solar_14_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_14_si As controles.control_radio_flat
     Friend WithEvents Label543 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat157 As controles.control_radio_flat
     Friend WithEvents TransPanel92 As controles.TransPanel
     Friend WithEvents Groupb195 As controles.Groupb
     Friend WithEvents Control_advertencia37 As controles.control_advertencia
     Friend WithEvents Label544 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_acumulacion_solar_18_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_18_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_18_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_18_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_19 As System.Windows.Forms.Panel
     Friend WithEvents Label537 As System.Windows.Forms.Label
     Friend WithEvents Groupb35 As controles.Groupb
@@ -33,48 +33,48 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_advertencia34 As controles.control_advertencia
     Friend WithEvents Label542 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat149 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_13_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_13_si As controles.control_radio_flat
     Friend WithEvents Groupb198 As controles.Groupb
     Friend WithEvents Control_advertencia33 As controles.control_advertencia
     Friend WithEvents Control_radio_flat85 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_12_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_12_si As controles.control_radio_flat
     Friend WithEvents Label540 As System.Windows.Forms.Label
     Friend WithEvents Groupb197 As controles.Groupb
-    Friend WithEvents quavirix_sistema_acumulacion_solar_11_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_11_si As controles.control_radio_flat
     Friend WithEvents Label539 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat81 As controles.control_radio_flat
     Friend WithEvents Groupb196 As controles.Groupb
     Friend WithEvents Control_advertencia32 As controles.control_advertencia
     Friend WithEvents Control_radio_flat79 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_10_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_10_si As controles.control_radio_flat
     Friend WithEvents Label538 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_18 As System.Windows.Forms.Panel
     Friend WithEvents Label541 As System.Windows.Forms.Label
     Friend WithEvents Groupb32 As controles.Groupb
     Friend WithEvents TransPanel89 As controles.TransPanel
     Friend WithEvents Control_radio_flat151 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_7_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_7_si As controles.control_radio_flat
     Friend WithEvents Label590 As System.Windows.Forms.Label
     Friend WithEvents TransPanel90 As controles.TransPanel
     Friend WithEvents Groupb34 As controles.Groupb
-    Friend WithEvents quavirix_sistema_acumulacion_solar_9_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_9_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_9_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_9_si As controles.control_radio_flat
     Friend WithEvents Label565 As System.Windows.Forms.Label
     Friend WithEvents Groupb33 As controles.Groupb
     Friend WithEvents Control_advertencia31 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_acumulacion_solar_8_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_8_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_8_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_8_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_17 As System.Windows.Forms.Panel
     Friend WithEvents Label545 As System.Windows.Forms.Label
     Friend WithEvents Groupb31 As controles.Groupb
     Friend WithEvents TransPanel87 As controles.TransPanel
     Friend WithEvents Control_advertencia30 As controles.control_advertencia
     Friend WithEvents Control_radio_flat145 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_6_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_6_si As controles.control_radio_flat
     Friend WithEvents Label556 As System.Windows.Forms.Label
     Friend WithEvents TransPanel55 As controles.TransPanel
     Friend WithEvents Control_advertencia29 As controles.control_advertencia
     Friend WithEvents Control_radio_flat87 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_5_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_5_si As controles.control_radio_flat
     Friend WithEvents Label546 As System.Windows.Forms.Label
 End Class

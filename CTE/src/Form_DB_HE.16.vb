@@ -185,7 +185,7 @@ Partial Public Class Form_DB_HE
 
     'aceptacion de campos opcionales, si se selecciona si se activan el resto de 
     'campos opcionales
-    Private Sub quavirix_aplicacion_limitacion_demanda_energetica_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_aplicacion_limitacion_demanda_energetica_si.CheckedChanged
+    Private Sub radio_aplicacion_limitacion_demanda_energetica_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_aplicacion_limitacion_demanda_energetica_si.CheckedChanged
 
 
         ' sender is declared as Object, so .checked is resolved by late binding at run time.
@@ -194,13 +194,13 @@ Partial Public Class Form_DB_HE
             Me.TPanel_Determinacion_zona_climatica.mostrar_des()
             ' The two sub-panels follow their radio buttons' current state, so turning the option
             ' back on restores whichever method was last chosen.
-            If Me.quavirix_zona_climatica_valores_tabulados.Checked Then
+            If Me.radio_zona_climatica_valores_tabulados.Checked Then
                 Me.TPanel_Determinacion_zona_climatica_valores_tabulados.mostrar_des()
             Else
                 Me.TPanel_Determinacion_zona_climatica_valores_tabulados.ocultar_des()
             End If
 
-            If Me.quavirix_zona_climatica_registros_climaticos.Checked Then
+            If Me.radio_zona_climatica_registros_climaticos.Checked Then
                 Me.TPanel_Determinacion_zona_climatica_registros_climaticos.mostrar_des()
             Else
                 Me.TPanel_Determinacion_zona_climatica_registros_climaticos.ocultar_des()
@@ -218,7 +218,7 @@ Partial Public Class Form_DB_HE
 
     End Sub
 
-    Private Sub quavirix_zona_climatica_valores_tabulados_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_zona_climatica_valores_tabulados.CheckedChanged
+    Private Sub radio_zona_climatica_valores_tabulados_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_zona_climatica_valores_tabulados.CheckedChanged
 
         If (sender.checked) Then
             Me.TPanel_Determinacion_zona_climatica_valores_tabulados.mostrar_des()
@@ -232,7 +232,7 @@ Partial Public Class Form_DB_HE
 
     End Sub
 
-    Private Sub quavirix_zona_climatica_registros_climaticos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_zona_climatica_registros_climaticos.CheckedChanged
+    Private Sub radio_zona_climatica_registros_climaticos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_zona_climatica_registros_climaticos.CheckedChanged
 
         If (sender.checked) Then
             Me.TPanel_Determinacion_zona_climatica_registros_climaticos.mostrar_des()

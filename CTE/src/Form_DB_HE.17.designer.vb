@@ -3,39 +3,39 @@ Partial Class Form_DB_HE
 
     Friend WithEvents TransPanel56 As controles.TransPanel
     Friend WithEvents Control_informacion_HE4_acumulacion_solar_prefabricada As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_acumulacion_solar_4_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_4_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_4_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_4_si As controles.control_radio_flat
     Friend WithEvents Label547 As System.Windows.Forms.Label
     Friend WithEvents TransPanel86 As controles.TransPanel
     Friend WithEvents Control_informacion_acumulacion_solar_conexion_puntual As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela As controles.control_radio_flat
     Friend WithEvents Label549 As System.Windows.Forms.Label
     Friend WithEvents RichTb_noprefabricada_tratamiento_antilegionela As System.Windows.Forms.RichTextBox
-    Friend WithEvents quavirix_sistema_acumulacion_solar_noprefabricada_conexionado_puntual As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_noprefabricada_niveles_termicos As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_niveles_noprefabricada_termicos As controles.TransPanel
+    Friend WithEvents radio_sistema_acumulacion_solar_noprefabricada_conexionado_puntual As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_noprefabricada_niveles_termicos As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_niveles_noprefabricada_termicos As controles.TransPanel
     Friend WithEvents RichTb_metodo_antilegionela As System.Windows.Forms.RichTextBox
-    Friend WithEvents quavirix_sistema_acumulacion_solar_metodos_antilegionela As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_niveles_termicos As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_metodos_antilegionela As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_niveles_termicos As controles.control_radio_flat
     Friend WithEvents Label548 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_16 As System.Windows.Forms.Panel
     Friend WithEvents Label588 As System.Windows.Forms.Label
     Friend WithEvents Groupb30 As controles.Groupb
     Friend WithEvents Groupb204 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_acumulacion_solar_zonas_interiores As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_acumulacion_solar_3_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_3_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_3_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_3_si As controles.control_radio_flat
     Friend WithEvents Label550 As System.Windows.Forms.Label
     Friend WithEvents Groupb203 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_acumulacion_solar_vertical As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_acumulacion_solar_2_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_2_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_2_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_2_si As controles.control_radio_flat
     Friend WithEvents Label551 As System.Windows.Forms.Label
     Friend WithEvents Groupb201 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_acumulacion_solar_deposito As controles.Control_informacion
-    Friend WithEvents quavirix_sistema_acumulacion_solar_1_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_1_si As controles.control_radio_flat
     Friend WithEvents Label554 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_acumulacion_solar_1_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_1_no As controles.control_radio_flat
     Friend WithEvents Groupb200 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_acumulacion_volumen As controles.Control_informacion
     Friend WithEvents tb_volumen_acumulacion As controles.Textbox_num
@@ -45,8 +45,8 @@ Partial Class Form_DB_HE
     Friend WithEvents Label555 As System.Windows.Forms.Label
     Friend WithEvents Label589 As System.Windows.Forms.Label
     Friend WithEvents tb_num_depositos As controles.Textbox_num
-    Friend WithEvents quavirix_sistema_acumulacion_solar_circuitos_equilibrados As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_acumulacion_solar_serie_invertida As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_circuitos_equilibrados As controles.control_radio_flat
+    Friend WithEvents radio_sistema_acumulacion_solar_serie_invertida As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_15 As System.Windows.Forms.Panel
     Friend WithEvents Label587 As System.Windows.Forms.Label
     Friend WithEvents Groupb29 As controles.Groupb
@@ -60,11 +60,11 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_advertencia26 As controles.control_advertencia
     Friend WithEvents Label559 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat135 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_4_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_4_si As controles.control_radio_flat
     Friend WithEvents Groupb146 As controles.Groupb
     Friend WithEvents Control_advertencia27 As controles.control_advertencia
     Friend WithEvents Control_radio_flat102 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_5_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_5_si As controles.control_radio_flat
     Friend WithEvents Label558 As System.Windows.Forms.Label
     Friend WithEvents Groupb147 As controles.Groupb
     Friend WithEvents Control_informacion_superficie_captadores As controles.Control_informacion

@@ -290,7 +290,7 @@ Partial Public Class Form_DB_HE
     ''' unchecked. sender is read late-bound, so this relies on it being a control with a Checked
     ''' property.
     ''' </summary>
-    Private Sub quavirix_comprobacion_simplificada_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_comprobacion_simplificada.CheckedChanged
+    Private Sub radio_comprobacion_simplificada_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_comprobacion_simplificada.CheckedChanged
 
         If sender.checked Then
             Tpnl_condiciones_aplicabilidad_simplificada.mostrar_des()

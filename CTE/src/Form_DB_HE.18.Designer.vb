@@ -4,45 +4,45 @@ Partial Class Form_DB_HE
     Friend WithEvents tb_superficie_captadores As controles.Textbox_num
     Friend WithEvents Label557 As System.Windows.Forms.Label
     Friend WithEvents Groupb148 As controles.Groupb
-    Friend WithEvents quavirix_sistema_captacion_fila_captadores_paralelo As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_fila_captadores_serie As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_fila_captadores_paralelo As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_fila_captadores_serie As controles.control_radio_flat
     Friend WithEvents Label583 As System.Windows.Forms.Label
     Friend WithEvents Groupb150 As controles.Groupb
-    Friend WithEvents quavirix_sistema_captacion_retorno_invertido As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_retorno_invertido As controles.control_radio_flat
     Friend WithEvents Label586 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_captacion_valvulas_equilibrado As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_valvulas_equilibrado As controles.control_radio_flat
     Friend WithEvents TransPanel81 As controles.TransPanel
     Friend WithEvents Groupb149 As controles.Groupb
-    Friend WithEvents quavirix_sistema_captacion_6_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_6_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_6_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_6_si As controles.control_radio_flat
     Friend WithEvents Label584 As System.Windows.Forms.Label
     Friend WithEvents TransPanel82 As controles.TransPanel
     Friend WithEvents Groupb253 As controles.Groupb
     Friend WithEvents Control_advertencia28 As controles.control_advertencia
     Friend WithEvents Control_radio_flat138 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_7_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_7_si As controles.control_radio_flat
     Friend WithEvents Label585 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_13 As System.Windows.Forms.Panel
     Friend WithEvents Groupb27 As controles.Groupb
     Friend WithEvents TransPanel78 As controles.TransPanel
-    Friend WithEvents quavirix_sistema_captacion_paralelo As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_serieparalelo As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_serie As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_paralelo As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_serieparalelo As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_serie As controles.control_radio_flat
     Friend WithEvents Label582 As System.Windows.Forms.Label
     Friend WithEvents TransPanel69 As controles.TransPanel
-    Friend WithEvents quavirix_sistema_captacion_3_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_3_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_3_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_3_si As controles.control_radio_flat
     Friend WithEvents lb_HE4_sistema_captacion_info_conexionado As System.Windows.Forms.Label
     Friend WithEvents TransPanel70 As controles.TransPanel
     Friend WithEvents Control_advertencia25 As controles.control_advertencia
     Friend WithEvents Control_radio_flat105 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_2_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_2_si As controles.control_radio_flat
     Friend WithEvents Label581 As System.Windows.Forms.Label
     Friend WithEvents Groupb26 As controles.Groupb
     Friend WithEvents TransPanel63 As controles.TransPanel
     Friend WithEvents Control_advertencia24 As controles.control_advertencia
     Friend WithEvents Control_radio_flat103 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_captacion_1_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_captacion_1_si As controles.control_radio_flat
     Friend WithEvents Label561 As System.Windows.Forms.Label
     Friend WithEvents TransPanel64 As controles.TransPanel
     Friend WithEvents Control_informacion_HE4_captador As controles.Control_informacion
@@ -57,23 +57,23 @@ Partial Class Form_DB_HE
     Friend WithEvents Label574 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_11 As System.Windows.Forms.Panel
     Friend WithEvents Groupb172 As controles.Groupb
-    Friend WithEvents quavirix_flujo_natural_no As controles.control_radio_flat
-    Friend WithEvents quavirix_flujo_natural_si As controles.control_radio_flat
+    Friend WithEvents radio_flujo_natural_no As controles.control_radio_flat
+    Friend WithEvents radio_flujo_natural_si As controles.control_radio_flat
     Friend WithEvents Label580 As System.Windows.Forms.Label
     Friend WithEvents Groupb170 As controles.Groupb
-    Friend WithEvents quavirix_acumulador_debajo_captador_no As controles.control_radio_flat
-    Friend WithEvents quavirix_acumulador_debajo_captador_si As controles.control_radio_flat
+    Friend WithEvents radio_acumulador_debajo_captador_no As controles.control_radio_flat
+    Friend WithEvents radio_acumulador_debajo_captador_si As controles.control_radio_flat
     Friend WithEvents Label577 As System.Windows.Forms.Label
     Friend WithEvents Groupb169 As controles.Groupb
     Friend WithEvents Control_advertencia21 As controles.control_advertencia
-    Friend WithEvents quavirix_perdidas_flujo_inverso_si As controles.control_radio_flat
+    Friend WithEvents radio_perdidas_flujo_inverso_si As controles.control_radio_flat
     Friend WithEvents Label566 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_perdidas_flujo_inverso_no As controles.control_radio_flat
+    Friend WithEvents radio_perdidas_flujo_inverso_no As controles.control_radio_flat
     Friend WithEvents Label568 As System.Windows.Forms.Label
     Friend WithEvents TransPanel75 As controles.TransPanel
     Friend WithEvents Groupb171 As controles.Groupb
     Friend WithEvents Control_advertencia22 As controles.control_advertencia
-    Friend WithEvents quavirix_flujo_inverso_precauciones_si As controles.control_radio_flat
+    Friend WithEvents radio_flujo_inverso_precauciones_si As controles.control_radio_flat
     Friend WithEvents Label578 As System.Windows.Forms.Label
 
 End Class

@@ -87,13 +87,13 @@ Partial Public Class Form_DB_HE
     Private Sub ck_espacio_habitable_alta_carga_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_espacio_habitable_alta_carga.CheckedChanged
         coloca_paneles()
     End Sub
-    Private Sub quavirix_comprobacion_general_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_comprobacion_general.CheckedChanged
+    Private Sub radio_comprobacion_general_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_comprobacion_general.CheckedChanged
         coloca_paneles()
     End Sub
-    Private Sub quavirix_comprobacion_simplificada_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_comprobacion_simplificada_si.CheckedChanged
+    Private Sub radio_comprobacion_simplificada_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_comprobacion_simplificada_si.CheckedChanged
         coloca_paneles()
     End Sub
-    Private Sub quavirix_aplicacion_limitacion_eficiencia_iluminacion_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.CheckedChanged
+    Private Sub radio_aplicacion_limitacion_eficiencia_iluminacion_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_aplicacion_limitacion_eficiencia_iluminacion_si.CheckedChanged
         coloca_paneles()
     End Sub
     ''' <summary>
@@ -259,7 +259,7 @@ Partial Public Class Form_DB_HE
         ' The name list is filled only when the simplified check is chosen with its "yes" option,
         ' and only for the space types whose checkbox is ticked. Otherwise the buffers stay empty
         ' and no duplicate is ever reported.
-        If Me.quavirix_comprobacion_simplificada.Checked = True And Me.quavirix_comprobacion_simplificada_si.Checked = True Then
+        If Me.radio_comprobacion_simplificada.Checked = True And Me.radio_comprobacion_simplificada_si.Checked = True Then
             'alta y baja
             If Me.ck_espacio_habitable_alta_carga.Checked = True Then
                 ' Every call gets the same pos and buffers, so the high-load groups and then the

@@ -1,77 +1,77 @@
 Partial Class Form_DB_HE
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents quavirix_flujo_inverso_precauciones_no As controles.control_radio_flat
+    Friend WithEvents radio_flujo_inverso_precauciones_no As controles.control_radio_flat
     Friend WithEvents TransPanel76 As controles.TransPanel
     Friend WithEvents Groupb173 As controles.Groupb
     Friend WithEvents Control_advertencia23 As controles.control_advertencia
     Friend WithEvents Label579 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_flujo_natural_valvulas_antirretorno_no As controles.control_radio_flat
-    Friend WithEvents quavirix_flujo_natural_valvulas_antirretorno_si As controles.control_radio_flat
+    Friend WithEvents radio_flujo_natural_valvulas_antirretorno_no As controles.control_radio_flat
+    Friend WithEvents radio_flujo_natural_valvulas_antirretorno_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_10 As System.Windows.Forms.Panel
     Friend WithEvents Groupb176 As controles.Groupb
-    Friend WithEvents quavirix_sistemas_consumo_abierto_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistemas_consumo_abierto_si As controles.control_radio_flat
+    Friend WithEvents radio_sistemas_consumo_abierto_no As controles.control_radio_flat
+    Friend WithEvents radio_sistemas_consumo_abierto_si As controles.control_radio_flat
     Friend WithEvents Label575 As System.Windows.Forms.Label
     Friend WithEvents Groupb175 As controles.Groupb
     Friend WithEvents Control_advertencia19 As controles.control_advertencia
     Friend WithEvents Label571 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_circuito_maxima_presion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_maxima_presion_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_maxima_presion_no As controles.control_radio_flat
+    Friend WithEvents radio_circuito_maxima_presion_si As controles.control_radio_flat
     Friend WithEvents Groupb174 As controles.Groupb
     Friend WithEvents Control_advertencia18 As controles.control_advertencia
-    Friend WithEvents quavirix_resistencia_presion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_resistencia_presion_si As controles.control_radio_flat
+    Friend WithEvents radio_resistencia_presion_no As controles.control_radio_flat
+    Friend WithEvents radio_resistencia_presion_si As controles.control_radio_flat
     Friend WithEvents Label570 As System.Windows.Forms.Label
     Friend WithEvents Label572 As System.Windows.Forms.Label
     Friend WithEvents TransPanel73 As controles.TransPanel
     Friend WithEvents Groupb177 As controles.Groupb
     Friend WithEvents Control_advertencia20 As controles.control_advertencia
     Friend WithEvents Label576 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_circuito_soporta_maxima_presion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_circuito_soporta_maxima_presion_si As controles.control_radio_flat
+    Friend WithEvents radio_circuito_soporta_maxima_presion_no As controles.control_radio_flat
+    Friend WithEvents radio_circuito_soporta_maxima_presion_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_9 As System.Windows.Forms.Panel
     Friend WithEvents Groupb179 As controles.Groupb
     Friend WithEvents Control_advertencia17 As controles.control_advertencia
-    Friend WithEvents quavirix_proteccion_altas_temperaturas_no As controles.control_radio_flat
-    Friend WithEvents quavirix_proteccion_altas_temperaturas_si As controles.control_radio_flat
+    Friend WithEvents radio_proteccion_altas_temperaturas_no As controles.control_radio_flat
+    Friend WithEvents radio_proteccion_altas_temperaturas_si As controles.control_radio_flat
     Friend WithEvents Label509 As System.Windows.Forms.Label
     Friend WithEvents Groupb178 As controles.Groupb
     Friend WithEvents Label518 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistemas_mayor_60_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistemas_mayor_60_si As controles.control_radio_flat
+    Friend WithEvents radio_sistemas_mayor_60_no As controles.control_radio_flat
+    Friend WithEvents radio_sistemas_mayor_60_si As controles.control_radio_flat
     Friend WithEvents Label519 As System.Windows.Forms.Label
     Friend WithEvents TransPanel43 As controles.TransPanel
     Friend WithEvents Groupb180 As controles.Groupb
     Friend WithEvents Control_advertencia16 As controles.control_advertencia
-    Friend WithEvents quavirix_sistemas_limitar_mayor_60_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistemas_limitar_mayor_60_si As controles.control_radio_flat
+    Friend WithEvents radio_sistemas_limitar_mayor_60_no As controles.control_radio_flat
+    Friend WithEvents radio_sistemas_limitar_mayor_60_si As controles.control_radio_flat
     Friend WithEvents Label517 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_8 As System.Windows.Forms.Panel
     Friend WithEvents Groupb181 As controles.Groupb
-    Friend WithEvents quavirix_sistema_control_sobrecalentamientos_automatico As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_control_sobrecalentamientos_manual As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_sobrecalentamientos_automatico As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_sobrecalentamientos_manual As controles.control_radio_flat
     Friend WithEvents Label494 As System.Windows.Forms.Label
     Friend WithEvents Label508 As System.Windows.Forms.Label
     Friend WithEvents Groupb182 As controles.Groupb
     Friend WithEvents Label479 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat47 As controles.control_radio_flat
-    Friend WithEvents quavirix_proteccion_drenajes_sobrecalentamientos As controles.control_radio_flat
+    Friend WithEvents radio_proteccion_drenajes_sobrecalentamientos As controles.control_radio_flat
     Friend WithEvents Groupb184 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_aguas_duras As controles.Control_informacion
-    Friend WithEvents quavirix_aguas_duras_no As controles.control_radio_flat
-    Friend WithEvents quavirix_aguas_duras_si As controles.control_radio_flat
+    Friend WithEvents radio_aguas_duras_no As controles.control_radio_flat
+    Friend WithEvents radio_aguas_duras_si As controles.control_radio_flat
     Friend WithEvents Label506 As System.Windows.Forms.Label
     Friend WithEvents TransPanel11 As controles.TransPanel
     Friend WithEvents Groupb252 As controles.Groupb
     Friend WithEvents Control_advertencia13 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante As controles.control_radio_flat
+    Friend WithEvents radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante As controles.control_radio_flat
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat328 As controles.control_radio_flat
     Friend WithEvents TransPanel19 As controles.TransPanel
     Friend WithEvents Groupb183 As controles.Groupb
     Friend WithEvents Control_advertencia14 As controles.control_advertencia
-    Friend WithEvents quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si As controles.control_radio_flat
+    Friend WithEvents radio_proteccion_drenajes_sobrecalentamientos_construccion_si As controles.control_radio_flat
     Friend WithEvents Label477 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat9 As controles.control_radio_flat
     Friend WithEvents TransPanel20 As controles.TransPanel

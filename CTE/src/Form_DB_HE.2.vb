@@ -6,7 +6,7 @@ Partial Public Class Form_DB_HE
         '
         'TransPanel98
         '
-        Me.TransPanel98.Controls.Add(Me.quavirix_circuito_hidraulico_1_si)
+        Me.TransPanel98.Controls.Add(Me.radio_circuito_hidraulico_1_si)
         Me.TransPanel98.Controls.Add(Me.Label531)
         Me.TransPanel98.DATO10 = Nothing
         Me.TransPanel98.DATO11 = Nothing
@@ -20,36 +20,36 @@ Partial Public Class Form_DB_HE
         Me.TransPanel98.Size = New System.Drawing.Size(408, 88)
         Me.TransPanel98.TabIndex = 165
         '
-        'quavirix_circuito_hidraulico_1_no
+        'radio_circuito_hidraulico_1_no
         '
-        Me.quavirix_circuito_hidraulico_1_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_1_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_1_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_1_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_1_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_1_no.Location = New System.Drawing.Point(8, 60)
-        Me.quavirix_circuito_hidraulico_1_no.Name = "quavirix_circuito_hidraulico_1_no"
-        Me.quavirix_circuito_hidraulico_1_no.Size = New System.Drawing.Size(188, 20)
-        Me.quavirix_circuito_hidraulico_1_no.sPanel = "TransPanel46"
-        Me.quavirix_circuito_hidraulico_1_no.TabIndex = 0
-        Me.quavirix_circuito_hidraulico_1_no.Tag = "2"
-        Me.quavirix_circuito_hidraulico_1_no.Text = "No"
+        Me.radio_circuito_hidraulico_1_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_1_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_1_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_1_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_1_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_1_no.Location = New System.Drawing.Point(8, 60)
+        Me.radio_circuito_hidraulico_1_no.Name = "radio_circuito_hidraulico_1_no"
+        Me.radio_circuito_hidraulico_1_no.Size = New System.Drawing.Size(188, 20)
+        Me.radio_circuito_hidraulico_1_no.sPanel = "TransPanel46"
+        Me.radio_circuito_hidraulico_1_no.TabIndex = 0
+        Me.radio_circuito_hidraulico_1_no.Tag = "2"
+        Me.radio_circuito_hidraulico_1_no.Text = "No"
         '
-        'quavirix_circuito_hidraulico_1_si
+        'radio_circuito_hidraulico_1_si
         '
-        Me.quavirix_circuito_hidraulico_1_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_1_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_1_si.Checked = True
-        Me.quavirix_circuito_hidraulico_1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_1_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_1_si.Location = New System.Drawing.Point(8, 36)
-        Me.quavirix_circuito_hidraulico_1_si.Name = "quavirix_circuito_hidraulico_1_si"
-        Me.quavirix_circuito_hidraulico_1_si.Size = New System.Drawing.Size(188, 20)
-        Me.quavirix_circuito_hidraulico_1_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_1_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_1_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_1_si.Text = "Si"
+        Me.radio_circuito_hidraulico_1_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_1_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_1_si.Checked = True
+        Me.radio_circuito_hidraulico_1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_1_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_1_si.Location = New System.Drawing.Point(8, 36)
+        Me.radio_circuito_hidraulico_1_si.Name = "radio_circuito_hidraulico_1_si"
+        Me.radio_circuito_hidraulico_1_si.Size = New System.Drawing.Size(188, 20)
+        Me.radio_circuito_hidraulico_1_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_1_si.TabStop = True
+        Me.radio_circuito_hidraulico_1_si.Tag = "1"
+        Me.radio_circuito_hidraulico_1_si.Text = "Si"
         '
         'Label531
         '
@@ -155,7 +155,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel46.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel46.Controls.Add(Me.Control_advertencia40)
         Me.TransPanel46.Controls.Add(Me.Control_radio_flat67)
-        Me.TransPanel46.Controls.Add(Me.quavirix_circuito_hidraulico_2_si)
+        Me.TransPanel46.Controls.Add(Me.radio_circuito_hidraulico_2_si)
         Me.TransPanel46.Controls.Add(Me.Label527)
         Me.TransPanel46.DATO10 = Nothing
         Me.TransPanel46.DATO11 = Nothing
@@ -197,21 +197,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat67.Tag = "2"
         Me.Control_radio_flat67.Text = "No"
         '
-        'quavirix_circuito_hidraulico_2_si
+        'radio_circuito_hidraulico_2_si
         '
-        Me.quavirix_circuito_hidraulico_2_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_2_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_2_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_2_si.Checked = True
-        Me.quavirix_circuito_hidraulico_2_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_2_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_2_si.Location = New System.Drawing.Point(8, 36)
-        Me.quavirix_circuito_hidraulico_2_si.Name = "quavirix_circuito_hidraulico_2_si"
-        Me.quavirix_circuito_hidraulico_2_si.Size = New System.Drawing.Size(172, 20)
-        Me.quavirix_circuito_hidraulico_2_si.TabIndex = 53
-        Me.quavirix_circuito_hidraulico_2_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_2_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_2_si.Text = "Si"
+        Me.radio_circuito_hidraulico_2_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_2_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_2_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_2_si.Checked = True
+        Me.radio_circuito_hidraulico_2_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_2_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_2_si.Location = New System.Drawing.Point(8, 36)
+        Me.radio_circuito_hidraulico_2_si.Name = "radio_circuito_hidraulico_2_si"
+        Me.radio_circuito_hidraulico_2_si.Size = New System.Drawing.Size(172, 20)
+        Me.radio_circuito_hidraulico_2_si.TabIndex = 53
+        Me.radio_circuito_hidraulico_2_si.TabStop = True
+        Me.radio_circuito_hidraulico_2_si.Tag = "1"
+        Me.radio_circuito_hidraulico_2_si.Text = "Si"
         '
         'Label527
         '
@@ -265,8 +265,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb186.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb186.Controls.Add(Me.Control_informacion_sistema_intercambio_potencia)
-        Me.Groupb186.Controls.Add(Me.quavirix_sistema_intercambiador_incorporado)
-        Me.Groupb186.Controls.Add(Me.quavirix_sistema_intercambiador_independiente)
+        Me.Groupb186.Controls.Add(Me.radio_sistema_intercambiador_incorporado)
+        Me.Groupb186.Controls.Add(Me.radio_sistema_intercambiador_independiente)
         Me.Groupb186.Controls.Add(Me.Label592)
         Me.Groupb186.Location = New System.Drawing.Point(12, 24)
         Me.Groupb186.Name = "Groupb186"
@@ -285,35 +285,35 @@ Partial Public Class Form_DB_HE
         Me.Control_informacion_sistema_intercambio_potencia.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_sistema_intercambio_potencia.TabIndex = 140
         '
-        'quavirix_sistema_intercambiador_incorporado
+        'radio_sistema_intercambiador_incorporado
         '
-        Me.quavirix_sistema_intercambiador_incorporado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_intercambiador_incorporado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_intercambiador_incorporado.Checked = True
-        Me.quavirix_sistema_intercambiador_incorporado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_intercambiador_incorporado.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_intercambiador_incorporado.Location = New System.Drawing.Point(16, 60)
-        Me.quavirix_sistema_intercambiador_incorporado.Name = "quavirix_sistema_intercambiador_incorporado"
-        Me.quavirix_sistema_intercambiador_incorporado.Size = New System.Drawing.Size(320, 20)
-        Me.quavirix_sistema_intercambiador_incorporado.sPanel = "TransPanel97"
-        Me.quavirix_sistema_intercambiador_incorporado.TabIndex = 0
-        Me.quavirix_sistema_intercambiador_incorporado.TabStop = True
-        Me.quavirix_sistema_intercambiador_incorporado.Tag = "2"
-        Me.quavirix_sistema_intercambiador_incorporado.Text = "Intercambiador incorporado al acumulador."
+        Me.radio_sistema_intercambiador_incorporado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_intercambiador_incorporado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_intercambiador_incorporado.Checked = True
+        Me.radio_sistema_intercambiador_incorporado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_intercambiador_incorporado.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_intercambiador_incorporado.Location = New System.Drawing.Point(16, 60)
+        Me.radio_sistema_intercambiador_incorporado.Name = "radio_sistema_intercambiador_incorporado"
+        Me.radio_sistema_intercambiador_incorporado.Size = New System.Drawing.Size(320, 20)
+        Me.radio_sistema_intercambiador_incorporado.sPanel = "TransPanel97"
+        Me.radio_sistema_intercambiador_incorporado.TabIndex = 0
+        Me.radio_sistema_intercambiador_incorporado.TabStop = True
+        Me.radio_sistema_intercambiador_incorporado.Tag = "2"
+        Me.radio_sistema_intercambiador_incorporado.Text = "Intercambiador incorporado al acumulador."
         '
-        'quavirix_sistema_intercambiador_independiente
+        'radio_sistema_intercambiador_independiente
         '
-        Me.quavirix_sistema_intercambiador_independiente.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_intercambiador_independiente.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_intercambiador_independiente.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_intercambiador_independiente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_intercambiador_independiente.Location = New System.Drawing.Point(16, 36)
-        Me.quavirix_sistema_intercambiador_independiente.Name = "quavirix_sistema_intercambiador_independiente"
-        Me.quavirix_sistema_intercambiador_independiente.Size = New System.Drawing.Size(320, 20)
-        Me.quavirix_sistema_intercambiador_independiente.sPanel = "TransPanel96"
-        Me.quavirix_sistema_intercambiador_independiente.TabIndex = 1
-        Me.quavirix_sistema_intercambiador_independiente.Tag = "1"
-        Me.quavirix_sistema_intercambiador_independiente.Text = "Intercambiador independiente"
+        Me.radio_sistema_intercambiador_independiente.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_intercambiador_independiente.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_intercambiador_independiente.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_intercambiador_independiente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_intercambiador_independiente.Location = New System.Drawing.Point(16, 36)
+        Me.radio_sistema_intercambiador_independiente.Name = "radio_sistema_intercambiador_independiente"
+        Me.radio_sistema_intercambiador_independiente.Size = New System.Drawing.Size(320, 20)
+        Me.radio_sistema_intercambiador_independiente.sPanel = "TransPanel96"
+        Me.radio_sistema_intercambiador_independiente.TabIndex = 1
+        Me.radio_sistema_intercambiador_independiente.Tag = "1"
+        Me.radio_sistema_intercambiador_independiente.Text = "Intercambiador independiente"
         '
         'Label592
         '
@@ -328,9 +328,9 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb188.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb188.Controls.Add(Me.Control_advertencia39)
-        Me.Groupb188.Controls.Add(Me.quavirix_sistema_intercambiador_1_si)
+        Me.Groupb188.Controls.Add(Me.radio_sistema_intercambiador_1_si)
         Me.Groupb188.Controls.Add(Me.Label591)
-        Me.Groupb188.Controls.Add(Me.quavirix_sistema_intercambiador_1_no)
+        Me.Groupb188.Controls.Add(Me.radio_sistema_intercambiador_1_no)
         Me.Groupb188.Location = New System.Drawing.Point(12, 108)
         Me.Groupb188.Name = "Groupb188"
         Me.Groupb188.Size = New System.Drawing.Size(404, 116)
@@ -351,20 +351,20 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia39.TabIndex = 163
         Me.Control_advertencia39.Visible = False
         '
-        'quavirix_sistema_intercambiador_1_si
+        'radio_sistema_intercambiador_1_si
         '
-        Me.quavirix_sistema_intercambiador_1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_intercambiador_1_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_intercambiador_1_si.Checked = True
-        Me.quavirix_sistema_intercambiador_1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_intercambiador_1_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_intercambiador_1_si.Location = New System.Drawing.Point(16, 70)
-        Me.quavirix_sistema_intercambiador_1_si.Name = "quavirix_sistema_intercambiador_1_si"
-        Me.quavirix_sistema_intercambiador_1_si.Size = New System.Drawing.Size(160, 20)
-        Me.quavirix_sistema_intercambiador_1_si.TabIndex = 1
-        Me.quavirix_sistema_intercambiador_1_si.TabStop = True
-        Me.quavirix_sistema_intercambiador_1_si.Tag = "1"
-        Me.quavirix_sistema_intercambiador_1_si.Text = "Si"
+        Me.radio_sistema_intercambiador_1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_intercambiador_1_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_intercambiador_1_si.Checked = True
+        Me.radio_sistema_intercambiador_1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_intercambiador_1_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_intercambiador_1_si.Location = New System.Drawing.Point(16, 70)
+        Me.radio_sistema_intercambiador_1_si.Name = "radio_sistema_intercambiador_1_si"
+        Me.radio_sistema_intercambiador_1_si.Size = New System.Drawing.Size(160, 20)
+        Me.radio_sistema_intercambiador_1_si.TabIndex = 1
+        Me.radio_sistema_intercambiador_1_si.TabStop = True
+        Me.radio_sistema_intercambiador_1_si.Tag = "1"
+        Me.radio_sistema_intercambiador_1_si.Text = "Si"
         '
         'Label591
         '
@@ -376,25 +376,25 @@ Partial Public Class Form_DB_HE
         Me.Label591.Text = "¿En cada una de las tuberías de entrada y salida de agua del intercambiador de ca" & _
             "lor se instalará una válvula de cierre próxima al manguito correspondiente?"
         '
-        'quavirix_sistema_intercambiador_1_no
+        'radio_sistema_intercambiador_1_no
         '
-        Me.quavirix_sistema_intercambiador_1_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_intercambiador_1_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_intercambiador_1_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_intercambiador_1_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_intercambiador_1_no.Location = New System.Drawing.Point(16, 90)
-        Me.quavirix_sistema_intercambiador_1_no.Name = "quavirix_sistema_intercambiador_1_no"
-        Me.quavirix_sistema_intercambiador_1_no.sAdvertencia = "Control_advertencia39"
-        Me.quavirix_sistema_intercambiador_1_no.Size = New System.Drawing.Size(160, 20)
-        Me.quavirix_sistema_intercambiador_1_no.TabIndex = 0
-        Me.quavirix_sistema_intercambiador_1_no.Tag = "2"
-        Me.quavirix_sistema_intercambiador_1_no.Text = "No"
+        Me.radio_sistema_intercambiador_1_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_intercambiador_1_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_intercambiador_1_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_intercambiador_1_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_intercambiador_1_no.Location = New System.Drawing.Point(16, 90)
+        Me.radio_sistema_intercambiador_1_no.Name = "radio_sistema_intercambiador_1_no"
+        Me.radio_sistema_intercambiador_1_no.sAdvertencia = "Control_advertencia39"
+        Me.radio_sistema_intercambiador_1_no.Size = New System.Drawing.Size(160, 20)
+        Me.radio_sistema_intercambiador_1_no.TabIndex = 0
+        Me.radio_sistema_intercambiador_1_no.Tag = "2"
+        Me.radio_sistema_intercambiador_1_no.Text = "No"
         '
         'Groupb189
         '
         Me.Groupb189.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb189.Controls.Add(Me.quavirix_sistema_intercambiador_2_no)
-        Me.Groupb189.Controls.Add(Me.quavirix_sistema_intercambiador_2_si)
+        Me.Groupb189.Controls.Add(Me.radio_sistema_intercambiador_2_no)
+        Me.Groupb189.Controls.Add(Me.radio_sistema_intercambiador_2_si)
         Me.Groupb189.Controls.Add(Me.Label532)
         Me.Groupb189.Location = New System.Drawing.Point(12, 228)
         Me.Groupb189.Name = "Groupb189"
@@ -403,33 +403,33 @@ Partial Public Class Form_DB_HE
         Me.Groupb189.TabStop = False
         Me.Groupb189.Text = Nothing
         '
-        'quavirix_sistema_intercambiador_2_no
+        'radio_sistema_intercambiador_2_no
         '
-        Me.quavirix_sistema_intercambiador_2_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_intercambiador_2_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_intercambiador_2_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_intercambiador_2_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_intercambiador_2_no.Location = New System.Drawing.Point(16, 68)
-        Me.quavirix_sistema_intercambiador_2_no.Name = "quavirix_sistema_intercambiador_2_no"
-        Me.quavirix_sistema_intercambiador_2_no.Size = New System.Drawing.Size(156, 20)
-        Me.quavirix_sistema_intercambiador_2_no.TabIndex = 0
-        Me.quavirix_sistema_intercambiador_2_no.Tag = "2"
-        Me.quavirix_sistema_intercambiador_2_no.Text = "No"
+        Me.radio_sistema_intercambiador_2_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_intercambiador_2_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_intercambiador_2_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_intercambiador_2_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_intercambiador_2_no.Location = New System.Drawing.Point(16, 68)
+        Me.radio_sistema_intercambiador_2_no.Name = "radio_sistema_intercambiador_2_no"
+        Me.radio_sistema_intercambiador_2_no.Size = New System.Drawing.Size(156, 20)
+        Me.radio_sistema_intercambiador_2_no.TabIndex = 0
+        Me.radio_sistema_intercambiador_2_no.Tag = "2"
+        Me.radio_sistema_intercambiador_2_no.Text = "No"
         '
-        'quavirix_sistema_intercambiador_2_si
+        'radio_sistema_intercambiador_2_si
         '
-        Me.quavirix_sistema_intercambiador_2_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_intercambiador_2_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_intercambiador_2_si.Checked = True
-        Me.quavirix_sistema_intercambiador_2_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_intercambiador_2_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_intercambiador_2_si.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_sistema_intercambiador_2_si.Name = "quavirix_sistema_intercambiador_2_si"
-        Me.quavirix_sistema_intercambiador_2_si.Size = New System.Drawing.Size(156, 20)
-        Me.quavirix_sistema_intercambiador_2_si.TabIndex = 1
-        Me.quavirix_sistema_intercambiador_2_si.TabStop = True
-        Me.quavirix_sistema_intercambiador_2_si.Tag = "1"
-        Me.quavirix_sistema_intercambiador_2_si.Text = "Si"
+        Me.radio_sistema_intercambiador_2_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_intercambiador_2_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_intercambiador_2_si.Checked = True
+        Me.radio_sistema_intercambiador_2_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_intercambiador_2_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_intercambiador_2_si.Location = New System.Drawing.Point(16, 48)
+        Me.radio_sistema_intercambiador_2_si.Name = "radio_sistema_intercambiador_2_si"
+        Me.radio_sistema_intercambiador_2_si.Size = New System.Drawing.Size(156, 20)
+        Me.radio_sistema_intercambiador_2_si.TabIndex = 1
+        Me.radio_sistema_intercambiador_2_si.TabStop = True
+        Me.radio_sistema_intercambiador_2_si.Tag = "1"
+        Me.radio_sistema_intercambiador_2_si.Text = "Si"
         '
         'Label532
         '
@@ -463,7 +463,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb190.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb190.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb190.Controls.Add(Me.Control_advertencia38)
-        Me.Groupb190.Controls.Add(Me.quavirix_sistema_intercambiador_incorporado_si)
+        Me.Groupb190.Controls.Add(Me.radio_sistema_intercambiador_incorporado_si)
         Me.Groupb190.Controls.Add(Me.Label594)
         Me.Groupb190.Controls.Add(Me.Control_radio_flat167)
         Me.Groupb190.Location = New System.Drawing.Point(0, -8)
@@ -486,21 +486,21 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia38.TabIndex = 162
         Me.Control_advertencia38.Visible = False
         '
-        'quavirix_sistema_intercambiador_incorporado_si
+        'radio_sistema_intercambiador_incorporado_si
         '
-        Me.quavirix_sistema_intercambiador_incorporado_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_intercambiador_incorporado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_intercambiador_incorporado_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_intercambiador_incorporado_si.Checked = True
-        Me.quavirix_sistema_intercambiador_incorporado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_intercambiador_incorporado_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_intercambiador_incorporado_si.Location = New System.Drawing.Point(8, 42)
-        Me.quavirix_sistema_intercambiador_incorporado_si.Name = "quavirix_sistema_intercambiador_incorporado_si"
-        Me.quavirix_sistema_intercambiador_incorporado_si.Size = New System.Drawing.Size(176, 20)
-        Me.quavirix_sistema_intercambiador_incorporado_si.TabIndex = 53
-        Me.quavirix_sistema_intercambiador_incorporado_si.TabStop = True
-        Me.quavirix_sistema_intercambiador_incorporado_si.Tag = "1"
-        Me.quavirix_sistema_intercambiador_incorporado_si.Text = "Si"
+        Me.radio_sistema_intercambiador_incorporado_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_intercambiador_incorporado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_intercambiador_incorporado_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_intercambiador_incorporado_si.Checked = True
+        Me.radio_sistema_intercambiador_incorporado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_intercambiador_incorporado_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_intercambiador_incorporado_si.Location = New System.Drawing.Point(8, 42)
+        Me.radio_sistema_intercambiador_incorporado_si.Name = "radio_sistema_intercambiador_incorporado_si"
+        Me.radio_sistema_intercambiador_incorporado_si.Size = New System.Drawing.Size(176, 20)
+        Me.radio_sistema_intercambiador_incorporado_si.TabIndex = 53
+        Me.radio_sistema_intercambiador_incorporado_si.TabStop = True
+        Me.radio_sistema_intercambiador_incorporado_si.Tag = "1"
+        Me.radio_sistema_intercambiador_incorporado_si.Text = "Si"
         '
         'Label594
         '
@@ -618,8 +618,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb194.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb194.Controls.Add(Me.Control_informacion_acumulacion_solar_sistema_auxiliar)
-        Me.Groupb194.Controls.Add(Me.quavirix_sistema_acumulacion_solar_17_no)
-        Me.Groupb194.Controls.Add(Me.quavirix_sistema_acumulacion_solar_17_si)
+        Me.Groupb194.Controls.Add(Me.radio_sistema_acumulacion_solar_17_no)
+        Me.Groupb194.Controls.Add(Me.radio_sistema_acumulacion_solar_17_si)
         Me.Groupb194.Controls.Add(Me.Label534)
         Me.Groupb194.Location = New System.Drawing.Point(12, 344)
         Me.Groupb194.Name = "Groupb194"
@@ -638,36 +638,36 @@ Partial Public Class Form_DB_HE
         Me.Control_informacion_acumulacion_solar_sistema_auxiliar.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_acumulacion_solar_sistema_auxiliar.TabIndex = 139
         '
-        'quavirix_sistema_acumulacion_solar_17_no
+        'radio_sistema_acumulacion_solar_17_no
         '
-        Me.quavirix_sistema_acumulacion_solar_17_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_17_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_17_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_17_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_17_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_17_no.Location = New System.Drawing.Point(8, 64)
-        Me.quavirix_sistema_acumulacion_solar_17_no.Name = "quavirix_sistema_acumulacion_solar_17_no"
-        Me.quavirix_sistema_acumulacion_solar_17_no.Size = New System.Drawing.Size(160, 20)
-        Me.quavirix_sistema_acumulacion_solar_17_no.TabIndex = 0
-        Me.quavirix_sistema_acumulacion_solar_17_no.Tag = "2"
-        Me.quavirix_sistema_acumulacion_solar_17_no.Text = "No"
+        Me.radio_sistema_acumulacion_solar_17_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_17_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_17_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_17_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_17_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_17_no.Location = New System.Drawing.Point(8, 64)
+        Me.radio_sistema_acumulacion_solar_17_no.Name = "radio_sistema_acumulacion_solar_17_no"
+        Me.radio_sistema_acumulacion_solar_17_no.Size = New System.Drawing.Size(160, 20)
+        Me.radio_sistema_acumulacion_solar_17_no.TabIndex = 0
+        Me.radio_sistema_acumulacion_solar_17_no.Tag = "2"
+        Me.radio_sistema_acumulacion_solar_17_no.Text = "No"
         '
-        'quavirix_sistema_acumulacion_solar_17_si
+        'radio_sistema_acumulacion_solar_17_si
         '
-        Me.quavirix_sistema_acumulacion_solar_17_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_17_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_17_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_17_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_17_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_17_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_17_si.Location = New System.Drawing.Point(8, 44)
-        Me.quavirix_sistema_acumulacion_solar_17_si.Name = "quavirix_sistema_acumulacion_solar_17_si"
-        Me.quavirix_sistema_acumulacion_solar_17_si.Size = New System.Drawing.Size(160, 20)
-        Me.quavirix_sistema_acumulacion_solar_17_si.sPanel = "TransPanel92"
-        Me.quavirix_sistema_acumulacion_solar_17_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_17_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_17_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_17_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_17_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_17_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_17_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_17_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_17_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_17_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_17_si.Location = New System.Drawing.Point(8, 44)
+        Me.radio_sistema_acumulacion_solar_17_si.Name = "radio_sistema_acumulacion_solar_17_si"
+        Me.radio_sistema_acumulacion_solar_17_si.Size = New System.Drawing.Size(160, 20)
+        Me.radio_sistema_acumulacion_solar_17_si.sPanel = "TransPanel92"
+        Me.radio_sistema_acumulacion_solar_17_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_17_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_17_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_17_si.Text = "Si"
         '
         'Label534
         '
@@ -682,7 +682,7 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb193.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb193.Controls.Add(Me.Control_advertencia36)
-        Me.Groupb193.Controls.Add(Me.quavirix_sistema_acumulacion_solar_16_si)
+        Me.Groupb193.Controls.Add(Me.radio_sistema_acumulacion_solar_16_si)
         Me.Groupb193.Controls.Add(Me.Label535)
         Me.Groupb193.Controls.Add(Me.Control_radio_flat77)
         Me.Groupb193.Location = New System.Drawing.Point(12, 232)
@@ -706,20 +706,20 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia36.TabIndex = 160
         Me.Control_advertencia36.Visible = False
         '
-        'quavirix_sistema_acumulacion_solar_16_si
+        'radio_sistema_acumulacion_solar_16_si
         '
-        Me.quavirix_sistema_acumulacion_solar_16_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_16_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_16_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_16_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_16_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_16_si.Location = New System.Drawing.Point(12, 56)
-        Me.quavirix_sistema_acumulacion_solar_16_si.Name = "quavirix_sistema_acumulacion_solar_16_si"
-        Me.quavirix_sistema_acumulacion_solar_16_si.Size = New System.Drawing.Size(156, 20)
-        Me.quavirix_sistema_acumulacion_solar_16_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_16_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_16_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_16_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_16_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_16_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_16_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_16_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_16_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_16_si.Location = New System.Drawing.Point(12, 56)
+        Me.radio_sistema_acumulacion_solar_16_si.Name = "radio_sistema_acumulacion_solar_16_si"
+        Me.radio_sistema_acumulacion_solar_16_si.Size = New System.Drawing.Size(156, 20)
+        Me.radio_sistema_acumulacion_solar_16_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_16_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_16_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_16_si.Text = "Si"
         '
         'Label535
         '

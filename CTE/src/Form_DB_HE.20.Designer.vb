@@ -2,8 +2,8 @@ Partial Class Form_DB_HE
     Inherits formulario_resx.form_resx
 
     Friend WithEvents Control_advertencia15 As controles.control_advertencia
-    Friend WithEvents quavirix_aguas_duras_previsiones_necesarias_no As controles.control_radio_flat
-    Friend WithEvents quavirix_aguas_duras_previsiones_necesarias_si As controles.control_radio_flat
+    Friend WithEvents radio_aguas_duras_previsiones_necesarias_no As controles.control_radio_flat
+    Friend WithEvents radio_aguas_duras_previsiones_necesarias_si As controles.control_radio_flat
     Friend WithEvents Label478 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_7 As System.Windows.Forms.Panel
     Friend WithEvents Groupb151 As controles.Groupb
@@ -12,45 +12,45 @@ Partial Class Form_DB_HE
     Friend WithEvents Label513 As System.Windows.Forms.Label
     Friend WithEvents Groupb152 As controles.Groupb
     Friend WithEvents Control_advertencia10 As controles.control_advertencia
-    Friend WithEvents quavirix_temperatura_danhos_permanentes_no As controles.control_radio_flat
-    Friend WithEvents quavirix_temperatura_danhos_permanentes_si As controles.control_radio_flat
+    Friend WithEvents radio_temperatura_danhos_permanentes_no As controles.control_radio_flat
+    Friend WithEvents radio_temperatura_danhos_permanentes_si As controles.control_radio_flat
     Friend WithEvents Label511 As System.Windows.Forms.Label
     Friend WithEvents Groupb153 As controles.Groupb
-    Friend WithEvents quavirix_recinto_bajo_0_no As controles.control_radio_flat
-    Friend WithEvents quavirix_recinto_bajo_0_si As controles.control_radio_flat
+    Friend WithEvents radio_recinto_bajo_0_no As controles.control_radio_flat
+    Friend WithEvents radio_recinto_bajo_0_si As controles.control_radio_flat
     Friend WithEvents Label507 As System.Windows.Forms.Label
     Friend WithEvents Groupb155 As controles.Groupb
-    Friend WithEvents quavirix_sistema_proteccion_heladas_otro As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_proteccion_heladas_producto_quimico As controles.control_radio_flat
+    Friend WithEvents radio_sistema_proteccion_heladas_otro As controles.control_radio_flat
+    Friend WithEvents radio_sistema_proteccion_heladas_producto_quimico As controles.control_radio_flat
     Friend WithEvents Label475 As System.Windows.Forms.Label
     Friend WithEvents TransPanel34 As controles.TransPanel
     Friend WithEvents Groupb156 As controles.Groupb
     Friend WithEvents Control_advertencia12 As controles.control_advertencia
-    Friend WithEvents quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_proteccion_heladas_otro_mismo_nivel_si As controles.control_radio_flat
     Friend WithEvents Label476 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_proteccion_heladas_otro_mismo_nivel_no As controles.control_radio_flat
     Friend WithEvents TransPanel15 As controles.TransPanel
     Friend WithEvents Groupb154 As controles.Groupb
     Friend WithEvents Control_advertencia11 As controles.control_advertencia
-    Friend WithEvents quavirix_recinto_bajo_0_protegido_heladas_no As controles.control_radio_flat
-    Friend WithEvents quavirix_recinto_bajo_0_si_protegido_helada_si As controles.control_radio_flat
+    Friend WithEvents radio_recinto_bajo_0_protegido_heladas_no As controles.control_radio_flat
+    Friend WithEvents radio_recinto_bajo_0_si_protegido_helada_si As controles.control_radio_flat
     Friend WithEvents Label474 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_6 As System.Windows.Forms.Panel
     Friend WithEvents Label503 As System.Windows.Forms.Label
     Friend WithEvents Groupb157 As controles.Groupb
     Friend WithEvents Control_advertencia8 As controles.control_advertencia
     Friend WithEvents Control_radio_flat39 As controles.control_radio_flat
-    Friend WithEvents quavirix_fluido_trabajo_fluido_portador_si As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_portador_si As controles.control_radio_flat
     Friend WithEvents Label502 As System.Windows.Forms.Label
     Friend WithEvents Groupb158 As controles.Groupb
-    Friend WithEvents quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada As controles.control_radio_flat
-    Friend WithEvents quavirix_fluido_trabajo_fluido_circuito_primario_red As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_circuito_primario_desmineralizada As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_circuito_primario_red As controles.control_radio_flat
     Friend WithEvents Label501 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_fluido_trabajo_fluido_circuito_primario_otros As controles.control_radio_flat
-    Friend WithEvents quavirix_fluido_trabajo_fluido_circuito_primario_aditivos As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_circuito_primario_otros As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_circuito_primario_aditivos As controles.control_radio_flat
     Friend WithEvents Groupb160 As controles.Groupb
-    Friend WithEvents quavirix_fluido_trabajo_fluido_agua_ph20_no As controles.control_radio_flat
-    Friend WithEvents quavirix_fluido_trabajo_fluido_agua_ph20_si As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_agua_ph20_no As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_agua_ph20_si As controles.control_radio_flat
     Friend WithEvents Label473 As System.Windows.Forms.Label
     Friend WithEvents Label505 As System.Windows.Forms.Label
     Friend WithEvents Label472 As System.Windows.Forms.Label
@@ -66,7 +66,7 @@ Partial Class Form_DB_HE
     Friend WithEvents Groupb161 As controles.Groupb
     Friend WithEvents Control_advertencia9 As controles.control_advertencia
     Friend WithEvents Control_radio_flat5 As controles.control_radio_flat
-    Friend WithEvents quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada As controles.control_radio_flat
+    Friend WithEvents radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada As controles.control_radio_flat
     Friend WithEvents Label510 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_5 As System.Windows.Forms.Panel
     Friend WithEvents Label468 As System.Windows.Forms.Label

@@ -1,51 +1,51 @@
 Partial Class Form_DB_HE
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents quavirix_condiciones_generales_circuito_primario_si As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_circuito_primario_si As controles.control_radio_flat
     Friend WithEvents Label465 As System.Windows.Forms.Label
     Friend WithEvents Groupb163 As controles.Groupb
-    Friend WithEvents quavirix_condiciones_generales_10m_captacion_si As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_10m_captacion_si As controles.control_radio_flat
     Friend WithEvents Label466 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat3 As controles.control_radio_flat
     Friend WithEvents Groupb165 As controles.Groupb
-    Friend WithEvents quavirix_condiciones_generales_agua_60_si As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_agua_60_si As controles.control_radio_flat
     Friend WithEvents Label497 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat23 As controles.control_radio_flat
     Friend WithEvents Groupb167 As controles.Groupb
     Friend WithEvents Control_advertencia6 As controles.control_advertencia
     Friend WithEvents Label498 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat25 As controles.control_radio_flat
-    Friend WithEvents quavirix_condiciones_generales_reglamentacion_si As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_reglamentacion_si As controles.control_radio_flat
     Friend WithEvents Groupb168 As controles.Groupb
     Friend WithEvents Control_advertencia7 As controles.control_advertencia
     Friend WithEvents Control_radio_flat27 As controles.control_radio_flat
-    Friend WithEvents quavirix_condiciones_generales_manguitos_electroliticos_si As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_manguitos_electroliticos_si As controles.control_radio_flat
     Friend WithEvents Label499 As System.Windows.Forms.Label
     Friend WithEvents TransPanel24 As controles.TransPanel
     Friend WithEvents Groupb166 As controles.Groupb
     Friend WithEvents Control_advertencia5 As controles.control_advertencia
-    Friend WithEvents quavirix_condiciones_generales_agua_60_acero_galvanizado_no As controles.control_radio_flat
-    Friend WithEvents quavirix_condiciones_generales_agua_60_acero_galvanizado_si As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_agua_60_acero_galvanizado_no As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_agua_60_acero_galvanizado_si As controles.control_radio_flat
     Friend WithEvents Label469 As System.Windows.Forms.Label
     Friend WithEvents TransPanel22 As controles.TransPanel
     Friend WithEvents Groupb164 As controles.Groupb
     Friend WithEvents Control_advertencia4 As controles.control_advertencia
     Friend WithEvents Control_radio_flat19 As controles.control_radio_flat
-    Friend WithEvents quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si As controles.control_radio_flat
+    Friend WithEvents radio_condiciones_generales_10m_captacion_circulacion_forzada_si As controles.control_radio_flat
     Friend WithEvents Label467 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_4 As System.Windows.Forms.Panel
     Friend WithEvents Groupb209 As controles.Groupb
     Friend WithEvents Control_advertencia2 As controles.control_advertencia
     Friend WithEvents Control_radio_flat15 As controles.control_radio_flat
-    Friend WithEvents quavirix_db_he4_vigilancia_instalacion_si As controles.control_radio_flat
+    Friend WithEvents radio_db_he4_vigilancia_instalacion_si As controles.control_radio_flat
     Friend WithEvents Label496 As System.Windows.Forms.Label
     Friend WithEvents Groupb207 As controles.Groupb
     Friend WithEvents Control_radio_flat13 As controles.control_radio_flat
-    Friend WithEvents quavirix_db_he4_contribucion_110_si As controles.control_radio_flat
+    Friend WithEvents radio_db_he4_contribucion_110_si As controles.control_radio_flat
     Friend WithEvents Label495 As System.Windows.Forms.Label
     Friend WithEvents Groupb205 As controles.Groupb
     Friend WithEvents Control_radio_flat1 As controles.control_radio_flat
-    Friend WithEvents quavirix_db_he4_ocupaciones_parciales_si As controles.control_radio_flat
+    Friend WithEvents radio_db_he4_ocupaciones_parciales_si As controles.control_radio_flat
     Friend WithEvents Label464 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion3 As controles.Control_informacion
     Friend WithEvents Label363 As System.Windows.Forms.Label
@@ -59,7 +59,7 @@ Partial Class Form_DB_HE
     Friend WithEvents Groupb206 As controles.Groupb
     Friend WithEvents Control_advertencia1 As controles.control_advertencia
     Friend WithEvents Control_radio_flat11 As controles.control_radio_flat
-    Friend WithEvents quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si As controles.control_radio_flat
+    Friend WithEvents radio_db_he4_ocupaciones_parciales_cumple_condiciones_si As controles.control_radio_flat
     Friend WithEvents Label343 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion8 As controles.Control_informacion
     Friend WithEvents pnl_HE_Seccion4_3 As System.Windows.Forms.Panel
@@ -67,8 +67,8 @@ Partial Class Form_DB_HE
     Friend WithEvents RichTb_justificacion_imposibilidad_contribucion_solar As System.Windows.Forms.RichTextBox
     Friend WithEvents Label329 As System.Windows.Forms.Label
     Friend WithEvents Gb_piscina_cubierta As controles.Groupb
-    Friend WithEvents quavirix_piscina_cubierta_no As controles.control_radio_flat
-    Friend WithEvents quavirix_piscina_cubierta_si As controles.control_radio_flat
+    Friend WithEvents radio_piscina_cubierta_no As controles.control_radio_flat
+    Friend WithEvents radio_piscina_cubierta_si As controles.control_radio_flat
     Friend WithEvents Control_DB_HE4_contribucion_piscina As controles.Control_DB_HE4_contribucion_piscina
     Friend WithEvents Groupb24 As controles.Groupb
 End Class

@@ -46,7 +46,7 @@ Inherits formulario_resx.form_resx
     Private Sub cargar_condensaciones()
         ' Both the simplified check and its "yes" option must be set. Both load types can be
         ' ticked at once, and then both sets are loaded.
-        If quavirix_comprobacion_simplificada.Checked = True And quavirix_comprobacion_simplificada_si.Checked = True Then
+        If radio_comprobacion_simplificada.Checked = True And radio_comprobacion_simplificada_si.Checked = True Then
             If ck_espacio_habitable_baja_carga.Checked = True Then
                 cargar_condensaciones_baixa()
             End If
@@ -172,7 +172,7 @@ Inherits formulario_resx.form_resx
     Private Sub comprueba_valores()
         ' Same gating as cargar_condensaciones, so checks run only for the load types whose data
         ' was loaded.
-        If quavirix_comprobacion_simplificada.Checked = True And quavirix_comprobacion_simplificada_si.Checked = True Then
+        If radio_comprobacion_simplificada.Checked = True And radio_comprobacion_simplificada_si.Checked = True Then
             If ck_espacio_habitable_baja_carga.Checked = True Then
                 comprueba_valores_baja()
             End If

@@ -26,8 +26,8 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_informacion2 As controles.Control_informacion
     Friend WithEvents TransPanel10 As controles.TransPanel
     Friend WithEvents Groupb250 As controles.Groupb
-    Friend WithEvents quavirix_contribucion_solar_minima_si As controles.control_radio_flat
-    Friend WithEvents quavirix_contribucion_solar_minima_no As controles.control_radio_flat
+    Friend WithEvents radio_contribucion_solar_minima_si As controles.control_radio_flat
+    Friend WithEvents radio_contribucion_solar_minima_no As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion5_1 As System.Windows.Forms.Panel
     Friend WithEvents TransPanel113 As controles.TransPanel
     Friend WithEvents Groupb131 As controles.Groupb
@@ -38,13 +38,13 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_informacion_aplicacion_seccion5 As controles.Control_informacion
     Friend WithEvents pnl_HE_Seccion4_final3 As System.Windows.Forms.Panel
     Friend WithEvents Groupb53 As controles.Groupb
-    Friend WithEvents quavirix_db_HE4_anexo4_no As controles.control_radio_flat
-    Friend WithEvents quavirix_db_HE4_anexo4_si As controles.control_radio_flat
+    Friend WithEvents radio_db_HE4_anexo4_no As controles.control_radio_flat
+    Friend WithEvents radio_db_HE4_anexo4_si As controles.control_radio_flat
     Friend WithEvents Label619 As System.Windows.Forms.Label
     Friend WithEvents Groupb51 As controles.Groupb
     Friend WithEvents Control_advertencia110 As controles.control_advertencia
-    Friend WithEvents quavirix_db_HE4_mantenimiento_no As controles.control_radio_flat
-    Friend WithEvents quavirix_db_HE4_mantenimiento_si As controles.control_radio_flat
+    Friend WithEvents radio_db_HE4_mantenimiento_no As controles.control_radio_flat
+    Friend WithEvents radio_db_HE4_mantenimiento_si As controles.control_radio_flat
     Friend WithEvents Label618 As System.Windows.Forms.Label
     Friend WithEvents Control_informacion6 As controles.Control_informacion
     Friend WithEvents Groupb50 As controles.Groupb

@@ -16,8 +16,8 @@ Partial Class Form_DB_HE
     Friend WithEvents Gb_condiciones_genrales_y_componentes As controles.Groupb
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_DB_HE4_condiciones_componentes_usuario As controles.control_radio_flat
-    Friend WithEvents quavirix_DB_HE4_condiciones_componentes_memorias As controles.control_radio_flat
+    Friend WithEvents radio_DB_HE4_condiciones_componentes_usuario As controles.control_radio_flat
+    Friend WithEvents radio_DB_HE4_condiciones_componentes_memorias As controles.control_radio_flat
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion3_6 As System.Windows.Forms.Panel
     Friend WithEvents Label157 As System.Windows.Forms.Label
@@ -25,13 +25,13 @@ Partial Class Form_DB_HE
     Friend WithEvents Label156 As System.Windows.Forms.Label
     Friend WithEvents Groupb222 As controles.Groupb
     Friend WithEvents TransPanel8 As controles.TransPanel
-    Friend WithEvents quavirix_caracteristicas_productos_construccion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_caracteristicas_productos_construccion_si As controles.control_radio_flat
+    Friend WithEvents radio_caracteristicas_productos_construccion_no As controles.control_radio_flat
+    Friend WithEvents radio_caracteristicas_productos_construccion_si As controles.control_radio_flat
     Friend WithEvents Control_informacion9 As controles.Control_informacion
     Friend WithEvents Groupb223 As controles.Groupb
     Friend WithEvents TransPanel9 As controles.TransPanel
-    Friend WithEvents quavirix_apendice_terminologia_HE3_no As controles.control_radio_flat
-    Friend WithEvents quavirix_apendice_terminologia_HE3_si As controles.control_radio_flat
+    Friend WithEvents radio_apendice_terminologia_HE3_no As controles.control_radio_flat
+    Friend WithEvents radio_apendice_terminologia_HE3_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion1_1 As System.Windows.Forms.Panel
     Friend WithEvents TPanel_Determinacion_zona_climatica_valores_tabulados As controles.TransPanel
     Friend WithEvents tb_altura_localidad As controles.TextBox_Int
@@ -46,13 +46,13 @@ Partial Class Form_DB_HE
     Friend WithEvents lb_zona_climatica_desnivel_valores_tabulados As System.Windows.Forms.Label
     Friend WithEvents lb_zona_climatica_valores_tabulados As System.Windows.Forms.Label
     Friend WithEvents Tpanel_aplicacion_limitacion_demanda_energetica As controles.TransPanel
-    Friend WithEvents quavirix_aplicacion_limitacion_demanda_energetica_no As controles.control_radio_flat
-    Friend WithEvents quavirix_aplicacion_limitacion_demanda_energetica_si As controles.control_radio_flat
+    Friend WithEvents radio_aplicacion_limitacion_demanda_energetica_no As controles.control_radio_flat
+    Friend WithEvents radio_aplicacion_limitacion_demanda_energetica_si As controles.control_radio_flat
     Friend WithEvents lb_titulo_HE1_1 As System.Windows.Forms.Label
     Friend WithEvents lb_aplicacion_limitacion_demanda_energetica As System.Windows.Forms.Label
     Friend WithEvents TPanel_Determinacion_zona_climatica As controles.TransPanel
-    Friend WithEvents quavirix_zona_climatica_valores_tabulados As controles.control_radio_flat
-    Friend WithEvents quavirix_zona_climatica_registros_climaticos As controles.control_radio_flat
+    Friend WithEvents radio_zona_climatica_valores_tabulados As controles.control_radio_flat
+    Friend WithEvents radio_zona_climatica_registros_climaticos As controles.control_radio_flat
     Friend WithEvents lb_metodo_determinacion_zona_climatica As System.Windows.Forms.Label
     Friend WithEvents Control_informacion_HE1_3 As controles.Control_informacion
     Friend WithEvents TPanel_Determinacion_zona_climatica_registros_climaticos As controles.TransPanel

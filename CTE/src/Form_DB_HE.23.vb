@@ -355,9 +355,9 @@ Partial Public Class Form_DB_HE
     ''' Shows or hides the minimum-solar panel and then re-lays out the panels, because the panel
     ''' height change shifts the sections after it.
     ''' </summary>
-    Private Sub quavirix_contribucion_solar_minima_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_contribucion_solar_minima_si.CheckedChanged
+    Private Sub radio_contribucion_solar_minima_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_contribucion_solar_minima_si.CheckedChanged
 
-        If quavirix_contribucion_solar_minima_si.Checked Then
+        If radio_contribucion_solar_minima_si.Checked Then
             Me.Tpanel_contribucion_solar_minima_si.mostrar_des()
 
 
@@ -459,7 +459,7 @@ Partial Public Class Form_DB_HE
     ''' for the pool control. Unchecking shrinks the box and moves the panel back up. The
     ''' auxiliary-energy label, group and panel follow the same visibility.
     ''' </summary>
-    Private Sub quavirix_piscina_cubierta_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_piscina_cubierta_si.CheckedChanged
+    Private Sub radio_piscina_cubierta_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_piscina_cubierta_si.CheckedChanged
 
 
         If sender.checked Then
@@ -505,7 +505,7 @@ Partial Public Class Form_DB_HE
     ''' selected and the pool check fails. A pool warning is ignored while the pool option is off.
     ''' </summary>
     Private Sub mostrar_texto_justificacion()
-        If (Control_DB_HE4_Contribucion_solar1.advertencia_contribucion Or (Me.quavirix_piscina_cubierta_si.Checked And Control_DB_HE4_contribucion_piscina.advertencia_contribucion)) Then
+        If (Control_DB_HE4_Contribucion_solar1.advertencia_contribucion Or (Me.radio_piscina_cubierta_si.Checked And Control_DB_HE4_contribucion_piscina.advertencia_contribucion)) Then
             ' Visible is set true in both branches. Whether the panel appears is governed by
             ' mostrar_des / ocultar_des, not by Visible.
             Me.TPanel_imposibilidad_contribucion_solar.Visible = True

@@ -65,5 +65,5 @@ Partial Class Form_DB_HE
     Friend WithEvents Label48 As System.Windows.Forms.Label
     Friend WithEvents tb_Anchura As controles.Textbox_num
     Friend WithEvents Gb_tipoZonaLocal As controles.Groupb
-    Friend WithEvents quavirix_ZonaRepresentacion As controles.control_radio_flat
+    Friend WithEvents radio_ZonaRepresentacion As controles.control_radio_flat
 End Class

@@ -364,7 +364,7 @@ Partial Public Class Form_DB_HE
 
     Private Sub tb_volumen_botellin_purga_aire_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_volumen_botellin_purga_aire.TextChanged
         If sender.text <> "" Then
-            If Me.quavirix_circuito_hidraulico_desaireador_no.Checked = True Then
+            If Me.radio_circuito_hidraulico_desaireador_no.Checked = True Then
                 Dim res As Double = funciones.funciones.obten_doble(Me.tb_volumen_botellin_purga_aire.Text)
                 If res <> 0 Then
                     ' Control_advertencia52 is shown only when the no-deaerator answer is checked
@@ -383,17 +383,17 @@ Partial Public Class Form_DB_HE
         End If
     End Sub
 
-    Private Sub quavirix_sistema_llenado_riesgo_heladas_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_sistema_llenado_riesgo_heladas_si.CheckedChanged
+    Private Sub radio_sistema_llenado_riesgo_heladas_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_sistema_llenado_riesgo_heladas_si.CheckedChanged
         comprueba_sistema_llenado_automatico()
     End Sub
 
-    Private Sub quavirix_sistema_llenado_pureza_agua_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_sistema_llenado_pureza_agua_si.CheckedChanged
+    Private Sub radio_sistema_llenado_pureza_agua_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_sistema_llenado_pureza_agua_si.CheckedChanged
         comprueba_sistema_llenado_automatico()
     End Sub
     Private Sub comprueba_sistema_llenado_automatico()
         ' The two panels are mutually exclusive. A si on frost risk or on water purity shows the
         ' any-option panel; otherwise the no-option panel is shown.
-        If Me.quavirix_sistema_llenado_riesgo_heladas_si.Checked = True Or Me.quavirix_sistema_llenado_pureza_agua_si.Checked = True Then
+        If Me.radio_sistema_llenado_riesgo_heladas_si.Checked = True Or Me.radio_sistema_llenado_pureza_agua_si.Checked = True Then
             Me.TransPanel_sistema_llenado_alguna_opcion.mostrar_des()
             Me.TransPanel_sistema_llenado_ninguna_opcion.ocultar_des()
         Else
@@ -402,17 +402,17 @@ Partial Public Class Form_DB_HE
         End If
     End Sub
 
-    Private Sub quavirix_sistema_llenado_deposiciones_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_sistema_llenado_deposiciones_si.CheckedChanged
+    Private Sub radio_sistema_llenado_deposiciones_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_sistema_llenado_deposiciones_si.CheckedChanged
         comprueba_agua_red_circuito_primario()
     End Sub
 
-    Private Sub quavirix_sistema_llenado_anticongelante_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_sistema_llenado_anticongelante_si.CheckedChanged
+    Private Sub radio_sistema_llenado_anticongelante_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_sistema_llenado_anticongelante_si.CheckedChanged
         comprueba_agua_red_circuito_primario()
     End Sub
     Private Sub comprueba_agua_red_circuito_primario()
         ' A si on either deposits or antifreeze shows the mains-water panel for the primary
         ' circuit.
-        If Me.quavirix_sistema_llenado_deposiciones_si.Checked = True Or Me.quavirix_sistema_llenado_anticongelante_si.Checked = True Then
+        If Me.radio_sistema_llenado_deposiciones_si.Checked = True Or Me.radio_sistema_llenado_anticongelante_si.Checked = True Then
             Me.TransPanel_sistema_llenado_agua_red_circuito_primario.mostrar_des()
         Else
             Me.TransPanel_sistema_llenado_agua_red_circuito_primario.ocultar_des()
@@ -431,15 +431,15 @@ Partial Public Class Form_DB_HE
                 Me.TransPanel_sistema_medida_paneles_superior_20.Visible = True
                 Me.TransPanel_sistema_medida_paneles_inferior_20.Visible = False
                 If dSuperficie_captadores > 50 Then
-                    Me.quavirix_circuito_hidraulico_8_no.Visible = False
-                    Me.quavirix_circuito_hidraulico_8_si.Visible = True
+                    Me.radio_circuito_hidraulico_8_no.Visible = False
+                    Me.radio_circuito_hidraulico_8_si.Visible = True
                     ' Once the area goes above 50, the si answer stays checked and visible when
                     ' the area drops; only the no answer is made visible again.
-                    Me.quavirix_circuito_hidraulico_8_si.Checked = True
+                    Me.radio_circuito_hidraulico_8_si.Checked = True
                     Me.TransPanel39.Visible = True
 
                 Else
-                    Me.quavirix_circuito_hidraulico_8_no.Visible = True
+                    Me.radio_circuito_hidraulico_8_no.Visible = True
                     Me.TransPanel39.Visible = False
 
                 End If
@@ -447,7 +447,7 @@ Partial Public Class Form_DB_HE
             Else
                 Me.TransPanel_sistema_medida_paneles_superior_20.Visible = False
                 Me.TransPanel_sistema_medida_paneles_inferior_20.Visible = True
-                Me.quavirix_circuito_hidraulico_8_no.Visible = True
+                Me.radio_circuito_hidraulico_8_no.Visible = True
                 Me.TransPanel39.Visible = False
 
             End If

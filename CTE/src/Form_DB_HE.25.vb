@@ -12,7 +12,7 @@ Partial Public Class Form_DB_HE
         Dim cadena_xml As String = ""
         ' When the section does not apply, the result holds only aplicacion_HE4 with the "no"
         ' text. Every other element in this method is written only on this "si" path.
-        If quavirix_contribucion_solar_minima_si.Checked Then
+        If radio_contribucion_solar_minima_si.Checked Then
             cadena_xml &= "<aplicacion_HE4>"
             ' Resource names are a base name plus the extension for the current language. Each
             ' text block used here must exist as an embedded resource for every language
@@ -114,7 +114,7 @@ Partial Public Class Form_DB_HE
                 ' value leaves fuente_energetica as an empty element.
                 Select Case LCase(.fuente_energetica)
                     ' The chosen option's caption, in the window's language.
-                    Case "general", "joule" : cadena_xml &= funciones.clase_xml.pasar_texto_a_texto_xml(.Controls.Find("quavirix_DB_HE4_fuente_" & LCase(.fuente_energetica), True)(0).Text)
+                    Case "general", "joule" : cadena_xml &= funciones.clase_xml.pasar_texto_a_texto_xml(.Controls.Find("radio_DB_HE4_fuente_" & LCase(.fuente_energetica), True)(0).Text)
 
                 End Select
                 cadena_xml &= "</fuente_energetica>"
@@ -137,7 +137,7 @@ Partial Public Class Form_DB_HE
                 cadena_xml &= "</contribucion_solar_proxecto>"
             End With
 
-            If quavirix_piscina_cubierta_si.Checked Then 'Porque antes de ecivir onicialmnete la Contribucion solar minimas del ACS, hay que comprbar que piscina subierta esta a no pues si es a si en la funcion de calculo ya se ha minimizado.
+            If radio_piscina_cubierta_si.Checked Then 'Porque antes de ecivir onicialmnete la Contribucion solar minimas del ACS, hay que comprbar que piscina subierta esta a no pues si es a si en la funcion de calculo ya se ha minimizado.
 
                 cadena_xml &= "<tabla_contribucion_solar_minima>"
                 sr = New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_aplica_seccion_contribucion_solar_piscina" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
@@ -169,7 +169,7 @@ Partial Public Class Form_DB_HE
             cadena_xml &= "</tabla_radiacion_solar_zona>"
 
             'Si la contribucion minima no llega al minimo se justifica inotrduccendo estos campos
-            If Control_DB_HE4_Contribucion_solar1.advertencia_contribucion Or (quavirix_piscina_cubierta_si.Checked And Control_DB_HE4_contribucion_piscina.advertencia_contribucion) Then
+            If Control_DB_HE4_Contribucion_solar1.advertencia_contribucion Or (radio_piscina_cubierta_si.Checked And Control_DB_HE4_contribucion_piscina.advertencia_contribucion) Then
                 cadena_xml &= "<justificacion_no_contribucion>"
                 Dim sr_imposibilidad_solar As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_aplica_seccion_justificacion_no_contribucion" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 cadena_xml &= funciones.clase_xml.pasar_texto_a_texto_xml(sr_imposibilidad_solar.ReadToEnd)
@@ -181,7 +181,7 @@ Partial Public Class Form_DB_HE
 
             End If
 
-            If quavirix_db_he4_ocupaciones_parciales_si.Checked And quavirix_db_he4_ocupaciones_parciales_si.Checked Then
+            If radio_db_he4_ocupaciones_parciales_si.Checked And radio_db_he4_ocupaciones_parciales_si.Checked Then
                 cadena_xml &= "<ocupaciones_parciales>"
                 Dim sr_ocupaciones_parciales As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_ocupaciones_parciales" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 cadena_xml &= funciones.clase_xml.pasar_texto_a_texto_xml(sr_ocupaciones_parciales.ReadToEnd)
@@ -191,7 +191,7 @@ Partial Public Class Form_DB_HE
             ' When selected, the introductory text always goes first inside contribucion_110. Each
             ' checked measure then adds its text in the order A, B, C, D. With no measure checked,
             ' only the introduction appears.
-            If quavirix_db_he4_contribucion_110_si.Checked Then
+            If radio_db_he4_contribucion_110_si.Checked Then
                 cadena_xml &= "<contribucion_110>"
                 Dim sr_contribucion_110 As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_contribucion_110" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 cadena_xml &= funciones.clase_xml.pasar_texto_a_texto_xml(sr_contribucion_110.ReadToEnd)
@@ -217,7 +217,7 @@ Partial Public Class Form_DB_HE
                 cadena_xml &= "</contribucion_110>"
             End If
 
-            If quavirix_db_he4_vigilancia_instalacion_si.Checked Then
+            If radio_db_he4_vigilancia_instalacion_si.Checked Then
                 cadena_xml &= "<vigilancia_instalacion>"
                 Dim sr_vigilancia_instalacion As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_vigilancia_instalacion" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
                 cadena_xml &= funciones.clase_xml.pasar_texto_a_texto_xml(sr_vigilancia_instalacion.ReadToEnd)
@@ -250,7 +250,7 @@ Partial Public Class Form_DB_HE
         Dim xml As String = ""
         xml &= "<condiciones_generales_componentes>"
 
-        If quavirix_DB_HE4_condiciones_componentes_memorias.Checked Then
+        If radio_DB_HE4_condiciones_componentes_memorias.Checked Then
 
             ' These blocks are read with leer_arquivo_resx from the textos_xml_DB_HE4 set, not
             ' from an embedded stream. They are appended without passing through
@@ -258,7 +258,7 @@ Partial Public Class Form_DB_HE
             xml &= Idiomas.IdiomasUtilidades.leer_arquivo_resx("condiciones_generales_componentes_memorias", idiomaToInt, "textos_xml_DB_HE4", False)
 
         End If
-        If quavirix_DB_HE4_condiciones_componentes_usuario.Checked Then
+        If radio_DB_HE4_condiciones_componentes_usuario.Checked Then
 
             xml &= Idiomas.IdiomasUtilidades.leer_arquivo_resx("condiciones_generales_usuario", idiomaToInt, "textos_xml_DB_HE4", False)
 
@@ -296,7 +296,7 @@ Partial Public Class Form_DB_HE
         Dim cadena As String = ""
         cadena &= "<condiciones_generales>"
 
-        If quavirix_condiciones_generales_circuito_primario_si.Checked Then
+        If radio_condiciones_generales_circuito_primario_si.Checked Then
 
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_condiciones_generales_circuito_primario" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
@@ -304,7 +304,7 @@ Partial Public Class Form_DB_HE
         End If
 
         ' This text needs both answers checked: the 10 m answer and forced circulation.
-        If quavirix_condiciones_generales_10m_captacion_si.Checked And quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Checked Then
+        If radio_condiciones_generales_10m_captacion_si.Checked And radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Checked Then
 
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_condiciones_generales_10m_captacion" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
@@ -312,7 +312,7 @@ Partial Public Class Form_DB_HE
         End If
 
         ' This text is written only when water at 60 is "si" and galvanised steel is "no".
-        If quavirix_condiciones_generales_agua_60_si.Checked And quavirix_condiciones_generales_agua_60_acero_galvanizado_no.Checked Then
+        If radio_condiciones_generales_agua_60_si.Checked And radio_condiciones_generales_agua_60_acero_galvanizado_no.Checked Then
 
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_condiciones_generales_agua_60" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
@@ -320,7 +320,7 @@ Partial Public Class Form_DB_HE
 
         End If
 
-        If quavirix_condiciones_generales_reglamentacion_si.Checked Then
+        If radio_condiciones_generales_reglamentacion_si.Checked Then
 
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_condiciones_generales_reglamentacion" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
@@ -328,7 +328,7 @@ Partial Public Class Form_DB_HE
 
         End If
 
-        If quavirix_condiciones_generales_manguitos_electroliticos_si.Checked Then
+        If radio_condiciones_generales_manguitos_electroliticos_si.Checked Then
 
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_condiciones_generales_manguitos" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
@@ -353,27 +353,27 @@ Partial Public Class Form_DB_HE
         cadena &= "<fluido_trabajo>"
         ' Each fluid option is tested separately. If more than one is checked, all their texts are
         ' appended in the order portador, tipo1, tipo2, tipo3, tipo4.
-        If quavirix_fluido_trabajo_fluido_portador_si.Checked Then
+        If radio_fluido_trabajo_fluido_portador_si.Checked Then
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_fluido_portador" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd)
         End If
-        If quavirix_fluido_trabajo_fluido_circuito_primario_red.Checked Then
+        If radio_fluido_trabajo_fluido_circuito_primario_red.Checked Then
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_fluido_tipo1" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd)
         End If
-        If quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.Checked Then
+        If radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.Checked Then
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_fluido_tipo2" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd)
         End If
-        If quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.Checked Then
+        If radio_fluido_trabajo_fluido_circuito_primario_aditivos.Checked Then
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_fluido_tipo3" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd)
         End If
-        If quavirix_fluido_trabajo_fluido_circuito_primario_otros.Checked Then
+        If radio_fluido_trabajo_fluido_circuito_primario_otros.Checked Then
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_fluido_tipo4" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd)
@@ -381,11 +381,11 @@ Partial Public Class Form_DB_HE
 
         ' The pH "si" text takes priority. The "no" text is written only when "no" and treated
         ' water are both checked. Otherwise nothing about pH is written.
-        If quavirix_fluido_trabajo_fluido_agua_ph20_si.Checked Then
+        If radio_fluido_trabajo_fluido_agua_ph20_si.Checked Then
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_fluido_ph20_si" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd)
-        ElseIf quavirix_fluido_trabajo_fluido_agua_ph20_no.Checked And quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Checked Then
+        ElseIf radio_fluido_trabajo_fluido_agua_ph20_no.Checked And radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Checked Then
             Dim sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_fluido_ph20_no" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(sr.ReadToEnd)
@@ -397,7 +397,7 @@ Partial Public Class Form_DB_HE
 
         ' Composition and specific heat are written after fluido_trabajo closes, as sibling
         ' elements, and only for the "otros" fluid.
-        If quavirix_fluido_trabajo_fluido_circuito_primario_otros.Checked Then
+        If radio_fluido_trabajo_fluido_circuito_primario_otros.Checked Then
 
             cadena &= "<composicion_fluido_trabajo>"
             cadena &= funciones.funciones.pasar_texto_a_texto_xml_rtf(tb_fluido_trabajo_fluido_circuito_primario_otros_composicion.Text)
@@ -426,22 +426,22 @@ Partial Public Class Form_DB_HE
         ' Only the first matching branch of this chain is written, in this order: permanent
         ' damage, enclosure below 0 that is protected, another system at the same level, chemical
         ' product. If none matches, proteccion_heladas is empty.
-        If quavirix_temperatura_danhos_permanentes_si.Checked Then
+        If radio_temperatura_danhos_permanentes_si.Checked Then
 
             Dim Sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_proteccion_heladas_danhos_permanentes" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(Sr.ReadToEnd)
-        ElseIf quavirix_recinto_bajo_0_si.Checked And quavirix_recinto_bajo_0_si_protegido_helada_si.Checked Then
+        ElseIf radio_recinto_bajo_0_si.Checked And radio_recinto_bajo_0_si_protegido_helada_si.Checked Then
             Dim Sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_proteccion_heladas_recintos_0" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(Sr.ReadToEnd)
 
-        ElseIf quavirix_sistema_proteccion_heladas_otro.Checked And quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.Checked Then
+        ElseIf radio_sistema_proteccion_heladas_otro.Checked And radio_sistema_proteccion_heladas_otro_mismo_nivel_si.Checked Then
             Dim Sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_proteccion_heladas_otro_sistema" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(Sr.ReadToEnd)
 
-        ElseIf quavirix_sistema_proteccion_heladas_producto_quimico.Checked Then
+        ElseIf radio_sistema_proteccion_heladas_producto_quimico.Checked Then
             Dim Sr As New IO.StreamReader(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_HE4_proteccion_heladas_producto_quimico" & Idiomas.IdiomasUtilidades.get_extension_del_idioma(idiomaToInt)))
 
             cadena &= funciones.clase_xml.pasar_texto_a_texto_xml(Sr.ReadToEnd)

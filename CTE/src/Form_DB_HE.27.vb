@@ -414,7 +414,7 @@ Partial Public Class Form_DB_HE
         End If
     End Sub
 
-    Private Sub quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.CheckedChanged
+    Private Sub radio_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_sistema_acumulacion_solar_noprefabricada_metodos_antilegionela.CheckedChanged
         ' The treatment text box is shown only while its checkbox is ticked.
         If sender.Checked Then
             RichTb_noprefabricada_tratamiento_antilegionela.Visible = True
@@ -423,7 +423,7 @@ Partial Public Class Form_DB_HE
         End If
     End Sub
 
-    Private Sub quavirix_sistema_acumulacion_solar_metodos_antilegionela_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_sistema_acumulacion_solar_metodos_antilegionela.CheckedChanged
+    Private Sub radio_sistema_acumulacion_solar_metodos_antilegionela_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_sistema_acumulacion_solar_metodos_antilegionela.CheckedChanged
         If sender.Checked Then
             RichTb_metodo_antilegionela.Visible = True
         Else
@@ -438,11 +438,11 @@ Partial Public Class Form_DB_HE
     ''' them.
     ''' </summary>
     Private Sub checked_vasos_expansion(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-    quavirix_componentes_vasos_expansion_cerrados_transferencia_si.CheckedChanged, quavirix_componentes_vasos_expansion_cerrados_si.CheckedChanged
+    radio_componentes_vasos_expansion_cerrados_transferencia_si.CheckedChanged, radio_componentes_vasos_expansion_cerrados_si.CheckedChanged
         ' The panel is shown only when the closed expansion vessels option and the transfer option
         ' are both ticked. Clearing either one hides it.
-        If quavirix_componentes_vasos_expansion_cerrados_si.Checked Then
-            If quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Checked Then
+        If radio_componentes_vasos_expansion_cerrados_si.Checked Then
+            If radio_componentes_vasos_expansion_cerrados_transferencia_si.Checked Then
                 TransPanel127.mostrar_des()
 
             Else

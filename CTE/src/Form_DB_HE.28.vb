@@ -259,8 +259,8 @@ Partial Public Class Form_DB_HE
         Select Case Me.obtener_tipo_obra
             Case 1, 2, 3
 
-                Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Enabled = False
-                Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.Checked = True
+                Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.Enabled = False
+                Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.Checked = True
 
                 Me.Groupb221.Visible = False
 
@@ -280,7 +280,7 @@ Partial Public Class Form_DB_HE
                 Me.TextControl_011.Visible = False
                 Me.TextControl_invisible.Visible = False
 
-                Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.Checked = True
+                Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.Checked = True
 
         End Select
     End Sub

@@ -49,7 +49,7 @@ Partial Class Form_DB_HE
     End Structure
 
     Private Structure ControlRadioFlat
-        Dim quavirix As controles.control_radio_flat
+        Dim radio As controles.control_radio_flat
         Dim panel As Windows.Forms.Control
         Dim name As String
     End Structure
@@ -149,8 +149,8 @@ Partial Class Form_DB_HE
         comprueba_valor_max_alta(ubicacion)             'comprueba valores máxima transmitancia y controla si se sale del conjunto
     End Sub
 
-    Private Sub quavirix_apartado5_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_apartado5_si.CheckedChanged
-        If Me.quavirix_apartado5_si.Checked = True Then
+    Private Sub radio_apartado5_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_apartado5_si.CheckedChanged
+        If Me.radio_apartado5_si.Checked = True Then
             Me.adv_apartado5.Visible = False
         Else
             Me.adv_apartado5.Visible = True
@@ -158,11 +158,11 @@ Partial Class Form_DB_HE
     End Sub
 
     ''' <summary>
-    ''' This tests quavirix_apartado5_si, not the no option, so both handlers give the same result. The
+    ''' This tests radio_apartado5_si, not the no option, so both handlers give the same result. The
     ''' warning is shown whenever si is unchecked, including when neither option is chosen.
     ''' </summary>
-    Private Sub quavirix_apartado5_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_apartado5_no.CheckedChanged
-        If Me.quavirix_apartado5_si.Checked = True Then
+    Private Sub radio_apartado5_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_apartado5_no.CheckedChanged
+        If Me.radio_apartado5_si.Checked = True Then
             Me.adv_apartado5.Visible = False
         Else
             Me.adv_apartado5.Visible = True

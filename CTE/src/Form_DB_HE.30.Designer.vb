@@ -57,10 +57,10 @@ Partial Class Form_DB_HE
     Friend WithEvents Tpnl_condiciones_aplicabilidad_simplificada As controles.TransPanel
     Friend WithEvents Control_informacion_HE1_10 As controles.Control_informacion
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_comprobacion_simplificada_si As controles.control_radio_flat
-    Friend WithEvents quavirix_comprobacion_simplificada_no As controles.control_radio_flat
-    Friend WithEvents quavirix_comprobacion_simplificada As controles.control_radio_flat
-    Friend WithEvents quavirix_comprobacion_general As controles.control_radio_flat
+    Friend WithEvents radio_comprobacion_simplificada_si As controles.control_radio_flat
+    Friend WithEvents radio_comprobacion_simplificada_no As controles.control_radio_flat
+    Friend WithEvents radio_comprobacion_simplificada As controles.control_radio_flat
+    Friend WithEvents radio_comprobacion_general As controles.control_radio_flat
     Friend WithEvents Control_informacion_HE1_8 As controles.Control_informacion
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents lb_procedimiento_comprobacion As System.Windows.Forms.Label

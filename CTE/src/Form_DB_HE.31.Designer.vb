@@ -8,20 +8,20 @@ Partial Class Form_DB_HE
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents TransPanel3 As controles.TransPanel
     Friend WithEvents Groupb249 As controles.Groupb
-    Friend WithEvents quavirix_permeabilidad_aire_no As controles.control_radio_flat
-    Friend WithEvents quavirix_permeabilidad_aire_si As controles.control_radio_flat
+    Friend WithEvents radio_permeabilidad_aire_no As controles.control_radio_flat
+    Friend WithEvents radio_permeabilidad_aire_si As controles.control_radio_flat
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents TransPanel4 As controles.TransPanel
     Friend WithEvents Groupb248 As controles.Groupb
-    Friend WithEvents quavirix_condensaciones_intersticiales_si As controles.control_radio_flat
-    Friend WithEvents quavirix_condensaciones_intersticiales_no As controles.control_radio_flat
+    Friend WithEvents radio_condensaciones_intersticiales_si As controles.control_radio_flat
+    Friend WithEvents radio_condensaciones_intersticiales_no As controles.control_radio_flat
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TransPanel2 As controles.TransPanel
     Friend WithEvents Groupb247 As controles.Groupb
-    Friend WithEvents quavirix_condensaciones_superficiales_no As controles.control_radio_flat
-    Friend WithEvents quavirix_condensaciones_superficiales_si As controles.control_radio_flat
+    Friend WithEvents radio_condensaciones_superficiales_no As controles.control_radio_flat
+    Friend WithEvents radio_condensaciones_superficiales_si As controles.control_radio_flat
     Friend WithEvents lb_titulo_HE1_3 As System.Windows.Forms.Label
     Friend WithEvents lb_condensaciones As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion1_2 As System.Windows.Forms.Panel

@@ -280,10 +280,10 @@ Partial Public Class Form_DB_HE
         Me.Tpnl_condiciones_aplicabilidad_simplificada = New controles.TransPanel(Me.components)
         Me.Control_informacion_HE1_10 = New controles.Control_informacion
         Me.Label7 = New System.Windows.Forms.Label
-        Me.quavirix_comprobacion_simplificada_si = New controles.control_radio_flat
-        Me.quavirix_comprobacion_simplificada_no = New controles.control_radio_flat
-        Me.quavirix_comprobacion_simplificada = New controles.control_radio_flat
-        Me.quavirix_comprobacion_general = New controles.control_radio_flat
+        Me.radio_comprobacion_simplificada_si = New controles.control_radio_flat
+        Me.radio_comprobacion_simplificada_no = New controles.control_radio_flat
+        Me.radio_comprobacion_simplificada = New controles.control_radio_flat
+        Me.radio_comprobacion_general = New controles.control_radio_flat
         Me.Control_informacion_HE1_8 = New controles.Control_informacion
         Me.Label5 = New System.Windows.Forms.Label
         Me.lb_procedimiento_comprobacion = New System.Windows.Forms.Label
@@ -294,20 +294,20 @@ Partial Public Class Form_DB_HE
         Me.Label4 = New System.Windows.Forms.Label
         Me.TransPanel3 = New controles.TransPanel(Me.components)
         Me.Groupb249 = New controles.Groupb
-        Me.quavirix_permeabilidad_aire_no = New controles.control_radio_flat
-        Me.quavirix_permeabilidad_aire_si = New controles.control_radio_flat
+        Me.radio_permeabilidad_aire_no = New controles.control_radio_flat
+        Me.radio_permeabilidad_aire_si = New controles.control_radio_flat
         Me.Label6 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.TransPanel4 = New controles.TransPanel(Me.components)
         Me.Groupb248 = New controles.Groupb
-        Me.quavirix_condensaciones_intersticiales_si = New controles.control_radio_flat
-        Me.quavirix_condensaciones_intersticiales_no = New controles.control_radio_flat
+        Me.radio_condensaciones_intersticiales_si = New controles.control_radio_flat
+        Me.radio_condensaciones_intersticiales_no = New controles.control_radio_flat
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.TransPanel2 = New controles.TransPanel(Me.components)
         Me.Groupb247 = New controles.Groupb
-        Me.quavirix_condensaciones_superficiales_no = New controles.control_radio_flat
-        Me.quavirix_condensaciones_superficiales_si = New controles.control_radio_flat
+        Me.radio_condensaciones_superficiales_no = New controles.control_radio_flat
+        Me.radio_condensaciones_superficiales_si = New controles.control_radio_flat
         Me.lb_titulo_HE1_3 = New System.Windows.Forms.Label
         Me.lb_condensaciones = New System.Windows.Forms.Label
         Me.pnl_HE_Seccion1_2 = New System.Windows.Forms.Panel
@@ -827,7 +827,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel55.SuspendLayout()
         Me.TransPanel56.SuspendLayout()
         Me.TransPanel86.SuspendLayout()
-        Me.quavirix_sistema_acumulacion_solar_niveles_noprefabricada_termicos.SuspendLayout()
+        Me.radio_sistema_acumulacion_solar_niveles_noprefabricada_termicos.SuspendLayout()
         Me.pnl_HE_Seccion4_16.SuspendLayout()
         Me.Groupb30.SuspendLayout()
         Me.Groupb204.SuspendLayout()

@@ -56,8 +56,8 @@ Partial Public Class Form_DB_HE
         '
         'TransPanel8
         '
-        Me.TransPanel8.Controls.Add(Me.quavirix_caracteristicas_productos_construccion_no)
-        Me.TransPanel8.Controls.Add(Me.quavirix_caracteristicas_productos_construccion_si)
+        Me.TransPanel8.Controls.Add(Me.radio_caracteristicas_productos_construccion_no)
+        Me.TransPanel8.Controls.Add(Me.radio_caracteristicas_productos_construccion_si)
         Me.TransPanel8.DATO10 = Nothing
         Me.TransPanel8.DATO11 = Nothing
         Me.TransPanel8.DATO11a = Nothing
@@ -70,29 +70,29 @@ Partial Public Class Form_DB_HE
         Me.TransPanel8.Size = New System.Drawing.Size(472, 60)
         Me.TransPanel8.TabIndex = 121
         '
-        'quavirix_caracteristicas_productos_construccion_no
+        'radio_caracteristicas_productos_construccion_no
         '
-        Me.quavirix_caracteristicas_productos_construccion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caracteristicas_productos_construccion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caracteristicas_productos_construccion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caracteristicas_productos_construccion_no.Location = New System.Drawing.Point(12, 32)
-        Me.quavirix_caracteristicas_productos_construccion_no.Name = "quavirix_caracteristicas_productos_construccion_no"
-        Me.quavirix_caracteristicas_productos_construccion_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_caracteristicas_productos_construccion_no.TabIndex = 0
-        Me.quavirix_caracteristicas_productos_construccion_no.Tag = "2"
-        Me.quavirix_caracteristicas_productos_construccion_no.text = "No"
+        Me.radio_caracteristicas_productos_construccion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caracteristicas_productos_construccion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caracteristicas_productos_construccion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caracteristicas_productos_construccion_no.Location = New System.Drawing.Point(12, 32)
+        Me.radio_caracteristicas_productos_construccion_no.Name = "radio_caracteristicas_productos_construccion_no"
+        Me.radio_caracteristicas_productos_construccion_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_caracteristicas_productos_construccion_no.TabIndex = 0
+        Me.radio_caracteristicas_productos_construccion_no.Tag = "2"
+        Me.radio_caracteristicas_productos_construccion_no.text = "No"
         '
-        'quavirix_caracteristicas_productos_construccion_si
+        'radio_caracteristicas_productos_construccion_si
         '
-        Me.quavirix_caracteristicas_productos_construccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caracteristicas_productos_construccion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caracteristicas_productos_construccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caracteristicas_productos_construccion_si.Location = New System.Drawing.Point(12, 8)
-        Me.quavirix_caracteristicas_productos_construccion_si.Name = "quavirix_caracteristicas_productos_construccion_si"
-        Me.quavirix_caracteristicas_productos_construccion_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_caracteristicas_productos_construccion_si.TabIndex = 1
-        Me.quavirix_caracteristicas_productos_construccion_si.Tag = "1"
-        Me.quavirix_caracteristicas_productos_construccion_si.text = "Si"
+        Me.radio_caracteristicas_productos_construccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caracteristicas_productos_construccion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caracteristicas_productos_construccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caracteristicas_productos_construccion_si.Location = New System.Drawing.Point(12, 8)
+        Me.radio_caracteristicas_productos_construccion_si.Name = "radio_caracteristicas_productos_construccion_si"
+        Me.radio_caracteristicas_productos_construccion_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_caracteristicas_productos_construccion_si.TabIndex = 1
+        Me.radio_caracteristicas_productos_construccion_si.Tag = "1"
+        Me.radio_caracteristicas_productos_construccion_si.text = "Si"
         '
         'Control_informacion9
         '
@@ -117,8 +117,8 @@ Partial Public Class Form_DB_HE
         '
         'TransPanel9
         '
-        Me.TransPanel9.Controls.Add(Me.quavirix_apendice_terminologia_HE3_no)
-        Me.TransPanel9.Controls.Add(Me.quavirix_apendice_terminologia_HE3_si)
+        Me.TransPanel9.Controls.Add(Me.radio_apendice_terminologia_HE3_no)
+        Me.TransPanel9.Controls.Add(Me.radio_apendice_terminologia_HE3_si)
         Me.TransPanel9.DATO10 = Nothing
         Me.TransPanel9.DATO11 = Nothing
         Me.TransPanel9.DATO11a = Nothing
@@ -131,29 +131,29 @@ Partial Public Class Form_DB_HE
         Me.TransPanel9.Size = New System.Drawing.Size(472, 60)
         Me.TransPanel9.TabIndex = 123
         '
-        'quavirix_apendice_terminologia_HE3_no
+        'radio_apendice_terminologia_HE3_no
         '
-        Me.quavirix_apendice_terminologia_HE3_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_apendice_terminologia_HE3_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_apendice_terminologia_HE3_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_apendice_terminologia_HE3_no.Location = New System.Drawing.Point(12, 32)
-        Me.quavirix_apendice_terminologia_HE3_no.Name = "quavirix_apendice_terminologia_HE3_no"
-        Me.quavirix_apendice_terminologia_HE3_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_apendice_terminologia_HE3_no.TabIndex = 0
-        Me.quavirix_apendice_terminologia_HE3_no.Tag = "2"
-        Me.quavirix_apendice_terminologia_HE3_no.text = "No"
+        Me.radio_apendice_terminologia_HE3_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_apendice_terminologia_HE3_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_apendice_terminologia_HE3_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_apendice_terminologia_HE3_no.Location = New System.Drawing.Point(12, 32)
+        Me.radio_apendice_terminologia_HE3_no.Name = "radio_apendice_terminologia_HE3_no"
+        Me.radio_apendice_terminologia_HE3_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_apendice_terminologia_HE3_no.TabIndex = 0
+        Me.radio_apendice_terminologia_HE3_no.Tag = "2"
+        Me.radio_apendice_terminologia_HE3_no.text = "No"
         '
-        'quavirix_apendice_terminologia_HE3_si
+        'radio_apendice_terminologia_HE3_si
         '
-        Me.quavirix_apendice_terminologia_HE3_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_apendice_terminologia_HE3_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_apendice_terminologia_HE3_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_apendice_terminologia_HE3_si.Location = New System.Drawing.Point(12, 8)
-        Me.quavirix_apendice_terminologia_HE3_si.Name = "quavirix_apendice_terminologia_HE3_si"
-        Me.quavirix_apendice_terminologia_HE3_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_apendice_terminologia_HE3_si.TabIndex = 1
-        Me.quavirix_apendice_terminologia_HE3_si.Tag = "1"
-        Me.quavirix_apendice_terminologia_HE3_si.text = "Si"
+        Me.radio_apendice_terminologia_HE3_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_apendice_terminologia_HE3_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_apendice_terminologia_HE3_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_apendice_terminologia_HE3_si.Location = New System.Drawing.Point(12, 8)
+        Me.radio_apendice_terminologia_HE3_si.Name = "radio_apendice_terminologia_HE3_si"
+        Me.radio_apendice_terminologia_HE3_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_apendice_terminologia_HE3_si.TabIndex = 1
+        Me.radio_apendice_terminologia_HE3_si.Tag = "1"
+        Me.radio_apendice_terminologia_HE3_si.text = "Si"
         '
         'pnl_HE_Seccion1_1
         '
@@ -307,8 +307,8 @@ Partial Public Class Form_DB_HE
         '
         'Tpanel_aplicacion_limitacion_demanda_energetica
         '
-        Me.Tpanel_aplicacion_limitacion_demanda_energetica.Controls.Add(Me.quavirix_aplicacion_limitacion_demanda_energetica_no)
-        Me.Tpanel_aplicacion_limitacion_demanda_energetica.Controls.Add(Me.quavirix_aplicacion_limitacion_demanda_energetica_si)
+        Me.Tpanel_aplicacion_limitacion_demanda_energetica.Controls.Add(Me.radio_aplicacion_limitacion_demanda_energetica_no)
+        Me.Tpanel_aplicacion_limitacion_demanda_energetica.Controls.Add(Me.radio_aplicacion_limitacion_demanda_energetica_si)
         Me.Tpanel_aplicacion_limitacion_demanda_energetica.DATO10 = Nothing
         Me.Tpanel_aplicacion_limitacion_demanda_energetica.DATO11 = Nothing
         Me.Tpanel_aplicacion_limitacion_demanda_energetica.DATO11a = Nothing
@@ -321,29 +321,29 @@ Partial Public Class Form_DB_HE
         Me.Tpanel_aplicacion_limitacion_demanda_energetica.Size = New System.Drawing.Size(472, 60)
         Me.Tpanel_aplicacion_limitacion_demanda_energetica.TabIndex = 121
         '
-        'quavirix_aplicacion_limitacion_demanda_energetica_no
+        'radio_aplicacion_limitacion_demanda_energetica_no
         '
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.Location = New System.Drawing.Point(12, 32)
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.Name = "quavirix_aplicacion_limitacion_demanda_energetica_no"
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.TabIndex = 0
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.Tag = "2"
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_no.text = "No"
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.Location = New System.Drawing.Point(12, 32)
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.Name = "radio_aplicacion_limitacion_demanda_energetica_no"
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.TabIndex = 0
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.Tag = "2"
+        Me.radio_aplicacion_limitacion_demanda_energetica_no.text = "No"
         '
-        'quavirix_aplicacion_limitacion_demanda_energetica_si
+        'radio_aplicacion_limitacion_demanda_energetica_si
         '
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.Location = New System.Drawing.Point(12, 8)
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.Name = "quavirix_aplicacion_limitacion_demanda_energetica_si"
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.TabIndex = 1
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.Tag = "1"
-        Me.quavirix_aplicacion_limitacion_demanda_energetica_si.text = "Si"
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.Location = New System.Drawing.Point(12, 8)
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.Name = "radio_aplicacion_limitacion_demanda_energetica_si"
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.TabIndex = 1
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.Tag = "1"
+        Me.radio_aplicacion_limitacion_demanda_energetica_si.text = "Si"
         '
         'lb_titulo_HE1_1
         '
@@ -370,8 +370,8 @@ Partial Public Class Form_DB_HE
         Me.TPanel_Determinacion_zona_climatica.Ancho_fijo = 472
         Me.TPanel_Determinacion_zona_climatica.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.TPanel_Determinacion_zona_climatica.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TPanel_Determinacion_zona_climatica.Controls.Add(Me.quavirix_zona_climatica_valores_tabulados)
-        Me.TPanel_Determinacion_zona_climatica.Controls.Add(Me.quavirix_zona_climatica_registros_climaticos)
+        Me.TPanel_Determinacion_zona_climatica.Controls.Add(Me.radio_zona_climatica_valores_tabulados)
+        Me.TPanel_Determinacion_zona_climatica.Controls.Add(Me.radio_zona_climatica_registros_climaticos)
         Me.TPanel_Determinacion_zona_climatica.Controls.Add(Me.lb_metodo_determinacion_zona_climatica)
         Me.TPanel_Determinacion_zona_climatica.Controls.Add(Me.Control_informacion_HE1_3)
         Me.TPanel_Determinacion_zona_climatica.DATO10 = Nothing
@@ -386,29 +386,29 @@ Partial Public Class Form_DB_HE
         Me.TPanel_Determinacion_zona_climatica.Size = New System.Drawing.Size(472, 88)
         Me.TPanel_Determinacion_zona_climatica.TabIndex = 57
         '
-        'quavirix_zona_climatica_valores_tabulados
+        'radio_zona_climatica_valores_tabulados
         '
-        Me.quavirix_zona_climatica_valores_tabulados.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_zona_climatica_valores_tabulados.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_zona_climatica_valores_tabulados.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_zona_climatica_valores_tabulados.Location = New System.Drawing.Point(12, 36)
-        Me.quavirix_zona_climatica_valores_tabulados.Name = "quavirix_zona_climatica_valores_tabulados"
-        Me.quavirix_zona_climatica_valores_tabulados.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_zona_climatica_valores_tabulados.TabIndex = 3
-        Me.quavirix_zona_climatica_valores_tabulados.Tag = "1"
-        Me.quavirix_zona_climatica_valores_tabulados.text = "A partir de valores tabulados"
+        Me.radio_zona_climatica_valores_tabulados.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_zona_climatica_valores_tabulados.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_zona_climatica_valores_tabulados.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_zona_climatica_valores_tabulados.Location = New System.Drawing.Point(12, 36)
+        Me.radio_zona_climatica_valores_tabulados.Name = "radio_zona_climatica_valores_tabulados"
+        Me.radio_zona_climatica_valores_tabulados.Size = New System.Drawing.Size(328, 17)
+        Me.radio_zona_climatica_valores_tabulados.TabIndex = 3
+        Me.radio_zona_climatica_valores_tabulados.Tag = "1"
+        Me.radio_zona_climatica_valores_tabulados.text = "A partir de valores tabulados"
         '
-        'quavirix_zona_climatica_registros_climaticos
+        'radio_zona_climatica_registros_climaticos
         '
-        Me.quavirix_zona_climatica_registros_climaticos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_zona_climatica_registros_climaticos.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_zona_climatica_registros_climaticos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_zona_climatica_registros_climaticos.Location = New System.Drawing.Point(12, 56)
-        Me.quavirix_zona_climatica_registros_climaticos.Name = "quavirix_zona_climatica_registros_climaticos"
-        Me.quavirix_zona_climatica_registros_climaticos.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_zona_climatica_registros_climaticos.TabIndex = 2
-        Me.quavirix_zona_climatica_registros_climaticos.Tag = "2"
-        Me.quavirix_zona_climatica_registros_climaticos.text = "A partir de registros climáticos"
+        Me.radio_zona_climatica_registros_climaticos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_zona_climatica_registros_climaticos.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_zona_climatica_registros_climaticos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_zona_climatica_registros_climaticos.Location = New System.Drawing.Point(12, 56)
+        Me.radio_zona_climatica_registros_climaticos.Name = "radio_zona_climatica_registros_climaticos"
+        Me.radio_zona_climatica_registros_climaticos.Size = New System.Drawing.Size(328, 17)
+        Me.radio_zona_climatica_registros_climaticos.TabIndex = 2
+        Me.radio_zona_climatica_registros_climaticos.Tag = "2"
+        Me.radio_zona_climatica_registros_climaticos.text = "A partir de registros climáticos"
         '
         'lb_metodo_determinacion_zona_climatica
         '

@@ -451,8 +451,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb143.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb143.Controls.Add(Me.Control_advertencia109)
         Me.Groupb143.Controls.Add(Me.Label761)
-        Me.Groupb143.Controls.Add(Me.quavirix_sistema_electrico_sondas_union_no)
-        Me.Groupb143.Controls.Add(Me.quavirix_sistema_electrico_sondas_union_si)
+        Me.Groupb143.Controls.Add(Me.radio_sistema_electrico_sondas_union_no)
+        Me.Groupb143.Controls.Add(Me.radio_sistema_electrico_sondas_union_si)
         Me.Groupb143.Location = New System.Drawing.Point(16, 220)
         Me.Groupb143.Name = "Groupb143"
         Me.Groupb143.Size = New System.Drawing.Size(400, 96)
@@ -475,34 +475,34 @@ Partial Public Class Form_DB_HE
         Me.Label761.TabIndex = 51
         Me.Label761.Text = "¿Se tendrá especial cuidado en asegurar una adecuada unión entre las sondas de co" & _
             "ntactos y la superficie metálica?"
-        Me.quavirix_sistema_electrico_sondas_union_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sondas_union_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sondas_union_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sondas_union_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sondas_union_no.Location = New System.Drawing.Point(16, 70)
-        Me.quavirix_sistema_electrico_sondas_union_no.Name = "quavirix_sistema_electrico_sondas_union_no"
-        Me.quavirix_sistema_electrico_sondas_union_no.sAdvertencia = "Control_advertencia109"
-        Me.quavirix_sistema_electrico_sondas_union_no.Size = New System.Drawing.Size(128, 17)
-        Me.quavirix_sistema_electrico_sondas_union_no.TabIndex = 0
-        Me.quavirix_sistema_electrico_sondas_union_no.Tag = "2"
-        Me.quavirix_sistema_electrico_sondas_union_no.Text = "No"
-        Me.quavirix_sistema_electrico_sondas_union_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sondas_union_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sondas_union_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sondas_union_si.Checked = True
-        Me.quavirix_sistema_electrico_sondas_union_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sondas_union_si.Location = New System.Drawing.Point(16, 54)
-        Me.quavirix_sistema_electrico_sondas_union_si.Name = "quavirix_sistema_electrico_sondas_union_si"
-        Me.quavirix_sistema_electrico_sondas_union_si.Size = New System.Drawing.Size(128, 17)
-        Me.quavirix_sistema_electrico_sondas_union_si.TabIndex = 1
-        Me.quavirix_sistema_electrico_sondas_union_si.TabStop = True
-        Me.quavirix_sistema_electrico_sondas_union_si.Tag = "1"
-        Me.quavirix_sistema_electrico_sondas_union_si.Text = "Si"
+        Me.radio_sistema_electrico_sondas_union_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sondas_union_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sondas_union_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sondas_union_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sondas_union_no.Location = New System.Drawing.Point(16, 70)
+        Me.radio_sistema_electrico_sondas_union_no.Name = "radio_sistema_electrico_sondas_union_no"
+        Me.radio_sistema_electrico_sondas_union_no.sAdvertencia = "Control_advertencia109"
+        Me.radio_sistema_electrico_sondas_union_no.Size = New System.Drawing.Size(128, 17)
+        Me.radio_sistema_electrico_sondas_union_no.TabIndex = 0
+        Me.radio_sistema_electrico_sondas_union_no.Tag = "2"
+        Me.radio_sistema_electrico_sondas_union_no.Text = "No"
+        Me.radio_sistema_electrico_sondas_union_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sondas_union_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sondas_union_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sondas_union_si.Checked = True
+        Me.radio_sistema_electrico_sondas_union_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sondas_union_si.Location = New System.Drawing.Point(16, 54)
+        Me.radio_sistema_electrico_sondas_union_si.Name = "radio_sistema_electrico_sondas_union_si"
+        Me.radio_sistema_electrico_sondas_union_si.Size = New System.Drawing.Size(128, 17)
+        Me.radio_sistema_electrico_sondas_union_si.TabIndex = 1
+        Me.radio_sistema_electrico_sondas_union_si.TabStop = True
+        Me.radio_sistema_electrico_sondas_union_si.Tag = "1"
+        Me.radio_sistema_electrico_sondas_union_si.Text = "Si"
         Me.Groupb120.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb120.Controls.Add(Me.Control_advertencia108)
         Me.Groupb120.Controls.Add(Me.Label733)
-        Me.Groupb120.Controls.Add(Me.quavirix_sistema_electrico_sondas_ubicacion_no)
-        Me.Groupb120.Controls.Add(Me.quavirix_sistema_electrico_sondas_ubicacion_si)
+        Me.Groupb120.Controls.Add(Me.radio_sistema_electrico_sondas_ubicacion_no)
+        Me.Groupb120.Controls.Add(Me.radio_sistema_electrico_sondas_ubicacion_si)
         Me.Groupb120.Location = New System.Drawing.Point(16, 58)
         Me.Groupb120.Name = "Groupb120"
         Me.Groupb120.Size = New System.Drawing.Size(400, 154)
@@ -526,24 +526,24 @@ Partial Public Class Form_DB_HE
             "temperaturas que se desean controlar, instalándose los sensores en el interior d" & _
             "e vainas y evitando las tuberías separadas de la salida de los captadores y las " & _
             "zonas de estancamiento en los depósitos.?"
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.Location = New System.Drawing.Point(16, 128)
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.Name = "quavirix_sistema_electrico_sondas_ubicacion_no"
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.sAdvertencia = "Control_advertencia108"
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.Size = New System.Drawing.Size(120, 17)
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.TabIndex = 0
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.Tag = "2"
-        Me.quavirix_sistema_electrico_sondas_ubicacion_no.Text = "No"
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.Checked = True
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.Location = New System.Drawing.Point(16, 112)
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.Name = "quavirix_sistema_electrico_sondas_ubicacion_si"
+        Me.radio_sistema_electrico_sondas_ubicacion_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sondas_ubicacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sondas_ubicacion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sondas_ubicacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sondas_ubicacion_no.Location = New System.Drawing.Point(16, 128)
+        Me.radio_sistema_electrico_sondas_ubicacion_no.Name = "radio_sistema_electrico_sondas_ubicacion_no"
+        Me.radio_sistema_electrico_sondas_ubicacion_no.sAdvertencia = "Control_advertencia108"
+        Me.radio_sistema_electrico_sondas_ubicacion_no.Size = New System.Drawing.Size(120, 17)
+        Me.radio_sistema_electrico_sondas_ubicacion_no.TabIndex = 0
+        Me.radio_sistema_electrico_sondas_ubicacion_no.Tag = "2"
+        Me.radio_sistema_electrico_sondas_ubicacion_no.Text = "No"
+        Me.radio_sistema_electrico_sondas_ubicacion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sondas_ubicacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sondas_ubicacion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sondas_ubicacion_si.Checked = True
+        Me.radio_sistema_electrico_sondas_ubicacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sondas_ubicacion_si.Location = New System.Drawing.Point(16, 112)
+        Me.radio_sistema_electrico_sondas_ubicacion_si.Name = "radio_sistema_electrico_sondas_ubicacion_si"
     End Sub
 
 End Class

@@ -6,13 +6,13 @@ Partial Class Form_DB_HE
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart11()
         '
-        'quavirix_sistema_electrico_sondas_ubicacion_si
+        'radio_sistema_electrico_sondas_ubicacion_si
         '
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.Size = New System.Drawing.Size(120, 17)
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.TabIndex = 1
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.TabStop = True
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.Tag = "1"
-        Me.quavirix_sistema_electrico_sondas_ubicacion_si.Text = "Si"
+        Me.radio_sistema_electrico_sondas_ubicacion_si.Size = New System.Drawing.Size(120, 17)
+        Me.radio_sistema_electrico_sondas_ubicacion_si.TabIndex = 1
+        Me.radio_sistema_electrico_sondas_ubicacion_si.TabStop = True
+        Me.radio_sistema_electrico_sondas_ubicacion_si.Tag = "1"
+        Me.radio_sistema_electrico_sondas_ubicacion_si.Text = "Si"
         '
         'Label735
         '
@@ -45,8 +45,8 @@ Partial Class Form_DB_HE
         Me.Groupb142.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb142.Controls.Add(Me.Control_advertencia107)
         Me.Groupb142.Controls.Add(Me.Label760)
-        Me.Groupb142.Controls.Add(Me.quavirix_sistema_electrico_sensores_no)
-        Me.Groupb142.Controls.Add(Me.quavirix_sistema_electrico_sensores_si)
+        Me.Groupb142.Controls.Add(Me.radio_sistema_electrico_sensores_no)
+        Me.Groupb142.Controls.Add(Me.radio_sistema_electrico_sensores_si)
         Me.Groupb142.Location = New System.Drawing.Point(16, 300)
         Me.Groupb142.Name = "Groupb142"
         Me.Groupb142.Size = New System.Drawing.Size(400, 98)
@@ -75,34 +75,34 @@ Partial Class Form_DB_HE
         Me.Label760.Text = "¿ Los sensores de temperatura están aislados contra la influencia de las condicio" & _
         "nes ambientales que le rodean?"
         '
-        'quavirix_sistema_electrico_sensores_no
+        'radio_sistema_electrico_sensores_no
         '
-        Me.quavirix_sistema_electrico_sensores_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sensores_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sensores_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sensores_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sensores_no.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_sistema_electrico_sensores_no.Name = "quavirix_sistema_electrico_sensores_no"
-        Me.quavirix_sistema_electrico_sensores_no.sAdvertencia = "Control_advertencia107"
-        Me.quavirix_sistema_electrico_sensores_no.Size = New System.Drawing.Size(142, 17)
-        Me.quavirix_sistema_electrico_sensores_no.TabIndex = 0
-        Me.quavirix_sistema_electrico_sensores_no.Tag = "2"
-        Me.quavirix_sistema_electrico_sensores_no.Text = "No"
+        Me.radio_sistema_electrico_sensores_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sensores_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sensores_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sensores_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sensores_no.Location = New System.Drawing.Point(16, 72)
+        Me.radio_sistema_electrico_sensores_no.Name = "radio_sistema_electrico_sensores_no"
+        Me.radio_sistema_electrico_sensores_no.sAdvertencia = "Control_advertencia107"
+        Me.radio_sistema_electrico_sensores_no.Size = New System.Drawing.Size(142, 17)
+        Me.radio_sistema_electrico_sensores_no.TabIndex = 0
+        Me.radio_sistema_electrico_sensores_no.Tag = "2"
+        Me.radio_sistema_electrico_sensores_no.Text = "No"
         '
-        'quavirix_sistema_electrico_sensores_si
+        'radio_sistema_electrico_sensores_si
         '
-        Me.quavirix_sistema_electrico_sensores_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sensores_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sensores_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sensores_si.Checked = True
-        Me.quavirix_sistema_electrico_sensores_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sensores_si.Location = New System.Drawing.Point(16, 56)
-        Me.quavirix_sistema_electrico_sensores_si.Name = "quavirix_sistema_electrico_sensores_si"
-        Me.quavirix_sistema_electrico_sensores_si.Size = New System.Drawing.Size(142, 17)
-        Me.quavirix_sistema_electrico_sensores_si.TabIndex = 1
-        Me.quavirix_sistema_electrico_sensores_si.TabStop = True
-        Me.quavirix_sistema_electrico_sensores_si.Tag = "1"
-        Me.quavirix_sistema_electrico_sensores_si.Text = "Si"
+        Me.radio_sistema_electrico_sensores_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sensores_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sensores_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sensores_si.Checked = True
+        Me.radio_sistema_electrico_sensores_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sensores_si.Location = New System.Drawing.Point(16, 56)
+        Me.radio_sistema_electrico_sensores_si.Name = "radio_sistema_electrico_sensores_si"
+        Me.radio_sistema_electrico_sensores_si.Size = New System.Drawing.Size(142, 17)
+        Me.radio_sistema_electrico_sensores_si.TabIndex = 1
+        Me.radio_sistema_electrico_sensores_si.TabStop = True
+        Me.radio_sistema_electrico_sensores_si.Tag = "1"
+        Me.radio_sistema_electrico_sensores_si.Text = "Si"
         '
         'Groupb141
         '
@@ -110,7 +110,7 @@ Partial Class Form_DB_HE
         Me.Groupb141.Controls.Add(Me.Control_informacion_componentes_sondas_inmersion)
         Me.Groupb141.Controls.Add(Me.Label759)
         Me.Groupb141.Controls.Add(Me.Control_radio_flat355)
-        Me.Groupb141.Controls.Add(Me.quavirix_sistema_electrico_sondas_si)
+        Me.Groupb141.Controls.Add(Me.radio_sistema_electrico_sondas_si)
         Me.Groupb141.Location = New System.Drawing.Point(16, 178)
         Me.Groupb141.Name = "Groupb141"
         Me.Groupb141.Size = New System.Drawing.Size(400, 108)
@@ -149,29 +149,29 @@ Partial Class Form_DB_HE
         Me.Control_radio_flat355.Tag = "2"
         Me.Control_radio_flat355.Text = "No"
         '
-        'quavirix_sistema_electrico_sondas_si
+        'radio_sistema_electrico_sondas_si
         '
-        Me.quavirix_sistema_electrico_sondas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sondas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sondas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sondas_si.Checked = True
-        Me.quavirix_sistema_electrico_sondas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sondas_si.Location = New System.Drawing.Point(16, 66)
-        Me.quavirix_sistema_electrico_sondas_si.Name = "quavirix_sistema_electrico_sondas_si"
-        Me.quavirix_sistema_electrico_sondas_si.Size = New System.Drawing.Size(144, 17)
-        Me.quavirix_sistema_electrico_sondas_si.sPanel = "TransPanel134"
-        Me.quavirix_sistema_electrico_sondas_si.TabIndex = 1
-        Me.quavirix_sistema_electrico_sondas_si.TabStop = True
-        Me.quavirix_sistema_electrico_sondas_si.Tag = "1"
-        Me.quavirix_sistema_electrico_sondas_si.Text = "Si"
+        Me.radio_sistema_electrico_sondas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sondas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sondas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sondas_si.Checked = True
+        Me.radio_sistema_electrico_sondas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sondas_si.Location = New System.Drawing.Point(16, 66)
+        Me.radio_sistema_electrico_sondas_si.Name = "radio_sistema_electrico_sondas_si"
+        Me.radio_sistema_electrico_sondas_si.Size = New System.Drawing.Size(144, 17)
+        Me.radio_sistema_electrico_sondas_si.sPanel = "TransPanel134"
+        Me.radio_sistema_electrico_sondas_si.TabIndex = 1
+        Me.radio_sistema_electrico_sondas_si.TabStop = True
+        Me.radio_sistema_electrico_sondas_si.Tag = "1"
+        Me.radio_sistema_electrico_sondas_si.Text = "Si"
         '
         'Groupb122
         '
         Me.Groupb122.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb122.Controls.Add(Me.Control_advertencia105)
         Me.Groupb122.Controls.Add(Me.Label736)
-        Me.Groupb122.Controls.Add(Me.quavirix_sistema_electrico_localizacion_no)
-        Me.Groupb122.Controls.Add(Me.quavirix_sistema_electrico_localizacion_si)
+        Me.Groupb122.Controls.Add(Me.radio_sistema_electrico_localizacion_no)
+        Me.Groupb122.Controls.Add(Me.radio_sistema_electrico_localizacion_si)
         Me.Groupb122.Location = New System.Drawing.Point(16, 58)
         Me.Groupb122.Name = "Groupb122"
         Me.Groupb122.Size = New System.Drawing.Size(400, 110)
@@ -200,34 +200,34 @@ Partial Class Form_DB_HE
         Me.Label736.Text = "¿La localización e instalación de los sensores de temperatura asegura un buen con" & _
         "tacto térmico con la parte en la cual hay que medir la temperatura?"
         '
-        'quavirix_sistema_electrico_localizacion_no
+        'radio_sistema_electrico_localizacion_no
         '
-        Me.quavirix_sistema_electrico_localizacion_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_localizacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_localizacion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_localizacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_localizacion_no.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_sistema_electrico_localizacion_no.Name = "quavirix_sistema_electrico_localizacion_no"
-        Me.quavirix_sistema_electrico_localizacion_no.sAdvertencia = "Control_advertencia105"
-        Me.quavirix_sistema_electrico_localizacion_no.Size = New System.Drawing.Size(134, 17)
-        Me.quavirix_sistema_electrico_localizacion_no.TabIndex = 0
-        Me.quavirix_sistema_electrico_localizacion_no.Tag = "2"
-        Me.quavirix_sistema_electrico_localizacion_no.Text = "No"
+        Me.radio_sistema_electrico_localizacion_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_localizacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_localizacion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_localizacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_localizacion_no.Location = New System.Drawing.Point(16, 84)
+        Me.radio_sistema_electrico_localizacion_no.Name = "radio_sistema_electrico_localizacion_no"
+        Me.radio_sistema_electrico_localizacion_no.sAdvertencia = "Control_advertencia105"
+        Me.radio_sistema_electrico_localizacion_no.Size = New System.Drawing.Size(134, 17)
+        Me.radio_sistema_electrico_localizacion_no.TabIndex = 0
+        Me.radio_sistema_electrico_localizacion_no.Tag = "2"
+        Me.radio_sistema_electrico_localizacion_no.Text = "No"
         '
-        'quavirix_sistema_electrico_localizacion_si
+        'radio_sistema_electrico_localizacion_si
         '
-        Me.quavirix_sistema_electrico_localizacion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_localizacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_localizacion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_localizacion_si.Checked = True
-        Me.quavirix_sistema_electrico_localizacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_localizacion_si.Location = New System.Drawing.Point(16, 68)
-        Me.quavirix_sistema_electrico_localizacion_si.Name = "quavirix_sistema_electrico_localizacion_si"
-        Me.quavirix_sistema_electrico_localizacion_si.Size = New System.Drawing.Size(134, 17)
-        Me.quavirix_sistema_electrico_localizacion_si.TabIndex = 1
-        Me.quavirix_sistema_electrico_localizacion_si.TabStop = True
-        Me.quavirix_sistema_electrico_localizacion_si.Tag = "1"
-        Me.quavirix_sistema_electrico_localizacion_si.Text = "Si"
+        Me.radio_sistema_electrico_localizacion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_localizacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_localizacion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_localizacion_si.Checked = True
+        Me.radio_sistema_electrico_localizacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_localizacion_si.Location = New System.Drawing.Point(16, 68)
+        Me.radio_sistema_electrico_localizacion_si.Name = "radio_sistema_electrico_localizacion_si"
+        Me.radio_sistema_electrico_localizacion_si.Size = New System.Drawing.Size(134, 17)
+        Me.radio_sistema_electrico_localizacion_si.TabIndex = 1
+        Me.radio_sistema_electrico_localizacion_si.TabStop = True
+        Me.radio_sistema_electrico_localizacion_si.Tag = "1"
+        Me.radio_sistema_electrico_localizacion_si.Text = "Si"
         '
         'Label738
         '
@@ -264,8 +264,8 @@ Partial Class Form_DB_HE
         Me.Groupb123.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb123.Controls.Add(Me.Control_advertencia106)
         Me.Groupb123.Controls.Add(Me.Label737)
-        Me.Groupb123.Controls.Add(Me.quavirix_sistema_electrico_sondas_si_sensores_no)
-        Me.Groupb123.Controls.Add(Me.quavirix_sistema_electrico_sondas_si_sensores_si)
+        Me.Groupb123.Controls.Add(Me.radio_sistema_electrico_sondas_si_sensores_no)
+        Me.Groupb123.Controls.Add(Me.radio_sistema_electrico_sondas_si_sensores_si)
         Me.Groupb123.Location = New System.Drawing.Point(0, -8)
         Me.Groupb123.Name = "Groupb123"
         Me.Groupb123.Size = New System.Drawing.Size(368, 108)
@@ -293,34 +293,34 @@ Partial Class Form_DB_HE
         Me.Label737.TabIndex = 51
         Me.Label737.Text = "¿Los sensores de inmersión se instalarán en contra corriente con el fluido?"
         '
-        'quavirix_sistema_electrico_sondas_si_sensores_no
+        'radio_sistema_electrico_sondas_si_sensores_no
         '
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.Location = New System.Drawing.Point(16, 82)
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.Name = "quavirix_sistema_electrico_sondas_si_sensores_no"
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.sAdvertencia = "Control_advertencia106"
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.TabIndex = 0
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.Tag = "2"
-        Me.quavirix_sistema_electrico_sondas_si_sensores_no.Text = "No"
+        Me.radio_sistema_electrico_sondas_si_sensores_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sondas_si_sensores_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sondas_si_sensores_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sondas_si_sensores_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sondas_si_sensores_no.Location = New System.Drawing.Point(16, 82)
+        Me.radio_sistema_electrico_sondas_si_sensores_no.Name = "radio_sistema_electrico_sondas_si_sensores_no"
+        Me.radio_sistema_electrico_sondas_si_sensores_no.sAdvertencia = "Control_advertencia106"
+        Me.radio_sistema_electrico_sondas_si_sensores_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_electrico_sondas_si_sensores_no.TabIndex = 0
+        Me.radio_sistema_electrico_sondas_si_sensores_no.Tag = "2"
+        Me.radio_sistema_electrico_sondas_si_sensores_no.Text = "No"
         '
-        'quavirix_sistema_electrico_sondas_si_sensores_si
+        'radio_sistema_electrico_sondas_si_sensores_si
         '
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.Checked = True
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.Location = New System.Drawing.Point(16, 66)
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.Name = "quavirix_sistema_electrico_sondas_si_sensores_si"
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.TabIndex = 1
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.TabStop = True
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.Tag = "1"
-        Me.quavirix_sistema_electrico_sondas_si_sensores_si.Text = "Si"
+        Me.radio_sistema_electrico_sondas_si_sensores_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_electrico_sondas_si_sensores_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_electrico_sondas_si_sensores_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_electrico_sondas_si_sensores_si.Checked = True
+        Me.radio_sistema_electrico_sondas_si_sensores_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_electrico_sondas_si_sensores_si.Location = New System.Drawing.Point(16, 66)
+        Me.radio_sistema_electrico_sondas_si_sensores_si.Name = "radio_sistema_electrico_sondas_si_sensores_si"
+        Me.radio_sistema_electrico_sondas_si_sensores_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_electrico_sondas_si_sensores_si.TabIndex = 1
+        Me.radio_sistema_electrico_sondas_si_sensores_si.TabStop = True
+        Me.radio_sistema_electrico_sondas_si_sensores_si.Tag = "1"
+        Me.radio_sistema_electrico_sondas_si_sensores_si.Text = "Si"
         '
         'pnl_HE_Seccion4_44
         '
@@ -342,8 +342,8 @@ Partial Class Form_DB_HE
         Me.Groupb140.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb140.Controls.Add(Me.Control_informacion_HE4_componentes_sistema_llenado_valvulas)
         Me.Groupb140.Controls.Add(Me.Label758)
-        Me.Groupb140.Controls.Add(Me.quavirix_sistema_llenado_automaticas_no)
-        Me.Groupb140.Controls.Add(Me.quavirix_sistema_llenado_automaticas_si)
+        Me.Groupb140.Controls.Add(Me.radio_sistema_llenado_automaticas_no)
+        Me.Groupb140.Controls.Add(Me.radio_sistema_llenado_automaticas_si)
         Me.Groupb140.Location = New System.Drawing.Point(16, 418)
         Me.Groupb140.Name = "Groupb140"
         Me.Groupb140.Size = New System.Drawing.Size(400, 78)
@@ -369,38 +369,38 @@ Partial Class Form_DB_HE
         Me.Label758.TabIndex = 51
         Me.Label758.Text = "¿Se usan válvulas de llenado automáticas.?"
         '
-        'quavirix_sistema_llenado_automaticas_no
+        'radio_sistema_llenado_automaticas_no
         '
-        Me.quavirix_sistema_llenado_automaticas_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_automaticas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_automaticas_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_automaticas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_automaticas_no.Location = New System.Drawing.Point(16, 52)
-        Me.quavirix_sistema_llenado_automaticas_no.Name = "quavirix_sistema_llenado_automaticas_no"
-        Me.quavirix_sistema_llenado_automaticas_no.Size = New System.Drawing.Size(316, 17)
-        Me.quavirix_sistema_llenado_automaticas_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_automaticas_no.Tag = "2"
-        Me.quavirix_sistema_llenado_automaticas_no.Text = "No"
+        Me.radio_sistema_llenado_automaticas_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_automaticas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_automaticas_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_automaticas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_automaticas_no.Location = New System.Drawing.Point(16, 52)
+        Me.radio_sistema_llenado_automaticas_no.Name = "radio_sistema_llenado_automaticas_no"
+        Me.radio_sistema_llenado_automaticas_no.Size = New System.Drawing.Size(316, 17)
+        Me.radio_sistema_llenado_automaticas_no.TabIndex = 0
+        Me.radio_sistema_llenado_automaticas_no.Tag = "2"
+        Me.radio_sistema_llenado_automaticas_no.Text = "No"
         '
-        'quavirix_sistema_llenado_automaticas_si
+        'radio_sistema_llenado_automaticas_si
         '
-        Me.quavirix_sistema_llenado_automaticas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_automaticas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_automaticas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_automaticas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_automaticas_si.Location = New System.Drawing.Point(16, 36)
-        Me.quavirix_sistema_llenado_automaticas_si.Name = "quavirix_sistema_llenado_automaticas_si"
-        Me.quavirix_sistema_llenado_automaticas_si.Size = New System.Drawing.Size(138, 17)
-        Me.quavirix_sistema_llenado_automaticas_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_automaticas_si.Tag = "1"
-        Me.quavirix_sistema_llenado_automaticas_si.Text = "Si"
+        Me.radio_sistema_llenado_automaticas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_automaticas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_automaticas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_automaticas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_automaticas_si.Location = New System.Drawing.Point(16, 36)
+        Me.radio_sistema_llenado_automaticas_si.Name = "radio_sistema_llenado_automaticas_si"
+        Me.radio_sistema_llenado_automaticas_si.Size = New System.Drawing.Size(138, 17)
+        Me.radio_sistema_llenado_automaticas_si.TabIndex = 1
+        Me.radio_sistema_llenado_automaticas_si.Tag = "1"
+        Me.radio_sistema_llenado_automaticas_si.Text = "Si"
         '
         'Groupb124
         '
         Me.Groupb124.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb124.Controls.Add(Me.Label739)
-        Me.Groupb124.Controls.Add(Me.quavirix_sistema_llenado_anticongelante_no)
-        Me.Groupb124.Controls.Add(Me.quavirix_sistema_llenado_anticongelante_si)
+        Me.Groupb124.Controls.Add(Me.radio_sistema_llenado_anticongelante_no)
+        Me.Groupb124.Controls.Add(Me.radio_sistema_llenado_anticongelante_si)
         Me.Groupb124.Location = New System.Drawing.Point(16, 64)
         Me.Groupb124.Name = "Groupb124"
         Me.Groupb124.Size = New System.Drawing.Size(400, 120)
@@ -417,34 +417,34 @@ Partial Class Form_DB_HE
         Me.Label739.Text = "¿El circuito necesita anticongelante por riesgo de heladas o cualquier otro aditi" & _
         "vo para su correcto funcionamiento?"
         '
-        'quavirix_sistema_llenado_anticongelante_no
+        'radio_sistema_llenado_anticongelante_no
         '
-        Me.quavirix_sistema_llenado_anticongelante_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_anticongelante_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_anticongelante_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_anticongelante_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_anticongelante_no.Location = New System.Drawing.Point(16, 94)
-        Me.quavirix_sistema_llenado_anticongelante_no.Name = "quavirix_sistema_llenado_anticongelante_no"
-        Me.quavirix_sistema_llenado_anticongelante_no.Size = New System.Drawing.Size(200, 17)
-        Me.quavirix_sistema_llenado_anticongelante_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_anticongelante_no.Tag = "2"
-        Me.quavirix_sistema_llenado_anticongelante_no.Text = "No"
+        Me.radio_sistema_llenado_anticongelante_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_anticongelante_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_anticongelante_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_anticongelante_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_anticongelante_no.Location = New System.Drawing.Point(16, 94)
+        Me.radio_sistema_llenado_anticongelante_no.Name = "radio_sistema_llenado_anticongelante_no"
+        Me.radio_sistema_llenado_anticongelante_no.Size = New System.Drawing.Size(200, 17)
+        Me.radio_sistema_llenado_anticongelante_no.TabIndex = 0
+        Me.radio_sistema_llenado_anticongelante_no.Tag = "2"
+        Me.radio_sistema_llenado_anticongelante_no.Text = "No"
         '
-        'quavirix_sistema_llenado_anticongelante_si
+        'radio_sistema_llenado_anticongelante_si
         '
-        Me.quavirix_sistema_llenado_anticongelante_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_anticongelante_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_anticongelante_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_anticongelante_si.Checked = True
-        Me.quavirix_sistema_llenado_anticongelante_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_anticongelante_si.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_sistema_llenado_anticongelante_si.Name = "quavirix_sistema_llenado_anticongelante_si"
-        Me.quavirix_sistema_llenado_anticongelante_si.Size = New System.Drawing.Size(200, 17)
-        Me.quavirix_sistema_llenado_anticongelante_si.sPanel = "TransPanel135"
-        Me.quavirix_sistema_llenado_anticongelante_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_anticongelante_si.TabStop = True
-        Me.quavirix_sistema_llenado_anticongelante_si.Tag = "1"
-        Me.quavirix_sistema_llenado_anticongelante_si.Text = "Si"
+        Me.radio_sistema_llenado_anticongelante_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_anticongelante_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_anticongelante_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_anticongelante_si.Checked = True
+        Me.radio_sistema_llenado_anticongelante_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_anticongelante_si.Location = New System.Drawing.Point(16, 78)
+        Me.radio_sistema_llenado_anticongelante_si.Name = "radio_sistema_llenado_anticongelante_si"
+        Me.radio_sistema_llenado_anticongelante_si.Size = New System.Drawing.Size(200, 17)
+        Me.radio_sistema_llenado_anticongelante_si.sPanel = "TransPanel135"
+        Me.radio_sistema_llenado_anticongelante_si.TabIndex = 1
+        Me.radio_sistema_llenado_anticongelante_si.TabStop = True
+        Me.radio_sistema_llenado_anticongelante_si.Tag = "1"
+        Me.radio_sistema_llenado_anticongelante_si.Text = "Si"
         '
         'Label741
         '
@@ -463,8 +463,8 @@ Partial Class Form_DB_HE
         Me.Groupb139.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb139.Controls.Add(Me.Control_advertencia104)
         Me.Groupb139.Controls.Add(Me.Label757)
-        Me.Groupb139.Controls.Add(Me.quavirix_sistema_llenado_aportes_no)
-        Me.Groupb139.Controls.Add(Me.quavirix_sistema_llenado_aportes_si)
+        Me.Groupb139.Controls.Add(Me.radio_sistema_llenado_aportes_no)
+        Me.Groupb139.Controls.Add(Me.radio_sistema_llenado_aportes_si)
         Me.Groupb139.Location = New System.Drawing.Point(18, 284)
         Me.Groupb139.Name = "Groupb139"
         Me.Groupb139.Size = New System.Drawing.Size(400, 126)
@@ -494,34 +494,34 @@ Partial Class Form_DB_HE
         "ados y la entrada de aire que pueda aumentar los riesgos de corrosión originados" & _
         " por el oxígeno del aire?"
         '
-        'quavirix_sistema_llenado_aportes_no
+        'radio_sistema_llenado_aportes_no
         '
-        Me.quavirix_sistema_llenado_aportes_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_aportes_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_aportes_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_aportes_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_aportes_no.Location = New System.Drawing.Point(16, 100)
-        Me.quavirix_sistema_llenado_aportes_no.Name = "quavirix_sistema_llenado_aportes_no"
-        Me.quavirix_sistema_llenado_aportes_no.sAdvertencia = "Control_advertencia104"
-        Me.quavirix_sistema_llenado_aportes_no.Size = New System.Drawing.Size(132, 17)
-        Me.quavirix_sistema_llenado_aportes_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_aportes_no.Tag = "2"
-        Me.quavirix_sistema_llenado_aportes_no.Text = "No"
+        Me.radio_sistema_llenado_aportes_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_aportes_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_aportes_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_aportes_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_aportes_no.Location = New System.Drawing.Point(16, 100)
+        Me.radio_sistema_llenado_aportes_no.Name = "radio_sistema_llenado_aportes_no"
+        Me.radio_sistema_llenado_aportes_no.sAdvertencia = "Control_advertencia104"
+        Me.radio_sistema_llenado_aportes_no.Size = New System.Drawing.Size(132, 17)
+        Me.radio_sistema_llenado_aportes_no.TabIndex = 0
+        Me.radio_sistema_llenado_aportes_no.Tag = "2"
+        Me.radio_sistema_llenado_aportes_no.Text = "No"
         '
-        'quavirix_sistema_llenado_aportes_si
+        'radio_sistema_llenado_aportes_si
         '
-        Me.quavirix_sistema_llenado_aportes_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_aportes_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_aportes_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_aportes_si.Checked = True
-        Me.quavirix_sistema_llenado_aportes_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_aportes_si.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_sistema_llenado_aportes_si.Name = "quavirix_sistema_llenado_aportes_si"
-        Me.quavirix_sistema_llenado_aportes_si.Size = New System.Drawing.Size(132, 17)
-        Me.quavirix_sistema_llenado_aportes_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_aportes_si.TabStop = True
-        Me.quavirix_sistema_llenado_aportes_si.Tag = "1"
-        Me.quavirix_sistema_llenado_aportes_si.Text = "Si"
+        Me.radio_sistema_llenado_aportes_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_aportes_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_aportes_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_aportes_si.Checked = True
+        Me.radio_sistema_llenado_aportes_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_aportes_si.Location = New System.Drawing.Point(16, 84)
+        Me.radio_sistema_llenado_aportes_si.Name = "radio_sistema_llenado_aportes_si"
+        Me.radio_sistema_llenado_aportes_si.Size = New System.Drawing.Size(132, 17)
+        Me.radio_sistema_llenado_aportes_si.TabIndex = 1
+        Me.radio_sistema_llenado_aportes_si.TabStop = True
+        Me.radio_sistema_llenado_aportes_si.Tag = "1"
+        Me.radio_sistema_llenado_aportes_si.Text = "Si"
         '
         'TransPanel_sistema_llenado_agua_red_circuito_primario
         '
@@ -545,8 +545,8 @@ Partial Class Form_DB_HE
         Me.Groupb138.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb138.Controls.Add(Me.Control_advertencia103)
         Me.Groupb138.Controls.Add(Me.Label756)
-        Me.Groupb138.Controls.Add(Me.quavirix_sistema_llenado_agua_red_no)
-        Me.Groupb138.Controls.Add(Me.quavirix_sistema_llenado_agua_red_si)
+        Me.Groupb138.Controls.Add(Me.radio_sistema_llenado_agua_red_no)
+        Me.Groupb138.Controls.Add(Me.radio_sistema_llenado_agua_red_si)
         Me.Groupb138.Location = New System.Drawing.Point(0, -8)
         Me.Groupb138.Name = "Groupb138"
         Me.Groupb138.Size = New System.Drawing.Size(400, 84)
@@ -577,34 +577,34 @@ Partial Class Form_DB_HE
         Me.Label756.TabIndex = 51
         Me.Label756.Text = "¿Se utiliza agua de red para el rellenado del circuito primario?"
         '
-        'quavirix_sistema_llenado_agua_red_no
+        'radio_sistema_llenado_agua_red_no
         '
-        Me.quavirix_sistema_llenado_agua_red_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_agua_red_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_agua_red_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_agua_red_no.Checked = True
-        Me.quavirix_sistema_llenado_agua_red_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_agua_red_no.Location = New System.Drawing.Point(16, 58)
-        Me.quavirix_sistema_llenado_agua_red_no.Name = "quavirix_sistema_llenado_agua_red_no"
-        Me.quavirix_sistema_llenado_agua_red_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_agua_red_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_agua_red_no.TabStop = True
-        Me.quavirix_sistema_llenado_agua_red_no.Tag = "2"
-        Me.quavirix_sistema_llenado_agua_red_no.Text = "No"
+        Me.radio_sistema_llenado_agua_red_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_agua_red_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_agua_red_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_agua_red_no.Checked = True
+        Me.radio_sistema_llenado_agua_red_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_agua_red_no.Location = New System.Drawing.Point(16, 58)
+        Me.radio_sistema_llenado_agua_red_no.Name = "radio_sistema_llenado_agua_red_no"
+        Me.radio_sistema_llenado_agua_red_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_agua_red_no.TabIndex = 0
+        Me.radio_sistema_llenado_agua_red_no.TabStop = True
+        Me.radio_sistema_llenado_agua_red_no.Tag = "2"
+        Me.radio_sistema_llenado_agua_red_no.Text = "No"
         '
-        'quavirix_sistema_llenado_agua_red_si
+        'radio_sistema_llenado_agua_red_si
         '
-        Me.quavirix_sistema_llenado_agua_red_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_agua_red_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_agua_red_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_agua_red_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_agua_red_si.Location = New System.Drawing.Point(16, 42)
-        Me.quavirix_sistema_llenado_agua_red_si.Name = "quavirix_sistema_llenado_agua_red_si"
-        Me.quavirix_sistema_llenado_agua_red_si.sAdvertencia = "Control_advertencia103"
-        Me.quavirix_sistema_llenado_agua_red_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_agua_red_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_agua_red_si.Tag = "1"
-        Me.quavirix_sistema_llenado_agua_red_si.Text = "Si"
+        Me.radio_sistema_llenado_agua_red_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_agua_red_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_agua_red_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_agua_red_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_agua_red_si.Location = New System.Drawing.Point(16, 42)
+        Me.radio_sistema_llenado_agua_red_si.Name = "radio_sistema_llenado_agua_red_si"
+        Me.radio_sistema_llenado_agua_red_si.sAdvertencia = "Control_advertencia103"
+        Me.radio_sistema_llenado_agua_red_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_agua_red_si.TabIndex = 1
+        Me.radio_sistema_llenado_agua_red_si.Tag = "1"
+        Me.radio_sistema_llenado_agua_red_si.Text = "Si"
         '
         'TransPanel135
         '
@@ -629,8 +629,8 @@ Partial Class Form_DB_HE
         Me.Groupb125.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb125.Controls.Add(Me.Control_advertencia102)
         Me.Groupb125.Controls.Add(Me.Label740)
-        Me.Groupb125.Controls.Add(Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no)
-        Me.Groupb125.Controls.Add(Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si)
+        Me.Groupb125.Controls.Add(Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no)
+        Me.Groupb125.Controls.Add(Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si)
         Me.Groupb125.Location = New System.Drawing.Point(0, -8)
         Me.Groupb125.Name = "Groupb125"
         Me.Groupb125.Size = New System.Drawing.Size(368, 120)
@@ -659,34 +659,34 @@ Partial Class Form_DB_HE
         Me.Label740.TabIndex = 51
         Me.Label740.Text = "¿Se incluye un sistema que permite el relleno manual del anticongelante?"
         '
-        'quavirix_sistema_llenado_anticongelante_si_relleno_manual_no
+        'radio_sistema_llenado_anticongelante_si_relleno_manual_no
         '
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.Location = New System.Drawing.Point(16, 94)
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.Name = "quavirix_sistema_llenado_anticongelante_si_relleno_manual_no"
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.sAdvertencia = "Control_advertencia102"
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.Tag = "2"
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_no.Text = "No"
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.Location = New System.Drawing.Point(16, 94)
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.Name = "radio_sistema_llenado_anticongelante_si_relleno_manual_no"
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.sAdvertencia = "Control_advertencia102"
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.TabIndex = 0
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.Tag = "2"
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_no.Text = "No"
         '
-        'quavirix_sistema_llenado_anticongelante_si_relleno_manual_si
+        'radio_sistema_llenado_anticongelante_si_relleno_manual_si
         '
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Checked = True
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Name = "quavirix_sistema_llenado_anticongelante_si_relleno_manual_si"
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.TabStop = True
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Tag = "1"
-        Me.quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Text = "Si"
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.Checked = True
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.Location = New System.Drawing.Point(16, 78)
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.Name = "radio_sistema_llenado_anticongelante_si_relleno_manual_si"
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.TabIndex = 1
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.TabStop = True
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.Tag = "1"
+        Me.radio_sistema_llenado_anticongelante_si_relleno_manual_si.Text = "Si"
         '
         'pnl_HE_Seccion4_43
         '

@@ -19,17 +19,17 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat337.TabStop = True
         Me.Control_radio_flat337.Tag = "2"
         Me.Control_radio_flat337.Text = "No"
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.Name = "quavirix_componentes_purgadores_vapor_si_automaticos_si"
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.sAdvertencia = "Control_advertencia98"
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.TabIndex = 1
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.Tag = "1"
-        Me.quavirix_componentes_purgadores_vapor_si_automaticos_si.Text = "Si"
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.Location = New System.Drawing.Point(16, 78)
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.Name = "radio_componentes_purgadores_vapor_si_automaticos_si"
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.sAdvertencia = "Control_advertencia98"
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.TabIndex = 1
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.Tag = "1"
+        Me.radio_componentes_purgadores_vapor_si_automaticos_si.Text = "Si"
         Me.pnl_HE_Seccion4_41.Controls.Add(Me.Groupb100)
         Me.pnl_HE_Seccion4_41.Controls.Add(Me.Label728)
         Me.pnl_HE_Seccion4_41.Controls.Add(Me.TransPanel127)
@@ -42,8 +42,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb100.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.Groupb100.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb100.Controls.Add(Me.Label702)
-        Me.Groupb100.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_no)
-        Me.Groupb100.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_si)
+        Me.Groupb100.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_no)
+        Me.Groupb100.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_si)
         Me.Groupb100.Controls.Add(Me.TransPanel126)
         Me.Groupb100.Location = New System.Drawing.Point(16, 54)
         Me.Groupb100.Name = "Groupb100"
@@ -56,27 +56,27 @@ Partial Public Class Form_DB_HE
         Me.Label702.Size = New System.Drawing.Size(328, 16)
         Me.Label702.TabIndex = 51
         Me.Label702.Text = "¿Existen vasos de expansión cerrados?"
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.Location = New System.Drawing.Point(18, 384)
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.Name = "quavirix_componentes_vasos_expansion_cerrados_no"
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_cerrados_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.Checked = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.Location = New System.Drawing.Point(16, 38)
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.Name = "quavirix_componentes_vasos_expansion_cerrados_si"
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.sPanel = "TransPanel126"
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_cerrados_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_cerrados_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_no.Location = New System.Drawing.Point(18, 384)
+        Me.radio_componentes_vasos_expansion_cerrados_no.Name = "radio_componentes_vasos_expansion_cerrados_no"
+        Me.radio_componentes_vasos_expansion_cerrados_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_cerrados_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_cerrados_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_cerrados_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_si.Checked = True
+        Me.radio_componentes_vasos_expansion_cerrados_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_si.Location = New System.Drawing.Point(16, 38)
+        Me.radio_componentes_vasos_expansion_cerrados_si.Name = "radio_componentes_vasos_expansion_cerrados_si"
+        Me.radio_componentes_vasos_expansion_cerrados_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_si.sPanel = "TransPanel126"
+        Me.radio_componentes_vasos_expansion_cerrados_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_cerrados_si.TabStop = True
+        Me.radio_componentes_vasos_expansion_cerrados_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_cerrados_si.Text = "Si"
         Me.TransPanel126.Alto_fijo = 326
         Me.TransPanel126.Ancho_fijo = 354
         Me.TransPanel126.Controls.Add(Me.Groupb144)
@@ -95,8 +95,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb144.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb144.Controls.Add(Me.Control_advertencia94)
         Me.Groupb144.Controls.Add(Me.Label762)
-        Me.Groupb144.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no)
-        Me.Groupb144.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si)
+        Me.Groupb144.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_expansion_no)
+        Me.Groupb144.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_expansion_si)
         Me.Groupb144.Location = New System.Drawing.Point(6, 4)
         Me.Groupb144.Name = "Groupb144"
         Me.Groupb144.Size = New System.Drawing.Size(342, 212)
@@ -122,33 +122,33 @@ Partial Public Class Form_DB_HE
             " a la bomba de circulación del circuito de captadores, justo cuando la radiación " & _
             "solar sea máxima, se pueda restablecer la operación automáticamente cuando la po" & _
             "tencia esté disponible de nuevo?"
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.Location = New System.Drawing.Point(16, 184)
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.Name = "quavirix_componentes_vasos_expansion_cerrados_expansion_no"
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.sAdvertencia = "Control_advertencia94"
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.Checked = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.Location = New System.Drawing.Point(16, 168)
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.Name = "quavirix_componentes_vasos_expansion_cerrados_expansion_si"
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_cerrados_expansion_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.Location = New System.Drawing.Point(16, 184)
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.Name = "radio_componentes_vasos_expansion_cerrados_expansion_no"
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.sAdvertencia = "Control_advertencia94"
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.Checked = True
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.Location = New System.Drawing.Point(16, 168)
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.Name = "radio_componentes_vasos_expansion_cerrados_expansion_si"
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.TabStop = True
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_cerrados_expansion_si.Text = "Si"
         Me.Groupb121.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb121.Controls.Add(Me.Label734)
-        Me.Groupb121.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no)
-        Me.Groupb121.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si)
+        Me.Groupb121.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_no)
+        Me.Groupb121.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_si)
         Me.Groupb121.Location = New System.Drawing.Point(6, 222)
         Me.Groupb121.Name = "Groupb121"
         Me.Groupb121.Size = New System.Drawing.Size(342, 98)
@@ -161,27 +161,27 @@ Partial Public Class Form_DB_HE
         Me.Label734.TabIndex = 51
         Me.Label734.Text = "¿ El medio de transferencia de calor puede evaporarse bajo condiciones de estanca" & _
             "miento?"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_no"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Location = New System.Drawing.Point(16, 56)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_si"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.Location = New System.Drawing.Point(16, 72)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_no"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.Location = New System.Drawing.Point(16, 56)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.TabStop = True
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_si.Text = "Si"
         Me.Label728.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label728.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label728.Location = New System.Drawing.Point(16, 8)
@@ -211,8 +211,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb118.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb118.Controls.Add(Me.Control_advertencia96)
         Me.Groupb118.Controls.Add(Me.Label731)
-        Me.Groupb118.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no)
-        Me.Groupb118.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si)
+        Me.Groupb118.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no)
+        Me.Groupb118.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si)
         Me.Groupb118.Location = New System.Drawing.Point(6, 200)
         Me.Groupb118.Name = "Groupb118"
         Me.Groupb118.Size = New System.Drawing.Size(394, 124)
@@ -235,36 +235,36 @@ Partial Public Class Form_DB_HE
         Me.Label731.Text = "¿El aislamiento impide dejar zonas visibles de tuberías o accesorios, quedando úni" & _
             "camente al exterior los elementos que sean necesarios para el buen funcionamient" & _
             "o y operación de los componentes.?"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Checked = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Location = New System.Drawing.Point(16, 98)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.sAdvertencia = "Control_advertencia96"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.sPanel = "TransPanel132"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Location = New System.Drawing.Point(16, 82)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Checked = True
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Location = New System.Drawing.Point(16, 98)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.sAdvertencia = "Control_advertencia96"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.sPanel = "TransPanel132"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.TabStop = True
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Location = New System.Drawing.Point(16, 82)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si.Text = "Si"
         Me.Groupb117.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb117.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb117.Controls.Add(Me.Control_advertencia95)
         Me.Groupb117.Controls.Add(Me.Label730)
-        Me.Groupb117.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no)
-        Me.Groupb117.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si)
+        Me.Groupb117.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no)
+        Me.Groupb117.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si)
         Me.Groupb117.Location = New System.Drawing.Point(6, -2)
         Me.Groupb117.Name = "Groupb117"
         Me.Groupb117.Size = New System.Drawing.Size(394, 196)
@@ -291,29 +291,29 @@ Partial Public Class Form_DB_HE
             "berá ser capaz de compensar el volumen del medio de transferencia de calor en to" & _
             "do el grupo de captadores completo incluyendo todas las tuberías de conexión ent" & _
             "re captadores más un 10 %.?"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Location = New System.Drawing.Point(16, 170)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.sAdvertencia = "Control_advertencia95"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Checked = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Location = New System.Drawing.Point(16, 154)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Location = New System.Drawing.Point(16, 170)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.sAdvertencia = "Control_advertencia95"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Checked = True
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Location = New System.Drawing.Point(16, 154)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.TabStop = True
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Text = "Si"
         Me.TransPanel132.Alto_fijo = 118
         Me.TransPanel132.Ancho_fijo = 400
         Me.TransPanel132.Controls.Add(Me.Groupb119)
@@ -332,8 +332,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb119.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb119.Controls.Add(Me.Control_advertencia97)
         Me.Groupb119.Controls.Add(Me.Label732)
-        Me.Groupb119.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no)
-        Me.Groupb119.Controls.Add(Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si)
+        Me.Groupb119.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no)
+        Me.Groupb119.Controls.Add(Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si)
         Me.Groupb119.Location = New System.Drawing.Point(0, 0)
         Me.Groupb119.Name = "Groupb119"
         Me.Groupb119.Size = New System.Drawing.Size(394, 112)
@@ -355,29 +355,29 @@ Partial Public Class Form_DB_HE
         Me.Label732.TabIndex = 51
         Me.Label732.Text = "¿Los aislamientos empleados serán resistentes a los efectos de la intemperie, pája" & _
             "ros y roedores. ?"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Location = New System.Drawing.Point(16, 86)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.sAdvertencia = "Control_advertencia97"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Checked = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Location = New System.Drawing.Point(16, 70)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Name = "quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Location = New System.Drawing.Point(16, 86)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.sAdvertencia = "Control_advertencia97"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Checked = True
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Location = New System.Drawing.Point(16, 70)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Name = "radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.TabStop = True
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Text = "Si"
         Me.pnl_HE_Seccion4_40.Controls.Add(Me.Groupb97)
         Me.pnl_HE_Seccion4_40.Controls.Add(Me.Label700)
         Me.pnl_HE_Seccion4_40.Controls.Add(Me.TransPanel111)
@@ -389,8 +389,8 @@ Partial Public Class Form_DB_HE
         Me.pnl_HE_Seccion4_40.Visible = False
         Me.Groupb97.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb97.Controls.Add(Me.Label634)
-        Me.Groupb97.Controls.Add(Me.quavirix_componentes_vasos_expansion_abiertos_no)
-        Me.Groupb97.Controls.Add(Me.quavirix_componentes_vasos_expansion_abiertos_si)
+        Me.Groupb97.Controls.Add(Me.radio_componentes_vasos_expansion_abiertos_no)
+        Me.Groupb97.Controls.Add(Me.radio_componentes_vasos_expansion_abiertos_si)
         Me.Groupb97.Location = New System.Drawing.Point(16, 64)
         Me.Groupb97.Name = "Groupb97"
         Me.Groupb97.Size = New System.Drawing.Size(400, 130)
@@ -402,29 +402,29 @@ Partial Public Class Form_DB_HE
         Me.Label634.Size = New System.Drawing.Size(376, 16)
         Me.Label634.TabIndex = 51
         Me.Label634.Text = "¿Existen vasos de expansión abiertos?"
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.Location = New System.Drawing.Point(16, 104)
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.Name = "quavirix_componentes_vasos_expansion_abiertos_no"
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.Size = New System.Drawing.Size(162, 17)
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_abiertos_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.Checked = True
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.Location = New System.Drawing.Point(16, 88)
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.Name = "quavirix_componentes_vasos_expansion_abiertos_si"
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.Size = New System.Drawing.Size(162, 17)
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.sPanel = "TransPanel111"
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_abiertos_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_abiertos_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_abiertos_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_abiertos_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_abiertos_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_abiertos_no.Location = New System.Drawing.Point(16, 104)
+        Me.radio_componentes_vasos_expansion_abiertos_no.Name = "radio_componentes_vasos_expansion_abiertos_no"
+        Me.radio_componentes_vasos_expansion_abiertos_no.Size = New System.Drawing.Size(162, 17)
+        Me.radio_componentes_vasos_expansion_abiertos_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_abiertos_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_abiertos_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_abiertos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_abiertos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_abiertos_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_abiertos_si.Checked = True
+        Me.radio_componentes_vasos_expansion_abiertos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_abiertos_si.Location = New System.Drawing.Point(16, 88)
+        Me.radio_componentes_vasos_expansion_abiertos_si.Name = "radio_componentes_vasos_expansion_abiertos_si"
+        Me.radio_componentes_vasos_expansion_abiertos_si.Size = New System.Drawing.Size(162, 17)
+        Me.radio_componentes_vasos_expansion_abiertos_si.sPanel = "TransPanel111"
+        Me.radio_componentes_vasos_expansion_abiertos_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_abiertos_si.TabStop = True
+        Me.radio_componentes_vasos_expansion_abiertos_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_abiertos_si.Text = "Si"
         Me.Label700.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label700.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label700.Location = New System.Drawing.Point(16, 8)
@@ -451,8 +451,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb98.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb98.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb98.Controls.Add(Me.Label699)
-        Me.Groupb98.Controls.Add(Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no)
-        Me.Groupb98.Controls.Add(Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si)
+        Me.Groupb98.Controls.Add(Me.radio_componentes_vasos_expansion_abiertos_llenado_no)
+        Me.Groupb98.Controls.Add(Me.radio_componentes_vasos_expansion_abiertos_llenado_si)
         Me.Groupb98.Controls.Add(Me.Control_advertencia93)
         Me.Groupb98.Location = New System.Drawing.Point(0, -8)
         Me.Groupb98.Name = "Groupb98"
@@ -467,29 +467,29 @@ Partial Public Class Form_DB_HE
         Me.Label699.Text = "¿Los vasos de expansión abiertos, cuando se utilicen como sistemas de llenado o de" & _
             " rellenado, dispondrán de una línea de alimentación, mediante sistemas tipo flot" & _
             "ador o similar?"
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.Location = New System.Drawing.Point(16, 104)
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.Name = "quavirix_componentes_vasos_expansion_abiertos_llenado_no"
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.sAdvertencia = "Control_advertencia93"
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.TabIndex = 0
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.Tag = "2"
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_no.Text = "No"
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.Checked = True
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.Location = New System.Drawing.Point(16, 88)
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.Name = "quavirix_componentes_vasos_expansion_abiertos_llenado_si"
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.TabIndex = 1
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.TabStop = True
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.Tag = "1"
-        Me.quavirix_componentes_vasos_expansion_abiertos_llenado_si.Text = "Si"
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.Location = New System.Drawing.Point(16, 104)
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.Name = "radio_componentes_vasos_expansion_abiertos_llenado_no"
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.sAdvertencia = "Control_advertencia93"
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.TabIndex = 0
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.Tag = "2"
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_no.Text = "No"
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.Checked = True
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.Location = New System.Drawing.Point(16, 88)
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.Name = "radio_componentes_vasos_expansion_abiertos_llenado_si"
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.TabIndex = 1
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.TabStop = True
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.Tag = "1"
+        Me.radio_componentes_vasos_expansion_abiertos_llenado_si.Text = "Si"
         Me.Control_advertencia93.BackColor = System.Drawing.Color.White
         Me.Control_advertencia93.CorDeFondo = System.Drawing.Color.White
         Me.Control_advertencia93.Cursor = System.Windows.Forms.Cursors.Hand
@@ -513,8 +513,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb99.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb99.Controls.Add(Me.Control_advertencia92)
         Me.Groupb99.Controls.Add(Me.Label726)
-        Me.Groupb99.Controls.Add(Me.quavirix_componentes_valvulas_seguridad_no)
-        Me.Groupb99.Controls.Add(Me.quavirix_componentes_valvulas_seguridad_si)
+        Me.Groupb99.Controls.Add(Me.radio_componentes_valvulas_seguridad_no)
+        Me.Groupb99.Controls.Add(Me.radio_componentes_valvulas_seguridad_si)
         Me.Groupb99.Location = New System.Drawing.Point(20, 288)
         Me.Groupb99.Name = "Groupb99"
         Me.Groupb99.Size = New System.Drawing.Size(400, 138)
@@ -537,9 +537,9 @@ Partial Public Class Form_DB_HE
         Me.Label726.Text = "¿ Las válvulas de seguridad son capaces de derivar la potencia máxima del captador" & _
             " o grupo de captadores, incluso en forma de vapor, de manera que en ningún caso " & _
             "sobrepase la máxima presión de trabajo del captador o del sistema.? "
-        Me.quavirix_componentes_valvulas_seguridad_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_valvulas_seguridad_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_valvulas_seguridad_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_valvulas_seguridad_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_valvulas_seguridad_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_valvulas_seguridad_no.ButtonColor = System.Drawing.SystemColors.Control
     End Sub
 
 End Class

@@ -5,26 +5,26 @@ Partial Public Class Form_DB_HE
     'Puede modificarse usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart14()
-        Me.quavirix_componentes_valvulas_seguridad_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_valvulas_seguridad_no.Location = New System.Drawing.Point(16, 112)
-        Me.quavirix_componentes_valvulas_seguridad_no.Name = "quavirix_componentes_valvulas_seguridad_no"
-        Me.quavirix_componentes_valvulas_seguridad_no.sAdvertencia = "Control_advertencia92"
-        Me.quavirix_componentes_valvulas_seguridad_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_valvulas_seguridad_no.TabIndex = 0
-        Me.quavirix_componentes_valvulas_seguridad_no.Tag = "2"
-        Me.quavirix_componentes_valvulas_seguridad_no.Text = "No"
-        Me.quavirix_componentes_valvulas_seguridad_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_valvulas_seguridad_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_valvulas_seguridad_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_valvulas_seguridad_si.Checked = True
-        Me.quavirix_componentes_valvulas_seguridad_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_valvulas_seguridad_si.Location = New System.Drawing.Point(16, 96)
-        Me.quavirix_componentes_valvulas_seguridad_si.Name = "quavirix_componentes_valvulas_seguridad_si"
-        Me.quavirix_componentes_valvulas_seguridad_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_valvulas_seguridad_si.TabIndex = 1
-        Me.quavirix_componentes_valvulas_seguridad_si.TabStop = True
-        Me.quavirix_componentes_valvulas_seguridad_si.Tag = "1"
-        Me.quavirix_componentes_valvulas_seguridad_si.Text = "Si"
+        Me.radio_componentes_valvulas_seguridad_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_valvulas_seguridad_no.Location = New System.Drawing.Point(16, 112)
+        Me.radio_componentes_valvulas_seguridad_no.Name = "radio_componentes_valvulas_seguridad_no"
+        Me.radio_componentes_valvulas_seguridad_no.sAdvertencia = "Control_advertencia92"
+        Me.radio_componentes_valvulas_seguridad_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_valvulas_seguridad_no.TabIndex = 0
+        Me.radio_componentes_valvulas_seguridad_no.Tag = "2"
+        Me.radio_componentes_valvulas_seguridad_no.Text = "No"
+        Me.radio_componentes_valvulas_seguridad_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_valvulas_seguridad_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_valvulas_seguridad_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_valvulas_seguridad_si.Checked = True
+        Me.radio_componentes_valvulas_seguridad_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_valvulas_seguridad_si.Location = New System.Drawing.Point(16, 96)
+        Me.radio_componentes_valvulas_seguridad_si.Name = "radio_componentes_valvulas_seguridad_si"
+        Me.radio_componentes_valvulas_seguridad_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_valvulas_seguridad_si.TabIndex = 1
+        Me.radio_componentes_valvulas_seguridad_si.TabStop = True
+        Me.radio_componentes_valvulas_seguridad_si.Tag = "1"
+        Me.radio_componentes_valvulas_seguridad_si.Text = "Si"
         '
         'Groupb102
         '
@@ -38,8 +38,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb102.Controls.Add(Me.Label722)
         Me.Groupb102.Controls.Add(Me.Label723)
         Me.Groupb102.Controls.Add(Me.Label724)
-        Me.Groupb102.Controls.Add(Me.quavirix_componentes_valvulas_no)
-        Me.Groupb102.Controls.Add(Me.quavirix_componentes_valvulas_si)
+        Me.Groupb102.Controls.Add(Me.radio_componentes_valvulas_no)
+        Me.Groupb102.Controls.Add(Me.radio_componentes_valvulas_si)
         Me.Groupb102.Location = New System.Drawing.Point(20, 48)
         Me.Groupb102.Name = "Groupb102"
         Me.Groupb102.Size = New System.Drawing.Size(400, 228)
@@ -121,34 +121,34 @@ Partial Public Class Form_DB_HE
         Me.Label724.TabIndex = 51
         Me.Label724.Text = "¿La elección de las válvulas sigue los criterios que a continuación se citan?"
         '
-        'quavirix_componentes_valvulas_no
+        'radio_componentes_valvulas_no
         '
-        Me.quavirix_componentes_valvulas_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_valvulas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_valvulas_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_valvulas_no.Checked = True
-        Me.quavirix_componentes_valvulas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_valvulas_no.Location = New System.Drawing.Point(16, 202)
-        Me.quavirix_componentes_valvulas_no.Name = "quavirix_componentes_valvulas_no"
-        Me.quavirix_componentes_valvulas_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_valvulas_no.sPanel = "TransPanel138"
-        Me.quavirix_componentes_valvulas_no.TabIndex = 0
-        Me.quavirix_componentes_valvulas_no.TabStop = True
-        Me.quavirix_componentes_valvulas_no.Tag = "2"
-        Me.quavirix_componentes_valvulas_no.Text = "No"
+        Me.radio_componentes_valvulas_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_valvulas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_valvulas_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_valvulas_no.Checked = True
+        Me.radio_componentes_valvulas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_valvulas_no.Location = New System.Drawing.Point(16, 202)
+        Me.radio_componentes_valvulas_no.Name = "radio_componentes_valvulas_no"
+        Me.radio_componentes_valvulas_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_valvulas_no.sPanel = "TransPanel138"
+        Me.radio_componentes_valvulas_no.TabIndex = 0
+        Me.radio_componentes_valvulas_no.TabStop = True
+        Me.radio_componentes_valvulas_no.Tag = "2"
+        Me.radio_componentes_valvulas_no.Text = "No"
         '
-        'quavirix_componentes_valvulas_si
+        'radio_componentes_valvulas_si
         '
-        Me.quavirix_componentes_valvulas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_valvulas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_valvulas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_valvulas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_valvulas_si.Location = New System.Drawing.Point(16, 186)
-        Me.quavirix_componentes_valvulas_si.Name = "quavirix_componentes_valvulas_si"
-        Me.quavirix_componentes_valvulas_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_valvulas_si.TabIndex = 1
-        Me.quavirix_componentes_valvulas_si.Tag = "1"
-        Me.quavirix_componentes_valvulas_si.Text = "Si"
+        Me.radio_componentes_valvulas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_valvulas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_valvulas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_valvulas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_valvulas_si.Location = New System.Drawing.Point(16, 186)
+        Me.radio_componentes_valvulas_si.Name = "radio_componentes_valvulas_si"
+        Me.radio_componentes_valvulas_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_valvulas_si.TabIndex = 1
+        Me.radio_componentes_valvulas_si.Tag = "1"
+        Me.radio_componentes_valvulas_si.Text = "Si"
         '
         'Label703
         '
@@ -270,8 +270,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb113.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb113.Controls.Add(Me.Control_advertencia91)
-        Me.Groupb113.Controls.Add(Me.quavirix_componentes_tuberias_pintura_no)
-        Me.Groupb113.Controls.Add(Me.quavirix_componentes_tuberias_pintura_si)
+        Me.Groupb113.Controls.Add(Me.radio_componentes_tuberias_pintura_no)
+        Me.Groupb113.Controls.Add(Me.radio_componentes_tuberias_pintura_si)
         Me.Groupb113.Controls.Add(Me.Label718)
         Me.Groupb113.Location = New System.Drawing.Point(16, 234)
         Me.Groupb113.Name = "Groupb113"
@@ -292,34 +292,34 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia91.TabIndex = 198
         Me.Control_advertencia91.Visible = False
         '
-        'quavirix_componentes_tuberias_pintura_no
+        'radio_componentes_tuberias_pintura_no
         '
-        Me.quavirix_componentes_tuberias_pintura_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_tuberias_pintura_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_tuberias_pintura_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_tuberias_pintura_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_tuberias_pintura_no.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_componentes_tuberias_pintura_no.Name = "quavirix_componentes_tuberias_pintura_no"
-        Me.quavirix_componentes_tuberias_pintura_no.sAdvertencia = "Control_advertencia91"
-        Me.quavirix_componentes_tuberias_pintura_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_tuberias_pintura_no.TabIndex = 52
-        Me.quavirix_componentes_tuberias_pintura_no.Tag = "2"
-        Me.quavirix_componentes_tuberias_pintura_no.Text = "No"
+        Me.radio_componentes_tuberias_pintura_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_tuberias_pintura_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_tuberias_pintura_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_tuberias_pintura_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_tuberias_pintura_no.Location = New System.Drawing.Point(16, 72)
+        Me.radio_componentes_tuberias_pintura_no.Name = "radio_componentes_tuberias_pintura_no"
+        Me.radio_componentes_tuberias_pintura_no.sAdvertencia = "Control_advertencia91"
+        Me.radio_componentes_tuberias_pintura_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_tuberias_pintura_no.TabIndex = 52
+        Me.radio_componentes_tuberias_pintura_no.Tag = "2"
+        Me.radio_componentes_tuberias_pintura_no.Text = "No"
         '
-        'quavirix_componentes_tuberias_pintura_si
+        'radio_componentes_tuberias_pintura_si
         '
-        Me.quavirix_componentes_tuberias_pintura_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_tuberias_pintura_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_tuberias_pintura_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_tuberias_pintura_si.Checked = True
-        Me.quavirix_componentes_tuberias_pintura_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_tuberias_pintura_si.Location = New System.Drawing.Point(16, 56)
-        Me.quavirix_componentes_tuberias_pintura_si.Name = "quavirix_componentes_tuberias_pintura_si"
-        Me.quavirix_componentes_tuberias_pintura_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_tuberias_pintura_si.TabIndex = 53
-        Me.quavirix_componentes_tuberias_pintura_si.TabStop = True
-        Me.quavirix_componentes_tuberias_pintura_si.Tag = "1"
-        Me.quavirix_componentes_tuberias_pintura_si.Text = "Si"
+        Me.radio_componentes_tuberias_pintura_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_tuberias_pintura_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_tuberias_pintura_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_tuberias_pintura_si.Checked = True
+        Me.radio_componentes_tuberias_pintura_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_tuberias_pintura_si.Location = New System.Drawing.Point(16, 56)
+        Me.radio_componentes_tuberias_pintura_si.Name = "radio_componentes_tuberias_pintura_si"
+        Me.radio_componentes_tuberias_pintura_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_tuberias_pintura_si.TabIndex = 53
+        Me.radio_componentes_tuberias_pintura_si.TabStop = True
+        Me.radio_componentes_tuberias_pintura_si.Tag = "1"
+        Me.radio_componentes_tuberias_pintura_si.Text = "Si"
         '
         'Label718
         '
@@ -437,8 +437,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb103.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb103.Controls.Add(Me.Control_advertencia85)
         Me.Groupb103.Controls.Add(Me.Label707)
-        Me.Groupb103.Controls.Add(Me.quavirix_componentes_bombas_materiales_no)
-        Me.Groupb103.Controls.Add(Me.quavirix_componentes_bombas_materiales_si)
+        Me.Groupb103.Controls.Add(Me.radio_componentes_bombas_materiales_no)
+        Me.Groupb103.Controls.Add(Me.radio_componentes_bombas_materiales_si)
         Me.Groupb103.Location = New System.Drawing.Point(16, 34)
         Me.Groupb103.Name = "Groupb103"
         Me.Groupb103.Size = New System.Drawing.Size(400, 108)
@@ -467,43 +467,43 @@ Partial Public Class Form_DB_HE
         Me.Label707.Text = "¿Los materiales de la bomba del circuito primario son compatibles con las mezclas" & _
             " anticongelantes y en general con el fluido de trabajo utilizado?"
         '
-        'quavirix_componentes_bombas_materiales_no
+        'radio_componentes_bombas_materiales_no
         '
-        Me.quavirix_componentes_bombas_materiales_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_materiales_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_materiales_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_materiales_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_materiales_no.Location = New System.Drawing.Point(16, 82)
-        Me.quavirix_componentes_bombas_materiales_no.Name = "quavirix_componentes_bombas_materiales_no"
-        Me.quavirix_componentes_bombas_materiales_no.sAdvertencia = "Control_advertencia85"
-        Me.quavirix_componentes_bombas_materiales_no.Size = New System.Drawing.Size(198, 17)
-        Me.quavirix_componentes_bombas_materiales_no.TabIndex = 0
-        Me.quavirix_componentes_bombas_materiales_no.Tag = "2"
-        Me.quavirix_componentes_bombas_materiales_no.Text = "No"
+        Me.radio_componentes_bombas_materiales_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_materiales_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_materiales_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_materiales_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_materiales_no.Location = New System.Drawing.Point(16, 82)
+        Me.radio_componentes_bombas_materiales_no.Name = "radio_componentes_bombas_materiales_no"
+        Me.radio_componentes_bombas_materiales_no.sAdvertencia = "Control_advertencia85"
+        Me.radio_componentes_bombas_materiales_no.Size = New System.Drawing.Size(198, 17)
+        Me.radio_componentes_bombas_materiales_no.TabIndex = 0
+        Me.radio_componentes_bombas_materiales_no.Tag = "2"
+        Me.radio_componentes_bombas_materiales_no.Text = "No"
         '
-        'quavirix_componentes_bombas_materiales_si
+        'radio_componentes_bombas_materiales_si
         '
-        Me.quavirix_componentes_bombas_materiales_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_materiales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_materiales_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_materiales_si.Checked = True
-        Me.quavirix_componentes_bombas_materiales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_materiales_si.Location = New System.Drawing.Point(16, 66)
-        Me.quavirix_componentes_bombas_materiales_si.Name = "quavirix_componentes_bombas_materiales_si"
-        Me.quavirix_componentes_bombas_materiales_si.Size = New System.Drawing.Size(198, 17)
-        Me.quavirix_componentes_bombas_materiales_si.sPanel = "TransPanel116"
-        Me.quavirix_componentes_bombas_materiales_si.TabIndex = 1
-        Me.quavirix_componentes_bombas_materiales_si.TabStop = True
-        Me.quavirix_componentes_bombas_materiales_si.Tag = "1"
-        Me.quavirix_componentes_bombas_materiales_si.Text = "Si"
+        Me.radio_componentes_bombas_materiales_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_materiales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_materiales_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_materiales_si.Checked = True
+        Me.radio_componentes_bombas_materiales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_materiales_si.Location = New System.Drawing.Point(16, 66)
+        Me.radio_componentes_bombas_materiales_si.Name = "radio_componentes_bombas_materiales_si"
+        Me.radio_componentes_bombas_materiales_si.Size = New System.Drawing.Size(198, 17)
+        Me.radio_componentes_bombas_materiales_si.sPanel = "TransPanel116"
+        Me.radio_componentes_bombas_materiales_si.TabIndex = 1
+        Me.radio_componentes_bombas_materiales_si.TabStop = True
+        Me.radio_componentes_bombas_materiales_si.Tag = "1"
+        Me.radio_componentes_bombas_materiales_si.Text = "Si"
         '
         'Groupb104
         '
         Me.Groupb104.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb104.Controls.Add(Me.Control_advertencia86)
         Me.Groupb104.Controls.Add(Me.Label708)
-        Me.Groupb104.Controls.Add(Me.quavirix_componentes_bombas_caudal_nominal_no)
-        Me.Groupb104.Controls.Add(Me.quavirix_componentes_bombas_caudal_nominal_si)
+        Me.Groupb104.Controls.Add(Me.radio_componentes_bombas_caudal_nominal_no)
+        Me.Groupb104.Controls.Add(Me.radio_componentes_bombas_caudal_nominal_si)
         Me.Groupb104.Location = New System.Drawing.Point(16, 138)
         Me.Groupb104.Name = "Groupb104"
         Me.Groupb104.Size = New System.Drawing.Size(400, 94)
@@ -532,34 +532,34 @@ Partial Public Class Form_DB_HE
         Me.Label708.Text = "¿El caudal nominal será el igual caudal unitario de diseño multiplicado por la su" & _
             "perficie total de captadores en paralelo?"
         '
-        'quavirix_componentes_bombas_caudal_nominal_no
+        'radio_componentes_bombas_caudal_nominal_no
         '
-        Me.quavirix_componentes_bombas_caudal_nominal_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_caudal_nominal_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_caudal_nominal_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_caudal_nominal_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_caudal_nominal_no.Location = New System.Drawing.Point(16, 68)
-        Me.quavirix_componentes_bombas_caudal_nominal_no.Name = "quavirix_componentes_bombas_caudal_nominal_no"
-        Me.quavirix_componentes_bombas_caudal_nominal_no.sAdvertencia = "Control_advertencia86"
-        Me.quavirix_componentes_bombas_caudal_nominal_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_caudal_nominal_no.TabIndex = 0
-        Me.quavirix_componentes_bombas_caudal_nominal_no.Tag = "2"
-        Me.quavirix_componentes_bombas_caudal_nominal_no.Text = "No"
+        Me.radio_componentes_bombas_caudal_nominal_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_caudal_nominal_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_caudal_nominal_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_caudal_nominal_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_caudal_nominal_no.Location = New System.Drawing.Point(16, 68)
+        Me.radio_componentes_bombas_caudal_nominal_no.Name = "radio_componentes_bombas_caudal_nominal_no"
+        Me.radio_componentes_bombas_caudal_nominal_no.sAdvertencia = "Control_advertencia86"
+        Me.radio_componentes_bombas_caudal_nominal_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_caudal_nominal_no.TabIndex = 0
+        Me.radio_componentes_bombas_caudal_nominal_no.Tag = "2"
+        Me.radio_componentes_bombas_caudal_nominal_no.Text = "No"
         '
-        'quavirix_componentes_bombas_caudal_nominal_si
+        'radio_componentes_bombas_caudal_nominal_si
         '
-        Me.quavirix_componentes_bombas_caudal_nominal_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_caudal_nominal_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_caudal_nominal_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_caudal_nominal_si.Checked = True
-        Me.quavirix_componentes_bombas_caudal_nominal_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_caudal_nominal_si.Location = New System.Drawing.Point(16, 52)
-        Me.quavirix_componentes_bombas_caudal_nominal_si.Name = "quavirix_componentes_bombas_caudal_nominal_si"
-        Me.quavirix_componentes_bombas_caudal_nominal_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_caudal_nominal_si.TabIndex = 1
-        Me.quavirix_componentes_bombas_caudal_nominal_si.TabStop = True
-        Me.quavirix_componentes_bombas_caudal_nominal_si.Tag = "1"
-        Me.quavirix_componentes_bombas_caudal_nominal_si.Text = "Si"
+        Me.radio_componentes_bombas_caudal_nominal_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_caudal_nominal_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_caudal_nominal_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_caudal_nominal_si.Checked = True
+        Me.radio_componentes_bombas_caudal_nominal_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_caudal_nominal_si.Location = New System.Drawing.Point(16, 52)
+        Me.radio_componentes_bombas_caudal_nominal_si.Name = "radio_componentes_bombas_caudal_nominal_si"
+        Me.radio_componentes_bombas_caudal_nominal_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_caudal_nominal_si.TabIndex = 1
+        Me.radio_componentes_bombas_caudal_nominal_si.TabStop = True
+        Me.radio_componentes_bombas_caudal_nominal_si.Tag = "1"
+        Me.radio_componentes_bombas_caudal_nominal_si.Text = "Si"
         '
         'Groupb106
         '
@@ -629,8 +629,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb108.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb108.Controls.Add(Me.Label713)
-        Me.Groupb108.Controls.Add(Me.quavirix_componentes_bombas_grande)
-        Me.Groupb108.Controls.Add(Me.quavirix_componentes_bombas_pequenho)
+        Me.Groupb108.Controls.Add(Me.radio_componentes_bombas_grande)
+        Me.Groupb108.Controls.Add(Me.radio_componentes_bombas_pequenho)
         Me.Groupb108.Location = New System.Drawing.Point(16, 328)
         Me.Groupb108.Name = "Groupb108"
         Me.Groupb108.Size = New System.Drawing.Size(400, 110)
@@ -646,43 +646,43 @@ Partial Public Class Form_DB_HE
         Me.Label713.TabIndex = 51
         Me.Label713.Text = "¿Qué tipo de sistema es? "
         '
-        'quavirix_componentes_bombas_grande
+        'radio_componentes_bombas_grande
         '
-        Me.quavirix_componentes_bombas_grande.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_grande.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_grande.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_grande.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_grande.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_componentes_bombas_grande.Name = "quavirix_componentes_bombas_grande"
-        Me.quavirix_componentes_bombas_grande.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_grande.sPanel = "TransPanel_bombas_sistema_grande"
-        Me.quavirix_componentes_bombas_grande.TabIndex = 0
-        Me.quavirix_componentes_bombas_grande.Tag = "2"
-        Me.quavirix_componentes_bombas_grande.Text = "Sistema Grande."
+        Me.radio_componentes_bombas_grande.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_grande.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_grande.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_grande.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_grande.Location = New System.Drawing.Point(16, 84)
+        Me.radio_componentes_bombas_grande.Name = "radio_componentes_bombas_grande"
+        Me.radio_componentes_bombas_grande.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_grande.sPanel = "TransPanel_bombas_sistema_grande"
+        Me.radio_componentes_bombas_grande.TabIndex = 0
+        Me.radio_componentes_bombas_grande.Tag = "2"
+        Me.radio_componentes_bombas_grande.Text = "Sistema Grande."
         '
-        'quavirix_componentes_bombas_pequenho
+        'radio_componentes_bombas_pequenho
         '
-        Me.quavirix_componentes_bombas_pequenho.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_pequenho.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_pequenho.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_pequenho.Checked = True
-        Me.quavirix_componentes_bombas_pequenho.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_pequenho.Location = New System.Drawing.Point(16, 66)
-        Me.quavirix_componentes_bombas_pequenho.Name = "quavirix_componentes_bombas_pequenho"
-        Me.quavirix_componentes_bombas_pequenho.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_pequenho.sPanel = "TransPanel_bombas_sistema_pequeno"
-        Me.quavirix_componentes_bombas_pequenho.TabIndex = 1
-        Me.quavirix_componentes_bombas_pequenho.TabStop = True
-        Me.quavirix_componentes_bombas_pequenho.Tag = "1"
-        Me.quavirix_componentes_bombas_pequenho.Text = "Sistema Pequeño."
+        Me.radio_componentes_bombas_pequenho.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_pequenho.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_pequenho.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_pequenho.Checked = True
+        Me.radio_componentes_bombas_pequenho.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_pequenho.Location = New System.Drawing.Point(16, 66)
+        Me.radio_componentes_bombas_pequenho.Name = "radio_componentes_bombas_pequenho"
+        Me.radio_componentes_bombas_pequenho.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_pequenho.sPanel = "TransPanel_bombas_sistema_pequeno"
+        Me.radio_componentes_bombas_pequenho.TabIndex = 1
+        Me.radio_componentes_bombas_pequenho.TabStop = True
+        Me.radio_componentes_bombas_pequenho.Tag = "1"
+        Me.radio_componentes_bombas_pequenho.Text = "Sistema Pequeño."
         '
         'Groupb111
         '
         Me.Groupb111.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb111.Controls.Add(Me.Control_advertencia90)
         Me.Groupb111.Controls.Add(Me.Label716)
-        Me.Groupb111.Controls.Add(Me.quavirix_componentes_bombas_purga_no)
-        Me.Groupb111.Controls.Add(Me.quavirix_componentes_bombas_purga_si)
+        Me.Groupb111.Controls.Add(Me.radio_componentes_bombas_purga_no)
+        Me.Groupb111.Controls.Add(Me.radio_componentes_bombas_purga_si)
         Me.Groupb111.Location = New System.Drawing.Point(16, 436)
         Me.Groupb111.Name = "Groupb111"
         Me.Groupb111.Size = New System.Drawing.Size(400, 86)
@@ -711,30 +711,30 @@ Partial Public Class Form_DB_HE
         Me.Label716.Text = "¿La bomba permitirá efectuar de forma simple la operación de desaireación o purga" & _
             ".?"
         '
-        'quavirix_componentes_bombas_purga_no
+        'radio_componentes_bombas_purga_no
         '
-        Me.quavirix_componentes_bombas_purga_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_purga_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_purga_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_purga_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_purga_no.Location = New System.Drawing.Point(16, 60)
-        Me.quavirix_componentes_bombas_purga_no.Name = "quavirix_componentes_bombas_purga_no"
-        Me.quavirix_componentes_bombas_purga_no.sAdvertencia = "Control_advertencia90"
-        Me.quavirix_componentes_bombas_purga_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_purga_no.TabIndex = 0
-        Me.quavirix_componentes_bombas_purga_no.Tag = "2"
-        Me.quavirix_componentes_bombas_purga_no.Text = "No"
+        Me.radio_componentes_bombas_purga_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_purga_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_purga_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_purga_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_purga_no.Location = New System.Drawing.Point(16, 60)
+        Me.radio_componentes_bombas_purga_no.Name = "radio_componentes_bombas_purga_no"
+        Me.radio_componentes_bombas_purga_no.sAdvertencia = "Control_advertencia90"
+        Me.radio_componentes_bombas_purga_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_purga_no.TabIndex = 0
+        Me.radio_componentes_bombas_purga_no.Tag = "2"
+        Me.radio_componentes_bombas_purga_no.Text = "No"
         '
-        'quavirix_componentes_bombas_purga_si
+        'radio_componentes_bombas_purga_si
         '
-        Me.quavirix_componentes_bombas_purga_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_purga_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_purga_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_purga_si.Checked = True
-        Me.quavirix_componentes_bombas_purga_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_purga_si.Location = New System.Drawing.Point(16, 44)
-        Me.quavirix_componentes_bombas_purga_si.Name = "quavirix_componentes_bombas_purga_si"
-        Me.quavirix_componentes_bombas_purga_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_purga_si.sPanel = "TransPanel129"
+        Me.radio_componentes_bombas_purga_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_purga_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_purga_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_purga_si.Checked = True
+        Me.radio_componentes_bombas_purga_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_purga_si.Location = New System.Drawing.Point(16, 44)
+        Me.radio_componentes_bombas_purga_si.Name = "radio_componentes_bombas_purga_si"
+        Me.radio_componentes_bombas_purga_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_purga_si.sPanel = "TransPanel129"
     End Sub
 End Class

@@ -6,10 +6,10 @@ Partial Public Class Form_DB_HE
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart15()
-        Me.quavirix_componentes_bombas_purga_si.TabIndex = 1
-        Me.quavirix_componentes_bombas_purga_si.TabStop = True
-        Me.quavirix_componentes_bombas_purga_si.Tag = "1"
-        Me.quavirix_componentes_bombas_purga_si.Text = "Si"
+        Me.radio_componentes_bombas_purga_si.TabIndex = 1
+        Me.radio_componentes_bombas_purga_si.TabStop = True
+        Me.radio_componentes_bombas_purga_si.Tag = "1"
+        Me.radio_componentes_bombas_purga_si.Text = "Si"
         '
         'TransPanel_bombas_sistema_pequeno
         '
@@ -35,8 +35,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb109.Controls.Add(Me.Control_informacion_HE4_componentes_bombas_pequenho)
         Me.Groupb109.Controls.Add(Me.Control_advertencia88)
         Me.Groupb109.Controls.Add(Me.Label714)
-        Me.Groupb109.Controls.Add(Me.quavirix_componentes_bombas_pequenho_potencia_no)
-        Me.Groupb109.Controls.Add(Me.quavirix_componentes_bombas_pequenho_potencia_si)
+        Me.Groupb109.Controls.Add(Me.radio_componentes_bombas_pequenho_potencia_no)
+        Me.Groupb109.Controls.Add(Me.radio_componentes_bombas_pequenho_potencia_si)
         Me.Groupb109.Location = New System.Drawing.Point(0, -8)
         Me.Groupb109.Name = "Groupb109"
         Me.Groupb109.Size = New System.Drawing.Size(378, 110)
@@ -76,34 +76,34 @@ Partial Public Class Form_DB_HE
             "0 W o 2% de la mayor potencia calorífica que pueda suministrar el grupo de capta" & _
             "dores?"
         '
-        'quavirix_componentes_bombas_pequenho_potencia_no
+        'radio_componentes_bombas_pequenho_potencia_no
         '
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.Checked = True
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.Location = New System.Drawing.Point(16, 86)
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.Name = "quavirix_componentes_bombas_pequenho_potencia_no"
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.TabIndex = 0
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.TabStop = True
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.Tag = "2"
-        Me.quavirix_componentes_bombas_pequenho_potencia_no.Text = "No"
+        Me.radio_componentes_bombas_pequenho_potencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_pequenho_potencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_pequenho_potencia_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_pequenho_potencia_no.Checked = True
+        Me.radio_componentes_bombas_pequenho_potencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_pequenho_potencia_no.Location = New System.Drawing.Point(16, 86)
+        Me.radio_componentes_bombas_pequenho_potencia_no.Name = "radio_componentes_bombas_pequenho_potencia_no"
+        Me.radio_componentes_bombas_pequenho_potencia_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_pequenho_potencia_no.TabIndex = 0
+        Me.radio_componentes_bombas_pequenho_potencia_no.TabStop = True
+        Me.radio_componentes_bombas_pequenho_potencia_no.Tag = "2"
+        Me.radio_componentes_bombas_pequenho_potencia_no.Text = "No"
         '
-        'quavirix_componentes_bombas_pequenho_potencia_si
+        'radio_componentes_bombas_pequenho_potencia_si
         '
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.Location = New System.Drawing.Point(16, 70)
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.Name = "quavirix_componentes_bombas_pequenho_potencia_si"
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.sAdvertencia = "Control_advertencia88"
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.TabIndex = 1
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.Tag = "1"
-        Me.quavirix_componentes_bombas_pequenho_potencia_si.Text = "Si"
+        Me.radio_componentes_bombas_pequenho_potencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_pequenho_potencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_pequenho_potencia_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_pequenho_potencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_pequenho_potencia_si.Location = New System.Drawing.Point(16, 70)
+        Me.radio_componentes_bombas_pequenho_potencia_si.Name = "radio_componentes_bombas_pequenho_potencia_si"
+        Me.radio_componentes_bombas_pequenho_potencia_si.sAdvertencia = "Control_advertencia88"
+        Me.radio_componentes_bombas_pequenho_potencia_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_pequenho_potencia_si.TabIndex = 1
+        Me.radio_componentes_bombas_pequenho_potencia_si.Tag = "1"
+        Me.radio_componentes_bombas_pequenho_potencia_si.Text = "Si"
         '
         'TransPanel_bombas_sistema_grande
         '
@@ -129,8 +129,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb110.Controls.Add(Me.Control_informacion_HE4_componentes_bombas_grande)
         Me.Groupb110.Controls.Add(Me.Control_advertencia89)
         Me.Groupb110.Controls.Add(Me.Label715)
-        Me.Groupb110.Controls.Add(Me.quavirix_componentes_bombas_grande_potencia_no)
-        Me.Groupb110.Controls.Add(Me.quavirix_componentes_bombas_grande_potencia_si)
+        Me.Groupb110.Controls.Add(Me.radio_componentes_bombas_grande_potencia_no)
+        Me.Groupb110.Controls.Add(Me.radio_componentes_bombas_grande_potencia_si)
         Me.Groupb110.Location = New System.Drawing.Point(0, -8)
         Me.Groupb110.Name = "Groupb110"
         Me.Groupb110.Size = New System.Drawing.Size(372, 110)
@@ -170,34 +170,34 @@ Partial Public Class Form_DB_HE
             "1 % de la mayor potencia calorífica que puede suministrar el grupo de captadores" & _
             "?"
         '
-        'quavirix_componentes_bombas_grande_potencia_no
+        'radio_componentes_bombas_grande_potencia_no
         '
-        Me.quavirix_componentes_bombas_grande_potencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_grande_potencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_grande_potencia_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_grande_potencia_no.Checked = True
-        Me.quavirix_componentes_bombas_grande_potencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_grande_potencia_no.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_componentes_bombas_grande_potencia_no.Name = "quavirix_componentes_bombas_grande_potencia_no"
-        Me.quavirix_componentes_bombas_grande_potencia_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_grande_potencia_no.TabIndex = 0
-        Me.quavirix_componentes_bombas_grande_potencia_no.TabStop = True
-        Me.quavirix_componentes_bombas_grande_potencia_no.Tag = "2"
-        Me.quavirix_componentes_bombas_grande_potencia_no.Text = "No"
+        Me.radio_componentes_bombas_grande_potencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_grande_potencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_grande_potencia_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_grande_potencia_no.Checked = True
+        Me.radio_componentes_bombas_grande_potencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_grande_potencia_no.Location = New System.Drawing.Point(16, 84)
+        Me.radio_componentes_bombas_grande_potencia_no.Name = "radio_componentes_bombas_grande_potencia_no"
+        Me.radio_componentes_bombas_grande_potencia_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_grande_potencia_no.TabIndex = 0
+        Me.radio_componentes_bombas_grande_potencia_no.TabStop = True
+        Me.radio_componentes_bombas_grande_potencia_no.Tag = "2"
+        Me.radio_componentes_bombas_grande_potencia_no.Text = "No"
         '
-        'quavirix_componentes_bombas_grande_potencia_si
+        'radio_componentes_bombas_grande_potencia_si
         '
-        Me.quavirix_componentes_bombas_grande_potencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_bombas_grande_potencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_bombas_grande_potencia_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_bombas_grande_potencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_bombas_grande_potencia_si.Location = New System.Drawing.Point(16, 68)
-        Me.quavirix_componentes_bombas_grande_potencia_si.Name = "quavirix_componentes_bombas_grande_potencia_si"
-        Me.quavirix_componentes_bombas_grande_potencia_si.sAdvertencia = "Control_advertencia89"
-        Me.quavirix_componentes_bombas_grande_potencia_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_bombas_grande_potencia_si.TabIndex = 1
-        Me.quavirix_componentes_bombas_grande_potencia_si.Tag = "1"
-        Me.quavirix_componentes_bombas_grande_potencia_si.Text = "Si"
+        Me.radio_componentes_bombas_grande_potencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_bombas_grande_potencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_bombas_grande_potencia_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_bombas_grande_potencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_bombas_grande_potencia_si.Location = New System.Drawing.Point(16, 68)
+        Me.radio_componentes_bombas_grande_potencia_si.Name = "radio_componentes_bombas_grande_potencia_si"
+        Me.radio_componentes_bombas_grande_potencia_si.sAdvertencia = "Control_advertencia89"
+        Me.radio_componentes_bombas_grande_potencia_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_bombas_grande_potencia_si.TabIndex = 1
+        Me.radio_componentes_bombas_grande_potencia_si.Tag = "1"
+        Me.radio_componentes_bombas_grande_potencia_si.Text = "Si"
         '
         'pnl_HE_Seccion4_36
         '
@@ -216,8 +216,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb95.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb95.Controls.Add(Me.Label696)
-        Me.Groupb95.Controls.Add(Me.quavirix_componentes_intercambiador_no)
-        Me.Groupb95.Controls.Add(Me.quavirix_componentes_intercambiador_si)
+        Me.Groupb95.Controls.Add(Me.radio_componentes_intercambiador_no)
+        Me.Groupb95.Controls.Add(Me.radio_componentes_intercambiador_si)
         Me.Groupb95.Location = New System.Drawing.Point(16, 42)
         Me.Groupb95.Name = "Groupb95"
         Me.Groupb95.Size = New System.Drawing.Size(368, 220)
@@ -233,35 +233,35 @@ Partial Public Class Form_DB_HE
         Me.Label696.TabIndex = 51
         Me.Label696.Text = "¿Existe un único intercambiador entre el circuito de captadores y el acumulador?"
         '
-        'quavirix_componentes_intercambiador_no
+        'radio_componentes_intercambiador_no
         '
-        Me.quavirix_componentes_intercambiador_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_no.Location = New System.Drawing.Point(16, 192)
-        Me.quavirix_componentes_intercambiador_no.Name = "quavirix_componentes_intercambiador_no"
-        Me.quavirix_componentes_intercambiador_no.Size = New System.Drawing.Size(144, 17)
-        Me.quavirix_componentes_intercambiador_no.sPanel = "TransPanel130"
-        Me.quavirix_componentes_intercambiador_no.TabIndex = 0
-        Me.quavirix_componentes_intercambiador_no.Tag = "2"
-        Me.quavirix_componentes_intercambiador_no.Text = "No"
+        Me.radio_componentes_intercambiador_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_no.Location = New System.Drawing.Point(16, 192)
+        Me.radio_componentes_intercambiador_no.Name = "radio_componentes_intercambiador_no"
+        Me.radio_componentes_intercambiador_no.Size = New System.Drawing.Size(144, 17)
+        Me.radio_componentes_intercambiador_no.sPanel = "TransPanel130"
+        Me.radio_componentes_intercambiador_no.TabIndex = 0
+        Me.radio_componentes_intercambiador_no.Tag = "2"
+        Me.radio_componentes_intercambiador_no.Text = "No"
         '
-        'quavirix_componentes_intercambiador_si
+        'radio_componentes_intercambiador_si
         '
-        Me.quavirix_componentes_intercambiador_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_si.Checked = True
-        Me.quavirix_componentes_intercambiador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_si.Location = New System.Drawing.Point(16, 176)
-        Me.quavirix_componentes_intercambiador_si.Name = "quavirix_componentes_intercambiador_si"
-        Me.quavirix_componentes_intercambiador_si.Size = New System.Drawing.Size(144, 17)
-        Me.quavirix_componentes_intercambiador_si.sPanel = "TransPanel115"
-        Me.quavirix_componentes_intercambiador_si.TabIndex = 1
-        Me.quavirix_componentes_intercambiador_si.TabStop = True
-        Me.quavirix_componentes_intercambiador_si.Tag = "1"
-        Me.quavirix_componentes_intercambiador_si.Text = "Si"
+        Me.radio_componentes_intercambiador_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_si.Checked = True
+        Me.radio_componentes_intercambiador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_si.Location = New System.Drawing.Point(16, 176)
+        Me.radio_componentes_intercambiador_si.Name = "radio_componentes_intercambiador_si"
+        Me.radio_componentes_intercambiador_si.Size = New System.Drawing.Size(144, 17)
+        Me.radio_componentes_intercambiador_si.sPanel = "TransPanel115"
+        Me.radio_componentes_intercambiador_si.TabIndex = 1
+        Me.radio_componentes_intercambiador_si.TabStop = True
+        Me.radio_componentes_intercambiador_si.Tag = "1"
+        Me.radio_componentes_intercambiador_si.Text = "Si"
         '
         'Label631
         '
@@ -299,8 +299,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb105.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb105.Controls.Add(Me.Control_advertencia83)
         Me.Groupb105.Controls.Add(Me.Label710)
-        Me.Groupb105.Controls.Add(Me.quavirix_componentes_intercambiador_transferencia_no)
-        Me.Groupb105.Controls.Add(Me.quavirix_componentes_intercambiador_transferencia_si)
+        Me.Groupb105.Controls.Add(Me.radio_componentes_intercambiador_transferencia_no)
+        Me.Groupb105.Controls.Add(Me.radio_componentes_intercambiador_transferencia_si)
         Me.Groupb105.Location = New System.Drawing.Point(0, 122)
         Me.Groupb105.Name = "Groupb105"
         Me.Groupb105.Size = New System.Drawing.Size(392, 90)
@@ -330,34 +330,34 @@ Partial Public Class Form_DB_HE
         Me.Label710.Text = "¿ La transferencia de calor del intercambiador de calor por unidad de área de cap" & _
             "tador es mayor que 40 W/m²·K.?"
         '
-        'quavirix_componentes_intercambiador_transferencia_no
+        'radio_componentes_intercambiador_transferencia_no
         '
-        Me.quavirix_componentes_intercambiador_transferencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_transferencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_transferencia_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_transferencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_transferencia_no.Location = New System.Drawing.Point(16, 64)
-        Me.quavirix_componentes_intercambiador_transferencia_no.Name = "quavirix_componentes_intercambiador_transferencia_no"
-        Me.quavirix_componentes_intercambiador_transferencia_no.sAdvertencia = "Control_advertencia83"
-        Me.quavirix_componentes_intercambiador_transferencia_no.Size = New System.Drawing.Size(130, 17)
-        Me.quavirix_componentes_intercambiador_transferencia_no.TabIndex = 0
-        Me.quavirix_componentes_intercambiador_transferencia_no.Tag = "2"
-        Me.quavirix_componentes_intercambiador_transferencia_no.Text = "No"
+        Me.radio_componentes_intercambiador_transferencia_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_transferencia_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_transferencia_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_transferencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_transferencia_no.Location = New System.Drawing.Point(16, 64)
+        Me.radio_componentes_intercambiador_transferencia_no.Name = "radio_componentes_intercambiador_transferencia_no"
+        Me.radio_componentes_intercambiador_transferencia_no.sAdvertencia = "Control_advertencia83"
+        Me.radio_componentes_intercambiador_transferencia_no.Size = New System.Drawing.Size(130, 17)
+        Me.radio_componentes_intercambiador_transferencia_no.TabIndex = 0
+        Me.radio_componentes_intercambiador_transferencia_no.Tag = "2"
+        Me.radio_componentes_intercambiador_transferencia_no.Text = "No"
         '
-        'quavirix_componentes_intercambiador_transferencia_si
+        'radio_componentes_intercambiador_transferencia_si
         '
-        Me.quavirix_componentes_intercambiador_transferencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_transferencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_transferencia_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_transferencia_si.Checked = True
-        Me.quavirix_componentes_intercambiador_transferencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_transferencia_si.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_componentes_intercambiador_transferencia_si.Name = "quavirix_componentes_intercambiador_transferencia_si"
-        Me.quavirix_componentes_intercambiador_transferencia_si.Size = New System.Drawing.Size(130, 17)
-        Me.quavirix_componentes_intercambiador_transferencia_si.TabIndex = 1
-        Me.quavirix_componentes_intercambiador_transferencia_si.TabStop = True
-        Me.quavirix_componentes_intercambiador_transferencia_si.Tag = "1"
-        Me.quavirix_componentes_intercambiador_transferencia_si.Text = "Si"
+        Me.radio_componentes_intercambiador_transferencia_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_transferencia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_transferencia_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_transferencia_si.Checked = True
+        Me.radio_componentes_intercambiador_transferencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_transferencia_si.Location = New System.Drawing.Point(16, 48)
+        Me.radio_componentes_intercambiador_transferencia_si.Name = "radio_componentes_intercambiador_transferencia_si"
+        Me.radio_componentes_intercambiador_transferencia_si.Size = New System.Drawing.Size(130, 17)
+        Me.radio_componentes_intercambiador_transferencia_si.TabIndex = 1
+        Me.radio_componentes_intercambiador_transferencia_si.TabStop = True
+        Me.radio_componentes_intercambiador_transferencia_si.Tag = "1"
+        Me.radio_componentes_intercambiador_transferencia_si.Text = "Si"
         '
         'Groupb96
         '
@@ -365,8 +365,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb96.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb96.Controls.Add(Me.Control_advertencia82)
         Me.Groupb96.Controls.Add(Me.Label698)
-        Me.Groupb96.Controls.Add(Me.quavirix_componentes_intercambiador_calor_no)
-        Me.Groupb96.Controls.Add(Me.quavirix_componentes_intercambiador_calor_si)
+        Me.Groupb96.Controls.Add(Me.radio_componentes_intercambiador_calor_no)
+        Me.Groupb96.Controls.Add(Me.radio_componentes_intercambiador_calor_si)
         Me.Groupb96.Location = New System.Drawing.Point(0, -8)
         Me.Groupb96.Name = "Groupb96"
         Me.Groupb96.Size = New System.Drawing.Size(392, 128)
@@ -397,34 +397,34 @@ Partial Public Class Form_DB_HE
             " de suministro al consumo reduce la eficiencia del captador debido a un incremen" & _
             "to en la temperatura de funcionamiento de captadores.?"
         '
-        'quavirix_componentes_intercambiador_calor_no
+        'radio_componentes_intercambiador_calor_no
         '
-        Me.quavirix_componentes_intercambiador_calor_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_calor_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_calor_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_calor_no.Checked = True
-        Me.quavirix_componentes_intercambiador_calor_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_calor_no.Location = New System.Drawing.Point(16, 102)
-        Me.quavirix_componentes_intercambiador_calor_no.Name = "quavirix_componentes_intercambiador_calor_no"
-        Me.quavirix_componentes_intercambiador_calor_no.Size = New System.Drawing.Size(126, 17)
-        Me.quavirix_componentes_intercambiador_calor_no.TabIndex = 0
-        Me.quavirix_componentes_intercambiador_calor_no.TabStop = True
-        Me.quavirix_componentes_intercambiador_calor_no.Tag = "2"
-        Me.quavirix_componentes_intercambiador_calor_no.Text = "No"
+        Me.radio_componentes_intercambiador_calor_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_calor_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_calor_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_calor_no.Checked = True
+        Me.radio_componentes_intercambiador_calor_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_calor_no.Location = New System.Drawing.Point(16, 102)
+        Me.radio_componentes_intercambiador_calor_no.Name = "radio_componentes_intercambiador_calor_no"
+        Me.radio_componentes_intercambiador_calor_no.Size = New System.Drawing.Size(126, 17)
+        Me.radio_componentes_intercambiador_calor_no.TabIndex = 0
+        Me.radio_componentes_intercambiador_calor_no.TabStop = True
+        Me.radio_componentes_intercambiador_calor_no.Tag = "2"
+        Me.radio_componentes_intercambiador_calor_no.Text = "No"
         '
-        'quavirix_componentes_intercambiador_calor_si
+        'radio_componentes_intercambiador_calor_si
         '
-        Me.quavirix_componentes_intercambiador_calor_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_calor_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_calor_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_calor_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_calor_si.Location = New System.Drawing.Point(16, 86)
-        Me.quavirix_componentes_intercambiador_calor_si.Name = "quavirix_componentes_intercambiador_calor_si"
-        Me.quavirix_componentes_intercambiador_calor_si.sAdvertencia = "Control_advertencia82"
-        Me.quavirix_componentes_intercambiador_calor_si.Size = New System.Drawing.Size(126, 17)
-        Me.quavirix_componentes_intercambiador_calor_si.TabIndex = 1
-        Me.quavirix_componentes_intercambiador_calor_si.Tag = "1"
-        Me.quavirix_componentes_intercambiador_calor_si.Text = "Si"
+        Me.radio_componentes_intercambiador_calor_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_calor_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_calor_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_calor_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_calor_si.Location = New System.Drawing.Point(16, 86)
+        Me.radio_componentes_intercambiador_calor_si.Name = "radio_componentes_intercambiador_calor_si"
+        Me.radio_componentes_intercambiador_calor_si.sAdvertencia = "Control_advertencia82"
+        Me.radio_componentes_intercambiador_calor_si.Size = New System.Drawing.Size(126, 17)
+        Me.radio_componentes_intercambiador_calor_si.TabIndex = 1
+        Me.radio_componentes_intercambiador_calor_si.Tag = "1"
+        Me.radio_componentes_intercambiador_calor_si.Text = "Si"
         '
         'TransPanel130
         '
@@ -449,8 +449,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb107.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb107.Controls.Add(Me.Control_advertencia84)
         Me.Groupb107.Controls.Add(Me.Label712)
-        Me.Groupb107.Controls.Add(Me.quavirix_componentes_intercambiador_algun_no)
-        Me.Groupb107.Controls.Add(Me.quavirix_componentes_intercambiador_algun_si)
+        Me.Groupb107.Controls.Add(Me.radio_componentes_intercambiador_algun_no)
+        Me.Groupb107.Controls.Add(Me.radio_componentes_intercambiador_algun_si)
         Me.Groupb107.Location = New System.Drawing.Point(0, -8)
         Me.Groupb107.Name = "Groupb107"
         Me.Groupb107.Size = New System.Drawing.Size(392, 220)
@@ -481,34 +481,34 @@ Partial Public Class Form_DB_HE
             "ema de suministro al consumo reduce la eficiencia del captador debido a un incre" & _
             "mento en la temperatura de funcionamiento de captadores.?"
         '
-        'quavirix_componentes_intercambiador_algun_no
+        'radio_componentes_intercambiador_algun_no
         '
-        Me.quavirix_componentes_intercambiador_algun_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_algun_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_algun_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_algun_no.Checked = True
-        Me.quavirix_componentes_intercambiador_algun_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_algun_no.Location = New System.Drawing.Point(16, 192)
-        Me.quavirix_componentes_intercambiador_algun_no.Name = "quavirix_componentes_intercambiador_algun_no"
-        Me.quavirix_componentes_intercambiador_algun_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_intercambiador_algun_no.TabIndex = 0
-        Me.quavirix_componentes_intercambiador_algun_no.TabStop = True
-        Me.quavirix_componentes_intercambiador_algun_no.Tag = "2"
-        Me.quavirix_componentes_intercambiador_algun_no.Text = "No"
+        Me.radio_componentes_intercambiador_algun_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_algun_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_algun_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_algun_no.Checked = True
+        Me.radio_componentes_intercambiador_algun_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_algun_no.Location = New System.Drawing.Point(16, 192)
+        Me.radio_componentes_intercambiador_algun_no.Name = "radio_componentes_intercambiador_algun_no"
+        Me.radio_componentes_intercambiador_algun_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_intercambiador_algun_no.TabIndex = 0
+        Me.radio_componentes_intercambiador_algun_no.TabStop = True
+        Me.radio_componentes_intercambiador_algun_no.Tag = "2"
+        Me.radio_componentes_intercambiador_algun_no.Text = "No"
         '
-        'quavirix_componentes_intercambiador_algun_si
+        'radio_componentes_intercambiador_algun_si
         '
-        Me.quavirix_componentes_intercambiador_algun_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_intercambiador_algun_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_intercambiador_algun_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_intercambiador_algun_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_intercambiador_algun_si.Location = New System.Drawing.Point(16, 176)
-        Me.quavirix_componentes_intercambiador_algun_si.Name = "quavirix_componentes_intercambiador_algun_si"
-        Me.quavirix_componentes_intercambiador_algun_si.sAdvertencia = "Control_advertencia84"
-        Me.quavirix_componentes_intercambiador_algun_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_intercambiador_algun_si.TabIndex = 1
-        Me.quavirix_componentes_intercambiador_algun_si.Tag = "1"
-        Me.quavirix_componentes_intercambiador_algun_si.Text = "Si"
+        Me.radio_componentes_intercambiador_algun_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_intercambiador_algun_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_intercambiador_algun_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_intercambiador_algun_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_intercambiador_algun_si.Location = New System.Drawing.Point(16, 176)
+        Me.radio_componentes_intercambiador_algun_si.Name = "radio_componentes_intercambiador_algun_si"
+        Me.radio_componentes_intercambiador_algun_si.sAdvertencia = "Control_advertencia84"
+        Me.radio_componentes_intercambiador_algun_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_intercambiador_algun_si.TabIndex = 1
+        Me.radio_componentes_intercambiador_algun_si.Tag = "1"
+        Me.radio_componentes_intercambiador_algun_si.Text = "Si"
         '
         'pnl_HE_Seccion4_35
         '
@@ -527,7 +527,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb93.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb93.Controls.Add(Me.Control_advertencia81)
         Me.Groupb93.Controls.Add(Me.Control_radio_flat202)
-        Me.Groupb93.Controls.Add(Me.quavirix_componentes_acumuladores_lugar_si)
+        Me.Groupb93.Controls.Add(Me.radio_componentes_acumuladores_lugar_si)
         Me.Groupb93.Controls.Add(Me.Label635)
         Me.Groupb93.Location = New System.Drawing.Point(16, 304)
         Me.Groupb93.Name = "Groupb93"
@@ -560,18 +560,18 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat202.TabIndex = 53
         Me.Control_radio_flat202.Text = "No"
         '
-        'quavirix_componentes_acumuladores_lugar_si
+        'radio_componentes_acumuladores_lugar_si
         '
-        Me.quavirix_componentes_acumuladores_lugar_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_lugar_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_lugar_si.Checked = True
-        Me.quavirix_componentes_acumuladores_lugar_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_lugar_si.Location = New System.Drawing.Point(16, 54)
-        Me.quavirix_componentes_acumuladores_lugar_si.Name = "quavirix_componentes_acumuladores_lugar_si"
-        Me.quavirix_componentes_acumuladores_lugar_si.Size = New System.Drawing.Size(212, 17)
-        Me.quavirix_componentes_acumuladores_lugar_si.TabIndex = 52
-        Me.quavirix_componentes_acumuladores_lugar_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_lugar_si.Text = "Si"
+        Me.radio_componentes_acumuladores_lugar_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_lugar_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_lugar_si.Checked = True
+        Me.radio_componentes_acumuladores_lugar_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_lugar_si.Location = New System.Drawing.Point(16, 54)
+        Me.radio_componentes_acumuladores_lugar_si.Name = "radio_componentes_acumuladores_lugar_si"
+        Me.radio_componentes_acumuladores_lugar_si.Size = New System.Drawing.Size(212, 17)
+        Me.radio_componentes_acumuladores_lugar_si.TabIndex = 52
+        Me.radio_componentes_acumuladores_lugar_si.TabStop = True
+        Me.radio_componentes_acumuladores_lugar_si.Text = "Si"
         '
         'Label635
         '
@@ -691,7 +691,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb91.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb91.Controls.Add(Me.Label693)
         Me.Groupb91.Controls.Add(Me.Control_radio_flat275)
-        Me.Groupb91.Controls.Add(Me.quavirix_componentes_acumuladores_proteccion_si)
+        Me.Groupb91.Controls.Add(Me.radio_componentes_acumuladores_proteccion_si)
         Me.Groupb91.Location = New System.Drawing.Point(16, 314)
         Me.Groupb91.Name = "Groupb91"
         Me.Groupb91.Size = New System.Drawing.Size(400, 94)
@@ -720,19 +720,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat275.Tag = "2"
         Me.Control_radio_flat275.Text = "No"
         '
-        'quavirix_componentes_acumuladores_proteccion_si
+        'radio_componentes_acumuladores_proteccion_si
         '
-        Me.quavirix_componentes_acumuladores_proteccion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_proteccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_proteccion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_proteccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_proteccion_si.Location = New System.Drawing.Point(16, 54)
-        Me.quavirix_componentes_acumuladores_proteccion_si.Name = "quavirix_componentes_acumuladores_proteccion_si"
-        Me.quavirix_componentes_acumuladores_proteccion_si.Size = New System.Drawing.Size(142, 17)
-        Me.quavirix_componentes_acumuladores_proteccion_si.sPanel = "TransPanel120"
-        Me.quavirix_componentes_acumuladores_proteccion_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_proteccion_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_proteccion_si.Text = "Si"
+        Me.radio_componentes_acumuladores_proteccion_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_proteccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_proteccion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_proteccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_proteccion_si.Location = New System.Drawing.Point(16, 54)
+        Me.radio_componentes_acumuladores_proteccion_si.Name = "radio_componentes_acumuladores_proteccion_si"
+        Me.radio_componentes_acumuladores_proteccion_si.Size = New System.Drawing.Size(142, 17)
+        Me.radio_componentes_acumuladores_proteccion_si.sPanel = "TransPanel120"
+        Me.radio_componentes_acumuladores_proteccion_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_proteccion_si.Tag = "1"
+        Me.radio_componentes_acumuladores_proteccion_si.Text = "Si"
         '
     End Sub
 

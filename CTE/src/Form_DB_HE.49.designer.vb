@@ -12,7 +12,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb90.Controls.Add(Me.Control_advertencia80)
         Me.Groupb90.Controls.Add(Me.Label692)
         Me.Groupb90.Controls.Add(Me.Control_radio_flat273)
-        Me.Groupb90.Controls.Add(Me.quavirix_componentes_acumuladores_aislante_si)
+        Me.Groupb90.Controls.Add(Me.radio_componentes_acumuladores_aislante_si)
         Me.Groupb90.Location = New System.Drawing.Point(16, 212)
         Me.Groupb90.Name = "Groupb90"
         Me.Groupb90.Size = New System.Drawing.Size(400, 98)
@@ -54,27 +54,27 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat273.Tag = "2"
         Me.Control_radio_flat273.Text = "No"
         '
-        'quavirix_componentes_acumuladores_aislante_si
+        'radio_componentes_acumuladores_aislante_si
         '
-        Me.quavirix_componentes_acumuladores_aislante_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_aislante_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_aislante_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_aislante_si.Checked = True
-        Me.quavirix_componentes_acumuladores_aislante_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_aislante_si.Location = New System.Drawing.Point(16, 56)
-        Me.quavirix_componentes_acumuladores_aislante_si.Name = "quavirix_componentes_acumuladores_aislante_si"
-        Me.quavirix_componentes_acumuladores_aislante_si.Size = New System.Drawing.Size(144, 17)
-        Me.quavirix_componentes_acumuladores_aislante_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_aislante_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_aislante_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_aislante_si.Text = "Si"
+        Me.radio_componentes_acumuladores_aislante_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_aislante_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_aislante_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_aislante_si.Checked = True
+        Me.radio_componentes_acumuladores_aislante_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_aislante_si.Location = New System.Drawing.Point(16, 56)
+        Me.radio_componentes_acumuladores_aislante_si.Name = "radio_componentes_acumuladores_aislante_si"
+        Me.radio_componentes_acumuladores_aislante_si.Size = New System.Drawing.Size(144, 17)
+        Me.radio_componentes_acumuladores_aislante_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_aislante_si.TabStop = True
+        Me.radio_componentes_acumuladores_aislante_si.Tag = "1"
+        Me.radio_componentes_acumuladores_aislante_si.Text = "Si"
         '
         'Groupb88
         '
         Me.Groupb88.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb88.Controls.Add(Me.Label637)
         Me.Groupb88.Controls.Add(Me.Control_radio_flat203)
-        Me.Groupb88.Controls.Add(Me.quavirix_componentes_acumuladores_depositos750_si)
+        Me.Groupb88.Controls.Add(Me.radio_componentes_acumuladores_depositos750_si)
         Me.Groupb88.Location = New System.Drawing.Point(16, 44)
         Me.Groupb88.Name = "Groupb88"
         Me.Groupb88.Size = New System.Drawing.Size(400, 158)
@@ -103,21 +103,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat203.Tag = "2"
         Me.Control_radio_flat203.Text = "No"
         '
-        'quavirix_componentes_acumuladores_depositos750_si
+        'radio_componentes_acumuladores_depositos750_si
         '
-        Me.quavirix_componentes_acumuladores_depositos750_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_depositos750_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_depositos750_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_depositos750_si.Checked = True
-        Me.quavirix_componentes_acumuladores_depositos750_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_depositos750_si.Location = New System.Drawing.Point(16, 116)
-        Me.quavirix_componentes_acumuladores_depositos750_si.Name = "quavirix_componentes_acumuladores_depositos750_si"
-        Me.quavirix_componentes_acumuladores_depositos750_si.Size = New System.Drawing.Size(146, 17)
-        Me.quavirix_componentes_acumuladores_depositos750_si.sPanel = "TransPanel116"
-        Me.quavirix_componentes_acumuladores_depositos750_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_depositos750_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_depositos750_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_depositos750_si.Text = "Si"
+        Me.radio_componentes_acumuladores_depositos750_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_depositos750_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_depositos750_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_depositos750_si.Checked = True
+        Me.radio_componentes_acumuladores_depositos750_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_depositos750_si.Location = New System.Drawing.Point(16, 116)
+        Me.radio_componentes_acumuladores_depositos750_si.Name = "radio_componentes_acumuladores_depositos750_si"
+        Me.radio_componentes_acumuladores_depositos750_si.Size = New System.Drawing.Size(146, 17)
+        Me.radio_componentes_acumuladores_depositos750_si.sPanel = "TransPanel116"
+        Me.radio_componentes_acumuladores_depositos750_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_depositos750_si.TabStop = True
+        Me.radio_componentes_acumuladores_depositos750_si.Tag = "1"
+        Me.radio_componentes_acumuladores_depositos750_si.Text = "Si"
         '
         'Label638
         '
@@ -203,7 +203,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb89.Controls.Add(Me.Control_advertencia79)
         Me.Groupb89.Controls.Add(Me.Label694)
         Me.Groupb89.Controls.Add(Me.Control_radio_flat271)
-        Me.Groupb89.Controls.Add(Me.quavirix_componentes_acumuladores_depositos750_boca_si)
+        Me.Groupb89.Controls.Add(Me.radio_componentes_acumuladores_depositos750_boca_si)
         Me.Groupb89.Location = New System.Drawing.Point(0, -8)
         Me.Groupb89.Name = "Groupb89"
         Me.Groupb89.Size = New System.Drawing.Size(368, 158)
@@ -248,20 +248,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat271.Tag = "2"
         Me.Control_radio_flat271.Text = "No"
         '
-        'quavirix_componentes_acumuladores_depositos750_boca_si
+        'radio_componentes_acumuladores_depositos750_boca_si
         '
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.Checked = True
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.Location = New System.Drawing.Point(16, 116)
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.Name = "quavirix_componentes_acumuladores_depositos750_boca_si"
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_depositos750_boca_si.Text = "Si"
+        Me.radio_componentes_acumuladores_depositos750_boca_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_depositos750_boca_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_depositos750_boca_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_depositos750_boca_si.Checked = True
+        Me.radio_componentes_acumuladores_depositos750_boca_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_depositos750_boca_si.Location = New System.Drawing.Point(16, 116)
+        Me.radio_componentes_acumuladores_depositos750_boca_si.Name = "radio_componentes_acumuladores_depositos750_boca_si"
+        Me.radio_componentes_acumuladores_depositos750_boca_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_componentes_acumuladores_depositos750_boca_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_depositos750_boca_si.TabStop = True
+        Me.radio_componentes_acumuladores_depositos750_boca_si.Tag = "1"
+        Me.radio_componentes_acumuladores_depositos750_boca_si.Text = "Si"
         '
         'pnl_HE_Seccion4_33
         '
@@ -283,7 +283,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb87.Controls.Add(Me.Control_advertencia78)
         Me.Groupb87.Controls.Add(Me.Label639)
         Me.Groupb87.Controls.Add(Me.Control_radio_flat269)
-        Me.Groupb87.Controls.Add(Me.quavirix_componentes_acumuladores_placa_perdida_si)
+        Me.Groupb87.Controls.Add(Me.radio_componentes_acumuladores_placa_perdida_si)
         Me.Groupb87.Location = New System.Drawing.Point(20, 426)
         Me.Groupb87.Name = "Groupb87"
         Me.Groupb87.Size = New System.Drawing.Size(400, 90)
@@ -325,20 +325,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat269.Tag = "2"
         Me.Control_radio_flat269.Text = "No"
         '
-        'quavirix_componentes_acumuladores_placa_perdida_si
+        'radio_componentes_acumuladores_placa_perdida_si
         '
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.Checked = True
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.Location = New System.Drawing.Point(14, 48)
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.Name = "quavirix_componentes_acumuladores_placa_perdida_si"
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_placa_perdida_si.Text = "Si"
+        Me.radio_componentes_acumuladores_placa_perdida_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_placa_perdida_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_placa_perdida_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_placa_perdida_si.Checked = True
+        Me.radio_componentes_acumuladores_placa_perdida_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_placa_perdida_si.Location = New System.Drawing.Point(14, 48)
+        Me.radio_componentes_acumuladores_placa_perdida_si.Name = "radio_componentes_acumuladores_placa_perdida_si"
+        Me.radio_componentes_acumuladores_placa_perdida_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_componentes_acumuladores_placa_perdida_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_placa_perdida_si.TabStop = True
+        Me.radio_componentes_acumuladores_placa_perdida_si.Tag = "1"
+        Me.radio_componentes_acumuladores_placa_perdida_si.Text = "Si"
         '
         'Groupb86
         '
@@ -350,7 +350,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb86.Controls.Add(Me.Label687)
         Me.Groupb86.Controls.Add(Me.Label688)
         Me.Groupb86.Controls.Add(Me.Control_radio_flat205)
-        Me.Groupb86.Controls.Add(Me.quavirix_componentes_acumuladores_manguitos_si)
+        Me.Groupb86.Controls.Add(Me.radio_componentes_acumuladores_manguitos_si)
         Me.Groupb86.Controls.Add(Me.Control_advertencia77)
         Me.Groupb86.Location = New System.Drawing.Point(20, 172)
         Me.Groupb86.Name = "Groupb86"
@@ -424,20 +424,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat205.Tag = "2"
         Me.Control_radio_flat205.Text = "No"
         '
-        'quavirix_componentes_acumuladores_manguitos_si
+        'radio_componentes_acumuladores_manguitos_si
         '
-        Me.quavirix_componentes_acumuladores_manguitos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_manguitos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_manguitos_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_manguitos_si.Checked = True
-        Me.quavirix_componentes_acumuladores_manguitos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_manguitos_si.Location = New System.Drawing.Point(16, 210)
-        Me.quavirix_componentes_acumuladores_manguitos_si.Name = "quavirix_componentes_acumuladores_manguitos_si"
-        Me.quavirix_componentes_acumuladores_manguitos_si.Size = New System.Drawing.Size(166, 17)
-        Me.quavirix_componentes_acumuladores_manguitos_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_manguitos_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_manguitos_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_manguitos_si.Text = "Si"
+        Me.radio_componentes_acumuladores_manguitos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_manguitos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_manguitos_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_manguitos_si.Checked = True
+        Me.radio_componentes_acumuladores_manguitos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_manguitos_si.Location = New System.Drawing.Point(16, 210)
+        Me.radio_componentes_acumuladores_manguitos_si.Name = "radio_componentes_acumuladores_manguitos_si"
+        Me.radio_componentes_acumuladores_manguitos_si.Size = New System.Drawing.Size(166, 17)
+        Me.radio_componentes_acumuladores_manguitos_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_manguitos_si.TabStop = True
+        Me.radio_componentes_acumuladores_manguitos_si.Tag = "1"
+        Me.radio_componentes_acumuladores_manguitos_si.Text = "Si"
         '
         'Control_advertencia77
         '
@@ -457,7 +457,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb84.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb84.Controls.Add(Me.Label682)
         Me.Groupb84.Controls.Add(Me.Control_radio_flat265)
-        Me.Groupb84.Controls.Add(Me.quavirix_componentes_acumuladores_intercambiador_si)
+        Me.Groupb84.Controls.Add(Me.radio_componentes_acumuladores_intercambiador_si)
         Me.Groupb84.Location = New System.Drawing.Point(20, 40)
         Me.Groupb84.Name = "Groupb84"
         Me.Groupb84.Size = New System.Drawing.Size(400, 128)
@@ -486,21 +486,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat265.Tag = "2"
         Me.Control_radio_flat265.Text = "No"
         '
-        'quavirix_componentes_acumuladores_intercambiador_si
+        'radio_componentes_acumuladores_intercambiador_si
         '
-        Me.quavirix_componentes_acumuladores_intercambiador_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_intercambiador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_intercambiador_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_intercambiador_si.Checked = True
-        Me.quavirix_componentes_acumuladores_intercambiador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_intercambiador_si.Location = New System.Drawing.Point(16, 86)
-        Me.quavirix_componentes_acumuladores_intercambiador_si.Name = "quavirix_componentes_acumuladores_intercambiador_si"
-        Me.quavirix_componentes_acumuladores_intercambiador_si.Size = New System.Drawing.Size(128, 17)
-        Me.quavirix_componentes_acumuladores_intercambiador_si.sPanel = "TransPanel117"
-        Me.quavirix_componentes_acumuladores_intercambiador_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_intercambiador_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_intercambiador_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_intercambiador_si.Text = "Si"
+        Me.radio_componentes_acumuladores_intercambiador_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_intercambiador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_intercambiador_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_intercambiador_si.Checked = True
+        Me.radio_componentes_acumuladores_intercambiador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_intercambiador_si.Location = New System.Drawing.Point(16, 86)
+        Me.radio_componentes_acumuladores_intercambiador_si.Name = "radio_componentes_acumuladores_intercambiador_si"
+        Me.radio_componentes_acumuladores_intercambiador_si.Size = New System.Drawing.Size(128, 17)
+        Me.radio_componentes_acumuladores_intercambiador_si.sPanel = "TransPanel117"
+        Me.radio_componentes_acumuladores_intercambiador_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_intercambiador_si.TabStop = True
+        Me.radio_componentes_acumuladores_intercambiador_si.Tag = "1"
+        Me.radio_componentes_acumuladores_intercambiador_si.Text = "Si"
         '
         'Label640
         '
@@ -539,7 +539,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb85.Controls.Add(Me.Label684)
         Me.Groupb85.Controls.Add(Me.Label683)
         Me.Groupb85.Controls.Add(Me.Control_radio_flat267)
-        Me.Groupb85.Controls.Add(Me.quavirix_componentes_acumuladores_intercambiador_placa_si)
+        Me.Groupb85.Controls.Add(Me.radio_componentes_acumuladores_intercambiador_placa_si)
         Me.Groupb85.Location = New System.Drawing.Point(0, -8)
         Me.Groupb85.Name = "Groupb85"
         Me.Groupb85.Size = New System.Drawing.Size(360, 126)
@@ -584,20 +584,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat267.Tag = "2"
         Me.Control_radio_flat267.Text = "No"
         '
-        'quavirix_componentes_acumuladores_intercambiador_placa_si
+        'radio_componentes_acumuladores_intercambiador_placa_si
         '
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.Checked = True
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.Name = "quavirix_componentes_acumuladores_intercambiador_placa_si"
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.Size = New System.Drawing.Size(138, 17)
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.TabIndex = 1
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.TabStop = True
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.Tag = "1"
-        Me.quavirix_componentes_acumuladores_intercambiador_placa_si.Text = "Si"
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.Checked = True
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.Location = New System.Drawing.Point(16, 84)
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.Name = "radio_componentes_acumuladores_intercambiador_placa_si"
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.Size = New System.Drawing.Size(138, 17)
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.TabIndex = 1
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.TabStop = True
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.Tag = "1"
+        Me.radio_componentes_acumuladores_intercambiador_placa_si.Text = "Si"
         '
         'pnl_HE_Seccion4_32
         '
@@ -625,7 +625,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb82.Controls.Add(Me.Label675)
         Me.Groupb82.Controls.Add(Me.Label641)
         Me.Groupb82.Controls.Add(Me.Control_radio_flat207)
-        Me.Groupb82.Controls.Add(Me.quavirix_componentes_captores_placa_si)
+        Me.Groupb82.Controls.Add(Me.radio_componentes_captores_placa_si)
         Me.Groupb82.Location = New System.Drawing.Point(28, 296)
         Me.Groupb82.Name = "Groupb82"
         Me.Groupb82.Size = New System.Drawing.Size(396, 202)
@@ -715,20 +715,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat207.Tag = "2"
         Me.Control_radio_flat207.Text = "No"
         '
-        'quavirix_componentes_captores_placa_si
+        'radio_componentes_captores_placa_si
         '
-        Me.quavirix_componentes_captores_placa_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_placa_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_placa_si.Checked = True
-        Me.quavirix_componentes_captores_placa_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_placa_si.Location = New System.Drawing.Point(24, 160)
-        Me.quavirix_componentes_captores_placa_si.Name = "quavirix_componentes_captores_placa_si"
-        Me.quavirix_componentes_captores_placa_si.Size = New System.Drawing.Size(110, 17)
-        Me.quavirix_componentes_captores_placa_si.sPanel = "TransPanel118"
-        Me.quavirix_componentes_captores_placa_si.TabIndex = 1
-        Me.quavirix_componentes_captores_placa_si.TabStop = True
-        Me.quavirix_componentes_captores_placa_si.Tag = "1"
-        Me.quavirix_componentes_captores_placa_si.Text = "Si"
+        Me.radio_componentes_captores_placa_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_placa_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_placa_si.Checked = True
+        Me.radio_componentes_captores_placa_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_placa_si.Location = New System.Drawing.Point(24, 160)
+        Me.radio_componentes_captores_placa_si.Name = "radio_componentes_captores_placa_si"
+        Me.radio_componentes_captores_placa_si.Size = New System.Drawing.Size(110, 17)
+        Me.radio_componentes_captores_placa_si.sPanel = "TransPanel118"
+        Me.radio_componentes_captores_placa_si.TabIndex = 1
+        Me.radio_componentes_captores_placa_si.TabStop = True
+        Me.radio_componentes_captores_placa_si.Tag = "1"
+        Me.radio_componentes_captores_placa_si.Text = "Si"
         '
         'Groupb80
         '
@@ -736,7 +736,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb80.Controls.Add(Me.Control_advertencia74)
         Me.Groupb80.Controls.Add(Me.Label673)
         Me.Groupb80.Controls.Add(Me.Control_radio_flat259)
-        Me.Groupb80.Controls.Add(Me.quavirix_componentes_captores_carcasa_si)
+        Me.Groupb80.Controls.Add(Me.radio_componentes_captores_carcasa_si)
         Me.Groupb80.Location = New System.Drawing.Point(28, 182)
         Me.Groupb80.Name = "Groupb80"
         Me.Groupb80.Size = New System.Drawing.Size(396, 114)

@@ -13,21 +13,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat259.TabIndex = 0
         Me.Control_radio_flat259.Tag = "2"
         Me.Control_radio_flat259.Text = "No"
-        Me.quavirix_componentes_captores_carcasa_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_carcasa_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_carcasa_si.Checked = True
-        Me.quavirix_componentes_captores_carcasa_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_carcasa_si.Location = New System.Drawing.Point(24, 70)
-        Me.quavirix_componentes_captores_carcasa_si.Name = "quavirix_componentes_captores_carcasa_si"
-        Me.quavirix_componentes_captores_carcasa_si.Size = New System.Drawing.Size(90, 17)
-        Me.quavirix_componentes_captores_carcasa_si.TabIndex = 1
-        Me.quavirix_componentes_captores_carcasa_si.TabStop = True
-        Me.quavirix_componentes_captores_carcasa_si.Tag = "1"
-        Me.quavirix_componentes_captores_carcasa_si.Text = "Si"
+        Me.radio_componentes_captores_carcasa_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_carcasa_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_carcasa_si.Checked = True
+        Me.radio_componentes_captores_carcasa_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_carcasa_si.Location = New System.Drawing.Point(24, 70)
+        Me.radio_componentes_captores_carcasa_si.Name = "radio_componentes_captores_carcasa_si"
+        Me.radio_componentes_captores_carcasa_si.Size = New System.Drawing.Size(90, 17)
+        Me.radio_componentes_captores_carcasa_si.TabIndex = 1
+        Me.radio_componentes_captores_carcasa_si.TabStop = True
+        Me.radio_componentes_captores_carcasa_si.Tag = "1"
+        Me.radio_componentes_captores_carcasa_si.Text = "Si"
         Me.Groupb81.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb81.Controls.Add(Me.Control_advertencia73)
         Me.Groupb81.Controls.Add(Me.Label674)
-        Me.Groupb81.Controls.Add(Me.quavirix_componentes_captores_caract_opticas_no)
+        Me.Groupb81.Controls.Add(Me.radio_componentes_captores_caract_opticas_no)
         Me.Groupb81.Controls.Add(Me.Control_radio_flat262)
         Me.Groupb81.Location = New System.Drawing.Point(28, 42)
         Me.Groupb81.Name = "Groupb81"
@@ -51,17 +51,17 @@ Partial Public Class Form_DB_HE
         Me.Label674.Text = "¿Las características ópticas del tratamiento superficial aplicado al absorbedor s" & _
             "e modifican substancialmente en el transcurso del periodo de vida previsto por e" & _
             "l fabricante, incluso en condiciones de temperaturas máximas del captador.?"
-        Me.quavirix_componentes_captores_caract_opticas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_caract_opticas_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_caract_opticas_no.Checked = True
-        Me.quavirix_componentes_captores_caract_opticas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_caract_opticas_no.Location = New System.Drawing.Point(24, 112)
-        Me.quavirix_componentes_captores_caract_opticas_no.Name = "quavirix_componentes_captores_caract_opticas_no"
-        Me.quavirix_componentes_captores_caract_opticas_no.Size = New System.Drawing.Size(102, 17)
-        Me.quavirix_componentes_captores_caract_opticas_no.TabIndex = 0
-        Me.quavirix_componentes_captores_caract_opticas_no.TabStop = True
-        Me.quavirix_componentes_captores_caract_opticas_no.Tag = "2"
-        Me.quavirix_componentes_captores_caract_opticas_no.Text = "No"
+        Me.radio_componentes_captores_caract_opticas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_caract_opticas_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_caract_opticas_no.Checked = True
+        Me.radio_componentes_captores_caract_opticas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_caract_opticas_no.Location = New System.Drawing.Point(24, 112)
+        Me.radio_componentes_captores_caract_opticas_no.Name = "radio_componentes_captores_caract_opticas_no"
+        Me.radio_componentes_captores_caract_opticas_no.Size = New System.Drawing.Size(102, 17)
+        Me.radio_componentes_captores_caract_opticas_no.TabIndex = 0
+        Me.radio_componentes_captores_caract_opticas_no.TabStop = True
+        Me.radio_componentes_captores_caract_opticas_no.Tag = "2"
+        Me.radio_componentes_captores_caract_opticas_no.Text = "No"
         Me.Control_radio_flat262.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
         Me.Control_radio_flat262.ButtonColor = System.Drawing.SystemColors.Control
         Me.Control_radio_flat262.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -100,7 +100,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb83.Controls.Add(Me.Control_advertencia75)
         Me.Groupb83.Controls.Add(Me.Label681)
         Me.Groupb83.Controls.Add(Me.Control_radio_flat263)
-        Me.Groupb83.Controls.Add(Me.quavirix_componentes_captores_placa_castellano_si)
+        Me.Groupb83.Controls.Add(Me.radio_componentes_captores_placa_castellano_si)
         Me.Groupb83.Location = New System.Drawing.Point(4, -8)
         Me.Groupb83.Name = "Groupb83"
         Me.Groupb83.Size = New System.Drawing.Size(358, 202)
@@ -132,17 +132,17 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat263.TabIndex = 0
         Me.Control_radio_flat263.Tag = "2"
         Me.Control_radio_flat263.Text = "No"
-        Me.quavirix_componentes_captores_placa_castellano_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_placa_castellano_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_placa_castellano_si.Checked = True
-        Me.quavirix_componentes_captores_placa_castellano_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_placa_castellano_si.Location = New System.Drawing.Point(24, 158)
-        Me.quavirix_componentes_captores_placa_castellano_si.Name = "quavirix_componentes_captores_placa_castellano_si"
-        Me.quavirix_componentes_captores_placa_castellano_si.Size = New System.Drawing.Size(120, 17)
-        Me.quavirix_componentes_captores_placa_castellano_si.TabIndex = 1
-        Me.quavirix_componentes_captores_placa_castellano_si.TabStop = True
-        Me.quavirix_componentes_captores_placa_castellano_si.Tag = "1"
-        Me.quavirix_componentes_captores_placa_castellano_si.Text = "Si"
+        Me.radio_componentes_captores_placa_castellano_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_placa_castellano_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_placa_castellano_si.Checked = True
+        Me.radio_componentes_captores_placa_castellano_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_placa_castellano_si.Location = New System.Drawing.Point(24, 158)
+        Me.radio_componentes_captores_placa_castellano_si.Name = "radio_componentes_captores_placa_castellano_si"
+        Me.radio_componentes_captores_placa_castellano_si.Size = New System.Drawing.Size(120, 17)
+        Me.radio_componentes_captores_placa_castellano_si.TabIndex = 1
+        Me.radio_componentes_captores_placa_castellano_si.TabStop = True
+        Me.radio_componentes_captores_placa_castellano_si.Tag = "1"
+        Me.radio_componentes_captores_placa_castellano_si.Text = "Si"
         Me.pnl_HE_Seccion4_31.Controls.Add(Me.Groupb79)
         Me.pnl_HE_Seccion4_31.Controls.Add(Me.Groupb78)
         Me.pnl_HE_Seccion4_31.Controls.Add(Me.Groupb76)
@@ -159,7 +159,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb79.Controls.Add(Me.Control_advertencia72)
         Me.Groupb79.Controls.Add(Me.Label672)
         Me.Groupb79.Controls.Add(Me.Control_radio_flat257)
-        Me.Groupb79.Controls.Add(Me.quavirix_componentes_captores_tipos_si)
+        Me.Groupb79.Controls.Add(Me.radio_componentes_captores_tipos_si)
         Me.Groupb79.Location = New System.Drawing.Point(26, 376)
         Me.Groupb79.Name = "Groupb79"
         Me.Groupb79.Size = New System.Drawing.Size(396, 138)
@@ -193,22 +193,22 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat257.TabIndex = 0
         Me.Control_radio_flat257.Tag = "2"
         Me.Control_radio_flat257.Text = "No"
-        Me.quavirix_componentes_captores_tipos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_tipos_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_tipos_si.Checked = True
-        Me.quavirix_componentes_captores_tipos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_tipos_si.Location = New System.Drawing.Point(24, 96)
-        Me.quavirix_componentes_captores_tipos_si.Name = "quavirix_componentes_captores_tipos_si"
-        Me.quavirix_componentes_captores_tipos_si.Size = New System.Drawing.Size(124, 17)
-        Me.quavirix_componentes_captores_tipos_si.TabIndex = 1
-        Me.quavirix_componentes_captores_tipos_si.TabStop = True
-        Me.quavirix_componentes_captores_tipos_si.Tag = "1"
-        Me.quavirix_componentes_captores_tipos_si.Text = "Si"
+        Me.radio_componentes_captores_tipos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_tipos_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_tipos_si.Checked = True
+        Me.radio_componentes_captores_tipos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_tipos_si.Location = New System.Drawing.Point(24, 96)
+        Me.radio_componentes_captores_tipos_si.Name = "radio_componentes_captores_tipos_si"
+        Me.radio_componentes_captores_tipos_si.Size = New System.Drawing.Size(124, 17)
+        Me.radio_componentes_captores_tipos_si.TabIndex = 1
+        Me.radio_componentes_captores_tipos_si.TabStop = True
+        Me.radio_componentes_captores_tipos_si.Tag = "1"
+        Me.radio_componentes_captores_tipos_si.Text = "Si"
         Me.Groupb78.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb78.Controls.Add(Me.Control_advertencia71)
         Me.Groupb78.Controls.Add(Me.Label671)
         Me.Groupb78.Controls.Add(Me.Control_radio_flat255)
-        Me.Groupb78.Controls.Add(Me.quavirix_componentes_captores_ventilacion_si)
+        Me.Groupb78.Controls.Add(Me.radio_componentes_captores_ventilacion_si)
         Me.Groupb78.Location = New System.Drawing.Point(24, 218)
         Me.Groupb78.Name = "Groupb78"
         Me.Groupb78.Size = New System.Drawing.Size(396, 156)
@@ -242,21 +242,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat255.TabIndex = 0
         Me.Control_radio_flat255.Tag = "2"
         Me.Control_radio_flat255.Text = "No"
-        Me.quavirix_componentes_captores_ventilacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_ventilacion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_ventilacion_si.Checked = True
-        Me.quavirix_componentes_captores_ventilacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_ventilacion_si.Location = New System.Drawing.Point(24, 112)
-        Me.quavirix_componentes_captores_ventilacion_si.Name = "quavirix_componentes_captores_ventilacion_si"
-        Me.quavirix_componentes_captores_ventilacion_si.Size = New System.Drawing.Size(116, 17)
-        Me.quavirix_componentes_captores_ventilacion_si.TabIndex = 1
-        Me.quavirix_componentes_captores_ventilacion_si.TabStop = True
-        Me.quavirix_componentes_captores_ventilacion_si.Tag = "1"
-        Me.quavirix_componentes_captores_ventilacion_si.Text = "Si"
+        Me.radio_componentes_captores_ventilacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_ventilacion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_ventilacion_si.Checked = True
+        Me.radio_componentes_captores_ventilacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_ventilacion_si.Location = New System.Drawing.Point(24, 112)
+        Me.radio_componentes_captores_ventilacion_si.Name = "radio_componentes_captores_ventilacion_si"
+        Me.radio_componentes_captores_ventilacion_si.Size = New System.Drawing.Size(116, 17)
+        Me.radio_componentes_captores_ventilacion_si.TabIndex = 1
+        Me.radio_componentes_captores_ventilacion_si.TabStop = True
+        Me.radio_componentes_captores_ventilacion_si.Tag = "1"
+        Me.radio_componentes_captores_ventilacion_si.Text = "Si"
         Me.Groupb76.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb76.Controls.Add(Me.Label669)
         Me.Groupb76.Controls.Add(Me.Control_radio_flat251)
-        Me.Groupb76.Controls.Add(Me.quavirix_componentes_captores_absorvente_aluminio_si)
+        Me.Groupb76.Controls.Add(Me.radio_componentes_captores_absorvente_aluminio_si)
         Me.Groupb76.Location = New System.Drawing.Point(24, 130)
         Me.Groupb76.Name = "Groupb76"
         Me.Groupb76.Size = New System.Drawing.Size(396, 88)
@@ -277,22 +277,22 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat251.TabIndex = 0
         Me.Control_radio_flat251.Tag = "2"
         Me.Control_radio_flat251.Text = "No"
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.Checked = True
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.Location = New System.Drawing.Point(24, 44)
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.Name = "quavirix_componentes_captores_absorvente_aluminio_si"
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.Size = New System.Drawing.Size(122, 17)
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.sPanel = "TransPanel119"
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.TabIndex = 1
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.TabStop = True
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.Tag = "1"
-        Me.quavirix_componentes_captores_absorvente_aluminio_si.Text = "Si"
+        Me.radio_componentes_captores_absorvente_aluminio_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_absorvente_aluminio_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_absorvente_aluminio_si.Checked = True
+        Me.radio_componentes_captores_absorvente_aluminio_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_absorvente_aluminio_si.Location = New System.Drawing.Point(24, 44)
+        Me.radio_componentes_captores_absorvente_aluminio_si.Name = "radio_componentes_captores_absorvente_aluminio_si"
+        Me.radio_componentes_captores_absorvente_aluminio_si.Size = New System.Drawing.Size(122, 17)
+        Me.radio_componentes_captores_absorvente_aluminio_si.sPanel = "TransPanel119"
+        Me.radio_componentes_captores_absorvente_aluminio_si.TabIndex = 1
+        Me.radio_componentes_captores_absorvente_aluminio_si.TabStop = True
+        Me.radio_componentes_captores_absorvente_aluminio_si.Tag = "1"
+        Me.radio_componentes_captores_absorvente_aluminio_si.Text = "Si"
         Me.Groupb75.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb75.Controls.Add(Me.Control_advertencia69)
         Me.Groupb75.Controls.Add(Me.Label643)
-        Me.Groupb75.Controls.Add(Me.quavirix_componentes_captores_absorvente_hierro_no)
+        Me.Groupb75.Controls.Add(Me.radio_componentes_captores_absorvente_hierro_no)
         Me.Groupb75.Controls.Add(Me.Control_radio_flat210)
         Me.Groupb75.Location = New System.Drawing.Point(24, 44)
         Me.Groupb75.Name = "Groupb75"
@@ -315,17 +315,17 @@ Partial Public Class Form_DB_HE
         Me.Label643.Size = New System.Drawing.Size(370, 20)
         Me.Label643.TabIndex = 51
         Me.Label643.Text = "¿Se utilizan captadores solares con absorbente de hierro? "
-        Me.quavirix_componentes_captores_absorvente_hierro_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_absorvente_hierro_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_absorvente_hierro_no.Checked = True
-        Me.quavirix_componentes_captores_absorvente_hierro_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_absorvente_hierro_no.Location = New System.Drawing.Point(24, 58)
-        Me.quavirix_componentes_captores_absorvente_hierro_no.Name = "quavirix_componentes_captores_absorvente_hierro_no"
-        Me.quavirix_componentes_captores_absorvente_hierro_no.Size = New System.Drawing.Size(88, 17)
-        Me.quavirix_componentes_captores_absorvente_hierro_no.TabIndex = 0
-        Me.quavirix_componentes_captores_absorvente_hierro_no.TabStop = True
-        Me.quavirix_componentes_captores_absorvente_hierro_no.Tag = "2"
-        Me.quavirix_componentes_captores_absorvente_hierro_no.Text = "No"
+        Me.radio_componentes_captores_absorvente_hierro_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_absorvente_hierro_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_absorvente_hierro_no.Checked = True
+        Me.radio_componentes_captores_absorvente_hierro_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_absorvente_hierro_no.Location = New System.Drawing.Point(24, 58)
+        Me.radio_componentes_captores_absorvente_hierro_no.Name = "radio_componentes_captores_absorvente_hierro_no"
+        Me.radio_componentes_captores_absorvente_hierro_no.Size = New System.Drawing.Size(88, 17)
+        Me.radio_componentes_captores_absorvente_hierro_no.TabIndex = 0
+        Me.radio_componentes_captores_absorvente_hierro_no.TabStop = True
+        Me.radio_componentes_captores_absorvente_hierro_no.Tag = "2"
+        Me.radio_componentes_captores_absorvente_hierro_no.Text = "No"
         Me.Control_radio_flat210.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
         Me.Control_radio_flat210.ButtonColor = System.Drawing.SystemColors.Control
         Me.Control_radio_flat210.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -364,7 +364,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb77.Controls.Add(Me.Control_advertencia70)
         Me.Groupb77.Controls.Add(Me.Label670)
         Me.Groupb77.Controls.Add(Me.Control_radio_flat253)
-        Me.Groupb77.Controls.Add(Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si)
+        Me.Groupb77.Controls.Add(Me.radio_componentes_captores_absorvente_aluminio_si_iones_si)
         Me.Groupb77.Location = New System.Drawing.Point(0, -8)
         Me.Groupb77.Name = "Groupb77"
         Me.Groupb77.Size = New System.Drawing.Size(352, 88)
@@ -396,17 +396,17 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat253.TabIndex = 0
         Me.Control_radio_flat253.Tag = "2"
         Me.Control_radio_flat253.Text = "No"
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.Checked = True
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.Location = New System.Drawing.Point(28, 46)
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.Name = "quavirix_componentes_captores_absorvente_aluminio_si_iones_si"
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.Size = New System.Drawing.Size(270, 17)
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.TabIndex = 1
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.TabStop = True
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.Tag = "1"
-        Me.quavirix_componentes_captores_absorvente_aluminio_si_iones_si.Text = "Si"
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.Checked = True
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.Location = New System.Drawing.Point(28, 46)
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.Name = "radio_componentes_captores_absorvente_aluminio_si_iones_si"
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.Size = New System.Drawing.Size(270, 17)
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.TabIndex = 1
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.TabStop = True
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.Tag = "1"
+        Me.radio_componentes_captores_absorvente_aluminio_si_iones_si.Text = "Si"
         Me.pnl_HE_Seccion4_30.Controls.Add(Me.Label646)
         Me.pnl_HE_Seccion4_30.Controls.Add(Me.TransPanel_sistema_medida_paneles_superior_20)
         Me.pnl_HE_Seccion4_30.Controls.Add(Me.TransPanel_sistema_medida_paneles_inferior_20)
@@ -442,8 +442,8 @@ Partial Public Class Form_DB_HE
         Me.TransPanel_sistema_medida_paneles_superior_20.TabIndex = 132
         Me.Groupb73.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb73.Controls.Add(Me.Control_advertencia68)
-        Me.Groupb73.Controls.Add(Me.quavirix_sistema_medida_sup20_tratamiento_no)
-        Me.Groupb73.Controls.Add(Me.quavirix_sistema_medida_sup20_tratamiento_si)
+        Me.Groupb73.Controls.Add(Me.radio_sistema_medida_sup20_tratamiento_no)
+        Me.Groupb73.Controls.Add(Me.radio_sistema_medida_sup20_tratamiento_si)
         Me.Groupb73.Controls.Add(Me.Label664)
         Me.Groupb73.Location = New System.Drawing.Point(8, 186)
         Me.Groupb73.Name = "Groupb73"
@@ -460,27 +460,27 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia68.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia68.TabIndex = 181
         Me.Control_advertencia68.Visible = False
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.Location = New System.Drawing.Point(16, 56)
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.Name = "quavirix_sistema_medida_sup20_tratamiento_no"
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.sAdvertencia = "Control_advertencia68"
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.TabIndex = 0
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.Tag = "2"
-        Me.quavirix_sistema_medida_sup20_tratamiento_no.Text = "No"
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.Checked = True
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.Location = New System.Drawing.Point(16, 34)
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.Name = "quavirix_sistema_medida_sup20_tratamiento_si"
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.TabIndex = 1
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.TabStop = True
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.Tag = "1"
-        Me.quavirix_sistema_medida_sup20_tratamiento_si.Text = "Si"
+        Me.radio_sistema_medida_sup20_tratamiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_medida_sup20_tratamiento_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_medida_sup20_tratamiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_medida_sup20_tratamiento_no.Location = New System.Drawing.Point(16, 56)
+        Me.radio_sistema_medida_sup20_tratamiento_no.Name = "radio_sistema_medida_sup20_tratamiento_no"
+        Me.radio_sistema_medida_sup20_tratamiento_no.sAdvertencia = "Control_advertencia68"
+        Me.radio_sistema_medida_sup20_tratamiento_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_medida_sup20_tratamiento_no.TabIndex = 0
+        Me.radio_sistema_medida_sup20_tratamiento_no.Tag = "2"
+        Me.radio_sistema_medida_sup20_tratamiento_no.Text = "No"
+        Me.radio_sistema_medida_sup20_tratamiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_medida_sup20_tratamiento_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_medida_sup20_tratamiento_si.Checked = True
+        Me.radio_sistema_medida_sup20_tratamiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_medida_sup20_tratamiento_si.Location = New System.Drawing.Point(16, 34)
+        Me.radio_sistema_medida_sup20_tratamiento_si.Name = "radio_sistema_medida_sup20_tratamiento_si"
+        Me.radio_sistema_medida_sup20_tratamiento_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_medida_sup20_tratamiento_si.TabIndex = 1
+        Me.radio_sistema_medida_sup20_tratamiento_si.TabStop = True
+        Me.radio_sistema_medida_sup20_tratamiento_si.Tag = "1"
+        Me.radio_sistema_medida_sup20_tratamiento_si.Text = "Si"
         Me.Label664.Location = New System.Drawing.Point(8, 12)
         Me.Label664.Name = "Label664"
         Me.Label664.Size = New System.Drawing.Size(720, 20)
@@ -492,8 +492,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb72.Controls.Add(Me.Label667)
         Me.Groupb72.Controls.Add(Me.Label666)
         Me.Groupb72.Controls.Add(Me.Label665)
-        Me.Groupb72.Controls.Add(Me.quavirix_sistema_medida_sup20_analogico_no)
-        Me.Groupb72.Controls.Add(Me.quavirix_sistema_medida_sup20_analogico_si)
+        Me.Groupb72.Controls.Add(Me.radio_sistema_medida_sup20_analogico_no)
+        Me.Groupb72.Controls.Add(Me.radio_sistema_medida_sup20_analogico_si)
         Me.Groupb72.Controls.Add(Me.Label645)
         Me.Groupb72.Location = New System.Drawing.Point(8, 6)
         Me.Groupb72.Name = "Groupb72"
@@ -525,27 +525,27 @@ Partial Public Class Form_DB_HE
         Me.Label665.Size = New System.Drawing.Size(432, 18)
         Me.Label665.TabIndex = 52
         Me.Label665.Text = "a) temperatura de entrada agua fría de red;"
-        Me.quavirix_sistema_medida_sup20_analogico_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_medida_sup20_analogico_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_medida_sup20_analogico_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_medida_sup20_analogico_no.Location = New System.Drawing.Point(16, 134)
-        Me.quavirix_sistema_medida_sup20_analogico_no.Name = "quavirix_sistema_medida_sup20_analogico_no"
-        Me.quavirix_sistema_medida_sup20_analogico_no.sAdvertencia = "Control_advertencia67"
-        Me.quavirix_sistema_medida_sup20_analogico_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_medida_sup20_analogico_no.TabIndex = 0
-        Me.quavirix_sistema_medida_sup20_analogico_no.Tag = "2"
-        Me.quavirix_sistema_medida_sup20_analogico_no.Text = "No"
-        Me.quavirix_sistema_medida_sup20_analogico_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_medida_sup20_analogico_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_medida_sup20_analogico_si.Checked = True
-        Me.quavirix_sistema_medida_sup20_analogico_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_medida_sup20_analogico_si.Location = New System.Drawing.Point(16, 114)
-        Me.quavirix_sistema_medida_sup20_analogico_si.Name = "quavirix_sistema_medida_sup20_analogico_si"
-        Me.quavirix_sistema_medida_sup20_analogico_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_medida_sup20_analogico_si.TabIndex = 1
-        Me.quavirix_sistema_medida_sup20_analogico_si.TabStop = True
-        Me.quavirix_sistema_medida_sup20_analogico_si.Tag = "1"
-        Me.quavirix_sistema_medida_sup20_analogico_si.Text = "Si"
+        Me.radio_sistema_medida_sup20_analogico_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_medida_sup20_analogico_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_medida_sup20_analogico_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_medida_sup20_analogico_no.Location = New System.Drawing.Point(16, 134)
+        Me.radio_sistema_medida_sup20_analogico_no.Name = "radio_sistema_medida_sup20_analogico_no"
+        Me.radio_sistema_medida_sup20_analogico_no.sAdvertencia = "Control_advertencia67"
+        Me.radio_sistema_medida_sup20_analogico_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_medida_sup20_analogico_no.TabIndex = 0
+        Me.radio_sistema_medida_sup20_analogico_no.Tag = "2"
+        Me.radio_sistema_medida_sup20_analogico_no.Text = "No"
+        Me.radio_sistema_medida_sup20_analogico_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_medida_sup20_analogico_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_medida_sup20_analogico_si.Checked = True
+        Me.radio_sistema_medida_sup20_analogico_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_medida_sup20_analogico_si.Location = New System.Drawing.Point(16, 114)
+        Me.radio_sistema_medida_sup20_analogico_si.Name = "radio_sistema_medida_sup20_analogico_si"
+        Me.radio_sistema_medida_sup20_analogico_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_medida_sup20_analogico_si.TabIndex = 1
+        Me.radio_sistema_medida_sup20_analogico_si.TabStop = True
+        Me.radio_sistema_medida_sup20_analogico_si.Tag = "1"
+        Me.radio_sistema_medida_sup20_analogico_si.Text = "Si"
         Me.Label645.Location = New System.Drawing.Point(8, 12)
         Me.Label645.Name = "Label645"
         Me.Label645.Size = New System.Drawing.Size(720, 48)
@@ -570,8 +570,8 @@ Partial Public Class Form_DB_HE
         Me.TransPanel_sistema_medida_paneles_inferior_20.TabIndex = 133
         Me.Groupb74.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb74.Controls.Add(Me.Control_advertencia66)
-        Me.Groupb74.Controls.Add(Me.quavirix_sistema_medida_inf20_aparatos_no)
-        Me.Groupb74.Controls.Add(Me.quavirix_sistema_medida_inf20_aparatos_si)
+        Me.Groupb74.Controls.Add(Me.radio_sistema_medida_inf20_aparatos_no)
+        Me.Groupb74.Controls.Add(Me.radio_sistema_medida_inf20_aparatos_si)
         Me.Groupb74.Controls.Add(Me.Label668)
     End Sub
 End Class

@@ -27,32 +27,32 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia66.TabIndex = 180
         Me.Control_advertencia66.Visible = False
         '
-        'quavirix_sistema_medida_inf20_aparatos_no
+        'radio_sistema_medida_inf20_aparatos_no
         '
-        Me.quavirix_sistema_medida_inf20_aparatos_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_medida_inf20_aparatos_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_medida_inf20_aparatos_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_medida_inf20_aparatos_no.Location = New System.Drawing.Point(16, 74)
-        Me.quavirix_sistema_medida_inf20_aparatos_no.Name = "quavirix_sistema_medida_inf20_aparatos_no"
-        Me.quavirix_sistema_medida_inf20_aparatos_no.sAdvertencia = "Control_advertencia66"
-        Me.quavirix_sistema_medida_inf20_aparatos_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_medida_inf20_aparatos_no.TabIndex = 0
-        Me.quavirix_sistema_medida_inf20_aparatos_no.Tag = "2"
-        Me.quavirix_sistema_medida_inf20_aparatos_no.Text = "No"
+        Me.radio_sistema_medida_inf20_aparatos_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_medida_inf20_aparatos_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_medida_inf20_aparatos_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_medida_inf20_aparatos_no.Location = New System.Drawing.Point(16, 74)
+        Me.radio_sistema_medida_inf20_aparatos_no.Name = "radio_sistema_medida_inf20_aparatos_no"
+        Me.radio_sistema_medida_inf20_aparatos_no.sAdvertencia = "Control_advertencia66"
+        Me.radio_sistema_medida_inf20_aparatos_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_medida_inf20_aparatos_no.TabIndex = 0
+        Me.radio_sistema_medida_inf20_aparatos_no.Tag = "2"
+        Me.radio_sistema_medida_inf20_aparatos_no.Text = "No"
         '
-        'quavirix_sistema_medida_inf20_aparatos_si
+        'radio_sistema_medida_inf20_aparatos_si
         '
-        Me.quavirix_sistema_medida_inf20_aparatos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_medida_inf20_aparatos_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_medida_inf20_aparatos_si.Checked = True
-        Me.quavirix_sistema_medida_inf20_aparatos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_medida_inf20_aparatos_si.Location = New System.Drawing.Point(16, 56)
-        Me.quavirix_sistema_medida_inf20_aparatos_si.Name = "quavirix_sistema_medida_inf20_aparatos_si"
-        Me.quavirix_sistema_medida_inf20_aparatos_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_medida_inf20_aparatos_si.TabIndex = 1
-        Me.quavirix_sistema_medida_inf20_aparatos_si.TabStop = True
-        Me.quavirix_sistema_medida_inf20_aparatos_si.Tag = "1"
-        Me.quavirix_sistema_medida_inf20_aparatos_si.Text = "Si"
+        Me.radio_sistema_medida_inf20_aparatos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_medida_inf20_aparatos_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_medida_inf20_aparatos_si.Checked = True
+        Me.radio_sistema_medida_inf20_aparatos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_medida_inf20_aparatos_si.Location = New System.Drawing.Point(16, 56)
+        Me.radio_sistema_medida_inf20_aparatos_si.Name = "radio_sistema_medida_inf20_aparatos_si"
+        Me.radio_sistema_medida_inf20_aparatos_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_medida_inf20_aparatos_si.TabIndex = 1
+        Me.radio_sistema_medida_inf20_aparatos_si.TabStop = True
+        Me.radio_sistema_medida_inf20_aparatos_si.Tag = "1"
+        Me.radio_sistema_medida_inf20_aparatos_si.Text = "Si"
         '
         'Label668
         '
@@ -83,8 +83,8 @@ Partial Public Class Form_DB_HE
         'Groupb69
         '
         Me.Groupb69.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb69.Controls.Add(Me.quavirix_sistema_control_aplicaciones_si)
-        Me.Groupb69.Controls.Add(Me.quavirix_sistema_control_aplicaciones_no)
+        Me.Groupb69.Controls.Add(Me.radio_sistema_control_aplicaciones_si)
+        Me.Groupb69.Controls.Add(Me.radio_sistema_control_aplicaciones_no)
         Me.Groupb69.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb69.Location = New System.Drawing.Point(18, 268)
         Me.Groupb69.Name = "Groupb69"
@@ -93,34 +93,34 @@ Partial Public Class Form_DB_HE
         Me.Groupb69.TabStop = False
         Me.Groupb69.Text = "¿Las instalaciones solares tienen varias aplicaciones?"
         '
-        'quavirix_sistema_control_aplicaciones_si
+        'radio_sistema_control_aplicaciones_si
         '
-        Me.quavirix_sistema_control_aplicaciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_aplicaciones_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_aplicaciones_si.Checked = True
-        Me.quavirix_sistema_control_aplicaciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_aplicaciones_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_aplicaciones_si.Location = New System.Drawing.Point(16, 80)
-        Me.quavirix_sistema_control_aplicaciones_si.Name = "quavirix_sistema_control_aplicaciones_si"
-        Me.quavirix_sistema_control_aplicaciones_si.Size = New System.Drawing.Size(284, 20)
-        Me.quavirix_sistema_control_aplicaciones_si.sPanel = "TransPanel121"
-        Me.quavirix_sistema_control_aplicaciones_si.TabIndex = 1
-        Me.quavirix_sistema_control_aplicaciones_si.TabStop = True
-        Me.quavirix_sistema_control_aplicaciones_si.Tag = "1"
-        Me.quavirix_sistema_control_aplicaciones_si.Text = "Si"
+        Me.radio_sistema_control_aplicaciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_aplicaciones_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_aplicaciones_si.Checked = True
+        Me.radio_sistema_control_aplicaciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_aplicaciones_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_aplicaciones_si.Location = New System.Drawing.Point(16, 80)
+        Me.radio_sistema_control_aplicaciones_si.Name = "radio_sistema_control_aplicaciones_si"
+        Me.radio_sistema_control_aplicaciones_si.Size = New System.Drawing.Size(284, 20)
+        Me.radio_sistema_control_aplicaciones_si.sPanel = "TransPanel121"
+        Me.radio_sistema_control_aplicaciones_si.TabIndex = 1
+        Me.radio_sistema_control_aplicaciones_si.TabStop = True
+        Me.radio_sistema_control_aplicaciones_si.Tag = "1"
+        Me.radio_sistema_control_aplicaciones_si.Text = "Si"
         '
-        'quavirix_sistema_control_aplicaciones_no
+        'radio_sistema_control_aplicaciones_no
         '
-        Me.quavirix_sistema_control_aplicaciones_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_aplicaciones_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_aplicaciones_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_aplicaciones_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_aplicaciones_no.Location = New System.Drawing.Point(16, 96)
-        Me.quavirix_sistema_control_aplicaciones_no.Name = "quavirix_sistema_control_aplicaciones_no"
-        Me.quavirix_sistema_control_aplicaciones_no.Size = New System.Drawing.Size(284, 20)
-        Me.quavirix_sistema_control_aplicaciones_no.TabIndex = 0
-        Me.quavirix_sistema_control_aplicaciones_no.Tag = "2"
-        Me.quavirix_sistema_control_aplicaciones_no.Text = "No"
+        Me.radio_sistema_control_aplicaciones_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_aplicaciones_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_aplicaciones_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_aplicaciones_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_aplicaciones_no.Location = New System.Drawing.Point(16, 96)
+        Me.radio_sistema_control_aplicaciones_no.Name = "radio_sistema_control_aplicaciones_no"
+        Me.radio_sistema_control_aplicaciones_no.Size = New System.Drawing.Size(284, 20)
+        Me.radio_sistema_control_aplicaciones_no.TabIndex = 0
+        Me.radio_sistema_control_aplicaciones_no.Tag = "2"
+        Me.radio_sistema_control_aplicaciones_no.Text = "No"
         '
         'Label661
         '
@@ -135,8 +135,8 @@ Partial Public Class Form_DB_HE
         'Groupb68
         '
         Me.Groupb68.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb68.Controls.Add(Me.quavirix_sistema_control_temp_minima_si)
-        Me.Groupb68.Controls.Add(Me.quavirix_sistema_control_temp_minima_no)
+        Me.Groupb68.Controls.Add(Me.radio_sistema_control_temp_minima_si)
+        Me.Groupb68.Controls.Add(Me.radio_sistema_control_temp_minima_no)
         Me.Groupb68.Controls.Add(Me.Control_advertencia65)
         Me.Groupb68.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb68.Location = New System.Drawing.Point(22, 148)
@@ -146,34 +146,34 @@ Partial Public Class Form_DB_HE
         Me.Groupb68.TabStop = False
         Me.Groupb68.Text = Nothing
         '
-        'quavirix_sistema_control_temp_minima_si
+        'radio_sistema_control_temp_minima_si
         '
-        Me.quavirix_sistema_control_temp_minima_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_temp_minima_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_temp_minima_si.Checked = True
-        Me.quavirix_sistema_control_temp_minima_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_temp_minima_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_temp_minima_si.Location = New System.Drawing.Point(14, 56)
-        Me.quavirix_sistema_control_temp_minima_si.Name = "quavirix_sistema_control_temp_minima_si"
-        Me.quavirix_sistema_control_temp_minima_si.Size = New System.Drawing.Size(106, 20)
-        Me.quavirix_sistema_control_temp_minima_si.TabIndex = 1
-        Me.quavirix_sistema_control_temp_minima_si.TabStop = True
-        Me.quavirix_sistema_control_temp_minima_si.Tag = "1"
-        Me.quavirix_sistema_control_temp_minima_si.Text = "Si"
+        Me.radio_sistema_control_temp_minima_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_temp_minima_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_temp_minima_si.Checked = True
+        Me.radio_sistema_control_temp_minima_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_temp_minima_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_temp_minima_si.Location = New System.Drawing.Point(14, 56)
+        Me.radio_sistema_control_temp_minima_si.Name = "radio_sistema_control_temp_minima_si"
+        Me.radio_sistema_control_temp_minima_si.Size = New System.Drawing.Size(106, 20)
+        Me.radio_sistema_control_temp_minima_si.TabIndex = 1
+        Me.radio_sistema_control_temp_minima_si.TabStop = True
+        Me.radio_sistema_control_temp_minima_si.Tag = "1"
+        Me.radio_sistema_control_temp_minima_si.Text = "Si"
         '
-        'quavirix_sistema_control_temp_minima_no
+        'radio_sistema_control_temp_minima_no
         '
-        Me.quavirix_sistema_control_temp_minima_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_temp_minima_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_temp_minima_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_temp_minima_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_temp_minima_no.Location = New System.Drawing.Point(14, 74)
-        Me.quavirix_sistema_control_temp_minima_no.Name = "quavirix_sistema_control_temp_minima_no"
-        Me.quavirix_sistema_control_temp_minima_no.sAdvertencia = "Control_advertencia65"
-        Me.quavirix_sistema_control_temp_minima_no.Size = New System.Drawing.Size(106, 20)
-        Me.quavirix_sistema_control_temp_minima_no.TabIndex = 0
-        Me.quavirix_sistema_control_temp_minima_no.Tag = "2"
-        Me.quavirix_sistema_control_temp_minima_no.Text = "No"
+        Me.radio_sistema_control_temp_minima_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_temp_minima_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_temp_minima_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_temp_minima_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_temp_minima_no.Location = New System.Drawing.Point(14, 74)
+        Me.radio_sistema_control_temp_minima_no.Name = "radio_sistema_control_temp_minima_no"
+        Me.radio_sistema_control_temp_minima_no.sAdvertencia = "Control_advertencia65"
+        Me.radio_sistema_control_temp_minima_no.Size = New System.Drawing.Size(106, 20)
+        Me.radio_sistema_control_temp_minima_no.TabIndex = 0
+        Me.radio_sistema_control_temp_minima_no.Tag = "2"
+        Me.radio_sistema_control_temp_minima_no.Text = "No"
         '
         'Control_advertencia65
         '
@@ -201,8 +201,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb67.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb67.Controls.Add(Me.Control_advertencia64)
-        Me.Groupb67.Controls.Add(Me.quavirix_sistema_control_temp_maxima_si)
-        Me.Groupb67.Controls.Add(Me.quavirix_sistema_control_temp_maxima_no)
+        Me.Groupb67.Controls.Add(Me.radio_sistema_control_temp_maxima_si)
+        Me.Groupb67.Controls.Add(Me.radio_sistema_control_temp_maxima_no)
         Me.Groupb67.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb67.Location = New System.Drawing.Point(22, 48)
         Me.Groupb67.Name = "Groupb67"
@@ -223,34 +223,34 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia64.TabIndex = 178
         Me.Control_advertencia64.Visible = False
         '
-        'quavirix_sistema_control_temp_maxima_si
+        'radio_sistema_control_temp_maxima_si
         '
-        Me.quavirix_sistema_control_temp_maxima_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_temp_maxima_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_temp_maxima_si.Checked = True
-        Me.quavirix_sistema_control_temp_maxima_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_temp_maxima_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_temp_maxima_si.Location = New System.Drawing.Point(14, 48)
-        Me.quavirix_sistema_control_temp_maxima_si.Name = "quavirix_sistema_control_temp_maxima_si"
-        Me.quavirix_sistema_control_temp_maxima_si.Size = New System.Drawing.Size(146, 20)
-        Me.quavirix_sistema_control_temp_maxima_si.TabIndex = 1
-        Me.quavirix_sistema_control_temp_maxima_si.TabStop = True
-        Me.quavirix_sistema_control_temp_maxima_si.Tag = "1"
-        Me.quavirix_sistema_control_temp_maxima_si.Text = "Si"
+        Me.radio_sistema_control_temp_maxima_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_temp_maxima_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_temp_maxima_si.Checked = True
+        Me.radio_sistema_control_temp_maxima_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_temp_maxima_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_temp_maxima_si.Location = New System.Drawing.Point(14, 48)
+        Me.radio_sistema_control_temp_maxima_si.Name = "radio_sistema_control_temp_maxima_si"
+        Me.radio_sistema_control_temp_maxima_si.Size = New System.Drawing.Size(146, 20)
+        Me.radio_sistema_control_temp_maxima_si.TabIndex = 1
+        Me.radio_sistema_control_temp_maxima_si.TabStop = True
+        Me.radio_sistema_control_temp_maxima_si.Tag = "1"
+        Me.radio_sistema_control_temp_maxima_si.Text = "Si"
         '
-        'quavirix_sistema_control_temp_maxima_no
+        'radio_sistema_control_temp_maxima_no
         '
-        Me.quavirix_sistema_control_temp_maxima_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_temp_maxima_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_temp_maxima_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_temp_maxima_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_temp_maxima_no.Location = New System.Drawing.Point(14, 66)
-        Me.quavirix_sistema_control_temp_maxima_no.Name = "quavirix_sistema_control_temp_maxima_no"
-        Me.quavirix_sistema_control_temp_maxima_no.sAdvertencia = "Control_advertencia64"
-        Me.quavirix_sistema_control_temp_maxima_no.Size = New System.Drawing.Size(146, 20)
-        Me.quavirix_sistema_control_temp_maxima_no.TabIndex = 0
-        Me.quavirix_sistema_control_temp_maxima_no.Tag = "2"
-        Me.quavirix_sistema_control_temp_maxima_no.Text = "No"
+        Me.radio_sistema_control_temp_maxima_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_temp_maxima_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_temp_maxima_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_temp_maxima_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_temp_maxima_no.Location = New System.Drawing.Point(14, 66)
+        Me.radio_sistema_control_temp_maxima_no.Name = "radio_sistema_control_temp_maxima_no"
+        Me.radio_sistema_control_temp_maxima_no.sAdvertencia = "Control_advertencia64"
+        Me.radio_sistema_control_temp_maxima_no.Size = New System.Drawing.Size(146, 20)
+        Me.radio_sistema_control_temp_maxima_no.TabIndex = 0
+        Me.radio_sistema_control_temp_maxima_no.Tag = "2"
+        Me.radio_sistema_control_temp_maxima_no.Text = "No"
         '
         'Label648
         '
@@ -286,8 +286,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb70.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb70.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb70.Controls.Add(Me.quavirix_sistema_control_aplicaciones_sistema_individual_si)
-        Me.Groupb70.Controls.Add(Me.quavirix_sistema_control_aplicaciones_sistema_individual_no)
+        Me.Groupb70.Controls.Add(Me.radio_sistema_control_aplicaciones_sistema_individual_si)
+        Me.Groupb70.Controls.Add(Me.radio_sistema_control_aplicaciones_sistema_individual_no)
         Me.Groupb70.Controls.Add(Me.Label662)
         Me.Groupb70.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb70.Location = New System.Drawing.Point(0, -8)
@@ -297,34 +297,34 @@ Partial Public Class Form_DB_HE
         Me.Groupb70.TabStop = False
         Me.Groupb70.Text = Nothing
         '
-        'quavirix_sistema_control_aplicaciones_sistema_individual_si
+        'radio_sistema_control_aplicaciones_sistema_individual_si
         '
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.Checked = True
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.Location = New System.Drawing.Point(16, 80)
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.Name = "quavirix_sistema_control_aplicaciones_sistema_individual_si"
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.Size = New System.Drawing.Size(284, 20)
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.sPanel = "TransPanel122"
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.TabIndex = 1
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.TabStop = True
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.Tag = "1"
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_si.Text = "Si"
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.Checked = True
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.Location = New System.Drawing.Point(16, 80)
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.Name = "radio_sistema_control_aplicaciones_sistema_individual_si"
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.Size = New System.Drawing.Size(284, 20)
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.sPanel = "TransPanel122"
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.TabIndex = 1
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.TabStop = True
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.Tag = "1"
+        Me.radio_sistema_control_aplicaciones_sistema_individual_si.Text = "Si"
         '
-        'quavirix_sistema_control_aplicaciones_sistema_individual_no
+        'radio_sistema_control_aplicaciones_sistema_individual_no
         '
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.Location = New System.Drawing.Point(16, 96)
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.Name = "quavirix_sistema_control_aplicaciones_sistema_individual_no"
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.Size = New System.Drawing.Size(284, 20)
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.TabIndex = 0
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.Tag = "2"
-        Me.quavirix_sistema_control_aplicaciones_sistema_individual_no.Text = "No"
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.Location = New System.Drawing.Point(16, 96)
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.Name = "radio_sistema_control_aplicaciones_sistema_individual_no"
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.Size = New System.Drawing.Size(284, 20)
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.TabIndex = 0
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.Tag = "2"
+        Me.radio_sistema_control_aplicaciones_sistema_individual_no.Text = "No"
         '
         'Label662
         '
@@ -401,8 +401,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb65.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb65.Controls.Add(Me.Control_informacion_HE4_sistema_control_tipo_diferencial)
-        Me.Groupb65.Controls.Add(Me.quavirix_sistema_control_diferencial)
-        Me.Groupb65.Controls.Add(Me.quavirix_sistema_control_radiacion)
+        Me.Groupb65.Controls.Add(Me.radio_sistema_control_diferencial)
+        Me.Groupb65.Controls.Add(Me.radio_sistema_control_radiacion)
         Me.Groupb65.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb65.Location = New System.Drawing.Point(20, 42)
         Me.Groupb65.Name = "Groupb65"
@@ -421,34 +421,34 @@ Partial Public Class Form_DB_HE
         Me.Control_informacion_HE4_sistema_control_tipo_diferencial.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_HE4_sistema_control_tipo_diferencial.TabIndex = 145
         '
-        'quavirix_sistema_control_diferencial
+        'radio_sistema_control_diferencial
         '
-        Me.quavirix_sistema_control_diferencial.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_diferencial.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_diferencial.Checked = True
-        Me.quavirix_sistema_control_diferencial.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_diferencial.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_diferencial.Location = New System.Drawing.Point(18, 24)
-        Me.quavirix_sistema_control_diferencial.Name = "quavirix_sistema_control_diferencial"
-        Me.quavirix_sistema_control_diferencial.Size = New System.Drawing.Size(284, 20)
-        Me.quavirix_sistema_control_diferencial.sPanel = "TransPanel_he4_tipo_control"
-        Me.quavirix_sistema_control_diferencial.TabIndex = 1
-        Me.quavirix_sistema_control_diferencial.TabStop = True
-        Me.quavirix_sistema_control_diferencial.Tag = "1"
-        Me.quavirix_sistema_control_diferencial.Text = "De tipo diferencial"
+        Me.radio_sistema_control_diferencial.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_diferencial.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_diferencial.Checked = True
+        Me.radio_sistema_control_diferencial.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_diferencial.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_diferencial.Location = New System.Drawing.Point(18, 24)
+        Me.radio_sistema_control_diferencial.Name = "radio_sistema_control_diferencial"
+        Me.radio_sistema_control_diferencial.Size = New System.Drawing.Size(284, 20)
+        Me.radio_sistema_control_diferencial.sPanel = "TransPanel_he4_tipo_control"
+        Me.radio_sistema_control_diferencial.TabIndex = 1
+        Me.radio_sistema_control_diferencial.TabStop = True
+        Me.radio_sistema_control_diferencial.Tag = "1"
+        Me.radio_sistema_control_diferencial.Text = "De tipo diferencial"
         '
-        'quavirix_sistema_control_radiacion
+        'radio_sistema_control_radiacion
         '
-        Me.quavirix_sistema_control_radiacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_radiacion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_radiacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_radiacion.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_control_radiacion.Location = New System.Drawing.Point(18, 48)
-        Me.quavirix_sistema_control_radiacion.Name = "quavirix_sistema_control_radiacion"
-        Me.quavirix_sistema_control_radiacion.Size = New System.Drawing.Size(284, 36)
-        Me.quavirix_sistema_control_radiacion.TabIndex = 0
-        Me.quavirix_sistema_control_radiacion.Tag = "2"
-        Me.quavirix_sistema_control_radiacion.Text = "Sistemas de control accionados en función de la radiación solar"
+        Me.radio_sistema_control_radiacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_radiacion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_radiacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_radiacion.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_control_radiacion.Location = New System.Drawing.Point(18, 48)
+        Me.radio_sistema_control_radiacion.Name = "radio_sistema_control_radiacion"
+        Me.radio_sistema_control_radiacion.Size = New System.Drawing.Size(284, 36)
+        Me.radio_sistema_control_radiacion.TabIndex = 0
+        Me.radio_sistema_control_radiacion.Tag = "2"
+        Me.radio_sistema_control_radiacion.Text = "Sistemas de control accionados en función de la radiación solar"
         '
         'Label650
         '
@@ -502,8 +502,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb66.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb66.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb66.Controls.Add(Me.Control_informacion_HE4_sistema_control_sensor_temperatura)
-        Me.Groupb66.Controls.Add(Me.quavirix_sistema_control_diferencial_sensor_no)
-        Me.Groupb66.Controls.Add(Me.quavirix_sistema_control_diferencial_sensor_si)
+        Me.Groupb66.Controls.Add(Me.radio_sistema_control_diferencial_sensor_no)
+        Me.Groupb66.Controls.Add(Me.radio_sistema_control_diferencial_sensor_si)
         Me.Groupb66.Location = New System.Drawing.Point(6, 348)
         Me.Groupb66.Name = "Groupb66"
         Me.Groupb66.Size = New System.Drawing.Size(404, 104)
@@ -521,33 +521,33 @@ Partial Public Class Form_DB_HE
         Me.Control_informacion_HE4_sistema_control_sensor_temperatura.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_HE4_sistema_control_sensor_temperatura.TabIndex = 144
         '
-        'quavirix_sistema_control_diferencial_sensor_no
+        'radio_sistema_control_diferencial_sensor_no
         '
-        Me.quavirix_sistema_control_diferencial_sensor_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_control_diferencial_sensor_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_diferencial_sensor_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_diferencial_sensor_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_diferencial_sensor_no.Location = New System.Drawing.Point(16, 80)
-        Me.quavirix_sistema_control_diferencial_sensor_no.Name = "quavirix_sistema_control_diferencial_sensor_no"
-        Me.quavirix_sistema_control_diferencial_sensor_no.Size = New System.Drawing.Size(180, 17)
-        Me.quavirix_sistema_control_diferencial_sensor_no.TabIndex = 2
-        Me.quavirix_sistema_control_diferencial_sensor_no.Tag = "2"
-        Me.quavirix_sistema_control_diferencial_sensor_no.Text = "No"
+        Me.radio_sistema_control_diferencial_sensor_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_control_diferencial_sensor_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_diferencial_sensor_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_diferencial_sensor_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_diferencial_sensor_no.Location = New System.Drawing.Point(16, 80)
+        Me.radio_sistema_control_diferencial_sensor_no.Name = "radio_sistema_control_diferencial_sensor_no"
+        Me.radio_sistema_control_diferencial_sensor_no.Size = New System.Drawing.Size(180, 17)
+        Me.radio_sistema_control_diferencial_sensor_no.TabIndex = 2
+        Me.radio_sistema_control_diferencial_sensor_no.Tag = "2"
+        Me.radio_sistema_control_diferencial_sensor_no.Text = "No"
         '
-        'quavirix_sistema_control_diferencial_sensor_si
+        'radio_sistema_control_diferencial_sensor_si
         '
-        Me.quavirix_sistema_control_diferencial_sensor_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_control_diferencial_sensor_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_diferencial_sensor_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_diferencial_sensor_si.Checked = True
-        Me.quavirix_sistema_control_diferencial_sensor_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_diferencial_sensor_si.Location = New System.Drawing.Point(16, 64)
-        Me.quavirix_sistema_control_diferencial_sensor_si.Name = "quavirix_sistema_control_diferencial_sensor_si"
-        Me.quavirix_sistema_control_diferencial_sensor_si.Size = New System.Drawing.Size(180, 17)
-        Me.quavirix_sistema_control_diferencial_sensor_si.TabIndex = 3
-        Me.quavirix_sistema_control_diferencial_sensor_si.TabStop = True
-        Me.quavirix_sistema_control_diferencial_sensor_si.Tag = "1"
-        Me.quavirix_sistema_control_diferencial_sensor_si.Text = "Si"
+        Me.radio_sistema_control_diferencial_sensor_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_control_diferencial_sensor_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_diferencial_sensor_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_diferencial_sensor_si.Checked = True
+        Me.radio_sistema_control_diferencial_sensor_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_diferencial_sensor_si.Location = New System.Drawing.Point(16, 64)
+        Me.radio_sistema_control_diferencial_sensor_si.Name = "radio_sistema_control_diferencial_sensor_si"
+        Me.radio_sistema_control_diferencial_sensor_si.Size = New System.Drawing.Size(180, 17)
+        Me.radio_sistema_control_diferencial_sensor_si.TabIndex = 3
+        Me.radio_sistema_control_diferencial_sensor_si.TabStop = True
+        Me.radio_sistema_control_diferencial_sensor_si.Tag = "1"
+        Me.radio_sistema_control_diferencial_sensor_si.Text = "Si"
         '
         'Label660
         '
@@ -567,7 +567,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb64.Controls.Add(Me.Control_advertencia63)
         Me.Groupb64.Controls.Add(Me.Control_advertencia62)
         Me.Groupb64.Controls.Add(Me.Control_radio_flat237)
-        Me.Groupb64.Controls.Add(Me.quavirix_sistema_control_diferencial_sondas_si)
+        Me.Groupb64.Controls.Add(Me.radio_sistema_control_diferencial_sondas_si)
         Me.Groupb64.Location = New System.Drawing.Point(6, 238)
         Me.Groupb64.Name = "Groupb64"
         Me.Groupb64.Size = New System.Drawing.Size(404, 104)
@@ -613,20 +613,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat237.Tag = "2"
         Me.Control_radio_flat237.Text = "No"
         '
-        'quavirix_sistema_control_diferencial_sondas_si
+        'radio_sistema_control_diferencial_sondas_si
         '
-        Me.quavirix_sistema_control_diferencial_sondas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_control_diferencial_sondas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_diferencial_sondas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_diferencial_sondas_si.Checked = True
-        Me.quavirix_sistema_control_diferencial_sondas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_diferencial_sondas_si.Location = New System.Drawing.Point(16, 64)
-        Me.quavirix_sistema_control_diferencial_sondas_si.Name = "quavirix_sistema_control_diferencial_sondas_si"
-        Me.quavirix_sistema_control_diferencial_sondas_si.Size = New System.Drawing.Size(166, 17)
-        Me.quavirix_sistema_control_diferencial_sondas_si.TabIndex = 3
-        Me.quavirix_sistema_control_diferencial_sondas_si.TabStop = True
-        Me.quavirix_sistema_control_diferencial_sondas_si.Tag = "1"
-        Me.quavirix_sistema_control_diferencial_sondas_si.Text = "Si"
+        Me.radio_sistema_control_diferencial_sondas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_control_diferencial_sondas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_diferencial_sondas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_diferencial_sondas_si.Checked = True
+        Me.radio_sistema_control_diferencial_sondas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_diferencial_sondas_si.Location = New System.Drawing.Point(16, 64)
+        Me.radio_sistema_control_diferencial_sondas_si.Name = "radio_sistema_control_diferencial_sondas_si"
+        Me.radio_sistema_control_diferencial_sondas_si.Size = New System.Drawing.Size(166, 17)
+        Me.radio_sistema_control_diferencial_sondas_si.TabIndex = 3
+        Me.radio_sistema_control_diferencial_sondas_si.TabStop = True
+        Me.radio_sistema_control_diferencial_sondas_si.Tag = "1"
+        Me.radio_sistema_control_diferencial_sondas_si.Text = "Si"
         '
         'Label659
         '
@@ -645,7 +645,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb63.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb63.Controls.Add(Me.Control_advertencia61)
         Me.Groupb63.Controls.Add(Me.Control_radio_flat233)
-        Me.Groupb63.Controls.Add(Me.quavirix_sistema_control_diferencial_flujo_si)
+        Me.Groupb63.Controls.Add(Me.radio_sistema_control_diferencial_flujo_si)
         Me.Groupb63.Location = New System.Drawing.Point(6, 142)
         Me.Groupb63.Name = "Groupb63"
         Me.Groupb63.Size = New System.Drawing.Size(404, 92)
@@ -679,20 +679,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat233.Tag = "2"
         Me.Control_radio_flat233.Text = "No"
         '
-        'quavirix_sistema_control_diferencial_flujo_si
+        'radio_sistema_control_diferencial_flujo_si
         '
-        Me.quavirix_sistema_control_diferencial_flujo_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_control_diferencial_flujo_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_diferencial_flujo_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_diferencial_flujo_si.Checked = True
-        Me.quavirix_sistema_control_diferencial_flujo_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_diferencial_flujo_si.Location = New System.Drawing.Point(16, 52)
-        Me.quavirix_sistema_control_diferencial_flujo_si.Name = "quavirix_sistema_control_diferencial_flujo_si"
-        Me.quavirix_sistema_control_diferencial_flujo_si.Size = New System.Drawing.Size(164, 17)
-        Me.quavirix_sistema_control_diferencial_flujo_si.TabIndex = 3
-        Me.quavirix_sistema_control_diferencial_flujo_si.TabStop = True
-        Me.quavirix_sistema_control_diferencial_flujo_si.Tag = "1"
-        Me.quavirix_sistema_control_diferencial_flujo_si.Text = "Si"
+        Me.radio_sistema_control_diferencial_flujo_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_control_diferencial_flujo_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_diferencial_flujo_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_diferencial_flujo_si.Checked = True
+        Me.radio_sistema_control_diferencial_flujo_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_diferencial_flujo_si.Location = New System.Drawing.Point(16, 52)
+        Me.radio_sistema_control_diferencial_flujo_si.Name = "radio_sistema_control_diferencial_flujo_si"
+        Me.radio_sistema_control_diferencial_flujo_si.Size = New System.Drawing.Size(164, 17)
+        Me.radio_sistema_control_diferencial_flujo_si.TabIndex = 3
+        Me.radio_sistema_control_diferencial_flujo_si.TabStop = True
+        Me.radio_sistema_control_diferencial_flujo_si.Tag = "1"
+        Me.radio_sistema_control_diferencial_flujo_si.Text = "Si"
         '
         'Label658
         '

@@ -10,7 +10,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb62.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb62.Controls.Add(Me.Control_advertencia60)
         Me.Groupb62.Controls.Add(Me.Control_radio_flat235)
-        Me.Groupb62.Controls.Add(Me.quavirix_sistema_control_diferencial_bombas_si)
+        Me.Groupb62.Controls.Add(Me.radio_sistema_control_diferencial_bombas_si)
         Me.Groupb62.Location = New System.Drawing.Point(6, 2)
         Me.Groupb62.Name = "Groupb62"
         Me.Groupb62.Size = New System.Drawing.Size(404, 136)
@@ -44,20 +44,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat235.Tag = "2"
         Me.Control_radio_flat235.Text = "No"
         '
-        'quavirix_sistema_control_diferencial_bombas_si
+        'radio_sistema_control_diferencial_bombas_si
         '
-        Me.quavirix_sistema_control_diferencial_bombas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_control_diferencial_bombas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_diferencial_bombas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_diferencial_bombas_si.Checked = True
-        Me.quavirix_sistema_control_diferencial_bombas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_diferencial_bombas_si.Location = New System.Drawing.Point(16, 96)
-        Me.quavirix_sistema_control_diferencial_bombas_si.Name = "quavirix_sistema_control_diferencial_bombas_si"
-        Me.quavirix_sistema_control_diferencial_bombas_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_control_diferencial_bombas_si.TabIndex = 3
-        Me.quavirix_sistema_control_diferencial_bombas_si.TabStop = True
-        Me.quavirix_sistema_control_diferencial_bombas_si.Tag = "1"
-        Me.quavirix_sistema_control_diferencial_bombas_si.Text = "Si"
+        Me.radio_sistema_control_diferencial_bombas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_control_diferencial_bombas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_diferencial_bombas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_diferencial_bombas_si.Checked = True
+        Me.radio_sistema_control_diferencial_bombas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_diferencial_bombas_si.Location = New System.Drawing.Point(16, 96)
+        Me.radio_sistema_control_diferencial_bombas_si.Name = "radio_sistema_control_diferencial_bombas_si"
+        Me.radio_sistema_control_diferencial_bombas_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_control_diferencial_bombas_si.TabIndex = 3
+        Me.radio_sistema_control_diferencial_bombas_si.TabStop = True
+        Me.radio_sistema_control_diferencial_bombas_si.Tag = "1"
+        Me.radio_sistema_control_diferencial_bombas_si.Text = "Si"
         '
         'pnl_HE_Seccion4_27
         '
@@ -110,7 +110,7 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb58.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb58.Controls.Add(Me.Control_advertencia57)
-        Me.Groupb58.Controls.Add(Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si)
+        Me.Groupb58.Controls.Add(Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si)
         Me.Groupb58.Controls.Add(Me.Control_radio_flat228)
         Me.Groupb58.Location = New System.Drawing.Point(2, 8)
         Me.Groupb58.Name = "Groupb58"
@@ -131,19 +131,19 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia57.TabIndex = 176
         Me.Control_advertencia57.Visible = False
         '
-        'quavirix_sistema_energia_convencional_acumulacion_no_termostato_si
+        'radio_sistema_energia_convencional_acumulacion_no_termostato_si
         '
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.Checked = True
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.Location = New System.Drawing.Point(12, 32)
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.Name = "quavirix_sistema_energia_convencional_acumulacion_no_termostato_si"
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.TabIndex = 1
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.TabStop = True
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.Tag = "1"
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_termostato_si.Text = "Si"
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.Checked = True
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.Location = New System.Drawing.Point(12, 32)
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.Name = "radio_sistema_energia_convencional_acumulacion_no_termostato_si"
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.TabIndex = 1
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.TabStop = True
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.Tag = "1"
+        Me.radio_sistema_energia_convencional_acumulacion_no_termostato_si.Text = "Si"
         '
         'Control_radio_flat228
         '
@@ -174,7 +174,7 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb59.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb59.Controls.Add(Me.Control_advertencia58)
-        Me.Groupb59.Controls.Add(Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si)
+        Me.Groupb59.Controls.Add(Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si)
         Me.Groupb59.Controls.Add(Me.Control_radio_flat230)
         Me.Groupb59.Location = New System.Drawing.Point(2, 84)
         Me.Groupb59.Name = "Groupb59"
@@ -195,19 +195,19 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia58.TabIndex = 176
         Me.Control_advertencia58.Visible = False
         '
-        'quavirix_sistema_energia_convencional_acumulacion_no_modulante_si
+        'radio_sistema_energia_convencional_acumulacion_no_modulante_si
         '
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.Checked = True
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.Location = New System.Drawing.Point(12, 24)
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.Name = "quavirix_sistema_energia_convencional_acumulacion_no_modulante_si"
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.TabIndex = 1
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.TabStop = True
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.Tag = "1"
-        Me.quavirix_sistema_energia_convencional_acumulacion_no_modulante_si.Text = "Si"
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.Checked = True
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.Location = New System.Drawing.Point(12, 24)
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.Name = "radio_sistema_energia_convencional_acumulacion_no_modulante_si"
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.TabIndex = 1
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.TabStop = True
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.Tag = "1"
+        Me.radio_sistema_energia_convencional_acumulacion_no_modulante_si.Text = "Si"
         '
         'Control_radio_flat230
         '
@@ -273,8 +273,8 @@ Partial Public Class Form_DB_HE
         'Groupb54
         '
         Me.Groupb54.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb54.Controls.Add(Me.quavirix_sistema_energia_convencional_auxiliar_si)
-        Me.Groupb54.Controls.Add(Me.quavirix_sistema_energia_convencional_auxiliar_no)
+        Me.Groupb54.Controls.Add(Me.radio_sistema_energia_convencional_auxiliar_si)
+        Me.Groupb54.Controls.Add(Me.radio_sistema_energia_convencional_auxiliar_no)
         Me.Groupb54.Controls.Add(Me.Control_advertencia54)
         Me.Groupb54.Location = New System.Drawing.Point(4, -4)
         Me.Groupb54.Name = "Groupb54"
@@ -284,32 +284,32 @@ Partial Public Class Form_DB_HE
         Me.Groupb54.Text = "¿Se instalará un sistema de energía convencional auxiliar en el circuito primario" & _
             " de captadores?"
         '
-        'quavirix_sistema_energia_convencional_auxiliar_si
+        'radio_sistema_energia_convencional_auxiliar_si
         '
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.Location = New System.Drawing.Point(12, 20)
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.Name = "quavirix_sistema_energia_convencional_auxiliar_si"
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.sAdvertencia = "Control_advertencia54"
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.TabIndex = 1
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.Tag = "1"
-        Me.quavirix_sistema_energia_convencional_auxiliar_si.Text = "Si"
+        Me.radio_sistema_energia_convencional_auxiliar_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_auxiliar_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_auxiliar_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_auxiliar_si.Location = New System.Drawing.Point(12, 20)
+        Me.radio_sistema_energia_convencional_auxiliar_si.Name = "radio_sistema_energia_convencional_auxiliar_si"
+        Me.radio_sistema_energia_convencional_auxiliar_si.sAdvertencia = "Control_advertencia54"
+        Me.radio_sistema_energia_convencional_auxiliar_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_auxiliar_si.TabIndex = 1
+        Me.radio_sistema_energia_convencional_auxiliar_si.Tag = "1"
+        Me.radio_sistema_energia_convencional_auxiliar_si.Text = "Si"
         '
-        'quavirix_sistema_energia_convencional_auxiliar_no
+        'radio_sistema_energia_convencional_auxiliar_no
         '
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.Checked = True
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.Location = New System.Drawing.Point(12, 36)
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.Name = "quavirix_sistema_energia_convencional_auxiliar_no"
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.TabIndex = 0
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.TabStop = True
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.Tag = "2"
-        Me.quavirix_sistema_energia_convencional_auxiliar_no.Text = "No"
+        Me.radio_sistema_energia_convencional_auxiliar_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_auxiliar_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_auxiliar_no.Checked = True
+        Me.radio_sistema_energia_convencional_auxiliar_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_auxiliar_no.Location = New System.Drawing.Point(12, 36)
+        Me.radio_sistema_energia_convencional_auxiliar_no.Name = "radio_sistema_energia_convencional_auxiliar_no"
+        Me.radio_sistema_energia_convencional_auxiliar_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_auxiliar_no.TabIndex = 0
+        Me.radio_sistema_energia_convencional_auxiliar_no.TabStop = True
+        Me.radio_sistema_energia_convencional_auxiliar_no.Tag = "2"
+        Me.radio_sistema_energia_convencional_auxiliar_no.Text = "No"
         '
         'Control_advertencia54
         '
@@ -327,8 +327,8 @@ Partial Public Class Form_DB_HE
         'Groupb55
         '
         Me.Groupb55.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb55.Controls.Add(Me.quavirix_sistema_energia_convencional_necesario_si)
-        Me.Groupb55.Controls.Add(Me.quavirix_sistema_energia_convencional_necesario_no)
+        Me.Groupb55.Controls.Add(Me.radio_sistema_energia_convencional_necesario_si)
+        Me.Groupb55.Controls.Add(Me.radio_sistema_energia_convencional_necesario_no)
         Me.Groupb55.Controls.Add(Me.Control_advertencia55)
         Me.Groupb55.Location = New System.Drawing.Point(4, 60)
         Me.Groupb55.Name = "Groupb55"
@@ -337,32 +337,32 @@ Partial Public Class Form_DB_HE
         Me.Groupb55.TabStop = False
         Me.Groupb55.Text = Nothing
         '
-        'quavirix_sistema_energia_convencional_necesario_si
+        'radio_sistema_energia_convencional_necesario_si
         '
-        Me.quavirix_sistema_energia_convencional_necesario_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_necesario_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_necesario_si.Checked = True
-        Me.quavirix_sistema_energia_convencional_necesario_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_necesario_si.Location = New System.Drawing.Point(12, 30)
-        Me.quavirix_sistema_energia_convencional_necesario_si.Name = "quavirix_sistema_energia_convencional_necesario_si"
-        Me.quavirix_sistema_energia_convencional_necesario_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_necesario_si.TabIndex = 1
-        Me.quavirix_sistema_energia_convencional_necesario_si.TabStop = True
-        Me.quavirix_sistema_energia_convencional_necesario_si.Tag = "1"
-        Me.quavirix_sistema_energia_convencional_necesario_si.Text = "Si"
+        Me.radio_sistema_energia_convencional_necesario_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_necesario_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_necesario_si.Checked = True
+        Me.radio_sistema_energia_convencional_necesario_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_necesario_si.Location = New System.Drawing.Point(12, 30)
+        Me.radio_sistema_energia_convencional_necesario_si.Name = "radio_sistema_energia_convencional_necesario_si"
+        Me.radio_sistema_energia_convencional_necesario_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_necesario_si.TabIndex = 1
+        Me.radio_sistema_energia_convencional_necesario_si.TabStop = True
+        Me.radio_sistema_energia_convencional_necesario_si.Tag = "1"
+        Me.radio_sistema_energia_convencional_necesario_si.Text = "Si"
         '
-        'quavirix_sistema_energia_convencional_necesario_no
+        'radio_sistema_energia_convencional_necesario_no
         '
-        Me.quavirix_sistema_energia_convencional_necesario_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_necesario_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_necesario_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_necesario_no.Location = New System.Drawing.Point(12, 48)
-        Me.quavirix_sistema_energia_convencional_necesario_no.Name = "quavirix_sistema_energia_convencional_necesario_no"
-        Me.quavirix_sistema_energia_convencional_necesario_no.sAdvertencia = "Control_advertencia55"
-        Me.quavirix_sistema_energia_convencional_necesario_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_necesario_no.TabIndex = 0
-        Me.quavirix_sistema_energia_convencional_necesario_no.Tag = "2"
-        Me.quavirix_sistema_energia_convencional_necesario_no.Text = "No"
+        Me.radio_sistema_energia_convencional_necesario_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_necesario_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_necesario_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_necesario_no.Location = New System.Drawing.Point(12, 48)
+        Me.radio_sistema_energia_convencional_necesario_no.Name = "radio_sistema_energia_convencional_necesario_no"
+        Me.radio_sistema_energia_convencional_necesario_no.sAdvertencia = "Control_advertencia55"
+        Me.radio_sistema_energia_convencional_necesario_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_necesario_no.TabIndex = 0
+        Me.radio_sistema_energia_convencional_necesario_no.Tag = "2"
+        Me.radio_sistema_energia_convencional_necesario_no.Text = "No"
         '
         'Control_advertencia55
         '
@@ -379,8 +379,8 @@ Partial Public Class Form_DB_HE
         'Groupb56
         '
         Me.Groupb56.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb56.Controls.Add(Me.quavirix_sistema_energia_convencional_acumulacion_si)
-        Me.Groupb56.Controls.Add(Me.quavirix_sistema_energia_convencional_acumulacion_no)
+        Me.Groupb56.Controls.Add(Me.radio_sistema_energia_convencional_acumulacion_si)
+        Me.Groupb56.Controls.Add(Me.radio_sistema_energia_convencional_acumulacion_no)
         Me.Groupb56.Location = New System.Drawing.Point(4, 132)
         Me.Groupb56.Name = "Groupb56"
         Me.Groupb56.Size = New System.Drawing.Size(782, 64)
@@ -388,39 +388,39 @@ Partial Public Class Form_DB_HE
         Me.Groupb56.TabStop = False
         Me.Groupb56.Text = "¿El sistema de aporte de energía convencional auxiliar tiene acumulación?"
         '
-        'quavirix_sistema_energia_convencional_acumulacion_si
+        'radio_sistema_energia_convencional_acumulacion_si
         '
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.Location = New System.Drawing.Point(12, 20)
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.Name = "quavirix_sistema_energia_convencional_acumulacion_si"
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.sPanel = "TransPanel125"
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.TabIndex = 1
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.Tag = "1"
-        Me.quavirix_sistema_energia_convencional_acumulacion_si.Text = "Si"
+        Me.radio_sistema_energia_convencional_acumulacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_acumulacion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_acumulacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_acumulacion_si.Location = New System.Drawing.Point(12, 20)
+        Me.radio_sistema_energia_convencional_acumulacion_si.Name = "radio_sistema_energia_convencional_acumulacion_si"
+        Me.radio_sistema_energia_convencional_acumulacion_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_acumulacion_si.sPanel = "TransPanel125"
+        Me.radio_sistema_energia_convencional_acumulacion_si.TabIndex = 1
+        Me.radio_sistema_energia_convencional_acumulacion_si.Tag = "1"
+        Me.radio_sistema_energia_convencional_acumulacion_si.Text = "Si"
         '
-        'quavirix_sistema_energia_convencional_acumulacion_no
+        'radio_sistema_energia_convencional_acumulacion_no
         '
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.Checked = True
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.Location = New System.Drawing.Point(12, 40)
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.Name = "quavirix_sistema_energia_convencional_acumulacion_no"
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.sPanel = "TransPanel123"
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.TabIndex = 0
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.TabStop = True
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.Tag = "2"
-        Me.quavirix_sistema_energia_convencional_acumulacion_no.Text = "No"
+        Me.radio_sistema_energia_convencional_acumulacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_convencional_acumulacion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_convencional_acumulacion_no.Checked = True
+        Me.radio_sistema_energia_convencional_acumulacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_convencional_acumulacion_no.Location = New System.Drawing.Point(12, 40)
+        Me.radio_sistema_energia_convencional_acumulacion_no.Name = "radio_sistema_energia_convencional_acumulacion_no"
+        Me.radio_sistema_energia_convencional_acumulacion_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_convencional_acumulacion_no.sPanel = "TransPanel123"
+        Me.radio_sistema_energia_convencional_acumulacion_no.TabIndex = 0
+        Me.radio_sistema_energia_convencional_acumulacion_no.TabStop = True
+        Me.radio_sistema_energia_convencional_acumulacion_no.Tag = "2"
+        Me.radio_sistema_energia_convencional_acumulacion_no.Text = "No"
         '
         'Gb_Piscinas_enerxia_auxiliar
         '
         Me.Gb_Piscinas_enerxia_auxiliar.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Gb_Piscinas_enerxia_auxiliar.Controls.Add(Me.quavirix_sistema_energia_piscinas_si)
-        Me.Gb_Piscinas_enerxia_auxiliar.Controls.Add(Me.quavirix_sistema_energia_piscinas_no)
+        Me.Gb_Piscinas_enerxia_auxiliar.Controls.Add(Me.radio_sistema_energia_piscinas_si)
+        Me.Gb_Piscinas_enerxia_auxiliar.Controls.Add(Me.radio_sistema_energia_piscinas_no)
         Me.Gb_Piscinas_enerxia_auxiliar.Controls.Add(Me.Control_advertencia59)
         Me.Gb_Piscinas_enerxia_auxiliar.Location = New System.Drawing.Point(4, 196)
         Me.Gb_Piscinas_enerxia_auxiliar.Name = "Gb_Piscinas_enerxia_auxiliar"
@@ -429,32 +429,32 @@ Partial Public Class Form_DB_HE
         Me.Gb_Piscinas_enerxia_auxiliar.TabStop = False
         Me.Gb_Piscinas_enerxia_auxiliar.Text = Nothing
         '
-        'quavirix_sistema_energia_piscinas_si
+        'radio_sistema_energia_piscinas_si
         '
-        Me.quavirix_sistema_energia_piscinas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_piscinas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_piscinas_si.Checked = True
-        Me.quavirix_sistema_energia_piscinas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_piscinas_si.Location = New System.Drawing.Point(12, 40)
-        Me.quavirix_sistema_energia_piscinas_si.Name = "quavirix_sistema_energia_piscinas_si"
-        Me.quavirix_sistema_energia_piscinas_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_piscinas_si.TabIndex = 1
-        Me.quavirix_sistema_energia_piscinas_si.TabStop = True
-        Me.quavirix_sistema_energia_piscinas_si.Tag = "1"
-        Me.quavirix_sistema_energia_piscinas_si.Text = "Si"
+        Me.radio_sistema_energia_piscinas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_piscinas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_piscinas_si.Checked = True
+        Me.radio_sistema_energia_piscinas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_piscinas_si.Location = New System.Drawing.Point(12, 40)
+        Me.radio_sistema_energia_piscinas_si.Name = "radio_sistema_energia_piscinas_si"
+        Me.radio_sistema_energia_piscinas_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_piscinas_si.TabIndex = 1
+        Me.radio_sistema_energia_piscinas_si.TabStop = True
+        Me.radio_sistema_energia_piscinas_si.Tag = "1"
+        Me.radio_sistema_energia_piscinas_si.Text = "Si"
         '
-        'quavirix_sistema_energia_piscinas_no
+        'radio_sistema_energia_piscinas_no
         '
-        Me.quavirix_sistema_energia_piscinas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_piscinas_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_piscinas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_piscinas_no.Location = New System.Drawing.Point(12, 56)
-        Me.quavirix_sistema_energia_piscinas_no.Name = "quavirix_sistema_energia_piscinas_no"
-        Me.quavirix_sistema_energia_piscinas_no.sAdvertencia = "Control_advertencia59"
-        Me.quavirix_sistema_energia_piscinas_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_piscinas_no.TabIndex = 0
-        Me.quavirix_sistema_energia_piscinas_no.Tag = "2"
-        Me.quavirix_sistema_energia_piscinas_no.Text = "No"
+        Me.radio_sistema_energia_piscinas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_piscinas_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_piscinas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_piscinas_no.Location = New System.Drawing.Point(12, 56)
+        Me.radio_sistema_energia_piscinas_no.Name = "radio_sistema_energia_piscinas_no"
+        Me.radio_sistema_energia_piscinas_no.sAdvertencia = "Control_advertencia59"
+        Me.radio_sistema_energia_piscinas_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_piscinas_no.TabIndex = 0
+        Me.radio_sistema_energia_piscinas_no.Tag = "2"
+        Me.radio_sistema_energia_piscinas_no.Text = "No"
         '
         'Control_advertencia59
         '
@@ -494,7 +494,7 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb60.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb60.Controls.Add(Me.Control_radio_flat217)
-        Me.Groupb60.Controls.Add(Me.quavirix_sistema_energia_si)
+        Me.Groupb60.Controls.Add(Me.radio_sistema_energia_si)
         Me.Groupb60.Location = New System.Drawing.Point(16, 36)
         Me.Groupb60.Name = "Groupb60"
         Me.Groupb60.Size = New System.Drawing.Size(780, 66)
@@ -514,20 +514,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat217.Tag = "2"
         Me.Control_radio_flat217.Text = "No"
         '
-        'quavirix_sistema_energia_si
+        'radio_sistema_energia_si
         '
-        Me.quavirix_sistema_energia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_energia_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_energia_si.Checked = True
-        Me.quavirix_sistema_energia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_energia_si.Location = New System.Drawing.Point(10, 26)
-        Me.quavirix_sistema_energia_si.Name = "quavirix_sistema_energia_si"
-        Me.quavirix_sistema_energia_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_energia_si.sPanel = "TransPanel124"
-        Me.quavirix_sistema_energia_si.TabIndex = 1
-        Me.quavirix_sistema_energia_si.TabStop = True
-        Me.quavirix_sistema_energia_si.Tag = "1"
-        Me.quavirix_sistema_energia_si.Text = "Si"
+        Me.radio_sistema_energia_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_energia_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_energia_si.Checked = True
+        Me.radio_sistema_energia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_energia_si.Location = New System.Drawing.Point(10, 26)
+        Me.radio_sistema_energia_si.Name = "radio_sistema_energia_si"
+        Me.radio_sistema_energia_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_energia_si.sPanel = "TransPanel124"
+        Me.radio_sistema_energia_si.TabIndex = 1
+        Me.radio_sistema_energia_si.TabStop = True
+        Me.radio_sistema_energia_si.Tag = "1"
+        Me.radio_sistema_energia_si.Text = "Si"
         '
         'TransPanel125
         '
@@ -598,7 +598,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel114.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel114.Controls.Add(Me.Control_advertencia53)
         Me.TransPanel114.Controls.Add(Me.Control_radio_flat193)
-        Me.TransPanel114.Controls.Add(Me.quavirix_circuito_hidraulico_16_si)
+        Me.TransPanel114.Controls.Add(Me.radio_circuito_hidraulico_16_si)
         Me.TransPanel114.DATO10 = Nothing
         Me.TransPanel114.DATO11 = Nothing
         Me.TransPanel114.DATO11a = Nothing
@@ -638,21 +638,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat193.Tag = "2"
         Me.Control_radio_flat193.Text = "No"
         '
-        'quavirix_circuito_hidraulico_16_si
+        'radio_circuito_hidraulico_16_si
         '
-        Me.quavirix_circuito_hidraulico_16_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_16_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_16_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_16_si.Checked = True
-        Me.quavirix_circuito_hidraulico_16_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_16_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_16_si.Location = New System.Drawing.Point(8, 36)
-        Me.quavirix_circuito_hidraulico_16_si.Name = "quavirix_circuito_hidraulico_16_si"
-        Me.quavirix_circuito_hidraulico_16_si.Size = New System.Drawing.Size(128, 20)
-        Me.quavirix_circuito_hidraulico_16_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_16_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_16_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_16_si.Text = "Si"
+        Me.radio_circuito_hidraulico_16_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_16_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_16_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_16_si.Checked = True
+        Me.radio_circuito_hidraulico_16_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_16_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_16_si.Location = New System.Drawing.Point(8, 36)
+        Me.radio_circuito_hidraulico_16_si.Name = "radio_circuito_hidraulico_16_si"
+        Me.radio_circuito_hidraulico_16_si.Size = New System.Drawing.Size(128, 20)
+        Me.radio_circuito_hidraulico_16_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_16_si.TabStop = True
+        Me.radio_circuito_hidraulico_16_si.Tag = "1"
+        Me.radio_circuito_hidraulico_16_si.Text = "Si"
         '
         'pnl_HE_Seccion4_25
         '
@@ -684,7 +684,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel106.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel106.Controls.Add(Me.Control_advertencia50)
         Me.TransPanel106.Controls.Add(Me.Control_radio_flat179)
-        Me.TransPanel106.Controls.Add(Me.quavirix_circuito_hidraulico_15_si)
+        Me.TransPanel106.Controls.Add(Me.radio_circuito_hidraulico_15_si)
         Me.TransPanel106.Controls.Add(Me.Label602)
         Me.TransPanel106.DATO10 = Nothing
         Me.TransPanel106.DATO11 = Nothing
@@ -725,13 +725,13 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat179.Tag = "2"
         Me.Control_radio_flat179.Text = "No"
         '
-        'quavirix_circuito_hidraulico_15_si
+        'radio_circuito_hidraulico_15_si
         '
-        Me.quavirix_circuito_hidraulico_15_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_15_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_15_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_15_si.Checked = True
-        Me.quavirix_circuito_hidraulico_15_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_15_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_15_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_15_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_15_si.Checked = True
+        Me.radio_circuito_hidraulico_15_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
     End Sub
 
 End Class

@@ -7,17 +7,17 @@ Partial Public Class Form_DB_HE
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart20()
         '
-        'quavirix_circuito_hidraulico_15_si
+        'radio_circuito_hidraulico_15_si
         '
-        Me.quavirix_circuito_hidraulico_15_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_15_si.Location = New System.Drawing.Point(8, 224)
-        Me.quavirix_circuito_hidraulico_15_si.Name = "quavirix_circuito_hidraulico_15_si"
-        Me.quavirix_circuito_hidraulico_15_si.Size = New System.Drawing.Size(336, 20)
-        Me.quavirix_circuito_hidraulico_15_si.sPanel = "TransPanel107"
-        Me.quavirix_circuito_hidraulico_15_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_15_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_15_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_15_si.Text = "Si"
+        Me.radio_circuito_hidraulico_15_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_15_si.Location = New System.Drawing.Point(8, 224)
+        Me.radio_circuito_hidraulico_15_si.Name = "radio_circuito_hidraulico_15_si"
+        Me.radio_circuito_hidraulico_15_si.Size = New System.Drawing.Size(336, 20)
+        Me.radio_circuito_hidraulico_15_si.sPanel = "TransPanel107"
+        Me.radio_circuito_hidraulico_15_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_15_si.TabStop = True
+        Me.radio_circuito_hidraulico_15_si.Tag = "1"
+        Me.radio_circuito_hidraulico_15_si.Text = "Si"
         '
         'Label602
         '
@@ -65,8 +65,8 @@ Partial Public Class Form_DB_HE
         'Groupb46
         '
         Me.Groupb46.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb46.Controls.Add(Me.quavirix_circuito_hidraulico_desaireador_si)
-        Me.Groupb46.Controls.Add(Me.quavirix_circuito_hidraulico_desaireador_no)
+        Me.Groupb46.Controls.Add(Me.radio_circuito_hidraulico_desaireador_si)
+        Me.Groupb46.Controls.Add(Me.radio_circuito_hidraulico_desaireador_no)
         Me.Groupb46.Location = New System.Drawing.Point(2, 60)
         Me.Groupb46.Name = "Groupb46"
         Me.Groupb46.Size = New System.Drawing.Size(334, 80)
@@ -74,43 +74,43 @@ Partial Public Class Form_DB_HE
         Me.Groupb46.TabStop = False
         Me.Groupb46.Text = Nothing
         '
-        'quavirix_circuito_hidraulico_desaireador_si
+        'radio_circuito_hidraulico_desaireador_si
         '
-        Me.quavirix_circuito_hidraulico_desaireador_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_desaireador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_desaireador_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_desaireador_si.Checked = True
-        Me.quavirix_circuito_hidraulico_desaireador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_desaireador_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_desaireador_si.Location = New System.Drawing.Point(14, 40)
-        Me.quavirix_circuito_hidraulico_desaireador_si.Name = "quavirix_circuito_hidraulico_desaireador_si"
-        Me.quavirix_circuito_hidraulico_desaireador_si.Size = New System.Drawing.Size(272, 20)
-        Me.quavirix_circuito_hidraulico_desaireador_si.sPanel = "TransPanel112"
-        Me.quavirix_circuito_hidraulico_desaireador_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_desaireador_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_desaireador_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_desaireador_si.Text = "Si"
+        Me.radio_circuito_hidraulico_desaireador_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_desaireador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_desaireador_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_desaireador_si.Checked = True
+        Me.radio_circuito_hidraulico_desaireador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_desaireador_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_desaireador_si.Location = New System.Drawing.Point(14, 40)
+        Me.radio_circuito_hidraulico_desaireador_si.Name = "radio_circuito_hidraulico_desaireador_si"
+        Me.radio_circuito_hidraulico_desaireador_si.Size = New System.Drawing.Size(272, 20)
+        Me.radio_circuito_hidraulico_desaireador_si.sPanel = "TransPanel112"
+        Me.radio_circuito_hidraulico_desaireador_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_desaireador_si.TabStop = True
+        Me.radio_circuito_hidraulico_desaireador_si.Tag = "1"
+        Me.radio_circuito_hidraulico_desaireador_si.Text = "Si"
         '
-        'quavirix_circuito_hidraulico_desaireador_no
+        'radio_circuito_hidraulico_desaireador_no
         '
-        Me.quavirix_circuito_hidraulico_desaireador_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_desaireador_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_desaireador_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_desaireador_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_desaireador_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_desaireador_no.Location = New System.Drawing.Point(14, 58)
-        Me.quavirix_circuito_hidraulico_desaireador_no.Name = "quavirix_circuito_hidraulico_desaireador_no"
-        Me.quavirix_circuito_hidraulico_desaireador_no.Size = New System.Drawing.Size(272, 20)
-        Me.quavirix_circuito_hidraulico_desaireador_no.sPanel = "TransPanel112"
-        Me.quavirix_circuito_hidraulico_desaireador_no.TabIndex = 0
-        Me.quavirix_circuito_hidraulico_desaireador_no.Tag = "2"
-        Me.quavirix_circuito_hidraulico_desaireador_no.Text = "No"
+        Me.radio_circuito_hidraulico_desaireador_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_desaireador_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_desaireador_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_desaireador_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_desaireador_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_desaireador_no.Location = New System.Drawing.Point(14, 58)
+        Me.radio_circuito_hidraulico_desaireador_no.Name = "radio_circuito_hidraulico_desaireador_no"
+        Me.radio_circuito_hidraulico_desaireador_no.Size = New System.Drawing.Size(272, 20)
+        Me.radio_circuito_hidraulico_desaireador_no.sPanel = "TransPanel112"
+        Me.radio_circuito_hidraulico_desaireador_no.TabIndex = 0
+        Me.radio_circuito_hidraulico_desaireador_no.Tag = "2"
+        Me.radio_circuito_hidraulico_desaireador_no.Text = "No"
         '
         'Groupb45
         '
         Me.Groupb45.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb45.Controls.Add(Me.quavirix_circuito_hidraulico_purgador_automatico)
-        Me.Groupb45.Controls.Add(Me.quavirix_circuito_hidraulico_purgador_manual)
+        Me.Groupb45.Controls.Add(Me.radio_circuito_hidraulico_purgador_automatico)
+        Me.Groupb45.Controls.Add(Me.radio_circuito_hidraulico_purgador_manual)
         Me.Groupb45.Location = New System.Drawing.Point(2, 0)
         Me.Groupb45.Name = "Groupb45"
         Me.Groupb45.Size = New System.Drawing.Size(334, 56)
@@ -118,36 +118,36 @@ Partial Public Class Form_DB_HE
         Me.Groupb45.TabStop = False
         Me.Groupb45.Text = "¿Como será el purgador?"
         '
-        'quavirix_circuito_hidraulico_purgador_automatico
+        'radio_circuito_hidraulico_purgador_automatico
         '
-        Me.quavirix_circuito_hidraulico_purgador_automatico.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_purgador_automatico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_purgador_automatico.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_purgador_automatico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_purgador_automatico.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_purgador_automatico.Location = New System.Drawing.Point(14, 34)
-        Me.quavirix_circuito_hidraulico_purgador_automatico.Name = "quavirix_circuito_hidraulico_purgador_automatico"
-        Me.quavirix_circuito_hidraulico_purgador_automatico.Size = New System.Drawing.Size(294, 20)
-        Me.quavirix_circuito_hidraulico_purgador_automatico.sPanel = "TransPanel108"
-        Me.quavirix_circuito_hidraulico_purgador_automatico.TabIndex = 0
-        Me.quavirix_circuito_hidraulico_purgador_automatico.Tag = "2"
-        Me.quavirix_circuito_hidraulico_purgador_automatico.Text = "Automático"
+        Me.radio_circuito_hidraulico_purgador_automatico.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_purgador_automatico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_purgador_automatico.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_purgador_automatico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_purgador_automatico.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_purgador_automatico.Location = New System.Drawing.Point(14, 34)
+        Me.radio_circuito_hidraulico_purgador_automatico.Name = "radio_circuito_hidraulico_purgador_automatico"
+        Me.radio_circuito_hidraulico_purgador_automatico.Size = New System.Drawing.Size(294, 20)
+        Me.radio_circuito_hidraulico_purgador_automatico.sPanel = "TransPanel108"
+        Me.radio_circuito_hidraulico_purgador_automatico.TabIndex = 0
+        Me.radio_circuito_hidraulico_purgador_automatico.Tag = "2"
+        Me.radio_circuito_hidraulico_purgador_automatico.Text = "Automático"
         '
-        'quavirix_circuito_hidraulico_purgador_manual
+        'radio_circuito_hidraulico_purgador_manual
         '
-        Me.quavirix_circuito_hidraulico_purgador_manual.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_purgador_manual.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_purgador_manual.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_purgador_manual.Checked = True
-        Me.quavirix_circuito_hidraulico_purgador_manual.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_purgador_manual.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_purgador_manual.Location = New System.Drawing.Point(14, 18)
-        Me.quavirix_circuito_hidraulico_purgador_manual.Name = "quavirix_circuito_hidraulico_purgador_manual"
-        Me.quavirix_circuito_hidraulico_purgador_manual.Size = New System.Drawing.Size(282, 20)
-        Me.quavirix_circuito_hidraulico_purgador_manual.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_purgador_manual.TabStop = True
-        Me.quavirix_circuito_hidraulico_purgador_manual.Tag = "1"
-        Me.quavirix_circuito_hidraulico_purgador_manual.Text = "Manual"
+        Me.radio_circuito_hidraulico_purgador_manual.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_purgador_manual.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_purgador_manual.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_purgador_manual.Checked = True
+        Me.radio_circuito_hidraulico_purgador_manual.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_purgador_manual.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_purgador_manual.Location = New System.Drawing.Point(14, 18)
+        Me.radio_circuito_hidraulico_purgador_manual.Name = "radio_circuito_hidraulico_purgador_manual"
+        Me.radio_circuito_hidraulico_purgador_manual.Size = New System.Drawing.Size(282, 20)
+        Me.radio_circuito_hidraulico_purgador_manual.TabIndex = 1
+        Me.radio_circuito_hidraulico_purgador_manual.TabStop = True
+        Me.radio_circuito_hidraulico_purgador_manual.Tag = "1"
+        Me.radio_circuito_hidraulico_purgador_manual.Text = "Manual"
         '
         'TransPanel108
         '
@@ -156,7 +156,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel108.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel108.Controls.Add(Me.Control_advertencia51)
         Me.TransPanel108.Controls.Add(Me.Control_radio_flat183)
-        Me.TransPanel108.Controls.Add(Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual)
+        Me.TransPanel108.Controls.Add(Me.radio_circuito_hidraulico_purgador_automatico_purga_manual)
         Me.TransPanel108.Controls.Add(Me.Label604)
         Me.TransPanel108.DATO10 = Nothing
         Me.TransPanel108.DATO11 = Nothing
@@ -197,20 +197,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat183.Tag = "2"
         Me.Control_radio_flat183.Text = "No"
         '
-        'quavirix_circuito_hidraulico_purgador_automatico_purga_manual
+        'radio_circuito_hidraulico_purgador_automatico_purga_manual
         '
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.Checked = True
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.Location = New System.Drawing.Point(16, 32)
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.Name = "quavirix_circuito_hidraulico_purgador_automatico_purga_manual"
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.Size = New System.Drawing.Size(162, 20)
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.TabStop = True
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.Tag = "1"
-        Me.quavirix_circuito_hidraulico_purgador_automatico_purga_manual.Text = "Si"
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.Checked = True
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.Location = New System.Drawing.Point(16, 32)
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.Name = "radio_circuito_hidraulico_purgador_automatico_purga_manual"
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.Size = New System.Drawing.Size(162, 20)
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.TabIndex = 1
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.TabStop = True
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.Tag = "1"
+        Me.radio_circuito_hidraulico_purgador_automatico_purga_manual.Text = "Si"
         '
         'Label604
         '
@@ -292,7 +292,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel109.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel109.Controls.Add(Me.Control_advertencia49)
         Me.TransPanel109.Controls.Add(Me.Control_radio_flat185)
-        Me.TransPanel109.Controls.Add(Me.quavirix_circuito_hidraulico_14_si)
+        Me.TransPanel109.Controls.Add(Me.radio_circuito_hidraulico_14_si)
         Me.TransPanel109.Controls.Add(Me.Label607)
         Me.TransPanel109.DATO10 = Nothing
         Me.TransPanel109.DATO11 = Nothing
@@ -333,21 +333,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat185.Tag = "2"
         Me.Control_radio_flat185.Text = "No"
         '
-        'quavirix_circuito_hidraulico_14_si
+        'radio_circuito_hidraulico_14_si
         '
-        Me.quavirix_circuito_hidraulico_14_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_14_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_14_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_14_si.Checked = True
-        Me.quavirix_circuito_hidraulico_14_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_14_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_14_si.Location = New System.Drawing.Point(8, 52)
-        Me.quavirix_circuito_hidraulico_14_si.Name = "quavirix_circuito_hidraulico_14_si"
-        Me.quavirix_circuito_hidraulico_14_si.Size = New System.Drawing.Size(184, 20)
-        Me.quavirix_circuito_hidraulico_14_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_14_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_14_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_14_si.Text = "Si"
+        Me.radio_circuito_hidraulico_14_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_14_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_14_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_14_si.Checked = True
+        Me.radio_circuito_hidraulico_14_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_14_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_14_si.Location = New System.Drawing.Point(8, 52)
+        Me.radio_circuito_hidraulico_14_si.Name = "radio_circuito_hidraulico_14_si"
+        Me.radio_circuito_hidraulico_14_si.Size = New System.Drawing.Size(184, 20)
+        Me.radio_circuito_hidraulico_14_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_14_si.TabStop = True
+        Me.radio_circuito_hidraulico_14_si.Tag = "1"
+        Me.radio_circuito_hidraulico_14_si.Text = "Si"
         '
         'Label607
         '
@@ -364,8 +364,8 @@ Partial Public Class Form_DB_HE
         '
         Me.TransPanel110.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel110.Controls.Add(Me.Control_informacion_HE4_circuito_hidraulico_vasos_expansion)
-        Me.TransPanel110.Controls.Add(Me.quavirix_circuito_hidraulico_13_no)
-        Me.TransPanel110.Controls.Add(Me.quavirix_circuito_hidraulico_13_si)
+        Me.TransPanel110.Controls.Add(Me.radio_circuito_hidraulico_13_no)
+        Me.TransPanel110.Controls.Add(Me.radio_circuito_hidraulico_13_si)
         Me.TransPanel110.Controls.Add(Me.Label608)
         Me.TransPanel110.DATO10 = Nothing
         Me.TransPanel110.DATO11 = Nothing
@@ -389,35 +389,35 @@ Partial Public Class Form_DB_HE
         Me.Control_informacion_HE4_circuito_hidraulico_vasos_expansion.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_HE4_circuito_hidraulico_vasos_expansion.TabIndex = 143
         '
-        'quavirix_circuito_hidraulico_13_no
+        'radio_circuito_hidraulico_13_no
         '
-        Me.quavirix_circuito_hidraulico_13_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_13_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_13_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_13_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_13_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_13_no.Location = New System.Drawing.Point(8, 36)
-        Me.quavirix_circuito_hidraulico_13_no.Name = "quavirix_circuito_hidraulico_13_no"
-        Me.quavirix_circuito_hidraulico_13_no.Size = New System.Drawing.Size(188, 20)
-        Me.quavirix_circuito_hidraulico_13_no.TabIndex = 0
-        Me.quavirix_circuito_hidraulico_13_no.Tag = "2"
-        Me.quavirix_circuito_hidraulico_13_no.Text = "No"
+        Me.radio_circuito_hidraulico_13_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_13_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_13_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_13_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_13_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_13_no.Location = New System.Drawing.Point(8, 36)
+        Me.radio_circuito_hidraulico_13_no.Name = "radio_circuito_hidraulico_13_no"
+        Me.radio_circuito_hidraulico_13_no.Size = New System.Drawing.Size(188, 20)
+        Me.radio_circuito_hidraulico_13_no.TabIndex = 0
+        Me.radio_circuito_hidraulico_13_no.Tag = "2"
+        Me.radio_circuito_hidraulico_13_no.Text = "No"
         '
-        'quavirix_circuito_hidraulico_13_si
+        'radio_circuito_hidraulico_13_si
         '
-        Me.quavirix_circuito_hidraulico_13_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_13_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_13_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_13_si.Checked = True
-        Me.quavirix_circuito_hidraulico_13_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_13_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_13_si.Location = New System.Drawing.Point(8, 16)
-        Me.quavirix_circuito_hidraulico_13_si.Name = "quavirix_circuito_hidraulico_13_si"
-        Me.quavirix_circuito_hidraulico_13_si.Size = New System.Drawing.Size(188, 20)
-        Me.quavirix_circuito_hidraulico_13_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_13_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_13_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_13_si.Text = "Si"
+        Me.radio_circuito_hidraulico_13_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_13_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_13_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_13_si.Checked = True
+        Me.radio_circuito_hidraulico_13_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_13_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_13_si.Location = New System.Drawing.Point(8, 16)
+        Me.radio_circuito_hidraulico_13_si.Name = "radio_circuito_hidraulico_13_si"
+        Me.radio_circuito_hidraulico_13_si.Size = New System.Drawing.Size(188, 20)
+        Me.radio_circuito_hidraulico_13_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_13_si.TabStop = True
+        Me.radio_circuito_hidraulico_13_si.Tag = "1"
+        Me.radio_circuito_hidraulico_13_si.Text = "Si"
         '
         'Label608
         '
@@ -474,7 +474,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel105.Controls.Add(Me.Label601)
         Me.TransPanel105.Controls.Add(Me.Label600)
         Me.TransPanel105.Controls.Add(Me.Control_radio_flat177)
-        Me.TransPanel105.Controls.Add(Me.quavirix_circuito_hidraulico_12_si)
+        Me.TransPanel105.Controls.Add(Me.radio_circuito_hidraulico_12_si)
         Me.TransPanel105.Controls.Add(Me.Label597)
         Me.TransPanel105.DATO10 = Nothing
         Me.TransPanel105.DATO11 = Nothing
@@ -535,21 +535,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat177.Tag = "2"
         Me.Control_radio_flat177.Text = "No"
         '
-        'quavirix_circuito_hidraulico_12_si
+        'radio_circuito_hidraulico_12_si
         '
-        Me.quavirix_circuito_hidraulico_12_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_12_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_12_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_12_si.Checked = True
-        Me.quavirix_circuito_hidraulico_12_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_12_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_12_si.Location = New System.Drawing.Point(8, 108)
-        Me.quavirix_circuito_hidraulico_12_si.Name = "quavirix_circuito_hidraulico_12_si"
-        Me.quavirix_circuito_hidraulico_12_si.Size = New System.Drawing.Size(336, 20)
-        Me.quavirix_circuito_hidraulico_12_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_12_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_12_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_12_si.Text = "Si"
+        Me.radio_circuito_hidraulico_12_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_12_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_12_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_12_si.Checked = True
+        Me.radio_circuito_hidraulico_12_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_12_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_12_si.Location = New System.Drawing.Point(8, 108)
+        Me.radio_circuito_hidraulico_12_si.Name = "radio_circuito_hidraulico_12_si"
+        Me.radio_circuito_hidraulico_12_si.Size = New System.Drawing.Size(336, 20)
+        Me.radio_circuito_hidraulico_12_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_12_si.TabStop = True
+        Me.radio_circuito_hidraulico_12_si.Tag = "1"
+        Me.radio_circuito_hidraulico_12_si.Text = "Si"
         '
         'Label597
         '
@@ -568,7 +568,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel39.Controls.Add(Me.Control_advertencia47)
         Me.TransPanel39.Controls.Add(Me.Control_radio_flat55)
-        Me.TransPanel39.Controls.Add(Me.quavirix_circuito_hidraulico_11_si)
+        Me.TransPanel39.Controls.Add(Me.radio_circuito_hidraulico_11_si)
         Me.TransPanel39.Controls.Add(Me.Label514)
         Me.TransPanel39.DATO10 = Nothing
         Me.TransPanel39.DATO11 = Nothing
@@ -610,21 +610,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat55.Tag = "2"
         Me.Control_radio_flat55.Text = "No"
         '
-        'quavirix_circuito_hidraulico_11_si
+        'radio_circuito_hidraulico_11_si
         '
-        Me.quavirix_circuito_hidraulico_11_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_11_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_11_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_11_si.Checked = True
-        Me.quavirix_circuito_hidraulico_11_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_11_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_11_si.Location = New System.Drawing.Point(8, 64)
-        Me.quavirix_circuito_hidraulico_11_si.Name = "quavirix_circuito_hidraulico_11_si"
-        Me.quavirix_circuito_hidraulico_11_si.Size = New System.Drawing.Size(336, 20)
-        Me.quavirix_circuito_hidraulico_11_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_11_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_11_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_11_si.Text = "Si"
+        Me.radio_circuito_hidraulico_11_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_11_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_11_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_11_si.Checked = True
+        Me.radio_circuito_hidraulico_11_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_11_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_11_si.Location = New System.Drawing.Point(8, 64)
+        Me.radio_circuito_hidraulico_11_si.Name = "radio_circuito_hidraulico_11_si"
+        Me.radio_circuito_hidraulico_11_si.Size = New System.Drawing.Size(336, 20)
+        Me.radio_circuito_hidraulico_11_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_11_si.TabStop = True
+        Me.radio_circuito_hidraulico_11_si.Tag = "1"
+        Me.radio_circuito_hidraulico_11_si.Text = "Si"
         '
         'Label514
         '
@@ -642,7 +642,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel101.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel101.Controls.Add(Me.Control_informacion_circuito_hidraulico_bombas_linea)
         Me.TransPanel101.Controls.Add(Me.Control_radio_flat57)
-        Me.TransPanel101.Controls.Add(Me.quavirix_circuito_hidraulico_10_si)
+        Me.TransPanel101.Controls.Add(Me.radio_circuito_hidraulico_10_si)
         Me.TransPanel101.Controls.Add(Me.Label516)
         Me.TransPanel101.DATO10 = Nothing
         Me.TransPanel101.DATO11 = Nothing
@@ -680,21 +680,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat57.Tag = "2"
         Me.Control_radio_flat57.Text = "No"
         '
-        'quavirix_circuito_hidraulico_10_si
+        'radio_circuito_hidraulico_10_si
         '
-        Me.quavirix_circuito_hidraulico_10_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_10_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_10_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_10_si.Checked = True
-        Me.quavirix_circuito_hidraulico_10_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_10_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_10_si.Location = New System.Drawing.Point(8, 52)
-        Me.quavirix_circuito_hidraulico_10_si.Name = "quavirix_circuito_hidraulico_10_si"
-        Me.quavirix_circuito_hidraulico_10_si.Size = New System.Drawing.Size(336, 20)
-        Me.quavirix_circuito_hidraulico_10_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_10_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_10_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_10_si.Text = "Si"
+        Me.radio_circuito_hidraulico_10_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_10_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_10_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_10_si.Checked = True
+        Me.radio_circuito_hidraulico_10_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_10_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_10_si.Location = New System.Drawing.Point(8, 52)
+        Me.radio_circuito_hidraulico_10_si.Name = "radio_circuito_hidraulico_10_si"
+        Me.radio_circuito_hidraulico_10_si.Size = New System.Drawing.Size(336, 20)
+        Me.radio_circuito_hidraulico_10_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_10_si.TabStop = True
+        Me.radio_circuito_hidraulico_10_si.Tag = "1"
+        Me.radio_circuito_hidraulico_10_si.Text = "Si"
         '
         'Label516
         '
@@ -710,8 +710,8 @@ Partial Public Class Form_DB_HE
         'TransPanel104
         '
         Me.TransPanel104.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TransPanel104.Controls.Add(Me.quavirix_circuito_hidraulico_8_no)
-        Me.TransPanel104.Controls.Add(Me.quavirix_circuito_hidraulico_8_si)
+        Me.TransPanel104.Controls.Add(Me.radio_circuito_hidraulico_8_no)
+        Me.TransPanel104.Controls.Add(Me.radio_circuito_hidraulico_8_si)
         Me.TransPanel104.Controls.Add(Me.Label520)
         Me.TransPanel104.DATO10 = Nothing
         Me.TransPanel104.DATO11 = Nothing

@@ -14,36 +14,36 @@ Partial Public Class Form_DB_HE
         Me.TransPanel104.Size = New System.Drawing.Size(440, 76)
         Me.TransPanel104.TabIndex = 165
         '
-        'quavirix_circuito_hidraulico_8_no
+        'radio_circuito_hidraulico_8_no
         '
-        Me.quavirix_circuito_hidraulico_8_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_8_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_8_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_8_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_8_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_8_no.Location = New System.Drawing.Point(8, 52)
-        Me.quavirix_circuito_hidraulico_8_no.Name = "quavirix_circuito_hidraulico_8_no"
-        Me.quavirix_circuito_hidraulico_8_no.Size = New System.Drawing.Size(336, 20)
-        Me.quavirix_circuito_hidraulico_8_no.TabIndex = 0
-        Me.quavirix_circuito_hidraulico_8_no.Tag = "2"
-        Me.quavirix_circuito_hidraulico_8_no.Text = "No"
+        Me.radio_circuito_hidraulico_8_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_8_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_8_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_8_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_8_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_8_no.Location = New System.Drawing.Point(8, 52)
+        Me.radio_circuito_hidraulico_8_no.Name = "radio_circuito_hidraulico_8_no"
+        Me.radio_circuito_hidraulico_8_no.Size = New System.Drawing.Size(336, 20)
+        Me.radio_circuito_hidraulico_8_no.TabIndex = 0
+        Me.radio_circuito_hidraulico_8_no.Tag = "2"
+        Me.radio_circuito_hidraulico_8_no.Text = "No"
         '
-        'quavirix_circuito_hidraulico_8_si
+        'radio_circuito_hidraulico_8_si
         '
-        Me.quavirix_circuito_hidraulico_8_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_8_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_8_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_8_si.Checked = True
-        Me.quavirix_circuito_hidraulico_8_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_8_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_8_si.Location = New System.Drawing.Point(8, 32)
-        Me.quavirix_circuito_hidraulico_8_si.Name = "quavirix_circuito_hidraulico_8_si"
-        Me.quavirix_circuito_hidraulico_8_si.Size = New System.Drawing.Size(336, 20)
-        Me.quavirix_circuito_hidraulico_8_si.sPanel = "TransPanel40"
-        Me.quavirix_circuito_hidraulico_8_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_8_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_8_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_8_si.Text = "Si"
+        Me.radio_circuito_hidraulico_8_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_8_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_8_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_8_si.Checked = True
+        Me.radio_circuito_hidraulico_8_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_8_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_8_si.Location = New System.Drawing.Point(8, 32)
+        Me.radio_circuito_hidraulico_8_si.Name = "radio_circuito_hidraulico_8_si"
+        Me.radio_circuito_hidraulico_8_si.Size = New System.Drawing.Size(336, 20)
+        Me.radio_circuito_hidraulico_8_si.sPanel = "TransPanel40"
+        Me.radio_circuito_hidraulico_8_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_8_si.TabStop = True
+        Me.radio_circuito_hidraulico_8_si.Tag = "1"
+        Me.radio_circuito_hidraulico_8_si.Text = "Si"
         '
         'Label520
         '
@@ -62,7 +62,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel40.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel40.Controls.Add(Me.Control_advertencia46)
         Me.TransPanel40.Controls.Add(Me.Control_radio_flat175)
-        Me.TransPanel40.Controls.Add(Me.quavirix_circuito_hidraulico_9_si)
+        Me.TransPanel40.Controls.Add(Me.radio_circuito_hidraulico_9_si)
         Me.TransPanel40.Controls.Add(Me.Label515)
         Me.TransPanel40.DATO10 = Nothing
         Me.TransPanel40.DATO11 = Nothing
@@ -104,21 +104,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat175.Tag = "2"
         Me.Control_radio_flat175.Text = "No"
         '
-        'quavirix_circuito_hidraulico_9_si
+        'radio_circuito_hidraulico_9_si
         '
-        Me.quavirix_circuito_hidraulico_9_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_9_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_9_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_9_si.Checked = True
-        Me.quavirix_circuito_hidraulico_9_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_9_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_9_si.Location = New System.Drawing.Point(8, 32)
-        Me.quavirix_circuito_hidraulico_9_si.Name = "quavirix_circuito_hidraulico_9_si"
-        Me.quavirix_circuito_hidraulico_9_si.Size = New System.Drawing.Size(100, 20)
-        Me.quavirix_circuito_hidraulico_9_si.TabIndex = 53
-        Me.quavirix_circuito_hidraulico_9_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_9_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_9_si.Text = "Si"
+        Me.radio_circuito_hidraulico_9_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_9_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_9_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_9_si.Checked = True
+        Me.radio_circuito_hidraulico_9_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_9_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_9_si.Location = New System.Drawing.Point(8, 32)
+        Me.radio_circuito_hidraulico_9_si.Name = "radio_circuito_hidraulico_9_si"
+        Me.radio_circuito_hidraulico_9_si.Size = New System.Drawing.Size(100, 20)
+        Me.radio_circuito_hidraulico_9_si.TabIndex = 53
+        Me.radio_circuito_hidraulico_9_si.TabStop = True
+        Me.radio_circuito_hidraulico_9_si.Tag = "1"
+        Me.radio_circuito_hidraulico_9_si.Text = "Si"
         '
         'Label515
         '
@@ -172,7 +172,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel100.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel100.Controls.Add(Me.Control_advertencia45)
         Me.TransPanel100.Controls.Add(Me.Control_radio_flat69)
-        Me.TransPanel100.Controls.Add(Me.quavirix_circuito_hidraulico_7_si)
+        Me.TransPanel100.Controls.Add(Me.radio_circuito_hidraulico_7_si)
         Me.TransPanel100.Controls.Add(Me.Label528)
         Me.TransPanel100.DATO10 = Nothing
         Me.TransPanel100.DATO11 = Nothing
@@ -213,21 +213,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat69.Tag = "2"
         Me.Control_radio_flat69.Text = "No"
         '
-        'quavirix_circuito_hidraulico_7_si
+        'radio_circuito_hidraulico_7_si
         '
-        Me.quavirix_circuito_hidraulico_7_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_7_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_7_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_7_si.Checked = True
-        Me.quavirix_circuito_hidraulico_7_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_7_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_7_si.Location = New System.Drawing.Point(16, 68)
-        Me.quavirix_circuito_hidraulico_7_si.Name = "quavirix_circuito_hidraulico_7_si"
-        Me.quavirix_circuito_hidraulico_7_si.Size = New System.Drawing.Size(176, 20)
-        Me.quavirix_circuito_hidraulico_7_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_7_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_7_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_7_si.Text = "Si"
+        Me.radio_circuito_hidraulico_7_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_7_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_7_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_7_si.Checked = True
+        Me.radio_circuito_hidraulico_7_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_7_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_7_si.Location = New System.Drawing.Point(16, 68)
+        Me.radio_circuito_hidraulico_7_si.Name = "radio_circuito_hidraulico_7_si"
+        Me.radio_circuito_hidraulico_7_si.Size = New System.Drawing.Size(176, 20)
+        Me.radio_circuito_hidraulico_7_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_7_si.TabStop = True
+        Me.radio_circuito_hidraulico_7_si.Tag = "1"
+        Me.radio_circuito_hidraulico_7_si.Text = "Si"
         '
         'Label528
         '
@@ -245,7 +245,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel41.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel41.Controls.Add(Me.Control_advertencia44)
         Me.TransPanel41.Controls.Add(Me.Control_radio_flat59)
-        Me.TransPanel41.Controls.Add(Me.quavirix_circuito_hidraulico_6_si)
+        Me.TransPanel41.Controls.Add(Me.radio_circuito_hidraulico_6_si)
         Me.TransPanel41.Controls.Add(Me.Label521)
         Me.TransPanel41.DATO10 = Nothing
         Me.TransPanel41.DATO11 = Nothing
@@ -286,22 +286,22 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat59.Tag = "2"
         Me.Control_radio_flat59.Text = "No"
         '
-        'quavirix_circuito_hidraulico_6_si
+        'radio_circuito_hidraulico_6_si
         '
-        Me.quavirix_circuito_hidraulico_6_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_6_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_6_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_6_si.Checked = True
-        Me.quavirix_circuito_hidraulico_6_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_6_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_6_si.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_circuito_hidraulico_6_si.Name = "quavirix_circuito_hidraulico_6_si"
-        Me.quavirix_circuito_hidraulico_6_si.Size = New System.Drawing.Size(180, 20)
-        Me.quavirix_circuito_hidraulico_6_si.sPanel = "TransPanel47"
-        Me.quavirix_circuito_hidraulico_6_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_6_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_6_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_6_si.Text = "Si"
+        Me.radio_circuito_hidraulico_6_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_6_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_6_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_6_si.Checked = True
+        Me.radio_circuito_hidraulico_6_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_6_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_6_si.Location = New System.Drawing.Point(16, 84)
+        Me.radio_circuito_hidraulico_6_si.Name = "radio_circuito_hidraulico_6_si"
+        Me.radio_circuito_hidraulico_6_si.Size = New System.Drawing.Size(180, 20)
+        Me.radio_circuito_hidraulico_6_si.sPanel = "TransPanel47"
+        Me.radio_circuito_hidraulico_6_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_6_si.TabStop = True
+        Me.radio_circuito_hidraulico_6_si.Tag = "1"
+        Me.radio_circuito_hidraulico_6_si.Text = "Si"
         '
         'Label521
         '
@@ -320,7 +320,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel42.Controls.Add(Me.Control_advertencia43)
         Me.TransPanel42.Controls.Add(Me.Control_radio_flat61)
-        Me.TransPanel42.Controls.Add(Me.quavirix_circuito_hidraulico_5_si)
+        Me.TransPanel42.Controls.Add(Me.radio_circuito_hidraulico_5_si)
         Me.TransPanel42.Controls.Add(Me.Label522)
         Me.TransPanel42.DATO10 = Nothing
         Me.TransPanel42.DATO11 = Nothing
@@ -362,21 +362,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat61.Tag = "2"
         Me.Control_radio_flat61.Text = "No"
         '
-        'quavirix_circuito_hidraulico_5_si
+        'radio_circuito_hidraulico_5_si
         '
-        Me.quavirix_circuito_hidraulico_5_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_5_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_5_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_5_si.Checked = True
-        Me.quavirix_circuito_hidraulico_5_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_5_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_5_si.Location = New System.Drawing.Point(16, 52)
-        Me.quavirix_circuito_hidraulico_5_si.Name = "quavirix_circuito_hidraulico_5_si"
-        Me.quavirix_circuito_hidraulico_5_si.Size = New System.Drawing.Size(168, 20)
-        Me.quavirix_circuito_hidraulico_5_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_5_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_5_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_5_si.Text = "Si"
+        Me.radio_circuito_hidraulico_5_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_5_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_5_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_5_si.Checked = True
+        Me.radio_circuito_hidraulico_5_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_5_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_5_si.Location = New System.Drawing.Point(16, 52)
+        Me.radio_circuito_hidraulico_5_si.Name = "radio_circuito_hidraulico_5_si"
+        Me.radio_circuito_hidraulico_5_si.Size = New System.Drawing.Size(168, 20)
+        Me.radio_circuito_hidraulico_5_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_5_si.TabStop = True
+        Me.radio_circuito_hidraulico_5_si.Tag = "1"
+        Me.radio_circuito_hidraulico_5_si.Text = "Si"
         '
         'Label522
         '
@@ -488,7 +488,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel102.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel102.Controls.Add(Me.Control_advertencia42)
         Me.TransPanel102.Controls.Add(Me.Control_radio_flat169)
-        Me.TransPanel102.Controls.Add(Me.quavirix_circuito_hidraulico_4_si)
+        Me.TransPanel102.Controls.Add(Me.radio_circuito_hidraulico_4_si)
         Me.TransPanel102.Controls.Add(Me.Label598)
         Me.TransPanel102.DATO10 = Nothing
         Me.TransPanel102.DATO11 = Nothing
@@ -530,21 +530,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat169.Tag = "2"
         Me.Control_radio_flat169.Text = "No"
         '
-        'quavirix_circuito_hidraulico_4_si
+        'radio_circuito_hidraulico_4_si
         '
-        Me.quavirix_circuito_hidraulico_4_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_4_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_4_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_4_si.Checked = True
-        Me.quavirix_circuito_hidraulico_4_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_4_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_4_si.Location = New System.Drawing.Point(8, 56)
-        Me.quavirix_circuito_hidraulico_4_si.Name = "quavirix_circuito_hidraulico_4_si"
-        Me.quavirix_circuito_hidraulico_4_si.Size = New System.Drawing.Size(216, 20)
-        Me.quavirix_circuito_hidraulico_4_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_4_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_4_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_4_si.Text = "Si"
+        Me.radio_circuito_hidraulico_4_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_4_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_4_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_4_si.Checked = True
+        Me.radio_circuito_hidraulico_4_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_4_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_4_si.Location = New System.Drawing.Point(8, 56)
+        Me.radio_circuito_hidraulico_4_si.Name = "radio_circuito_hidraulico_4_si"
+        Me.radio_circuito_hidraulico_4_si.Size = New System.Drawing.Size(216, 20)
+        Me.radio_circuito_hidraulico_4_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_4_si.TabStop = True
+        Me.radio_circuito_hidraulico_4_si.Tag = "1"
+        Me.radio_circuito_hidraulico_4_si.Text = "Si"
         '
         'Label598
         '
@@ -561,7 +561,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel103.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel103.Controls.Add(Me.Control_advertencia41)
         Me.TransPanel103.Controls.Add(Me.Control_radio_flat171)
-        Me.TransPanel103.Controls.Add(Me.quavirix_circuito_hidraulico_3_si)
+        Me.TransPanel103.Controls.Add(Me.radio_circuito_hidraulico_3_si)
         Me.TransPanel103.Controls.Add(Me.Label599)
         Me.TransPanel103.DATO10 = Nothing
         Me.TransPanel103.DATO11 = Nothing
@@ -604,21 +604,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat171.Tag = "2"
         Me.Control_radio_flat171.Text = "No"
         '
-        'quavirix_circuito_hidraulico_3_si
+        'radio_circuito_hidraulico_3_si
         '
-        Me.quavirix_circuito_hidraulico_3_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_3_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_3_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_3_si.Checked = True
-        Me.quavirix_circuito_hidraulico_3_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_3_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_3_si.Location = New System.Drawing.Point(8, 52)
-        Me.quavirix_circuito_hidraulico_3_si.Name = "quavirix_circuito_hidraulico_3_si"
-        Me.quavirix_circuito_hidraulico_3_si.Size = New System.Drawing.Size(204, 20)
-        Me.quavirix_circuito_hidraulico_3_si.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_3_si.TabStop = True
-        Me.quavirix_circuito_hidraulico_3_si.Tag = "1"
-        Me.quavirix_circuito_hidraulico_3_si.Text = "Si"
+        Me.radio_circuito_hidraulico_3_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_3_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_3_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_3_si.Checked = True
+        Me.radio_circuito_hidraulico_3_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_3_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_3_si.Location = New System.Drawing.Point(8, 52)
+        Me.radio_circuito_hidraulico_3_si.Name = "radio_circuito_hidraulico_3_si"
+        Me.radio_circuito_hidraulico_3_si.Size = New System.Drawing.Size(204, 20)
+        Me.radio_circuito_hidraulico_3_si.TabIndex = 1
+        Me.radio_circuito_hidraulico_3_si.TabStop = True
+        Me.radio_circuito_hidraulico_3_si.Tag = "1"
+        Me.radio_circuito_hidraulico_3_si.Text = "Si"
         '
         'Label599
         '
@@ -661,8 +661,8 @@ Partial Public Class Form_DB_HE
         'TransPanel48
         '
         Me.TransPanel48.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TransPanel48.Controls.Add(Me.quavirix_circuito_hidraulico_valores_caracteristicos)
-        Me.TransPanel48.Controls.Add(Me.quavirix_circuito_hidraulico_especificaciones_fabricantes)
+        Me.TransPanel48.Controls.Add(Me.radio_circuito_hidraulico_valores_caracteristicos)
+        Me.TransPanel48.Controls.Add(Me.radio_circuito_hidraulico_especificaciones_fabricantes)
         Me.TransPanel48.Controls.Add(Me.Label530)
         Me.TransPanel48.DATO10 = Nothing
         Me.TransPanel48.DATO11 = Nothing
@@ -676,37 +676,37 @@ Partial Public Class Form_DB_HE
         Me.TransPanel48.Size = New System.Drawing.Size(408, 72)
         Me.TransPanel48.TabIndex = 166
         '
-        'quavirix_circuito_hidraulico_valores_caracteristicos
+        'radio_circuito_hidraulico_valores_caracteristicos
         '
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.Location = New System.Drawing.Point(8, 48)
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.Name = "quavirix_circuito_hidraulico_valores_caracteristicos"
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.Size = New System.Drawing.Size(236, 20)
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.sPanel = "TransPanel45"
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.TabIndex = 0
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.Tag = "2"
-        Me.quavirix_circuito_hidraulico_valores_caracteristicos.Text = "Valores característicos."
+        Me.radio_circuito_hidraulico_valores_caracteristicos.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_valores_caracteristicos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_valores_caracteristicos.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_valores_caracteristicos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_valores_caracteristicos.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_valores_caracteristicos.Location = New System.Drawing.Point(8, 48)
+        Me.radio_circuito_hidraulico_valores_caracteristicos.Name = "radio_circuito_hidraulico_valores_caracteristicos"
+        Me.radio_circuito_hidraulico_valores_caracteristicos.Size = New System.Drawing.Size(236, 20)
+        Me.radio_circuito_hidraulico_valores_caracteristicos.sPanel = "TransPanel45"
+        Me.radio_circuito_hidraulico_valores_caracteristicos.TabIndex = 0
+        Me.radio_circuito_hidraulico_valores_caracteristicos.Tag = "2"
+        Me.radio_circuito_hidraulico_valores_caracteristicos.Text = "Valores característicos."
         '
-        'quavirix_circuito_hidraulico_especificaciones_fabricantes
+        'radio_circuito_hidraulico_especificaciones_fabricantes
         '
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Checked = True
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Location = New System.Drawing.Point(8, 28)
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Name = "quavirix_circuito_hidraulico_especificaciones_fabricantes"
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Size = New System.Drawing.Size(236, 20)
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.sPanel = "TransPanel99"
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.TabIndex = 1
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.TabStop = True
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Tag = "1"
-        Me.quavirix_circuito_hidraulico_especificaciones_fabricantes.Text = "Especificaciones del fabricante."
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Checked = True
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Location = New System.Drawing.Point(8, 28)
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Name = "radio_circuito_hidraulico_especificaciones_fabricantes"
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Size = New System.Drawing.Size(236, 20)
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.sPanel = "TransPanel99"
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.TabIndex = 1
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.TabStop = True
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Tag = "1"
+        Me.radio_circuito_hidraulico_especificaciones_fabricantes.Text = "Especificaciones del fabricante."
         '
         'Label530
         '
@@ -720,7 +720,7 @@ Partial Public Class Form_DB_HE
         'TransPanel98
         '
         Me.TransPanel98.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TransPanel98.Controls.Add(Me.quavirix_circuito_hidraulico_1_no)
+        Me.TransPanel98.Controls.Add(Me.radio_circuito_hidraulico_1_no)
 End Sub
 
 End Class

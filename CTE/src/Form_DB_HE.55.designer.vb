@@ -24,7 +24,7 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat77.Text = "No"
         Me.Groupb192.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb192.Controls.Add(Me.Control_radio_flat153)
-        Me.Groupb192.Controls.Add(Me.quavirix_sistema_acumulacion_solar_15_si)
+        Me.Groupb192.Controls.Add(Me.radio_sistema_acumulacion_solar_15_si)
         Me.Groupb192.Controls.Add(Me.Label536)
         Me.Groupb192.Location = New System.Drawing.Point(12, 124)
         Me.Groupb192.Name = "Groupb192"
@@ -42,18 +42,18 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat153.TabIndex = 0
         Me.Control_radio_flat153.Tag = "2"
         Me.Control_radio_flat153.Text = "No"
-        Me.quavirix_sistema_acumulacion_solar_15_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_15_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_15_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_15_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_15_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_15_si.Location = New System.Drawing.Point(8, 56)
-        Me.quavirix_sistema_acumulacion_solar_15_si.Name = "quavirix_sistema_acumulacion_solar_15_si"
-        Me.quavirix_sistema_acumulacion_solar_15_si.Size = New System.Drawing.Size(160, 20)
-        Me.quavirix_sistema_acumulacion_solar_15_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_15_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_15_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_15_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_15_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_15_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_15_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_15_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_15_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_15_si.Location = New System.Drawing.Point(8, 56)
+        Me.radio_sistema_acumulacion_solar_15_si.Name = "radio_sistema_acumulacion_solar_15_si"
+        Me.radio_sistema_acumulacion_solar_15_si.Size = New System.Drawing.Size(160, 20)
+        Me.radio_sistema_acumulacion_solar_15_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_15_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_15_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_15_si.Text = "Si"
         Me.Label536.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label536.Location = New System.Drawing.Point(4, 12)
         Me.Label536.Name = "Label536"
@@ -64,7 +64,7 @@ Partial Public Class Form_DB_HE
             "nalmente opuestos?"
         Me.Groupb191.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb191.Controls.Add(Me.Control_advertencia35)
-        Me.Groupb191.Controls.Add(Me.quavirix_sistema_acumulacion_solar_14_si)
+        Me.Groupb191.Controls.Add(Me.radio_sistema_acumulacion_solar_14_si)
         Me.Groupb191.Controls.Add(Me.Label543)
         Me.Groupb191.Controls.Add(Me.Control_radio_flat157)
         Me.Groupb191.Location = New System.Drawing.Point(12, 20)
@@ -83,19 +83,19 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia35.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia35.TabIndex = 159
         Me.Control_advertencia35.Visible = False
-        Me.quavirix_sistema_acumulacion_solar_14_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_14_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_14_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_14_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_14_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_14_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_14_si.Location = New System.Drawing.Point(20, 48)
-        Me.quavirix_sistema_acumulacion_solar_14_si.Name = "quavirix_sistema_acumulacion_solar_14_si"
-        Me.quavirix_sistema_acumulacion_solar_14_si.Size = New System.Drawing.Size(144, 20)
-        Me.quavirix_sistema_acumulacion_solar_14_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_14_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_14_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_14_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_14_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_14_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_14_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_14_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_14_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_14_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_14_si.Location = New System.Drawing.Point(20, 48)
+        Me.radio_sistema_acumulacion_solar_14_si.Name = "radio_sistema_acumulacion_solar_14_si"
+        Me.radio_sistema_acumulacion_solar_14_si.Size = New System.Drawing.Size(144, 20)
+        Me.radio_sistema_acumulacion_solar_14_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_14_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_14_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_14_si.Text = "Si"
         Me.Label543.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label543.Location = New System.Drawing.Point(16, 12)
         Me.Label543.Name = "Label543"
@@ -133,8 +133,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb195.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb195.Controls.Add(Me.Control_advertencia37)
         Me.Groupb195.Controls.Add(Me.Label544)
-        Me.Groupb195.Controls.Add(Me.quavirix_sistema_acumulacion_solar_18_no)
-        Me.Groupb195.Controls.Add(Me.quavirix_sistema_acumulacion_solar_18_si)
+        Me.Groupb195.Controls.Add(Me.radio_sistema_acumulacion_solar_18_no)
+        Me.Groupb195.Controls.Add(Me.radio_sistema_acumulacion_solar_18_si)
         Me.Groupb195.Location = New System.Drawing.Point(0, -8)
         Me.Groupb195.Name = "Groupb195"
         Me.Groupb195.Size = New System.Drawing.Size(348, 92)
@@ -163,31 +163,31 @@ Partial Public Class Form_DB_HE
         Me.Label544.TabIndex = 51
         Me.Label544.Text = "¿Se anula esta posibilidad de forma permanente, mediante sellado irreversible u o" & _
             "tro medio?"
-        Me.quavirix_sistema_acumulacion_solar_18_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_18_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_18_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_18_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_18_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_18_no.Location = New System.Drawing.Point(16, 68)
-        Me.quavirix_sistema_acumulacion_solar_18_no.Name = "quavirix_sistema_acumulacion_solar_18_no"
-        Me.quavirix_sistema_acumulacion_solar_18_no.sAdvertencia = "Control_advertencia37"
-        Me.quavirix_sistema_acumulacion_solar_18_no.Size = New System.Drawing.Size(108, 20)
-        Me.quavirix_sistema_acumulacion_solar_18_no.TabIndex = 0
-        Me.quavirix_sistema_acumulacion_solar_18_no.Tag = "2"
-        Me.quavirix_sistema_acumulacion_solar_18_no.Text = "No"
-        Me.quavirix_sistema_acumulacion_solar_18_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_18_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_18_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_18_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_18_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_18_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_18_si.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_sistema_acumulacion_solar_18_si.Name = "quavirix_sistema_acumulacion_solar_18_si"
-        Me.quavirix_sistema_acumulacion_solar_18_si.Size = New System.Drawing.Size(108, 20)
-        Me.quavirix_sistema_acumulacion_solar_18_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_18_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_18_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_18_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_18_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_18_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_18_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_18_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_18_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_18_no.Location = New System.Drawing.Point(16, 68)
+        Me.radio_sistema_acumulacion_solar_18_no.Name = "radio_sistema_acumulacion_solar_18_no"
+        Me.radio_sistema_acumulacion_solar_18_no.sAdvertencia = "Control_advertencia37"
+        Me.radio_sistema_acumulacion_solar_18_no.Size = New System.Drawing.Size(108, 20)
+        Me.radio_sistema_acumulacion_solar_18_no.TabIndex = 0
+        Me.radio_sistema_acumulacion_solar_18_no.Tag = "2"
+        Me.radio_sistema_acumulacion_solar_18_no.Text = "No"
+        Me.radio_sistema_acumulacion_solar_18_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_18_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_18_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_18_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_18_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_18_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_18_si.Location = New System.Drawing.Point(16, 48)
+        Me.radio_sistema_acumulacion_solar_18_si.Name = "radio_sistema_acumulacion_solar_18_si"
+        Me.radio_sistema_acumulacion_solar_18_si.Size = New System.Drawing.Size(108, 20)
+        Me.radio_sistema_acumulacion_solar_18_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_18_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_18_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_18_si.Text = "Si"
         Me.pnl_HE_Seccion4_19.Controls.Add(Me.Label537)
         Me.pnl_HE_Seccion4_19.Controls.Add(Me.Groupb35)
         Me.pnl_HE_Seccion4_19.Font = New System.Drawing.Font("Tahoma", 10.0!)
@@ -221,7 +221,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb199.Controls.Add(Me.Control_advertencia34)
         Me.Groupb199.Controls.Add(Me.Label542)
         Me.Groupb199.Controls.Add(Me.Control_radio_flat149)
-        Me.Groupb199.Controls.Add(Me.quavirix_sistema_acumulacion_solar_13_si)
+        Me.Groupb199.Controls.Add(Me.radio_sistema_acumulacion_solar_13_si)
         Me.Groupb199.Location = New System.Drawing.Point(12, 352)
         Me.Groupb199.Name = "Groupb199"
         Me.Groupb199.Size = New System.Drawing.Size(412, 92)
@@ -256,23 +256,23 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat149.TabIndex = 0
         Me.Control_radio_flat149.Tag = "2"
         Me.Control_radio_flat149.Text = "No"
-        Me.quavirix_sistema_acumulacion_solar_13_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_13_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_13_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_13_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_13_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_13_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_13_si.Location = New System.Drawing.Point(14, 48)
-        Me.quavirix_sistema_acumulacion_solar_13_si.Name = "quavirix_sistema_acumulacion_solar_13_si"
-        Me.quavirix_sistema_acumulacion_solar_13_si.Size = New System.Drawing.Size(168, 20)
-        Me.quavirix_sistema_acumulacion_solar_13_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_13_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_13_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_13_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_13_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_13_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_13_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_13_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_13_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_13_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_13_si.Location = New System.Drawing.Point(14, 48)
+        Me.radio_sistema_acumulacion_solar_13_si.Name = "radio_sistema_acumulacion_solar_13_si"
+        Me.radio_sistema_acumulacion_solar_13_si.Size = New System.Drawing.Size(168, 20)
+        Me.radio_sistema_acumulacion_solar_13_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_13_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_13_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_13_si.Text = "Si"
         Me.Groupb198.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb198.Controls.Add(Me.Control_advertencia33)
         Me.Groupb198.Controls.Add(Me.Control_radio_flat85)
-        Me.Groupb198.Controls.Add(Me.quavirix_sistema_acumulacion_solar_12_si)
+        Me.Groupb198.Controls.Add(Me.radio_sistema_acumulacion_solar_12_si)
         Me.Groupb198.Controls.Add(Me.Label540)
         Me.Groupb198.Location = New System.Drawing.Point(12, 236)
         Me.Groupb198.Name = "Groupb198"
@@ -302,19 +302,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat85.TabIndex = 0
         Me.Control_radio_flat85.Tag = "2"
         Me.Control_radio_flat85.Text = "No"
-        Me.quavirix_sistema_acumulacion_solar_12_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_12_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_12_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_12_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_12_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_12_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_12_si.Location = New System.Drawing.Point(14, 68)
-        Me.quavirix_sistema_acumulacion_solar_12_si.Name = "quavirix_sistema_acumulacion_solar_12_si"
-        Me.quavirix_sistema_acumulacion_solar_12_si.Size = New System.Drawing.Size(144, 20)
-        Me.quavirix_sistema_acumulacion_solar_12_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_12_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_12_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_12_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_12_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_12_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_12_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_12_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_12_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_12_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_12_si.Location = New System.Drawing.Point(14, 68)
+        Me.radio_sistema_acumulacion_solar_12_si.Name = "radio_sistema_acumulacion_solar_12_si"
+        Me.radio_sistema_acumulacion_solar_12_si.Size = New System.Drawing.Size(144, 20)
+        Me.radio_sistema_acumulacion_solar_12_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_12_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_12_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_12_si.Text = "Si"
         Me.Label540.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label540.Location = New System.Drawing.Point(4, 12)
         Me.Label540.Name = "Label540"
@@ -323,7 +323,7 @@ Partial Public Class Form_DB_HE
         Me.Label540.Text = "¿La conexión de salida de agua fría del acumulador hacia el intercambiador o los " & _
             "captadores se realizará por la parte inferior de éste?"
         Me.Groupb197.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb197.Controls.Add(Me.quavirix_sistema_acumulacion_solar_11_si)
+        Me.Groupb197.Controls.Add(Me.radio_sistema_acumulacion_solar_11_si)
         Me.Groupb197.Controls.Add(Me.Label539)
         Me.Groupb197.Controls.Add(Me.Control_radio_flat81)
         Me.Groupb197.Location = New System.Drawing.Point(12, 120)
@@ -332,18 +332,18 @@ Partial Public Class Form_DB_HE
         Me.Groupb197.TabIndex = 170
         Me.Groupb197.TabStop = False
         Me.Groupb197.Text = Nothing
-        Me.quavirix_sistema_acumulacion_solar_11_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_11_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_11_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_11_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_11_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_11_si.Location = New System.Drawing.Point(16, 74)
-        Me.quavirix_sistema_acumulacion_solar_11_si.Name = "quavirix_sistema_acumulacion_solar_11_si"
-        Me.quavirix_sistema_acumulacion_solar_11_si.Size = New System.Drawing.Size(152, 20)
-        Me.quavirix_sistema_acumulacion_solar_11_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_11_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_11_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_11_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_11_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_11_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_11_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_11_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_11_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_11_si.Location = New System.Drawing.Point(16, 74)
+        Me.radio_sistema_acumulacion_solar_11_si.Name = "radio_sistema_acumulacion_solar_11_si"
+        Me.radio_sistema_acumulacion_solar_11_si.Size = New System.Drawing.Size(152, 20)
+        Me.radio_sistema_acumulacion_solar_11_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_11_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_11_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_11_si.Text = "Si"
         Me.Label539.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label539.Location = New System.Drawing.Point(4, 12)
         Me.Label539.Name = "Label539"
@@ -365,7 +365,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb196.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb196.Controls.Add(Me.Control_advertencia32)
         Me.Groupb196.Controls.Add(Me.Control_radio_flat79)
-        Me.Groupb196.Controls.Add(Me.quavirix_sistema_acumulacion_solar_10_si)
+        Me.Groupb196.Controls.Add(Me.radio_sistema_acumulacion_solar_10_si)
         Me.Groupb196.Controls.Add(Me.Label538)
         Me.Groupb196.Location = New System.Drawing.Point(12, 20)
         Me.Groupb196.Name = "Groupb196"
@@ -394,19 +394,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat79.TabIndex = 0
         Me.Control_radio_flat79.Tag = "2"
         Me.Control_radio_flat79.Text = "No"
-        Me.quavirix_sistema_acumulacion_solar_10_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_10_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_10_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_10_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_10_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_10_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_10_si.Location = New System.Drawing.Point(16, 50)
-        Me.quavirix_sistema_acumulacion_solar_10_si.Name = "quavirix_sistema_acumulacion_solar_10_si"
-        Me.quavirix_sistema_acumulacion_solar_10_si.Size = New System.Drawing.Size(136, 20)
-        Me.quavirix_sistema_acumulacion_solar_10_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_10_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_10_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_10_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_10_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_10_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_10_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_10_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_10_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_10_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_10_si.Location = New System.Drawing.Point(16, 50)
+        Me.radio_sistema_acumulacion_solar_10_si.Name = "radio_sistema_acumulacion_solar_10_si"
+        Me.radio_sistema_acumulacion_solar_10_si.Size = New System.Drawing.Size(136, 20)
+        Me.radio_sistema_acumulacion_solar_10_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_10_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_10_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_10_si.Text = "Si"
         Me.Label538.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label538.Location = New System.Drawing.Point(6, 14)
         Me.Label538.Name = "Label538"
@@ -443,7 +443,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb32.Text = "Sistema de acumulación solar"
         Me.TransPanel89.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel89.Controls.Add(Me.Control_radio_flat151)
-        Me.TransPanel89.Controls.Add(Me.quavirix_sistema_acumulacion_solar_7_si)
+        Me.TransPanel89.Controls.Add(Me.radio_sistema_acumulacion_solar_7_si)
         Me.TransPanel89.Controls.Add(Me.Label590)
         Me.TransPanel89.DATO10 = Nothing
         Me.TransPanel89.DATO11 = Nothing
@@ -467,20 +467,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat151.TabIndex = 0
         Me.Control_radio_flat151.Tag = "2"
         Me.Control_radio_flat151.Text = "No"
-        Me.quavirix_sistema_acumulacion_solar_7_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_acumulacion_solar_7_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_7_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_7_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_7_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_7_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_7_si.Location = New System.Drawing.Point(8, 152)
-        Me.quavirix_sistema_acumulacion_solar_7_si.Name = "quavirix_sistema_acumulacion_solar_7_si"
-        Me.quavirix_sistema_acumulacion_solar_7_si.Size = New System.Drawing.Size(164, 20)
-        Me.quavirix_sistema_acumulacion_solar_7_si.sPanel = "TransPanel90"
-        Me.quavirix_sistema_acumulacion_solar_7_si.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_7_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_7_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_7_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_7_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_acumulacion_solar_7_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_7_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_7_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_7_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_7_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_7_si.Location = New System.Drawing.Point(8, 152)
+        Me.radio_sistema_acumulacion_solar_7_si.Name = "radio_sistema_acumulacion_solar_7_si"
+        Me.radio_sistema_acumulacion_solar_7_si.Size = New System.Drawing.Size(164, 20)
+        Me.radio_sistema_acumulacion_solar_7_si.sPanel = "TransPanel90"
+        Me.radio_sistema_acumulacion_solar_7_si.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_7_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_7_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_7_si.Text = "Si"
         Me.Label590.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label590.Location = New System.Drawing.Point(4, 4)
         Me.Label590.Name = "Label590"
@@ -505,8 +505,8 @@ Partial Public Class Form_DB_HE
         Me.TransPanel90.Size = New System.Drawing.Size(344, 204)
         Me.TransPanel90.TabIndex = 168
         Me.Groupb34.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb34.Controls.Add(Me.quavirix_sistema_acumulacion_solar_9_no)
-        Me.Groupb34.Controls.Add(Me.quavirix_sistema_acumulacion_solar_9_si)
+        Me.Groupb34.Controls.Add(Me.radio_sistema_acumulacion_solar_9_no)
+        Me.Groupb34.Controls.Add(Me.radio_sistema_acumulacion_solar_9_si)
         Me.Groupb34.Controls.Add(Me.Label565)
         Me.Groupb34.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb34.Location = New System.Drawing.Point(8, 92)
@@ -515,28 +515,28 @@ Partial Public Class Form_DB_HE
         Me.Groupb34.TabIndex = 56
         Me.Groupb34.TabStop = False
         Me.Groupb34.Text = Nothing
-        Me.quavirix_sistema_acumulacion_solar_9_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_9_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_9_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_9_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_9_no.Location = New System.Drawing.Point(16, 52)
-        Me.quavirix_sistema_acumulacion_solar_9_no.Name = "quavirix_sistema_acumulacion_solar_9_no"
-        Me.quavirix_sistema_acumulacion_solar_9_no.Size = New System.Drawing.Size(112, 20)
-        Me.quavirix_sistema_acumulacion_solar_9_no.TabIndex = 52
-        Me.quavirix_sistema_acumulacion_solar_9_no.Tag = "2"
-        Me.quavirix_sistema_acumulacion_solar_9_no.Text = "No"
-        Me.quavirix_sistema_acumulacion_solar_9_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_9_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_9_si.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_9_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_9_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_9_si.Location = New System.Drawing.Point(16, 28)
-        Me.quavirix_sistema_acumulacion_solar_9_si.Name = "quavirix_sistema_acumulacion_solar_9_si"
-        Me.quavirix_sistema_acumulacion_solar_9_si.Size = New System.Drawing.Size(112, 20)
-        Me.quavirix_sistema_acumulacion_solar_9_si.TabIndex = 53
-        Me.quavirix_sistema_acumulacion_solar_9_si.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_9_si.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_9_si.Text = "Si"
+        Me.radio_sistema_acumulacion_solar_9_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_9_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_9_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_9_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_9_no.Location = New System.Drawing.Point(16, 52)
+        Me.radio_sistema_acumulacion_solar_9_no.Name = "radio_sistema_acumulacion_solar_9_no"
+        Me.radio_sistema_acumulacion_solar_9_no.Size = New System.Drawing.Size(112, 20)
+        Me.radio_sistema_acumulacion_solar_9_no.TabIndex = 52
+        Me.radio_sistema_acumulacion_solar_9_no.Tag = "2"
+        Me.radio_sistema_acumulacion_solar_9_no.Text = "No"
+        Me.radio_sistema_acumulacion_solar_9_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_9_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_9_si.Checked = True
+        Me.radio_sistema_acumulacion_solar_9_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_9_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_9_si.Location = New System.Drawing.Point(16, 28)
+        Me.radio_sistema_acumulacion_solar_9_si.Name = "radio_sistema_acumulacion_solar_9_si"
+        Me.radio_sistema_acumulacion_solar_9_si.Size = New System.Drawing.Size(112, 20)
+        Me.radio_sistema_acumulacion_solar_9_si.TabIndex = 53
+        Me.radio_sistema_acumulacion_solar_9_si.TabStop = True
+        Me.radio_sistema_acumulacion_solar_9_si.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_9_si.Text = "Si"
         Me.Label565.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label565.Location = New System.Drawing.Point(12, -4)
         Me.Label565.Name = "Label565"
@@ -545,8 +545,8 @@ Partial Public Class Form_DB_HE
         Me.Label565.Text = "¿Se utilizará un pequeño almacenamiento de inercia en el primario?"
         Me.Groupb33.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb33.Controls.Add(Me.Control_advertencia31)
-        Me.Groupb33.Controls.Add(Me.quavirix_sistema_acumulacion_solar_8_no)
-        Me.Groupb33.Controls.Add(Me.quavirix_sistema_acumulacion_solar_8_si)
+        Me.Groupb33.Controls.Add(Me.radio_sistema_acumulacion_solar_8_no)
+        Me.Groupb33.Controls.Add(Me.radio_sistema_acumulacion_solar_8_si)
         Me.Groupb33.Location = New System.Drawing.Point(8, 8)
         Me.Groupb33.Name = "Groupb33"
         Me.Groupb33.Size = New System.Drawing.Size(328, 80)
@@ -563,13 +563,13 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia31.Size = New System.Drawing.Size(24, 24)
         Me.Control_advertencia31.TabIndex = 159
         Me.Control_advertencia31.Visible = False
-        Me.quavirix_sistema_acumulacion_solar_8_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_8_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_8_no.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_8_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_8_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_8_no.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_sistema_acumulacion_solar_8_no.Name = "quavirix_sistema_acumulacion_solar_8_no"
+        Me.radio_sistema_acumulacion_solar_8_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_8_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_8_no.Checked = True
+        Me.radio_sistema_acumulacion_solar_8_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_8_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_8_no.Location = New System.Drawing.Point(16, 48)
+        Me.radio_sistema_acumulacion_solar_8_no.Name = "radio_sistema_acumulacion_solar_8_no"
 
     End Sub
 

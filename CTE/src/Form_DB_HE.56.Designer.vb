@@ -51,8 +51,8 @@ Partial Class Form_DB_HE
         Me.Groupb202.Controls.Add(Me.Label555)
         Me.Groupb202.Controls.Add(Me.Label589)
         Me.Groupb202.Controls.Add(Me.tb_num_depositos)
-        Me.Groupb202.Controls.Add(Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados)
-        Me.Groupb202.Controls.Add(Me.quavirix_sistema_acumulacion_solar_serie_invertida)
+        Me.Groupb202.Controls.Add(Me.radio_sistema_acumulacion_solar_circuitos_equilibrados)
+        Me.Groupb202.Controls.Add(Me.radio_sistema_acumulacion_solar_serie_invertida)
         Me.Groupb202.Location = New System.Drawing.Point(0, -8)
         Me.Groupb202.Name = "Groupb202"
         Me.Groupb202.Size = New System.Drawing.Size(360, 148)
@@ -77,28 +77,28 @@ Partial Class Form_DB_HE
         Me.tb_num_depositos.TabIndex = 53
         Me.tb_num_depositos.Text = "0"
         Me.tb_num_depositos.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.Location = New System.Drawing.Point(12, 108)
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.Name = "quavirix_sistema_acumulacion_solar_circuitos_equilibrados"
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.Size = New System.Drawing.Size(332, 36)
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.TabIndex = 0
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.Tag = "2"
-        Me.quavirix_sistema_acumulacion_solar_circuitos_equilibrados.Text = "En paralelo con los circuitos primarios y secundarios equilibrados."
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.Checked = True
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.Location = New System.Drawing.Point(12, 72)
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.Name = "quavirix_sistema_acumulacion_solar_serie_invertida"
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.Size = New System.Drawing.Size(332, 36)
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.TabIndex = 1
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.TabStop = True
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.Tag = "1"
-        Me.quavirix_sistema_acumulacion_solar_serie_invertida.Text = "En serie invertida en el circuito de consumo (preferentemente)"
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.Location = New System.Drawing.Point(12, 108)
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.Name = "radio_sistema_acumulacion_solar_circuitos_equilibrados"
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.Size = New System.Drawing.Size(332, 36)
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.TabIndex = 0
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.Tag = "2"
+        Me.radio_sistema_acumulacion_solar_circuitos_equilibrados.Text = "En paralelo con los circuitos primarios y secundarios equilibrados."
+        Me.radio_sistema_acumulacion_solar_serie_invertida.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_acumulacion_solar_serie_invertida.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_acumulacion_solar_serie_invertida.Checked = True
+        Me.radio_sistema_acumulacion_solar_serie_invertida.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_acumulacion_solar_serie_invertida.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_acumulacion_solar_serie_invertida.Location = New System.Drawing.Point(12, 72)
+        Me.radio_sistema_acumulacion_solar_serie_invertida.Name = "radio_sistema_acumulacion_solar_serie_invertida"
+        Me.radio_sistema_acumulacion_solar_serie_invertida.Size = New System.Drawing.Size(332, 36)
+        Me.radio_sistema_acumulacion_solar_serie_invertida.TabIndex = 1
+        Me.radio_sistema_acumulacion_solar_serie_invertida.TabStop = True
+        Me.radio_sistema_acumulacion_solar_serie_invertida.Tag = "1"
+        Me.radio_sistema_acumulacion_solar_serie_invertida.Text = "En serie invertida en el circuito de consumo (preferentemente)"
         Me.pnl_HE_Seccion4_15.Controls.Add(Me.Label587)
         Me.pnl_HE_Seccion4_15.Controls.Add(Me.Groupb29)
         Me.pnl_HE_Seccion4_15.Font = New System.Drawing.Font("Tahoma", 10.0!)
@@ -183,7 +183,7 @@ Partial Class Form_DB_HE
         Me.Groupb145.Controls.Add(Me.Control_advertencia26)
         Me.Groupb145.Controls.Add(Me.Label559)
         Me.Groupb145.Controls.Add(Me.Control_radio_flat135)
-        Me.Groupb145.Controls.Add(Me.quavirix_sistema_captacion_4_si)
+        Me.Groupb145.Controls.Add(Me.radio_sistema_captacion_4_si)
         Me.Groupb145.Location = New System.Drawing.Point(16, 16)
         Me.Groupb145.Name = "Groupb145"
         Me.Groupb145.Size = New System.Drawing.Size(368, 132)
@@ -218,22 +218,22 @@ Partial Class Form_DB_HE
         Me.Control_radio_flat135.TabIndex = 0
         Me.Control_radio_flat135.Tag = "2"
         Me.Control_radio_flat135.Text = "No"
-        Me.quavirix_sistema_captacion_4_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_4_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_4_si.Checked = True
-        Me.quavirix_sistema_captacion_4_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_4_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_4_si.Location = New System.Drawing.Point(20, 88)
-        Me.quavirix_sistema_captacion_4_si.Name = "quavirix_sistema_captacion_4_si"
-        Me.quavirix_sistema_captacion_4_si.Size = New System.Drawing.Size(128, 20)
-        Me.quavirix_sistema_captacion_4_si.TabIndex = 1
-        Me.quavirix_sistema_captacion_4_si.TabStop = True
-        Me.quavirix_sistema_captacion_4_si.Tag = "1"
-        Me.quavirix_sistema_captacion_4_si.Text = "Si"
+        Me.radio_sistema_captacion_4_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_4_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_4_si.Checked = True
+        Me.radio_sistema_captacion_4_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_4_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_4_si.Location = New System.Drawing.Point(20, 88)
+        Me.radio_sistema_captacion_4_si.Name = "radio_sistema_captacion_4_si"
+        Me.radio_sistema_captacion_4_si.Size = New System.Drawing.Size(128, 20)
+        Me.radio_sistema_captacion_4_si.TabIndex = 1
+        Me.radio_sistema_captacion_4_si.TabStop = True
+        Me.radio_sistema_captacion_4_si.Tag = "1"
+        Me.radio_sistema_captacion_4_si.Text = "Si"
         Me.Groupb146.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb146.Controls.Add(Me.Control_advertencia27)
         Me.Groupb146.Controls.Add(Me.Control_radio_flat102)
-        Me.Groupb146.Controls.Add(Me.quavirix_sistema_captacion_5_si)
+        Me.Groupb146.Controls.Add(Me.radio_sistema_captacion_5_si)
         Me.Groupb146.Controls.Add(Me.Label558)
         Me.Groupb146.Location = New System.Drawing.Point(16, 144)
         Me.Groupb146.Name = "Groupb146"
@@ -261,18 +261,18 @@ Partial Class Form_DB_HE
         Me.Control_radio_flat102.TabIndex = 0
         Me.Control_radio_flat102.Tag = "2"
         Me.Control_radio_flat102.Text = "No"
-        Me.quavirix_sistema_captacion_5_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_5_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_5_si.Checked = True
-        Me.quavirix_sistema_captacion_5_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_5_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_5_si.Location = New System.Drawing.Point(20, 52)
-        Me.quavirix_sistema_captacion_5_si.Name = "quavirix_sistema_captacion_5_si"
-        Me.quavirix_sistema_captacion_5_si.Size = New System.Drawing.Size(104, 20)
-        Me.quavirix_sistema_captacion_5_si.TabIndex = 1
-        Me.quavirix_sistema_captacion_5_si.TabStop = True
-        Me.quavirix_sistema_captacion_5_si.Tag = "1"
-        Me.quavirix_sistema_captacion_5_si.Text = "Si"
+        Me.radio_sistema_captacion_5_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_5_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_5_si.Checked = True
+        Me.radio_sistema_captacion_5_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_5_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_5_si.Location = New System.Drawing.Point(20, 52)
+        Me.radio_sistema_captacion_5_si.Name = "radio_sistema_captacion_5_si"
+        Me.radio_sistema_captacion_5_si.Size = New System.Drawing.Size(104, 20)
+        Me.radio_sistema_captacion_5_si.TabIndex = 1
+        Me.radio_sistema_captacion_5_si.TabStop = True
+        Me.radio_sistema_captacion_5_si.Tag = "1"
+        Me.radio_sistema_captacion_5_si.Text = "Si"
         Me.Label558.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label558.Location = New System.Drawing.Point(4, 16)
         Me.Label558.Name = "Label558"
@@ -310,8 +310,8 @@ Partial Class Form_DB_HE
         Me.Label557.TabIndex = 51
         Me.Label557.Text = "¿Que superficie de captadores se instalará (m²)?"
         Me.Groupb148.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb148.Controls.Add(Me.quavirix_sistema_captacion_fila_captadores_paralelo)
-        Me.Groupb148.Controls.Add(Me.quavirix_sistema_captacion_fila_captadores_serie)
+        Me.Groupb148.Controls.Add(Me.radio_sistema_captacion_fila_captadores_paralelo)
+        Me.Groupb148.Controls.Add(Me.radio_sistema_captacion_fila_captadores_serie)
         Me.Groupb148.Controls.Add(Me.Label583)
         Me.Groupb148.Location = New System.Drawing.Point(16, 292)
         Me.Groupb148.Name = "Groupb148"
@@ -319,30 +319,30 @@ Partial Class Form_DB_HE
         Me.Groupb148.TabIndex = 172
         Me.Groupb148.TabStop = False
         Me.Groupb148.Text = Nothing
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.Location = New System.Drawing.Point(16, 60)
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.Name = "quavirix_sistema_captacion_fila_captadores_paralelo"
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.Size = New System.Drawing.Size(148, 20)
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.sPanel = "TransPanel82"
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.TabIndex = 0
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.Tag = "2"
-        Me.quavirix_sistema_captacion_fila_captadores_paralelo.Text = "En paralelo"
-        Me.quavirix_sistema_captacion_fila_captadores_serie.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_fila_captadores_serie.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_fila_captadores_serie.Checked = True
-        Me.quavirix_sistema_captacion_fila_captadores_serie.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_fila_captadores_serie.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_fila_captadores_serie.Location = New System.Drawing.Point(16, 40)
-        Me.quavirix_sistema_captacion_fila_captadores_serie.Name = "quavirix_sistema_captacion_fila_captadores_serie"
-        Me.quavirix_sistema_captacion_fila_captadores_serie.Size = New System.Drawing.Size(148, 20)
-        Me.quavirix_sistema_captacion_fila_captadores_serie.sPanel = "TransPanel81"
-        Me.quavirix_sistema_captacion_fila_captadores_serie.TabIndex = 1
-        Me.quavirix_sistema_captacion_fila_captadores_serie.TabStop = True
-        Me.quavirix_sistema_captacion_fila_captadores_serie.Tag = "1"
-        Me.quavirix_sistema_captacion_fila_captadores_serie.Text = "En serie"
+        Me.radio_sistema_captacion_fila_captadores_paralelo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_fila_captadores_paralelo.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_fila_captadores_paralelo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_fila_captadores_paralelo.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_fila_captadores_paralelo.Location = New System.Drawing.Point(16, 60)
+        Me.radio_sistema_captacion_fila_captadores_paralelo.Name = "radio_sistema_captacion_fila_captadores_paralelo"
+        Me.radio_sistema_captacion_fila_captadores_paralelo.Size = New System.Drawing.Size(148, 20)
+        Me.radio_sistema_captacion_fila_captadores_paralelo.sPanel = "TransPanel82"
+        Me.radio_sistema_captacion_fila_captadores_paralelo.TabIndex = 0
+        Me.radio_sistema_captacion_fila_captadores_paralelo.Tag = "2"
+        Me.radio_sistema_captacion_fila_captadores_paralelo.Text = "En paralelo"
+        Me.radio_sistema_captacion_fila_captadores_serie.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_fila_captadores_serie.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_fila_captadores_serie.Checked = True
+        Me.radio_sistema_captacion_fila_captadores_serie.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_fila_captadores_serie.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_fila_captadores_serie.Location = New System.Drawing.Point(16, 40)
+        Me.radio_sistema_captacion_fila_captadores_serie.Name = "radio_sistema_captacion_fila_captadores_serie"
+        Me.radio_sistema_captacion_fila_captadores_serie.Size = New System.Drawing.Size(148, 20)
+        Me.radio_sistema_captacion_fila_captadores_serie.sPanel = "TransPanel81"
+        Me.radio_sistema_captacion_fila_captadores_serie.TabIndex = 1
+        Me.radio_sistema_captacion_fila_captadores_serie.TabStop = True
+        Me.radio_sistema_captacion_fila_captadores_serie.Tag = "1"
+        Me.radio_sistema_captacion_fila_captadores_serie.Text = "En serie"
         Me.Label583.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label583.Location = New System.Drawing.Point(8, 16)
         Me.Label583.Name = "Label583"
@@ -350,27 +350,27 @@ Partial Class Form_DB_HE
         Me.Label583.TabIndex = 51
         Me.Label583.Text = "¿Dentro de cada fila como se conectarán los captadores?"
         Me.Groupb150.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb150.Controls.Add(Me.quavirix_sistema_captacion_retorno_invertido)
+        Me.Groupb150.Controls.Add(Me.radio_sistema_captacion_retorno_invertido)
         Me.Groupb150.Controls.Add(Me.Label586)
-        Me.Groupb150.Controls.Add(Me.quavirix_sistema_captacion_valvulas_equilibrado)
+        Me.Groupb150.Controls.Add(Me.radio_sistema_captacion_valvulas_equilibrado)
         Me.Groupb150.Location = New System.Drawing.Point(16, 372)
         Me.Groupb150.Name = "Groupb150"
         Me.Groupb150.Size = New System.Drawing.Size(368, 100)
         Me.Groupb150.TabIndex = 173
         Me.Groupb150.TabStop = False
         Me.Groupb150.Text = Nothing
-        Me.quavirix_sistema_captacion_retorno_invertido.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_retorno_invertido.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_retorno_invertido.Checked = True
-        Me.quavirix_sistema_captacion_retorno_invertido.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_retorno_invertido.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_retorno_invertido.Location = New System.Drawing.Point(12, 52)
-        Me.quavirix_sistema_captacion_retorno_invertido.Name = "quavirix_sistema_captacion_retorno_invertido"
-        Me.quavirix_sistema_captacion_retorno_invertido.Size = New System.Drawing.Size(248, 20)
-        Me.quavirix_sistema_captacion_retorno_invertido.TabIndex = 1
-        Me.quavirix_sistema_captacion_retorno_invertido.TabStop = True
-        Me.quavirix_sistema_captacion_retorno_invertido.Tag = "1"
-        Me.quavirix_sistema_captacion_retorno_invertido.Text = "Retorno invertido (recomendado)"
+        Me.radio_sistema_captacion_retorno_invertido.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_retorno_invertido.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_retorno_invertido.Checked = True
+        Me.radio_sistema_captacion_retorno_invertido.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_retorno_invertido.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_retorno_invertido.Location = New System.Drawing.Point(12, 52)
+        Me.radio_sistema_captacion_retorno_invertido.Name = "radio_sistema_captacion_retorno_invertido"
+        Me.radio_sistema_captacion_retorno_invertido.Size = New System.Drawing.Size(248, 20)
+        Me.radio_sistema_captacion_retorno_invertido.TabIndex = 1
+        Me.radio_sistema_captacion_retorno_invertido.TabStop = True
+        Me.radio_sistema_captacion_retorno_invertido.Tag = "1"
+        Me.radio_sistema_captacion_retorno_invertido.Text = "Retorno invertido (recomendado)"
         Me.Label586.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label586.Location = New System.Drawing.Point(4, 16)
         Me.Label586.Name = "Label586"
@@ -378,16 +378,16 @@ Partial Class Form_DB_HE
         Me.Label586.TabIndex = 51
         Me.Label586.Text = "¿Para equilibrar el circuito de conexión entre captadores y entre filas  que sist" & _
             "ema utilizará?"
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.Location = New System.Drawing.Point(12, 72)
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.Name = "quavirix_sistema_captacion_valvulas_equilibrado"
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.Size = New System.Drawing.Size(248, 20)
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.TabIndex = 0
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.Tag = "2"
-        Me.quavirix_sistema_captacion_valvulas_equilibrado.Text = "Instalación de válvulas de equilibrado"
+        Me.radio_sistema_captacion_valvulas_equilibrado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_valvulas_equilibrado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_valvulas_equilibrado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_valvulas_equilibrado.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_valvulas_equilibrado.Location = New System.Drawing.Point(12, 72)
+        Me.radio_sistema_captacion_valvulas_equilibrado.Name = "radio_sistema_captacion_valvulas_equilibrado"
+        Me.radio_sistema_captacion_valvulas_equilibrado.Size = New System.Drawing.Size(248, 20)
+        Me.radio_sistema_captacion_valvulas_equilibrado.TabIndex = 0
+        Me.radio_sistema_captacion_valvulas_equilibrado.Tag = "2"
+        Me.radio_sistema_captacion_valvulas_equilibrado.Text = "Instalación de válvulas de equilibrado"
         Me.TransPanel81.Alto_fijo = 84
         Me.TransPanel81.Ancho_fijo = 380
         Me.TransPanel81.Controls.Add(Me.Groupb149)
@@ -404,8 +404,8 @@ Partial Class Form_DB_HE
         Me.TransPanel81.TabIndex = 166
         Me.Groupb149.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb149.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb149.Controls.Add(Me.quavirix_sistema_captacion_6_no)
-        Me.Groupb149.Controls.Add(Me.quavirix_sistema_captacion_6_si)
+        Me.Groupb149.Controls.Add(Me.radio_sistema_captacion_6_no)
+        Me.Groupb149.Controls.Add(Me.radio_sistema_captacion_6_si)
         Me.Groupb149.Controls.Add(Me.Label584)
         Me.Groupb149.Location = New System.Drawing.Point(6, -8)
         Me.Groupb149.Name = "Groupb149"
@@ -413,28 +413,28 @@ Partial Class Form_DB_HE
         Me.Groupb149.TabIndex = 173
         Me.Groupb149.TabStop = False
         Me.Groupb149.Text = Nothing
-        Me.quavirix_sistema_captacion_6_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_6_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_6_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_6_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_6_no.Location = New System.Drawing.Point(16, 52)
-        Me.quavirix_sistema_captacion_6_no.Name = "quavirix_sistema_captacion_6_no"
-        Me.quavirix_sistema_captacion_6_no.Size = New System.Drawing.Size(180, 20)
-        Me.quavirix_sistema_captacion_6_no.TabIndex = 0
-        Me.quavirix_sistema_captacion_6_no.Tag = "2"
-        Me.quavirix_sistema_captacion_6_no.Text = "No"
-        Me.quavirix_sistema_captacion_6_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_6_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_6_si.Checked = True
-        Me.quavirix_sistema_captacion_6_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_6_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_6_si.Location = New System.Drawing.Point(16, 36)
-        Me.quavirix_sistema_captacion_6_si.Name = "quavirix_sistema_captacion_6_si"
-        Me.quavirix_sistema_captacion_6_si.Size = New System.Drawing.Size(180, 20)
-        Me.quavirix_sistema_captacion_6_si.TabIndex = 1
-        Me.quavirix_sistema_captacion_6_si.TabStop = True
-        Me.quavirix_sistema_captacion_6_si.Tag = "1"
-        Me.quavirix_sistema_captacion_6_si.Text = "Si"
+        Me.radio_sistema_captacion_6_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_6_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_6_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_6_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_6_no.Location = New System.Drawing.Point(16, 52)
+        Me.radio_sistema_captacion_6_no.Name = "radio_sistema_captacion_6_no"
+        Me.radio_sistema_captacion_6_no.Size = New System.Drawing.Size(180, 20)
+        Me.radio_sistema_captacion_6_no.TabIndex = 0
+        Me.radio_sistema_captacion_6_no.Tag = "2"
+        Me.radio_sistema_captacion_6_no.Text = "No"
+        Me.radio_sistema_captacion_6_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_6_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_6_si.Checked = True
+        Me.radio_sistema_captacion_6_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_6_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_6_si.Location = New System.Drawing.Point(16, 36)
+        Me.radio_sistema_captacion_6_si.Name = "radio_sistema_captacion_6_si"
+        Me.radio_sistema_captacion_6_si.Size = New System.Drawing.Size(180, 20)
+        Me.radio_sistema_captacion_6_si.TabIndex = 1
+        Me.radio_sistema_captacion_6_si.TabStop = True
+        Me.radio_sistema_captacion_6_si.Tag = "1"
+        Me.radio_sistema_captacion_6_si.Text = "Si"
         Me.Label584.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label584.Location = New System.Drawing.Point(8, 16)
         Me.Label584.Name = "Label584"
@@ -459,7 +459,7 @@ Partial Class Form_DB_HE
         Me.Groupb253.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb253.Controls.Add(Me.Control_advertencia28)
         Me.Groupb253.Controls.Add(Me.Control_radio_flat138)
-        Me.Groupb253.Controls.Add(Me.quavirix_sistema_captacion_7_si)
+        Me.Groupb253.Controls.Add(Me.radio_sistema_captacion_7_si)
         Me.Groupb253.Controls.Add(Me.Label585)
         Me.Groupb253.Location = New System.Drawing.Point(0, -8)
         Me.Groupb253.Name = "Groupb253"
@@ -488,18 +488,18 @@ Partial Class Form_DB_HE
         Me.Control_radio_flat138.TabIndex = 0
         Me.Control_radio_flat138.Tag = "2"
         Me.Control_radio_flat138.Text = "No"
-        Me.quavirix_sistema_captacion_7_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_7_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_7_si.Checked = True
-        Me.quavirix_sistema_captacion_7_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_7_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_7_si.Location = New System.Drawing.Point(16, 42)
-        Me.quavirix_sistema_captacion_7_si.Name = "quavirix_sistema_captacion_7_si"
-        Me.quavirix_sistema_captacion_7_si.Size = New System.Drawing.Size(116, 20)
-        Me.quavirix_sistema_captacion_7_si.TabIndex = 1
-        Me.quavirix_sistema_captacion_7_si.TabStop = True
-        Me.quavirix_sistema_captacion_7_si.Tag = "1"
-        Me.quavirix_sistema_captacion_7_si.Text = "Si"
+        Me.radio_sistema_captacion_7_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_7_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_7_si.Checked = True
+        Me.radio_sistema_captacion_7_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_7_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_7_si.Location = New System.Drawing.Point(16, 42)
+        Me.radio_sistema_captacion_7_si.Name = "radio_sistema_captacion_7_si"
+        Me.radio_sistema_captacion_7_si.Size = New System.Drawing.Size(116, 20)
+        Me.radio_sistema_captacion_7_si.TabIndex = 1
+        Me.radio_sistema_captacion_7_si.TabStop = True
+        Me.radio_sistema_captacion_7_si.Tag = "1"
+        Me.radio_sistema_captacion_7_si.Text = "Si"
         Me.Label585.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label585.Location = New System.Drawing.Point(8, 12)
         Me.Label585.Name = "Label585"
@@ -527,9 +527,9 @@ Partial Class Form_DB_HE
         Me.Groupb27.TabStop = False
         Me.Groupb27.Text = "Conexionado"
         Me.TransPanel78.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TransPanel78.Controls.Add(Me.quavirix_sistema_captacion_paralelo)
-        Me.TransPanel78.Controls.Add(Me.quavirix_sistema_captacion_serieparalelo)
-        Me.TransPanel78.Controls.Add(Me.quavirix_sistema_captacion_serie)
+        Me.TransPanel78.Controls.Add(Me.radio_sistema_captacion_paralelo)
+        Me.TransPanel78.Controls.Add(Me.radio_sistema_captacion_serieparalelo)
+        Me.TransPanel78.Controls.Add(Me.radio_sistema_captacion_serie)
         Me.TransPanel78.Controls.Add(Me.Label582)
         Me.TransPanel78.DATO10 = Nothing
         Me.TransPanel78.DATO11 = Nothing
@@ -542,21 +542,21 @@ Partial Class Form_DB_HE
         Me.TransPanel78.Name = "TransPanel78"
         Me.TransPanel78.Size = New System.Drawing.Size(364, 76)
         Me.TransPanel78.TabIndex = 164
-        Me.quavirix_sistema_captacion_paralelo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_paralelo.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_paralelo.Checked = True
-        Me.quavirix_sistema_captacion_paralelo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_paralelo.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_paralelo.Location = New System.Drawing.Point(12, 24)
-        Me.quavirix_sistema_captacion_paralelo.Name = "quavirix_sistema_captacion_paralelo"
-        Me.quavirix_sistema_captacion_paralelo.Size = New System.Drawing.Size(156, 20)
-        Me.quavirix_sistema_captacion_paralelo.TabIndex = 52
-        Me.quavirix_sistema_captacion_paralelo.TabStop = True
-        Me.quavirix_sistema_captacion_paralelo.Tag = "1"
-        Me.quavirix_sistema_captacion_paralelo.Text = "En paralelo"
-        Me.quavirix_sistema_captacion_serieparalelo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_serieparalelo.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_serieparalelo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_paralelo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_paralelo.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_paralelo.Checked = True
+        Me.radio_sistema_captacion_paralelo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_paralelo.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_paralelo.Location = New System.Drawing.Point(12, 24)
+        Me.radio_sistema_captacion_paralelo.Name = "radio_sistema_captacion_paralelo"
+        Me.radio_sistema_captacion_paralelo.Size = New System.Drawing.Size(156, 20)
+        Me.radio_sistema_captacion_paralelo.TabIndex = 52
+        Me.radio_sistema_captacion_paralelo.TabStop = True
+        Me.radio_sistema_captacion_paralelo.Tag = "1"
+        Me.radio_sistema_captacion_paralelo.Text = "En paralelo"
+        Me.radio_sistema_captacion_serieparalelo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_serieparalelo.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_serieparalelo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
     End Sub
 
 End Class

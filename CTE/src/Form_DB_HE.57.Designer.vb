@@ -4,28 +4,28 @@ Partial Public Class Form_DB_HE
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart26()
         '
-        'quavirix_sistema_captacion_serieparalelo
+        'radio_sistema_captacion_serieparalelo
         '
-        Me.quavirix_sistema_captacion_serieparalelo.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_serieparalelo.Location = New System.Drawing.Point(12, 56)
-        Me.quavirix_sistema_captacion_serieparalelo.Name = "quavirix_sistema_captacion_serieparalelo"
-        Me.quavirix_sistema_captacion_serieparalelo.Size = New System.Drawing.Size(156, 20)
-        Me.quavirix_sistema_captacion_serieparalelo.TabIndex = 0
-        Me.quavirix_sistema_captacion_serieparalelo.Tag = "2"
-        Me.quavirix_sistema_captacion_serieparalelo.Text = "En serieparalelo"
+        Me.radio_sistema_captacion_serieparalelo.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_serieparalelo.Location = New System.Drawing.Point(12, 56)
+        Me.radio_sistema_captacion_serieparalelo.Name = "radio_sistema_captacion_serieparalelo"
+        Me.radio_sistema_captacion_serieparalelo.Size = New System.Drawing.Size(156, 20)
+        Me.radio_sistema_captacion_serieparalelo.TabIndex = 0
+        Me.radio_sistema_captacion_serieparalelo.Tag = "2"
+        Me.radio_sistema_captacion_serieparalelo.Text = "En serieparalelo"
         '
-        'quavirix_sistema_captacion_serie
+        'radio_sistema_captacion_serie
         '
-        Me.quavirix_sistema_captacion_serie.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_serie.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_serie.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_serie.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_serie.Location = New System.Drawing.Point(12, 40)
-        Me.quavirix_sistema_captacion_serie.Name = "quavirix_sistema_captacion_serie"
-        Me.quavirix_sistema_captacion_serie.Size = New System.Drawing.Size(156, 20)
-        Me.quavirix_sistema_captacion_serie.TabIndex = 1
-        Me.quavirix_sistema_captacion_serie.Tag = "1"
-        Me.quavirix_sistema_captacion_serie.Text = "En serie"
+        Me.radio_sistema_captacion_serie.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_serie.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_serie.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_serie.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_serie.Location = New System.Drawing.Point(12, 40)
+        Me.radio_sistema_captacion_serie.Name = "radio_sistema_captacion_serie"
+        Me.radio_sistema_captacion_serie.Size = New System.Drawing.Size(156, 20)
+        Me.radio_sistema_captacion_serie.TabIndex = 1
+        Me.radio_sistema_captacion_serie.Tag = "1"
+        Me.radio_sistema_captacion_serie.Text = "En serie"
         '
         'Label582
         '
@@ -39,8 +39,8 @@ Partial Public Class Form_DB_HE
         'TransPanel69
         '
         Me.TransPanel69.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TransPanel69.Controls.Add(Me.quavirix_sistema_captacion_3_no)
-        Me.TransPanel69.Controls.Add(Me.quavirix_sistema_captacion_3_si)
+        Me.TransPanel69.Controls.Add(Me.radio_sistema_captacion_3_no)
+        Me.TransPanel69.Controls.Add(Me.radio_sistema_captacion_3_si)
         Me.TransPanel69.Controls.Add(Me.lb_HE4_sistema_captacion_info_conexionado)
         Me.TransPanel69.DATO10 = Nothing
         Me.TransPanel69.DATO11 = Nothing
@@ -54,33 +54,33 @@ Partial Public Class Form_DB_HE
         Me.TransPanel69.Size = New System.Drawing.Size(364, 76)
         Me.TransPanel69.TabIndex = 163
         '
-        'quavirix_sistema_captacion_3_no
+        'radio_sistema_captacion_3_no
         '
-        Me.quavirix_sistema_captacion_3_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_3_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_3_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_3_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_3_no.Location = New System.Drawing.Point(12, 56)
-        Me.quavirix_sistema_captacion_3_no.Name = "quavirix_sistema_captacion_3_no"
-        Me.quavirix_sistema_captacion_3_no.Size = New System.Drawing.Size(132, 20)
-        Me.quavirix_sistema_captacion_3_no.TabIndex = 0
-        Me.quavirix_sistema_captacion_3_no.Tag = "2"
-        Me.quavirix_sistema_captacion_3_no.Text = "No"
+        Me.radio_sistema_captacion_3_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_3_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_3_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_3_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_3_no.Location = New System.Drawing.Point(12, 56)
+        Me.radio_sistema_captacion_3_no.Name = "radio_sistema_captacion_3_no"
+        Me.radio_sistema_captacion_3_no.Size = New System.Drawing.Size(132, 20)
+        Me.radio_sistema_captacion_3_no.TabIndex = 0
+        Me.radio_sistema_captacion_3_no.Tag = "2"
+        Me.radio_sistema_captacion_3_no.Text = "No"
         '
-        'quavirix_sistema_captacion_3_si
+        'radio_sistema_captacion_3_si
         '
-        Me.quavirix_sistema_captacion_3_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_3_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_3_si.Checked = True
-        Me.quavirix_sistema_captacion_3_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_3_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_3_si.Location = New System.Drawing.Point(12, 40)
-        Me.quavirix_sistema_captacion_3_si.Name = "quavirix_sistema_captacion_3_si"
-        Me.quavirix_sistema_captacion_3_si.Size = New System.Drawing.Size(132, 20)
-        Me.quavirix_sistema_captacion_3_si.TabIndex = 1
-        Me.quavirix_sistema_captacion_3_si.TabStop = True
-        Me.quavirix_sistema_captacion_3_si.Tag = "1"
-        Me.quavirix_sistema_captacion_3_si.Text = "Si (recomendado)"
+        Me.radio_sistema_captacion_3_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_3_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_3_si.Checked = True
+        Me.radio_sistema_captacion_3_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_3_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_3_si.Location = New System.Drawing.Point(12, 40)
+        Me.radio_sistema_captacion_3_si.Name = "radio_sistema_captacion_3_si"
+        Me.radio_sistema_captacion_3_si.Size = New System.Drawing.Size(132, 20)
+        Me.radio_sistema_captacion_3_si.TabIndex = 1
+        Me.radio_sistema_captacion_3_si.TabStop = True
+        Me.radio_sistema_captacion_3_si.Tag = "1"
+        Me.radio_sistema_captacion_3_si.Text = "Si (recomendado)"
         '
         'lb_HE4_sistema_captacion_info_conexionado
         '
@@ -97,7 +97,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel70.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel70.Controls.Add(Me.Control_advertencia25)
         Me.TransPanel70.Controls.Add(Me.Control_radio_flat105)
-        Me.TransPanel70.Controls.Add(Me.quavirix_sistema_captacion_2_si)
+        Me.TransPanel70.Controls.Add(Me.radio_sistema_captacion_2_si)
         Me.TransPanel70.Controls.Add(Me.Label581)
         Me.TransPanel70.DATO10 = Nothing
         Me.TransPanel70.DATO11 = Nothing
@@ -138,20 +138,20 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat105.Tag = "2"
         Me.Control_radio_flat105.Text = "No"
         '
-        'quavirix_sistema_captacion_2_si
+        'radio_sistema_captacion_2_si
         '
-        Me.quavirix_sistema_captacion_2_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_2_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_2_si.Checked = True
-        Me.quavirix_sistema_captacion_2_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_2_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_2_si.Location = New System.Drawing.Point(12, 40)
-        Me.quavirix_sistema_captacion_2_si.Name = "quavirix_sistema_captacion_2_si"
-        Me.quavirix_sistema_captacion_2_si.Size = New System.Drawing.Size(124, 20)
-        Me.quavirix_sistema_captacion_2_si.TabIndex = 1
-        Me.quavirix_sistema_captacion_2_si.TabStop = True
-        Me.quavirix_sistema_captacion_2_si.Tag = "1"
-        Me.quavirix_sistema_captacion_2_si.Text = "Si"
+        Me.radio_sistema_captacion_2_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_2_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_2_si.Checked = True
+        Me.radio_sistema_captacion_2_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_2_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_2_si.Location = New System.Drawing.Point(12, 40)
+        Me.radio_sistema_captacion_2_si.Name = "radio_sistema_captacion_2_si"
+        Me.radio_sistema_captacion_2_si.Size = New System.Drawing.Size(124, 20)
+        Me.radio_sistema_captacion_2_si.TabIndex = 1
+        Me.radio_sistema_captacion_2_si.TabStop = True
+        Me.radio_sistema_captacion_2_si.Tag = "1"
+        Me.radio_sistema_captacion_2_si.Text = "Si"
         '
         'Label581
         '
@@ -181,7 +181,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel63.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TransPanel63.Controls.Add(Me.Control_advertencia24)
         Me.TransPanel63.Controls.Add(Me.Control_radio_flat103)
-        Me.TransPanel63.Controls.Add(Me.quavirix_sistema_captacion_1_si)
+        Me.TransPanel63.Controls.Add(Me.radio_sistema_captacion_1_si)
         Me.TransPanel63.Controls.Add(Me.Label561)
         Me.TransPanel63.DATO10 = Nothing
         Me.TransPanel63.DATO11 = Nothing
@@ -221,21 +221,21 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat103.Tag = "2"
         Me.Control_radio_flat103.Text = "No"
         '
-        'quavirix_sistema_captacion_1_si
+        'radio_sistema_captacion_1_si
         '
-        Me.quavirix_sistema_captacion_1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_captacion_1_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_captacion_1_si.Checked = True
-        Me.quavirix_sistema_captacion_1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_captacion_1_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_sistema_captacion_1_si.Location = New System.Drawing.Point(12, 152)
-        Me.quavirix_sistema_captacion_1_si.Name = "quavirix_sistema_captacion_1_si"
-        Me.quavirix_sistema_captacion_1_si.Size = New System.Drawing.Size(124, 20)
-        Me.quavirix_sistema_captacion_1_si.sPanel = "TransPanel64"
-        Me.quavirix_sistema_captacion_1_si.TabIndex = 1
-        Me.quavirix_sistema_captacion_1_si.TabStop = True
-        Me.quavirix_sistema_captacion_1_si.Tag = "1"
-        Me.quavirix_sistema_captacion_1_si.Text = "Si"
+        Me.radio_sistema_captacion_1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_captacion_1_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_captacion_1_si.Checked = True
+        Me.radio_sistema_captacion_1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_captacion_1_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_sistema_captacion_1_si.Location = New System.Drawing.Point(12, 152)
+        Me.radio_sistema_captacion_1_si.Name = "radio_sistema_captacion_1_si"
+        Me.radio_sistema_captacion_1_si.Size = New System.Drawing.Size(124, 20)
+        Me.radio_sistema_captacion_1_si.sPanel = "TransPanel64"
+        Me.radio_sistema_captacion_1_si.TabIndex = 1
+        Me.radio_sistema_captacion_1_si.TabStop = True
+        Me.radio_sistema_captacion_1_si.Tag = "1"
+        Me.radio_sistema_captacion_1_si.Text = "Si"
         '
         'Label561
         '
@@ -395,8 +395,8 @@ Partial Public Class Form_DB_HE
         'Groupb172
         '
         Me.Groupb172.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb172.Controls.Add(Me.quavirix_flujo_natural_no)
-        Me.Groupb172.Controls.Add(Me.quavirix_flujo_natural_si)
+        Me.Groupb172.Controls.Add(Me.radio_flujo_natural_no)
+        Me.Groupb172.Controls.Add(Me.radio_flujo_natural_si)
         Me.Groupb172.Controls.Add(Me.Label580)
         Me.Groupb172.Location = New System.Drawing.Point(24, 320)
         Me.Groupb172.Name = "Groupb172"
@@ -405,32 +405,32 @@ Partial Public Class Form_DB_HE
         Me.Groupb172.TabStop = False
         Me.Groupb172.Text = Nothing
         '
-        'quavirix_flujo_natural_no
+        'radio_flujo_natural_no
         '
-        Me.quavirix_flujo_natural_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_flujo_natural_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_flujo_natural_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_flujo_natural_no.Location = New System.Drawing.Point(14, 92)
-        Me.quavirix_flujo_natural_no.Name = "quavirix_flujo_natural_no"
-        Me.quavirix_flujo_natural_no.Size = New System.Drawing.Size(98, 17)
-        Me.quavirix_flujo_natural_no.sPanel = "TransPanel76"
-        Me.quavirix_flujo_natural_no.TabIndex = 0
-        Me.quavirix_flujo_natural_no.Tag = "2"
-        Me.quavirix_flujo_natural_no.Text = "No"
+        Me.radio_flujo_natural_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_flujo_natural_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_flujo_natural_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_flujo_natural_no.Location = New System.Drawing.Point(14, 92)
+        Me.radio_flujo_natural_no.Name = "radio_flujo_natural_no"
+        Me.radio_flujo_natural_no.Size = New System.Drawing.Size(98, 17)
+        Me.radio_flujo_natural_no.sPanel = "TransPanel76"
+        Me.radio_flujo_natural_no.TabIndex = 0
+        Me.radio_flujo_natural_no.Tag = "2"
+        Me.radio_flujo_natural_no.Text = "No"
         '
-        'quavirix_flujo_natural_si
+        'radio_flujo_natural_si
         '
-        Me.quavirix_flujo_natural_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_flujo_natural_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_flujo_natural_si.Checked = True
-        Me.quavirix_flujo_natural_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_flujo_natural_si.Location = New System.Drawing.Point(14, 76)
-        Me.quavirix_flujo_natural_si.Name = "quavirix_flujo_natural_si"
-        Me.quavirix_flujo_natural_si.Size = New System.Drawing.Size(98, 17)
-        Me.quavirix_flujo_natural_si.TabIndex = 1
-        Me.quavirix_flujo_natural_si.TabStop = True
-        Me.quavirix_flujo_natural_si.Tag = "1"
-        Me.quavirix_flujo_natural_si.Text = "Si"
+        Me.radio_flujo_natural_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_flujo_natural_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_flujo_natural_si.Checked = True
+        Me.radio_flujo_natural_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_flujo_natural_si.Location = New System.Drawing.Point(14, 76)
+        Me.radio_flujo_natural_si.Name = "radio_flujo_natural_si"
+        Me.radio_flujo_natural_si.Size = New System.Drawing.Size(98, 17)
+        Me.radio_flujo_natural_si.TabIndex = 1
+        Me.radio_flujo_natural_si.TabStop = True
+        Me.radio_flujo_natural_si.Tag = "1"
+        Me.radio_flujo_natural_si.Text = "Si"
         '
         'Label580
         '
@@ -443,8 +443,8 @@ Partial Public Class Form_DB_HE
         'Groupb170
         '
         Me.Groupb170.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb170.Controls.Add(Me.quavirix_acumulador_debajo_captador_no)
-        Me.Groupb170.Controls.Add(Me.quavirix_acumulador_debajo_captador_si)
+        Me.Groupb170.Controls.Add(Me.radio_acumulador_debajo_captador_no)
+        Me.Groupb170.Controls.Add(Me.radio_acumulador_debajo_captador_si)
         Me.Groupb170.Controls.Add(Me.Label577)
         Me.Groupb170.Location = New System.Drawing.Point(24, 180)
         Me.Groupb170.Name = "Groupb170"
@@ -453,32 +453,32 @@ Partial Public Class Form_DB_HE
         Me.Groupb170.TabStop = False
         Me.Groupb170.Text = Nothing
         '
-        'quavirix_acumulador_debajo_captador_no
+        'radio_acumulador_debajo_captador_no
         '
-        Me.quavirix_acumulador_debajo_captador_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_acumulador_debajo_captador_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_acumulador_debajo_captador_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_acumulador_debajo_captador_no.Location = New System.Drawing.Point(16, 96)
-        Me.quavirix_acumulador_debajo_captador_no.Name = "quavirix_acumulador_debajo_captador_no"
-        Me.quavirix_acumulador_debajo_captador_no.Size = New System.Drawing.Size(84, 17)
-        Me.quavirix_acumulador_debajo_captador_no.TabIndex = 0
-        Me.quavirix_acumulador_debajo_captador_no.Tag = "2"
-        Me.quavirix_acumulador_debajo_captador_no.Text = "No"
+        Me.radio_acumulador_debajo_captador_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_acumulador_debajo_captador_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_acumulador_debajo_captador_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_acumulador_debajo_captador_no.Location = New System.Drawing.Point(16, 96)
+        Me.radio_acumulador_debajo_captador_no.Name = "radio_acumulador_debajo_captador_no"
+        Me.radio_acumulador_debajo_captador_no.Size = New System.Drawing.Size(84, 17)
+        Me.radio_acumulador_debajo_captador_no.TabIndex = 0
+        Me.radio_acumulador_debajo_captador_no.Tag = "2"
+        Me.radio_acumulador_debajo_captador_no.Text = "No"
         '
-        'quavirix_acumulador_debajo_captador_si
+        'radio_acumulador_debajo_captador_si
         '
-        Me.quavirix_acumulador_debajo_captador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_acumulador_debajo_captador_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_acumulador_debajo_captador_si.Checked = True
-        Me.quavirix_acumulador_debajo_captador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_acumulador_debajo_captador_si.Location = New System.Drawing.Point(16, 80)
-        Me.quavirix_acumulador_debajo_captador_si.Name = "quavirix_acumulador_debajo_captador_si"
-        Me.quavirix_acumulador_debajo_captador_si.Size = New System.Drawing.Size(84, 17)
-        Me.quavirix_acumulador_debajo_captador_si.sPanel = "TransPanel75"
-        Me.quavirix_acumulador_debajo_captador_si.TabIndex = 1
-        Me.quavirix_acumulador_debajo_captador_si.TabStop = True
-        Me.quavirix_acumulador_debajo_captador_si.Tag = "1"
-        Me.quavirix_acumulador_debajo_captador_si.Text = "Si"
+        Me.radio_acumulador_debajo_captador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_acumulador_debajo_captador_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_acumulador_debajo_captador_si.Checked = True
+        Me.radio_acumulador_debajo_captador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_acumulador_debajo_captador_si.Location = New System.Drawing.Point(16, 80)
+        Me.radio_acumulador_debajo_captador_si.Name = "radio_acumulador_debajo_captador_si"
+        Me.radio_acumulador_debajo_captador_si.Size = New System.Drawing.Size(84, 17)
+        Me.radio_acumulador_debajo_captador_si.sPanel = "TransPanel75"
+        Me.radio_acumulador_debajo_captador_si.TabIndex = 1
+        Me.radio_acumulador_debajo_captador_si.TabStop = True
+        Me.radio_acumulador_debajo_captador_si.Tag = "1"
+        Me.radio_acumulador_debajo_captador_si.Text = "Si"
         '
         'Label577
         '
@@ -492,9 +492,9 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb169.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb169.Controls.Add(Me.Control_advertencia21)
-        Me.Groupb169.Controls.Add(Me.quavirix_perdidas_flujo_inverso_si)
+        Me.Groupb169.Controls.Add(Me.radio_perdidas_flujo_inverso_si)
         Me.Groupb169.Controls.Add(Me.Label566)
-        Me.Groupb169.Controls.Add(Me.quavirix_perdidas_flujo_inverso_no)
+        Me.Groupb169.Controls.Add(Me.radio_perdidas_flujo_inverso_no)
         Me.Groupb169.Location = New System.Drawing.Point(24, 48)
         Me.Groupb169.Name = "Groupb169"
         Me.Groupb169.Size = New System.Drawing.Size(364, 120)
@@ -516,19 +516,19 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia21.TabIndex = 150
         Me.Control_advertencia21.Visible = False
         '
-        'quavirix_perdidas_flujo_inverso_si
+        'radio_perdidas_flujo_inverso_si
         '
-        Me.quavirix_perdidas_flujo_inverso_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_perdidas_flujo_inverso_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_perdidas_flujo_inverso_si.Checked = True
-        Me.quavirix_perdidas_flujo_inverso_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_perdidas_flujo_inverso_si.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_perdidas_flujo_inverso_si.Name = "quavirix_perdidas_flujo_inverso_si"
-        Me.quavirix_perdidas_flujo_inverso_si.Size = New System.Drawing.Size(104, 17)
-        Me.quavirix_perdidas_flujo_inverso_si.TabIndex = 1
-        Me.quavirix_perdidas_flujo_inverso_si.TabStop = True
-        Me.quavirix_perdidas_flujo_inverso_si.Tag = "1"
-        Me.quavirix_perdidas_flujo_inverso_si.Text = "Si"
+        Me.radio_perdidas_flujo_inverso_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_perdidas_flujo_inverso_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_perdidas_flujo_inverso_si.Checked = True
+        Me.radio_perdidas_flujo_inverso_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_perdidas_flujo_inverso_si.Location = New System.Drawing.Point(16, 78)
+        Me.radio_perdidas_flujo_inverso_si.Name = "radio_perdidas_flujo_inverso_si"
+        Me.radio_perdidas_flujo_inverso_si.Size = New System.Drawing.Size(104, 17)
+        Me.radio_perdidas_flujo_inverso_si.TabIndex = 1
+        Me.radio_perdidas_flujo_inverso_si.TabStop = True
+        Me.radio_perdidas_flujo_inverso_si.Tag = "1"
+        Me.radio_perdidas_flujo_inverso_si.Text = "Si"
         '
         'Label566
         '
@@ -540,18 +540,18 @@ Partial Public Class Form_DB_HE
             "elevantes debidas a flujos inversos no intencionados en ningún circuito hidráuli" & _
             "co del sistema. ?"
         '
-        'quavirix_perdidas_flujo_inverso_no
+        'radio_perdidas_flujo_inverso_no
         '
-        Me.quavirix_perdidas_flujo_inverso_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_perdidas_flujo_inverso_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_perdidas_flujo_inverso_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_perdidas_flujo_inverso_no.Location = New System.Drawing.Point(16, 94)
-        Me.quavirix_perdidas_flujo_inverso_no.Name = "quavirix_perdidas_flujo_inverso_no"
-        Me.quavirix_perdidas_flujo_inverso_no.sAdvertencia = "Control_advertencia21"
-        Me.quavirix_perdidas_flujo_inverso_no.Size = New System.Drawing.Size(104, 17)
-        Me.quavirix_perdidas_flujo_inverso_no.TabIndex = 0
-        Me.quavirix_perdidas_flujo_inverso_no.Tag = "2"
-        Me.quavirix_perdidas_flujo_inverso_no.Text = "No"
+        Me.radio_perdidas_flujo_inverso_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_perdidas_flujo_inverso_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_perdidas_flujo_inverso_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_perdidas_flujo_inverso_no.Location = New System.Drawing.Point(16, 94)
+        Me.radio_perdidas_flujo_inverso_no.Name = "radio_perdidas_flujo_inverso_no"
+        Me.radio_perdidas_flujo_inverso_no.sAdvertencia = "Control_advertencia21"
+        Me.radio_perdidas_flujo_inverso_no.Size = New System.Drawing.Size(104, 17)
+        Me.radio_perdidas_flujo_inverso_no.TabIndex = 0
+        Me.radio_perdidas_flujo_inverso_no.Tag = "2"
+        Me.radio_perdidas_flujo_inverso_no.Text = "No"
         '
         'Label568
         '
@@ -587,9 +587,9 @@ Partial Public Class Form_DB_HE
         Me.Groupb171.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb171.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb171.Controls.Add(Me.Control_advertencia22)
-        Me.Groupb171.Controls.Add(Me.quavirix_flujo_inverso_precauciones_si)
+        Me.Groupb171.Controls.Add(Me.radio_flujo_inverso_precauciones_si)
         Me.Groupb171.Controls.Add(Me.Label578)
-        Me.Groupb171.Controls.Add(Me.quavirix_flujo_inverso_precauciones_no)
+        Me.Groupb171.Controls.Add(Me.radio_flujo_inverso_precauciones_no)
         Me.Groupb171.Location = New System.Drawing.Point(0, -8)
         Me.Groupb171.Name = "Groupb171"
         Me.Groupb171.Size = New System.Drawing.Size(360, 118)
@@ -609,19 +609,19 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia22.TabIndex = 151
         Me.Control_advertencia22.Visible = False
         '
-        'quavirix_flujo_inverso_precauciones_si
+        'radio_flujo_inverso_precauciones_si
         '
-        Me.quavirix_flujo_inverso_precauciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_flujo_inverso_precauciones_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_flujo_inverso_precauciones_si.Checked = True
-        Me.quavirix_flujo_inverso_precauciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_flujo_inverso_precauciones_si.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_flujo_inverso_precauciones_si.Name = "quavirix_flujo_inverso_precauciones_si"
-        Me.quavirix_flujo_inverso_precauciones_si.Size = New System.Drawing.Size(106, 17)
-        Me.quavirix_flujo_inverso_precauciones_si.TabIndex = 1
-        Me.quavirix_flujo_inverso_precauciones_si.TabStop = True
-        Me.quavirix_flujo_inverso_precauciones_si.Tag = "1"
-        Me.quavirix_flujo_inverso_precauciones_si.Text = "Si"
+        Me.radio_flujo_inverso_precauciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_flujo_inverso_precauciones_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_flujo_inverso_precauciones_si.Checked = True
+        Me.radio_flujo_inverso_precauciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_flujo_inverso_precauciones_si.Location = New System.Drawing.Point(16, 78)
+        Me.radio_flujo_inverso_precauciones_si.Name = "radio_flujo_inverso_precauciones_si"
+        Me.radio_flujo_inverso_precauciones_si.Size = New System.Drawing.Size(106, 17)
+        Me.radio_flujo_inverso_precauciones_si.TabIndex = 1
+        Me.radio_flujo_inverso_precauciones_si.TabStop = True
+        Me.radio_flujo_inverso_precauciones_si.Tag = "1"
+        Me.radio_flujo_inverso_precauciones_si.Text = "Si"
         '
         'Label578
         '
@@ -633,18 +633,18 @@ Partial Public Class Form_DB_HE
             "cumulador se encuentra por debajo del captador.¿Tomará , en esos casos, las prec" & _
             "auciones oportunas para evitarlo.?"
         '
-        'quavirix_flujo_inverso_precauciones_no
+        'radio_flujo_inverso_precauciones_no
         '
-        Me.quavirix_flujo_inverso_precauciones_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_flujo_inverso_precauciones_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_flujo_inverso_precauciones_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_flujo_inverso_precauciones_no.Location = New System.Drawing.Point(16, 94)
-        Me.quavirix_flujo_inverso_precauciones_no.Name = "quavirix_flujo_inverso_precauciones_no"
-        Me.quavirix_flujo_inverso_precauciones_no.sAdvertencia = "Control_advertencia22"
-        Me.quavirix_flujo_inverso_precauciones_no.Size = New System.Drawing.Size(106, 17)
-        Me.quavirix_flujo_inverso_precauciones_no.TabIndex = 0
-        Me.quavirix_flujo_inverso_precauciones_no.Tag = "2"
-        Me.quavirix_flujo_inverso_precauciones_no.Text = "No"
+        Me.radio_flujo_inverso_precauciones_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_flujo_inverso_precauciones_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_flujo_inverso_precauciones_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_flujo_inverso_precauciones_no.Location = New System.Drawing.Point(16, 94)
+        Me.radio_flujo_inverso_precauciones_no.Name = "radio_flujo_inverso_precauciones_no"
+        Me.radio_flujo_inverso_precauciones_no.sAdvertencia = "Control_advertencia22"
+        Me.radio_flujo_inverso_precauciones_no.Size = New System.Drawing.Size(106, 17)
+        Me.radio_flujo_inverso_precauciones_no.TabIndex = 0
+        Me.radio_flujo_inverso_precauciones_no.Tag = "2"
+        Me.radio_flujo_inverso_precauciones_no.Text = "No"
         '
         'TransPanel76
         '
@@ -669,8 +669,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb173.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb173.Controls.Add(Me.Control_advertencia23)
         Me.Groupb173.Controls.Add(Me.Label579)
-        Me.Groupb173.Controls.Add(Me.quavirix_flujo_natural_valvulas_antirretorno_no)
-        Me.Groupb173.Controls.Add(Me.quavirix_flujo_natural_valvulas_antirretorno_si)
+        Me.Groupb173.Controls.Add(Me.radio_flujo_natural_valvulas_antirretorno_no)
+        Me.Groupb173.Controls.Add(Me.radio_flujo_natural_valvulas_antirretorno_si)
         Me.Groupb173.Location = New System.Drawing.Point(0, -8)
         Me.Groupb173.Name = "Groupb173"
         Me.Groupb173.Size = New System.Drawing.Size(360, 120)
@@ -700,32 +700,32 @@ Partial Public Class Form_DB_HE
             ", salvo que el equipo sea por circulación natural. (no es el caso)¿Utilizará vál" & _
             "vulas antirretorno.?"
         '
-        'quavirix_flujo_natural_valvulas_antirretorno_no
+        'radio_flujo_natural_valvulas_antirretorno_no
         '
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.Location = New System.Drawing.Point(14, 96)
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.Name = "quavirix_flujo_natural_valvulas_antirretorno_no"
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.sAdvertencia = "Control_advertencia23"
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.Size = New System.Drawing.Size(112, 17)
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.TabIndex = 0
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.Tag = "2"
-        Me.quavirix_flujo_natural_valvulas_antirretorno_no.Text = "No"
+        Me.radio_flujo_natural_valvulas_antirretorno_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_flujo_natural_valvulas_antirretorno_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_flujo_natural_valvulas_antirretorno_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_flujo_natural_valvulas_antirretorno_no.Location = New System.Drawing.Point(14, 96)
+        Me.radio_flujo_natural_valvulas_antirretorno_no.Name = "radio_flujo_natural_valvulas_antirretorno_no"
+        Me.radio_flujo_natural_valvulas_antirretorno_no.sAdvertencia = "Control_advertencia23"
+        Me.radio_flujo_natural_valvulas_antirretorno_no.Size = New System.Drawing.Size(112, 17)
+        Me.radio_flujo_natural_valvulas_antirretorno_no.TabIndex = 0
+        Me.radio_flujo_natural_valvulas_antirretorno_no.Tag = "2"
+        Me.radio_flujo_natural_valvulas_antirretorno_no.Text = "No"
         '
-        'quavirix_flujo_natural_valvulas_antirretorno_si
+        'radio_flujo_natural_valvulas_antirretorno_si
         '
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.Checked = True
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.Location = New System.Drawing.Point(14, 80)
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.Name = "quavirix_flujo_natural_valvulas_antirretorno_si"
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.Size = New System.Drawing.Size(112, 17)
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.TabIndex = 1
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.TabStop = True
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.Tag = "1"
-        Me.quavirix_flujo_natural_valvulas_antirretorno_si.Text = "Si"
+        Me.radio_flujo_natural_valvulas_antirretorno_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_flujo_natural_valvulas_antirretorno_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_flujo_natural_valvulas_antirretorno_si.Checked = True
+        Me.radio_flujo_natural_valvulas_antirretorno_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_flujo_natural_valvulas_antirretorno_si.Location = New System.Drawing.Point(14, 80)
+        Me.radio_flujo_natural_valvulas_antirretorno_si.Name = "radio_flujo_natural_valvulas_antirretorno_si"
+        Me.radio_flujo_natural_valvulas_antirretorno_si.Size = New System.Drawing.Size(112, 17)
+        Me.radio_flujo_natural_valvulas_antirretorno_si.TabIndex = 1
+        Me.radio_flujo_natural_valvulas_antirretorno_si.TabStop = True
+        Me.radio_flujo_natural_valvulas_antirretorno_si.Tag = "1"
+        Me.radio_flujo_natural_valvulas_antirretorno_si.Text = "Si"
         '
         'pnl_HE_Seccion4_10
         '
@@ -744,8 +744,8 @@ Partial Public Class Form_DB_HE
         'Groupb176
         '
         Me.Groupb176.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb176.Controls.Add(Me.quavirix_sistemas_consumo_abierto_no)
-        Me.Groupb176.Controls.Add(Me.quavirix_sistemas_consumo_abierto_si)
+        Me.Groupb176.Controls.Add(Me.radio_sistemas_consumo_abierto_no)
+        Me.Groupb176.Controls.Add(Me.radio_sistemas_consumo_abierto_si)
         Me.Groupb176.Controls.Add(Me.Label575)
         Me.Groupb176.Location = New System.Drawing.Point(20, 360)
         Me.Groupb176.Name = "Groupb176"

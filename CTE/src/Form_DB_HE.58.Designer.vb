@@ -12,32 +12,32 @@ Partial Class Form_DB_HE
         Me.Groupb176.TabStop = False
         Me.Groupb176.Text = Nothing
         '
-        'quavirix_sistemas_consumo_abierto_no
+        'radio_sistemas_consumo_abierto_no
         '
-        Me.quavirix_sistemas_consumo_abierto_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistemas_consumo_abierto_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistemas_consumo_abierto_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistemas_consumo_abierto_no.Location = New System.Drawing.Point(12, 80)
-        Me.quavirix_sistemas_consumo_abierto_no.Name = "quavirix_sistemas_consumo_abierto_no"
-        Me.quavirix_sistemas_consumo_abierto_no.Size = New System.Drawing.Size(120, 17)
-        Me.quavirix_sistemas_consumo_abierto_no.TabIndex = 0
-        Me.quavirix_sistemas_consumo_abierto_no.Tag = "2"
-        Me.quavirix_sistemas_consumo_abierto_no.Text = "No"
+        Me.radio_sistemas_consumo_abierto_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistemas_consumo_abierto_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistemas_consumo_abierto_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistemas_consumo_abierto_no.Location = New System.Drawing.Point(12, 80)
+        Me.radio_sistemas_consumo_abierto_no.Name = "radio_sistemas_consumo_abierto_no"
+        Me.radio_sistemas_consumo_abierto_no.Size = New System.Drawing.Size(120, 17)
+        Me.radio_sistemas_consumo_abierto_no.TabIndex = 0
+        Me.radio_sistemas_consumo_abierto_no.Tag = "2"
+        Me.radio_sistemas_consumo_abierto_no.Text = "No"
         '
-        'quavirix_sistemas_consumo_abierto_si
+        'radio_sistemas_consumo_abierto_si
         '
-        Me.quavirix_sistemas_consumo_abierto_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistemas_consumo_abierto_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistemas_consumo_abierto_si.Checked = True
-        Me.quavirix_sistemas_consumo_abierto_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistemas_consumo_abierto_si.Location = New System.Drawing.Point(12, 60)
-        Me.quavirix_sistemas_consumo_abierto_si.Name = "quavirix_sistemas_consumo_abierto_si"
-        Me.quavirix_sistemas_consumo_abierto_si.Size = New System.Drawing.Size(120, 17)
-        Me.quavirix_sistemas_consumo_abierto_si.sPanel = "TransPanel73"
-        Me.quavirix_sistemas_consumo_abierto_si.TabIndex = 1
-        Me.quavirix_sistemas_consumo_abierto_si.TabStop = True
-        Me.quavirix_sistemas_consumo_abierto_si.Tag = "1"
-        Me.quavirix_sistemas_consumo_abierto_si.Text = "Si"
+        Me.radio_sistemas_consumo_abierto_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistemas_consumo_abierto_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistemas_consumo_abierto_si.Checked = True
+        Me.radio_sistemas_consumo_abierto_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistemas_consumo_abierto_si.Location = New System.Drawing.Point(12, 60)
+        Me.radio_sistemas_consumo_abierto_si.Name = "radio_sistemas_consumo_abierto_si"
+        Me.radio_sistemas_consumo_abierto_si.Size = New System.Drawing.Size(120, 17)
+        Me.radio_sistemas_consumo_abierto_si.sPanel = "TransPanel73"
+        Me.radio_sistemas_consumo_abierto_si.TabIndex = 1
+        Me.radio_sistemas_consumo_abierto_si.TabStop = True
+        Me.radio_sistemas_consumo_abierto_si.Tag = "1"
+        Me.radio_sistemas_consumo_abierto_si.Text = "Si"
         '
         'Label575
         '
@@ -52,8 +52,8 @@ Partial Class Form_DB_HE
         Me.Groupb175.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb175.Controls.Add(Me.Control_advertencia19)
         Me.Groupb175.Controls.Add(Me.Label571)
-        Me.Groupb175.Controls.Add(Me.quavirix_circuito_maxima_presion_no)
-        Me.Groupb175.Controls.Add(Me.quavirix_circuito_maxima_presion_si)
+        Me.Groupb175.Controls.Add(Me.radio_circuito_maxima_presion_no)
+        Me.Groupb175.Controls.Add(Me.radio_circuito_maxima_presion_si)
         Me.Groupb175.Location = New System.Drawing.Point(20, 232)
         Me.Groupb175.Name = "Groupb175"
         Me.Groupb175.Size = New System.Drawing.Size(364, 124)
@@ -85,39 +85,39 @@ Partial Class Form_DB_HE
             "s nacionales/europeas de agua potable para instalaciones de agua de consumo abie" & _
             "rtas o cerradas.?"
         '
-        'quavirix_circuito_maxima_presion_no
+        'radio_circuito_maxima_presion_no
         '
-        Me.quavirix_circuito_maxima_presion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_maxima_presion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_maxima_presion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_maxima_presion_no.Location = New System.Drawing.Point(12, 96)
-        Me.quavirix_circuito_maxima_presion_no.Name = "quavirix_circuito_maxima_presion_no"
-        Me.quavirix_circuito_maxima_presion_no.sAdvertencia = "Control_advertencia19"
-        Me.quavirix_circuito_maxima_presion_no.Size = New System.Drawing.Size(136, 17)
-        Me.quavirix_circuito_maxima_presion_no.TabIndex = 0
-        Me.quavirix_circuito_maxima_presion_no.Tag = "2"
-        Me.quavirix_circuito_maxima_presion_no.Text = "No"
+        Me.radio_circuito_maxima_presion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_maxima_presion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_maxima_presion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_maxima_presion_no.Location = New System.Drawing.Point(12, 96)
+        Me.radio_circuito_maxima_presion_no.Name = "radio_circuito_maxima_presion_no"
+        Me.radio_circuito_maxima_presion_no.sAdvertencia = "Control_advertencia19"
+        Me.radio_circuito_maxima_presion_no.Size = New System.Drawing.Size(136, 17)
+        Me.radio_circuito_maxima_presion_no.TabIndex = 0
+        Me.radio_circuito_maxima_presion_no.Tag = "2"
+        Me.radio_circuito_maxima_presion_no.Text = "No"
         '
-        'quavirix_circuito_maxima_presion_si
+        'radio_circuito_maxima_presion_si
         '
-        Me.quavirix_circuito_maxima_presion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_maxima_presion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_maxima_presion_si.Checked = True
-        Me.quavirix_circuito_maxima_presion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_maxima_presion_si.Location = New System.Drawing.Point(12, 80)
-        Me.quavirix_circuito_maxima_presion_si.Name = "quavirix_circuito_maxima_presion_si"
-        Me.quavirix_circuito_maxima_presion_si.Size = New System.Drawing.Size(136, 17)
-        Me.quavirix_circuito_maxima_presion_si.TabIndex = 1
-        Me.quavirix_circuito_maxima_presion_si.TabStop = True
-        Me.quavirix_circuito_maxima_presion_si.Tag = "1"
-        Me.quavirix_circuito_maxima_presion_si.Text = "Si"
+        Me.radio_circuito_maxima_presion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_maxima_presion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_maxima_presion_si.Checked = True
+        Me.radio_circuito_maxima_presion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_maxima_presion_si.Location = New System.Drawing.Point(12, 80)
+        Me.radio_circuito_maxima_presion_si.Name = "radio_circuito_maxima_presion_si"
+        Me.radio_circuito_maxima_presion_si.Size = New System.Drawing.Size(136, 17)
+        Me.radio_circuito_maxima_presion_si.TabIndex = 1
+        Me.radio_circuito_maxima_presion_si.TabStop = True
+        Me.radio_circuito_maxima_presion_si.Tag = "1"
+        Me.radio_circuito_maxima_presion_si.Text = "Si"
         '
         'Groupb174
         '
         Me.Groupb174.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb174.Controls.Add(Me.Control_advertencia18)
-        Me.Groupb174.Controls.Add(Me.quavirix_resistencia_presion_no)
-        Me.Groupb174.Controls.Add(Me.quavirix_resistencia_presion_si)
+        Me.Groupb174.Controls.Add(Me.radio_resistencia_presion_no)
+        Me.Groupb174.Controls.Add(Me.radio_resistencia_presion_si)
         Me.Groupb174.Controls.Add(Me.Label570)
         Me.Groupb174.Location = New System.Drawing.Point(20, 40)
         Me.Groupb174.Name = "Groupb174"
@@ -139,32 +139,32 @@ Partial Class Form_DB_HE
         Me.Control_advertencia18.TabIndex = 147
         Me.Control_advertencia18.Visible = False
         '
-        'quavirix_resistencia_presion_no
+        'radio_resistencia_presion_no
         '
-        Me.quavirix_resistencia_presion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_resistencia_presion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_resistencia_presion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_resistencia_presion_no.Location = New System.Drawing.Point(12, 164)
-        Me.quavirix_resistencia_presion_no.Name = "quavirix_resistencia_presion_no"
-        Me.quavirix_resistencia_presion_no.sAdvertencia = "Control_advertencia18"
-        Me.quavirix_resistencia_presion_no.Size = New System.Drawing.Size(104, 17)
-        Me.quavirix_resistencia_presion_no.TabIndex = 0
-        Me.quavirix_resistencia_presion_no.Tag = "2"
-        Me.quavirix_resistencia_presion_no.Text = "No"
+        Me.radio_resistencia_presion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_resistencia_presion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_resistencia_presion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_resistencia_presion_no.Location = New System.Drawing.Point(12, 164)
+        Me.radio_resistencia_presion_no.Name = "radio_resistencia_presion_no"
+        Me.radio_resistencia_presion_no.sAdvertencia = "Control_advertencia18"
+        Me.radio_resistencia_presion_no.Size = New System.Drawing.Size(104, 17)
+        Me.radio_resistencia_presion_no.TabIndex = 0
+        Me.radio_resistencia_presion_no.Tag = "2"
+        Me.radio_resistencia_presion_no.Text = "No"
         '
-        'quavirix_resistencia_presion_si
+        'radio_resistencia_presion_si
         '
-        Me.quavirix_resistencia_presion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_resistencia_presion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_resistencia_presion_si.Checked = True
-        Me.quavirix_resistencia_presion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_resistencia_presion_si.Location = New System.Drawing.Point(12, 144)
-        Me.quavirix_resistencia_presion_si.Name = "quavirix_resistencia_presion_si"
-        Me.quavirix_resistencia_presion_si.Size = New System.Drawing.Size(104, 17)
-        Me.quavirix_resistencia_presion_si.TabIndex = 1
-        Me.quavirix_resistencia_presion_si.TabStop = True
-        Me.quavirix_resistencia_presion_si.Tag = "1"
-        Me.quavirix_resistencia_presion_si.Text = "Si"
+        Me.radio_resistencia_presion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_resistencia_presion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_resistencia_presion_si.Checked = True
+        Me.radio_resistencia_presion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_resistencia_presion_si.Location = New System.Drawing.Point(12, 144)
+        Me.radio_resistencia_presion_si.Name = "radio_resistencia_presion_si"
+        Me.radio_resistencia_presion_si.Size = New System.Drawing.Size(104, 17)
+        Me.radio_resistencia_presion_si.TabIndex = 1
+        Me.radio_resistencia_presion_si.TabStop = True
+        Me.radio_resistencia_presion_si.Tag = "1"
+        Me.radio_resistencia_presion_si.Text = "Si"
         '
         'Label570
         '
@@ -213,8 +213,8 @@ Partial Class Form_DB_HE
         Me.Groupb177.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb177.Controls.Add(Me.Control_advertencia20)
         Me.Groupb177.Controls.Add(Me.Label576)
-        Me.Groupb177.Controls.Add(Me.quavirix_circuito_soporta_maxima_presion_no)
-        Me.Groupb177.Controls.Add(Me.quavirix_circuito_soporta_maxima_presion_si)
+        Me.Groupb177.Controls.Add(Me.radio_circuito_soporta_maxima_presion_no)
+        Me.Groupb177.Controls.Add(Me.radio_circuito_soporta_maxima_presion_si)
         Me.Groupb177.Location = New System.Drawing.Point(4, -8)
         Me.Groupb177.Name = "Groupb177"
         Me.Groupb177.Size = New System.Drawing.Size(360, 104)
@@ -245,32 +245,32 @@ Partial Class Form_DB_HE
         Me.Label576.Text = "¿Se tendrá en cuenta la máxima presión de la misma para verificar que todos los co" & _
             "mponentes del circuito de consumo soportan dicha presión.?"
         '
-        'quavirix_circuito_soporta_maxima_presion_no
+        'radio_circuito_soporta_maxima_presion_no
         '
-        Me.quavirix_circuito_soporta_maxima_presion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_soporta_maxima_presion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_soporta_maxima_presion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_soporta_maxima_presion_no.Location = New System.Drawing.Point(12, 78)
-        Me.quavirix_circuito_soporta_maxima_presion_no.Name = "quavirix_circuito_soporta_maxima_presion_no"
-        Me.quavirix_circuito_soporta_maxima_presion_no.sAdvertencia = "Control_advertencia20"
-        Me.quavirix_circuito_soporta_maxima_presion_no.Size = New System.Drawing.Size(140, 17)
-        Me.quavirix_circuito_soporta_maxima_presion_no.TabIndex = 0
-        Me.quavirix_circuito_soporta_maxima_presion_no.Tag = "2"
-        Me.quavirix_circuito_soporta_maxima_presion_no.Text = "No"
+        Me.radio_circuito_soporta_maxima_presion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_soporta_maxima_presion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_soporta_maxima_presion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_soporta_maxima_presion_no.Location = New System.Drawing.Point(12, 78)
+        Me.radio_circuito_soporta_maxima_presion_no.Name = "radio_circuito_soporta_maxima_presion_no"
+        Me.radio_circuito_soporta_maxima_presion_no.sAdvertencia = "Control_advertencia20"
+        Me.radio_circuito_soporta_maxima_presion_no.Size = New System.Drawing.Size(140, 17)
+        Me.radio_circuito_soporta_maxima_presion_no.TabIndex = 0
+        Me.radio_circuito_soporta_maxima_presion_no.Tag = "2"
+        Me.radio_circuito_soporta_maxima_presion_no.Text = "No"
         '
-        'quavirix_circuito_soporta_maxima_presion_si
+        'radio_circuito_soporta_maxima_presion_si
         '
-        Me.quavirix_circuito_soporta_maxima_presion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_circuito_soporta_maxima_presion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_circuito_soporta_maxima_presion_si.Checked = True
-        Me.quavirix_circuito_soporta_maxima_presion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_circuito_soporta_maxima_presion_si.Location = New System.Drawing.Point(12, 62)
-        Me.quavirix_circuito_soporta_maxima_presion_si.Name = "quavirix_circuito_soporta_maxima_presion_si"
-        Me.quavirix_circuito_soporta_maxima_presion_si.Size = New System.Drawing.Size(140, 17)
-        Me.quavirix_circuito_soporta_maxima_presion_si.TabIndex = 1
-        Me.quavirix_circuito_soporta_maxima_presion_si.TabStop = True
-        Me.quavirix_circuito_soporta_maxima_presion_si.Tag = "1"
-        Me.quavirix_circuito_soporta_maxima_presion_si.Text = "Si"
+        Me.radio_circuito_soporta_maxima_presion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_circuito_soporta_maxima_presion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_circuito_soporta_maxima_presion_si.Checked = True
+        Me.radio_circuito_soporta_maxima_presion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_circuito_soporta_maxima_presion_si.Location = New System.Drawing.Point(12, 62)
+        Me.radio_circuito_soporta_maxima_presion_si.Name = "radio_circuito_soporta_maxima_presion_si"
+        Me.radio_circuito_soporta_maxima_presion_si.Size = New System.Drawing.Size(140, 17)
+        Me.radio_circuito_soporta_maxima_presion_si.TabIndex = 1
+        Me.radio_circuito_soporta_maxima_presion_si.TabStop = True
+        Me.radio_circuito_soporta_maxima_presion_si.Tag = "1"
+        Me.radio_circuito_soporta_maxima_presion_si.Text = "Si"
         '
         'pnl_HE_Seccion4_9
         '
@@ -289,8 +289,8 @@ Partial Class Form_DB_HE
         '
         Me.Groupb179.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb179.Controls.Add(Me.Control_advertencia17)
-        Me.Groupb179.Controls.Add(Me.quavirix_proteccion_altas_temperaturas_no)
-        Me.Groupb179.Controls.Add(Me.quavirix_proteccion_altas_temperaturas_si)
+        Me.Groupb179.Controls.Add(Me.radio_proteccion_altas_temperaturas_no)
+        Me.Groupb179.Controls.Add(Me.radio_proteccion_altas_temperaturas_si)
         Me.Groupb179.Controls.Add(Me.Label509)
         Me.Groupb179.Location = New System.Drawing.Point(12, 224)
         Me.Groupb179.Name = "Groupb179"
@@ -313,32 +313,32 @@ Partial Class Form_DB_HE
         Me.Control_advertencia17.TabIndex = 146
         Me.Control_advertencia17.Visible = False
         '
-        'quavirix_proteccion_altas_temperaturas_no
+        'radio_proteccion_altas_temperaturas_no
         '
-        Me.quavirix_proteccion_altas_temperaturas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proteccion_altas_temperaturas_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proteccion_altas_temperaturas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proteccion_altas_temperaturas_no.Location = New System.Drawing.Point(16, 104)
-        Me.quavirix_proteccion_altas_temperaturas_no.Name = "quavirix_proteccion_altas_temperaturas_no"
-        Me.quavirix_proteccion_altas_temperaturas_no.sAdvertencia = "Control_advertencia17"
-        Me.quavirix_proteccion_altas_temperaturas_no.Size = New System.Drawing.Size(112, 17)
-        Me.quavirix_proteccion_altas_temperaturas_no.TabIndex = 52
-        Me.quavirix_proteccion_altas_temperaturas_no.Tag = "2"
-        Me.quavirix_proteccion_altas_temperaturas_no.Text = "No"
+        Me.radio_proteccion_altas_temperaturas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proteccion_altas_temperaturas_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proteccion_altas_temperaturas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proteccion_altas_temperaturas_no.Location = New System.Drawing.Point(16, 104)
+        Me.radio_proteccion_altas_temperaturas_no.Name = "radio_proteccion_altas_temperaturas_no"
+        Me.radio_proteccion_altas_temperaturas_no.sAdvertencia = "Control_advertencia17"
+        Me.radio_proteccion_altas_temperaturas_no.Size = New System.Drawing.Size(112, 17)
+        Me.radio_proteccion_altas_temperaturas_no.TabIndex = 52
+        Me.radio_proteccion_altas_temperaturas_no.Tag = "2"
+        Me.radio_proteccion_altas_temperaturas_no.Text = "No"
         '
-        'quavirix_proteccion_altas_temperaturas_si
+        'radio_proteccion_altas_temperaturas_si
         '
-        Me.quavirix_proteccion_altas_temperaturas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proteccion_altas_temperaturas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proteccion_altas_temperaturas_si.Checked = True
-        Me.quavirix_proteccion_altas_temperaturas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proteccion_altas_temperaturas_si.Location = New System.Drawing.Point(16, 80)
-        Me.quavirix_proteccion_altas_temperaturas_si.Name = "quavirix_proteccion_altas_temperaturas_si"
-        Me.quavirix_proteccion_altas_temperaturas_si.Size = New System.Drawing.Size(112, 17)
-        Me.quavirix_proteccion_altas_temperaturas_si.TabIndex = 53
-        Me.quavirix_proteccion_altas_temperaturas_si.TabStop = True
-        Me.quavirix_proteccion_altas_temperaturas_si.Tag = "1"
-        Me.quavirix_proteccion_altas_temperaturas_si.Text = "Si"
+        Me.radio_proteccion_altas_temperaturas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proteccion_altas_temperaturas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proteccion_altas_temperaturas_si.Checked = True
+        Me.radio_proteccion_altas_temperaturas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proteccion_altas_temperaturas_si.Location = New System.Drawing.Point(16, 80)
+        Me.radio_proteccion_altas_temperaturas_si.Name = "radio_proteccion_altas_temperaturas_si"
+        Me.radio_proteccion_altas_temperaturas_si.Size = New System.Drawing.Size(112, 17)
+        Me.radio_proteccion_altas_temperaturas_si.TabIndex = 53
+        Me.radio_proteccion_altas_temperaturas_si.TabStop = True
+        Me.radio_proteccion_altas_temperaturas_si.Tag = "1"
+        Me.radio_proteccion_altas_temperaturas_si.Text = "Si"
         '
         'Label509
         '
@@ -354,8 +354,8 @@ Partial Class Form_DB_HE
         '
         Me.Groupb178.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb178.Controls.Add(Me.Label518)
-        Me.Groupb178.Controls.Add(Me.quavirix_sistemas_mayor_60_no)
-        Me.Groupb178.Controls.Add(Me.quavirix_sistemas_mayor_60_si)
+        Me.Groupb178.Controls.Add(Me.radio_sistemas_mayor_60_no)
+        Me.Groupb178.Controls.Add(Me.radio_sistemas_mayor_60_si)
         Me.Groupb178.Location = New System.Drawing.Point(12, 56)
         Me.Groupb178.Name = "Groupb178"
         Me.Groupb178.Size = New System.Drawing.Size(380, 152)
@@ -372,32 +372,32 @@ Partial Class Form_DB_HE
         Me.Label518.Text = "¿Existen sistemas de Agua Caliente Sanitaria, donde la temperatura de agua calient" & _
             "e en los puntos de consumo pueda exceder de 60 ºC?"
         '
-        'quavirix_sistemas_mayor_60_no
+        'radio_sistemas_mayor_60_no
         '
-        Me.quavirix_sistemas_mayor_60_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistemas_mayor_60_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistemas_mayor_60_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistemas_mayor_60_no.Location = New System.Drawing.Point(16, 124)
-        Me.quavirix_sistemas_mayor_60_no.Name = "quavirix_sistemas_mayor_60_no"
-        Me.quavirix_sistemas_mayor_60_no.Size = New System.Drawing.Size(172, 17)
-        Me.quavirix_sistemas_mayor_60_no.TabIndex = 0
-        Me.quavirix_sistemas_mayor_60_no.Tag = "2"
-        Me.quavirix_sistemas_mayor_60_no.Text = "No"
+        Me.radio_sistemas_mayor_60_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistemas_mayor_60_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistemas_mayor_60_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistemas_mayor_60_no.Location = New System.Drawing.Point(16, 124)
+        Me.radio_sistemas_mayor_60_no.Name = "radio_sistemas_mayor_60_no"
+        Me.radio_sistemas_mayor_60_no.Size = New System.Drawing.Size(172, 17)
+        Me.radio_sistemas_mayor_60_no.TabIndex = 0
+        Me.radio_sistemas_mayor_60_no.Tag = "2"
+        Me.radio_sistemas_mayor_60_no.Text = "No"
         '
-        'quavirix_sistemas_mayor_60_si
+        'radio_sistemas_mayor_60_si
         '
-        Me.quavirix_sistemas_mayor_60_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistemas_mayor_60_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistemas_mayor_60_si.Checked = True
-        Me.quavirix_sistemas_mayor_60_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistemas_mayor_60_si.Location = New System.Drawing.Point(16, 104)
-        Me.quavirix_sistemas_mayor_60_si.Name = "quavirix_sistemas_mayor_60_si"
-        Me.quavirix_sistemas_mayor_60_si.Size = New System.Drawing.Size(172, 17)
-        Me.quavirix_sistemas_mayor_60_si.sPanel = "TransPanel43"
-        Me.quavirix_sistemas_mayor_60_si.TabIndex = 1
-        Me.quavirix_sistemas_mayor_60_si.TabStop = True
-        Me.quavirix_sistemas_mayor_60_si.Tag = "1"
-        Me.quavirix_sistemas_mayor_60_si.Text = "Si"
+        Me.radio_sistemas_mayor_60_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistemas_mayor_60_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistemas_mayor_60_si.Checked = True
+        Me.radio_sistemas_mayor_60_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistemas_mayor_60_si.Location = New System.Drawing.Point(16, 104)
+        Me.radio_sistemas_mayor_60_si.Name = "radio_sistemas_mayor_60_si"
+        Me.radio_sistemas_mayor_60_si.Size = New System.Drawing.Size(172, 17)
+        Me.radio_sistemas_mayor_60_si.sPanel = "TransPanel43"
+        Me.radio_sistemas_mayor_60_si.TabIndex = 1
+        Me.radio_sistemas_mayor_60_si.TabStop = True
+        Me.radio_sistemas_mayor_60_si.Tag = "1"
+        Me.radio_sistemas_mayor_60_si.Text = "Si"
         '
         'Label519
         '
@@ -433,8 +433,8 @@ Partial Class Form_DB_HE
         Me.Groupb180.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb180.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb180.Controls.Add(Me.Control_advertencia16)
-        Me.Groupb180.Controls.Add(Me.quavirix_sistemas_limitar_mayor_60_no)
-        Me.Groupb180.Controls.Add(Me.quavirix_sistemas_limitar_mayor_60_si)
+        Me.Groupb180.Controls.Add(Me.radio_sistemas_limitar_mayor_60_no)
+        Me.Groupb180.Controls.Add(Me.radio_sistemas_limitar_mayor_60_si)
         Me.Groupb180.Controls.Add(Me.Label517)
         Me.Groupb180.Location = New System.Drawing.Point(0, -4)
         Me.Groupb180.Name = "Groupb180"
@@ -456,32 +456,32 @@ Partial Class Form_DB_HE
         Me.Control_advertencia16.TabIndex = 145
         Me.Control_advertencia16.Visible = False
         '
-        'quavirix_sistemas_limitar_mayor_60_no
+        'radio_sistemas_limitar_mayor_60_no
         '
-        Me.quavirix_sistemas_limitar_mayor_60_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistemas_limitar_mayor_60_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistemas_limitar_mayor_60_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistemas_limitar_mayor_60_no.Location = New System.Drawing.Point(12, 124)
-        Me.quavirix_sistemas_limitar_mayor_60_no.Name = "quavirix_sistemas_limitar_mayor_60_no"
-        Me.quavirix_sistemas_limitar_mayor_60_no.sAdvertencia = "Control_advertencia16"
-        Me.quavirix_sistemas_limitar_mayor_60_no.Size = New System.Drawing.Size(156, 17)
-        Me.quavirix_sistemas_limitar_mayor_60_no.TabIndex = 0
-        Me.quavirix_sistemas_limitar_mayor_60_no.Tag = "2"
-        Me.quavirix_sistemas_limitar_mayor_60_no.Text = "No"
+        Me.radio_sistemas_limitar_mayor_60_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistemas_limitar_mayor_60_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistemas_limitar_mayor_60_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistemas_limitar_mayor_60_no.Location = New System.Drawing.Point(12, 124)
+        Me.radio_sistemas_limitar_mayor_60_no.Name = "radio_sistemas_limitar_mayor_60_no"
+        Me.radio_sistemas_limitar_mayor_60_no.sAdvertencia = "Control_advertencia16"
+        Me.radio_sistemas_limitar_mayor_60_no.Size = New System.Drawing.Size(156, 17)
+        Me.radio_sistemas_limitar_mayor_60_no.TabIndex = 0
+        Me.radio_sistemas_limitar_mayor_60_no.Tag = "2"
+        Me.radio_sistemas_limitar_mayor_60_no.Text = "No"
         '
-        'quavirix_sistemas_limitar_mayor_60_si
+        'radio_sistemas_limitar_mayor_60_si
         '
-        Me.quavirix_sistemas_limitar_mayor_60_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistemas_limitar_mayor_60_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistemas_limitar_mayor_60_si.Checked = True
-        Me.quavirix_sistemas_limitar_mayor_60_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistemas_limitar_mayor_60_si.Location = New System.Drawing.Point(12, 108)
-        Me.quavirix_sistemas_limitar_mayor_60_si.Name = "quavirix_sistemas_limitar_mayor_60_si"
-        Me.quavirix_sistemas_limitar_mayor_60_si.Size = New System.Drawing.Size(156, 17)
-        Me.quavirix_sistemas_limitar_mayor_60_si.TabIndex = 1
-        Me.quavirix_sistemas_limitar_mayor_60_si.TabStop = True
-        Me.quavirix_sistemas_limitar_mayor_60_si.Tag = "1"
-        Me.quavirix_sistemas_limitar_mayor_60_si.Text = "Si"
+        Me.radio_sistemas_limitar_mayor_60_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistemas_limitar_mayor_60_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistemas_limitar_mayor_60_si.Checked = True
+        Me.radio_sistemas_limitar_mayor_60_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistemas_limitar_mayor_60_si.Location = New System.Drawing.Point(12, 108)
+        Me.radio_sistemas_limitar_mayor_60_si.Name = "radio_sistemas_limitar_mayor_60_si"
+        Me.radio_sistemas_limitar_mayor_60_si.Size = New System.Drawing.Size(156, 17)
+        Me.radio_sistemas_limitar_mayor_60_si.TabIndex = 1
+        Me.radio_sistemas_limitar_mayor_60_si.TabStop = True
+        Me.radio_sistemas_limitar_mayor_60_si.Tag = "1"
+        Me.radio_sistemas_limitar_mayor_60_si.Text = "Si"
         '
         'Label517
         '
@@ -513,8 +513,8 @@ Partial Class Form_DB_HE
         'Groupb181
         '
         Me.Groupb181.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb181.Controls.Add(Me.quavirix_sistema_control_sobrecalentamientos_automatico)
-        Me.Groupb181.Controls.Add(Me.quavirix_sistema_control_sobrecalentamientos_manual)
+        Me.Groupb181.Controls.Add(Me.radio_sistema_control_sobrecalentamientos_automatico)
+        Me.Groupb181.Controls.Add(Me.radio_sistema_control_sobrecalentamientos_manual)
         Me.Groupb181.Controls.Add(Me.Label494)
         Me.Groupb181.Location = New System.Drawing.Point(8, 40)
         Me.Groupb181.Name = "Groupb181"
@@ -523,32 +523,32 @@ Partial Class Form_DB_HE
         Me.Groupb181.TabStop = False
         Me.Groupb181.Text = Nothing
         '
-        'quavirix_sistema_control_sobrecalentamientos_automatico
+        'radio_sistema_control_sobrecalentamientos_automatico
         '
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.Checked = True
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.Location = New System.Drawing.Point(12, 160)
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.Name = "quavirix_sistema_control_sobrecalentamientos_automatico"
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.sPanel = "TransPanel11"
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.TabIndex = 0
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.TabStop = True
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.Tag = "2"
-        Me.quavirix_sistema_control_sobrecalentamientos_automatico.Text = "Control automático"
+        Me.radio_sistema_control_sobrecalentamientos_automatico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_sobrecalentamientos_automatico.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_sobrecalentamientos_automatico.Checked = True
+        Me.radio_sistema_control_sobrecalentamientos_automatico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_sobrecalentamientos_automatico.Location = New System.Drawing.Point(12, 160)
+        Me.radio_sistema_control_sobrecalentamientos_automatico.Name = "radio_sistema_control_sobrecalentamientos_automatico"
+        Me.radio_sistema_control_sobrecalentamientos_automatico.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_control_sobrecalentamientos_automatico.sPanel = "TransPanel11"
+        Me.radio_sistema_control_sobrecalentamientos_automatico.TabIndex = 0
+        Me.radio_sistema_control_sobrecalentamientos_automatico.TabStop = True
+        Me.radio_sistema_control_sobrecalentamientos_automatico.Tag = "2"
+        Me.radio_sistema_control_sobrecalentamientos_automatico.Text = "Control automático"
         '
-        'quavirix_sistema_control_sobrecalentamientos_manual
+        'radio_sistema_control_sobrecalentamientos_manual
         '
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.Location = New System.Drawing.Point(12, 140)
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.Name = "quavirix_sistema_control_sobrecalentamientos_manual"
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.TabIndex = 1
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.Tag = "1"
-        Me.quavirix_sistema_control_sobrecalentamientos_manual.Text = "Control manual"
+        Me.radio_sistema_control_sobrecalentamientos_manual.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_sobrecalentamientos_manual.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_sobrecalentamientos_manual.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_sobrecalentamientos_manual.Location = New System.Drawing.Point(12, 140)
+        Me.radio_sistema_control_sobrecalentamientos_manual.Name = "radio_sistema_control_sobrecalentamientos_manual"
+        Me.radio_sistema_control_sobrecalentamientos_manual.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_control_sobrecalentamientos_manual.TabIndex = 1
+        Me.radio_sistema_control_sobrecalentamientos_manual.Tag = "1"
+        Me.radio_sistema_control_sobrecalentamientos_manual.Text = "Control manual"
         '
         'Label494
         '
@@ -575,7 +575,7 @@ Partial Class Form_DB_HE
         Me.Groupb182.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb182.Controls.Add(Me.Label479)
         Me.Groupb182.Controls.Add(Me.Control_radio_flat47)
-        Me.Groupb182.Controls.Add(Me.quavirix_proteccion_drenajes_sobrecalentamientos)
+        Me.Groupb182.Controls.Add(Me.radio_proteccion_drenajes_sobrecalentamientos)
         Me.Groupb182.Location = New System.Drawing.Point(8, 220)
         Me.Groupb182.Name = "Groupb182"
         Me.Groupb182.Size = New System.Drawing.Size(384, 128)
@@ -604,27 +604,27 @@ Partial Class Form_DB_HE
         Me.Control_radio_flat47.Tag = "2"
         Me.Control_radio_flat47.Text = "No"
         '
-        'quavirix_proteccion_drenajes_sobrecalentamientos
+        'radio_proteccion_drenajes_sobrecalentamientos
         '
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.Checked = True
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.Name = "quavirix_proteccion_drenajes_sobrecalentamientos"
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.sPanel = "TransPanel19"
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.TabIndex = 1
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.TabStop = True
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.Tag = "1"
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos.Text = "Si"
+        Me.radio_proteccion_drenajes_sobrecalentamientos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proteccion_drenajes_sobrecalentamientos.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proteccion_drenajes_sobrecalentamientos.Checked = True
+        Me.radio_proteccion_drenajes_sobrecalentamientos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proteccion_drenajes_sobrecalentamientos.Location = New System.Drawing.Point(16, 84)
+        Me.radio_proteccion_drenajes_sobrecalentamientos.Name = "radio_proteccion_drenajes_sobrecalentamientos"
+        Me.radio_proteccion_drenajes_sobrecalentamientos.Size = New System.Drawing.Size(260, 17)
+        Me.radio_proteccion_drenajes_sobrecalentamientos.sPanel = "TransPanel19"
+        Me.radio_proteccion_drenajes_sobrecalentamientos.TabIndex = 1
+        Me.radio_proteccion_drenajes_sobrecalentamientos.TabStop = True
+        Me.radio_proteccion_drenajes_sobrecalentamientos.Tag = "1"
+        Me.radio_proteccion_drenajes_sobrecalentamientos.Text = "Si"
         '
         'Groupb184
         '
         Me.Groupb184.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb184.Controls.Add(Me.Control_informacion_HE4_aguas_duras)
-        Me.Groupb184.Controls.Add(Me.quavirix_aguas_duras_no)
-        Me.Groupb184.Controls.Add(Me.quavirix_aguas_duras_si)
+        Me.Groupb184.Controls.Add(Me.radio_aguas_duras_no)
+        Me.Groupb184.Controls.Add(Me.radio_aguas_duras_si)
         Me.Groupb184.Controls.Add(Me.Label506)
         Me.Groupb184.Location = New System.Drawing.Point(8, 344)
         Me.Groupb184.Name = "Groupb184"
@@ -643,32 +643,32 @@ Partial Class Form_DB_HE
         Me.Control_informacion_HE4_aguas_duras.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_HE4_aguas_duras.TabIndex = 132
         '
-        'quavirix_aguas_duras_no
+        'radio_aguas_duras_no
         '
-        Me.quavirix_aguas_duras_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aguas_duras_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aguas_duras_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aguas_duras_no.Location = New System.Drawing.Point(8, 120)
-        Me.quavirix_aguas_duras_no.Name = "quavirix_aguas_duras_no"
-        Me.quavirix_aguas_duras_no.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_aguas_duras_no.TabIndex = 0
-        Me.quavirix_aguas_duras_no.Tag = "2"
-        Me.quavirix_aguas_duras_no.Text = "No"
+        Me.radio_aguas_duras_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aguas_duras_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aguas_duras_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aguas_duras_no.Location = New System.Drawing.Point(8, 120)
+        Me.radio_aguas_duras_no.Name = "radio_aguas_duras_no"
+        Me.radio_aguas_duras_no.Size = New System.Drawing.Size(260, 17)
+        Me.radio_aguas_duras_no.TabIndex = 0
+        Me.radio_aguas_duras_no.Tag = "2"
+        Me.radio_aguas_duras_no.Text = "No"
         '
-        'quavirix_aguas_duras_si
+        'radio_aguas_duras_si
         '
-        Me.quavirix_aguas_duras_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aguas_duras_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aguas_duras_si.Checked = True
-        Me.quavirix_aguas_duras_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aguas_duras_si.Location = New System.Drawing.Point(8, 96)
-        Me.quavirix_aguas_duras_si.Name = "quavirix_aguas_duras_si"
-        Me.quavirix_aguas_duras_si.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_aguas_duras_si.sPanel = "TransPanel20"
-        Me.quavirix_aguas_duras_si.TabIndex = 1
-        Me.quavirix_aguas_duras_si.TabStop = True
-        Me.quavirix_aguas_duras_si.Tag = "1"
-        Me.quavirix_aguas_duras_si.Text = "Si"
+        Me.radio_aguas_duras_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aguas_duras_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aguas_duras_si.Checked = True
+        Me.radio_aguas_duras_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aguas_duras_si.Location = New System.Drawing.Point(8, 96)
+        Me.radio_aguas_duras_si.Name = "radio_aguas_duras_si"
+        Me.radio_aguas_duras_si.Size = New System.Drawing.Size(260, 17)
+        Me.radio_aguas_duras_si.sPanel = "TransPanel20"
+        Me.radio_aguas_duras_si.TabIndex = 1
+        Me.radio_aguas_duras_si.TabStop = True
+        Me.radio_aguas_duras_si.Tag = "1"
+        Me.radio_aguas_duras_si.Text = "Si"
         '
         'Label506
         '
@@ -700,7 +700,7 @@ Partial Class Form_DB_HE
         Me.Groupb252.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb252.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb252.Controls.Add(Me.Control_advertencia13)
-        Me.Groupb252.Controls.Add(Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante)
+        Me.Groupb252.Controls.Add(Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante)
         Me.Groupb252.Controls.Add(Me.Label28)
         Me.Groupb252.Controls.Add(Me.Control_radio_flat328)
         Me.Groupb252.Location = New System.Drawing.Point(0, -8)
@@ -722,19 +722,19 @@ Partial Class Form_DB_HE
         Me.Control_advertencia13.TabIndex = 142
         Me.Control_advertencia13.Visible = False
         '
-        'quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante
+        'radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante
         '
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Checked = True
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Location = New System.Drawing.Point(10, 140)
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Name = "quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante"
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Size = New System.Drawing.Size(132, 17)
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.TabIndex = 1
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.TabStop = True
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Tag = "1"
-        Me.quavirix_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Text = "Si"
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Checked = True
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Location = New System.Drawing.Point(10, 140)
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Name = "radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante"
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Size = New System.Drawing.Size(132, 17)
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.TabIndex = 1
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.TabStop = True
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Tag = "1"
+        Me.radio_sistema_control_sobrecalentamientos_perdidas_flujo_anticongelante.Text = "Si"
         '
         'Label28
         '

@@ -21,7 +21,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb183.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb183.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb183.Controls.Add(Me.Control_advertencia14)
-        Me.Groupb183.Controls.Add(Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si)
+        Me.Groupb183.Controls.Add(Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si)
         Me.Groupb183.Controls.Add(Me.Label477)
         Me.Groupb183.Controls.Add(Me.Control_radio_flat9)
         Me.Groupb183.Location = New System.Drawing.Point(0, -8)
@@ -43,19 +43,19 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia14.TabIndex = 143
         Me.Control_advertencia14.Visible = False
         '
-        'quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si
+        'radio_proteccion_drenajes_sobrecalentamientos_construccion_si
         '
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.Checked = True
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.Location = New System.Drawing.Point(12, 80)
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.Name = "quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si"
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.TabIndex = 1
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.TabStop = True
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.Tag = "1"
-        Me.quavirix_proteccion_drenajes_sobrecalentamientos_construccion_si.Text = "Si"
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.Checked = True
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.Location = New System.Drawing.Point(12, 80)
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.Name = "radio_proteccion_drenajes_sobrecalentamientos_construccion_si"
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.Size = New System.Drawing.Size(260, 17)
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.TabIndex = 1
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.TabStop = True
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.Tag = "1"
+        Me.radio_proteccion_drenajes_sobrecalentamientos_construccion_si.Text = "Si"
         '
         'Label477
         '
@@ -102,8 +102,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb185.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb185.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb185.Controls.Add(Me.Control_advertencia15)
-        Me.Groupb185.Controls.Add(Me.quavirix_aguas_duras_previsiones_necesarias_no)
-        Me.Groupb185.Controls.Add(Me.quavirix_aguas_duras_previsiones_necesarias_si)
+        Me.Groupb185.Controls.Add(Me.radio_aguas_duras_previsiones_necesarias_no)
+        Me.Groupb185.Controls.Add(Me.radio_aguas_duras_previsiones_necesarias_si)
         Me.Groupb185.Controls.Add(Me.Label478)
         Me.Groupb185.Location = New System.Drawing.Point(0, -8)
         Me.Groupb185.Name = "Groupb185"
@@ -124,32 +124,32 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia15.TabIndex = 144
         Me.Control_advertencia15.Visible = False
         '
-        'quavirix_aguas_duras_previsiones_necesarias_no
+        'radio_aguas_duras_previsiones_necesarias_no
         '
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.Location = New System.Drawing.Point(16, 126)
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.Name = "quavirix_aguas_duras_previsiones_necesarias_no"
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.sAdvertencia = "Control_advertencia15"
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.TabIndex = 0
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.Tag = "2"
-        Me.quavirix_aguas_duras_previsiones_necesarias_no.Text = "No"
+        Me.radio_aguas_duras_previsiones_necesarias_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aguas_duras_previsiones_necesarias_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aguas_duras_previsiones_necesarias_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aguas_duras_previsiones_necesarias_no.Location = New System.Drawing.Point(16, 126)
+        Me.radio_aguas_duras_previsiones_necesarias_no.Name = "radio_aguas_duras_previsiones_necesarias_no"
+        Me.radio_aguas_duras_previsiones_necesarias_no.sAdvertencia = "Control_advertencia15"
+        Me.radio_aguas_duras_previsiones_necesarias_no.Size = New System.Drawing.Size(260, 17)
+        Me.radio_aguas_duras_previsiones_necesarias_no.TabIndex = 0
+        Me.radio_aguas_duras_previsiones_necesarias_no.Tag = "2"
+        Me.radio_aguas_duras_previsiones_necesarias_no.Text = "No"
         '
-        'quavirix_aguas_duras_previsiones_necesarias_si
+        'radio_aguas_duras_previsiones_necesarias_si
         '
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.Checked = True
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.Location = New System.Drawing.Point(16, 110)
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.Name = "quavirix_aguas_duras_previsiones_necesarias_si"
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.TabIndex = 1
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.TabStop = True
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.Tag = "1"
-        Me.quavirix_aguas_duras_previsiones_necesarias_si.Text = "Si"
+        Me.radio_aguas_duras_previsiones_necesarias_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aguas_duras_previsiones_necesarias_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aguas_duras_previsiones_necesarias_si.Checked = True
+        Me.radio_aguas_duras_previsiones_necesarias_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aguas_duras_previsiones_necesarias_si.Location = New System.Drawing.Point(16, 110)
+        Me.radio_aguas_duras_previsiones_necesarias_si.Name = "radio_aguas_duras_previsiones_necesarias_si"
+        Me.radio_aguas_duras_previsiones_necesarias_si.Size = New System.Drawing.Size(260, 17)
+        Me.radio_aguas_duras_previsiones_necesarias_si.TabIndex = 1
+        Me.radio_aguas_duras_previsiones_necesarias_si.TabStop = True
+        Me.radio_aguas_duras_previsiones_necesarias_si.Tag = "1"
+        Me.radio_aguas_duras_previsiones_necesarias_si.Text = "Si"
         '
         'Label478
         '
@@ -227,8 +227,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb152.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb152.Controls.Add(Me.Control_advertencia10)
-        Me.Groupb152.Controls.Add(Me.quavirix_temperatura_danhos_permanentes_no)
-        Me.Groupb152.Controls.Add(Me.quavirix_temperatura_danhos_permanentes_si)
+        Me.Groupb152.Controls.Add(Me.radio_temperatura_danhos_permanentes_no)
+        Me.Groupb152.Controls.Add(Me.radio_temperatura_danhos_permanentes_si)
         Me.Groupb152.Controls.Add(Me.Label511)
         Me.Groupb152.Location = New System.Drawing.Point(12, 104)
         Me.Groupb152.Name = "Groupb152"
@@ -251,32 +251,32 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia10.TabIndex = 141
         Me.Control_advertencia10.Visible = False
         '
-        'quavirix_temperatura_danhos_permanentes_no
+        'radio_temperatura_danhos_permanentes_no
         '
-        Me.quavirix_temperatura_danhos_permanentes_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_temperatura_danhos_permanentes_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_temperatura_danhos_permanentes_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_temperatura_danhos_permanentes_no.Location = New System.Drawing.Point(8, 88)
-        Me.quavirix_temperatura_danhos_permanentes_no.Name = "quavirix_temperatura_danhos_permanentes_no"
-        Me.quavirix_temperatura_danhos_permanentes_no.sAdvertencia = "Control_advertencia10"
-        Me.quavirix_temperatura_danhos_permanentes_no.Size = New System.Drawing.Size(158, 17)
-        Me.quavirix_temperatura_danhos_permanentes_no.TabIndex = 0
-        Me.quavirix_temperatura_danhos_permanentes_no.Tag = "2"
-        Me.quavirix_temperatura_danhos_permanentes_no.Text = "No"
+        Me.radio_temperatura_danhos_permanentes_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_temperatura_danhos_permanentes_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_temperatura_danhos_permanentes_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_temperatura_danhos_permanentes_no.Location = New System.Drawing.Point(8, 88)
+        Me.radio_temperatura_danhos_permanentes_no.Name = "radio_temperatura_danhos_permanentes_no"
+        Me.radio_temperatura_danhos_permanentes_no.sAdvertencia = "Control_advertencia10"
+        Me.radio_temperatura_danhos_permanentes_no.Size = New System.Drawing.Size(158, 17)
+        Me.radio_temperatura_danhos_permanentes_no.TabIndex = 0
+        Me.radio_temperatura_danhos_permanentes_no.Tag = "2"
+        Me.radio_temperatura_danhos_permanentes_no.Text = "No"
         '
-        'quavirix_temperatura_danhos_permanentes_si
+        'radio_temperatura_danhos_permanentes_si
         '
-        Me.quavirix_temperatura_danhos_permanentes_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_temperatura_danhos_permanentes_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_temperatura_danhos_permanentes_si.Checked = True
-        Me.quavirix_temperatura_danhos_permanentes_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_temperatura_danhos_permanentes_si.Location = New System.Drawing.Point(8, 68)
-        Me.quavirix_temperatura_danhos_permanentes_si.Name = "quavirix_temperatura_danhos_permanentes_si"
-        Me.quavirix_temperatura_danhos_permanentes_si.Size = New System.Drawing.Size(158, 17)
-        Me.quavirix_temperatura_danhos_permanentes_si.TabIndex = 1
-        Me.quavirix_temperatura_danhos_permanentes_si.TabStop = True
-        Me.quavirix_temperatura_danhos_permanentes_si.Tag = "1"
-        Me.quavirix_temperatura_danhos_permanentes_si.Text = "Si"
+        Me.radio_temperatura_danhos_permanentes_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_temperatura_danhos_permanentes_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_temperatura_danhos_permanentes_si.Checked = True
+        Me.radio_temperatura_danhos_permanentes_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_temperatura_danhos_permanentes_si.Location = New System.Drawing.Point(8, 68)
+        Me.radio_temperatura_danhos_permanentes_si.Name = "radio_temperatura_danhos_permanentes_si"
+        Me.radio_temperatura_danhos_permanentes_si.Size = New System.Drawing.Size(158, 17)
+        Me.radio_temperatura_danhos_permanentes_si.TabIndex = 1
+        Me.radio_temperatura_danhos_permanentes_si.TabStop = True
+        Me.radio_temperatura_danhos_permanentes_si.Tag = "1"
+        Me.radio_temperatura_danhos_permanentes_si.Text = "Si"
         '
         'Label511
         '
@@ -290,8 +290,8 @@ Partial Public Class Form_DB_HE
         'Groupb153
         '
         Me.Groupb153.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb153.Controls.Add(Me.quavirix_recinto_bajo_0_no)
-        Me.Groupb153.Controls.Add(Me.quavirix_recinto_bajo_0_si)
+        Me.Groupb153.Controls.Add(Me.radio_recinto_bajo_0_no)
+        Me.Groupb153.Controls.Add(Me.radio_recinto_bajo_0_si)
         Me.Groupb153.Controls.Add(Me.Label507)
         Me.Groupb153.Location = New System.Drawing.Point(12, 216)
         Me.Groupb153.Name = "Groupb153"
@@ -300,32 +300,32 @@ Partial Public Class Form_DB_HE
         Me.Groupb153.TabStop = False
         Me.Groupb153.Text = Nothing
         '
-        'quavirix_recinto_bajo_0_no
+        'radio_recinto_bajo_0_no
         '
-        Me.quavirix_recinto_bajo_0_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_recinto_bajo_0_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_recinto_bajo_0_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_recinto_bajo_0_no.Location = New System.Drawing.Point(10, 70)
-        Me.quavirix_recinto_bajo_0_no.Name = "quavirix_recinto_bajo_0_no"
-        Me.quavirix_recinto_bajo_0_no.Size = New System.Drawing.Size(232, 17)
-        Me.quavirix_recinto_bajo_0_no.TabIndex = 0
-        Me.quavirix_recinto_bajo_0_no.Tag = "2"
-        Me.quavirix_recinto_bajo_0_no.Text = "No"
+        Me.radio_recinto_bajo_0_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_recinto_bajo_0_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_recinto_bajo_0_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_recinto_bajo_0_no.Location = New System.Drawing.Point(10, 70)
+        Me.radio_recinto_bajo_0_no.Name = "radio_recinto_bajo_0_no"
+        Me.radio_recinto_bajo_0_no.Size = New System.Drawing.Size(232, 17)
+        Me.radio_recinto_bajo_0_no.TabIndex = 0
+        Me.radio_recinto_bajo_0_no.Tag = "2"
+        Me.radio_recinto_bajo_0_no.Text = "No"
         '
-        'quavirix_recinto_bajo_0_si
+        'radio_recinto_bajo_0_si
         '
-        Me.quavirix_recinto_bajo_0_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_recinto_bajo_0_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_recinto_bajo_0_si.Checked = True
-        Me.quavirix_recinto_bajo_0_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_recinto_bajo_0_si.Location = New System.Drawing.Point(10, 48)
-        Me.quavirix_recinto_bajo_0_si.Name = "quavirix_recinto_bajo_0_si"
-        Me.quavirix_recinto_bajo_0_si.Size = New System.Drawing.Size(232, 17)
-        Me.quavirix_recinto_bajo_0_si.sPanel = "TransPanel15"
-        Me.quavirix_recinto_bajo_0_si.TabIndex = 1
-        Me.quavirix_recinto_bajo_0_si.TabStop = True
-        Me.quavirix_recinto_bajo_0_si.Tag = "1"
-        Me.quavirix_recinto_bajo_0_si.Text = "Si"
+        Me.radio_recinto_bajo_0_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_recinto_bajo_0_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_recinto_bajo_0_si.Checked = True
+        Me.radio_recinto_bajo_0_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_recinto_bajo_0_si.Location = New System.Drawing.Point(10, 48)
+        Me.radio_recinto_bajo_0_si.Name = "radio_recinto_bajo_0_si"
+        Me.radio_recinto_bajo_0_si.Size = New System.Drawing.Size(232, 17)
+        Me.radio_recinto_bajo_0_si.sPanel = "TransPanel15"
+        Me.radio_recinto_bajo_0_si.TabIndex = 1
+        Me.radio_recinto_bajo_0_si.TabStop = True
+        Me.radio_recinto_bajo_0_si.Tag = "1"
+        Me.radio_recinto_bajo_0_si.Text = "Si"
         '
         'Label507
         '
@@ -338,8 +338,8 @@ Partial Public Class Form_DB_HE
         'Groupb155
         '
         Me.Groupb155.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb155.Controls.Add(Me.quavirix_sistema_proteccion_heladas_otro)
-        Me.Groupb155.Controls.Add(Me.quavirix_sistema_proteccion_heladas_producto_quimico)
+        Me.Groupb155.Controls.Add(Me.radio_sistema_proteccion_heladas_otro)
+        Me.Groupb155.Controls.Add(Me.radio_sistema_proteccion_heladas_producto_quimico)
         Me.Groupb155.Controls.Add(Me.Label475)
         Me.Groupb155.Location = New System.Drawing.Point(12, 306)
         Me.Groupb155.Name = "Groupb155"
@@ -348,32 +348,32 @@ Partial Public Class Form_DB_HE
         Me.Groupb155.TabStop = False
         Me.Groupb155.Text = Nothing
         '
-        'quavirix_sistema_proteccion_heladas_otro
+        'radio_sistema_proteccion_heladas_otro
         '
-        Me.quavirix_sistema_proteccion_heladas_otro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_proteccion_heladas_otro.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_proteccion_heladas_otro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_proteccion_heladas_otro.Location = New System.Drawing.Point(12, 178)
-        Me.quavirix_sistema_proteccion_heladas_otro.Name = "quavirix_sistema_proteccion_heladas_otro"
-        Me.quavirix_sistema_proteccion_heladas_otro.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_proteccion_heladas_otro.sPanel = "TransPanel34"
-        Me.quavirix_sistema_proteccion_heladas_otro.TabIndex = 0
-        Me.quavirix_sistema_proteccion_heladas_otro.Tag = "2"
-        Me.quavirix_sistema_proteccion_heladas_otro.Text = "Otro sistema de protección contra heladas"
+        Me.radio_sistema_proteccion_heladas_otro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_proteccion_heladas_otro.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_proteccion_heladas_otro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_proteccion_heladas_otro.Location = New System.Drawing.Point(12, 178)
+        Me.radio_sistema_proteccion_heladas_otro.Name = "radio_sistema_proteccion_heladas_otro"
+        Me.radio_sistema_proteccion_heladas_otro.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_proteccion_heladas_otro.sPanel = "TransPanel34"
+        Me.radio_sistema_proteccion_heladas_otro.TabIndex = 0
+        Me.radio_sistema_proteccion_heladas_otro.Tag = "2"
+        Me.radio_sistema_proteccion_heladas_otro.Text = "Otro sistema de protección contra heladas"
         '
-        'quavirix_sistema_proteccion_heladas_producto_quimico
+        'radio_sistema_proteccion_heladas_producto_quimico
         '
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.Checked = True
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.Location = New System.Drawing.Point(10, 30)
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.Name = "quavirix_sistema_proteccion_heladas_producto_quimico"
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.Size = New System.Drawing.Size(402, 82)
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.TabIndex = 1
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.TabStop = True
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.Tag = "1"
-        Me.quavirix_sistema_proteccion_heladas_producto_quimico.Text = "Producto químico no tóxico cuyo calor específico no será inferior a 3 kJ/kg K, e" & _
+        Me.radio_sistema_proteccion_heladas_producto_quimico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_proteccion_heladas_producto_quimico.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_proteccion_heladas_producto_quimico.Checked = True
+        Me.radio_sistema_proteccion_heladas_producto_quimico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_proteccion_heladas_producto_quimico.Location = New System.Drawing.Point(10, 30)
+        Me.radio_sistema_proteccion_heladas_producto_quimico.Name = "radio_sistema_proteccion_heladas_producto_quimico"
+        Me.radio_sistema_proteccion_heladas_producto_quimico.Size = New System.Drawing.Size(402, 82)
+        Me.radio_sistema_proteccion_heladas_producto_quimico.TabIndex = 1
+        Me.radio_sistema_proteccion_heladas_producto_quimico.TabStop = True
+        Me.radio_sistema_proteccion_heladas_producto_quimico.Tag = "1"
+        Me.radio_sistema_proteccion_heladas_producto_quimico.Text = "Producto químico no tóxico cuyo calor específico no será inferior a 3 kJ/kg K, e" & _
             "n 5 ºC por debajo de la mínima histórica registrada con objeto de no producir da" & _
             "ños en el circuito primario de captadores por heladas. Adicionalmente este produ" & _
             "cto químico mantendrá todas sus propiedades físicas y químicas dentro de los int" & _
@@ -410,9 +410,9 @@ Partial Public Class Form_DB_HE
         Me.Groupb156.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb156.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb156.Controls.Add(Me.Control_advertencia12)
-        Me.Groupb156.Controls.Add(Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si)
+        Me.Groupb156.Controls.Add(Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si)
         Me.Groupb156.Controls.Add(Me.Label476)
-        Me.Groupb156.Controls.Add(Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no)
+        Me.Groupb156.Controls.Add(Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no)
         Me.Groupb156.Location = New System.Drawing.Point(4, -6)
         Me.Groupb156.Name = "Groupb156"
         Me.Groupb156.Size = New System.Drawing.Size(370, 206)
@@ -433,19 +433,19 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia12.TabIndex = 143
         Me.Control_advertencia12.Visible = False
         '
-        'quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si
+        'radio_sistema_proteccion_heladas_otro_mismo_nivel_si
         '
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.Checked = True
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.Location = New System.Drawing.Point(12, 160)
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.Name = "quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si"
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.TabIndex = 1
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.TabStop = True
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.Tag = "1"
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_si.Text = "Si"
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.Checked = True
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.Location = New System.Drawing.Point(12, 160)
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.Name = "radio_sistema_proteccion_heladas_otro_mismo_nivel_si"
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.Size = New System.Drawing.Size(260, 17)
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.TabIndex = 1
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.TabStop = True
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.Tag = "1"
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_si.Text = "Si"
         '
         'Label476
         '
@@ -456,18 +456,18 @@ Partial Public Class Form_DB_HE
         Me.Label476.Text = "¿Alcanza el mismo nivel de protección que el punto primero estando aprobado por l" & _
             "a Administración Competente?"
         '
-        'quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no
+        'radio_sistema_proteccion_heladas_otro_mismo_nivel_no
         '
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.Location = New System.Drawing.Point(12, 178)
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.Name = "quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no"
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.sAdvertencia = "Control_advertencia12"
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.Size = New System.Drawing.Size(260, 17)
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.TabIndex = 0
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.Tag = "2"
-        Me.quavirix_sistema_proteccion_heladas_otro_mismo_nivel_no.Text = "No"
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.Location = New System.Drawing.Point(12, 178)
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.Name = "radio_sistema_proteccion_heladas_otro_mismo_nivel_no"
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.sAdvertencia = "Control_advertencia12"
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.Size = New System.Drawing.Size(260, 17)
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.TabIndex = 0
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.Tag = "2"
+        Me.radio_sistema_proteccion_heladas_otro_mismo_nivel_no.Text = "No"
         '
         'TransPanel15
         '
@@ -491,8 +491,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb154.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb154.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb154.Controls.Add(Me.Control_advertencia11)
-        Me.Groupb154.Controls.Add(Me.quavirix_recinto_bajo_0_protegido_heladas_no)
-        Me.Groupb154.Controls.Add(Me.quavirix_recinto_bajo_0_si_protegido_helada_si)
+        Me.Groupb154.Controls.Add(Me.radio_recinto_bajo_0_protegido_heladas_no)
+        Me.Groupb154.Controls.Add(Me.radio_recinto_bajo_0_si_protegido_helada_si)
         Me.Groupb154.Controls.Add(Me.Label474)
         Me.Groupb154.Location = New System.Drawing.Point(0, -4)
         Me.Groupb154.Name = "Groupb154"
@@ -515,32 +515,32 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia11.TabIndex = 142
         Me.Control_advertencia11.Visible = False
         '
-        'quavirix_recinto_bajo_0_protegido_heladas_no
+        'radio_recinto_bajo_0_protegido_heladas_no
         '
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.Location = New System.Drawing.Point(10, 62)
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.Name = "quavirix_recinto_bajo_0_protegido_heladas_no"
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.sAdvertencia = "Control_advertencia11"
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.Size = New System.Drawing.Size(164, 17)
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.TabIndex = 0
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.Tag = "2"
-        Me.quavirix_recinto_bajo_0_protegido_heladas_no.Text = "No"
+        Me.radio_recinto_bajo_0_protegido_heladas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_recinto_bajo_0_protegido_heladas_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_recinto_bajo_0_protegido_heladas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_recinto_bajo_0_protegido_heladas_no.Location = New System.Drawing.Point(10, 62)
+        Me.radio_recinto_bajo_0_protegido_heladas_no.Name = "radio_recinto_bajo_0_protegido_heladas_no"
+        Me.radio_recinto_bajo_0_protegido_heladas_no.sAdvertencia = "Control_advertencia11"
+        Me.radio_recinto_bajo_0_protegido_heladas_no.Size = New System.Drawing.Size(164, 17)
+        Me.radio_recinto_bajo_0_protegido_heladas_no.TabIndex = 0
+        Me.radio_recinto_bajo_0_protegido_heladas_no.Tag = "2"
+        Me.radio_recinto_bajo_0_protegido_heladas_no.Text = "No"
         '
-        'quavirix_recinto_bajo_0_si_protegido_helada_si
+        'radio_recinto_bajo_0_si_protegido_helada_si
         '
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.Checked = True
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.Location = New System.Drawing.Point(10, 46)
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.Name = "quavirix_recinto_bajo_0_si_protegido_helada_si"
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.Size = New System.Drawing.Size(164, 17)
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.TabIndex = 1
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.TabStop = True
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.Tag = "1"
-        Me.quavirix_recinto_bajo_0_si_protegido_helada_si.Text = "Si"
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.Checked = True
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.Location = New System.Drawing.Point(10, 46)
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.Name = "radio_recinto_bajo_0_si_protegido_helada_si"
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.Size = New System.Drawing.Size(164, 17)
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.TabIndex = 1
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.TabStop = True
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.Tag = "1"
+        Me.radio_recinto_bajo_0_si_protegido_helada_si.Text = "Si"
         '
         'Label474
         '
@@ -583,7 +583,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb157.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb157.Controls.Add(Me.Control_advertencia8)
         Me.Groupb157.Controls.Add(Me.Control_radio_flat39)
-        Me.Groupb157.Controls.Add(Me.quavirix_fluido_trabajo_fluido_portador_si)
+        Me.Groupb157.Controls.Add(Me.radio_fluido_trabajo_fluido_portador_si)
         Me.Groupb157.Controls.Add(Me.Label502)
         Me.Groupb157.Location = New System.Drawing.Point(16, 32)
         Me.Groupb157.Name = "Groupb157"
@@ -618,19 +618,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat39.Tag = "2"
         Me.Control_radio_flat39.Text = "No"
         '
-        'quavirix_fluido_trabajo_fluido_portador_si
+        'radio_fluido_trabajo_fluido_portador_si
         '
-        Me.quavirix_fluido_trabajo_fluido_portador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_portador_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_portador_si.Checked = True
-        Me.quavirix_fluido_trabajo_fluido_portador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_portador_si.Location = New System.Drawing.Point(14, 48)
-        Me.quavirix_fluido_trabajo_fluido_portador_si.Name = "quavirix_fluido_trabajo_fluido_portador_si"
-        Me.quavirix_fluido_trabajo_fluido_portador_si.Size = New System.Drawing.Size(234, 17)
-        Me.quavirix_fluido_trabajo_fluido_portador_si.TabIndex = 1
-        Me.quavirix_fluido_trabajo_fluido_portador_si.TabStop = True
-        Me.quavirix_fluido_trabajo_fluido_portador_si.Tag = "1"
-        Me.quavirix_fluido_trabajo_fluido_portador_si.Text = "Si"
+        Me.radio_fluido_trabajo_fluido_portador_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_portador_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_portador_si.Checked = True
+        Me.radio_fluido_trabajo_fluido_portador_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_portador_si.Location = New System.Drawing.Point(14, 48)
+        Me.radio_fluido_trabajo_fluido_portador_si.Name = "radio_fluido_trabajo_fluido_portador_si"
+        Me.radio_fluido_trabajo_fluido_portador_si.Size = New System.Drawing.Size(234, 17)
+        Me.radio_fluido_trabajo_fluido_portador_si.TabIndex = 1
+        Me.radio_fluido_trabajo_fluido_portador_si.TabStop = True
+        Me.radio_fluido_trabajo_fluido_portador_si.Tag = "1"
+        Me.radio_fluido_trabajo_fluido_portador_si.Text = "Si"
         '
         'Label502
         '
@@ -644,11 +644,11 @@ Partial Public Class Form_DB_HE
         'Groupb158
         '
         Me.Groupb158.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb158.Controls.Add(Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada)
-        Me.Groupb158.Controls.Add(Me.quavirix_fluido_trabajo_fluido_circuito_primario_red)
+        Me.Groupb158.Controls.Add(Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada)
+        Me.Groupb158.Controls.Add(Me.radio_fluido_trabajo_fluido_circuito_primario_red)
         Me.Groupb158.Controls.Add(Me.Label501)
-        Me.Groupb158.Controls.Add(Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros)
-        Me.Groupb158.Controls.Add(Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos)
+        Me.Groupb158.Controls.Add(Me.radio_fluido_trabajo_fluido_circuito_primario_otros)
+        Me.Groupb158.Controls.Add(Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos)
         Me.Groupb158.Location = New System.Drawing.Point(16, 122)
         Me.Groupb158.Name = "Groupb158"
         Me.Groupb158.Size = New System.Drawing.Size(432, 110)
@@ -656,31 +656,31 @@ Partial Public Class Form_DB_HE
         Me.Groupb158.TabStop = False
         Me.Groupb158.Text = Nothing
         '
-        'quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada
+        'radio_fluido_trabajo_fluido_circuito_primario_desmineralizada
         '
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.Location = New System.Drawing.Point(14, 46)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.Name = "quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.Size = New System.Drawing.Size(274, 17)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.TabIndex = 0
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.Tag = "2"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_desmineralizada.Text = "Agua desmineralizada"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.Location = New System.Drawing.Point(14, 46)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.Name = "radio_fluido_trabajo_fluido_circuito_primario_desmineralizada"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.Size = New System.Drawing.Size(274, 17)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.TabIndex = 0
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.Tag = "2"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_desmineralizada.Text = "Agua desmineralizada"
         '
-        'quavirix_fluido_trabajo_fluido_circuito_primario_red
+        'radio_fluido_trabajo_fluido_circuito_primario_red
         '
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.Checked = True
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.Location = New System.Drawing.Point(14, 26)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.Name = "quavirix_fluido_trabajo_fluido_circuito_primario_red"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.Size = New System.Drawing.Size(274, 17)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.TabIndex = 1
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.TabStop = True
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.Tag = "1"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_red.Text = "Agua de la red"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.Checked = True
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.Location = New System.Drawing.Point(14, 26)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.Name = "radio_fluido_trabajo_fluido_circuito_primario_red"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.Size = New System.Drawing.Size(274, 17)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.TabIndex = 1
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.TabStop = True
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.Tag = "1"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_red.Text = "Agua de la red"
         '
         'Label501
         '
@@ -690,36 +690,36 @@ Partial Public Class Form_DB_HE
         Me.Label501.TabIndex = 51
         Me.Label501.Text = "¿Que fluido se utiliza en el circuito primario?"
         '
-        'quavirix_fluido_trabajo_fluido_circuito_primario_otros
+        'radio_fluido_trabajo_fluido_circuito_primario_otros
         '
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.Location = New System.Drawing.Point(14, 86)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.Name = "quavirix_fluido_trabajo_fluido_circuito_primario_otros"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.Size = New System.Drawing.Size(274, 17)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.sPanel = "TransPanel30"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.TabIndex = 52
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.Tag = "2"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_otros.Text = "Otros"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.Location = New System.Drawing.Point(14, 86)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.Name = "radio_fluido_trabajo_fluido_circuito_primario_otros"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.Size = New System.Drawing.Size(274, 17)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.sPanel = "TransPanel30"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.TabIndex = 52
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.Tag = "2"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_otros.Text = "Otros"
         '
-        'quavirix_fluido_trabajo_fluido_circuito_primario_aditivos
+        'radio_fluido_trabajo_fluido_circuito_primario_aditivos
         '
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.Location = New System.Drawing.Point(14, 66)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.Name = "quavirix_fluido_trabajo_fluido_circuito_primario_aditivos"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.Size = New System.Drawing.Size(274, 17)
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.TabIndex = 53
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.Tag = "1"
-        Me.quavirix_fluido_trabajo_fluido_circuito_primario_aditivos.Text = "Agua con aditivos"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.Location = New System.Drawing.Point(14, 66)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.Name = "radio_fluido_trabajo_fluido_circuito_primario_aditivos"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.Size = New System.Drawing.Size(274, 17)
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.TabIndex = 53
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.Tag = "1"
+        Me.radio_fluido_trabajo_fluido_circuito_primario_aditivos.Text = "Agua con aditivos"
         '
         'Groupb160
         '
         Me.Groupb160.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb160.Controls.Add(Me.quavirix_fluido_trabajo_fluido_agua_ph20_no)
-        Me.Groupb160.Controls.Add(Me.quavirix_fluido_trabajo_fluido_agua_ph20_si)
+        Me.Groupb160.Controls.Add(Me.radio_fluido_trabajo_fluido_agua_ph20_no)
+        Me.Groupb160.Controls.Add(Me.radio_fluido_trabajo_fluido_agua_ph20_si)
         Me.Groupb160.Controls.Add(Me.Label473)
         Me.Groupb160.Controls.Add(Me.Label505)
         Me.Groupb160.Controls.Add(Me.Label472)

@@ -162,10 +162,10 @@ Partial Public Class Form_DB_HE
         g = 0
         d = 0
         h = 0
-        If Not quavirix_aplicacion_limitacion_demanda_energetica_si.Checked Then
+        If Not radio_aplicacion_limitacion_demanda_energetica_si.Checked Then
             h = 4
         End If
-        If quavirix_aplicacion_limitacion_demanda_energetica_si.Checked And quavirix_comprobacion_simplificada.Checked And quavirix_comprobacion_simplificada_si.Checked Then
+        If radio_aplicacion_limitacion_demanda_energetica_si.Checked And radio_comprobacion_simplificada.Checked And radio_comprobacion_simplificada_si.Checked Then
             If ck_espacio_habitable_baja_carga.Checked Then
                 contador = 0
                 c = 9
@@ -177,7 +177,7 @@ Partial Public Class Form_DB_HE
 
         End If
         Dim tipo_obra As Integer = obtener_tipo_obra()
-        If quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
+        If radio_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
             Select Case tipo_obra
                 Case esta_obra.nueva_const_o_reforma_sin_cambio_de_uso, esta_obra.ampliacion, esta_obra.reforma_cambio_uso
                     g = 0
@@ -186,17 +186,17 @@ Partial Public Class Form_DB_HE
             End Select
         End If
 
-        If quavirix_contribucion_solar_minima_si.Checked Then
+        If radio_contribucion_solar_minima_si.Checked Then
             d = 48
-            If quavirix_DB_HE4_condiciones_componentes_memorias.Checked Then
+            If radio_DB_HE4_condiciones_componentes_memorias.Checked Then
                 d = 49
             End If
-            If quavirix_DB_HE4_condiciones_componentes_usuario.Checked Then
+            If radio_DB_HE4_condiciones_componentes_usuario.Checked Then
                 d = 9
             End If
         End If
 
-        If Not quavirix_aplicacion_limitacion_demanda_energetica_si.Checked Then
+        If Not radio_aplicacion_limitacion_demanda_energetica_si.Checked Then
             c = 0
             c = c - 4
         End If
@@ -210,12 +210,12 @@ Partial Public Class Form_DB_HE
         paneles(1) = pnl_HE_Titulo_seccion1
         paneles(2) = pnl_HE_Seccion1_1
 
-        If quavirix_aplicacion_limitacion_demanda_energetica_si.Checked Then
+        If radio_aplicacion_limitacion_demanda_energetica_si.Checked Then
             paneles(3) = pnl_HE_Seccion1_2
             paneles(4) = pnl_HE_Seccion1_3
             paneles(5) = pnl_HE_Seccion1_4
 
-            If ck_espacio_habitable_baja_carga.Checked And quavirix_comprobacion_simplificada.Checked And quavirix_comprobacion_simplificada_si.Checked Then
+            If ck_espacio_habitable_baja_carga.Checked And radio_comprobacion_simplificada.Checked And radio_comprobacion_simplificada_si.Checked Then
                 paneles(6) = pnl_HE_Seccion1_titulo_baja_carga
                 paneles(7) = pnl_HE_Seccion1_5
                 paneles(8) = pnl_HE_Seccion1_6
@@ -232,7 +232,7 @@ Partial Public Class Form_DB_HE
                 pnl_HE_Seccion1_12.Tag = 14
 
             End If
-            If ck_espacio_habitable_alta_carga.Checked And quavirix_comprobacion_simplificada.Checked And quavirix_comprobacion_simplificada_si.Checked Then
+            If ck_espacio_habitable_alta_carga.Checked And radio_comprobacion_simplificada.Checked And radio_comprobacion_simplificada_si.Checked Then
                 ' The high-load block is offset by c, so when both load types are checked it
                 ' follows the low-load block at 15-23. Alone it takes 6-14.
                 paneles(c + 5 + 1) = pnl_HE_Seccion1_titulo_alta_carga
@@ -272,7 +272,7 @@ Partial Public Class Form_DB_HE
         Select Case tipo_obra
             Case esta_obra.nueva_const_o_reforma_sin_cambio_de_uso, esta_obra.ampliacion, esta_obra.reforma_cambio_uso
             Case Else
-                If quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
+                If radio_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
                     ' With g=8 these eight panels take c+b+11 to c+b+18, right after
                     ' pnl_HE_Seccion3_1 at c+b+10. Section 4 then starts at c+b+19.
                     paneles(c + b + g + 3) = pnl_HE_Seccion3_2
@@ -289,8 +289,8 @@ Partial Public Class Form_DB_HE
         pnl_HE_Titulo_seccion4.Tag = c + b + g + 11
         paneles(c + b + g + 11) = pnl_HE_Titulo_seccion4
         paneles(c + b + g + 12) = pnl_HE_Seccion4_1
-        If quavirix_contribucion_solar_minima_si.Checked Then
-            If quavirix_DB_HE4_condiciones_componentes_memorias.Checked Then
+        If radio_contribucion_solar_minima_si.Checked Then
+            If radio_DB_HE4_condiciones_componentes_memorias.Checked Then
                 ' i is the last solar index. With d=49, i-48 to i cover 49 panels from c+b+g+13 to
                 ' c+b+g+61, so section 5 starts at c+b+g+62.
                 i = c + b + g + 12 + d
@@ -342,7 +342,7 @@ Partial Public Class Form_DB_HE
                 paneles(i - 3) = pnl_HE_Seccion4_46
             End If
 
-            If quavirix_DB_HE4_condiciones_componentes_usuario.Checked Then
+            If radio_DB_HE4_condiciones_componentes_usuario.Checked Then
                 ' With d=9 the user-conditions path fills i-8 to i, which is 9 panels.
                 i = c + b + g + 12 + d
                 paneles(i - 8) = pnl_HE_Seccion4_2

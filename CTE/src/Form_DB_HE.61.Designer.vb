@@ -8,17 +8,17 @@ Partial Public Class Form_DB_HE
     Private Sub InitializeComponentPart30()
             Me.Control_radio_flat15.Tag = "2"
             Me.Control_radio_flat15.Text = "No"
-            Me.quavirix_db_he4_vigilancia_instalacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.quavirix_db_he4_vigilancia_instalacion_si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.quavirix_db_he4_vigilancia_instalacion_si.Checked = True
-            Me.quavirix_db_he4_vigilancia_instalacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.quavirix_db_he4_vigilancia_instalacion_si.Location = New System.Drawing.Point(16, 68)
-            Me.quavirix_db_he4_vigilancia_instalacion_si.Name = "quavirix_db_he4_vigilancia_instalacion_si"
-            Me.quavirix_db_he4_vigilancia_instalacion_si.Size = New System.Drawing.Size(328, 17)
-            Me.quavirix_db_he4_vigilancia_instalacion_si.TabIndex = 1
-            Me.quavirix_db_he4_vigilancia_instalacion_si.TabStop = True
-            Me.quavirix_db_he4_vigilancia_instalacion_si.Tag = "1"
-            Me.quavirix_db_he4_vigilancia_instalacion_si.Text = "Si"
+            Me.radio_db_he4_vigilancia_instalacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.radio_db_he4_vigilancia_instalacion_si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.radio_db_he4_vigilancia_instalacion_si.Checked = True
+            Me.radio_db_he4_vigilancia_instalacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.radio_db_he4_vigilancia_instalacion_si.Location = New System.Drawing.Point(16, 68)
+            Me.radio_db_he4_vigilancia_instalacion_si.Name = "radio_db_he4_vigilancia_instalacion_si"
+            Me.radio_db_he4_vigilancia_instalacion_si.Size = New System.Drawing.Size(328, 17)
+            Me.radio_db_he4_vigilancia_instalacion_si.TabIndex = 1
+            Me.radio_db_he4_vigilancia_instalacion_si.TabStop = True
+            Me.radio_db_he4_vigilancia_instalacion_si.Tag = "1"
+            Me.radio_db_he4_vigilancia_instalacion_si.Text = "Si"
             Me.Label496.Location = New System.Drawing.Point(4, 12)
             Me.Label496.Name = "Label496"
             Me.Label496.Size = New System.Drawing.Size(408, 52)
@@ -27,7 +27,7 @@ Partial Public Class Form_DB_HE
                 "es daños ocasionados  por los posibles calentamientos?"
             Me.Groupb207.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
             Me.Groupb207.Controls.Add(Me.Control_radio_flat13)
-            Me.Groupb207.Controls.Add(Me.quavirix_db_he4_contribucion_110_si)
+            Me.Groupb207.Controls.Add(Me.radio_db_he4_contribucion_110_si)
             Me.Groupb207.Controls.Add(Me.Label495)
             Me.Groupb207.Location = New System.Drawing.Point(16, 172)
             Me.Groupb207.Name = "Groupb207"
@@ -44,18 +44,18 @@ Partial Public Class Form_DB_HE
             Me.Control_radio_flat13.TabIndex = 0
             Me.Control_radio_flat13.Tag = "2"
             Me.Control_radio_flat13.Text = "No"
-            Me.quavirix_db_he4_contribucion_110_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.quavirix_db_he4_contribucion_110_si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.quavirix_db_he4_contribucion_110_si.Checked = True
-            Me.quavirix_db_he4_contribucion_110_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.quavirix_db_he4_contribucion_110_si.Location = New System.Drawing.Point(16, 92)
-            Me.quavirix_db_he4_contribucion_110_si.Name = "quavirix_db_he4_contribucion_110_si"
-            Me.quavirix_db_he4_contribucion_110_si.Size = New System.Drawing.Size(328, 17)
-            Me.quavirix_db_he4_contribucion_110_si.sPanel = "TPanel_contribucion_110"
-            Me.quavirix_db_he4_contribucion_110_si.TabIndex = 1
-            Me.quavirix_db_he4_contribucion_110_si.TabStop = True
-            Me.quavirix_db_he4_contribucion_110_si.Tag = "1"
-            Me.quavirix_db_he4_contribucion_110_si.Text = "Si"
+            Me.radio_db_he4_contribucion_110_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.radio_db_he4_contribucion_110_si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.radio_db_he4_contribucion_110_si.Checked = True
+            Me.radio_db_he4_contribucion_110_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.radio_db_he4_contribucion_110_si.Location = New System.Drawing.Point(16, 92)
+            Me.radio_db_he4_contribucion_110_si.Name = "radio_db_he4_contribucion_110_si"
+            Me.radio_db_he4_contribucion_110_si.Size = New System.Drawing.Size(328, 17)
+            Me.radio_db_he4_contribucion_110_si.sPanel = "TPanel_contribucion_110"
+            Me.radio_db_he4_contribucion_110_si.TabIndex = 1
+            Me.radio_db_he4_contribucion_110_si.TabStop = True
+            Me.radio_db_he4_contribucion_110_si.Tag = "1"
+            Me.radio_db_he4_contribucion_110_si.Text = "Si"
             Me.Label495.Location = New System.Drawing.Point(8, 16)
             Me.Label495.Name = "Label495"
             Me.Label495.Size = New System.Drawing.Size(400, 48)
@@ -65,7 +65,7 @@ Partial Public Class Form_DB_HE
                 "las siguientes medidas?"
             Me.Groupb205.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
             Me.Groupb205.Controls.Add(Me.Control_radio_flat1)
-            Me.Groupb205.Controls.Add(Me.quavirix_db_he4_ocupaciones_parciales_si)
+            Me.Groupb205.Controls.Add(Me.radio_db_he4_ocupaciones_parciales_si)
             Me.Groupb205.Controls.Add(Me.Label464)
             Me.Groupb205.Controls.Add(Me.Control_informacion3)
             Me.Groupb205.Location = New System.Drawing.Point(16, 60)
@@ -83,18 +83,18 @@ Partial Public Class Form_DB_HE
             Me.Control_radio_flat1.TabIndex = 0
             Me.Control_radio_flat1.Tag = "2"
             Me.Control_radio_flat1.Text = "No"
-            Me.quavirix_db_he4_ocupaciones_parciales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.quavirix_db_he4_ocupaciones_parciales_si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.quavirix_db_he4_ocupaciones_parciales_si.Checked = True
-            Me.quavirix_db_he4_ocupaciones_parciales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.quavirix_db_he4_ocupaciones_parciales_si.Location = New System.Drawing.Point(12, 56)
-            Me.quavirix_db_he4_ocupaciones_parciales_si.Name = "quavirix_db_he4_ocupaciones_parciales_si"
-            Me.quavirix_db_he4_ocupaciones_parciales_si.Size = New System.Drawing.Size(328, 17)
-            Me.quavirix_db_he4_ocupaciones_parciales_si.sPanel = "TransPanel1"
-            Me.quavirix_db_he4_ocupaciones_parciales_si.TabIndex = 1
-            Me.quavirix_db_he4_ocupaciones_parciales_si.TabStop = True
-            Me.quavirix_db_he4_ocupaciones_parciales_si.Tag = "1"
-            Me.quavirix_db_he4_ocupaciones_parciales_si.Text = "Si"
+            Me.radio_db_he4_ocupaciones_parciales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.radio_db_he4_ocupaciones_parciales_si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.radio_db_he4_ocupaciones_parciales_si.Checked = True
+            Me.radio_db_he4_ocupaciones_parciales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.radio_db_he4_ocupaciones_parciales_si.Location = New System.Drawing.Point(12, 56)
+            Me.radio_db_he4_ocupaciones_parciales_si.Name = "radio_db_he4_ocupaciones_parciales_si"
+            Me.radio_db_he4_ocupaciones_parciales_si.Size = New System.Drawing.Size(328, 17)
+            Me.radio_db_he4_ocupaciones_parciales_si.sPanel = "TransPanel1"
+            Me.radio_db_he4_ocupaciones_parciales_si.TabIndex = 1
+            Me.radio_db_he4_ocupaciones_parciales_si.TabStop = True
+            Me.radio_db_he4_ocupaciones_parciales_si.Tag = "1"
+            Me.radio_db_he4_ocupaciones_parciales_si.Text = "Si"
             Me.Label464.Location = New System.Drawing.Point(8, 16)
             Me.Label464.Name = "Label464"
             Me.Label464.Size = New System.Drawing.Size(368, 36)
@@ -185,7 +185,7 @@ Partial Public Class Form_DB_HE
             Me.Groupb206.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
             Me.Groupb206.Controls.Add(Me.Control_advertencia1)
             Me.Groupb206.Controls.Add(Me.Control_radio_flat11)
-            Me.Groupb206.Controls.Add(Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si)
+            Me.Groupb206.Controls.Add(Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si)
             Me.Groupb206.Controls.Add(Me.Label343)
             Me.Groupb206.Controls.Add(Me.Control_informacion8)
             Me.Groupb206.Location = New System.Drawing.Point(4, -8)
@@ -213,17 +213,17 @@ Partial Public Class Form_DB_HE
             Me.Control_radio_flat11.TabIndex = 52
             Me.Control_radio_flat11.Tag = "2"
             Me.Control_radio_flat11.Text = "No"
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.Checked = True
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.Location = New System.Drawing.Point(20, 52)
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.Name = "quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si"
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.Size = New System.Drawing.Size(236, 17)
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.TabIndex = 53
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.TabStop = True
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.Tag = "1"
-            Me.quavirix_db_he4_ocupaciones_parciales_cumple_condiciones_si.Text = "Si"
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.Checked = True
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.Location = New System.Drawing.Point(20, 52)
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.Name = "radio_db_he4_ocupaciones_parciales_cumple_condiciones_si"
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.Size = New System.Drawing.Size(236, 17)
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.TabIndex = 53
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.TabStop = True
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.Tag = "1"
+            Me.radio_db_he4_ocupaciones_parciales_cumple_condiciones_si.Text = "Si"
             Me.Label343.Location = New System.Drawing.Point(8, 16)
             Me.Label343.Name = "Label343"
             Me.Label343.Size = New System.Drawing.Size(284, 32)
@@ -283,8 +283,8 @@ Partial Public Class Form_DB_HE
                 "se optar por aquella solución que de lugar a la contribución solar mínima"". Just" & _
                 "ifique la imposibilidad"
             Me.Gb_piscina_cubierta.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-            Me.Gb_piscina_cubierta.Controls.Add(Me.quavirix_piscina_cubierta_no)
-            Me.Gb_piscina_cubierta.Controls.Add(Me.quavirix_piscina_cubierta_si)
+            Me.Gb_piscina_cubierta.Controls.Add(Me.radio_piscina_cubierta_no)
+            Me.Gb_piscina_cubierta.Controls.Add(Me.radio_piscina_cubierta_si)
             Me.Gb_piscina_cubierta.Controls.Add(Me.Control_DB_HE4_contribucion_piscina)
             Me.Gb_piscina_cubierta.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             Me.Gb_piscina_cubierta.Location = New System.Drawing.Point(16, 200)
@@ -293,26 +293,26 @@ Partial Public Class Form_DB_HE
             Me.Gb_piscina_cubierta.TabIndex = 151
             Me.Gb_piscina_cubierta.TabStop = False
             Me.Gb_piscina_cubierta.Text = "¿Existen piscinas cubiertas?"
-            Me.quavirix_piscina_cubierta_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.quavirix_piscina_cubierta_no.ButtonColor = System.Drawing.SystemColors.Control
-            Me.quavirix_piscina_cubierta_no.Checked = True
-            Me.quavirix_piscina_cubierta_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.quavirix_piscina_cubierta_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-            Me.quavirix_piscina_cubierta_no.Location = New System.Drawing.Point(26, 46)
-            Me.quavirix_piscina_cubierta_no.Name = "quavirix_piscina_cubierta_no"
-            Me.quavirix_piscina_cubierta_no.Size = New System.Drawing.Size(246, 20)
-            Me.quavirix_piscina_cubierta_no.TabIndex = 2
-            Me.quavirix_piscina_cubierta_no.TabStop = True
-            Me.quavirix_piscina_cubierta_no.Text = "No"
-            Me.quavirix_piscina_cubierta_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-            Me.quavirix_piscina_cubierta_si.ButtonColor = System.Drawing.SystemColors.Control
-            Me.quavirix_piscina_cubierta_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-            Me.quavirix_piscina_cubierta_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-            Me.quavirix_piscina_cubierta_si.Location = New System.Drawing.Point(26, 22)
-            Me.quavirix_piscina_cubierta_si.Name = "quavirix_piscina_cubierta_si"
-            Me.quavirix_piscina_cubierta_si.Size = New System.Drawing.Size(246, 20)
-            Me.quavirix_piscina_cubierta_si.TabIndex = 1
-            Me.quavirix_piscina_cubierta_si.Text = "Si"
+            Me.radio_piscina_cubierta_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.radio_piscina_cubierta_no.ButtonColor = System.Drawing.SystemColors.Control
+            Me.radio_piscina_cubierta_no.Checked = True
+            Me.radio_piscina_cubierta_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.radio_piscina_cubierta_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Me.radio_piscina_cubierta_no.Location = New System.Drawing.Point(26, 46)
+            Me.radio_piscina_cubierta_no.Name = "radio_piscina_cubierta_no"
+            Me.radio_piscina_cubierta_no.Size = New System.Drawing.Size(246, 20)
+            Me.radio_piscina_cubierta_no.TabIndex = 2
+            Me.radio_piscina_cubierta_no.TabStop = True
+            Me.radio_piscina_cubierta_no.Text = "No"
+            Me.radio_piscina_cubierta_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+            Me.radio_piscina_cubierta_si.ButtonColor = System.Drawing.SystemColors.Control
+            Me.radio_piscina_cubierta_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+            Me.radio_piscina_cubierta_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Me.radio_piscina_cubierta_si.Location = New System.Drawing.Point(26, 22)
+            Me.radio_piscina_cubierta_si.Name = "radio_piscina_cubierta_si"
+            Me.radio_piscina_cubierta_si.Size = New System.Drawing.Size(246, 20)
+            Me.radio_piscina_cubierta_si.TabIndex = 1
+            Me.radio_piscina_cubierta_si.Text = "Si"
             Me.Control_DB_HE4_contribucion_piscina.advertencia_contribucion = False
             Me.Control_DB_HE4_contribucion_piscina.BackColor = System.Drawing.Color.White
             Me.Control_DB_HE4_contribucion_piscina.conexionCAT = Nothing
@@ -534,8 +534,8 @@ Partial Public Class Form_DB_HE
             Me.TransPanel10.Size = New System.Drawing.Size(472, 72)
             Me.TransPanel10.TabIndex = 121
             Me.Groupb250.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-            Me.Groupb250.Controls.Add(Me.quavirix_contribucion_solar_minima_si)
-            Me.Groupb250.Controls.Add(Me.quavirix_contribucion_solar_minima_no)
+            Me.Groupb250.Controls.Add(Me.radio_contribucion_solar_minima_si)
+            Me.Groupb250.Controls.Add(Me.radio_contribucion_solar_minima_no)
             Me.Groupb250.Location = New System.Drawing.Point(0, 8)
             Me.Groupb250.Name = "Groupb250"
             Me.Groupb250.Size = New System.Drawing.Size(464, 64)

@@ -11,29 +11,29 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb250.Text = Nothing
         '
-        'quavirix_contribucion_solar_minima_si
+        'radio_contribucion_solar_minima_si
         '
-        Me.quavirix_contribucion_solar_minima_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_contribucion_solar_minima_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_contribucion_solar_minima_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_contribucion_solar_minima_si.Location = New System.Drawing.Point(16, 16)
-        Me.quavirix_contribucion_solar_minima_si.Name = "quavirix_contribucion_solar_minima_si"
-        Me.quavirix_contribucion_solar_minima_si.Size = New System.Drawing.Size(80, 17)
-        Me.quavirix_contribucion_solar_minima_si.TabIndex = 1
-        Me.quavirix_contribucion_solar_minima_si.Tag = "1"
-        Me.quavirix_contribucion_solar_minima_si.Text = "Si"
+        Me.radio_contribucion_solar_minima_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_contribucion_solar_minima_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_contribucion_solar_minima_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_contribucion_solar_minima_si.Location = New System.Drawing.Point(16, 16)
+        Me.radio_contribucion_solar_minima_si.Name = "radio_contribucion_solar_minima_si"
+        Me.radio_contribucion_solar_minima_si.Size = New System.Drawing.Size(80, 17)
+        Me.radio_contribucion_solar_minima_si.TabIndex = 1
+        Me.radio_contribucion_solar_minima_si.Tag = "1"
+        Me.radio_contribucion_solar_minima_si.Text = "Si"
         '
-        'quavirix_contribucion_solar_minima_no
+        'radio_contribucion_solar_minima_no
         '
-        Me.quavirix_contribucion_solar_minima_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_contribucion_solar_minima_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_contribucion_solar_minima_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_contribucion_solar_minima_no.Location = New System.Drawing.Point(16, 40)
-        Me.quavirix_contribucion_solar_minima_no.Name = "quavirix_contribucion_solar_minima_no"
-        Me.quavirix_contribucion_solar_minima_no.Size = New System.Drawing.Size(80, 17)
-        Me.quavirix_contribucion_solar_minima_no.TabIndex = 0
-        Me.quavirix_contribucion_solar_minima_no.Tag = "2"
-        Me.quavirix_contribucion_solar_minima_no.Text = "No"
+        Me.radio_contribucion_solar_minima_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_contribucion_solar_minima_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_contribucion_solar_minima_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_contribucion_solar_minima_no.Location = New System.Drawing.Point(16, 40)
+        Me.radio_contribucion_solar_minima_no.Name = "radio_contribucion_solar_minima_no"
+        Me.radio_contribucion_solar_minima_no.Size = New System.Drawing.Size(80, 17)
+        Me.radio_contribucion_solar_minima_no.TabIndex = 0
+        Me.radio_contribucion_solar_minima_no.Tag = "2"
+        Me.radio_contribucion_solar_minima_no.Text = "No"
         '
         'pnl_HE_Seccion5_1
         '
@@ -159,8 +159,8 @@ Partial Public Class Form_DB_HE
         'Groupb53
         '
         Me.Groupb53.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb53.Controls.Add(Me.quavirix_db_HE4_anexo4_no)
-        Me.Groupb53.Controls.Add(Me.quavirix_db_HE4_anexo4_si)
+        Me.Groupb53.Controls.Add(Me.radio_db_HE4_anexo4_no)
+        Me.Groupb53.Controls.Add(Me.radio_db_HE4_anexo4_si)
         Me.Groupb53.Controls.Add(Me.Label619)
         Me.Groupb53.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb53.Location = New System.Drawing.Point(24, 302)
@@ -170,31 +170,31 @@ Partial Public Class Form_DB_HE
         Me.Groupb53.TabStop = False
         Me.Groupb53.Text = "Anexo de terminología"
         '
-        'quavirix_db_HE4_anexo4_no
+        'radio_db_HE4_anexo4_no
         '
-        Me.quavirix_db_HE4_anexo4_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_db_HE4_anexo4_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_db_HE4_anexo4_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_db_HE4_anexo4_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_db_HE4_anexo4_no.Location = New System.Drawing.Point(24, 64)
-        Me.quavirix_db_HE4_anexo4_no.Name = "quavirix_db_HE4_anexo4_no"
-        Me.quavirix_db_HE4_anexo4_no.Size = New System.Drawing.Size(104, 20)
-        Me.quavirix_db_HE4_anexo4_no.TabIndex = 133
-        Me.quavirix_db_HE4_anexo4_no.Text = "No"
+        Me.radio_db_HE4_anexo4_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_db_HE4_anexo4_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_db_HE4_anexo4_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_db_HE4_anexo4_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_db_HE4_anexo4_no.Location = New System.Drawing.Point(24, 64)
+        Me.radio_db_HE4_anexo4_no.Name = "radio_db_HE4_anexo4_no"
+        Me.radio_db_HE4_anexo4_no.Size = New System.Drawing.Size(104, 20)
+        Me.radio_db_HE4_anexo4_no.TabIndex = 133
+        Me.radio_db_HE4_anexo4_no.Text = "No"
         '
-        'quavirix_db_HE4_anexo4_si
+        'radio_db_HE4_anexo4_si
         '
-        Me.quavirix_db_HE4_anexo4_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_db_HE4_anexo4_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_db_HE4_anexo4_si.Checked = True
-        Me.quavirix_db_HE4_anexo4_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_db_HE4_anexo4_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_db_HE4_anexo4_si.Location = New System.Drawing.Point(24, 40)
-        Me.quavirix_db_HE4_anexo4_si.Name = "quavirix_db_HE4_anexo4_si"
-        Me.quavirix_db_HE4_anexo4_si.Size = New System.Drawing.Size(104, 20)
-        Me.quavirix_db_HE4_anexo4_si.TabIndex = 132
-        Me.quavirix_db_HE4_anexo4_si.TabStop = True
-        Me.quavirix_db_HE4_anexo4_si.Text = "Si"
+        Me.radio_db_HE4_anexo4_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_db_HE4_anexo4_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_db_HE4_anexo4_si.Checked = True
+        Me.radio_db_HE4_anexo4_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_db_HE4_anexo4_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_db_HE4_anexo4_si.Location = New System.Drawing.Point(24, 40)
+        Me.radio_db_HE4_anexo4_si.Name = "radio_db_HE4_anexo4_si"
+        Me.radio_db_HE4_anexo4_si.Size = New System.Drawing.Size(104, 20)
+        Me.radio_db_HE4_anexo4_si.TabIndex = 132
+        Me.radio_db_HE4_anexo4_si.TabStop = True
+        Me.radio_db_HE4_anexo4_si.Text = "Si"
         '
         'Label619
         '
@@ -209,8 +209,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb51.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb51.Controls.Add(Me.Control_advertencia110)
-        Me.Groupb51.Controls.Add(Me.quavirix_db_HE4_mantenimiento_no)
-        Me.Groupb51.Controls.Add(Me.quavirix_db_HE4_mantenimiento_si)
+        Me.Groupb51.Controls.Add(Me.radio_db_HE4_mantenimiento_no)
+        Me.Groupb51.Controls.Add(Me.radio_db_HE4_mantenimiento_si)
         Me.Groupb51.Controls.Add(Me.Label618)
         Me.Groupb51.Controls.Add(Me.Control_informacion6)
         Me.Groupb51.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -233,32 +233,32 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia110.TabIndex = 214
         Me.Control_advertencia110.Visible = False
         '
-        'quavirix_db_HE4_mantenimiento_no
+        'radio_db_HE4_mantenimiento_no
         '
-        Me.quavirix_db_HE4_mantenimiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_db_HE4_mantenimiento_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_db_HE4_mantenimiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_db_HE4_mantenimiento_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_db_HE4_mantenimiento_no.Location = New System.Drawing.Point(24, 80)
-        Me.quavirix_db_HE4_mantenimiento_no.Name = "quavirix_db_HE4_mantenimiento_no"
-        Me.quavirix_db_HE4_mantenimiento_no.sAdvertencia = "Control_advertencia110"
-        Me.quavirix_db_HE4_mantenimiento_no.Size = New System.Drawing.Size(104, 20)
-        Me.quavirix_db_HE4_mantenimiento_no.TabIndex = 133
-        Me.quavirix_db_HE4_mantenimiento_no.Text = "No"
+        Me.radio_db_HE4_mantenimiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_db_HE4_mantenimiento_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_db_HE4_mantenimiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_db_HE4_mantenimiento_no.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_db_HE4_mantenimiento_no.Location = New System.Drawing.Point(24, 80)
+        Me.radio_db_HE4_mantenimiento_no.Name = "radio_db_HE4_mantenimiento_no"
+        Me.radio_db_HE4_mantenimiento_no.sAdvertencia = "Control_advertencia110"
+        Me.radio_db_HE4_mantenimiento_no.Size = New System.Drawing.Size(104, 20)
+        Me.radio_db_HE4_mantenimiento_no.TabIndex = 133
+        Me.radio_db_HE4_mantenimiento_no.Text = "No"
         '
-        'quavirix_db_HE4_mantenimiento_si
+        'radio_db_HE4_mantenimiento_si
         '
-        Me.quavirix_db_HE4_mantenimiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_db_HE4_mantenimiento_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_db_HE4_mantenimiento_si.Checked = True
-        Me.quavirix_db_HE4_mantenimiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_db_HE4_mantenimiento_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_db_HE4_mantenimiento_si.Location = New System.Drawing.Point(24, 56)
-        Me.quavirix_db_HE4_mantenimiento_si.Name = "quavirix_db_HE4_mantenimiento_si"
-        Me.quavirix_db_HE4_mantenimiento_si.Size = New System.Drawing.Size(104, 20)
-        Me.quavirix_db_HE4_mantenimiento_si.TabIndex = 132
-        Me.quavirix_db_HE4_mantenimiento_si.TabStop = True
-        Me.quavirix_db_HE4_mantenimiento_si.Text = "Si"
+        Me.radio_db_HE4_mantenimiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_db_HE4_mantenimiento_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_db_HE4_mantenimiento_si.Checked = True
+        Me.radio_db_HE4_mantenimiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_db_HE4_mantenimiento_si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_db_HE4_mantenimiento_si.Location = New System.Drawing.Point(24, 56)
+        Me.radio_db_HE4_mantenimiento_si.Name = "radio_db_HE4_mantenimiento_si"
+        Me.radio_db_HE4_mantenimiento_si.Size = New System.Drawing.Size(104, 20)
+        Me.radio_db_HE4_mantenimiento_si.TabIndex = 132
+        Me.radio_db_HE4_mantenimiento_si.TabStop = True
+        Me.radio_db_HE4_mantenimiento_si.Text = "Si"
         '
         'Label618
         '
@@ -646,8 +646,8 @@ Partial Public Class Form_DB_HE
         Me.Gb_condiciones_genrales_y_componentes.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Gb_condiciones_genrales_y_componentes.Controls.Add(Me.Label14)
         Me.Gb_condiciones_genrales_y_componentes.Controls.Add(Me.Label15)
-        Me.Gb_condiciones_genrales_y_componentes.Controls.Add(Me.quavirix_DB_HE4_condiciones_componentes_usuario)
-        Me.Gb_condiciones_genrales_y_componentes.Controls.Add(Me.quavirix_DB_HE4_condiciones_componentes_memorias)
+        Me.Gb_condiciones_genrales_y_componentes.Controls.Add(Me.radio_DB_HE4_condiciones_componentes_usuario)
+        Me.Gb_condiciones_genrales_y_componentes.Controls.Add(Me.radio_DB_HE4_condiciones_componentes_memorias)
         Me.Gb_condiciones_genrales_y_componentes.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_condiciones_genrales_y_componentes.Location = New System.Drawing.Point(20, 56)
         Me.Gb_condiciones_genrales_y_componentes.Name = "Gb_condiciones_genrales_y_componentes"
@@ -677,31 +677,31 @@ Partial Public Class Form_DB_HE
         " de la Sección HE 4) ud podrá redactarlo de manera personalizada o utilizar el p" & _
         "rograma"
         '
-        'quavirix_DB_HE4_condiciones_componentes_usuario
+        'radio_DB_HE4_condiciones_componentes_usuario
         '
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.Location = New System.Drawing.Point(18, 186)
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.Name = "quavirix_DB_HE4_condiciones_componentes_usuario"
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.Size = New System.Drawing.Size(370, 20)
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.TabIndex = 133
-        Me.quavirix_DB_HE4_condiciones_componentes_usuario.Text = "Introducir texto creado por el usuario"
+        Me.radio_DB_HE4_condiciones_componentes_usuario.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_DB_HE4_condiciones_componentes_usuario.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_DB_HE4_condiciones_componentes_usuario.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_DB_HE4_condiciones_componentes_usuario.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_DB_HE4_condiciones_componentes_usuario.Location = New System.Drawing.Point(18, 186)
+        Me.radio_DB_HE4_condiciones_componentes_usuario.Name = "radio_DB_HE4_condiciones_componentes_usuario"
+        Me.radio_DB_HE4_condiciones_componentes_usuario.Size = New System.Drawing.Size(370, 20)
+        Me.radio_DB_HE4_condiciones_componentes_usuario.TabIndex = 133
+        Me.radio_DB_HE4_condiciones_componentes_usuario.Text = "Introducir texto creado por el usuario"
         '
-        'quavirix_DB_HE4_condiciones_componentes_memorias
+        'radio_DB_HE4_condiciones_componentes_memorias
         '
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.Checked = True
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.Location = New System.Drawing.Point(18, 160)
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.Name = "quavirix_DB_HE4_condiciones_componentes_memorias"
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.Size = New System.Drawing.Size(218, 20)
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.TabIndex = 132
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.TabStop = True
-        Me.quavirix_DB_HE4_condiciones_componentes_memorias.Text = "Utilizar Memorias 2"
+        Me.radio_DB_HE4_condiciones_componentes_memorias.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_DB_HE4_condiciones_componentes_memorias.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_DB_HE4_condiciones_componentes_memorias.Checked = True
+        Me.radio_DB_HE4_condiciones_componentes_memorias.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_DB_HE4_condiciones_componentes_memorias.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_DB_HE4_condiciones_componentes_memorias.Location = New System.Drawing.Point(18, 160)
+        Me.radio_DB_HE4_condiciones_componentes_memorias.Name = "radio_DB_HE4_condiciones_componentes_memorias"
+        Me.radio_DB_HE4_condiciones_componentes_memorias.Size = New System.Drawing.Size(218, 20)
+        Me.radio_DB_HE4_condiciones_componentes_memorias.TabIndex = 132
+        Me.radio_DB_HE4_condiciones_componentes_memorias.TabStop = True
+        Me.radio_DB_HE4_condiciones_componentes_memorias.Text = "Utilizar Memorias 2"
         '
         'Label20
         '

@@ -423,32 +423,32 @@ Partial Public Class Form_DB_HE
         Me.tb_Anchura.Text = ""
         Me.tb_Anchura.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.Gb_tipoZonaLocal.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Gb_tipoZonaLocal.Controls.Add(Me.quavirix_ZonaRepresentacion)
-        Me.Gb_tipoZonaLocal.Controls.Add(Me.quavirix_ZonaNoRepresentacion)
+        Me.Gb_tipoZonaLocal.Controls.Add(Me.radio_ZonaRepresentacion)
+        Me.Gb_tipoZonaLocal.Controls.Add(Me.radio_ZonaNoRepresentacion)
         Me.Gb_tipoZonaLocal.Location = New System.Drawing.Point(8, 8)
         Me.Gb_tipoZonaLocal.Name = "Gb_tipoZonaLocal"
         Me.Gb_tipoZonaLocal.Size = New System.Drawing.Size(432, 100)
         Me.Gb_tipoZonaLocal.TabIndex = 16
         Me.Gb_tipoZonaLocal.TabStop = False
         Me.Gb_tipoZonaLocal.Text = Nothing
-        Me.quavirix_ZonaRepresentacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ZonaRepresentacion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ZonaRepresentacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ZonaRepresentacion.Location = New System.Drawing.Point(16, 64)
-        Me.quavirix_ZonaRepresentacion.Name = "quavirix_ZonaRepresentacion"
-        Me.quavirix_ZonaRepresentacion.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_ZonaRepresentacion.TabIndex = 2
-        Me.quavirix_ZonaRepresentacion.Text = "Zona de representacion"
-        Me.quavirix_ZonaNoRepresentacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ZonaNoRepresentacion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ZonaNoRepresentacion.Checked = True
-        Me.quavirix_ZonaNoRepresentacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ZonaNoRepresentacion.Location = New System.Drawing.Point(16, 32)
-        Me.quavirix_ZonaNoRepresentacion.Name = "quavirix_ZonaNoRepresentacion"
-        Me.quavirix_ZonaNoRepresentacion.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_ZonaNoRepresentacion.TabIndex = 1
-        Me.quavirix_ZonaNoRepresentacion.TabStop = True
-        Me.quavirix_ZonaNoRepresentacion.Text = "Zona de no representación"
+        Me.radio_ZonaRepresentacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ZonaRepresentacion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ZonaRepresentacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ZonaRepresentacion.Location = New System.Drawing.Point(16, 64)
+        Me.radio_ZonaRepresentacion.Name = "radio_ZonaRepresentacion"
+        Me.radio_ZonaRepresentacion.Size = New System.Drawing.Size(216, 17)
+        Me.radio_ZonaRepresentacion.TabIndex = 2
+        Me.radio_ZonaRepresentacion.Text = "Zona de representacion"
+        Me.radio_ZonaNoRepresentacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ZonaNoRepresentacion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ZonaNoRepresentacion.Checked = True
+        Me.radio_ZonaNoRepresentacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ZonaNoRepresentacion.Location = New System.Drawing.Point(16, 32)
+        Me.radio_ZonaNoRepresentacion.Name = "radio_ZonaNoRepresentacion"
+        Me.radio_ZonaNoRepresentacion.Size = New System.Drawing.Size(216, 17)
+        Me.radio_ZonaNoRepresentacion.TabIndex = 1
+        Me.radio_ZonaNoRepresentacion.TabStop = True
+        Me.radio_ZonaNoRepresentacion.Text = "Zona de no representación"
         Me.ccf_local_TipoActividad.BorderColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ccf_local_TipoActividad.ButtonColor = System.Drawing.SystemColors.Control
         Me.ccf_local_TipoActividad.Location = New System.Drawing.Point(16, 144)
@@ -492,8 +492,8 @@ Partial Public Class Form_DB_HE
         Me.lb_aplicacion_limitacion_eficiencia_iluminacion.TabIndex = 51
         Me.lb_aplicacion_limitacion_eficiencia_iluminacion.Text = "¿Es de aplicación la sección HE 3  ""Eficiencia energética de las instalaciones de" & _
             " iluminación""?"
-        Me.Tpanel_aplicacion_eficiencia_iluminacion.Controls.Add(Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no)
-        Me.Tpanel_aplicacion_eficiencia_iluminacion.Controls.Add(Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si)
+        Me.Tpanel_aplicacion_eficiencia_iluminacion.Controls.Add(Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no)
+        Me.Tpanel_aplicacion_eficiencia_iluminacion.Controls.Add(Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si)
         Me.Tpanel_aplicacion_eficiencia_iluminacion.DATO10 = Nothing
         Me.Tpanel_aplicacion_eficiencia_iluminacion.DATO11 = Nothing
         Me.Tpanel_aplicacion_eficiencia_iluminacion.DATO11a = Nothing
@@ -505,24 +505,24 @@ Partial Public Class Form_DB_HE
         Me.Tpanel_aplicacion_eficiencia_iluminacion.Name = "Tpanel_aplicacion_eficiencia_iluminacion"
         Me.Tpanel_aplicacion_eficiencia_iluminacion.Size = New System.Drawing.Size(472, 60)
         Me.Tpanel_aplicacion_eficiencia_iluminacion.TabIndex = 121
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.Location = New System.Drawing.Point(12, 32)
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.Name = "quavirix_aplicacion_limitacion_eficiencia_iluminacion_no"
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.TabIndex = 0
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.Tag = "2"
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_no.Text = "No"
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Location = New System.Drawing.Point(12, 8)
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Name = "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si"
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.TabIndex = 1
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Tag = "1"
-        Me.quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Text = "Si"
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.Location = New System.Drawing.Point(12, 32)
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.Name = "radio_aplicacion_limitacion_eficiencia_iluminacion_no"
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.TabIndex = 0
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.Tag = "2"
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_no.Text = "No"
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.Location = New System.Drawing.Point(12, 8)
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.Name = "radio_aplicacion_limitacion_eficiencia_iluminacion_si"
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.TabIndex = 1
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.Tag = "1"
+        Me.radio_aplicacion_limitacion_eficiencia_iluminacion_si.Text = "Si"
         Me.lb_titulo_HE3_1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lb_titulo_HE3_1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lb_titulo_HE3_1.Location = New System.Drawing.Point(12, 8)

@@ -6,8 +6,8 @@ Partial Public Class Form_DB_HE
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart34()
         Dim resources As New System.Resources.ResourceManager(GetType(Form_DB_HE))
-        Me.Groupb3.Controls.Add(Me.quavirix_apartado5_no)
-        Me.Groupb3.Controls.Add(Me.quavirix_apartado5_si)
+        Me.Groupb3.Controls.Add(Me.radio_apartado5_no)
+        Me.Groupb3.Controls.Add(Me.radio_apartado5_si)
         Me.Groupb3.Controls.Add(Me.Label304)
         Me.Groupb3.Location = New System.Drawing.Point(12, 288)
         Me.Groupb3.Name = "Groupb3"
@@ -26,29 +26,29 @@ Partial Public Class Form_DB_HE
         Me.PictureBox7.TabIndex = 119
         Me.PictureBox7.TabStop = False
         '
-        'quavirix_apartado5_no
+        'radio_apartado5_no
         '
-        Me.quavirix_apartado5_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_apartado5_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_apartado5_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_apartado5_no.Location = New System.Drawing.Point(24, 76)
-        Me.quavirix_apartado5_no.Name = "quavirix_apartado5_no"
-        Me.quavirix_apartado5_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_apartado5_no.TabIndex = 0
-        Me.quavirix_apartado5_no.Tag = "2"
-        Me.quavirix_apartado5_no.Text = "No"
+        Me.radio_apartado5_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_apartado5_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_apartado5_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_apartado5_no.Location = New System.Drawing.Point(24, 76)
+        Me.radio_apartado5_no.Name = "radio_apartado5_no"
+        Me.radio_apartado5_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_apartado5_no.TabIndex = 0
+        Me.radio_apartado5_no.Tag = "2"
+        Me.radio_apartado5_no.Text = "No"
         '
-        'quavirix_apartado5_si
+        'radio_apartado5_si
         '
-        Me.quavirix_apartado5_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_apartado5_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_apartado5_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_apartado5_si.Location = New System.Drawing.Point(24, 52)
-        Me.quavirix_apartado5_si.Name = "quavirix_apartado5_si"
-        Me.quavirix_apartado5_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_apartado5_si.TabIndex = 1
-        Me.quavirix_apartado5_si.Tag = "1"
-        Me.quavirix_apartado5_si.Text = "Si"
+        Me.radio_apartado5_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_apartado5_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_apartado5_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_apartado5_si.Location = New System.Drawing.Point(24, 52)
+        Me.radio_apartado5_si.Name = "radio_apartado5_si"
+        Me.radio_apartado5_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_apartado5_si.TabIndex = 1
+        Me.radio_apartado5_si.Tag = "1"
+        Me.radio_apartado5_si.Text = "Si"
         '
         'Label304
         '
@@ -63,8 +63,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb2.Controls.Add(Me.PictureBox6)
-        Me.Groupb2.Controls.Add(Me.quavirix_productos_construccion_no)
-        Me.Groupb2.Controls.Add(Me.quavirix_productos_construccion_si)
+        Me.Groupb2.Controls.Add(Me.radio_productos_construccion_no)
+        Me.Groupb2.Controls.Add(Me.radio_productos_construccion_si)
         Me.Groupb2.Controls.Add(Me.Label117)
         Me.Groupb2.Location = New System.Drawing.Point(12, 168)
         Me.Groupb2.Name = "Groupb2"
@@ -83,29 +83,29 @@ Partial Public Class Form_DB_HE
         Me.PictureBox6.TabIndex = 119
         Me.PictureBox6.TabStop = False
         '
-        'quavirix_productos_construccion_no
+        'radio_productos_construccion_no
         '
-        Me.quavirix_productos_construccion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_productos_construccion_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_productos_construccion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_productos_construccion_no.Location = New System.Drawing.Point(24, 76)
-        Me.quavirix_productos_construccion_no.Name = "quavirix_productos_construccion_no"
-        Me.quavirix_productos_construccion_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_productos_construccion_no.TabIndex = 0
-        Me.quavirix_productos_construccion_no.Tag = "2"
-        Me.quavirix_productos_construccion_no.Text = "No"
+        Me.radio_productos_construccion_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_productos_construccion_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_productos_construccion_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_productos_construccion_no.Location = New System.Drawing.Point(24, 76)
+        Me.radio_productos_construccion_no.Name = "radio_productos_construccion_no"
+        Me.radio_productos_construccion_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_productos_construccion_no.TabIndex = 0
+        Me.radio_productos_construccion_no.Tag = "2"
+        Me.radio_productos_construccion_no.Text = "No"
         '
-        'quavirix_productos_construccion_si
+        'radio_productos_construccion_si
         '
-        Me.quavirix_productos_construccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_productos_construccion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_productos_construccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_productos_construccion_si.Location = New System.Drawing.Point(24, 52)
-        Me.quavirix_productos_construccion_si.Name = "quavirix_productos_construccion_si"
-        Me.quavirix_productos_construccion_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_productos_construccion_si.TabIndex = 1
-        Me.quavirix_productos_construccion_si.Tag = "1"
-        Me.quavirix_productos_construccion_si.Text = "Si"
+        Me.radio_productos_construccion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_productos_construccion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_productos_construccion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_productos_construccion_si.Location = New System.Drawing.Point(24, 52)
+        Me.radio_productos_construccion_si.Name = "radio_productos_construccion_si"
+        Me.radio_productos_construccion_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_productos_construccion_si.TabIndex = 1
+        Me.radio_productos_construccion_si.Tag = "1"
+        Me.radio_productos_construccion_si.Text = "Si"
         '
         'Label117
         '
@@ -119,8 +119,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb1.Controls.Add(Me.PictureBox5)
-        Me.Groupb1.Controls.Add(Me.quavirix_apendice_terminologia_HE1_no)
-        Me.Groupb1.Controls.Add(Me.quavirix_apendice_terminologia_HE1_si)
+        Me.Groupb1.Controls.Add(Me.radio_apendice_terminologia_HE1_no)
+        Me.Groupb1.Controls.Add(Me.radio_apendice_terminologia_HE1_si)
         Me.Groupb1.Controls.Add(Me.Label338)
         Me.Groupb1.Location = New System.Drawing.Point(12, 48)
         Me.Groupb1.Name = "Groupb1"
@@ -139,29 +139,29 @@ Partial Public Class Form_DB_HE
         Me.PictureBox5.TabIndex = 119
         Me.PictureBox5.TabStop = False
         '
-        'quavirix_apendice_terminologia_HE1_no
+        'radio_apendice_terminologia_HE1_no
         '
-        Me.quavirix_apendice_terminologia_HE1_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_apendice_terminologia_HE1_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_apendice_terminologia_HE1_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_apendice_terminologia_HE1_no.Location = New System.Drawing.Point(24, 76)
-        Me.quavirix_apendice_terminologia_HE1_no.Name = "quavirix_apendice_terminologia_HE1_no"
-        Me.quavirix_apendice_terminologia_HE1_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_apendice_terminologia_HE1_no.TabIndex = 0
-        Me.quavirix_apendice_terminologia_HE1_no.Tag = "2"
-        Me.quavirix_apendice_terminologia_HE1_no.Text = "No"
+        Me.radio_apendice_terminologia_HE1_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_apendice_terminologia_HE1_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_apendice_terminologia_HE1_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_apendice_terminologia_HE1_no.Location = New System.Drawing.Point(24, 76)
+        Me.radio_apendice_terminologia_HE1_no.Name = "radio_apendice_terminologia_HE1_no"
+        Me.radio_apendice_terminologia_HE1_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_apendice_terminologia_HE1_no.TabIndex = 0
+        Me.radio_apendice_terminologia_HE1_no.Tag = "2"
+        Me.radio_apendice_terminologia_HE1_no.Text = "No"
         '
-        'quavirix_apendice_terminologia_HE1_si
+        'radio_apendice_terminologia_HE1_si
         '
-        Me.quavirix_apendice_terminologia_HE1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_apendice_terminologia_HE1_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_apendice_terminologia_HE1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_apendice_terminologia_HE1_si.Location = New System.Drawing.Point(24, 52)
-        Me.quavirix_apendice_terminologia_HE1_si.Name = "quavirix_apendice_terminologia_HE1_si"
-        Me.quavirix_apendice_terminologia_HE1_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_apendice_terminologia_HE1_si.TabIndex = 1
-        Me.quavirix_apendice_terminologia_HE1_si.Tag = "1"
-        Me.quavirix_apendice_terminologia_HE1_si.Text = "Si"
+        Me.radio_apendice_terminologia_HE1_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_apendice_terminologia_HE1_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_apendice_terminologia_HE1_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_apendice_terminologia_HE1_si.Location = New System.Drawing.Point(24, 52)
+        Me.radio_apendice_terminologia_HE1_si.Name = "radio_apendice_terminologia_HE1_si"
+        Me.radio_apendice_terminologia_HE1_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_apendice_terminologia_HE1_si.TabIndex = 1
+        Me.radio_apendice_terminologia_HE1_si.Tag = "1"
+        Me.radio_apendice_terminologia_HE1_si.Text = "Si"
         '
         'Label338
         '

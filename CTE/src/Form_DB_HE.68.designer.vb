@@ -513,8 +513,8 @@ Partial Public Class Form_DB_HE
         ' 
         Me.pnl_procedimiento_comprobacion.Controls.Add(Me.Control_informacion_HE1_9)
         Me.pnl_procedimiento_comprobacion.Controls.Add(Me.Tpnl_condiciones_aplicabilidad_simplificada)
-        Me.pnl_procedimiento_comprobacion.Controls.Add(Me.quavirix_comprobacion_simplificada)
-        Me.pnl_procedimiento_comprobacion.Controls.Add(Me.quavirix_comprobacion_general)
+        Me.pnl_procedimiento_comprobacion.Controls.Add(Me.radio_comprobacion_simplificada)
+        Me.pnl_procedimiento_comprobacion.Controls.Add(Me.radio_comprobacion_general)
         Me.pnl_procedimiento_comprobacion.Controls.Add(Me.Control_informacion_HE1_8)
         Me.pnl_procedimiento_comprobacion.DATO10 = Nothing
         Me.pnl_procedimiento_comprobacion.DATO11 = Nothing
@@ -546,8 +546,8 @@ Partial Public Class Form_DB_HE
         Me.Tpnl_condiciones_aplicabilidad_simplificada.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Tpnl_condiciones_aplicabilidad_simplificada.Controls.Add(Me.Control_informacion_HE1_10)
         Me.Tpnl_condiciones_aplicabilidad_simplificada.Controls.Add(Me.Label7)
-        Me.Tpnl_condiciones_aplicabilidad_simplificada.Controls.Add(Me.quavirix_comprobacion_simplificada_si)
-        Me.Tpnl_condiciones_aplicabilidad_simplificada.Controls.Add(Me.quavirix_comprobacion_simplificada_no)
+        Me.Tpnl_condiciones_aplicabilidad_simplificada.Controls.Add(Me.radio_comprobacion_simplificada_si)
+        Me.Tpnl_condiciones_aplicabilidad_simplificada.Controls.Add(Me.radio_comprobacion_simplificada_no)
         Me.Tpnl_condiciones_aplicabilidad_simplificada.DATO10 = Nothing
         Me.Tpnl_condiciones_aplicabilidad_simplificada.DATO11 = Nothing
         Me.Tpnl_condiciones_aplicabilidad_simplificada.DATO11a = Nothing
@@ -578,53 +578,53 @@ Partial Public Class Form_DB_HE
         Me.Label7.TabIndex = 124
         Me.Label7.Text = "¿Se cumplen las condiciones de aplicabilidad para esta opción?"
         ' 
-        'quavirix_comprobacion_simplificada_si
+        'radio_comprobacion_simplificada_si
         ' 
-        Me.quavirix_comprobacion_simplificada_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_comprobacion_simplificada_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_comprobacion_simplificada_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_comprobacion_simplificada_si.Location = New System.Drawing.Point(8, 28)
-        Me.quavirix_comprobacion_simplificada_si.Name = "quavirix_comprobacion_simplificada_si"
-        Me.quavirix_comprobacion_simplificada_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_comprobacion_simplificada_si.TabIndex = 123
-        Me.quavirix_comprobacion_simplificada_si.Tag = "1"
-        Me.quavirix_comprobacion_simplificada_si.Text = "Si"
+        Me.radio_comprobacion_simplificada_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_comprobacion_simplificada_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_comprobacion_simplificada_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_comprobacion_simplificada_si.Location = New System.Drawing.Point(8, 28)
+        Me.radio_comprobacion_simplificada_si.Name = "radio_comprobacion_simplificada_si"
+        Me.radio_comprobacion_simplificada_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_comprobacion_simplificada_si.TabIndex = 123
+        Me.radio_comprobacion_simplificada_si.Tag = "1"
+        Me.radio_comprobacion_simplificada_si.Text = "Si"
         ' 
-        'quavirix_comprobacion_simplificada_no
+        'radio_comprobacion_simplificada_no
         ' 
-        Me.quavirix_comprobacion_simplificada_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_comprobacion_simplificada_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_comprobacion_simplificada_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_comprobacion_simplificada_no.Location = New System.Drawing.Point(8, 48)
-        Me.quavirix_comprobacion_simplificada_no.Name = "quavirix_comprobacion_simplificada_no"
-        Me.quavirix_comprobacion_simplificada_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_comprobacion_simplificada_no.TabIndex = 122
-        Me.quavirix_comprobacion_simplificada_no.Tag = "2"
-        Me.quavirix_comprobacion_simplificada_no.Text = "No"
+        Me.radio_comprobacion_simplificada_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_comprobacion_simplificada_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_comprobacion_simplificada_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_comprobacion_simplificada_no.Location = New System.Drawing.Point(8, 48)
+        Me.radio_comprobacion_simplificada_no.Name = "radio_comprobacion_simplificada_no"
+        Me.radio_comprobacion_simplificada_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_comprobacion_simplificada_no.TabIndex = 122
+        Me.radio_comprobacion_simplificada_no.Tag = "2"
+        Me.radio_comprobacion_simplificada_no.Text = "No"
         ' 
-        'quavirix_comprobacion_simplificada
+        'radio_comprobacion_simplificada
         ' 
-        Me.quavirix_comprobacion_simplificada.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_comprobacion_simplificada.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_comprobacion_simplificada.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_comprobacion_simplificada.Location = New System.Drawing.Point(16, 40)
-        Me.quavirix_comprobacion_simplificada.Name = "quavirix_comprobacion_simplificada"
-        Me.quavirix_comprobacion_simplificada.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_comprobacion_simplificada.TabIndex = 1
-        Me.quavirix_comprobacion_simplificada.Tag = "1"
-        Me.quavirix_comprobacion_simplificada.Text = "Opción simplificada"
+        Me.radio_comprobacion_simplificada.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_comprobacion_simplificada.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_comprobacion_simplificada.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_comprobacion_simplificada.Location = New System.Drawing.Point(16, 40)
+        Me.radio_comprobacion_simplificada.Name = "radio_comprobacion_simplificada"
+        Me.radio_comprobacion_simplificada.Size = New System.Drawing.Size(328, 17)
+        Me.radio_comprobacion_simplificada.TabIndex = 1
+        Me.radio_comprobacion_simplificada.Tag = "1"
+        Me.radio_comprobacion_simplificada.Text = "Opción simplificada"
         ' 
-        'quavirix_comprobacion_general
+        'radio_comprobacion_general
         ' 
-        Me.quavirix_comprobacion_general.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_comprobacion_general.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_comprobacion_general.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_comprobacion_general.Location = New System.Drawing.Point(16, 8)
-        Me.quavirix_comprobacion_general.Name = "quavirix_comprobacion_general"
-        Me.quavirix_comprobacion_general.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_comprobacion_general.TabIndex = 0
-        Me.quavirix_comprobacion_general.Tag = "2"
-        Me.quavirix_comprobacion_general.Text = "Opción general"
+        Me.radio_comprobacion_general.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_comprobacion_general.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_comprobacion_general.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_comprobacion_general.Location = New System.Drawing.Point(16, 8)
+        Me.radio_comprobacion_general.Name = "radio_comprobacion_general"
+        Me.radio_comprobacion_general.Size = New System.Drawing.Size(328, 17)
+        Me.radio_comprobacion_general.TabIndex = 0
+        Me.radio_comprobacion_general.Tag = "2"
+        Me.radio_comprobacion_general.Text = "Opción general"
         ' 
         'Control_informacion_HE1_8
         ' 
@@ -731,8 +731,8 @@ Partial Public Class Form_DB_HE
         'Groupb249
         ' 
         Me.Groupb249.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb249.Controls.Add(Me.quavirix_permeabilidad_aire_no)
-        Me.Groupb249.Controls.Add(Me.quavirix_permeabilidad_aire_si)
+        Me.Groupb249.Controls.Add(Me.radio_permeabilidad_aire_no)
+        Me.Groupb249.Controls.Add(Me.radio_permeabilidad_aire_si)
         Me.Groupb249.Location = New System.Drawing.Point(8, -4)
         Me.Groupb249.Name = "Groupb249"
         Me.Groupb249.Size = New System.Drawing.Size(364, 60)
@@ -740,12 +740,12 @@ Partial Public Class Form_DB_HE
         Me.Groupb249.TabStop = False
         Me.Groupb249.Text = Nothing
         ' 
-        'quavirix_permeabilidad_aire_no
+        'radio_permeabilidad_aire_no
         ' 
-        Me.quavirix_permeabilidad_aire_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_permeabilidad_aire_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_permeabilidad_aire_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_permeabilidad_aire_no.Location = New System.Drawing.Point(12, 36)
-        Me.quavirix_permeabilidad_aire_no.Name = "quavirix_permeabilidad_aire_no"
+        Me.radio_permeabilidad_aire_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_permeabilidad_aire_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_permeabilidad_aire_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_permeabilidad_aire_no.Location = New System.Drawing.Point(12, 36)
+        Me.radio_permeabilidad_aire_no.Name = "radio_permeabilidad_aire_no"
     End Sub
 End Class

@@ -4,72 +4,72 @@ Public Partial Class Form_DB_HE
     Friend WithEvents Groupb143 As controles.Groupb
     Friend WithEvents Control_advertencia109 As controles.control_advertencia
     Friend WithEvents Label761 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_electrico_sondas_union_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_electrico_sondas_union_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sondas_union_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sondas_union_si As controles.control_radio_flat
     Friend WithEvents Groupb120 As controles.Groupb
     Friend WithEvents Control_advertencia108 As controles.control_advertencia
     Friend WithEvents Label733 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_electrico_sondas_ubicacion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_electrico_sondas_ubicacion_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sondas_ubicacion_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sondas_ubicacion_si As controles.control_radio_flat
     Friend WithEvents Label735 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion4_45 As System.Windows.Forms.Panel
     Friend WithEvents Groupb142 As controles.Groupb
     Friend WithEvents Control_advertencia107 As controles.control_advertencia
     Friend WithEvents Label760 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_electrico_sensores_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_electrico_sensores_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sensores_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sensores_si As controles.control_radio_flat
     Friend WithEvents Groupb141 As controles.Groupb
     Friend WithEvents Control_informacion_componentes_sondas_inmersion As controles.Control_informacion
     Friend WithEvents Label759 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat355 As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_electrico_sondas_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sondas_si As controles.control_radio_flat
     Friend WithEvents Groupb122 As controles.Groupb
     Friend WithEvents Control_advertencia105 As controles.control_advertencia
     Friend WithEvents Label736 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_electrico_localizacion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_electrico_localizacion_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_localizacion_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_localizacion_si As controles.control_radio_flat
     Friend WithEvents Label738 As System.Windows.Forms.Label
     Friend WithEvents TransPanel134 As controles.TransPanel
     Friend WithEvents Groupb123 As controles.Groupb
     Friend WithEvents Control_advertencia106 As controles.control_advertencia
     Friend WithEvents Label737 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_electrico_sondas_si_sensores_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_electrico_sondas_si_sensores_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sondas_si_sensores_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_electrico_sondas_si_sensores_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_44 As System.Windows.Forms.Panel
     Friend WithEvents Groupb140 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_componentes_sistema_llenado_valvulas As controles.Control_informacion
     Friend WithEvents Label758 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_automaticas_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_automaticas_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_automaticas_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_automaticas_si As controles.control_radio_flat
     Friend WithEvents Groupb124 As controles.Groupb
     Friend WithEvents Label739 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_anticongelante_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_anticongelante_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_anticongelante_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_anticongelante_si As controles.control_radio_flat
     Friend WithEvents Label741 As System.Windows.Forms.Label
     Friend WithEvents Groupb139 As controles.Groupb
     Friend WithEvents Control_advertencia104 As controles.control_advertencia
     Friend WithEvents Label757 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_aportes_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_aportes_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_aportes_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_aportes_si As controles.control_radio_flat
     Friend WithEvents TransPanel_sistema_llenado_agua_red_circuito_primario As controles.TransPanel
     Friend WithEvents Groupb138 As controles.Groupb
     Friend WithEvents Control_advertencia103 As controles.control_advertencia
     Friend WithEvents Label756 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_agua_red_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_agua_red_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_agua_red_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_agua_red_si As controles.control_radio_flat
     Friend WithEvents TransPanel135 As controles.TransPanel
     Friend WithEvents Groupb125 As controles.Groupb
     Friend WithEvents Control_advertencia102 As controles.control_advertencia
     Friend WithEvents Label740 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_anticongelante_si_relleno_manual_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_anticongelante_si_relleno_manual_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_anticongelante_si_relleno_manual_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_anticongelante_si_relleno_manual_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_43 As System.Windows.Forms.Panel
     Friend WithEvents TransPanel_sistema_llenado_ninguna_opcion As controles.TransPanel
     Friend WithEvents Groupb136 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_componentes_sistema_llenado_sistema_automatico As controles.Control_informacion
     Friend WithEvents Label754 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_ninguna_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_ninguna_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_ninguna_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_ninguna_si As controles.control_radio_flat
     Friend WithEvents TransPanel_sistema_llenado_ninguna_opcion_manual As controles.TransPanel
     Friend WithEvents Groupb127 As controles.Groupb
 End Class

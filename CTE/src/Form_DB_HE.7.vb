@@ -79,8 +79,8 @@ Partial Public Class Form_DB_HE
     End Sub
 
     'incluímos un novo radio para sistemas de acumulación que use apoio por termostato
-    Friend WithEvents quavirix_sistema_energia_convencional_acumulacion_si_termostato_si As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_energia_convencional_acumulacion_si_termostato_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_acumulacion_si_termostato_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_energia_convencional_acumulacion_si_termostato_no As controles.control_radio_flat
     Friend WithEvents Control_advertencia_sistema_auxiliar_legionelosis1 As controles.control_advertencia
     Friend WithEvents Groupb_enerxia_convencional_auxiliar1 As controles.Groupb
     ''' <summary>
@@ -92,24 +92,24 @@ Partial Public Class Form_DB_HE
 
         ' These WithEvents fields get new instances here, so anything that used the previous ones
         ' stops receiving these controls' events.
-        quavirix_sistema_energia_convencional_acumulacion_si_termostato_si = New controles.control_radio_flat()
-        quavirix_sistema_energia_convencional_acumulacion_si_termostato_no = New controles.control_radio_flat()
+        radio_sistema_energia_convencional_acumulacion_si_termostato_si = New controles.control_radio_flat()
+        radio_sistema_energia_convencional_acumulacion_si_termostato_no = New controles.control_radio_flat()
         Control_advertencia_sistema_auxiliar_legionelosis1 = New controles.control_advertencia()
         Groupb_enerxia_convencional_auxiliar1 = New controles.Groupb()
 
         ' Both options send cambia_check to the same radio_check_panel handler. Because the
         ' controls are new, this is the only handler attached by this method.
-        AddHandler quavirix_sistema_energia_convencional_acumulacion_si_termostato_si.cambia_check, AddressOf radio_check_panel
-        AddHandler quavirix_sistema_energia_convencional_acumulacion_si_termostato_no.cambia_check, AddressOf radio_check_panel
+        AddHandler radio_sistema_energia_convencional_acumulacion_si_termostato_si.cambia_check, AddressOf radio_check_panel
+        AddHandler radio_sistema_energia_convencional_acumulacion_si_termostato_no.cambia_check, AddressOf radio_check_panel
 
-        With Me.quavirix_sistema_energia_convencional_acumulacion_si_termostato_si
-            .Name = "quavirix_sistema_energia_convencional_acumulacion_si_termostato_si"
+        With Me.radio_sistema_energia_convencional_acumulacion_si_termostato_si
+            .Name = "radio_sistema_energia_convencional_acumulacion_si_termostato_si"
             .Text = "Sí"
             .Height = 17
             .Location = New System.Drawing.Point(10, 38)
         End With
-        With Me.quavirix_sistema_energia_convencional_acumulacion_si_termostato_no
-            .Name = "quavirix_sistema_energia_convencional_acumulacion_si_termostato_no"
+        With Me.radio_sistema_energia_convencional_acumulacion_si_termostato_no
+            .Name = "radio_sistema_energia_convencional_acumulacion_si_termostato_no"
             .Text = "No"
             .Height = 17
             .Location = New System.Drawing.Point(10, 54)
@@ -133,8 +133,8 @@ Partial Public Class Form_DB_HE
             ' Layout is suspended while the three children are added, so the group lays out once
             ' on ResumeLayout.
             .SuspendLayout()
-            .Controls.Add(Me.quavirix_sistema_energia_convencional_acumulacion_si_termostato_si)
-            .Controls.Add(Me.quavirix_sistema_energia_convencional_acumulacion_si_termostato_no)
+            .Controls.Add(Me.radio_sistema_energia_convencional_acumulacion_si_termostato_si)
+            .Controls.Add(Me.radio_sistema_energia_convencional_acumulacion_si_termostato_no)
             .Controls.Add(Me.Control_advertencia_sistema_auxiliar_legionelosis1)
             .ResumeLayout()
         End With

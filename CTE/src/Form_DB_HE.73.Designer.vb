@@ -211,7 +211,7 @@ Partial Public Class Form_DB_HE
         Me.TransPanel55.ResumeLayout(False)
         Me.TransPanel56.ResumeLayout(False)
         Me.TransPanel86.ResumeLayout(False)
-        Me.quavirix_sistema_acumulacion_solar_niveles_noprefabricada_termicos.ResumeLayout(False)
+        Me.radio_sistema_acumulacion_solar_niveles_noprefabricada_termicos.ResumeLayout(False)
         Me.pnl_HE_Seccion4_16.ResumeLayout(False)
         Me.Groupb30.ResumeLayout(False)
         Me.Groupb204.ResumeLayout(False)

@@ -576,8 +576,8 @@ Partial Public Class Form_DB_HE
         Try
             Dim comando As New OleDb.OleDbCommand(sql, oconn_P)
             comando.Parameters.AddWithValue("zona_climatica", fixNothing(sZona_climatica))
-            comando.Parameters.AddWithValue("valores_tabulados", IIf(quavirix_zona_climatica_registros_climaticos.Checked, "", fixNothing(sZona_climatica)))
-            comando.Parameters.AddWithValue("registros_climaticos", IIf(quavirix_zona_climatica_registros_climaticos.Checked, ccf_zona_climatica_registros_climaticos.Text, ""))
+            comando.Parameters.AddWithValue("valores_tabulados", IIf(radio_zona_climatica_registros_climaticos.Checked, "", fixNothing(sZona_climatica)))
+            comando.Parameters.AddWithValue("registros_climaticos", IIf(radio_zona_climatica_registros_climaticos.Checked, ccf_zona_climatica_registros_climaticos.Text, ""))
             comando.Parameters.AddWithValue("altura_localidade", funciones.funciones.obten_entero(tb_altura_localidad.Text))
             comando.ExecuteNonQuery()
         Finally
@@ -589,10 +589,10 @@ Partial Public Class Form_DB_HE
     ''' The answers of every section (DB_HE_Controles, read back by cargar_valores_radio): checked
     ''' radios and checks by their list index, and the texts of the boxes and combos.
     ''' </summary>
-    Private Sub grabar_quavirix()
+    Private Sub grabar_radio()
         Dim filas As New List(Of Object())
         For i As Integer = 0 To Controles_radio.Length - 1
-            If Not Controles_radio(i).quavirix Is Nothing AndAlso Controles_radio(i).quavirix.Checked Then filas.Add(New Object() {Controles_radio(i).quavirix.Name, "", "R", i})
+            If Not Controles_radio(i).radio Is Nothing AndAlso Controles_radio(i).radio.Checked Then filas.Add(New Object() {Controles_radio(i).radio.Name, "", "R", i})
         Next
         For i As Integer = 0 To array_radios_paneis.Length - 1
             If Not array_radios_paneis(i) Is Nothing AndAlso array_radios_paneis(i).Checked Then filas.Add(New Object() {array_radios_paneis(i).Name, "", "R4", i})
@@ -783,7 +783,7 @@ Partial Public Class Form_DB_HE
     Private Sub xerar_rtf(ByVal nome_documento As String, ByVal ruta_documento As String)
         Dim t_rtf As String = ""
         t_rtf &= xml_generales()
-        If quavirix_aplicacion_limitacion_demanda_energetica_si.Checked Then
+        If radio_aplicacion_limitacion_demanda_energetica_si.Checked Then
             t_rtf &= xml_texto_opcion_calculo()
             t_rtf &= xml_valores_limite()
             t_rtf &= xml_estructura_ficha1_carga("baja") & xml_estructura_ficha1_carga("alta")
@@ -795,16 +795,16 @@ Partial Public Class Form_DB_HE
         End If
         t_rtf &= xml_texto_articulo5()
         t_rtf &= xml_texto_aplcacion_HE3()
-        If quavirix_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
+        If radio_aplicacion_limitacion_eficiencia_iluminacion_si.Checked Then
             t_rtf &= xml_estructuras_locales()
             t_rtf &= xml_texto_mantenimiento_iluminacion()
             t_rtf &= xml_texto_productos_construccion()
             t_rtf &= xml_texto_apendice_HE3()
         End If
-        If quavirix_contribucion_solar_minima_si.Checked Then
+        If radio_contribucion_solar_minima_si.Checked Then
             t_rtf &= xml_texto_HE4_panel4() & xml_texto_HE4_condiciones_generales()
-            If quavirix_DB_HE4_condiciones_componentes_usuario.Checked Then t_rtf &= xml_texto_HE4_condiciones_generales_usuario()
-            If quavirix_DB_HE4_condiciones_componentes_memorias.Checked Then
+            If radio_DB_HE4_condiciones_componentes_usuario.Checked Then t_rtf &= xml_texto_HE4_condiciones_generales_usuario()
+            If radio_DB_HE4_condiciones_componentes_memorias.Checked Then
                 t_rtf &= xml_texto_HE4_panel5() & xml_texto_HE4_panel6() & xml_texto_HE4_panel7()
                 t_rtf &= xml_texto_HE4_panel37_bombas() & xml_texto_HE4_panel38_tuberias() & xml_texto_HE4_panel39_valvulas() & xml_texto_HE4_panel40_vasos_expansion()
                 t_rtf &= xml_texto_HE4_panel42_purgadores() & xml_texto_HE4_panel43_sistema_llenado() & xml_texto_HE4_panel45_sistema_electrico()
@@ -955,7 +955,7 @@ Partial Public Class Form_DB_HE
         tb_FM.Text = l.Fm : tb_Em.Text = l.Em : tb_UGR.Text = l.UGR : tb_Ra.Text = l.Ra : tb_Potencia_total.Text = l.P
         tb_puntos_local.Text = l.iNumeroPuntosProxecto
         ccf_local_TipoActividad.Text = l.sActividade
-        quavirix_ZonaRepresentacion.Checked = l.boolTipoZona : quavirix_ZonaNoRepresentacion.Checked = Not l.boolTipoZona
+        radio_ZonaRepresentacion.Checked = l.boolTipoZona : radio_ZonaNoRepresentacion.Checked = Not l.boolTipoZona
         ck_SistemaControl_luz_1.Checked = l.bool_SistemaControl1 : ck_SistemaControl_luz_2.Checked = l.bool_SistemaControl2
         ck_SistemaControl_luz_3.Checked = l.bool_SistemaControl3 : ck_SistemaControl_luz_4.Checked = l.bool_SistemaControl4
         iLocal_actual = id
@@ -1181,14 +1181,14 @@ Partial Public Class Form_DB_HE
         bool_cambio = True
     End Sub
 
-    Private Sub ck_SistemaControl_luz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_SistemaControl_luz_1.CheckedChanged, ck_SistemaControl_luz_2.CheckedChanged, ck_SistemaControl_luz_3.CheckedChanged, ck_SistemaControl_luz_4.CheckedChanged, quavirix_ZonaRepresentacion.CheckedChanged
+    Private Sub ck_SistemaControl_luz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ck_SistemaControl_luz_1.CheckedChanged, ck_SistemaControl_luz_2.CheckedChanged, ck_SistemaControl_luz_3.CheckedChanged, ck_SistemaControl_luz_4.CheckedChanged, radio_ZonaRepresentacion.CheckedChanged
         If Not hai_local() Then Exit Sub
         With estruct_locais(iLocal_actual)
             .bool_SistemaControl1 = ck_SistemaControl_luz_1.Checked
             .bool_SistemaControl2 = ck_SistemaControl_luz_2.Checked
             .bool_SistemaControl3 = ck_SistemaControl_luz_3.Checked
             .bool_SistemaControl4 = ck_SistemaControl_luz_4.Checked
-            .boolTipoZona = quavirix_ZonaRepresentacion.Checked
+            .boolTipoZona = radio_ZonaRepresentacion.Checked
         End With
     End Sub
 

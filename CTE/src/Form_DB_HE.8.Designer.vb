@@ -3,44 +3,44 @@ Partial Class Form_DB_HE
 
     Friend WithEvents Control_advertencia101 As controles.control_advertencia
     Friend WithEvents Label743 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_ninguna_no_manual_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_ninguna_no_manual_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_ninguna_no_manual_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_ninguna_no_manual_si As controles.control_radio_flat
     Friend WithEvents Groupb134 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_componentes_sistema_llenado_ph As controles.Control_informacion
     Friend WithEvents Label752 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_pureza_agua_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_pureza_agua_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_pureza_agua_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_pureza_agua_si As controles.control_radio_flat
     Friend WithEvents Groupb126 As controles.Groupb
     Friend WithEvents Label742 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_riesgo_heladas_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_riesgo_heladas_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_riesgo_heladas_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_riesgo_heladas_si As controles.control_radio_flat
     Friend WithEvents Label744 As System.Windows.Forms.Label
     Friend WithEvents Groupb137 As controles.Groupb
     Friend WithEvents Label755 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_deposiciones_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_deposiciones_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_deposiciones_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_deposiciones_si As controles.control_radio_flat
     Friend WithEvents TransPanel_sistema_llenado_alguna_opcion As controles.TransPanel
     Friend WithEvents Groupb135 As controles.Groupb
     Friend WithEvents Control_advertencia100 As controles.control_advertencia
     Friend WithEvents Label753 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_sistema_llenado_alguna_no As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_llenado_alguna_si As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_alguna_no As controles.control_radio_flat
+    Friend WithEvents radio_sistema_llenado_alguna_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_42 As System.Windows.Forms.Panel
     Friend WithEvents Groupb128 As controles.Groupb
     Friend WithEvents Label745 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_purgadores_vapor_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_purgadores_vapor_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_purgadores_vapor_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_purgadores_vapor_si As controles.control_radio_flat
     Friend WithEvents Label747 As System.Windows.Forms.Label
     Friend WithEvents TransPanel_purgadores_vapor_no As controles.TransPanel
     Friend WithEvents Groupb132 As controles.Groupb
     Friend WithEvents Label750 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_purgadores_vapor_no_automaticos_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_purgadores_vapor_no_automaticos_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_purgadores_vapor_no_automaticos_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_purgadores_vapor_no_automaticos_si As controles.control_radio_flat
     Friend WithEvents TransPanel_purgadores_vapor_no_automaticos As controles.TransPanel
     Friend WithEvents Link_zona_climatica_DB_HE As System.Windows.Forms.LinkLabel
     Friend WithEvents Gb_zona_climatica_purgador As controles.Groupb
-    Friend WithEvents quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si As controles.control_radio_flat
     Friend WithEvents lb_purgadores_vapor_no_automaticos As System.Windows.Forms.Label
     Friend WithEvents Control_advertencia99 As controles.control_advertencia
     Friend WithEvents TransPanel_purgadores_vapor_si As controles.TransPanel
@@ -48,20 +48,20 @@ Partial Class Form_DB_HE
     Friend WithEvents Control_advertencia98 As controles.control_advertencia
     Friend WithEvents Label746 As System.Windows.Forms.Label
     Friend WithEvents Control_radio_flat337 As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_purgadores_vapor_si_automaticos_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_purgadores_vapor_si_automaticos_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_41 As System.Windows.Forms.Panel
     Friend WithEvents Groupb100 As controles.Groupb
     Friend WithEvents Label702 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_si As controles.control_radio_flat
     Friend WithEvents TransPanel126 As controles.TransPanel
     Friend WithEvents Groupb144 As controles.Groupb
     Friend WithEvents Control_advertencia94 As controles.control_advertencia
     Friend WithEvents Label762 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_expansion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_expansion_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_expansion_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_expansion_si As controles.control_radio_flat
     Friend WithEvents Groupb121 As controles.Groupb
     Friend WithEvents Label734 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_si As controles.control_radio_flat
 End Class

@@ -232,18 +232,18 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia_productos_construccion_HE3.BackColor = System.Drawing.Color.White
         ' This string equals the Name given to the warning just above; keep the two identical when
         ' renaming either.
-        Me.quavirix_caracteristicas_productos_construccion_no.sAdvertencia = "Control_advertencia_productos_construccion_HE3"
+        Me.radio_caracteristicas_productos_construccion_no.sAdvertencia = "Control_advertencia_productos_construccion_HE3"
         Me.Groupb222.SuspendLayout()
         Me.Groupb222.Controls.Add(Me.Control_advertencia_productos_construccion_HE3)
         Me.Groupb222.ResumeLayout(False)
 
         ' AddHandler adds one more subscription on every call. A second run of this method would
         ' make radio_check_panel fire twice per change.
-        AddHandler quavirix_caracteristicas_productos_construccion_no.cambia_check, AddressOf Me.radio_check_panel
+        AddHandler radio_caracteristicas_productos_construccion_no.cambia_check, AddressOf Me.radio_check_panel
 
-        Me.quavirix_ZonaNoRepresentacion.Checked = False
+        Me.radio_ZonaNoRepresentacion.Checked = False
 
-        Me.quavirix_ZonaNoRepresentacion.Checked = False
+        Me.radio_ZonaNoRepresentacion.Checked = False
 
         ' The warnings are placed into their own panels, so their Location values are relative to
         ' those panels, not to the form.
@@ -280,19 +280,19 @@ Partial Public Class Form_DB_HE
     "estando disponible al público para su libre utilización."""
         ' Matches the Name built from the two joined pieces at the warning's setup,
         ' "Control_advertencia_opcion_general"; keep them identical.
-        Me.quavirix_comprobacion_general.sAdvertencia = "Control_advertencia_opcion_general"
+        Me.radio_comprobacion_general.sAdvertencia = "Control_advertencia_opcion_general"
         ' Matches the Name of Control_advertencia_simplificada_no.
-        Me.quavirix_comprobacion_simplificada_no.sAdvertencia = "Control_advertencia_simplificada_no"
+        Me.radio_comprobacion_simplificada_no.sAdvertencia = "Control_advertencia_simplificada_no"
         ' Same rule as above: each run of this method attaches radio_check_panel once more to both
         ' radio buttons.
-        AddHandler quavirix_comprobacion_general.cambia_check, AddressOf Me.radio_check_panel
-        AddHandler quavirix_comprobacion_simplificada_no.cambia_check, AddressOf Me.radio_check_panel
+        AddHandler radio_comprobacion_general.cambia_check, AddressOf Me.radio_check_panel
+        AddHandler radio_comprobacion_simplificada_no.cambia_check, AddressOf Me.radio_check_panel
         Me.tb_total_demanda_60_grados.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         ' Starts hidden.
         Me.Control_informacion1.Visible = False
 
-        Me.quavirix_sistema_captacion_3_si.Text = "Si (recomendado)"
-        Me.quavirix_sistema_llenado_automaticas_no.Text = "No (aconsejable. Apartado 3.4.9.3 – HE4)"
+        Me.radio_sistema_captacion_3_si.Text = "Si (recomendado)"
+        Me.radio_sistema_llenado_automaticas_no.Text = "No (aconsejable. Apartado 3.4.9.3 – HE4)"
         ' Starts hidden.
         Me.Control_informacion_HE4_componentes_sistema_llenado_valvulas.Visible = False
         Me.ck_SistemaControl_luz_1.Text = "Regulación y control bajo demanda del usuario,por interruptor manual, pulsador," & _

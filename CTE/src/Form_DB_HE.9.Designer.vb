@@ -6,37 +6,37 @@ Partial Class Form_DB_HE
     Friend WithEvents Groupb118 As controles.Groupb
     Friend WithEvents Control_advertencia96 As controles.control_advertencia
     Friend WithEvents Label731 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si As controles.control_radio_flat
     Friend WithEvents Groupb117 As controles.Groupb
     Friend WithEvents Control_advertencia95 As controles.control_advertencia
     Friend WithEvents Label730 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si As controles.control_radio_flat
     Friend WithEvents TransPanel132 As controles.TransPanel
     Friend WithEvents Groupb119 As controles.Groupb
     Friend WithEvents Control_advertencia97 As controles.control_advertencia
     Friend WithEvents Label732 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si As controles.control_radio_flat
     Friend WithEvents pnl_HE_Seccion4_40 As System.Windows.Forms.Panel
     Friend WithEvents Groupb97 As controles.Groupb
     Friend WithEvents Label634 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_abiertos_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_abiertos_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_abiertos_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_abiertos_si As controles.control_radio_flat
     Friend WithEvents Label700 As System.Windows.Forms.Label
     Friend WithEvents TransPanel111 As controles.TransPanel
     Friend WithEvents Groupb98 As controles.Groupb
     Friend WithEvents Label699 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_vasos_expansion_abiertos_llenado_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_vasos_expansion_abiertos_llenado_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_abiertos_llenado_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_vasos_expansion_abiertos_llenado_si As controles.control_radio_flat
     Friend WithEvents Control_advertencia93 As controles.control_advertencia
     Friend WithEvents pnl_HE_Seccion4_39 As System.Windows.Forms.Panel
     Friend WithEvents Groupb99 As controles.Groupb
     Friend WithEvents Control_advertencia92 As controles.control_advertencia
     Friend WithEvents Label726 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_valvulas_seguridad_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_valvulas_seguridad_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_valvulas_seguridad_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_valvulas_seguridad_si As controles.control_radio_flat
     Friend WithEvents Groupb102 As controles.Groupb
     Friend WithEvents Control_informacion_HE4_componentes_valvulas_eleccion As controles.Control_informacion
     Friend WithEvents Label725 As System.Windows.Forms.Label
@@ -47,8 +47,8 @@ Partial Class Form_DB_HE
     Friend WithEvents Label722 As System.Windows.Forms.Label
     Friend WithEvents Label723 As System.Windows.Forms.Label
     Friend WithEvents Label724 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_componentes_valvulas_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_valvulas_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_valvulas_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_valvulas_si As controles.control_radio_flat
     Friend WithEvents Label703 As System.Windows.Forms.Label
     Friend WithEvents TransPanel138 As controles.TransPanel
     Friend WithEvents Groupb130 As controles.Groupb
@@ -61,8 +61,8 @@ Partial Class Form_DB_HE
     Friend WithEvents Label719 As System.Windows.Forms.Label
     Friend WithEvents Groupb113 As controles.Groupb
     Friend WithEvents Control_advertencia91 As controles.control_advertencia
-    Friend WithEvents quavirix_componentes_tuberias_pintura_no As controles.control_radio_flat
-    Friend WithEvents quavirix_componentes_tuberias_pintura_si As controles.control_radio_flat
+    Friend WithEvents radio_componentes_tuberias_pintura_no As controles.control_radio_flat
+    Friend WithEvents radio_componentes_tuberias_pintura_si As controles.control_radio_flat
     Friend WithEvents Label718 As System.Windows.Forms.Label
     Friend WithEvents Groupb112 As controles.Groupb
     Friend WithEvents Label717 As System.Windows.Forms.Label

@@ -34,7 +34,7 @@ Partial Public Class Form_DB_HE
         cambios_HE4_sistema_enexia_auxiliar()
         carga_paneles_manualmente()
         PictureBox5.Visible = False
-        quavirix_DB_HE4_condiciones_componentes_usuario.Checked = True
+        radio_DB_HE4_condiciones_componentes_usuario.Checked = True
         tb_altura_localidad.Text = "0"
         lb_nome_peche_3_alta.Cursor = Cursors.Hand
         tbFactorSolar3_alta.ReadOnly = True
@@ -97,18 +97,18 @@ Partial Public Class Form_DB_HE
         adv_caracteristicas_productos.Visible = False
         ' sAdvertencia is the exact Name string given to the marker above. The two strings must
         ' stay identical.
-        quavirix_productos_construccion_no.sAdvertencia = "adv_caracteristicas_productos"
-        AddHandler quavirix_productos_construccion_no.cambia_check, AddressOf radio_check_panel
+        radio_productos_construccion_no.sAdvertencia = "adv_caracteristicas_productos"
+        AddHandler radio_productos_construccion_no.cambia_check, AddressOf radio_check_panel
         adv_apartado5.Name = "adv_apartado5"
         adv_apartado5.Location = (New System.Drawing.Point(484, 72))
         adv_apartado5.Cursor = Cursors.Hand
         adv_apartado5.mensaxe = "Se deben comprobar las indicaciones"
-        quavirix_apartado5_no.sAdvertencia = "adv_apartado5"
-        AddHandler quavirix_apartado5_no.cambia_check, AddressOf radio_check_panel
+        radio_apartado5_no.sAdvertencia = "adv_apartado5"
+        AddHandler radio_apartado5_no.cambia_check, AddressOf radio_check_panel
         ' Checked is set after AddHandler. Any cambia_check this assignment raises already reaches
         ' radio_check_panel. Unlike adv_caracteristicas_productos, this marker's Visible is left
         ' at its default.
-        quavirix_apartado5_no.Checked = True
+        radio_apartado5_no.Checked = True
 
         ' Layout stays suspended while Panel_00 and its group are populated and sized, so each
         ' property change does not trigger its own layout pass.
@@ -265,8 +265,8 @@ Partial Public Class Form_DB_HE
         adv_condensaciones_superficiales.mensaxe = "Deben cumplirse las condiciones"
         adv_condensaciones_superficiales.Visible = False
         ' As with the earlier markers, sAdvertencia matches the Name assigned just above.
-        quavirix_condensaciones_superficiales_no.sAdvertencia = "adv_condensaciones_superficiales"
-        AddHandler quavirix_condensaciones_superficiales_no.cambia_check, AddressOf radio_check_panel
+        radio_condensaciones_superficiales_no.sAdvertencia = "adv_condensaciones_superficiales"
+        AddHandler radio_condensaciones_superficiales_no.cambia_check, AddressOf radio_check_panel
 
 
         adv_condensaciones_intersticiales.Location = (New System.Drawing.Point(544, 40))
@@ -274,8 +274,8 @@ Partial Public Class Form_DB_HE
         adv_condensaciones_intersticiales.Cursor = Cursors.Hand
         adv_condensaciones_intersticiales.mensaxe = "Deben cumplirse las condiciones"
         adv_condensaciones_intersticiales.Visible = False
-        quavirix_condensaciones_intersticiales_no.sAdvertencia = "adv_condensaciones_intersticiales"
-        AddHandler quavirix_condensaciones_intersticiales_no.cambia_check, AddressOf radio_check_panel
+        radio_condensaciones_intersticiales_no.sAdvertencia = "adv_condensaciones_intersticiales"
+        AddHandler radio_condensaciones_intersticiales_no.cambia_check, AddressOf radio_check_panel
 
 
         adv_permeabilidad.Location = (New System.Drawing.Point(544, 32))
@@ -283,8 +283,8 @@ Partial Public Class Form_DB_HE
         adv_permeabilidad.Cursor = Cursors.Hand
         adv_permeabilidad.mensaxe = "Deben cumplirse las condiciones."
         adv_permeabilidad.Visible = False
-        quavirix_permeabilidad_aire_no.sAdvertencia = "adv_permeabilidad"
-        AddHandler quavirix_permeabilidad_aire_no.cambia_check, AddressOf radio_check_panel
+        radio_permeabilidad_aire_no.sAdvertencia = "adv_permeabilidad"
+        AddHandler radio_permeabilidad_aire_no.cambia_check, AddressOf radio_check_panel
     End Sub
 
     ''' <summary>
@@ -301,56 +301,56 @@ Partial Public Class Form_DB_HE
         Control_radio_flat3.Checked = True
 
         Control_radio_flat23.Checked = True
-        quavirix_fluido_trabajo_fluido_circuito_primario_red.Checked = True
+        radio_fluido_trabajo_fluido_circuito_primario_red.Checked = True
         TransPanel30.ocultar_des()
 
-        quavirix_fluido_trabajo_fluido_agua_ph20_si.Checked = True
+        radio_fluido_trabajo_fluido_agua_ph20_si.Checked = True
 
-        quavirix_recinto_bajo_0_no.Checked = True
+        radio_recinto_bajo_0_no.Checked = True
 
 
-        quavirix_sistema_proteccion_heladas_producto_quimico.Checked = True
+        radio_sistema_proteccion_heladas_producto_quimico.Checked = True
 
         TransPanel34.ocultar_des()
 
 
-        quavirix_sistema_control_sobrecalentamientos_manual.Checked = True
+        radio_sistema_control_sobrecalentamientos_manual.Checked = True
 
         Control_radio_flat47.Checked = True
 
-        quavirix_aguas_duras_no.Checked = True
+        radio_aguas_duras_no.Checked = True
 
-        quavirix_sistemas_mayor_60_no.Checked = True
+        radio_sistemas_mayor_60_no.Checked = True
 
-        quavirix_sistemas_consumo_abierto_no.Checked = True
+        radio_sistemas_consumo_abierto_no.Checked = True
 
-        quavirix_acumulador_debajo_captador_no.Checked = True
+        radio_acumulador_debajo_captador_no.Checked = True
 
-        quavirix_flujo_natural_si.Checked = True
+        radio_flujo_natural_si.Checked = True
 
         TransPanel76.ocultar_des()
 
         Control_radio_flat103.Checked = True
 
 
-        quavirix_sistema_acumulacion_solar_1_si.Checked = True
+        radio_sistema_acumulacion_solar_1_si.Checked = True
 
         TransPanel85.ocultar_des()
 
 
         ' sPanel is assigned before Checked, so the panel name is in place when the check changes.
         ' The panel is then shown explicitly.
-        quavirix_sistema_acumulacion_solar_4_si.sPanel = "quavirix_sistema_acumulacion_solar_niveles_noprefabricada_termicos"
-        quavirix_sistema_acumulacion_solar_4_si.Checked = True
-        quavirix_sistema_acumulacion_solar_niveles_noprefabricada_termicos.mostrar_des()
+        radio_sistema_acumulacion_solar_4_si.sPanel = "radio_sistema_acumulacion_solar_niveles_noprefabricada_termicos"
+        radio_sistema_acumulacion_solar_4_si.Checked = True
+        radio_sistema_acumulacion_solar_niveles_noprefabricada_termicos.mostrar_des()
 
         TransPanel86.ocultar_des()
 
         Control_radio_flat151.Checked = True
 
-        quavirix_sistema_acumulacion_solar_17_no.Checked = True
+        radio_sistema_acumulacion_solar_17_no.Checked = True
 
-        quavirix_sistema_intercambiador_incorporado.Checked = True
+        radio_sistema_intercambiador_incorporado.Checked = True
 
 
         TransPanel96.ocultar_des()
@@ -358,12 +358,12 @@ Partial Public Class Form_DB_HE
         TransPanel97.mostrar_des()
 
 
-        quavirix_circuito_hidraulico_1_si.Checked = True
+        radio_circuito_hidraulico_1_si.Checked = True
 
         TransPanel46.ocultar_des()
 
 
-        quavirix_circuito_hidraulico_especificaciones_fabricantes.Checked = True
+        radio_circuito_hidraulico_especificaciones_fabricantes.Checked = True
 
         TransPanel45.ocultar_des()
 
@@ -371,7 +371,7 @@ Partial Public Class Form_DB_HE
 
         Control_radio_flat59.Checked = True
 
-        quavirix_circuito_hidraulico_8_no.Checked = True
+        radio_circuito_hidraulico_8_no.Checked = True
 
         Control_radio_flat179.Checked = True
 
@@ -383,13 +383,13 @@ Partial Public Class Form_DB_HE
 
         TransPanel125.ocultar_des()
 
-        quavirix_sistema_control_radiacion.Checked = True
+        radio_sistema_control_radiacion.Checked = True
 
 
         TransPanel_he4_tipo_control.ocultar_des()
 
 
-        quavirix_sistema_control_aplicaciones_no.Checked = True
+        radio_sistema_control_aplicaciones_no.Checked = True
 
         TransPanel121.ocultar_des()
 
@@ -414,17 +414,17 @@ Partial Public Class Form_DB_HE
         TransPanel130.ocultar_des()
         TransPanel115.mostrar_des()
 
-        quavirix_componentes_intercambiador_si.Checked = True
+        radio_componentes_intercambiador_si.Checked = True
 
-        quavirix_componentes_valvulas_si.Checked = True
+        radio_componentes_valvulas_si.Checked = True
 
-        quavirix_componentes_vasos_expansion_abiertos_no.Checked = True
+        radio_componentes_vasos_expansion_abiertos_no.Checked = True
 
         TransPanel126.ocultar_des()
         TransPanel127.ocultar_des()
 
-        quavirix_componentes_vasos_expansion_cerrados_no.Checked = True
-        quavirix_sistema_llenado_anticongelante_no.Checked = True
+        radio_componentes_vasos_expansion_cerrados_no.Checked = True
+        radio_sistema_llenado_anticongelante_no.Checked = True
 
         Control_radio_flat355.Checked = True
 

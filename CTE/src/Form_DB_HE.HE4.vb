@@ -18,26 +18,26 @@ Partial Public Class Form_DB_HE
 
         texto_xml = texto_xml + "<componentes_bombas>"
 
-        If quavirix_componentes_bombas_materiales_si.Checked = True Then
+        If radio_componentes_bombas_materiales_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_bombas_1", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_componentes_bombas_caudal_nominal_si.Checked = True Then
+        If radio_componentes_bombas_caudal_nominal_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_bombas_2", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
 
         ' A pump-size text is added only when that size is selected and its power question is
         ' answered no. The small and large texts can both be added.
-        If quavirix_componentes_bombas_pequenho.Checked = True And quavirix_componentes_bombas_pequenho_potencia_no.Checked = True Then
+        If radio_componentes_bombas_pequenho.Checked = True And radio_componentes_bombas_pequenho_potencia_no.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_bombas_4", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_componentes_bombas_grande.Checked = True And quavirix_componentes_bombas_grande_potencia_no.Checked = True Then
+        If radio_componentes_bombas_grande.Checked = True And radio_componentes_bombas_grande_potencia_no.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_bombas_5", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_componentes_bombas_purga_si.Checked = True Then
+        If radio_componentes_bombas_purga_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_bombas_6", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
@@ -80,7 +80,7 @@ Partial Public Class Form_DB_HE
 
         End Select
 
-        If quavirix_componentes_tuberias_pintura_si.Checked = True Then
+        If radio_componentes_tuberias_pintura_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_tuberias_6", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
@@ -112,13 +112,13 @@ Partial Public Class Form_DB_HE
 
         texto_xml = texto_xml + "<componentes_valvulas>"
 
-        If quavirix_componentes_valvulas_si.Checked = True Then
+        If radio_componentes_valvulas_si.Checked = True Then
 
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_valvulas_1", idiomaToInt(), "textos_xml_DB_HE4", False)
 
         End If
 
-        If quavirix_componentes_valvulas_no.Checked = True And RichTextBox_criterios_eleccion_valvulas.Text <> "" Then
+        If radio_componentes_valvulas_no.Checked = True And RichTextBox_criterios_eleccion_valvulas.Text <> "" Then
 
             ' When valves answer no, the user's own criteria text from the rich text box is
             ' converted to XML text and written in place of a resx entry, ending its line as they do.
@@ -127,7 +127,7 @@ Partial Public Class Form_DB_HE
         End If
 
 
-        If quavirix_componentes_valvulas_seguridad_si.Checked = True Then
+        If radio_componentes_valvulas_seguridad_si.Checked = True Then
 
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_valvulas_2", idiomaToInt(), "textos_xml_DB_HE4", False)
 
@@ -147,24 +147,24 @@ Partial Public Class Form_DB_HE
 
         texto_xml = texto_xml + "<componentes_vasos_expansion>"
 
-        If quavirix_componentes_vasos_expansion_abiertos_si.Checked = True And quavirix_componentes_vasos_expansion_abiertos_llenado_si.Checked = True Then
+        If radio_componentes_vasos_expansion_abiertos_si.Checked = True And radio_componentes_vasos_expansion_abiertos_llenado_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_vasos_expansion_1", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
 
-        If quavirix_componentes_vasos_expansion_cerrados_si.Checked = True And quavirix_componentes_vasos_expansion_cerrados_expansion_si.Checked = True Then
+        If radio_componentes_vasos_expansion_cerrados_si.Checked = True And radio_componentes_vasos_expansion_cerrados_expansion_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_vasos_expansion_2", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
         ' Texts 3 and 4 need closed vessels and the transfer answer to be yes. Inside that, text 4
         ' also requires no insulation and exposure to the weather.
-        If quavirix_componentes_vasos_expansion_cerrados_si.Checked = True And quavirix_componentes_vasos_expansion_cerrados_transferencia_si.Checked = True Then
+        If radio_componentes_vasos_expansion_cerrados_si.Checked = True And radio_componentes_vasos_expansion_cerrados_transferencia_si.Checked = True Then
 
-            If quavirix_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Checked = True Then
+            If radio_componentes_vasos_expansion_cerrados_transferencia_dimensionado_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_vasos_expansion_3", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
 
-            If quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Checked = True And quavirix_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Checked = True Then
+            If radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no.Checked = True And radio_componentes_vasos_expansion_cerrados_transferencia_intemperie_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_vasos_expansion_4", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
 
@@ -191,12 +191,12 @@ Partial Public Class Form_DB_HE
 
         ' Text 1 needs both the vapour answer and automatic purgers to be yes. The vapour-no
         ' branch below handles the remaining answers.
-        If quavirix_componentes_purgadores_vapor_si.Checked = True And quavirix_componentes_purgadores_vapor_si_automaticos_si.Checked = True Then
+        If radio_componentes_purgadores_vapor_si.Checked = True And radio_componentes_purgadores_vapor_si_automaticos_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_purgadores_1", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_componentes_purgadores_vapor_no.Checked = True Then
-            If quavirix_componentes_purgadores_vapor_no_automaticos_si.Checked = True And quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Checked = True Then
+        If radio_componentes_purgadores_vapor_no.Checked = True Then
+            If radio_componentes_purgadores_vapor_no_automaticos_si.Checked = True And radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Checked = True Then
                 zona_climatica = ""
                 zona_climatica = obtener_zona_Climatica_DB_HE4()
 
@@ -220,7 +220,7 @@ Partial Public Class Form_DB_HE
                 If zona_climatica <> "" Then texto_xml = texto_xml + texto_purgador_2
             End If
 
-            If quavirix_componentes_purgadores_vapor_no_automaticos_no.Checked = True Then
+            If radio_componentes_purgadores_vapor_no_automaticos_no.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_purgadores_3", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
 
@@ -240,35 +240,35 @@ Partial Public Class Form_DB_HE
 
         texto_xml = texto_xml + "<componentes_sistema_llenado>"
 
-        If quavirix_sistema_llenado_riesgo_heladas_si.Checked = True Then
+        If radio_sistema_llenado_riesgo_heladas_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_1", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_sistema_llenado_pureza_agua_si.Checked = True Then
+        If radio_sistema_llenado_pureza_agua_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_2", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
         ' Text 3 depends on frost risk or water-purity risk being present together with alguna_si.
         ' Only when neither risk is present can the ninguna branch add text 4, or, with ninguna_no,
         ' text 5 if manual filling is chosen (its question shows on ninguna_no).
-        If quavirix_sistema_llenado_riesgo_heladas_si.Checked = True Or quavirix_sistema_llenado_pureza_agua_si.Checked = True Then
-            If quavirix_sistema_llenado_alguna_si.Checked = True Then
+        If radio_sistema_llenado_riesgo_heladas_si.Checked = True Or radio_sistema_llenado_pureza_agua_si.Checked = True Then
+            If radio_sistema_llenado_alguna_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_3", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
         Else
-            If quavirix_sistema_llenado_ninguna_si.Checked = True Then
+            If radio_sistema_llenado_ninguna_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_4", idiomaToInt(), "textos_xml_DB_HE4", False)
-            ElseIf quavirix_sistema_llenado_ninguna_no_manual_si.Checked = True Then
+            ElseIf radio_sistema_llenado_ninguna_no_manual_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_5", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
         End If
 
-        If quavirix_sistema_llenado_deposiciones_si.Checked = True Then
+        If radio_sistema_llenado_deposiciones_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_6", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_sistema_llenado_anticongelante_si.Checked = True Then
-            If quavirix_sistema_llenado_anticongelante_si_relleno_manual_si.Checked = True Then
+        If radio_sistema_llenado_anticongelante_si.Checked = True Then
+            If radio_sistema_llenado_anticongelante_si_relleno_manual_si.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_7", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
         End If
@@ -276,21 +276,21 @@ Partial Public Class Form_DB_HE
 
         ' Text 8 is added when either deposits or antifreeze is present and mains water is
         ' answered no. It is independent of texts 6 and 7 above it.
-        If quavirix_sistema_llenado_deposiciones_si.Checked = True Or quavirix_sistema_llenado_anticongelante_si.Checked = True Then
-            If quavirix_sistema_llenado_agua_red_no.Checked = True Then
+        If radio_sistema_llenado_deposiciones_si.Checked = True Or radio_sistema_llenado_anticongelante_si.Checked = True Then
+            If radio_sistema_llenado_agua_red_no.Checked = True Then
                 texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_8", idiomaToInt(), "textos_xml_DB_HE4", False)
             End If
         End If
 
-        If quavirix_sistema_llenado_aportes_si.Checked = True Then
+        If radio_sistema_llenado_aportes_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_9", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_sistema_llenado_automaticas_si.Checked = True Then
+        If radio_sistema_llenado_automaticas_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_10", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_sistema_llenado_automaticas_no.Checked = True Then
+        If radio_sistema_llenado_automaticas_no.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_llenado_11", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
@@ -308,26 +308,26 @@ Partial Public Class Form_DB_HE
 
         texto_xml = texto_xml + "<componentes_sistema_electrico>"
 
-        If quavirix_sistema_electrico_localizacion_si.Checked = True Then
+        If radio_sistema_electrico_localizacion_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_electrico_1", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
 
         ' Text 2 needs both the probe answer and its sensor sub-answer. Text 3 depends on a
         ' separate sensor control.
-        If quavirix_sistema_electrico_sondas_si.Checked = True And quavirix_sistema_electrico_sondas_si_sensores_si.Checked = True Then
+        If radio_sistema_electrico_sondas_si.Checked = True And radio_sistema_electrico_sondas_si_sensores_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_electrico_2", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_sistema_electrico_sensores_si.Checked = True Then
+        If radio_sistema_electrico_sensores_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_electrico_3", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_sistema_electrico_sondas_ubicacion_si.Checked = True Then
+        If radio_sistema_electrico_sondas_ubicacion_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_electrico_4", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
-        If quavirix_sistema_electrico_sondas_union_si.Checked = True Then
+        If radio_sistema_electrico_sondas_union_si.Checked = True Then
             texto_xml = texto_xml + Idiomas.IdiomasUtilidades.leer_arquivo_resx("componentes_sistema_electrico_5", idiomaToInt(), "textos_xml_DB_HE4", False)
         End If
 
@@ -474,8 +474,8 @@ Partial Public Class Form_DB_HE
     ''' <summary>
     ''' The control-type settings apply only to forced circulation, so they are disabled otherwise.
     ''' </summary>
-    Private Sub quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.CheckedChanged
-        If quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Checked = True Then
+    Private Sub radio_condiciones_generales_10m_captacion_circulacion_forzada_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_condiciones_generales_10m_captacion_circulacion_forzada_si.CheckedChanged
+        If radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Checked = True Then
             Groupb65.Enabled = True
             TransPanel_he4_tipo_control.Enabled = True
         Else
@@ -489,7 +489,7 @@ Partial Public Class Form_DB_HE
     ''' This handler and the serie handler both set Groupb104.Visible. When both controls change
     ''' together, whichever handler runs last decides.
     ''' </summary>
-    Private Sub quavirix_sistema_captacion_fila_captadores_paralelo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_sistema_captacion_fila_captadores_paralelo.CheckedChanged
+    Private Sub radio_sistema_captacion_fila_captadores_paralelo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_sistema_captacion_fila_captadores_paralelo.CheckedChanged
 
         If sender.checked = True Then
 
@@ -502,7 +502,7 @@ Partial Public Class Form_DB_HE
 
     End Sub
 
-    Private Sub quavirix_sistema_captacion_fila_captadores_serie_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_sistema_captacion_fila_captadores_serie.CheckedChanged
+    Private Sub radio_sistema_captacion_fila_captadores_serie_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_sistema_captacion_fila_captadores_serie.CheckedChanged
         If sender.checked = True Then
             Groupb104.Visible = False
         Else
@@ -511,7 +511,7 @@ Partial Public Class Form_DB_HE
 
     End Sub
 
-    Private Sub quavirix_componentes_vasos_expansion_cerrados_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_componentes_vasos_expansion_cerrados_si.CheckedChanged
+    Private Sub radio_componentes_vasos_expansion_cerrados_si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_componentes_vasos_expansion_cerrados_si.CheckedChanged
 
         If sender.checked = True Then
             Groupb126.Visible = True
@@ -789,7 +789,7 @@ Partial Public Class Form_DB_HE
     ''' <summary>
     ''' Changing this option alters which panels are laid out, so the panels are placed again.
     ''' </summary>
-    Private Sub quavirix_DB_HE4_condiciones_componentes_memorias_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_DB_HE4_condiciones_componentes_memorias.CheckedChanged
+    Private Sub radio_DB_HE4_condiciones_componentes_memorias_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_DB_HE4_condiciones_componentes_memorias.CheckedChanged
         coloca_paneles()
     End Sub
 

@@ -21,8 +21,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb136.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb136.Controls.Add(Me.Control_informacion_HE4_componentes_sistema_llenado_sistema_automatico)
         Me.Groupb136.Controls.Add(Me.Label754)
-        Me.Groupb136.Controls.Add(Me.quavirix_sistema_llenado_ninguna_no)
-        Me.Groupb136.Controls.Add(Me.quavirix_sistema_llenado_ninguna_si)
+        Me.Groupb136.Controls.Add(Me.radio_sistema_llenado_ninguna_no)
+        Me.Groupb136.Controls.Add(Me.radio_sistema_llenado_ninguna_si)
         Me.Groupb136.Location = New System.Drawing.Point(0, -8)
         Me.Groupb136.Name = "Groupb136"
         Me.Groupb136.Size = New System.Drawing.Size(400, 160)
@@ -51,34 +51,34 @@ Partial Public Class Form_DB_HE
         "o para el circuito primario cuyas características incumplan esta Sección del Cód" & _
         "igo Técnico o con una concentración de anticongelante más baja. ?"
         '
-        'quavirix_sistema_llenado_ninguna_no
+        'radio_sistema_llenado_ninguna_no
         '
-        Me.quavirix_sistema_llenado_ninguna_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_ninguna_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_ninguna_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_ninguna_no.Checked = True
-        Me.quavirix_sistema_llenado_ninguna_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_ninguna_no.Location = New System.Drawing.Point(16, 134)
-        Me.quavirix_sistema_llenado_ninguna_no.Name = "quavirix_sistema_llenado_ninguna_no"
-        Me.quavirix_sistema_llenado_ninguna_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_ninguna_no.sPanel = "TransPanel_sistema_llenado_ninguna_opcion_manual"
-        Me.quavirix_sistema_llenado_ninguna_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_ninguna_no.TabStop = True
-        Me.quavirix_sistema_llenado_ninguna_no.Tag = "2"
-        Me.quavirix_sistema_llenado_ninguna_no.Text = "No"
+        Me.radio_sistema_llenado_ninguna_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_ninguna_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_ninguna_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_ninguna_no.Checked = True
+        Me.radio_sistema_llenado_ninguna_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_ninguna_no.Location = New System.Drawing.Point(16, 134)
+        Me.radio_sistema_llenado_ninguna_no.Name = "radio_sistema_llenado_ninguna_no"
+        Me.radio_sistema_llenado_ninguna_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_ninguna_no.sPanel = "TransPanel_sistema_llenado_ninguna_opcion_manual"
+        Me.radio_sistema_llenado_ninguna_no.TabIndex = 0
+        Me.radio_sistema_llenado_ninguna_no.TabStop = True
+        Me.radio_sistema_llenado_ninguna_no.Tag = "2"
+        Me.radio_sistema_llenado_ninguna_no.Text = "No"
         '
-        'quavirix_sistema_llenado_ninguna_si
+        'radio_sistema_llenado_ninguna_si
         '
-        Me.quavirix_sistema_llenado_ninguna_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_ninguna_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_ninguna_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_ninguna_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_ninguna_si.Location = New System.Drawing.Point(16, 118)
-        Me.quavirix_sistema_llenado_ninguna_si.Name = "quavirix_sistema_llenado_ninguna_si"
-        Me.quavirix_sistema_llenado_ninguna_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_ninguna_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_ninguna_si.Tag = "1"
-        Me.quavirix_sistema_llenado_ninguna_si.Text = "Si"
+        Me.radio_sistema_llenado_ninguna_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_ninguna_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_ninguna_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_ninguna_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_ninguna_si.Location = New System.Drawing.Point(16, 118)
+        Me.radio_sistema_llenado_ninguna_si.Name = "radio_sistema_llenado_ninguna_si"
+        Me.radio_sistema_llenado_ninguna_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_ninguna_si.TabIndex = 1
+        Me.radio_sistema_llenado_ninguna_si.Tag = "1"
+        Me.radio_sistema_llenado_ninguna_si.Text = "Si"
         '
         'TransPanel_sistema_llenado_ninguna_opcion_manual
         '
@@ -103,8 +103,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb127.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb127.Controls.Add(Me.Control_advertencia101)
         Me.Groupb127.Controls.Add(Me.Label743)
-        Me.Groupb127.Controls.Add(Me.quavirix_sistema_llenado_ninguna_no_manual_no)
-        Me.Groupb127.Controls.Add(Me.quavirix_sistema_llenado_ninguna_no_manual_si)
+        Me.Groupb127.Controls.Add(Me.radio_sistema_llenado_ninguna_no_manual_no)
+        Me.Groupb127.Controls.Add(Me.radio_sistema_llenado_ninguna_no_manual_si)
         Me.Groupb127.Location = New System.Drawing.Point(0, -8)
         Me.Groupb127.Name = "Groupb127"
         Me.Groupb127.Size = New System.Drawing.Size(368, 158)
@@ -133,42 +133,42 @@ Partial Public Class Form_DB_HE
         Me.Label743.Text = "¿Se instalará un sistema de llenado manual que permita llenar el circuito y mante" & _
         "nerlo presurizado?"
         '
-        'quavirix_sistema_llenado_ninguna_no_manual_no
+        'radio_sistema_llenado_ninguna_no_manual_no
         '
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.Location = New System.Drawing.Point(16, 130)
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.Name = "quavirix_sistema_llenado_ninguna_no_manual_no"
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.sAdvertencia = "Control_advertencia101"
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.Tag = "2"
-        Me.quavirix_sistema_llenado_ninguna_no_manual_no.Text = "No"
+        Me.radio_sistema_llenado_ninguna_no_manual_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_ninguna_no_manual_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_ninguna_no_manual_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_ninguna_no_manual_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_ninguna_no_manual_no.Location = New System.Drawing.Point(16, 130)
+        Me.radio_sistema_llenado_ninguna_no_manual_no.Name = "radio_sistema_llenado_ninguna_no_manual_no"
+        Me.radio_sistema_llenado_ninguna_no_manual_no.sAdvertencia = "Control_advertencia101"
+        Me.radio_sistema_llenado_ninguna_no_manual_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_ninguna_no_manual_no.TabIndex = 0
+        Me.radio_sistema_llenado_ninguna_no_manual_no.Tag = "2"
+        Me.radio_sistema_llenado_ninguna_no_manual_no.Text = "No"
         '
-        'quavirix_sistema_llenado_ninguna_no_manual_si
+        'radio_sistema_llenado_ninguna_no_manual_si
         '
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.Checked = True
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.Location = New System.Drawing.Point(16, 114)
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.Name = "quavirix_sistema_llenado_ninguna_no_manual_si"
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.TabStop = True
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.Tag = "1"
-        Me.quavirix_sistema_llenado_ninguna_no_manual_si.Text = "Si"
+        Me.radio_sistema_llenado_ninguna_no_manual_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_ninguna_no_manual_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_ninguna_no_manual_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_ninguna_no_manual_si.Checked = True
+        Me.radio_sistema_llenado_ninguna_no_manual_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_ninguna_no_manual_si.Location = New System.Drawing.Point(16, 114)
+        Me.radio_sistema_llenado_ninguna_no_manual_si.Name = "radio_sistema_llenado_ninguna_no_manual_si"
+        Me.radio_sistema_llenado_ninguna_no_manual_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_ninguna_no_manual_si.TabIndex = 1
+        Me.radio_sistema_llenado_ninguna_no_manual_si.TabStop = True
+        Me.radio_sistema_llenado_ninguna_no_manual_si.Tag = "1"
+        Me.radio_sistema_llenado_ninguna_no_manual_si.Text = "Si"
         '
         'Groupb134
         '
         Me.Groupb134.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb134.Controls.Add(Me.Control_informacion_HE4_componentes_sistema_llenado_ph)
         Me.Groupb134.Controls.Add(Me.Label752)
-        Me.Groupb134.Controls.Add(Me.quavirix_sistema_llenado_pureza_agua_no)
-        Me.Groupb134.Controls.Add(Me.quavirix_sistema_llenado_pureza_agua_si)
+        Me.Groupb134.Controls.Add(Me.radio_sistema_llenado_pureza_agua_no)
+        Me.Groupb134.Controls.Add(Me.radio_sistema_llenado_pureza_agua_si)
         Me.Groupb134.Location = New System.Drawing.Point(20, 144)
         Me.Groupb134.Name = "Groupb134"
         Me.Groupb134.Size = New System.Drawing.Size(400, 108)
@@ -195,40 +195,40 @@ Partial Public Class Form_DB_HE
         Me.Label752.Text = "¿La fuente habitual de suministro de agua incumple las condiciones de pH y pureza" & _
         " requeridas en esta Sección del Código Técnico?"
         '
-        'quavirix_sistema_llenado_pureza_agua_no
+        'radio_sistema_llenado_pureza_agua_no
         '
-        Me.quavirix_sistema_llenado_pureza_agua_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_pureza_agua_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_pureza_agua_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_pureza_agua_no.Checked = True
-        Me.quavirix_sistema_llenado_pureza_agua_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_pureza_agua_no.Location = New System.Drawing.Point(16, 82)
-        Me.quavirix_sistema_llenado_pureza_agua_no.Name = "quavirix_sistema_llenado_pureza_agua_no"
-        Me.quavirix_sistema_llenado_pureza_agua_no.Size = New System.Drawing.Size(212, 17)
-        Me.quavirix_sistema_llenado_pureza_agua_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_pureza_agua_no.TabStop = True
-        Me.quavirix_sistema_llenado_pureza_agua_no.Tag = "2"
-        Me.quavirix_sistema_llenado_pureza_agua_no.Text = "No"
+        Me.radio_sistema_llenado_pureza_agua_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_pureza_agua_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_pureza_agua_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_pureza_agua_no.Checked = True
+        Me.radio_sistema_llenado_pureza_agua_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_pureza_agua_no.Location = New System.Drawing.Point(16, 82)
+        Me.radio_sistema_llenado_pureza_agua_no.Name = "radio_sistema_llenado_pureza_agua_no"
+        Me.radio_sistema_llenado_pureza_agua_no.Size = New System.Drawing.Size(212, 17)
+        Me.radio_sistema_llenado_pureza_agua_no.TabIndex = 0
+        Me.radio_sistema_llenado_pureza_agua_no.TabStop = True
+        Me.radio_sistema_llenado_pureza_agua_no.Tag = "2"
+        Me.radio_sistema_llenado_pureza_agua_no.Text = "No"
         '
-        'quavirix_sistema_llenado_pureza_agua_si
+        'radio_sistema_llenado_pureza_agua_si
         '
-        Me.quavirix_sistema_llenado_pureza_agua_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_pureza_agua_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_pureza_agua_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_pureza_agua_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_pureza_agua_si.Location = New System.Drawing.Point(16, 66)
-        Me.quavirix_sistema_llenado_pureza_agua_si.Name = "quavirix_sistema_llenado_pureza_agua_si"
-        Me.quavirix_sistema_llenado_pureza_agua_si.Size = New System.Drawing.Size(212, 17)
-        Me.quavirix_sistema_llenado_pureza_agua_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_pureza_agua_si.Tag = "1"
-        Me.quavirix_sistema_llenado_pureza_agua_si.Text = "Si"
+        Me.radio_sistema_llenado_pureza_agua_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_pureza_agua_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_pureza_agua_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_pureza_agua_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_pureza_agua_si.Location = New System.Drawing.Point(16, 66)
+        Me.radio_sistema_llenado_pureza_agua_si.Name = "radio_sistema_llenado_pureza_agua_si"
+        Me.radio_sistema_llenado_pureza_agua_si.Size = New System.Drawing.Size(212, 17)
+        Me.radio_sistema_llenado_pureza_agua_si.TabIndex = 1
+        Me.radio_sistema_llenado_pureza_agua_si.Tag = "1"
+        Me.radio_sistema_llenado_pureza_agua_si.Text = "Si"
         '
         'Groupb126
         '
         Me.Groupb126.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb126.Controls.Add(Me.Label742)
-        Me.Groupb126.Controls.Add(Me.quavirix_sistema_llenado_riesgo_heladas_no)
-        Me.Groupb126.Controls.Add(Me.quavirix_sistema_llenado_riesgo_heladas_si)
+        Me.Groupb126.Controls.Add(Me.radio_sistema_llenado_riesgo_heladas_no)
+        Me.Groupb126.Controls.Add(Me.radio_sistema_llenado_riesgo_heladas_si)
         Me.Groupb126.Location = New System.Drawing.Point(20, 50)
         Me.Groupb126.Name = "Groupb126"
         Me.Groupb126.Size = New System.Drawing.Size(400, 92)
@@ -245,33 +245,33 @@ Partial Public Class Form_DB_HE
         Me.Label742.Text = "¿Por el emplazamiento de la instalación, en alguna época del año pueda existir rie" & _
         "sgo de heladas?"
         '
-        'quavirix_sistema_llenado_riesgo_heladas_no
+        'radio_sistema_llenado_riesgo_heladas_no
         '
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.Checked = True
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.Location = New System.Drawing.Point(16, 68)
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.Name = "quavirix_sistema_llenado_riesgo_heladas_no"
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.TabStop = True
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.Tag = "2"
-        Me.quavirix_sistema_llenado_riesgo_heladas_no.Text = "No"
+        Me.radio_sistema_llenado_riesgo_heladas_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_riesgo_heladas_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_riesgo_heladas_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_riesgo_heladas_no.Checked = True
+        Me.radio_sistema_llenado_riesgo_heladas_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_riesgo_heladas_no.Location = New System.Drawing.Point(16, 68)
+        Me.radio_sistema_llenado_riesgo_heladas_no.Name = "radio_sistema_llenado_riesgo_heladas_no"
+        Me.radio_sistema_llenado_riesgo_heladas_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_llenado_riesgo_heladas_no.TabIndex = 0
+        Me.radio_sistema_llenado_riesgo_heladas_no.TabStop = True
+        Me.radio_sistema_llenado_riesgo_heladas_no.Tag = "2"
+        Me.radio_sistema_llenado_riesgo_heladas_no.Text = "No"
         '
-        'quavirix_sistema_llenado_riesgo_heladas_si
+        'radio_sistema_llenado_riesgo_heladas_si
         '
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.Location = New System.Drawing.Point(16, 52)
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.Name = "quavirix_sistema_llenado_riesgo_heladas_si"
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.Tag = "1"
-        Me.quavirix_sistema_llenado_riesgo_heladas_si.Text = "Si"
+        Me.radio_sistema_llenado_riesgo_heladas_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_riesgo_heladas_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_riesgo_heladas_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_riesgo_heladas_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_riesgo_heladas_si.Location = New System.Drawing.Point(16, 52)
+        Me.radio_sistema_llenado_riesgo_heladas_si.Name = "radio_sistema_llenado_riesgo_heladas_si"
+        Me.radio_sistema_llenado_riesgo_heladas_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_sistema_llenado_riesgo_heladas_si.TabIndex = 1
+        Me.radio_sistema_llenado_riesgo_heladas_si.Tag = "1"
+        Me.radio_sistema_llenado_riesgo_heladas_si.Text = "Si"
         '
         'Label744
         '
@@ -289,8 +289,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb137.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb137.Controls.Add(Me.Label755)
-        Me.Groupb137.Controls.Add(Me.quavirix_sistema_llenado_deposiciones_no)
-        Me.Groupb137.Controls.Add(Me.quavirix_sistema_llenado_deposiciones_si)
+        Me.Groupb137.Controls.Add(Me.radio_sistema_llenado_deposiciones_no)
+        Me.Groupb137.Controls.Add(Me.radio_sistema_llenado_deposiciones_si)
         Me.Groupb137.Location = New System.Drawing.Point(20, 416)
         Me.Groupb137.Name = "Groupb137"
         Me.Groupb137.Size = New System.Drawing.Size(400, 92)
@@ -307,33 +307,33 @@ Partial Public Class Form_DB_HE
         Me.Label755.Text = "¿El agua de red puede dar lugar a incrustaciones, deposiciones o ataques en el ci" & _
         "rcuito?"
         '
-        'quavirix_sistema_llenado_deposiciones_no
+        'radio_sistema_llenado_deposiciones_no
         '
-        Me.quavirix_sistema_llenado_deposiciones_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_deposiciones_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_deposiciones_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_deposiciones_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_deposiciones_no.Location = New System.Drawing.Point(16, 66)
-        Me.quavirix_sistema_llenado_deposiciones_no.Name = "quavirix_sistema_llenado_deposiciones_no"
-        Me.quavirix_sistema_llenado_deposiciones_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_deposiciones_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_deposiciones_no.Tag = "2"
-        Me.quavirix_sistema_llenado_deposiciones_no.Text = "No"
+        Me.radio_sistema_llenado_deposiciones_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_deposiciones_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_deposiciones_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_deposiciones_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_deposiciones_no.Location = New System.Drawing.Point(16, 66)
+        Me.radio_sistema_llenado_deposiciones_no.Name = "radio_sistema_llenado_deposiciones_no"
+        Me.radio_sistema_llenado_deposiciones_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_deposiciones_no.TabIndex = 0
+        Me.radio_sistema_llenado_deposiciones_no.Tag = "2"
+        Me.radio_sistema_llenado_deposiciones_no.Text = "No"
         '
-        'quavirix_sistema_llenado_deposiciones_si
+        'radio_sistema_llenado_deposiciones_si
         '
-        Me.quavirix_sistema_llenado_deposiciones_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_deposiciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_deposiciones_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_deposiciones_si.Checked = True
-        Me.quavirix_sistema_llenado_deposiciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_deposiciones_si.Location = New System.Drawing.Point(16, 50)
-        Me.quavirix_sistema_llenado_deposiciones_si.Name = "quavirix_sistema_llenado_deposiciones_si"
-        Me.quavirix_sistema_llenado_deposiciones_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_deposiciones_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_deposiciones_si.TabStop = True
-        Me.quavirix_sistema_llenado_deposiciones_si.Tag = "1"
-        Me.quavirix_sistema_llenado_deposiciones_si.Text = "Si"
+        Me.radio_sistema_llenado_deposiciones_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_deposiciones_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_deposiciones_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_deposiciones_si.Checked = True
+        Me.radio_sistema_llenado_deposiciones_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_deposiciones_si.Location = New System.Drawing.Point(16, 50)
+        Me.radio_sistema_llenado_deposiciones_si.Name = "radio_sistema_llenado_deposiciones_si"
+        Me.radio_sistema_llenado_deposiciones_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_deposiciones_si.TabIndex = 1
+        Me.radio_sistema_llenado_deposiciones_si.TabStop = True
+        Me.radio_sistema_llenado_deposiciones_si.Tag = "1"
+        Me.radio_sistema_llenado_deposiciones_si.Text = "Si"
         '
         'TransPanel_sistema_llenado_alguna_opcion
         '
@@ -357,8 +357,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb135.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb135.Controls.Add(Me.Control_advertencia100)
         Me.Groupb135.Controls.Add(Me.Label753)
-        Me.Groupb135.Controls.Add(Me.quavirix_sistema_llenado_alguna_no)
-        Me.Groupb135.Controls.Add(Me.quavirix_sistema_llenado_alguna_si)
+        Me.Groupb135.Controls.Add(Me.radio_sistema_llenado_alguna_no)
+        Me.Groupb135.Controls.Add(Me.radio_sistema_llenado_alguna_si)
         Me.Groupb135.Location = New System.Drawing.Point(0, -8)
         Me.Groupb135.Name = "Groupb135"
         Me.Groupb135.Size = New System.Drawing.Size(400, 158)
@@ -389,34 +389,34 @@ Partial Public Class Form_DB_HE
         "o para el circuito primario cuyas características incumplan esta Sección del Cód" & _
         "igo Técnico o con una concentración de anticongelante más baja. ?"
         '
-        'quavirix_sistema_llenado_alguna_no
+        'radio_sistema_llenado_alguna_no
         '
-        Me.quavirix_sistema_llenado_alguna_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_alguna_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_alguna_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_alguna_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_alguna_no.Location = New System.Drawing.Point(16, 132)
-        Me.quavirix_sistema_llenado_alguna_no.Name = "quavirix_sistema_llenado_alguna_no"
-        Me.quavirix_sistema_llenado_alguna_no.sAdvertencia = "Control_advertencia100"
-        Me.quavirix_sistema_llenado_alguna_no.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_alguna_no.TabIndex = 0
-        Me.quavirix_sistema_llenado_alguna_no.Tag = "2"
-        Me.quavirix_sistema_llenado_alguna_no.Text = "No"
+        Me.radio_sistema_llenado_alguna_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_alguna_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_alguna_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_alguna_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_alguna_no.Location = New System.Drawing.Point(16, 132)
+        Me.radio_sistema_llenado_alguna_no.Name = "radio_sistema_llenado_alguna_no"
+        Me.radio_sistema_llenado_alguna_no.sAdvertencia = "Control_advertencia100"
+        Me.radio_sistema_llenado_alguna_no.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_alguna_no.TabIndex = 0
+        Me.radio_sistema_llenado_alguna_no.Tag = "2"
+        Me.radio_sistema_llenado_alguna_no.Text = "No"
         '
-        'quavirix_sistema_llenado_alguna_si
+        'radio_sistema_llenado_alguna_si
         '
-        Me.quavirix_sistema_llenado_alguna_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_sistema_llenado_alguna_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_llenado_alguna_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_llenado_alguna_si.Checked = True
-        Me.quavirix_sistema_llenado_alguna_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_llenado_alguna_si.Location = New System.Drawing.Point(16, 116)
-        Me.quavirix_sistema_llenado_alguna_si.Name = "quavirix_sistema_llenado_alguna_si"
-        Me.quavirix_sistema_llenado_alguna_si.Size = New System.Drawing.Size(216, 17)
-        Me.quavirix_sistema_llenado_alguna_si.TabIndex = 1
-        Me.quavirix_sistema_llenado_alguna_si.TabStop = True
-        Me.quavirix_sistema_llenado_alguna_si.Tag = "1"
-        Me.quavirix_sistema_llenado_alguna_si.Text = "Si"
+        Me.radio_sistema_llenado_alguna_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_sistema_llenado_alguna_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_llenado_alguna_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_llenado_alguna_si.Checked = True
+        Me.radio_sistema_llenado_alguna_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_llenado_alguna_si.Location = New System.Drawing.Point(16, 116)
+        Me.radio_sistema_llenado_alguna_si.Name = "radio_sistema_llenado_alguna_si"
+        Me.radio_sistema_llenado_alguna_si.Size = New System.Drawing.Size(216, 17)
+        Me.radio_sistema_llenado_alguna_si.TabIndex = 1
+        Me.radio_sistema_llenado_alguna_si.TabStop = True
+        Me.radio_sistema_llenado_alguna_si.Tag = "1"
+        Me.radio_sistema_llenado_alguna_si.Text = "Si"
         '
         'pnl_HE_Seccion4_42
         '
@@ -435,8 +435,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Groupb128.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb128.Controls.Add(Me.Label745)
-        Me.Groupb128.Controls.Add(Me.quavirix_componentes_purgadores_vapor_no)
-        Me.Groupb128.Controls.Add(Me.quavirix_componentes_purgadores_vapor_si)
+        Me.Groupb128.Controls.Add(Me.radio_componentes_purgadores_vapor_no)
+        Me.Groupb128.Controls.Add(Me.radio_componentes_purgadores_vapor_si)
         Me.Groupb128.Location = New System.Drawing.Point(16, 64)
         Me.Groupb128.Name = "Groupb128"
         Me.Groupb128.Size = New System.Drawing.Size(400, 120)
@@ -452,35 +452,35 @@ Partial Public Class Form_DB_HE
         Me.Label745.TabIndex = 51
         Me.Label745.Text = "¿Se  prevé la formación de vapor en el circuito.?"
         '
-        'quavirix_componentes_purgadores_vapor_no
+        'radio_componentes_purgadores_vapor_no
         '
-        Me.quavirix_componentes_purgadores_vapor_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_purgadores_vapor_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_purgadores_vapor_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_purgadores_vapor_no.Checked = True
-        Me.quavirix_componentes_purgadores_vapor_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_purgadores_vapor_no.Location = New System.Drawing.Point(16, 94)
-        Me.quavirix_componentes_purgadores_vapor_no.Name = "quavirix_componentes_purgadores_vapor_no"
-        Me.quavirix_componentes_purgadores_vapor_no.Size = New System.Drawing.Size(156, 17)
-        Me.quavirix_componentes_purgadores_vapor_no.sPanel = "TransPanel_purgadores_vapor_no"
-        Me.quavirix_componentes_purgadores_vapor_no.TabIndex = 0
-        Me.quavirix_componentes_purgadores_vapor_no.TabStop = True
-        Me.quavirix_componentes_purgadores_vapor_no.Tag = "2"
-        Me.quavirix_componentes_purgadores_vapor_no.Text = "No"
+        Me.radio_componentes_purgadores_vapor_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_purgadores_vapor_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_purgadores_vapor_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_purgadores_vapor_no.Checked = True
+        Me.radio_componentes_purgadores_vapor_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_purgadores_vapor_no.Location = New System.Drawing.Point(16, 94)
+        Me.radio_componentes_purgadores_vapor_no.Name = "radio_componentes_purgadores_vapor_no"
+        Me.radio_componentes_purgadores_vapor_no.Size = New System.Drawing.Size(156, 17)
+        Me.radio_componentes_purgadores_vapor_no.sPanel = "TransPanel_purgadores_vapor_no"
+        Me.radio_componentes_purgadores_vapor_no.TabIndex = 0
+        Me.radio_componentes_purgadores_vapor_no.TabStop = True
+        Me.radio_componentes_purgadores_vapor_no.Tag = "2"
+        Me.radio_componentes_purgadores_vapor_no.Text = "No"
         '
-        'quavirix_componentes_purgadores_vapor_si
+        'radio_componentes_purgadores_vapor_si
         '
-        Me.quavirix_componentes_purgadores_vapor_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_purgadores_vapor_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_purgadores_vapor_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_purgadores_vapor_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_purgadores_vapor_si.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_componentes_purgadores_vapor_si.Name = "quavirix_componentes_purgadores_vapor_si"
-        Me.quavirix_componentes_purgadores_vapor_si.Size = New System.Drawing.Size(156, 17)
-        Me.quavirix_componentes_purgadores_vapor_si.sPanel = "TransPanel_purgadores_vapor_si"
-        Me.quavirix_componentes_purgadores_vapor_si.TabIndex = 1
-        Me.quavirix_componentes_purgadores_vapor_si.Tag = "1"
-        Me.quavirix_componentes_purgadores_vapor_si.Text = "Si"
+        Me.radio_componentes_purgadores_vapor_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_purgadores_vapor_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_purgadores_vapor_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_purgadores_vapor_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_purgadores_vapor_si.Location = New System.Drawing.Point(16, 78)
+        Me.radio_componentes_purgadores_vapor_si.Name = "radio_componentes_purgadores_vapor_si"
+        Me.radio_componentes_purgadores_vapor_si.Size = New System.Drawing.Size(156, 17)
+        Me.radio_componentes_purgadores_vapor_si.sPanel = "TransPanel_purgadores_vapor_si"
+        Me.radio_componentes_purgadores_vapor_si.TabIndex = 1
+        Me.radio_componentes_purgadores_vapor_si.Tag = "1"
+        Me.radio_componentes_purgadores_vapor_si.Text = "Si"
         '
         'Label747
         '
@@ -517,8 +517,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb132.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb132.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb132.Controls.Add(Me.Label750)
-        Me.Groupb132.Controls.Add(Me.quavirix_componentes_purgadores_vapor_no_automaticos_no)
-        Me.Groupb132.Controls.Add(Me.quavirix_componentes_purgadores_vapor_no_automaticos_si)
+        Me.Groupb132.Controls.Add(Me.radio_componentes_purgadores_vapor_no_automaticos_no)
+        Me.Groupb132.Controls.Add(Me.radio_componentes_purgadores_vapor_no_automaticos_si)
         Me.Groupb132.Location = New System.Drawing.Point(0, -8)
         Me.Groupb132.Name = "Groupb132"
         Me.Groupb132.Size = New System.Drawing.Size(368, 120)
@@ -534,33 +534,33 @@ Partial Public Class Form_DB_HE
         Me.Label750.TabIndex = 51
         Me.Label750.Text = "¿Se instalan purgadores automáticos?"
         '
-        'quavirix_componentes_purgadores_vapor_no_automaticos_no
+        'radio_componentes_purgadores_vapor_no_automaticos_no
         '
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.Location = New System.Drawing.Point(16, 94)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.Name = "quavirix_componentes_purgadores_vapor_no_automaticos_no"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.Size = New System.Drawing.Size(172, 17)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.TabIndex = 0
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.Tag = "2"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_no.Text = "No"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.Location = New System.Drawing.Point(16, 94)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.Name = "radio_componentes_purgadores_vapor_no_automaticos_no"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.Size = New System.Drawing.Size(172, 17)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.TabIndex = 0
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.Tag = "2"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_no.Text = "No"
         '
-        'quavirix_componentes_purgadores_vapor_no_automaticos_si
+        'radio_componentes_purgadores_vapor_no_automaticos_si
         '
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.Checked = True
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.Name = "quavirix_componentes_purgadores_vapor_no_automaticos_si"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.Size = New System.Drawing.Size(172, 17)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.TabIndex = 1
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.TabStop = True
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.Tag = "1"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si.Text = "Si"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.Checked = True
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.Location = New System.Drawing.Point(16, 78)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.Name = "radio_componentes_purgadores_vapor_no_automaticos_si"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.Size = New System.Drawing.Size(172, 17)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.TabIndex = 1
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.TabStop = True
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.Tag = "1"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si.Text = "Si"
         '
         'TransPanel_purgadores_vapor_no_automaticos
         '
@@ -596,8 +596,8 @@ Partial Public Class Form_DB_HE
         '
         Me.Gb_zona_climatica_purgador.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Gb_zona_climatica_purgador.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Gb_zona_climatica_purgador.Controls.Add(Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no)
-        Me.Gb_zona_climatica_purgador.Controls.Add(Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si)
+        Me.Gb_zona_climatica_purgador.Controls.Add(Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no)
+        Me.Gb_zona_climatica_purgador.Controls.Add(Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si)
         Me.Gb_zona_climatica_purgador.Controls.Add(Me.lb_purgadores_vapor_no_automaticos)
         Me.Gb_zona_climatica_purgador.Controls.Add(Me.Control_advertencia99)
         Me.Gb_zona_climatica_purgador.Location = New System.Drawing.Point(0, -8)
@@ -607,34 +607,34 @@ Partial Public Class Form_DB_HE
         Me.Gb_zona_climatica_purgador.TabStop = False
         Me.Gb_zona_climatica_purgador.Text = Nothing
         '
-        'quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no
+        'radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no
         '
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Location = New System.Drawing.Point(16, 128)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Name = "quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.sAdvertencia = "Control_advertencia99"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Size = New System.Drawing.Size(174, 17)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.TabIndex = 0
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Tag = "2"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Text = "No"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Location = New System.Drawing.Point(16, 128)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Name = "radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.sAdvertencia = "Control_advertencia99"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Size = New System.Drawing.Size(174, 17)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.TabIndex = 0
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Tag = "2"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_no.Text = "No"
         '
-        'quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si
+        'radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si
         '
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Checked = True
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Location = New System.Drawing.Point(16, 112)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Name = "quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Size = New System.Drawing.Size(174, 17)
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.TabIndex = 1
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.TabStop = True
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Tag = "1"
-        Me.quavirix_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Text = "Si"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Checked = True
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Location = New System.Drawing.Point(16, 112)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Name = "radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Size = New System.Drawing.Size(174, 17)
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.TabIndex = 1
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.TabStop = True
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Tag = "1"
+        Me.radio_componentes_purgadores_vapor_no_automaticos_si_estancamiento_si.Text = "Si"
         '
         'lb_purgadores_vapor_no_automaticos
         '
@@ -682,7 +682,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb129.Controls.Add(Me.Control_advertencia98)
         Me.Groupb129.Controls.Add(Me.Label746)
         Me.Groupb129.Controls.Add(Me.Control_radio_flat337)
-        Me.Groupb129.Controls.Add(Me.quavirix_componentes_purgadores_vapor_si_automaticos_si)
+        Me.Groupb129.Controls.Add(Me.radio_componentes_purgadores_vapor_si_automaticos_si)
         Me.Groupb129.Location = New System.Drawing.Point(0, -8)
         Me.Groupb129.Name = "Groupb129"
         Me.Groupb129.Size = New System.Drawing.Size(368, 120)

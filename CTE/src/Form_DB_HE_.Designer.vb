@@ -1,7 +1,7 @@
 Partial Class Form_DB_HE
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents quavirix_ZonaNoRepresentacion As controles.control_radio_flat
+    Friend WithEvents radio_ZonaNoRepresentacion As controles.control_radio_flat
     Friend WithEvents ccf_local_TipoActividad As controles.control_combo_flat
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion3_1 As System.Windows.Forms.Panel
@@ -9,24 +9,24 @@ Partial Class Form_DB_HE
     Friend WithEvents PictureBox59 As System.Windows.Forms.PictureBox
     Friend WithEvents lb_aplicacion_limitacion_eficiencia_iluminacion As System.Windows.Forms.Label
     Friend WithEvents Tpanel_aplicacion_eficiencia_iluminacion As controles.TransPanel
-    Friend WithEvents quavirix_aplicacion_limitacion_eficiencia_iluminacion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_aplicacion_limitacion_eficiencia_iluminacion_si As controles.control_radio_flat
+    Friend WithEvents radio_aplicacion_limitacion_eficiencia_iluminacion_no As controles.control_radio_flat
+    Friend WithEvents radio_aplicacion_limitacion_eficiencia_iluminacion_si As controles.control_radio_flat
     Friend WithEvents lb_titulo_HE3_1 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion1_21 As System.Windows.Forms.Panel
     Friend WithEvents Groupb3 As controles.Groupb
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
-    Friend WithEvents quavirix_apartado5_no As controles.control_radio_flat
-    Friend WithEvents quavirix_apartado5_si As controles.control_radio_flat
+    Friend WithEvents radio_apartado5_no As controles.control_radio_flat
+    Friend WithEvents radio_apartado5_si As controles.control_radio_flat
     Friend WithEvents Label304 As System.Windows.Forms.Label
     Friend WithEvents Groupb2 As controles.Groupb
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
-    Friend WithEvents quavirix_productos_construccion_no As controles.control_radio_flat
-    Friend WithEvents quavirix_productos_construccion_si As controles.control_radio_flat
+    Friend WithEvents radio_productos_construccion_no As controles.control_radio_flat
+    Friend WithEvents radio_productos_construccion_si As controles.control_radio_flat
     Friend WithEvents Label117 As System.Windows.Forms.Label
     Friend WithEvents Groupb1 As controles.Groupb
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
-    Friend WithEvents quavirix_apendice_terminologia_HE1_no As controles.control_radio_flat
-    Friend WithEvents quavirix_apendice_terminologia_HE1_si As controles.control_radio_flat
+    Friend WithEvents radio_apendice_terminologia_HE1_no As controles.control_radio_flat
+    Friend WithEvents radio_apendice_terminologia_HE1_si As controles.control_radio_flat
     Friend WithEvents Label338 As System.Windows.Forms.Label
     Friend WithEvents Label337 As System.Windows.Forms.Label
     Friend WithEvents pnl_HE_Seccion1_20 As System.Windows.Forms.Panel

@@ -8,26 +8,26 @@ Partial Public Class Form_DB_HE
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_DB_HE))
         Dim arrayString As String()
         '
-        'quavirix_permeabilidad_aire_no
+        'radio_permeabilidad_aire_no
         '
-        Me.quavirix_permeabilidad_aire_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_permeabilidad_aire_no.TabIndex = 0
-        Me.quavirix_permeabilidad_aire_no.Tag = "2"
-        Me.quavirix_permeabilidad_aire_no.Text = "No"
+        Me.radio_permeabilidad_aire_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_permeabilidad_aire_no.TabIndex = 0
+        Me.radio_permeabilidad_aire_no.Tag = "2"
+        Me.radio_permeabilidad_aire_no.Text = "No"
         '
-        'quavirix_permeabilidad_aire_si
+        'radio_permeabilidad_aire_si
         '
-        Me.quavirix_permeabilidad_aire_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_permeabilidad_aire_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_permeabilidad_aire_si.Checked = True
-        Me.quavirix_permeabilidad_aire_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_permeabilidad_aire_si.Location = New System.Drawing.Point(12, 16)
-        Me.quavirix_permeabilidad_aire_si.Name = "quavirix_permeabilidad_aire_si"
-        Me.quavirix_permeabilidad_aire_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_permeabilidad_aire_si.TabIndex = 1
-        Me.quavirix_permeabilidad_aire_si.TabStop = True
-        Me.quavirix_permeabilidad_aire_si.Tag = "1"
-        Me.quavirix_permeabilidad_aire_si.Text = "Si"
+        Me.radio_permeabilidad_aire_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_permeabilidad_aire_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_permeabilidad_aire_si.Checked = True
+        Me.radio_permeabilidad_aire_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_permeabilidad_aire_si.Location = New System.Drawing.Point(12, 16)
+        Me.radio_permeabilidad_aire_si.Name = "radio_permeabilidad_aire_si"
+        Me.radio_permeabilidad_aire_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_permeabilidad_aire_si.TabIndex = 1
+        Me.radio_permeabilidad_aire_si.TabStop = True
+        Me.radio_permeabilidad_aire_si.Tag = "1"
+        Me.radio_permeabilidad_aire_si.Text = "Si"
         '
         'Label6
         '
@@ -65,8 +65,8 @@ Partial Public Class Form_DB_HE
         'Groupb248
         '
         Me.Groupb248.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb248.Controls.Add(Me.quavirix_condensaciones_intersticiales_si)
-        Me.Groupb248.Controls.Add(Me.quavirix_condensaciones_intersticiales_no)
+        Me.Groupb248.Controls.Add(Me.radio_condensaciones_intersticiales_si)
+        Me.Groupb248.Controls.Add(Me.radio_condensaciones_intersticiales_no)
         Me.Groupb248.Location = New System.Drawing.Point(8, 0)
         Me.Groupb248.Name = "Groupb248"
         Me.Groupb248.Size = New System.Drawing.Size(364, 68)
@@ -74,31 +74,31 @@ Partial Public Class Form_DB_HE
         Me.Groupb248.TabStop = False
         Me.Groupb248.Text = Nothing
         '
-        'quavirix_condensaciones_intersticiales_si
+        'radio_condensaciones_intersticiales_si
         '
-        Me.quavirix_condensaciones_intersticiales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condensaciones_intersticiales_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condensaciones_intersticiales_si.Checked = True
-        Me.quavirix_condensaciones_intersticiales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condensaciones_intersticiales_si.Location = New System.Drawing.Point(12, 16)
-        Me.quavirix_condensaciones_intersticiales_si.Name = "quavirix_condensaciones_intersticiales_si"
-        Me.quavirix_condensaciones_intersticiales_si.Size = New System.Drawing.Size(120, 17)
-        Me.quavirix_condensaciones_intersticiales_si.TabIndex = 1
-        Me.quavirix_condensaciones_intersticiales_si.TabStop = True
-        Me.quavirix_condensaciones_intersticiales_si.Tag = "1"
-        Me.quavirix_condensaciones_intersticiales_si.Text = "Si"
+        Me.radio_condensaciones_intersticiales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condensaciones_intersticiales_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condensaciones_intersticiales_si.Checked = True
+        Me.radio_condensaciones_intersticiales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condensaciones_intersticiales_si.Location = New System.Drawing.Point(12, 16)
+        Me.radio_condensaciones_intersticiales_si.Name = "radio_condensaciones_intersticiales_si"
+        Me.radio_condensaciones_intersticiales_si.Size = New System.Drawing.Size(120, 17)
+        Me.radio_condensaciones_intersticiales_si.TabIndex = 1
+        Me.radio_condensaciones_intersticiales_si.TabStop = True
+        Me.radio_condensaciones_intersticiales_si.Tag = "1"
+        Me.radio_condensaciones_intersticiales_si.Text = "Si"
         '
-        'quavirix_condensaciones_intersticiales_no
+        'radio_condensaciones_intersticiales_no
         '
-        Me.quavirix_condensaciones_intersticiales_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condensaciones_intersticiales_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condensaciones_intersticiales_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condensaciones_intersticiales_no.Location = New System.Drawing.Point(12, 40)
-        Me.quavirix_condensaciones_intersticiales_no.Name = "quavirix_condensaciones_intersticiales_no"
-        Me.quavirix_condensaciones_intersticiales_no.Size = New System.Drawing.Size(120, 17)
-        Me.quavirix_condensaciones_intersticiales_no.TabIndex = 0
-        Me.quavirix_condensaciones_intersticiales_no.Tag = "2"
-        Me.quavirix_condensaciones_intersticiales_no.Text = "No"
+        Me.radio_condensaciones_intersticiales_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condensaciones_intersticiales_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condensaciones_intersticiales_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condensaciones_intersticiales_no.Location = New System.Drawing.Point(12, 40)
+        Me.radio_condensaciones_intersticiales_no.Name = "radio_condensaciones_intersticiales_no"
+        Me.radio_condensaciones_intersticiales_no.Size = New System.Drawing.Size(120, 17)
+        Me.radio_condensaciones_intersticiales_no.TabIndex = 0
+        Me.radio_condensaciones_intersticiales_no.Tag = "2"
+        Me.radio_condensaciones_intersticiales_no.Text = "No"
         '
         'Label2
         '
@@ -142,8 +142,8 @@ Partial Public Class Form_DB_HE
         'Groupb247
         '
         Me.Groupb247.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb247.Controls.Add(Me.quavirix_condensaciones_superficiales_no)
-        Me.Groupb247.Controls.Add(Me.quavirix_condensaciones_superficiales_si)
+        Me.Groupb247.Controls.Add(Me.radio_condensaciones_superficiales_no)
+        Me.Groupb247.Controls.Add(Me.radio_condensaciones_superficiales_si)
         Me.Groupb247.Location = New System.Drawing.Point(4, 0)
         Me.Groupb247.Name = "Groupb247"
         Me.Groupb247.Size = New System.Drawing.Size(368, 80)
@@ -151,31 +151,31 @@ Partial Public Class Form_DB_HE
         Me.Groupb247.TabStop = False
         Me.Groupb247.Text = Nothing
         '
-        'quavirix_condensaciones_superficiales_no
+        'radio_condensaciones_superficiales_no
         '
-        Me.quavirix_condensaciones_superficiales_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condensaciones_superficiales_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condensaciones_superficiales_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condensaciones_superficiales_no.Location = New System.Drawing.Point(12, 48)
-        Me.quavirix_condensaciones_superficiales_no.Name = "quavirix_condensaciones_superficiales_no"
-        Me.quavirix_condensaciones_superficiales_no.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_condensaciones_superficiales_no.TabIndex = 0
-        Me.quavirix_condensaciones_superficiales_no.Tag = "2"
-        Me.quavirix_condensaciones_superficiales_no.Text = "No"
+        Me.radio_condensaciones_superficiales_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condensaciones_superficiales_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condensaciones_superficiales_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condensaciones_superficiales_no.Location = New System.Drawing.Point(12, 48)
+        Me.radio_condensaciones_superficiales_no.Name = "radio_condensaciones_superficiales_no"
+        Me.radio_condensaciones_superficiales_no.Size = New System.Drawing.Size(328, 17)
+        Me.radio_condensaciones_superficiales_no.TabIndex = 0
+        Me.radio_condensaciones_superficiales_no.Tag = "2"
+        Me.radio_condensaciones_superficiales_no.Text = "No"
         '
-        'quavirix_condensaciones_superficiales_si
+        'radio_condensaciones_superficiales_si
         '
-        Me.quavirix_condensaciones_superficiales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condensaciones_superficiales_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condensaciones_superficiales_si.Checked = True
-        Me.quavirix_condensaciones_superficiales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condensaciones_superficiales_si.Location = New System.Drawing.Point(12, 24)
-        Me.quavirix_condensaciones_superficiales_si.Name = "quavirix_condensaciones_superficiales_si"
-        Me.quavirix_condensaciones_superficiales_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_condensaciones_superficiales_si.TabIndex = 1
-        Me.quavirix_condensaciones_superficiales_si.TabStop = True
-        Me.quavirix_condensaciones_superficiales_si.Tag = "1"
-        Me.quavirix_condensaciones_superficiales_si.Text = "Si"
+        Me.radio_condensaciones_superficiales_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condensaciones_superficiales_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condensaciones_superficiales_si.Checked = True
+        Me.radio_condensaciones_superficiales_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condensaciones_superficiales_si.Location = New System.Drawing.Point(12, 24)
+        Me.radio_condensaciones_superficiales_si.Name = "radio_condensaciones_superficiales_si"
+        Me.radio_condensaciones_superficiales_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_condensaciones_superficiales_si.TabIndex = 1
+        Me.radio_condensaciones_superficiales_si.TabStop = True
+        Me.radio_condensaciones_superficiales_si.Tag = "1"
+        Me.radio_condensaciones_superficiales_si.Text = "Si"
         '
         'lb_titulo_HE1_3
         '

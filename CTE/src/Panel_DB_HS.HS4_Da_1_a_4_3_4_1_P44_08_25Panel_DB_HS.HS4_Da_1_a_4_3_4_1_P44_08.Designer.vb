@@ -18,8 +18,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb204.BackColor = System.Drawing.Color.White
         Me.Groupb204.BorderColor = System.Drawing.Color.Black
         Me.Groupb204.Controls.Add(Me.Control_advertencia_P44_02)
-        Me.Groupb204.Controls.Add(Me.Quavirix_P44_02_Si)
-        Me.Groupb204.Controls.Add(Me.Quavirix_P44_02_No)
+        Me.Groupb204.Controls.Add(Me.Radio_P44_02_Si)
+        Me.Groupb204.Controls.Add(Me.Radio_P44_02_No)
         Me.Groupb204.Controls.Add(Me.Label126)
         Me.Groupb204.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb204.Location = New System.Drawing.Point(8, 98)
@@ -42,36 +42,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P44_02.TabIndex = 74
         Me.Control_advertencia_P44_02.Visible = False
         '
-        'Quavirix_P44_02_Si
+        'Radio_P44_02_Si
         '
-        Me.Quavirix_P44_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_02_Si.Checked = True
-        Me.Quavirix_P44_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_02_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P44_02_Si.Name = "Quavirix_P44_02_Si"
-        Me.Quavirix_P44_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_02_Si.TabIndex = 0
-        Me.Quavirix_P44_02_Si.TabStop = True
-        Me.Quavirix_P44_02_Si.Tag = "1"
-        Me.Quavirix_P44_02_Si.Text = "Si"
+        Me.Radio_P44_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_02_Si.Checked = True
+        Me.Radio_P44_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_02_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P44_02_Si.Name = "Radio_P44_02_Si"
+        Me.Radio_P44_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_02_Si.TabIndex = 0
+        Me.Radio_P44_02_Si.TabStop = True
+        Me.Radio_P44_02_Si.Tag = "1"
+        Me.Radio_P44_02_Si.Text = "Si"
         '
-        'Quavirix_P44_02_No
+        'Radio_P44_02_No
         '
-        Me.Quavirix_P44_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_02_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P44_02_No.Name = "Quavirix_P44_02_No"
-        Me.Quavirix_P44_02_No.sAdvertencia = "Control_advertencia_P44_02"
-        Me.Quavirix_P44_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_02_No.TabIndex = 1
-        Me.Quavirix_P44_02_No.Tag = "2"
-        Me.Quavirix_P44_02_No.Text = "No"
+        Me.Radio_P44_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_02_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P44_02_No.Name = "Radio_P44_02_No"
+        Me.Radio_P44_02_No.sAdvertencia = "Control_advertencia_P44_02"
+        Me.Radio_P44_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_02_No.TabIndex = 1
+        Me.Radio_P44_02_No.Tag = "2"
+        Me.Radio_P44_02_No.Text = "No"
         '
         'Label126
         '
@@ -89,8 +89,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb205.BackColor = System.Drawing.Color.White
         Me.Groupb205.BorderColor = System.Drawing.Color.Black
         Me.Groupb205.Controls.Add(Me.Control_advertencia_P44_03)
-        Me.Groupb205.Controls.Add(Me.Quavirix_P44_03_Si)
-        Me.Groupb205.Controls.Add(Me.Quavirix_P44_03_No)
+        Me.Groupb205.Controls.Add(Me.Radio_P44_03_Si)
+        Me.Groupb205.Controls.Add(Me.Radio_P44_03_No)
         Me.Groupb205.Controls.Add(Me.Label127)
         Me.Groupb205.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb205.Location = New System.Drawing.Point(8, 180)
@@ -113,36 +113,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P44_03.TabIndex = 74
         Me.Control_advertencia_P44_03.Visible = False
         '
-        'Quavirix_P44_03_Si
+        'Radio_P44_03_Si
         '
-        Me.Quavirix_P44_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_03_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_03_Si.Checked = True
-        Me.Quavirix_P44_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_03_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P44_03_Si.Name = "Quavirix_P44_03_Si"
-        Me.Quavirix_P44_03_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_03_Si.TabIndex = 0
-        Me.Quavirix_P44_03_Si.TabStop = True
-        Me.Quavirix_P44_03_Si.Tag = "1"
-        Me.Quavirix_P44_03_Si.Text = "Si"
+        Me.Radio_P44_03_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_03_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_03_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_03_Si.Checked = True
+        Me.Radio_P44_03_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_03_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_03_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P44_03_Si.Name = "Radio_P44_03_Si"
+        Me.Radio_P44_03_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_03_Si.TabIndex = 0
+        Me.Radio_P44_03_Si.TabStop = True
+        Me.Radio_P44_03_Si.Tag = "1"
+        Me.Radio_P44_03_Si.Text = "Si"
         '
-        'Quavirix_P44_03_No
+        'Radio_P44_03_No
         '
-        Me.Quavirix_P44_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_03_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P44_03_No.Name = "Quavirix_P44_03_No"
-        Me.Quavirix_P44_03_No.sAdvertencia = "Control_advertencia_P44_03"
-        Me.Quavirix_P44_03_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_03_No.TabIndex = 1
-        Me.Quavirix_P44_03_No.Tag = "2"
-        Me.Quavirix_P44_03_No.Text = "No"
+        Me.Radio_P44_03_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_03_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_03_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P44_03_No.Name = "Radio_P44_03_No"
+        Me.Radio_P44_03_No.sAdvertencia = "Control_advertencia_P44_03"
+        Me.Radio_P44_03_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_03_No.TabIndex = 1
+        Me.Radio_P44_03_No.Tag = "2"
+        Me.Radio_P44_03_No.Text = "No"
         '
         'Label127
         '
@@ -159,8 +159,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb200.BackColor = System.Drawing.Color.White
         Me.Groupb200.BorderColor = System.Drawing.Color.Black
         Me.Groupb200.Controls.Add(Me.Control_advertencia_P44_04)
-        Me.Groupb200.Controls.Add(Me.Quavirix_P44_04_Si)
-        Me.Groupb200.Controls.Add(Me.Quavirix_P44_04_No)
+        Me.Groupb200.Controls.Add(Me.Radio_P44_04_Si)
+        Me.Groupb200.Controls.Add(Me.Radio_P44_04_No)
         Me.Groupb200.Controls.Add(Me.Label130)
         Me.Groupb200.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb200.Location = New System.Drawing.Point(8, 262)
@@ -183,36 +183,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P44_04.TabIndex = 74
         Me.Control_advertencia_P44_04.Visible = False
         '
-        'Quavirix_P44_04_Si
+        'Radio_P44_04_Si
         '
-        Me.Quavirix_P44_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_04_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_04_Si.Checked = True
-        Me.Quavirix_P44_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_04_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P44_04_Si.Name = "Quavirix_P44_04_Si"
-        Me.Quavirix_P44_04_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_04_Si.TabIndex = 0
-        Me.Quavirix_P44_04_Si.TabStop = True
-        Me.Quavirix_P44_04_Si.Tag = "1"
-        Me.Quavirix_P44_04_Si.Text = "Si"
+        Me.Radio_P44_04_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_04_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_04_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_04_Si.Checked = True
+        Me.Radio_P44_04_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_04_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_04_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P44_04_Si.Name = "Radio_P44_04_Si"
+        Me.Radio_P44_04_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_04_Si.TabIndex = 0
+        Me.Radio_P44_04_Si.TabStop = True
+        Me.Radio_P44_04_Si.Tag = "1"
+        Me.Radio_P44_04_Si.Text = "Si"
         '
-        'Quavirix_P44_04_No
+        'Radio_P44_04_No
         '
-        Me.Quavirix_P44_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_04_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_04_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P44_04_No.Name = "Quavirix_P44_04_No"
-        Me.Quavirix_P44_04_No.sAdvertencia = "Control_advertencia_P44_04"
-        Me.Quavirix_P44_04_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_04_No.TabIndex = 1
-        Me.Quavirix_P44_04_No.Tag = "2"
-        Me.Quavirix_P44_04_No.Text = "No"
+        Me.Radio_P44_04_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_04_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_04_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_04_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_04_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_04_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P44_04_No.Name = "Radio_P44_04_No"
+        Me.Radio_P44_04_No.sAdvertencia = "Control_advertencia_P44_04"
+        Me.Radio_P44_04_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_04_No.TabIndex = 1
+        Me.Radio_P44_04_No.Tag = "2"
+        Me.Radio_P44_04_No.Text = "No"
         '
         'Label130
         '
@@ -231,8 +231,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb206.BackColor = System.Drawing.Color.White
         Me.Groupb206.BorderColor = System.Drawing.Color.Black
         Me.Groupb206.Controls.Add(Me.Control_advertencia_P44_06)
-        Me.Groupb206.Controls.Add(Me.Quavirix_P44_05_Si)
-        Me.Groupb206.Controls.Add(Me.Quavirix_P44_05_No)
+        Me.Groupb206.Controls.Add(Me.Radio_P44_05_Si)
+        Me.Groupb206.Controls.Add(Me.Radio_P44_05_No)
         Me.Groupb206.Controls.Add(Me.Label128)
         Me.Groupb206.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb206.Location = New System.Drawing.Point(8, 344)
@@ -255,37 +255,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P44_06.TabIndex = 75
         Me.Control_advertencia_P44_06.Visible = False
         '
-        'Quavirix_P44_05_Si
+        'Radio_P44_05_Si
         '
-        Me.Quavirix_P44_05_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_05_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_05_Si.Checked = True
-        Me.Quavirix_P44_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_05_Si.Location = New System.Drawing.Point(16, 46)
-        Me.Quavirix_P44_05_Si.Name = "Quavirix_P44_05_Si"
-        Me.Quavirix_P44_05_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_05_Si.sPanel = "TPanel_P44_01"
-        Me.Quavirix_P44_05_Si.TabIndex = 0
-        Me.Quavirix_P44_05_Si.TabStop = True
-        Me.Quavirix_P44_05_Si.Tag = "1"
-        Me.Quavirix_P44_05_Si.Text = "Si"
+        Me.Radio_P44_05_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_05_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_05_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_05_Si.Checked = True
+        Me.Radio_P44_05_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_05_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_05_Si.Location = New System.Drawing.Point(16, 46)
+        Me.Radio_P44_05_Si.Name = "Radio_P44_05_Si"
+        Me.Radio_P44_05_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_05_Si.sPanel = "TPanel_P44_01"
+        Me.Radio_P44_05_Si.TabIndex = 0
+        Me.Radio_P44_05_Si.TabStop = True
+        Me.Radio_P44_05_Si.Tag = "1"
+        Me.Radio_P44_05_Si.Text = "Si"
         '
-        'Quavirix_P44_05_No
+        'Radio_P44_05_No
         '
-        Me.Quavirix_P44_05_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_05_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_05_No.Location = New System.Drawing.Point(16, 62)
-        Me.Quavirix_P44_05_No.Name = "Quavirix_P44_05_No"
-        Me.Quavirix_P44_05_No.sAdvertencia = "Control_advertencia_P44_06"
-        Me.Quavirix_P44_05_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P44_05_No.TabIndex = 1
-        Me.Quavirix_P44_05_No.Tag = "2"
-        Me.Quavirix_P44_05_No.Text = "No"
+        Me.Radio_P44_05_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_05_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_05_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_05_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_05_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_05_No.Location = New System.Drawing.Point(16, 62)
+        Me.Radio_P44_05_No.Name = "Radio_P44_05_No"
+        Me.Radio_P44_05_No.sAdvertencia = "Control_advertencia_P44_06"
+        Me.Radio_P44_05_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P44_05_No.TabIndex = 1
+        Me.Radio_P44_05_No.Tag = "2"
+        Me.Radio_P44_05_No.Text = "No"
         '
         'Label128
         '
@@ -319,8 +319,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb202.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb202.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb202.Controls.Add(Me.Quavirix_P44_05_Si_01_Si)
-        Me.Groupb202.Controls.Add(Me.Quavirix_P44_05_Si_01_No)
+        Me.Groupb202.Controls.Add(Me.Radio_P44_05_Si_01_Si)
+        Me.Groupb202.Controls.Add(Me.Radio_P44_05_Si_01_No)
         Me.Groupb202.Controls.Add(Me.Control_advertencia_P44_05)
         Me.Groupb202.Controls.Add(Me.Label124)
         Me.Groupb202.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -331,36 +331,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb202.TabStop = False
         Me.Groupb202.Text = Nothing
         '
-        'Quavirix_P44_05_Si_01_Si
+        'Radio_P44_05_Si_01_Si
         '
-        Me.Quavirix_P44_05_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_05_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_05_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_05_Si_01_Si.Checked = True
-        Me.Quavirix_P44_05_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_05_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_05_Si_01_Si.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_P44_05_Si_01_Si.Name = "Quavirix_P44_05_Si_01_Si"
-        Me.Quavirix_P44_05_Si_01_Si.Size = New System.Drawing.Size(307, 19)
-        Me.Quavirix_P44_05_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P44_05_Si_01_Si.TabStop = True
-        Me.Quavirix_P44_05_Si_01_Si.Tag = "1"
-        Me.Quavirix_P44_05_Si_01_Si.Text = "Si"
+        Me.Radio_P44_05_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_05_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_05_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_05_Si_01_Si.Checked = True
+        Me.Radio_P44_05_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_05_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_05_Si_01_Si.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_P44_05_Si_01_Si.Name = "Radio_P44_05_Si_01_Si"
+        Me.Radio_P44_05_Si_01_Si.Size = New System.Drawing.Size(307, 19)
+        Me.Radio_P44_05_Si_01_Si.TabIndex = 0
+        Me.Radio_P44_05_Si_01_Si.TabStop = True
+        Me.Radio_P44_05_Si_01_Si.Tag = "1"
+        Me.Radio_P44_05_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P44_05_Si_01_No
+        'Radio_P44_05_Si_01_No
         '
-        Me.Quavirix_P44_05_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P44_05_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P44_05_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P44_05_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P44_05_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P44_05_Si_01_No.Location = New System.Drawing.Point(16, 63)
-        Me.Quavirix_P44_05_Si_01_No.Name = "Quavirix_P44_05_Si_01_No"
-        Me.Quavirix_P44_05_Si_01_No.sAdvertencia = "Control_advertencia_P44_05"
-        Me.Quavirix_P44_05_Si_01_No.Size = New System.Drawing.Size(307, 19)
-        Me.Quavirix_P44_05_Si_01_No.TabIndex = 1
-        Me.Quavirix_P44_05_Si_01_No.Tag = "2"
-        Me.Quavirix_P44_05_Si_01_No.Text = "No"
+        Me.Radio_P44_05_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P44_05_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P44_05_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P44_05_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P44_05_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P44_05_Si_01_No.Location = New System.Drawing.Point(16, 63)
+        Me.Radio_P44_05_Si_01_No.Name = "Radio_P44_05_Si_01_No"
+        Me.Radio_P44_05_Si_01_No.sAdvertencia = "Control_advertencia_P44_05"
+        Me.Radio_P44_05_Si_01_No.Size = New System.Drawing.Size(307, 19)
+        Me.Radio_P44_05_Si_01_No.TabIndex = 1
+        Me.Radio_P44_05_Si_01_No.Tag = "2"
+        Me.Radio_P44_05_Si_01_No.Text = "No"
         '
         'Control_advertencia_P44_05
         '
@@ -431,8 +431,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb208.BackColor = System.Drawing.Color.White
         Me.Groupb208.BorderColor = System.Drawing.Color.Black
         Me.Groupb208.Controls.Add(Me.Control_advertencia_P45_01)
-        Me.Groupb208.Controls.Add(Me.Quavirix_P45_01_Si)
-        Me.Groupb208.Controls.Add(Me.Quavirix_P45_01_No)
+        Me.Groupb208.Controls.Add(Me.Radio_P45_01_Si)
+        Me.Groupb208.Controls.Add(Me.Radio_P45_01_No)
         Me.Groupb208.Controls.Add(Me.Label131)
         Me.Groupb208.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb208.Location = New System.Drawing.Point(8, 30)
@@ -455,36 +455,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P45_01.TabIndex = 74
         Me.Control_advertencia_P45_01.Visible = False
         '
-        'Quavirix_P45_01_Si
+        'Radio_P45_01_Si
         '
-        Me.Quavirix_P45_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P45_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_Si.Checked = True
-        Me.Quavirix_P45_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_01_Si.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_P45_01_Si.Name = "Quavirix_P45_01_Si"
-        Me.Quavirix_P45_01_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_01_Si.TabIndex = 0
-        Me.Quavirix_P45_01_Si.TabStop = True
-        Me.Quavirix_P45_01_Si.Tag = "1"
-        Me.Quavirix_P45_01_Si.Text = "Si"
+        Me.Radio_P45_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P45_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_Si.Checked = True
+        Me.Radio_P45_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_01_Si.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_P45_01_Si.Name = "Radio_P45_01_Si"
+        Me.Radio_P45_01_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_01_Si.TabIndex = 0
+        Me.Radio_P45_01_Si.TabStop = True
+        Me.Radio_P45_01_Si.Tag = "1"
+        Me.Radio_P45_01_Si.Text = "Si"
         '
-        'Quavirix_P45_01_No
+        'Radio_P45_01_No
         '
-        Me.Quavirix_P45_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P45_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_01_No.Location = New System.Drawing.Point(16, 48)
-        Me.Quavirix_P45_01_No.Name = "Quavirix_P45_01_No"
-        Me.Quavirix_P45_01_No.sAdvertencia = "Control_advertencia_P45_01"
-        Me.Quavirix_P45_01_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_01_No.TabIndex = 1
-        Me.Quavirix_P45_01_No.Tag = "2"
-        Me.Quavirix_P45_01_No.Text = "No"
+        Me.Radio_P45_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P45_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_01_No.Location = New System.Drawing.Point(16, 48)
+        Me.Radio_P45_01_No.Name = "Radio_P45_01_No"
+        Me.Radio_P45_01_No.sAdvertencia = "Control_advertencia_P45_01"
+        Me.Radio_P45_01_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_01_No.TabIndex = 1
+        Me.Radio_P45_01_No.Tag = "2"
+        Me.Radio_P45_01_No.Text = "No"
         '
         'Label131
         '
@@ -501,8 +501,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb212.BackColor = System.Drawing.Color.White
         Me.Groupb212.BorderColor = System.Drawing.Color.Black
         Me.Groupb212.Controls.Add(Me.Control_advertencia_P45_02)
-        Me.Groupb212.Controls.Add(Me.Quavirix_P45_02_Si)
-        Me.Groupb212.Controls.Add(Me.Quavirix_P45_02_No)
+        Me.Groupb212.Controls.Add(Me.Radio_P45_02_Si)
+        Me.Groupb212.Controls.Add(Me.Radio_P45_02_No)
         Me.Groupb212.Controls.Add(Me.Label135)
         Me.Groupb212.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb212.Location = New System.Drawing.Point(8, 98)
@@ -525,37 +525,37 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Control_advertencia_P45_02.TabIndex = 75
         Me.Control_advertencia_P45_02.Visible = False
         '
-        'Quavirix_P45_02_Si
+        'Radio_P45_02_Si
         '
-        Me.Quavirix_P45_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P45_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_02_Si.Checked = True
-        Me.Quavirix_P45_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_02_Si.Location = New System.Drawing.Point(16, 74)
-        Me.Quavirix_P45_02_Si.Name = "Quavirix_P45_02_Si"
-        Me.Quavirix_P45_02_Si.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_02_Si.sPanel = "TPanel_P45_01"
-        Me.Quavirix_P45_02_Si.TabIndex = 0
-        Me.Quavirix_P45_02_Si.TabStop = True
-        Me.Quavirix_P45_02_Si.Tag = "1"
-        Me.Quavirix_P45_02_Si.Text = "Si"
+        Me.Radio_P45_02_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P45_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_02_Si.Checked = True
+        Me.Radio_P45_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_02_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_02_Si.Location = New System.Drawing.Point(16, 74)
+        Me.Radio_P45_02_Si.Name = "Radio_P45_02_Si"
+        Me.Radio_P45_02_Si.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_02_Si.sPanel = "TPanel_P45_01"
+        Me.Radio_P45_02_Si.TabIndex = 0
+        Me.Radio_P45_02_Si.TabStop = True
+        Me.Radio_P45_02_Si.Tag = "1"
+        Me.Radio_P45_02_Si.Text = "Si"
         '
-        'Quavirix_P45_02_No
+        'Radio_P45_02_No
         '
-        Me.Quavirix_P45_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P45_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_02_No.Location = New System.Drawing.Point(16, 90)
-        Me.Quavirix_P45_02_No.Name = "Quavirix_P45_02_No"
-        Me.Quavirix_P45_02_No.sAdvertencia = "Control_advertencia_P45_02"
-        Me.Quavirix_P45_02_No.Size = New System.Drawing.Size(305, 19)
-        Me.Quavirix_P45_02_No.TabIndex = 1
-        Me.Quavirix_P45_02_No.Tag = "2"
-        Me.Quavirix_P45_02_No.Text = "No"
+        Me.Radio_P45_02_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P45_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_02_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_02_No.Location = New System.Drawing.Point(16, 90)
+        Me.Radio_P45_02_No.Name = "Radio_P45_02_No"
+        Me.Radio_P45_02_No.sAdvertencia = "Control_advertencia_P45_02"
+        Me.Radio_P45_02_No.Size = New System.Drawing.Size(305, 19)
+        Me.Radio_P45_02_No.TabIndex = 1
+        Me.Radio_P45_02_No.Tag = "2"
+        Me.Radio_P45_02_No.Text = "No"
         '
         'Label135
         '
@@ -589,8 +589,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         '
         Me.Groupb213.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb213.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb213.Controls.Add(Me.Quavirix_P45_02_Si_01_Si)
-        Me.Groupb213.Controls.Add(Me.Quavirix_P45_02_Si_01_No)
+        Me.Groupb213.Controls.Add(Me.Radio_P45_02_Si_01_Si)
+        Me.Groupb213.Controls.Add(Me.Radio_P45_02_Si_01_No)
         Me.Groupb213.Controls.Add(Me.Control_advertencia_P45_03)
         Me.Groupb213.Controls.Add(Me.Label136)
         Me.Groupb213.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -601,36 +601,36 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb213.TabStop = False
         Me.Groupb213.Text = Nothing
         '
-        'Quavirix_P45_02_Si_01_Si
+        'Radio_P45_02_Si_01_Si
         '
-        Me.Quavirix_P45_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P45_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_02_Si_01_Si.Checked = True
-        Me.Quavirix_P45_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_02_Si_01_Si.Location = New System.Drawing.Point(16, 75)
-        Me.Quavirix_P45_02_Si_01_Si.Name = "Quavirix_P45_02_Si_01_Si"
-        Me.Quavirix_P45_02_Si_01_Si.Size = New System.Drawing.Size(307, 19)
-        Me.Quavirix_P45_02_Si_01_Si.TabIndex = 0
-        Me.Quavirix_P45_02_Si_01_Si.TabStop = True
-        Me.Quavirix_P45_02_Si_01_Si.Tag = "1"
-        Me.Quavirix_P45_02_Si_01_Si.Text = "Si"
+        Me.Radio_P45_02_Si_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P45_02_Si_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_02_Si_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_02_Si_01_Si.Checked = True
+        Me.Radio_P45_02_Si_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_02_Si_01_Si.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_02_Si_01_Si.Location = New System.Drawing.Point(16, 75)
+        Me.Radio_P45_02_Si_01_Si.Name = "Radio_P45_02_Si_01_Si"
+        Me.Radio_P45_02_Si_01_Si.Size = New System.Drawing.Size(307, 19)
+        Me.Radio_P45_02_Si_01_Si.TabIndex = 0
+        Me.Radio_P45_02_Si_01_Si.TabStop = True
+        Me.Radio_P45_02_Si_01_Si.Tag = "1"
+        Me.Radio_P45_02_Si_01_Si.Text = "Si"
         '
-        'Quavirix_P45_02_Si_01_No
+        'Radio_P45_02_Si_01_No
         '
-        Me.Quavirix_P45_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P45_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P45_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P45_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P45_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P45_02_Si_01_No.Location = New System.Drawing.Point(16, 91)
-        Me.Quavirix_P45_02_Si_01_No.Name = "Quavirix_P45_02_Si_01_No"
-        Me.Quavirix_P45_02_Si_01_No.sAdvertencia = "Control_advertencia_P45_03"
-        Me.Quavirix_P45_02_Si_01_No.Size = New System.Drawing.Size(307, 19)
-        Me.Quavirix_P45_02_Si_01_No.TabIndex = 1
-        Me.Quavirix_P45_02_Si_01_No.Tag = "2"
-        Me.Quavirix_P45_02_Si_01_No.Text = "No"
+        Me.Radio_P45_02_Si_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P45_02_Si_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P45_02_Si_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P45_02_Si_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P45_02_Si_01_No.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P45_02_Si_01_No.Location = New System.Drawing.Point(16, 91)
+        Me.Radio_P45_02_Si_01_No.Name = "Radio_P45_02_Si_01_No"
+        Me.Radio_P45_02_Si_01_No.sAdvertencia = "Control_advertencia_P45_03"
+        Me.Radio_P45_02_Si_01_No.Size = New System.Drawing.Size(307, 19)
+        Me.Radio_P45_02_Si_01_No.TabIndex = 1
+        Me.Radio_P45_02_Si_01_No.Tag = "2"
+        Me.Radio_P45_02_Si_01_No.Text = "No"
         '
         'Control_advertencia_P45_03
         '
@@ -703,8 +703,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Me.Groupb211.BackColor = System.Drawing.Color.White
         Me.Groupb211.BorderColor = System.Drawing.Color.Black
         Me.Groupb211.Controls.Add(Me.Control_advertencia_P46_01)
-        Me.Groupb211.Controls.Add(Me.Quavirix_P46_01_Si)
-        Me.Groupb211.Controls.Add(Me.Quavirix_P46_01_No)
+        Me.Groupb211.Controls.Add(Me.Radio_P46_01_Si)
+        Me.Groupb211.Controls.Add(Me.Radio_P46_01_No)
         Me.Groupb211.Controls.Add(Me.Label133)
         Me.Groupb211.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb211.Location = New System.Drawing.Point(8, 30)

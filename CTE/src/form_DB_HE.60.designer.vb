@@ -5,30 +5,30 @@ Partial Public Class Form_DB_HE
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart29()
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.Checked = True
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.Location = New System.Drawing.Point(16, 248)
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.Name = "quavirix_fluido_trabajo_fluido_agua_ph20_no"
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.Size = New System.Drawing.Size(146, 17)
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.sPanel = "TransPanel14"
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.TabIndex = 0
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.TabStop = True
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.Tag = "2"
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no.Text = "No"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.Checked = True
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.Location = New System.Drawing.Point(16, 248)
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.Name = "radio_fluido_trabajo_fluido_agua_ph20_no"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.Size = New System.Drawing.Size(146, 17)
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.sPanel = "TransPanel14"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.TabIndex = 0
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.TabStop = True
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.Tag = "2"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no.Text = "No"
         '
-        'quavirix_fluido_trabajo_fluido_agua_ph20_si
+        'radio_fluido_trabajo_fluido_agua_ph20_si
         '
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.Location = New System.Drawing.Point(16, 226)
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.Name = "quavirix_fluido_trabajo_fluido_agua_ph20_si"
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.Size = New System.Drawing.Size(146, 17)
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.TabIndex = 1
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.Tag = "1"
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_si.Text = "Si"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.Location = New System.Drawing.Point(16, 226)
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.Name = "radio_fluido_trabajo_fluido_agua_ph20_si"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.Size = New System.Drawing.Size(146, 17)
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.TabIndex = 1
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.Tag = "1"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_si.Text = "Si"
         '
         'Label473
         '
@@ -165,7 +165,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb161.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb161.Controls.Add(Me.Control_advertencia9)
         Me.Groupb161.Controls.Add(Me.Control_radio_flat5)
-        Me.Groupb161.Controls.Add(Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada)
+        Me.Groupb161.Controls.Add(Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada)
         Me.Groupb161.Controls.Add(Me.Label510)
         Me.Groupb161.Location = New System.Drawing.Point(2, -6)
         Me.Groupb161.Name = "Groupb161"
@@ -200,19 +200,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat5.Tag = "2"
         Me.Control_radio_flat5.Text = "No"
         '
-        'quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada
+        'radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada
         '
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Checked = True
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Location = New System.Drawing.Point(8, 222)
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Name = "quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada"
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Size = New System.Drawing.Size(112, 17)
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.TabIndex = 1
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.TabStop = True
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Tag = "1"
-        Me.quavirix_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Text = "Si"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Checked = True
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Location = New System.Drawing.Point(8, 222)
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Name = "radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Size = New System.Drawing.Size(112, 17)
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.TabIndex = 1
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.TabStop = True
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Tag = "1"
+        Me.radio_fluido_trabajo_fluido_agua_ph20_no_agua_tratada.Text = "Si"
         '
         'Label510
         '
@@ -256,7 +256,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb162.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb162.Controls.Add(Me.Control_advertencia3)
         Me.Groupb162.Controls.Add(Me.Control_radio_flat17)
-        Me.Groupb162.Controls.Add(Me.quavirix_condiciones_generales_circuito_primario_si)
+        Me.Groupb162.Controls.Add(Me.radio_condiciones_generales_circuito_primario_si)
         Me.Groupb162.Controls.Add(Me.Label465)
         Me.Groupb162.Location = New System.Drawing.Point(16, 32)
         Me.Groupb162.Name = "Groupb162"
@@ -290,19 +290,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat17.Tag = "2"
         Me.Control_radio_flat17.Text = "No"
         '
-        'quavirix_condiciones_generales_circuito_primario_si
+        'radio_condiciones_generales_circuito_primario_si
         '
-        Me.quavirix_condiciones_generales_circuito_primario_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_circuito_primario_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_circuito_primario_si.Checked = True
-        Me.quavirix_condiciones_generales_circuito_primario_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_circuito_primario_si.Location = New System.Drawing.Point(8, 76)
-        Me.quavirix_condiciones_generales_circuito_primario_si.Name = "quavirix_condiciones_generales_circuito_primario_si"
-        Me.quavirix_condiciones_generales_circuito_primario_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_condiciones_generales_circuito_primario_si.TabIndex = 1
-        Me.quavirix_condiciones_generales_circuito_primario_si.TabStop = True
-        Me.quavirix_condiciones_generales_circuito_primario_si.Tag = "1"
-        Me.quavirix_condiciones_generales_circuito_primario_si.Text = "Si"
+        Me.radio_condiciones_generales_circuito_primario_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_circuito_primario_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_circuito_primario_si.Checked = True
+        Me.radio_condiciones_generales_circuito_primario_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_circuito_primario_si.Location = New System.Drawing.Point(8, 76)
+        Me.radio_condiciones_generales_circuito_primario_si.Name = "radio_condiciones_generales_circuito_primario_si"
+        Me.radio_condiciones_generales_circuito_primario_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_condiciones_generales_circuito_primario_si.TabIndex = 1
+        Me.radio_condiciones_generales_circuito_primario_si.TabStop = True
+        Me.radio_condiciones_generales_circuito_primario_si.Tag = "1"
+        Me.radio_condiciones_generales_circuito_primario_si.Text = "Si"
         '
         'Label465
         '
@@ -317,7 +317,7 @@ Partial Public Class Form_DB_HE
         'Groupb163
         '
         Me.Groupb163.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb163.Controls.Add(Me.quavirix_condiciones_generales_10m_captacion_si)
+        Me.Groupb163.Controls.Add(Me.radio_condiciones_generales_10m_captacion_si)
         Me.Groupb163.Controls.Add(Me.Label466)
         Me.Groupb163.Controls.Add(Me.Control_radio_flat3)
         Me.Groupb163.Location = New System.Drawing.Point(16, 148)
@@ -327,20 +327,20 @@ Partial Public Class Form_DB_HE
         Me.Groupb163.TabStop = False
         Me.Groupb163.Text = Nothing
         '
-        'quavirix_condiciones_generales_10m_captacion_si
+        'radio_condiciones_generales_10m_captacion_si
         '
-        Me.quavirix_condiciones_generales_10m_captacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_10m_captacion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_10m_captacion_si.Checked = True
-        Me.quavirix_condiciones_generales_10m_captacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_10m_captacion_si.Location = New System.Drawing.Point(8, 44)
-        Me.quavirix_condiciones_generales_10m_captacion_si.Name = "quavirix_condiciones_generales_10m_captacion_si"
-        Me.quavirix_condiciones_generales_10m_captacion_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_condiciones_generales_10m_captacion_si.sPanel = "TransPanel22"
-        Me.quavirix_condiciones_generales_10m_captacion_si.TabIndex = 1
-        Me.quavirix_condiciones_generales_10m_captacion_si.TabStop = True
-        Me.quavirix_condiciones_generales_10m_captacion_si.Tag = "1"
-        Me.quavirix_condiciones_generales_10m_captacion_si.Text = "Si"
+        Me.radio_condiciones_generales_10m_captacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_10m_captacion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_10m_captacion_si.Checked = True
+        Me.radio_condiciones_generales_10m_captacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_10m_captacion_si.Location = New System.Drawing.Point(8, 44)
+        Me.radio_condiciones_generales_10m_captacion_si.Name = "radio_condiciones_generales_10m_captacion_si"
+        Me.radio_condiciones_generales_10m_captacion_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_condiciones_generales_10m_captacion_si.sPanel = "TransPanel22"
+        Me.radio_condiciones_generales_10m_captacion_si.TabIndex = 1
+        Me.radio_condiciones_generales_10m_captacion_si.TabStop = True
+        Me.radio_condiciones_generales_10m_captacion_si.Tag = "1"
+        Me.radio_condiciones_generales_10m_captacion_si.Text = "Si"
         '
         'Label466
         '
@@ -366,7 +366,7 @@ Partial Public Class Form_DB_HE
         'Groupb165
         '
         Me.Groupb165.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb165.Controls.Add(Me.quavirix_condiciones_generales_agua_60_si)
+        Me.Groupb165.Controls.Add(Me.radio_condiciones_generales_agua_60_si)
         Me.Groupb165.Controls.Add(Me.Label497)
         Me.Groupb165.Controls.Add(Me.Control_radio_flat23)
         Me.Groupb165.Location = New System.Drawing.Point(16, 228)
@@ -376,20 +376,20 @@ Partial Public Class Form_DB_HE
         Me.Groupb165.TabStop = False
         Me.Groupb165.Text = Nothing
         '
-        'quavirix_condiciones_generales_agua_60_si
+        'radio_condiciones_generales_agua_60_si
         '
-        Me.quavirix_condiciones_generales_agua_60_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_agua_60_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_agua_60_si.Checked = True
-        Me.quavirix_condiciones_generales_agua_60_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_agua_60_si.Location = New System.Drawing.Point(8, 52)
-        Me.quavirix_condiciones_generales_agua_60_si.Name = "quavirix_condiciones_generales_agua_60_si"
-        Me.quavirix_condiciones_generales_agua_60_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_condiciones_generales_agua_60_si.sPanel = "TransPanel24"
-        Me.quavirix_condiciones_generales_agua_60_si.TabIndex = 1
-        Me.quavirix_condiciones_generales_agua_60_si.TabStop = True
-        Me.quavirix_condiciones_generales_agua_60_si.Tag = "1"
-        Me.quavirix_condiciones_generales_agua_60_si.Text = "Si"
+        Me.radio_condiciones_generales_agua_60_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_agua_60_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_agua_60_si.Checked = True
+        Me.radio_condiciones_generales_agua_60_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_agua_60_si.Location = New System.Drawing.Point(8, 52)
+        Me.radio_condiciones_generales_agua_60_si.Name = "radio_condiciones_generales_agua_60_si"
+        Me.radio_condiciones_generales_agua_60_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_condiciones_generales_agua_60_si.sPanel = "TransPanel24"
+        Me.radio_condiciones_generales_agua_60_si.TabIndex = 1
+        Me.radio_condiciones_generales_agua_60_si.TabStop = True
+        Me.radio_condiciones_generales_agua_60_si.Tag = "1"
+        Me.radio_condiciones_generales_agua_60_si.Text = "Si"
         '
         'Label497
         '
@@ -417,7 +417,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb167.Controls.Add(Me.Control_advertencia6)
         Me.Groupb167.Controls.Add(Me.Label498)
         Me.Groupb167.Controls.Add(Me.Control_radio_flat25)
-        Me.Groupb167.Controls.Add(Me.quavirix_condiciones_generales_reglamentacion_si)
+        Me.Groupb167.Controls.Add(Me.radio_condiciones_generales_reglamentacion_si)
         Me.Groupb167.Location = New System.Drawing.Point(16, 324)
         Me.Groupb167.Name = "Groupb167"
         Me.Groupb167.Size = New System.Drawing.Size(428, 100)
@@ -461,26 +461,26 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat25.Tag = "2"
         Me.Control_radio_flat25.Text = "No"
         '
-        'quavirix_condiciones_generales_reglamentacion_si
+        'radio_condiciones_generales_reglamentacion_si
         '
-        Me.quavirix_condiciones_generales_reglamentacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_reglamentacion_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_reglamentacion_si.Checked = True
-        Me.quavirix_condiciones_generales_reglamentacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_reglamentacion_si.Location = New System.Drawing.Point(12, 60)
-        Me.quavirix_condiciones_generales_reglamentacion_si.Name = "quavirix_condiciones_generales_reglamentacion_si"
-        Me.quavirix_condiciones_generales_reglamentacion_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_condiciones_generales_reglamentacion_si.TabIndex = 1
-        Me.quavirix_condiciones_generales_reglamentacion_si.TabStop = True
-        Me.quavirix_condiciones_generales_reglamentacion_si.Tag = "1"
-        Me.quavirix_condiciones_generales_reglamentacion_si.Text = "Si"
+        Me.radio_condiciones_generales_reglamentacion_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_reglamentacion_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_reglamentacion_si.Checked = True
+        Me.radio_condiciones_generales_reglamentacion_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_reglamentacion_si.Location = New System.Drawing.Point(12, 60)
+        Me.radio_condiciones_generales_reglamentacion_si.Name = "radio_condiciones_generales_reglamentacion_si"
+        Me.radio_condiciones_generales_reglamentacion_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_condiciones_generales_reglamentacion_si.TabIndex = 1
+        Me.radio_condiciones_generales_reglamentacion_si.TabStop = True
+        Me.radio_condiciones_generales_reglamentacion_si.Tag = "1"
+        Me.radio_condiciones_generales_reglamentacion_si.Text = "Si"
         '
         'Groupb168
         '
         Me.Groupb168.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb168.Controls.Add(Me.Control_advertencia7)
         Me.Groupb168.Controls.Add(Me.Control_radio_flat27)
-        Me.Groupb168.Controls.Add(Me.quavirix_condiciones_generales_manguitos_electroliticos_si)
+        Me.Groupb168.Controls.Add(Me.radio_condiciones_generales_manguitos_electroliticos_si)
         Me.Groupb168.Controls.Add(Me.Label499)
         Me.Groupb168.Location = New System.Drawing.Point(16, 420)
         Me.Groupb168.Name = "Groupb168"
@@ -515,19 +515,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat27.Tag = "2"
         Me.Control_radio_flat27.Text = "No"
         '
-        'quavirix_condiciones_generales_manguitos_electroliticos_si
+        'radio_condiciones_generales_manguitos_electroliticos_si
         '
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.Checked = True
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.Location = New System.Drawing.Point(12, 48)
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.Name = "quavirix_condiciones_generales_manguitos_electroliticos_si"
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.TabIndex = 1
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.TabStop = True
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.Tag = "1"
-        Me.quavirix_condiciones_generales_manguitos_electroliticos_si.Text = "Si"
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.Checked = True
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.Location = New System.Drawing.Point(12, 48)
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.Name = "radio_condiciones_generales_manguitos_electroliticos_si"
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.Size = New System.Drawing.Size(328, 17)
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.TabIndex = 1
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.TabStop = True
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.Tag = "1"
+        Me.radio_condiciones_generales_manguitos_electroliticos_si.Text = "Si"
         '
         'Label499
         '
@@ -560,8 +560,8 @@ Partial Public Class Form_DB_HE
         Me.Groupb166.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.Groupb166.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb166.Controls.Add(Me.Control_advertencia5)
-        Me.Groupb166.Controls.Add(Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no)
-        Me.Groupb166.Controls.Add(Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si)
+        Me.Groupb166.Controls.Add(Me.radio_condiciones_generales_agua_60_acero_galvanizado_no)
+        Me.Groupb166.Controls.Add(Me.radio_condiciones_generales_agua_60_acero_galvanizado_si)
         Me.Groupb166.Controls.Add(Me.Label469)
         Me.Groupb166.Location = New System.Drawing.Point(0, -8)
         Me.Groupb166.Name = "Groupb166"
@@ -584,32 +584,32 @@ Partial Public Class Form_DB_HE
         Me.Control_advertencia5.TabIndex = 136
         Me.Control_advertencia5.Visible = False
         '
-        'quavirix_condiciones_generales_agua_60_acero_galvanizado_no
+        'radio_condiciones_generales_agua_60_acero_galvanizado_no
         '
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.Checked = True
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.Location = New System.Drawing.Point(8, 76)
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.Name = "quavirix_condiciones_generales_agua_60_acero_galvanizado_no"
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.Size = New System.Drawing.Size(108, 17)
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.TabIndex = 0
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.TabStop = True
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.Tag = "2"
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_no.Text = "No"
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.Checked = True
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.Location = New System.Drawing.Point(8, 76)
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.Name = "radio_condiciones_generales_agua_60_acero_galvanizado_no"
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.Size = New System.Drawing.Size(108, 17)
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.TabIndex = 0
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.TabStop = True
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.Tag = "2"
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_no.Text = "No"
         '
-        'quavirix_condiciones_generales_agua_60_acero_galvanizado_si
+        'radio_condiciones_generales_agua_60_acero_galvanizado_si
         '
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.Location = New System.Drawing.Point(8, 52)
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.Name = "quavirix_condiciones_generales_agua_60_acero_galvanizado_si"
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.sAdvertencia = "Control_advertencia5"
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.Size = New System.Drawing.Size(108, 17)
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.TabIndex = 1
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.Tag = "1"
-        Me.quavirix_condiciones_generales_agua_60_acero_galvanizado_si.Text = "Si"
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.Location = New System.Drawing.Point(8, 52)
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.Name = "radio_condiciones_generales_agua_60_acero_galvanizado_si"
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.sAdvertencia = "Control_advertencia5"
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.Size = New System.Drawing.Size(108, 17)
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.TabIndex = 1
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.Tag = "1"
+        Me.radio_condiciones_generales_agua_60_acero_galvanizado_si.Text = "Si"
         '
         'Label469
         '
@@ -642,7 +642,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb164.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb164.Controls.Add(Me.Control_advertencia4)
         Me.Groupb164.Controls.Add(Me.Control_radio_flat19)
-        Me.Groupb164.Controls.Add(Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si)
+        Me.Groupb164.Controls.Add(Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si)
         Me.Groupb164.Controls.Add(Me.Label467)
         Me.Groupb164.Location = New System.Drawing.Point(0, -8)
         Me.Groupb164.Name = "Groupb164"
@@ -678,19 +678,19 @@ Partial Public Class Form_DB_HE
         Me.Control_radio_flat19.Tag = "2"
         Me.Control_radio_flat19.Text = "No"
         '
-        'quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si
+        'radio_condiciones_generales_10m_captacion_circulacion_forzada_si
         '
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Checked = True
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Location = New System.Drawing.Point(18, 36)
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Name = "quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si"
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Size = New System.Drawing.Size(126, 17)
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.TabIndex = 1
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.TabStop = True
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Tag = "1"
-        Me.quavirix_condiciones_generales_10m_captacion_circulacion_forzada_si.Text = "Si"
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Checked = True
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Location = New System.Drawing.Point(18, 36)
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Name = "radio_condiciones_generales_10m_captacion_circulacion_forzada_si"
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Size = New System.Drawing.Size(126, 17)
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.TabIndex = 1
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.TabStop = True
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Tag = "1"
+        Me.radio_condiciones_generales_10m_captacion_circulacion_forzada_si.Text = "Si"
         '
         'Label467
         '
@@ -720,7 +720,7 @@ Partial Public Class Form_DB_HE
         Me.Groupb209.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb209.Controls.Add(Me.Control_advertencia2)
         Me.Groupb209.Controls.Add(Me.Control_radio_flat15)
-        Me.Groupb209.Controls.Add(Me.quavirix_db_he4_vigilancia_instalacion_si)
+        Me.Groupb209.Controls.Add(Me.radio_db_he4_vigilancia_instalacion_si)
         Me.Groupb209.Controls.Add(Me.Label496)
         Me.Groupb209.Location = New System.Drawing.Point(16, 324)
         Me.Groupb209.Name = "Groupb209"

@@ -28,9 +28,9 @@ Partial Class form_tipo_cerr
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents Label28 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_camara_san_caso3 As controles.control_radio_flat
-    Friend WithEvents quavirix_camara_san_caso2 As controles.control_radio_flat
-    Friend WithEvents quavirix_camara_san_caso1 As controles.control_radio_flat
+    Friend WithEvents radio_camara_san_caso3 As controles.control_radio_flat
+    Friend WithEvents radio_camara_san_caso2 As controles.control_radio_flat
+    Friend WithEvents radio_camara_san_caso1 As controles.control_radio_flat
     Friend WithEvents PictureBox_camara_sanitaria_casos As System.Windows.Forms.PictureBox
     Friend WithEvents link_calcular_peche_camara_san_E11 As System.Windows.Forms.LinkLabel
     Friend WithEvents link_editar_peche_camara_san_E11 As System.Windows.Forms.LinkLabel

@@ -54,19 +54,19 @@ Partial Public Class form_tipo_cerr
             ' fire a second time.
             Select Case value
                 Case DB_HE_peche_solos.suelo_contactoterreno_posicion_horizontal_menos_05metro
-                    quavirix_menos_medio_metro.Checked = True
+                    radio_menos_medio_metro.Checked = True
                 Case DB_HE_peche_solos.suelo_contactoterreno_posicion_horizontal_mas_05metro_pla
-                    quavirix_mas_medio_metro.Checked = True
+                    radio_mas_medio_metro.Checked = True
                 ' The ventilated chamber options tick both the space-type radio and the chamber
                 ' radio, so the panel and the chamber choice agree.
                 Case DB_HE_peche_solos.suelo_contactospaciosnoacondicionados_camarasanitaria_si
-                    quavirix_suelo_cto_espacio_nohabitables.Checked = True
-                    quavirix_camara_sanitaria_si.Checked = True
+                    radio_suelo_cto_espacio_nohabitables.Checked = True
+                    radio_camara_sanitaria_si.Checked = True
                 Case DB_HE_peche_solos.suelo_contactospaciosnoacondicionados_camarasanitaria_no
-                    quavirix_suelo_cto_espacio_nohabitables.Checked = True
-                    quavirix_camara_sanitaria_no.Checked = True
+                    radio_suelo_cto_espacio_nohabitables.Checked = True
+                    radio_camara_sanitaria_no.Checked = True
                 Case DB_HE_peche_solos.suelo_contactoaireexterior
-                    quavirix_suelos_aire_exterior.Checked = True
+                    radio_suelos_aire_exterior.Checked = True
             End Select
         End Set
     End Property
@@ -83,11 +83,11 @@ Partial Public Class form_tipo_cerr
             Select Case value
 
                 Case DB_HE_peche_solos_illamento.horizontal
-                    quavirix_caso1_horizontal.Checked = True
+                    radio_caso1_horizontal.Checked = True
                     imagen_caso1_aislamiento_horizontal = Funciones_Instalaciones.Cargar_Imaxe_Dun_Recurso_Incrustado("suelos_contacto_terreno_caso1_horizontal.png")
                     Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_horizontal
                 Case DB_HE_peche_solos_illamento.vertical
-                    quavirix_caso1_vertical.Checked = True
+                    radio_caso1_vertical.Checked = True
                     imagen_caso1_aislamiento_vertical = Funciones_Instalaciones.Cargar_Imaxe_Dun_Recurso_Incrustado("suelos_contacto_terreno_caso1_vertical.png")
                     Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_vertical
             End Select
@@ -196,26 +196,26 @@ Partial Public Class form_tipo_cerr
     Public Sub inicializa_peches(tipo As Enumerados.DB_HE_peche_solos)
         Select Case tipo
             Case DB_HE_peche_solos.suelo_contactoterreno_posicion_horizontal_menos_05metro
-                quavirix_suelo_apoyado_terreno.Visible = False
-                quavirix_suelo_cto_espacio_nohabitables.Visible = False
-                quavirix_suelos_aire_exterior.Visible = False
+                radio_suelo_apoyado_terreno.Visible = False
+                radio_suelo_cto_espacio_nohabitables.Visible = False
+                radio_suelos_aire_exterior.Visible = False
                 ' The ground radio is checked while the others are disabled, so the terrain panel
                 ' stays the only active one.
-                quavirix_suelo_apoyado_terreno.Checked = True
-                quavirix_suelo_cto_espacio_nohabitables.Enabled = False
-                quavirix_suelos_aire_exterior.Enabled = False
+                radio_suelo_apoyado_terreno.Checked = True
+                radio_suelo_cto_espacio_nohabitables.Enabled = False
+                radio_suelos_aire_exterior.Enabled = False
                 TransPanel_suelos_cto_espacio_no_hab.Visible = False
                 TransPanel_suelos_cto_aire_exterior.Visible = False
                 TransPanel_suelos_cto_terreno.Visible = True
             Case DB_HE_peche_solos.suelo_contactospaciosnoacondicionados_camarasanitaria_si
-                quavirix_suelo_apoyado_terreno.Visible = False
-                quavirix_suelo_cto_espacio_nohabitables.Visible = False
-                quavirix_suelos_aire_exterior.Visible = False
+                radio_suelo_apoyado_terreno.Visible = False
+                radio_suelo_cto_espacio_nohabitables.Visible = False
+                radio_suelos_aire_exterior.Visible = False
                 ' The same rule applies for the unheated space: that radio is checked and the
                 ' ground and outside air radios are disabled.
-                quavirix_suelo_cto_espacio_nohabitables.Checked = True
-                quavirix_suelo_apoyado_terreno.Enabled = False
-                quavirix_suelos_aire_exterior.Enabled = False
+                radio_suelo_cto_espacio_nohabitables.Checked = True
+                radio_suelo_apoyado_terreno.Enabled = False
+                radio_suelos_aire_exterior.Enabled = False
                 TransPanel_suelos_cto_espacio_no_hab.Visible = True
                 TransPanel_suelos_cto_aire_exterior.Visible = False
                 TransPanel_suelos_cto_terreno.Visible = False
@@ -244,31 +244,31 @@ Partial Public Class form_tipo_cerr
         End If
         ' Images are chosen from the radio states, which may already have been set through the
         ' properties before Load.
-        If quavirix_caso1_horizontal.Checked Then Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_horizontal
-        If quavirix_caso1_vertical.Checked Then Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_vertical
+        If radio_caso1_horizontal.Checked Then Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_horizontal
+        If radio_caso1_vertical.Checked Then Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_vertical
         Pict_Imaxe_Peche_caso2.Image = imagen_caso2
         ' Chamber and partition images are only set when the unheated space option is checked. The
         ' other layouts keep their designer images.
-        If quavirix_suelo_cto_espacio_nohabitables.Checked Then
+        If radio_suelo_cto_espacio_nohabitables.Checked Then
             ' verificamos que tipo de cámara
-            If quavirix_camara_sanitaria_si.Checked Then
+            If radio_camara_sanitaria_si.Checked Then
 
                 ' With a chamber, the C case picks the image from the three case radios, and the D
                 ' case uses the single chamber image in a different picture box.
                 Select Case caso_camara_sanitarias()
                     Case tipo_camara_san.C_Op1si_Op2no
-                        If quavirix_camara_san_caso1.Checked Then PictureBox_camara_sanitaria_casos.Image = imagen_tipo1
-                        If quavirix_camara_san_caso2.Checked Then PictureBox_camara_sanitaria_casos.Image = imagen_tipo2
-                        If quavirix_camara_san_caso3.Checked Then PictureBox_camara_sanitaria_casos.Image = imagen_tipo3
+                        If radio_camara_san_caso1.Checked Then PictureBox_camara_sanitaria_casos.Image = imagen_tipo1
+                        If radio_camara_san_caso2.Checked Then PictureBox_camara_sanitaria_casos.Image = imagen_tipo2
+                        If radio_camara_san_caso3.Checked Then PictureBox_camara_sanitaria_casos.Image = imagen_tipo3
                     Case tipo_camara_san.D_Op1si_Op2si
                         Pict_Imaxe_camaras_sanitarias.Image = imagen_camara_sanitaria
                 End Select
             End If
             ' Without a chamber the image follows the three partition type radios.
-            If quavirix_camara_sanitaria_no.Checked Then
-                If quavirix_tipo_1.Checked Then Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo1
-                If quavirix_tipo_2.Checked Then Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo2
-                If quavirix_tipo_3.Checked Then Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo3
+            If radio_camara_sanitaria_no.Checked Then
+                If radio_tipo_1.Checked Then Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo1
+                If radio_tipo_2.Checked Then Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo2
+                If radio_tipo_3.Checked Then Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo3
             End If
         End If
     End Sub
@@ -278,22 +278,22 @@ Partial Public Class form_tipo_cerr
 
 #Region "Eventos del suelo en contacto con el terreno"
 
-    Private Sub quavirix_caso1_horizontal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_caso1_horizontal.Click
+    Private Sub radio_caso1_horizontal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_caso1_horizontal.Click
         ' Insulation position changes count only while the under 0.5 m case is selected.
-        If sender.checked And quavirix_menos_medio_metro.Checked Then
+        If sender.checked And radio_menos_medio_metro.Checked Then
             Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_horizontal
             _peche_solo.posicion_illamento = DB_HE_peche_solos_illamento.horizontal
         End If
     End Sub
 
-    Private Sub quavirix_caso1_vertical_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_caso1_vertical.Click
-        If sender.checked And quavirix_menos_medio_metro.Checked Then
+    Private Sub radio_caso1_vertical_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_caso1_vertical.Click
+        If sender.checked And radio_menos_medio_metro.Checked Then
             Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_vertical
             _peche_solo.posicion_illamento = DB_HE_peche_solos_illamento.vertical
         End If
     End Sub
 
-    Private Sub quavirix_menos_medio_metro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_menos_medio_metro.CheckedChanged
+    Private Sub radio_menos_medio_metro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_menos_medio_metro.CheckedChanged
         If sender.checked Then
             ' The panel height is fixed before it is shown. Both depth cases use the same height
             ' of 408.
@@ -303,7 +303,7 @@ Partial Public Class form_tipo_cerr
             TransPanel1.mostrar_des()
             ' Choosing under 0.5 m always resets the position to horizontal. The image is set
             ' directly on the next line.
-            quavirix_caso1_horizontal.Checked = True
+            radio_caso1_horizontal.Checked = True
             _peche_solo.posicion_illamento = DB_HE_peche_solos_illamento.horizontal
             Pict_Imaxe_Peche_caso1.Image = imagen_caso1_aislamiento_horizontal
         Else
@@ -311,7 +311,7 @@ Partial Public Class form_tipo_cerr
         End If
     End Sub
 
-    Private Sub quavirix_mas_medio_metro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_mas_medio_metro.CheckedChanged
+    Private Sub radio_mas_medio_metro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_mas_medio_metro.CheckedChanged
 
         If sender.checked Then
             TransPanel_suelos_cto_terreno.Alto_fijo = 408
@@ -342,7 +342,7 @@ Partial Public Class form_tipo_cerr
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         ' Acceptance is refused only when a ventilated chamber is chosen and neither condition is
         ' ticked. Either condition on its own is enough.
-        If quavirix_suelo_cto_espacio_nohabitables.Checked And quavirix_camara_sanitaria_si.Checked And Not ck_condiciones_1.Checked And Not ck_condiciones_2.Checked Then
+        If radio_suelo_cto_espacio_nohabitables.Checked And radio_camara_sanitaria_si.Checked And Not ck_condiciones_1.Checked And Not ck_condiciones_2.Checked Then
             mostrar_mensaje("DB_HE_camara_condiciones", True, MsgBoxStyle.Information)
         Else Me.DialogResult = Windows.Forms.DialogResult.OK
         End If

@@ -8,8 +8,8 @@ Partial Class form_tipo_cerr
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(form_tipo_cerr))
-        Me.quavirix_menos_medio_metro = New controles.control_radio_flat
-        Me.quavirix_mas_medio_metro = New controles.control_radio_flat
+        Me.radio_menos_medio_metro = New controles.control_radio_flat
+        Me.radio_mas_medio_metro = New controles.control_radio_flat
         Me.lb_titulo_suelos_contacto_terreno = New System.Windows.Forms.Label
         Me.TransPanel1 = New controles.TransPanel(Me.components)
         Me.Groupb1 = New controles.Groupb
@@ -25,8 +25,8 @@ Partial Class form_tipo_cerr
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Pict_Imaxe_Peche_caso1 = New System.Windows.Forms.PictureBox
-        Me.quavirix_caso1_vertical = New controles.control_radio_flat
-        Me.quavirix_caso1_horizontal = New controles.control_radio_flat
+        Me.radio_caso1_vertical = New controles.control_radio_flat
+        Me.radio_caso1_horizontal = New controles.control_radio_flat
         Me.TransPanel2 = New controles.TransPanel(Me.components)
         Me.Groupb2 = New controles.Groupb
         Me.link_editar_solera_enterrada = New System.Windows.Forms.LinkLabel
@@ -48,15 +48,15 @@ Partial Class form_tipo_cerr
         Me.TransPanel_suelos_cto_terreno = New controles.TransPanel(Me.components)
         Me.TransPanel_suelos_cto_espacio_no_hab = New controles.TransPanel(Me.components)
         Me.Groupb5 = New controles.Groupb
-        Me.quavirix_camara_sanitaria_si = New controles.control_radio_flat
-        Me.quavirix_camara_sanitaria_no = New controles.control_radio_flat
+        Me.radio_camara_sanitaria_si = New controles.control_radio_flat
+        Me.radio_camara_sanitaria_no = New controles.control_radio_flat
         Me.Groupb_particion_interior = New controles.Groupb
         Me.link_editar_resistencia_particion_interior = New System.Windows.Forms.LinkLabel
         Me.ccf_estanqueidad_particiones_interiores = New controles.control_combo_flat
         Me.Label13 = New System.Windows.Forms.Label
-        Me.quavirix_tipo_3 = New controles.control_radio_flat
-        Me.quavirix_tipo_2 = New controles.control_radio_flat
-        Me.quavirix_tipo_1 = New controles.control_radio_flat
+        Me.radio_tipo_3 = New controles.control_radio_flat
+        Me.radio_tipo_2 = New controles.control_radio_flat
+        Me.radio_tipo_1 = New controles.control_radio_flat
         Me.link_resistencia_particion_interior = New System.Windows.Forms.LinkLabel
         Me.tb_transmitancia_paticiones_interiores = New controles.Textbox_num
         Me.Label14 = New System.Windows.Forms.Label
@@ -76,9 +76,9 @@ Partial Class form_tipo_cerr
         Me.link_editar_resistencia_camara_san_E131 = New System.Windows.Forms.LinkLabel
         Me.ccf_estanqueidad_camara_san_E131 = New controles.control_combo_flat
         Me.Label25 = New System.Windows.Forms.Label
-        Me.quavirix_camara_san_caso3 = New controles.control_radio_flat
-        Me.quavirix_camara_san_caso2 = New controles.control_radio_flat
-        Me.quavirix_camara_san_caso1 = New controles.control_radio_flat
+        Me.radio_camara_san_caso3 = New controles.control_radio_flat
+        Me.radio_camara_san_caso2 = New controles.control_radio_flat
+        Me.radio_camara_san_caso1 = New controles.control_radio_flat
         Me.link_resistencia_camara_san_E131 = New System.Windows.Forms.LinkLabel
         Me.tb_area_interior_camara_san_E131 = New controles.Textbox_num
         Me.Label26 = New System.Windows.Forms.Label
@@ -120,9 +120,9 @@ Partial Class form_tipo_cerr
         Me.tb_nome_peche_contacto_aire = New System.Windows.Forms.TextBox
         Me.link_editar_peche_contacto_aire = New System.Windows.Forms.LinkLabel
         Me.Label11 = New System.Windows.Forms.Label
-        Me.quavirix_suelo_apoyado_terreno = New controles.control_radio_flat
-        Me.quavirix_suelo_cto_espacio_nohabitables = New controles.control_radio_flat
-        Me.quavirix_suelos_aire_exterior = New controles.control_radio_flat
+        Me.radio_suelo_apoyado_terreno = New controles.control_radio_flat
+        Me.radio_suelo_cto_espacio_nohabitables = New controles.control_radio_flat
+        Me.radio_suelos_aire_exterior = New controles.control_radio_flat
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.TransPanel1.SuspendLayout()
         Me.Groupb1.SuspendLayout()
@@ -145,28 +145,28 @@ Partial Class form_tipo_cerr
         Me.Groupb3.SuspendLayout()
         Me.SuspendLayout()
         '
-        'quavirix_menos_medio_metro
+        'radio_menos_medio_metro
         '
-        Me.quavirix_menos_medio_metro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_menos_medio_metro.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_menos_medio_metro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_menos_medio_metro.Location = New System.Drawing.Point(16, 6)
-        Me.quavirix_menos_medio_metro.Name = "quavirix_menos_medio_metro"
-        Me.quavirix_menos_medio_metro.Size = New System.Drawing.Size(632, 17)
-        Me.quavirix_menos_medio_metro.TabIndex = 1
-        Me.quavirix_menos_medio_metro.Text = "Soleras o losas apoyadas sobre el nivel del terreno o como máximo 0,50 m por deb" & _
+        Me.radio_menos_medio_metro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_menos_medio_metro.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_menos_medio_metro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_menos_medio_metro.Location = New System.Drawing.Point(16, 6)
+        Me.radio_menos_medio_metro.Name = "radio_menos_medio_metro"
+        Me.radio_menos_medio_metro.Size = New System.Drawing.Size(632, 17)
+        Me.radio_menos_medio_metro.TabIndex = 1
+        Me.radio_menos_medio_metro.Text = "Soleras o losas apoyadas sobre el nivel del terreno o como máximo 0,50 m por deb" & _
             "ajo de éste"
         '
-        'quavirix_mas_medio_metro
+        'radio_mas_medio_metro
         '
-        Me.quavirix_mas_medio_metro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_mas_medio_metro.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_mas_medio_metro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_mas_medio_metro.Location = New System.Drawing.Point(16, 26)
-        Me.quavirix_mas_medio_metro.Name = "quavirix_mas_medio_metro"
-        Me.quavirix_mas_medio_metro.Size = New System.Drawing.Size(632, 17)
-        Me.quavirix_mas_medio_metro.TabIndex = 2
-        Me.quavirix_mas_medio_metro.Text = "Soleras o losas a una profundidad superior a 0,5 m respecto al nivel del terreno"
+        Me.radio_mas_medio_metro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_mas_medio_metro.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_mas_medio_metro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_mas_medio_metro.Location = New System.Drawing.Point(16, 26)
+        Me.radio_mas_medio_metro.Name = "radio_mas_medio_metro"
+        Me.radio_mas_medio_metro.Size = New System.Drawing.Size(632, 17)
+        Me.radio_mas_medio_metro.TabIndex = 2
+        Me.radio_mas_medio_metro.Text = "Soleras o losas a una profundidad superior a 0,5 m respecto al nivel del terreno"
         '
         'lb_titulo_suelos_contacto_terreno
         '
@@ -213,8 +213,8 @@ Partial Class form_tipo_cerr
         Me.Groupb1.Controls.Add(Me.Label2)
         Me.Groupb1.Controls.Add(Me.Label1)
         Me.Groupb1.Controls.Add(Me.Pict_Imaxe_Peche_caso1)
-        Me.Groupb1.Controls.Add(Me.quavirix_caso1_vertical)
-        Me.Groupb1.Controls.Add(Me.quavirix_caso1_horizontal)
+        Me.Groupb1.Controls.Add(Me.radio_caso1_vertical)
+        Me.Groupb1.Controls.Add(Me.radio_caso1_horizontal)
         Me.Groupb1.ForeColor = System.Drawing.Color.Black
         Me.Groupb1.Location = New System.Drawing.Point(8, 8)
         Me.Groupb1.Name = "Groupb1"
@@ -356,29 +356,29 @@ Partial Class form_tipo_cerr
         Me.Pict_Imaxe_Peche_caso1.TabIndex = 0
         Me.Pict_Imaxe_Peche_caso1.TabStop = False
         '
-        'quavirix_caso1_vertical
+        'radio_caso1_vertical
         '
-        Me.quavirix_caso1_vertical.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caso1_vertical.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caso1_vertical.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caso1_vertical.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_caso1_vertical.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_caso1_vertical.Name = "quavirix_caso1_vertical"
-        Me.quavirix_caso1_vertical.Size = New System.Drawing.Size(368, 17)
-        Me.quavirix_caso1_vertical.TabIndex = 4
-        Me.quavirix_caso1_vertical.Text = "Aislamiento vertical"
+        Me.radio_caso1_vertical.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caso1_vertical.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caso1_vertical.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caso1_vertical.ForeColor = System.Drawing.Color.Black
+        Me.radio_caso1_vertical.Location = New System.Drawing.Point(16, 48)
+        Me.radio_caso1_vertical.Name = "radio_caso1_vertical"
+        Me.radio_caso1_vertical.Size = New System.Drawing.Size(368, 17)
+        Me.radio_caso1_vertical.TabIndex = 4
+        Me.radio_caso1_vertical.Text = "Aislamiento vertical"
         '
-        'quavirix_caso1_horizontal
+        'radio_caso1_horizontal
         '
-        Me.quavirix_caso1_horizontal.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caso1_horizontal.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caso1_horizontal.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caso1_horizontal.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_caso1_horizontal.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_caso1_horizontal.Name = "quavirix_caso1_horizontal"
-        Me.quavirix_caso1_horizontal.Size = New System.Drawing.Size(368, 17)
-        Me.quavirix_caso1_horizontal.TabIndex = 3
-        Me.quavirix_caso1_horizontal.Text = "Aislamiento horizontal"
+        Me.radio_caso1_horizontal.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caso1_horizontal.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caso1_horizontal.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caso1_horizontal.ForeColor = System.Drawing.Color.Black
+        Me.radio_caso1_horizontal.Location = New System.Drawing.Point(16, 24)
+        Me.radio_caso1_horizontal.Name = "radio_caso1_horizontal"
+        Me.radio_caso1_horizontal.Size = New System.Drawing.Size(368, 17)
+        Me.radio_caso1_horizontal.TabIndex = 3
+        Me.radio_caso1_horizontal.Text = "Aislamiento horizontal"
         '
         'TransPanel2
         '
@@ -612,8 +612,8 @@ Partial Class form_tipo_cerr
         Me.TransPanel_suelos_cto_terreno.Ancho_fijo = 722
         Me.TransPanel_suelos_cto_terreno.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.TransPanel_suelos_cto_terreno.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TransPanel_suelos_cto_terreno.Controls.Add(Me.quavirix_menos_medio_metro)
-        Me.TransPanel_suelos_cto_terreno.Controls.Add(Me.quavirix_mas_medio_metro)
+        Me.TransPanel_suelos_cto_terreno.Controls.Add(Me.radio_menos_medio_metro)
+        Me.TransPanel_suelos_cto_terreno.Controls.Add(Me.radio_mas_medio_metro)
         Me.TransPanel_suelos_cto_terreno.Controls.Add(Me.TransPanel2)
         Me.TransPanel_suelos_cto_terreno.Controls.Add(Me.TransPanel1)
         Me.TransPanel_suelos_cto_terreno.DATO10 = Nothing
@@ -653,8 +653,8 @@ Partial Class form_tipo_cerr
         'Groupb5
         '
         Me.Groupb5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb5.Controls.Add(Me.quavirix_camara_sanitaria_si)
-        Me.Groupb5.Controls.Add(Me.quavirix_camara_sanitaria_no)
+        Me.Groupb5.Controls.Add(Me.radio_camara_sanitaria_si)
+        Me.Groupb5.Controls.Add(Me.radio_camara_sanitaria_no)
         Me.Groupb5.Location = New System.Drawing.Point(8, 6)
         Me.Groupb5.Name = "Groupb5"
         Me.Groupb5.Size = New System.Drawing.Size(706, 54)
@@ -662,27 +662,27 @@ Partial Class form_tipo_cerr
         Me.Groupb5.TabStop = False
         Me.Groupb5.Text = "¿Es cámara sanitaria ?"
         '
-        'quavirix_camara_sanitaria_si
+        'radio_camara_sanitaria_si
         '
-        Me.quavirix_camara_sanitaria_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_camara_sanitaria_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_camara_sanitaria_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_camara_sanitaria_si.Location = New System.Drawing.Point(40, 18)
-        Me.quavirix_camara_sanitaria_si.Name = "quavirix_camara_sanitaria_si"
-        Me.quavirix_camara_sanitaria_si.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_camara_sanitaria_si.TabIndex = 3
-        Me.quavirix_camara_sanitaria_si.Text = "Si"
+        Me.radio_camara_sanitaria_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_camara_sanitaria_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_camara_sanitaria_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_camara_sanitaria_si.Location = New System.Drawing.Point(40, 18)
+        Me.radio_camara_sanitaria_si.Name = "radio_camara_sanitaria_si"
+        Me.radio_camara_sanitaria_si.Size = New System.Drawing.Size(312, 17)
+        Me.radio_camara_sanitaria_si.TabIndex = 3
+        Me.radio_camara_sanitaria_si.Text = "Si"
         '
-        'quavirix_camara_sanitaria_no
+        'radio_camara_sanitaria_no
         '
-        Me.quavirix_camara_sanitaria_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_camara_sanitaria_no.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_camara_sanitaria_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_camara_sanitaria_no.Location = New System.Drawing.Point(40, 34)
-        Me.quavirix_camara_sanitaria_no.Name = "quavirix_camara_sanitaria_no"
-        Me.quavirix_camara_sanitaria_no.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_camara_sanitaria_no.TabIndex = 4
-        Me.quavirix_camara_sanitaria_no.Text = "No"
+        Me.radio_camara_sanitaria_no.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_camara_sanitaria_no.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_camara_sanitaria_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_camara_sanitaria_no.Location = New System.Drawing.Point(40, 34)
+        Me.radio_camara_sanitaria_no.Name = "radio_camara_sanitaria_no"
+        Me.radio_camara_sanitaria_no.Size = New System.Drawing.Size(312, 17)
+        Me.radio_camara_sanitaria_no.TabIndex = 4
+        Me.radio_camara_sanitaria_no.Text = "No"
         '
         'Groupb_particion_interior
         '
@@ -690,9 +690,9 @@ Partial Class form_tipo_cerr
         Me.Groupb_particion_interior.Controls.Add(Me.link_editar_resistencia_particion_interior)
         Me.Groupb_particion_interior.Controls.Add(Me.ccf_estanqueidad_particiones_interiores)
         Me.Groupb_particion_interior.Controls.Add(Me.Label13)
-        Me.Groupb_particion_interior.Controls.Add(Me.quavirix_tipo_3)
-        Me.Groupb_particion_interior.Controls.Add(Me.quavirix_tipo_2)
-        Me.Groupb_particion_interior.Controls.Add(Me.quavirix_tipo_1)
+        Me.Groupb_particion_interior.Controls.Add(Me.radio_tipo_3)
+        Me.Groupb_particion_interior.Controls.Add(Me.radio_tipo_2)
+        Me.Groupb_particion_interior.Controls.Add(Me.radio_tipo_1)
         Me.Groupb_particion_interior.Controls.Add(Me.link_resistencia_particion_interior)
         Me.Groupb_particion_interior.Controls.Add(Me.tb_transmitancia_paticiones_interiores)
         Me.Groupb_particion_interior.Controls.Add(Me.Label14)
@@ -745,41 +745,41 @@ Partial Class form_tipo_cerr
         Me.Label13.TabIndex = 29
         Me.Label13.Text = "Área del cerramiento entre el espacio no habitable y el exterior (Aue)"
         '
-        'quavirix_tipo_3
+        'radio_tipo_3
         '
-        Me.quavirix_tipo_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_tipo_3.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_tipo_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_tipo_3.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_tipo_3.Location = New System.Drawing.Point(470, 16)
-        Me.quavirix_tipo_3.Name = "quavirix_tipo_3"
-        Me.quavirix_tipo_3.Size = New System.Drawing.Size(226, 30)
-        Me.quavirix_tipo_3.TabIndex = 28
-        Me.quavirix_tipo_3.Text = "Espacio habitable en contacto con espacios no habitables (caso 3)"
+        Me.radio_tipo_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_tipo_3.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_tipo_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_tipo_3.ForeColor = System.Drawing.Color.Black
+        Me.radio_tipo_3.Location = New System.Drawing.Point(470, 16)
+        Me.radio_tipo_3.Name = "radio_tipo_3"
+        Me.radio_tipo_3.Size = New System.Drawing.Size(226, 30)
+        Me.radio_tipo_3.TabIndex = 28
+        Me.radio_tipo_3.Text = "Espacio habitable en contacto con espacios no habitables (caso 3)"
         '
-        'quavirix_tipo_2
+        'radio_tipo_2
         '
-        Me.quavirix_tipo_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_tipo_2.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_tipo_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_tipo_2.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_tipo_2.Location = New System.Drawing.Point(236, 16)
-        Me.quavirix_tipo_2.Name = "quavirix_tipo_2"
-        Me.quavirix_tipo_2.Size = New System.Drawing.Size(232, 30)
-        Me.quavirix_tipo_2.TabIndex = 27
-        Me.quavirix_tipo_2.Text = "Espacio habitable en contacto con espacios no habitables (caso 2)"
+        Me.radio_tipo_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_tipo_2.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_tipo_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_tipo_2.ForeColor = System.Drawing.Color.Black
+        Me.radio_tipo_2.Location = New System.Drawing.Point(236, 16)
+        Me.radio_tipo_2.Name = "radio_tipo_2"
+        Me.radio_tipo_2.Size = New System.Drawing.Size(232, 30)
+        Me.radio_tipo_2.TabIndex = 27
+        Me.radio_tipo_2.Text = "Espacio habitable en contacto con espacios no habitables (caso 2)"
         '
-        'quavirix_tipo_1
+        'radio_tipo_1
         '
-        Me.quavirix_tipo_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_tipo_1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_tipo_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_tipo_1.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_tipo_1.Location = New System.Drawing.Point(12, 16)
-        Me.quavirix_tipo_1.Name = "quavirix_tipo_1"
-        Me.quavirix_tipo_1.Size = New System.Drawing.Size(252, 30)
-        Me.quavirix_tipo_1.TabIndex = 26
-        Me.quavirix_tipo_1.Text = "Espacio habitable en contacto con espacios no habitables (caso 1)"
+        Me.radio_tipo_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_tipo_1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_tipo_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_tipo_1.ForeColor = System.Drawing.Color.Black
+        Me.radio_tipo_1.Location = New System.Drawing.Point(12, 16)
+        Me.radio_tipo_1.Name = "radio_tipo_1"
+        Me.radio_tipo_1.Size = New System.Drawing.Size(252, 30)
+        Me.radio_tipo_1.TabIndex = 26
+        Me.radio_tipo_1.Text = "Espacio habitable en contacto con espacios no habitables (caso 1)"
         '
         'link_resistencia_particion_interior
         '
@@ -962,9 +962,9 @@ Partial Class form_tipo_cerr
         Me.Groupb8.Controls.Add(Me.link_editar_resistencia_camara_san_E131)
         Me.Groupb8.Controls.Add(Me.ccf_estanqueidad_camara_san_E131)
         Me.Groupb8.Controls.Add(Me.Label25)
-        Me.Groupb8.Controls.Add(Me.quavirix_camara_san_caso3)
-        Me.Groupb8.Controls.Add(Me.quavirix_camara_san_caso2)
-        Me.Groupb8.Controls.Add(Me.quavirix_camara_san_caso1)
+        Me.Groupb8.Controls.Add(Me.radio_camara_san_caso3)
+        Me.Groupb8.Controls.Add(Me.radio_camara_san_caso2)
+        Me.Groupb8.Controls.Add(Me.radio_camara_san_caso1)
         Me.Groupb8.Controls.Add(Me.link_resistencia_camara_san_E131)
         Me.Groupb8.Controls.Add(Me.tb_area_interior_camara_san_E131)
         Me.Groupb8.Controls.Add(Me.Label26)
@@ -1016,44 +1016,44 @@ Partial Class form_tipo_cerr
         Me.Label25.TabIndex = 44
         Me.Label25.Text = "Área del cerramiento entre el espacio no habitable y el exterior (Aue)"
         '
-        'quavirix_camara_san_caso3
+        'radio_camara_san_caso3
         '
-        Me.quavirix_camara_san_caso3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_camara_san_caso3.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_camara_san_caso3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_camara_san_caso3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_camara_san_caso3.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_camara_san_caso3.Location = New System.Drawing.Point(440, 16)
-        Me.quavirix_camara_san_caso3.Name = "quavirix_camara_san_caso3"
-        Me.quavirix_camara_san_caso3.Size = New System.Drawing.Size(226, 34)
-        Me.quavirix_camara_san_caso3.TabIndex = 43
-        Me.quavirix_camara_san_caso3.Text = "Espacio habitable en contacto con espacios no habitables (caso 3)"
+        Me.radio_camara_san_caso3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_camara_san_caso3.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_camara_san_caso3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_camara_san_caso3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_camara_san_caso3.ForeColor = System.Drawing.Color.Black
+        Me.radio_camara_san_caso3.Location = New System.Drawing.Point(440, 16)
+        Me.radio_camara_san_caso3.Name = "radio_camara_san_caso3"
+        Me.radio_camara_san_caso3.Size = New System.Drawing.Size(226, 34)
+        Me.radio_camara_san_caso3.TabIndex = 43
+        Me.radio_camara_san_caso3.Text = "Espacio habitable en contacto con espacios no habitables (caso 3)"
         '
-        'quavirix_camara_san_caso2
+        'radio_camara_san_caso2
         '
-        Me.quavirix_camara_san_caso2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_camara_san_caso2.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_camara_san_caso2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_camara_san_caso2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_camara_san_caso2.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_camara_san_caso2.Location = New System.Drawing.Point(223, 16)
-        Me.quavirix_camara_san_caso2.Name = "quavirix_camara_san_caso2"
-        Me.quavirix_camara_san_caso2.Size = New System.Drawing.Size(232, 34)
-        Me.quavirix_camara_san_caso2.TabIndex = 42
-        Me.quavirix_camara_san_caso2.Text = "Espacio habitable en contacto con espacios no habitables (caso 2)"
+        Me.radio_camara_san_caso2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_camara_san_caso2.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_camara_san_caso2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_camara_san_caso2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_camara_san_caso2.ForeColor = System.Drawing.Color.Black
+        Me.radio_camara_san_caso2.Location = New System.Drawing.Point(223, 16)
+        Me.radio_camara_san_caso2.Name = "radio_camara_san_caso2"
+        Me.radio_camara_san_caso2.Size = New System.Drawing.Size(232, 34)
+        Me.radio_camara_san_caso2.TabIndex = 42
+        Me.radio_camara_san_caso2.Text = "Espacio habitable en contacto con espacios no habitables (caso 2)"
         '
-        'quavirix_camara_san_caso1
+        'radio_camara_san_caso1
         '
-        Me.quavirix_camara_san_caso1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_camara_san_caso1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_camara_san_caso1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_camara_san_caso1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_camara_san_caso1.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_camara_san_caso1.Location = New System.Drawing.Point(8, 16)
-        Me.quavirix_camara_san_caso1.Name = "quavirix_camara_san_caso1"
-        Me.quavirix_camara_san_caso1.Size = New System.Drawing.Size(217, 34)
-        Me.quavirix_camara_san_caso1.TabIndex = 41
-        Me.quavirix_camara_san_caso1.Text = "Espacio habitable en contacto con espacios no habitables (caso 1)"
+        Me.radio_camara_san_caso1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_camara_san_caso1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_camara_san_caso1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_camara_san_caso1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_camara_san_caso1.ForeColor = System.Drawing.Color.Black
+        Me.radio_camara_san_caso1.Location = New System.Drawing.Point(8, 16)
+        Me.radio_camara_san_caso1.Name = "radio_camara_san_caso1"
+        Me.radio_camara_san_caso1.Size = New System.Drawing.Size(217, 34)
+        Me.radio_camara_san_caso1.TabIndex = 41
+        Me.radio_camara_san_caso1.Text = "Espacio habitable en contacto con espacios no habitables (caso 1)"
         '
         'link_resistencia_camara_san_E131
         '
@@ -1571,47 +1571,47 @@ Partial Class form_tipo_cerr
         Me.Label11.Text = "Nombre del cerramiento seleccionado:"
         Me.Label11.Visible = False
         '
-        'quavirix_suelo_apoyado_terreno
+        'radio_suelo_apoyado_terreno
         '
-        Me.quavirix_suelo_apoyado_terreno.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_suelo_apoyado_terreno.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_suelo_apoyado_terreno.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_suelo_apoyado_terreno.Location = New System.Drawing.Point(28, 38)
-        Me.quavirix_suelo_apoyado_terreno.Name = "quavirix_suelo_apoyado_terreno"
-        Me.quavirix_suelo_apoyado_terreno.Size = New System.Drawing.Size(446, 17)
-        Me.quavirix_suelo_apoyado_terreno.TabIndex = 52
-        Me.quavirix_suelo_apoyado_terreno.Text = "Suelos apoyados sobre el terreno"
+        Me.radio_suelo_apoyado_terreno.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_suelo_apoyado_terreno.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_suelo_apoyado_terreno.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_suelo_apoyado_terreno.Location = New System.Drawing.Point(28, 38)
+        Me.radio_suelo_apoyado_terreno.Name = "radio_suelo_apoyado_terreno"
+        Me.radio_suelo_apoyado_terreno.Size = New System.Drawing.Size(446, 17)
+        Me.radio_suelo_apoyado_terreno.TabIndex = 52
+        Me.radio_suelo_apoyado_terreno.Text = "Suelos apoyados sobre el terreno"
         '
-        'quavirix_suelo_cto_espacio_nohabitables
+        'radio_suelo_cto_espacio_nohabitables
         '
-        Me.quavirix_suelo_cto_espacio_nohabitables.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_suelo_cto_espacio_nohabitables.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_suelo_cto_espacio_nohabitables.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_suelo_cto_espacio_nohabitables.Location = New System.Drawing.Point(28, 58)
-        Me.quavirix_suelo_cto_espacio_nohabitables.Name = "quavirix_suelo_cto_espacio_nohabitables"
-        Me.quavirix_suelo_cto_espacio_nohabitables.Size = New System.Drawing.Size(446, 17)
-        Me.quavirix_suelo_cto_espacio_nohabitables.TabIndex = 53
-        Me.quavirix_suelo_cto_espacio_nohabitables.Text = "Suelos en contacto con espacios no habitables"
+        Me.radio_suelo_cto_espacio_nohabitables.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_suelo_cto_espacio_nohabitables.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_suelo_cto_espacio_nohabitables.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_suelo_cto_espacio_nohabitables.Location = New System.Drawing.Point(28, 58)
+        Me.radio_suelo_cto_espacio_nohabitables.Name = "radio_suelo_cto_espacio_nohabitables"
+        Me.radio_suelo_cto_espacio_nohabitables.Size = New System.Drawing.Size(446, 17)
+        Me.radio_suelo_cto_espacio_nohabitables.TabIndex = 53
+        Me.radio_suelo_cto_espacio_nohabitables.Text = "Suelos en contacto con espacios no habitables"
         '
-        'quavirix_suelos_aire_exterior
+        'radio_suelos_aire_exterior
         '
-        Me.quavirix_suelos_aire_exterior.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_suelos_aire_exterior.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_suelos_aire_exterior.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_suelos_aire_exterior.Location = New System.Drawing.Point(28, 78)
-        Me.quavirix_suelos_aire_exterior.Name = "quavirix_suelos_aire_exterior"
-        Me.quavirix_suelos_aire_exterior.Size = New System.Drawing.Size(446, 17)
-        Me.quavirix_suelos_aire_exterior.TabIndex = 54
-        Me.quavirix_suelos_aire_exterior.Text = "Suelos en contacto con el aire exterior"
+        Me.radio_suelos_aire_exterior.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_suelos_aire_exterior.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_suelos_aire_exterior.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_suelos_aire_exterior.Location = New System.Drawing.Point(28, 78)
+        Me.radio_suelos_aire_exterior.Name = "radio_suelos_aire_exterior"
+        Me.radio_suelos_aire_exterior.Size = New System.Drawing.Size(446, 17)
+        Me.radio_suelos_aire_exterior.TabIndex = 54
+        Me.radio_suelos_aire_exterior.Text = "Suelos en contacto con el aire exterior"
         '
         'form_tipo_cerr
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 16)
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(768, 645)
-        Me.Controls.Add(Me.quavirix_suelos_aire_exterior)
-        Me.Controls.Add(Me.quavirix_suelo_cto_espacio_nohabitables)
-        Me.Controls.Add(Me.quavirix_suelo_apoyado_terreno)
+        Me.Controls.Add(Me.radio_suelos_aire_exterior)
+        Me.Controls.Add(Me.radio_suelo_cto_espacio_nohabitables)
+        Me.Controls.Add(Me.radio_suelo_apoyado_terreno)
         Me.Controls.Add(Me.WinRoundPanel1)
         Me.Controls.Add(Me.lb_titulo_suelos_contacto_terreno)
         Me.Controls.Add(Me.TransPanel_suelos_cto_espacio_no_hab)

@@ -5,7 +5,7 @@ Imports Tipos_de_datos.Enumerados
 Partial Public Class form_tipo_cerr
     Inherits formulario_resx.form_resx
 #Region "Funcions formulario"
-    Private Sub quavirix_suelo_apoyado_terreno_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_suelo_apoyado_terreno.CheckedChanged
+    Private Sub radio_suelo_apoyado_terreno_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_suelo_apoyado_terreno.CheckedChanged
         ' sender is typed as Object, so Checked is resolved at run time.
         If sender.checked Then
             TransPanel_suelos_cto_terreno.Alto_fijo = 48
@@ -17,7 +17,7 @@ Partial Public Class form_tipo_cerr
         End If
     End Sub
 
-    Private Sub quavirix_suelo_cto_espacio_nohabitables_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_suelo_cto_espacio_nohabitables.CheckedChanged
+    Private Sub radio_suelo_cto_espacio_nohabitables_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_suelo_cto_espacio_nohabitables.CheckedChanged
         If sender.checked Then
             TransPanel_suelos_cto_espacio_no_hab.Alto_fijo = 68
             TransPanel_suelos_cto_espacio_no_hab.mostrar_des()
@@ -34,10 +34,10 @@ Partial Public Class form_tipo_cerr
 
     End Sub
 
-    Private Sub quavirix_suelos_aire_exterior_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_suelos_aire_exterior.CheckedChanged
+    Private Sub radio_suelos_aire_exterior_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_suelos_aire_exterior.CheckedChanged
     End Sub
 
-    Private Sub quavirix_camara_sanitaria_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_camara_sanitaria_si.CheckedChanged
+    Private Sub radio_camara_sanitaria_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_camara_sanitaria_si.CheckedChanged
         If sender.checked Then
             Groupb_camara_sanitaria.Visible = True
             Pict_Imaxe_camaras_sanitarias.Image = imagen_camara_sanitaria
@@ -50,7 +50,7 @@ Partial Public Class form_tipo_cerr
             Groupb_camara_sanitaria.Visible = False
         End If
     End Sub
-    Private Sub quavirix_camara_sanitaria_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_camara_sanitaria_no.CheckedChanged
+    Private Sub radio_camara_sanitaria_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_camara_sanitaria_no.CheckedChanged
         If sender.checked Then
             Groupb_particion_interior.Visible = True
             Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo1
@@ -113,17 +113,17 @@ Partial Public Class form_tipo_cerr
     End Function
     Private Function obter_tipo() As Integer
         Dim tipo As Integer = 0
-        If quavirix_tipo_1.Checked Then
+        If radio_tipo_1.Checked Then
             tipo = 1
             ' Besides returning the type, this sets Opcion_espacio_no_hab. When no type is
             ' checked the type is 0 and the option keeps its previous value.
             Opcion_espacio_no_hab = DB_HE_peche_solos_espazos_no_habitables.tipo1
         End If
-        If quavirix_tipo_2.Checked Then
+        If radio_tipo_2.Checked Then
             tipo = 2
             Opcion_espacio_no_hab = DB_HE_peche_solos_espazos_no_habitables.tipo2
         End If
-        If quavirix_tipo_3.Checked Then
+        If radio_tipo_3.Checked Then
             tipo = 3
             Opcion_espacio_no_hab = DB_HE_peche_solos_espazos_no_habitables.tipo3
         End If
@@ -209,26 +209,26 @@ Partial Public Class form_tipo_cerr
         tb_transmitancia_paticiones_interiores.Text = Format(Un, "0.00")
     End Sub
 
-    Private Sub quavirix_tipo_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_tipo_1.CheckedChanged
+    Private Sub radio_tipo_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_tipo_1.CheckedChanged
         ' The type images and the b-factor belong to the unheated-space branch, so they are
         ' only refreshed while "no crawl space" is selected.
-        If sender.checked And quavirix_camara_sanitaria_no.Checked Then
+        If sender.checked And radio_camara_sanitaria_no.Checked Then
             Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo1
             Opcion_espacio_no_hab = DB_HE_peche_solos_espazos_no_habitables.tipo1
             calcula_transmitancia_espazos_no_hab()
         End If
     End Sub
 
-    Private Sub quavirix_tipo_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_tipo_2.CheckedChanged
-        If sender.checked And quavirix_camara_sanitaria_no.Checked Then
+    Private Sub radio_tipo_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_tipo_2.CheckedChanged
+        If sender.checked And radio_camara_sanitaria_no.Checked Then
             Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo2
             Opcion_espacio_no_hab = DB_HE_peche_solos_espazos_no_habitables.tipo2
             calcula_transmitancia_espazos_no_hab()
         End If
     End Sub
 
-    Private Sub quavirix_tipo_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_tipo_3.CheckedChanged
-        If sender.checked And quavirix_camara_sanitaria_no.Checked Then
+    Private Sub radio_tipo_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_tipo_3.CheckedChanged
+        If sender.checked And radio_camara_sanitaria_no.Checked Then
             Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo3
             Opcion_espacio_no_hab = DB_HE_peche_solos_espazos_no_habitables.tipo3
             calcula_transmitancia_espazos_no_hab()

@@ -206,15 +206,15 @@ Partial Public Class form_tipo_cerr
         ' Each checked radio overwrites both iOpcion and Opcion_espacio_no_hab. If more than one
         ' is checked, the last in the order 1, 2, 3 wins. Every recalculation also resets
         ' Opcion_espacio_no_hab as a side effect.
-        If Me.quavirix_camara_san_caso1.Checked Then
+        If Me.radio_camara_san_caso1.Checked Then
             iOpcion = 1
             Opcion_espacio_no_hab = Tipos_de_datos.Enumerados.DB_HE_peche_solos_espazos_no_habitables.Câmara_sanitaria_con_puerta_no_mejorable
         End If
-        If Me.quavirix_camara_san_caso2.Checked Then
+        If Me.radio_camara_san_caso2.Checked Then
             iOpcion = 2
             Opcion_espacio_no_hab = Tipos_de_datos.Enumerados.DB_HE_peche_solos_espazos_no_habitables.Acceso_a_piscina_Vestibulos_de_independencia_con_puertas_suficientes
         End If
-        If Me.quavirix_camara_san_caso3.Checked Then
+        If Me.radio_camara_san_caso3.Checked Then
             iOpcion = 3
             Opcion_espacio_no_hab = Tipos_de_datos.Enumerados.DB_HE_peche_solos_espazos_no_habitables.Locales_no_habitables_con_huecos
         End If
@@ -290,27 +290,27 @@ Partial Public Class form_tipo_cerr
 
     End Sub
 
-    Private Sub quavirix_camara_san_caso1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_camara_san_caso1.CheckedChanged
+    Private Sub radio_camara_san_caso1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_camara_san_caso1.CheckedChanged
 
         ' Unchecking the previous radio raises this event too, and that call is ignored. The
         ' calculation and image change only happen while the crawl-space option is selected.
-        If sender.checked And quavirix_camara_sanitaria_si.Checked Then
+        If sender.checked And radio_camara_sanitaria_si.Checked Then
             Me.PictureBox_camara_sanitaria_casos.Image = Me.imagen_tipo1
             Opcion_espacio_no_hab = Tipos_de_datos.Enumerados.DB_HE_peche_solos_espazos_no_habitables.Câmara_sanitaria_con_puerta_no_mejorable
             calcula_transmitancia_camara_san_E131()
         End If
     End Sub
 
-    Private Sub quavirix_camara_san_caso2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_camara_san_caso2.CheckedChanged
-        If sender.checked And quavirix_camara_sanitaria_si.Checked Then
+    Private Sub radio_camara_san_caso2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_camara_san_caso2.CheckedChanged
+        If sender.checked And radio_camara_sanitaria_si.Checked Then
             Me.PictureBox_camara_sanitaria_casos.Image = Me.imagen_tipo2
             Opcion_espacio_no_hab = Tipos_de_datos.Enumerados.DB_HE_peche_solos_espazos_no_habitables.Câmara_sanitaria_con_puerta_no_mejorable
             calcula_transmitancia_camara_san_E131()
         End If
     End Sub
 
-    Private Sub quavirix_camara_san_caso3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_camara_san_caso3.CheckedChanged
-        If sender.checked And quavirix_camara_sanitaria_si.Checked Then
+    Private Sub radio_camara_san_caso3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_camara_san_caso3.CheckedChanged
+        If sender.checked And radio_camara_sanitaria_si.Checked Then
             Me.PictureBox_camara_sanitaria_casos.Image = Me.imagen_tipo3
             Opcion_espacio_no_hab = Tipos_de_datos.Enumerados.DB_HE_peche_solos_espazos_no_habitables.Câmara_sanitaria_con_puerta_no_mejorable
 

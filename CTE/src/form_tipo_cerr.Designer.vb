@@ -20,16 +20,16 @@ Partial Class form_tipo_cerr
     Friend WithEvents TransPanel_suelos_cto_terreno As controles.TransPanel
     Friend WithEvents TransPanel_suelos_cto_espacio_no_hab As controles.TransPanel
     Friend WithEvents TransPanel_suelos_cto_aire_exterior As controles.TransPanel
-    Friend WithEvents quavirix_suelo_apoyado_terreno As controles.control_radio_flat
-    Friend WithEvents quavirix_suelo_cto_espacio_nohabitables As controles.control_radio_flat
-    Friend WithEvents quavirix_suelos_aire_exterior As controles.control_radio_flat
+    Friend WithEvents radio_suelo_apoyado_terreno As controles.control_radio_flat
+    Friend WithEvents radio_suelo_cto_espacio_nohabitables As controles.control_radio_flat
+    Friend WithEvents radio_suelos_aire_exterior As controles.control_radio_flat
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Groupb_particion_interior As controles.Groupb
     Friend WithEvents ccf_estanqueidad_particiones_interiores As controles.control_combo_flat
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_tipo_3 As controles.control_radio_flat
-    Friend WithEvents quavirix_tipo_2 As controles.control_radio_flat
-    Friend WithEvents quavirix_tipo_1 As controles.control_radio_flat
+    Friend WithEvents radio_tipo_3 As controles.control_radio_flat
+    Friend WithEvents radio_tipo_2 As controles.control_radio_flat
+    Friend WithEvents radio_tipo_1 As controles.control_radio_flat
     Friend WithEvents link_resistencia_particion_interior As System.Windows.Forms.LinkLabel
     Friend WithEvents tb_transmitancia_paticiones_interiores As controles.Textbox_num
     Friend WithEvents Label14 As System.Windows.Forms.Label
@@ -39,8 +39,8 @@ Partial Class form_tipo_cerr
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Pict_Imaxe_tipo_particion_interior As System.Windows.Forms.PictureBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_camara_sanitaria_no As controles.control_radio_flat
-    Friend WithEvents quavirix_camara_sanitaria_si As controles.control_radio_flat
+    Friend WithEvents radio_camara_sanitaria_no As controles.control_radio_flat
+    Friend WithEvents radio_camara_sanitaria_si As controles.control_radio_flat
     Friend WithEvents Groupb_camara_sanitaria As controles.Groupb
     Friend WithEvents Groupb4 As controles.Groupb
     Friend WithEvents ck_condiciones_2 As System.Windows.Forms.CheckBox

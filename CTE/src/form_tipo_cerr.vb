@@ -94,12 +94,12 @@ Partial Public Class form_tipo_cerr
 
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Groupb1 As controles.Groupb
-    Friend WithEvents quavirix_mas_medio_metro As controles.control_radio_flat
-    Friend WithEvents quavirix_menos_medio_metro As controles.control_radio_flat
-    Friend WithEvents quavirix_caso1_vertical As controles.control_radio_flat
+    Friend WithEvents radio_mas_medio_metro As controles.control_radio_flat
+    Friend WithEvents radio_menos_medio_metro As controles.control_radio_flat
+    Friend WithEvents radio_caso1_vertical As controles.control_radio_flat
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_caso1_horizontal As controles.control_radio_flat
+    Friend WithEvents radio_caso1_horizontal As controles.control_radio_flat
     Friend WithEvents lb_titulo_suelos_contacto_terreno As System.Windows.Forms.Label
     Friend WithEvents TransPanel1 As controles.TransPanel
     Friend WithEvents Label6 As System.Windows.Forms.Label

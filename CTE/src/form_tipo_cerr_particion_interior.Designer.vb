@@ -24,15 +24,15 @@ Partial Class form_tipo_cerr_particion_interior
         Me.components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(form_tipo_cerr_particion_interior))
         Me.lb_titulo_particiones_interiores = New System.Windows.Forms.Label
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta = New controles.control_radio_flat
-        Me.quavirix_particiones_interiores_no_habi_adyacente = New controles.control_radio_flat
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta = New controles.control_radio_flat
+        Me.radio_particiones_interiores_no_habi_adyacente = New controles.control_radio_flat
         Me.TransPanel_paticion_interior = New controles.TransPanel(Me.components)
         Me.Groupb_particion_interior = New controles.Groupb
         Me.ccf_estanqueidad_particiones_interiores = New controles.control_combo_flat
         Me.Label1 = New System.Windows.Forms.Label
-        Me.quavirix_tipo_3 = New controles.control_radio_flat
-        Me.quavirix_tipo_2 = New controles.control_radio_flat
-        Me.quavirix_tipo_1 = New controles.control_radio_flat
+        Me.radio_tipo_3 = New controles.control_radio_flat
+        Me.radio_tipo_2 = New controles.control_radio_flat
+        Me.radio_tipo_1 = New controles.control_radio_flat
         Me.link_resistencia_particion_interior = New System.Windows.Forms.LinkLabel
         Me.tb_transmitancia_paticiones_interiores = New controles.Textbox_num
         Me.Label9 = New System.Windows.Forms.Label
@@ -47,8 +47,8 @@ Partial Class form_tipo_cerr_particion_interior
         Me.WinRoundPanel1 = New controles.PanelRedondeado
         Me.btnAceptar = New System.Windows.Forms.Button
         Me.btnCancelar = New System.Windows.Forms.Button
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab = New controles.control_radio_flat
-        Me.quavirix_particiones_interiores_camara_sanitaria = New controles.control_radio_flat
+        Me.radio_particiones_interiores_otros_espacios_no_hab = New controles.control_radio_flat
+        Me.radio_particiones_interiores_camara_sanitaria = New controles.control_radio_flat
         Me.Groupb1 = New controles.Groupb
         Me.TransPanel_camara_sanitaria = New controles.TransPanel(Me.components)
         Me.Groupb2 = New controles.Groupb
@@ -108,29 +108,29 @@ Partial Class form_tipo_cerr_particion_interior
         Me.lb_titulo_particiones_interiores.Text = "Particiones interiores en contacto con espacios no habitables"
         Me.lb_titulo_particiones_interiores.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'quavirix_particiones_interiores_no_habi_bajo_cubierta
+        'radio_particiones_interiores_no_habi_bajo_cubierta
         '
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Location = New System.Drawing.Point(12, 44)
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Name = "quavirix_particiones_interiores_no_habi_bajo_cubierta"
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Size = New System.Drawing.Size(632, 20)
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.TabIndex = 5
-        Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Text = "Espacio habitable de espacio no acondicionado bajo cubierta inclinada"
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.Location = New System.Drawing.Point(12, 44)
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.Name = "radio_particiones_interiores_no_habi_bajo_cubierta"
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.Size = New System.Drawing.Size(632, 20)
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.TabIndex = 5
+        Me.radio_particiones_interiores_no_habi_bajo_cubierta.Text = "Espacio habitable de espacio no acondicionado bajo cubierta inclinada"
         '
-        'quavirix_particiones_interiores_no_habi_adyacente
+        'radio_particiones_interiores_no_habi_adyacente
         '
-        Me.quavirix_particiones_interiores_no_habi_adyacente.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_particiones_interiores_no_habi_adyacente.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_particiones_interiores_no_habi_adyacente.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_particiones_interiores_no_habi_adyacente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_particiones_interiores_no_habi_adyacente.Location = New System.Drawing.Point(12, 20)
-        Me.quavirix_particiones_interiores_no_habi_adyacente.Name = "quavirix_particiones_interiores_no_habi_adyacente"
-        Me.quavirix_particiones_interiores_no_habi_adyacente.Size = New System.Drawing.Size(632, 20)
-        Me.quavirix_particiones_interiores_no_habi_adyacente.TabIndex = 4
-        Me.quavirix_particiones_interiores_no_habi_adyacente.Text = "Espacio habitable de espacio adyacente no habitable (trasteros, despensas,garajes" & _
+        Me.radio_particiones_interiores_no_habi_adyacente.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_particiones_interiores_no_habi_adyacente.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_particiones_interiores_no_habi_adyacente.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_particiones_interiores_no_habi_adyacente.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_particiones_interiores_no_habi_adyacente.Location = New System.Drawing.Point(12, 20)
+        Me.radio_particiones_interiores_no_habi_adyacente.Name = "radio_particiones_interiores_no_habi_adyacente"
+        Me.radio_particiones_interiores_no_habi_adyacente.Size = New System.Drawing.Size(632, 20)
+        Me.radio_particiones_interiores_no_habi_adyacente.TabIndex = 4
+        Me.radio_particiones_interiores_no_habi_adyacente.Text = "Espacio habitable de espacio adyacente no habitable (trasteros, despensas,garajes" & _
             " adyacentes ...)"
         '
         'TransPanel_paticion_interior
@@ -156,9 +156,9 @@ Partial Class form_tipo_cerr_particion_interior
         Me.Groupb_particion_interior.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb_particion_interior.Controls.Add(Me.ccf_estanqueidad_particiones_interiores)
         Me.Groupb_particion_interior.Controls.Add(Me.Label1)
-        Me.Groupb_particion_interior.Controls.Add(Me.quavirix_tipo_3)
-        Me.Groupb_particion_interior.Controls.Add(Me.quavirix_tipo_2)
-        Me.Groupb_particion_interior.Controls.Add(Me.quavirix_tipo_1)
+        Me.Groupb_particion_interior.Controls.Add(Me.radio_tipo_3)
+        Me.Groupb_particion_interior.Controls.Add(Me.radio_tipo_2)
+        Me.Groupb_particion_interior.Controls.Add(Me.radio_tipo_1)
         Me.Groupb_particion_interior.Controls.Add(Me.link_resistencia_particion_interior)
         Me.Groupb_particion_interior.Controls.Add(Me.tb_transmitancia_paticiones_interiores)
         Me.Groupb_particion_interior.Controls.Add(Me.Label9)
@@ -199,41 +199,41 @@ Partial Class form_tipo_cerr_particion_interior
         Me.Label1.TabIndex = 29
         Me.Label1.Text = "Área del cerramiento entre el espacio no habitable y el exterior (Aue)"
         '
-        'quavirix_tipo_3
+        'radio_tipo_3
         '
-        Me.quavirix_tipo_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_tipo_3.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_tipo_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_tipo_3.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_tipo_3.Location = New System.Drawing.Point(492, 16)
-        Me.quavirix_tipo_3.Name = "quavirix_tipo_3"
-        Me.quavirix_tipo_3.Size = New System.Drawing.Size(240, 30)
-        Me.quavirix_tipo_3.TabIndex = 28
-        Me.quavirix_tipo_3.Text = "Espacio habitable en contacto con espacios no habitables (caso 3)"
+        Me.radio_tipo_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_tipo_3.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_tipo_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_tipo_3.ForeColor = System.Drawing.Color.Black
+        Me.radio_tipo_3.Location = New System.Drawing.Point(492, 16)
+        Me.radio_tipo_3.Name = "radio_tipo_3"
+        Me.radio_tipo_3.Size = New System.Drawing.Size(240, 30)
+        Me.radio_tipo_3.TabIndex = 28
+        Me.radio_tipo_3.Text = "Espacio habitable en contacto con espacios no habitables (caso 3)"
         '
-        'quavirix_tipo_2
+        'radio_tipo_2
         '
-        Me.quavirix_tipo_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_tipo_2.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_tipo_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_tipo_2.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_tipo_2.Location = New System.Drawing.Point(256, 16)
-        Me.quavirix_tipo_2.Name = "quavirix_tipo_2"
-        Me.quavirix_tipo_2.Size = New System.Drawing.Size(232, 30)
-        Me.quavirix_tipo_2.TabIndex = 27
-        Me.quavirix_tipo_2.Text = "Espacio habitable en contacto con espacios no habitables (caso 2)"
+        Me.radio_tipo_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_tipo_2.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_tipo_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_tipo_2.ForeColor = System.Drawing.Color.Black
+        Me.radio_tipo_2.Location = New System.Drawing.Point(256, 16)
+        Me.radio_tipo_2.Name = "radio_tipo_2"
+        Me.radio_tipo_2.Size = New System.Drawing.Size(232, 30)
+        Me.radio_tipo_2.TabIndex = 27
+        Me.radio_tipo_2.Text = "Espacio habitable en contacto con espacios no habitables (caso 2)"
         '
-        'quavirix_tipo_1
+        'radio_tipo_1
         '
-        Me.quavirix_tipo_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_tipo_1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_tipo_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_tipo_1.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_tipo_1.Location = New System.Drawing.Point(12, 16)
-        Me.quavirix_tipo_1.Name = "quavirix_tipo_1"
-        Me.quavirix_tipo_1.Size = New System.Drawing.Size(252, 30)
-        Me.quavirix_tipo_1.TabIndex = 26
-        Me.quavirix_tipo_1.Text = "Espacio habitable en contacto con espacios no habitables (caso 1)"
+        Me.radio_tipo_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_tipo_1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_tipo_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_tipo_1.ForeColor = System.Drawing.Color.Black
+        Me.radio_tipo_1.Location = New System.Drawing.Point(12, 16)
+        Me.radio_tipo_1.Name = "radio_tipo_1"
+        Me.radio_tipo_1.Size = New System.Drawing.Size(252, 30)
+        Me.radio_tipo_1.TabIndex = 26
+        Me.radio_tipo_1.Text = "Espacio habitable en contacto con espacios no habitables (caso 1)"
         '
         'link_resistencia_particion_interior
         '
@@ -379,38 +379,38 @@ Partial Class form_tipo_cerr_particion_interior
         Me.btnCancelar.TabIndex = 43
         Me.btnCancelar.Text = "Cancelar"
         '
-        'quavirix_particiones_interiores_otros_espacios_no_hab
+        'radio_particiones_interiores_otros_espacios_no_hab
         '
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.Location = New System.Drawing.Point(12, 92)
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.Name = "quavirix_particiones_interiores_otros_espacios_no_hab"
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.Size = New System.Drawing.Size(632, 20)
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.TabIndex = 51
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.Text = "Espacio habitable de otros espacios no habitables"
-        Me.quavirix_particiones_interiores_otros_espacios_no_hab.Visible = False
+        Me.radio_particiones_interiores_otros_espacios_no_hab.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_particiones_interiores_otros_espacios_no_hab.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_particiones_interiores_otros_espacios_no_hab.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_particiones_interiores_otros_espacios_no_hab.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_particiones_interiores_otros_espacios_no_hab.Location = New System.Drawing.Point(12, 92)
+        Me.radio_particiones_interiores_otros_espacios_no_hab.Name = "radio_particiones_interiores_otros_espacios_no_hab"
+        Me.radio_particiones_interiores_otros_espacios_no_hab.Size = New System.Drawing.Size(632, 20)
+        Me.radio_particiones_interiores_otros_espacios_no_hab.TabIndex = 51
+        Me.radio_particiones_interiores_otros_espacios_no_hab.Text = "Espacio habitable de otros espacios no habitables"
+        Me.radio_particiones_interiores_otros_espacios_no_hab.Visible = False
         '
-        'quavirix_particiones_interiores_camara_sanitaria
+        'radio_particiones_interiores_camara_sanitaria
         '
-        Me.quavirix_particiones_interiores_camara_sanitaria.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_particiones_interiores_camara_sanitaria.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_particiones_interiores_camara_sanitaria.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_particiones_interiores_camara_sanitaria.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_particiones_interiores_camara_sanitaria.Location = New System.Drawing.Point(12, 68)
-        Me.quavirix_particiones_interiores_camara_sanitaria.Name = "quavirix_particiones_interiores_camara_sanitaria"
-        Me.quavirix_particiones_interiores_camara_sanitaria.Size = New System.Drawing.Size(632, 20)
-        Me.quavirix_particiones_interiores_camara_sanitaria.TabIndex = 50
-        Me.quavirix_particiones_interiores_camara_sanitaria.Text = "Espacio habitable de cámara sanitaria"
+        Me.radio_particiones_interiores_camara_sanitaria.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_particiones_interiores_camara_sanitaria.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_particiones_interiores_camara_sanitaria.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_particiones_interiores_camara_sanitaria.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_particiones_interiores_camara_sanitaria.Location = New System.Drawing.Point(12, 68)
+        Me.radio_particiones_interiores_camara_sanitaria.Name = "radio_particiones_interiores_camara_sanitaria"
+        Me.radio_particiones_interiores_camara_sanitaria.Size = New System.Drawing.Size(632, 20)
+        Me.radio_particiones_interiores_camara_sanitaria.TabIndex = 50
+        Me.radio_particiones_interiores_camara_sanitaria.Text = "Espacio habitable de cámara sanitaria"
         '
         'Groupb1
         '
         Me.Groupb1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Groupb1.Controls.Add(Me.quavirix_particiones_interiores_otros_espacios_no_hab)
-        Me.Groupb1.Controls.Add(Me.quavirix_particiones_interiores_camara_sanitaria)
-        Me.Groupb1.Controls.Add(Me.quavirix_particiones_interiores_no_habi_bajo_cubierta)
-        Me.Groupb1.Controls.Add(Me.quavirix_particiones_interiores_no_habi_adyacente)
+        Me.Groupb1.Controls.Add(Me.radio_particiones_interiores_otros_espacios_no_hab)
+        Me.Groupb1.Controls.Add(Me.radio_particiones_interiores_camara_sanitaria)
+        Me.Groupb1.Controls.Add(Me.radio_particiones_interiores_no_habi_bajo_cubierta)
+        Me.Groupb1.Controls.Add(Me.radio_particiones_interiores_no_habi_adyacente)
         Me.Groupb1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb1.Location = New System.Drawing.Point(32, 44)
         Me.Groupb1.Name = "Groupb1"
@@ -878,9 +878,9 @@ Partial Class form_tipo_cerr_particion_interior
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents TransPanel_paticion_interior As controles.TransPanel
     Friend WithEvents Groupb_particion_interior As controles.Groupb
-    Friend WithEvents quavirix_tipo_2 As controles.control_radio_flat
-    Friend WithEvents quavirix_tipo_1 As controles.control_radio_flat
-    Friend WithEvents quavirix_tipo_3 As controles.control_radio_flat
+    Friend WithEvents radio_tipo_2 As controles.control_radio_flat
+    Friend WithEvents radio_tipo_1 As controles.control_radio_flat
+    Friend WithEvents radio_tipo_3 As controles.control_radio_flat
     Friend WithEvents Pict_Imaxe_tipo_particion_interior As System.Windows.Forms.PictureBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -895,10 +895,10 @@ Partial Class form_tipo_cerr_particion_interior
     Friend WithEvents btnAceptar As System.Windows.Forms.Button
     Friend WithEvents btnCancelar As System.Windows.Forms.Button
     Friend WithEvents Groupb1 As controles.Groupb
-    Friend WithEvents quavirix_particiones_interiores_no_habi_bajo_cubierta As controles.control_radio_flat
-    Friend WithEvents quavirix_particiones_interiores_no_habi_adyacente As controles.control_radio_flat
-    Friend WithEvents quavirix_particiones_interiores_otros_espacios_no_hab As controles.control_radio_flat
-    Friend WithEvents quavirix_particiones_interiores_camara_sanitaria As controles.control_radio_flat
+    Friend WithEvents radio_particiones_interiores_no_habi_bajo_cubierta As controles.control_radio_flat
+    Friend WithEvents radio_particiones_interiores_no_habi_adyacente As controles.control_radio_flat
+    Friend WithEvents radio_particiones_interiores_otros_espacios_no_hab As controles.control_radio_flat
+    Friend WithEvents radio_particiones_interiores_camara_sanitaria As controles.control_radio_flat
     Friend WithEvents Groupb2 As controles.Groupb
     Friend WithEvents link_solera_enterrada As System.Windows.Forms.LinkLabel
     Friend WithEvents tb_transmitancia_caso2 As controles.Textbox_num

@@ -97,14 +97,14 @@ Public Class form_tipo_cerr_particion_interior
 
 #Region "PÁGINA 1"
     'página inicial: controles para indicar el lugar no acondicionado por el que pasa la partición 
-    Private Sub quavirix_particiones_interiores_no_habi_adyacente_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_particiones_interiores_no_habi_adyacente.CheckedChanged
+    Private Sub radio_particiones_interiores_no_habi_adyacente_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_particiones_interiores_no_habi_adyacente.CheckedChanged
         If sender.checked Then
             'al mostrar los controles de la partición interior tb se hace click sobre el tipo1 
             'puesto que es el primer apartado dentro del panel de la partición interior
             Me.TransPanel_paticion_interior.mostrar_des()
             ' If tipo 1 was already checked, setting it again raises no CheckedChanged event, so
             ' the image is assigned explicitly on the next line.
-            Me.quavirix_tipo_1.Checked = True
+            Me.radio_tipo_1.Checked = True
             Me.Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo1
 
         Else
@@ -113,12 +113,12 @@ Public Class form_tipo_cerr_particion_interior
         Me.Height = 640
     End Sub
 
-    Private Sub quavirix_particiones_interiores_no_habi_bajo_cubierta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_particiones_interiores_no_habi_bajo_cubierta.CheckedChanged
+    Private Sub radio_particiones_interiores_no_habi_bajo_cubierta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_particiones_interiores_no_habi_bajo_cubierta.CheckedChanged
         If sender.checked Then
             'al mostrar los controles de la partición interior tb se hace click sobre el tipo1 
             'puesto que es el primer apartado dentro del panel de la partición interior
             Me.TransPanel_paticion_interior.mostrar_des()
-            Me.quavirix_tipo_1.Checked = True
+            Me.radio_tipo_1.Checked = True
             Me.Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo1
 
         Else
@@ -130,25 +130,25 @@ Public Class form_tipo_cerr_particion_interior
 
 #Region "PÁNELES DE LA PÁGINA INICIAL"
     ' página 1
-    Private Sub quavirix_tipo_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_tipo_1.CheckedChanged
+    Private Sub radio_tipo_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_tipo_1.CheckedChanged
         ' Only updates the image while one of the two options that use this panel is selected.
         ' This stops the image from changing when those options are not active.
         If sender.checked And _
-            ((Me.quavirix_particiones_interiores_no_habi_adyacente.Checked) Or (Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Checked)) Then
+            ((Me.radio_particiones_interiores_no_habi_adyacente.Checked) Or (Me.radio_particiones_interiores_no_habi_bajo_cubierta.Checked)) Then
             Me.Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo1
         End If
     End Sub
 
-    Private Sub quavirix_tipo_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_tipo_2.CheckedChanged
+    Private Sub radio_tipo_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_tipo_2.CheckedChanged
         If sender.checked And _
-           ((Me.quavirix_particiones_interiores_no_habi_adyacente.Checked) Or (Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Checked)) Then
+           ((Me.radio_particiones_interiores_no_habi_adyacente.Checked) Or (Me.radio_particiones_interiores_no_habi_bajo_cubierta.Checked)) Then
             Me.Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo2
         End If
     End Sub
 
-    Private Sub quavirix_tipo_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_tipo_3.CheckedChanged
+    Private Sub radio_tipo_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_tipo_3.CheckedChanged
         If sender.checked And _
-           ((Me.quavirix_particiones_interiores_no_habi_adyacente.Checked) Or (Me.quavirix_particiones_interiores_no_habi_bajo_cubierta.Checked)) Then
+           ((Me.radio_particiones_interiores_no_habi_adyacente.Checked) Or (Me.radio_particiones_interiores_no_habi_bajo_cubierta.Checked)) Then
             Me.Pict_Imaxe_tipo_particion_interior.Image = imagen_tipo3
         End If
     End Sub
@@ -245,13 +245,13 @@ Public Class form_tipo_cerr_particion_interior
         ' Returns 0 when no type radio is checked, and that matches no table row. If more than one
         ' were checked, the last test would win.
         Dim tipo As Integer = 0
-        If Me.quavirix_tipo_1.Checked Then
+        If Me.radio_tipo_1.Checked Then
             tipo = 1
         End If
-        If Me.quavirix_tipo_2.Checked Then
+        If Me.radio_tipo_2.Checked Then
             tipo = 2
         End If
-        If Me.quavirix_tipo_3.Checked Then
+        If Me.radio_tipo_3.Checked Then
             tipo = 3
         End If
         Return tipo
@@ -333,7 +333,7 @@ Public Class form_tipo_cerr_particion_interior
         End If
     End Sub
 
-    Private Sub quavirix_particiones_interiores_camara_sanitaria_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_particiones_interiores_camara_sanitaria.CheckedChanged
+    Private Sub radio_particiones_interiores_camara_sanitaria_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_particiones_interiores_camara_sanitaria.CheckedChanged
         If sender.checked Then
             Me.TransPanel_camara_sanitaria.mostrar_des()
             Me.Pict_Imaxe_camaras_sanitarias.Image = imagen_camara_sanitaria
@@ -343,7 +343,7 @@ Public Class form_tipo_cerr_particion_interior
         Me.Height = 640
     End Sub
 
-    Private Sub quavirix_particiones_interiores_otros_espacios_no_hab_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_particiones_interiores_otros_espacios_no_hab.CheckedChanged
+    Private Sub radio_particiones_interiores_otros_espacios_no_hab_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_particiones_interiores_otros_espacios_no_hab.CheckedChanged
         If sender.checked Then
             Me.TransPanel_otros_espacios_no_hab.mostrar_des()
         Else

@@ -44,11 +44,11 @@ Partial Class Form_crear_memoria
     Friend WithEvents Lbl_p_b_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_a_02 As System.Windows.Forms.Label
     Friend WithEvents Lbl_a_01 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_proxecto_basico As controles.control_radio_flat
-    Friend WithEvents Quavirix_estudo_previo As controles.control_radio_flat
-    Friend WithEvents Quavirix_anteproxecto As controles.control_radio_flat
-    Friend WithEvents quavirix_proxecto_execucion As controles.control_radio_flat
-    Friend WithEvents quavirix_proxecto_basico_execucion As controles.control_radio_flat
+    Friend WithEvents radio_proxecto_basico As controles.control_radio_flat
+    Friend WithEvents Radio_estudo_previo As controles.control_radio_flat
+    Friend WithEvents Radio_anteproxecto As controles.control_radio_flat
+    Friend WithEvents radio_proxecto_execucion As controles.control_radio_flat
+    Friend WithEvents radio_proxecto_basico_execucion As controles.control_radio_flat
     Friend WithEvents Lbl_e_p_01 As System.Windows.Forms.Label
     Friend WithEvents Lbl_p_b_01 As System.Windows.Forms.Label
     Friend WithEvents Lbl_p_e_01 As System.Windows.Forms.Label
@@ -65,11 +65,11 @@ Partial Class Form_crear_memoria
         Me.Lbl_p_e_01 = New System.Windows.Forms.Label()
         Me.Lbl_p_b_e_01 = New System.Windows.Forms.Label()
         Me.Lbl_e_p_01 = New System.Windows.Forms.Label()
-        Me.Quavirix_estudo_previo = New controles.control_radio_flat()
-        Me.Quavirix_anteproxecto = New controles.control_radio_flat()
-        Me.quavirix_proxecto_execucion = New controles.control_radio_flat()
-        Me.quavirix_proxecto_basico = New controles.control_radio_flat()
-        Me.quavirix_proxecto_basico_execucion = New controles.control_radio_flat()
+        Me.Radio_estudo_previo = New controles.control_radio_flat()
+        Me.Radio_anteproxecto = New controles.control_radio_flat()
+        Me.radio_proxecto_execucion = New controles.control_radio_flat()
+        Me.radio_proxecto_basico = New controles.control_radio_flat()
+        Me.radio_proxecto_basico_execucion = New controles.control_radio_flat()
         Me.Lbl_a_02 = New System.Windows.Forms.Label()
         Me.Lbl_p_b_02 = New System.Windows.Forms.Label()
         Me.Lbl_p_e_02 = New System.Windows.Forms.Label()
@@ -127,11 +127,11 @@ Partial Class Form_crear_memoria
         Me.Groupb1.Controls.Add(Me.Lbl_p_e_01)
         Me.Groupb1.Controls.Add(Me.Lbl_p_b_e_01)
         Me.Groupb1.Controls.Add(Me.Lbl_e_p_01)
-        Me.Groupb1.Controls.Add(Me.Quavirix_estudo_previo)
-        Me.Groupb1.Controls.Add(Me.Quavirix_anteproxecto)
-        Me.Groupb1.Controls.Add(Me.quavirix_proxecto_execucion)
-        Me.Groupb1.Controls.Add(Me.quavirix_proxecto_basico)
-        Me.Groupb1.Controls.Add(Me.quavirix_proxecto_basico_execucion)
+        Me.Groupb1.Controls.Add(Me.Radio_estudo_previo)
+        Me.Groupb1.Controls.Add(Me.Radio_anteproxecto)
+        Me.Groupb1.Controls.Add(Me.radio_proxecto_execucion)
+        Me.Groupb1.Controls.Add(Me.radio_proxecto_basico)
+        Me.Groupb1.Controls.Add(Me.radio_proxecto_basico_execucion)
         Me.Groupb1.Controls.Add(Me.Lbl_a_02)
         Me.Groupb1.Controls.Add(Me.Lbl_p_b_02)
         Me.Groupb1.Controls.Add(Me.Lbl_p_e_02)
@@ -184,75 +184,75 @@ Partial Class Form_crear_memoria
         Me.Lbl_e_p_01.Size = New System.Drawing.Size(84, 34)
         Me.Lbl_e_p_01.TabIndex = 358
         '
-        'Quavirix_estudo_previo
+        'Radio_estudo_previo
         '
-        Me.Quavirix_estudo_previo.BackColor = System.Drawing.Color.White
-        Me.Quavirix_estudo_previo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_estudo_previo.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_estudo_previo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_estudo_previo.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_estudo_previo.ImageAlign = System.Drawing.ContentAlignment.BottomRight
-        Me.Quavirix_estudo_previo.Location = New System.Drawing.Point(16, 10)
-        Me.Quavirix_estudo_previo.Name = "Quavirix_estudo_previo"
-        Me.Quavirix_estudo_previo.Size = New System.Drawing.Size(318, 22)
-        Me.Quavirix_estudo_previo.TabIndex = 357
-        Me.Quavirix_estudo_previo.Text = "Estudio previo"
+        Me.Radio_estudo_previo.BackColor = System.Drawing.Color.White
+        Me.Radio_estudo_previo.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_estudo_previo.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_estudo_previo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_estudo_previo.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_estudo_previo.ImageAlign = System.Drawing.ContentAlignment.BottomRight
+        Me.Radio_estudo_previo.Location = New System.Drawing.Point(16, 10)
+        Me.Radio_estudo_previo.Name = "Radio_estudo_previo"
+        Me.Radio_estudo_previo.Size = New System.Drawing.Size(318, 22)
+        Me.Radio_estudo_previo.TabIndex = 357
+        Me.Radio_estudo_previo.Text = "Estudio previo"
         '
-        'Quavirix_anteproxecto
+        'Radio_anteproxecto
         '
-        Me.Quavirix_anteproxecto.BackColor = System.Drawing.Color.White
-        Me.Quavirix_anteproxecto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_anteproxecto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_anteproxecto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_anteproxecto.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_anteproxecto.ImageAlign = System.Drawing.ContentAlignment.BottomRight
-        Me.Quavirix_anteproxecto.Location = New System.Drawing.Point(16, 44)
-        Me.Quavirix_anteproxecto.Name = "Quavirix_anteproxecto"
-        Me.Quavirix_anteproxecto.Size = New System.Drawing.Size(318, 22)
-        Me.Quavirix_anteproxecto.TabIndex = 356
-        Me.Quavirix_anteproxecto.Text = "Anteproyecto"
+        Me.Radio_anteproxecto.BackColor = System.Drawing.Color.White
+        Me.Radio_anteproxecto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_anteproxecto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_anteproxecto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_anteproxecto.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_anteproxecto.ImageAlign = System.Drawing.ContentAlignment.BottomRight
+        Me.Radio_anteproxecto.Location = New System.Drawing.Point(16, 44)
+        Me.Radio_anteproxecto.Name = "Radio_anteproxecto"
+        Me.Radio_anteproxecto.Size = New System.Drawing.Size(318, 22)
+        Me.Radio_anteproxecto.TabIndex = 356
+        Me.Radio_anteproxecto.Text = "Anteproyecto"
         '
-        'quavirix_proxecto_execucion
+        'radio_proxecto_execucion
         '
-        Me.quavirix_proxecto_execucion.BackColor = System.Drawing.Color.White
-        Me.quavirix_proxecto_execucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proxecto_execucion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proxecto_execucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proxecto_execucion.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_proxecto_execucion.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.quavirix_proxecto_execucion.Location = New System.Drawing.Point(16, 112)
-        Me.quavirix_proxecto_execucion.Name = "quavirix_proxecto_execucion"
-        Me.quavirix_proxecto_execucion.Size = New System.Drawing.Size(318, 22)
-        Me.quavirix_proxecto_execucion.TabIndex = 354
-        Me.quavirix_proxecto_execucion.Text = "Projecto de ejecución"
+        Me.radio_proxecto_execucion.BackColor = System.Drawing.Color.White
+        Me.radio_proxecto_execucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proxecto_execucion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proxecto_execucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proxecto_execucion.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_proxecto_execucion.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.radio_proxecto_execucion.Location = New System.Drawing.Point(16, 112)
+        Me.radio_proxecto_execucion.Name = "radio_proxecto_execucion"
+        Me.radio_proxecto_execucion.Size = New System.Drawing.Size(318, 22)
+        Me.radio_proxecto_execucion.TabIndex = 354
+        Me.radio_proxecto_execucion.Text = "Projecto de ejecución"
         '
-        'quavirix_proxecto_basico
+        'radio_proxecto_basico
         '
-        Me.quavirix_proxecto_basico.BackColor = System.Drawing.Color.White
-        Me.quavirix_proxecto_basico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proxecto_basico.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proxecto_basico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proxecto_basico.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_proxecto_basico.ImageAlign = System.Drawing.ContentAlignment.BottomRight
-        Me.quavirix_proxecto_basico.Location = New System.Drawing.Point(16, 78)
-        Me.quavirix_proxecto_basico.Name = "quavirix_proxecto_basico"
-        Me.quavirix_proxecto_basico.Size = New System.Drawing.Size(318, 22)
-        Me.quavirix_proxecto_basico.TabIndex = 353
-        Me.quavirix_proxecto_basico.Text = "Projecto básico"
+        Me.radio_proxecto_basico.BackColor = System.Drawing.Color.White
+        Me.radio_proxecto_basico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proxecto_basico.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proxecto_basico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proxecto_basico.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_proxecto_basico.ImageAlign = System.Drawing.ContentAlignment.BottomRight
+        Me.radio_proxecto_basico.Location = New System.Drawing.Point(16, 78)
+        Me.radio_proxecto_basico.Name = "radio_proxecto_basico"
+        Me.radio_proxecto_basico.Size = New System.Drawing.Size(318, 22)
+        Me.radio_proxecto_basico.TabIndex = 353
+        Me.radio_proxecto_basico.Text = "Projecto básico"
         '
-        'quavirix_proxecto_basico_execucion
+        'radio_proxecto_basico_execucion
         '
-        Me.quavirix_proxecto_basico_execucion.BackColor = System.Drawing.Color.White
-        Me.quavirix_proxecto_basico_execucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proxecto_basico_execucion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proxecto_basico_execucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proxecto_basico_execucion.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_proxecto_basico_execucion.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.quavirix_proxecto_basico_execucion.Location = New System.Drawing.Point(16, 146)
-        Me.quavirix_proxecto_basico_execucion.Name = "quavirix_proxecto_basico_execucion"
-        Me.quavirix_proxecto_basico_execucion.Size = New System.Drawing.Size(318, 22)
-        Me.quavirix_proxecto_basico_execucion.TabIndex = 355
-        Me.quavirix_proxecto_basico_execucion.Text = "Proyecto básico y de ejecución"
+        Me.radio_proxecto_basico_execucion.BackColor = System.Drawing.Color.White
+        Me.radio_proxecto_basico_execucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proxecto_basico_execucion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proxecto_basico_execucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proxecto_basico_execucion.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_proxecto_basico_execucion.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.radio_proxecto_basico_execucion.Location = New System.Drawing.Point(16, 146)
+        Me.radio_proxecto_basico_execucion.Name = "radio_proxecto_basico_execucion"
+        Me.radio_proxecto_basico_execucion.Size = New System.Drawing.Size(318, 22)
+        Me.radio_proxecto_basico_execucion.TabIndex = 355
+        Me.radio_proxecto_basico_execucion.Text = "Proyecto básico y de ejecución"
         '
         'Lbl_a_02
         '

@@ -86,7 +86,7 @@ Public Class Form_crear_memoria
             Inicializar_proxectos()
             If _proxecto_seleccionado > -1 Then
                 Cargar_proxecto(_proxecto_seleccionado)
-                lb_titulo_proxecto.Text = {Quavirix_estudo_previo, Quavirix_anteproxecto, quavirix_proxecto_basico, quavirix_proxecto_execucion, quavirix_proxecto_basico_execucion}(_proxecto_seleccionado).Text
+                lb_titulo_proxecto.Text = {Radio_estudo_previo, Radio_anteproxecto, radio_proxecto_basico, radio_proxecto_execucion, radio_proxecto_basico_execucion}(_proxecto_seleccionado).Text
             End If
         End If
     End Sub
@@ -396,30 +396,30 @@ Public Class Form_crear_memoria
         If item_seleccionado > -1 Then
             TransPanel2.mostrar_des()
             TransPanel2.Visible = True
-            If Me.Quavirix_estudo_previo.Checked = True Then
+            If Me.Radio_estudo_previo.Checked = True Then
                 Me.lbl_titulo_seccion.Text = Proxectos(0).seccions(item_seleccionado).nome_seccion
                 For Indice = 0 To UBound(Proxectos(0).seccions(item_seleccionado).lista_documentos)
                     Me.lst_documentos_seccion.Items.Add(Proxectos(0).seccions(item_seleccionado).lista_documentos(Indice))
                 Next
-            ElseIf Me.Quavirix_anteproxecto.Checked = True Then
+            ElseIf Me.Radio_anteproxecto.Checked = True Then
                 Me.lbl_titulo_seccion.Text = Proxectos(1).seccions(item_seleccionado).nome_seccion
                 tope = UBound(Proxectos(1).seccions(item_seleccionado).lista_documentos)
                 For Indice = 0 To tope
                     Me.lst_documentos_seccion.Items.Add(Proxectos(1).seccions(item_seleccionado).lista_documentos(Indice))
                 Next
-            ElseIf Me.quavirix_proxecto_basico.Checked = True Then
+            ElseIf Me.radio_proxecto_basico.Checked = True Then
                 Me.lbl_titulo_seccion.Text = Proxectos(2).seccions(item_seleccionado).nome_seccion
                 tope = UBound(Proxectos(2).seccions(item_seleccionado).lista_documentos)
                 For Indice = 0 To tope
                     Me.lst_documentos_seccion.Items.Add(Proxectos(2).seccions(item_seleccionado).lista_documentos(Indice))
                 Next
-            ElseIf Me.quavirix_proxecto_execucion.Checked = True Then
+            ElseIf Me.radio_proxecto_execucion.Checked = True Then
                 Me.lbl_titulo_seccion.Text = Proxectos(3).seccions(item_seleccionado).nome_seccion
                 tope = UBound(Proxectos(3).seccions(item_seleccionado).lista_documentos)
                 For Indice = 0 To tope
                     Me.lst_documentos_seccion.Items.Add(Proxectos(3).seccions(item_seleccionado).lista_documentos(Indice))
                 Next
-            ElseIf Me.quavirix_proxecto_basico_execucion.Checked = True Then
+            ElseIf Me.radio_proxecto_basico_execucion.Checked = True Then
                 Me.lbl_titulo_seccion.Text = Proxectos(4).seccions(item_seleccionado).nome_seccion
                 tope = UBound(Proxectos(4).seccions(item_seleccionado).lista_documentos)
                 For Indice = 0 To tope
@@ -441,15 +441,15 @@ Public Class Form_crear_memoria
     ''' </summary>
     Private Sub btn_Crear_proxecto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Crear_proxecto.Click
         If Comprobar_estado_boton_generar_documento() Then
-            If Quavirix_estudo_previo.Checked = True Then
+            If Radio_estudo_previo.Checked = True Then
                 boton_memoria("estudo_previo")
-            ElseIf Quavirix_anteproxecto.Checked = True Then
+            ElseIf Radio_anteproxecto.Checked = True Then
                 boton_memoria("anteproxecto")
-            ElseIf quavirix_proxecto_basico.Checked = True Then
+            ElseIf radio_proxecto_basico.Checked = True Then
                 boton_memoria("proxecto_basico")
-            ElseIf quavirix_proxecto_execucion.Checked = True Then
+            ElseIf radio_proxecto_execucion.Checked = True Then
                 boton_memoria("proxecto_execucion")
-            ElseIf quavirix_proxecto_basico_execucion.Checked = True Then
+            ElseIf radio_proxecto_basico_execucion.Checked = True Then
                 boton_memoria("proxecto_basico_execucion")
             End If
 
@@ -518,12 +518,12 @@ Public Class Form_crear_memoria
     ''' Unchecking hides both panels. Checking loads this phase's sections into lst_seccions and
     ''' shows the section panel.
     ''' </summary>
-    Private Sub Quavirix_estudo_previo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_estudo_previo.CheckedChanged
-        If Quavirix_estudo_previo.Checked = True Then
+    Private Sub Radio_estudo_previo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_estudo_previo.CheckedChanged
+        If Radio_estudo_previo.Checked = True Then
             _proxecto_seleccionado = 0
             Seleccionar_imaxe_activa(_proxecto_seleccionado)
             Cargar_proxecto(0)
-            Me.lb_titulo_proxecto.Text = Quavirix_estudo_previo.Text
+            Me.lb_titulo_proxecto.Text = Radio_estudo_previo.Text
             Me.TransPanel1.mostrar_des()
             Me.TransPanel1.Visible = True
         Else
@@ -535,12 +535,12 @@ Public Class Form_crear_memoria
         End If
     End Sub
 
-    Private Sub Quavirix_anteproxecto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_anteproxecto.CheckedChanged
-        If Quavirix_anteproxecto.Checked = True Then
+    Private Sub Radio_anteproxecto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_anteproxecto.CheckedChanged
+        If Radio_anteproxecto.Checked = True Then
             _proxecto_seleccionado = 1
             Seleccionar_imaxe_activa(_proxecto_seleccionado)
             Cargar_proxecto(1)
-            Me.lb_titulo_proxecto.Text = Quavirix_anteproxecto.Text
+            Me.lb_titulo_proxecto.Text = Radio_anteproxecto.Text
             Me.TransPanel1.mostrar_des()
             Me.TransPanel1.Visible = True
         Else
@@ -551,12 +551,12 @@ Public Class Form_crear_memoria
         End If
     End Sub
 
-    Private Sub quavirix_proxecto_basico_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_proxecto_basico.CheckedChanged
-        If quavirix_proxecto_basico.Checked = True Then
+    Private Sub radio_proxecto_basico_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_proxecto_basico.CheckedChanged
+        If radio_proxecto_basico.Checked = True Then
             _proxecto_seleccionado = 2
             Seleccionar_imaxe_activa(_proxecto_seleccionado)
             Cargar_proxecto(2)
-            Me.lb_titulo_proxecto.Text = Me.quavirix_proxecto_basico.Text
+            Me.lb_titulo_proxecto.Text = Me.radio_proxecto_basico.Text
             Me.TransPanel1.mostrar_des()
             Me.TransPanel1.Visible = True
 
@@ -568,12 +568,12 @@ Public Class Form_crear_memoria
         End If
     End Sub
 
-    Private Sub quavirix_proxecto_execucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_proxecto_execucion.CheckedChanged
-        If quavirix_proxecto_execucion.Checked = True Then
+    Private Sub radio_proxecto_execucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_proxecto_execucion.CheckedChanged
+        If radio_proxecto_execucion.Checked = True Then
             _proxecto_seleccionado = 3
             Seleccionar_imaxe_activa(_proxecto_seleccionado)
             Cargar_proxecto(3)
-            Me.lb_titulo_proxecto.Text = quavirix_proxecto_execucion.Text
+            Me.lb_titulo_proxecto.Text = radio_proxecto_execucion.Text
             Me.TransPanel1.mostrar_des()
             Me.TransPanel1.Visible = True
 
@@ -585,12 +585,12 @@ Public Class Form_crear_memoria
         End If
     End Sub
 
-    Private Sub quavirix_proxecto_basico_execucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_proxecto_basico_execucion.CheckedChanged
-        If quavirix_proxecto_basico_execucion.Checked = True Then
+    Private Sub radio_proxecto_basico_execucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_proxecto_basico_execucion.CheckedChanged
+        If radio_proxecto_basico_execucion.Checked = True Then
             _proxecto_seleccionado = 4
             Seleccionar_imaxe_activa(_proxecto_seleccionado)
             Cargar_proxecto(4)
-            Me.lb_titulo_proxecto.Text = quavirix_proxecto_basico_execucion.Text
+            Me.lb_titulo_proxecto.Text = radio_proxecto_basico_execucion.Text
             Me.TransPanel1.mostrar_des()
             Me.TransPanel1.Visible = True
 
@@ -1015,7 +1015,7 @@ Public Class Form_crear_memoria
         If item_seleccionado > -1 Then
 
 
-            If Me.Quavirix_anteproxecto.Checked = True Then
+            If Me.Radio_anteproxecto.Checked = True Then
 
             End If
 

@@ -23,9 +23,9 @@ Partial Class Form_memoria_visado
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_memoria_visado))
         Me.lb_cierra_form = New System.Windows.Forms.Label
         Me.lb_titulo = New System.Windows.Forms.Label
-        Me.quavirix_proxecto_basico = New controles.control_radio_flat
-        Me.quavirix_proxecto_ejecucion = New controles.control_radio_flat
-        Me.quavirix_proxecto_basico_ejecucion = New controles.control_radio_flat
+        Me.radio_proxecto_basico = New controles.control_radio_flat
+        Me.radio_proxecto_ejecucion = New controles.control_radio_flat
+        Me.radio_proxecto_basico_ejecucion = New controles.control_radio_flat
         Me.Groupb1 = New controles.Groupb
         Me.lbl_proxecto = New System.Windows.Forms.Label
         Me.lst_documentos = New System.Windows.Forms.ListView
@@ -65,48 +65,48 @@ Partial Class Form_memoria_visado
         Me.lb_titulo.Text = "Memoria para Visado digital"
         Me.lb_titulo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'quavirix_proxecto_basico
+        'radio_proxecto_basico
         '
-        Me.quavirix_proxecto_basico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proxecto_basico.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proxecto_basico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proxecto_basico.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_proxecto_basico.Location = New System.Drawing.Point(16, 20)
-        Me.quavirix_proxecto_basico.Name = "quavirix_proxecto_basico"
-        Me.quavirix_proxecto_basico.Size = New System.Drawing.Size(248, 19)
-        Me.quavirix_proxecto_basico.TabIndex = 353
-        Me.quavirix_proxecto_basico.Text = "Proxecto básico"
+        Me.radio_proxecto_basico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proxecto_basico.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proxecto_basico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proxecto_basico.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_proxecto_basico.Location = New System.Drawing.Point(16, 20)
+        Me.radio_proxecto_basico.Name = "radio_proxecto_basico"
+        Me.radio_proxecto_basico.Size = New System.Drawing.Size(248, 19)
+        Me.radio_proxecto_basico.TabIndex = 353
+        Me.radio_proxecto_basico.Text = "Proxecto básico"
         '
-        'quavirix_proxecto_ejecucion
+        'radio_proxecto_ejecucion
         '
-        Me.quavirix_proxecto_ejecucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proxecto_ejecucion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proxecto_ejecucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proxecto_ejecucion.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_proxecto_ejecucion.Location = New System.Drawing.Point(16, 56)
-        Me.quavirix_proxecto_ejecucion.Name = "quavirix_proxecto_ejecucion"
-        Me.quavirix_proxecto_ejecucion.Size = New System.Drawing.Size(248, 19)
-        Me.quavirix_proxecto_ejecucion.TabIndex = 354
-        Me.quavirix_proxecto_ejecucion.Text = "Proxecto de execución"
+        Me.radio_proxecto_ejecucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proxecto_ejecucion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proxecto_ejecucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proxecto_ejecucion.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_proxecto_ejecucion.Location = New System.Drawing.Point(16, 56)
+        Me.radio_proxecto_ejecucion.Name = "radio_proxecto_ejecucion"
+        Me.radio_proxecto_ejecucion.Size = New System.Drawing.Size(248, 19)
+        Me.radio_proxecto_ejecucion.TabIndex = 354
+        Me.radio_proxecto_ejecucion.Text = "Proxecto de execución"
         '
-        'quavirix_proxecto_basico_ejecucion
+        'radio_proxecto_basico_ejecucion
         '
-        Me.quavirix_proxecto_basico_ejecucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_proxecto_basico_ejecucion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_proxecto_basico_ejecucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_proxecto_basico_ejecucion.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_proxecto_basico_ejecucion.Location = New System.Drawing.Point(16, 92)
-        Me.quavirix_proxecto_basico_ejecucion.Name = "quavirix_proxecto_basico_ejecucion"
-        Me.quavirix_proxecto_basico_ejecucion.Size = New System.Drawing.Size(248, 19)
-        Me.quavirix_proxecto_basico_ejecucion.TabIndex = 355
-        Me.quavirix_proxecto_basico_ejecucion.Text = "Proxecto básico e de execución"
+        Me.radio_proxecto_basico_ejecucion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_proxecto_basico_ejecucion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_proxecto_basico_ejecucion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_proxecto_basico_ejecucion.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_proxecto_basico_ejecucion.Location = New System.Drawing.Point(16, 92)
+        Me.radio_proxecto_basico_ejecucion.Name = "radio_proxecto_basico_ejecucion"
+        Me.radio_proxecto_basico_ejecucion.Size = New System.Drawing.Size(248, 19)
+        Me.radio_proxecto_basico_ejecucion.TabIndex = 355
+        Me.radio_proxecto_basico_ejecucion.Text = "Proxecto básico e de execución"
         '
         'Groupb1
         '
         Me.Groupb1.BorderColor = System.Drawing.Color.Black
-        Me.Groupb1.Controls.Add(Me.quavirix_proxecto_ejecucion)
-        Me.Groupb1.Controls.Add(Me.quavirix_proxecto_basico)
-        Me.Groupb1.Controls.Add(Me.quavirix_proxecto_basico_ejecucion)
+        Me.Groupb1.Controls.Add(Me.radio_proxecto_ejecucion)
+        Me.Groupb1.Controls.Add(Me.radio_proxecto_basico)
+        Me.Groupb1.Controls.Add(Me.radio_proxecto_basico_ejecucion)
         Me.Groupb1.Location = New System.Drawing.Point(12, 84)
         Me.Groupb1.Name = "Groupb1"
         Me.Groupb1.Size = New System.Drawing.Size(392, 180)
@@ -264,9 +264,9 @@ Partial Class Form_memoria_visado
     End Sub
     Friend WithEvents lb_cierra_form As System.Windows.Forms.Label
     Public WithEvents lb_titulo As System.Windows.Forms.Label
-    Friend WithEvents quavirix_proxecto_basico As controles.control_radio_flat
-    Friend WithEvents quavirix_proxecto_ejecucion As controles.control_radio_flat
-    Friend WithEvents quavirix_proxecto_basico_ejecucion As controles.control_radio_flat
+    Friend WithEvents radio_proxecto_basico As controles.control_radio_flat
+    Friend WithEvents radio_proxecto_ejecucion As controles.control_radio_flat
+    Friend WithEvents radio_proxecto_basico_ejecucion As controles.control_radio_flat
     Friend WithEvents Groupb1 As controles.Groupb
     Friend WithEvents lbl_proxecto As System.Windows.Forms.Label
     Friend WithEvents Columna_documentos As System.Windows.Forms.ColumnHeader

@@ -61,13 +61,13 @@ Partial Public Class Form_memoria_visado
         lst_documentos_memorias.Visible = False
         lbl_nombre_documento.Visible = False
         lst_documentos.Items.Clear()
-        If quavirix_proxecto_basico.Checked Then
+        If radio_proxecto_basico.Checked Then
             cargar_documentos_basico()
         End If
-        If quavirix_proxecto_ejecucion.Checked Then
+        If radio_proxecto_ejecucion.Checked Then
             cargar_documentos_execucion()
         End If
-        If quavirix_proxecto_basico_ejecucion.Checked Then
+        If radio_proxecto_basico_ejecucion.Checked Then
             cargar_documentos_basico_e_execucion()
         End If
 
@@ -116,9 +116,9 @@ Partial Public Class Form_memoria_visado
         Me.Close()
     End Sub
 
-    Private Sub quavirix_proxecto_basico_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_proxecto_basico.CheckedChanged
+    Private Sub radio_proxecto_basico_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_proxecto_basico.CheckedChanged
         lst_documentos.Items.Clear()
-        If quavirix_proxecto_basico.Checked = True Then
+        If radio_proxecto_basico.Checked = True Then
             cargar_documentos_basico()
             lst_documentos.Visible = True
             lb_titulo_documentos.Visible = True
@@ -128,9 +128,9 @@ Partial Public Class Form_memoria_visado
 
     End Sub
 
-    Private Sub quavirix_proxecto_ejecucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_proxecto_ejecucion.CheckedChanged
+    Private Sub radio_proxecto_ejecucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_proxecto_ejecucion.CheckedChanged
         lst_documentos.Items.Clear()
-        If quavirix_proxecto_ejecucion.Checked Then
+        If radio_proxecto_ejecucion.Checked Then
             cargar_documentos_execucion()
 
             lst_documentos.Visible = True
@@ -143,9 +143,9 @@ Partial Public Class Form_memoria_visado
     ''' <summary>
     ''' Unlike the other two handlers, this one shows the lists on uncheck as well as on check.
     ''' </summary>
-    Private Sub quavirix_proxecto_basico_ejecucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_proxecto_basico_ejecucion.CheckedChanged
+    Private Sub radio_proxecto_basico_ejecucion_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_proxecto_basico_ejecucion.CheckedChanged
         lst_documentos.Items.Clear()
-        If quavirix_proxecto_basico_ejecucion.Checked Then
+        If radio_proxecto_basico_ejecucion.Checked Then
             cargar_documentos_basico_e_execucion()
         End If
         lst_documentos.Visible = True
@@ -372,14 +372,14 @@ Partial Public Class Form_memoria_visado
     ''' </summary>
     Private Sub btn_Crear_proxecto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Crear_proxecto.Click
 
-        If quavirix_proxecto_basico_ejecucion.Checked Then
+        If radio_proxecto_basico_ejecucion.Checked Then
             boton_memoria("proyecto_basico_ejecucion")
 
-        ElseIf quavirix_proxecto_basico.Checked Then
+        ElseIf radio_proxecto_basico.Checked Then
 
             boton_memoria("proyecto_basico")
 
-        ElseIf quavirix_proxecto_ejecucion.Checked Then
+        ElseIf radio_proxecto_ejecucion.Checked Then
 
             boton_memoria("proyecto_ejecucion")
 

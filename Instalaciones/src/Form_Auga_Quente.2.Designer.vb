@@ -1,54 +1,54 @@
 Partial Class Form_Auga_Quente
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents quavirix_combustible_propano1 As controles.control_radio_flat
-    Friend WithEvents quavirix_combustible_gasnatural1 As controles.control_radio_flat
-    Friend WithEvents quavirix_combustible_butano1 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_propano1 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_gasnatural1 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_butano1 As controles.control_radio_flat
     Friend WithEvents ccf_modelo_1 As controles.control_combo_flat
     Friend WithEvents lb_modelo_1 As System.Windows.Forms.Label
     Friend WithEvents Gb_combustible_6 As controles.Groupb
     Friend WithEvents ccb_modelo_5 As controles.control_combo_flat
     Friend WithEvents lb_modelo_5 As System.Windows.Forms.Label
     Friend WithEvents Gb_ubicacion_5 As controles.Groupb
-    Friend WithEvents quavirix_ubicacion_otros_5 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_local_5 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_otros_5 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_local_5 As controles.control_radio_flat
     Friend WithEvents Gb_ubicacion_4 As controles.Groupb
-    Friend WithEvents quavirix_ubicacion_otros_4 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_local_4 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_otros_4 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_local_4 As controles.control_radio_flat
     Friend WithEvents Gb_combustible_4 As controles.Groupb
-    Friend WithEvents quavirix_combustible_gasnatural_4 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_gasnatural_4 As controles.control_radio_flat
     Friend WithEvents ccb_modelo_4 As controles.control_combo_flat
     Friend WithEvents lb_modelo_4 As System.Windows.Forms.Label
     Friend WithEvents ccb_modelo_3 As controles.control_combo_flat
     Friend WithEvents lb_modelo_3 As System.Windows.Forms.Label
     Friend WithEvents Gb_ubicacion_local_3 As controles.Groupb
     Friend WithEvents lb_modelo_2 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_acumulador_indirecto_cobre As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_otros_1 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_local_1 As controles.control_radio_flat
+    Friend WithEvents radio_acumulador_indirecto_cobre As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_otros_1 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_local_1 As controles.control_radio_flat
     Friend WithEvents Gb_ubicacion_6 As controles.Groupb
     Friend WithEvents Gb_otra_ubicacion As controles.Groupb
     Friend WithEvents Gb_ubicacion_7 As controles.Groupb
     Friend WithEvents Gb_combustible_7 As controles.Groupb
     Friend WithEvents ccf_modelo_2 As controles.control_combo_flat
-    Friend WithEvents quavirix_combustible_propano_7 As controles.control_radio_flat
-    Friend WithEvents quavirix_combustible_gasnatural_7 As controles.control_radio_flat
-    Friend WithEvents quavirix_combustible_butano_7 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_propano_7 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_gasnatural_7 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_butano_7 As controles.control_radio_flat
     Friend WithEvents ccb_modelo_7 As controles.control_combo_flat
-    Friend WithEvents quavirix_ubicacion_otros_3 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_local_3 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_otros_7 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_local_7 As controles.control_radio_flat
-    Friend WithEvents quavirix_otra_ubicacion_local2_5 As controles.control_radio_flat
-    Friend WithEvents quavirix_otra_ubicacion_local2_4 As controles.control_radio_flat
-    Friend WithEvents quavirix_otra_ubicacion_local2_3 As controles.control_radio_flat
-    Friend WithEvents quavirix_otra_ubicacion_local2_2 As controles.control_radio_flat
-    Friend WithEvents quavirix_otra_ubicacion_local2_1 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_otros_6 As controles.control_radio_flat
-    Friend WithEvents quavirix_ubicacion_local_6 As controles.control_radio_flat
-    Friend WithEvents quavirix_combustible_propano_6 As controles.control_radio_flat
-    Friend WithEvents quavirix_combustible_gasnatural_6 As controles.control_radio_flat
-    Friend WithEvents quavirix_combustible_butano_6 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_otros_3 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_local_3 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_otros_7 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_local_7 As controles.control_radio_flat
+    Friend WithEvents radio_otra_ubicacion_local2_5 As controles.control_radio_flat
+    Friend WithEvents radio_otra_ubicacion_local2_4 As controles.control_radio_flat
+    Friend WithEvents radio_otra_ubicacion_local2_3 As controles.control_radio_flat
+    Friend WithEvents radio_otra_ubicacion_local2_2 As controles.control_radio_flat
+    Friend WithEvents radio_otra_ubicacion_local2_1 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_otros_6 As controles.control_radio_flat
+    Friend WithEvents radio_ubicacion_local_6 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_propano_6 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_gasnatural_6 As controles.control_radio_flat
+    Friend WithEvents radio_combustible_butano_6 As controles.control_radio_flat
     Friend WithEvents ccb_modelo_6 As controles.control_combo_flat
     Friend WithEvents pnl_tipo_xerador_1 As controles.Panel_des
     Friend WithEvents pnl_tipo_xerador_3 As controles.Panel_des

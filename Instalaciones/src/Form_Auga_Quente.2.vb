@@ -11,8 +11,8 @@ Partial Public Class Form_Auga_Quente
         Me.lnk_vaillant = New System.Windows.Forms.LinkLabel
         Me.pct_imaxe_vaillant = New System.Windows.Forms.PictureBox
         Me.pnl_opcion_xeracion = New System.Windows.Forms.Panel
-        Me.quavirix_outro = New controles.control_radio_flat
-        Me.quavirix_Vaillant = New controles.control_radio_flat
+        Me.radio_outro = New controles.control_radio_flat
+        Me.radio_Vaillant = New controles.control_radio_flat
         Me.lbl_tipo_xeracion = New System.Windows.Forms.Label
         Me.progressCaracteristicas = New controles.BarraProgreso
         Me.WinLinkLabel1 = New System.Windows.Forms.LinkLabel
@@ -54,43 +54,43 @@ Partial Public Class Form_Auga_Quente
         Me.Label1 = New System.Windows.Forms.Label
         Me.pnl_caldeiras_vaillant = New System.Windows.Forms.Panel
         Me.pnl_tipo_xerador = New System.Windows.Forms.Panel
-        Me.quavirix_acumulador_agua_gas = New controles.control_radio_flat
-        Me.quavirix_sistema_solar = New controles.control_radio_flat
-        Me.quavirix_caldeira_pe_quemador_atmosferico = New controles.control_radio_flat
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion = New controles.control_radio_flat
-        Me.quavirix_caldeira_gas_elec_mixta = New controles.control_radio_flat
-        Me.quavirix_caldeira_gas_elec_condensacion = New controles.control_radio_flat
-        Me.quavirix_Acumulador_de_ACS_indirecto = New controles.control_radio_flat
-        Me.quavirix_calentadores_agua_a_gas = New controles.control_radio_flat
+        Me.radio_acumulador_agua_gas = New controles.control_radio_flat
+        Me.radio_sistema_solar = New controles.control_radio_flat
+        Me.radio_caldeira_pe_quemador_atmosferico = New controles.control_radio_flat
+        Me.radio_caldeira_gas_elec_mixta_acumulacion = New controles.control_radio_flat
+        Me.radio_caldeira_gas_elec_mixta = New controles.control_radio_flat
+        Me.radio_caldeira_gas_elec_condensacion = New controles.control_radio_flat
+        Me.radio_Acumulador_de_ACS_indirecto = New controles.control_radio_flat
+        Me.radio_calentadores_agua_a_gas = New controles.control_radio_flat
         Me.lbl_tipos_xeradores = New System.Windows.Forms.Label
         Me.pnl_tipo_xerador_1 = New controles.Panel_des(Me.components)
         Me.Pict_modelo1 = New System.Windows.Forms.PictureBox
         Me.Gb_ubicacion_1 = New controles.Groupb
         Me.tb_otros_ubicacion_1 = New System.Windows.Forms.TextBox
-        Me.quavirix_ubicacion_otros_1 = New controles.control_radio_flat
-        Me.quavirix_ubicacion_local_1 = New controles.control_radio_flat
+        Me.radio_ubicacion_otros_1 = New controles.control_radio_flat
+        Me.radio_ubicacion_local_1 = New controles.control_radio_flat
         Me.Gb_combustible_1 = New controles.Groupb
-        Me.quavirix_combustible_propano1 = New controles.control_radio_flat
-        Me.quavirix_combustible_gasnatural1 = New controles.control_radio_flat
-        Me.quavirix_combustible_butano1 = New controles.control_radio_flat
+        Me.radio_combustible_propano1 = New controles.control_radio_flat
+        Me.radio_combustible_gasnatural1 = New controles.control_radio_flat
+        Me.radio_combustible_butano1 = New controles.control_radio_flat
         Me.ccf_modelo_1 = New controles.control_combo_flat
         Me.lb_modelo_1 = New System.Windows.Forms.Label
         Me.pnl_tipo_xerador_7 = New controles.Panel_des(Me.components)
         Me.Pict_modelo7 = New System.Windows.Forms.PictureBox
         Me.Gb_ubicacion_6 = New controles.Groupb
         Me.tb_otros_ubicacion_7 = New System.Windows.Forms.TextBox
-        Me.quavirix_ubicacion_otros_7 = New controles.control_radio_flat
-        Me.quavirix_ubicacion_local_7 = New controles.control_radio_flat
+        Me.radio_ubicacion_otros_7 = New controles.control_radio_flat
+        Me.radio_ubicacion_local_7 = New controles.control_radio_flat
         Me.Gb_combustible_6 = New controles.Groupb
-        Me.quavirix_combustible_propano_7 = New controles.control_radio_flat
-        Me.quavirix_combustible_gasnatural_7 = New controles.control_radio_flat
-        Me.quavirix_combustible_butano_7 = New controles.control_radio_flat
+        Me.radio_combustible_propano_7 = New controles.control_radio_flat
+        Me.radio_combustible_gasnatural_7 = New controles.control_radio_flat
+        Me.radio_combustible_butano_7 = New controles.control_radio_flat
         Me.ccb_modelo_7 = New controles.control_combo_flat
         Me.lb_modelo_7 = New System.Windows.Forms.Label
         Me.pnl_tipo_xerador_2 = New controles.Panel_des(Me.components)
         Me.Pict_modelo2 = New System.Windows.Forms.PictureBox
-        Me.quavirix_acumulador_indirecto_acero = New controles.control_radio_flat
-        Me.quavirix_acumulador_indirecto_cobre = New controles.control_radio_flat
+        Me.radio_acumulador_indirecto_acero = New controles.control_radio_flat
+        Me.radio_acumulador_indirecto_cobre = New controles.control_radio_flat
         Me.ccf_modelo_2 = New controles.control_combo_flat
         Me.lb_modelo_2 = New System.Windows.Forms.Label
         Me.pnl_tipo_xerador_3 = New controles.Panel_des(Me.components)
@@ -99,29 +99,29 @@ Partial Public Class Form_Auga_Quente
         Me.lb_modelo_3 = New System.Windows.Forms.Label
         Me.Gb_ubicacion_local_3 = New controles.Groupb
         Me.tb_otros_ubicacion_3 = New System.Windows.Forms.TextBox
-        Me.quavirix_ubicacion_otros_3 = New controles.control_radio_flat
-        Me.quavirix_ubicacion_local_3 = New controles.control_radio_flat
+        Me.radio_ubicacion_otros_3 = New controles.control_radio_flat
+        Me.radio_ubicacion_local_3 = New controles.control_radio_flat
         Me.pnl_tipo_xerador_8_solar = New controles.Panel_des(Me.components)
         Me.Pict_modelo8 = New System.Windows.Forms.PictureBox
         Me.Groupb1 = New controles.Groupb
         Me.tb_otros_ubicacion_8 = New System.Windows.Forms.TextBox
-        Me.quavirix_ubicacion_otros_8 = New controles.control_radio_flat
-        Me.quavirix_ubicacion_local_8 = New controles.control_radio_flat
+        Me.radio_ubicacion_otros_8 = New controles.control_radio_flat
+        Me.radio_ubicacion_local_8 = New controles.control_radio_flat
         Me.Groupb2 = New controles.Groupb
-        Me.quavirix_combustible_propano_8 = New controles.control_radio_flat
-        Me.quavirix_combustible_gas_natural_8 = New controles.control_radio_flat
-        Me.quavirix_combustible_butano_8 = New controles.control_radio_flat
+        Me.radio_combustible_propano_8 = New controles.control_radio_flat
+        Me.radio_combustible_gas_natural_8 = New controles.control_radio_flat
+        Me.radio_combustible_butano_8 = New controles.control_radio_flat
         Me.ccb_modelo_8_ACS = New controles.control_combo_flat
         Me.Label2 = New System.Windows.Forms.Label
         Me.pnl_tipo_xerador_4 = New controles.Panel_des(Me.components)
         Me.Pict_modelo4 = New System.Windows.Forms.PictureBox
         Me.Gb_ubicacion_4 = New controles.Groupb
         Me.tb_otros_ubicacion_4 = New System.Windows.Forms.TextBox
-        Me.quavirix_ubicacion_otros_4 = New controles.control_radio_flat
-        Me.quavirix_ubicacion_local_4 = New controles.control_radio_flat
+        Me.radio_ubicacion_otros_4 = New controles.control_radio_flat
+        Me.radio_ubicacion_local_4 = New controles.control_radio_flat
         Me.Gb_combustible_4 = New controles.Groupb
-        Me.quavirix_combustible_GLP_4 = New controles.control_radio_flat
-        Me.quavirix_combustible_gasnatural_4 = New controles.control_radio_flat
+        Me.radio_combustible_GLP_4 = New controles.control_radio_flat
+        Me.radio_combustible_gasnatural_4 = New controles.control_radio_flat
         Me.ccb_modelo_4 = New controles.control_combo_flat
         Me.lb_modelo_4 = New System.Windows.Forms.Label
         Me.pnl_tipo_xerador_5 = New controles.Panel_des(Me.components)
@@ -130,34 +130,34 @@ Partial Public Class Form_Auga_Quente
         Me.lb_modelo_5 = New System.Windows.Forms.Label
         Me.Gb_ubicacion_5 = New controles.Groupb
         Me.tb_otros_ubicacion_5 = New System.Windows.Forms.TextBox
-        Me.quavirix_ubicacion_otros_5 = New controles.control_radio_flat
-        Me.quavirix_ubicacion_local_5 = New controles.control_radio_flat
+        Me.radio_ubicacion_otros_5 = New controles.control_radio_flat
+        Me.radio_ubicacion_local_5 = New controles.control_radio_flat
         Me.pnl_tipo_xerador_6 = New controles.Panel_des(Me.components)
         Me.Pict_modelo6 = New System.Windows.Forms.PictureBox
         Me.Gb_otra_ubicacion = New controles.Groupb
         Me.tb_otros_ventilacion_6 = New System.Windows.Forms.TextBox
-        Me.quavirix_otra_ubicacion_local2_5 = New controles.control_radio_flat
-        Me.quavirix_otra_ubicacion_local2_4 = New controles.control_radio_flat
-        Me.quavirix_otra_ubicacion_local2_3 = New controles.control_radio_flat
-        Me.quavirix_otra_ubicacion_local2_2 = New controles.control_radio_flat
-        Me.quavirix_otra_ubicacion_local2_1 = New controles.control_radio_flat
+        Me.radio_otra_ubicacion_local2_5 = New controles.control_radio_flat
+        Me.radio_otra_ubicacion_local2_4 = New controles.control_radio_flat
+        Me.radio_otra_ubicacion_local2_3 = New controles.control_radio_flat
+        Me.radio_otra_ubicacion_local2_2 = New controles.control_radio_flat
+        Me.radio_otra_ubicacion_local2_1 = New controles.control_radio_flat
         Me.Gb_ubicacion_7 = New controles.Groupb
         Me.tb_otros_ubicacion_6 = New System.Windows.Forms.TextBox
-        Me.quavirix_ubicacion_otros_6 = New controles.control_radio_flat
-        Me.quavirix_ubicacion_local_6 = New controles.control_radio_flat
+        Me.radio_ubicacion_otros_6 = New controles.control_radio_flat
+        Me.radio_ubicacion_local_6 = New controles.control_radio_flat
         Me.Gb_combustible_7 = New controles.Groupb
-        Me.quavirix_combustible_propano_6 = New controles.control_radio_flat
-        Me.quavirix_combustible_gasnatural_6 = New controles.control_radio_flat
-        Me.quavirix_combustible_butano_6 = New controles.control_radio_flat
+        Me.radio_combustible_propano_6 = New controles.control_radio_flat
+        Me.radio_combustible_gasnatural_6 = New controles.control_radio_flat
+        Me.radio_combustible_butano_6 = New controles.control_radio_flat
         Me.ccb_modelo_6 = New controles.control_combo_flat
         Me.lb_modelo_6 = New System.Windows.Forms.Label
         Me.pnl_tipo_xerador_8 = New controles.Panel_des(Me.components)
-        Me.quavirix_sistema_solar_6 = New controles.control_radio_flat
-        Me.quavirix_sistema_solar_4 = New controles.control_radio_flat
-        Me.quavirix_sistema_solar_5 = New controles.control_radio_flat
-        Me.quavirix_sistema_solar_3 = New controles.control_radio_flat
-        Me.quavirix_sistema_solar_2 = New controles.control_radio_flat
-        Me.quavirix_sistema_solar_1 = New controles.control_radio_flat
+        Me.radio_sistema_solar_6 = New controles.control_radio_flat
+        Me.radio_sistema_solar_4 = New controles.control_radio_flat
+        Me.radio_sistema_solar_5 = New controles.control_radio_flat
+        Me.radio_sistema_solar_3 = New controles.control_radio_flat
+        Me.radio_sistema_solar_2 = New controles.control_radio_flat
+        Me.radio_sistema_solar_1 = New controles.control_radio_flat
         Me.pnl_xeracion_calor.SuspendLayout()
         Me.pnl_des_datos_vaillant.SuspendLayout()
         Me.pnl_opcion_xeracion.SuspendLayout()
@@ -241,39 +241,39 @@ Partial Public Class Form_Auga_Quente
         '
         Me.pnl_opcion_xeracion.AutoScroll = True
         Me.pnl_opcion_xeracion.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnl_opcion_xeracion.Controls.Add(Me.quavirix_outro)
-        Me.pnl_opcion_xeracion.Controls.Add(Me.quavirix_Vaillant)
+        Me.pnl_opcion_xeracion.Controls.Add(Me.radio_outro)
+        Me.pnl_opcion_xeracion.Controls.Add(Me.radio_Vaillant)
         Me.pnl_opcion_xeracion.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.pnl_opcion_xeracion.Location = New System.Drawing.Point(8, 32)
         Me.pnl_opcion_xeracion.Name = "pnl_opcion_xeracion"
         Me.pnl_opcion_xeracion.Size = New System.Drawing.Size(376, 144)
         Me.pnl_opcion_xeracion.TabIndex = 50
         '
-        'quavirix_outro
+        'radio_outro
         '
-        Me.quavirix_outro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_outro.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_outro.Checked = True
-        Me.quavirix_outro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_outro.Location = New System.Drawing.Point(8, 16)
-        Me.quavirix_outro.Name = "quavirix_outro"
-        Me.quavirix_outro.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_outro.TabIndex = 1
-        Me.quavirix_outro.TabStop = True
-        Me.quavirix_outro.Tag = "1"
-        Me.quavirix_outro.Text = "Caldera o acumulador personalizado"
+        Me.radio_outro.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_outro.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_outro.Checked = True
+        Me.radio_outro.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_outro.Location = New System.Drawing.Point(8, 16)
+        Me.radio_outro.Name = "radio_outro"
+        Me.radio_outro.Size = New System.Drawing.Size(328, 17)
+        Me.radio_outro.TabIndex = 1
+        Me.radio_outro.TabStop = True
+        Me.radio_outro.Tag = "1"
+        Me.radio_outro.Text = "Caldera o acumulador personalizado"
         '
-        'quavirix_Vaillant
+        'radio_Vaillant
         '
-        Me.quavirix_Vaillant.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_Vaillant.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_Vaillant.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_Vaillant.Location = New System.Drawing.Point(8, 48)
-        Me.quavirix_Vaillant.Name = "quavirix_Vaillant"
-        Me.quavirix_Vaillant.Size = New System.Drawing.Size(328, 17)
-        Me.quavirix_Vaillant.TabIndex = 0
-        Me.quavirix_Vaillant.Tag = "2"
-        Me.quavirix_Vaillant.Text = "Caldeira ou acumulador marca Vaillant"
+        Me.radio_Vaillant.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_Vaillant.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_Vaillant.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_Vaillant.Location = New System.Drawing.Point(8, 48)
+        Me.radio_Vaillant.Name = "radio_Vaillant"
+        Me.radio_Vaillant.Size = New System.Drawing.Size(328, 17)
+        Me.radio_Vaillant.TabIndex = 0
+        Me.radio_Vaillant.Tag = "2"
+        Me.radio_Vaillant.Text = "Caldeira ou acumulador marca Vaillant"
         '
         'lbl_tipo_xeracion
         '
@@ -745,115 +745,115 @@ Partial Public Class Form_Auga_Quente
         '
         Me.pnl_tipo_xerador.AutoScroll = True
         Me.pnl_tipo_xerador.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_acumulador_agua_gas)
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_sistema_solar)
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_caldeira_pe_quemador_atmosferico)
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_caldeira_gas_elec_mixta_acumulacion)
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_caldeira_gas_elec_mixta)
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_caldeira_gas_elec_condensacion)
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_Acumulador_de_ACS_indirecto)
-        Me.pnl_tipo_xerador.Controls.Add(Me.quavirix_calentadores_agua_a_gas)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_acumulador_agua_gas)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_sistema_solar)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_caldeira_pe_quemador_atmosferico)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_caldeira_gas_elec_mixta_acumulacion)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_caldeira_gas_elec_mixta)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_caldeira_gas_elec_condensacion)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_Acumulador_de_ACS_indirecto)
+        Me.pnl_tipo_xerador.Controls.Add(Me.radio_calentadores_agua_a_gas)
         Me.pnl_tipo_xerador.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.pnl_tipo_xerador.Location = New System.Drawing.Point(8, 32)
         Me.pnl_tipo_xerador.Name = "pnl_tipo_xerador"
         Me.pnl_tipo_xerador.Size = New System.Drawing.Size(384, 336)
         Me.pnl_tipo_xerador.TabIndex = 50
         '
-        'quavirix_acumulador_agua_gas
+        'radio_acumulador_agua_gas
         '
-        Me.quavirix_acumulador_agua_gas.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_acumulador_agua_gas.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_acumulador_agua_gas.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_acumulador_agua_gas.Location = New System.Drawing.Point(8, 256)
-        Me.quavirix_acumulador_agua_gas.Name = "quavirix_acumulador_agua_gas"
-        Me.quavirix_acumulador_agua_gas.Size = New System.Drawing.Size(364, 17)
-        Me.quavirix_acumulador_agua_gas.TabIndex = 6
-        Me.quavirix_acumulador_agua_gas.Tag = "7"
-        Me.quavirix_acumulador_agua_gas.Text = "Acumulador de agua a Gas (atmoSTOR)"
+        Me.radio_acumulador_agua_gas.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_acumulador_agua_gas.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_acumulador_agua_gas.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_acumulador_agua_gas.Location = New System.Drawing.Point(8, 256)
+        Me.radio_acumulador_agua_gas.Name = "radio_acumulador_agua_gas"
+        Me.radio_acumulador_agua_gas.Size = New System.Drawing.Size(364, 17)
+        Me.radio_acumulador_agua_gas.TabIndex = 6
+        Me.radio_acumulador_agua_gas.Tag = "7"
+        Me.radio_acumulador_agua_gas.Text = "Acumulador de agua a Gas (atmoSTOR)"
         '
-        'quavirix_sistema_solar
+        'radio_sistema_solar
         '
-        Me.quavirix_sistema_solar.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_solar.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_solar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_solar.Location = New System.Drawing.Point(8, 284)
-        Me.quavirix_sistema_solar.Name = "quavirix_sistema_solar"
-        Me.quavirix_sistema_solar.Size = New System.Drawing.Size(364, 17)
-        Me.quavirix_sistema_solar.TabIndex = 7
-        Me.quavirix_sistema_solar.Tag = "8"
-        Me.quavirix_sistema_solar.Text = "Sistema solar"
+        Me.radio_sistema_solar.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_solar.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_solar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_solar.Location = New System.Drawing.Point(8, 284)
+        Me.radio_sistema_solar.Name = "radio_sistema_solar"
+        Me.radio_sistema_solar.Size = New System.Drawing.Size(364, 17)
+        Me.radio_sistema_solar.TabIndex = 7
+        Me.radio_sistema_solar.Tag = "8"
+        Me.radio_sistema_solar.Text = "Sistema solar"
         '
-        'quavirix_caldeira_pe_quemador_atmosferico
+        'radio_caldeira_pe_quemador_atmosferico
         '
-        Me.quavirix_caldeira_pe_quemador_atmosferico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caldeira_pe_quemador_atmosferico.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caldeira_pe_quemador_atmosferico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caldeira_pe_quemador_atmosferico.Location = New System.Drawing.Point(8, 212)
-        Me.quavirix_caldeira_pe_quemador_atmosferico.Name = "quavirix_caldeira_pe_quemador_atmosferico"
-        Me.quavirix_caldeira_pe_quemador_atmosferico.Size = New System.Drawing.Size(364, 17)
-        Me.quavirix_caldeira_pe_quemador_atmosferico.TabIndex = 5
-        Me.quavirix_caldeira_pe_quemador_atmosferico.Tag = "6"
-        Me.quavirix_caldeira_pe_quemador_atmosferico.Text = "Caldera de pie con quemador atmosférico de gas. Mixta (atmoVIT)"
+        Me.radio_caldeira_pe_quemador_atmosferico.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caldeira_pe_quemador_atmosferico.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caldeira_pe_quemador_atmosferico.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caldeira_pe_quemador_atmosferico.Location = New System.Drawing.Point(8, 212)
+        Me.radio_caldeira_pe_quemador_atmosferico.Name = "radio_caldeira_pe_quemador_atmosferico"
+        Me.radio_caldeira_pe_quemador_atmosferico.Size = New System.Drawing.Size(364, 17)
+        Me.radio_caldeira_pe_quemador_atmosferico.TabIndex = 5
+        Me.radio_caldeira_pe_quemador_atmosferico.Tag = "6"
+        Me.radio_caldeira_pe_quemador_atmosferico.Text = "Caldera de pie con quemador atmosférico de gas. Mixta (atmoVIT)"
         '
-        'quavirix_caldeira_gas_elec_mixta_acumulacion
+        'radio_caldeira_gas_elec_mixta_acumulacion
         '
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.Location = New System.Drawing.Point(8, 124)
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.Name = "quavirix_caldeira_gas_elec_mixta_acumulacion"
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.Size = New System.Drawing.Size(364, 30)
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.TabIndex = 3
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.Tag = "4"
-        Me.quavirix_caldeira_gas_elec_mixta_acumulacion.Text = "Caldera mural a gas electrónica. Mixta con acumulación incorporada (aquaBLOCK)"
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.Location = New System.Drawing.Point(8, 124)
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.Name = "radio_caldeira_gas_elec_mixta_acumulacion"
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.Size = New System.Drawing.Size(364, 30)
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.TabIndex = 3
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.Tag = "4"
+        Me.radio_caldeira_gas_elec_mixta_acumulacion.Text = "Caldera mural a gas electrónica. Mixta con acumulación incorporada (aquaBLOCK)"
         '
-        'quavirix_caldeira_gas_elec_mixta
+        'radio_caldeira_gas_elec_mixta
         '
-        Me.quavirix_caldeira_gas_elec_mixta.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caldeira_gas_elec_mixta.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caldeira_gas_elec_mixta.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caldeira_gas_elec_mixta.Location = New System.Drawing.Point(8, 168)
-        Me.quavirix_caldeira_gas_elec_mixta.Name = "quavirix_caldeira_gas_elec_mixta"
-        Me.quavirix_caldeira_gas_elec_mixta.Size = New System.Drawing.Size(364, 17)
-        Me.quavirix_caldeira_gas_elec_mixta.TabIndex = 4
-        Me.quavirix_caldeira_gas_elec_mixta.Tag = "5"
-        Me.quavirix_caldeira_gas_elec_mixta.Text = "Caldera mural a gas electrónica. Mixta (MAXplus)-(MAXpro)"
+        Me.radio_caldeira_gas_elec_mixta.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caldeira_gas_elec_mixta.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caldeira_gas_elec_mixta.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caldeira_gas_elec_mixta.Location = New System.Drawing.Point(8, 168)
+        Me.radio_caldeira_gas_elec_mixta.Name = "radio_caldeira_gas_elec_mixta"
+        Me.radio_caldeira_gas_elec_mixta.Size = New System.Drawing.Size(364, 17)
+        Me.radio_caldeira_gas_elec_mixta.TabIndex = 4
+        Me.radio_caldeira_gas_elec_mixta.Tag = "5"
+        Me.radio_caldeira_gas_elec_mixta.Text = "Caldera mural a gas electrónica. Mixta (MAXplus)-(MAXpro)"
         '
-        'quavirix_caldeira_gas_elec_condensacion
+        'radio_caldeira_gas_elec_condensacion
         '
-        Me.quavirix_caldeira_gas_elec_condensacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_caldeira_gas_elec_condensacion.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_caldeira_gas_elec_condensacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_caldeira_gas_elec_condensacion.Location = New System.Drawing.Point(8, 80)
-        Me.quavirix_caldeira_gas_elec_condensacion.Name = "quavirix_caldeira_gas_elec_condensacion"
-        Me.quavirix_caldeira_gas_elec_condensacion.Size = New System.Drawing.Size(364, 17)
-        Me.quavirix_caldeira_gas_elec_condensacion.TabIndex = 2
-        Me.quavirix_caldeira_gas_elec_condensacion.Tag = "3"
-        Me.quavirix_caldeira_gas_elec_condensacion.Text = "Caldera mural a gas electrónica de condensación mixta (ecoTEC)"
+        Me.radio_caldeira_gas_elec_condensacion.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_caldeira_gas_elec_condensacion.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_caldeira_gas_elec_condensacion.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_caldeira_gas_elec_condensacion.Location = New System.Drawing.Point(8, 80)
+        Me.radio_caldeira_gas_elec_condensacion.Name = "radio_caldeira_gas_elec_condensacion"
+        Me.radio_caldeira_gas_elec_condensacion.Size = New System.Drawing.Size(364, 17)
+        Me.radio_caldeira_gas_elec_condensacion.TabIndex = 2
+        Me.radio_caldeira_gas_elec_condensacion.Tag = "3"
+        Me.radio_caldeira_gas_elec_condensacion.Text = "Caldera mural a gas electrónica de condensación mixta (ecoTEC)"
         '
-        'quavirix_Acumulador_de_ACS_indirecto
+        'radio_Acumulador_de_ACS_indirecto
         '
-        Me.quavirix_Acumulador_de_ACS_indirecto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_Acumulador_de_ACS_indirecto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_Acumulador_de_ACS_indirecto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_Acumulador_de_ACS_indirecto.Location = New System.Drawing.Point(8, 36)
-        Me.quavirix_Acumulador_de_ACS_indirecto.Name = "quavirix_Acumulador_de_ACS_indirecto"
-        Me.quavirix_Acumulador_de_ACS_indirecto.Size = New System.Drawing.Size(364, 30)
-        Me.quavirix_Acumulador_de_ACS_indirecto.TabIndex = 1
-        Me.quavirix_Acumulador_de_ACS_indirecto.Tag = "2"
-        Me.quavirix_Acumulador_de_ACS_indirecto.Text = "Acumulador de agua Caliente Sanitaria Indirecto      (VAC y uniSTOR)"
+        Me.radio_Acumulador_de_ACS_indirecto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_Acumulador_de_ACS_indirecto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_Acumulador_de_ACS_indirecto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_Acumulador_de_ACS_indirecto.Location = New System.Drawing.Point(8, 36)
+        Me.radio_Acumulador_de_ACS_indirecto.Name = "radio_Acumulador_de_ACS_indirecto"
+        Me.radio_Acumulador_de_ACS_indirecto.Size = New System.Drawing.Size(364, 30)
+        Me.radio_Acumulador_de_ACS_indirecto.TabIndex = 1
+        Me.radio_Acumulador_de_ACS_indirecto.Tag = "2"
+        Me.radio_Acumulador_de_ACS_indirecto.Text = "Acumulador de agua Caliente Sanitaria Indirecto      (VAC y uniSTOR)"
         '
-        'quavirix_calentadores_agua_a_gas
+        'radio_calentadores_agua_a_gas
         '
-        Me.quavirix_calentadores_agua_a_gas.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_calentadores_agua_a_gas.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_calentadores_agua_a_gas.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_calentadores_agua_a_gas.Location = New System.Drawing.Point(8, 8)
-        Me.quavirix_calentadores_agua_a_gas.Name = "quavirix_calentadores_agua_a_gas"
-        Me.quavirix_calentadores_agua_a_gas.Size = New System.Drawing.Size(364, 17)
-        Me.quavirix_calentadores_agua_a_gas.TabIndex = 0
-        Me.quavirix_calentadores_agua_a_gas.Tag = "1"
-        Me.quavirix_calentadores_agua_a_gas.Text = "Calentador agua a gas (mini,performance,standard)"
+        Me.radio_calentadores_agua_a_gas.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_calentadores_agua_a_gas.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_calentadores_agua_a_gas.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_calentadores_agua_a_gas.Location = New System.Drawing.Point(8, 8)
+        Me.radio_calentadores_agua_a_gas.Name = "radio_calentadores_agua_a_gas"
+        Me.radio_calentadores_agua_a_gas.Size = New System.Drawing.Size(364, 17)
+        Me.radio_calentadores_agua_a_gas.TabIndex = 0
+        Me.radio_calentadores_agua_a_gas.Tag = "1"
+        Me.radio_calentadores_agua_a_gas.Text = "Calentador agua a gas (mini,performance,standard)"
         '
         'lbl_tipos_xeradores
         '
@@ -894,8 +894,8 @@ Partial Public Class Form_Auga_Quente
         '
         Me.Gb_ubicacion_1.BorderColor = System.Drawing.Color.White
         Me.Gb_ubicacion_1.Controls.Add(Me.tb_otros_ubicacion_1)
-        Me.Gb_ubicacion_1.Controls.Add(Me.quavirix_ubicacion_otros_1)
-        Me.Gb_ubicacion_1.Controls.Add(Me.quavirix_ubicacion_local_1)
+        Me.Gb_ubicacion_1.Controls.Add(Me.radio_ubicacion_otros_1)
+        Me.Gb_ubicacion_1.Controls.Add(Me.radio_ubicacion_local_1)
         Me.Gb_ubicacion_1.Location = New System.Drawing.Point(16, 192)
         Me.Gb_ubicacion_1.Name = "Gb_ubicacion_1"
         Me.Gb_ubicacion_1.Size = New System.Drawing.Size(336, 136)
@@ -914,37 +914,37 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ubicacion_1.Text = ""
         Me.tb_otros_ubicacion_1.Visible = False
         '
-        'quavirix_ubicacion_otros_1
+        'radio_ubicacion_otros_1
         '
-        Me.quavirix_ubicacion_otros_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_otros_1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_otros_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_otros_1.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_ubicacion_otros_1.Name = "quavirix_ubicacion_otros_1"
-        Me.quavirix_ubicacion_otros_1.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_ubicacion_otros_1.TabIndex = 9
-        Me.quavirix_ubicacion_otros_1.Tag = "6"
-        Me.quavirix_ubicacion_otros_1.Text = "Otros"
+        Me.radio_ubicacion_otros_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_otros_1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_otros_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_otros_1.Location = New System.Drawing.Point(16, 84)
+        Me.radio_ubicacion_otros_1.Name = "radio_ubicacion_otros_1"
+        Me.radio_ubicacion_otros_1.Size = New System.Drawing.Size(312, 17)
+        Me.radio_ubicacion_otros_1.TabIndex = 9
+        Me.radio_ubicacion_otros_1.Tag = "6"
+        Me.radio_ubicacion_otros_1.Text = "Otros"
         '
-        'quavirix_ubicacion_local_1
+        'radio_ubicacion_local_1
         '
-        Me.quavirix_ubicacion_local_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_local_1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_local_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_local_1.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_ubicacion_local_1.Name = "quavirix_ubicacion_local_1"
-        Me.quavirix_ubicacion_local_1.Size = New System.Drawing.Size(304, 30)
-        Me.quavirix_ubicacion_local_1.TabIndex = 8
-        Me.quavirix_ubicacion_local_1.Tag = "5"
-        Me.quavirix_ubicacion_local_1.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
+        Me.radio_ubicacion_local_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_local_1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_local_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_local_1.Location = New System.Drawing.Point(16, 24)
+        Me.radio_ubicacion_local_1.Name = "radio_ubicacion_local_1"
+        Me.radio_ubicacion_local_1.Size = New System.Drawing.Size(304, 30)
+        Me.radio_ubicacion_local_1.TabIndex = 8
+        Me.radio_ubicacion_local_1.Tag = "5"
+        Me.radio_ubicacion_local_1.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
             "S y calefacción"
         '
         'Gb_combustible_1
         '
         Me.Gb_combustible_1.BorderColor = System.Drawing.Color.White
-        Me.Gb_combustible_1.Controls.Add(Me.quavirix_combustible_propano1)
-        Me.Gb_combustible_1.Controls.Add(Me.quavirix_combustible_gasnatural1)
-        Me.Gb_combustible_1.Controls.Add(Me.quavirix_combustible_butano1)
+        Me.Gb_combustible_1.Controls.Add(Me.radio_combustible_propano1)
+        Me.Gb_combustible_1.Controls.Add(Me.radio_combustible_gasnatural1)
+        Me.Gb_combustible_1.Controls.Add(Me.radio_combustible_butano1)
         Me.Gb_combustible_1.Location = New System.Drawing.Point(16, 72)
         Me.Gb_combustible_1.Name = "Gb_combustible_1"
         Me.Gb_combustible_1.Size = New System.Drawing.Size(336, 104)
@@ -952,41 +952,41 @@ Partial Public Class Form_Auga_Quente
         Me.Gb_combustible_1.TabStop = False
         Me.Gb_combustible_1.Text = "Combustible"
         '
-        'quavirix_combustible_propano1
+        'radio_combustible_propano1
         '
-        Me.quavirix_combustible_propano1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_propano1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_propano1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_propano1.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_combustible_propano1.Name = "quavirix_combustible_propano1"
-        Me.quavirix_combustible_propano1.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_combustible_propano1.TabIndex = 9
-        Me.quavirix_combustible_propano1.Tag = "3"
-        Me.quavirix_combustible_propano1.Text = "Gas propano"
+        Me.radio_combustible_propano1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_propano1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_propano1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_propano1.Location = New System.Drawing.Point(16, 48)
+        Me.radio_combustible_propano1.Name = "radio_combustible_propano1"
+        Me.radio_combustible_propano1.Size = New System.Drawing.Size(312, 17)
+        Me.radio_combustible_propano1.TabIndex = 9
+        Me.radio_combustible_propano1.Tag = "3"
+        Me.radio_combustible_propano1.Text = "Gas propano"
         '
-        'quavirix_combustible_gasnatural1
+        'radio_combustible_gasnatural1
         '
-        Me.quavirix_combustible_gasnatural1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_gasnatural1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_gasnatural1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_gasnatural1.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_combustible_gasnatural1.Name = "quavirix_combustible_gasnatural1"
-        Me.quavirix_combustible_gasnatural1.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_gasnatural1.TabIndex = 10
-        Me.quavirix_combustible_gasnatural1.Tag = "4"
-        Me.quavirix_combustible_gasnatural1.Text = "Gas natural"
+        Me.radio_combustible_gasnatural1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_gasnatural1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_gasnatural1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_gasnatural1.Location = New System.Drawing.Point(16, 72)
+        Me.radio_combustible_gasnatural1.Name = "radio_combustible_gasnatural1"
+        Me.radio_combustible_gasnatural1.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_gasnatural1.TabIndex = 10
+        Me.radio_combustible_gasnatural1.Tag = "4"
+        Me.radio_combustible_gasnatural1.Text = "Gas natural"
         '
-        'quavirix_combustible_butano1
+        'radio_combustible_butano1
         '
-        Me.quavirix_combustible_butano1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_butano1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_butano1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_butano1.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_combustible_butano1.Name = "quavirix_combustible_butano1"
-        Me.quavirix_combustible_butano1.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_butano1.TabIndex = 8
-        Me.quavirix_combustible_butano1.Tag = "2"
-        Me.quavirix_combustible_butano1.Text = "Gas butano"
+        Me.radio_combustible_butano1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_butano1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_butano1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_butano1.Location = New System.Drawing.Point(16, 24)
+        Me.radio_combustible_butano1.Name = "radio_combustible_butano1"
+        Me.radio_combustible_butano1.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_butano1.TabIndex = 8
+        Me.radio_combustible_butano1.Tag = "2"
+        Me.radio_combustible_butano1.Text = "Gas butano"
         '
         'ccf_modelo_1
         '
@@ -1036,8 +1036,8 @@ Partial Public Class Form_Auga_Quente
         '
         Me.Gb_ubicacion_6.BorderColor = System.Drawing.Color.White
         Me.Gb_ubicacion_6.Controls.Add(Me.tb_otros_ubicacion_7)
-        Me.Gb_ubicacion_6.Controls.Add(Me.quavirix_ubicacion_otros_7)
-        Me.Gb_ubicacion_6.Controls.Add(Me.quavirix_ubicacion_local_7)
+        Me.Gb_ubicacion_6.Controls.Add(Me.radio_ubicacion_otros_7)
+        Me.Gb_ubicacion_6.Controls.Add(Me.radio_ubicacion_local_7)
         Me.Gb_ubicacion_6.Location = New System.Drawing.Point(12, 188)
         Me.Gb_ubicacion_6.Name = "Gb_ubicacion_6"
         Me.Gb_ubicacion_6.Size = New System.Drawing.Size(336, 132)
@@ -1056,37 +1056,37 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ubicacion_7.Text = ""
         Me.tb_otros_ubicacion_7.Visible = False
         '
-        'quavirix_ubicacion_otros_7
+        'radio_ubicacion_otros_7
         '
-        Me.quavirix_ubicacion_otros_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_otros_7.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_otros_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_otros_7.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_ubicacion_otros_7.Name = "quavirix_ubicacion_otros_7"
-        Me.quavirix_ubicacion_otros_7.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_ubicacion_otros_7.TabIndex = 9
-        Me.quavirix_ubicacion_otros_7.Tag = "6"
-        Me.quavirix_ubicacion_otros_7.Text = "Otros"
+        Me.radio_ubicacion_otros_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_otros_7.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_otros_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_otros_7.Location = New System.Drawing.Point(16, 84)
+        Me.radio_ubicacion_otros_7.Name = "radio_ubicacion_otros_7"
+        Me.radio_ubicacion_otros_7.Size = New System.Drawing.Size(312, 17)
+        Me.radio_ubicacion_otros_7.TabIndex = 9
+        Me.radio_ubicacion_otros_7.Tag = "6"
+        Me.radio_ubicacion_otros_7.Text = "Otros"
         '
-        'quavirix_ubicacion_local_7
+        'radio_ubicacion_local_7
         '
-        Me.quavirix_ubicacion_local_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_local_7.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_local_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_local_7.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_ubicacion_local_7.Name = "quavirix_ubicacion_local_7"
-        Me.quavirix_ubicacion_local_7.Size = New System.Drawing.Size(304, 30)
-        Me.quavirix_ubicacion_local_7.TabIndex = 8
-        Me.quavirix_ubicacion_local_7.Tag = "5"
-        Me.quavirix_ubicacion_local_7.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
+        Me.radio_ubicacion_local_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_local_7.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_local_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_local_7.Location = New System.Drawing.Point(16, 24)
+        Me.radio_ubicacion_local_7.Name = "radio_ubicacion_local_7"
+        Me.radio_ubicacion_local_7.Size = New System.Drawing.Size(304, 30)
+        Me.radio_ubicacion_local_7.TabIndex = 8
+        Me.radio_ubicacion_local_7.Tag = "5"
+        Me.radio_ubicacion_local_7.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
             "S y calefacción"
         '
         'Gb_combustible_6
         '
         Me.Gb_combustible_6.BorderColor = System.Drawing.Color.White
-        Me.Gb_combustible_6.Controls.Add(Me.quavirix_combustible_propano_7)
-        Me.Gb_combustible_6.Controls.Add(Me.quavirix_combustible_gasnatural_7)
-        Me.Gb_combustible_6.Controls.Add(Me.quavirix_combustible_butano_7)
+        Me.Gb_combustible_6.Controls.Add(Me.radio_combustible_propano_7)
+        Me.Gb_combustible_6.Controls.Add(Me.radio_combustible_gasnatural_7)
+        Me.Gb_combustible_6.Controls.Add(Me.radio_combustible_butano_7)
         Me.Gb_combustible_6.Location = New System.Drawing.Point(12, 68)
         Me.Gb_combustible_6.Name = "Gb_combustible_6"
         Me.Gb_combustible_6.Size = New System.Drawing.Size(336, 104)
@@ -1094,41 +1094,41 @@ Partial Public Class Form_Auga_Quente
         Me.Gb_combustible_6.TabStop = False
         Me.Gb_combustible_6.Text = "Combustible"
         '
-        'quavirix_combustible_propano_7
+        'radio_combustible_propano_7
         '
-        Me.quavirix_combustible_propano_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_propano_7.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_propano_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_propano_7.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_combustible_propano_7.Name = "quavirix_combustible_propano_7"
-        Me.quavirix_combustible_propano_7.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_combustible_propano_7.TabIndex = 9
-        Me.quavirix_combustible_propano_7.Tag = "3"
-        Me.quavirix_combustible_propano_7.Text = "Gas propano"
+        Me.radio_combustible_propano_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_propano_7.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_propano_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_propano_7.Location = New System.Drawing.Point(16, 48)
+        Me.radio_combustible_propano_7.Name = "radio_combustible_propano_7"
+        Me.radio_combustible_propano_7.Size = New System.Drawing.Size(312, 17)
+        Me.radio_combustible_propano_7.TabIndex = 9
+        Me.radio_combustible_propano_7.Tag = "3"
+        Me.radio_combustible_propano_7.Text = "Gas propano"
         '
-        'quavirix_combustible_gasnatural_7
+        'radio_combustible_gasnatural_7
         '
-        Me.quavirix_combustible_gasnatural_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_gasnatural_7.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_gasnatural_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_gasnatural_7.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_combustible_gasnatural_7.Name = "quavirix_combustible_gasnatural_7"
-        Me.quavirix_combustible_gasnatural_7.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_gasnatural_7.TabIndex = 10
-        Me.quavirix_combustible_gasnatural_7.Tag = "4"
-        Me.quavirix_combustible_gasnatural_7.Text = "Gas natural"
+        Me.radio_combustible_gasnatural_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_gasnatural_7.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_gasnatural_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_gasnatural_7.Location = New System.Drawing.Point(16, 72)
+        Me.radio_combustible_gasnatural_7.Name = "radio_combustible_gasnatural_7"
+        Me.radio_combustible_gasnatural_7.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_gasnatural_7.TabIndex = 10
+        Me.radio_combustible_gasnatural_7.Tag = "4"
+        Me.radio_combustible_gasnatural_7.Text = "Gas natural"
         '
-        'quavirix_combustible_butano_7
+        'radio_combustible_butano_7
         '
-        Me.quavirix_combustible_butano_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_butano_7.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_butano_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_butano_7.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_combustible_butano_7.Name = "quavirix_combustible_butano_7"
-        Me.quavirix_combustible_butano_7.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_butano_7.TabIndex = 8
-        Me.quavirix_combustible_butano_7.Tag = "2"
-        Me.quavirix_combustible_butano_7.Text = "Gas butano"
+        Me.radio_combustible_butano_7.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_butano_7.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_butano_7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_butano_7.Location = New System.Drawing.Point(16, 24)
+        Me.radio_combustible_butano_7.Name = "radio_combustible_butano_7"
+        Me.radio_combustible_butano_7.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_butano_7.TabIndex = 8
+        Me.radio_combustible_butano_7.Tag = "2"
+        Me.radio_combustible_butano_7.Text = "Gas butano"
         '
         'ccb_modelo_7
         '
@@ -1154,8 +1154,8 @@ Partial Public Class Form_Auga_Quente
         Me.pnl_tipo_xerador_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.pnl_tipo_xerador_2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pnl_tipo_xerador_2.Controls.Add(Me.Pict_modelo2)
-        Me.pnl_tipo_xerador_2.Controls.Add(Me.quavirix_acumulador_indirecto_acero)
-        Me.pnl_tipo_xerador_2.Controls.Add(Me.quavirix_acumulador_indirecto_cobre)
+        Me.pnl_tipo_xerador_2.Controls.Add(Me.radio_acumulador_indirecto_acero)
+        Me.pnl_tipo_xerador_2.Controls.Add(Me.radio_acumulador_indirecto_cobre)
         Me.pnl_tipo_xerador_2.Controls.Add(Me.ccf_modelo_2)
         Me.pnl_tipo_xerador_2.Controls.Add(Me.lb_modelo_2)
         Me.pnl_tipo_xerador_2.Font = New System.Drawing.Font("Tahoma", 10.0!)
@@ -1173,29 +1173,29 @@ Partial Public Class Form_Auga_Quente
         Me.Pict_modelo2.TabIndex = 116
         Me.Pict_modelo2.TabStop = False
         '
-        'quavirix_acumulador_indirecto_acero
+        'radio_acumulador_indirecto_acero
         '
-        Me.quavirix_acumulador_indirecto_acero.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_acumulador_indirecto_acero.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_acumulador_indirecto_acero.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_acumulador_indirecto_acero.Location = New System.Drawing.Point(16, 44)
-        Me.quavirix_acumulador_indirecto_acero.Name = "quavirix_acumulador_indirecto_acero"
-        Me.quavirix_acumulador_indirecto_acero.Size = New System.Drawing.Size(348, 17)
-        Me.quavirix_acumulador_indirecto_acero.TabIndex = 3
-        Me.quavirix_acumulador_indirecto_acero.Tag = "2"
-        Me.quavirix_acumulador_indirecto_acero.Text = "Indirecto de acero vitrificado ( uniSTOR)"
+        Me.radio_acumulador_indirecto_acero.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_acumulador_indirecto_acero.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_acumulador_indirecto_acero.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_acumulador_indirecto_acero.Location = New System.Drawing.Point(16, 44)
+        Me.radio_acumulador_indirecto_acero.Name = "radio_acumulador_indirecto_acero"
+        Me.radio_acumulador_indirecto_acero.Size = New System.Drawing.Size(348, 17)
+        Me.radio_acumulador_indirecto_acero.TabIndex = 3
+        Me.radio_acumulador_indirecto_acero.Tag = "2"
+        Me.radio_acumulador_indirecto_acero.Text = "Indirecto de acero vitrificado ( uniSTOR)"
         '
-        'quavirix_acumulador_indirecto_cobre
+        'radio_acumulador_indirecto_cobre
         '
-        Me.quavirix_acumulador_indirecto_cobre.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_acumulador_indirecto_cobre.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_acumulador_indirecto_cobre.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_acumulador_indirecto_cobre.Location = New System.Drawing.Point(16, 20)
-        Me.quavirix_acumulador_indirecto_cobre.Name = "quavirix_acumulador_indirecto_cobre"
-        Me.quavirix_acumulador_indirecto_cobre.Size = New System.Drawing.Size(348, 17)
-        Me.quavirix_acumulador_indirecto_cobre.TabIndex = 2
-        Me.quavirix_acumulador_indirecto_cobre.Tag = "1"
-        Me.quavirix_acumulador_indirecto_cobre.Text = "Indirecto de cobre (VAC)"
+        Me.radio_acumulador_indirecto_cobre.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_acumulador_indirecto_cobre.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_acumulador_indirecto_cobre.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_acumulador_indirecto_cobre.Location = New System.Drawing.Point(16, 20)
+        Me.radio_acumulador_indirecto_cobre.Name = "radio_acumulador_indirecto_cobre"
+        Me.radio_acumulador_indirecto_cobre.Size = New System.Drawing.Size(348, 17)
+        Me.radio_acumulador_indirecto_cobre.TabIndex = 2
+        Me.radio_acumulador_indirecto_cobre.Tag = "1"
+        Me.radio_acumulador_indirecto_cobre.Text = "Indirecto de cobre (VAC)"
         '
         'ccf_modelo_2
         '
@@ -1260,8 +1260,8 @@ Partial Public Class Form_Auga_Quente
         '
         Me.Gb_ubicacion_local_3.BorderColor = System.Drawing.Color.White
         Me.Gb_ubicacion_local_3.Controls.Add(Me.tb_otros_ubicacion_3)
-        Me.Gb_ubicacion_local_3.Controls.Add(Me.quavirix_ubicacion_otros_3)
-        Me.Gb_ubicacion_local_3.Controls.Add(Me.quavirix_ubicacion_local_3)
+        Me.Gb_ubicacion_local_3.Controls.Add(Me.radio_ubicacion_otros_3)
+        Me.Gb_ubicacion_local_3.Controls.Add(Me.radio_ubicacion_local_3)
         Me.Gb_ubicacion_local_3.Location = New System.Drawing.Point(12, 76)
         Me.Gb_ubicacion_local_3.Name = "Gb_ubicacion_local_3"
         Me.Gb_ubicacion_local_3.Size = New System.Drawing.Size(336, 136)
@@ -1280,29 +1280,29 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ubicacion_3.Text = ""
         Me.tb_otros_ubicacion_3.Visible = False
         '
-        'quavirix_ubicacion_otros_3
+        'radio_ubicacion_otros_3
         '
-        Me.quavirix_ubicacion_otros_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_otros_3.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_otros_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_otros_3.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_ubicacion_otros_3.Name = "quavirix_ubicacion_otros_3"
-        Me.quavirix_ubicacion_otros_3.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_ubicacion_otros_3.TabIndex = 9
-        Me.quavirix_ubicacion_otros_3.Tag = "3"
-        Me.quavirix_ubicacion_otros_3.Text = "Otros"
+        Me.radio_ubicacion_otros_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_otros_3.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_otros_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_otros_3.Location = New System.Drawing.Point(16, 84)
+        Me.radio_ubicacion_otros_3.Name = "radio_ubicacion_otros_3"
+        Me.radio_ubicacion_otros_3.Size = New System.Drawing.Size(312, 17)
+        Me.radio_ubicacion_otros_3.TabIndex = 9
+        Me.radio_ubicacion_otros_3.Tag = "3"
+        Me.radio_ubicacion_otros_3.Text = "Otros"
         '
-        'quavirix_ubicacion_local_3
+        'radio_ubicacion_local_3
         '
-        Me.quavirix_ubicacion_local_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_local_3.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_local_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_local_3.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_ubicacion_local_3.Name = "quavirix_ubicacion_local_3"
-        Me.quavirix_ubicacion_local_3.Size = New System.Drawing.Size(304, 30)
-        Me.quavirix_ubicacion_local_3.TabIndex = 8
-        Me.quavirix_ubicacion_local_3.Tag = "2"
-        Me.quavirix_ubicacion_local_3.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
+        Me.radio_ubicacion_local_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_local_3.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_local_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_local_3.Location = New System.Drawing.Point(16, 24)
+        Me.radio_ubicacion_local_3.Name = "radio_ubicacion_local_3"
+        Me.radio_ubicacion_local_3.Size = New System.Drawing.Size(304, 30)
+        Me.radio_ubicacion_local_3.TabIndex = 8
+        Me.radio_ubicacion_local_3.Tag = "2"
+        Me.radio_ubicacion_local_3.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
             "S y calefacción"
         '
         'pnl_tipo_xerador_8_solar
@@ -1337,8 +1337,8 @@ Partial Public Class Form_Auga_Quente
         '
         Me.Groupb1.BorderColor = System.Drawing.Color.White
         Me.Groupb1.Controls.Add(Me.tb_otros_ubicacion_8)
-        Me.Groupb1.Controls.Add(Me.quavirix_ubicacion_otros_8)
-        Me.Groupb1.Controls.Add(Me.quavirix_ubicacion_local_8)
+        Me.Groupb1.Controls.Add(Me.radio_ubicacion_otros_8)
+        Me.Groupb1.Controls.Add(Me.radio_ubicacion_local_8)
         Me.Groupb1.Location = New System.Drawing.Point(12, 156)
         Me.Groupb1.Name = "Groupb1"
         Me.Groupb1.Size = New System.Drawing.Size(340, 136)
@@ -1357,37 +1357,37 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ubicacion_8.Text = ""
         Me.tb_otros_ubicacion_8.Visible = False
         '
-        'quavirix_ubicacion_otros_8
+        'radio_ubicacion_otros_8
         '
-        Me.quavirix_ubicacion_otros_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_otros_8.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_otros_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_otros_8.Location = New System.Drawing.Point(16, 80)
-        Me.quavirix_ubicacion_otros_8.Name = "quavirix_ubicacion_otros_8"
-        Me.quavirix_ubicacion_otros_8.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_ubicacion_otros_8.TabIndex = 9
-        Me.quavirix_ubicacion_otros_8.Tag = "6"
-        Me.quavirix_ubicacion_otros_8.Text = "Otros"
+        Me.radio_ubicacion_otros_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_otros_8.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_otros_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_otros_8.Location = New System.Drawing.Point(16, 80)
+        Me.radio_ubicacion_otros_8.Name = "radio_ubicacion_otros_8"
+        Me.radio_ubicacion_otros_8.Size = New System.Drawing.Size(312, 17)
+        Me.radio_ubicacion_otros_8.TabIndex = 9
+        Me.radio_ubicacion_otros_8.Tag = "6"
+        Me.radio_ubicacion_otros_8.Text = "Otros"
         '
-        'quavirix_ubicacion_local_8
+        'radio_ubicacion_local_8
         '
-        Me.quavirix_ubicacion_local_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_local_8.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_local_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_local_8.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_ubicacion_local_8.Name = "quavirix_ubicacion_local_8"
-        Me.quavirix_ubicacion_local_8.Size = New System.Drawing.Size(304, 30)
-        Me.quavirix_ubicacion_local_8.TabIndex = 8
-        Me.quavirix_ubicacion_local_8.Tag = "5"
-        Me.quavirix_ubicacion_local_8.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
+        Me.radio_ubicacion_local_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_local_8.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_local_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_local_8.Location = New System.Drawing.Point(16, 24)
+        Me.radio_ubicacion_local_8.Name = "radio_ubicacion_local_8"
+        Me.radio_ubicacion_local_8.Size = New System.Drawing.Size(304, 30)
+        Me.radio_ubicacion_local_8.TabIndex = 8
+        Me.radio_ubicacion_local_8.Tag = "5"
+        Me.radio_ubicacion_local_8.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
             "S y calefacción"
         '
         'Groupb2
         '
         Me.Groupb2.BorderColor = System.Drawing.Color.White
-        Me.Groupb2.Controls.Add(Me.quavirix_combustible_propano_8)
-        Me.Groupb2.Controls.Add(Me.quavirix_combustible_gas_natural_8)
-        Me.Groupb2.Controls.Add(Me.quavirix_combustible_butano_8)
+        Me.Groupb2.Controls.Add(Me.radio_combustible_propano_8)
+        Me.Groupb2.Controls.Add(Me.radio_combustible_gas_natural_8)
+        Me.Groupb2.Controls.Add(Me.radio_combustible_butano_8)
         Me.Groupb2.Location = New System.Drawing.Point(12, 52)
         Me.Groupb2.Name = "Groupb2"
         Me.Groupb2.Size = New System.Drawing.Size(340, 104)
@@ -1395,41 +1395,41 @@ Partial Public Class Form_Auga_Quente
         Me.Groupb2.TabStop = False
         Me.Groupb2.Text = "Combustible"
         '
-        'quavirix_combustible_propano_8
+        'radio_combustible_propano_8
         '
-        Me.quavirix_combustible_propano_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_propano_8.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_propano_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_propano_8.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_combustible_propano_8.Name = "quavirix_combustible_propano_8"
-        Me.quavirix_combustible_propano_8.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_combustible_propano_8.TabIndex = 9
-        Me.quavirix_combustible_propano_8.Tag = "3"
-        Me.quavirix_combustible_propano_8.Text = "Gas propano"
+        Me.radio_combustible_propano_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_propano_8.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_propano_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_propano_8.Location = New System.Drawing.Point(16, 48)
+        Me.radio_combustible_propano_8.Name = "radio_combustible_propano_8"
+        Me.radio_combustible_propano_8.Size = New System.Drawing.Size(312, 17)
+        Me.radio_combustible_propano_8.TabIndex = 9
+        Me.radio_combustible_propano_8.Tag = "3"
+        Me.radio_combustible_propano_8.Text = "Gas propano"
         '
-        'quavirix_combustible_gas_natural_8
+        'radio_combustible_gas_natural_8
         '
-        Me.quavirix_combustible_gas_natural_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_gas_natural_8.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_gas_natural_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_gas_natural_8.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_combustible_gas_natural_8.Name = "quavirix_combustible_gas_natural_8"
-        Me.quavirix_combustible_gas_natural_8.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_gas_natural_8.TabIndex = 10
-        Me.quavirix_combustible_gas_natural_8.Tag = "4"
-        Me.quavirix_combustible_gas_natural_8.Text = "Gas natural"
+        Me.radio_combustible_gas_natural_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_gas_natural_8.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_gas_natural_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_gas_natural_8.Location = New System.Drawing.Point(16, 72)
+        Me.radio_combustible_gas_natural_8.Name = "radio_combustible_gas_natural_8"
+        Me.radio_combustible_gas_natural_8.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_gas_natural_8.TabIndex = 10
+        Me.radio_combustible_gas_natural_8.Tag = "4"
+        Me.radio_combustible_gas_natural_8.Text = "Gas natural"
         '
-        'quavirix_combustible_butano_8
+        'radio_combustible_butano_8
         '
-        Me.quavirix_combustible_butano_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_butano_8.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_butano_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_butano_8.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_combustible_butano_8.Name = "quavirix_combustible_butano_8"
-        Me.quavirix_combustible_butano_8.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_butano_8.TabIndex = 8
-        Me.quavirix_combustible_butano_8.Tag = "2"
-        Me.quavirix_combustible_butano_8.Text = "Gas butano"
+        Me.radio_combustible_butano_8.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_butano_8.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_butano_8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_butano_8.Location = New System.Drawing.Point(16, 24)
+        Me.radio_combustible_butano_8.Name = "radio_combustible_butano_8"
+        Me.radio_combustible_butano_8.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_butano_8.TabIndex = 8
+        Me.radio_combustible_butano_8.Tag = "2"
+        Me.radio_combustible_butano_8.Text = "Gas butano"
         '
         'ccb_modelo_8_ACS
         '
@@ -1479,8 +1479,8 @@ Partial Public Class Form_Auga_Quente
         '
         Me.Gb_ubicacion_4.BorderColor = System.Drawing.Color.White
         Me.Gb_ubicacion_4.Controls.Add(Me.tb_otros_ubicacion_4)
-        Me.Gb_ubicacion_4.Controls.Add(Me.quavirix_ubicacion_otros_4)
-        Me.Gb_ubicacion_4.Controls.Add(Me.quavirix_ubicacion_local_4)
+        Me.Gb_ubicacion_4.Controls.Add(Me.radio_ubicacion_otros_4)
+        Me.Gb_ubicacion_4.Controls.Add(Me.radio_ubicacion_local_4)
         Me.Gb_ubicacion_4.Location = New System.Drawing.Point(12, 164)
         Me.Gb_ubicacion_4.Name = "Gb_ubicacion_4"
         Me.Gb_ubicacion_4.Size = New System.Drawing.Size(336, 128)
@@ -1499,36 +1499,36 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ubicacion_4.Text = ""
         Me.tb_otros_ubicacion_4.Visible = False
         '
-        'quavirix_ubicacion_otros_4
+        'radio_ubicacion_otros_4
         '
-        Me.quavirix_ubicacion_otros_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_otros_4.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_otros_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_otros_4.Location = New System.Drawing.Point(16, 80)
-        Me.quavirix_ubicacion_otros_4.Name = "quavirix_ubicacion_otros_4"
-        Me.quavirix_ubicacion_otros_4.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_ubicacion_otros_4.TabIndex = 9
-        Me.quavirix_ubicacion_otros_4.Tag = "5"
-        Me.quavirix_ubicacion_otros_4.Text = "Otros"
+        Me.radio_ubicacion_otros_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_otros_4.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_otros_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_otros_4.Location = New System.Drawing.Point(16, 80)
+        Me.radio_ubicacion_otros_4.Name = "radio_ubicacion_otros_4"
+        Me.radio_ubicacion_otros_4.Size = New System.Drawing.Size(312, 17)
+        Me.radio_ubicacion_otros_4.TabIndex = 9
+        Me.radio_ubicacion_otros_4.Tag = "5"
+        Me.radio_ubicacion_otros_4.Text = "Otros"
         '
-        'quavirix_ubicacion_local_4
+        'radio_ubicacion_local_4
         '
-        Me.quavirix_ubicacion_local_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_local_4.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_local_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_local_4.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_ubicacion_local_4.Name = "quavirix_ubicacion_local_4"
-        Me.quavirix_ubicacion_local_4.Size = New System.Drawing.Size(304, 30)
-        Me.quavirix_ubicacion_local_4.TabIndex = 8
-        Me.quavirix_ubicacion_local_4.Tag = "4"
-        Me.quavirix_ubicacion_local_4.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
+        Me.radio_ubicacion_local_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_local_4.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_local_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_local_4.Location = New System.Drawing.Point(16, 24)
+        Me.radio_ubicacion_local_4.Name = "radio_ubicacion_local_4"
+        Me.radio_ubicacion_local_4.Size = New System.Drawing.Size(304, 30)
+        Me.radio_ubicacion_local_4.TabIndex = 8
+        Me.radio_ubicacion_local_4.Tag = "4"
+        Me.radio_ubicacion_local_4.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
             "S y calefacción"
         '
         'Gb_combustible_4
         '
         Me.Gb_combustible_4.BorderColor = System.Drawing.Color.White
-        Me.Gb_combustible_4.Controls.Add(Me.quavirix_combustible_GLP_4)
-        Me.Gb_combustible_4.Controls.Add(Me.quavirix_combustible_gasnatural_4)
+        Me.Gb_combustible_4.Controls.Add(Me.radio_combustible_GLP_4)
+        Me.Gb_combustible_4.Controls.Add(Me.radio_combustible_gasnatural_4)
         Me.Gb_combustible_4.Location = New System.Drawing.Point(12, 76)
         Me.Gb_combustible_4.Name = "Gb_combustible_4"
         Me.Gb_combustible_4.Size = New System.Drawing.Size(336, 80)
@@ -1536,29 +1536,29 @@ Partial Public Class Form_Auga_Quente
         Me.Gb_combustible_4.TabStop = False
         Me.Gb_combustible_4.Text = "Combustible"
         '
-        'quavirix_combustible_GLP_4
+        'radio_combustible_GLP_4
         '
-        Me.quavirix_combustible_GLP_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_GLP_4.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_GLP_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_GLP_4.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_combustible_GLP_4.Name = "quavirix_combustible_GLP_4"
-        Me.quavirix_combustible_GLP_4.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_combustible_GLP_4.TabIndex = 9
-        Me.quavirix_combustible_GLP_4.Tag = "3"
-        Me.quavirix_combustible_GLP_4.Text = "GLP"
+        Me.radio_combustible_GLP_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_GLP_4.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_GLP_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_GLP_4.Location = New System.Drawing.Point(16, 48)
+        Me.radio_combustible_GLP_4.Name = "radio_combustible_GLP_4"
+        Me.radio_combustible_GLP_4.Size = New System.Drawing.Size(312, 17)
+        Me.radio_combustible_GLP_4.TabIndex = 9
+        Me.radio_combustible_GLP_4.Tag = "3"
+        Me.radio_combustible_GLP_4.Text = "GLP"
         '
-        'quavirix_combustible_gasnatural_4
+        'radio_combustible_gasnatural_4
         '
-        Me.quavirix_combustible_gasnatural_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_gasnatural_4.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_gasnatural_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_gasnatural_4.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_combustible_gasnatural_4.Name = "quavirix_combustible_gasnatural_4"
-        Me.quavirix_combustible_gasnatural_4.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_gasnatural_4.TabIndex = 10
-        Me.quavirix_combustible_gasnatural_4.Tag = "2"
-        Me.quavirix_combustible_gasnatural_4.Text = "Gas natural"
+        Me.radio_combustible_gasnatural_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_gasnatural_4.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_gasnatural_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_gasnatural_4.Location = New System.Drawing.Point(16, 24)
+        Me.radio_combustible_gasnatural_4.Name = "radio_combustible_gasnatural_4"
+        Me.radio_combustible_gasnatural_4.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_gasnatural_4.TabIndex = 10
+        Me.radio_combustible_gasnatural_4.Tag = "2"
+        Me.radio_combustible_gasnatural_4.Text = "Gas natural"
         '
         'ccb_modelo_4
         '
@@ -1623,8 +1623,8 @@ Partial Public Class Form_Auga_Quente
         '
         Me.Gb_ubicacion_5.BorderColor = System.Drawing.Color.White
         Me.Gb_ubicacion_5.Controls.Add(Me.tb_otros_ubicacion_5)
-        Me.Gb_ubicacion_5.Controls.Add(Me.quavirix_ubicacion_otros_5)
-        Me.Gb_ubicacion_5.Controls.Add(Me.quavirix_ubicacion_local_5)
+        Me.Gb_ubicacion_5.Controls.Add(Me.radio_ubicacion_otros_5)
+        Me.Gb_ubicacion_5.Controls.Add(Me.radio_ubicacion_local_5)
         Me.Gb_ubicacion_5.Location = New System.Drawing.Point(12, 76)
         Me.Gb_ubicacion_5.Name = "Gb_ubicacion_5"
         Me.Gb_ubicacion_5.Size = New System.Drawing.Size(336, 132)
@@ -1643,29 +1643,29 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ubicacion_5.Text = ""
         Me.tb_otros_ubicacion_5.Visible = False
         '
-        'quavirix_ubicacion_otros_5
+        'radio_ubicacion_otros_5
         '
-        Me.quavirix_ubicacion_otros_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_otros_5.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_otros_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_otros_5.Location = New System.Drawing.Point(16, 84)
-        Me.quavirix_ubicacion_otros_5.Name = "quavirix_ubicacion_otros_5"
-        Me.quavirix_ubicacion_otros_5.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_ubicacion_otros_5.TabIndex = 9
-        Me.quavirix_ubicacion_otros_5.Tag = "3"
-        Me.quavirix_ubicacion_otros_5.Text = "Otros"
+        Me.radio_ubicacion_otros_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_otros_5.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_otros_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_otros_5.Location = New System.Drawing.Point(16, 84)
+        Me.radio_ubicacion_otros_5.Name = "radio_ubicacion_otros_5"
+        Me.radio_ubicacion_otros_5.Size = New System.Drawing.Size(312, 17)
+        Me.radio_ubicacion_otros_5.TabIndex = 9
+        Me.radio_ubicacion_otros_5.Tag = "3"
+        Me.radio_ubicacion_otros_5.Text = "Otros"
         '
-        'quavirix_ubicacion_local_5
+        'radio_ubicacion_local_5
         '
-        Me.quavirix_ubicacion_local_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_local_5.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_local_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_local_5.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_ubicacion_local_5.Name = "quavirix_ubicacion_local_5"
-        Me.quavirix_ubicacion_local_5.Size = New System.Drawing.Size(304, 30)
-        Me.quavirix_ubicacion_local_5.TabIndex = 8
-        Me.quavirix_ubicacion_local_5.Tag = "2"
-        Me.quavirix_ubicacion_local_5.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
+        Me.radio_ubicacion_local_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_local_5.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_local_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_local_5.Location = New System.Drawing.Point(16, 24)
+        Me.radio_ubicacion_local_5.Name = "radio_ubicacion_local_5"
+        Me.radio_ubicacion_local_5.Size = New System.Drawing.Size(304, 30)
+        Me.radio_ubicacion_local_5.TabIndex = 8
+        Me.radio_ubicacion_local_5.Tag = "2"
+        Me.radio_ubicacion_local_5.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
             "S y calefacción"
         '
         'pnl_tipo_xerador_6
@@ -1700,11 +1700,11 @@ Partial Public Class Form_Auga_Quente
         '
         Me.Gb_otra_ubicacion.BorderColor = System.Drawing.Color.White
         Me.Gb_otra_ubicacion.Controls.Add(Me.tb_otros_ventilacion_6)
-        Me.Gb_otra_ubicacion.Controls.Add(Me.quavirix_otra_ubicacion_local2_5)
-        Me.Gb_otra_ubicacion.Controls.Add(Me.quavirix_otra_ubicacion_local2_4)
-        Me.Gb_otra_ubicacion.Controls.Add(Me.quavirix_otra_ubicacion_local2_3)
-        Me.Gb_otra_ubicacion.Controls.Add(Me.quavirix_otra_ubicacion_local2_2)
-        Me.Gb_otra_ubicacion.Controls.Add(Me.quavirix_otra_ubicacion_local2_1)
+        Me.Gb_otra_ubicacion.Controls.Add(Me.radio_otra_ubicacion_local2_5)
+        Me.Gb_otra_ubicacion.Controls.Add(Me.radio_otra_ubicacion_local2_4)
+        Me.Gb_otra_ubicacion.Controls.Add(Me.radio_otra_ubicacion_local2_3)
+        Me.Gb_otra_ubicacion.Controls.Add(Me.radio_otra_ubicacion_local2_2)
+        Me.Gb_otra_ubicacion.Controls.Add(Me.radio_otra_ubicacion_local2_1)
         Me.Gb_otra_ubicacion.Location = New System.Drawing.Point(12, 300)
         Me.Gb_otra_ubicacion.Name = "Gb_otra_ubicacion"
         Me.Gb_otra_ubicacion.Size = New System.Drawing.Size(348, 284)
@@ -1723,76 +1723,76 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ventilacion_6.Text = ""
         Me.tb_otros_ventilacion_6.Visible = False
         '
-        'quavirix_otra_ubicacion_local2_5
+        'radio_otra_ubicacion_local2_5
         '
-        Me.quavirix_otra_ubicacion_local2_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_otra_ubicacion_local2_5.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_otra_ubicacion_local2_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_otra_ubicacion_local2_5.Location = New System.Drawing.Point(16, 232)
-        Me.quavirix_otra_ubicacion_local2_5.Name = "quavirix_otra_ubicacion_local2_5"
-        Me.quavirix_otra_ubicacion_local2_5.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_otra_ubicacion_local2_5.TabIndex = 12
-        Me.quavirix_otra_ubicacion_local2_5.Tag = "11"
-        Me.quavirix_otra_ubicacion_local2_5.Text = "Otros"
+        Me.radio_otra_ubicacion_local2_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_otra_ubicacion_local2_5.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_otra_ubicacion_local2_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_otra_ubicacion_local2_5.Location = New System.Drawing.Point(16, 232)
+        Me.radio_otra_ubicacion_local2_5.Name = "radio_otra_ubicacion_local2_5"
+        Me.radio_otra_ubicacion_local2_5.Size = New System.Drawing.Size(312, 17)
+        Me.radio_otra_ubicacion_local2_5.TabIndex = 12
+        Me.radio_otra_ubicacion_local2_5.Tag = "11"
+        Me.radio_otra_ubicacion_local2_5.Text = "Otros"
         '
-        'quavirix_otra_ubicacion_local2_4
+        'radio_otra_ubicacion_local2_4
         '
-        Me.quavirix_otra_ubicacion_local2_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_otra_ubicacion_local2_4.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_otra_ubicacion_local2_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_otra_ubicacion_local2_4.Location = New System.Drawing.Point(16, 180)
-        Me.quavirix_otra_ubicacion_local2_4.Name = "quavirix_otra_ubicacion_local2_4"
-        Me.quavirix_otra_ubicacion_local2_4.Size = New System.Drawing.Size(312, 30)
-        Me.quavirix_otra_ubicacion_local2_4.TabIndex = 11
-        Me.quavirix_otra_ubicacion_local2_4.Tag = "10"
-        Me.quavirix_otra_ubicacion_local2_4.Text = "El local donde se ubica la caldera de gas ventila inferiormente mediante conducto" & _
+        Me.radio_otra_ubicacion_local2_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_otra_ubicacion_local2_4.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_otra_ubicacion_local2_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_otra_ubicacion_local2_4.Location = New System.Drawing.Point(16, 180)
+        Me.radio_otra_ubicacion_local2_4.Name = "radio_otra_ubicacion_local2_4"
+        Me.radio_otra_ubicacion_local2_4.Size = New System.Drawing.Size(312, 30)
+        Me.radio_otra_ubicacion_local2_4.TabIndex = 11
+        Me.radio_otra_ubicacion_local2_4.Tag = "10"
+        Me.radio_otra_ubicacion_local2_4.Text = "El local donde se ubica la caldera de gas ventila inferiormente mediante conducto" & _
             " horizontal"
         '
-        'quavirix_otra_ubicacion_local2_3
+        'radio_otra_ubicacion_local2_3
         '
-        Me.quavirix_otra_ubicacion_local2_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_otra_ubicacion_local2_3.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_otra_ubicacion_local2_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_otra_ubicacion_local2_3.Location = New System.Drawing.Point(16, 124)
-        Me.quavirix_otra_ubicacion_local2_3.Name = "quavirix_otra_ubicacion_local2_3"
-        Me.quavirix_otra_ubicacion_local2_3.Size = New System.Drawing.Size(320, 30)
-        Me.quavirix_otra_ubicacion_local2_3.TabIndex = 10
-        Me.quavirix_otra_ubicacion_local2_3.Tag = "9"
-        Me.quavirix_otra_ubicacion_local2_3.Text = "En el local donde se ubica la caldera de gas se sitúan 2 aberturas permanentes en" & _
+        Me.radio_otra_ubicacion_local2_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_otra_ubicacion_local2_3.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_otra_ubicacion_local2_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_otra_ubicacion_local2_3.Location = New System.Drawing.Point(16, 124)
+        Me.radio_otra_ubicacion_local2_3.Name = "radio_otra_ubicacion_local2_3"
+        Me.radio_otra_ubicacion_local2_3.Size = New System.Drawing.Size(320, 30)
+        Me.radio_otra_ubicacion_local2_3.TabIndex = 10
+        Me.radio_otra_ubicacion_local2_3.Tag = "9"
+        Me.radio_otra_ubicacion_local2_3.Text = "En el local donde se ubica la caldera de gas se sitúan 2 aberturas permanentes en" & _
             " paredes exteriores"
         '
-        'quavirix_otra_ubicacion_local2_2
+        'radio_otra_ubicacion_local2_2
         '
-        Me.quavirix_otra_ubicacion_local2_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_otra_ubicacion_local2_2.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_otra_ubicacion_local2_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_otra_ubicacion_local2_2.Location = New System.Drawing.Point(16, 76)
-        Me.quavirix_otra_ubicacion_local2_2.Name = "quavirix_otra_ubicacion_local2_2"
-        Me.quavirix_otra_ubicacion_local2_2.Size = New System.Drawing.Size(320, 30)
-        Me.quavirix_otra_ubicacion_local2_2.TabIndex = 9
-        Me.quavirix_otra_ubicacion_local2_2.Tag = "8"
-        Me.quavirix_otra_ubicacion_local2_2.Text = "El local donde se ubica la caldera de gasóleo ventila por 2 conductos horizontale" & _
+        Me.radio_otra_ubicacion_local2_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_otra_ubicacion_local2_2.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_otra_ubicacion_local2_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_otra_ubicacion_local2_2.Location = New System.Drawing.Point(16, 76)
+        Me.radio_otra_ubicacion_local2_2.Name = "radio_otra_ubicacion_local2_2"
+        Me.radio_otra_ubicacion_local2_2.Size = New System.Drawing.Size(320, 30)
+        Me.radio_otra_ubicacion_local2_2.TabIndex = 9
+        Me.radio_otra_ubicacion_local2_2.Tag = "8"
+        Me.radio_otra_ubicacion_local2_2.Text = "El local donde se ubica la caldera de gasóleo ventila por 2 conductos horizontale" & _
             "s"
         '
-        'quavirix_otra_ubicacion_local2_1
+        'radio_otra_ubicacion_local2_1
         '
-        Me.quavirix_otra_ubicacion_local2_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_otra_ubicacion_local2_1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_otra_ubicacion_local2_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_otra_ubicacion_local2_1.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_otra_ubicacion_local2_1.Name = "quavirix_otra_ubicacion_local2_1"
-        Me.quavirix_otra_ubicacion_local2_1.Size = New System.Drawing.Size(320, 30)
-        Me.quavirix_otra_ubicacion_local2_1.TabIndex = 8
-        Me.quavirix_otra_ubicacion_local2_1.Tag = "7"
-        Me.quavirix_otra_ubicacion_local2_1.Text = "En el local donde se ubica la caldera de gasóleo, se situan 2 aberturas permanent" & _
+        Me.radio_otra_ubicacion_local2_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_otra_ubicacion_local2_1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_otra_ubicacion_local2_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_otra_ubicacion_local2_1.Location = New System.Drawing.Point(16, 24)
+        Me.radio_otra_ubicacion_local2_1.Name = "radio_otra_ubicacion_local2_1"
+        Me.radio_otra_ubicacion_local2_1.Size = New System.Drawing.Size(320, 30)
+        Me.radio_otra_ubicacion_local2_1.TabIndex = 8
+        Me.radio_otra_ubicacion_local2_1.Tag = "7"
+        Me.radio_otra_ubicacion_local2_1.Text = "En el local donde se ubica la caldera de gasóleo, se situan 2 aberturas permanent" & _
             "es en paredes exteriores"
         '
         'Gb_ubicacion_7
         '
         Me.Gb_ubicacion_7.BorderColor = System.Drawing.Color.White
         Me.Gb_ubicacion_7.Controls.Add(Me.tb_otros_ubicacion_6)
-        Me.Gb_ubicacion_7.Controls.Add(Me.quavirix_ubicacion_otros_6)
-        Me.Gb_ubicacion_7.Controls.Add(Me.quavirix_ubicacion_local_6)
+        Me.Gb_ubicacion_7.Controls.Add(Me.radio_ubicacion_otros_6)
+        Me.Gb_ubicacion_7.Controls.Add(Me.radio_ubicacion_local_6)
         Me.Gb_ubicacion_7.Location = New System.Drawing.Point(12, 172)
         Me.Gb_ubicacion_7.Name = "Gb_ubicacion_7"
         Me.Gb_ubicacion_7.Size = New System.Drawing.Size(348, 124)
@@ -1811,37 +1811,37 @@ Partial Public Class Form_Auga_Quente
         Me.tb_otros_ubicacion_6.Text = ""
         Me.tb_otros_ubicacion_6.Visible = False
         '
-        'quavirix_ubicacion_otros_6
+        'radio_ubicacion_otros_6
         '
-        Me.quavirix_ubicacion_otros_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_otros_6.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_otros_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_otros_6.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_ubicacion_otros_6.Name = "quavirix_ubicacion_otros_6"
-        Me.quavirix_ubicacion_otros_6.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_ubicacion_otros_6.TabIndex = 9
-        Me.quavirix_ubicacion_otros_6.Tag = "6"
-        Me.quavirix_ubicacion_otros_6.Text = "Otros"
+        Me.radio_ubicacion_otros_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_otros_6.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_otros_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_otros_6.Location = New System.Drawing.Point(16, 72)
+        Me.radio_ubicacion_otros_6.Name = "radio_ubicacion_otros_6"
+        Me.radio_ubicacion_otros_6.Size = New System.Drawing.Size(312, 17)
+        Me.radio_ubicacion_otros_6.TabIndex = 9
+        Me.radio_ubicacion_otros_6.Tag = "6"
+        Me.radio_ubicacion_otros_6.Text = "Otros"
         '
-        'quavirix_ubicacion_local_6
+        'radio_ubicacion_local_6
         '
-        Me.quavirix_ubicacion_local_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_ubicacion_local_6.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_ubicacion_local_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_ubicacion_local_6.Location = New System.Drawing.Point(16, 20)
-        Me.quavirix_ubicacion_local_6.Name = "quavirix_ubicacion_local_6"
-        Me.quavirix_ubicacion_local_6.Size = New System.Drawing.Size(324, 30)
-        Me.quavirix_ubicacion_local_6.TabIndex = 8
-        Me.quavirix_ubicacion_local_6.Tag = "5"
-        Me.quavirix_ubicacion_local_6.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
+        Me.radio_ubicacion_local_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_ubicacion_local_6.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_ubicacion_local_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_ubicacion_local_6.Location = New System.Drawing.Point(16, 20)
+        Me.radio_ubicacion_local_6.Name = "radio_ubicacion_local_6"
+        Me.radio_ubicacion_local_6.Size = New System.Drawing.Size(324, 30)
+        Me.radio_ubicacion_local_6.TabIndex = 8
+        Me.radio_ubicacion_local_6.Tag = "5"
+        Me.radio_ubicacion_local_6.Text = "Local dedicado exclusivamente a la caldera y equipamiento de la instalación de AC" & _
             "S y calefacción"
         '
         'Gb_combustible_7
         '
         Me.Gb_combustible_7.BorderColor = System.Drawing.Color.White
-        Me.Gb_combustible_7.Controls.Add(Me.quavirix_combustible_propano_6)
-        Me.Gb_combustible_7.Controls.Add(Me.quavirix_combustible_gasnatural_6)
-        Me.Gb_combustible_7.Controls.Add(Me.quavirix_combustible_butano_6)
+        Me.Gb_combustible_7.Controls.Add(Me.radio_combustible_propano_6)
+        Me.Gb_combustible_7.Controls.Add(Me.radio_combustible_gasnatural_6)
+        Me.Gb_combustible_7.Controls.Add(Me.radio_combustible_butano_6)
         Me.Gb_combustible_7.Location = New System.Drawing.Point(12, 64)
         Me.Gb_combustible_7.Name = "Gb_combustible_7"
         Me.Gb_combustible_7.Size = New System.Drawing.Size(348, 104)
@@ -1849,41 +1849,41 @@ Partial Public Class Form_Auga_Quente
         Me.Gb_combustible_7.TabStop = False
         Me.Gb_combustible_7.Text = "Combustible"
         '
-        'quavirix_combustible_propano_6
+        'radio_combustible_propano_6
         '
-        Me.quavirix_combustible_propano_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_propano_6.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_propano_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_propano_6.Location = New System.Drawing.Point(16, 48)
-        Me.quavirix_combustible_propano_6.Name = "quavirix_combustible_propano_6"
-        Me.quavirix_combustible_propano_6.Size = New System.Drawing.Size(312, 17)
-        Me.quavirix_combustible_propano_6.TabIndex = 9
-        Me.quavirix_combustible_propano_6.Tag = "3"
-        Me.quavirix_combustible_propano_6.Text = "Gas propano"
+        Me.radio_combustible_propano_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_propano_6.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_propano_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_propano_6.Location = New System.Drawing.Point(16, 48)
+        Me.radio_combustible_propano_6.Name = "radio_combustible_propano_6"
+        Me.radio_combustible_propano_6.Size = New System.Drawing.Size(312, 17)
+        Me.radio_combustible_propano_6.TabIndex = 9
+        Me.radio_combustible_propano_6.Tag = "3"
+        Me.radio_combustible_propano_6.Text = "Gas propano"
         '
-        'quavirix_combustible_gasnatural_6
+        'radio_combustible_gasnatural_6
         '
-        Me.quavirix_combustible_gasnatural_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_gasnatural_6.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_gasnatural_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_gasnatural_6.Location = New System.Drawing.Point(16, 72)
-        Me.quavirix_combustible_gasnatural_6.Name = "quavirix_combustible_gasnatural_6"
-        Me.quavirix_combustible_gasnatural_6.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_gasnatural_6.TabIndex = 10
-        Me.quavirix_combustible_gasnatural_6.Tag = "4"
-        Me.quavirix_combustible_gasnatural_6.Text = "Gas natural"
+        Me.radio_combustible_gasnatural_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_gasnatural_6.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_gasnatural_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_gasnatural_6.Location = New System.Drawing.Point(16, 72)
+        Me.radio_combustible_gasnatural_6.Name = "radio_combustible_gasnatural_6"
+        Me.radio_combustible_gasnatural_6.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_gasnatural_6.TabIndex = 10
+        Me.radio_combustible_gasnatural_6.Tag = "4"
+        Me.radio_combustible_gasnatural_6.Text = "Gas natural"
         '
-        'quavirix_combustible_butano_6
+        'radio_combustible_butano_6
         '
-        Me.quavirix_combustible_butano_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_combustible_butano_6.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_combustible_butano_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_combustible_butano_6.Location = New System.Drawing.Point(16, 24)
-        Me.quavirix_combustible_butano_6.Name = "quavirix_combustible_butano_6"
-        Me.quavirix_combustible_butano_6.Size = New System.Drawing.Size(304, 17)
-        Me.quavirix_combustible_butano_6.TabIndex = 8
-        Me.quavirix_combustible_butano_6.Tag = "2"
-        Me.quavirix_combustible_butano_6.Text = "Gas butano"
+        Me.radio_combustible_butano_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_combustible_butano_6.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_combustible_butano_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_combustible_butano_6.Location = New System.Drawing.Point(16, 24)
+        Me.radio_combustible_butano_6.Name = "radio_combustible_butano_6"
+        Me.radio_combustible_butano_6.Size = New System.Drawing.Size(304, 17)
+        Me.radio_combustible_butano_6.TabIndex = 8
+        Me.radio_combustible_butano_6.Tag = "2"
+        Me.radio_combustible_butano_6.Text = "Gas butano"
         '
         'ccb_modelo_6
         '
@@ -1908,89 +1908,89 @@ Partial Public Class Form_Auga_Quente
         Me.pnl_tipo_xerador_8.Ancho_fijo = 384
         Me.pnl_tipo_xerador_8.BackColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.pnl_tipo_xerador_8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnl_tipo_xerador_8.Controls.Add(Me.quavirix_sistema_solar_6)
-        Me.pnl_tipo_xerador_8.Controls.Add(Me.quavirix_sistema_solar_4)
-        Me.pnl_tipo_xerador_8.Controls.Add(Me.quavirix_sistema_solar_5)
-        Me.pnl_tipo_xerador_8.Controls.Add(Me.quavirix_sistema_solar_3)
-        Me.pnl_tipo_xerador_8.Controls.Add(Me.quavirix_sistema_solar_2)
-        Me.pnl_tipo_xerador_8.Controls.Add(Me.quavirix_sistema_solar_1)
+        Me.pnl_tipo_xerador_8.Controls.Add(Me.radio_sistema_solar_6)
+        Me.pnl_tipo_xerador_8.Controls.Add(Me.radio_sistema_solar_4)
+        Me.pnl_tipo_xerador_8.Controls.Add(Me.radio_sistema_solar_5)
+        Me.pnl_tipo_xerador_8.Controls.Add(Me.radio_sistema_solar_3)
+        Me.pnl_tipo_xerador_8.Controls.Add(Me.radio_sistema_solar_2)
+        Me.pnl_tipo_xerador_8.Controls.Add(Me.radio_sistema_solar_1)
         Me.pnl_tipo_xerador_8.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.pnl_tipo_xerador_8.Location = New System.Drawing.Point(400, 32)
         Me.pnl_tipo_xerador_8.Name = "pnl_tipo_xerador_8"
         Me.pnl_tipo_xerador_8.Size = New System.Drawing.Size(384, 152)
         Me.pnl_tipo_xerador_8.TabIndex = 59
         '
-        'quavirix_sistema_solar_6
+        'radio_sistema_solar_6
         '
-        Me.quavirix_sistema_solar_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_solar_6.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_solar_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_solar_6.Location = New System.Drawing.Point(20, 128)
-        Me.quavirix_sistema_solar_6.Name = "quavirix_sistema_solar_6"
-        Me.quavirix_sistema_solar_6.Size = New System.Drawing.Size(352, 17)
-        Me.quavirix_sistema_solar_6.TabIndex = 11
-        Me.quavirix_sistema_solar_6.Tag = "6"
-        Me.quavirix_sistema_solar_6.Text = "auroSTEP VSL S 250 ET"
+        Me.radio_sistema_solar_6.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_solar_6.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_solar_6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_solar_6.Location = New System.Drawing.Point(20, 128)
+        Me.radio_sistema_solar_6.Name = "radio_sistema_solar_6"
+        Me.radio_sistema_solar_6.Size = New System.Drawing.Size(352, 17)
+        Me.radio_sistema_solar_6.TabIndex = 11
+        Me.radio_sistema_solar_6.Tag = "6"
+        Me.radio_sistema_solar_6.Text = "auroSTEP VSL S 250 ET"
         '
-        'quavirix_sistema_solar_4
+        'radio_sistema_solar_4
         '
-        Me.quavirix_sistema_solar_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_solar_4.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_solar_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_solar_4.Location = New System.Drawing.Point(20, 80)
-        Me.quavirix_sistema_solar_4.Name = "quavirix_sistema_solar_4"
-        Me.quavirix_sistema_solar_4.Size = New System.Drawing.Size(352, 17)
-        Me.quavirix_sistema_solar_4.TabIndex = 9
-        Me.quavirix_sistema_solar_4.Tag = "4"
-        Me.quavirix_sistema_solar_4.Text = "auroSTEP VSL S 250 T"
+        Me.radio_sistema_solar_4.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_solar_4.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_solar_4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_solar_4.Location = New System.Drawing.Point(20, 80)
+        Me.radio_sistema_solar_4.Name = "radio_sistema_solar_4"
+        Me.radio_sistema_solar_4.Size = New System.Drawing.Size(352, 17)
+        Me.radio_sistema_solar_4.TabIndex = 9
+        Me.radio_sistema_solar_4.Tag = "4"
+        Me.radio_sistema_solar_4.Text = "auroSTEP VSL S 250 T"
         '
-        'quavirix_sistema_solar_5
+        'radio_sistema_solar_5
         '
-        Me.quavirix_sistema_solar_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_solar_5.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_solar_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_solar_5.Location = New System.Drawing.Point(20, 104)
-        Me.quavirix_sistema_solar_5.Name = "quavirix_sistema_solar_5"
-        Me.quavirix_sistema_solar_5.Size = New System.Drawing.Size(352, 17)
-        Me.quavirix_sistema_solar_5.TabIndex = 10
-        Me.quavirix_sistema_solar_5.Tag = "5"
-        Me.quavirix_sistema_solar_5.Text = "auroSTEP VSL S 250 EF"
+        Me.radio_sistema_solar_5.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_solar_5.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_solar_5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_solar_5.Location = New System.Drawing.Point(20, 104)
+        Me.radio_sistema_solar_5.Name = "radio_sistema_solar_5"
+        Me.radio_sistema_solar_5.Size = New System.Drawing.Size(352, 17)
+        Me.radio_sistema_solar_5.TabIndex = 10
+        Me.radio_sistema_solar_5.Tag = "5"
+        Me.radio_sistema_solar_5.Text = "auroSTEP VSL S 250 EF"
         '
-        'quavirix_sistema_solar_3
+        'radio_sistema_solar_3
         '
-        Me.quavirix_sistema_solar_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_solar_3.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_solar_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_solar_3.Location = New System.Drawing.Point(20, 56)
-        Me.quavirix_sistema_solar_3.Name = "quavirix_sistema_solar_3"
-        Me.quavirix_sistema_solar_3.Size = New System.Drawing.Size(352, 17)
-        Me.quavirix_sistema_solar_3.TabIndex = 8
-        Me.quavirix_sistema_solar_3.Tag = "3"
-        Me.quavirix_sistema_solar_3.Text = "auroSTEP VSL S 250 F"
+        Me.radio_sistema_solar_3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_solar_3.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_solar_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_solar_3.Location = New System.Drawing.Point(20, 56)
+        Me.radio_sistema_solar_3.Name = "radio_sistema_solar_3"
+        Me.radio_sistema_solar_3.Size = New System.Drawing.Size(352, 17)
+        Me.radio_sistema_solar_3.TabIndex = 8
+        Me.radio_sistema_solar_3.Tag = "3"
+        Me.radio_sistema_solar_3.Text = "auroSTEP VSL S 250 F"
         '
-        'quavirix_sistema_solar_2
+        'radio_sistema_solar_2
         '
-        Me.quavirix_sistema_solar_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_solar_2.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_solar_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_solar_2.Location = New System.Drawing.Point(20, 32)
-        Me.quavirix_sistema_solar_2.Name = "quavirix_sistema_solar_2"
-        Me.quavirix_sistema_solar_2.Size = New System.Drawing.Size(352, 17)
-        Me.quavirix_sistema_solar_2.TabIndex = 7
-        Me.quavirix_sistema_solar_2.Tag = "2"
-        Me.quavirix_sistema_solar_2.Text = "auroSTEP VSL S 150 T"
+        Me.radio_sistema_solar_2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_solar_2.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_solar_2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_solar_2.Location = New System.Drawing.Point(20, 32)
+        Me.radio_sistema_solar_2.Name = "radio_sistema_solar_2"
+        Me.radio_sistema_solar_2.Size = New System.Drawing.Size(352, 17)
+        Me.radio_sistema_solar_2.TabIndex = 7
+        Me.radio_sistema_solar_2.Tag = "2"
+        Me.radio_sistema_solar_2.Text = "auroSTEP VSL S 150 T"
         '
-        'quavirix_sistema_solar_1
+        'radio_sistema_solar_1
         '
-        Me.quavirix_sistema_solar_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_sistema_solar_1.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_sistema_solar_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_sistema_solar_1.Location = New System.Drawing.Point(20, 8)
-        Me.quavirix_sistema_solar_1.Name = "quavirix_sistema_solar_1"
-        Me.quavirix_sistema_solar_1.Size = New System.Drawing.Size(352, 17)
-        Me.quavirix_sistema_solar_1.TabIndex = 6
-        Me.quavirix_sistema_solar_1.Tag = "1"
-        Me.quavirix_sistema_solar_1.Text = "auroSTEP VSL S 150 F"
+        Me.radio_sistema_solar_1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_sistema_solar_1.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_sistema_solar_1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_sistema_solar_1.Location = New System.Drawing.Point(20, 8)
+        Me.radio_sistema_solar_1.Name = "radio_sistema_solar_1"
+        Me.radio_sistema_solar_1.Size = New System.Drawing.Size(352, 17)
+        Me.radio_sistema_solar_1.TabIndex = 6
+        Me.radio_sistema_solar_1.Tag = "1"
+        Me.radio_sistema_solar_1.Text = "auroSTEP VSL S 150 F"
         '
         'Form_Auga_Quente
         '

@@ -220,8 +220,8 @@ Partial Public Class Form_Auga_Quente
         paneles_control(0).subpanel = Nothing
         paneles_control(0).tabla = "Ins_Agu_Cal_Nor_"
 
-        ' Index 1 is treated specially: grabar_datos skips it when quavirix_Vaillant is checked, and
-        ' generar_rtf adds it only when quavirix_outro is checked.
+        ' Index 1 is treated specially: grabar_datos skips it when radio_Vaillant is checked, and
+        ' generar_rtf adds it only when radio_outro is checked.
         paneles_control(1).panel = panel_descripcion
         paneles_control(1).subpanel = Nothing
         paneles_control(1).tabla = "Ins_Agu_Cal_Par_"
@@ -483,9 +483,9 @@ Partial Public Class Form_Auga_Quente
         Dim ii As Integer
 
         For i = 0 To paneles_control.Length - 1
-            ' With quavirix_Vaillant checked, panel 1 is not saved, so its stored values stay as they
+            ' With radio_Vaillant checked, panel 1 is not saved, so its stored values stay as they
             ' were.
-            If (i = 1 And Me.quavirix_Vaillant.Checked) Then
+            If (i = 1 And Me.radio_Vaillant.Checked) Then
             Else
                 panel_din.salva_paneles(paneles_control(i).panel, paneles_control(i).tabla)
             End If
@@ -547,7 +547,7 @@ Partial Public Class Form_Auga_Quente
         Dim texto_xml As String
 
         For i = 0 To paneles_control.Length - 1
-            ' Panel 1 (panel_descripcion) is left out here and appended only when quavirix_outro is
+            ' Panel 1 (panel_descripcion) is left out here and appended only when radio_outro is
             ' checked.
             If Not (i = 1) Then
                 texto_xml = texto_xml & oXML.xml_panel(paneles_control(i).panel, paneles_control(i).tabla)
@@ -555,17 +555,17 @@ Partial Public Class Form_Auga_Quente
 
         Next
 
-        ' Starts at 1 because static panel 0 is added to the report only when quavirix_Vaillant is
+        ' Starts at 1 because static panel 0 is added to the report only when radio_Vaillant is
         ' checked, further down.
         For ii = 1 To paneles_estaticos.Length - 1
             texto_xml = texto_xml & oXML.xml_panel(paneles_estaticos(ii).panel, paneles_estaticos(ii).tabla)
         Next
 
-        If quavirix_outro.Checked = True Then
+        If radio_outro.Checked = True Then
             texto_xml = texto_xml & oXML.xml_panel(paneles_control(1).panel, paneles_control(1).tabla)
         End If
 
-        If Me.quavirix_Vaillant.Checked Then
+        If Me.radio_Vaillant.Checked Then
             ' buscar el modelo seleccionado en el combo del panel tal q pnl_des_datos_vaillant
 
             Dim Modelo As String
@@ -618,43 +618,43 @@ Partial Public Class Form_Auga_Quente
 
     ''' <summary>
     ''' The checks run in order and each match overwrites the previous one, so with several boxes
-    ''' checked the last one (quavirix_sistema_solar) wins. The name is lower-cased with leading spaces
+    ''' checked the last one (radio_sistema_solar) wins. The name is lower-cased with leading spaces
     ''' removed, and the result is "" when nothing is checked.
     ''' </summary>
     Private Function NomeXeradorSolteria() As String
         Dim Modelo As String
         Modelo = ""
-        If quavirix_calentadores_agua_a_gas.Checked Then
+        If radio_calentadores_agua_a_gas.Checked Then
             Modelo = LCase(LTrim(ccf_modelo_1.Text))
         End If
-        If quavirix_Acumulador_de_ACS_indirecto.Checked Then
+        If radio_Acumulador_de_ACS_indirecto.Checked Then
             Modelo = LCase(LTrim(ccf_modelo_2.Text))
         End If
 
 
-        If quavirix_caldeira_gas_elec_condensacion.Checked Then
+        If radio_caldeira_gas_elec_condensacion.Checked Then
             Modelo = LCase(LTrim(ccb_modelo_3.Text))
         End If
 
-        If quavirix_caldeira_gas_elec_mixta_acumulacion.Checked Then
+        If radio_caldeira_gas_elec_mixta_acumulacion.Checked Then
             Modelo = LCase(LTrim(ccb_modelo_4.Text))
         End If
 
-        If quavirix_caldeira_gas_elec_mixta.Checked Then
+        If radio_caldeira_gas_elec_mixta.Checked Then
             Modelo = LCase(LTrim(ccb_modelo_5.Text))
         End If
 
 
-        If quavirix_caldeira_pe_quemador_atmosferico.Checked Then
+        If radio_caldeira_pe_quemador_atmosferico.Checked Then
             Modelo = LCase(LTrim(ccb_modelo_6.Text))
         End If
 
 
-        If quavirix_acumulador_agua_gas.Checked Then
+        If radio_acumulador_agua_gas.Checked Then
             Modelo = LCase(LTrim(ccb_modelo_7.Text))
         End If
 
-        If quavirix_sistema_solar.Checked Then
+        If radio_sistema_solar.Checked Then
             Modelo = LCase(LTrim(ccb_modelo_8_ACS.Text))
         End If
         Return Modelo

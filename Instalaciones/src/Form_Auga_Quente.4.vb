@@ -335,11 +335,11 @@ Partial Public Class Form_Auga_Quente
         Process.Start("http://www.vaillant.es")
     End Sub
 
-    Private Sub quavirix_Vaillant_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_Vaillant.CheckedChanged
+    Private Sub radio_Vaillant_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_Vaillant.CheckedChanged
 
-        If quavirix_Vaillant.Checked Then
+        If radio_Vaillant.Checked Then
             pnl_des_datos_vaillant.mostrar_des()
-            ' The third step slot now shows the boiler panel. quavirix_outro puts Panel2 back in that
+            ' The third step slot now shows the boiler panel. radio_outro puts Panel2 back in that
             ' slot.
             paneles(2) = pnl_caldeiras_vaillant
 
@@ -349,9 +349,9 @@ Partial Public Class Form_Auga_Quente
 
     End Sub
 
-    Private Sub quavirix_outro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_outro.CheckedChanged
+    Private Sub radio_outro_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_outro.CheckedChanged
 
-        If quavirix_outro.Checked Then
+        If radio_outro.Checked Then
             paneles(2) = Panel2
             pnl_caldeiras_vaillant.Visible = False
         End If
@@ -379,14 +379,14 @@ Partial Public Class Form_Auga_Quente
         Next
     End Sub
 
-    Private Sub quavirix_calentadores_agua_a_gas_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_Acumulador_de_ACS_indirecto.CheckedChanged, _
-                quavirix_calentadores_agua_a_gas.CheckedChanged, _
-                quavirix_caldeira_gas_elec_mixta_acumulacion.CheckedChanged, _
-                quavirix_caldeira_gas_elec_mixta.CheckedChanged, _
-                quavirix_caldeira_gas_elec_condensacion.CheckedChanged, _
-                quavirix_acumulador_agua_gas.CheckedChanged, _
-                quavirix_sistema_solar.CheckedChanged, _
-                quavirix_caldeira_pe_quemador_atmosferico.CheckedChanged
+    Private Sub radio_calentadores_agua_a_gas_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_Acumulador_de_ACS_indirecto.CheckedChanged, _
+                radio_calentadores_agua_a_gas.CheckedChanged, _
+                radio_caldeira_gas_elec_mixta_acumulacion.CheckedChanged, _
+                radio_caldeira_gas_elec_mixta.CheckedChanged, _
+                radio_caldeira_gas_elec_condensacion.CheckedChanged, _
+                radio_acumulador_agua_gas.CheckedChanged, _
+                radio_sistema_solar.CheckedChanged, _
+                radio_caldeira_pe_quemador_atmosferico.CheckedChanged
         If CBool(sender.Checked) Then
 
             ' Tag runs from 1 to 8. Tag minus 1 picks the data panel, and the Tag itself picks the
@@ -435,8 +435,8 @@ Partial Public Class Form_Auga_Quente
                 ReDim ControlesValoresVaillant(3)
 
                 ControlesValoresVaillant(0).ctr = ccb_modelo_3
-                ControlesValoresVaillant(1).ctr = quavirix_ubicacion_local_3
-                ControlesValoresVaillant(2).ctr = quavirix_ubicacion_otros_3
+                ControlesValoresVaillant(1).ctr = radio_ubicacion_local_3
+                ControlesValoresVaillant(2).ctr = radio_ubicacion_otros_3
                 ControlesValoresVaillant(3).ctr = tb_otros_ubicacion_3
 
                 ' "t" marks the model combo and text boxes, and "r" marks the radio buttons, in
@@ -453,10 +453,10 @@ Partial Public Class Form_Auga_Quente
                 ReDim ControlesValoresVaillant(5)
 
                 ControlesValoresVaillant(0).ctr = ccb_modelo_4
-                ControlesValoresVaillant(1).ctr = quavirix_combustible_gasnatural_4
-                ControlesValoresVaillant(2).ctr = quavirix_combustible_GLP_4
-                ControlesValoresVaillant(3).ctr = quavirix_ubicacion_local_4
-                ControlesValoresVaillant(4).ctr = quavirix_ubicacion_otros_4
+                ControlesValoresVaillant(1).ctr = radio_combustible_gasnatural_4
+                ControlesValoresVaillant(2).ctr = radio_combustible_GLP_4
+                ControlesValoresVaillant(3).ctr = radio_ubicacion_local_4
+                ControlesValoresVaillant(4).ctr = radio_ubicacion_otros_4
                 ControlesValoresVaillant(5).ctr = tb_otros_ubicacion_4
 
                 ControlesValoresVaillant(0).tipo = "t"
@@ -474,8 +474,8 @@ Partial Public Class Form_Auga_Quente
                 ReDim ControlesValoresVaillant(3)
 
                 ControlesValoresVaillant(0).ctr = ccb_modelo_5
-                ControlesValoresVaillant(1).ctr = quavirix_ubicacion_local_5
-                ControlesValoresVaillant(2).ctr = quavirix_ubicacion_otros_5
+                ControlesValoresVaillant(1).ctr = radio_ubicacion_local_5
+                ControlesValoresVaillant(2).ctr = radio_ubicacion_otros_5
                 ControlesValoresVaillant(3).ctr = tb_otros_ubicacion_5
 
                 ControlesValoresVaillant(0).tipo = "t"
@@ -490,16 +490,16 @@ Partial Public Class Form_Auga_Quente
                 ReDim ControlesValoresVaillant(12)
 
                 ControlesValoresVaillant(0).ctr = ccb_modelo_6
-                ControlesValoresVaillant(1).ctr = quavirix_combustible_butano_6
-                ControlesValoresVaillant(2).ctr = quavirix_combustible_propano_6
-                ControlesValoresVaillant(3).ctr = quavirix_combustible_gasnatural_6
-                ControlesValoresVaillant(4).ctr = quavirix_ubicacion_local_6
-                ControlesValoresVaillant(5).ctr = quavirix_ubicacion_otros_6
-                ControlesValoresVaillant(6).ctr = quavirix_otra_ubicacion_local2_1
-                ControlesValoresVaillant(7).ctr = quavirix_otra_ubicacion_local2_2
-                ControlesValoresVaillant(8).ctr = quavirix_otra_ubicacion_local2_3
-                ControlesValoresVaillant(9).ctr = quavirix_otra_ubicacion_local2_4
-                ControlesValoresVaillant(10).ctr = quavirix_otra_ubicacion_local2_5
+                ControlesValoresVaillant(1).ctr = radio_combustible_butano_6
+                ControlesValoresVaillant(2).ctr = radio_combustible_propano_6
+                ControlesValoresVaillant(3).ctr = radio_combustible_gasnatural_6
+                ControlesValoresVaillant(4).ctr = radio_ubicacion_local_6
+                ControlesValoresVaillant(5).ctr = radio_ubicacion_otros_6
+                ControlesValoresVaillant(6).ctr = radio_otra_ubicacion_local2_1
+                ControlesValoresVaillant(7).ctr = radio_otra_ubicacion_local2_2
+                ControlesValoresVaillant(8).ctr = radio_otra_ubicacion_local2_3
+                ControlesValoresVaillant(9).ctr = radio_otra_ubicacion_local2_4
+                ControlesValoresVaillant(10).ctr = radio_otra_ubicacion_local2_5
                 ControlesValoresVaillant(11).ctr = tb_otros_ubicacion_6
                 ControlesValoresVaillant(12).ctr = tb_otros_ventilacion_6
 
@@ -551,12 +551,12 @@ Partial Public Class Form_Auga_Quente
     End Sub
 
     Private Sub comprobar_solar()
-        If quavirix_sistema_solar_1.Checked Or quavirix_sistema_solar_2.Checked Or quavirix_sistema_solar_3.Checked Or quavirix_sistema_solar_4.Checked Then
+        If radio_sistema_solar_1.Checked Or radio_sistema_solar_2.Checked Or radio_sistema_solar_3.Checked Or radio_sistema_solar_4.Checked Then
             pnl_tipo_xerador_8_solar.mostrar_des()
         End If
     End Sub
 
-    Private Sub quavirix_acumulador_indirecto_cobre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_acumulador_indirecto_cobre.CheckedChanged
+    Private Sub radio_acumulador_indirecto_cobre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_acumulador_indirecto_cobre.CheckedChanged
         Dim Acd As New Acceso_datos.Acceso_datos
         Acd.conexion = oConexion_Vaillant
         Dim Ds As DataSet
@@ -582,7 +582,7 @@ Partial Public Class Form_Auga_Quente
         End If
     End Sub
 
-    Private Sub quavirix_acumulador_indirecto_acero_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_acumulador_indirecto_acero.CheckedChanged
+    Private Sub radio_acumulador_indirecto_acero_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_acumulador_indirecto_acero.CheckedChanged
         Dim Acd As New Acceso_datos.Acceso_datos
         Acd.conexion = oConexion_Vaillant
         Dim Ds As DataSet

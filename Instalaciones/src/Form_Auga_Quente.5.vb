@@ -5,7 +5,7 @@ Partial Public Class Form_Auga_Quente
 
     ''' <summary>
     ''' Binds each designer control into the static arrays with a column name ("nombre") and a table
-    ''' prefix ("tabla"). Indices 0 to 42 for quavirix, 0 to 7 for ccf and 0 to 7 for textboxes are
+    ''' prefix ("tabla"). Indices 0 to 42 for radio, 0 to 7 for ccf and 0 to 7 for textboxes are
     ''' written here, so each collection must already hold that many slots.
     ''' </summary>
     Private Sub cargar_controles_estaticos()
@@ -13,226 +13,226 @@ Partial Public Class Form_Auga_Quente
         ' Options that answer the same question share one Name and one nombre, e.g. butane,
         ' propane and natural gas under "combustible", so entries are grouped by name plus table,
         ' not by control.
-        quavirix_estaticos(0).quavirix = quavirix_combustible_butano1
+        radio_estaticos(0).radio = radio_combustible_butano1
         ' Setting Name overwrites the designer name of the control. The Handles clauses below are
         ' bound to the fields, not to Name, so they keep working.
-        quavirix_estaticos(0).quavirix.Name = "combustible"
-        quavirix_estaticos(0).nombre = "combustible"
-        quavirix_estaticos(0).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(0).radio.Name = "combustible"
+        radio_estaticos(0).nombre = "combustible"
+        radio_estaticos(0).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(1).quavirix = quavirix_combustible_propano1
-        quavirix_estaticos(1).quavirix.Name = "combustible"
-        quavirix_estaticos(1).nombre = "combustible"
-        quavirix_estaticos(1).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(1).radio = radio_combustible_propano1
+        radio_estaticos(1).radio.Name = "combustible"
+        radio_estaticos(1).nombre = "combustible"
+        radio_estaticos(1).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(2).quavirix = quavirix_combustible_gasnatural1
-        quavirix_estaticos(2).quavirix.Name = "combustible"
-        quavirix_estaticos(2).nombre = "combustible"
-        quavirix_estaticos(2).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(2).radio = radio_combustible_gasnatural1
+        radio_estaticos(2).radio.Name = "combustible"
+        radio_estaticos(2).nombre = "combustible"
+        radio_estaticos(2).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(3).quavirix = quavirix_ubicacion_local_1
-        quavirix_estaticos(3).quavirix.Name = "ubicacion"
-        quavirix_estaticos(3).nombre = "ubicacion"
-        quavirix_estaticos(3).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(3).radio = radio_ubicacion_local_1
+        radio_estaticos(3).radio.Name = "ubicacion"
+        radio_estaticos(3).nombre = "ubicacion"
+        radio_estaticos(3).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(4).quavirix = quavirix_ubicacion_otros_1
-        quavirix_estaticos(4).quavirix.Name = "ubicacion"
-        quavirix_estaticos(4).nombre = "ubicacion"
-        quavirix_estaticos(4).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(4).radio = radio_ubicacion_otros_1
+        radio_estaticos(4).radio.Name = "ubicacion"
+        radio_estaticos(4).nombre = "ubicacion"
+        radio_estaticos(4).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(5).quavirix = quavirix_acumulador_indirecto_cobre
-        quavirix_estaticos(5).quavirix.Name = "acumulador_indirecto"
-        quavirix_estaticos(5).nombre = "acumulador_indirecto"
-        quavirix_estaticos(5).tabla = "Ins_Agu_Cal_Vaillant_2_"
+        radio_estaticos(5).radio = radio_acumulador_indirecto_cobre
+        radio_estaticos(5).radio.Name = "acumulador_indirecto"
+        radio_estaticos(5).nombre = "acumulador_indirecto"
+        radio_estaticos(5).tabla = "Ins_Agu_Cal_Vaillant_2_"
 
-        quavirix_estaticos(6).quavirix = quavirix_acumulador_indirecto_acero
-        quavirix_estaticos(6).quavirix.Name = "acumulador_indirecto"
-        quavirix_estaticos(6).nombre = "acumulador_indirecto"
-        quavirix_estaticos(6).tabla = "Ins_Agu_Cal_Vaillant_2_"
+        radio_estaticos(6).radio = radio_acumulador_indirecto_acero
+        radio_estaticos(6).radio.Name = "acumulador_indirecto"
+        radio_estaticos(6).nombre = "acumulador_indirecto"
+        radio_estaticos(6).tabla = "Ins_Agu_Cal_Vaillant_2_"
 
-        quavirix_estaticos(7).quavirix = quavirix_ubicacion_local_3
-        quavirix_estaticos(7).quavirix.Name = "ubicacion"
-        quavirix_estaticos(7).nombre = "ubicacion"
-        quavirix_estaticos(7).tabla = "Ins_Agu_Cal_Vaillant_3_"
+        radio_estaticos(7).radio = radio_ubicacion_local_3
+        radio_estaticos(7).radio.Name = "ubicacion"
+        radio_estaticos(7).nombre = "ubicacion"
+        radio_estaticos(7).tabla = "Ins_Agu_Cal_Vaillant_3_"
 
-        quavirix_estaticos(8).quavirix = quavirix_ubicacion_otros_3
-        quavirix_estaticos(8).quavirix.Name = "ubicacion"
-        quavirix_estaticos(8).nombre = "ubicacion"
-        quavirix_estaticos(8).tabla = "Ins_Agu_Cal_Vaillant_3_"
+        radio_estaticos(8).radio = radio_ubicacion_otros_3
+        radio_estaticos(8).radio.Name = "ubicacion"
+        radio_estaticos(8).nombre = "ubicacion"
+        radio_estaticos(8).tabla = "Ins_Agu_Cal_Vaillant_3_"
 
-        quavirix_estaticos(9).quavirix = quavirix_combustible_GLP_4
-        quavirix_estaticos(9).quavirix.Name = "combustible"
-        quavirix_estaticos(9).nombre = "combustible"
-        quavirix_estaticos(9).tabla = "Ins_Agu_Cal_Vaillant_4_"
+        radio_estaticos(9).radio = radio_combustible_GLP_4
+        radio_estaticos(9).radio.Name = "combustible"
+        radio_estaticos(9).nombre = "combustible"
+        radio_estaticos(9).tabla = "Ins_Agu_Cal_Vaillant_4_"
 
-        quavirix_estaticos(10).quavirix = quavirix_combustible_gasnatural_4
-        quavirix_estaticos(10).quavirix.Name = "combustible"
-        quavirix_estaticos(10).nombre = "combustible"
-        quavirix_estaticos(10).tabla = "Ins_Agu_Cal_Vaillant_4_"
+        radio_estaticos(10).radio = radio_combustible_gasnatural_4
+        radio_estaticos(10).radio.Name = "combustible"
+        radio_estaticos(10).nombre = "combustible"
+        radio_estaticos(10).tabla = "Ins_Agu_Cal_Vaillant_4_"
 
-        quavirix_estaticos(11).quavirix = quavirix_ubicacion_local_4
-        quavirix_estaticos(11).quavirix.Name = "ubicacion"
-        quavirix_estaticos(11).nombre = "ubicacion"
-        quavirix_estaticos(11).tabla = "Ins_Agu_Cal_Vaillant_4_"
+        radio_estaticos(11).radio = radio_ubicacion_local_4
+        radio_estaticos(11).radio.Name = "ubicacion"
+        radio_estaticos(11).nombre = "ubicacion"
+        radio_estaticos(11).tabla = "Ins_Agu_Cal_Vaillant_4_"
 
-        quavirix_estaticos(12).quavirix = quavirix_ubicacion_otros_4
-        quavirix_estaticos(12).quavirix.Name = "ubicacion"
-        quavirix_estaticos(12).nombre = "ubicacion"
-        quavirix_estaticos(12).tabla = "Ins_Agu_Cal_Vaillant_4_"
+        radio_estaticos(12).radio = radio_ubicacion_otros_4
+        radio_estaticos(12).radio.Name = "ubicacion"
+        radio_estaticos(12).nombre = "ubicacion"
+        radio_estaticos(12).tabla = "Ins_Agu_Cal_Vaillant_4_"
 
-        quavirix_estaticos(13).quavirix = quavirix_ubicacion_local_5
-        quavirix_estaticos(13).quavirix.Name = "ubicacion"
-        quavirix_estaticos(13).nombre = "ubicacion"
-        quavirix_estaticos(13).tabla = "Ins_Agu_Cal_Vaillant_5_"
+        radio_estaticos(13).radio = radio_ubicacion_local_5
+        radio_estaticos(13).radio.Name = "ubicacion"
+        radio_estaticos(13).nombre = "ubicacion"
+        radio_estaticos(13).tabla = "Ins_Agu_Cal_Vaillant_5_"
 
-        quavirix_estaticos(14).quavirix = quavirix_ubicacion_otros_5
-        quavirix_estaticos(14).quavirix.Name = "ubicacion"
-        quavirix_estaticos(14).nombre = "ubicacion"
-        quavirix_estaticos(14).tabla = "Ins_Agu_Cal_Vaillant_5_"
+        radio_estaticos(14).radio = radio_ubicacion_otros_5
+        radio_estaticos(14).radio.Name = "ubicacion"
+        radio_estaticos(14).nombre = "ubicacion"
+        radio_estaticos(14).tabla = "Ins_Agu_Cal_Vaillant_5_"
 
-        quavirix_estaticos(15).quavirix = quavirix_combustible_butano_6
-        quavirix_estaticos(15).quavirix.Name = "combustible"
-        quavirix_estaticos(15).nombre = "combustible"
-        quavirix_estaticos(15).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(15).radio = radio_combustible_butano_6
+        radio_estaticos(15).radio.Name = "combustible"
+        radio_estaticos(15).nombre = "combustible"
+        radio_estaticos(15).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(16).quavirix = quavirix_combustible_propano_6
-        quavirix_estaticos(16).quavirix.Name = "combustible"
-        quavirix_estaticos(16).nombre = "combustible"
-        quavirix_estaticos(16).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(16).radio = radio_combustible_propano_6
+        radio_estaticos(16).radio.Name = "combustible"
+        radio_estaticos(16).nombre = "combustible"
+        radio_estaticos(16).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(17).quavirix = quavirix_combustible_gasnatural_6
-        quavirix_estaticos(17).quavirix.Name = "combustible"
-        quavirix_estaticos(17).nombre = "combustible"
-        quavirix_estaticos(17).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(17).radio = radio_combustible_gasnatural_6
+        radio_estaticos(17).radio.Name = "combustible"
+        radio_estaticos(17).nombre = "combustible"
+        radio_estaticos(17).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(18).quavirix = quavirix_ubicacion_local_6
-        quavirix_estaticos(18).quavirix.Name = "ubicacion"
-        quavirix_estaticos(18).nombre = "ubicacion"
-        quavirix_estaticos(18).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(18).radio = radio_ubicacion_local_6
+        radio_estaticos(18).radio.Name = "ubicacion"
+        radio_estaticos(18).nombre = "ubicacion"
+        radio_estaticos(18).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(19).quavirix = quavirix_ubicacion_otros_6
-        quavirix_estaticos(19).quavirix.Name = "ubicacion"
-        quavirix_estaticos(19).nombre = "ubicacion"
-        quavirix_estaticos(19).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(19).radio = radio_ubicacion_otros_6
+        radio_estaticos(19).radio.Name = "ubicacion"
+        radio_estaticos(19).nombre = "ubicacion"
+        radio_estaticos(19).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
         ' The five ventilation options for table 6 share the name "ventilacion". Option 5 also
-        ' shows a free-text box (see quavirix_otra_ubicacion_local2_5_CheckedChanged).
-        quavirix_estaticos(20).quavirix = quavirix_otra_ubicacion_local2_1
-        quavirix_estaticos(20).quavirix.Name = "ventilacion"
-        quavirix_estaticos(20).nombre = "ventilacion"
-        quavirix_estaticos(20).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        ' shows a free-text box (see radio_otra_ubicacion_local2_5_CheckedChanged).
+        radio_estaticos(20).radio = radio_otra_ubicacion_local2_1
+        radio_estaticos(20).radio.Name = "ventilacion"
+        radio_estaticos(20).nombre = "ventilacion"
+        radio_estaticos(20).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(21).quavirix = quavirix_otra_ubicacion_local2_2
-        quavirix_estaticos(21).quavirix.Name = "ventilacion"
-        quavirix_estaticos(21).nombre = "ventilacion"
-        quavirix_estaticos(21).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(21).radio = radio_otra_ubicacion_local2_2
+        radio_estaticos(21).radio.Name = "ventilacion"
+        radio_estaticos(21).nombre = "ventilacion"
+        radio_estaticos(21).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(22).quavirix = quavirix_otra_ubicacion_local2_3
-        quavirix_estaticos(22).quavirix.Name = "ventilacion"
-        quavirix_estaticos(22).nombre = "ventilacion"
-        quavirix_estaticos(22).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(22).radio = radio_otra_ubicacion_local2_3
+        radio_estaticos(22).radio.Name = "ventilacion"
+        radio_estaticos(22).nombre = "ventilacion"
+        radio_estaticos(22).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(23).quavirix = quavirix_otra_ubicacion_local2_4
-        quavirix_estaticos(23).quavirix.Name = "ventilacion"
-        quavirix_estaticos(23).nombre = "ventilacion"
-        quavirix_estaticos(23).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(23).radio = radio_otra_ubicacion_local2_4
+        radio_estaticos(23).radio.Name = "ventilacion"
+        radio_estaticos(23).nombre = "ventilacion"
+        radio_estaticos(23).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(24).quavirix = quavirix_otra_ubicacion_local2_5
-        quavirix_estaticos(24).quavirix.Name = "ventilacion"
-        quavirix_estaticos(24).nombre = "ventilacion"
-        quavirix_estaticos(24).tabla = "Ins_Agu_Cal_Vaillant_6_"
+        radio_estaticos(24).radio = radio_otra_ubicacion_local2_5
+        radio_estaticos(24).radio.Name = "ventilacion"
+        radio_estaticos(24).nombre = "ventilacion"
+        radio_estaticos(24).tabla = "Ins_Agu_Cal_Vaillant_6_"
 
-        quavirix_estaticos(25).quavirix = quavirix_combustible_butano_7
-        quavirix_estaticos(25).quavirix.Name = "combustible"
-        quavirix_estaticos(25).nombre = "combustible"
-        quavirix_estaticos(25).tabla = "Ins_Agu_Cal_Vaillant_7_"
+        radio_estaticos(25).radio = radio_combustible_butano_7
+        radio_estaticos(25).radio.Name = "combustible"
+        radio_estaticos(25).nombre = "combustible"
+        radio_estaticos(25).tabla = "Ins_Agu_Cal_Vaillant_7_"
 
-        quavirix_estaticos(26).quavirix = quavirix_combustible_propano_7
-        quavirix_estaticos(26).quavirix.Name = "combustible"
-        quavirix_estaticos(26).nombre = "combustible"
-        quavirix_estaticos(26).tabla = "Ins_Agu_Cal_Vaillant_7_"
+        radio_estaticos(26).radio = radio_combustible_propano_7
+        radio_estaticos(26).radio.Name = "combustible"
+        radio_estaticos(26).nombre = "combustible"
+        radio_estaticos(26).tabla = "Ins_Agu_Cal_Vaillant_7_"
 
-        quavirix_estaticos(27).quavirix = quavirix_combustible_gasnatural_7
-        quavirix_estaticos(27).quavirix.Name = "combustible"
-        quavirix_estaticos(27).nombre = "combustible"
-        quavirix_estaticos(27).tabla = "Ins_Agu_Cal_Vaillant_7_"
+        radio_estaticos(27).radio = radio_combustible_gasnatural_7
+        radio_estaticos(27).radio.Name = "combustible"
+        radio_estaticos(27).nombre = "combustible"
+        radio_estaticos(27).tabla = "Ins_Agu_Cal_Vaillant_7_"
 
-        quavirix_estaticos(28).quavirix = quavirix_ubicacion_local_7
-        quavirix_estaticos(28).quavirix.Name = "ubicacion"
-        quavirix_estaticos(28).nombre = "ubicacion"
-        quavirix_estaticos(28).tabla = "Ins_Agu_Cal_Vaillant_7_"
+        radio_estaticos(28).radio = radio_ubicacion_local_7
+        radio_estaticos(28).radio.Name = "ubicacion"
+        radio_estaticos(28).nombre = "ubicacion"
+        radio_estaticos(28).tabla = "Ins_Agu_Cal_Vaillant_7_"
 
-        quavirix_estaticos(29).quavirix = quavirix_ubicacion_otros_7
-        quavirix_estaticos(29).quavirix.Name = "ubicacion"
-        quavirix_estaticos(29).nombre = "ubicacion"
-        quavirix_estaticos(29).tabla = "Ins_Agu_Cal_Vaillant_7_"
+        radio_estaticos(29).radio = radio_ubicacion_otros_7
+        radio_estaticos(29).radio.Name = "ubicacion"
+        radio_estaticos(29).nombre = "ubicacion"
+        radio_estaticos(29).tabla = "Ins_Agu_Cal_Vaillant_7_"
 
         ' The equipment-type options (indices 30 to 37) all write "desc_parte" to the base table
         ' prefix, which the first static panel also uses.
-        quavirix_estaticos(30).quavirix = quavirix_calentadores_agua_a_gas
-        quavirix_estaticos(30).quavirix.Name = "desc_parte"
-        quavirix_estaticos(30).nombre = "desc_parte"
-        quavirix_estaticos(30).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(30).radio = radio_calentadores_agua_a_gas
+        radio_estaticos(30).radio.Name = "desc_parte"
+        radio_estaticos(30).nombre = "desc_parte"
+        radio_estaticos(30).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(31).quavirix = quavirix_Acumulador_de_ACS_indirecto
-        quavirix_estaticos(31).quavirix.Name = "desc_parte"
-        quavirix_estaticos(31).nombre = "desc_parte"
-        quavirix_estaticos(31).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(31).radio = radio_Acumulador_de_ACS_indirecto
+        radio_estaticos(31).radio.Name = "desc_parte"
+        radio_estaticos(31).nombre = "desc_parte"
+        radio_estaticos(31).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(32).quavirix = quavirix_caldeira_gas_elec_condensacion
-        quavirix_estaticos(32).quavirix.Name = "desc_parte"
-        quavirix_estaticos(32).nombre = "desc_parte"
-        quavirix_estaticos(32).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(32).radio = radio_caldeira_gas_elec_condensacion
+        radio_estaticos(32).radio.Name = "desc_parte"
+        radio_estaticos(32).nombre = "desc_parte"
+        radio_estaticos(32).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(33).quavirix = quavirix_caldeira_gas_elec_mixta_acumulacion
-        quavirix_estaticos(33).quavirix.Name = "desc_parte"
-        quavirix_estaticos(33).nombre = "desc_parte"
-        quavirix_estaticos(33).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(33).radio = radio_caldeira_gas_elec_mixta_acumulacion
+        radio_estaticos(33).radio.Name = "desc_parte"
+        radio_estaticos(33).nombre = "desc_parte"
+        radio_estaticos(33).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(34).quavirix = quavirix_caldeira_gas_elec_mixta
-        quavirix_estaticos(34).quavirix.Name = "desc_parte"
-        quavirix_estaticos(34).nombre = "desc_parte"
-        quavirix_estaticos(34).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(34).radio = radio_caldeira_gas_elec_mixta
+        radio_estaticos(34).radio.Name = "desc_parte"
+        radio_estaticos(34).nombre = "desc_parte"
+        radio_estaticos(34).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(35).quavirix = quavirix_caldeira_pe_quemador_atmosferico
-        quavirix_estaticos(35).quavirix.Name = "desc_parte"
-        quavirix_estaticos(35).nombre = "desc_parte"
-        quavirix_estaticos(35).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(35).radio = radio_caldeira_pe_quemador_atmosferico
+        radio_estaticos(35).radio.Name = "desc_parte"
+        radio_estaticos(35).nombre = "desc_parte"
+        radio_estaticos(35).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(36).quavirix = quavirix_acumulador_agua_gas
-        quavirix_estaticos(36).quavirix.Name = "desc_parte"
-        quavirix_estaticos(36).nombre = "desc_parte"
-        quavirix_estaticos(36).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(36).radio = radio_acumulador_agua_gas
+        radio_estaticos(36).radio.Name = "desc_parte"
+        radio_estaticos(36).nombre = "desc_parte"
+        radio_estaticos(36).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(37).quavirix = quavirix_sistema_solar
-        quavirix_estaticos(37).quavirix.Name = "desc_parte"
-        quavirix_estaticos(37).nombre = "desc_parte"
-        quavirix_estaticos(37).tabla = "Ins_Agu_Cal_Vaillant_"
+        radio_estaticos(37).radio = radio_sistema_solar
+        radio_estaticos(37).radio.Name = "desc_parte"
+        radio_estaticos(37).nombre = "desc_parte"
+        radio_estaticos(37).tabla = "Ins_Agu_Cal_Vaillant_"
 
-        quavirix_estaticos(38).quavirix = quavirix_combustible_butano_8
-        quavirix_estaticos(38).quavirix.Name = "combustible"
-        quavirix_estaticos(38).nombre = "combustible"
-        quavirix_estaticos(38).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(38).radio = radio_combustible_butano_8
+        radio_estaticos(38).radio.Name = "combustible"
+        radio_estaticos(38).nombre = "combustible"
+        radio_estaticos(38).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(39).quavirix = quavirix_combustible_propano_8
-        quavirix_estaticos(39).quavirix.Name = "combustible"
-        quavirix_estaticos(39).nombre = "combustible"
-        quavirix_estaticos(39).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(39).radio = radio_combustible_propano_8
+        radio_estaticos(39).radio.Name = "combustible"
+        radio_estaticos(39).nombre = "combustible"
+        radio_estaticos(39).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(40).quavirix = quavirix_combustible_gas_natural_8
-        quavirix_estaticos(40).quavirix.Name = "combustible"
-        quavirix_estaticos(40).nombre = "combustible"
-        quavirix_estaticos(40).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(40).radio = radio_combustible_gas_natural_8
+        radio_estaticos(40).radio.Name = "combustible"
+        radio_estaticos(40).nombre = "combustible"
+        radio_estaticos(40).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(41).quavirix = quavirix_ubicacion_local_8
-        quavirix_estaticos(41).quavirix.Name = "ubicacion"
-        quavirix_estaticos(41).nombre = "ubicacion"
-        quavirix_estaticos(41).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(41).radio = radio_ubicacion_local_8
+        radio_estaticos(41).radio.Name = "ubicacion"
+        radio_estaticos(41).nombre = "ubicacion"
+        radio_estaticos(41).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
-        quavirix_estaticos(42).quavirix = quavirix_ubicacion_otros_8
-        quavirix_estaticos(42).quavirix.Name = "ubicacion"
-        quavirix_estaticos(42).nombre = "ubicacion"
-        quavirix_estaticos(42).tabla = "Ins_Agu_Cal_Vaillant_1_"
+        radio_estaticos(42).radio = radio_ubicacion_otros_8
+        radio_estaticos(42).radio.Name = "ubicacion"
+        radio_estaticos(42).nombre = "ubicacion"
+        radio_estaticos(42).tabla = "Ins_Agu_Cal_Vaillant_1_"
 
         ' The eight model combos share the Name "modelo_vaillant" and a single table prefix, so
         ' each is told apart only by its index here.
@@ -352,7 +352,7 @@ Partial Public Class Form_Auga_Quente
     End Sub
 
 
-    Private Sub quavirix_ubicacion_otros_6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_ubicacion_otros_6.CheckedChanged
+    Private Sub radio_ubicacion_otros_6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_ubicacion_otros_6.CheckedChanged
 
         ' "sender.checked" is resolved by late binding on an Object, so this file relies on Option
         ' Strict being off.
@@ -369,7 +369,7 @@ Partial Public Class Form_Auga_Quente
     ''' Ventilation option 5 drives the ventilation text box, not a location one, even though the
     ''' handler follows the same pattern as the location handlers.
     ''' </summary>
-    Private Sub quavirix_otra_ubicacion_local2_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_otra_ubicacion_local2_5.CheckedChanged
+    Private Sub radio_otra_ubicacion_local2_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_otra_ubicacion_local2_5.CheckedChanged
 
         If sender.checked Then
             tb_otros_ventilacion_6.Visible = True
@@ -378,7 +378,7 @@ Partial Public Class Form_Auga_Quente
 
         End If
     End Sub
-    Private Sub quavirix_ubicacion_otros_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_ubicacion_otros_1.CheckedChanged
+    Private Sub radio_ubicacion_otros_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_ubicacion_otros_1.CheckedChanged
 
         If sender.checked Then
             tb_otros_ubicacion_1.Visible = True
@@ -387,7 +387,7 @@ Partial Public Class Form_Auga_Quente
 
         End If
     End Sub
-    Private Sub quavirix_ubicacion_otros_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_ubicacion_otros_3.CheckedChanged
+    Private Sub radio_ubicacion_otros_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_ubicacion_otros_3.CheckedChanged
 
         If sender.checked Then
             tb_otros_ubicacion_3.Visible = True
@@ -396,7 +396,7 @@ Partial Public Class Form_Auga_Quente
 
         End If
     End Sub
-    Private Sub quavirix_ubicacion_otros_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_ubicacion_otros_4.CheckedChanged
+    Private Sub radio_ubicacion_otros_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_ubicacion_otros_4.CheckedChanged
 
         If sender.checked Then
             tb_otros_ubicacion_4.Visible = True
@@ -405,7 +405,7 @@ Partial Public Class Form_Auga_Quente
 
         End If
     End Sub
-    Private Sub quavirix_ubicacion_otros_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_ubicacion_otros_5.CheckedChanged
+    Private Sub radio_ubicacion_otros_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_ubicacion_otros_5.CheckedChanged
 
         If sender.checked Then
             tb_otros_ubicacion_5.Visible = True
@@ -414,7 +414,7 @@ Partial Public Class Form_Auga_Quente
 
         End If
     End Sub
-    Private Sub quavirix_ubicacion_otros_7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_ubicacion_otros_7.CheckedChanged
+    Private Sub radio_ubicacion_otros_7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_ubicacion_otros_7.CheckedChanged
 
         If sender.checked Then
             tb_otros_ubicacion_7.Visible = True
@@ -423,7 +423,7 @@ Partial Public Class Form_Auga_Quente
 
         End If
     End Sub
-    Private Sub quavirix_ubicacion_otros_8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_ubicacion_otros_8.CheckedChanged
+    Private Sub radio_ubicacion_otros_8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_ubicacion_otros_8.CheckedChanged
 
         If sender.checked Then
             tb_otros_ubicacion_8.Visible = True
@@ -438,7 +438,7 @@ Partial Public Class Form_Auga_Quente
     ''' boilers meant for heating. Each check re-runs the query, so the combo always reflects the
     ''' option checked last.
     ''' </summary>
-    Private Sub quavirix_sistema_solar_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_sistema_solar_1.CheckedChanged
+    Private Sub radio_sistema_solar_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_sistema_solar_1.CheckedChanged
         Dim consulta As String
         ' CheckedChanged fires both for the option that becomes checked and for the one that loses
         ' its check. Switching options therefore runs one handler's Else branch and another's If
@@ -456,7 +456,7 @@ Partial Public Class Form_Auga_Quente
             pnl_tipo_xerador_8_solar.ocultar_des()
         End If
     End Sub
-    Private Sub quavirix_sistema_solar_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_sistema_solar_2.CheckedChanged
+    Private Sub radio_sistema_solar_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_sistema_solar_2.CheckedChanged
         Dim consulta As String
         If sender.checked Then
             pnl_tipo_xerador_8_solar.Visible = True
@@ -469,7 +469,7 @@ Partial Public Class Form_Auga_Quente
             pnl_tipo_xerador_8_solar.ocultar_des()
         End If
     End Sub
-    Private Sub quavirix_sistema_solar_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_sistema_solar_3.CheckedChanged
+    Private Sub radio_sistema_solar_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_sistema_solar_3.CheckedChanged
         Dim consulta As String
         If sender.checked Then
             pnl_tipo_xerador_8_solar.Visible = True
@@ -482,7 +482,7 @@ Partial Public Class Form_Auga_Quente
             pnl_tipo_xerador_8_solar.ocultar_des()
         End If
     End Sub
-    Private Sub quavirix_sistema_solar_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_sistema_solar_4.CheckedChanged
+    Private Sub radio_sistema_solar_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_sistema_solar_4.CheckedChanged
         Dim consulta As String
         If sender.checked Then
             pnl_tipo_xerador_8_solar.Visible = True
@@ -503,12 +503,12 @@ Partial Public Class Form_Auga_Quente
         pnl_tipo_xerador_8.add_PanelFillo(pnl_tipo_xerador_8_solar)
         ' All six solar options share one Name, so they are treated as answers to a single
         ' question.
-        quavirix_sistema_solar_1.Name = "sistema_solar_prefabricado"
-        quavirix_sistema_solar_2.Name = "sistema_solar_prefabricado"
-        quavirix_sistema_solar_3.Name = "sistema_solar_prefabricado"
-        quavirix_sistema_solar_4.Name = "sistema_solar_prefabricado"
-        quavirix_sistema_solar_5.Name = "sistema_solar_prefabricado"
-        quavirix_sistema_solar_6.Name = "sistema_solar_prefabricado"
+        radio_sistema_solar_1.Name = "sistema_solar_prefabricado"
+        radio_sistema_solar_2.Name = "sistema_solar_prefabricado"
+        radio_sistema_solar_3.Name = "sistema_solar_prefabricado"
+        radio_sistema_solar_4.Name = "sistema_solar_prefabricado"
+        radio_sistema_solar_5.Name = "sistema_solar_prefabricado"
+        radio_sistema_solar_6.Name = "sistema_solar_prefabricado"
     End Sub
 
     'Cargamos los combos segun el panel anterior o el sistema solar

@@ -36,8 +36,8 @@ Partial Public Class Form_Auga_Quente
         Dim texto As String
     End Structure
 
-    Structure quavirix_no_gen
-        Dim quavirix As controles.control_radio_flat
+    Structure radio_no_gen
+        Dim radio As controles.control_radio_flat
         Dim nombre As String
         Dim tabla As String
         Dim texto As String
@@ -56,9 +56,9 @@ Partial Public Class Form_Auga_Quente
         Dim obj As New Form_visor_caracteristicas_Vaillant
         obj.StartPosition = FormStartPosition.CenterScreen
         ' If neither radio button is checked, rutaImagen is left unset when the viewer opens.
-        If quavirix_acumulador_indirecto_cobre.Checked Then
+        If radio_acumulador_indirecto_cobre.Checked Then
             obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "VAC2.png"
-        ElseIf quavirix_acumulador_indirecto_acero.Checked Then
+        ElseIf radio_acumulador_indirecto_acero.Checked Then
             obj.rutaImagen = System.IO.Directory.GetCurrentDirectory() & System.IO.Path.DirectorySeparatorChar & "documentacion" & System.IO.Path.DirectorySeparatorChar & "vaillant" & System.IO.Path.DirectorySeparatorChar & "uniSTOR VIH.png"
         End If
         obj.ShowDialog()

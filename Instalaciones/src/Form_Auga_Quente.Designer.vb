@@ -37,27 +37,27 @@ Partial Class Form_Auga_Quente
     Friend WithEvents Panel_aparatos As System.Windows.Forms.Panel
     Friend WithEvents lbl_tipo_xeracion As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents quavirix_Vaillant As controles.control_radio_flat
+    Friend WithEvents radio_Vaillant As controles.control_radio_flat
     Friend WithEvents pnl_xeracion_calor As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents quavirix_outro As controles.control_radio_flat
+    Friend WithEvents radio_outro As controles.control_radio_flat
     Friend WithEvents pnl_des_datos_vaillant As controles.Panel_des
     Friend WithEvents pct_imaxe_vaillant As System.Windows.Forms.PictureBox
     Friend WithEvents lnk_vaillant As System.Windows.Forms.LinkLabel
     Friend WithEvents pnl_caldeiras_vaillant As System.Windows.Forms.Panel
-    Friend WithEvents quavirix_Acumulador_de_ACS_indirecto As controles.control_radio_flat
-    Friend WithEvents quavirix_calentadores_agua_a_gas As controles.control_radio_flat
+    Friend WithEvents radio_Acumulador_de_ACS_indirecto As controles.control_radio_flat
+    Friend WithEvents radio_calentadores_agua_a_gas As controles.control_radio_flat
     Friend WithEvents lbl_tipos_xeradores As System.Windows.Forms.Label
     Friend WithEvents pnl_opcion_xeracion As System.Windows.Forms.Panel
     Friend WithEvents panel_descripcion As System.Windows.Forms.Panel
     Friend WithEvents pnl_tipo_xerador As System.Windows.Forms.Panel
-    Friend WithEvents quavirix_caldeira_gas_elec_mixta_acumulacion As controles.control_radio_flat
-    Friend WithEvents quavirix_caldeira_gas_elec_mixta As controles.control_radio_flat
-    Friend WithEvents quavirix_caldeira_gas_elec_condensacion As controles.control_radio_flat
-    Friend WithEvents quavirix_acumulador_agua_gas As controles.control_radio_flat
-    Friend WithEvents quavirix_sistema_solar As controles.control_radio_flat
-    Friend WithEvents quavirix_caldeira_pe_quemador_atmosferico As controles.control_radio_flat
-    Friend WithEvents quavirix_acumulador_indirecto_acero As controles.control_radio_flat
+    Friend WithEvents radio_caldeira_gas_elec_mixta_acumulacion As controles.control_radio_flat
+    Friend WithEvents radio_caldeira_gas_elec_mixta As controles.control_radio_flat
+    Friend WithEvents radio_caldeira_gas_elec_condensacion As controles.control_radio_flat
+    Friend WithEvents radio_acumulador_agua_gas As controles.control_radio_flat
+    Friend WithEvents radio_sistema_solar As controles.control_radio_flat
+    Friend WithEvents radio_caldeira_pe_quemador_atmosferico As controles.control_radio_flat
+    Friend WithEvents radio_acumulador_indirecto_acero As controles.control_radio_flat
     Friend WithEvents Gb_ubicacion_1 As controles.Groupb
     Friend WithEvents Gb_combustible_1 As controles.Groupb
 

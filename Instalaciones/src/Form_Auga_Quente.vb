@@ -110,7 +110,7 @@ Partial Public Class Form_Auga_Quente
     ''' Class-level Dim is Private; bound 42 gives 43 slots (0 to 42), while tex_box_estaticos and
     ''' ccf_estaticos have eight each (0 to 7).
     ''' </summary>
-    Dim quavirix_estaticos(42) As quavirix_no_gen
+    Dim radio_estaticos(42) As radio_no_gen
     Dim ccf_estaticos(7) As ccf_no_gen
     ''' <summary>
     ''' Bound 1 gives two slots, indices 0 and 1.

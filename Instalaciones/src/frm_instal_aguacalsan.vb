@@ -164,9 +164,9 @@ Public Class frm_instal_aguacalsan
 
             Case Else
                 Lbl_P06_01.Visible = True
-                ' Setting Checked runs Quavirix_01_texto_CheckedChanged, which sets modificado; the
+                ' Setting Checked runs Radio_01_texto_CheckedChanged, which sets modificado; the
                 ' flag is cleared again at the end of Load.
-                Quavirix_01_texto.Checked = True
+                Radio_01_texto.Checked = True
                 Gbx_tipo_justificacion.Visible = False
         End Select
         paneles(panel_actual).BringToFront()
@@ -540,11 +540,11 @@ Public Class frm_instal_aguacalsan
         Dim cadena_xml, ficherortf As String
         Dim n, n1, n2 As Integer
         Dim nombre, valor, fichero_rtf, fichero_rtf_bak As String
-        If Me.Quavirix_01_texto.Checked Then
+        If Me.Radio_01_texto.Checked Then
             nombre_plantilla = ficherortf_word
             ficherortf_word = Plantilla
             cadena_xml &= "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_augacalsan", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
-        ElseIf Me.Quavirix_01_asistencia.Checked Then
+        ElseIf Me.Radio_01_asistencia.Checked Then
             For n = 0 To 7
                 cadena_xml &= clase_plantillaxml.xml_panel(paneles_control(n).panel, paneles_control(n).tabla)
             Next
@@ -574,7 +574,7 @@ Public Class frm_instal_aguacalsan
 
         clase_plantillaxml.gen_rtf(ficherortf_word, directoriorelativo, True, False, False, False, False, False, "", True)
 
-        If Me.Quavirix_01_texto.Checked Then
+        If Me.Radio_01_texto.Checked Then
 
             fichero_rtf = ruta_proyecto & directoriorelativo & System.IO.Path.DirectorySeparatorChar & nombre_plantilla & "_gen.rtf"
 
@@ -1022,8 +1022,8 @@ Public Class frm_instal_aguacalsan
     ''' <summary>
     ''' Pages are added in order because each Poner_Panel needs its predecessor already in paneles.
     ''' </summary>
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Me.Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Me.Radio_01_asistencia.Checked Then
             Me.TPanel.ocultar_des()
             Me.TPanel.Visible = False
             Poner_Panel(Panel1, Panel0)
@@ -1037,8 +1037,8 @@ Public Class frm_instal_aguacalsan
     ''' Pages are removed from the last back; a page already absent is skipped, so repeated toggling
     ''' changes nothing further.
     ''' </summary>
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Me.Quavirix_01_texto.Checked Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Me.Radio_01_texto.Checked Then
             Quitar_Panel(Panel4)
             Quitar_Panel(Panel3)
             Quitar_Panel(Panel2)

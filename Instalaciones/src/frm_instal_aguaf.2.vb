@@ -192,7 +192,7 @@ Partial Public Class frm_instal_aguaf
             Case Else
                 Lbl_P06_01.Visible = True
                 progressCaracteristicas.Visible = False
-                Quavirix_01_texto.Checked = True
+                Radio_01_texto.Checked = True
                 Gbx_tipo_justificacion.Visible = False
 
         End Select
@@ -208,7 +208,7 @@ Partial Public Class frm_instal_aguaf
             "Textos" & System.IO.Path.DirectorySeparatorChar & Me.Name)
 
 
-        ' Setting Quavirix_01_texto.Checked above fires cambia_algo through the handlers just attached,
+        ' Setting Radio_01_texto.Checked above fires cambia_algo through the handlers just attached,
         ' so the flag is cleared last to start unmodified after loading.
         modificado = False
     End Sub
@@ -325,26 +325,26 @@ Partial Public Class frm_instal_aguaf
         tex_box_estaticos(13).tabla = "Ins_Agu_Fri_Cal_Pre_Otr_"
 
 
-        quavirix_estaticos(0).quavirix = quavirix_cau_ins
-        quavirix_estaticos(0).quavirix.Name = "red_caudal"
-        quavirix_estaticos(0).nombre = "red_caudal"
-        quavirix_estaticos(0).tabla = "Ins_Agu_Fri_Red_Cau_"
-        quavirix_estaticos(1).quavirix = quavirix_cau_suf
-        quavirix_estaticos(1).quavirix.Name = "red_caudal"
-        quavirix_estaticos(1).nombre = "red_caudal"
-        quavirix_estaticos(1).tabla = "Ins_Agu_Fri_Red_Cau_"
-        quavirix_estaticos(2).quavirix = quavirix_pre_ins
-        quavirix_estaticos(2).quavirix.Name = "presion_acometida"
-        quavirix_estaticos(2).nombre = "presion_acometida"
-        quavirix_estaticos(2).tabla = "Ins_Agu_Fri_Cal_Pre_"
-        quavirix_estaticos(3).quavirix = quavirix_pre_otr
-        quavirix_estaticos(3).quavirix.Name = "presion_acometida"
-        quavirix_estaticos(3).nombre = "presion_acometida"
-        quavirix_estaticos(3).tabla = "Ins_Agu_Fri_Cal_Pre_"
-        quavirix_estaticos(4).quavirix = quavirix_pre_suf
-        quavirix_estaticos(4).quavirix.Name = "presion_acometida"
-        quavirix_estaticos(4).nombre = "presion_acometida"
-        quavirix_estaticos(4).tabla = "Ins_Agu_Fri_Cal_Pre_"
+        radio_estaticos(0).radio = radio_cau_ins
+        radio_estaticos(0).radio.Name = "red_caudal"
+        radio_estaticos(0).nombre = "red_caudal"
+        radio_estaticos(0).tabla = "Ins_Agu_Fri_Red_Cau_"
+        radio_estaticos(1).radio = radio_cau_suf
+        radio_estaticos(1).radio.Name = "red_caudal"
+        radio_estaticos(1).nombre = "red_caudal"
+        radio_estaticos(1).tabla = "Ins_Agu_Fri_Red_Cau_"
+        radio_estaticos(2).radio = radio_pre_ins
+        radio_estaticos(2).radio.Name = "presion_acometida"
+        radio_estaticos(2).nombre = "presion_acometida"
+        radio_estaticos(2).tabla = "Ins_Agu_Fri_Cal_Pre_"
+        radio_estaticos(3).radio = radio_pre_otr
+        radio_estaticos(3).radio.Name = "presion_acometida"
+        radio_estaticos(3).nombre = "presion_acometida"
+        radio_estaticos(3).tabla = "Ins_Agu_Fri_Cal_Pre_"
+        radio_estaticos(4).radio = radio_pre_suf
+        radio_estaticos(4).radio.Name = "presion_acometida"
+        radio_estaticos(4).nombre = "presion_acometida"
+        radio_estaticos(4).tabla = "Ins_Agu_Fri_Cal_Pre_"
     End Sub
     Private Sub cargar_paneles_estaticos()
         paneles_estaticos(0).panel = Ins_Agu_Fri_Red_Cau
@@ -515,33 +515,33 @@ Partial Public Class frm_instal_aguaf
         Return obtener_valor
     End Function
     ''' <summary>
-    ''' Cargamos do elemento QUAVIRIX que pasamos o seu valor e texto gardado segundo o idioma correcto
+    ''' Cargamos do elemento RADIO que pasamos o seu valor e texto gardado segundo o idioma correcto
     ''' </summary>
-    ''' <param name="quavirix">Elemento quavirix a cargar</param>
+    ''' <param name="radio">Elemento radio a cargar</param>
     ''' <remarks></remarks>
-    Private Sub cargar_quavirix(ByRef quavirix As frm_instal_aguaf.quavirix_no_gen)
+    Private Sub cargar_radio(ByRef radio As frm_instal_aguaf.radio_no_gen)
         acceso_bd.conexion = oConn_Cat
-        Dim consulta As String = " Select * from " & quavirix.tabla & "idioma where Texto_xml=""" & quavirix.nombre & """ and idioma = " & idiomaToInt.ToString
+        Dim consulta As String = " Select * from " & radio.tabla & "idioma where Texto_xml=""" & radio.nombre & """ and idioma = " & idiomaToInt.ToString
         Dim registros As DataSet = acceso_bd.ejecuta_consulta(consulta, error_txt)
         Dim id As Integer
         If registros.Tables(0).Rows.Count > 0 Then
             id = registros.Tables(0).Rows(0).Item("id")
             Try
-                quavirix.texto = registros.Tables(0).Rows(0).Item("texto_doc")
+                radio.texto = registros.Tables(0).Rows(0).Item("texto_doc")
             Catch ex As Exception
-                quavirix.texto = ""
+                radio.texto = ""
             End Try
         End If
         acceso_bd.conexion = oConn_P
-        consulta = " SELECT * FROM " & quavirix.tabla & "Val WHERE Id_Relacionado=" & id.ToString
+        consulta = " SELECT * FROM " & radio.tabla & "Val WHERE Id_Relacionado=" & id.ToString
         registros = acceso_bd.ejecuta_consulta(consulta, error_txt)
         If registros.Tables(0).Rows.Count > 0 Then
             Try
-                CType(quavirix.quavirix, RadioButton).Checked = CType(registros.Tables(0).Rows(0).Item("valor"), Boolean)
+                CType(radio.radio, RadioButton).Checked = CType(registros.Tables(0).Rows(0).Item("valor"), Boolean)
             Catch ex As Exception
                 ' A stored valor that cannot be converted to Boolean leaves the radio button
                 ' checked.
-                CType(quavirix.quavirix, RadioButton).Checked = True
+                CType(radio.radio, RadioButton).Checked = True
             End Try
         End If
     End Sub

@@ -24,8 +24,8 @@ Partial Public Class frm_instal_aguaf
         Me.GroupBoxCaudal = New System.Windows.Forms.GroupBox()
         Me.TextboxCaudal = New System.Windows.Forms.TextBox()
         Me.Ins_Agu_Fri_Red_Cau = New System.Windows.Forms.Panel()
-        Me.quavirix_cau_suf = New controles.control_radio_flat()
-        Me.quavirix_cau_ins = New controles.control_radio_flat()
+        Me.radio_cau_suf = New controles.control_radio_flat()
+        Me.radio_cau_ins = New controles.control_radio_flat()
         Me.LabelCaudal = New System.Windows.Forms.Label()
         Me.Ins_Agu_Fri_Red_Cau_Ubi = New controles.Panel_des(Me.components)
         Me.lbl_cau_ins_marca = New System.Windows.Forms.Label()
@@ -83,9 +83,9 @@ Partial Public Class frm_instal_aguaf
         Me.LabelJustif_calculo = New System.Windows.Forms.Label()
         Me.WinGroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Ins_Agu_Fri_Cal_Pre = New System.Windows.Forms.Panel()
-        Me.quavirix_pre_otr = New controles.control_radio_flat()
-        Me.quavirix_pre_ins = New controles.control_radio_flat()
-        Me.quavirix_pre_suf = New controles.control_radio_flat()
+        Me.radio_pre_otr = New controles.control_radio_flat()
+        Me.radio_pre_ins = New controles.control_radio_flat()
+        Me.radio_pre_suf = New controles.control_radio_flat()
         Me.Ins_Agu_Fri_Cal_Pre_Gru = New controles.Panel_des(Me.components)
         Me.lbl_pre_capacidade = New System.Windows.Forms.Label()
         Me.txt_pre_capacidade = New System.Windows.Forms.TextBox()
@@ -104,8 +104,8 @@ Partial Public Class frm_instal_aguaf
         Me.TextControl_011 = New controles.TextControl_01()
         Me.Gbx_tipo_justificacion = New controles.Groupb()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat()
-        Me.Quavirix_01_texto = New controles.control_radio_flat()
+        Me.Radio_01_asistencia = New controles.control_radio_flat()
+        Me.Radio_01_texto = New controles.control_radio_flat()
         Me.Pnl_08_invisible = New System.Windows.Forms.Panel()
         Me.TextControl_08_invisible = New controles.TextControl_01()
         Me.GroupBoxPresion.SuspendLayout()
@@ -311,37 +311,37 @@ Partial Public Class frm_instal_aguaf
         '
         Me.Ins_Agu_Fri_Red_Cau.AutoScroll = True
         Me.Ins_Agu_Fri_Red_Cau.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Ins_Agu_Fri_Red_Cau.Controls.Add(Me.quavirix_cau_suf)
-        Me.Ins_Agu_Fri_Red_Cau.Controls.Add(Me.quavirix_cau_ins)
+        Me.Ins_Agu_Fri_Red_Cau.Controls.Add(Me.radio_cau_suf)
+        Me.Ins_Agu_Fri_Red_Cau.Controls.Add(Me.radio_cau_ins)
         Me.Ins_Agu_Fri_Red_Cau.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.Ins_Agu_Fri_Red_Cau.Location = New System.Drawing.Point(8, 48)
         Me.Ins_Agu_Fri_Red_Cau.Name = "Ins_Agu_Fri_Red_Cau"
         Me.Ins_Agu_Fri_Red_Cau.Size = New System.Drawing.Size(384, 80)
         Me.Ins_Agu_Fri_Red_Cau.TabIndex = 4
         '
-        'quavirix_cau_suf
+        'radio_cau_suf
         '
-        Me.quavirix_cau_suf.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_cau_suf.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_cau_suf.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_cau_suf.Location = New System.Drawing.Point(7, 56)
-        Me.quavirix_cau_suf.Name = "quavirix_cau_suf"
-        Me.quavirix_cau_suf.Size = New System.Drawing.Size(368, 17)
-        Me.quavirix_cau_suf.TabIndex = 3
-        Me.quavirix_cau_suf.Tag = "2"
-        Me.quavirix_cau_suf.Text = "É suficiente"
+        Me.radio_cau_suf.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_cau_suf.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_cau_suf.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_cau_suf.Location = New System.Drawing.Point(7, 56)
+        Me.radio_cau_suf.Name = "radio_cau_suf"
+        Me.radio_cau_suf.Size = New System.Drawing.Size(368, 17)
+        Me.radio_cau_suf.TabIndex = 3
+        Me.radio_cau_suf.Tag = "2"
+        Me.radio_cau_suf.Text = "É suficiente"
         '
-        'quavirix_cau_ins
+        'radio_cau_ins
         '
-        Me.quavirix_cau_ins.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_cau_ins.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_cau_ins.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_cau_ins.Location = New System.Drawing.Point(7, 11)
-        Me.quavirix_cau_ins.Name = "quavirix_cau_ins"
-        Me.quavirix_cau_ins.Size = New System.Drawing.Size(368, 17)
-        Me.quavirix_cau_ins.TabIndex = 2
-        Me.quavirix_cau_ins.Tag = "1"
-        Me.quavirix_cau_ins.Text = "É insuficiente para abastecer ó edificio"
+        Me.radio_cau_ins.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_cau_ins.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_cau_ins.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_cau_ins.Location = New System.Drawing.Point(7, 11)
+        Me.radio_cau_ins.Name = "radio_cau_ins"
+        Me.radio_cau_ins.Size = New System.Drawing.Size(368, 17)
+        Me.radio_cau_ins.TabIndex = 2
+        Me.radio_cau_ins.Tag = "1"
+        Me.radio_cau_ins.Text = "É insuficiente para abastecer ó edificio"
         '
         'LabelCaudal
         '
@@ -990,50 +990,50 @@ Partial Public Class frm_instal_aguaf
         '
         Me.Ins_Agu_Fri_Cal_Pre.AutoScroll = True
         Me.Ins_Agu_Fri_Cal_Pre.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Ins_Agu_Fri_Cal_Pre.Controls.Add(Me.quavirix_pre_otr)
-        Me.Ins_Agu_Fri_Cal_Pre.Controls.Add(Me.quavirix_pre_ins)
-        Me.Ins_Agu_Fri_Cal_Pre.Controls.Add(Me.quavirix_pre_suf)
+        Me.Ins_Agu_Fri_Cal_Pre.Controls.Add(Me.radio_pre_otr)
+        Me.Ins_Agu_Fri_Cal_Pre.Controls.Add(Me.radio_pre_ins)
+        Me.Ins_Agu_Fri_Cal_Pre.Controls.Add(Me.radio_pre_suf)
         Me.Ins_Agu_Fri_Cal_Pre.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.Ins_Agu_Fri_Cal_Pre.Location = New System.Drawing.Point(8, 24)
         Me.Ins_Agu_Fri_Cal_Pre.Name = "Ins_Agu_Fri_Cal_Pre"
         Me.Ins_Agu_Fri_Cal_Pre.Size = New System.Drawing.Size(400, 176)
         Me.Ins_Agu_Fri_Cal_Pre.TabIndex = 16
         '
-        'quavirix_pre_otr
+        'radio_pre_otr
         '
-        Me.quavirix_pre_otr.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_pre_otr.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_pre_otr.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_pre_otr.Location = New System.Drawing.Point(16, 58)
-        Me.quavirix_pre_otr.Name = "quavirix_pre_otr"
-        Me.quavirix_pre_otr.Size = New System.Drawing.Size(368, 17)
-        Me.quavirix_pre_otr.TabIndex = 2
-        Me.quavirix_pre_otr.Tag = "3"
-        Me.quavirix_pre_otr.Text = "Outros"
+        Me.radio_pre_otr.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_pre_otr.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_pre_otr.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_pre_otr.Location = New System.Drawing.Point(16, 58)
+        Me.radio_pre_otr.Name = "radio_pre_otr"
+        Me.radio_pre_otr.Size = New System.Drawing.Size(368, 17)
+        Me.radio_pre_otr.TabIndex = 2
+        Me.radio_pre_otr.Tag = "3"
+        Me.radio_pre_otr.Text = "Outros"
         '
-        'quavirix_pre_ins
+        'radio_pre_ins
         '
-        Me.quavirix_pre_ins.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_pre_ins.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_pre_ins.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_pre_ins.Location = New System.Drawing.Point(16, 34)
-        Me.quavirix_pre_ins.Name = "quavirix_pre_ins"
-        Me.quavirix_pre_ins.Size = New System.Drawing.Size(368, 17)
-        Me.quavirix_pre_ins.TabIndex = 1
-        Me.quavirix_pre_ins.Tag = "2"
-        Me.quavirix_pre_ins.Text = "É insuficiente, proxectándose un grupo de presión"
+        Me.radio_pre_ins.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_pre_ins.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_pre_ins.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_pre_ins.Location = New System.Drawing.Point(16, 34)
+        Me.radio_pre_ins.Name = "radio_pre_ins"
+        Me.radio_pre_ins.Size = New System.Drawing.Size(368, 17)
+        Me.radio_pre_ins.TabIndex = 1
+        Me.radio_pre_ins.Tag = "2"
+        Me.radio_pre_ins.Text = "É insuficiente, proxectándose un grupo de presión"
         '
-        'quavirix_pre_suf
+        'radio_pre_suf
         '
-        Me.quavirix_pre_suf.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_pre_suf.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_pre_suf.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_pre_suf.Location = New System.Drawing.Point(16, 10)
-        Me.quavirix_pre_suf.Name = "quavirix_pre_suf"
-        Me.quavirix_pre_suf.Size = New System.Drawing.Size(368, 17)
-        Me.quavirix_pre_suf.TabIndex = 0
-        Me.quavirix_pre_suf.Tag = "1"
-        Me.quavirix_pre_suf.Text = "É suficiente para abastecer ó edificio"
+        Me.radio_pre_suf.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_pre_suf.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_pre_suf.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_pre_suf.Location = New System.Drawing.Point(16, 10)
+        Me.radio_pre_suf.Name = "radio_pre_suf"
+        Me.radio_pre_suf.Size = New System.Drawing.Size(368, 17)
+        Me.radio_pre_suf.TabIndex = 0
+        Me.radio_pre_suf.Tag = "1"
+        Me.radio_pre_suf.Text = "É suficiente para abastecer ó edificio"
         '
         'Ins_Agu_Fri_Cal_Pre_Gru
         '
@@ -1212,8 +1212,8 @@ Partial Public Class frm_instal_aguaf
         '
         Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Me.Gbx_tipo_justificacion.Controls.Add(Me.Label12)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
         Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 24)
         Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -1231,31 +1231,31 @@ Partial Public Class frm_instal_aguaf
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "¿De que manera desea describir y justificar esta instalación?"
         '
-        'Quavirix_01_asistencia
+        'Radio_01_asistencia
         '
-        Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_asistencia.TabIndex = 3
-        Me.Quavirix_01_asistencia.Tag = "1"
-        Me.Quavirix_01_asistencia.Text = "Mediante asistencia del programa"
+        Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Me.Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_asistencia.TabIndex = 3
+        Me.Radio_01_asistencia.Tag = "1"
+        Me.Radio_01_asistencia.Text = "Mediante asistencia del programa"
         '
-        'Quavirix_01_texto
+        'Radio_01_texto
         '
-        Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Me.Quavirix_01_texto.Size = New System.Drawing.Size(656, 20)
-        Me.Quavirix_01_texto.TabIndex = 2
-        Me.Quavirix_01_texto.Tag = "2"
-        Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_texto.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_01_texto.Name = "Radio_01_texto"
+        Me.Radio_01_texto.Size = New System.Drawing.Size(656, 20)
+        Me.Radio_01_texto.TabIndex = 2
+        Me.Radio_01_texto.Tag = "2"
+        Me.Radio_01_texto.Text = "Mediante texto personalizado"
         '
         'Pnl_08_invisible
         '

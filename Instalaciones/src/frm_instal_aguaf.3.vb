@@ -102,7 +102,7 @@ Partial Public Class frm_instal_aguaf
         ' In free-text mode the template name replaces fichero before monta_xml runs. This means
         ' the XML data file and the generated RTF are both written under the template's name, and
         ' the base name is kept in documento_base so the result can be renamed back.
-        If (Me.Quavirix_01_texto.Checked) Then
+        If (Me.Radio_01_texto.Checked) Then
 
             documento_base = Me.fichero
 
@@ -114,7 +114,7 @@ Partial Public Class frm_instal_aguaf
 
         Munt_XML.gen_rtf(Me.fichero, Me.directorio, False, False, False, False, False, False, "", True)
 
-        If (Me.Quavirix_01_texto.Checked) Then
+        If (Me.Radio_01_texto.Checked) Then
 
             Dim documento_old As String
             Dim documento_new As String
@@ -183,7 +183,7 @@ Partial Public Class frm_instal_aguaf
 
         ' str_xml starts as Nothing, and VB concatenation treats that as empty. If neither report
         ' option is checked, the file gets an empty <informe> element.
-        If Me.Quavirix_01_asistencia.Checked = True Then
+        If Me.Radio_01_asistencia.Checked = True Then
 
             ' RECORRER Paneles para coger los comentarios
 
@@ -246,7 +246,7 @@ Partial Public Class frm_instal_aguaf
             str_xml = str_xml & "<nombre_aparato>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.ubicacion) & "</nombre_aparato>"
 
 
-        ElseIf (Me.Quavirix_01_texto.Checked) Then
+        ElseIf (Me.Radio_01_texto.Checked) Then
 
             str_xml = str_xml & "<titulo_rtf>" & pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_auga_fria", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
@@ -860,12 +860,12 @@ Partial Public Class frm_instal_aguaf
 
 #Region "Para la lista de caudales"
 
-    Private Sub quavirix_cau_ins_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_cau_ins.CheckedChanged
+    Private Sub radio_cau_ins_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_cau_ins.CheckedChanged
 
 
-        ' Checking this option also checks quavirix_pre_ins, whose handler checks this one back, so the
+        ' Checking this option also checks radio_pre_ins, whose handler checks this one back, so the
         ' flow and pressure choices move together.
-        If Me.quavirix_cau_ins.Checked = True Then
+        If Me.radio_cau_ins.Checked = True Then
 
 
             funciones.funciones.Visualizar_Controls(Ins_Agu_Fri_Red_Cau_Ubi, True)
@@ -873,20 +873,20 @@ Partial Public Class frm_instal_aguaf
 
             Ins_Agu_Fri_Red_Cau_Ubi.mostrar_des()
 
-            Me.quavirix_pre_ins.Checked = True
+            Me.radio_pre_ins.Checked = True
 
         End If
 
 
     End Sub
 
-    Private Sub quavirix_cau_suf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_cau_suf.CheckedChanged
+    Private Sub radio_cau_suf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_cau_suf.CheckedChanged
 
-        If Me.quavirix_cau_suf.Checked = True Then
+        If Me.radio_cau_suf.Checked = True Then
 
             funciones.funciones.Visualizar_Controls(Ins_Agu_Fri_Red_Cau_Ubi, False)
 
-            Me.quavirix_pre_suf.Checked = True
+            Me.radio_pre_suf.Checked = True
 
         End If
 
@@ -899,25 +899,25 @@ Partial Public Class frm_instal_aguaf
 #Region "para los presostatos"
 
     ''' <summary>
-    ''' This is paired with quavirix_cau_suf. Hiding both pressure panels goes with the sufficient-flow
+    ''' This is paired with radio_cau_suf. Hiding both pressure panels goes with the sufficient-flow
     ''' choice.
     ''' </summary>
-    Private Sub quavirix_pre_suf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_pre_suf.CheckedChanged
+    Private Sub radio_pre_suf_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_pre_suf.CheckedChanged
 
-        If Me.quavirix_pre_suf.Checked = True Then
+        If Me.radio_pre_suf.Checked = True Then
 
             funciones.funciones.Visualizar_Controls(Ins_Agu_Fri_Cal_Pre_Gru, False)
             funciones.funciones.Visualizar_Controls(Ins_Agu_Fri_Cal_Pre_Otr, False)
 
-            Me.quavirix_cau_suf.Checked = True
+            Me.radio_cau_suf.Checked = True
 
         End If
 
     End Sub
 
-    Private Sub quavirix_pre_ins_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_pre_ins.CheckedChanged
+    Private Sub radio_pre_ins_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_pre_ins.CheckedChanged
 
-        If Me.quavirix_pre_ins.Checked = True Then
+        If Me.radio_pre_ins.Checked = True Then
 
 
             funciones.funciones.Visualizar_Controls(Ins_Agu_Fri_Cal_Pre_Gru, True)
@@ -927,7 +927,7 @@ Partial Public Class frm_instal_aguaf
 
             Ins_Agu_Fri_Cal_Pre_Gru.mostrar_des()
 
-            Me.quavirix_cau_ins.Checked = True
+            Me.radio_cau_ins.Checked = True
 
 
         End If

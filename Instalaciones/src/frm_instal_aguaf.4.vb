@@ -11,8 +11,8 @@ Partial Public Class frm_instal_aguaf
         Public nombre As String
         Public tabla As String
     End Structure
-    Public Structure quavirix_no_gen
-        Public quavirix As controles.control_radio_flat
+    Public Structure radio_no_gen
+        Public radio As controles.control_radio_flat
         Public nombre As String
         Public tabla As String
         Public texto As String
@@ -65,9 +65,9 @@ Partial Public Class frm_instal_aguaf
     End Function
 
   
-    Private Sub quavirix_pre_otr_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_pre_otr.CheckedChanged
+    Private Sub radio_pre_otr_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_pre_otr.CheckedChanged
         ' Unchecking does nothing here; the panels stay as they were.
-        If Me.quavirix_pre_otr.Checked Then
+        If Me.radio_pre_otr.Checked Then
             funciones.funciones.Visualizar_Controls(Me.Ins_Agu_Fri_Cal_Pre_Gru, False)
             funciones.funciones.Visualizar_Controls(Me.Ins_Agu_Fri_Cal_Pre_Otr, True)
             Me.Ins_Agu_Fri_Cal_Pre_Otr.Size = New System.Drawing.Size(0, 0)
@@ -75,8 +75,8 @@ Partial Public Class frm_instal_aguaf
         End If
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Me.Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Me.Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
             TPanel.Visible = False
             ' Each call pairs a panel with the one before it, so the chain must run Panel0 to
@@ -89,8 +89,8 @@ Partial Public Class frm_instal_aguaf
     ''' Runs on both check and uncheck, so modificado is set either way; the guided-entry handler
     ''' sets it only when checked.
     ''' </summary>
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Me.Quavirix_01_texto.Checked Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Me.Radio_01_texto.Checked Then
             ' Panels are removed in the reverse of the order they are placed, from panel5 back to
             ' Panel1.
             Quitar_Panel(panel5) : Quitar_Panel(Panel4) : Quitar_Panel(Panel3) : Quitar_Panel(Panel2) : Quitar_Panel(Panel1)

@@ -40,19 +40,19 @@ Partial Class frm_instal_aguaf
     Friend WithEvents Panel_aparatos As System.Windows.Forms.Panel
     Friend WithEvents LinkLabel_Eliminar_aparato As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel_Anhadir_Aparato As System.Windows.Forms.LinkLabel
-    Friend WithEvents quavirix_pre_otr As controles.control_radio_flat
+    Friend WithEvents radio_pre_otr As controles.control_radio_flat
     Friend WithEvents lbl_pre_marca As System.Windows.Forms.Label
     Friend WithEvents txt_pre_marca As System.Windows.Forms.TextBox
     Friend WithEvents lbl_pre_modelo As System.Windows.Forms.Label
     Friend WithEvents txt_pre_modelo As System.Windows.Forms.TextBox
     Friend WithEvents lbl_pre_capacidade As System.Windows.Forms.Label
     Friend WithEvents txt_pre_capacidade As System.Windows.Forms.TextBox
-    Friend WithEvents quavirix_cau_suf As controles.control_radio_flat
+    Friend WithEvents radio_cau_suf As controles.control_radio_flat
     Friend WithEvents lbl_cau_ins_marca As System.Windows.Forms.Label
-    Friend WithEvents quavirix_cau_ins As controles.control_radio_flat
+    Friend WithEvents radio_cau_ins As controles.control_radio_flat
     Friend WithEvents txt_cau_ins_stuacion As System.Windows.Forms.TextBox
-    Friend WithEvents quavirix_pre_ins As controles.control_radio_flat
-    Friend WithEvents quavirix_pre_suf As controles.control_radio_flat
+    Friend WithEvents radio_pre_ins As controles.control_radio_flat
+    Friend WithEvents radio_pre_suf As controles.control_radio_flat
     Friend WithEvents txt_red_otro As System.Windows.Forms.TextBox
     Friend WithEvents Ins_Agu_Fri_Cal_Pre_Otr As controles.Panel_des
     Friend WithEvents Ins_Agu_Fri_Cal_Pre_Gru As controles.Panel_des
@@ -61,8 +61,8 @@ Partial Class frm_instal_aguaf
     Friend WithEvents Ins_Agu_Fri_Cal_Pre As System.Windows.Forms.Panel
     Friend WithEvents Panel0 As System.Windows.Forms.Panel
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Lkl_anterior As System.Windows.Forms.LinkLabel
     Friend WithEvents Lkl_seguinte As System.Windows.Forms.LinkLabel

@@ -47,7 +47,7 @@ Partial Public Class frm_instal_aguaf
     ''' <summary>
     ''' Upper bound 4 gives five slots, 0 to 4.
     ''' </summary>
-    Private quavirix_estaticos(4) As quavirix_no_gen
+    Private radio_estaticos(4) As radio_no_gen
     ''' <summary>
     ''' Upper bound 10 gives eleven slots, 0 to 10.
     ''' </summary>

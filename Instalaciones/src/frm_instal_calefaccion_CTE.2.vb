@@ -116,14 +116,14 @@ Partial Public Class frm_instal_calefaccion_CTE
 
         Select Case Tipo_de_obra
             ' For these extension works only Lbl_P06_01 is hidden. All other works also hide the
-            ' progress bar and the justification group and tick Quavirix_01_texto.
+            ' progress bar and the justification group and tick Radio_01_texto.
             Case Enumerados.Tipo_de_obras.AMP_006, Enumerados.Tipo_de_obras.AMP_008, Enumerados.Tipo_de_obras.AMP_011
                 'Cargas el panel normal, ocultas los botones para desactivar el programa y activar las características de la instalación
                 Lbl_P06_01.Visible = False
             Case Else
                 Lbl_P06_01.Visible = True
                 progressCaracteristicas.Visible = False
-                Quavirix_01_texto.Checked = True
+                Radio_01_texto.Checked = True
                 Gbx_tipo_justificacion.Visible = False
         End Select
 

@@ -18,13 +18,13 @@ Partial Public Class frm_instal_calefaccion_CTE
         ' In text mode the template name replaces the catalogue name, so the XML and generated RTF
         ' carry Plantilla's name. The catalogue name is kept in fich_cat_rtf so the output can be
         ' renamed back at the end.
-        If CType(Quavirix_01_texto, RadioButton).Checked = True Then
+        If CType(Radio_01_texto, RadioButton).Checked = True Then
             fich_cat_rtf = fich_rtf_2
             fich_rtf_2 = Plantilla
 
             cad_xml &= "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_calefaccion_cte", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
-        ElseIf CType(Quavirix_01_asistencia, RadioButton).Checked = True Then
+        ElseIf CType(Radio_01_asistencia, RadioButton).Checked = True Then
             For i As Integer = 0 To paneles_control.Length - 1
                 cad_xml &= xml.xml_panel(paneles_control(i).panel, paneles_control(i).tabla)
             Next
@@ -88,7 +88,7 @@ Partial Public Class frm_instal_calefaccion_CTE
         '//////////////////////////////////////////////
         '//se carga el informe llenos en el control TX//
         '//////////////////////////////////////////////
-        If CType(Quavirix_01_texto, RadioButton).Checked = True Then
+        If CType(Radio_01_texto, RadioButton).Checked = True Then
             sRuta_nueva = ruta_proyecto & dir_cat_rtf & IO.Path.DirectorySeparatorChar & fich_cat_rtf & "_gen.rtf"
             sRuta_orig = ruta_proyecto & dir_cat_rtf & IO.Path.DirectorySeparatorChar & fich_rtf_2 & "_gen.rtf"
             Dim camino_txt As String

@@ -261,10 +261,10 @@ Partial Public Class frm_instal_calefaccion_CTE
 
 #Region "Comprobar_Ver_Texto"
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
 
 
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
             TPanel.Visible = False
 
@@ -292,10 +292,10 @@ Partial Public Class frm_instal_calefaccion_CTE
         End If
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
 
 
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
 
             ' Panels are removed in the reverse of the order Poner_Panel added them, from Panel13
             ' down to Panel1.

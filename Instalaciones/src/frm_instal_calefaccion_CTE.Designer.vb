@@ -161,8 +161,8 @@ Partial Class frm_instal_calefaccion_CTE
     Friend WithEvents tb_EditableList As System.Windows.Forms.TextBox
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_08_invisible As controles.TextControl_01
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label

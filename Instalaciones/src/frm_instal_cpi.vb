@@ -256,7 +256,7 @@ Public Class frm_instal_cpi
             Case Else
                 Lbl_P06_01.Visible = True
                 progressCaracteristicas.Visible = False
-                Quavirix_01_texto.Checked = True
+                Radio_01_texto.Checked = True
                 Gbx_tipo_justificacion.Visible = False
 
         End Select
@@ -269,7 +269,7 @@ Public Class frm_instal_cpi
         ' This path must match the one used in grabar_datos, or saved text will not be reloaded.
         funciones.funciones.Cargar_TextControis(Txt_control, ruta_proyecto & System.IO.Path.DirectorySeparatorChar & "07 BD" & System.IO.Path.DirectorySeparatorChar & "Textos" & System.IO.Path.DirectorySeparatorChar & Name)
 
-        ' Setting Quavirix_01_texto.Checked above and restoring control values both raise handlers that
+        ' Setting Radio_01_texto.Checked above and restoring control values both raise handlers that
         ' set modificado. It is reset here so that merely opening the form does not count as a
         ' change.
         modificado = False
@@ -376,14 +376,14 @@ Public Class frm_instal_cpi
         ' In free-text mode, the XML and RTF are generated under the Plantilla name, and
         ' nombre_rtf keeps the form's own file name for the rename below. In guided mode, each
         ' panel's XML is concatenated in paneles_control order.
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             nombre_rtf = arch_rtf
             arch_rtf = Plantilla
             ' texto_memoria starts as Nothing. Concatenation treats Nothing as an empty string. If
             ' neither radio button is checked, only the empty <informe> wrapper is written.
             texto_memoria = texto_memoria & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_cpi", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
-        ElseIf Quavirix_01_asistencia.Checked = True Then
+        ElseIf Radio_01_asistencia.Checked = True Then
             For contador = 0 To paneles_control.Length - 1
                 texto_memoria = texto_memoria & clase_xml.xml_panel(paneles_control(contador).panel, paneles_control(contador).tabla)
             Next
@@ -406,7 +406,7 @@ Public Class frm_instal_cpi
         FicheroXML.Close()
         clase_xml.gen_rtf(arch_rtf, dir_rtf, True, False, False, False, False, False, "", True)
 
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             fich_rtf = ruta_proyecto & dir_rtf & System.IO.Path.DirectorySeparatorChar & nombre_rtf & "_gen.rtf"
             fich_rtf_pen_eje = ruta_proyecto & dir_rtf & System.IO.Path.DirectorySeparatorChar & arch_rtf & "_gen.rtf"
             fichero_archivo_rtf = ruta_proyecto & dir_rtf & System.IO.Path.DirectorySeparatorChar & arch_rtf
@@ -695,9 +695,9 @@ Public Class frm_instal_cpi
 
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         ' Hides the free-text editor and inserts the guided panels after Panel0.
-        If Quavirix_01_asistencia.Checked = True Then
+        If Radio_01_asistencia.Checked = True Then
             TPanel.ocultar_des()
             TPanel.Visible = False
             ' Each call anchors on the panel inserted by the previous call, so this order must
@@ -714,10 +714,10 @@ Public Class frm_instal_cpi
     End Sub
 
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
         ' Each removal is ignored if the panel is not currently listed, so this is harmless when
         ' the guided panels were never added.
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             Quitar_Panel(Panel5)
             Quitar_Panel(Panel4)
             Quitar_Panel(Panel3)

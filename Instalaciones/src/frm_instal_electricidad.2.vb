@@ -70,7 +70,7 @@ Partial Public Class frm_instal_electricidad
                 Lbl_P06_01.Visible = False
             Case Else
                 Lbl_P06_01.Visible = True
-                Quavirix_01_texto.Checked = True
+                Radio_01_texto.Checked = True
                 Gbx_tipo_justificacion.Visible = False
 
         End Select

@@ -200,7 +200,7 @@ Partial Public Class frm_instal_electricidad
 
         ' In text mode the report is built under the Plantilla name. The catalog name is kept in
         ' ruta_padre so that the output can be renamed to it at the end.
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             ruta_padre = aux_nombre_fichero
 
             aux_nombre_fichero = Plantilla
@@ -209,7 +209,7 @@ Partial Public Class frm_instal_electricidad
             ' string, so &= needs no prior initialisation.
             nombre_xml_documento &= "<titulo_rtf>" & pasar_texto_a_texto_xml_rtf(Me.mostrar_mensaje("titulo_electricidade", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
 
-        ElseIf Quavirix_01_asistencia.Checked Then
+        ElseIf Radio_01_asistencia.Checked Then
             ' Panels contribute their XML in array order, followed by the loose text boxes, the
             ' conductors and the location and promoter elements.
             For i As Integer = 0 To paneles_control.Length - 1
@@ -274,7 +274,7 @@ Partial Public Class frm_instal_electricidad
             funciones.funciones.reemplaza_simbolo_rtf(ruta_proyecto & ruta_directorio & "\" & aux_nombre_fichero & "_gen.rtf", cadena_buscada, cadena_reemplazo)
         End If
 
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Dim fichero_bueno As String
             Dim fichero_malo As String
             Dim NombreDocumento As String = ruta_proyecto & ruta_directorio & IO.Path.DirectorySeparatorChar & aux_nombre_fichero
@@ -459,10 +459,10 @@ Partial Public Class frm_instal_electricidad
 
     ''' <summary>
     ''' This handler acts only on the checked side. Leaving assisted mode is handled by
-    ''' Quavirix_01_texto_CheckedChanged.
+    ''' Radio_01_texto_CheckedChanged.
     ''' </summary>
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
 
             Me.TPanel.Visible = False
@@ -482,8 +482,8 @@ Partial Public Class frm_instal_electricidad
         End If
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Quavirix_01_texto.Checked Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Radio_01_texto.Checked Then
             Quitar_Panel(Me.Panel7)
             Quitar_Panel(Me.Panel6)
             Quitar_Panel(Me.Panel5)

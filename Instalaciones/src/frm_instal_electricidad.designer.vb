@@ -38,8 +38,8 @@ Partial Class frm_instal_electricidad
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Lkl_Seguinte As System.Windows.Forms.LinkLabel
     Friend WithEvents Lkl_Anterior As System.Windows.Forms.LinkLabel

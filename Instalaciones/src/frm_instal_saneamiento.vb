@@ -101,9 +101,9 @@ Public Class frm_instal_saneamiento
             Case Else
                 Me.Lbl_P06_01.Visible = True
                 Me.progressCaracteristicas.Visible = False
-                ' Setting Checked here runs Quavirix_01_texto_CheckedChanged, which shows the free-text
+                ' Setting Checked here runs Radio_01_texto_CheckedChanged, which shows the free-text
                 ' editor and sets modificado.
-                Me.Quavirix_01_texto.Checked = True
+                Me.Radio_01_texto.Checked = True
                 Me.Gbx_tipo_justificacion.Visible = False
         End Select
         comprobar_lb_siguiente_y_anterior()
@@ -318,11 +318,11 @@ Handles Lkl_Anterior.LinkClicked
         Dim info_txt As String
         ' In free-text mode the XML holds only the title and is written under the Plantilla name.
         ' title keeps the catalogue file name for the rename at the end.
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             title = formato_texto
             formato_texto = Plantilla
             info_txt &= "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_saneamento", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
-        ElseIf Quavirix_01_asistencia.Checked = True Then
+        ElseIf Radio_01_asistencia.Checked = True Then
             Dim i As Integer
             For i = 0 To paneles_control.Length - 1
                 info_txt &= clase_xml.xml_panel(paneles_control(i).panel, paneles_control(i).tabla)
@@ -345,7 +345,7 @@ Handles Lkl_Anterior.LinkClicked
         escritor_xml.Close()
 
         clase_xml.gen_rtf(formato_texto, directorio_txt, True, False, False, False, False, False, "", True)
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             Dim origen As String = ruta_proyecto & directorio_txt & Path.DirectorySeparatorChar & title & "_gen.rtf"
             Dim destino As String = ruta_proyecto & directorio_txt & Path.DirectorySeparatorChar & formato_texto & "_gen.rtf"
             Dim txt_box As String = ruta_proyecto & directorio_txt & Path.DirectorySeparatorChar & formato_texto
@@ -517,9 +517,9 @@ Handles Lkl_Anterior.LinkClicked
         WinImageButton1_Click(sender, e)
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
 
-        If Quavirix_01_asistencia.Checked = True Then
+        If Radio_01_asistencia.Checked = True Then
             TPanel.ocultar_des()
             TPanel.Visible = False
 
@@ -541,8 +541,8 @@ Handles Lkl_Anterior.LinkClicked
 
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Quavirix_01_texto.Checked = True Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Radio_01_texto.Checked = True Then
             ' Removing from the last step backwards means each call takes the final entry, so
             ' nothing has to be shifted.
             Quitar_Panel(Panel10)

@@ -127,9 +127,9 @@ Public Class frm_instal_teleco
             Case Else
                 Me.Lbl_P06_01.Visible = True
                 Me.progressCaracteristicas.Visible = False
-                ' Checking this fires Quavirix_01_texto_CheckedChanged, which shows TPanel and sets
+                ' Checking this fires Radio_01_texto_CheckedChanged, which shows TPanel and sets
                 ' modificado.
-                Me.Quavirix_01_texto.Checked = True
+                Me.Radio_01_texto.Checked = True
                 Me.Gbx_tipo_justificacion.Visible = False
         End Select
 
@@ -411,7 +411,7 @@ Public Class frm_instal_teleco
         Dim datos_xml As String
         Dim texto_aux As String
         Dim archivo As IO.StreamWriter
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             rtf_antiguo = ruta_plantilla
             ruta_plantilla = Plantilla
             'generamos el archivo xml:
@@ -422,7 +422,7 @@ Public Class frm_instal_teleco
             ' The custom-text XML carries only the title. The body text is inserted into the RTF
             ' after generation.
             str_datos = str_datos & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(texto_aux) & "</titulo_rtf>"
-        ElseIf Quavirix_01_asistencia.Checked Then
+        ElseIf Radio_01_asistencia.Checked Then
             ' str_datos starts as Nothing, which & treats as an empty string. If neither option is
             ' checked, the file gets an empty informe element.
             str_datos = str_datos & tablas_numero_viviendas(If(Tb_num_viviendas.Text = "", 1, CInt(Val(Tb_num_viviendas.Text))))
@@ -461,7 +461,7 @@ Public Class frm_instal_teleco
         'Cambiar los textos que tiene el usuario en el formulario.
         'Traemos esos textos en un archivo rtf temporal.
         'Abrimos el rtf temporal y traemos el texto, abrimos el que vamos a cambiar y excuchamos el texto..
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Dim ruta_rtf As String
             Dim ruta_rtf_temp As String
             Dim ruta_txt As String
@@ -691,9 +691,9 @@ Public Class frm_instal_teleco
     End Sub
 #End Region
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         'ocultar
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
             TPanel.Visible = False
             'mostrar el texto para asistente.
@@ -704,10 +704,10 @@ Public Class frm_instal_teleco
         End If
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
 
         'ocultar asistente.
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Quitar_Panel(Me.Panel3)
             Quitar_Panel(Me.Panel2)
             Quitar_Panel(Me.Panel1)

@@ -227,8 +227,8 @@ Partial Class frm_LE_Agentes
         Me.TextControl_011 = New controles.TextControl_01
         Me.Gbx_tipo_justificacion = New controles.Groupb
         Me.Label5 = New System.Windows.Forms.Label
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat
-        Me.Quavirix_01_texto = New controles.control_radio_flat
+        Me.Radio_01_asistencia = New controles.control_radio_flat
+        Me.Radio_01_texto = New controles.control_radio_flat
         Me.WinRoundPanel1.SuspendLayout()
         Me.Groupb1.SuspendLayout()
         Me.Panel_Titulo_seccion_01.SuspendLayout()

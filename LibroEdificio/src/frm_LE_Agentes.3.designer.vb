@@ -18,12 +18,12 @@ Partial Class frm_LE_Agentes
     Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Lkl_Engadir_01 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel6 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel8 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel9 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Lb_PanelTitulo9_link9 As System.Windows.Forms.Label
     Friend WithEvents Pnl_08_invisible As System.Windows.Forms.Panel

@@ -494,8 +494,8 @@ Partial Public Class frm_LE_Agentes
         '
         Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Me.Gbx_tipo_justificacion.Controls.Add(Me.Label5)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
         Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 24)
         Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -513,32 +513,32 @@ Partial Public Class frm_LE_Agentes
         Me.Label5.TabIndex = 0
         Me.Label5.Text = "¿De que manera desea describir e justificar este documento?"
         '
-        'Quavirix_01_asistencia
+        'Radio_01_asistencia
         '
-        Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_asistencia.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(690, 20)
-        Me.Quavirix_01_asistencia.TabIndex = 3
-        Me.Quavirix_01_asistencia.Tag = "1"
-        Me.Quavirix_01_asistencia.Text = "Mediante asistencia do programa"
+        Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_asistencia.ForeColor = System.Drawing.Color.Black
+        Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Me.Radio_01_asistencia.Size = New System.Drawing.Size(690, 20)
+        Me.Radio_01_asistencia.TabIndex = 3
+        Me.Radio_01_asistencia.Tag = "1"
+        Me.Radio_01_asistencia.Text = "Mediante asistencia do programa"
         '
-        'Quavirix_01_texto
+        'Radio_01_texto
         '
-        Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Me.Quavirix_01_texto.Size = New System.Drawing.Size(690, 20)
-        Me.Quavirix_01_texto.TabIndex = 2
-        Me.Quavirix_01_texto.Tag = "2"
-        Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_texto.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_01_texto.Name = "Radio_01_texto"
+        Me.Radio_01_texto.Size = New System.Drawing.Size(690, 20)
+        Me.Radio_01_texto.TabIndex = 2
+        Me.Radio_01_texto.Tag = "2"
+        Me.Radio_01_texto.Text = "Mediante texto personalizado"
         '
         'frm_LE_Agentes
         '

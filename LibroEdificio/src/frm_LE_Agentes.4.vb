@@ -415,14 +415,14 @@ Partial Public Class frm_LE_Agentes
 
         ' When the text box is ticked, fichero temporarily holds the template name. montar_xml and
         ' gen_rtf both read fichero, so the swap must happen before either of them runs.
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Fich_XSLT = Me.fichero
             Me.fichero = Me.Plantilla
         End If
         montar_xml()
         _xml.gen_rtf(Me.fichero, directorio, False, False, False, False, False, False, "", True)
 
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             ' With the box ticked, the output was generated under the template name, so its
             ' "_gen.rtf" is renamed here to the form's own file name, which the rest of the
             ' program expects.
@@ -469,9 +469,9 @@ Partial Public Class frm_LE_Agentes
         cadea = cadea & "<?xml-stylesheet href=""24-NBE_CT-79KG.xslt"" type=""text/xsl""?><informe>"
 
         cadea = cadea & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(lb_titulo.Text) & "</titulo_rtf>"
-        ' The agents block is only written when Quavirix_01_asistencia is ticked. Otherwise the report
+        ' The agents block is only written when Radio_01_asistencia is ticked. Otherwise the report
         ' holds just the title.
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
             cadea = cadea + "<agentes>"
             cadea += xmlAgente(Ctrl_ListaAxente1, Enumerado_tipo_axente_LOE.Promotor)
             cadea += xmlAgente(Ctrl_ListaAxente_Proyectista, Enumerado_tipo_axente_LOE.Proyectista)

@@ -278,18 +278,18 @@ Partial Public Class frm_LE_Agentes
     End Sub
 
 #End Region
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        Sub_Quavirix_01_asistencia()
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        Sub_Radio_01_asistencia()
     End Sub
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        Sub_Quavirix_01_asistencia()
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        Sub_Radio_01_asistencia()
     End Sub
     ''' <summary>
     ''' Both radio buttons call this method, so one switch may run it twice. The branch depends on
     ''' which button is Checked, not on the sender. If neither is checked, nothing changes.
     ''' </summary>
-    Private Sub Sub_Quavirix_01_asistencia()
-        If Me.Quavirix_01_asistencia.Checked Then
+    Private Sub Sub_Radio_01_asistencia()
+        If Me.Radio_01_asistencia.Checked Then
             ' Each call passes the panel from the previous call as its second argument, starting
             ' from PanelAgente0. The calls therefore run title 1, content 1, title 2, content 2,
             ' and so on up to 9. A new section must be inserted into this chain in order.
@@ -319,7 +319,7 @@ Partial Public Class frm_LE_Agentes
             Me.progressCaracteristicas.Visible = True
             Me.Lkl_anterior.Visible = True
             Me.Lkl_seguinte.Visible = True
-        ElseIf Me.Quavirix_01_texto.Checked Then
+        ElseIf Me.Radio_01_texto.Checked Then
             ' The text view removes the title and content panels but leaves PanelAgente0 in place.
             Quitar_Panel(Panel_Titulo_seccion_01)
             Quitar_Panel(Panel_Titulo_seccion_02)

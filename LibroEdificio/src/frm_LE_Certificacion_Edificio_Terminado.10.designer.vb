@@ -367,8 +367,8 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Me.Groupb4.Controls.Add(Me.Control_informacion5)
         Me.Groupb4.Controls.Add(Me.Control_informacion4)
         Me.Groupb4.Controls.Add(Me.Control_informacion3)
-        Me.Groupb4.Controls.Add(Me.Quavirix_P00_01_Si_A)
-        Me.Groupb4.Controls.Add(Me.Quavirix_P00_01_Si_B)
+        Me.Groupb4.Controls.Add(Me.Radio_P00_01_Si_A)
+        Me.Groupb4.Controls.Add(Me.Radio_P00_01_Si_B)
         Me.Groupb4.Controls.Add(Me.Label4)
         Me.Groupb4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb4.Location = New System.Drawing.Point(-1, -8)
@@ -444,26 +444,26 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Me.Control_informacion3.Name = "Control_informacion3"
         Me.Control_informacion3.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion3.TabIndex = 385
-        Me.Quavirix_P00_01_Si_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_Si_A.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_Si_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_Si_A.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_Si_A.Location = New System.Drawing.Point(26, 134)
-        Me.Quavirix_P00_01_Si_A.Name = "Quavirix_P00_01_Si_A"
-        Me.Quavirix_P00_01_Si_A.Size = New System.Drawing.Size(398, 23)
-        Me.Quavirix_P00_01_Si_A.TabIndex = 382
-        Me.Quavirix_P00_01_Si_A.Tag = "1"
-        Me.Quavirix_P00_01_Si_A.Text = "b) Opción general, de carácter prestacional."
-        Me.Quavirix_P00_01_Si_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_Si_B.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_Si_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_Si_B.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_Si_B.Location = New System.Drawing.Point(26, 100)
-        Me.Quavirix_P00_01_Si_B.Name = "Quavirix_P00_01_Si_B"
-        Me.Quavirix_P00_01_Si_B.Size = New System.Drawing.Size(392, 23)
-        Me.Quavirix_P00_01_Si_B.TabIndex = 383
-        Me.Quavirix_P00_01_Si_B.Tag = "2"
-        Me.Quavirix_P00_01_Si_B.Text = "a) Opción simplificada, de carácter prescriptivo."
+        Me.Radio_P00_01_Si_A.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_Si_A.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_Si_A.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_Si_A.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_Si_A.Location = New System.Drawing.Point(26, 134)
+        Me.Radio_P00_01_Si_A.Name = "Radio_P00_01_Si_A"
+        Me.Radio_P00_01_Si_A.Size = New System.Drawing.Size(398, 23)
+        Me.Radio_P00_01_Si_A.TabIndex = 382
+        Me.Radio_P00_01_Si_A.Tag = "1"
+        Me.Radio_P00_01_Si_A.Text = "b) Opción general, de carácter prestacional."
+        Me.Radio_P00_01_Si_B.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_Si_B.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_Si_B.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_Si_B.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_Si_B.Location = New System.Drawing.Point(26, 100)
+        Me.Radio_P00_01_Si_B.Name = "Radio_P00_01_Si_B"
+        Me.Radio_P00_01_Si_B.Size = New System.Drawing.Size(392, 23)
+        Me.Radio_P00_01_Si_B.TabIndex = 383
+        Me.Radio_P00_01_Si_B.Tag = "2"
+        Me.Radio_P00_01_Si_B.Text = "a) Opción simplificada, de carácter prescriptivo."
         Me.Label4.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(16, 38)
         Me.Label4.Name = "Label4"
@@ -473,8 +473,8 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         "gética del edificio?"
         Me.Gb_P00_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Gb_P00_01.Controls.Add(Me.Control_informacion2)
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_P00_01_Si)
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_P00_01_No)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_P00_01_Si)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_P00_01_No)
         Me.Gb_P00_01.Controls.Add(Me.Label5)
         Me.Gb_P00_01.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P00_01.Location = New System.Drawing.Point(12, 32)
@@ -490,26 +490,26 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         Me.Control_informacion2.Name = "Control_informacion2"
         Me.Control_informacion2.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion2.TabIndex = 382
-        Me.Quavirix_P00_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_Si.Location = New System.Drawing.Point(32, 84)
-        Me.Quavirix_P00_01_Si.Name = "Quavirix_P00_01_Si"
-        Me.Quavirix_P00_01_Si.Size = New System.Drawing.Size(358, 23)
-        Me.Quavirix_P00_01_Si.TabIndex = 380
-        Me.Quavirix_P00_01_Si.Tag = "1"
-        Me.Quavirix_P00_01_Si.Text = "Sí"
-        Me.Quavirix_P00_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_No.Location = New System.Drawing.Point(32, 108)
-        Me.Quavirix_P00_01_No.Name = "Quavirix_P00_01_No"
-        Me.Quavirix_P00_01_No.Size = New System.Drawing.Size(358, 23)
-        Me.Quavirix_P00_01_No.TabIndex = 381
-        Me.Quavirix_P00_01_No.Tag = "2"
-        Me.Quavirix_P00_01_No.Text = "No"
+        Me.Radio_P00_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_Si.Location = New System.Drawing.Point(32, 84)
+        Me.Radio_P00_01_Si.Name = "Radio_P00_01_Si"
+        Me.Radio_P00_01_Si.Size = New System.Drawing.Size(358, 23)
+        Me.Radio_P00_01_Si.TabIndex = 380
+        Me.Radio_P00_01_Si.Tag = "1"
+        Me.Radio_P00_01_Si.Text = "Sí"
+        Me.Radio_P00_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_No.Location = New System.Drawing.Point(32, 108)
+        Me.Radio_P00_01_No.Name = "Radio_P00_01_No"
+        Me.Radio_P00_01_No.Size = New System.Drawing.Size(358, 23)
+        Me.Radio_P00_01_No.TabIndex = 381
+        Me.Radio_P00_01_No.Tag = "2"
+        Me.Radio_P00_01_No.Text = "No"
         Me.Label5.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(14, 44)
         Me.Label5.Name = "Label5"

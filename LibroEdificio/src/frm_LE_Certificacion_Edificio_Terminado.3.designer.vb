@@ -1,7 +1,7 @@
 Partial Class frm_LE_Certificacion_Edificio_Terminado
     Inherits formulario_resx.form_resx
 
-    Friend WithEvents Quavirix_P00_01_Si_B As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_Si_B As controles.control_radio_flat
     Friend WithEvents Label1_zona_vivienda As System.Windows.Forms.Label
     Friend WithEvents Label1_zona_edificio As System.Windows.Forms.Label
     Friend WithEvents Panel1_b As System.Windows.Forms.Panel

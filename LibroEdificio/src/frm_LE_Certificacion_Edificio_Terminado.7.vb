@@ -332,11 +332,11 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' Panel1, and Panel1_bb before Panel1_b. Only building types 1 to 5 get the simplified panels.
     ''' Any other type shows the warning instead.
     ''' </summary>
-    Private Sub Quavirix_P00_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_Si.CheckedChanged
-        If Quavirix_P00_01_Si.Checked Then
+    Private Sub Radio_P00_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_Si.CheckedChanged
+        If Radio_P00_01_Si.Checked Then
             TPanel_P00_01.mostrar_des()
             TPanel_P00_01.Visible = True
-            If Quavirix_P00_01_Si_B.Checked Then 'divide segun tipo de edificio
+            If Radio_P00_01_Si_B.Checked Then 'divide segun tipo de edificio
                 Select Case _ProyectoTipoEdificio
                     Case 1, 2, 3, 4, 5
                         Poner_Panel(Panel0_simplificada, Panel_Titulo_seccion_02)
@@ -351,7 +351,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
             End If
             'proyectos complejos
 
-            If Quavirix_P00_01_Si_A.Checked Then
+            If Radio_P00_01_Si_A.Checked Then
                 Poner_Panel(Panel1_bb, Panel_Titulo_seccion_02)
                 Poner_Panel(Panel1_b, Panel1_bb)
             Else
@@ -377,21 +377,21 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
     ''' </summary>
     Private Function xml_Panel00() As String
 
-        If Quavirix_P00_01_Si.Checked Then
+        If Radio_P00_01_Si.Checked Then
             xml_Panel00 &= "<certificacion>" + leer_arquivo_resx("certificacion_aplicacion_si", idiomaToInt(), "Textos_xml_LE", False) + "</certificacion>"
-            If Quavirix_P00_01_Si_A.Checked Then
+            If Radio_P00_01_Si_A.Checked Then
                 xml_Panel00 &= "<texto_certificacion>" + leer_arquivo_resx("certificacion_aplicacion_general", idiomaToInt(), "Textos_xml_LE", False) + "</texto_certificacion>"
-            ElseIf Quavirix_P00_01_Si_B.Checked Then
+            ElseIf Radio_P00_01_Si_B.Checked Then
                 xml_Panel00 &= "<texto_certificacion>" + leer_arquivo_resx("certificacion_aplicacion_simplificada", idiomaToInt(), "Textos_xml_LE", False) + "</texto_certificacion>"
             End If
-        ElseIf Quavirix_P00_01_No.Checked Then
+        ElseIf Radio_P00_01_No.Checked Then
             xml_Panel00 &= "<certificacion>" + leer_arquivo_resx("certificacion_aplicacion_no", idiomaToInt(), "Textos_xml_LE", False) + "</certificacion>"
         End If
 
     End Function
 
-    Private Sub Quavirix_P00_01_Si_B_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_Si_B.CheckedChanged
-        If Quavirix_P00_01_Si.Checked And Quavirix_P00_01_Si_B.Checked Then 'divide segun tipo de edificio
+    Private Sub Radio_P00_01_Si_B_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_Si_B.CheckedChanged
+        If Radio_P00_01_Si.Checked And Radio_P00_01_Si_B.Checked Then 'divide segun tipo de edificio
             Select Case _ProyectoTipoEdificio
                 Case 1, 2, 3, 4, 5
                     Poner_Panel(Panel0_simplificada, Panel_Titulo_seccion_02)
@@ -410,9 +410,9 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
         End If
     End Sub
 
-    Private Sub Quavirix_P00_01_Si_A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_Si_A.CheckedChanged
+    Private Sub Radio_P00_01_Si_A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_Si_A.CheckedChanged
         'proyectos complejos
-        If Quavirix_P00_01_Si.Checked And Quavirix_P00_01_Si_A.Checked Then
+        If Radio_P00_01_Si.Checked And Radio_P00_01_Si_A.Checked Then
             Poner_Panel(Panel1_bb, Panel_Titulo_seccion_02)
             Poner_Panel(Panel1_b, Panel1_bb)
         Else

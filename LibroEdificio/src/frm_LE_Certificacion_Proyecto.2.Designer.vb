@@ -62,8 +62,8 @@ Partial Class frm_LE_Certificacion_Proyecto
     Friend WithEvents Groupb4 As controles.Groupb
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Gb_P00_01 As controles.Groupb
-    Friend WithEvents Quavirix_P00_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_No As controles.control_radio_flat
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P00_01_Si_A As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_Si_A As controles.control_radio_flat
 End Class

@@ -292,13 +292,13 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         Me.Control_informacion5 = New controles.Control_informacion
         Me.Control_informacion4 = New controles.Control_informacion
         Me.Control_informacion3 = New controles.Control_informacion
-        Me.Quavirix_P00_01_Si_A = New controles.control_radio_flat
-        Me.Quavirix_P00_01_Si_B = New controles.control_radio_flat
+        Me.Radio_P00_01_Si_A = New controles.control_radio_flat
+        Me.Radio_P00_01_Si_B = New controles.control_radio_flat
         Me.Label4 = New System.Windows.Forms.Label
         Me.Gb_P00_01 = New controles.Groupb
         Me.Control_informacion2 = New controles.Control_informacion
-        Me.Quavirix_P00_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P00_01_No = New controles.control_radio_flat
+        Me.Radio_P00_01_Si = New controles.control_radio_flat
+        Me.Radio_P00_01_No = New controles.control_radio_flat
         Me.Label5 = New System.Windows.Forms.Label
         Me.Panel1_b = New System.Windows.Forms.Panel
         Me.Groupb1 = New controles.Groupb

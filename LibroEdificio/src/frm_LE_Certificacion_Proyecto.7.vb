@@ -601,14 +601,14 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 #Region " Panel 0 "
 
     ' Panel 0
-    Private Sub Quavirix_P00_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_Si.CheckedChanged
+    Private Sub Radio_P00_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_Si.CheckedChanged
 
-        If Quavirix_P00_01_Si.Checked Then
+        If Radio_P00_01_Si.Checked Then
 
             TPanel_P00_01.mostrar_des()
             TPanel_P00_01.Visible = True
 
-            If Quavirix_P00_01_Si_B.Checked Then
+            If Radio_P00_01_Si_B.Checked Then
                 ' The simplified section is only laid out for building types 1 to 5. Any other
                 ' type shows the warning and adds no panels.
                 Select Case _ProyectoTipoEdificio
@@ -631,7 +631,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
                 Quitar_Panel(Panel1)
             End If
 
-            If Quavirix_P00_01_Si_A.Checked Then
+            If Radio_P00_01_Si_A.Checked Then
                 ' Panel1_b takes Panel1_bb as its reference, so Panel1_bb is put in first.
                 Poner_Panel(Panel1_bb, Panel_Titulo_seccion_02)
                 Poner_Panel(Panel1_b, Panel1_bb)
@@ -658,7 +658,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     Private Function xml_Panel00() As String
 
         Dim txt_xml As String
-        If Quavirix_P00_01_Si.Checked Then
+        If Radio_P00_01_Si.Checked Then
 
 
             txt_xml += "<certificacion>" & _
@@ -667,7 +667,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
                 "</certificacion>"
 
             ' When both A and B are checked, only the general text (A) is written.
-            If Quavirix_P00_01_Si_A.Checked Then
+            If Radio_P00_01_Si_A.Checked Then
 
 
                 txt_xml += "<texto_certificacion>" & _
@@ -675,7 +675,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
                                 "Textos_xml_LE", False) & _
                 "</texto_certificacion>"
 
-            ElseIf Quavirix_P00_01_Si_B.Checked Then
+            ElseIf Radio_P00_01_Si_B.Checked Then
 
 
                 txt_xml += "<texto_certificacion>" & _
@@ -685,7 +685,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
 
             End If
 
-        ElseIf Quavirix_P00_01_No.Checked Then
+        ElseIf Radio_P00_01_No.Checked Then
 
 
             txt_xml += "<certificacion>" & _

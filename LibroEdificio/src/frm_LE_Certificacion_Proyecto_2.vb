@@ -20,10 +20,10 @@ Partial Public Class frm_LE_Certificacion_Proyecto
     Public Delegate Sub eventoControlCapituloEventHandler(ByVal iCapitulo As Integer)
 #End Region
 
-    Private Sub Quavirix_P00_01_Si_B_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_Si_B.CheckedChanged
+    Private Sub Radio_P00_01_Si_B_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_Si_B.CheckedChanged
         ' The simplified section needs both checkboxes ticked. Only building types 1–5 get its
         ' panels, and any other type shows a warning instead.
-        If Quavirix_P00_01_Si.Checked And Quavirix_P00_01_Si_B.Checked = True Then
+        If Radio_P00_01_Si.Checked And Radio_P00_01_Si_B.Checked = True Then
             Select Case _ProyectoTipoEdificio
                 Case 1, 2, 3, 4, 5
                     Poner_Panel(Panel0_simplificada, Panel_Titulo_seccion_02)
@@ -47,8 +47,8 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         End If
     End Sub
 
-    Private Sub Quavirix_P00_01_Si_A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_Si_A.CheckedChanged
-        If Quavirix_P00_01_Si.Checked And Quavirix_P00_01_Si_A.Checked = True Then
+    Private Sub Radio_P00_01_Si_A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_Si_A.CheckedChanged
+        If Radio_P00_01_Si.Checked And Radio_P00_01_Si_A.Checked = True Then
             Poner_Panel(Panel1_bb, Panel_Titulo_seccion_02)
             ' Panel1_b is placed against Panel1_bb, so Panel1_bb goes in first.
             Poner_Panel(Panel1_b, Panel1_bb)

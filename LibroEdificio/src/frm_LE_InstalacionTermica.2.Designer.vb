@@ -22,8 +22,8 @@ Partial Class frm_LE_InstalacionTermica
         Me.Label6 = New System.Windows.Forms.Label
         Me.Gb_P00_01 = New controles.Groupb
         Me.Control_informacion_info_04 = New controles.Control_informacion
-        Me.Quavirix_P00_01_separata = New controles.control_radio_flat
-        Me.Quavirix_P00_01_escaneado = New controles.control_radio_flat
+        Me.Radio_P00_01_separata = New controles.control_radio_flat
+        Me.Radio_P00_01_escaneado = New controles.control_radio_flat
         Me.TPanel_P00_03 = New controles.TransPanel(Me.components)
         Me.Groupb6 = New controles.Groupb
         Me.btn_P00_03 = New System.Windows.Forms.Button
@@ -34,13 +34,13 @@ Partial Class frm_LE_InstalacionTermica
         Me.Ctrl_ListaImaxen_P00_02 = New ctrl_ListaImaxen
         Me.Groupb3 = New controles.Groupb
         Me.Control_informacion_info_03 = New controles.Control_informacion
-        Me.Quavirix_P00_03_separata = New controles.control_radio_flat
-        Me.Quavirix_P00_03_escaneado = New controles.control_radio_flat
+        Me.Radio_P00_03_separata = New controles.control_radio_flat
+        Me.Radio_P00_03_escaneado = New controles.control_radio_flat
         Me.Label5 = New System.Windows.Forms.Label
         Me.Groupb2 = New controles.Groupb
         Me.Control_informacion_info_05 = New controles.Control_informacion
-        Me.Quavirix_P00_02_separata = New controles.control_radio_flat
-        Me.Quavirix_P00_02_escaneado = New controles.control_radio_flat
+        Me.Radio_P00_02_separata = New controles.control_radio_flat
+        Me.Radio_P00_02_escaneado = New controles.control_radio_flat
         Me.Panel4_new = New System.Windows.Forms.Panel
         Me.Label1 = New System.Windows.Forms.Label
         Me.TPanel_P04_01 = New controles.TransPanel(Me.components)
@@ -49,16 +49,16 @@ Partial Class frm_LE_InstalacionTermica
         Me.Ctrl_ListaImaxen_P04_01 = New ctrl_ListaImaxen
         Me.Gb_P04_01 = New controles.Groupb
         Me.Control_informacion_info_01 = New controles.Control_informacion
-        Me.Quavirix_P04_01_Separata = New controles.control_radio_flat
-        Me.Quavirix_P04_01_escaneado = New controles.control_radio_flat
+        Me.Radio_P04_01_Separata = New controles.control_radio_flat
+        Me.Radio_P04_01_escaneado = New controles.control_radio_flat
         Me.TPanel_P03_01 = New controles.TransPanel(Me.components)
         Me.Groupb9 = New controles.Groupb
         Me.btn_P03_01 = New System.Windows.Forms.Button
         Me.Ctrl_ListaImaxen_P03_01 = New ctrl_ListaImaxen
         Me.Gb_P03_01 = New controles.Groupb
         Me.Control_informacion_info_02 = New controles.Control_informacion
-        Me.Quavirix_P03_01_Separata = New controles.control_radio_flat
-        Me.Quavirix_P03_01_escaneado = New controles.control_radio_flat
+        Me.Radio_P03_01_Separata = New controles.control_radio_flat
+        Me.Radio_P03_01_escaneado = New controles.control_radio_flat
         Me.Panel_Titulo_seccion_01 = New System.Windows.Forms.Panel
         Me.Label260 = New System.Windows.Forms.Label
         Me.Label257 = New System.Windows.Forms.Label
@@ -144,8 +144,8 @@ Partial Class frm_LE_InstalacionTermica
         Me.Ctrl_ListaImaxen_P05_01 = New ctrl_ListaImaxen
         Me.Gb_P05_01 = New controles.Groupb
         Me.Control_informacion_info_06 = New controles.Control_informacion
-        Me.Quavirix_P05_01_Separata = New controles.control_radio_flat
-        Me.Quavirix_P05_01_escaneado = New controles.control_radio_flat
+        Me.Radio_P05_01_Separata = New controles.control_radio_flat
+        Me.Radio_P05_01_escaneado = New controles.control_radio_flat
         Me.WinRoundPanel1.SuspendLayout()
         Me.Panel0.SuspendLayout()
         Me.TPanel_P00_01.SuspendLayout()
@@ -384,8 +384,8 @@ Partial Class frm_LE_InstalacionTermica
         '
         Me.Gb_P00_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Gb_P00_01.Controls.Add(Me.Control_informacion_info_04)
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_P00_01_separata)
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_P00_01_escaneado)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_P00_01_separata)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_P00_01_escaneado)
         Me.Gb_P00_01.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P00_01.Location = New System.Drawing.Point(15, 24)
         Me.Gb_P00_01.Name = "Gb_P00_01"
@@ -404,31 +404,31 @@ Partial Class frm_LE_InstalacionTermica
         Me.Control_informacion_info_04.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_info_04.TabIndex = 382
         '
-        'Quavirix_P00_01_separata
+        'Radio_P00_01_separata
         '
-        Me.Quavirix_P00_01_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_separata.Location = New System.Drawing.Point(22, 62)
-        Me.Quavirix_P00_01_separata.Name = "Quavirix_P00_01_separata"
-        Me.Quavirix_P00_01_separata.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P00_01_separata.TabIndex = 380
-        Me.Quavirix_P00_01_separata.Tag = "1"
-        Me.Quavirix_P00_01_separata.Text = "Incorporar separata"
+        Me.Radio_P00_01_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_separata.Location = New System.Drawing.Point(22, 62)
+        Me.Radio_P00_01_separata.Name = "Radio_P00_01_separata"
+        Me.Radio_P00_01_separata.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P00_01_separata.TabIndex = 380
+        Me.Radio_P00_01_separata.Tag = "1"
+        Me.Radio_P00_01_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P00_01_escaneado
+        'Radio_P00_01_escaneado
         '
-        Me.Quavirix_P00_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_escaneado.Location = New System.Drawing.Point(22, 88)
-        Me.Quavirix_P00_01_escaneado.Name = "Quavirix_P00_01_escaneado"
-        Me.Quavirix_P00_01_escaneado.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P00_01_escaneado.TabIndex = 381
-        Me.Quavirix_P00_01_escaneado.Tag = "2"
-        Me.Quavirix_P00_01_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P00_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_escaneado.Location = New System.Drawing.Point(22, 88)
+        Me.Radio_P00_01_escaneado.Name = "Radio_P00_01_escaneado"
+        Me.Radio_P00_01_escaneado.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P00_01_escaneado.TabIndex = 381
+        Me.Radio_P00_01_escaneado.Tag = "2"
+        Me.Radio_P00_01_escaneado.Text = "Incorporar separata y escaneado"
         '
         'TPanel_P00_03
         '
@@ -540,8 +540,8 @@ Partial Class frm_LE_InstalacionTermica
         '
         Me.Groupb3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb3.Controls.Add(Me.Control_informacion_info_03)
-        Me.Groupb3.Controls.Add(Me.Quavirix_P00_03_separata)
-        Me.Groupb3.Controls.Add(Me.Quavirix_P00_03_escaneado)
+        Me.Groupb3.Controls.Add(Me.Radio_P00_03_separata)
+        Me.Groupb3.Controls.Add(Me.Radio_P00_03_escaneado)
         Me.Groupb3.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb3.Location = New System.Drawing.Point(15, 24)
         Me.Groupb3.Name = "Groupb3"
@@ -560,31 +560,31 @@ Partial Class frm_LE_InstalacionTermica
         Me.Control_informacion_info_03.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_info_03.TabIndex = 380
         '
-        'Quavirix_P00_03_separata
+        'Radio_P00_03_separata
         '
-        Me.Quavirix_P00_03_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_03_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_03_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_03_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_03_separata.Location = New System.Drawing.Point(22, 62)
-        Me.Quavirix_P00_03_separata.Name = "Quavirix_P00_03_separata"
-        Me.Quavirix_P00_03_separata.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P00_03_separata.TabIndex = 378
-        Me.Quavirix_P00_03_separata.Tag = "1"
-        Me.Quavirix_P00_03_separata.Text = "Incorporar separata"
+        Me.Radio_P00_03_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_03_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_03_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_03_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_03_separata.Location = New System.Drawing.Point(22, 62)
+        Me.Radio_P00_03_separata.Name = "Radio_P00_03_separata"
+        Me.Radio_P00_03_separata.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P00_03_separata.TabIndex = 378
+        Me.Radio_P00_03_separata.Tag = "1"
+        Me.Radio_P00_03_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P00_03_escaneado
+        'Radio_P00_03_escaneado
         '
-        Me.Quavirix_P00_03_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_03_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_03_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_03_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_03_escaneado.Location = New System.Drawing.Point(22, 88)
-        Me.Quavirix_P00_03_escaneado.Name = "Quavirix_P00_03_escaneado"
-        Me.Quavirix_P00_03_escaneado.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P00_03_escaneado.TabIndex = 379
-        Me.Quavirix_P00_03_escaneado.Tag = "2"
-        Me.Quavirix_P00_03_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P00_03_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_03_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_03_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_03_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_03_escaneado.Location = New System.Drawing.Point(22, 88)
+        Me.Radio_P00_03_escaneado.Name = "Radio_P00_03_escaneado"
+        Me.Radio_P00_03_escaneado.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P00_03_escaneado.TabIndex = 379
+        Me.Radio_P00_03_escaneado.Tag = "2"
+        Me.Radio_P00_03_escaneado.Text = "Incorporar separata y escaneado"
         '
         'Label5
         '
@@ -600,8 +600,8 @@ Partial Class frm_LE_InstalacionTermica
         '
         Me.Groupb2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb2.Controls.Add(Me.Control_informacion_info_05)
-        Me.Groupb2.Controls.Add(Me.Quavirix_P00_02_separata)
-        Me.Groupb2.Controls.Add(Me.Quavirix_P00_02_escaneado)
+        Me.Groupb2.Controls.Add(Me.Radio_P00_02_separata)
+        Me.Groupb2.Controls.Add(Me.Radio_P00_02_escaneado)
         Me.Groupb2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb2.Location = New System.Drawing.Point(15, 24)
         Me.Groupb2.Name = "Groupb2"
@@ -620,31 +620,31 @@ Partial Class frm_LE_InstalacionTermica
         Me.Control_informacion_info_05.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_info_05.TabIndex = 380
         '
-        'Quavirix_P00_02_separata
+        'Radio_P00_02_separata
         '
-        Me.Quavirix_P00_02_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_02_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_02_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_02_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_02_separata.Location = New System.Drawing.Point(22, 62)
-        Me.Quavirix_P00_02_separata.Name = "Quavirix_P00_02_separata"
-        Me.Quavirix_P00_02_separata.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P00_02_separata.TabIndex = 378
-        Me.Quavirix_P00_02_separata.Tag = "1"
-        Me.Quavirix_P00_02_separata.Text = "Incorporar separata"
+        Me.Radio_P00_02_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_02_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_02_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_02_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_02_separata.Location = New System.Drawing.Point(22, 62)
+        Me.Radio_P00_02_separata.Name = "Radio_P00_02_separata"
+        Me.Radio_P00_02_separata.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P00_02_separata.TabIndex = 378
+        Me.Radio_P00_02_separata.Tag = "1"
+        Me.Radio_P00_02_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P00_02_escaneado
+        'Radio_P00_02_escaneado
         '
-        Me.Quavirix_P00_02_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_02_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_02_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_02_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_02_escaneado.Location = New System.Drawing.Point(22, 88)
-        Me.Quavirix_P00_02_escaneado.Name = "Quavirix_P00_02_escaneado"
-        Me.Quavirix_P00_02_escaneado.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P00_02_escaneado.TabIndex = 379
-        Me.Quavirix_P00_02_escaneado.Tag = "2"
-        Me.Quavirix_P00_02_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P00_02_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_02_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_02_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_02_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_02_escaneado.Location = New System.Drawing.Point(22, 88)
+        Me.Radio_P00_02_escaneado.Name = "Radio_P00_02_escaneado"
+        Me.Radio_P00_02_escaneado.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P00_02_escaneado.TabIndex = 379
+        Me.Radio_P00_02_escaneado.Tag = "2"
+        Me.Radio_P00_02_escaneado.Text = "Incorporar separata y escaneado"
         '
         'Panel4_new
         '
@@ -725,8 +725,8 @@ Partial Class frm_LE_InstalacionTermica
         '
         Me.Gb_P04_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Gb_P04_01.Controls.Add(Me.Control_informacion_info_01)
-        Me.Gb_P04_01.Controls.Add(Me.Quavirix_P04_01_Separata)
-        Me.Gb_P04_01.Controls.Add(Me.Quavirix_P04_01_escaneado)
+        Me.Gb_P04_01.Controls.Add(Me.Radio_P04_01_Separata)
+        Me.Gb_P04_01.Controls.Add(Me.Radio_P04_01_escaneado)
         Me.Gb_P04_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P04_01.Location = New System.Drawing.Point(15, 24)
         Me.Gb_P04_01.Name = "Gb_P04_01"
@@ -745,31 +745,31 @@ Partial Class frm_LE_InstalacionTermica
         Me.Control_informacion_info_01.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_info_01.TabIndex = 382
         '
-        'Quavirix_P04_01_Separata
+        'Radio_P04_01_Separata
         '
-        Me.Quavirix_P04_01_Separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_Separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_Separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_Separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_Separata.Location = New System.Drawing.Point(22, 62)
-        Me.Quavirix_P04_01_Separata.Name = "Quavirix_P04_01_Separata"
-        Me.Quavirix_P04_01_Separata.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P04_01_Separata.TabIndex = 380
-        Me.Quavirix_P04_01_Separata.Tag = "1"
-        Me.Quavirix_P04_01_Separata.Text = "Incorporar separata"
+        Me.Radio_P04_01_Separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_Separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_Separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_Separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_Separata.Location = New System.Drawing.Point(22, 62)
+        Me.Radio_P04_01_Separata.Name = "Radio_P04_01_Separata"
+        Me.Radio_P04_01_Separata.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P04_01_Separata.TabIndex = 380
+        Me.Radio_P04_01_Separata.Tag = "1"
+        Me.Radio_P04_01_Separata.Text = "Incorporar separata"
         '
-        'Quavirix_P04_01_escaneado
+        'Radio_P04_01_escaneado
         '
-        Me.Quavirix_P04_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_escaneado.Location = New System.Drawing.Point(22, 88)
-        Me.Quavirix_P04_01_escaneado.Name = "Quavirix_P04_01_escaneado"
-        Me.Quavirix_P04_01_escaneado.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P04_01_escaneado.TabIndex = 381
-        Me.Quavirix_P04_01_escaneado.Tag = "2"
-        Me.Quavirix_P04_01_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P04_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_escaneado.Location = New System.Drawing.Point(22, 88)
+        Me.Radio_P04_01_escaneado.Name = "Radio_P04_01_escaneado"
+        Me.Radio_P04_01_escaneado.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P04_01_escaneado.TabIndex = 381
+        Me.Radio_P04_01_escaneado.Tag = "2"
+        Me.Radio_P04_01_escaneado.Text = "Incorporar separata y escaneado"
         '
         'TPanel_P03_01
         '
@@ -828,8 +828,8 @@ Partial Class frm_LE_InstalacionTermica
         '
         Me.Gb_P03_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Gb_P03_01.Controls.Add(Me.Control_informacion_info_02)
-        Me.Gb_P03_01.Controls.Add(Me.Quavirix_P03_01_Separata)
-        Me.Gb_P03_01.Controls.Add(Me.Quavirix_P03_01_escaneado)
+        Me.Gb_P03_01.Controls.Add(Me.Radio_P03_01_Separata)
+        Me.Gb_P03_01.Controls.Add(Me.Radio_P03_01_escaneado)
         Me.Gb_P03_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P03_01.Location = New System.Drawing.Point(15, 24)
         Me.Gb_P03_01.Name = "Gb_P03_01"
@@ -848,31 +848,31 @@ Partial Class frm_LE_InstalacionTermica
         Me.Control_informacion_info_02.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_info_02.TabIndex = 382
         '
-        'Quavirix_P03_01_Separata
+        'Radio_P03_01_Separata
         '
-        Me.Quavirix_P03_01_Separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_Separata.Location = New System.Drawing.Point(22, 62)
-        Me.Quavirix_P03_01_Separata.Name = "Quavirix_P03_01_Separata"
-        Me.Quavirix_P03_01_Separata.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P03_01_Separata.TabIndex = 380
-        Me.Quavirix_P03_01_Separata.Tag = "1"
-        Me.Quavirix_P03_01_Separata.Text = "Incorporar separata"
+        Me.Radio_P03_01_Separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_Separata.Location = New System.Drawing.Point(22, 62)
+        Me.Radio_P03_01_Separata.Name = "Radio_P03_01_Separata"
+        Me.Radio_P03_01_Separata.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P03_01_Separata.TabIndex = 380
+        Me.Radio_P03_01_Separata.Tag = "1"
+        Me.Radio_P03_01_Separata.Text = "Incorporar separata"
         '
-        'Quavirix_P03_01_escaneado
+        'Radio_P03_01_escaneado
         '
-        Me.Quavirix_P03_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_escaneado.Location = New System.Drawing.Point(22, 88)
-        Me.Quavirix_P03_01_escaneado.Name = "Quavirix_P03_01_escaneado"
-        Me.Quavirix_P03_01_escaneado.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P03_01_escaneado.TabIndex = 381
-        Me.Quavirix_P03_01_escaneado.Tag = "2"
-        Me.Quavirix_P03_01_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P03_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_escaneado.Location = New System.Drawing.Point(22, 88)
+        Me.Radio_P03_01_escaneado.Name = "Radio_P03_01_escaneado"
+        Me.Radio_P03_01_escaneado.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P03_01_escaneado.TabIndex = 381
+        Me.Radio_P03_01_escaneado.Tag = "2"
+        Me.Radio_P03_01_escaneado.Text = "Incorporar separata y escaneado"
         '
         'Panel_Titulo_seccion_01
         '
@@ -1788,8 +1788,8 @@ Partial Class frm_LE_InstalacionTermica
         '
         Me.Gb_P05_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Gb_P05_01.Controls.Add(Me.Control_informacion_info_06)
-        Me.Gb_P05_01.Controls.Add(Me.Quavirix_P05_01_Separata)
-        Me.Gb_P05_01.Controls.Add(Me.Quavirix_P05_01_escaneado)
+        Me.Gb_P05_01.Controls.Add(Me.Radio_P05_01_Separata)
+        Me.Gb_P05_01.Controls.Add(Me.Radio_P05_01_escaneado)
         Me.Gb_P05_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P05_01.Location = New System.Drawing.Point(15, 24)
         Me.Gb_P05_01.Name = "Gb_P05_01"
@@ -1808,31 +1808,31 @@ Partial Class frm_LE_InstalacionTermica
         Me.Control_informacion_info_06.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion_info_06.TabIndex = 382
         '
-        'Quavirix_P05_01_Separata
+        'Radio_P05_01_Separata
         '
-        Me.Quavirix_P05_01_Separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_Separata.Location = New System.Drawing.Point(22, 62)
-        Me.Quavirix_P05_01_Separata.Name = "Quavirix_P05_01_Separata"
-        Me.Quavirix_P05_01_Separata.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P05_01_Separata.TabIndex = 380
-        Me.Quavirix_P05_01_Separata.Tag = "1"
-        Me.Quavirix_P05_01_Separata.Text = "Incorporar separata"
+        Me.Radio_P05_01_Separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_Separata.Location = New System.Drawing.Point(22, 62)
+        Me.Radio_P05_01_Separata.Name = "Radio_P05_01_Separata"
+        Me.Radio_P05_01_Separata.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P05_01_Separata.TabIndex = 380
+        Me.Radio_P05_01_Separata.Tag = "1"
+        Me.Radio_P05_01_Separata.Text = "Incorporar separata"
         '
-        'Quavirix_P05_01_escaneado
+        'Radio_P05_01_escaneado
         '
-        Me.Quavirix_P05_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_escaneado.Location = New System.Drawing.Point(22, 88)
-        Me.Quavirix_P05_01_escaneado.Name = "Quavirix_P05_01_escaneado"
-        Me.Quavirix_P05_01_escaneado.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P05_01_escaneado.TabIndex = 381
-        Me.Quavirix_P05_01_escaneado.Tag = "2"
-        Me.Quavirix_P05_01_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P05_01_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_escaneado.Location = New System.Drawing.Point(22, 88)
+        Me.Radio_P05_01_escaneado.Name = "Radio_P05_01_escaneado"
+        Me.Radio_P05_01_escaneado.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P05_01_escaneado.TabIndex = 381
+        Me.Radio_P05_01_escaneado.Tag = "2"
+        Me.Radio_P05_01_escaneado.Text = "Incorporar separata y escaneado"
         '
         'frm_LE_InstalacionTermica
         '

@@ -246,15 +246,15 @@ Partial Public Class frm_LE_InstalacionTermica
     ''' Only the option that becomes checked changes the panel, so the event raised when an option
     ''' is unchecked does nothing.
     ''' </summary>
-    Private Sub Quavirix_P00_01_separata_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_separata.CheckedChanged
-        If Quavirix_P00_01_separata.Checked Then
+    Private Sub Radio_P00_01_separata_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_separata.CheckedChanged
+        If Radio_P00_01_separata.Checked Then
             TPanel_P00_01.ocultar_des()
             TPanel_P00_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P00_01_escaneado_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_01_escaneado.CheckedChanged
-        If Quavirix_P00_01_escaneado.Checked Then
+    Private Sub Radio_P00_01_escaneado_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_01_escaneado.CheckedChanged
+        If Radio_P00_01_escaneado.Checked Then
             TPanel_P00_01.mostrar_des()
             TPanel_P00_01.Visible = True
         End If
@@ -281,15 +281,15 @@ Partial Public Class frm_LE_InstalacionTermica
 
     End Sub
 
-    Private Sub Quavirix_P00_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_02_separata.CheckedChanged
-        If Quavirix_P00_02_separata.Checked Then
+    Private Sub Radio_P00_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_02_separata.CheckedChanged
+        If Radio_P00_02_separata.Checked Then
             TPanel_P00_02.ocultar_des()
             TPanel_P00_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P00_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_02_escaneado.CheckedChanged
-        If Quavirix_P00_02_escaneado.Checked Then
+    Private Sub Radio_P00_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_02_escaneado.CheckedChanged
+        If Radio_P00_02_escaneado.Checked Then
             TPanel_P00_02.mostrar_des()
             TPanel_P00_02.Visible = True
         End If
@@ -311,15 +311,15 @@ Partial Public Class frm_LE_InstalacionTermica
 
 
     End Sub
-    Private Sub Quavirix_P00_03_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_03_separata.CheckedChanged
-        If Quavirix_P00_03_separata.Checked Then
+    Private Sub Radio_P00_03_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_03_separata.CheckedChanged
+        If Radio_P00_03_separata.Checked Then
             TPanel_P00_03.ocultar_des()
             TPanel_P00_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P00_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P00_03_escaneado.CheckedChanged
-        If Quavirix_P00_03_escaneado.Checked Then
+    Private Sub Radio_P00_03_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P00_03_escaneado.CheckedChanged
+        If Radio_P00_03_escaneado.Checked Then
             TPanel_P00_03.mostrar_des()
             TPanel_P00_03.Visible = True
         End If
@@ -341,15 +341,15 @@ Partial Public Class frm_LE_InstalacionTermica
 
 
     End Sub
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_Separata.CheckedChanged
-        If Quavirix_P03_01_Separata.Checked Then
+    Private Sub Radio_P03_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_01_Separata.CheckedChanged
+        If Radio_P03_01_Separata.Checked Then
             TPanel_P03_01.ocultar_des()
             TPanel_P03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P03_01_escaneado.CheckedChanged
-        If Quavirix_P03_01_escaneado.Checked Then
+    Private Sub Radio_P03_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P03_01_escaneado.CheckedChanged
+        If Radio_P03_01_escaneado.Checked Then
             TPanel_P03_01.mostrar_des()
             TPanel_P03_01.Visible = True
         End If
@@ -371,15 +371,15 @@ Partial Public Class frm_LE_InstalacionTermica
 
 
     End Sub
-    Private Sub Quavirix_P04_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_Separata.CheckedChanged
-        If Quavirix_P04_01_Separata.Checked Then
+    Private Sub Radio_P04_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_Separata.CheckedChanged
+        If Radio_P04_01_Separata.Checked Then
             TPanel_P04_01.ocultar_des()
             TPanel_P04_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P04_01_escaneado.CheckedChanged
-        If Quavirix_P04_01_escaneado.Checked Then
+    Private Sub Radio_P04_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P04_01_escaneado.CheckedChanged
+        If Radio_P04_01_escaneado.Checked Then
             TPanel_P04_01.mostrar_des()
             TPanel_P04_01.Visible = True
         End If
@@ -399,15 +399,15 @@ Partial Public Class frm_LE_InstalacionTermica
         TPanel_P05_01.ocultar_des()
         TPanel_P05_01.Visible = False
     End Sub
-    Private Sub Quavirix_P05_01_Separata_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_Separata.CheckedChanged
-        If Quavirix_P05_01_Separata.Checked Then
+    Private Sub Radio_P05_01_Separata_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P05_01_Separata.CheckedChanged
+        If Radio_P05_01_Separata.Checked Then
             TPanel_P05_01.ocultar_des()
             TPanel_P05_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P05_01_escaneado_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_P05_01_escaneado.CheckedChanged
-        If Quavirix_P05_01_escaneado.Checked Then
+    Private Sub Radio_P05_01_escaneado_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_P05_01_escaneado.CheckedChanged
+        If Radio_P05_01_escaneado.Checked Then
             TPanel_P05_01.mostrar_des()
             TPanel_P05_01.Visible = True
         End If

@@ -25,32 +25,32 @@ Partial Public Class frm_LE_InstalacionTermica
         stringTemporal += "<escaneados1>"
         ' Empty lists still write their empty escaneadosN element, so all six sections are always
         ' present; a list is written only when its section is handed in scanned, not as a separata.
-        If Quavirix_P00_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_01.Lista.Items.Count > 0 Then
+        If Radio_P00_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_01.Lista.Items.Count > 0 Then
             stringTemporal += xmlListaImaxen(Ctrl_ListaImaxen_P00_01, ImaxesEscaneados)
         End If
         stringTemporal += "</escaneados1>"
         stringTemporal += "<escaneados2>"
-        If Quavirix_P00_02_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_02.Lista.Items.Count > 0 Then
+        If Radio_P00_02_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_02.Lista.Items.Count > 0 Then
             stringTemporal += xmlListaImaxen(Ctrl_ListaImaxen_P00_02, ImaxesEscaneados)
         End If
         stringTemporal += "</escaneados2>"
         stringTemporal += "<escaneados3>"
-        If Quavirix_P00_03_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_03.Lista.Items.Count > 0 Then
+        If Radio_P00_03_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_03.Lista.Items.Count > 0 Then
             stringTemporal += xmlListaImaxen(Ctrl_ListaImaxen_P00_03, ImaxesEscaneados)
         End If
         stringTemporal += "</escaneados3>"
         stringTemporal += "<escaneados4>"
-        If Quavirix_P03_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P03_01.Lista.Items.Count > 0 Then
+        If Radio_P03_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P03_01.Lista.Items.Count > 0 Then
             stringTemporal += xmlListaImaxen(Ctrl_ListaImaxen_P03_01, ImaxesEscaneados)
         End If
         stringTemporal += "</escaneados4>"
         stringTemporal += "<escaneados5>"
-        If Quavirix_P04_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P04_01.Lista.Items.Count > 0 Then
+        If Radio_P04_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P04_01.Lista.Items.Count > 0 Then
             stringTemporal += xmlListaImaxen(Ctrl_ListaImaxen_P04_01, ImaxesEscaneados)
         End If
         stringTemporal += "</escaneados5>"
         stringTemporal += "<escaneados6>"
-        If Quavirix_P05_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P05_01.Lista.Items.Count > 0 Then
+        If Radio_P05_01_escaneado.Checked And Me.Ctrl_ListaImaxen_P05_01.Lista.Items.Count > 0 Then
             stringTemporal += xmlListaImaxen(Ctrl_ListaImaxen_P05_01, ImaxesEscaneados)
         End If
         stringTemporal += "</escaneados6>"

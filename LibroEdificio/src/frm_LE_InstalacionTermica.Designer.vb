@@ -38,18 +38,18 @@ Partial Class frm_LE_InstalacionTermica
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Groupb1 As controles.Groupb
     Friend WithEvents TPanel_P00_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P00_01_separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_01_escaneado As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_03_separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_03_escaneado As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_02_separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_02_escaneado As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_Separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P04_01_escaneado As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_Separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_escaneado As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_Separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P05_01_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_separata As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P00_03_separata As controles.control_radio_flat
+    Friend WithEvents Radio_P00_03_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P00_02_separata As controles.control_radio_flat
+    Friend WithEvents Radio_P00_02_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_Separata As controles.control_radio_flat
+    Friend WithEvents Radio_P04_01_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Separata As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_Separata As controles.control_radio_flat
+    Friend WithEvents Radio_P05_01_escaneado As controles.control_radio_flat
     Friend WithEvents btn_P00_01 As System.Windows.Forms.Button
     Friend WithEvents Ctrl_ListaImaxen_P00_01 As ctrl_ListaImaxen
     Friend WithEvents Control_informacion_info_01 As controles.Control_informacion

@@ -18,8 +18,8 @@ Partial Class frm_LE_Proyecto
     Friend WithEvents Panel_DB_HS3_01 As System.Windows.Forms.Panel
     Friend WithEvents Groupb_P78_01_01 As controles.Groupb
     Friend WithEvents Label_P78_02 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_P01_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P01_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P01_01_Si As controles.control_radio_flat
     Friend WithEvents Control_interrogacion1 As controles.Control_interrogacion
     Friend WithEvents WinRoundPanel1 As controles.PanelRedondeado
     Friend WithEvents Btn_rematar As System.Windows.Forms.Button
@@ -39,8 +39,8 @@ Partial Class frm_LE_Proyecto
         Me.Groupb_P78_01_01 = New controles.Groupb
         Me.Control_interrogacion1 = New controles.Control_interrogacion
         Me.Label_P78_02 = New System.Windows.Forms.Label
-        Me.Quavirix_P01_01_No = New controles.control_radio_flat
-        Me.Quavirix_P01_01_Si = New controles.control_radio_flat
+        Me.Radio_P01_01_No = New controles.control_radio_flat
+        Me.Radio_P01_01_Si = New controles.control_radio_flat
         Me.WinRoundPanel1 = New controles.PanelRedondeado
         Me.Btn_rematar = New System.Windows.Forms.Button
         Me.btn_grabar_datos = New System.Windows.Forms.Button
@@ -97,8 +97,8 @@ Partial Class frm_LE_Proyecto
         Me.Groupb_P78_01_01.BorderColor = System.Drawing.Color.Black
         Me.Groupb_P78_01_01.Controls.Add(Me.Control_interrogacion1)
         Me.Groupb_P78_01_01.Controls.Add(Me.Label_P78_02)
-        Me.Groupb_P78_01_01.Controls.Add(Me.Quavirix_P01_01_No)
-        Me.Groupb_P78_01_01.Controls.Add(Me.Quavirix_P01_01_Si)
+        Me.Groupb_P78_01_01.Controls.Add(Me.Radio_P01_01_No)
+        Me.Groupb_P78_01_01.Controls.Add(Me.Radio_P01_01_Si)
         Me.Groupb_P78_01_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb_P78_01_01.ForeColor = System.Drawing.Color.Black
         Me.Groupb_P78_01_01.Location = New System.Drawing.Point(8, 82)
@@ -132,33 +132,33 @@ Partial Class frm_LE_Proyecto
         Me.Label_P78_02.Text = "¿Desea añadir una separata con el título ""PROYECTO""  en el documento que obtendrá " & _
             "do libro do edificio?"
         '
-        'Quavirix_P01_01_No
+        'Radio_P01_01_No
         '
-        Me.Quavirix_P01_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_No.Checked = True
-        Me.Quavirix_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_No.Location = New System.Drawing.Point(8, 63)
-        Me.Quavirix_P01_01_No.Name = "Quavirix_P01_01_No"
-        Me.Quavirix_P01_01_No.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P01_01_No.TabIndex = 1
-        Me.Quavirix_P01_01_No.TabStop = True
-        Me.Quavirix_P01_01_No.Tag = "2"
-        Me.Quavirix_P01_01_No.Text = "No"
+        Me.Radio_P01_01_No.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P01_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_No.Checked = True
+        Me.Radio_P01_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_No.Location = New System.Drawing.Point(8, 63)
+        Me.Radio_P01_01_No.Name = "Radio_P01_01_No"
+        Me.Radio_P01_01_No.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_01_No.TabIndex = 1
+        Me.Radio_P01_01_No.TabStop = True
+        Me.Radio_P01_01_No.Tag = "2"
+        Me.Radio_P01_01_No.Text = "No"
         '
-        'Quavirix_P01_01_Si
+        'Radio_P01_01_Si
         '
-        Me.Quavirix_P01_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Quavirix_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P01_01_Si.Location = New System.Drawing.Point(8, 47)
-        Me.Quavirix_P01_01_Si.Name = "Quavirix_P01_01_Si"
-        Me.Quavirix_P01_01_Si.Size = New System.Drawing.Size(288, 17)
-        Me.Quavirix_P01_01_Si.TabIndex = 0
-        Me.Quavirix_P01_01_Si.Tag = "1"
-        Me.Quavirix_P01_01_Si.Text = "Si"
+        Me.Radio_P01_01_Si.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Radio_P01_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P01_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P01_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P01_01_Si.Location = New System.Drawing.Point(8, 47)
+        Me.Radio_P01_01_Si.Name = "Radio_P01_01_Si"
+        Me.Radio_P01_01_Si.Size = New System.Drawing.Size(288, 17)
+        Me.Radio_P01_01_Si.TabIndex = 0
+        Me.Radio_P01_01_Si.Tag = "1"
+        Me.Radio_P01_01_Si.Text = "Si"
         '
         'WinRoundPanel1
         '

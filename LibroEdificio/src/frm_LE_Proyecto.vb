@@ -186,7 +186,7 @@ Partial Public Class frm_LE_Proyecto
 
         'creamos xml para el informe de la separata proyecto
         Try
-        If Quavirix_P01_01_Si.Checked = True Then
+        If Radio_P01_01_Si.Checked = True Then
 
             ' From here on, fichero names the template that the XML and the generated RTF are
             ' built from.
@@ -262,16 +262,16 @@ Partial Public Class frm_LE_Proyecto
 
     End Sub
 
-    Private Sub Quavirix_P01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_Si.CheckedChanged
-        If Quavirix_P01_01_Si.Checked Then
+    Private Sub Radio_P01_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_01_Si.CheckedChanged
+        If Radio_P01_01_Si.Checked Then
             Btn_visualizar.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub Quavirix_P01_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_P01_01_No.CheckedChanged
-        If Quavirix_P01_01_No.Checked Then
+    Private Sub Radio_P01_01_No_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_P01_01_No.CheckedChanged
+        If Radio_P01_01_No.Checked Then
             Btn_visualizar.Enabled = False
 
         End If

@@ -335,17 +335,17 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P00_01.Visible = False
     End Sub
 
-    Private Sub Quavirix_P00_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_01_Si.CheckedChanged
+    Private Sub Radio_P00_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_01_Si.CheckedChanged
         ' Only the checked transition acts; clearing Si does not hide the panel, that is left to
         ' the No handler.
-        If Quavirix_P00_01_Si.Checked Then
+        If Radio_P00_01_Si.Checked Then
             TPanel_P00_01.mostrar_des()
             TPanel_P00_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P00_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_01_No.CheckedChanged
-        If Quavirix_P00_01_No.Checked Then
+    Private Sub Radio_P00_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_01_No.CheckedChanged
+        If Radio_P00_01_No.Checked Then
             TPanel_P00_01.ocultar_des()
             TPanel_P00_01.Visible = False
         End If
@@ -359,24 +359,24 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P00_02.Visible = False
     End Sub
 
-    Private Sub Quavirix_P00_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_02_Si.CheckedChanged
-        If Quavirix_P00_02_Si.Checked Then
+    Private Sub Radio_P00_02_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_02_Si.CheckedChanged
+        If Radio_P00_02_Si.Checked Then
             TPanel_P00_02.mostrar_des()
             TPanel_P00_02.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P00_02_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_02_No.CheckedChanged
-        If Quavirix_P00_02_No.Checked Then
+    Private Sub Radio_P00_02_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_02_No.CheckedChanged
+        If Radio_P00_02_No.Checked Then
             TPanel_P00_02.ocultar_des()
             TPanel_P00_02.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P00_02_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_02_Si_escaneado.CheckedChanged
+    Private Sub Radio_P00_02_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_02_Si_escaneado.CheckedChanged
         ' Unlike the P03 to P05 handlers, this one also hides the button and list when the option
         ' is cleared.
-        If Quavirix_P00_02_Si_escaneado.Checked Then
+        If Radio_P00_02_Si_escaneado.Checked Then
             btn_P00_02.Visible = True
             Ctrl_ListaImaxen_P00_02.Visible = True
         Else
@@ -407,22 +407,22 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P00_03.ocultar_des()
         TPanel_P00_03.Visible = False
     End Sub
-    Private Sub Quavirix_P00_03_si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_03_si.CheckedChanged
-        If Quavirix_P00_03_si.Checked Then
+    Private Sub Radio_P00_03_si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_03_si.CheckedChanged
+        If Radio_P00_03_si.Checked Then
             TPanel_P00_03.mostrar_des()
             TPanel_P00_03.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P00_03_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_03_No.CheckedChanged
-        If Quavirix_P00_03_No.Checked Then
+    Private Sub Radio_P00_03_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_03_No.CheckedChanged
+        If Radio_P00_03_No.Checked Then
             TPanel_P00_03.ocultar_des()
             TPanel_P00_03.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P00_03_si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P00_03_si_escaneado.CheckedChanged
-        If Quavirix_P00_03_si_escaneado.Checked Then
+    Private Sub Radio_P00_03_si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P00_03_si_escaneado.CheckedChanged
+        If Radio_P00_03_si_escaneado.Checked Then
             btn_P00_03.Visible = True
             Ctrl_ListaImaxen_P00_03.Visible = True
         Else
@@ -449,34 +449,34 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P03_01.ocultar_des()
         TPanel_P03_01.Visible = False
     End Sub
-    Private Sub Quavirix_P03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P03_01_Si.CheckedChanged
-        If Quavirix_P03_01_Si.Checked Then
+    Private Sub Radio_P03_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P03_01_Si.CheckedChanged
+        If Radio_P03_01_Si.Checked Then
             TPanel_P03_01.mostrar_des()
             TPanel_P03_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P03_01_No.CheckedChanged
-        If Quavirix_P03_01_No.Checked Then
+    Private Sub Radio_P03_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P03_01_No.CheckedChanged
+        If Radio_P03_01_No.Checked Then
             TPanel_P03_01.ocultar_des()
             TPanel_P03_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P03_01_Si_separata_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P03_01_Si_separata.CheckedChanged
+    Private Sub Radio_P03_01_Si_separata_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P03_01_Si_separata.CheckedChanged
         ' Acts only when this option becomes checked; showing them again is left to the escaneado
         ' handler.
-        If Quavirix_P03_01_Si_separata.Checked Then
+        If Radio_P03_01_Si_separata.Checked Then
             btn_P03_01.Visible = False
             Ctrl_ListaImaxen_P03_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P03_01_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P03_01_Si_escaneado.CheckedChanged
+    Private Sub Radio_P03_01_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P03_01_Si_escaneado.CheckedChanged
         ' Acts only when this option becomes checked; hiding them again is left to the separata
         ' handler.
-        If Quavirix_P03_01_Si_escaneado.Checked Then
+        If Radio_P03_01_Si_escaneado.Checked Then
             btn_P03_01.Visible = True
             Ctrl_ListaImaxen_P03_01.Visible = True
 
@@ -502,30 +502,30 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P04_01.ocultar_des()
         TPanel_P04_01.Visible = False
     End Sub
-    Private Sub Quavirix_P04_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P04_01_Si.CheckedChanged
-        If Quavirix_P04_01_Si.Checked Then
+    Private Sub Radio_P04_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P04_01_Si.CheckedChanged
+        If Radio_P04_01_Si.Checked Then
             TPanel_P04_01.mostrar_des()
             TPanel_P04_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P04_01_No.CheckedChanged
-        If Quavirix_P04_01_No.Checked Then
+    Private Sub Radio_P04_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P04_01_No.CheckedChanged
+        If Radio_P04_01_No.Checked Then
             TPanel_P04_01.ocultar_des()
             TPanel_P04_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_Si_separata_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P04_01_Si_separata.CheckedChanged
-        If Quavirix_P04_01_Si_separata.Checked Then
+    Private Sub Radio_P04_01_Si_separata_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P04_01_Si_separata.CheckedChanged
+        If Radio_P04_01_Si_separata.Checked Then
             btn_P04_01.Visible = False
             Ctrl_ListaImaxen_P04_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P04_01_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P04_01_Si_escaneado.CheckedChanged
-        If Quavirix_P04_01_Si_escaneado.Checked Then
+    Private Sub Radio_P04_01_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P04_01_Si_escaneado.CheckedChanged
+        If Radio_P04_01_Si_escaneado.Checked Then
             btn_P04_01.Visible = True
             Ctrl_ListaImaxen_P04_01.Visible = True
 
@@ -550,30 +550,30 @@ Partial Class frm_LE_SituacionJuridica
         TPanel_P05_01.ocultar_des()
         TPanel_P05_01.Visible = False
     End Sub
-    Private Sub Quavirix_P05_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P05_01_Si.CheckedChanged
-        If Quavirix_P05_01_Si.Checked Then
+    Private Sub Radio_P05_01_Si_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P05_01_Si.CheckedChanged
+        If Radio_P05_01_Si.Checked Then
             TPanel_P05_01.mostrar_des()
             TPanel_P05_01.Visible = True
         End If
     End Sub
 
-    Private Sub Quavirix_P05_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P05_01_No.CheckedChanged
-        If Quavirix_P05_01_No.Checked Then
+    Private Sub Radio_P05_01_No_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P05_01_No.CheckedChanged
+        If Radio_P05_01_No.Checked Then
             TPanel_P05_01.ocultar_des()
             TPanel_P05_01.Visible = False
         End If
     End Sub
 
-    Private Sub Quavirix_P05_01_Si_separata_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P05_01_Si_separata.CheckedChanged
-        If Quavirix_P05_01_Si_separata.Checked Then
+    Private Sub Radio_P05_01_Si_separata_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P05_01_Si_separata.CheckedChanged
+        If Radio_P05_01_Si_separata.Checked Then
             btn_P05_01.Visible = False
             Ctrl_ListaImaxen_P05_01.Visible = False
 
         End If
     End Sub
 
-    Private Sub Quavirix_P05_01_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Quavirix_P05_01_Si_escaneado.CheckedChanged
-        If Quavirix_P05_01_Si_escaneado.Checked Then
+    Private Sub Radio_P05_01_Si_escaneado_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Radio_P05_01_Si_escaneado.CheckedChanged
+        If Radio_P05_01_Si_escaneado.Checked Then
             btn_P05_01.Visible = True
             Ctrl_ListaImaxen_P05_01.Visible = True
 

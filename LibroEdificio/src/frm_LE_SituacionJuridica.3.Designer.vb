@@ -23,53 +23,53 @@ Partial Class frm_LE_SituacionJuridica
         Me.TextControl_011 = New controles.TextControl_01
         Me.Label3 = New System.Windows.Forms.Label
         Me.Gb_P00_01 = New controles.Groupb
-        Me.Quavirix_P00_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P00_01_No = New controles.control_radio_flat
+        Me.Radio_P00_01_Si = New controles.control_radio_flat
+        Me.Radio_P00_01_No = New controles.control_radio_flat
         Me.Label2 = New System.Windows.Forms.Label
         Me.TPanel_P00_03 = New controles.TransPanel(Me.components)
         Me.Groupb6 = New controles.Groupb
         Me.Control_informacion_info_01 = New controles.Control_informacion
         Me.btn_P00_03 = New System.Windows.Forms.Button
         Me.Ctrl_ListaImaxen_P00_03 = New ctrl_ListaImaxen
-        Me.Quavirix_P00_03_si_separata = New controles.control_radio_flat
-        Me.Quavirix_P00_03_si_escaneado = New controles.control_radio_flat
+        Me.Radio_P00_03_si_separata = New controles.control_radio_flat
+        Me.Radio_P00_03_si_escaneado = New controles.control_radio_flat
         Me.TPanel_P00_02 = New controles.TransPanel(Me.components)
         Me.Groupb5 = New controles.Groupb
         Me.Control_informacion_info_05 = New controles.Control_informacion
         Me.btn_P00_02 = New System.Windows.Forms.Button
         Me.Ctrl_ListaImaxen_P00_02 = New ctrl_ListaImaxen
-        Me.Quavirix_P00_02_Si_separata = New controles.control_radio_flat
-        Me.Quavirix_P00_02_Si_escaneado = New controles.control_radio_flat
+        Me.Radio_P00_02_Si_separata = New controles.control_radio_flat
+        Me.Radio_P00_02_Si_escaneado = New controles.control_radio_flat
         Me.Groupb3 = New controles.Groupb
         Me.Label5 = New System.Windows.Forms.Label
-        Me.Quavirix_P00_03_si = New controles.control_radio_flat
-        Me.Quavirix_P00_03_No = New controles.control_radio_flat
+        Me.Radio_P00_03_si = New controles.control_radio_flat
+        Me.Radio_P00_03_No = New controles.control_radio_flat
         Me.Groupb2 = New controles.Groupb
         Me.Label4 = New System.Windows.Forms.Label
-        Me.Quavirix_P00_02_Si = New controles.control_radio_flat
-        Me.Quavirix_P00_02_No = New controles.control_radio_flat
+        Me.Radio_P00_02_Si = New controles.control_radio_flat
+        Me.Radio_P00_02_No = New controles.control_radio_flat
         Me.Panel4_new = New System.Windows.Forms.Panel
         Me.TPanel_P04_01 = New controles.TransPanel(Me.components)
         Me.Groupb7 = New controles.Groupb
         Me.Control_informacion_info_03 = New controles.Control_informacion
         Me.btn_P04_01 = New System.Windows.Forms.Button
         Me.Ctrl_ListaImaxen_P04_01 = New ctrl_ListaImaxen
-        Me.Quavirix_P04_01_Si_separata = New controles.control_radio_flat
-        Me.Quavirix_P04_01_Si_escaneado = New controles.control_radio_flat
+        Me.Radio_P04_01_Si_separata = New controles.control_radio_flat
+        Me.Radio_P04_01_Si_escaneado = New controles.control_radio_flat
         Me.Gb_P04_01 = New controles.Groupb
-        Me.Quavirix_P04_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P04_01_No = New controles.control_radio_flat
+        Me.Radio_P04_01_Si = New controles.control_radio_flat
+        Me.Radio_P04_01_No = New controles.control_radio_flat
         Me.Label1 = New System.Windows.Forms.Label
         Me.TPanel_P03_01 = New controles.TransPanel(Me.components)
         Me.Groupb9 = New controles.Groupb
         Me.Control_informacion_info_02 = New controles.Control_informacion
         Me.btn_P03_01 = New System.Windows.Forms.Button
         Me.Ctrl_ListaImaxen_P03_01 = New ctrl_ListaImaxen
-        Me.Quavirix_P03_01_Si_separata = New controles.control_radio_flat
-        Me.Quavirix_P03_01_Si_escaneado = New controles.control_radio_flat
+        Me.Radio_P03_01_Si_separata = New controles.control_radio_flat
+        Me.Radio_P03_01_Si_escaneado = New controles.control_radio_flat
         Me.Gb_P03_01 = New controles.Groupb
-        Me.Quavirix_P03_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P03_01_No = New controles.control_radio_flat
+        Me.Radio_P03_01_Si = New controles.control_radio_flat
+        Me.Radio_P03_01_No = New controles.control_radio_flat
         Me.Label10 = New System.Windows.Forms.Label
         Me.Panel_Titulo_seccion_01 = New System.Windows.Forms.Panel
         Me.Label7 = New System.Windows.Forms.Label
@@ -158,11 +158,11 @@ Partial Class frm_LE_SituacionJuridica
         Me.Control_informacion_info_04 = New controles.Control_informacion
         Me.btn_P05_01 = New System.Windows.Forms.Button
         Me.Ctrl_ListaImaxen_P05_01 = New ctrl_ListaImaxen
-        Me.Quavirix_P05_01_Si_separata = New controles.control_radio_flat
-        Me.Quavirix_P05_01_Si_escaneado = New controles.control_radio_flat
+        Me.Radio_P05_01_Si_separata = New controles.control_radio_flat
+        Me.Radio_P05_01_Si_escaneado = New controles.control_radio_flat
         Me.Gb_P05_01 = New controles.Groupb
-        Me.Quavirix_P05_01_Si = New controles.control_radio_flat
-        Me.Quavirix_P05_01_No = New controles.control_radio_flat
+        Me.Radio_P05_01_Si = New controles.control_radio_flat
+        Me.Radio_P05_01_No = New controles.control_radio_flat
         Me.Label15 = New System.Windows.Forms.Label
         Me.TextControl_08_invisible = New controles.TextControl_01
         Me.WinRoundPanel1.SuspendLayout()
@@ -387,8 +387,8 @@ Partial Class frm_LE_SituacionJuridica
         'Gb_P00_01
         '
         Me.Gb_P00_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_P00_01_Si)
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_P00_01_No)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_P00_01_Si)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_P00_01_No)
         Me.Gb_P00_01.Controls.Add(Me.Label2)
         Me.Gb_P00_01.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P00_01.Location = New System.Drawing.Point(12, 32)
@@ -398,31 +398,31 @@ Partial Class frm_LE_SituacionJuridica
         Me.Gb_P00_01.TabStop = False
         Me.Gb_P00_01.Text = "Régimen jurídico de protección."
         '
-        'Quavirix_P00_01_Si
+        'Radio_P00_01_Si
         '
-        Me.Quavirix_P00_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_Si.Location = New System.Drawing.Point(44, 84)
-        Me.Quavirix_P00_01_Si.Name = "Quavirix_P00_01_Si"
-        Me.Quavirix_P00_01_Si.Size = New System.Drawing.Size(442, 23)
-        Me.Quavirix_P00_01_Si.TabIndex = 380
-        Me.Quavirix_P00_01_Si.Tag = "1"
-        Me.Quavirix_P00_01_Si.Text = "Sí"
+        Me.Radio_P00_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_Si.Location = New System.Drawing.Point(44, 84)
+        Me.Radio_P00_01_Si.Name = "Radio_P00_01_Si"
+        Me.Radio_P00_01_Si.Size = New System.Drawing.Size(442, 23)
+        Me.Radio_P00_01_Si.TabIndex = 380
+        Me.Radio_P00_01_Si.Tag = "1"
+        Me.Radio_P00_01_Si.Text = "Sí"
         '
-        'Quavirix_P00_01_No
+        'Radio_P00_01_No
         '
-        Me.Quavirix_P00_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_01_No.Location = New System.Drawing.Point(44, 108)
-        Me.Quavirix_P00_01_No.Name = "Quavirix_P00_01_No"
-        Me.Quavirix_P00_01_No.Size = New System.Drawing.Size(442, 23)
-        Me.Quavirix_P00_01_No.TabIndex = 381
-        Me.Quavirix_P00_01_No.Tag = "2"
-        Me.Quavirix_P00_01_No.Text = "No"
+        Me.Radio_P00_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_01_No.Location = New System.Drawing.Point(44, 108)
+        Me.Radio_P00_01_No.Name = "Radio_P00_01_No"
+        Me.Radio_P00_01_No.Size = New System.Drawing.Size(442, 23)
+        Me.Radio_P00_01_No.TabIndex = 381
+        Me.Radio_P00_01_No.Tag = "2"
+        Me.Radio_P00_01_No.Text = "No"
         '
         'Label2
         '
@@ -459,8 +459,8 @@ Partial Class frm_LE_SituacionJuridica
         Me.Groupb6.Controls.Add(Me.Control_informacion_info_01)
         Me.Groupb6.Controls.Add(Me.btn_P00_03)
         Me.Groupb6.Controls.Add(Me.Ctrl_ListaImaxen_P00_03)
-        Me.Groupb6.Controls.Add(Me.Quavirix_P00_03_si_separata)
-        Me.Groupb6.Controls.Add(Me.Quavirix_P00_03_si_escaneado)
+        Me.Groupb6.Controls.Add(Me.Radio_P00_03_si_separata)
+        Me.Groupb6.Controls.Add(Me.Radio_P00_03_si_escaneado)
         Me.Groupb6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb6.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb6.Name = "Groupb6"
@@ -500,31 +500,31 @@ Partial Class frm_LE_SituacionJuridica
         Me.Ctrl_ListaImaxen_P00_03.Size = New System.Drawing.Size(762, 250)
         Me.Ctrl_ListaImaxen_P00_03.TabIndex = 382
         '
-        'Quavirix_P00_03_si_separata
+        'Radio_P00_03_si_separata
         '
-        Me.Quavirix_P00_03_si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_03_si_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_03_si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_03_si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_03_si_separata.Location = New System.Drawing.Point(16, 16)
-        Me.Quavirix_P00_03_si_separata.Name = "Quavirix_P00_03_si_separata"
-        Me.Quavirix_P00_03_si_separata.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P00_03_si_separata.TabIndex = 380
-        Me.Quavirix_P00_03_si_separata.Tag = "1"
-        Me.Quavirix_P00_03_si_separata.Text = "Incorporar separata"
+        Me.Radio_P00_03_si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_03_si_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_03_si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_03_si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_03_si_separata.Location = New System.Drawing.Point(16, 16)
+        Me.Radio_P00_03_si_separata.Name = "Radio_P00_03_si_separata"
+        Me.Radio_P00_03_si_separata.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P00_03_si_separata.TabIndex = 380
+        Me.Radio_P00_03_si_separata.Tag = "1"
+        Me.Radio_P00_03_si_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P00_03_si_escaneado
+        'Radio_P00_03_si_escaneado
         '
-        Me.Quavirix_P00_03_si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_03_si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_03_si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_03_si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_03_si_escaneado.Location = New System.Drawing.Point(16, 40)
-        Me.Quavirix_P00_03_si_escaneado.Name = "Quavirix_P00_03_si_escaneado"
-        Me.Quavirix_P00_03_si_escaneado.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P00_03_si_escaneado.TabIndex = 381
-        Me.Quavirix_P00_03_si_escaneado.Tag = "2"
-        Me.Quavirix_P00_03_si_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P00_03_si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_03_si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_03_si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_03_si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_03_si_escaneado.Location = New System.Drawing.Point(16, 40)
+        Me.Radio_P00_03_si_escaneado.Name = "Radio_P00_03_si_escaneado"
+        Me.Radio_P00_03_si_escaneado.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P00_03_si_escaneado.TabIndex = 381
+        Me.Radio_P00_03_si_escaneado.Tag = "2"
+        Me.Radio_P00_03_si_escaneado.Text = "Incorporar separata y escaneado"
         '
         'TPanel_P00_02
         '
@@ -552,8 +552,8 @@ Partial Class frm_LE_SituacionJuridica
         Me.Groupb5.Controls.Add(Me.Control_informacion_info_05)
         Me.Groupb5.Controls.Add(Me.btn_P00_02)
         Me.Groupb5.Controls.Add(Me.Ctrl_ListaImaxen_P00_02)
-        Me.Groupb5.Controls.Add(Me.Quavirix_P00_02_Si_separata)
-        Me.Groupb5.Controls.Add(Me.Quavirix_P00_02_Si_escaneado)
+        Me.Groupb5.Controls.Add(Me.Radio_P00_02_Si_separata)
+        Me.Groupb5.Controls.Add(Me.Radio_P00_02_Si_escaneado)
         Me.Groupb5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb5.Location = New System.Drawing.Point(0, -8)
         Me.Groupb5.Name = "Groupb5"
@@ -593,38 +593,38 @@ Partial Class frm_LE_SituacionJuridica
         Me.Ctrl_ListaImaxen_P00_02.Size = New System.Drawing.Size(754, 254)
         Me.Ctrl_ListaImaxen_P00_02.TabIndex = 382
         '
-        'Quavirix_P00_02_Si_separata
+        'Radio_P00_02_Si_separata
         '
-        Me.Quavirix_P00_02_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_02_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_02_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_02_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_02_Si_separata.Location = New System.Drawing.Point(16, 16)
-        Me.Quavirix_P00_02_Si_separata.Name = "Quavirix_P00_02_Si_separata"
-        Me.Quavirix_P00_02_Si_separata.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P00_02_Si_separata.TabIndex = 380
-        Me.Quavirix_P00_02_Si_separata.Tag = "1"
-        Me.Quavirix_P00_02_Si_separata.Text = "Incorporar separata"
+        Me.Radio_P00_02_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_02_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_02_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_02_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_02_Si_separata.Location = New System.Drawing.Point(16, 16)
+        Me.Radio_P00_02_Si_separata.Name = "Radio_P00_02_Si_separata"
+        Me.Radio_P00_02_Si_separata.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P00_02_Si_separata.TabIndex = 380
+        Me.Radio_P00_02_Si_separata.Tag = "1"
+        Me.Radio_P00_02_Si_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P00_02_Si_escaneado
+        'Radio_P00_02_Si_escaneado
         '
-        Me.Quavirix_P00_02_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_02_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_02_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_02_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_02_Si_escaneado.Location = New System.Drawing.Point(16, 40)
-        Me.Quavirix_P00_02_Si_escaneado.Name = "Quavirix_P00_02_Si_escaneado"
-        Me.Quavirix_P00_02_Si_escaneado.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P00_02_Si_escaneado.TabIndex = 381
-        Me.Quavirix_P00_02_Si_escaneado.Tag = "2"
-        Me.Quavirix_P00_02_Si_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P00_02_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_02_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_02_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_02_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_02_Si_escaneado.Location = New System.Drawing.Point(16, 40)
+        Me.Radio_P00_02_Si_escaneado.Name = "Radio_P00_02_Si_escaneado"
+        Me.Radio_P00_02_Si_escaneado.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P00_02_Si_escaneado.TabIndex = 381
+        Me.Radio_P00_02_Si_escaneado.Tag = "2"
+        Me.Radio_P00_02_Si_escaneado.Text = "Incorporar separata y escaneado"
         '
         'Groupb3
         '
         Me.Groupb3.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb3.Controls.Add(Me.Label5)
-        Me.Groupb3.Controls.Add(Me.Quavirix_P00_03_si)
-        Me.Groupb3.Controls.Add(Me.Quavirix_P00_03_No)
+        Me.Groupb3.Controls.Add(Me.Radio_P00_03_si)
+        Me.Groupb3.Controls.Add(Me.Radio_P00_03_No)
         Me.Groupb3.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb3.Location = New System.Drawing.Point(16, 16)
         Me.Groupb3.Name = "Groupb3"
@@ -643,38 +643,38 @@ Partial Class frm_LE_SituacionJuridica
         Me.Label5.Text = "¿Existen estatutos de la comunidad con las modificaciones  de las que fuesen obje" & _
             "to?"
         '
-        'Quavirix_P00_03_si
+        'Radio_P00_03_si
         '
-        Me.Quavirix_P00_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_03_si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_03_si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_03_si.Location = New System.Drawing.Point(14, 64)
-        Me.Quavirix_P00_03_si.Name = "Quavirix_P00_03_si"
-        Me.Quavirix_P00_03_si.Size = New System.Drawing.Size(360, 23)
-        Me.Quavirix_P00_03_si.TabIndex = 378
-        Me.Quavirix_P00_03_si.Tag = "1"
-        Me.Quavirix_P00_03_si.Text = "Sí"
+        Me.Radio_P00_03_si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_03_si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_03_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_03_si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_03_si.Location = New System.Drawing.Point(14, 64)
+        Me.Radio_P00_03_si.Name = "Radio_P00_03_si"
+        Me.Radio_P00_03_si.Size = New System.Drawing.Size(360, 23)
+        Me.Radio_P00_03_si.TabIndex = 378
+        Me.Radio_P00_03_si.Tag = "1"
+        Me.Radio_P00_03_si.Text = "Sí"
         '
-        'Quavirix_P00_03_No
+        'Radio_P00_03_No
         '
-        Me.Quavirix_P00_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_03_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_03_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_03_No.Location = New System.Drawing.Point(14, 88)
-        Me.Quavirix_P00_03_No.Name = "Quavirix_P00_03_No"
-        Me.Quavirix_P00_03_No.Size = New System.Drawing.Size(360, 23)
-        Me.Quavirix_P00_03_No.TabIndex = 379
-        Me.Quavirix_P00_03_No.Tag = "2"
-        Me.Quavirix_P00_03_No.Text = "No"
+        Me.Radio_P00_03_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_03_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_03_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_03_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_03_No.Location = New System.Drawing.Point(14, 88)
+        Me.Radio_P00_03_No.Name = "Radio_P00_03_No"
+        Me.Radio_P00_03_No.Size = New System.Drawing.Size(360, 23)
+        Me.Radio_P00_03_No.TabIndex = 379
+        Me.Radio_P00_03_No.Tag = "2"
+        Me.Radio_P00_03_No.Text = "No"
         '
         'Groupb2
         '
         Me.Groupb2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
         Me.Groupb2.Controls.Add(Me.Label4)
-        Me.Groupb2.Controls.Add(Me.Quavirix_P00_02_Si)
-        Me.Groupb2.Controls.Add(Me.Quavirix_P00_02_No)
+        Me.Groupb2.Controls.Add(Me.Radio_P00_02_Si)
+        Me.Groupb2.Controls.Add(Me.Radio_P00_02_No)
         Me.Groupb2.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb2.Location = New System.Drawing.Point(16, 16)
         Me.Groupb2.Name = "Groupb2"
@@ -692,31 +692,31 @@ Partial Class frm_LE_SituacionJuridica
         Me.Label4.TabIndex = 380
         Me.Label4.Text = "¿Existe copia de escritua de división horizontal?"
         '
-        'Quavirix_P00_02_Si
+        'Radio_P00_02_Si
         '
-        Me.Quavirix_P00_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_02_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_02_Si.Location = New System.Drawing.Point(20, 64)
-        Me.Quavirix_P00_02_Si.Name = "Quavirix_P00_02_Si"
-        Me.Quavirix_P00_02_Si.Size = New System.Drawing.Size(324, 23)
-        Me.Quavirix_P00_02_Si.TabIndex = 378
-        Me.Quavirix_P00_02_Si.Tag = "1"
-        Me.Quavirix_P00_02_Si.Text = "Sí"
+        Me.Radio_P00_02_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_02_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_02_Si.Location = New System.Drawing.Point(20, 64)
+        Me.Radio_P00_02_Si.Name = "Radio_P00_02_Si"
+        Me.Radio_P00_02_Si.Size = New System.Drawing.Size(324, 23)
+        Me.Radio_P00_02_Si.TabIndex = 378
+        Me.Radio_P00_02_Si.Tag = "1"
+        Me.Radio_P00_02_Si.Text = "Sí"
         '
-        'Quavirix_P00_02_No
+        'Radio_P00_02_No
         '
-        Me.Quavirix_P00_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P00_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P00_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P00_02_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P00_02_No.Location = New System.Drawing.Point(20, 88)
-        Me.Quavirix_P00_02_No.Name = "Quavirix_P00_02_No"
-        Me.Quavirix_P00_02_No.Size = New System.Drawing.Size(324, 23)
-        Me.Quavirix_P00_02_No.TabIndex = 379
-        Me.Quavirix_P00_02_No.Tag = "2"
-        Me.Quavirix_P00_02_No.Text = "No"
+        Me.Radio_P00_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P00_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P00_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P00_02_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P00_02_No.Location = New System.Drawing.Point(20, 88)
+        Me.Radio_P00_02_No.Name = "Radio_P00_02_No"
+        Me.Radio_P00_02_No.Size = New System.Drawing.Size(324, 23)
+        Me.Radio_P00_02_No.TabIndex = 379
+        Me.Radio_P00_02_No.Tag = "2"
+        Me.Radio_P00_02_No.Text = "No"
         '
         'Panel4_new
         '
@@ -755,8 +755,8 @@ Partial Class frm_LE_SituacionJuridica
         Me.Groupb7.Controls.Add(Me.Control_informacion_info_03)
         Me.Groupb7.Controls.Add(Me.btn_P04_01)
         Me.Groupb7.Controls.Add(Me.Ctrl_ListaImaxen_P04_01)
-        Me.Groupb7.Controls.Add(Me.Quavirix_P04_01_Si_separata)
-        Me.Groupb7.Controls.Add(Me.Quavirix_P04_01_Si_escaneado)
+        Me.Groupb7.Controls.Add(Me.Radio_P04_01_Si_separata)
+        Me.Groupb7.Controls.Add(Me.Radio_P04_01_Si_escaneado)
         Me.Groupb7.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb7.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb7.Name = "Groupb7"
@@ -797,37 +797,37 @@ Partial Class frm_LE_SituacionJuridica
         Me.Ctrl_ListaImaxen_P04_01.TabIndex = 384
         Me.Ctrl_ListaImaxen_P04_01.Visible = False
         '
-        'Quavirix_P04_01_Si_separata
+        'Radio_P04_01_Si_separata
         '
-        Me.Quavirix_P04_01_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_Si_separata.Location = New System.Drawing.Point(20, 26)
-        Me.Quavirix_P04_01_Si_separata.Name = "Quavirix_P04_01_Si_separata"
-        Me.Quavirix_P04_01_Si_separata.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P04_01_Si_separata.TabIndex = 382
-        Me.Quavirix_P04_01_Si_separata.Tag = "1"
-        Me.Quavirix_P04_01_Si_separata.Text = "Incorporar separata"
+        Me.Radio_P04_01_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_Si_separata.Location = New System.Drawing.Point(20, 26)
+        Me.Radio_P04_01_Si_separata.Name = "Radio_P04_01_Si_separata"
+        Me.Radio_P04_01_Si_separata.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P04_01_Si_separata.TabIndex = 382
+        Me.Radio_P04_01_Si_separata.Tag = "1"
+        Me.Radio_P04_01_Si_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P04_01_Si_escaneado
+        'Radio_P04_01_Si_escaneado
         '
-        Me.Quavirix_P04_01_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_Si_escaneado.Location = New System.Drawing.Point(20, 52)
-        Me.Quavirix_P04_01_Si_escaneado.Name = "Quavirix_P04_01_Si_escaneado"
-        Me.Quavirix_P04_01_Si_escaneado.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P04_01_Si_escaneado.TabIndex = 383
-        Me.Quavirix_P04_01_Si_escaneado.Tag = "2"
-        Me.Quavirix_P04_01_Si_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P04_01_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_Si_escaneado.Location = New System.Drawing.Point(20, 52)
+        Me.Radio_P04_01_Si_escaneado.Name = "Radio_P04_01_Si_escaneado"
+        Me.Radio_P04_01_Si_escaneado.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P04_01_Si_escaneado.TabIndex = 383
+        Me.Radio_P04_01_Si_escaneado.Tag = "2"
+        Me.Radio_P04_01_Si_escaneado.Text = "Incorporar separata y escaneado"
         '
         'Gb_P04_01
         '
         Me.Gb_P04_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Gb_P04_01.Controls.Add(Me.Quavirix_P04_01_Si)
-        Me.Gb_P04_01.Controls.Add(Me.Quavirix_P04_01_No)
+        Me.Gb_P04_01.Controls.Add(Me.Radio_P04_01_Si)
+        Me.Gb_P04_01.Controls.Add(Me.Radio_P04_01_No)
         Me.Gb_P04_01.Controls.Add(Me.Label1)
         Me.Gb_P04_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P04_01.Location = New System.Drawing.Point(15, 8)
@@ -837,31 +837,31 @@ Partial Class frm_LE_SituacionJuridica
         Me.Gb_P04_01.TabStop = False
         Me.Gb_P04_01.Text = Nothing
         '
-        'Quavirix_P04_01_Si
+        'Radio_P04_01_Si
         '
-        Me.Quavirix_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_Si.Location = New System.Drawing.Point(20, 86)
-        Me.Quavirix_P04_01_Si.Name = "Quavirix_P04_01_Si"
-        Me.Quavirix_P04_01_Si.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P04_01_Si.TabIndex = 380
-        Me.Quavirix_P04_01_Si.Tag = "1"
-        Me.Quavirix_P04_01_Si.Text = "Sí"
+        Me.Radio_P04_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_Si.Location = New System.Drawing.Point(20, 86)
+        Me.Radio_P04_01_Si.Name = "Radio_P04_01_Si"
+        Me.Radio_P04_01_Si.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P04_01_Si.TabIndex = 380
+        Me.Radio_P04_01_Si.Tag = "1"
+        Me.Radio_P04_01_Si.Text = "Sí"
         '
-        'Quavirix_P04_01_No
+        'Radio_P04_01_No
         '
-        Me.Quavirix_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P04_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P04_01_No.Location = New System.Drawing.Point(20, 110)
-        Me.Quavirix_P04_01_No.Name = "Quavirix_P04_01_No"
-        Me.Quavirix_P04_01_No.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P04_01_No.TabIndex = 381
-        Me.Quavirix_P04_01_No.Tag = "2"
-        Me.Quavirix_P04_01_No.Text = "No"
+        Me.Radio_P04_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P04_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P04_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P04_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P04_01_No.Location = New System.Drawing.Point(20, 110)
+        Me.Radio_P04_01_No.Name = "Radio_P04_01_No"
+        Me.Radio_P04_01_No.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P04_01_No.TabIndex = 381
+        Me.Radio_P04_01_No.Tag = "2"
+        Me.Radio_P04_01_No.Text = "No"
         '
         'Label1
         '
@@ -901,8 +901,8 @@ Partial Class frm_LE_SituacionJuridica
         Me.Groupb9.Controls.Add(Me.Control_informacion_info_02)
         Me.Groupb9.Controls.Add(Me.btn_P03_01)
         Me.Groupb9.Controls.Add(Me.Ctrl_ListaImaxen_P03_01)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P03_01_Si_separata)
-        Me.Groupb9.Controls.Add(Me.Quavirix_P03_01_Si_escaneado)
+        Me.Groupb9.Controls.Add(Me.Radio_P03_01_Si_separata)
+        Me.Groupb9.Controls.Add(Me.Radio_P03_01_Si_escaneado)
         Me.Groupb9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb9.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb9.Name = "Groupb9"
@@ -943,37 +943,37 @@ Partial Class frm_LE_SituacionJuridica
         Me.Ctrl_ListaImaxen_P03_01.TabIndex = 384
         Me.Ctrl_ListaImaxen_P03_01.Visible = False
         '
-        'Quavirix_P03_01_Si_separata
+        'Radio_P03_01_Si_separata
         '
-        Me.Quavirix_P03_01_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_Si_separata.Location = New System.Drawing.Point(20, 26)
-        Me.Quavirix_P03_01_Si_separata.Name = "Quavirix_P03_01_Si_separata"
-        Me.Quavirix_P03_01_Si_separata.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P03_01_Si_separata.TabIndex = 382
-        Me.Quavirix_P03_01_Si_separata.Tag = "1"
-        Me.Quavirix_P03_01_Si_separata.Text = "Incorporar separata"
+        Me.Radio_P03_01_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_Si_separata.Location = New System.Drawing.Point(20, 26)
+        Me.Radio_P03_01_Si_separata.Name = "Radio_P03_01_Si_separata"
+        Me.Radio_P03_01_Si_separata.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P03_01_Si_separata.TabIndex = 382
+        Me.Radio_P03_01_Si_separata.Tag = "1"
+        Me.Radio_P03_01_Si_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P03_01_Si_escaneado
+        'Radio_P03_01_Si_escaneado
         '
-        Me.Quavirix_P03_01_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_Si_escaneado.Location = New System.Drawing.Point(20, 52)
-        Me.Quavirix_P03_01_Si_escaneado.Name = "Quavirix_P03_01_Si_escaneado"
-        Me.Quavirix_P03_01_Si_escaneado.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P03_01_Si_escaneado.TabIndex = 383
-        Me.Quavirix_P03_01_Si_escaneado.Tag = "2"
-        Me.Quavirix_P03_01_Si_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P03_01_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_Si_escaneado.Location = New System.Drawing.Point(20, 52)
+        Me.Radio_P03_01_Si_escaneado.Name = "Radio_P03_01_Si_escaneado"
+        Me.Radio_P03_01_Si_escaneado.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P03_01_Si_escaneado.TabIndex = 383
+        Me.Radio_P03_01_Si_escaneado.Tag = "2"
+        Me.Radio_P03_01_Si_escaneado.Text = "Incorporar separata y escaneado"
         '
         'Gb_P03_01
         '
         Me.Gb_P03_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Gb_P03_01.Controls.Add(Me.Quavirix_P03_01_Si)
-        Me.Gb_P03_01.Controls.Add(Me.Quavirix_P03_01_No)
+        Me.Gb_P03_01.Controls.Add(Me.Radio_P03_01_Si)
+        Me.Gb_P03_01.Controls.Add(Me.Radio_P03_01_No)
         Me.Gb_P03_01.Controls.Add(Me.Label10)
         Me.Gb_P03_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P03_01.Location = New System.Drawing.Point(16, 8)
@@ -983,31 +983,31 @@ Partial Class frm_LE_SituacionJuridica
         Me.Gb_P03_01.TabStop = False
         Me.Gb_P03_01.Text = Nothing
         '
-        'Quavirix_P03_01_Si
+        'Radio_P03_01_Si
         '
-        Me.Quavirix_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_Si.Location = New System.Drawing.Point(14, 82)
-        Me.Quavirix_P03_01_Si.Name = "Quavirix_P03_01_Si"
-        Me.Quavirix_P03_01_Si.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P03_01_Si.TabIndex = 380
-        Me.Quavirix_P03_01_Si.Tag = "1"
-        Me.Quavirix_P03_01_Si.Text = "Sí"
+        Me.Radio_P03_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_Si.Location = New System.Drawing.Point(14, 82)
+        Me.Radio_P03_01_Si.Name = "Radio_P03_01_Si"
+        Me.Radio_P03_01_Si.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P03_01_Si.TabIndex = 380
+        Me.Radio_P03_01_Si.Tag = "1"
+        Me.Radio_P03_01_Si.Text = "Sí"
         '
-        'Quavirix_P03_01_No
+        'Radio_P03_01_No
         '
-        Me.Quavirix_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P03_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P03_01_No.Location = New System.Drawing.Point(14, 106)
-        Me.Quavirix_P03_01_No.Name = "Quavirix_P03_01_No"
-        Me.Quavirix_P03_01_No.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P03_01_No.TabIndex = 381
-        Me.Quavirix_P03_01_No.Tag = "2"
-        Me.Quavirix_P03_01_No.Text = "No"
+        Me.Radio_P03_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P03_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P03_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P03_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P03_01_No.Location = New System.Drawing.Point(14, 106)
+        Me.Radio_P03_01_No.Name = "Radio_P03_01_No"
+        Me.Radio_P03_01_No.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P03_01_No.TabIndex = 381
+        Me.Radio_P03_01_No.Tag = "2"
+        Me.Radio_P03_01_No.Text = "No"
         '
         'Label10
         '
@@ -1934,8 +1934,8 @@ Partial Class frm_LE_SituacionJuridica
         Me.Groupb13.Controls.Add(Me.Control_informacion_info_04)
         Me.Groupb13.Controls.Add(Me.btn_P05_01)
         Me.Groupb13.Controls.Add(Me.Ctrl_ListaImaxen_P05_01)
-        Me.Groupb13.Controls.Add(Me.Quavirix_P05_01_Si_separata)
-        Me.Groupb13.Controls.Add(Me.Quavirix_P05_01_Si_escaneado)
+        Me.Groupb13.Controls.Add(Me.Radio_P05_01_Si_separata)
+        Me.Groupb13.Controls.Add(Me.Radio_P05_01_Si_escaneado)
         Me.Groupb13.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Groupb13.Location = New System.Drawing.Point(-1, -8)
         Me.Groupb13.Name = "Groupb13"
@@ -1976,37 +1976,37 @@ Partial Class frm_LE_SituacionJuridica
         Me.Ctrl_ListaImaxen_P05_01.TabIndex = 384
         Me.Ctrl_ListaImaxen_P05_01.Visible = False
         '
-        'Quavirix_P05_01_Si_separata
+        'Radio_P05_01_Si_separata
         '
-        Me.Quavirix_P05_01_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_Si_separata.Location = New System.Drawing.Point(20, 26)
-        Me.Quavirix_P05_01_Si_separata.Name = "Quavirix_P05_01_Si_separata"
-        Me.Quavirix_P05_01_Si_separata.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P05_01_Si_separata.TabIndex = 382
-        Me.Quavirix_P05_01_Si_separata.Tag = "1"
-        Me.Quavirix_P05_01_Si_separata.Text = "Incorporar separata"
+        Me.Radio_P05_01_Si_separata.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si_separata.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si_separata.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si_separata.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_Si_separata.Location = New System.Drawing.Point(20, 26)
+        Me.Radio_P05_01_Si_separata.Name = "Radio_P05_01_Si_separata"
+        Me.Radio_P05_01_Si_separata.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P05_01_Si_separata.TabIndex = 382
+        Me.Radio_P05_01_Si_separata.Tag = "1"
+        Me.Radio_P05_01_Si_separata.Text = "Incorporar separata"
         '
-        'Quavirix_P05_01_Si_escaneado
+        'Radio_P05_01_Si_escaneado
         '
-        Me.Quavirix_P05_01_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_Si_escaneado.Location = New System.Drawing.Point(20, 52)
-        Me.Quavirix_P05_01_Si_escaneado.Name = "Quavirix_P05_01_Si_escaneado"
-        Me.Quavirix_P05_01_Si_escaneado.Size = New System.Drawing.Size(296, 23)
-        Me.Quavirix_P05_01_Si_escaneado.TabIndex = 383
-        Me.Quavirix_P05_01_Si_escaneado.Tag = "2"
-        Me.Quavirix_P05_01_Si_escaneado.Text = "Incorporar separata y escaneado"
+        Me.Radio_P05_01_Si_escaneado.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si_escaneado.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si_escaneado.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si_escaneado.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_Si_escaneado.Location = New System.Drawing.Point(20, 52)
+        Me.Radio_P05_01_Si_escaneado.Name = "Radio_P05_01_Si_escaneado"
+        Me.Radio_P05_01_Si_escaneado.Size = New System.Drawing.Size(296, 23)
+        Me.Radio_P05_01_Si_escaneado.TabIndex = 383
+        Me.Radio_P05_01_Si_escaneado.Tag = "2"
+        Me.Radio_P05_01_Si_escaneado.Text = "Incorporar separata y escaneado"
         '
         'Gb_P05_01
         '
         Me.Gb_P05_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(143, Byte), Integer))
-        Me.Gb_P05_01.Controls.Add(Me.Quavirix_P05_01_Si)
-        Me.Gb_P05_01.Controls.Add(Me.Quavirix_P05_01_No)
+        Me.Gb_P05_01.Controls.Add(Me.Radio_P05_01_Si)
+        Me.Gb_P05_01.Controls.Add(Me.Radio_P05_01_No)
         Me.Gb_P05_01.Controls.Add(Me.Label15)
         Me.Gb_P05_01.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P05_01.Location = New System.Drawing.Point(15, 8)
@@ -2016,31 +2016,31 @@ Partial Class frm_LE_SituacionJuridica
         Me.Gb_P05_01.TabStop = False
         Me.Gb_P05_01.Text = Nothing
         '
-        'Quavirix_P05_01_Si
+        'Radio_P05_01_Si
         '
-        Me.Quavirix_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_Si.Location = New System.Drawing.Point(20, 86)
-        Me.Quavirix_P05_01_Si.Name = "Quavirix_P05_01_Si"
-        Me.Quavirix_P05_01_Si.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P05_01_Si.TabIndex = 380
-        Me.Quavirix_P05_01_Si.Tag = "1"
-        Me.Quavirix_P05_01_Si.Text = "Sí"
+        Me.Radio_P05_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_Si.Location = New System.Drawing.Point(20, 86)
+        Me.Radio_P05_01_Si.Name = "Radio_P05_01_Si"
+        Me.Radio_P05_01_Si.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P05_01_Si.TabIndex = 380
+        Me.Radio_P05_01_Si.Tag = "1"
+        Me.Radio_P05_01_Si.Text = "Sí"
         '
-        'Quavirix_P05_01_No
+        'Radio_P05_01_No
         '
-        Me.Quavirix_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_P05_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_P05_01_No.Location = New System.Drawing.Point(20, 110)
-        Me.Quavirix_P05_01_No.Name = "Quavirix_P05_01_No"
-        Me.Quavirix_P05_01_No.Size = New System.Drawing.Size(314, 23)
-        Me.Quavirix_P05_01_No.TabIndex = 381
-        Me.Quavirix_P05_01_No.Tag = "2"
-        Me.Quavirix_P05_01_No.Text = "No"
+        Me.Radio_P05_01_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_P05_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_P05_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_P05_01_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_P05_01_No.Location = New System.Drawing.Point(20, 110)
+        Me.Radio_P05_01_No.Name = "Radio_P05_01_No"
+        Me.Radio_P05_01_No.Size = New System.Drawing.Size(314, 23)
+        Me.Radio_P05_01_No.TabIndex = 381
+        Me.Radio_P05_01_No.Tag = "2"
+        Me.Radio_P05_01_No.Text = "No"
         '
         'Label15
         '

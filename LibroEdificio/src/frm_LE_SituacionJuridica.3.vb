@@ -113,33 +113,33 @@ Partial Public Class frm_LE_SituacionJuridica
 
         linea += "<titulo_rtf>" + funciones.funciones.pasar_texto_a_texto_xml_rtf(Me.lb_titulo.Text) + "</titulo_rtf>"
         ' Section 1 (its heading and the typed text) only for a work under a protection regime.
-        If Quavirix_P00_01_Si.Checked Then linea += "<regimen>1</regimen>"
+        If Radio_P00_01_Si.Checked Then linea += "<regimen>1</regimen>"
 
         ReDim ImaxesEscaneados(-1)
 
         linea += "<escaneados1>"
         ' A list prints only under its section's Si and scanned answers; otherwise its element is left empty.
-        If Quavirix_P00_02_Si.Checked And Quavirix_P00_02_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_02.Lista.Items.Count > 0 Then
+        If Radio_P00_02_Si.Checked And Radio_P00_02_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_02.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P00_02, ImaxesEscaneados)
         End If
         linea += "</escaneados1>"
         linea += "<escaneados2>"
-        If Quavirix_P00_03_si.Checked And Quavirix_P00_03_si_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_03.Lista.Items.Count > 0 Then
+        If Radio_P00_03_si.Checked And Radio_P00_03_si_escaneado.Checked And Me.Ctrl_ListaImaxen_P00_03.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P00_03, ImaxesEscaneados)
         End If
         linea += "</escaneados2>"
         linea += "<escaneados3>"
-        If Quavirix_P03_01_Si.Checked And Quavirix_P03_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P03_01.Lista.Items.Count > 0 Then
+        If Radio_P03_01_Si.Checked And Radio_P03_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P03_01.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P03_01, ImaxesEscaneados)
         End If
         linea += "</escaneados3>"
         linea += "<escaneados4>"
-        If Quavirix_P04_01_Si.Checked And Quavirix_P04_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P04_01.Lista.Items.Count > 0 Then
+        If Radio_P04_01_Si.Checked And Radio_P04_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P04_01.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P04_01, ImaxesEscaneados)
         End If
         linea += "</escaneados4>"
         linea += "<escaneados5>"
-        If Quavirix_P05_01_Si.Checked And Quavirix_P05_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P05_01.Lista.Items.Count > 0 Then
+        If Radio_P05_01_Si.Checked And Radio_P05_01_Si_escaneado.Checked And Me.Ctrl_ListaImaxen_P05_01.Lista.Items.Count > 0 Then
             linea += Me.xmlListaImaxen(Me.Ctrl_ListaImaxen_P05_01, ImaxesEscaneados)
         End If
         linea += "</escaneados5>"

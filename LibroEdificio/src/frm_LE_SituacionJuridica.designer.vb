@@ -52,10 +52,10 @@ Partial Class frm_LE_SituacionJuridica
     Friend WithEvents Gb_P00_01 As controles.Groupb
     Friend WithEvents btn_P03_01 As System.Windows.Forms.Button
     Friend WithEvents Ctrl_ListaImaxen_P03_01 As Libro_Edificio.ctrl_ListaImaxen
-    Friend WithEvents Quavirix_P03_01_Si_separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_Si_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si_separata As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si_escaneado As controles.control_radio_flat
     Friend WithEvents Gb_P03_01 As controles.Groupb
-    Friend WithEvents Quavirix_P03_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P03_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P03_01_No As controles.control_radio_flat
     Friend WithEvents TPanel_P03_01 As controles.TransPanel
 End Class

@@ -32,8 +32,8 @@ Partial Class frm_LE_Xestion_Residuos
     Friend WithEvents Control_informacion2 As controles.Control_informacion
     Friend WithEvents Control_informacion3 As controles.Control_informacion
     Friend WithEvents Label48 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_Aplicacion_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_Aplicacion_No As controles.control_radio_flat
+    Friend WithEvents Radio_Aplicacion_Si As controles.control_radio_flat
+    Friend WithEvents Radio_Aplicacion_No As controles.control_radio_flat
     Friend WithEvents Control_informacion_articulo7 As controles.Control_informacion
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Label49 As System.Windows.Forms.Label

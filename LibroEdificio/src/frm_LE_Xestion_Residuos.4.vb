@@ -332,9 +332,9 @@ Partial Public Class frm_LE_Xestion_Residuos
 
         ' Neither text option is set, as on a form never saved before, so the assisted option and
         ' "apply" are chosen by default.
-        If Quavirix_01_asistencia.Checked = False And Quavirix_01_texto.Checked = False Then
-            Quavirix_Aplicacion_Si.Checked = True
-            Quavirix_01_asistencia.Checked = True
+        If Radio_01_asistencia.Checked = False And Radio_01_texto.Checked = False Then
+            Radio_Aplicacion_Si.Checked = True
+            Radio_01_asistencia.Checked = True
         End If
         ' Loading does not count as a user change.
         modificado = False

@@ -39,8 +39,8 @@ Partial Public Class frm_LE_Xestion_Residuos
         linea += "<informe>"
 
         linea += "<titulo_rtf>" & pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_xestion_residuos", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
-        If Quavirix_Aplicacion_Si.Checked Then
-            If Quavirix_01_asistencia.Checked Then
+        If Radio_Aplicacion_Si.Checked Then
+            If Radio_01_asistencia.Checked Then
                 linea += "<texto_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("gestion_residuos_plantilla", idiomaToInt, "Textos_xml_LE", False) & "</texto_rtf>"
 
                 ' If Elementos is Nothing, no designer tags are written. Otherwise each agent gets
@@ -216,8 +216,8 @@ Partial Public Class frm_LE_Xestion_Residuos
         ' is selected; left empty (the regulation not applying), nothing is inserted.
         ReDim buscar(0)
         ReDim Lista_controis_textos(0)
-        If Quavirix_Aplicacion_Si.Checked Then
-            If Quavirix_01_texto.Checked Then
+        If Radio_Aplicacion_Si.Checked Then
+            If Radio_01_texto.Checked Then
 
                 ' Text-only mode has one placeholder, which is filled from TextControl_011.
                 buscar(0) = "mem_texto_rtf_mem"
@@ -227,7 +227,7 @@ Partial Public Class frm_LE_Xestion_Residuos
 
 
             End If
-            If Quavirix_01_asistencia.Checked Then
+            If Radio_01_asistencia.Checked Then
 
                 ' Assistance mode resizes both arrays to four entries. Each buscar(i) is replaced
                 ' by the text of Lista_controis_textos(i), so the two arrays must stay paired by
@@ -284,9 +284,9 @@ Partial Public Class frm_LE_Xestion_Residuos
         modificado = True
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         ' The full layout is built only when both assistance mode and "applies" are checked.
-        If Quavirix_01_asistencia.Checked And Quavirix_Aplicacion_Si.Checked Then
+        If Radio_01_asistencia.Checked And Radio_Aplicacion_Si.Checked Then
 
             TPanel.ocultar_des()
             TPanel.Visible = False
@@ -358,9 +358,9 @@ Partial Public Class frm_LE_Xestion_Residuos
         End If
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
         ' Text mode removes every assisted-mode panel and title, and shows TPanel in their place.
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Quitar_Panel(Panel_agentes)
             Quitar_Panel(Panel_Titulo_parte_00)
             Quitar_Panel(Panel_02)

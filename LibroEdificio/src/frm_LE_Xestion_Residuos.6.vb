@@ -271,14 +271,14 @@ Partial Public Class frm_LE_Xestion_Residuos
     End Sub
 
 
-    Private Sub Quavirix_Aplicacion_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_Aplicacion_Si.CheckedChanged
+    Private Sub Radio_Aplicacion_Si_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_Aplicacion_Si.CheckedChanged
         modificado = True
-        If Quavirix_Aplicacion_Si.Checked Then
+        If Radio_Aplicacion_Si.Checked Then
 
             ' Without assistance, only Panel_01 is shown and the rest of the plan stays hidden.
             Poner_Panel(Panel_01, Panel_aplicacion1)
 
-            If Quavirix_01_asistencia.Checked Then
+            If Radio_01_asistencia.Checked Then
                 ' Each panel is placed after the one placed just before it, so the order of these
                 ' calls sets the order of the sections. Changing a reference panel moves
                 ' everything that follows it.

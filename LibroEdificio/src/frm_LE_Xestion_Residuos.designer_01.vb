@@ -302,8 +302,8 @@ Partial Public Class frm_LE_Xestion_Residuos
         Me.Gb_P00_01.Controls.Add(Me.Label47)
         Me.Gb_P00_01.Controls.Add(Me.Label39)
         Me.Gb_P00_01.Controls.Add(Me.Control_informacion1)
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_Aplicacion_Si)
-        Me.Gb_P00_01.Controls.Add(Me.Quavirix_Aplicacion_No)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_Aplicacion_Si)
+        Me.Gb_P00_01.Controls.Add(Me.Radio_Aplicacion_No)
         Me.Gb_P00_01.Controls.Add(Me.Label37)
         Me.Gb_P00_01.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Gb_P00_01.Location = New System.Drawing.Point(24, 32)
@@ -371,31 +371,31 @@ Partial Public Class frm_LE_Xestion_Residuos
         Me.Control_informacion1.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion1.TabIndex = 382
         '
-        'Quavirix_Aplicacion_Si
+        'Radio_Aplicacion_Si
         '
-        Me.Quavirix_Aplicacion_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_Aplicacion_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_Aplicacion_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_Aplicacion_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_Aplicacion_Si.Location = New System.Drawing.Point(28, 70)
-        Me.Quavirix_Aplicacion_Si.Name = "Quavirix_Aplicacion_Si"
-        Me.Quavirix_Aplicacion_Si.Size = New System.Drawing.Size(358, 23)
-        Me.Quavirix_Aplicacion_Si.TabIndex = 380
-        Me.Quavirix_Aplicacion_Si.Tag = "1"
-        Me.Quavirix_Aplicacion_Si.Text = "Sí"
+        Me.Radio_Aplicacion_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_Aplicacion_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_Aplicacion_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_Aplicacion_Si.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_Aplicacion_Si.Location = New System.Drawing.Point(28, 70)
+        Me.Radio_Aplicacion_Si.Name = "Radio_Aplicacion_Si"
+        Me.Radio_Aplicacion_Si.Size = New System.Drawing.Size(358, 23)
+        Me.Radio_Aplicacion_Si.TabIndex = 380
+        Me.Radio_Aplicacion_Si.Tag = "1"
+        Me.Radio_Aplicacion_Si.Text = "Sí"
         '
-        'Quavirix_Aplicacion_No
+        'Radio_Aplicacion_No
         '
-        Me.Quavirix_Aplicacion_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_Aplicacion_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_Aplicacion_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_Aplicacion_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_Aplicacion_No.Location = New System.Drawing.Point(28, 98)
-        Me.Quavirix_Aplicacion_No.Name = "Quavirix_Aplicacion_No"
-        Me.Quavirix_Aplicacion_No.Size = New System.Drawing.Size(358, 23)
-        Me.Quavirix_Aplicacion_No.TabIndex = 381
-        Me.Quavirix_Aplicacion_No.Tag = "2"
-        Me.Quavirix_Aplicacion_No.Text = "No"
+        Me.Radio_Aplicacion_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_Aplicacion_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_Aplicacion_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_Aplicacion_No.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_Aplicacion_No.Location = New System.Drawing.Point(28, 98)
+        Me.Radio_Aplicacion_No.Name = "Radio_Aplicacion_No"
+        Me.Radio_Aplicacion_No.Size = New System.Drawing.Size(358, 23)
+        Me.Radio_Aplicacion_No.TabIndex = 381
+        Me.Radio_Aplicacion_No.Tag = "2"
+        Me.Radio_Aplicacion_No.Text = "No"
         '
         'Label37
         '

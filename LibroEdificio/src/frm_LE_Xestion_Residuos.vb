@@ -68,8 +68,8 @@ Partial Public Class frm_LE_Xestion_Residuos
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_08_invisible As controles.TextControl_01
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Groupb3 As controles.Groupb

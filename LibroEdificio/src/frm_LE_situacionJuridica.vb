@@ -47,19 +47,19 @@ Partial Public Class frm_LE_SituacionJuridica
     Friend WithEvents btn_grabar_datos As System.Windows.Forms.Button
     Friend WithEvents btn_finalizar As System.Windows.Forms.Button
     Friend WithEvents TPanel_P00_01 As controles.TransPanel
-    Friend WithEvents Quavirix_P00_01_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P00_01_No As controles.control_radio_flat
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label277 As System.Windows.Forms.Label
     Friend WithEvents Groupb7 As controles.Groupb
-    Friend WithEvents Quavirix_P00_03_si_separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_03_si_escaneado As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_02_Si_separata As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_02_Si_escaneado As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_03_si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_03_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_P00_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_P00_03_si_separata As controles.control_radio_flat
+    Friend WithEvents Radio_P00_03_si_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P00_02_Si_separata As controles.control_radio_flat
+    Friend WithEvents Radio_P00_02_Si_escaneado As controles.control_radio_flat
+    Friend WithEvents Radio_P00_03_si As controles.control_radio_flat
+    Friend WithEvents Radio_P00_03_No As controles.control_radio_flat
+    Friend WithEvents Radio_P00_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_P00_02_No As controles.control_radio_flat
     Friend WithEvents lb_cierra_form As System.Windows.Forms.Label
     Friend WithEvents Groupb2 As controles.Groupb
     Friend WithEvents Groupb4 As controles.Groupb

@@ -3,8 +3,8 @@ Partial Class Form_Proy_Bas_orzamento
 
     Friend WithEvents Label169 As System.Windows.Forms.Label
     Friend WithEvents Txt_p_tot_cc_ss As System.Windows.Forms.TextBox
-    Friend WithEvents Quavirix_orzamento_porcentaxes As controles.control_radio_flat
-    Friend WithEvents Quavirix_orzamento_valores As controles.control_radio_flat
+    Friend WithEvents Radio_orzamento_porcentaxes As controles.control_radio_flat
+    Friend WithEvents Radio_orzamento_valores As controles.control_radio_flat
     Friend WithEvents linkAjustarPEC As System.Windows.Forms.LinkLabel
     Friend WithEvents linkAjustarPEM As System.Windows.Forms.LinkLabel
     Friend WithEvents lb_porcentaxe_restante As System.Windows.Forms.Label

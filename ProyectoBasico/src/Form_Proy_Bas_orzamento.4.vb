@@ -144,7 +144,7 @@ Partial Public Class Form_Proy_Bas_orzamento
         cargar_valores_radio()
 
         'Vemos con cual de los dos radiobuton hay que cargar los datos
-        If Quavirix_orzamento_porcentaxes.Checked = False And Quavirix_orzamento_valores.Checked = False Then
+        If Radio_orzamento_porcentaxes.Checked = False And Radio_orzamento_valores.Checked = False Then
             Dim nom_archivo As String = "datos"
 
             ' This sets the directorio field that the file path below is built from.
@@ -154,9 +154,9 @@ Partial Public Class Form_Proy_Bas_orzamento
             ' The path is ruta_proyecto, then directorio, then "\datos.xml". No separator is
             ' inserted between ruta_proyecto and directorio.
             If File.Exists(ruta_proyecto & directorio & "\" & nom_archivo & ".xml") = True Then
-                Quavirix_orzamento_valores.Checked = True
+                Radio_orzamento_valores.Checked = True
             Else
-                Quavirix_orzamento_porcentaxes.Checked = True
+                Radio_orzamento_porcentaxes.Checked = True
             End If
         End If
 
@@ -183,7 +183,7 @@ Partial Public Class Form_Proy_Bas_orzamento
 
         ' In percentage mode the chapters are shares of the PEM that was given and saved, not of
         ' the sum of their amounts (shares under 100 % would come back enlarged).
-        If Quavirix_orzamento_porcentaxes.Checked Then
+        If Radio_orzamento_porcentaxes.Checked Then
             oAcceso_datos.conexion = conexion_p
             Dim gardado As DataSet = oAcceso_datos.ejecuta_consulta("SELECT pem FROM Presupuesto_basico", error_txt)
             If error_txt = "" AndAlso gardado.Tables(0).Rows.Count > 0 AndAlso funciones.funciones.obten_doble(gardado.Tables(0).Rows(0)("pem").ToString) > 0 Then

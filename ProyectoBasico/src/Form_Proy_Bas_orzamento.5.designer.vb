@@ -350,8 +350,8 @@ Partial Public Class Form_Proy_Bas_orzamento
         Me.Label126 = New System.Windows.Forms.Label
         Me.Pnl_superior = New System.Windows.Forms.Panel
         Me.Panel1 = New System.Windows.Forms.Panel
-        Me.Quavirix_orzamento_porcentaxes = New controles.control_radio_flat
-        Me.Quavirix_orzamento_valores = New controles.control_radio_flat
+        Me.Radio_orzamento_porcentaxes = New controles.control_radio_flat
+        Me.Radio_orzamento_valores = New controles.control_radio_flat
         Me.pnl_porcentaxe_restante = New System.Windows.Forms.Panel
         Me.lb_porcentaxe_restante_valor = New System.Windows.Forms.Label
         Me.lb_porcentaxe_restante = New System.Windows.Forms.Label

@@ -237,7 +237,7 @@ Partial Public Class Form_Proy_Bas_orzamento
                 Case "groupb1" 'Capítulo 4 con capitulos adicionais.
             End Select
             ' PEC is only recalculated here in the values mode.
-            If Me.Quavirix_orzamento_valores.Checked = True Then calcula_PEC()
+            If Me.Radio_orzamento_valores.Checked = True Then calcula_PEC()
 
         End If
 
@@ -320,7 +320,7 @@ Partial Public Class Form_Proy_Bas_orzamento
     Private Sub ajusta_pem(ByVal relacion As Double)
         Dim valor As Double
         Dim resultado As String
-        If Quavirix_orzamento_valores.Checked Then
+        If Radio_orzamento_valores.Checked Then
             For i As Integer = 0 To 63
                 valor = get_valor(array_textbox(i).textbox)
                 ' Empty or zero fields stay blank instead of showing a scaled 0. Example: 1500
@@ -332,7 +332,7 @@ Partial Public Class Form_Proy_Bas_orzamento
                 End If
                 array_textbox(i).textbox.Text = resultado
             Next
-        ElseIf Quavirix_orzamento_porcentaxes.Checked Then
+        ElseIf Radio_orzamento_porcentaxes.Checked Then
             Dim aux As Double
             'por porcentaxes non se emprega a variable relacion
             For i As Integer = 0 To array_textbox.Length - 1

@@ -100,7 +100,7 @@ Partial Public Class Form_Proy_Bas_orzamento
         'revisar textbox 
         grabar_xml_campos()
         grabaValoresBD()
-        grabar_quavirix()
+        grabar_radio()
         fichero = get_fichero_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
         directorio = get_directorio_rtf(Me.Id_Form, idiomaToInt, oConn_Cat, "documentos")
         montar_xml()
@@ -161,7 +161,7 @@ Partial Public Class Form_Proy_Bas_orzamento
     ''' <summary>
     ''' In value mode the amounts are typed in directly and the percentage boxes are locked.
     ''' </summary>
-    Private Sub Quavirix_orzamento_valores_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_orzamento_valores.CheckedChanged
+    Private Sub Radio_orzamento_valores_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_orzamento_valores.CheckedChanged
         If sender.checked Then
             'hai que ver cales se poden teclear e que permitan rematar de encher un proyecto
             'activamos todos excepto os que dependen unha sobre outra
@@ -180,7 +180,7 @@ Partial Public Class Form_Proy_Bas_orzamento
     ''' In percentage mode only the percentage boxes accept input, and the amount boxes are filled
     ''' from them.
     ''' </summary>
-    Private Sub Quavirix_orzamento_porcentaxes_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_orzamento_porcentaxes.CheckedChanged
+    Private Sub Radio_orzamento_porcentaxes_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_orzamento_porcentaxes.CheckedChanged
         If sender.checked Then
             'hai que ver cales se poden teclear e que permitan rematar de encher un proyecto
             'activamos todos excepto os que dependen unha sobre outra
@@ -218,7 +218,7 @@ Partial Public Class Form_Proy_Bas_orzamento
     Private Sub TxtPorcentaxe_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ' Amounts are only recalculated from percentages while percentage mode is selected.
-        If CType(Me.Quavirix_orzamento_porcentaxes, RadioButton).Checked = True Then
+        If CType(Me.Radio_orzamento_porcentaxes, RadioButton).Checked = True Then
             'hai que calcular os valore para os outros cando a suma de porcentaxes chegue a 100 parar cando 
             'i se deja de teclear no campo sumar os posibles valores que la pudera hber e 
             '< 100 comprobamos se acado di pec y si i non si está a cumprir colcar un 0
@@ -277,10 +277,10 @@ Partial Public Class Form_Proy_Bas_orzamento
     End Sub
 
     Private Sub asignar_controles()
-        Controles_radio(0) = Me.Quavirix_orzamento_valores
-        Controles_radio(1) = Me.Quavirix_orzamento_porcentaxes
+        Controles_radio(0) = Me.Radio_orzamento_valores
+        Controles_radio(1) = Me.Radio_orzamento_porcentaxes
         ' The table name comes from the form's Name, so the table must exist before
-        ' cargar_valores_radio or grabar_quavirix run against it.
+        ' cargar_valores_radio or grabar_radio run against it.
         compruebaExisteTabla(Me.Name & "_Controles", conexion_p, "(id integer, Nome text(255) NULL, Tipo text(3) NULL ,Descripcion text NULL)")
     End Sub
 
@@ -307,7 +307,7 @@ Partial Public Class Form_Proy_Bas_orzamento
         End If
     End Sub
 
-    Private Sub grabar_quavirix()
+    Private Sub grabar_radio()
         Dim tam As Integer = Controles_radio.Length
         ' Dim SQL(tam) declares an upper bound of tam, giving tam + 1 slots: slot 0 for the delete
         ' and slot i + 1 for radio i.
@@ -425,7 +425,7 @@ Partial Public Class Form_Proy_Bas_orzamento
     Private Sub ajustar_a_pem(ByVal valor As Double)
         Dim anterior As Double = PEM
         PEM = valor
-        If Quavirix_orzamento_porcentaxes.Checked Then
+        If Radio_orzamento_porcentaxes.Checked Then
             ajusta_pem(1)
         ElseIf anterior > 0 Then
             ajusta_pem(valor / anterior)

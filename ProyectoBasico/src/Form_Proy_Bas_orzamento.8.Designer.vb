@@ -220,36 +220,36 @@ Partial Class Form_Proy_Bas_orzamento
         'Panel1
         '
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Quavirix_orzamento_porcentaxes)
-        Me.Panel1.Controls.Add(Me.Quavirix_orzamento_valores)
+        Me.Panel1.Controls.Add(Me.Radio_orzamento_porcentaxes)
+        Me.Panel1.Controls.Add(Me.Radio_orzamento_valores)
         Me.Panel1.Location = New System.Drawing.Point(0, 4)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(618, 32)
         Me.Panel1.TabIndex = 295
         '
-        'Quavirix_orzamento_porcentaxes
+        'Radio_orzamento_porcentaxes
         '
-        Me.Quavirix_orzamento_porcentaxes.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_orzamento_porcentaxes.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_orzamento_porcentaxes.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_orzamento_porcentaxes.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_orzamento_porcentaxes.Location = New System.Drawing.Point(314, 4)
-        Me.Quavirix_orzamento_porcentaxes.Name = "Quavirix_orzamento_porcentaxes"
-        Me.Quavirix_orzamento_porcentaxes.Size = New System.Drawing.Size(300, 23)
-        Me.Quavirix_orzamento_porcentaxes.TabIndex = 1
-        Me.Quavirix_orzamento_porcentaxes.Text = "Presupuesto mediante porcentajes"
+        Me.Radio_orzamento_porcentaxes.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_orzamento_porcentaxes.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_orzamento_porcentaxes.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_orzamento_porcentaxes.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_orzamento_porcentaxes.Location = New System.Drawing.Point(314, 4)
+        Me.Radio_orzamento_porcentaxes.Name = "Radio_orzamento_porcentaxes"
+        Me.Radio_orzamento_porcentaxes.Size = New System.Drawing.Size(300, 23)
+        Me.Radio_orzamento_porcentaxes.TabIndex = 1
+        Me.Radio_orzamento_porcentaxes.Text = "Presupuesto mediante porcentajes"
         '
-        'Quavirix_orzamento_valores
+        'Radio_orzamento_valores
         '
-        Me.Quavirix_orzamento_valores.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_orzamento_valores.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_orzamento_valores.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_orzamento_valores.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_orzamento_valores.Location = New System.Drawing.Point(8, 4)
-        Me.Quavirix_orzamento_valores.Name = "Quavirix_orzamento_valores"
-        Me.Quavirix_orzamento_valores.Size = New System.Drawing.Size(294, 23)
-        Me.Quavirix_orzamento_valores.TabIndex = 0
-        Me.Quavirix_orzamento_valores.Text = "Presupuesto mediante importes"
+        Me.Radio_orzamento_valores.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_orzamento_valores.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_orzamento_valores.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_orzamento_valores.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_orzamento_valores.Location = New System.Drawing.Point(8, 4)
+        Me.Radio_orzamento_valores.Name = "Radio_orzamento_valores"
+        Me.Radio_orzamento_valores.Size = New System.Drawing.Size(294, 23)
+        Me.Radio_orzamento_valores.TabIndex = 0
+        Me.Radio_orzamento_valores.Text = "Presupuesto mediante importes"
         '
         'pnl_porcentaxe_restante
         '

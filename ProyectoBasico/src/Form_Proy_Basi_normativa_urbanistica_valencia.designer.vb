@@ -70,8 +70,8 @@ Partial Class Form_Proy_Basi_normativa_urbanistica_valencia
         Me.Pnl_01 = New System.Windows.Forms.Panel
         Me.Gbx_tipo_justificacion = New controles.Groupb
         Me.Label14 = New System.Windows.Forms.Label
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat
-        Me.Quavirix_01_texto = New controles.control_radio_flat
+        Me.Radio_01_asistencia = New controles.control_radio_flat
+        Me.Radio_01_texto = New controles.control_radio_flat
         Me.TPanel_P01_01_01 = New controles.TransPanel(Me.components)
         Me.TextControl_011 = New controles.TextControl_01
         Me.Pnl_invisible = New System.Windows.Forms.Panel
@@ -660,8 +660,8 @@ Partial Class Form_Proy_Basi_normativa_urbanistica_valencia
         '
         Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Me.Gbx_tipo_justificacion.Controls.Add(Me.Label14)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
         Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(45, 64)
         Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(725, 79)
@@ -679,32 +679,32 @@ Partial Class Form_Proy_Basi_normativa_urbanistica_valencia
         Me.Label14.TabIndex = 0
         Me.Label14.Text = "¿De que manera desea describir y justificar la Ficha urbanística?"
         '
-        'Quavirix_01_asistencia
+        'Radio_01_asistencia
         '
-        Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_asistencia.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 32)
-        Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_asistencia.TabIndex = 3
-        Me.Quavirix_01_asistencia.Tag = "1"
-        Me.Quavirix_01_asistencia.Text = "Mediante asistencia del programa"
+        Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_asistencia.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_asistencia.ForeColor = System.Drawing.Color.Black
+        Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 32)
+        Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Me.Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_asistencia.TabIndex = 3
+        Me.Radio_01_asistencia.Tag = "1"
+        Me.Radio_01_asistencia.Text = "Mediante asistencia del programa"
         '
-        'Quavirix_01_texto
+        'Radio_01_texto
         '
-        Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_texto.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 52)
-        Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Me.Quavirix_01_texto.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_texto.TabIndex = 2
-        Me.Quavirix_01_texto.Tag = "2"
-        Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_texto.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_texto.Location = New System.Drawing.Point(16, 52)
+        Me.Radio_01_texto.Name = "Radio_01_texto"
+        Me.Radio_01_texto.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_texto.TabIndex = 2
+        Me.Radio_01_texto.Tag = "2"
+        Me.Radio_01_texto.Text = "Mediante texto personalizado"
         '
         'TPanel_P01_01_01
         '
@@ -834,8 +834,8 @@ Partial Class Form_Proy_Basi_normativa_urbanistica_valencia
     Friend WithEvents Pnl_01 As System.Windows.Forms.Panel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TPanel_P01_01_01 As controles.TransPanel
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Pnl_invisible As System.Windows.Forms.Panel

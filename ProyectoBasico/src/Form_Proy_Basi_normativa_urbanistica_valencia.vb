@@ -250,9 +250,9 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
                     chk = ctrl
                     AddHandler chk.CheckedChanged, AddressOf evento_modificado
                 Case "controles.control_radio_flat"
-                    Dim quavirix As controles.control_radio_flat
-                    quavirix = ctrl
-                    AddHandler quavirix.CheckedChanged, AddressOf evento_modificado
+                    Dim radio As controles.control_radio_flat
+                    radio = ctrl
+                    AddHandler radio.CheckedChanged, AddressOf evento_modificado
 
                 Case "system.windows.forms.textbox"
                     Dim txt As TextBox
@@ -362,13 +362,13 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
         texto_rtf &= "<titulo_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_general", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</titulo_rtf>"
 
 
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
             ' From here fichero names the template. The catalog name is kept in fic_aux.
             fichero = "plantilla_B_T1"
             texto_rtf &= "<texto_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("just_norm_urba_valencia", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</texto_rtf>"
             texto_rtf &= Xml_asistencia()
 
-        ElseIf Quavirix_01_texto.Checked Then
+        ElseIf Radio_01_texto.Checked Then
             fichero = "plantilla_A_T1"
         End If
 
@@ -386,7 +386,7 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
         fic_notas_pinga_gen = ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fic_aux & "_gen.rtf"
         fic_notas_pinga_ppal = ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
 
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Dim ruta As String
             ruta = ruta_proyecto & directorio & IO.Path.DirectorySeparatorChar & fichero
             Dim nomes_mems(0) As String
@@ -577,14 +577,14 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
         Me.Close()
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
     Private Sub Colocacion_Asistencia_programa()
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
             TPanel_P01_01_01.ocultar_des()
             TPanel_P01_01_01.Visible = False
             ' Order matters: each panel goes after the one inserted by the previous call, giving
@@ -593,7 +593,7 @@ Public Class Form_Proy_Basi_normativa_urbanistica_valencia
             Poner_Panel(Pnl_02, Pnl_01)
             Poner_Panel(Pnl_03, Pnl_02)
             Poner_Panel(Pnl_04, Pnl_03)
-        ElseIf Quavirix_01_texto.Checked Then
+        ElseIf Radio_01_texto.Checked Then
             TPanel_P01_01_01.mostrar_des()
             TPanel_P01_01_01.Visible = True
             Quitar_Panel(Pnl_02)

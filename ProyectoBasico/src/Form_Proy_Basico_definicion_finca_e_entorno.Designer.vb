@@ -74,8 +74,8 @@ Partial Class Form_Proy_Basico_definicion_finca_e_entorno
     Friend WithEvents Groupb40 As controles.Groupb
     Friend WithEvents Groupb3 As controles.Groupb
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_02_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_01_Si As controles.control_radio_flat
     Friend WithEvents Pnl_08_invisible As System.Windows.Forms.Panel
     Friend WithEvents Btn_rematar As System.Windows.Forms.Button
     Friend WithEvents Btn_visualizar As System.Windows.Forms.Button
@@ -110,8 +110,8 @@ Partial Class Form_Proy_Basico_definicion_finca_e_entorno
         Me.Pnl_05 = New System.Windows.Forms.Panel
         Me.Groupb3 = New controles.Groupb
         Me.Label12 = New System.Windows.Forms.Label
-        Me.Quavirix_01_Si = New controles.control_radio_flat
-        Me.Quavirix_02_No = New controles.control_radio_flat
+        Me.Radio_01_Si = New controles.control_radio_flat
+        Me.Radio_02_No = New controles.control_radio_flat
         Me.Label4 = New System.Windows.Forms.Label
         Me.TextControl_05 = New controles.TextControl_01
         Me.Pnl_04 = New System.Windows.Forms.Panel
@@ -393,8 +393,8 @@ Partial Class Form_Proy_Basico_definicion_finca_e_entorno
         '
         Me.Groupb3.BorderColor = System.Drawing.Color.Black
         Me.Groupb3.Controls.Add(Me.Label12)
-        Me.Groupb3.Controls.Add(Me.Quavirix_01_Si)
-        Me.Groupb3.Controls.Add(Me.Quavirix_02_No)
+        Me.Groupb3.Controls.Add(Me.Radio_01_Si)
+        Me.Groupb3.Controls.Add(Me.Radio_02_No)
         Me.Groupb3.Location = New System.Drawing.Point(45, 64)
         Me.Groupb3.Name = "Groupb3"
         Me.Groupb3.Size = New System.Drawing.Size(725, 79)
@@ -412,33 +412,33 @@ Partial Class Form_Proy_Basico_definicion_finca_e_entorno
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "¿Existe informe geotécnico?"
         '
-        'Quavirix_01_Si
+        'Radio_01_Si
         '
-        Me.Quavirix_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_Si.Name = "Quavirix_01_Si"
-        Me.Quavirix_01_Si.Size = New System.Drawing.Size(240, 20)
-        Me.Quavirix_01_Si.TabIndex = 3
-        Me.Quavirix_01_Si.Tag = "1"
-        Me.Quavirix_01_Si.Text = "Si"
+        Me.Radio_01_Si.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_Si.Name = "Radio_01_Si"
+        Me.Radio_01_Si.Size = New System.Drawing.Size(240, 20)
+        Me.Radio_01_Si.TabIndex = 3
+        Me.Radio_01_Si.Tag = "1"
+        Me.Radio_01_Si.Text = "Si"
         '
-        'Quavirix_02_No
+        'Radio_02_No
         '
-        Me.Quavirix_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_02_No.Checked = True
-        Me.Quavirix_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_02_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_02_No.Name = "Quavirix_02_No"
-        Me.Quavirix_02_No.Size = New System.Drawing.Size(232, 20)
-        Me.Quavirix_02_No.TabIndex = 2
-        Me.Quavirix_02_No.TabStop = True
-        Me.Quavirix_02_No.Tag = "2"
-        Me.Quavirix_02_No.Text = "No"
+        Me.Radio_02_No.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_02_No.Checked = True
+        Me.Radio_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_02_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_02_No.Name = "Radio_02_No"
+        Me.Radio_02_No.Size = New System.Drawing.Size(232, 20)
+        Me.Radio_02_No.TabIndex = 2
+        Me.Radio_02_No.TabStop = True
+        Me.Radio_02_No.Tag = "2"
+        Me.Radio_02_No.Text = "No"
         '
         'Label4
         '

@@ -145,7 +145,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
                         "Linde_Sur = """ & Replace(Me.tb_linde_S.Text, """", """""") & """," & _
                         "Linde_Este = """ & Replace(Me.tb_linde_E.Text, """", """""") & """," & _
                         "Linde_Oeste = """ & Replace(Me.tb_linde_O.Text, """", """""") & """, " & _
-                        "Informe_geo = " & Me.Quavirix_01_Si.Checked
+                        "Informe_geo = " & Me.Radio_01_Si.Checked
 
                 error_txt = acceso_bd2.ejecuta_actualizacion(consulta)
             Else
@@ -158,7 +158,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
                         Replace(Me.tb_linde_S.Text, """", """""") & """,""" & _
                         Replace(Me.tb_linde_E.Text, """", """""") & """,""" & _
                         Replace(Me.tb_linde_O.Text, """", """""") & """,'', " & _
-                        Quavirix_01_Si.Checked & _
+                        Radio_01_Si.Checked & _
                         ",'')"
 
                 error_txt = acceso_bd2.ejecuta_actualizacion(consulta)
@@ -271,7 +271,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
             Me.tb_linde_O.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Linde_Oeste"))
             Me.TextControl_05.TextControl.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Desc_Top"))
             ' The antecedents window writes its row without the plot columns, which stay null.
-            If Not IsDBNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Informe_geo")) Then Quavirix_01_Si.Checked = (dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Informe_geo"))
+            If Not IsDBNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Informe_geo")) Then Radio_01_Si.Checked = (dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Informe_geo"))
             Me.TextControl_03.TextControl.Text = FixNull(dt_pro_nec_dat_finca.Tables(0).Rows(0).Item("Desc_Orientacion"))
         End If
 
@@ -357,7 +357,7 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
             texto_xml = texto_xml & "<topografia_terreo>" & leer_arquivo_resx("Proy_basico_Datos_finca_topografia", CType(idiomaToInt(), Idiomas.IdiomasUtilidades.Idiomas), "Textos_xml", False) & "</topografia_terreo>"
             ' The geotechnical sentence is emitted only when the topography editor has text. It is
             ' collected in texto_RTF and appended after the closing lindes element.
-            If Me.Quavirix_01_Si.Checked Then
+            If Me.Radio_01_Si.Checked Then
                 texto_RTF = texto_RTF & "<texto_informe_xeotecnico>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("proy_basico_finca_e_entorno_02", False, MsgBoxStyle.Information, "")) & "</texto_informe_xeotecnico>"
             Else
                 texto_RTF = texto_RTF & "<texto_informe_xeotecnico>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("proy_basico_finca_e_entorno_01", False, MsgBoxStyle.Information, "")) & "</texto_informe_xeotecnico>"
@@ -620,12 +620,12 @@ Public Class Form_Proy_Basico_definicion_finca_e_entorno
         modificado = True
     End Sub
 
-    Private Sub Quavirix_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_Si.CheckedChanged
+    Private Sub Radio_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_Si.CheckedChanged
         modificado = True
 
     End Sub
 
-    Private Sub Quavirix_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_02_No.CheckedChanged
+    Private Sub Radio_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_02_No.CheckedChanged
         modificado = True
     End Sub
 

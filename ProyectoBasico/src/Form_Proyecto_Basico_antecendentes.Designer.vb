@@ -36,14 +36,14 @@ Partial Class Form_Proyecto_Basico_antecendentes
     Friend WithEvents TPanel_01 As controles.TransPanel
     Friend WithEvents TPanel_02 As controles.TransPanel
     Friend WithEvents Groupb1 As controles.Groupb
-    Friend WithEvents Quavirix_01_Si As controles.control_radio_flat
+    Friend WithEvents Radio_01_Si As controles.control_radio_flat
     Friend WithEvents Button_visualizar As System.Windows.Forms.Button
     Friend WithEvents Control_informacion As controles.Control_informacion
     Friend WithEvents Groupb3 As controles.Groupb
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_02_Si As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_No As controles.control_radio_flat
-    Friend WithEvents Quavirix_02_No As controles.control_radio_flat
+    Friend WithEvents Radio_02_Si As controles.control_radio_flat
+    Friend WithEvents Radio_01_No As controles.control_radio_flat
+    Friend WithEvents Radio_02_No As controles.control_radio_flat
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents TextControl_invisible As controles.TextControl_01
@@ -61,8 +61,8 @@ Partial Class Form_Proyecto_Basico_antecendentes
         Me.Label6 = New System.Windows.Forms.Label
         Me.Groupb3 = New controles.Groupb
         Me.Label5 = New System.Windows.Forms.Label
-        Me.Quavirix_02_Si = New controles.control_radio_flat
-        Me.Quavirix_02_No = New controles.control_radio_flat
+        Me.Radio_02_Si = New controles.control_radio_flat
+        Me.Radio_02_No = New controles.control_radio_flat
         Me.TPanel_02 = New controles.TransPanel(Me.components)
         Me.Groupb1 = New controles.Groupb
         Me.tb_arq_reforma = New System.Windows.Forms.TextBox
@@ -71,8 +71,8 @@ Partial Class Form_Proyecto_Basico_antecendentes
         Me.Label4 = New System.Windows.Forms.Label
         Me.Groupb40 = New controles.Groupb
         Me.Label86 = New System.Windows.Forms.Label
-        Me.Quavirix_01_Si = New controles.control_radio_flat
-        Me.Quavirix_01_No = New controles.control_radio_flat
+        Me.Radio_01_Si = New controles.control_radio_flat
+        Me.Radio_01_No = New controles.control_radio_flat
         Me.TPanel_01 = New controles.TransPanel(Me.components)
         Me.Groupb36 = New controles.Groupb
         Me.Label2 = New System.Windows.Forms.Label
@@ -169,8 +169,8 @@ Partial Class Form_Proyecto_Basico_antecendentes
         '
         Me.Groupb3.BorderColor = System.Drawing.Color.Black
         Me.Groupb3.Controls.Add(Me.Label5)
-        Me.Groupb3.Controls.Add(Me.Quavirix_02_Si)
-        Me.Groupb3.Controls.Add(Me.Quavirix_02_No)
+        Me.Groupb3.Controls.Add(Me.Radio_02_Si)
+        Me.Groupb3.Controls.Add(Me.Radio_02_No)
         Me.Groupb3.Location = New System.Drawing.Point(8, 120)
         Me.Groupb3.Name = "Groupb3"
         Me.Groupb3.Size = New System.Drawing.Size(272, 79)
@@ -188,33 +188,33 @@ Partial Class Form_Proyecto_Basico_antecendentes
         Me.Label5.TabIndex = 0
         Me.Label5.Text = "¿Es una obra de ampliación o reforma?"
         '
-        'Quavirix_02_Si
+        'Radio_02_Si
         '
-        Me.Quavirix_02_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_02_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_02_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_02_Si.Name = "Quavirix_02_Si"
-        Me.Quavirix_02_Si.Size = New System.Drawing.Size(240, 20)
-        Me.Quavirix_02_Si.TabIndex = 3
-        Me.Quavirix_02_Si.Tag = "1"
-        Me.Quavirix_02_Si.Text = "Si"
+        Me.Radio_02_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_02_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_02_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_02_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_02_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_02_Si.Name = "Radio_02_Si"
+        Me.Radio_02_Si.Size = New System.Drawing.Size(240, 20)
+        Me.Radio_02_Si.TabIndex = 3
+        Me.Radio_02_Si.Tag = "1"
+        Me.Radio_02_Si.Text = "Si"
         '
-        'Quavirix_02_No
+        'Radio_02_No
         '
-        Me.Quavirix_02_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_02_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_02_No.Checked = True
-        Me.Quavirix_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_02_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_02_No.Name = "Quavirix_02_No"
-        Me.Quavirix_02_No.Size = New System.Drawing.Size(232, 20)
-        Me.Quavirix_02_No.TabIndex = 2
-        Me.Quavirix_02_No.TabStop = True
-        Me.Quavirix_02_No.Tag = "2"
-        Me.Quavirix_02_No.Text = "No"
+        Me.Radio_02_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_02_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_02_No.Checked = True
+        Me.Radio_02_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_02_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_02_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_02_No.Name = "Radio_02_No"
+        Me.Radio_02_No.Size = New System.Drawing.Size(232, 20)
+        Me.Radio_02_No.TabIndex = 2
+        Me.Radio_02_No.TabStop = True
+        Me.Radio_02_No.Tag = "2"
+        Me.Radio_02_No.Text = "No"
         '
         'TPanel_02
         '
@@ -288,8 +288,8 @@ Partial Class Form_Proyecto_Basico_antecendentes
         '
         Me.Groupb40.BorderColor = System.Drawing.Color.Black
         Me.Groupb40.Controls.Add(Me.Label86)
-        Me.Groupb40.Controls.Add(Me.Quavirix_01_Si)
-        Me.Groupb40.Controls.Add(Me.Quavirix_01_No)
+        Me.Groupb40.Controls.Add(Me.Radio_01_Si)
+        Me.Groupb40.Controls.Add(Me.Radio_01_No)
         Me.Groupb40.Location = New System.Drawing.Point(8, 25)
         Me.Groupb40.Name = "Groupb40"
         Me.Groupb40.Size = New System.Drawing.Size(272, 79)
@@ -307,33 +307,33 @@ Partial Class Form_Proyecto_Basico_antecendentes
         Me.Label86.TabIndex = 0
         Me.Label86.Text = "¿Existe parcelación previa?"
         '
-        'Quavirix_01_Si
+        'Radio_01_Si
         '
-        Me.Quavirix_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_01_Si.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_Si.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_Si.Name = "Quavirix_01_Si"
-        Me.Quavirix_01_Si.Size = New System.Drawing.Size(240, 20)
-        Me.Quavirix_01_Si.TabIndex = 3
-        Me.Quavirix_01_Si.Tag = "1"
-        Me.Quavirix_01_Si.Text = "Si"
+        Me.Radio_01_Si.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_01_Si.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_Si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_Si.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_Si.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_Si.Name = "Radio_01_Si"
+        Me.Radio_01_Si.Size = New System.Drawing.Size(240, 20)
+        Me.Radio_01_Si.TabIndex = 3
+        Me.Radio_01_Si.Tag = "1"
+        Me.Radio_01_Si.Text = "Si"
         '
-        'Quavirix_01_No
+        'Radio_01_No
         '
-        Me.Quavirix_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
-        Me.Quavirix_01_No.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01_No.Checked = True
-        Me.Quavirix_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_No.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_01_No.Name = "Quavirix_01_No"
-        Me.Quavirix_01_No.Size = New System.Drawing.Size(232, 20)
-        Me.Quavirix_01_No.TabIndex = 2
-        Me.Quavirix_01_No.TabStop = True
-        Me.Quavirix_01_No.Tag = "2"
-        Me.Quavirix_01_No.Text = "No"
+        Me.Radio_01_No.BorderColor = System.Drawing.Color.FromArgb(46, 94, 124)
+        Me.Radio_01_No.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01_No.Checked = True
+        Me.Radio_01_No.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_No.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_No.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_01_No.Name = "Radio_01_No"
+        Me.Radio_01_No.Size = New System.Drawing.Size(232, 20)
+        Me.Radio_01_No.TabIndex = 2
+        Me.Radio_01_No.TabStop = True
+        Me.Radio_01_No.Tag = "2"
+        Me.Radio_01_No.Text = "No"
         '
         'TPanel_01
         '

@@ -87,11 +87,11 @@ Public Class Form_Proyecto_Basico_antecendentes
             nu = ds_info_rtf.Tables(0).Rows.Count
             If nu > 0 Then
                 ' There is no WHERE clause, so every row of Pro_Nec_Dat_Fin is overwritten.
-                ' Reforma is taken from Quavirix_02_Si as the literal True or False.
+                ' Reforma is taken from Radio_02_Si as the literal True or False.
                 sql_txt = "UPDATE Pro_Nec_Dat_Fin SET" _
                     & " Parcelacion = """ & Replace(Me.tb_parcelacion.Text, """", """""") & _
                     """, Fecha_aprobacion = """ & Me.Date_aprobacion.Value.ToShortDateString & _
-                    """, Reforma = " & Quavirix_02_Si.Checked.ToString & ", Arquitecto = """ & _
+                    """, Reforma = " & Radio_02_Si.Checked.ToString & ", Arquitecto = """ & _
                     Replace(Me.tb_arq_reforma.Text, """", """""") & """, Fecha_licencia = """ & Me.Date_licencia.Value.ToShortDateString & """"
 
                 Me.error_txt = acceso_bd.ejecuta_actualizacion(sql_txt)
@@ -100,7 +100,7 @@ Public Class Form_Proyecto_Basico_antecendentes
                     & " (Parcelacion,Fecha_aprobacion,Reforma,Arquitecto,Fecha_licencia)" _
                     & " VALUES " & " (""" & Replace(Me.tb_parcelacion.Text, """", """""") _
                     & """,""" & Me.Date_aprobacion.Value.ToShortDateString & """ , " _
-                    & Quavirix_02_Si.Checked.ToString & ", """ & Replace(Me.tb_arq_reforma.Text, """", """""") _
+                    & Radio_02_Si.Checked.ToString & ", """ & Replace(Me.tb_arq_reforma.Text, """", """""") _
                     & """, """ & Me.Date_licencia.Value.ToShortDateString & """)"
                 Me.error_txt = acceso_bd.ejecuta_actualizacion(sql_txt)
             End If
@@ -194,7 +194,7 @@ Public Class Form_Proyecto_Basico_antecendentes
 
         End If
         ' When this table has a row, its values replace the ones just read from
-        ' Proy_Basico_Antecedentes. Quavirix_02_Si is restored only from here.
+        ' Proy_Basico_Antecedentes. Radio_02_Si is restored only from here.
         sql_txt = "SELECT * FROM Pro_Nec_Dat_Fin "
         ds_info_rtf = acceso_bd.ejecuta_consulta(sql_txt, Me.error_txt)
         ' Any exception while reading these fields, such as a null date, is caught with no action.
@@ -205,7 +205,7 @@ Public Class Form_Proyecto_Basico_antecendentes
                 Exit Sub
             End If
             If ds_info_rtf.Tables(0).Rows.Count > 0 Then
-                Me.Quavirix_02_Si.Checked = ds_info_rtf.Tables(0).Rows(0)("Reforma")
+                Me.Radio_02_Si.Checked = ds_info_rtf.Tables(0).Rows(0)("Reforma")
                 Me.tb_parcelacion.Text = funciones.funciones.FixNull(ds_info_rtf.Tables(0).Rows(0)("Parcelacion"))
                 Me.Date_aprobacion.Value = ds_info_rtf.Tables(0).Rows(0)("Fecha_aprobacion")
                 Me.tb_arq_reforma.Text = ds_info_rtf.Tables(0).Rows(0)("Arquitecto")
@@ -275,9 +275,9 @@ Public Class Form_Proyecto_Basico_antecendentes
 
         ' If neither option is checked, no parcelling element is written. The number and the plan
         ' date are written only for "Si".
-        If Me.Quavirix_01_No.Checked = True Then
+        If Me.Radio_01_No.Checked = True Then
             cadena_informe = cadena_informe & "<parcelacion_previa>" & IdiomasUtilidades.leer_arquivo_resx("Proy_basico_antecedentes_parcelacion_no", idiomaToInt, "textos_xml", False) & "</parcelacion_previa>"
-        ElseIf Me.Quavirix_01_Si.Checked = True Then
+        ElseIf Me.Radio_01_Si.Checked = True Then
             cadena_informe = cadena_informe & "<parcelacion_previa>" & IdiomasUtilidades.leer_arquivo_resx("Proy_basico_antecedentes_parcelacion_si", idiomaToInt, "textos_xml", False) & "</parcelacion_previa>"
             cadena_informe = cadena_informe & "<num_parcelacion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_parcelacion.Text) & "</num_parcelacion>"
             ' The month index is Month - 1 because meses is zero-based. For example, 5 March 2010
@@ -298,7 +298,7 @@ Public Class Form_Proyecto_Basico_antecendentes
                 Dim texto_rtf_obras_amp As String
 
 
-                If Me.Quavirix_02_Si.Checked = True Then
+                If Me.Radio_02_Si.Checked = True Then
                     If Me.tb_arq_reforma.Text <> "" Then
                         texto_rtf_obras_amp = ""
                         texto_rtf_obras_amp = funciones.funciones.FixNull(ds_datos_texto.Tables(0).Rows(0)("obra_ampliacion_arq"))
@@ -373,16 +373,16 @@ Public Class Form_Proyecto_Basico_antecendentes
     ''' CheckedChanged fires on both buttons of a pair. Only the one that became checked changes the
     ''' panel, while both set modificado.
     ''' </summary>
-    Private Sub Quavirix_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_Si.CheckedChanged
-        If Me.Quavirix_01_Si.Checked = True Then
+    Private Sub Radio_01_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_Si.CheckedChanged
+        If Me.Radio_01_Si.Checked = True Then
             Me.TPanel_01.mostrar_des()
             Me.TPanel_01.Visible = True
         End If
         Me.modificado = True
     End Sub
 
-    Private Sub Quavirix_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_No.CheckedChanged
-        If Me.Quavirix_01_No.Checked = True Then
+    Private Sub Radio_01_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_No.CheckedChanged
+        If Me.Radio_01_No.Checked = True Then
             Me.TPanel_01.ocultar_des()
             Me.TPanel_01.Visible = False
         End If
@@ -396,16 +396,16 @@ Public Class Form_Proyecto_Basico_antecendentes
         Me.modificado = True
     End Sub
 
-    Private Sub Quavirix_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_02_Si.CheckedChanged
-        If Me.Quavirix_02_Si.Checked = True Then
+    Private Sub Radio_02_Si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_02_Si.CheckedChanged
+        If Me.Radio_02_Si.Checked = True Then
             Me.TPanel_02.mostrar_des()
             Me.TPanel_02.Visible = True
         End If
         Me.modificado = True
     End Sub
 
-    Private Sub Quavirix_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_02_No.CheckedChanged
-        If Me.Quavirix_02_No.Checked = True Then
+    Private Sub Radio_02_No_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_02_No.CheckedChanged
+        If Me.Radio_02_No.Checked = True Then
             Me.TPanel_02.ocultar_des()
             Me.TPanel_02.Visible = False
         End If

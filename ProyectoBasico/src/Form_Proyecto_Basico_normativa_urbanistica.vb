@@ -366,11 +366,11 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
         contenido = contenido & "<?xml-stylesheet href=" & Chr(34) & "24-NBE_CT-79KG.xslt" & Chr(34) _
             & " type=" & Chr(34) & "text/xsl" & Chr(34) & "?><informe>"
         contenido = contenido & "<titulo_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("titulo_general", CType(Me.idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</titulo_rtf>"
-        If Me.Quavirix_01_asistencia.Checked Then
+        If Me.Radio_01_asistencia.Checked Then
             fichero = "plantilla_B_T1"
             contenido = contenido & "<texto_rtf>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("just_norm_urba_general", CType(Me.idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas), "Justificacion_normativa_urbanistica", True) & "</texto_rtf>"
             contenido = contenido & Xml_asistencia()
-        ElseIf Me.Quavirix_01_texto.Checked Then
+        ElseIf Me.Radio_01_texto.Checked Then
             fichero = "plantilla_A_T1"
 
         End If
@@ -387,7 +387,7 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
 
         ' In custom-text mode the XML holds only the title. The user's text is inserted into the
         ' template's _gen.rtf here, before the file is moved.
-        If Me.Quavirix_01_texto.Checked Then
+        If Me.Radio_01_texto.Checked Then
             Dim RutaDocumento As String
             RutaDocumento = ruta_proyecto & Me.directorio & System.IO.Path.DirectorySeparatorChar & Me.fichero
             Dim SegundoParametro() As String = {"mem_texto_rtf_mem"}
@@ -485,7 +485,7 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
         Me.modificado = True
     End Sub
     ' The planning boxes, the mode and the typed text count as changes too, so closing saves them.
-    Private Sub Valor_modificado(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbPlaneamiento.TextChanged, tbClasificacionUrb.TextChanged, Tbx_Volumen.TextChanged, Quavirix_01_asistencia.CheckedChanged, Quavirix_01_texto.CheckedChanged
+    Private Sub Valor_modificado(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbPlaneamiento.TextChanged, tbClasificacionUrb.TextChanged, Tbx_Volumen.TextChanged, Radio_01_asistencia.CheckedChanged, Radio_01_texto.CheckedChanged
         Me.modificado = True
     End Sub
     Private Sub TextControl_011_TextoModificado(ByVal sender As controles.TextControl_01) Handles TextControl_011.TextoModificado
@@ -495,20 +495,20 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
     ''' Both radio handlers run when the choice changes, and each one reads the current Checked
     ''' state rather than the sender.
     ''' </summary>
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
         Colocacion_Asistencia_programa()
     End Sub
     Private Sub Colocacion_Asistencia_programa()
-        If Me.Quavirix_01_asistencia.Checked Then
+        If Me.Radio_01_asistencia.Checked Then
             TPanel_P01_01_01.ocultar_des()
             Me.TPanel_P01_01_01.Visible = False
             ' Order matters. Panel1 is placed after Panel2, so Panel2 must already be in the list.
             Poner_Panel(Me.Panel2, Me.Pnl_01)
             Poner_Panel(Me.Panel1, Me.Panel2)
-        ElseIf Me.Quavirix_01_texto.Checked Then
+        ElseIf Me.Radio_01_texto.Checked Then
             TPanel_P01_01_01.mostrar_des()
             Me.TPanel_P01_01_01.Visible = True
             ' Leaves only Pnl_01, so PasosTotales becomes 1 and comprobar_lb_siguiente_y_anterior

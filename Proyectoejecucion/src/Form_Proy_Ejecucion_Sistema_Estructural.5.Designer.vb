@@ -230,8 +230,8 @@ Partial Class Form_Proy_Ejecucion_sistema_estructural
     Protected WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Protected WithEvents Label1 As System.Windows.Forms.Label
-    Protected WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Protected WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Protected WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Protected WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_invisible As controles.TextControl_01
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -524,8 +524,8 @@ Partial Class Form_Proy_Ejecucion_sistema_estructural
         Me.TextControl_011 = New controles.TextControl_01()
         Me.Gbx_tipo_justificacion = New controles.Groupb()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat()
-        Me.Quavirix_01_texto = New controles.control_radio_flat()
+        Me.Radio_01_asistencia = New controles.control_radio_flat()
+        Me.Radio_01_texto = New controles.control_radio_flat()
         Me.Panel1.SuspendLayout()
         Me.Panel10.SuspendLayout()
         Me.Panel_accion_sismica.SuspendLayout()

@@ -116,8 +116,8 @@ Partial Class Form_Proy_Ejecucion_sistema_estructural
         dibujo_estructuras_forjado.MostraPanelCar(-1, 0)
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
             TPanel.Visible = False
             Dim i As Integer
@@ -132,8 +132,8 @@ Partial Class Form_Proy_Ejecucion_sistema_estructural
         End If
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Quavirix_01_texto.Checked = True Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Radio_01_texto.Checked = True Then
             Dim i As Integer
             For i = 0 To paneis_aux.Length - 1
                 Quitar_Panel(paneis_aux(i))

@@ -9,7 +9,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
 
         Dim fichero_original As String
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             ' While the user's template is chosen, fichero holds the template name, so montar_xml
             ' and genera_rtf write their XML and RTF under that name. The catalogue name is
             ' restored at the end.
@@ -23,7 +23,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
         genera_rtf() 'Se genera el rtf final a través del xml y el xslt
 
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             ' No separator is added between ruta_proyecto and directorio, so one of them must
             ' supply it.
             Dim fichero_gen_originaL As String = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero_original & "_gen.rtf"
@@ -114,7 +114,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         ' the XML file sits in.
         texto_xml = texto_xml & "<?xml-stylesheet href=" & Chr(34) & "NBE-CA-88.xslt" & Chr(34) & " type=" & Chr(34) & "text/xsl" & Chr(34) & "?>" & "<informe>"
 
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
             'Esto reinicializa los textos de los forjados:
             For i As Integer = 0 To texto_forjados.Length - 1
                 texto_forjados(i) = ""
@@ -470,7 +470,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         Else
             ' Without the assistant option only the title is written, and only when the user's
             ' template is chosen. With neither option the report is empty.
-            If Quavirix_01_texto.Checked Then
+            If Radio_01_texto.Checked Then
                 texto_xml = texto_xml & "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_sistema_estructural", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"
             End If
         End If

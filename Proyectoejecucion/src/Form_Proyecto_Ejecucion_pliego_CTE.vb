@@ -224,7 +224,7 @@ Public Class Form_Proyecto_Ejecucion_pliego_CTE
     ''' </summary>
     Private Sub grabar_datos()
         Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, Me.oConn_P, Me.Name & "_controis")
-        If Me.Quavirix_01_asistencia.Checked = True Then
+        If Me.Radio_01_asistencia.Checked = True Then
             Me.grabar_datos_xerais()
             Me.grabar_datos_particulares()
             ' grabar_datas sets no connection of its own. It relies on the two calls above having
@@ -236,7 +236,7 @@ Public Class Form_Proyecto_Ejecucion_pliego_CTE
                 mostrar_mensaje(140, True, MsgBoxStyle.Information, "")
                 Exit Sub
             End If
-        ElseIf Me.Quavirix_01_texto.Checked = True Then
+        ElseIf Me.Radio_01_texto.Checked = True Then
             Me.grabar_datos_textcontrol()
             Me.Xerar_rtf_texto()
         End If
@@ -942,8 +942,8 @@ Public Class Form_Proyecto_Ejecucion_pliego_CTE
     End Sub
 
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Me.Quavirix_01_asistencia.Checked = True Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Me.Radio_01_asistencia.Checked = True Then
             Me.TPanel.ocultar_des()
             Me.TPanel.Visible = False
             ' Order matters here. Panel2_particulares is placed after Panel1_generales, so
@@ -956,8 +956,8 @@ Public Class Form_Proyecto_Ejecucion_pliego_CTE
 
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Me.Quavirix_01_texto.Checked = True Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Me.Radio_01_texto.Checked = True Then
             ' Removing a panel that is not present does nothing, so this also runs safely on first
             ' load.
             Me.Quitar_Panel(Panel1_generales)

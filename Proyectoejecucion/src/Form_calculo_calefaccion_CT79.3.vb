@@ -588,8 +588,8 @@ Partial Public Class Form_calculo_calefaccion_CT79
     Private Sub lb_axudaGradosDia_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ctrl_interrogacion_01.MouseLeave
         form_axuda_GradosAnuais.Visible = False
     End Sub
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Quavirix_01_asistencia.Checked = True Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Radio_01_asistencia.Checked = True Then
 
             TPanel.ocultar_des()
             TPanel.Visible = False
@@ -602,8 +602,8 @@ Partial Public Class Form_calculo_calefaccion_CT79
             modificado = True
         End If
     End Sub
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Quavirix_01_texto.Checked = True Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Radio_01_texto.Checked = True Then
             ' /**
             '   * Ocultamos todos los paneles de datos de los generadores.
             '*/

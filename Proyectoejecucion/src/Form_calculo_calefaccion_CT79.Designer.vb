@@ -133,9 +133,9 @@ Partial Class Form_calculo_calefaccion_CT79
     Friend WithEvents Pnl_08_invisible As System.Windows.Forms.Panel
     Friend WithEvents Ctrl_interrogacion_01 As System.Windows.Forms.Label
     Friend WithEvents TextControl_011 As controles.TextControl_01
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Panel0 As System.Windows.Forms.Panel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
 End Class

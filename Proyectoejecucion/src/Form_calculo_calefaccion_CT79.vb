@@ -84,7 +84,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
             Case Else
                 Me.Lbl_P06_01.Visible = True
                 progressCaracteristicas.Visible = False
-                Quavirix_01_texto.Checked = True
+                Radio_01_texto.Checked = True
                 Gbx_tipo_justificacion.Visible = False
         End Select
 
@@ -411,14 +411,14 @@ Partial Public Class Form_calculo_calefaccion_CT79
         ' In text mode the catalog file name is kept in contenido_a_insertar_al_final and the
         ' report is generated from Plantilla. At the end the generated file is moved onto the
         ' catalog name.
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             contenido_a_insertar_al_final = nombre_fichero_rtf_original
             nombre_fichero_rtf_original = Plantilla
 
 
             contenido = contenido & "<titulo_rtf>" & mostrar_mensaje("titulo_calefaccion", False, MsgBoxStyle.Information, "") & "</titulo_rtf>"
 
-        ElseIf Quavirix_01_asistencia.Checked = True Then
+        ElseIf Radio_01_asistencia.Checked = True Then
 
 
             For i As Integer = 0 To paneles_estaticos.Length - 1
@@ -471,7 +471,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
             funciones.funciones.reemplaza_simbolo_rtf(ruta_proyecto & nombre_dir_rtf & System.IO.Path.DirectorySeparatorChar & nombre_fichero_rtf_original & "_gen.rtf", texto_cambiar, texto_cambiado)
         End If
 
-        If Me.Quavirix_01_texto.Checked = True Then
+        If Me.Radio_01_texto.Checked = True Then
 
             Dim nombre_fichero_origen As String
             Dim nombre_fichero_destino As String

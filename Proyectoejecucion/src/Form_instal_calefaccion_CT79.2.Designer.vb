@@ -15,6 +15,6 @@ Partial Class Form_instal_calefaccion_CT79
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
 End Class

@@ -115,7 +115,7 @@ Partial Public Class Form_instal_calefaccion_CT79
                 Lbl_P06_01.Visible = True
                 Me.progressCaracteristicas.Visible = False
                 'como no es obra a la que renunciaban es obligatorio usar la calificación
-                Me.Quavirix_01_texto.Checked = True
+                Me.Radio_01_texto.Checked = True
                 Me.Gbx_tipo_justificacion.Visible = False
         End Select
         'Check the visibility next and previus button
@@ -592,7 +592,7 @@ Partial Public Class Form_instal_calefaccion_CT79
         Dim subruta_bak As String
         Dim codigo_xml As String
 
-        If Quavirix_01_texto.Checked = True Then 'si se quiere generar el texto en lugar de la asistencia 
+        If Radio_01_texto.Checked = True Then 'si se quiere generar el texto en lugar de la asistencia 
             subruta_bak = subruta
             ' In text mode the template is generated under the Plantilla name. subruta_bak keeps
             ' the form's own name so the result can be renamed back to it afterwards.
@@ -601,7 +601,7 @@ Partial Public Class Form_instal_calefaccion_CT79
             ' is checked, only the <informe> wrapper is written.
             codigo_xml = codigo_xml & "<titulo_rtf>" & mostrar_mensaje("titulo_calefaccion", False, MsgBoxStyle.Information, "") & "</titulo_rtf>"
 
-        ElseIf Quavirix_01_asistencia.Checked = True Then 'si se quiere generar la asistencia, ponemos el código resultante xml en el rtf anterior
+        ElseIf Radio_01_asistencia.Checked = True Then 'si se quiere generar la asistencia, ponemos el código resultante xml en el rtf anterior
             For i As Integer = 0 To paneles_control.Length - 1
                 codigo_xml = codigo_xml & xml_act.xml_panel(paneles_control(i).panel, paneles_control(i).tabla)
             Next
@@ -652,7 +652,7 @@ Partial Public Class Form_instal_calefaccion_CT79
         'genera el RTF bueno y el código XML para los mensajes
 
         'si se quiere generar el texto lo genera como rtf
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             Dim nombre_rtf_gen As String = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & subruta_bak & "_gen.rtf"
             Dim nombre_rtf_gen2 As String = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & subruta & "_gen.rtf"
 

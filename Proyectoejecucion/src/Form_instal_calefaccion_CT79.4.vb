@@ -594,8 +594,8 @@ Partial Public Class Form_instal_calefaccion_CT79
         form_axuda_GradosAnuais.Visible = False
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
             TPanel.Visible = False
 
@@ -611,18 +611,18 @@ Partial Public Class Form_instal_calefaccion_CT79
             Poner_Panel(Panel10, Panel9)
             Poner_Panel(Panel11, Panel10) 'grafica de instalaciones
             Poner_Panel(Panel12, Panel11)
-            ' modificado is set only when guided mode is switched on. Quavirix_01_texto_CheckedChanged
+            ' modificado is set only when guided mode is switched on. Radio_01_texto_CheckedChanged
             ' covers the other direction.
             modificado = True
         End If
 
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
 
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             ' Panels are removed in the reverse of the order in which
-            ' Quavirix_01_asistencia_CheckedChanged places them.
+            ' Radio_01_asistencia_CheckedChanged places them.
             QUitar_Panel(Panel12)
             QUitar_Panel(Panel11)
             QUitar_Panel(Panel10)

@@ -212,7 +212,7 @@ Public Class Form_proy_ejec_PGCSSE
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, Me.oConn_P, Me.Name & "_controis")
         ' Custom text is only written to disk when that option is selected. The RTF is generated
         ' afterwards either way.
-        If Me.Quavirix_01_texto.Checked Then
+        If Me.Radio_01_texto.Checked Then
             grabar_datos_textcontrol()
         End If
         Xerar_rtf()
@@ -234,9 +234,9 @@ Public Class Form_proy_ejec_PGCSSE
         fichero = funciones.funciones.get_fichero_rtf(Me.Id_Form, idiomaToInt, Me.oConn_CAT, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Me.Id_Form, idiomaToInt, Me.oConn_CAT, "documentos")
         ' If neither option is checked, no RTF is produced.
-        If Me.Quavirix_01_asistencia.Checked Then
+        If Me.Radio_01_asistencia.Checked Then
             Xerar_RTF_asistencia_Si()
-        ElseIf Me.Quavirix_01_texto.Checked Then
+        ElseIf Me.Radio_01_texto.Checked Then
             Montar_xml_texto(fichero, directorio)
         End If
 
@@ -361,8 +361,8 @@ Public Class Form_proy_ejec_PGCSSE
         modificado = False
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Me.Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Me.Radio_01_asistencia.Checked Then
 
             ' Automatic mode hides the custom editor and adds Pnl_02 as the step after Pnl_01.
             Me.TPanel.ocultar_des()
@@ -374,8 +374,8 @@ Public Class Form_proy_ejec_PGCSSE
         modificado = True
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Me.Quavirix_01_texto.Checked Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Me.Radio_01_texto.Checked Then
             ' Custom mode drops the explanation step, leaving Pnl_01 as the only step.
             Quitar_Panel(Me.Pnl_02)
             Me.progressCaracteristicas.Visible = False

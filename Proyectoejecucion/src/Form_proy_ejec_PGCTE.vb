@@ -231,7 +231,7 @@ Public Class Form_proy_ejec_PGCTE
       Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, oConn_P, Me.Name & "_controis")
       ' Custom text is stored only in text mode. The document itself is regenerated in either
       ' mode.
-      If Quavirix_01_texto.Checked Then
+      If Radio_01_texto.Checked Then
          grabar_datos_textcontrol()
       End If
       Xerar_rtf()
@@ -250,9 +250,9 @@ Public Class Form_proy_ejec_PGCTE
       directorio = get_directorio_rtf(Id_Form, idiomaToInt(), oConn_CAT, "documentos")
 
       ' With neither option checked, no document is written.
-      If Quavirix_01_asistencia.Checked Then
+      If Radio_01_asistencia.Checked Then
          Xerar_RTF_asistencia_Si()
-      ElseIf Quavirix_01_texto.Checked Then
+      ElseIf Radio_01_texto.Checked Then
          Montar_xml_texto(fichero, directorio)
       End If
    End Sub
@@ -349,8 +349,8 @@ Public Class Form_proy_ejec_PGCTE
       modificado = False
    End Sub
 
-   Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-      If Quavirix_01_asistencia.Checked Then
+   Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+      If Radio_01_asistencia.Checked Then
          TPanel.ocultar_des()
          TPanel.Visible = False
          ' Pnl_02 always goes right after Pnl_01, making it the second step.
@@ -362,8 +362,8 @@ Public Class Form_proy_ejec_PGCTE
       modificado = True
    End Sub
 
-   Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-      If Quavirix_01_texto.Checked Then
+   Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+      If Radio_01_texto.Checked Then
          Quitar_Panel(Pnl_02)
          ' Hidden explicitly because Quitar_Panel may have shown it while PasosTotales was still
          ' above 1.
@@ -381,7 +381,7 @@ Public Class Form_proy_ejec_PGCTE
    Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
        grabar_datos()
        ' With neither mode chosen grabar_datos writes no document, so there is none to show.
-       If Not (Quavirix_01_asistencia.Checked Or Quavirix_01_texto.Checked) Then Exit Sub
+       If Not (Radio_01_asistencia.Checked Or Radio_01_texto.Checked) Then Exit Sub
        fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
        directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
        If Not form_visualizador Is Nothing Then

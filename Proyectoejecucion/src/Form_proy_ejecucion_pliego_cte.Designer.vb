@@ -42,12 +42,12 @@ Partial Class Form_proy_ejecucion_pliego_cte
         Me.TextControl_011 = New controles.TextControl_01()
         Me.Gbx_tipo_justificacion = New controles.Groupb()
         Me.Label62 = New System.Windows.Forms.Label()
-        Me.Quavirix_01_asistencia = New controles.control_radio_flat()
-        Me.Quavirix_01_texto = New controles.control_radio_flat()
+        Me.Radio_01_asistencia = New controles.control_radio_flat()
+        Me.Radio_01_texto = New controles.control_radio_flat()
         Me.Panel1_generales = New System.Windows.Forms.Panel()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.Quavirix_vista_caminho = New controles.control_radio_flat()
-        Me.Quavirix_vista_arbol = New controles.control_radio_flat()
+        Me.Radio_vista_caminho = New controles.control_radio_flat()
+        Me.Radio_vista_arbol = New controles.control_radio_flat()
         Me.Panel_polgarinho = New System.Windows.Forms.Panel()
         Me.Polgarinho1 = New controles.polgarinho()
         Me.Panel_treeView = New System.Windows.Forms.Panel()
@@ -216,8 +216,8 @@ Partial Class Form_proy_ejecucion_pliego_cte
         '
         Me.Gbx_tipo_justificacion.BorderColor = System.Drawing.Color.Black
         Me.Gbx_tipo_justificacion.Controls.Add(Me.Label62)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_asistencia)
-        Me.Gbx_tipo_justificacion.Controls.Add(Me.Quavirix_01_texto)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_asistencia)
+        Me.Gbx_tipo_justificacion.Controls.Add(Me.Radio_01_texto)
         Me.Gbx_tipo_justificacion.Location = New System.Drawing.Point(44, 24)
         Me.Gbx_tipo_justificacion.Name = "Gbx_tipo_justificacion"
         Me.Gbx_tipo_justificacion.Size = New System.Drawing.Size(724, 79)
@@ -235,33 +235,33 @@ Partial Class Form_proy_ejecucion_pliego_cte
         Me.Label62.TabIndex = 8
         Me.Label62.Text = "¿De que manera desea describir el Prego de Condiciones?"
         '
-        'Quavirix_01_asistencia
+        'Radio_01_asistencia
         '
-        Me.Quavirix_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_asistencia.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_01_asistencia.Enabled = False
-        Me.Quavirix_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_asistencia.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.Quavirix_01_asistencia.Location = New System.Drawing.Point(16, 30)
-        Me.Quavirix_01_asistencia.Name = "Quavirix_01_asistencia"
-        Me.Quavirix_01_asistencia.Size = New System.Drawing.Size(680, 20)
-        Me.Quavirix_01_asistencia.TabIndex = 5
-        Me.Quavirix_01_asistencia.Tag = "1"
-        Me.Quavirix_01_asistencia.Text = "Mediante asistencia do programa  (Por el momento no está disponible esta opción)"
+        Me.Radio_01_asistencia.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_asistencia.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_01_asistencia.Enabled = False
+        Me.Radio_01_asistencia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_asistencia.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_asistencia.ForeColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Radio_01_asistencia.Location = New System.Drawing.Point(16, 30)
+        Me.Radio_01_asistencia.Name = "Radio_01_asistencia"
+        Me.Radio_01_asistencia.Size = New System.Drawing.Size(680, 20)
+        Me.Radio_01_asistencia.TabIndex = 5
+        Me.Radio_01_asistencia.Tag = "1"
+        Me.Radio_01_asistencia.Text = "Mediante asistencia do programa  (Por el momento no está disponible esta opción)"
         '
-        'Quavirix_01_texto
+        'Radio_01_texto
         '
-        Me.Quavirix_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01_texto.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.Quavirix_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_01_texto.Location = New System.Drawing.Point(16, 47)
-        Me.Quavirix_01_texto.Name = "Quavirix_01_texto"
-        Me.Quavirix_01_texto.Size = New System.Drawing.Size(656, 20)
-        Me.Quavirix_01_texto.TabIndex = 4
-        Me.Quavirix_01_texto.Tag = "2"
-        Me.Quavirix_01_texto.Text = "Mediante texto personalizado"
+        Me.Radio_01_texto.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01_texto.ButtonColor = System.Drawing.Color.FromArgb(CType(CType(226, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.Radio_01_texto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01_texto.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_01_texto.Location = New System.Drawing.Point(16, 47)
+        Me.Radio_01_texto.Name = "Radio_01_texto"
+        Me.Radio_01_texto.Size = New System.Drawing.Size(656, 20)
+        Me.Radio_01_texto.TabIndex = 4
+        Me.Radio_01_texto.Tag = "2"
+        Me.Radio_01_texto.Text = "Mediante texto personalizado"
         '
         'Panel1_generales
         '
@@ -280,39 +280,39 @@ Partial Class Form_proy_ejecucion_pliego_cte
         'Panel1
         '
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Quavirix_vista_caminho)
-        Me.Panel1.Controls.Add(Me.Quavirix_vista_arbol)
+        Me.Panel1.Controls.Add(Me.Radio_vista_caminho)
+        Me.Panel1.Controls.Add(Me.Radio_vista_arbol)
         Me.Panel1.Location = New System.Drawing.Point(26, 6)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(790, 32)
         Me.Panel1.TabIndex = 296
         Me.Panel1.Visible = False
         '
-        'Quavirix_vista_caminho
+        'Radio_vista_caminho
         '
-        Me.Quavirix_vista_caminho.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_vista_caminho.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_vista_caminho.Checked = True
-        Me.Quavirix_vista_caminho.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_vista_caminho.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_vista_caminho.Location = New System.Drawing.Point(352, 4)
-        Me.Quavirix_vista_caminho.Name = "Quavirix_vista_caminho"
-        Me.Quavirix_vista_caminho.Size = New System.Drawing.Size(300, 23)
-        Me.Quavirix_vista_caminho.TabIndex = 1
-        Me.Quavirix_vista_caminho.TabStop = True
-        Me.Quavirix_vista_caminho.Text = "Vista en Camino jerárquico"
+        Me.Radio_vista_caminho.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_vista_caminho.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_vista_caminho.Checked = True
+        Me.Radio_vista_caminho.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_vista_caminho.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_vista_caminho.Location = New System.Drawing.Point(352, 4)
+        Me.Radio_vista_caminho.Name = "Radio_vista_caminho"
+        Me.Radio_vista_caminho.Size = New System.Drawing.Size(300, 23)
+        Me.Radio_vista_caminho.TabIndex = 1
+        Me.Radio_vista_caminho.TabStop = True
+        Me.Radio_vista_caminho.Text = "Vista en Camino jerárquico"
         '
-        'Quavirix_vista_arbol
+        'Radio_vista_arbol
         '
-        Me.Quavirix_vista_arbol.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_vista_arbol.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_vista_arbol.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_vista_arbol.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_vista_arbol.Location = New System.Drawing.Point(48, 4)
-        Me.Quavirix_vista_arbol.Name = "Quavirix_vista_arbol"
-        Me.Quavirix_vista_arbol.Size = New System.Drawing.Size(294, 23)
-        Me.Quavirix_vista_arbol.TabIndex = 0
-        Me.Quavirix_vista_arbol.Text = "Vista en árbol"
+        Me.Radio_vista_arbol.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_vista_arbol.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_vista_arbol.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_vista_arbol.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_vista_arbol.Location = New System.Drawing.Point(48, 4)
+        Me.Radio_vista_arbol.Name = "Radio_vista_arbol"
+        Me.Radio_vista_arbol.Size = New System.Drawing.Size(294, 23)
+        Me.Radio_vista_arbol.TabIndex = 0
+        Me.Radio_vista_arbol.Text = "Vista en árbol"
         '
         'Panel_polgarinho
         '
@@ -416,8 +416,8 @@ Partial Class Form_proy_ejecucion_pliego_cte
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label62 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents Panel1_generales As System.Windows.Forms.Panel
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents WinRoundPanel1 As controles.PanelRedondeado
@@ -428,8 +428,8 @@ Partial Class Form_proy_ejecucion_pliego_cte
     Friend WithEvents Panel_treeView As System.Windows.Forms.Panel
     Friend WithEvents Panel_polgarinho As System.Windows.Forms.Panel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_vista_caminho As controles.control_radio_flat
-    Friend WithEvents Quavirix_vista_arbol As controles.control_radio_flat
+    Friend WithEvents Radio_vista_caminho As controles.control_radio_flat
+    Friend WithEvents Radio_vista_arbol As controles.control_radio_flat
     Friend WithEvents oContextMenu As System.Windows.Forms.ContextMenu
     Friend WithEvents Control_informacion_01 As controles.Control_informacion
     Public WithEvents Lbl_titulo As System.Windows.Forms.Label

@@ -57,7 +57,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     End Sub
     ''' <summary>
     ''' Declared WithEvents so the Handles clauses below attach when load_xml_estruct assigns it.
-    ''' Until then it is Nothing, which Quavirix_vista_caminho_CheckedChanged tests for.
+    ''' Until then it is Nothing, which Radio_vista_caminho_CheckedChanged tests for.
     ''' </summary>
     Friend WithEvents m_ctlTriStateTreeView As controles.TriStateTreeView
 
@@ -246,11 +246,11 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, oConn_P, Me.Name & If(TipoDocumento = tipo_documento_arbol.Pliego_cond_tec, "", CStr(Id_Form)) & "_controis")
         ' If neither mode radio is checked, only the control values are saved and no document is
         ' generated.
-        If Quavirix_01_asistencia.Checked Then
-            If Quavirix_vista_arbol.Checked Then recollerValorArbol()
+        If Radio_01_asistencia.Checked Then
+            If Radio_vista_arbol.Checked Then recollerValorArbol()
             grabar_datos_estructuras()
             Xerar_rtf_asistencia()
-        ElseIf Quavirix_01_texto.Checked Then
+        ElseIf Radio_01_texto.Checked Then
             ' The document's name is taken first in the window's language, also after a language change
             ' with the window open, so the text is kept under the name the window reads it from.
             Xerar_rtf_texto()
@@ -400,7 +400,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     End Sub
 
     Private Sub Xerar_rtf_asistencia()
-        If Quavirix_vista_arbol.Checked Then recollerValorArbol()
+        If Radio_vista_arbol.Checked Then recollerValorArbol()
         Dim dir_tipo As String
         Dim ruta_gen As String
         Dim ruta_rtf As String
@@ -619,11 +619,11 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         iniciar_vista()
         cargar_aviso()
         ' Setting the tree view radio copies the check states just loaded into the tree nodes.
-        Quavirix_vista_arbol.Checked = True
+        Radio_vista_arbol.Checked = True
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
             TPanel.Visible = False
             Poner_Panel(Panel1_generales, Panel0)
@@ -632,8 +632,8 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         modificado = True
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Quavirix_01_texto.Checked Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Radio_01_texto.Checked Then
             Quitar_Panel(Panel1_generales)
             progressCaracteristicas.Visible = False
             TPanel.mostrar_des()
@@ -927,7 +927,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     End Sub
 
 
-    Private Sub Quavirix_vista_arbol_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_vista_arbol.CheckedChanged
+    Private Sub Radio_vista_arbol_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_vista_arbol.CheckedChanged
         CargarValoresCheckArbol()
         Panel_treeView.Visible = True
         Panel_polgarinho.Visible = False
@@ -935,7 +935,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
         Polgarinho1.Visible = False
     End Sub
 
-    Private Sub Quavirix_vista_caminho_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_vista_caminho.CheckedChanged
+    Private Sub Radio_vista_caminho_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_vista_caminho.CheckedChanged
         ' Acts only when the path view is selected. The tree is created at load, so this handler
         ' can fire before it exists.
         If sender.checked Then
@@ -1219,7 +1219,7 @@ Partial Public Class Form_proy_ejecucion_pliego_cte
     Private Sub btn_visualizar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         grabar_datos()
         ' With neither mode chosen grabar_datos writes no document, so there is none to show.
-        If Not (Quavirix_01_asistencia.Checked Or Quavirix_01_texto.Checked) Then Exit Sub
+        If Not (Radio_01_asistencia.Checked Or Radio_01_texto.Checked) Then Exit Sub
         fichero = get_fichero_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
         directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_Cat, "documentos")
         If Not form_visualizador Is Nothing Then

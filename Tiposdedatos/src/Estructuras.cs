@@ -1504,8 +1504,8 @@ namespace Tipos_de_datos
             public double dSeccion_de_conds_extraccion_minima_DBHS3;
             public double dSeccion_de_conds_extraccion_minima_proyecto;
             public double dQvt;
-            public bool bQuavirix_01;
-            public bool bQuavirix_01_01;
+            public bool bRadio_01;
+            public bool bRadio_01_01;
 
             public int iposicion;
         }

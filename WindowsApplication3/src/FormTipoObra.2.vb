@@ -448,69 +448,69 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
     ''' result depends only on the current checked states, so the second call gives the same value.
     ''' </summary>
     Private Sub Seleccionar_o_tipo_de_obra()
-        If Quavirix_01.Checked Then
+        If Radio_01.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.vivienda
 
             Return
 
         End If
-        If Quavirix_02.Checked Then
+        If Radio_02.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.edificios_de_oficinas
             Return
 
         End If
-        If Quavirix_03.Checked Then
+        If Radio_03.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.edificios_da_administracion
 
             Return
 
         End If
-        If Quavirix_04.Checked Then
+        If Radio_04.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.hoteis
             Return
 
         End If
-        If Quavirix_05.Checked Then
+        If Radio_05.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Centro_de_ensino
             Return
 
         End If
-        If Quavirix_06.Checked Then
+        If Radio_06.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Centros_sanitarios
             Return
 
         End If
-        If Quavirix_07.Checked Then
+        If Radio_07.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Centros_socio_culturales
             Return
 
         End If
-        If Quavirix_08.Checked Then
+        If Radio_08.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Centros_deportivos
             Return
 
         End If
-        If Quavirix_09.Checked Then
+        If Radio_09.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Estacions
             Return
 
         End If
-        If Quavirix_10.Checked Then
+        If Radio_10.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Equipamentos_en_medio_natural
             Return
 
         End If
-        If quavirix_15.Checked Then
+        If radio_15.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.locales_comercias
             Return
 
         End If
-        If quavirix_16.Checked Then
+        If radio_16.Checked Then
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Centros_de_produccion_e_artes_gaficas
             Return
 
         End If
-        If quavirix_17.Checked Then
+        If radio_17.Checked Then
 
             _tipo_de_obra = Tipos_de_datos.Enumerados.Tipo_de_obras.Naves_Industriales
             Return
@@ -520,71 +520,71 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
 
     End Sub
 
-    Private Sub Quavirix_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01.CheckedChanged
+    Private Sub Radio_01_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_02.CheckedChanged
+    Private Sub Radio_02_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_02.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_03_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_03.CheckedChanged
+    Private Sub Radio_03_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_03.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_04_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_04.CheckedChanged
+    Private Sub Radio_04_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_04.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_05_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_05.CheckedChanged
+    Private Sub Radio_05_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_05.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_06_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_06.CheckedChanged
+    Private Sub Radio_06_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_06.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_07_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_07.CheckedChanged
+    Private Sub Radio_07_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_07.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_08_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_08.CheckedChanged
+    Private Sub Radio_08_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_08.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_09_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_09.CheckedChanged
+    Private Sub Radio_09_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_09.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_10.CheckedChanged
+    Private Sub Radio_10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_10.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Radio_11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Radio_12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Radio_13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub Quavirix_14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Radio_14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub quavirix_15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_15.CheckedChanged
+    Private Sub radio_15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_15.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub quavirix_16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_16.CheckedChanged
+    Private Sub radio_16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_16.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 
-    Private Sub quavirix_17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles quavirix_17.CheckedChanged
+    Private Sub radio_17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radio_17.CheckedChanged
         Seleccionar_o_tipo_de_obra()
     End Sub
 

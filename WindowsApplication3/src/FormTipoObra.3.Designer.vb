@@ -68,22 +68,22 @@ Partial Class FormTipoObra
         Me.Control_radio_flat5 = New controles.control_radio_flat()
         Me.WinLabel5 = New System.Windows.Forms.Label()
         Me.Control_informacion = New controles.Control_informacion()
-        Me.quavirix_17 = New controles.control_radio_flat()
-        Me.quavirix_16 = New controles.control_radio_flat()
-        Me.quavirix_15 = New controles.control_radio_flat()
-        Me.Quavirix_07 = New controles.control_radio_flat()
-        Me.Quavirix_06 = New controles.control_radio_flat()
+        Me.radio_17 = New controles.control_radio_flat()
+        Me.radio_16 = New controles.control_radio_flat()
+        Me.radio_15 = New controles.control_radio_flat()
+        Me.Radio_07 = New controles.control_radio_flat()
+        Me.Radio_06 = New controles.control_radio_flat()
         Me.Control_radio_flat3 = New controles.control_radio_flat()
         Me.Control_radio_flat4 = New controles.control_radio_flat()
         Me.WinTextBox18 = New System.Windows.Forms.TextBox()
         Me.Control_radio_flat6 = New controles.control_radio_flat()
         Me.Control_radio_flat7 = New controles.control_radio_flat()
-        Me.Quavirix_09 = New controles.control_radio_flat()
+        Me.Radio_09 = New controles.control_radio_flat()
         Me.WinLabel3 = New System.Windows.Forms.Label()
-        Me.Quavirix_05 = New controles.control_radio_flat()
-        Me.Quavirix_02 = New controles.control_radio_flat()
-        Me.Quavirix_03 = New controles.control_radio_flat()
-        Me.Quavirix_01 = New controles.control_radio_flat()
+        Me.Radio_05 = New controles.control_radio_flat()
+        Me.Radio_02 = New controles.control_radio_flat()
+        Me.Radio_03 = New controles.control_radio_flat()
+        Me.Radio_01 = New controles.control_radio_flat()
         Me.Control_radio_flat13 = New controles.control_radio_flat()
         Me.WinTextBox19 = New System.Windows.Forms.TextBox()
         Me.WinTextBox20 = New System.Windows.Forms.TextBox()
@@ -92,14 +92,14 @@ Partial Class FormTipoObra
         Me.WinTextBox22 = New System.Windows.Forms.TextBox()
         Me.WinTextBox23 = New System.Windows.Forms.TextBox()
         Me.WinTextBox24 = New System.Windows.Forms.TextBox()
-        Me.Quavirix_04 = New controles.control_radio_flat()
+        Me.Radio_04 = New controles.control_radio_flat()
         Me.Control_radio_flat16 = New controles.control_radio_flat()
         Me.Control_radio_flat17 = New controles.control_radio_flat()
         Me.Control_radio_flat18 = New controles.control_radio_flat()
-        Me.Quavirix_08 = New controles.control_radio_flat()
+        Me.Radio_08 = New controles.control_radio_flat()
         Me.Control_radio_flat20 = New controles.control_radio_flat()
         Me.WinTextBox25 = New System.Windows.Forms.TextBox()
-        Me.Quavirix_10 = New controles.control_radio_flat()
+        Me.Radio_10 = New controles.control_radio_flat()
         Me.Control_radio_flat23 = New controles.control_radio_flat()
         Me.Panel_Estructura_Proyectos = New System.Windows.Forms.Panel()
         Me.Groupb1 = New controles.Groupb()
@@ -744,22 +744,22 @@ Partial Class FormTipoObra
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat5)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinLabel5)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_informacion)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.quavirix_17)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.quavirix_16)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.quavirix_15)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_07)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_06)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.radio_17)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.radio_16)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.radio_15)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_07)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_06)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat3)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat4)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinTextBox18)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat6)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat7)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_09)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_09)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinLabel3)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_05)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_02)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_03)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_01)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_05)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_02)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_03)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_01)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat13)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinTextBox19)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinTextBox20)
@@ -768,14 +768,14 @@ Partial Class FormTipoObra
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinTextBox22)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinTextBox23)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinTextBox24)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_04)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_04)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat16)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat17)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat18)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_08)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_08)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat20)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.WinTextBox25)
-        Me.Panel_Tipos_vivenda.Controls.Add(Me.Quavirix_10)
+        Me.Panel_Tipos_vivenda.Controls.Add(Me.Radio_10)
         Me.Panel_Tipos_vivenda.Controls.Add(Me.Control_radio_flat23)
         Me.Panel_Tipos_vivenda.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.Panel_Tipos_vivenda.Location = New System.Drawing.Point(8, 8)
@@ -822,84 +822,84 @@ Partial Class FormTipoObra
         Me.Control_informacion.Size = New System.Drawing.Size(26, 26)
         Me.Control_informacion.TabIndex = 103
         '
-        'quavirix_17
+        'radio_17
         '
-        Me.quavirix_17.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.quavirix_17.BackColor = System.Drawing.Color.White
-        Me.quavirix_17.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_17.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_17.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_17.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.quavirix_17.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_17.Location = New System.Drawing.Point(420, 252)
-        Me.quavirix_17.Name = "quavirix_17"
-        Me.quavirix_17.Size = New System.Drawing.Size(184, 21)
-        Me.quavirix_17.TabIndex = 102
-        Me.quavirix_17.Tag = "13"
-        Me.quavirix_17.Text = "Aparcamiento"
+        Me.radio_17.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.radio_17.BackColor = System.Drawing.Color.White
+        Me.radio_17.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_17.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_17.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_17.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.radio_17.ForeColor = System.Drawing.Color.Black
+        Me.radio_17.Location = New System.Drawing.Point(420, 252)
+        Me.radio_17.Name = "radio_17"
+        Me.radio_17.Size = New System.Drawing.Size(184, 21)
+        Me.radio_17.TabIndex = 102
+        Me.radio_17.Tag = "13"
+        Me.radio_17.Text = "Aparcamiento"
         '
-        'quavirix_16
+        'radio_16
         '
-        Me.quavirix_16.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.quavirix_16.BackColor = System.Drawing.Color.White
-        Me.quavirix_16.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_16.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_16.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_16.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.quavirix_16.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_16.Location = New System.Drawing.Point(420, 216)
-        Me.quavirix_16.Name = "quavirix_16"
-        Me.quavirix_16.Size = New System.Drawing.Size(184, 21)
-        Me.quavirix_16.TabIndex = 101
-        Me.quavirix_16.Tag = "12"
-        Me.quavirix_16.Text = "Comercial"
+        Me.radio_16.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.radio_16.BackColor = System.Drawing.Color.White
+        Me.radio_16.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_16.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_16.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_16.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.radio_16.ForeColor = System.Drawing.Color.Black
+        Me.radio_16.Location = New System.Drawing.Point(420, 216)
+        Me.radio_16.Name = "radio_16"
+        Me.radio_16.Size = New System.Drawing.Size(184, 21)
+        Me.radio_16.TabIndex = 101
+        Me.radio_16.Tag = "12"
+        Me.radio_16.Text = "Comercial"
         '
-        'quavirix_15
+        'radio_15
         '
-        Me.quavirix_15.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.quavirix_15.BackColor = System.Drawing.Color.White
-        Me.quavirix_15.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_15.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_15.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.quavirix_15.ForeColor = System.Drawing.Color.Black
-        Me.quavirix_15.Location = New System.Drawing.Point(220, 288)
-        Me.quavirix_15.Name = "quavirix_15"
-        Me.quavirix_15.Size = New System.Drawing.Size(184, 21)
-        Me.quavirix_15.TabIndex = 100
-        Me.quavirix_15.Tag = "11"
-        Me.quavirix_15.Text = "Administrativo"
+        Me.radio_15.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.radio_15.BackColor = System.Drawing.Color.White
+        Me.radio_15.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_15.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_15.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_15.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.radio_15.ForeColor = System.Drawing.Color.Black
+        Me.radio_15.Location = New System.Drawing.Point(220, 288)
+        Me.radio_15.Name = "radio_15"
+        Me.radio_15.Size = New System.Drawing.Size(184, 21)
+        Me.radio_15.TabIndex = 100
+        Me.radio_15.Tag = "11"
+        Me.radio_15.Text = "Administrativo"
         '
-        'Quavirix_07
+        'Radio_07
         '
-        Me.Quavirix_07.BackColor = System.Drawing.Color.White
-        Me.Quavirix_07.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_07.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_07.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_07.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_07.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_07.Location = New System.Drawing.Point(16, 252)
-        Me.Quavirix_07.Name = "Quavirix_07"
-        Me.Quavirix_07.Size = New System.Drawing.Size(184, 38)
-        Me.Quavirix_07.TabIndex = 86
-        Me.Quavirix_07.Tag = "7"
-        Me.Quavirix_07.Text = "Centro de enseñanza primaria"
+        Me.Radio_07.BackColor = System.Drawing.Color.White
+        Me.Radio_07.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_07.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_07.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_07.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_07.ForeColor = System.Drawing.Color.Black
+        Me.Radio_07.Location = New System.Drawing.Point(16, 252)
+        Me.Radio_07.Name = "Radio_07"
+        Me.Radio_07.Size = New System.Drawing.Size(184, 38)
+        Me.Radio_07.TabIndex = 86
+        Me.Radio_07.Tag = "7"
+        Me.Radio_07.Text = "Centro de enseñanza primaria"
         '
-        'Quavirix_06
+        'Radio_06
         '
-        Me.Quavirix_06.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Quavirix_06.BackColor = System.Drawing.Color.White
-        Me.Quavirix_06.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_06.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_06.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_06.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_06.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_06.Location = New System.Drawing.Point(16, 216)
-        Me.Quavirix_06.Name = "Quavirix_06"
-        Me.Quavirix_06.Size = New System.Drawing.Size(184, 21)
-        Me.Quavirix_06.TabIndex = 85
-        Me.Quavirix_06.Tag = "6"
-        Me.Quavirix_06.Text = "Escuela infantil"
+        Me.Radio_06.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Radio_06.BackColor = System.Drawing.Color.White
+        Me.Radio_06.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_06.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_06.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_06.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_06.ForeColor = System.Drawing.Color.Black
+        Me.Radio_06.Location = New System.Drawing.Point(16, 216)
+        Me.Radio_06.Name = "Radio_06"
+        Me.Radio_06.Size = New System.Drawing.Size(184, 21)
+        Me.Radio_06.TabIndex = 85
+        Me.Radio_06.Tag = "6"
+        Me.Radio_06.Text = "Escuela infantil"
         '
         'Control_radio_flat3
         '
@@ -980,20 +980,20 @@ Partial Class FormTipoObra
         Me.Control_radio_flat7.Text = "Pensión"
         Me.Control_radio_flat7.Visible = False
         '
-        'Quavirix_09
+        'Radio_09
         '
-        Me.Quavirix_09.BackColor = System.Drawing.Color.White
-        Me.Quavirix_09.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_09.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_09.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_09.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_09.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_09.Location = New System.Drawing.Point(220, 216)
-        Me.Quavirix_09.Name = "Quavirix_09"
-        Me.Quavirix_09.Size = New System.Drawing.Size(184, 38)
-        Me.Quavirix_09.TabIndex = 88
-        Me.Quavirix_09.Tag = "9"
-        Me.Quavirix_09.Text = "Edificios empleados por ancianos"
+        Me.Radio_09.BackColor = System.Drawing.Color.White
+        Me.Radio_09.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_09.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_09.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_09.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_09.ForeColor = System.Drawing.Color.Black
+        Me.Radio_09.Location = New System.Drawing.Point(220, 216)
+        Me.Radio_09.Name = "Radio_09"
+        Me.Radio_09.Size = New System.Drawing.Size(184, 38)
+        Me.Radio_09.TabIndex = 88
+        Me.Radio_09.Tag = "9"
+        Me.Radio_09.Text = "Edificios empleados por ancianos"
         '
         'WinLabel3
         '
@@ -1008,66 +1008,66 @@ Partial Class FormTipoObra
         Me.WinLabel3.Text = "PROYECTO"
         Me.WinLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'Quavirix_05
+        'Radio_05
         '
-        Me.Quavirix_05.BackColor = System.Drawing.Color.White
-        Me.Quavirix_05.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_05.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_05.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_05.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_05.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_05.Location = New System.Drawing.Point(208, 128)
-        Me.Quavirix_05.Name = "Quavirix_05"
-        Me.Quavirix_05.Size = New System.Drawing.Size(184, 21)
-        Me.Quavirix_05.TabIndex = 76
-        Me.Quavirix_05.Tag = "5"
-        Me.Quavirix_05.Text = "Cerrada"
+        Me.Radio_05.BackColor = System.Drawing.Color.White
+        Me.Radio_05.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_05.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_05.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_05.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_05.ForeColor = System.Drawing.Color.Black
+        Me.Radio_05.Location = New System.Drawing.Point(208, 128)
+        Me.Radio_05.Name = "Radio_05"
+        Me.Radio_05.Size = New System.Drawing.Size(184, 21)
+        Me.Radio_05.TabIndex = 76
+        Me.Radio_05.Tag = "5"
+        Me.Radio_05.Text = "Cerrada"
         '
-        'Quavirix_02
+        'Radio_02
         '
-        Me.Quavirix_02.BackColor = System.Drawing.Color.White
-        Me.Quavirix_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_02.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_02.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_02.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_02.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_02.Location = New System.Drawing.Point(16, 128)
-        Me.Quavirix_02.Name = "Quavirix_02"
-        Me.Quavirix_02.Size = New System.Drawing.Size(184, 21)
-        Me.Quavirix_02.TabIndex = 74
-        Me.Quavirix_02.Tag = "2"
-        Me.Quavirix_02.Text = "Pareada"
+        Me.Radio_02.BackColor = System.Drawing.Color.White
+        Me.Radio_02.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_02.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_02.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_02.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_02.ForeColor = System.Drawing.Color.Black
+        Me.Radio_02.Location = New System.Drawing.Point(16, 128)
+        Me.Radio_02.Name = "Radio_02"
+        Me.Radio_02.Size = New System.Drawing.Size(184, 21)
+        Me.Radio_02.TabIndex = 74
+        Me.Radio_02.Tag = "2"
+        Me.Radio_02.Text = "Pareada"
         '
-        'Quavirix_03
+        'Radio_03
         '
-        Me.Quavirix_03.BackColor = System.Drawing.Color.White
-        Me.Quavirix_03.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_03.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_03.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_03.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_03.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_03.Location = New System.Drawing.Point(16, 152)
-        Me.Quavirix_03.Name = "Quavirix_03"
-        Me.Quavirix_03.Size = New System.Drawing.Size(184, 21)
-        Me.Quavirix_03.TabIndex = 73
-        Me.Quavirix_03.Tag = "3"
-        Me.Quavirix_03.Text = "En hilera"
+        Me.Radio_03.BackColor = System.Drawing.Color.White
+        Me.Radio_03.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_03.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_03.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_03.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_03.ForeColor = System.Drawing.Color.Black
+        Me.Radio_03.Location = New System.Drawing.Point(16, 152)
+        Me.Radio_03.Name = "Radio_03"
+        Me.Radio_03.Size = New System.Drawing.Size(184, 21)
+        Me.Radio_03.TabIndex = 73
+        Me.Radio_03.Tag = "3"
+        Me.Radio_03.Text = "En hilera"
         '
-        'Quavirix_01
+        'Radio_01
         '
-        Me.Quavirix_01.BackColor = System.Drawing.Color.White
-        Me.Quavirix_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_01.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_01.Checked = True
-        Me.Quavirix_01.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_01.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_01.Location = New System.Drawing.Point(16, 104)
-        Me.Quavirix_01.Name = "Quavirix_01"
-        Me.Quavirix_01.Size = New System.Drawing.Size(184, 21)
-        Me.Quavirix_01.TabIndex = 72
-        Me.Quavirix_01.TabStop = True
-        Me.Quavirix_01.Tag = "1"
-        Me.Quavirix_01.Text = "Aislada"
+        Me.Radio_01.BackColor = System.Drawing.Color.White
+        Me.Radio_01.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_01.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_01.Checked = True
+        Me.Radio_01.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_01.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_01.Location = New System.Drawing.Point(16, 104)
+        Me.Radio_01.Name = "Radio_01"
+        Me.Radio_01.Size = New System.Drawing.Size(184, 21)
+        Me.Radio_01.TabIndex = 72
+        Me.Radio_01.TabStop = True
+        Me.Radio_01.Tag = "1"
+        Me.Radio_01.Text = "Aislada"
         '
         'Control_radio_flat13
         '
@@ -1177,20 +1177,20 @@ Partial Class FormTipoObra
         Me.WinTextBox24.TabIndex = 71
         Me.WinTextBox24.Text = "Colectiva"
         '
-        'Quavirix_04
+        'Radio_04
         '
-        Me.Quavirix_04.BackColor = System.Drawing.Color.White
-        Me.Quavirix_04.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_04.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_04.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_04.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_04.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_04.Location = New System.Drawing.Point(208, 104)
-        Me.Quavirix_04.Name = "Quavirix_04"
-        Me.Quavirix_04.Size = New System.Drawing.Size(184, 21)
-        Me.Quavirix_04.TabIndex = 75
-        Me.Quavirix_04.Tag = "4"
-        Me.Quavirix_04.Text = "Abierta"
+        Me.Radio_04.BackColor = System.Drawing.Color.White
+        Me.Radio_04.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_04.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_04.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_04.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_04.ForeColor = System.Drawing.Color.Black
+        Me.Radio_04.Location = New System.Drawing.Point(208, 104)
+        Me.Radio_04.Name = "Radio_04"
+        Me.Radio_04.Size = New System.Drawing.Size(184, 21)
+        Me.Radio_04.TabIndex = 75
+        Me.Radio_04.Tag = "4"
+        Me.Radio_04.Text = "Abierta"
         '
         'Control_radio_flat16
         '
@@ -1243,20 +1243,20 @@ Partial Class FormTipoObra
         Me.Control_radio_flat18.Text = "Hotel"
         Me.Control_radio_flat18.Visible = False
         '
-        'Quavirix_08
+        'Radio_08
         '
-        Me.Quavirix_08.BackColor = System.Drawing.Color.White
-        Me.Quavirix_08.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_08.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_08.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_08.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_08.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_08.Location = New System.Drawing.Point(16, 288)
-        Me.Quavirix_08.Name = "Quavirix_08"
-        Me.Quavirix_08.Size = New System.Drawing.Size(184, 38)
-        Me.Quavirix_08.TabIndex = 87
-        Me.Quavirix_08.Tag = "8"
-        Me.Quavirix_08.Text = "Centro de enseñanza secundaria"
+        Me.Radio_08.BackColor = System.Drawing.Color.White
+        Me.Radio_08.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_08.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_08.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_08.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_08.ForeColor = System.Drawing.Color.Black
+        Me.Radio_08.Location = New System.Drawing.Point(16, 288)
+        Me.Radio_08.Name = "Radio_08"
+        Me.Radio_08.Size = New System.Drawing.Size(184, 38)
+        Me.Radio_08.TabIndex = 87
+        Me.Radio_08.Tag = "8"
+        Me.Radio_08.Text = "Centro de enseñanza secundaria"
         '
         'Control_radio_flat20
         '
@@ -1288,21 +1288,21 @@ Partial Class FormTipoObra
         Me.WinTextBox25.Text = "Outros"
         Me.WinTextBox25.Visible = False
         '
-        'Quavirix_10
+        'Radio_10
         '
-        Me.Quavirix_10.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Quavirix_10.BackColor = System.Drawing.Color.White
-        Me.Quavirix_10.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.Quavirix_10.ButtonColor = System.Drawing.SystemColors.Control
-        Me.Quavirix_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_10.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.Quavirix_10.ForeColor = System.Drawing.Color.Black
-        Me.Quavirix_10.Location = New System.Drawing.Point(220, 252)
-        Me.Quavirix_10.Name = "Quavirix_10"
-        Me.Quavirix_10.Size = New System.Drawing.Size(184, 21)
-        Me.Quavirix_10.TabIndex = 95
-        Me.Quavirix_10.Tag = "10"
-        Me.Quavirix_10.Text = "Pública concurrencia"
+        Me.Radio_10.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Radio_10.BackColor = System.Drawing.Color.White
+        Me.Radio_10.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.Radio_10.ButtonColor = System.Drawing.SystemColors.Control
+        Me.Radio_10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_10.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Radio_10.ForeColor = System.Drawing.Color.Black
+        Me.Radio_10.Location = New System.Drawing.Point(220, 252)
+        Me.Radio_10.Name = "Radio_10"
+        Me.Radio_10.Size = New System.Drawing.Size(184, 21)
+        Me.Radio_10.TabIndex = 95
+        Me.Radio_10.Tag = "10"
+        Me.Radio_10.Text = "Pública concurrencia"
         '
         'Control_radio_flat23
         '

@@ -33,20 +33,20 @@ Partial Class FormTipoObra
     Friend WithEvents txt_ruta As System.Windows.Forms.TextBox
     Friend WithEvents txt_nome_proxecto As System.Windows.Forms.TextBox
     Friend WithEvents Panel_Tipos_vivenda As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_07 As controles.control_radio_flat
-    Friend WithEvents Quavirix_06 As controles.control_radio_flat
+    Friend WithEvents Radio_07 As controles.control_radio_flat
+    Friend WithEvents Radio_06 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat3 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat4 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat5 As controles.control_radio_flat
     Friend WithEvents WinTextBox18 As System.Windows.Forms.TextBox
     Friend WithEvents Control_radio_flat6 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat7 As controles.control_radio_flat
-    Friend WithEvents Quavirix_09 As controles.control_radio_flat
+    Friend WithEvents Radio_09 As controles.control_radio_flat
     Friend WithEvents WinLabel3 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_05 As controles.control_radio_flat
-    Friend WithEvents Quavirix_02 As controles.control_radio_flat
-    Friend WithEvents Quavirix_03 As controles.control_radio_flat
-    Friend WithEvents Quavirix_01 As controles.control_radio_flat
+    Friend WithEvents Radio_05 As controles.control_radio_flat
+    Friend WithEvents Radio_02 As controles.control_radio_flat
+    Friend WithEvents Radio_03 As controles.control_radio_flat
+    Friend WithEvents Radio_01 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat13 As controles.control_radio_flat
     Friend WithEvents WinTextBox19 As System.Windows.Forms.TextBox
     Friend WithEvents WinTextBox20 As System.Windows.Forms.TextBox
@@ -55,17 +55,17 @@ Partial Class FormTipoObra
     Friend WithEvents WinTextBox22 As System.Windows.Forms.TextBox
     Friend WithEvents WinTextBox23 As System.Windows.Forms.TextBox
     Friend WithEvents WinTextBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents Quavirix_04 As controles.control_radio_flat
+    Friend WithEvents Radio_04 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat16 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat17 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat18 As controles.control_radio_flat
-    Friend WithEvents Quavirix_08 As controles.control_radio_flat
+    Friend WithEvents Radio_08 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat20 As controles.control_radio_flat
     Friend WithEvents WinTextBox25 As System.Windows.Forms.TextBox
-    Friend WithEvents Quavirix_10 As controles.control_radio_flat
+    Friend WithEvents Radio_10 As controles.control_radio_flat
     Friend WithEvents Control_radio_flat23 As controles.control_radio_flat
-    Friend WithEvents quavirix_17 As controles.control_radio_flat
-    Friend WithEvents quavirix_16 As controles.control_radio_flat
-    Friend WithEvents quavirix_15 As controles.control_radio_flat
+    Friend WithEvents radio_17 As controles.control_radio_flat
+    Friend WithEvents radio_16 As controles.control_radio_flat
+    Friend WithEvents radio_15 As controles.control_radio_flat
     Friend WithEvents Control_informacion As controles.Control_informacion
 End Class

@@ -156,7 +156,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         fichero = funciones.funciones.get_fichero_rtf(Id_Form, idiomaToInt, oConn_CAT, "documentos")
         directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, oConn_CAT, "documentos")
         Dim fichero_def As String
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
 
             ' In text mode the template name temporarily replaces fichero. Both the XML and the
             ' generated RTF are written under the template name, and the result is renamed to the
@@ -169,7 +169,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         ' gen_rtf receives.
         montar_xml()
         xml_doc.gen_rtf(fichero, directorio, False, False, False, False, False, False, "", True)
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             Dim fichero_def_gen As String = ruta_proyecto + directorio + IO.Path.DirectorySeparatorChar + fichero_def + "_gen.rtf"
             Dim fichero_gen As String = ruta_proyecto + directorio + IO.Path.DirectorySeparatorChar + fichero + "_gen.rtf"
             Dim fichero_gen_sin_im As String = ruta_proyecto + directorio + IO.Path.DirectorySeparatorChar + fichero
@@ -214,7 +214,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         Dim texto As String
         texto = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         texto += "<?xml-stylesheet href=""NBE-CA-88.xslt"" type=""text/xsl""?><informe>"
-        If Quavirix_01_asistencia.Checked = True Then
+        If Radio_01_asistencia.Checked = True Then
             For i As Integer = 0 To paneles_control.Length - 1
                 ' Panels of phases not selected in fases are left out of the report.
                 If panel_visible(paneles_control(i).panel.Parent) = True Then
@@ -260,7 +260,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
             texto = texto + "<tabla7>" + tabla7
             texto = texto + "</tabla7>"
             texto = texto + xml_datos_generales()
-        ElseIf Quavirix_01_texto.Checked = True Then
+        ElseIf Radio_01_texto.Checked = True Then
             texto = texto + "<titulo_rtf>" + funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_justificacion_seguridad_salud", False, MsgBoxStyle.Information, "")) + "</titulo_rtf>"
         End If
         ' Accent conversion runs over the whole text, including the header and all tags.

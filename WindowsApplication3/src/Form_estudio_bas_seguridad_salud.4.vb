@@ -448,7 +448,7 @@ Partial Public Class Form_estudio_bas_seguridad_salud
 
 
         ' The panel sequence only exists in assisted mode, so it is rebuilt only then.
-        If Quavirix_01_asistencia.Checked Then coloca_paneles()
+        If Radio_01_asistencia.Checked Then coloca_paneles()
 
         modificado = True
     End Sub
@@ -694,8 +694,8 @@ Partial Public Class Form_estudio_bas_seguridad_salud
 
     End Sub
 
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Quavirix_01_asistencia.Checked Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Radio_01_asistencia.Checked Then
             TPanel.ocultar_des()
             TPanel.Visible = False
 
@@ -715,8 +715,8 @@ Partial Public Class Form_estudio_bas_seguridad_salud
         End If
     End Sub
 
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Quavirix_01_texto.Checked Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Radio_01_texto.Checked Then
             ' Panels are removed from last to first, and only after the sequence has been built.
             If Not paneles Is Nothing Then
                 Quitar_Panel(Panel14)

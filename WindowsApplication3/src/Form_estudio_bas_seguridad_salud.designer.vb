@@ -63,8 +63,8 @@ Partial Class Form_estudio_bas_seguridad_salud
     Friend WithEvents TPanel As controles.TransPanel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Label62 As System.Windows.Forms.Label
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents TextControl_011 As controles.TextControl_01
     Friend WithEvents TextControl_INVISIBLE As controles.TextControl_01
     Friend WithEvents Btn_rematar As System.Windows.Forms.Button

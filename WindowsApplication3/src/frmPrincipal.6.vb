@@ -337,7 +337,7 @@ Partial Public Class frmPrincipal
             compruebaExisteTabla("FCodigo_Tecnico_DB_HS_controis", oConexion_Proyecto, " (NOME_CONTROL TEXT, TAG TEXT (255), VALOR LONGTEXT NULL, PRIMARY KEY (NOME_CONTROL, TAG)) ")
 
             '1
-            RS = conx.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si'", error_txt)
+            RS = conx.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si'", error_txt)
             ' If the lookup fails, the insert is skipped rather than risking a duplicate key.
             If error_txt = "" Then
 
@@ -347,7 +347,7 @@ Partial Public Class frmPrincipal
                     If encontrado = 0 Then
 
                         actualizacion = "INSERT INTO FCodigo_Tecnico_DB_HS_controis (NOME_CONTROL, TAG, VALOR) VALUES " & _
-                        "('FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Quavirix_P01_Si', '1', 'True')"
+                        "('FCodigo_Tecnico_DB_HS.Panel_DB_HS_01.Groupb164.Groupb165.Radio_P01_Si', '1', 'True')"
 
                         error_txt = conx.ejecuta_actualizacion(actualizacion)
 
@@ -356,7 +356,7 @@ Partial Public Class frmPrincipal
 
             End If
             '2
-            RS = conx.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia'", error_txt)
+            RS = conx.ejecuta_consulta("SELECT * FROM FCodigo_Tecnico_DB_HS_controis WHERE NOME_CONTROL = 'FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia'", error_txt)
             If error_txt = "" Then
 
                 If RS IsNot Nothing Then
@@ -365,7 +365,7 @@ Partial Public Class frmPrincipal
                     If encontrado = 0 Then
 
                         actualizacion = "INSERT INTO FCodigo_Tecnico_DB_HS_controis (NOME_CONTROL, TAG, VALOR) VALUES " & _
-                        "('FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Quavirix_01_asistencia', '1', 'True')"
+                        "('FCodigo_Tecnico_DB_HS.Panel_DB_HS_01_01.Gbx_tipo_justificacion.Radio_01_asistencia', '1', 'True')"
 
                         error_txt = conx.ejecuta_actualizacion(actualizacion)
 

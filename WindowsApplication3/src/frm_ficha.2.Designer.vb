@@ -23,8 +23,8 @@ Partial Class frm_ficha
     Friend WithEvents Lkl_anterior As System.Windows.Forms.LinkLabel
     Friend WithEvents Gbx_tipo_justificacion As controles.Groupb
     Friend WithEvents Panel0 As System.Windows.Forms.Panel
-    Friend WithEvents Quavirix_01_asistencia As controles.control_radio_flat
-    Friend WithEvents Quavirix_01_texto As controles.control_radio_flat
+    Friend WithEvents Radio_01_asistencia As controles.control_radio_flat
+    Friend WithEvents Radio_01_texto As controles.control_radio_flat
     Friend WithEvents Lkl_seguinte As System.Windows.Forms.LinkLabel
 
 

@@ -199,7 +199,7 @@ Partial Public Class frm_ficha
         ' fichero temporarily takes the template name so that montar_xml and genera_rtf write
         ' their output under it. The real name is kept in fich_cust and restored only at the end
         ' of this block.
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             fich_cust = fichero
             fichero = Plantilla
         End If
@@ -209,7 +209,7 @@ Partial Public Class frm_ficha
         montar_xml()
         genera_rtf()
 
-        If Quavirix_01_texto.Checked Then
+        If Radio_01_texto.Checked Then
             Dim fich_rtf_def As String = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fich_cust & "_gen.rtf"
             Dim fich_rtf_hijo As String = ruta_proyecto & directorio & System.IO.Path.DirectorySeparatorChar & fichero & "_gen.rtf"
 
@@ -279,7 +279,7 @@ Partial Public Class frm_ficha
         cadea_XML = cadea_XML + "<?xml-stylesheet href=" & Chr(34) & "24-NBE_CT-79KG.xslt" & Chr(34) & " type=" & Chr(34) & "text/xsl" & Chr(34) & "?>" & "<informe>"
 
 
-        If Quavirix_01_asistencia.Checked Then
+        If Radio_01_asistencia.Checked Then
 
             ' Array_listas must hold at least 12 entries, each with box1 to box5 and lista_kc.
             For q As Integer = 0 To 11
@@ -407,7 +407,7 @@ Partial Public Class frm_ficha
 
             cadea_XML = cadea_XML + valores_axentesXML()
 
-        ElseIf Quavirix_01_texto.Checked Then
+        ElseIf Radio_01_texto.Checked Then
 
             ' In text mode the XML carries only the title.
             cadea_XML = cadea_XML + "<titulo_rtf>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_justificacion_norma_termica_nbe_ct_79", False, MsgBoxStyle.Information, "")) & "</titulo_rtf>"

@@ -528,7 +528,7 @@ Partial Public Class frm_ficha_acustica
     End Sub
 
     ''' <summary>
-    ''' When Quavirix_01_texto is checked, the document is generated under the template name and the
+    ''' When Radio_01_texto is checked, the document is generated under the template name and the
     ''' texts are inserted into it. It is then renamed to the real document name. fichero is swapped
     ''' for Plantilla for the generation and restored at the end.
     ''' </summary>
@@ -538,7 +538,7 @@ Partial Public Class frm_ficha_acustica
         directorio = get_directorio_rtf(Id_Form, idiomaToInt, oConn_CAT, "documentos")
 
         Dim fichero_bueno As String
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             fichero_bueno = fichero
             fichero = Plantilla
         End If
@@ -546,7 +546,7 @@ Partial Public Class frm_ficha_acustica
         montar_xml()
         genera_rtf()
 
-        If Quavirix_01_texto.Checked = True Then
+        If Radio_01_texto.Checked = True Then
             Dim path_completo As String = ruta_proyecto & directorio & Path.DirectorySeparatorChar & fichero_bueno & extension
             Dim path_fichero As String = ruta_proyecto & directorio & Path.DirectorySeparatorChar & fichero & extension
             Dim path_relativo As String = ruta_proyecto & directorio & Path.DirectorySeparatorChar & fichero

@@ -51,7 +51,7 @@ Partial Public Class frm_ficha_acustica
         texto = "<?xml version=""1.0"" encoding=""UTF-8"" ?>"
         texto &= "<?xml-stylesheet href=""NBE-CA-88.xslt"" type=""text/xsl""?>"
         texto &= "<informe>"
-        If (Quavirix_01_asistencia.Checked = True) Then
+        If (Radio_01_asistencia.Checked = True) Then
             For k = 0 To (listas_ficha.Length - 1)
                 For j = 0 To listas_ficha(k).lista1.Items().Count - 1
                     ' List 5 has ten columns, and its tags carry only the row index, for example
@@ -101,7 +101,7 @@ Partial Public Class frm_ficha_acustica
                     End If
                 Next
             Next
-        ElseIf (Quavirix_01_texto.Checked = True) Then
+        ElseIf (Radio_01_texto.Checked = True) Then
             texto = texto + "<titulo_rtf>" + pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_norma_acustica_nbe_ca_88", False, MsgBoxStyle.Information, "")) + "</titulo_rtf>"
         End If
         ' Accent conversion runs over the whole body before the closing tag, which is written
@@ -593,8 +593,8 @@ Partial Public Class frm_ficha_acustica
             Label7.Text = CStr(valores_texto(panel_actual - 1))
         End If
     End Sub
-    Private Sub Quavirix_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_asistencia.CheckedChanged
-        If Quavirix_01_asistencia.Checked = True Then
+    Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
+        If Radio_01_asistencia.Checked = True Then
             TPanel.ocultar_des()
             TPanel.Visible = False
             ' Panels are chained in order, each one placed after the previous one. Switching to
@@ -606,8 +606,8 @@ Partial Public Class frm_ficha_acustica
             Modificado = True
         End If
     End Sub
-    Private Sub Quavirix_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_01_texto.CheckedChanged
-        If Quavirix_01_texto.Checked = True Then
+    Private Sub Radio_01_texto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_texto.CheckedChanged
+        If Radio_01_texto.Checked = True Then
             Quitar_Panel(Panel3)
             Quitar_Panel(Panel2)
             Quitar_Panel(Panel1)

@@ -139,8 +139,8 @@ Public Class Form_actualizacion
 
                     With licencia_litixio
                         .Titulo = cargar_mensaxe(20, idiomas.windows_default)
-                        .Quavirix_licencia_si.Text = cargar_mensaxe(21, idiomas.windows_default)
-                        .Quavirix_licencia_no.Text = cargar_mensaxe(22, idiomas.windows_default)
+                        .Radio_licencia_si.Text = cargar_mensaxe(21, idiomas.windows_default)
+                        .Radio_licencia_no.Text = cargar_mensaxe(22, idiomas.windows_default)
                         .Btn_Aceptar.Text = cargar_mensaxe("btn_aceptar", idiomas.windows_default)
                         .Btn_cancelar.Text = cargar_mensaxe("btn_cancelar", idiomas.windows_default)
                         ' The licence is an embedded resource named "cluf_" plus the language

@@ -24,14 +24,14 @@ Partial Public Class Form_aviso_inicial
     Friend WithEvents Rtb_texto As System.Windows.Forms.RichTextBox
     Friend WithEvents Lbl_Titulo As System.Windows.Forms.Label
     Friend WithEvents Btn_cancelar As System.Windows.Forms.Button
-    Friend WithEvents Quavirix_licencia_si As System.Windows.Forms.RadioButton
-    Friend WithEvents Quavirix_licencia_no As System.Windows.Forms.RadioButton
+    Friend WithEvents Radio_licencia_si As System.Windows.Forms.RadioButton
+    Friend WithEvents Radio_licencia_no As System.Windows.Forms.RadioButton
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form_aviso_inicial))
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Btn_Aceptar = New System.Windows.Forms.Button
-        Me.Quavirix_licencia_no = New System.Windows.Forms.RadioButton
-        Me.Quavirix_licencia_si = New System.Windows.Forms.RadioButton
+        Me.Radio_licencia_no = New System.Windows.Forms.RadioButton
+        Me.Radio_licencia_si = New System.Windows.Forms.RadioButton
         Me.Btn_cancelar = New System.Windows.Forms.Button
         Me.Rtb_texto = New System.Windows.Forms.RichTextBox
         Me.Lbl_Titulo = New System.Windows.Forms.Label
@@ -42,8 +42,8 @@ Partial Public Class Form_aviso_inicial
         '
         Me.Panel1.BackColor = System.Drawing.Color.White
         Me.Panel1.Controls.Add(Me.Btn_Aceptar)
-        Me.Panel1.Controls.Add(Me.Quavirix_licencia_no)
-        Me.Panel1.Controls.Add(Me.Quavirix_licencia_si)
+        Me.Panel1.Controls.Add(Me.Radio_licencia_no)
+        Me.Panel1.Controls.Add(Me.Radio_licencia_si)
         Me.Panel1.Controls.Add(Me.Btn_cancelar)
         Me.Panel1.Controls.Add(Me.Rtb_texto)
         Me.Panel1.Controls.Add(Me.Lbl_Titulo)
@@ -67,25 +67,25 @@ Partial Public Class Form_aviso_inicial
         Me.Btn_Aceptar.TabIndex = 0
         Me.Btn_Aceptar.Text = "&Aceptar"
         '
-        'Quavirix_licencia_no
+        'Radio_licencia_no
         '
-        Me.Quavirix_licencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_licencia_no.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_licencia_no.Location = New System.Drawing.Point(24, 280)
-        Me.Quavirix_licencia_no.Name = "Quavirix_licencia_no"
-        Me.Quavirix_licencia_no.Size = New System.Drawing.Size(280, 18)
-        Me.Quavirix_licencia_no.TabIndex = 5
-        Me.Quavirix_licencia_no.Text = "No acepto"
+        Me.Radio_licencia_no.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_licencia_no.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_licencia_no.Location = New System.Drawing.Point(24, 280)
+        Me.Radio_licencia_no.Name = "Radio_licencia_no"
+        Me.Radio_licencia_no.Size = New System.Drawing.Size(280, 18)
+        Me.Radio_licencia_no.TabIndex = 5
+        Me.Radio_licencia_no.Text = "No acepto"
         '
-        'Quavirix_licencia_si
+        'Radio_licencia_si
         '
-        Me.Quavirix_licencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Quavirix_licencia_si.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Quavirix_licencia_si.Location = New System.Drawing.Point(24, 256)
-        Me.Quavirix_licencia_si.Name = "Quavirix_licencia_si"
-        Me.Quavirix_licencia_si.Size = New System.Drawing.Size(296, 24)
-        Me.Quavirix_licencia_si.TabIndex = 4
-        Me.Quavirix_licencia_si.Text = "Acepto los términos del contrato de licencia de uso"
+        Me.Radio_licencia_si.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Radio_licencia_si.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Radio_licencia_si.Location = New System.Drawing.Point(24, 256)
+        Me.Radio_licencia_si.Name = "Radio_licencia_si"
+        Me.Radio_licencia_si.Size = New System.Drawing.Size(296, 24)
+        Me.Radio_licencia_si.TabIndex = 4
+        Me.Radio_licencia_si.Text = "Acepto los términos del contrato de licencia de uso"
         '
         'Btn_cancelar
         '

@@ -37,7 +37,7 @@ Partial Public Class Form_aviso_inicial
         InitializeComponent()
 
         'Agregar cualquier inicialización después de la llamada a InitializeComponent()
-        Me.Quavirix_licencia_no.Checked = True
+        Me.Radio_licencia_no.Checked = True
 
     End Sub
 
@@ -53,15 +53,15 @@ Partial Public Class Form_aviso_inicial
     ''' <summary>
     ''' Radio buttons in Panel1 clear each other, so only this handler re-enables acceptance.
     ''' </summary>
-    Private Sub Quavirix_licencia_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_licencia_si.CheckedChanged
-        If Me.Quavirix_licencia_si.Checked Then
+    Private Sub Radio_licencia_si_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_licencia_si.CheckedChanged
+        If Me.Radio_licencia_si.Checked Then
             Me.Btn_Aceptar.Enabled = True
             Me.Btn_Aceptar.BackColor = Drawing.Color.FromArgb(CType(92, Byte), CType(120, Byte), CType(143, Byte))
         End If
     End Sub
 
-    Private Sub Quavirix_licencia_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quavirix_licencia_no.CheckedChanged
-        If Me.Quavirix_licencia_no.Checked Then
+    Private Sub Radio_licencia_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_licencia_no.CheckedChanged
+        If Me.Radio_licencia_no.Checked Then
             Me.Btn_Aceptar.Enabled = False
             Me.Btn_Aceptar.BackColor = Drawing.Color.LightGray
         End If

@@ -24,8 +24,8 @@ Partial Class Control_DB_HE4_Contribucion_solar
     Friend WithEvents Label465 As System.Windows.Forms.Label
     Friend WithEvents tb_contribucion_minima As controles.Textbox_num
     Friend WithEvents tb_contribucion_proyecto As controles.Textbox_num
-    Friend WithEvents quavirix_DB_HE4_fuente_general As controles.control_radio_flat
-    Friend WithEvents quavirix_DB_HE4_fuente_Joule As controles.control_radio_flat
+    Friend WithEvents radio_DB_HE4_fuente_general As controles.control_radio_flat
+    Friend WithEvents radio_DB_HE4_fuente_Joule As controles.control_radio_flat
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
@@ -36,8 +36,8 @@ Partial Class Control_DB_HE4_Contribucion_solar
         Me.tb_demanda_edificio = New controles.Textbox_num
         Me.tb_zona_climatica = New System.Windows.Forms.TextBox
         Me.Control_informacion1 = New controles.Control_informacion
-        Me.quavirix_DB_HE4_fuente_general = New controles.control_radio_flat
-        Me.quavirix_DB_HE4_fuente_Joule = New controles.control_radio_flat
+        Me.radio_DB_HE4_fuente_general = New controles.control_radio_flat
+        Me.radio_DB_HE4_fuente_Joule = New controles.control_radio_flat
         Me.Label329 = New System.Windows.Forms.Label
         Me.Label343 = New System.Windows.Forms.Label
         Me.Label363 = New System.Windows.Forms.Label
@@ -83,29 +83,29 @@ Partial Class Control_DB_HE4_Contribucion_solar
         Me.Control_informacion1.Size = New System.Drawing.Size(25, 28)
         Me.Control_informacion1.TabIndex = 132
         '
-        'quavirix_DB_HE4_fuente_general
+        'radio_DB_HE4_fuente_general
         '
-        Me.quavirix_DB_HE4_fuente_general.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_DB_HE4_fuente_general.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_DB_HE4_fuente_general.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_DB_HE4_fuente_general.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_DB_HE4_fuente_general.Location = New System.Drawing.Point(6, 38)
-        Me.quavirix_DB_HE4_fuente_general.Name = "quavirix_DB_HE4_fuente_general"
-        Me.quavirix_DB_HE4_fuente_general.Size = New System.Drawing.Size(224, 36)
-        Me.quavirix_DB_HE4_fuente_general.TabIndex = 135
-        Me.quavirix_DB_HE4_fuente_general.Text = "Gasóleo,Propano,gas natural, u otras"
+        Me.radio_DB_HE4_fuente_general.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_DB_HE4_fuente_general.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_DB_HE4_fuente_general.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_DB_HE4_fuente_general.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_DB_HE4_fuente_general.Location = New System.Drawing.Point(6, 38)
+        Me.radio_DB_HE4_fuente_general.Name = "radio_DB_HE4_fuente_general"
+        Me.radio_DB_HE4_fuente_general.Size = New System.Drawing.Size(224, 36)
+        Me.radio_DB_HE4_fuente_general.TabIndex = 135
+        Me.radio_DB_HE4_fuente_general.Text = "Gasóleo,Propano,gas natural, u otras"
         '
-        'quavirix_DB_HE4_fuente_Joule
+        'radio_DB_HE4_fuente_Joule
         '
-        Me.quavirix_DB_HE4_fuente_Joule.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
-        Me.quavirix_DB_HE4_fuente_Joule.ButtonColor = System.Drawing.SystemColors.Control
-        Me.quavirix_DB_HE4_fuente_Joule.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.quavirix_DB_HE4_fuente_Joule.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.quavirix_DB_HE4_fuente_Joule.Location = New System.Drawing.Point(6, 72)
-        Me.quavirix_DB_HE4_fuente_Joule.Name = "quavirix_DB_HE4_fuente_Joule"
-        Me.quavirix_DB_HE4_fuente_Joule.Size = New System.Drawing.Size(224, 20)
-        Me.quavirix_DB_HE4_fuente_Joule.TabIndex = 136
-        Me.quavirix_DB_HE4_fuente_Joule.Text = "Electricidad mediante Ejecto Joule"
+        Me.radio_DB_HE4_fuente_Joule.BorderColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(94, Byte), Integer), CType(CType(124, Byte), Integer))
+        Me.radio_DB_HE4_fuente_Joule.ButtonColor = System.Drawing.SystemColors.Control
+        Me.radio_DB_HE4_fuente_Joule.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.radio_DB_HE4_fuente_Joule.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.radio_DB_HE4_fuente_Joule.Location = New System.Drawing.Point(6, 72)
+        Me.radio_DB_HE4_fuente_Joule.Name = "radio_DB_HE4_fuente_Joule"
+        Me.radio_DB_HE4_fuente_Joule.Size = New System.Drawing.Size(224, 20)
+        Me.radio_DB_HE4_fuente_Joule.TabIndex = 136
+        Me.radio_DB_HE4_fuente_Joule.Text = "Electricidad mediante Ejecto Joule"
         '
         'Label329
         '
@@ -197,8 +197,8 @@ Partial Class Control_DB_HE4_Contribucion_solar
         Me.Panel1.Controls.Add(Me.tb_contribucion_proyecto)
         Me.Panel1.Controls.Add(Me.tb_zona_climatica)
         Me.Panel1.Controls.Add(Me.tb_demanda_edificio)
-        Me.Panel1.Controls.Add(Me.quavirix_DB_HE4_fuente_general)
-        Me.Panel1.Controls.Add(Me.quavirix_DB_HE4_fuente_Joule)
+        Me.Panel1.Controls.Add(Me.radio_DB_HE4_fuente_general)
+        Me.Panel1.Controls.Add(Me.radio_DB_HE4_fuente_Joule)
         Me.Panel1.Controls.Add(Me.Control_informacion1)
         Me.Panel1.Location = New System.Drawing.Point(1, 0)
         Me.Panel1.Name = "Panel1"

@@ -52,9 +52,9 @@ Public Class Control_DB_HE4_Contribucion_solar
             If Not (Value Is Nothing) Then
                 Select Case FixNull(Value)
                     Case "general"
-                        quavirix_DB_HE4_fuente_general.Checked = True
+                        radio_DB_HE4_fuente_general.Checked = True
                     Case "joule"
-                        quavirix_DB_HE4_fuente_Joule.Checked = True
+                        radio_DB_HE4_fuente_Joule.Checked = True
                 End Select
             End If
             RaiseEvent cambia_fuente_energetica(Me)
@@ -196,7 +196,7 @@ Public Class Control_DB_HE4_Contribucion_solar
         End If
     End Sub
 
-    Private Sub quavirix_DB_HE4_fuente_general_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_DB_HE4_fuente_general.CheckedChanged
+    Private Sub radio_DB_HE4_fuente_general_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_DB_HE4_fuente_general.CheckedChanged
         If sender.checked Then
             fuente_energetica = "general"
             calculaContribucionSolarMinima()
@@ -206,7 +206,7 @@ Public Class Control_DB_HE4_Contribucion_solar
             fuente_energetica = ""
         End If
     End Sub
-    Private Sub quavirix_DB_HE4_fuente_Joule_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles quavirix_DB_HE4_fuente_Joule.CheckedChanged
+    Private Sub radio_DB_HE4_fuente_Joule_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_DB_HE4_fuente_Joule.CheckedChanged
         If sender.checked Then
             fuente_energetica = "joule"
             calculaContribucionSolarMinima()

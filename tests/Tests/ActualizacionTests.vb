@@ -55,7 +55,7 @@ Public Class ActualizacionTests
                                     For Each f As Form In Application.OpenForms
                                         If TypeOf f Is Actualizaciones.Form_aviso_inicial AndAlso f.Visible Then
                                             If aceptar_licencia Then
-                                                CType(f.Controls.Find("Quavirix_licencia_si", True)(0), RadioButton).Checked = True
+                                                CType(f.Controls.Find("Radio_licencia_si", True)(0), RadioButton).Checked = True
                                                 CType(f.Controls.Find("Btn_Aceptar", True)(0), Button).PerformClick()
                                             Else
                                                 CType(f.Controls.Find("Btn_cancelar", True)(0), Button).PerformClick()

@@ -105,7 +105,7 @@ Public Class CTE_HETests
     <Fact>
     Public Sub O_DB_HE_garda_dous_muros_e_un_local_volve_con_eles_e_o_documento_os_ten()
         ' A public building (not a single-family house, whose HE3 is typed text): its lighting rooms are justified here.
-        CType(Programa.Control(CType(GetType(WindowsApplication3.frmPrincipal).GetField("ofrmtipo_obra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principal.f), Form), "Quavirix_10"), RadioButton).Checked = True
+        CType(Programa.Control(CType(GetType(WindowsApplication3.frmPrincipal).GetField("ofrmtipo_obra", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(principal.f), Form), "Radio_10"), RadioButton).Checked = True
         principal.Novo_proxecto("Obra HE")
         BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Salón", "32")
         BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (?, ?, ?)", 1, "Cociña", "12")
@@ -165,14 +165,14 @@ Public Class CTE_HETests
         Programa.Control(f, "tbArea3_otros_alta").Text = "2"
         Programa.Control(f, "tbFactorSolar3_alta").Text = "0,3"
         Assert.Equal("0,30", Programa.Control(f, "lb_Umedia_Lucernario_alta_carga").Text)
-        CType(Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_aplicacion_limitacion_demanda_energetica_si"), RadioButton).Checked = True
         ' Lugo, a provincial capital: its zone D1 comes from the table.
-        CType(Programa.Control(f, "quavirix_zona_climatica_valores_tabulados"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_zona_climatica_valores_tabulados"), RadioButton).Checked = True
         ' South-west windows of 40 to 50 % of the low-load facade: their UHlim is zone D1's for SE/SO at that share, as the high-load ones'.
         CType(Programa.Control(f, "ccf_PorcentaxeOcos_baixa_SO"), ComboBox).SelectedIndex = 4
         Assert.Equal("3,2", Programa.Control(f, "lb_Ulimite_OcosSO_baja_carga").Text)
-        Assert.True(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
-        CType(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si"), RadioButton).Checked = True
+        Assert.True(Programa.Control(f, "radio_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
+        CType(Programa.Control(f, "radio_aplicacion_limitacion_eficiencia_iluminacion_si"), RadioButton).Checked = True
         ' Siguiente walks on to the rooms' page.
         Dim seguinte As LinkLabel = CType(Programa.Control(f, "link_siguiente"), LinkLabel)
         Do While seguinte.Visible AndAlso Not Programa.Control(f, "pnl_HE_Seccion3_2").Visible
@@ -186,12 +186,12 @@ Public Class CTE_HETests
         Programa.Control(f, "ccf_local_TipoActividad").Text = "Estar & comedor"
         Programa.Clic(Programa.Control(Programa.Control(f, "TPanel_locais_iluminacion").Controls.OfType(Of controles.control_DB_HE_3_locales_descripcion)().First(Function(c) c.id = 1), "lb_nome_local"))
         Local(f, "4", "3", "500", "60")
-        CType(Programa.Control(f, "quavirix_ZonaRepresentacion"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_ZonaRepresentacion"), RadioButton).Checked = True
         Assert.Equal("1,00", Programa.Control(f, "lb_VEEI").Text)
         ' A floor of the high-load zones, over the outside air, named and typed on its card.
         Fila(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_alta_carga8"), 0, "Forxado do soportal", 2)
         ' The simplified option's condensation sheet: the north wall, in a building of hygrometry class 4.
-        For Each opcion As String In {"quavirix_comprobacion_simplificada", "quavirix_comprobacion_simplificada_si"}
+        For Each opcion As String In {"radio_comprobacion_simplificada", "radio_comprobacion_simplificada_si"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         For Each opcion As String In {"ck_espacio_habitable_baja_carga", "ck_espacio_higrometria4"}
@@ -265,7 +265,7 @@ Public Class CTE_HETests
         Assert.DoesNotContain("mem_texto_rtf_mem", documento)
         Assert.DoesNotContain("@", documento)
         ' HE4 applies: the texts strung together for its general conditions and pumps keep their words apart (no "\parLa").
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_memorias", "quavirix_componentes_bombas_materiales_no", "quavirix_componentes_bombas_caudal_nominal_si", "quavirix_componentes_valvulas_no", "quavirix_componentes_valvulas_seguridad_si"}
+        For Each opcion As String In {"radio_contribucion_solar_minima_si", "radio_DB_HE4_condiciones_componentes_memorias", "radio_componentes_bombas_materiales_no", "radio_componentes_bombas_caudal_nominal_si", "radio_componentes_valvulas_no", "radio_componentes_valvulas_seguridad_si"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         Programa.Control(f, "RichTextBox_criterios_eleccion_valvulas").Text = "Criterios propios."
@@ -274,7 +274,7 @@ Public Class CTE_HETests
         Premer(criterios, "LinkLabel_Engadir_Criterio_demanda")
         CType(Programa.Control(criterios, "ccf_DB_HE4_criterio_demanda"), ComboBox).SelectedIndex = 1
         Programa.Control(criterios, "tb_num_unidades").Text = "4"
-        CType(Programa.Control(f, "quavirix_DB_HE4_fuente_general"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_DB_HE4_fuente_general"), RadioButton).Checked = True
         ' Four people of a block of flats, 22 l a day each (DB-HE 4, table 3.1): 88 l, under 5000 l in zone I with general back-up, 30 %.
         Assert.Equal("88", Programa.Control(f, "tb_total_demanda_60_grados").Text)
         Assert.Equal("30", Programa.Control(f, "tb_contribucion_minima").Text)
@@ -295,7 +295,7 @@ Public Class CTE_HETests
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.Equal("Criterios propios.", Programa.Control(f, "RichTextBox_criterios_eleccion_valvulas").Text)
         ' The user's own texts instead: their heading, none of the component groups of the pages they skip, and nothing typed, neither of their headings.
-        CType(Programa.Control(f, "quavirix_DB_HE4_condiciones_componentes_usuario"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_DB_HE4_condiciones_componentes_usuario"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Visualizado(principal, "DB_HE")
         documento = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf"))
@@ -307,7 +307,7 @@ Public Class CTE_HETests
         ' Texts typed there, then Memorias chosen again: they are left out with the option
         Programa.Control(f, "RichTextBox_condiciones_generales").Text = "Condiciones propias."
         Programa.Control(f, "RichTextBox_componentes_instalacion").Text = "Componentes propios."
-        CType(Programa.Control(f, "quavirix_DB_HE4_condiciones_componentes_memorias"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_DB_HE4_condiciones_componentes_memorias"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Visualizado(principal, "DB_HE")
         Assert.DoesNotMatch("Condiciones propias|Componentes propios", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf")))
@@ -327,12 +327,12 @@ Public Class CTE_HETests
             Assert.True(f.Visible)
         Next
         ' A single-family house: HE3 answered No, justified only by typed text, none here.
-        Assert.False(Programa.Control(f, "quavirix_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
+        Assert.False(Programa.Control(f, "radio_aplicacion_limitacion_eficiencia_iluminacion_si").Enabled)
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.DoesNotContain("HE 3", Visualizado(principal, "DB_HE"))
         ' HE4 applies, with a covered pool, and no climate zone stored (the map never used): no "Zona climática:" without its zone, nor the
         ' purgers' "hasta ... ºC" without its temperature (their question waits for the zone).
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_piscina_cubierta_si", "quavirix_DB_HE4_condiciones_componentes_memorias", "quavirix_DB_HE4_fuente_joule"}
+        For Each opcion As String In {"radio_contribucion_solar_minima_si", "radio_piscina_cubierta_si", "radio_DB_HE4_condiciones_componentes_memorias", "radio_DB_HE4_fuente_joule"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
@@ -347,7 +347,7 @@ Public Class CTE_HETests
         Assert.DoesNotMatch("(?i)Zona clim\\'e1tica:\\cell ?(\\pard\\intbl )?\\cell", documento)
         Assert.DoesNotMatch("(?i)hasta  \\'baC", documento)
         ' No back-up source chosen: no "Fuente energética de apoyo:" without its source.
-        CType(Programa.Control(f, "quavirix_DB_HE4_fuente_joule"), RadioButton).Checked = False
+        CType(Programa.Control(f, "radio_DB_HE4_fuente_joule"), RadioButton).Checked = False
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Visualizado(principal, "DB_HE")
         Assert.DoesNotMatch("(?i)Fuente energ\\'e9tica de apoyo:\\cell ?(\\pard\\intbl )?\\cell", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_esp_gen.rtf")))
@@ -358,13 +358,13 @@ Public Class CTE_HETests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         ' The open window's HE4 auxiliary energy questions, moved into their scrolling panel, in Galician too, with their thermostat's answers.
         Assert.StartsWith("O sistema de achegue", Programa.Control(f, "Label655").Text)
-        Assert.Equal("Non", Programa.Control(f, "quavirix_sistema_energia_convencional_acumulacion_si_termostato_no").Text)
+        Assert.Equal("Non", Programa.Control(f, "radio_sistema_energia_convencional_acumulacion_si_termostato_no").Text)
         ' Its document, generated then, is the Galician one.
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.True(IO.File.Exists(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HE_gal_gen.rtf")))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HE")
         Assert.Equal("45,5", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "tb_contribucion_proyecto").Text)
-        Assert.Equal("Non", Programa.Control(f, "quavirix_aplicacion_limitacion_demanda_energetica_no").Text)
+        Assert.Equal("Non", Programa.Control(f, "radio_aplicacion_limitacion_demanda_energetica_no").Text)
         Assert.Equal("Fonte enerxética de apoio", Programa.Control(Programa.Control(f, "Control_DB_HE4_Contribucion_solar1"), "Label363").Text)
         Assert.Equal("Unidade de medida", Programa.Control(Programa.Control(f, "Control_DH_HE4_criterios_demanda_60_grados1"), "Label329").Text)
         Assert.Equal("Medianeiras", Programa.Control(f, "label126").Text)
@@ -384,7 +384,7 @@ Public Class CTE_HETests
         GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Caixa(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1"), 0, "TextBox1"), New Object() {EventArgs.Empty})
         Assert.Equal({"Seleccione o tipo de muro"}, CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "lb_nome_peche_1_baja"))).ToArray())
         ' A second low-load north wall named as the first, with the simplified option: the notice is in Galician.
-        For Each opcion As String In {"quavirix_comprobacion_simplificada", "quavirix_comprobacion_simplificada_si", "ck_espacio_habitable_baja_carga"}
+        For Each opcion As String In {"radio_comprobacion_simplificada", "radio_comprobacion_simplificada_si", "ck_espacio_habitable_baja_carga"}
             CObj(Programa.Control(f, opcion)).Checked = True
         Next
         Dim muros As Control = Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga1")
@@ -401,13 +401,13 @@ Public Class CTE_HETests
         ' A low-load floor over an unheated space: its dialog accepted with a ventilated chamber and neither of its conditions ticked.
         Fila(Programa.Control(f, "Control_DB_HE_ficha_peches_tipos_envolvente_baja_carga8"), 0, "Chan", 1)
         Assert.Equal({"Seleccione algunha das condicións que debe cumprir a cámara de aire ventilada."}, CTE_HETests.Avisos(Sub() Programa.Clic(Programa.Control(f, "lb_nome_peche_3_baja")), Sub(chan)
-                                                                                                                                                                                      CObj(Programa.Control(chan, "quavirix_suelo_cto_espacio_nohabitables")).Checked = True
-                                                                                                                                                                                      CObj(Programa.Control(chan, "quavirix_camara_sanitaria_si")).Checked = True
+                                                                                                                                                                                      CObj(Programa.Control(chan, "radio_suelo_cto_espacio_nohabitables")).Checked = True
+                                                                                                                                                                                      CObj(Programa.Control(chan, "radio_camara_sanitaria_si")).Checked = True
                                                                                                                                                                                       CType(Programa.Control(chan, "btnAceptar"), Button).PerformClick()
                                                                                                                                                                                       chan.Close()
                                                                                                                                                                                   End Sub).ToArray())
         ' The Galician document names the back-up energy source in Galician.
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_fuente_general"}
+        For Each opcion As String In {"radio_contribucion_solar_minima_si", "radio_DB_HE4_fuente_general"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
@@ -433,7 +433,7 @@ Public Class CTE_HETests
         principal.Novo_proxecto("Vasos HE")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HE_S4")
         ' HE4 applies, its components from Memorias; closed expansion vessels whose heat transfer medium can evaporate.
-        For Each opcion As String In {"quavirix_contribucion_solar_minima_si", "quavirix_DB_HE4_condiciones_componentes_memorias", "quavirix_componentes_vasos_expansion_cerrados_si", "quavirix_componentes_vasos_expansion_cerrados_transferencia_si"}
+        For Each opcion As String In {"radio_contribucion_solar_minima_si", "radio_DB_HE4_condiciones_componentes_memorias", "radio_componentes_vasos_expansion_cerrados_si", "radio_componentes_vasos_expansion_cerrados_transferencia_si"}
             CType(Programa.Control(f, opcion), RadioButton).Checked = True
         Next
         Dim seguinte As LinkLabel = CType(Programa.Control(f, "link_siguiente"), LinkLabel)
@@ -441,9 +441,9 @@ Public Class CTE_HETests
             GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(seguinte, New Object() {New LinkLabelLinkClickedEventArgs(seguinte.Links(0))})
         Loop
         ' Insulation that leaves no pipes visible: no warning; insulation that leaves some: the warning beside it.
-        CType(Programa.Control(f, "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_si"), RadioButton).Checked = True
         Assert.False(Programa.Control(f, "Control_advertencia96").Visible)
-        CType(Programa.Control(f, "quavirix_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no"), RadioButton).Checked = True
+        CType(Programa.Control(f, "radio_componentes_vasos_expansion_cerrados_transferencia_aislamiento_no"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "Control_advertencia96").Visible)
     End Sub
 

@@ -28,8 +28,8 @@ Public Class CTE_HSTests
     Public Sub O_HS1_garda_dúas_fachadas_e_un_muro_volve_con_eles_e_o_documento_os_ten()
         principal.Novo_proxecto("Obra HS")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
-        CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P03_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "control_fachadas"), "Fachada norte")
         Engadir(Programa.Control(f, "control_fachadas"), "Fachada sur")
         Engadir(Programa.Control(f, "Control_muros"), "Muro de soto")
@@ -40,7 +40,7 @@ Public Class CTE_HSTests
         CType(Programa.Control(Programa.Control(f, "Control_solos"), "Ccf_tipo_de_intervencion"), ComboBox).SelectedIndex = 2
         ' Sump pumps: each sized for the total flow (3.3.1), the chamber's volume not met (3.3.2)
         ' and a flat roof with accesses in a vertical wall made with a 20 cm step, and no corners, whose waterproofing's tops are finished as 2.4.4.1.2 lists
-        For Each r As String In {"Quavirix_P53_01_Si", "Quavirix_P53_01_Si_01_Si", "Quavirix_P53_01_Si_02_No", "Quavirix_P07_01_Si", "Quavirix_P36_01_No", "Quavirix_P36_02_Si", "Quavirix_P28_02_Si", "Quavirix_P73_03_Si", "Quavirix_P73_03_Si_01_Si", "Quavirix_P74_04_Si", "Quavirix_P54_02_Si", "Quavirix_P54_04_Si", "Quavirix_P18_01_Si", "Quavirix_P18_01_Si_01_Si"}
+        For Each r As String In {"Radio_P53_01_Si", "Radio_P53_01_Si_01_Si", "Radio_P53_01_Si_02_No", "Radio_P07_01_Si", "Radio_P36_01_No", "Radio_P36_02_Si", "Radio_P28_02_Si", "Radio_P73_03_Si", "Radio_P73_03_Si_01_Si", "Radio_P74_04_Si", "Radio_P54_02_Si", "Radio_P54_04_Si", "Radio_P18_01_Si", "Radio_P18_01_Si_01_Si"}
             CType(Programa.Control(f, r), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
@@ -106,10 +106,10 @@ Public Class CTE_HSTests
 
     ''' <summary>The windows whose answer decides their document: the answer saves their state and comes back on reopening.</summary>
     <Theory>
-    <InlineData("Lkl_DB_HS", "Quavirix_P01_No", "btn_Grabar", 88)>
-    <InlineData("Lkl_DB_HS_S3", "Quavirix_P01_01_No", "btn_grabar_datos", 102)>
-    <InlineData("Lkl_DB_HS_S4", "Quavirix_P01_01_Si", "btn_grabar_datos", 103)>
-    <InlineData("Lkl_DB_SE", "Quavirix_P01_No", "btn_Grabar", 89)>
+    <InlineData("Lkl_DB_HS", "Radio_P01_No", "btn_Grabar", 88)>
+    <InlineData("Lkl_DB_HS_S3", "Radio_P01_01_No", "btn_grabar_datos", 102)>
+    <InlineData("Lkl_DB_HS_S4", "Radio_P01_01_Si", "btn_grabar_datos", 103)>
+    <InlineData("Lkl_DB_SE", "Radio_P01_No", "btn_Grabar", 89)>
     Public Sub Unha_seccion_garda_a_sua_resposta_e_o_seu_estado(ByVal ligazon As String, ByVal resposta As String, ByVal gardar As String, ByVal id_form As Integer)
         principal.Novo_proxecto("Obra " & ligazon)
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", ligazon)
@@ -132,7 +132,7 @@ Public Class CTE_HSTests
         principal.Novo_proxecto("Obra SE")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SE")
         ' Foundations worked on, with no answer under them: their headings have no text
-        For Each resposta As String In {"Quavirix_01_asistencia", "Quavirix_P01_Si", "Quavirix_P02_01_Si", "Quavirix_P02_01_Si_01_no", "Quavirix_P05_01_si", "Quavirix_P05_01_si_01_si"}
+        For Each resposta As String In {"Radio_01_asistencia", "Radio_P01_Si", "Radio_P02_01_Si", "Radio_P02_01_Si_01_no", "Radio_P05_01_si", "Radio_P05_01_si_01_si"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
@@ -148,7 +148,7 @@ Public Class CTE_HSTests
         Assert.DoesNotContain("SEGURIDAD ESTRUCTURAL", documento)
         Assert.DoesNotContain("{\b Acciones en la edificaci\'f3n}", documento)
         ' Anchors met, soil reinforcement not: the anchors' text under the foundations' heading
-        For Each resposta As String In {"Quavirix_P04_01_si", "Quavirix_P04_01_si_01_no", "Quavirix_P04_02_si"}
+        For Each resposta As String In {"Radio_P04_01_si", "Radio_P04_01_si_01_no", "Radio_P04_02_si"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()
@@ -196,8 +196,8 @@ Public Class CTE_HSTests
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
         ' Its first page's hint names the section Anterior goes to
         Assert.Equal("Anterior: sección HS 1", Programa.Control(f, "Lbl_info_sig_ant").Text)
-        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P01_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Dim almacen As String()() = {({"Txt_ocupacion", "4"}), ({"Txt_Nome_almacen", "Cuarto común"}), ({"Txt_situacion_almacen", "Planta baixa"}), ({"Txt_SUt_P", "12,5"})}
         For Each caixa_valor As String() In almacen
             Programa.Control(f, caixa_valor(0)).Text = caixa_valor(1)
@@ -205,7 +205,7 @@ Public Class CTE_HSTests
         ' Four occupants in the dwelling: the light packaging's required capacity is Pv CA = 4 x 7,8
         Programa.Control(f, "Txt_Pv").Text = "4"
         ' A reserve space, with the useful area of the project typed for it
-        CType(Programa.Control(f, "Quavirix_P04B_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P04B_01_Si"), RadioButton).Checked = True
         Programa.Control(f, "Txt_Sr_P").Text = "3,5"
         Programa.Control(Programa.Control(Programa.Control(f, "Ctrl_Espazos_de_reserva"), "Control_fraccion_item_02"), "Txt_F_Tf_01").Text = "4"
         ' The store's light packaging collected every 3 days; the store outside the building (No at first)
@@ -216,7 +216,7 @@ Public Class CTE_HSTests
         Assert.Equal(31.2, CDbl(BD_temporal.Ler(principal.P(), "SELECT dC_HS FROM DB_HS_Fraccions_E_A_I WHERE iPosicion = 0").Rows(0)(0)), 6)
         Assert.Equal(1, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 101 AND ESTADO = 1").Rows.Count)
         ' HS2 applies: the DB-HS summary takes the sections as applying
-        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS"), "Quavirix_P01_Si"), RadioButton).Checked)
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS"), "Radio_P01_Si"), RadioButton).Checked)
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S2")
         For Each caixa_valor As String() In almacen
             Assert.Equal(caixa_valor(1), Programa.Control(f, caixa_valor(0)).Text)
@@ -240,7 +240,7 @@ Public Class CTE_HSTests
         ' What the window doesn't write leaves no line: no run of empty paragraphs before or after HS2's values
         Assert.DoesNotMatch("(\\par\b\s*){3}", Text.RegularExpressions.Regex.Replace(documento, "\{\\\*[^{}]*\}", ""))
         ' With no reserve space in the project, the document has no reserve space's row
-        CType(Programa.Control(f, "Quavirix_P04B_01_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P04B_01_No"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.DoesNotContain("Espacio de reserva", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S2_esp_gen.rtf")))
     End Sub
@@ -264,7 +264,7 @@ Public Class CTE_HSTests
         Using formulario As New Form, c As New CTE.Control_cond_extraccion_hib_HS3
             formulario.Controls.Add(c)
             formulario.Show()
-            Dim conducto As New Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3 With {.sNome = "Conducto", .sZona_Termica = "W", .sNumPlantas = "1", .sClasesDeTiro = "", .sSeccion_de_conds_extraccion_minima_DBHS3 = "", .sSeccion_de_conds_extraccion_minima_proyecto = "", .bQuavirix_01 = True, .bQuavirix_01_01 = False}
+            Dim conducto As New Tipos_de_datos.Estructuras.Tipo_cond_extraccion_hib_HS3 With {.sNome = "Conducto", .sZona_Termica = "W", .sNumPlantas = "1", .sClasesDeTiro = "", .sSeccion_de_conds_extraccion_minima_DBHS3 = "", .sSeccion_de_conds_extraccion_minima_proyecto = "", .bRadio_01 = True, .bRadio_01_01 = False}
             c.Elementos = New Tipos_de_datos.Estructuras.Tipo_conds_extraccion_hib_HS3 With {.vConds_extraccion_hib = {conducto, conducto}}
             Assert.Equal({True, True}, Programa.Control(c, "pnl_principal").Controls.OfType(Of CTE.Control_cond_extraccion_hib_HS3_datos)().Select(Function(r) r.Mostrar_advertencia).ToArray())
         End Using
@@ -275,34 +275,34 @@ Public Class CTE_HSTests
         principal.Novo_proxecto("Obra HS3")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
         ' The section applies, justified by the program's assistance; dwellings ventilated mechanically, waste stores hybrid
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P04_01_Si", "Quavirix_P09_01_Si"}
+        For Each resposta As String In {"Radio_P01_01_Si", "Radio_01_asistencia", "Radio_P04_01_Si", "Radio_P09_01_Si"}
             CType(Ata(f, resposta), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
         CType(Programa.Control(f, "Ckb_P09_02"), CheckBox).Checked = True
         CType(Programa.Control(f, "Ckb_P09_03"), CheckBox).Checked = True
-        CType(Ata(f, "Quavirix_P11_02_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P11_02_Si"), RadioButton).Checked = True
         ' With P11_02's first follow-up No, the waste stores' Si (P12_01) alone calls for the hybrid ducts' page
-        CType(Programa.Control(f, "Quavirix_P11_02_Si_01_No"), RadioButton).Checked = True
-        CType(Ata(f, "Quavirix_P12_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P11_02_Si_01_No"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P12_01_Si"), RadioButton).Checked = True
         ' Waste stores also mechanical, with admission ducts not longer than 10 m (the follow-up's No, as at first); storage rooms
         ' mechanical, the common zone's admission ducts at most 10 m long (the follow-up's Si, as at first)
-        CType(Ata(f, "Quavirix_P13_01_Si"), RadioButton).Checked = True
-        CType(Ata(f, "Quavirix_P15_01_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P13_01_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P15_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Ckb_P15_03"), CheckBox).Checked = True
-        CType(Ata(f, "Quavirix_P19_02_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P19_02_Si"), RadioButton).Checked = True
         ' Garages ventilated mechanically
-        CType(Ata(f, "Quavirix_P21_01_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P21_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Ckb_P21_02"), CheckBox).Checked = True
         ' ventilated by depression, for the car park's own use, with mechanical extraction
-        CType(Ata(f, "Quavirix_P23_01_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P23_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "Ckb_P23_01"), CheckBox).Checked = True
         ' Hybrid ventilation's exhaust outlets on the roof (3.2.1.6)
-        CType(Ata(f, "Quavirix_P27_01_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P27_01_Si"), RadioButton).Checked = True
         ' Hybrid ducts practicable at their top and bottom (3.2.3.6), though not of a uniform section (3.2.3.4)
-        CType(Ata(f, "Quavirix_P29_03_Si"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_P29_03_Si_02_No"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_P30_03_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P29_03_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P29_03_Si_02_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P30_03_Si"), RadioButton).Checked = True
         ' A figure typed in each list's box before its first item is added
         Programa.Control(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Txt_01_01").Text = "10"
         Engadir(Ata(f, "Ctrl_locais_aberturas_ventilacion_HS3"), "Cociña", "Txt_01")
@@ -322,9 +322,9 @@ Public Class CTE_HSTests
         BD_temporal.Premer(Programa.Control(f, "Ctrl_cond_extraccion_mec_HS3"), "Lkl_Engadir")
         Engadir(Ata(f, "Ctrl_locais_ventas_portas_HS3"), "Trasteiro", "Txt_01")
         Engadir(Programa.Control(f, "Ctrl_locais_ventas_portas_HS3"), "Lavadoiro", "Txt_01")
-        CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P08_02_Si"), RadioButton).Checked = True
         ' The ducts' passage through the floors built with their trimmers and ties (6.1.2.1)
-        CType(Programa.Control(f, "Quavirix_P44_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P44_01_Si"), RadioButton).Checked = True
         Programa.Control(f, "Txt_plazas_garage").Text = "4"
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
@@ -398,7 +398,7 @@ Public Class CTE_HSTests
         Assert.Empty(CTE_HETests.Avisos(Sub() ProyectoBasicoTests.Premer(f, "btn_grabar_datos")))
         ' The section applies by the program's assistance, dwellings ventilated mechanically: both rooms' lists are asked
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P04_01_Si"}
+        For Each resposta As String In {"Radio_P01_01_Si", "Radio_01_asistencia", "Radio_P04_01_Si"}
             CType(Ata(f, resposta), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P04_02"), CheckBox).Checked = True
@@ -433,12 +433,12 @@ Public Class CTE_HSTests
     Public Sub No_HS3_os_almacens_de_residuos_con_extraccion_mecanica_piden_os_seus_conductos()
         principal.Novo_proxecto("Obra HS3 mecanica")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P09_01_Si"}
+        For Each resposta As String In {"Radio_P01_01_Si", "Radio_01_asistencia", "Radio_P09_01_Si"}
             CType(Ata(f, resposta), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "Ckb_P09_03"), CheckBox).Checked = True
         ' The waste stores' Si (P14_01) alone calls for the mechanical ducts' page
-        CType(Ata(f, "Quavirix_P14_01_Si"), RadioButton).Checked = True
+        CType(Ata(f, "Radio_P14_01_Si"), RadioButton).Checked = True
         Ata(f, "Ctrl_cond_extraccion_mec_HS3")
     End Sub
 
@@ -464,7 +464,7 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS4_ten_o_deseño_unha_vez_e_o_mantemento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Obra HS4")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia", "Quavirix_P13_01_Unica", "Quavirix_P13_01_Unica_01_Si", "Quavirix_P90_01_Si", "Quavirix_P59_01_Si", "Quavirix_P59_02_No", "Quavirix_P43_01_Si", "Quavirix_P14_01_Si", "Quavirix_P25_02_Si", "Quavirix_P41_02_Si", "Quavirix_P41_02_Si_01_No", "Quavirix_P80_02_Si", "Quavirix_P06_01_Si", "Quavirix_P09_01_Si"}
+        For Each resposta As String In {"Radio_P01_01_Si", "Radio_01_asistencia", "Radio_P13_01_Unica", "Radio_P13_01_Unica_01_Si", "Radio_P90_01_Si", "Radio_P59_01_Si", "Radio_P59_02_No", "Radio_P43_01_Si", "Radio_P14_01_Si", "Radio_P25_02_Si", "Radio_P41_02_Si", "Radio_P41_02_Si_01_No", "Radio_P80_02_Si", "Radio_P06_01_Si", "Radio_P09_01_Si"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         ' Pumps with protection devices, connected straight to the supply pipes
@@ -490,11 +490,11 @@ Public Class CTE_HSTests
         ' The condensations' paragraph once; the materials' one (5.1.1.3.2.3) when its own question is answered Sí
         Assert.Equal(1, documento.Split({"Tanto en tuber\'edas empotradas"}, StringSplitOptions.None).Length - 1)
         Assert.DoesNotContain("5.1.1.3.2.3", documento)
-        CType(Programa.Control(f, "Quavirix_P59_02_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P59_02_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("norma UNE 100 171:1989 (apartado 5.1.1.3.2.3 HS4)", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf")))
         ' The wells' equipment and the return collector's characteristics the sentences announce follow them
-        For Each resposta As String In {"Quavirix_P15_02_Si", "Quavirix_P15_02_Si_si", "Quavirix_P32_01_Si", "Quavirix_P33_01_Si", "Quavirix_P33_01_Si_02_A"}
+        For Each resposta As String In {"Radio_P15_02_Si", "Radio_P15_02_Si_si", "Radio_P32_01_Si", "Radio_P33_01_Si", "Radio_P33_01_Si_02_A"}
             CType(Programa.Control(f, resposta), RadioButton).Checked = True
         Next
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
@@ -511,16 +511,16 @@ Public Class CTE_HSTests
     Public Sub O_HS5_garda_se_é_de_aplicacion_e_a_xanela_principal_leo()
         principal.Novo_proxecto("Obra HS5")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
-        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P01_01_Si"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
-        Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked)
+        Assert.True(CType(Programa.Control(f, "Radio_P01_01_Si"), RadioButton).Checked)
         Assert.True(CType(f, CTE.Form_Codigo_Tecnico_DB_HS_S5).Es_de_aplicacion)
         ' In Galician its question is Galician
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S5")
         Assert.Equal("É de aplicación a sección HS 5 Evacuación de augas?", Programa.Control(f, "Label_P01_01").Text)
-        Assert.Equal("Non", Programa.Control(f, "Quavirix_P01_01_No").Text)
+        Assert.Equal("Non", Programa.Control(f, "Radio_P01_01_No").Text)
     End Sub
 
     <Fact>
@@ -529,11 +529,11 @@ Public Class CTE_HSTests
         ' HS1 opened and closed unanswered, then HS3 applies: the DB-HS summary takes the sections as applying, by the program's assistance
         principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
         Dim f As Form = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
-        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P01_01_Si"), RadioButton).Checked = True
         CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick())
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_DB_HS")
-        Assert.True(CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked)
-        Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
+        Assert.True(CType(Programa.Control(f, "Radio_P01_Si"), RadioButton).Checked)
+        Assert.True(CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked)
         ' Anterior on the first page and Siguiente past the last go to the section before and after
         For Each ligazon_boton_seccion As Object() In {({"Lkl_DB_HS_S3", "Lkl_anterior", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S2)}), ({"Lkl_DB_HS_S3", "Lkl_seguinte", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S4)}),
                                                        ({"Lkl_DB_HS_S4", "Lkl_anterior", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S3)}), ({"Lkl_DB_HS_S4", "Lkl_seguinte", GetType(CTE.Form_Codigo_Tecnico_DB_HS_S5)})}
@@ -556,8 +556,8 @@ Public Class CTE_HSTests
     Public Sub O_documento_do_HS1_ten_a_zona_a_exposicion_e_o_grao_de_cada_fachada()
         principal.Novo_proxecto("Obra HS fachadas")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
-        CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P03_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Dim c As Control = Programa.Control(f, "control_fachadas")
         ' In a Spanish work the facades', walls' and floors' lists speak Spanish from the start
         Assert.Equal({"Añadir", "Añadir", "Añadir"}, {c, Programa.Control(f, "Control_muros"), Programa.Control(f, "Control_solos")}.Select(Function(l) Programa.Control(l, "Lkl_Engadir").Text))
@@ -634,10 +634,10 @@ Public Class CTE_HSTests
     Public Sub O_HS3_conta_as_redes_do_garaxe_por_parte_enteira_e_o_conducto_compartido_so_se_o_é()
         principal.Novo_proxecto("Obra HS3 garaxe")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S3")
-        For Each resposta As String In {"Quavirix_P01_01_Si", "Quavirix_01_asistencia"}
+        For Each resposta As String In {"Radio_P01_01_Si", "Radio_01_asistencia"}
             CType(Ata(f, resposta), RadioButton).Checked = True
         Next
-        CType(Programa.Control(f, "Quavirix_P08_02_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P08_02_Si"), RadioButton).Checked = True
         ' 100 places need 1 + the whole part of 100/40 = 3 networks (3.1.4.2.2)
         Programa.Control(f, "Txt_plazas_garage").Text = "100"
         Assert.Equal("3", Programa.Control(f, "Txt_P24_n_redes_DB_HS3").Text)
@@ -653,15 +653,15 @@ Public Class CTE_HSTests
     Public Sub O_HS4_escribe_o_antirretorno_das_duchas_so_se_as_hai_e_as_opcions_din_o_seu_texto()
         principal.Novo_proxecto("Obra HS4 duchas")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
-        CType(Programa.Control(f, "Quavirix_P01_01_Si"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P01_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         ' No hand showers (P39_02's No, as at first): no non-return paragraph for them
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         CTE_HETests.Visualizado(principal, "DB_HS_S4")
         Assert.DoesNotContain("rociadores de ducha manual", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf")))
         ' The items of a private installation in order, and the water to treat's three options each with its own text
         Assert.Equal({"a)", "b)", "c)", "d)"}, {"Label36", "Label34", "Label32", "Label24"}.Select(Function(n) Programa.Control(f, n).Text))
-        For Each pregunta As String In {"Quavirix_P85_01_Si_02_", "Quavirix_P86_01_Si_02_"}
+        For Each pregunta As String In {"Radio_P85_01_Si_02_", "Radio_P86_01_Si_02_"}
             Assert.Equal(3, {"A", "B", "C"}.Select(Function(o) Programa.Control(f, pregunta & o).Text).Distinct().Count())
         Next
     End Sub

@@ -40,7 +40,7 @@ Public Class CTE_SITests
         principal.Novo_proxecto("Obra SI")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
         Assert.IsType(Of CTE.Form_Codigo_Tecnico_DB_SI)(f)
-        CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
         ' The sector just added: its use, one situation and its walls' fire resistance.
         Escoller(Programa.Control(f, "Ctrl_sectores"), "Ccf_uso", 7)
@@ -111,7 +111,7 @@ Public Class CTE_SITests
         Assert.Equal(0, CType(Programa.Control(f, "Ctrl_listado_sectores"), CTE.Control_listado_sectores).posicion_sector_seleccionado)
         Assert.Equal("Residencial vivienda", Programa.Control(f, "Txt_P28_uso_sector").Text)
         Assert.Equal("Sobre rasante, altura de evacuación hasta 15 m", Programa.Control(f, "Txt_P28_situacion_sector_03").Text)
-        CType(Programa.Control(f, "Quavirix_P28_01_Taboa_3_1_e_3_2"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P28_01_Taboa_3_1_e_3_2"), RadioButton).Checked = True
         ' The tables' method shows the sectors list and the tables' panel.
         Assert.True(Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Scs").Visible And Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Tab_P29").Visible)
         For Each caixa_valor As String() In {({"Txt_P28_01_Coe_conversion", "0,07"}), ({"Txt_P28_02_Sup_Abe_fachada", "10"}), ({"Txt_P28_04_Sup_Con_solo", "100"}),
@@ -264,10 +264,10 @@ Public Class CTE_SITests
         No_fio_principal(Sub(p)
                              p.Novo_proxecto("Obra SU")
                              Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
-                             CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P01_Si"), RadioButton).Checked = True
                              ' Yes to the discontinuities in residential common areas shows its follow-up question
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_02")
-                             CType(Programa.Control(f, "Quavirix_P02_02_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P02_02_Si"), RadioButton).Checked = True
                              Assert.True(Programa.Control(f, "TPanel_P02_02").Visible)
                              ' The warnings beside No to the floors' minimum class (P01_02) and to the protection barriers' questions (P05), the general-use stairs' tread's (P07_02) and the ramps' handrails' (P14_01), have their text
                              Assert.Equal({"Compruebe la clase mínima de resbaladicidad de los suelos.", "Compruebe las características constructivas de las barreras de protección.", "Compruebe la medida de la huella.", "Compruebe los pasamanos de las rampas."},
@@ -279,8 +279,8 @@ Public Class CTE_SITests
                              Assert.Contains("Consulte la terminología del documento básico.", textos)
                              ' and no to the follow-up of the second question on imperceptible elements shows the next one
                              CType(f, CTE.Form_Codigo_Tecnico_DB_SU).Ir_ao_panel("Panel_DB_SU_21")
-                             CType(Programa.Control(f, "Quavirix_P21_02_Si"), RadioButton).Checked = True
-                             CType(Programa.Control(f, "Quavirix_P21_02_Si_01_No"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P21_02_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P21_02_Si_01_No"), RadioButton).Checked = True
                              Assert.True(Programa.Control(f, "TPanel_P21_04").Visible)
                              ' Ne = Ng Ae C1 / 10^6, isolated building (C1 = 2); Ng is the site's (shown, not typed)
                              Escoller(f, "Ccf_P35_01", 3)
@@ -395,7 +395,7 @@ Public Class CTE_SITests
         Programa.Clic(Programa.Control(seccion, "Label125"))
         seccion = Programa.Control(f, "Panel_Titulo_seccion_04")
         Assert.Equal(0, seccion.Parent.Controls.GetChildIndex(seccion))
-        CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Vivendas", "Txt_02", "250")
         Engadir(Programa.Control(f, "Ctrl_sectores"), "Lkl_engadir", "Txt_01", "Garaxe", "Txt_02", "600")
         Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salon", "Txt_recinto_superficie", "40")
@@ -406,7 +406,7 @@ Public Class CTE_SITests
         ' The sector's surface typed after saving is kept by the window's close
         Programa.Control(f, "Ctrl_sectores").Controls.Find("Txt_02", True).Last().Text = "613"
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel3")
-        CType(Programa.Control(f, "Quavirix_P28_02_tempo_equivalente"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P28_02_tempo_equivalente"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "Pnl_Jus_Inc_Res_Ele_Met_Cal_P29").Visible And Programa.Control(f, "Txt_P28_10_Tem_Equ_Exp_lume_proxecto").Visible)
         Dim tempos As New List(Of String)
         For Each sector_carga_proxecto As String() In {({"0", "650", "90"}), ({"1", "50", "30"})}
@@ -436,19 +436,19 @@ Public Class CTE_SITests
             CType(Programa.Control(Programa.Control(f, situacion), "Ckb_existe_situacion"), CheckBox).Checked = True
         Next
         ' No to the signs' coherence with the exits (P15_05); the other signalling answers stay Si
-        CType(Programa.Control(f, "Quavirix_P15_05_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P15_05_No"), RadioButton).Checked = True
         Assert.Equal("Compruebe la coherencia de las señales con la asignación de ocupantes a cada salida.", CType(Programa.Control(f, "Control_advertencia_P15_05"), controles.control_advertencia).mensaxe)
         ' P16_01's warning names its own check (the "Sin salida" signs); P23_01's (as P23_02's and P27_02's) fits its question
         Assert.Equal({"Compruebe la señal con el rótulo Sin salida junto a las puertas que no son salida.", "Compruebe que se cumplen las condiciones que el DB SI establece en esta pregunta."},
                      {"Control_advertencia_P16_01", "Control_advertencia_P23_01"}.Select(Function(n) CType(Programa.Control(f, n), controles.control_advertencia).mensaxe).ToArray())
         ' No to the manual protection installations' signs (P23_01) and to their visibility (P23_02)
-        CType(Programa.Control(f, "Quavirix_P23_01_No"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_P23_02_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P23_01_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P23_02_No"), RadioButton).Checked = True
         ' No to the protected stairs' structure being R 30 (P30_02) shows the warning beside it
-        CType(Programa.Control(f, "Quavirix_P30_02_No"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P30_02_No"), RadioButton).Checked = True
         Assert.True(Programa.Control(f, "Control_advertencia_P30_01").Visible)
         ' A special-risk room: each caption over its own box
-        CType(Programa.Control(f, "Quavirix_P03_01_Si"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_P03_01_Si"), RadioButton).Checked = True
         Engadir(Programa.Control(f, "Ctrl_locais"), "Lkl_Engadir", "Txt_Nome_do_local", "Cuarto")
         Dim locais As Control = Programa.Control(f, "Ctrl_locais")
         Assert.Equal({"Uso:", "Clasificación según tabla 3.2 del DB-SI:", "Resistencia al fuego suficiente de los elementos estructurales:", "¿Se cumplen las condiciones de los locales de riesgo especial?"},
@@ -546,23 +546,23 @@ Public Class CTE_SITests
                              Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU_S8")
                              Dim seccion_8 As Control = Programa.Control(f, "Panel_Titulo_seccion_08")
                              Assert.Equal(0, seccion_8.Parent.Controls.GetChildIndex(seccion_8))
-                             CType(Programa.Control(f, "Quavirix_P01_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P01_Si"), RadioButton).Checked = True
                              Escoller(f, "Ccf_P35_01", 3)
                              Programa.Control(f, "Txt_P35_Ae").Text = "20000"
-                             CType(Programa.Control(f, "Quavirix_P10_01_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P10_01_Si"), RadioButton).Checked = True
                              CType(Programa.Control(f, "Ckb_P10_02"), CheckBox).Checked = True
                              ' Glazing cleaned from inside, easily removable: its own sentence
-                             CType(Programa.Control(f, "Quavirix_P17_01_No"), RadioButton).Checked = True
-                             CType(Programa.Control(f, "Quavirix_P17_01_No_01_Si"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P17_01_No"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P17_01_No_01_Si"), RadioButton).Checked = True
                              ' General-use ramps: a landing with a change of direction and a firm handrail, each its own sentence
                              ' Restricted-use stairs' handrails and general-use stairs' steps and risers (Si, as every answer at first) print their own sentences
                              CType(Programa.Control(f, "Ckb_P06_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P07_01"), CheckBox).Checked = True
                              CType(Programa.Control(f, "Ckb_P10_01"), CheckBox).Checked = True
                              ' No to the ramps' width free of obstacles (P12_02): its sentence is not printed on P12_01's Si
-                             CType(Programa.Control(f, "Quavirix_P12_02_No"), RadioButton).Checked = True
+                             CType(Programa.Control(f, "Radio_P12_02_No"), RadioButton).Checked = True
                              For Each si As String In {"P13_01_Si", "P13_01_Si_02_Si", "P14_01_Si", "P14_01_Si_01_Si", "P14_01_Si_01_Si_03_Si"}
-                                 CType(Programa.Control(f, "Quavirix_" & si), RadioButton).Checked = True
+                                 CType(Programa.Control(f, "Radio_" & si), RadioButton).Checked = True
                              Next
                              ' Na = 5,5 / (C2 C3 C4 C5 1000), every coefficient 1
                              For Each lista_indice As Object() In {({"Ccf_P36_01_cuberta", 1}), ({"Ccf_P36_02_estructura", 1}), ({"Ccf_P36_03_contido_edificio", 1}), ({"Ccf_P36_04_uso_edificio", 2}), ({"Ccf_P36_05_actividades_no_edificio", 1})}

@@ -42,7 +42,7 @@ Public Class CrearMemoriaTests
             Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
             Dim memoria As String = ruta & "/01 Memoria/memoria_proxecto_basico_esp.rtf"
             ' Nothing saved yet: a notice, and no report.
-            Assert.Single(Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico"))
+            Assert.Single(Compor(programa, "Lkl_memoria", "radio_proxecto_basico"))
             Assert.False(IO.File.Exists(memoria))
 
             Dim traballo As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel12")
@@ -50,10 +50,10 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(traballo, "btn_grabar_datos"), Button).PerformClick()
             ' The basic project menu's annex, the waste study, is among the basic project's documents.
             Dim residuos As Form = programa.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
-            CType(Programa.Control(residuos, "Quavirix_Aplicacion_Si"), RadioButton).Checked = True
-            CType(Programa.Control(residuos, "Quavirix_01_asistencia"), RadioButton).Checked = True
+            CType(Programa.Control(residuos, "Radio_Aplicacion_Si"), RadioButton).Checked = True
+            CType(Programa.Control(residuos, "Radio_01_asistencia"), RadioButton).Checked = True
             CType(Programa.Control(residuos, "btn_grabar_datos"), Button).PerformClick()
-            Assert.Empty(Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico"))
+            Assert.Empty(Compor(programa, "Lkl_memoria", "radio_proxecto_basico"))
             Dim texto As String = Programa.Documento(memoria)
             ' The introduction holds the work's address as the new-work window took it, accent and all.
             Assert.Matches("(?s)Proyecto b.*Casa Lugo.*Introducci.*Rúa Nova.*Reforma da cuberta.*Gesti\\'F3n de residuos", texto)
@@ -63,8 +63,8 @@ Public Class CrearMemoriaTests
 
             ' The execution project's report holds the DB-HS summary, which holds HS1's document: HS1's facade once.
             Dim hs1 As Form = programa.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
-            CType(Programa.Control(hs1, "Quavirix_P03_01_Si"), RadioButton).Checked = True
-            CType(Programa.Control(hs1, "Quavirix_01_asistencia"), RadioButton).Checked = True
+            CType(Programa.Control(hs1, "Radio_P03_01_Si"), RadioButton).Checked = True
+            CType(Programa.Control(hs1, "Radio_01_asistencia"), RadioButton).Checked = True
             BD_temporal.Premer(Programa.Control(hs1, "control_fachadas"), "Lkl_Engadir")
             Programa.Control(hs1, "control_fachadas").Controls.Find("Txt_Nome_elemento", True).Last().Text = "Fachada sur"
             CType(Programa.Control(hs1, "btn_Grabar"), Button).PerformClick()
@@ -74,12 +74,12 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(estrutura, "btn_grabar_datos"), Button).PerformClick()
             ' With the old regulation's structural chapter saved too, the CTE chapter follows it under its own title.
             CType(Programa.Control(programa.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado"), "btn_grabar_datos"), Button).PerformClick()
-            Compor(programa, "Lkl_memoria", "quavirix_proxecto_execucion")
+            Compor(programa, "Lkl_memoria", "radio_proxecto_execucion")
             texto = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_execucion_esp.rtf")
             Assert.Single(Text.RegularExpressions.Regex.Matches(texto, "Fachada sur"))
             Assert.Matches("(?s)Formigon armado HA-25.*Fachada sur", texto)
             ' In both execution projects the CTE chapter stands under its title after the old one, and the DB-HS sections not written leave no run of empty lines after HS1's last line
-            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico_execucion")
+            Compor(programa, "Lkl_memoria", "radio_proxecto_basico_execucion")
             For Each proxecto As String In {texto, Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_execucion_esp.rtf")}
                 Assert.Matches("(?s)\{\\b SISTEMA ESTRUCTURAL\}.*\\b Sistema estructural CTE\b.*Formigon armado HA-25", proxecto)
                 Assert.Matches("Terminolog\\'EDa\s*\\par\b", proxecto)
@@ -97,7 +97,7 @@ Public Class CrearMemoriaTests
             CType(Programa.Control(traballo, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Reforma da cuberta"
             CType(Programa.Control(traballo, "btn_grabar_datos"), Button).PerformClick()
             Dim portada As New List(Of String)
-            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico", portada)
+            Compor(programa, "Lkl_memoria", "radio_proxecto_basico", portada)
             ' The cover window speaks Galician.
             Assert.Equal("Nome do proxecto:", portada(0))
             ' So does the colours' legend its information icon opens.
@@ -190,7 +190,7 @@ Public Class CrearMemoriaTests
             Assert.Contains("Instrucciones de uso y mantenimiento", CType(Programa.Control(composicion, "lst_documentos_seccion"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
             ' The report's composition, open when the language changes, lists the sections as it lists them opened anew.
             Dim seccions_de As Func(Of Form, String()) = Function(x As Form)
-                                                              CType(Programa.Control(x, "quavirix_proxecto_basico"), RadioButton).Checked = True
+                                                              CType(Programa.Control(x, "radio_proxecto_basico"), RadioButton).Checked = True
                                                               Return CType(Programa.Control(x, "lst_seccions"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
                                                           End Function
             Dim memoria As Form = programa.Abrir("lb_composicion_memorias", "Lkl_memoria")
@@ -231,7 +231,7 @@ Public Class CrearMemoriaTests
                                              End Sub)
             Next
             CType(Programa.Control(programa.Abrir("lb_proyecto_basico", "LinkLabel12"), "btn_grabar_datos"), Button).PerformClick()
-            Compor(programa, "Lkl_memoria", "quavirix_proxecto_basico")
+            Compor(programa, "Lkl_memoria", "radio_proxecto_basico")
             Dim texto As String = Programa.Documento(ruta & "/01 Memoria/memoria_proxecto_basico_esp.rtf")
             ' The cover prints the name once quoted; the introduction the description's quotes as quotes.
             Assert.Contains("\fs28 Casa ""Lar"" & <1>\par", texto)

@@ -32,7 +32,7 @@ Public Class EstudioSeguridadeTests
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (AgenteLOE_1, Nombre, Apellido) VALUES (True, 'Ana', 'Souto & Fillos <SL>')")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel16")
         Assert.IsType(Of WindowsApplication3.Form_estudio_bas_seguridad_salud)(f)
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Programa.Control(f, "tb_coordinador").Text = "Ánxela Souto"
         Programa.Control(f, "TextBox8").Text = "120"
         Programa.Control(f, "TextBox7").Text = "6"

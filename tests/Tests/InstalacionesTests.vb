@@ -159,7 +159,7 @@ Public Class InstalacionesTests
         Assert.Equal("Seguinte", Programa.Control(programa_necesidades, "LinkLabel_siguiente").Text)
         programa_necesidades.Close()
         ' Assisted, Grabar shows no message (the catalogue names each temperature's box).
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "WinButton1"), Button).PerformClick()))
         Assert.Contains("Situaci\'f3n: R\'faa Nova n\'famero 3, Lugo\par", Documento("instal_calefaccion_CTE", "gal"))
         ' It has its title, and each heated room and closure its row under the columns' labels.
@@ -249,7 +249,7 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Cadro xeral na entrada", Documento("instal_electricidad"))
         ' Assisted, each conductor's type and section print in its row, under its name.
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("Acometida\cell\pard\intbl Cobre\cell\pard\intbl 16\cell\row", Documento("instal_electricidad"))
         Assert.Contains("Potencia activa total del edificio: 9,2 kW\par", Documento("instal_electricidad"))
@@ -283,7 +283,7 @@ Public Class InstalacionesTests
         Assert.Contains("Recinto no baixo", Documento("instal_teleco"))
         ' Assisted, the document has its title, the work's location and the entrance box's size, each under its label,
         ' and no text mark.
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("{\b Instalaci\'f3n de telecomunicaciones}\par\par", Documento("instal_teleco"))
         Assert.Contains("Situaci\'f3n: R\'faa Nova n\'famero 3, Lugo\par", Documento("instal_teleco"))
@@ -331,7 +331,7 @@ Public Class InstalacionesTests
         ' Assisted, on the rooms the programme of needs saves: the title, and each appliance on its own row.
         Locais()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Aparatos(f, "Lavabo:0,1:0", "Ducha:0,2:1")
         Programa.Control(f, "TextBoxCaudal_aparato").Text = "0,15"
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
@@ -349,7 +349,7 @@ Public Class InstalacionesTests
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel8")
         Assert.StartsWith("Distancias entre soportes de tubaxes", Programa.Control(f, "WinLabel4").Text)
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         xerado = Documento("Auga_Quente", "gal")
         Assert.Contains("{\b Instalaci\'f3n de auga quente sanitaria}\par", xerado)
@@ -361,7 +361,7 @@ Public Class InstalacionesTests
         principal.Novo_proxecto("Obra auga fria")
         Locais()
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel7")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Aparatos(f, "Fregadero:0,2:0", "Ducha:0,1:1")
         Programa.Control(f, "TextBoxEntidad").Text = "Augas de Lugo & Cía"
         Programa.Control(f, "TextBoxCaudal_aparato").Text = "< 0,15"
@@ -370,7 +370,7 @@ Public Class InstalacionesTests
             CType(f.GetType().GetProperty(caixa.Split(":"c)(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), Control).Text = caixa.Split(":"c)(1)
         Next
         ' The pressure's answer (which answers the flow's too): Grabar shows no message, and the document prints both.
-        CType(f.GetType().GetProperty("quavirix_pre_ins", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
+        CType(f.GetType().GetProperty("radio_pre_ins", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
         Assert.Empty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()))
         Dim xerado As String = Documento("instal_aguaf")
         Assert.Contains("Entidad propietaria de la red urbana: Augas de Lugo & C\'eda\par", xerado)
@@ -389,7 +389,7 @@ Public Class InstalacionesTests
         Assert.Contains("Situaci\'f3n del grupo de presi\'f3n: Soto\par", xerado)
         Assert.DoesNotContain("Otros:", xerado)
         ' Answered sufficient, the boxes it hides print nothing (before: 'Marca del grupo de presión: Grundfos' under it).
-        CType(f.GetType().GetProperty("quavirix_pre_suf", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
+        CType(f.GetType().GetProperty("radio_pre_suf", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
         xerado = Documento("instal_aguaf")
         Assert.Contains("Presi\'f3n de la red: Es suficiente", xerado)
@@ -419,7 +419,7 @@ Public Class InstalacionesTests
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()
         Assert.Contains("Rede separativa", Documento("instal_saneamiento"))
         ' Assisted, the document has its title.
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Assert.Contains("{\b Instalaci\'f3n de saneamiento}\par\par", Documento("instal_saneamiento"))
         ' In Galician the design criteria's headings speak Galician.
@@ -435,7 +435,7 @@ Public Class InstalacionesTests
         ' The useful and built areas as the programme of needs saves them.
         BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Tab (util, total) VALUES (?, ?)", "146", "183")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel19")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
         Dim xerado As String = Documento("instal_cpi")
         ' The assisted document has its title and each area its label; no empty line for the unknown situation.
@@ -446,7 +446,7 @@ Public Class InstalacionesTests
         Assert.DoesNotContain("mem_texto_rtf_mem", xerado)
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel19")
-        CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_texto"), RadioButton).Checked = True
         Texto(f).Text = "Extintor en cada planta"
         ' Finalizar: the document stays finished after the window is closed.
         CType(Programa.Control(f, "WinButton2"), Button).PerformClick()

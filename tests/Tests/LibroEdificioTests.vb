@@ -65,21 +65,21 @@ Public Class LibroEdificioTests
     Public Sub Os_datos_do_proxecto_no_libro_gardanse_e_dan_o_seu_documento()
         principal.Novo_proxecto("Libro do proxecto")
         Dim f As Form = principal.Abrir("lb_final_obra", "Lkl_libro_general_proyecto")
-        Marcar(f, "Quavirix_P01_01_Si")
+        Marcar(f, "Radio_P01_01_Si")
         Boton(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
-        Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_Si"), Object).Checked)
+        Assert.True(CType(Programa.Control(f, "Radio_P01_01_Si"), Object).Checked)
         Assert.Contains("{\b Proyecto}", Documento("LE_Proyecto"))
         ' An answer changed and the window closed without Grabar is kept
-        Marcar(f, "Quavirix_P01_01_No")
+        Marcar(f, "Radio_P01_01_No")
         f = principal.Volver_abrir("lb_final_obra", "Lkl_libro_general_proyecto")
-        Assert.True(CType(Programa.Control(f, "Quavirix_P01_01_No"), Object).Checked)
+        Assert.True(CType(Programa.Control(f, "Radio_P01_01_No"), Object).Checked)
         ' No separata: the earlier answer's document is gone, so the book leaves it out
         Assert.Empty(IO.Directory.GetFiles(principal.ruta, "LE_Proyecto_esp_gen.rtf", IO.SearchOption.AllDirectories))
         Assert.EndsWith("del libro del edificio?", Programa.Control(f, "Label_P78_02").Text)
         ' Switched to Galician with the window open, Grabar writes the Galician document
-        Marcar(f, "Quavirix_P01_01_Si")
+        Marcar(f, "Radio_P01_01_Si")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Boton(f, "btn_grabar_datos")
         Assert.Contains("{\b Proxecto}", Programa.Documento(IO.Directory.GetFiles(principal.ruta, "LE_Proyecto_gal_gen.rtf", IO.SearchOption.AllDirectories).Single()))
@@ -89,7 +89,7 @@ Public Class LibroEdificioTests
         Assert.StartsWith("Segundo o art. 7 da LOE", Programa.Control(f, "Label1").Text)
         ' Switched back to Spanish with the window open, No and Grabar: the Galician document is gone too
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
-        Marcar(f, "Quavirix_P01_01_No")
+        Marcar(f, "Radio_P01_01_No")
         Boton(f, "btn_grabar_datos")
         Assert.Empty(IO.Directory.GetFiles(principal.ruta, "LE_Proyecto_*_gen.rtf", IO.SearchOption.AllDirectories))
     End Sub
@@ -101,7 +101,7 @@ Public Class LibroEdificioTests
         BD_temporal.Executar(principal.P(), "INSERT INTO Agentes_LOE (Nombre, Apellido) VALUES ('Xan', 'Vidal & Fillos')")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Equal("Agentes", Programa.Control(f, "Label251").Text)
-        Marcar(f, "Quavirix_01_asistencia")
+        Marcar(f, "Radio_01_asistencia")
         Con_dialogo(Sub() Premer(f, "Lkl_engadir_02"),
                     Sub(d)
                         For Each c As CheckBox In d.Controls.Find("Ckb_01", True)
@@ -139,16 +139,16 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Empty(CType(Programa.Control(f, "Ctrl_ListaAxente_Constructor"), Libro_Edificio.ctrl_ListaAxente).Lista.Items)
         ' A typed text: kept, back on reopening and in the document
-        Marcar(f, "Quavirix_01_texto")
+        Marcar(f, "Radio_01_texto")
         CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Axentes segundo o contrato"
         Boton(f, "btn_Grabar")
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
         Assert.Contains("Axentes segundo o contrato", CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text)
         Assert.Contains("Axentes segundo o contrato", Documento("LE_Agentes"))
         ' Back to assisted mode and closed without Grabar: kept
-        Marcar(f, "Quavirix_01_asistencia")
+        Marcar(f, "Radio_01_asistencia")
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
-        Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
+        Assert.True(CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked)
         ' A constructor added, then removed, each closed without Grabar: kept
         Con_dialogo(Sub() Premer(f, "Lkl_engadir_02"), Sub(d)
                                                          d.Controls.Find("Ckb_01", True).Cast(Of CheckBox).First().Checked = True
@@ -164,7 +164,7 @@ Public Class LibroEdificioTests
         ' In Galician each list is under its Galician heading
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_agentes")
-        Marcar(f, "Quavirix_01_asistencia")
+        Marcar(f, "Radio_01_asistencia")
         Dim dialogo As String() = Nothing
         Con_dialogo(Sub() Premer(f, "LinkLabel3"), Sub(d)
                                                      dialogo = {d.Text, Programa.Control(d, "Lbl_nome_zona_de_risco_especial").Text, Programa.Control(d, "Label5").Text, Programa.Control(d, "LabelNombre").Text}
@@ -226,13 +226,13 @@ Public Class LibroEdificioTests
         ' Section 4 asks about the charges it is titled with
         Assert.StartsWith("¿Existe descripción de cargas y gravámenes", Programa.Control(f, "Label10").Text)
         ' "No" to the protection regime hides the regime's text that "Sí" showed
-        Marcar(f, "Quavirix_P00_01_Si")
+        Marcar(f, "Radio_P00_01_Si")
         Assert.True(Programa.Control(f, "TPanel_P00_01").Visible)
-        Marcar(f, "Quavirix_P00_01_No")
+        Marcar(f, "Radio_P00_01_No")
         Assert.False(Programa.Control(f, "TPanel_P00_01").Visible)
         ' Under a protection regime, its text typed
-        Marcar(f, "Quavirix_P00_01_Si")
-        Marcar(f, "Quavirix_P00_02_Si", "Quavirix_P00_02_Si_escaneado")
+        Marcar(f, "Radio_P00_01_Si")
+        Marcar(f, "Radio_P00_02_Si", "Radio_P00_02_Si_escaneado")
         Engadir_documento(f, "btn_P00_02", Imaxe("escritura.png"))
         Engadir_documento(f, "btn_P00_02", Imaxe("licenza & plano.png"))
         CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Inscrito no rexistro da propiedade de Lugo" & vbLf & "Protexido pola Consellaria de Cultura"
@@ -261,11 +261,11 @@ Public Class LibroEdificioTests
         Boton(f, "btn_visualizar")
         Assert.Contains("Inscrito no rexistro da propiedade de Lugo", Visualizado())
         ' No regime: no regime's heading nor text; no title deeds' copy: none of its pictures
-        Marcar(f, "Quavirix_P00_01_No", "Quavirix_P00_02_No")
+        Marcar(f, "Radio_P00_01_No", "Radio_P00_02_No")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("Inscrito no rexistro", Documento("LE_SituacionJuridica"))
         Assert.DoesNotContain("\pict", Documento("LE_SituacionJuridica"))
-        Marcar(f, "Quavirix_P00_02_Si")
+        Marcar(f, "Radio_P00_02_Si")
         ' A document added after reopening is kept when the window closes without Grabar
         Engadir_documento(f, "btn_P00_02", Imaxe("plano.png"))
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_situacio_juridica")
@@ -284,7 +284,7 @@ Public Class LibroEdificioTests
     Public Sub A_instalacion_termica_garda_o_seu_documento_e_esta_no_documento()
         principal.Novo_proxecto("Libro instalacion")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_libro_Inst_Termica")
-        Marcar(f, "Quavirix_P00_01_escaneado")
+        Marcar(f, "Radio_P00_01_escaneado")
         Engadir_documento(f, "btn_P00_01", Imaxe("caldeira & queimador.png"))
         Boton(f, "btn_grabar_datos")
 
@@ -297,10 +297,10 @@ Public Class LibroEdificioTests
         Assert.Matches("(?s)\{\\b Instalaci\\'f3n t\\'e9rmica\}.*\{\\b 1\. Proyecto o memoria t\\'e9cnica de la instalaci\\'f3n t\\'e9rmica realmente ejecutada\}.*\\pict.*\{\\b 2\. Relaci\\'f3n de materiales", texto)
         Assert.Contains("{\b 6. Certificado de la inspecci\'f3n inicial de la instalaci\'f3n (o instalaciones) t\'e9rmica}", texto)
         ' Handed in as a separate document: its scanned pictures are not printed
-        Marcar(f, "Quavirix_P00_01_separata")
+        Marcar(f, "Radio_P00_01_separata")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("\pict", Documento("LE_InstalacionTermica"))
-        Marcar(f, "Quavirix_P00_01_escaneado")
+        Marcar(f, "Radio_P00_01_escaneado")
         ' A picture added after reopening is kept when the window closes without Grabar, and so is its removal
         Engadir_documento(f, "btn_P00_01", Imaxe("bomba.png"))
         f = principal.Volver_abrir("lb_final_obra", "Link_libro_Inst_Termica")
@@ -416,7 +416,7 @@ Public Class LibroEdificioTests
     Public Sub O_estudo_de_residuos_garda_dous_residuos_coas_suas_cantidades_e_estan_no_documento()
         principal.Novo_proxecto("Obra dos residuos & fillos")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
-        Marcar(f, "Quavirix_Aplicacion_Si", "Quavirix_01_asistencia")
+        Marcar(f, "Radio_Aplicacion_Si", "Radio_01_asistencia")
         ' Wood (17 02 01) and concrete (17 01 01), each ticked with its quantity and volume.
         For Each r As String() In {New String() {"ctrl_MAM_NivII_2", "58,5", "4,25"}, New String() {"ctrl_MAM_NivII_17", "731", "12"}}
             Dim residuo As Control = Programa.Control(f, r(0))
@@ -435,7 +435,7 @@ Public Class LibroEdificioTests
         Assert.DoesNotContain("euros", texto)
         ' The basic project's budget gives the estimate.
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
-        CType(Programa.Control(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_orzamento_valores"), RadioButton).Checked = True
         Programa.Control(f, "tb61_bis").Text = "1500"
         Boton(f, "btn_grabar_datos")
 
@@ -469,13 +469,13 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
         Assert.DoesNotContain("Souto & Rei", Documento("LE_Xestion_Residuos"))
         ' Text-only mode lists no wastes: no table header.
-        Marcar(f, "Quavirix_01_texto")
+        Marcar(f, "Radio_01_texto")
         Boton(f, "btn_grabar_datos")
         Assert.DoesNotContain("LER\cell", Documento("LE_Xestion_Residuos"))
         ' The regulation not applying, the window closed without Grabar: kept, and its document says so
-        Marcar(f, "Quavirix_Aplicacion_No")
+        Marcar(f, "Radio_Aplicacion_No")
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_Gestion_residuos")
-        Assert.True(CType(Programa.Control(f, "Quavirix_Aplicacion_No"), Object).Checked)
+        Assert.True(CType(Programa.Control(f, "Radio_Aplicacion_No"), Object).Checked)
         Assert.Contains("fuera del \'e1mbito de aplicaci\'f3n", Documento("LE_Xestion_Residuos"), StringComparison.OrdinalIgnoreCase)
         ' In Galician the last section's title page is Galician too
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
@@ -492,7 +492,7 @@ Public Class LibroEdificioTests
     Public Sub O_manual_de_uso_garda_o_seu_texto_e_esta_no_documento_baixo_o_seu_titulo()
         principal.Novo_proxecto("Libro manuais")
         Dim f As Form = principal.Abrir("lb_final_obra", "Link_manual_uso")
-        Marcar(f, "Quavirix_01_texto")
+        Marcar(f, "Radio_01_texto")
         CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Revisar os canlons cada outono"
         Boton(f, "btn_grabar_datos")
 
@@ -504,9 +504,9 @@ Public Class LibroEdificioTests
         f = principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento")
         Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
         ' Assisted and saved, it leaves the use manual its typed text's way
-        Marcar(f, "Quavirix_01_asistencia")
+        Marcar(f, "Radio_01_asistencia")
         Boton(f, "btn_grabar_datos")
-        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_manual_uso"), "Quavirix_01_texto"), Object).Checked)
+        Assert.True(CType(Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_manual_uso"), "Radio_01_texto"), Object).Checked)
         ' The acts' links open the act each one names: rejection, then partial reception
         Assert.IsType(Of documentos_Loe.Frm_doc_loe6)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_2"))
         Assert.IsType(Of documentos_Loe.Frm_doc_loe4)(principal.Volver_abrir("lb_final_obra", "Lkl_acta_recepcion_3"))
@@ -518,7 +518,7 @@ Public Class LibroEdificioTests
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Manual de mantenimiento", Programa.Control(f, "Lbl_titulo").Text)
         ' A text typed and saved then is back on reopening in Spanish
-        Marcar(f, "Quavirix_01_texto")
+        Marcar(f, "Radio_01_texto")
         CType(Programa.Control(f, "TextControl_011"), controles.TextControl_01).TextControl.Text = "Engrasar as bisagras"
         Boton(f, "btn_grabar_datos")
         Assert.Contains("Engrasar as bisagras", CType(Programa.Control(principal.Volver_abrir("lb_final_obra", "Link_manual_mantenimiento"), "TextControl_011"), controles.TextControl_01).TextControl.Text)

@@ -281,7 +281,7 @@ Public Class ProgramaTests
         ' m > 150 kg/m²: 36.5 lg 200 - 41.5 = 42.5 dBA; m <= 150: 16.6 lg 120 + 2 = 36.5 dBA.
         Assert.Equal(42.5, CDbl(CType(Control(ficha, "ListBox5"), ListBox).Items(0)))
         Assert.Equal(36.5, CDbl(CType(Control(ficha, "ListBox5"), ListBox).Items(1)))
-        CType(Control(ficha, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Control(ficha, "Radio_01_asistencia"), RadioButton).Checked = True
 
         CType(Control(ficha, "Btn_grabar_datos"), Button).PerformClick()
         Dim fila As DataRow = BD_temporal.Ler(p, "SELECT * FROM CA_valores_ficha").Rows(0)
@@ -290,7 +290,7 @@ Public Class ProgramaTests
 
         ' Reopened, its document holds a row per closure under the group's heading and the columns' labels, and the title.
         ficha = principal.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel18")
-        CType(Control(ficha, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Control(ficha, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Control(ficha, "Btn_visualizar"), Button).PerformClick()
         Dim documento As String = Programa.Documento(IO.Path.Combine(ruta, "01 Memoria", "Justificativa", "ficha_acustica_esp_gen.rtf"))
         Assert.Contains("Justificaci\'f3n de la norma NBE-CA-88", documento)

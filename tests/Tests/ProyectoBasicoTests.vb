@@ -135,7 +135,7 @@ Public Class ProyectoBasicoTests
         Texto(f, "TextControl_01").Text = "Solar en esquina"
         Texto(f, "TextControl_02").Text = "Rectangular"
         Texto(f, "TextControl_05").Text = "Chan"
-        CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_01_Si"), RadioButton).Checked = True
         ' A typed "&" in a boundary is text, not XML markup: saving shows no message.
         Caixa(f, "tb_linde_E").Text = "Horta & muro"
         Assert.Empty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
@@ -336,7 +336,7 @@ Public Class ProyectoBasicoTests
     Public Sub O_orzamento_por_porcentaxes_do_PEC_pedido_recarga_as_porcentaxes_gardadas()
         principal.Novo_proxecto("Obra do orzamento")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
-        CType(Caixa(f, "Quavirix_orzamento_porcentaxes"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_orzamento_porcentaxes"), RadioButton).Checked = True
         Caixa(f, "tb_gg").Text = "13"
         Caixa(f, "tb_bi").Text = "6"
         Caixa(f, "tb_iva").Text = "21"
@@ -366,7 +366,7 @@ Public Class ProyectoBasicoTests
         Premer(f, "btn_grabar_datos")
 
         f = principal.Volver_abrir("lb_proyecto_basico", "LinkLabel30")
-        Assert.True(CType(Caixa(f, "Quavirix_orzamento_porcentaxes"), RadioButton).Checked)
+        Assert.True(CType(Caixa(f, "Radio_orzamento_porcentaxes"), RadioButton).Checked)
         Assert.Equal("31", Caixa(f, "Txt_p_01").Text)
         Assert.Equal("63", Caixa(f, "Txt_p_02").Text)
         Assert.Equal("21", Caixa(f, "tb_iva").Text)
@@ -405,14 +405,14 @@ Public Class ProyectoBasicoTests
             BD_temporal.Premer(f, "LinkLabelSig")
         Next
         Dim redebuxados As New List(Of String)
-        For Each c As Control In {Caixa(f, "Quavirix_orzamento_valores"), Caixa(f, "Gb_04")}
+        For Each c As Control In {Caixa(f, "Radio_orzamento_valores"), Caixa(f, "Gb_04")}
             AddHandler c.Invalidated, Sub(s, e) redebuxados.Add(CType(s, Control).Text)
         Next
         principal.Elemento("MenuItemFerramentasIdiomaEspanol").PerformClick()
         Assert.Equal("Formación del cesped", Caixa(f, "Label103").Text)
         Assert.Equal({"Control de calidad y seguridad y salud", "Presupuesto mediante importes"}, redebuxados.Distinct().OrderBy(Function(t) t).ToArray())
         ' The execution project's budget (no residues box) shows the quality-control and safety amounts saved here in their own boxes.
-        CType(Caixa(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_orzamento_valores"), RadioButton).Checked = True
         Caixa(f, "tb63").Text = "2000"
         Dim pem As String = Caixa(f, "lb_pem").Text
         f.Close()
@@ -488,7 +488,7 @@ Public Class ProyectoBasicoTests
     Public Sub A_normativa_urbanistica_garda_os_parametros_e_os_pon_todos_na_taboa_do_documento()
         principal.Novo_proxecto("Obra da normativa")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel20")
-        CType(Caixa(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Caixa(f, "tbPlaneamiento").Text = "Plan xeral de Lugo"
         Dim valores(,) As String = {{"Altura", "7 m", "6,5 m"}, {"Ocupación", "60 %", "45 %"}}
         For n As Integer = 0 To 1
@@ -538,9 +538,9 @@ Public Class ProyectoBasicoTests
     Public Sub Os_antecedentes_gardan_a_parcelacion_e_a_reforma_e_van_ao_documento()
         principal.Novo_proxecto("Obra dos antecedentes")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_antecedentes")
-        CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_01_Si"), RadioButton).Checked = True
         Caixa(f, "tb_parcelacion").Text = "P-12"
-        CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_02_Si"), RadioButton).Checked = True
         Caixa(f, "tb_arq_reforma").Text = "Ana Pena & Souto"
         Texto(f, "TextControl_011").Text = "Vivenda de 1960"
         ' A typed "&" is text, not XML markup: saving shows no message.
@@ -548,7 +548,7 @@ Public Class ProyectoBasicoTests
 
         f = principal.Volver_abrir("lb_proyecto_basico", "Lkl_antecedentes")
         Assert.Equal("P-12", Caixa(f, "tb_parcelacion").Text)
-        Assert.True(CType(Caixa(f, "Quavirix_02_Si"), RadioButton).Checked)
+        Assert.True(CType(Caixa(f, "Radio_02_Si"), RadioButton).Checked)
         Assert.Equal("Ana Pena & Souto", Caixa(f, "tb_arq_reforma").Text)
         Assert.Equal("Vivenda de 1960", Texto(f, "TextControl_011").Text.TrimEnd())
         Visualizado(f, "Button_visualizar", "/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes")
@@ -560,13 +560,13 @@ Public Class ProyectoBasicoTests
         Assert.Contains("Vivenda de 1960", documento)
         Assert.Matches("\\b Antecedentes\s*\\par", documento)
         ' With no parcelling and no earlier works their marks stay unwritten and leave no empty lines.
-        CType(Caixa(f, "Quavirix_01_No"), RadioButton).Checked = True
-        CType(Caixa(f, "Quavirix_02_No"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_01_No"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_02_No"), RadioButton).Checked = True
         Premer(f, "btn_grabar_datos")
         Assert.DoesNotMatch("(\\par\s*){3}", Xerado_na_obra("/01 Memoria/Expositiva y descriptiva", "Proyecto_Basico_antecendentes"))
         ' The language changed with the window open: the plan's date takes the Galician month's name.
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
-        CType(Caixa(f, "Quavirix_01_Si"), RadioButton).Checked = True
+        CType(Caixa(f, "Radio_01_Si"), RadioButton).Checked = True
         CType(Caixa(f, "Date_aprobacion"), DateTimePicker).Value = New Date(2010, 6, 5)
         Premer(f, "btn_grabar_datos")
         Assert.Contains("5 de Xu\'f1o de 2010", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proyecto_Basico_antecendentes_gal_gen.rtf"), StringComparison.OrdinalIgnoreCase)

@@ -68,7 +68,7 @@ Public Class ProyectoejecucionTests
     Public Sub O_sistema_estrutural_garda_a_cimentacion_e_a_complementaria_e_o_documento_as_nomea()
         principal.Novo_proxecto("Obra estrutura")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Opcion(Programa.Control(f, "Panel_cimentacion"), "1").Checked = True
         CType(Programa.Control(f, "Panel_ciment_complementaria").Controls(0), CheckBox).Checked = True
         Opcion(Programa.Control(f, "Panel_ciment_complementaria_Tip"), "4").Checked = True
@@ -106,7 +106,7 @@ Public Class ProyectoejecucionTests
         ' With neither way chosen no document is written, and no viewer opens on a missing file.
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Empty(principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)())
-        CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_texto"), RadioButton).Checked = True
         Texto(f).Text = "Recepcion dos produtos en obra"
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
 
@@ -115,7 +115,7 @@ Public Class ProyectoejecucionTests
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Contains("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
         ' The assisted mode's document is the shipped text.
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
         Assert.DoesNotContain("Recepcion dos produtos en obra", Documento("proy_ejec_PGCTE"))
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
@@ -145,7 +145,7 @@ Public Class ProyectoejecucionTests
         Assert.Contains("Instalaci\'F3n de calefacci\'F3n", Documento("instal_calefaccion_CT79"))
         ' Assisted, Grabar shows no message (the catalogue names each temperature's box), and the document has its title,
         ' the work's location, the typed temperature and the heated room's row, each after its label.
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(f.GetType().GetProperty("txt_interior_local_calefactado", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), TextBox).Text = "21"
         ' The work is not placed on the map: with no climatic zone the degree-days are not warned of.
         Dim graos As TextBox = CType(f.GetType().GetProperty("txt_exterior_temp_grados_dia", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), TextBox)
@@ -216,7 +216,7 @@ Public Class ProyectoejecucionTests
         ' With neither way chosen no document is written, and no viewer opens on a missing file.
         CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
         Assert.Empty(principal.f.MdiChildren.OfType(Of VisualizadorRTF.visualizadorRTF)())
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Arbore(f).SelectedNode = Arbore(f).Nodes(0)
         Dim texto_elemento As String = Nothing
         Using reloxo As New Timer With {.Interval = 100}
@@ -256,7 +256,7 @@ Public Class ProyectoejecucionTests
             CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
 
             f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
-            Assert.True(CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked)
+            Assert.True(CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked)
             Assert.Equal("Ensaios", Arbore(f).Nodes(0).Nodes(7).Text)
             Assert.True(Arbore(f).Nodes(0).Nodes(1).Checked)
             Assert.True(Arbore(f).Nodes(0).Nodes(7).Checked)
@@ -264,7 +264,7 @@ Public Class ProyectoejecucionTests
             Assert.Matches("(?s)PLIEGO DE CONDICIONES.*Probetas de formigon", Documento("Proyecto_Ejecucion_pliego_CTE"))
 
             ' The other mode: the typed text.
-            CType(Programa.Control(f, "Quavirix_01_texto"), RadioButton).Checked = True
+            CType(Programa.Control(f, "Radio_01_texto"), RadioButton).Checked = True
             Texto(f).Text = "Recepcion dos materiais"
             CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
             f = principal.Volver_abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
@@ -289,8 +289,8 @@ Public Class ProyectoejecucionTests
     Public Sub O_prego_de_condicions_garda_o_marcado_na_vista_de_camino()
         principal.Novo_proxecto("Obra prego camino")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
-        CType(Programa.Control(f, "Quavirix_vista_caminho"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_vista_caminho"), RadioButton).Checked = True
         Dim elemento As controles.Ctrl_Elem_lista_pliego_cte = Programa.Control(f, "Panel_polgarinho").Controls.OfType(Of controles.Ctrl_Elem_lista_pliego_cte)().First(Function(c) Not c.OcultaCheck)
         elemento.EstadoCkb = CheckState.Checked
         CType(Programa.Control(f, "btn_grabar_datos"), Button).PerformClick()
@@ -304,7 +304,7 @@ Public Class ProyectoejecucionTests
         ' Two floors and a basement: the roof, two intermediate slabs and the ground slab.
         BD_temporal.Executar(principal.xeral, "UPDATE Proyectos SET num_sotanos = 1")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "radioEstructura_1"), RadioButton).Checked = True
         CType(Programa.Control(f, "tipo_calculo_hor2"), RadioButton).Checked = True
         CType(Programa.Control(f, "cb_resis_car_Formigon"), ComboBox).SelectedIndex = 2
@@ -401,7 +401,7 @@ Public Class ProyectoejecucionTests
     Public Sub O_sistema_estrutural_de_fabrica_e_madeira_imprime_a_fabrica_e_a_clase_da_madeira_escollidas()
         principal.Novo_proxecto("Obra fabrica")
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         CType(Programa.Control(f, "radioEstructura_3"), RadioButton).Checked = True
         ' Brick of 150 kg/cm², mortar M-80, lean-fat ("sograsa"), joints under 1 cm.
         For Each combo_indice In {"cb_TipoFabrica:0", "cb_resist_matfab:1", "cb_tipo_morterofab:2", "cb_plast_morterofab:1", "cb_espesor_juntas:0"}
@@ -547,7 +547,7 @@ Public Class ProyectoejecucionTests
         principal.Novo_proxecto("Obra prego galego")
         principal.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_PCCTE")
-        CType(Programa.Control(f, "Quavirix_01_asistencia"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Arbore(f).SelectedNode = Arbore(f).Nodes(0)
         Dim menu As ContextMenu = CType(f.GetType().GetProperty("oContextMenu", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ContextMenu)
         Assert.Equal({"Engadir elemento construtivo", "Eliminar elemento construtivo", "Modificar elemento construtivo", "-", "Subir elemento na lista", "Baixar elemento na lista"}, menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))

@@ -111,7 +111,7 @@ Public Class documentostortafenTests
         BD_temporal.Executar(principal.P(), "UPDATE Agentes_LOE SET Direccion = 'Rúa do Porto & 3 <baixo>'")
         ' The basic project's budget gives the sheet its PEM.
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel30")
-        CType(Programa.Control(f, "Quavirix_orzamento_valores"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_orzamento_valores"), RadioButton).Checked = True
         Escribir(f, "tb1", "48000")
         Premer(f, "btn_grabar_datos")
         f = principal.Abrir("lb_proyecto_basico", "LinkLabel26")

@@ -437,10 +437,10 @@ Public Class formscomunesTests
         Buscar(Of TextBox)(ficha, "WinTextBox18").Text = "20"
         Buscar(Of TextBox)(ficha, "WinTextBox17").Text = "15"
         Buscar(Of TextBox)(ficha, "WinTextBox38").Text = "450"
-        Buscar(Of RadioButton)(ficha, "Quavirix_01_asistencia").Checked = True
+        Buscar(Of RadioButton)(ficha, "Radio_01_asistencia").Checked = True
         Buscar(Of Button)(ficha, "Btn_grabar_datos").PerformClick()
         ficha = programa.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel17")
-        Buscar(Of RadioButton)(ficha, "Quavirix_01_asistencia").Checked = True
+        Buscar(Of RadioButton)(ficha, "Radio_01_asistencia").Checked = True
         Modais(Sub() Buscar(Of Button)(ficha, "Btn_visualizar").PerformClick(), Sub(x) x.Close())
         Dim documento As String = Programa.Documento(IO.Path.Combine(programa.ruta, "01 Memoria", "Justificativa", "ficha_esp_gen.rtf"))
         Assert.Contains("Justificaci\'f3n de la norma NBE-CT-79", documento)
@@ -461,7 +461,7 @@ Public Class formscomunesTests
         BD_temporal.Executar(programa.P(), "UPDATE Datos_Localizacion SET zona_temp_minima = ?", "Z")
         programa.Elemento("MenuItemFerramentasIdiomaGalego").PerformClick()
         ficha = programa.Volver_abrir("lb_proyecto_ejecucion", "LinkLabel17")
-        Buscar(Of RadioButton)(ficha, "Quavirix_01_asistencia").Checked = True
+        Buscar(Of RadioButton)(ficha, "Radio_01_asistencia").Checked = True
         Modais(Sub() Buscar(Of Button)(ficha, "Btn_visualizar").PerformClick(), Sub(x) x.Close())
         documento = Programa.Documento(IO.Path.Combine(programa.ruta, "01 Memoria", "Justificativa", "ficha_gal_gen.rtf"))
         Assert.Contains("Zona clim\'e1tica: Z\par", documento)
