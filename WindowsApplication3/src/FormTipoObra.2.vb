@@ -364,7 +364,7 @@ ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel
 
 
     ''' <summary>
-    ''' The location on the map (018): its province and municipality fill the work's address.
+    ''' The location on the map (Mapas): its province and municipality fill the work's address.
     ''' </summary>
     Private Sub btn_Situacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Situacion.Click
         form_mapa.add_dir_idiomas(dir_idiomas)

@@ -113,7 +113,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' The "loading data" splash (014) comes over this window from Timer1 once the window is on
+    ''' The "loading data" splash (Splashmemorias) comes over this window from Timer1 once the window is on
     ''' screen; segundos more ticks pass first.
     ''' </summary>
     Private Sub lanza_thread_cargadatos(ByVal segundos As Integer)
@@ -253,7 +253,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Unpacks a .mem file (028) and opens the project it holds.
+    ''' Unpacks a .mem file (ExportarImportar) and opens the project it holds.
     ''' </summary>
     Private Sub Importar_Proxecto(ByVal arquivo As String)
         Dim importar As New ExportarImportar.Form_importar_proxecto
