@@ -166,7 +166,7 @@ Partial Public Class frmPrincipal
     End Function
 
     ''' <summary>
-    ''' Takes a project of an older version up to this one (002 Actualizar_Proxecto).
+    ''' Takes a project of an older version up to this one (Actualizaciones' Actualizar_Proxecto).
     ''' </summary>
     Private Function actualizar_proxecto(ByVal version_vella As String, ByVal version_nova As String, ByVal ruta As String) As Boolean
         Dim actualizacion As New Actualizaciones.Actualizar_Proxecto(version_vella, version_nova, ruta, oConexion_G, oConexion_CAT, Directory.GetCurrentDirectory)
@@ -800,7 +800,7 @@ Partial Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' The works data (name, description, location, storeys, type of work) through 009's editor.
+    ''' The works data (name, description, location, storeys, type of work) through formscomunes' editor.
     ''' </summary>
     Private Sub modificar_proxecto(ByVal tipo As forms_comunes.tipo_datos_proxecto)
         Dim modificar As New forms_comunes.form_modificar_proxecto(oConexion_CAT, oConexion_Proyecto, oConexion_G, tipo)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The compass the heat-loss windows (025 frm_calefaccion_perdidas, frm_calefaccion_perdidas_CTE)
+''' The compass the heat-loss windows (Instalaciones' frm_calefaccion_perdidas, frm_calefaccion_perdidas_CTE)
 ''' open beside a wall's orientation link: eight buttons set round it, from N clockwise to NO.
 ''' Clicking one keeps its code in opcion and closes the dialog with OK; Escape closes it with
 ''' Cancel. The caller places it through Left and Top.

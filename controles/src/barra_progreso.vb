@@ -1,5 +1,5 @@
 ''' <summary>
-''' The progress bar of the update window (009 Frm_actualizacion): Value runs from 0 to Maximum in
+''' The progress bar of the update window (formscomunes' Frm_actualizacion): Value runs from 0 to Maximum in
 ''' steps of Step, and the filled part is painted with a gradient from BarColor1 to BarColor2 over
 ''' a background shaded from BackColor1 to BackColor2.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports Tipos_de_datos
 
 ''' <summary>
-''' One row of the DB-HE condensation sheet (004 Form_DB_HE): the type of envelope element, the
+''' One row of the DB-HE condensation sheet (CTE's Form_DB_HE): the type of envelope element, the
 ''' hygrometry class of the building, the surface factors fRsi and fRsmin, and, for each of the
 ''' element's first seven layers, the saturation pressure Psat and the vapour pressure Pn at the
 ''' layer's inner face. calcula_Presions works them out from the element's build-up (Peche) and

@@ -1,7 +1,7 @@
 ' Stand-in for the Internet Explorer browser ActiveX control (AxSHDocVw / SHDocVw interop), which can't be had here.
 ' The program only navigates it to the RTF documents it writes, to show them read-only: the stand-in shows the
 ' document read-only in the TXTextControl stand-in's editor, a RichTextBox that keeps aside the pictures Mono's
-' RichTextBox can't load; a table's cells are shown apart by tabs. Only the members the program calls (008 visualizadorRTF).
+' RichTextBox can't load; a table's cells are shown apart by tabs. Only the members the program calls (VisualizadorRTF).
 
 Namespace SHDocVw
 

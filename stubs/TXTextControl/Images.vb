@@ -1,5 +1,5 @@
 ' Stand-in for the TX Text Control editor's image classes (namespace TXTextControl), which can't be had here: only the
-' members the program calls, written from its callers (the image attributes dialog of 032).
+' members the program calls, written from its callers (the image attributes dialog of VisualizadorRTFXT).
 
 Public Enum ImageInsertionMode
     AsCharacter

@@ -1,5 +1,5 @@
 ' Stand-in for the VB6 compatibility library (Microsoft.VisualBasic.Compatibility.VB6), which is not on this machine.
-' Only the members the program calls are here (020 structvalida: VB6.CopyArray and VB6.FixedLengthString).
+' Only the members the program calls are here (structvalida: VB6.CopyArray and VB6.FixedLengthString).
 Namespace VB6
 
     Public Module Support

@@ -2,7 +2,7 @@ Imports OleDb
 Imports Xunit
 
 ''' <summary>
-''' The program's databases, read and written through Acceso_datos (022) over the Jet stand-in. The working folder is the test assembly's folder, where the build lays out CAT.mdb, General.mdb and P_000001.mdb.
+''' The program's databases, read and written through Acceso_datos (Accesodatos) over the Jet stand-in. The working folder is the test assembly's folder, where the build lays out CAT.mdb, General.mdb and P_000001.mdb.
 ''' </summary>
 Public Class AccesoDatosTests
 

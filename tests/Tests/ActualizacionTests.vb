@@ -1,6 +1,6 @@
 ''' <summary>
-''' The updater (001) on a folder laid out as an installed older version, and the project update
-''' (002) on an older project database.
+''' The updater (actualizacion2041) on a folder laid out as an installed older version, and the project update
+''' (Actualizaciones) on an older project database.
 ''' </summary>
 Public Class ActualizacionTests
 

@@ -1,11 +1,11 @@
 ''' <summary>
-''' The shared controls of 003 controles that the jobs rest on: the tree of sections of the
+''' The shared controls of controles that the jobs rest on: the tree of sections of the
 ''' execution project's specifications (ticking, adding and moving sections), the condensation
 ''' and solar contribution cards, the about window and the compass.
 ''' </summary>
 Public Class ControlesTests
 
-    ''' <summary>The tree as 030 Form_proy_ejecucion_pliego_cte builds it: a root without box and its sections.</summary>
+    ''' <summary>The tree as Proyectoejecucion's Form_proy_ejecucion_pliego_cte builds it: a root without box and its sections.</summary>
     Private Function Nova_arbore(ByRef seccions() As TreeNode) As controles.TriStateTreeView
         Dim arbore As New controles.TriStateTreeView(New ImageList)
         arbore.ImageList = New ImageList

@@ -1,5 +1,5 @@
 ''' <summary>
-''' 027's composing windows, opened from the main window's composition menu (lb_composicion_memorias) on a new work
+''' CrearMemoria's composing windows, opened from the main window's composition menu (lb_composicion_memorias) on a new work
 ''' whose documents were saved through their own windows.
 ''' </summary>
 Public Class CrearMemoriaTests

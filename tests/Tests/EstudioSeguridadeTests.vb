@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The basic health-and-safety study (006 Form_estudio_bas_seguridad_salud, id 43) opened from the execution project's
+''' The basic health-and-safety study (WindowsApplication3's Form_estudio_bas_seguridad_salud, id 43) opened from the execution project's
 ''' menu of a new work: its boxes saved apart by their CAT rows (Est_Bas_Seg_Sal_Jus_/Fas_idioma).
 ''' </summary>
 Public Class EstudioSeguridadeTests

@@ -1,7 +1,7 @@
 Imports OleDb
 
 ''' <summary>
-''' The services of 029 funciones that every document job rests on: the RTF template turned into
+''' The services of funciones that every document job rests on: the RTF template turned into
 ''' XSLT and into the document &lt;nome&gt;_gen.rtf, the form's state, the static and dynamic
 ''' panels saved to the project database and read back, the text controls' RTF files and the
 ''' check of a project folder. Each test works in folders and databases of its own.

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' The installation documents (025), opened from the execution project's menu on a new work: each saves what is typed,
+''' The installation documents (Instalaciones), opened from the execution project's menu on a new work: each saves what is typed,
 ''' gives it back on reopening and writes it into its document.
 ''' </summary>
 Public Class InstalacionesTests

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' The building book (017) as a user fills it: a new work, each window opened from the building-book menu
+''' The building book (LibroEdificio) as a user fills it: a new work, each window opened from the building-book menu
 ''' (lb_final_obra), values typed, saved, the window opened again, and the document it writes on the shipped
 ''' working folder.
 ''' </summary>

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' The map (018) as the new-work window opens it from the main window, on the shipped map images and CAT.
+''' The map (Mapas) as the new-work window opens it from the main window, on the shipped map images and CAT.
 ''' </summary>
 Public Class MapasTests
 

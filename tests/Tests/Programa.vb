@@ -1,5 +1,5 @@
 ''' <summary>
-''' The main program (006) behind its activation, as the job tests use it: frmPrincipal as the start builds it on a
+''' The main program (WindowsApplication3) behind its activation, as the job tests use it: frmPrincipal as the start builds it on a
 ''' temporary copy of the shipped General.mdb whose projects folder is a temporary one, a new work made through the
 ''' new-work window, and the windows its toolbar labels and menu links open on that work.
 ''' </summary>

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' The main program (006) behind its activation: frmPrincipal as the start builds it, its menus and
+''' The main program (WindowsApplication3) behind its activation: frmPrincipal as the start builds it, its menus and
 ''' toolbar, and the projects it creates and opens. General.mdb is a temporary copy whose projects
 ''' folder is a temporary one.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' The basic-project windows (019) as a user reaches them: a new work, the stage menu's link, values typed into the
+''' The basic-project windows (ProyectoBasico) as a user reaches them: a new work, the stage menu's link, values typed into the
 ''' window, Grabar, the window reopened, and the document generated from the shipped templates.
 ''' </summary>
 Public Class ProyectoBasicoTests

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' The execution project's chapters (030), opened from its menu on a new work: each saves what is typed, gives it back on
+''' The execution project's chapters (Proyectoejecucion), opened from its menu on a new work: each saves what is typed, gives it back on
 ''' reopening and writes it into its document.
 ''' </summary>
 Public Class ProyectoejecucionTests

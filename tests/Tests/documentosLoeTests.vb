@@ -1,5 +1,5 @@
 ''' <summary>
-''' The LOE acts (013) opened from the documentation menu on a new work: the works licence typed in each act is saved,
+''' The LOE acts (documentosLoe) opened from the documentation menu on a new work: the works licence typed in each act is saved,
 ''' comes back on reopening and stands under its label in the act's document, titled, from the shipped template; the second and ninth acts' projectists print name and surname apart.
 ''' </summary>
 Public Class documentosLoeTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The college's documents (005) opened from the main window's menus on a new work: typed values are saved, come back
+''' The college's documents (documentostortafen) opened from the main window's menus on a new work: typed values are saved, come back
 ''' on reopening and stand in the document written from the shipped template.
 ''' </summary>
 Public Class documentostortafenTests

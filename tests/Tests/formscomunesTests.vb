@@ -1,7 +1,7 @@
 Imports System.Threading
 
 ''' <summary>
-''' 009's closure and material windows as the main window's menus open them (on the study library, General.mdb, or the
+''' formscomunes' closure and material windows as the main window's menus open them (on the study library, General.mdb, or the
 ''' open work), the import of another project's closures, and the closures the NBE-CT-79 sheet adds from them.
 ''' </summary>
 Public Class formscomunesTests
