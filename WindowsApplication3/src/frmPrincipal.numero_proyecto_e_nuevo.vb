@@ -419,12 +419,12 @@ Partial Public Class frmPrincipal
             consulta = "INSERT INTO Datos_Localizacion (zona_temp_grados_dia, zona_temp_minima,zona_sismica,zona_eolica, sZonaEolicaCTE, sZonaTermicaCTE, temp_minima, raios_por_km2, valor_zona_sismica, dValorAltura, temp_terreno, valor_zona_climatica_CTE, iValorZonaPluviometricaCTE) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
 
             error_txt = ejecuta_actualizacion_parametros(oConexion_Proyecto, consulta, _
-                  CStr(ofrmtipo_obra.form_mapa.sZonaGradoDiaAnual), _
-                  CStr(ofrmtipo_obra.form_mapa.sZonaTempMinMedia), _
-                  CStr(ofrmtipo_obra.form_mapa.sZonaSismica), _
-                  CStr(ofrmtipo_obra.form_mapa.sZonaEolica), _
-                  CStr(ofrmtipo_obra.form_mapa.sZonaEolicaCTE), _
-                  CStr(ofrmtipo_obra.form_mapa.sZonaTermicaCTE), _
+                  ofrmtipo_obra.form_mapa.sZonaGradoDiaAnual, _
+                  ofrmtipo_obra.form_mapa.sZonaTempMinMedia, _
+                  ofrmtipo_obra.form_mapa.sZonaSismica, _
+                  ofrmtipo_obra.form_mapa.sZonaEolica, _
+                  ofrmtipo_obra.form_mapa.sZonaEolicaCTE, _
+                  ofrmtipo_obra.form_mapa.sZonaTermicaCTE, _
                   CStr(calcular_temperatura_minima_media(ofrmtipo_obra.form_mapa.sZonaTempMinMedia)), _
                   CStr(ofrmtipo_obra.form_mapa.dValorZonaRaios), _
                   CStr(ofrmtipo_obra.form_mapa.dValorZonaSismica), _

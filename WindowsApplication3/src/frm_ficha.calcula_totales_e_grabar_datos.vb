@@ -284,8 +284,8 @@ Partial Public Class frm_ficha
         For i As Integer = 0 To datos.Tables(0).Rows.Count - 1
             Dim num_lista As Integer
             num_lista = CType(datos.Tables(0).Rows(i).Item("num_lista"), Integer)
-            Array_listas(num_lista).lista.Items.Add(CType(datos.Tables(0).Rows(i).Item("nombre_cerramiento"), Object))
-            Array_listas(num_lista).lista_kc.Items.Add(CType(datos.Tables(0).Rows(i).Item("kc"), Object))
+            Array_listas(num_lista).lista.Items.Add(datos.Tables(0).Rows(i).Item("nombre_cerramiento"))
+            Array_listas(num_lista).lista_kc.Items.Add(datos.Tables(0).Rows(i).Item("kc"))
             Select Case Array_listas(num_lista).lista.Items.Count
                 Case 1
                     Array_listas(num_lista).box1.Text = datos.Tables(0).Rows(i).Item("superficie")

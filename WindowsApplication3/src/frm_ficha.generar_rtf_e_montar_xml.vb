@@ -322,7 +322,7 @@ Partial Public Class frm_ficha
 
                         Try
                             numero_cadea = ""
-                            numero_cadea = CStr(CStr(Array_listas(q).lista_kc.Items(i)).Replace(".", ","))
+                            numero_cadea = CStr(Array_listas(q).lista_kc.Items(i)).Replace(".", ",")
                             numero = Double.Parse(numero_cadea)
                             numero_cadea = Format(numero, "##0.00##")
 

@@ -68,35 +68,35 @@ Partial Public Class frm_ficha_acustica
                         sum = listas_ficha(k).lista8.Items(j)
                         dba_resta = listas_ficha(k).lista9.Items(j)
                         dba_f = listas_ficha(k).lista10.Items(j)
-                        cadena = "<nombre_f" + CStr(j) + ">" + funciones.clase_xml.pasar_texto_a_texto_xml(CStr(nombre_f)) + "</nombre_f" + CStr(j) + ">"
+                        cadena = "<nombre_f" + CStr(j) + ">" + funciones.clase_xml.pasar_texto_a_texto_xml(nombre_f) + "</nombre_f" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<sup_c" + CStr(j) + ">" + CStr(sup_c) + "</sup_c" + CStr(j) + ">"
+                        cadena = "<sup_c" + CStr(j) + ">" + sup_c + "</sup_c" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<masa_f" + CStr(j) + ">" + CStr(masa_f) + "</masa_f" + CStr(j) + ">"
+                        cadena = "<masa_f" + CStr(j) + ">" + masa_f + "</masa_f" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<dba_c" + CStr(j) + ">" + CStr(dba_c) + "</dba_c" + CStr(j) + ">"
+                        cadena = "<dba_c" + CStr(j) + ">" + dba_c + "</dba_c" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<sup_v" + CStr(j) + ">" + CStr(sup_v) + "</sup_v" + CStr(j) + ">"
+                        cadena = "<sup_v" + CStr(j) + ">" + sup_v + "</sup_v" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<espesor" + CStr(j) + ">" + CStr(espesor) + "</espesor" + CStr(j) + ">"
+                        cadena = "<espesor" + CStr(j) + ">" + espesor + "</espesor" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<dba_v" + CStr(j) + ">" + CStr(dba_v) + "</dba_v" + CStr(j) + ">"
+                        cadena = "<dba_v" + CStr(j) + ">" + dba_v + "</dba_v" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<sum" + CStr(j) + ">" + CStr(sum) + "</sum" + CStr(j) + ">"
+                        cadena = "<sum" + CStr(j) + ">" + sum + "</sum" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<dba_resta" + CStr(j) + ">" + CStr(dba_resta) + "</dba_resta" + CStr(j) + ">"
+                        cadena = "<dba_resta" + CStr(j) + ">" + dba_resta + "</dba_resta" + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<dba_f" + CStr(j) + ">" + CStr(dba_f) + "</dba_f" + CStr(j) + ">"
+                        cadena = "<dba_f" + CStr(j) + ">" + dba_f + "</dba_f" + CStr(j) + ">"
                         texto = texto + cadena
                     Else
                         nombre = listas_ficha(k).lista1.Items(j)
                         masa = listas_ficha(k).lista2.Items(j)
                         dba = listas_ficha(k).lista3.Items(j)
-                        cadena = "<nombre" + CStr(k) + CStr(j) + ">" + funciones.clase_xml.pasar_texto_a_texto_xml(CStr(nombre)) + "</nombre" + CStr(k) + CStr(j) + ">"
+                        cadena = "<nombre" + CStr(k) + CStr(j) + ">" + funciones.clase_xml.pasar_texto_a_texto_xml(nombre) + "</nombre" + CStr(k) + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<masa" + CStr(k) + CStr(j) + ">" + CStr(masa) + "</masa" + CStr(k) + CStr(j) + ">"
+                        cadena = "<masa" + CStr(k) + CStr(j) + ">" + masa + "</masa" + CStr(k) + CStr(j) + ">"
                         texto = texto + cadena
-                        cadena = "<dba" + CStr(k) + CStr(j) + ">" + CStr(dba) + "</dba" + CStr(k) + CStr(j) + ">"
+                        cadena = "<dba" + CStr(k) + CStr(j) + ">" + dba + "</dba" + CStr(k) + CStr(j) + ">"
                         texto = texto + cadena
                     End If
                 Next
@@ -590,7 +590,7 @@ Partial Public Class frm_ficha_acustica
         ' panel_actual counts from 1, and 0 means no panel, so valores_texto is indexed with
         ' panel_actual - 1.
         If panel_actual > 0 Then
-            Label7.Text = CStr(valores_texto(panel_actual - 1))
+            Label7.Text = valores_texto(panel_actual - 1)
         End If
     End Sub
     Private Sub Radio_01_asistencia_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radio_01_asistencia.CheckedChanged
