@@ -76,7 +76,6 @@ Partial Public Class Actualizar_Proxecto
     Private Function Func_2_0_29_Crear_taboa_DB_SI_Recintos(ByVal acceso As Acceso_datos.Acceso_datos) As String
 
         Dim consulta As String
-        Dim Mensaxe_de_error As String
 
         ' ID_recinto is the key that DB_SI_Dotacions and DB_SI_Saidas_dos_recintos refer to.
         consulta = "CREATE TABLE DB_SI_Recintos " & _
@@ -84,16 +83,13 @@ Partial Public Class Actualizar_Proxecto
                     "dRecinto_lonxitude_max_dos_recorridos_proxecto DOUBLE, dRecinto_lonxitude_max_proxecto DOUBLE, dRecinto_m2_persoas DOUBLE, dRecinto_superficie DOUBLE, eRecinto_uso INTEGER, " & _
                     "eRecinto_zona_de_actividade INTEGER, iNumero_de_salidas INTEGER, iRecinto_mini_uso INTEGER, iRecinto_num_persoas INTEGER, sRecinto_mini_uso TEXT(255), sRecinto_uso TEXT(255), sRecinto_zona_de_actividade TEXT(255), bChequeado BIT, PRIMARY KEY (ID_recinto))"
 
-        Mensaxe_de_error = acceso.ejecuta_actualizacion(consulta)
-
-        Return Mensaxe_de_error
+        Return acceso.ejecuta_actualizacion(consulta)
 
     End Function
 
     Private Function Func_2_0_29_Crear_taboa_DB_SI_dotacions(ByVal acceso As Acceso_datos.Acceso_datos) As String
 
         Dim consulta As String
-        Dim Mensaxe_de_error As String
 
         ' ID_recinto and ID_local link equipment to a room or to a premises; no foreign key
         ' enforces either link.
@@ -102,40 +98,32 @@ Partial Public Class Actualizar_Proxecto
                     "eInstalacion_automatica_extincion INTEGER, eSistema_alarma INTEGER, eSistema_deteccion INTEGER, eSistema_deteccion_y_alarma INTEGER, eTipo_dotacion INTEGER, eUso_previsto INTEGER, sTipo_dotacion TEXT(255), sUso_previsto TEXT(255), " & _
                     "ID_recinto INTEGER, ID_local INTEGER, PRIMARY KEY (ID_dotacion))"
 
-        Mensaxe_de_error = acceso.ejecuta_actualizacion(consulta)
-
-        Return Mensaxe_de_error
+        Return acceso.ejecuta_actualizacion(consulta)
 
     End Function
 
     Private Function Func_2_0_29_Crear_taboa_DB_SI_saidas_dos_recintos(ByVal acceso As Acceso_datos.Acceso_datos) As String
 
         Dim consulta As String
-        Dim Mensaxe_de_error As String
 
         ' The key pairs exit and room, so the same ID_saida can repeat across different rooms.
         consulta = "CREATE TABLE DB_SI_Saidas_dos_recintos " & _
                     "(ID_saida INTEGER, ID_Recinto INTEGER, sSaida_nome TEXT(255), eSaida_tipo INTEGER, iSaida_ocupacion_prevista INTEGER, iSaida_ocupantes INTEGER, sSaida_tipo TEXT(255), PRIMARY KEY (ID_saida, ID_recinto))"
 
-        Mensaxe_de_error = acceso.ejecuta_actualizacion(consulta)
-
-        Return Mensaxe_de_error
+        Return acceso.ejecuta_actualizacion(consulta)
 
     End Function
 
     Private Function Func_2_0_29_Crear_taboa_DB_SI_locais(ByVal acceso As Acceso_datos.Acceso_datos) As String
 
         Dim consulta As String
-        Dim Mensaxe_de_error As String
 
         ' ID_local is the key even though Nome_local comes first; it is the value that
         ' DB_SI_Dotacions refers to.
         consulta = "CREATE TABLE DB_SI_Locais " & _
                     "(Nome_local TEXT(255), Cumpre_condicions_local BIT, eClasificacion_local INTEGER, eResistencia_local INTEGER, eTamano_local INTEGER, eUso_local INTEGER, posicion_local INTEGER, sClasificacion_local TEXT(255), sResistencia_local TEXT(255), sTamano_local TEXT(255), sUso_local TEXT, Tempo_local INTEGER, ID_local INTEGER, bChequeado BIT, PRIMARY KEY (ID_local))"
 
-        Mensaxe_de_error = acceso.ejecuta_actualizacion(consulta)
-
-        Return Mensaxe_de_error
+        Return acceso.ejecuta_actualizacion(consulta)
 
     End Function
 

@@ -22,9 +22,7 @@ Partial Public Class Actualizar_Proxecto
             "sTipo_de_evacuacion TEXT(255), " & _
             "sProteccion_minima_DBSI TEXT(255), " & _
             "PRIMARY KEY (Posicion))"
-        Dim resultado As String
-        resultado = acceso.ejecuta_actualizacion(sql)
-        Return resultado
+        Return acceso.ejecuta_actualizacion(sql)
     End Function
 
     ''' <summary>
@@ -44,9 +42,7 @@ Partial Public Class Actualizar_Proxecto
             "sTipo_porta_de_evacuacion TEXT(255), " & _
             "sTipo_de_manobra_porta_de_evacuacion TEXT(255), " & _
             "PRIMARY KEY (Posicion))"
-        Dim resultado As String
-        resultado = acceso.ejecuta_actualizacion(sql)
-        Return resultado
+        Return acceso.ejecuta_actualizacion(sql)
     End Function
 
     ''' <summary>
@@ -73,9 +69,7 @@ Partial Public Class Actualizar_Proxecto
             "sTipo_elemento_de_evacuacion TEXT, " & _
             "sDefinicions TEXT," & _
             "PRIMARY KEY (iPosicion))"
-        Dim resultado As String
-        resultado = acceso.ejecuta_actualizacion(sql)
-        Return resultado
+        Return acceso.ejecuta_actualizacion(sql)
     End Function
 
     ''' <summary>
@@ -333,9 +327,7 @@ A:
             "sSaida_tipo TEXT(255), " & _
             "bE_porta BIT, " & _
             "PRIMARY KEY (ID_saida, ID_recinto))"
-        Dim resultado As String
-        resultado = acceso.ejecuta_actualizacion(sql)
-        Return resultado
+        Return acceso.ejecuta_actualizacion(sql)
     End Function
 
 End Class

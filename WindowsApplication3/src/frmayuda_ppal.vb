@@ -117,8 +117,7 @@ Public Class frmayuda_ppal
         Try
             ' The stream stays open because Image.FromStream needs it for as long as the image is
             ' used. A null stream or unreadable data throws, and that ends as Nothing.
-            Dim logo_colex As System.Drawing.Image = Drawing.Image.FromStream(Get_Stream_Recurso_Incrustado(nome_imaxe))
-            Return logo_colex
+            Return Drawing.Image.FromStream(Get_Stream_Recurso_Incrustado(nome_imaxe))
         Catch ex As Exception
             Return Nothing
 

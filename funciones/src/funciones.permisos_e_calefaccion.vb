@@ -437,10 +437,7 @@ Partial Public Class funciones
     ''' Must build the same path as ComprobaCarpetaDocumentosLE, so keep the two in step.
     ''' </summary>
     Public Shared Function DevuelveCarpetaDocumentosLE(ByVal rutaP) As String
-        Dim carpetaImaxes As String
-        carpetaImaxes = rutaP & Path.DirectorySeparatorChar & Path.Combine("00 Documentos", "Libro Edificio", "Docs")
-
-        Return carpetaImaxes
+        Return rutaP & Path.DirectorySeparatorChar & Path.Combine("00 Documentos", "Libro Edificio", "Docs")
     End Function
 
     Public Shared Sub garda_listaImaxes(ByVal lista As ListBox, ByVal nome_lista As String, ByVal nome_taboa As String, ByVal oConn As OleDb.OleDbConnection)
