@@ -53,17 +53,17 @@ Partial Public Class frm_ficha_acustica
     Private Sub progressCaracteristicas_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles progressCaracteristicas.MouseDown
         Dim sizeObtenido As Integer
         Dim totalBarra As Integer
-        Dim llllistaObtenido As Integer
+        Dim pasoObtenido As Integer
         sizeObtenido = CInt(sender.size.width)
         totalBarra = progressCaracteristicas.PasosTotales
 
         ' Converts the click position into a zero-based step index by dividing the bar width into
         ' equal slots. Example: a 300 px bar with 5 steps gives 60 px per step, so x = 130 selects
         ' step 2. Indexes outside 0 to PasosTotales-1 are ignored.
-        llllistaObtenido = CInt(Math.Floor(e.X / (sizeObtenido / totalBarra)))
-        If llllistaObtenido < progressCaracteristicas.PasosTotales And llllistaObtenido >= 0 Then
-            If llllistaObtenido <> panel_actual Then
-                panel_actual = llllistaObtenido
+        pasoObtenido = CInt(Math.Floor(e.X / (sizeObtenido / totalBarra)))
+        If pasoObtenido < progressCaracteristicas.PasosTotales And pasoObtenido >= 0 Then
+            If pasoObtenido <> panel_actual Then
+                panel_actual = pasoObtenido
                 For i = 0 To paneles.Length - 1
                     paneles(i).Visible = False
                 Next
