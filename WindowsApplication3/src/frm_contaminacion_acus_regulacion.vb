@@ -106,9 +106,9 @@ Partial Public Class frm_contaminacion_acus_regulacion
             End If
         Else
             If chequeado Then
-                valor = If(idiomaToInt() = 1, "CUMPRE", "CUMPLE")
+                valor = If(idiomaToInt() = Idiomas.IdiomasUtilidades.Idiomas.galego, "CUMPRE", "CUMPLE")
             Else
-                valor = If(idiomaToInt() = 1, "NON CUMPRE", "NO CUMPLE")
+                valor = If(idiomaToInt() = Idiomas.IdiomasUtilidades.Idiomas.galego, "NON CUMPRE", "NO CUMPLE")
             End If
         End If
         Return valor

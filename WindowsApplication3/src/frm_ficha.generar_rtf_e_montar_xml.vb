@@ -382,10 +382,10 @@ Partial Public Class frm_ficha
             ' name itself changes between the two outcomes, so the stylesheet tells them apart by
             ' which element is present.
             If kg_total_sup_tot <= factor_e Then
-                cadea2 = UCase(If(idiomaToInt() = 1, "Cumpre", "Cumple"))
+                cadea2 = UCase(If(idiomaToInt() = Idiomas.IdiomasUtilidades.Idiomas.galego, "Cumpre", "Cumple"))
                 cadea_XML = cadea_XML + "<cumpleKG>" & cadea2 & "</cumpleKG>"
             Else
-                cadea2 = UCase(If(idiomaToInt() = 1, "Non cumpre", "No cumple"))
+                cadea2 = UCase(If(idiomaToInt() = Idiomas.IdiomasUtilidades.Idiomas.galego, "Non cumpre", "No cumple"))
                 cadea_XML = cadea_XML + "<NOcumpleKG>" & cadea2 & "</NOcumpleKG>"
             End If
 
