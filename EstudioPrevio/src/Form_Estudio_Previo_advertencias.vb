@@ -14,7 +14,7 @@ Public Class Form_Estudio_Previo_advertencias
         Dim res As String
         ' Resolves against the current working directory, which can differ from the executable's
         ' folder.
-        Dim dir_real As String = System.IO.Directory.GetCurrentDirectory().ToString
+        Dim dir_real As String = System.IO.Directory.GetCurrentDirectory()
         Using lector As New System.IO.StreamReader(dir_real & "\" & ruta)
             res = lector.ReadToEnd()
         End Using
@@ -24,7 +24,7 @@ Public Class Form_Estudio_Previo_advertencias
     'delegado para el acceso desde otros formularios
     Public Sub carga_rtf_plano(ByVal ruta As String)
         Dim res As String
-        Dim dir_real As String = System.IO.Directory.GetCurrentDirectory().ToString
+        Dim dir_real As String = System.IO.Directory.GetCurrentDirectory()
         Using lector As New System.IO.StreamReader(dir_real & "\" & ruta)
             res = lector.ReadToEnd()
         End Using

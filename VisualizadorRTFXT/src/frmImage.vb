@@ -132,13 +132,13 @@ Public Class frmImage
     End Sub
 
     Private Function TwipsToMillimetersString(ByVal TwipsValue As Double) As String
-        Return CType(CType(TwipsValue / TwipsInOneMillimeter, Double), String)
+        Return CType(TwipsValue / TwipsInOneMillimeter, String)
     End Function
 
     Private Function MillimetersStringToTwips(ByVal MillimetersValue As String) As Integer
         ' The text is parsed with the current culture. The Integer conversion rounds halves to
         ' even: 5 mm gives 283.5 twips, which becomes 284.
-        Return CType(CType(CType(MillimetersValue, Double) * TwipsInOneMillimeter, Double), Integer)
+        Return CType(CType(MillimetersValue, Double) * TwipsInOneMillimeter, Integer)
     End Function
 
     Private Sub txtMaxResolution_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMaxResolution.TextChanged
