@@ -79,8 +79,6 @@ Public Class Form_Calculo_Termico_Dos_Peches
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-        Dim g = e.Graphics
-        g = e.Graphics
         ' The wall border is redrawn only once a layer count has been chosen.
         If Me.Control_combo_flat1.Text <> "" Then
             Me.pnl_Grafico_Dos_Peches.pintar_borde()
