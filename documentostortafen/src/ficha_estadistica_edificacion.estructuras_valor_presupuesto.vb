@@ -43,7 +43,7 @@ Partial Public Class ficha_estadistica_edificacion
     ''' Each of radio_29 to radio_33 selects one panel layout, 1 to 5, and passes 0 when unchecked.
     ''' </summary>
     Private Sub radio_30_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_30.CheckedChanged
-        If CType(radio_30, RadioButton).Checked Then
+        If radio_30.Checked Then
             coloca_paneles(1)
         Else
             coloca_paneles(0)
@@ -51,7 +51,7 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     Private Sub radio_31_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_31.CheckedChanged
-        If CType(radio_31, RadioButton).Checked Then
+        If radio_31.Checked Then
             coloca_paneles(2)
         Else
             coloca_paneles(0)
@@ -59,7 +59,7 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     Private Sub rb_rehabilitación_con_demolicion_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_32.CheckedChanged
-        If CType(radio_32, RadioButton).Checked Then
+        If radio_32.Checked Then
             coloca_paneles(3)
         Else
             coloca_paneles(0)
@@ -67,7 +67,7 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     Private Sub radio_33_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_33.CheckedChanged
-        If CType(radio_33, RadioButton).Checked Then
+        If radio_33.Checked Then
             coloca_paneles(4)
         Else
             coloca_paneles(0)
@@ -75,7 +75,7 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     Private Sub radio_29_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_29.CheckedChanged
-        If CType(radio_29, RadioButton).Checked Then
+        If radio_29.Checked Then
             coloca_paneles(5)
         Else
             coloca_paneles(0)
@@ -119,7 +119,7 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     Private Sub radio_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_5.CheckedChanged
-        If CType(radio_5, RadioButton).Checked Then
+        If radio_5.Checked Then
             tb_otros_tipochan.Visible = True
         Else
             tb_otros_tipochan.Visible = False
@@ -209,7 +209,7 @@ Partial Public Class ficha_estadistica_edificacion
     End Sub
 
     Private Sub radio_8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radio_8.CheckedChanged
-        If CType(radio_8, RadioButton).Checked Then
+        If radio_8.Checked Then
             tb_otros_carpinteria.Visible = True
 
         Else

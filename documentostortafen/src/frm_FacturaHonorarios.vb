@@ -837,7 +837,7 @@ Public Class frm_FacturaHonorarios
                     ' Each moved row takes the position of the slot it fills, then passes its own
                     ' bottom edge on as the position of the next slot.
                     Me.array_texbox(i).Location = p
-                    p = New Drawing.Point(Me.array_texbox(i).Location.X, CInt(Me.array_texbox(i).Location.Y + Me.array_texbox(i).Height))
+                    p = New Drawing.Point(Me.array_texbox(i).Location.X, Me.array_texbox(i).Location.Y + Me.array_texbox(i).Height)
 
                 Next
                 ' The last slot is dropped after the shift. With rows 0..3 and row 1 deleted, old

@@ -504,7 +504,7 @@ Public Class frm_comunicacion_encargo
         dni_cli = Nothing
         provincia_cli = Nothing
         If Not Control_lista_axentes_cliente.Elementos Is Nothing Then
-            For i As Integer = 0 To CInt(Control_lista_axentes_cliente.Elementos.Length - 1)
+            For i As Integer = 0 To Control_lista_axentes_cliente.Elementos.Length - 1
                 dni_cli = Control_lista_axentes_cliente.Elementos(i).axente.dni_nif
                 ' Address, phone, postcode, town and province are taken from the first client
                 ' only, while name and NIF are written for each client.
@@ -539,7 +539,7 @@ Public Class frm_comunicacion_encargo
         Dim var As String
 
         If Not Control_lista_axentes_arquitecto.Elementos Is Nothing Then
-            For i As Integer = 0 To CInt(Control_lista_axentes_arquitecto.Elementos.Length - 1)
+            For i As Integer = 0 To Control_lista_axentes_arquitecto.Elementos.Length - 1
                 var = Control_lista_axentes_arquitecto.Elementos(i).axente.nombre + " " + Control_lista_axentes_arquitecto.Elementos(i).axente.apellidos
                 dni_arq = funciones.funciones.FixNull(Control_lista_axentes_arquitecto.Elementos(i).axente.dni_nif)
                 num_col_arq = funciones.funciones.FixNull(Control_lista_axentes_arquitecto.Elementos(i).axente.cod_colegiado)
@@ -567,7 +567,7 @@ Public Class frm_comunicacion_encargo
             If Not Control_lista_axentes_representante.Elementos Is Nothing Then
                 ' Only the last representative's values survive the loop. With none listed, the
                 ' elements below are written empty.
-                For i As Integer = 0 To CInt(Control_lista_axentes_representante.Elementos.Length - 1)
+                For i As Integer = 0 To Control_lista_axentes_representante.Elementos.Length - 1
                     dni_rep = Control_lista_axentes_representante.Elementos(i).axente.dni_nif
                     domicilio_rep = funciones.funciones.FixNull(Control_lista_axentes_representante.Elementos(i).axente.direccion)
                     cp_rep = funciones.funciones.FixNull(Control_lista_axentes_representante.Elementos(i).axente.cp)
@@ -585,7 +585,7 @@ Public Class frm_comunicacion_encargo
         If Not Control_lista_axentes_sociedad.Elementos Is Nothing Then
             ' As with the representative, only the last company's data is kept, and it is written
             ' as one set of elements.
-            For i As Integer = 0 To CInt(Control_lista_axentes_sociedad.Elementos.Length - 1)
+            For i As Integer = 0 To Control_lista_axentes_sociedad.Elementos.Length - 1
                 nombre_sociedad = Control_lista_axentes_sociedad.Elementos(i).axente.nombre + " " + Control_lista_axentes_sociedad.Elementos(i).axente.apellidos
                 cif_sociedad = funciones.funciones.FixNull(Control_lista_axentes_sociedad.Elementos(i).axente.dni_nif)
                 numero_colegio_sociedad = funciones.funciones.FixNull(Control_lista_axentes_sociedad.Elementos(i).axente.cod_colegiado)
@@ -655,7 +655,7 @@ Public Class frm_comunicacion_encargo
         flag_primero = True
         ' Joins the checked phase texts in array order with ", ". Example: Estudio previo and
         ' Dirección de obra give "Estudio previo, Dirección de obra".
-        For i As Integer = 0 To CInt(ck_fases.Length - 1)
+        For i As Integer = 0 To ck_fases.Length - 1
             If ck_fases(i).Checked Then
                 If flag_primero = True Then
                     aux = aux & ck_fases(i).Text

@@ -119,11 +119,11 @@ Public Class frm_final_direcc_obra_mayor
         Control_lista_axentes_cliente.Numero_maximo_de_elementos = 1
         Control_lista_axentes_constructor.Numero_maximo_de_elementos = 1
 
-        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_tecnico, CType(Me, Form).Name, oConn_P)
-        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_autor, CType(Me, Form).Name, oConn_P)
-        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto, CType(Me, Form).Name, oConn_P)
-        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_cliente, CType(Me, Form).Name, oConn_P)
-        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_constructor, CType(Me, Form).Name, oConn_P)
+        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_tecnico, Me.Name, oConn_P)
+        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_autor, Me.Name, oConn_P)
+        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto, Me.Name, oConn_P)
+        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_cliente, Me.Name, oConn_P)
+        Agentes.Clase_estructuras_axente.Cargar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_constructor, Me.Name, oConn_P)
 
         cargar_otros()
 
@@ -218,11 +218,11 @@ Public Class frm_final_direcc_obra_mayor
     Private Sub grabar_datos()
         ' Agents are saved under the control's Name and the form's Name, so renaming either
         ' changes where they are stored.
-        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_tecnico.Name, CType(Me, Form).Name, Control_lista_axentes_arquitecto_tecnico.Elementos, oConn_P)
-        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_autor.Name, CType(Me, Form).Name, Control_lista_axentes_arquitecto_autor.Elementos, oConn_P)
-        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto.Name, CType(Me, Form).Name, Control_lista_axentes_arquitecto.Elementos, oConn_P)
-        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_cliente.Name, CType(Me, Form).Name, Control_lista_axentes_cliente.Elementos, oConn_P)
-        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_constructor.Name, CType(Me, Form).Name, Control_lista_axentes_constructor.Elementos, oConn_P)
+        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_tecnico.Name, Me.Name, Control_lista_axentes_arquitecto_tecnico.Elementos, oConn_P)
+        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto_autor.Name, Me.Name, Control_lista_axentes_arquitecto_autor.Elementos, oConn_P)
+        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_arquitecto.Name, Me.Name, Control_lista_axentes_arquitecto.Elementos, oConn_P)
+        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_cliente.Name, Me.Name, Control_lista_axentes_cliente.Elementos, oConn_P)
+        Agentes.Clase_estructuras_axente.Gardar_datos_lista_axentes("Agentes_documentos_LOE", Control_lista_axentes_constructor.Name, Me.Name, Control_lista_axentes_constructor.Elementos, oConn_P)
 
         acceso_bd.conexion = oConn_P
         ' The table keeps a single row, which cargar_otros reads back as Rows(0).
