@@ -362,8 +362,7 @@ Partial Public Class frm_LE_Certificacion_Edificio_Terminado
 
                 ' Validity is ten years from signing on the same day and month. AddYears turns a
                 ' signing on 29 February into 28 February when the target year is not a leap year.
-                Dim validez As Date = a.AddYears(10)
-                fecha = validez
+                fecha = a.AddYears(10)
 
                 ' CStr formats the date with the current culture's settings, so the displayed text
                 ' changes with regional settings.

@@ -515,8 +515,7 @@ Public Class contrato_pres_serv
         ' Only the first row of Datos_Proyecto is read. A value is returned only when the query
         ' reported no error and a row exists.
         If error_txt = "" And oData_set.Tables(0).Rows.Count > 0 Then
-            Dim dato_campo As String = funciones.funciones.FixNull(oData_set.Tables(0).Rows(0).Item(campo))
-            Return dato_campo
+            Return funciones.funciones.FixNull(oData_set.Tables(0).Rows(0).Item(campo))
         End If
 
 
