@@ -63,7 +63,7 @@ Partial Public Class frm_LE_Certificacion_Proyecto
         Dim C1, C2 As Double
         Dim Io As Double = obten_doble(tb_Io.Text)
         Dim Ir As Double = obten_doble(tb_Ir.Text)
-        Dim Is_Fictio As Double = obten_doble(tb_Is.Text)
+        Dim [Is] As Double = obten_doble(tb_Is.Text)
         Dim R As Double = obten_doble(tb_R.Text)
         Dim Rprima As Double = obten_doble(tb_Rprima.Text)
 
@@ -79,10 +79,10 @@ Partial Public Class frm_LE_Certificacion_Proyecto
             lb_valor_C1.Text = 0
         End If
 
-        If Is_Fictio <> 0 And Rprima <> 1 Then
+        If [Is] <> 0 And Rprima <> 1 Then
             ' C2 uses the same form with Is and R' and an offset of 0.5. For example Io = 80, Is =
             ' 100, R' = 2 gives (1.6 − 1)/2 + 0.5 = 0.8.
-            C2 = ((Io / Is_Fictio * Rprima - 1) / (2 * (Rprima - 1))) + 0.5
+            C2 = ((Io / [Is] * Rprima - 1) / (2 * (Rprima - 1))) + 0.5
             lb_valor_C2.Text = Format(C2, "0.###")
         Else
             lb_valor_C2.Text = 0

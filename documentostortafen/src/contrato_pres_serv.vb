@@ -290,10 +290,10 @@ Public Class contrato_pres_serv
             End If
         Next
 
-        Dim todosordenador As Boolean = True
+        Dim todas_fases_marcadas As Boolean = True
         For i = 0 To checkboxes.Length - 1
             If Not checkboxes(i).Checked Then
-                todosordenador = False
+                todas_fases_marcadas = False
             End If
         Next
 
@@ -302,7 +302,7 @@ Public Class contrato_pres_serv
         ' them. Otherwise the checked labels are joined in array order. For example, Estudio
         ' previo plus Dirección de obra gives "Estudio previo, Dirección de obra". If none are
         ' checked, the element is left empty.
-        If todosordenador Then
+        If todas_fases_marcadas Then
             cad_xml = cad_xml & "<fases>Misión completa</fases>"
         Else
             cad_xml = cad_xml & "<fases>" + texto + "</fases>"
