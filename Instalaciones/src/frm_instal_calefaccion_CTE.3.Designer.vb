@@ -1,4 +1,0 @@
-Partial Class frm_instal_calefaccion_CTE
-    Inherits formulario_resx.form_resx
-
-End Class
