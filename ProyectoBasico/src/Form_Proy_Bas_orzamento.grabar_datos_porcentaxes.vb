@@ -119,7 +119,7 @@ Partial Public Class Form_Proy_Bas_orzamento
         'primeiro limpio os valore que podan existir
         oAcceso_datos.ejecuta_actualizacion("delete from Presupuesto_basico")
         'logo engado novo rexistro
-        oAcceso_datos.ejecuta_actualizacion("insert into Presupuesto_basico (pem,pec,iva,gastos_gen,beneficio_ind) values ('" & CStr(Me.lb_pem.Text) & "','" & CStr(Me.lb_Pec.Text) & "','" & Ivacontratada.ToString & "','" & Importe_gastos_generales.ToString & "','" & Importe_beneficio_industrial.ToString & "')")
+        oAcceso_datos.ejecuta_actualizacion("insert into Presupuesto_basico (pem,pec,iva,gastos_gen,beneficio_ind) values ('" & Me.lb_pem.Text & "','" & Me.lb_Pec.Text & "','" & Ivacontratada.ToString & "','" & Importe_gastos_generales.ToString & "','" & Importe_beneficio_industrial.ToString & "')")
 
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

@@ -91,7 +91,7 @@ Public Class Form_Proy_Ejecucion_envolvinte_compartimentacion
         ' Each step's width is 809 / 2 = 404.5, which Math.Round makes 404 with the
         ' designer size. The \ divisor must not round to zero, or it throws
         ' DivideByZeroException.
-        Dim longitud As Double = Math.Round(CDbl(CDbl(fin) / CDbl(totalpaso)))
+        Dim longitud As Double = Math.Round(CDbl(fin) / CDbl(totalpaso))
         Dim pos_clic As Double
         ' Integer division maps the click to a step. X = 500 gives step 1, the second panel. X =
         ' 808, the bar's last pixel, gives 2, which the range check then ignores.

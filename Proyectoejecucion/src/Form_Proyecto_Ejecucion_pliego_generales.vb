@@ -340,7 +340,7 @@ Partial Public Class Form_Proyecto_Ejecucion_pliego_generales
         & "values (" _
         & "'" & CStr(Data_licencia.Value) & "', " _
         & "'" & CStr(Data_firma_documento.Value) & "', " _
-        & "'" & CStr(tb_NumeroLicencia.Text).Replace("'", "''") & "') "
+        & "'" & tb_NumeroLicencia.Text.Replace("'", "''") & "') "
 
 
         Me.error_txt = Me.acceso_bd.ejecuta_actualizacion(sSql)
