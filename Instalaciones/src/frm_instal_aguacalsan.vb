@@ -678,8 +678,7 @@ Public Class frm_instal_aguacalsan
     ''' appliances print theirs.
     ''' </summary>
     Private Function xml_valores(ByVal nombre As String, ByVal valor As String) As String
-        Dim elemento_xml As String = "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor) & "</" & nombre & ">"
-        Return elemento_xml
+        Return "<" & nombre & ">" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(valor) & "</" & nombre & ">"
     End Function
 
     Private Sub Link_engadir_aparato_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Anhadir_Aparato.LinkClicked
