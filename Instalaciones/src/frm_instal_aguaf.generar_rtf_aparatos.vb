@@ -502,7 +502,7 @@ Partial Public Class frm_instal_aguaf
     ''' <summary>
     ''' Builds one row of three controls per appliance. With engadir True, numero rows are appended
     ''' below the last existing row. Otherwise the array is replaced and rows start at the top.
-    ''' puntuacio is the array index of the first new row.
+    ''' antes is the array index of the first new row.
     ''' </summary>
     Private Sub numero_aparatos(ByVal numero As Integer, Optional ByVal engadir As Boolean = False)
         Dim contador As Integer
@@ -511,21 +511,21 @@ Partial Public Class frm_instal_aguaf
         Dim desviacion_vacio As Integer = 2
 
         Dim posicion_y As Integer
-        Dim puntuacio As Integer
+        Dim antes As Integer
 
 
         If engadir = True Then
 
-            puntuacio = Me.ArrayAparatos.Length
-            If puntuacio = 0 Then
+            antes = Me.ArrayAparatos.Length
+            If antes = 0 Then
                 ReDim ArrayAparatos(numero - 1)
                 posicion_y = desviacion_vacio
             Else
 
                 ' New rows keep the existing rows' X so the columns stay aligned.
-                desviacion_lleno = Me.ArrayAparatos(puntuacio - 1).aparato.Location.X
+                desviacion_lleno = Me.ArrayAparatos(antes - 1).aparato.Location.X
 
-                posicion_y = Me.ArrayAparatos(puntuacio - 1).aparato.Location.Y + Me.ArrayAparatos(puntuacio - 1).aparato.Height + 2
+                posicion_y = Me.ArrayAparatos(antes - 1).aparato.Location.Y + Me.ArrayAparatos(antes - 1).aparato.Height + 2
 
                 ReDim Preserve ArrayAparatos(Me.ArrayAparatos.Length + numero - 1)
 
@@ -533,7 +533,7 @@ Partial Public Class frm_instal_aguaf
 
         Else
 
-            puntuacio = 0
+            antes = 0
 
             posicion_y = desviacion_vacio
             ReDim ArrayAparatos(numero - 1)
@@ -550,24 +550,24 @@ Partial Public Class frm_instal_aguaf
             aux_textBox.Location = New Point(desviacion_lleno, posicion_y)
             aux_textBox.BorderStyle = BorderStyle.FixedSingle
             Me.Panel_aparatos.Controls.Add(aux_textBox)
-            Me.ArrayAparatos(contador + puntuacio).aparato = aux_textBox
+            Me.ArrayAparatos(contador + antes).aparato = aux_textBox
             ' Tag holds the array index. ActualizaAparatoActual and cambio_local use it to find
             ' the row, so it must be renumbered whenever rows move.
-            Me.ArrayAparatos(contador + puntuacio).aparato.Tag = contador + puntuacio
-            AddHandler Me.ArrayAparatos(contador + puntuacio).aparato.Enter, AddressOf ActualizaAparatoActual
+            Me.ArrayAparatos(contador + antes).aparato.Tag = contador + antes
+            AddHandler Me.ArrayAparatos(contador + antes).aparato.Enter, AddressOf ActualizaAparatoActual
 
             Dim auxiliar As New controles.control_combo_flat
             auxiliar.BorderColor = Color.FromArgb(226, 236, 242)
             auxiliar.Size = New Size(296, 24)
             auxiliar.Location = New Point(desviacion_lleno + 344, posicion_y)
-            Me.ArrayAparatos(contador + puntuacio).ubicacion = auxiliar
-            Me.ArrayAparatos(contador + puntuacio).ubicacion.Tag = contador + puntuacio
+            Me.ArrayAparatos(contador + antes).ubicacion = auxiliar
+            Me.ArrayAparatos(contador + antes).ubicacion.Tag = contador + antes
             ' This handler is attached before SelectedIndex is set below, so selecting the first
             ' local already fills id_local.
-            AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.SelectedIndexChanged, AddressOf cambio_local
-            AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.SelectedIndexChanged, AddressOf cambia_algo
-            AddHandler Me.ArrayAparatos(contador + puntuacio).ubicacion.Enter, AddressOf ActualizaAparatoActual
-            Me.Panel_aparatos.Controls.Add(Me.ArrayAparatos(contador + puntuacio).ubicacion)
+            AddHandler Me.ArrayAparatos(contador + antes).ubicacion.SelectedIndexChanged, AddressOf cambio_local
+            AddHandler Me.ArrayAparatos(contador + antes).ubicacion.SelectedIndexChanged, AddressOf cambia_algo
+            AddHandler Me.ArrayAparatos(contador + antes).ubicacion.Enter, AddressOf ActualizaAparatoActual
+            Me.Panel_aparatos.Controls.Add(Me.ArrayAparatos(contador + antes).ubicacion)
 
             If Not Me.ds_locales Is Nothing Then
 
@@ -602,13 +602,13 @@ Partial Public Class frm_instal_aguaf
 
                     nombre = Me.ArrayLocales(i).sNombre
 
-                    Me.ArrayAparatos(contador + puntuacio).ubicacion.Items.Add(sPlanta & " " & nombre)
+                    Me.ArrayAparatos(contador + antes).ubicacion.Items.Add(sPlanta & " " & nombre)
 
 
                 Next
 
-                If Me.ArrayAparatos(contador + puntuacio).ubicacion.Items.Count > 0 Then
-                    Me.ArrayAparatos(contador + puntuacio).ubicacion.SelectedIndex = 0
+                If Me.ArrayAparatos(contador + antes).ubicacion.Items.Count > 0 Then
+                    Me.ArrayAparatos(contador + antes).ubicacion.SelectedIndex = 0
                 End If
 
             End If
@@ -618,13 +618,13 @@ Partial Public Class frm_instal_aguaf
             aux_caudal.Location = New Point(desviacion_lleno + 648, posicion_y)
             aux_caudal.BorderStyle = BorderStyle.FixedSingle
             Me.Panel_aparatos.Controls.Add(aux_caudal)
-            Me.ArrayAparatos(contador + puntuacio).caudal = aux_caudal
-            Me.ArrayAparatos(contador + puntuacio).caudal.Tag = contador + puntuacio
-            AddHandler Me.ArrayAparatos(contador + puntuacio).caudal.Enter, AddressOf ActualizaAparatoActual
-            AddHandler Me.ArrayAparatos(contador + puntuacio).caudal.TextChanged, AddressOf cambia_algo
+            Me.ArrayAparatos(contador + antes).caudal = aux_caudal
+            Me.ArrayAparatos(contador + antes).caudal.Tag = contador + antes
+            AddHandler Me.ArrayAparatos(contador + antes).caudal.Enter, AddressOf ActualizaAparatoActual
+            AddHandler Me.ArrayAparatos(contador + antes).caudal.TextChanged, AddressOf cambia_algo
 
             ' The next row starts 2 pixels below this row's appliance box.
-            posicion_y = Me.ArrayAparatos(contador + puntuacio).aparato.Location.Y + Me.ArrayAparatos(puntuacio + contador).aparato.Height + 2
+            posicion_y = Me.ArrayAparatos(contador + antes).aparato.Location.Y + Me.ArrayAparatos(antes + contador).aparato.Height + 2
 
 
         Next
