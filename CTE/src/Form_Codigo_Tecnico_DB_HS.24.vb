@@ -10,14 +10,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' is selected, the warning keeps whatever visibility it had.
     ''' </summary>
     Private Sub Radio_P17_02_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_02_01_Si.CheckedChanged
-        If CType(Radio_P17_02_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_02_01_Si.Checked Then
 
             Me.Control_advertencia_P17_02_01.Visible = False
 
         End If
     End Sub
     Private Sub Radio_P17_02_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_02_01_No.CheckedChanged
-        If CType(Radio_P17_02_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_02_01_No.Checked Then
 
             Me.Control_advertencia_P17_02_01.Visible = True
 
@@ -25,14 +25,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P17_03_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_03_01_Si.CheckedChanged
-        If CType(Radio_P17_03_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_03_01_Si.Checked Then
 
             Me.Control_advertencia_P17_03_01.Visible = False
 
         End If
     End Sub
     Private Sub Radio_P17_03_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_03_01_No.CheckedChanged
-        If CType(Radio_P17_03_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_03_01_No.Checked Then
 
             Me.Control_advertencia_P17_03_01.Visible = True
 
@@ -40,14 +40,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P17_04_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_04_01_Si.CheckedChanged
-        If CType(Radio_P17_04_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_04_01_Si.Checked Then
 
             Me.Control_advertencia_P17_04_01.Visible = False
 
         End If
     End Sub
     Private Sub Radio_P17_04_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_04_01_No.CheckedChanged
-        If CType(Radio_P17_04_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_04_01_No.Checked Then
 
             Me.Control_advertencia_P17_04_01.Visible = True
 
@@ -55,14 +55,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P17_05_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_05_01_Si.CheckedChanged
-        If CType(Radio_P17_05_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_05_01_Si.Checked Then
 
             Me.Control_advertencia_P17_05_01.Visible = False
 
         End If
     End Sub
     Private Sub Radio_P17_05_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_05_01_No.CheckedChanged
-        If CType(Radio_P17_05_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_05_01_No.Checked Then
 
             Me.Control_advertencia_P17_05_01.Visible = True
 
@@ -70,14 +70,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P17_06_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_06_01_Si.CheckedChanged
-        If CType(Radio_P17_06_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_06_01_Si.Checked Then
 
             Me.Control_advertencia_P17_06_01.Visible = False
 
         End If
     End Sub
     Private Sub Radio_P17_06_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P17_06_01_No.CheckedChanged
-        If CType(Radio_P17_06_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P17_06_01_No.Checked Then
 
             Me.Control_advertencia_P17_06_01.Visible = True
 
@@ -91,7 +91,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' down.
     ''' </summary>
     Private Sub Radio_P19_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P19_01_Si.CheckedChanged
-        If CType(Radio_P19_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P19_01_Si.Checked Then
 
             ' Each TPanel is shown with mostrar_des and then Visible = True, and hidden with
             ' ocultar_des and then Visible = False. The handlers always keep the two calls
@@ -107,7 +107,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             Poner_Panel(Panel_DB_HS_21, Panel_DB_HS_20)
             Poner_Panel(Panel_DB_HS_22, Panel_DB_HS_21)
             Poner_Panel(Panel_DB_HS_23, Panel_DB_HS_22)
-            If CType(Radio_P22_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P22_01_Si.Checked Then
                 TPanel_P22_01_01.mostrar_des()
                 Me.TPanel_P22_01_01.Visible = True
 
@@ -150,7 +150,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             End If
 
 
-            If CType(Radio_P23_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P23_01_Si.Checked Then
                 TPanel_P23_01_01.mostrar_des()
                 Me.TPanel_P23_01_01.Visible = True
 
@@ -179,7 +179,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' checkbox and radio answers are not reset, so choosing Si again brings back the same layout.
     ''' </summary>
     Private Sub Radio_P19_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P19_01_No.CheckedChanged
-        If CType(Radio_P19_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P19_01_No.Checked Then
 
             TPanel_P19_01_01.ocultar_des()
             Me.TPanel_P19_01_01.Visible = False
@@ -257,7 +257,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' question. No hides it again.
     ''' </summary>
     Private Sub Radio_P21_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P21_01_Si.CheckedChanged
-        If CType(Radio_P21_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P21_01_Si.Checked Then
 
             Me.TPanel_P21_01_01.mostrar_des()
             Me.TPanel_P21_01_01.Visible = True
@@ -268,7 +268,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P21_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P21_01_No.CheckedChanged
-        If CType(Radio_P21_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P21_01_No.Checked Then
 
             Me.TPanel_P21_01_01.ocultar_des()
             Me.TPanel_P21_01_01.Visible = False
@@ -292,7 +292,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' needs the same change there.
     ''' </summary>
     Private Sub Radio_P22_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P22_01_Si.CheckedChanged
-        If CType(Radio_P22_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P22_01_Si.Checked Then
 
             TPanel_P22_01_01.mostrar_des()
             Me.TPanel_P22_01_01.Visible = True
@@ -327,7 +327,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P22_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P22_01_No.CheckedChanged
-        If CType(Radio_P22_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P22_01_No.Checked Then
 
             TPanel_P22_01_01.ocultar_des()
             Me.TPanel_P22_01_01.Visible = False
@@ -403,7 +403,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P23_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P23_01_Si.CheckedChanged
-        If CType(Radio_P23_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P23_01_Si.Checked Then
 
             TPanel_P23_01_01.mostrar_des()
             Me.TPanel_P23_01_01.Visible = True
@@ -413,7 +413,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P23_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P23_01_No.CheckedChanged
-        If CType(Radio_P23_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P23_01_No.Checked Then
 
             TPanel_P23_01_01.ocultar_des()
             Me.TPanel_P23_01_01.Visible = False
@@ -497,7 +497,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Si shows all three follow-ups of P24_01 together, and No hides all three.
     ''' </summary>
     Private Sub Radio_P24_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P24_01_Si.CheckedChanged
-        If CType(Radio_P24_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P24_01_Si.Checked Then
 
             TPanel_P24_01_01.mostrar_des()
             Me.TPanel_P24_01_01.Visible = True
@@ -509,7 +509,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P24_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P24_01_NO.CheckedChanged
-        If CType(Radio_P24_01_NO, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P24_01_NO.Checked Then
 
             TPanel_P24_01_01.ocultar_des()
             Me.TPanel_P24_01_01.Visible = False
@@ -522,7 +522,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P25_02_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P25_02_Si.CheckedChanged
-        If CType(Radio_P25_02_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P25_02_Si.Checked Then
 
             TPanel_P25_02_01.mostrar_des()
             Me.TPanel_P25_02_01.Visible = True
@@ -535,7 +535,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P25_02_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P25_02_No.CheckedChanged
-        If CType(Radio_P25_02_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P25_02_No.Checked Then
 
             TPanel_P25_02_01.ocultar_des()
             Me.TPanel_P25_02_01.Visible = False
@@ -548,7 +548,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P27_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P27_01_Si.CheckedChanged
-        If CType(Radio_P27_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P27_01_Si.Checked Then
 
             TPanel_P27_01_01.mostrar_des()
             Me.TPanel_P27_01_01.Visible = True
@@ -561,7 +561,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P27_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P27_01_No.CheckedChanged
-        If CType(Radio_P27_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P27_01_No.Checked Then
 
             TPanel_P27_01_01.ocultar_des()
             Me.TPanel_P27_01_01.Visible = False
@@ -607,7 +607,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
 
     Private Sub Radio_P29_02_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P29_02_Si.CheckedChanged
-        If CType(Radio_P29_02_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P29_02_Si.Checked Then
 
             TPanel_P29_02_01.mostrar_des()
             Me.TPanel_P29_02_01.Visible = True
@@ -621,7 +621,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P29_02_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P29_02_No.CheckedChanged
-        If CType(Radio_P29_02_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P29_02_No.Checked Then
 
             TPanel_P29_02_01.ocultar_des()
             Me.TPanel_P29_02_01.Visible = False
@@ -641,7 +641,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Sub
 
     Private Sub Radio_P32_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P32_01_Si.CheckedChanged
-        If CType(Radio_P32_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P32_01_Si.Checked Then
 
             TPanel_P32_01_01.mostrar_des()
             Me.TPanel_P32_01_01.Visible = True
@@ -651,7 +651,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P32_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P32_01_No.CheckedChanged
-        If CType(Radio_P32_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P32_01_No.Checked Then
 
             TPanel_P32_01_01.ocultar_des()
             Me.TPanel_P32_01_01.Visible = False
@@ -668,17 +668,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Radio_P33_01_Si_01_Si_01_Si is checked; otherwise the warning shows and 34 is removed.
     ''' </summary>
     Private Sub Radio_P33_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_Si.CheckedChanged
-        If CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P33_01_Si.Checked Then
 
             TPanel_P33_01_01.mostrar_des()
             Me.TPanel_P33_01_01.Visible = True
 
-            If CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P33_01_Si_01_Si.Checked Then
 
                 TPanel_P33_01_01_01.mostrar_des()
                 Me.TPanel_P33_01_01_01.Visible = True
 
-                If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+                If Radio_P33_01_Si_01_Si_01_Si.Checked Then
 
                     Me.Control_advertencia_P33_01.Visible = False
 
@@ -694,7 +694,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 End If
 
 
-            ElseIf CType(Radio_P33_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
+            ElseIf Radio_P33_01_Si_01_No.Checked Then
 
                 ' When the nested answer is No, the nested question is hidden and panel 34 is
                 ' removed through the shared routine.
@@ -710,7 +710,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' Radio_P33_01_Si_01_Si_01_Si alone decides panel 34 and the warning.
     ''' </summary>
     Private Sub Radio_P33_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_No.CheckedChanged
-        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P33_01_No.Checked Then
 
             TPanel_P33_01_01.ocultar_des()
             Me.TPanel_P33_01_01.Visible = False
@@ -718,7 +718,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             TPanel_P33_01_01_01.mostrar_des()
             Me.TPanel_P33_01_01_01.Visible = True
 
-            If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P33_01_Si_01_Si_01_Si.Checked Then
 
                 Me.Control_advertencia_P33_01.Visible = False
 
@@ -742,14 +742,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' No button's own handler.
     ''' </summary>
     Private Sub Radio_P33_01_Si_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P33_01_Si_01_Si.CheckedChanged
-        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked = False Then
+        If Radio_P33_01_No.Checked = False Then
 
-            If CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P33_01_Si_01_Si.Checked Then
 
                 TPanel_P33_01_01_01.mostrar_des()
                 Me.TPanel_P33_01_01_01.Visible = True
 
-                If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+                If Radio_P33_01_Si_01_Si_01_Si.Checked Then
 
                     Me.Control_advertencia_P33_01.Visible = False
 
@@ -776,9 +776,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     ''' answer is.
     ''' </summary>
     Private Sub Sub_Radio_P33_01_Si_01_No()
-        If CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P33_01_Si.Checked Then
 
-            If CType(Radio_P33_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P33_01_Si_01_No.Checked Then
 
                 TPanel_P33_01_01_01.ocultar_des()
                 Me.TPanel_P33_01_01_01.Visible = False
@@ -796,9 +796,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Private Sub Sub_Radio_P33_01_Si_01_Si_01_Si()
         ' The deepest answer counts only while its question is in effect: either P33_01 is No, or
         ' P33_01 is Si together with Radio_P33_01_Si_01_Si.
-        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked Or (CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked And CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked) Then
+        If Radio_P33_01_No.Checked Or (Radio_P33_01_Si.Checked And Radio_P33_01_Si_01_Si.Checked) Then
 
-            If CType(Radio_P33_01_Si_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P33_01_Si_01_Si_01_Si.Checked Then
 
                 Me.Control_advertencia_P33_01.Visible = False
 
@@ -814,9 +814,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     Private Sub Sub_Radio_P33_01_Si_01_Si_01_No()
         ' This uses the same condition as the Si counterpart, and only the checked button of the
         ' pair acts, so each change updates panel 34 once.
-        If CType(Radio_P33_01_No, System.Windows.Forms.RadioButton).Checked Or (CType(Radio_P33_01_Si, System.Windows.Forms.RadioButton).Checked And CType(Radio_P33_01_Si_01_Si, System.Windows.Forms.RadioButton).Checked) Then
+        If Radio_P33_01_No.Checked Or (Radio_P33_01_Si.Checked And Radio_P33_01_Si_01_Si.Checked) Then
 
-            If CType(Radio_P33_01_Si_01_Si_01_No, System.Windows.Forms.RadioButton).Checked Then
+            If Radio_P33_01_Si_01_Si_01_No.Checked Then
 
                 Me.Control_advertencia_P33_01.Visible = True
 
@@ -833,7 +833,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Control_informacion_P35_01.Cargar_RTF(Flujo_Entrada, System.Windows.Forms.RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
     Private Sub Radio_P35_01_Si_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P35_01_Si.CheckedChanged
-        If CType(Radio_P35_01_Si, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P35_01_Si.Checked Then
 
             TPanel_P35_01_01.mostrar_des()
             Me.TPanel_P35_01_01.Visible = True
@@ -843,7 +843,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
     End Sub
     Private Sub Radio_P35_01_No_CheckedChanged(ByVal sender As Object, ByVal eventArgs As System.EventArgs) Handles Radio_P35_01_No.CheckedChanged
-        If CType(Radio_P35_01_No, System.Windows.Forms.RadioButton).Checked Then
+        If Radio_P35_01_No.Checked Then
 
             TPanel_P35_01_01.ocultar_des()
             Me.TPanel_P35_01_01.Visible = False
