@@ -450,7 +450,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             'AKA LOS 15
 
-            If CBool(Array.IndexOf(paneles, Panel_DB_HS_14) > -1) = True Then
+            If (Array.IndexOf(paneles, Panel_DB_HS_14) > -1) = True Then
 
                 ' Panel 15 follows 14 when the P12_01 chain has placed it, and 13 otherwise, so
                 ' the order holds whichever box was checked first. Array.IndexOf gives -1 when the
@@ -1068,7 +1068,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             'AKA LOS 17_03
 
-            If CBool(Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
+            If (Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_03, Panel_DB_HS_17_02)
 
@@ -1096,11 +1096,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             'AKA LOS 17_04
 
-            If CBool(Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
+            If (Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_04, Panel_DB_HS_17_03)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_04, Panel_DB_HS_17_02)
 
@@ -1130,15 +1130,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             'AKA LOS 17_05
 
-            If CBool(Array.IndexOf(paneles, Panel_DB_HS_17_04) > -1) = True Then
+            If (Array.IndexOf(paneles, Panel_DB_HS_17_04) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_05, Panel_DB_HS_17_04)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_05, Panel_DB_HS_17_03)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_05, Panel_DB_HS_17_02)
 
@@ -1164,19 +1164,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             'AKA LOS 17_06
 
-            If CBool(Array.IndexOf(paneles, Panel_DB_HS_17_05) > -1) = True Then
+            If (Array.IndexOf(paneles, Panel_DB_HS_17_05) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_06, Panel_DB_HS_17_05)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_04) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_04) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_06, Panel_DB_HS_17_04)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_06, Panel_DB_HS_17_03)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_06, Panel_DB_HS_17_02)
 
@@ -1205,23 +1205,23 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
             'AKA LOS 17_07
 
-            If CBool(Array.IndexOf(paneles, Panel_DB_HS_17_06) > -1) = True Then
+            If (Array.IndexOf(paneles, Panel_DB_HS_17_06) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_07, Panel_DB_HS_17_06)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_05) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_05) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_07, Panel_DB_HS_17_05)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_04) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_04) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_07, Panel_DB_HS_17_04)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_03) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_07, Panel_DB_HS_17_03)
 
-            ElseIf CBool(Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
+            ElseIf (Array.IndexOf(paneles, Panel_DB_HS_17_02) > -1) = True Then
 
                 Poner_Panel(Panel_DB_HS_17_07, Panel_DB_HS_17_02)
 
