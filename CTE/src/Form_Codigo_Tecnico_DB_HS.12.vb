@@ -217,24 +217,24 @@ salta:
         Dim res, res_2 As controles.control_advertencia
         For Each c2 As Control In contenedor.Controls
             If c2.Name = snome Then
-                res_2 = c2
+                res = c2
                 Exit For
             Else
                 Dim tipo_control As String = c2.GetType.Name.ToString
                 If tipo_control = "Panel" Then
-                    res = obter_advertencia(snome, c2)
+                    res_2 = obter_advertencia(snome, c2)
                 ElseIf tipo_control = "Groupb" Then
-                    res = obter_advertencia(snome, c2)
+                    res_2 = obter_advertencia(snome, c2)
                 ElseIf tipo_control = "TransPanel" Then
-                    res = obter_advertencia(snome, c2)
+                    res_2 = obter_advertencia(snome, c2)
                 End If
-                If Not res Is Nothing Then
-                    res_2 = res
+                If Not res_2 Is Nothing Then
+                    res = res_2
                     Exit For
                 End If
             End If
         Next
-        Return res_2
+        Return res
     End Function
     Private Sub Form_Codigo_Tecnico_DB_HS_Load(ByVal sender As Object, _
     ByVal e As System.EventArgs) Handles MyBase.Load
