@@ -194,7 +194,7 @@ salta:
                 res = c2
                 Exit For
             Else
-                Dim tipo_control As String = c2.GetType.Name.ToString
+                Dim tipo_control As String = c2.GetType.Name
                 If tipo_control = "Panel" Then
                     res_2 = obter_panel(snome, c2)
                 ElseIf tipo_control = "Groupb" Then
@@ -220,7 +220,7 @@ salta:
                 res = c2
                 Exit For
             Else
-                Dim tipo_control As String = c2.GetType.Name.ToString
+                Dim tipo_control As String = c2.GetType.Name
                 If tipo_control = "Panel" Then
                     res_2 = obter_advertencia(snome, c2)
                 ElseIf tipo_control = "Groupb" Then
