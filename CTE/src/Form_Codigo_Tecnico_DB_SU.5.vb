@@ -303,7 +303,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
         ' The table name is built from the form's Name. Renaming the form means previously saved
         ' values are no longer found. The same applies to the _datos table.
-        funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(CType(Me, Control), _conexionP, Me.Name & "_controis")
+        funciones.Clase_paneis_estaticos.Cargar_valores_da_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
 
         Cargar_taboa_datos_DB_SU()
         ' Handlers are attached after the saved values are loaded, so loading does not mark the
@@ -565,7 +565,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         ' The table must exist before the save writes to it, so these calls run in this order.
         Crear_taboa_datos_DB_SU()
         Gardar_taboa_datos_DB_SU()
-        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(CType(Me, Control), _conexionP, Me.Name & "_controis")
+        funciones.Clase_paneis_estaticos.Gardar_valores_na_taboa_dun_formulario(Me, _conexionP, Me.Name & "_controis")
         ' Cleared only after both saves have run.
         modificado = False
     End Sub

@@ -41,8 +41,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Dim texto As String
         ' Standard text is produced only when both answers are Si. Any other combination,
         ' including no selection, yields the placeholder.
-        If CType(Radio_P01_01_Si, RadioButton).Checked Then
-            If CType(Radio_P01_02_Si, RadioButton).Checked Then
+        If Radio_P01_01_Si.Checked Then
+            If Radio_P01_02_Si.Checked Then
                 seccion_1 = True ' Leer seccion_1 Titulo
                 seccion_1_1 = True
                 TextoEnXML = "<DB_SU_resbaladicidade_dos_chans>" & clase_xml.pasar_texto_a_texto_xml(IdiomasUtilidades.leer_arquivo_resx("DB_SU_resbaladicidade_dos_chans_01", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False)) & "</DB_SU_resbaladicidade_dos_chans>"
@@ -54,15 +54,15 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
         ' This single answer is enough to write the text and mark subsection 1.2, whereas the next
         ' two questions also need a follow-up Si.
-        If CType(Radio_P01_03_Si, RadioButton).Checked Then
+        If Radio_P01_03_Si.Checked Then
             seccion_1 = True ' Leer seccion_1 Titulo
             seccion_1_2 = True
             TextoEnXML = TextoEnXML & "<DB_SU_discontinuidades_no_pavimento_01>" & clase_xml.pasar_texto_a_texto_xml(IdiomasUtilidades.leer_arquivo_resx("DB_SU_discontinuidades_no_pavimento_01", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False)) & "</DB_SU_discontinuidades_no_pavimento_01>"
         Else
             TextoEnXML = TextoEnXML & "<DB_SU_discontinuidades_no_pavimento_01> </DB_SU_discontinuidades_no_pavimento_01>"
         End If
-        If CType(Radio_P02_01_Si, RadioButton).Checked Then
-            If CType(Radio_P02_01_Si_Si, RadioButton).Checked Then
+        If Radio_P02_01_Si.Checked Then
+            If Radio_P02_01_Si_Si.Checked Then
                 seccion_1 = True ' Leer seccion_1 Titulo
                 seccion_1_2 = True
                 TextoEnXML = TextoEnXML & "<DB_SU_discontinuidades_no_pavimento_02>" & clase_xml.pasar_texto_a_texto_xml(IdiomasUtilidades.leer_arquivo_resx("DB_SU_discontinuidades_no_pavimento_02", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False)) & "</DB_SU_discontinuidades_no_pavimento_02>"
@@ -72,8 +72,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Else
             TextoEnXML = TextoEnXML & "<DB_SU_discontinuidades_no_pavimento_02> </DB_SU_discontinuidades_no_pavimento_02>"
         End If
-        If CType(Radio_P02_02_Si, RadioButton).Checked Then
-            If CType(Radio_P02_02_Si_Si, RadioButton).Checked Then
+        If Radio_P02_02_Si.Checked Then
+            If Radio_P02_02_Si_Si.Checked Then
                 seccion_1 = True ' Leer seccion_1 Titulo
                 seccion_1_2 = True
                 TextoEnXML = TextoEnXML & "<DB_SU_discontinuidades_no_pavimento_03>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_discontinuidades_no_pavimento_03", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_discontinuidades_no_pavimento_03>"
@@ -86,8 +86,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         ' Both sub-answers write text under the same element: Si_Si reads key _01_01 and anything
         ' else reads _01_02. Either one marks subsection 1.3.1, so only Radio_P03_01_Si decides
         ' whether text appears.
-        If CType(Radio_P03_01_Si, RadioButton).Checked Then
-            If CType(Radio_P03_01_Si_Si, RadioButton).Checked Then
+        If Radio_P03_01_Si.Checked Then
+            If Radio_P03_01_Si_Si.Checked Then
                 seccion_1 = True ' Leer seccion_1 Titulo
                 seccion_1_3 = True
                 seccion_1_3_1 = True
@@ -101,7 +101,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Else
             TextoEnXML = TextoEnXML & "<DB_SU_proteccion_de_los_desniveles_01> </DB_SU_proteccion_de_los_desniveles_01>"
         End If
-        If CType(Radio_P03_02_Si, RadioButton).Checked Then
+        If Radio_P03_02_Si.Checked Then
             seccion_1 = True ' Leer seccion_1 Titulo
             seccion_1_3 = True
             seccion_1_3_1 = True
@@ -111,7 +111,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
         ' Answering Si writes the height text and figure 3.1. The figure content is concatenated
         ' as read with no escaping, so the resource must already be valid XML content.
-        If CType(Radio_P04_01_Si, RadioButton).Checked Then
+        If Radio_P04_01_Si.Checked Then
             seccion_1 = True
             seccion_1_3 = True
             seccion_1_3_2 = True
@@ -125,7 +125,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             ' is left out altogether rather than emptied.
             TextoEnXML = TextoEnXML & "<DB_SU_altura> </DB_SU_altura>"
         End If
-        If CType(Radio_P04_02_Si, RadioButton).Checked Then
+        If Radio_P04_02_Si.Checked Then
             seccion_1 = True
             seccion_1_3 = True
             seccion_1_3_2 = True
@@ -136,8 +136,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
         ' Si_Si gives text _01 with figure 3_2, and No_Si gives text _02 with figure 3_2_b. Both
         ' go under the same DB_SU_caracteristicas_constructivas element, and both mark 1.3.2.3.
-        If CType(Radio_P05_01_Si, RadioButton).Checked Then
-            If CType(Radio_P05_01_Si_Si, RadioButton).Checked Then
+        If Radio_P05_01_Si.Checked Then
+            If Radio_P05_01_Si_Si.Checked Then
                 seccion_1 = True
                 seccion_1_3 = True
                 seccion_1_3_2 = True
@@ -152,8 +152,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Else
             ' When neither Si nor No is selected on P05_01, nothing at all is written for this
             ' question, not even the placeholder.
-            If CType(Radio_P05_01_No, RadioButton).Checked Then
-                If CType(Radio_P05_01_No_Si, RadioButton).Checked Then
+            If Radio_P05_01_No.Checked Then
+                If Radio_P05_01_No_Si.Checked Then
                     seccion_1 = True
                     seccion_1_3 = True
                     seccion_1_3_2 = True
@@ -169,8 +169,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         End If
         ' The barrier text and figure 3.3 need both Si answers; otherwise the figure element is
         ' absent.
-        If CType(Radio_P05_02_Si, RadioButton).Checked Then
-            If CType(Radio_P05_02_Si_Si, RadioButton).Checked Then
+        If Radio_P05_02_Si.Checked Then
+            If Radio_P05_02_Si_Si.Checked Then
                 seccion_1 = True
                 seccion_1_3 = True
                 seccion_1_3_2 = True
@@ -188,7 +188,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         ' The checkbox gates all four restricted-use stair items. When it is unchecked, the four
         ' placeholders at the end of this block are written instead.
         If Ckb_P06_01.Checked Then
-            If CType(Radio_P06_01_Si, RadioButton).Checked Then
+            If Radio_P06_01_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_1 = True
@@ -196,7 +196,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_restringido_01> </DB_SU_escaleras_uso_restringido_01>"
             End If
-            If CType(Radio_P06_02_Si, RadioButton).Checked Then
+            If Radio_P06_02_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_1 = True
@@ -204,7 +204,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_restringido_02> </DB_SU_escaleras_uso_restringido_02>"
             End If
-            If CType(Radio_P06_03_Si, RadioButton).Checked Then
+            If Radio_P06_03_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_1 = True
@@ -216,7 +216,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_restringido_03> </DB_SU_escaleras_uso_restringido_03>"
             End If
-            If CType(Radio_P06_04_Si, RadioButton).Checked Then
+            If Radio_P06_04_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_1 = True
@@ -248,7 +248,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 Case Enumerados.Tipo_de_obras.OALC, Enumerados.Tipo_de_obras.OPLT, Enumerados.Tipo_de_obras.PIST
                     sr = New StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_seccion_1_figura_4_2_170" & IdiomasUtilidades.get_extension_del_idioma(CType(idiomaToInt(), IdiomasUtilidades.Idiomas))))
                     texto_figura_4_2 = sr.ReadToEnd()
-                    If CType(Radio_P07_01_A_Si, RadioButton).Checked Then
+                    If Radio_P07_01_A_Si.Checked Then
                         seccion_1 = True
                         seccion_1_4 = True
                         seccion_1_4_2 = True
@@ -261,7 +261,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 Case Else
                     sr = New StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_seccion_1_figura_4_2_185" & IdiomasUtilidades.get_extension_del_idioma(CType(idiomaToInt(), IdiomasUtilidades.Idiomas))))
                     texto_figura_4_2 = sr.ReadToEnd()
-                    If CType(Radio_P07_01_B_Si, RadioButton).Checked Then
+                    If Radio_P07_01_B_Si.Checked Then
                         seccion_1 = True
                         seccion_1_4 = True
                         seccion_1_4_2 = True
@@ -272,8 +272,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                         TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_xeral_01> </DB_SU_escaleras_uso_xeral_01>"
                     End If
             End Select
-            If CType(Radio_P07_03_Si, RadioButton).Checked Then
-                If CType(Radio_P07_03_Si_Si, RadioButton).Checked Then
+            If Radio_P07_03_Si.Checked Then
+                If Radio_P07_03_Si_Si.Checked Then
                     seccion_1 = True
                     seccion_1_4 = True
                     seccion_1_4_2 = True
@@ -289,7 +289,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_xeral_02> </DB_SU_escaleras_uso_xeral_02>"
             End If
             ' Text _03 is triggered by the No option of P07_02, not by a Si.
-            If CType(Radio_P07_02_No, RadioButton).Checked Then
+            If Radio_P07_02_No.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_2 = True
@@ -299,7 +299,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_xeral_03> </DB_SU_escaleras_uso_xeral_03>"
             End If
             ' Item _04 reuses the figure read at the work-type switch rather than reading its own.
-            If CType(Radio_P07_04_Si, RadioButton).Checked Then
+            If Radio_P07_04_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_2 = True
@@ -309,7 +309,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_xeral_04> </DB_SU_escaleras_uso_xeral_04>"
             End If
-            If CType(Radio_P08_01_Si, RadioButton).Checked Then
+            If Radio_P08_01_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_2 = True
@@ -320,7 +320,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             End If
             ' Items 06 and 07 are tied to P08_03 and P08_02 respectively, so the element order
             ' here does not follow the question numbering.
-            If CType(Radio_P08_03_Si, RadioButton).Checked Then
+            If Radio_P08_03_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_2 = True
@@ -329,7 +329,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_xeral_06> </DB_SU_escaleras_uso_xeral_06>"
             End If
-            If CType(Radio_P08_02_Si, RadioButton).Checked Then
+            If Radio_P08_02_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_2 = True
@@ -338,7 +338,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_xeral_07> </DB_SU_escaleras_uso_xeral_07>"
             End If
-            If CType(Radio_P08_04_Si, RadioButton).Checked Then
+            If Radio_P08_04_Si.Checked Then
                 seccion_1 = True
                 seccion_1_4 = True
                 seccion_1_4_2 = True
@@ -349,8 +349,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             End If
             ' Items 09 and 10 each need both the question and its follow-up to be Si, and both
             ' mark 1.4.2.3.
-            If CType(Radio_P09_01_Si, RadioButton).Checked Then
-                If CType(Radio_P09_01_Si_Si, RadioButton).Checked Then
+            If Radio_P09_01_Si.Checked Then
+                If Radio_P09_01_Si_Si.Checked Then
                     seccion_1 = True
                     seccion_1_4 = True
                     seccion_1_4_2 = True
@@ -362,8 +362,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_escaleras_uso_xeral_09> </DB_SU_escaleras_uso_xeral_09>"
             End If
-            If CType(Radio_P09_02_Si, RadioButton).Checked Then
-                If CType(Radio_P09_02_Si_Si, RadioButton).Checked Then
+            If Radio_P09_02_Si.Checked Then
+                If Radio_P09_02_Si_Si.Checked Then
                     seccion_1 = True
                     seccion_1_4 = True
                     seccion_1_4_2 = True
@@ -403,12 +403,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Dim seccion_rampa_pasamanos As Boolean = False
         ' When P10_01 is not Si, no ramp content or placeholder is written here. The only ramp
         ' element left is the DB_SU_rampas placeholder below.
-        If CType(Radio_P10_01_Si, RadioButton).Checked Then
+        If Radio_P10_01_Si.Checked Then
             If Ckb_P10_01.Checked Then
                 ' This intro text is written whenever the checkbox is on, even if no ramp item
                 ' below is Si, and it raises no flag.
                 TextoEnXML = TextoEnXML & "<DB_SU_rampas_uso_general>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_rampas_uso_general", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_rampas_uso_general>"
-                If CType(Radio_P11_01_Si, RadioButton).Checked Then
+                If Radio_P11_01_Si.Checked Then
                     seccion_1 = True
                     seccion_rampas = True
                     seccion_rampa_uso_general_pendiente = True
@@ -417,7 +417,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 Else
                     TextoEnXML = TextoEnXML & "<DB_SU_rampas_pendiente_01> </DB_SU_rampas_pendiente_01>"
                 End If
-                If CType(Radio_P12_01_Si, RadioButton).Checked Then
+                If Radio_P12_01_Si.Checked Then
                     seccion_1 = True
                     seccion_rampas = True
                     seccion_rampa_tramos = True
@@ -426,7 +426,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 Else
                     TextoEnXML = TextoEnXML & "<DB_SU_rampas_tramos_01> </DB_SU_rampas_tramos_01>"
                 End If
-                If CType(Radio_P12_01_Si, RadioButton).Checked Then
+                If Radio_P12_01_Si.Checked Then
                     seccion_rampas = True
                     seccion_1 = True
                     seccion_rampa_tramos = True
@@ -435,7 +435,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 Else
                     TextoEnXML = TextoEnXML & "<DB_SU_rampas_tramos_02> </DB_SU_rampas_tramos_02>"
                 End If
-                If CType(Radio_P12_02_Si, RadioButton).Checked Then
+                If Radio_P12_02_Si.Checked Then
                     seccion_rampas = True
                     seccion_1 = True
                     seccion_rampa_tramos = True
@@ -446,8 +446,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 End If
                 ' Each landing item needs the question to be Si plus its own follow-up Si. If the
                 ' question is not Si, all three placeholders are written.
-                If CType(Radio_P13_01_Si, RadioButton).Checked Then
-                    If CType(Radio_P13_01_Si_01_Si, RadioButton).Checked Then
+                If Radio_P13_01_Si.Checked Then
+                    If Radio_P13_01_Si_01_Si.Checked Then
                         seccion_rampas = True
                         seccion_1 = True
                         seccion_rampa_mesetas = True
@@ -456,7 +456,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                     Else
                         TextoEnXML = TextoEnXML & "<DB_SU_rampas_mesetas_01> </DB_SU_rampas_mesetas_01>"
                     End If
-                    If CType(Radio_P13_01_Si_02_Si, RadioButton).Checked Then
+                    If Radio_P13_01_Si_02_Si.Checked Then
                         seccion_rampas = True
                         seccion_1 = True
                         seccion_rampa_mesetas = True
@@ -465,7 +465,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                     Else
                         TextoEnXML = TextoEnXML & "<DB_SU_rampas_mesetas_02> </DB_SU_rampas_mesetas_02>"
                     End If
-                    If CType(Radio_P13_01_Si_03_Si, RadioButton).Checked Then
+                    If Radio_P13_01_Si_03_Si.Checked Then
                         seccion_rampas = True
                         seccion_1 = True
                         seccion_rampa_mesetas = True
@@ -481,9 +481,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                 End If
                 ' Each handrail item needs three levels of Si. If either upper answer is not Si,
                 ' all three placeholders are written.
-                If CType(Radio_P14_01_Si, RadioButton).Checked Then
-                    If CType(Radio_P14_01_Si_01_Si, RadioButton).Checked Then
-                        If CType(Radio_P14_01_Si_01_Si_01_Si, RadioButton).Checked Then
+                If Radio_P14_01_Si.Checked Then
+                    If Radio_P14_01_Si_01_Si.Checked Then
+                        If Radio_P14_01_Si_01_Si_01_Si.Checked Then
                             seccion_rampas = True
                             seccion_1 = True
                             seccion_rampa_pasamanos = True
@@ -492,7 +492,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                         Else
                             TextoEnXML = TextoEnXML & "<DB_SU_rampas_pasamanos_01> </DB_SU_rampas_pasamanos_01>"
                         End If
-                        If CType(Radio_P14_01_Si_01_Si_02_Si, RadioButton).Checked Then
+                        If Radio_P14_01_Si_01_Si_02_Si.Checked Then
                             seccion_rampas = True
                             seccion_1 = True
                             seccion_rampa_pasamanos = True
@@ -501,7 +501,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                         Else
                             TextoEnXML = TextoEnXML & "<DB_SU_rampas_pasamanos_02> </DB_SU_rampas_pasamanos_02>"
                         End If
-                        If CType(Radio_P14_01_Si_01_Si_03_Si, RadioButton).Checked Then
+                        If Radio_P14_01_Si_01_Si_03_Si.Checked Then
                             seccion_rampas = True
                             seccion_1 = True
                             seccion_rampa_pasamanos = True
@@ -564,16 +564,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         Dim seccion_pasillo_escalonado As Boolean = False
         ' The stepped-corridor intro is written whenever P15_01 is Si, but its heading only when
         ' at least one of the two sub-items is Si.
-        If CType(Radio_P15_01_Si, RadioButton).Checked Then
+        If Radio_P15_01_Si.Checked Then
             TextoEnXML = TextoEnXML & "<DB_SU_pasillos_escalonados>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_pasillos_escalonados", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_pasillos_escalonados>"
-            If CType(Radio_P15_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P15_01_Si_01_Si.Checked Then
                 seccion_pasillo_escalonado = True
                 seccion_1 = True
                 TextoEnXML = TextoEnXML & "<DB_SU_pasillos_escalonados_01>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_pasillos_escalonados_01", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_pasillos_escalonados_01>"
             Else
                 TextoEnXML = TextoEnXML & "<DB_SU_pasillos_escalonados_01> </DB_SU_pasillos_escalonados_01>"
             End If
-            If CType(Radio_P15_01_Si_02_Si, RadioButton).Checked Then
+            If Radio_P15_01_Si_02_Si.Checked Then
                 seccion_pasillo_escalonado = True
                 seccion_1 = True
                 TextoEnXML = TextoEnXML & "<DB_SU_pasillos_escalonados_02>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_pasillos_escalonados_02", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_pasillos_escalonados_02>"
@@ -591,7 +591,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         ' Fixed ladders raise seccion_1 but no subsection flag, so for them the title block adds
         ' only the section title.
         If Ckb_P16_01.Checked Then
-            If CType(Radio_P16_01_Si, RadioButton).Checked Then
+            If Radio_P16_01_Si.Checked Then
                 seccion_1 = True
                 TextoEnXML = TextoEnXML & "<DB_SU_escalas_fijas>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_escalas_fijas", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_escalas_fijas>"
                 sr = New StreamReader(IdiomasUtilidades.Get_Stream_Recurso_Incrustado("DB_SU_seccion_1_figura_4_5" & IdiomasUtilidades.get_extension_del_idioma(CType(idiomaToInt(), IdiomasUtilidades.Idiomas))))
@@ -608,8 +608,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         ' element: key _01, key _05, or the placeholder.
         Dim seccion_1_5_opcional As Boolean = False
         Dim seccion_1_5 As Boolean = False
-        If CType(Radio_P17_01_Si, RadioButton).Checked Then
-            If CType(Radio_P17_01_Si_Si, RadioButton).Checked Then
+        If Radio_P17_01_Si.Checked Then
+            If Radio_P17_01_Si_Si.Checked Then
                 If Ckb_P17_01.Checked Then
                     seccion_1 = True
                     seccion_1_5_opcional = True
@@ -641,12 +641,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             ' placeholders. Text _02 alone applies when No_01 is Si. Otherwise _03 with figure 5.1
             ' and _04 are independent of each other, and when neither is selected the glazing
             ' section is not flagged.
-            If CType(Radio_P17_01_No_01_Si, RadioButton).Checked Then
+            If Radio_P17_01_No_01_Si.Checked Then
                 seccion_1 = True
                 seccion_1_5_opcional = True
                 TextoEnXML = TextoEnXML & "<DB_SU_limpieza_acristalamientos_exteriores_02>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_limpieza_acristalamientos_exteriores_02", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_limpieza_acristalamientos_exteriores_02>"
             Else
-                If CType(Radio_P17_01_No_01_No_01_Si, RadioButton).Checked Then
+                If Radio_P17_01_No_01_No_01_Si.Checked Then
                     seccion_1 = True
                     seccion_1_5_opcional = True
                     TextoEnXML = TextoEnXML & "<DB_SU_limpieza_acristalamientos_exteriores_03>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_limpieza_acristalamientos_exteriores_03", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_limpieza_acristalamientos_exteriores_03>"
@@ -654,7 +654,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
                     texto = sr.ReadToEnd()
                     TextoEnXML = TextoEnXML & "<DB_SU_seccion_1_figura_5_1>" & texto & "</DB_SU_seccion_1_figura_5_1>"
                 End If
-                If CType(Radio_P17_01_No_01_No_02_Si, RadioButton).Checked Then
+                If Radio_P17_01_No_01_No_02_Si.Checked Then
                     seccion_1 = True
                     seccion_1_5_opcional = True
                     TextoEnXML = TextoEnXML & "<DB_SU_limpieza_acristalamientos_exteriores_04>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_limpieza_acristalamientos_exteriores_04", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_limpieza_acristalamientos_exteriores_04>"
@@ -671,7 +671,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
             Else
                 ' Only the Si-without-follow-up path reaches this point with P17_01 Si, and it
                 ' writes key _05 inside the _01 element. The No path gets the placeholder.
-                If CType(Radio_P17_01_Si, RadioButton).Checked Then
+                If Radio_P17_01_Si.Checked Then
                     TextoEnXML = TextoEnXML & "<DB_SU_limpieza_acristalamientos_exteriores_01>" & IdiomasUtilidades.leer_arquivo_resx("DB_SU_limpieza_acristalamientos_exteriores_05", CType(idiomaToInt(), IdiomasUtilidades.Idiomas), "Textos_xml_DB_SU", False) & "</DB_SU_limpieza_acristalamientos_exteriores_01>"
                 Else
                     TextoEnXML = TextoEnXML & "<DB_SU_limpieza_acristalamientos_exteriores_01> </DB_SU_limpieza_acristalamientos_exteriores_01>"
