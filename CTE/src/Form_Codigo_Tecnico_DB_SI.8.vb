@@ -106,8 +106,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
 #End Region
 #Region "Taboa portas autoprotexidas"
     Private Function XML_portas() As String
-        Dim sArquivo_RTF As String = ""
-        Return sArquivo_RTF
+        Return ""
     End Function
 #End Region
 #Region "XML locais 5.1"
