@@ -202,35 +202,35 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
         If almacens_con_datos And espazos_de_reserva.Espacios_de_reserva IsNot Nothing Then
 
             ' Each pair is compared by the same item index only, never across indexes.
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_01.V_Checkeado And Ctrl_almacens.Control_fraccion_item_01.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_01.V_Checkeado And Ctrl_almacens.Control_fraccion_item_01.V_Checkeado And Me.Radio_P04B_01_Si.Checked Then
                 Ctrl_almacens.Control_fraccion_item_01.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_01.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_01.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_01.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_02.V_Checkeado And Ctrl_almacens.Control_fraccion_item_02.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_02.V_Checkeado And Ctrl_almacens.Control_fraccion_item_02.V_Checkeado And Me.Radio_P04B_01_Si.Checked Then
                 Ctrl_almacens.Control_fraccion_item_02.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_02.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_02.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_02.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_03.V_Checkeado And Ctrl_almacens.Control_fraccion_item_03.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_03.V_Checkeado And Ctrl_almacens.Control_fraccion_item_03.V_Checkeado And Me.Radio_P04B_01_Si.Checked Then
                 Ctrl_almacens.Control_fraccion_item_03.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_03.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_03.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_03.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_04.V_Checkeado And Ctrl_almacens.Control_fraccion_item_04.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_04.V_Checkeado And Ctrl_almacens.Control_fraccion_item_04.V_Checkeado And Me.Radio_P04B_01_Si.Checked Then
                 Ctrl_almacens.Control_fraccion_item_04.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_04.Mostrar_advertencia = True
             Else
                 Ctrl_almacens.Control_fraccion_item_04.Mostrar_advertencia = False
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_04.Mostrar_advertencia = False
             End If
-            If Ctrl_Espazos_de_reserva.Control_fraccion_item_05.V_Checkeado And Ctrl_almacens.Control_fraccion_item_05.V_Checkeado And CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
+            If Ctrl_Espazos_de_reserva.Control_fraccion_item_05.V_Checkeado And Ctrl_almacens.Control_fraccion_item_05.V_Checkeado And Me.Radio_P04B_01_Si.Checked Then
                 Ctrl_almacens.Control_fraccion_item_05.Mostrar_advertencia = True
                 Ctrl_Espazos_de_reserva.Control_fraccion_item_05.Mostrar_advertencia = True
             Else
@@ -256,10 +256,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
     ''' state.
     ''' </summary>
     Private Sub Colocar_espacios_de_reserva()
-        If CType(Me.Radio_P04B_01_Si, RadioButton).Checked Then
+        If Me.Radio_P04B_01_Si.Checked Then
             TPanel_P04B_01.mostrar_des()
             TPanel_P04B_01.Visible = True
-        ElseIf CType(Me.Radio_P04B_01_No, RadioButton).Checked Then
+        ElseIf Me.Radio_P04B_01_No.Checked Then
             TPanel_P04B_01.ocultar_des()
             TPanel_P04B_01.Visible = False
         End If

@@ -60,7 +60,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   1-
 
-        If CType(Radio_P49_01_Si, RadioButton).Checked Then
+        If Radio_P49_01_Si.Checked Then
 
             ' CType throws InvalidCastException if a field is not a RadioButton, or a CheckBox
             ' where one is cast below. The checks only read Checked and change no control.
@@ -76,7 +76,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   2-
 
-        If CType(Radio_P49_02_Si, RadioButton).Checked Then
+        If Radio_P49_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -88,7 +88,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   3-
 
-        If CType(Radio_P50_01_Si, RadioButton).Checked Then
+        If Radio_P50_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -104,8 +104,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   4-
 
-        If CType(Radio_P50_02_Si, RadioButton).Checked And _
-             CType(Radio_P50_02_Si_01_Si, RadioButton).Checked Then
+        If Radio_P50_02_Si.Checked And _
+             Radio_P50_02_Si_01_Si.Checked Then
 
             ' VB And and Or always evaluate both sides. With plain Checked reads this changes
             ' nothing, but any side effect added to either operand would run even when the other
@@ -124,8 +124,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   5-
 
-        If CType(Radio_P51_01_Si, RadioButton).Checked And _
-             CType(Radio_P51_01_Si_01_Si, RadioButton).Checked Then
+        If Radio_P51_01_Si.Checked And _
+             Radio_P51_01_Si_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -141,8 +141,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   6-
 
-        If CType(Radio_P51_02_Si, RadioButton).Checked And _
-           CType(Radio_P51_02_Si_01_Si, RadioButton).Checked Then
+        If Radio_P51_02_Si.Checked And _
+           Radio_P51_02_Si_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -158,8 +158,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   7-
 
-        If CType(Radio_P51_02_Si, RadioButton).Checked And _
-       CType(Radio_P51_02_Si_02_Si, RadioButton).Checked Then
+        If Radio_P51_02_Si.Checked And _
+       Radio_P51_02_Si_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -175,7 +175,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   8-
 
-        If CType(Radio_P52_01_Si, RadioButton).Checked Then
+        If Radio_P52_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -191,7 +191,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   9-
 
-        If CType(Radio_P52_02_Si, RadioButton).Checked Then
+        If Radio_P52_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -206,11 +206,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         End If
 
         'ORDEN   10-
-        If CType(Radio_P52_03_Si, RadioButton).Checked Then
+        If Radio_P52_03_Si.Checked Then
 
             ' ORDEN 10 to 14 all sit inside the Radio_P52_03_Si check. P53 answers count only when
             ' P52_03 is answered yes.
-            If CType(Radio_P52_03_Si_01_Si, RadioButton).Checked Then
+            If Radio_P52_03_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -225,11 +225,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             End If
 
             'ORDEN   11-
-            If CType(Radio_P53_01_Si, RadioButton).Checked Then
+            If Radio_P53_01_Si.Checked Then
 
                 ' Reached only when both Radio_P52_03_Si and Radio_P53_01_Si are checked. ORDEN 12
                 ' below shares that double guard.
-                If CType(Radio_P53_01_Si_01_Si, RadioButton).Checked Then
+                If Radio_P53_01_Si_01_Si.Checked Then
 
                     mostrarSeccion = True
 
@@ -245,8 +245,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
                 'ORDEN   12-
 
-                If CType(Radio_P53_01_Si_02_Si, RadioButton).Checked And _
-                    CType(Radio_P53_01_Si_02_Si_01_Si, RadioButton).Checked Then
+                If Radio_P53_01_Si_02_Si.Checked And _
+                    Radio_P53_01_Si_02_Si_01_Si.Checked Then
 
                     mostrarSeccion = True
 
@@ -263,8 +263,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             End If
 
             'ORDEN   13-
-            If CType(Radio_P53_02_Si, RadioButton).Checked And _
-                CType(Radio_P53_02_Si_01_Si, RadioButton).Checked Then
+            If Radio_P53_02_Si.Checked And _
+                Radio_P53_02_Si_01_Si.Checked Then
 
                 ' This block is outside the P53_01 check but still inside P52_03. P53_02 and
                 ' P53_03 need P52_03 yes, not P53_01 yes.
@@ -281,8 +281,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             End If
 
             'ORDEN   14-
-            If CType(Radio_P53_03_Si, RadioButton).Checked And _
-                CType(Radio_P53_03_Si_01_Si, RadioButton).Checked Then
+            If Radio_P53_03_Si.Checked And _
+                Radio_P53_03_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -300,13 +300,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   15-
 
-        If CType(Radio_P54_01_Si, RadioButton).Checked Then
+        If Radio_P54_01_Si.Checked Then
 
             ' With the question answered yes but neither box ticked, nothing is written, not even
             ' the lead-in clause 2_08. With either box ticked, 2_08 comes first, followed by 2_09
             ' and/or 2_10 in checkbox order.
-            If CType(Ckb_P54_01, CheckBox).Checked Or _
-                CType(Ckb_P54_02, CheckBox).Checked Then
+            If Ckb_P54_01.Checked Or _
+                Ckb_P54_02.Checked Then
 
                 mostrarSeccion = True
 
@@ -320,13 +320,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
                 ' These two clauses raise no flags of their own; the enclosing check already
                 ' raised the headings they need.
-                If CType(Ckb_P54_01, CheckBox).Checked Then
+                If Ckb_P54_01.Checked Then
 
                     resultado = resultado & "<db_hs_s4_5_1_1_2_09>" & pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_s4_5_1_1_2_09", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_5_1_1_2_09>"
 
                 End If
 
-                If CType(Ckb_P54_02, CheckBox).Checked Then
+                If Ckb_P54_02.Checked Then
 
                     resultado = resultado & "<db_hs_s4_5_1_1_2_10>" & pasar_texto_a_texto_xml_rtf(leer_arquivo_resx("db_hs_s4_5_1_1_2_10", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_5_1_1_2_10>"
 
@@ -336,8 +336,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         End If
 
         'ORDEN   16-
-        If CType(Radio_P54_02_Si, RadioButton).Checked And _
-            CType(Radio_P54_02_Si_01_Si, RadioButton).Checked Then
+        If Radio_P54_02_Si.Checked And _
+            Radio_P54_02_Si_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -353,12 +353,12 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   17-
 
-        If CType(Radio_P55_01_Si, RadioButton).Checked Then
+        If Radio_P55_01_Si.Checked Then
 
             ' ORDEN 17 to 27 all sit inside Radio_P55_01_Si, so P56, P57 and P58 answers count only
             ' when P55_01 is yes. Each of these blocks raises both mostrarxxx1young3 and
             ' mostrarxxx1young_, because heading 5_1_1_3_1 is only checked inside 5_1_1_3.
-            If CType(Radio_P55_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P55_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -379,8 +379,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   18-
 
-            If CType(Radio_P56_01_Si, RadioButton).Checked And _
-                CType(Radio_P56_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P56_01_Si.Checked And _
+                Radio_P56_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -398,8 +398,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   19-
 
-            If CType(Radio_P56_02_Si, RadioButton).Checked And _
-                CType(Radio_P56_02_Si_01_Si, RadioButton).Checked Then
+            If Radio_P56_02_Si.Checked And _
+                Radio_P56_02_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -417,8 +417,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   20-
 
-            If CType(Radio_P56_03_Si, RadioButton).Checked And _
-                CType(Radio_P56_03_Si_01_Si, RadioButton).Checked Then
+            If Radio_P56_03_Si.Checked And _
+                Radio_P56_03_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -436,8 +436,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   21-
 
-            If CType(Radio_P56_04_Si, RadioButton).Checked And _
-                CType(Radio_P56_04_Si_01_Si, RadioButton).Checked Then
+            If Radio_P56_04_Si.Checked And _
+                Radio_P56_04_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -455,8 +455,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   22-
 
-            If CType(Radio_P57_01_Si, RadioButton).Checked And _
-                CType(Radio_P57_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P57_01_Si.Checked And _
+                Radio_P57_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -474,8 +474,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   23-
 
-            If CType(Radio_P57_02_Si, RadioButton).Checked And _
-                CType(Radio_P57_02_Si_01_Si, RadioButton).Checked Then
+            If Radio_P57_02_Si.Checked And _
+                Radio_P57_02_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -493,8 +493,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   24-
 
-            If CType(Radio_P57_03_Si, RadioButton).Checked And _
-                CType(Radio_P57_03_Si_01_Si, RadioButton).Checked Then
+            If Radio_P57_03_Si.Checked And _
+                Radio_P57_03_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -512,8 +512,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   25-
 
-            If CType(Radio_P58_02_Si, RadioButton).Checked And _
-                CType(Radio_P58_02_Si_01_Si, RadioButton).Checked Then
+            If Radio_P58_02_Si.Checked And _
+                Radio_P58_02_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -531,8 +531,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   26-
 
-            If CType(Radio_P58_03_Si, RadioButton).Checked And _
-                   CType(Radio_P58_03_Si_01_Si, RadioButton).Checked Then
+            If Radio_P58_03_Si.Checked And _
+                   Radio_P58_03_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -550,8 +550,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   27-
 
-            If CType(Radio_P58_04_Si, RadioButton).Checked And _
-                 CType(Radio_P58_04_Si_01_Si, RadioButton).Checked Then
+            If Radio_P58_04_Si.Checked And _
+                 Radio_P58_04_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -571,7 +571,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   28-
 
-        If CType(Radio_P59_01_Si, RadioButton).Checked Then
+        If Radio_P59_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -589,7 +589,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             ' The follow-up adds text only and raises no flag, because the enclosing block already
             ' raised them.
-            If CType(Radio_P59_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P59_01_Si_01_Si.Checked Then
 
                 resultado = resultado & "<db_hs_s4_5_1_1_3_2_02>" & leer_arquivo_resx("db_hs_s4_5_1_1_3_2_02", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_5_1_1_3_2_02>"
             End If
@@ -598,7 +598,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   29-
 
-        If CType(Radio_P59_02_Si, RadioButton).Checked Then
+        If Radio_P59_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -617,7 +617,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   30-
 
-        If CType(Radio_P60_01_Si, RadioButton).Checked Then
+        If Radio_P60_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -635,8 +635,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   31-
 
-        If CType(Radio_P60_02_Si, RadioButton).Checked And _
-            CType(Radio_P60_02_Si_01_Si, RadioButton).Checked Then
+        If Radio_P60_02_Si.Checked And _
+            Radio_P60_02_Si_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -654,11 +654,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN  32-
 
-        If CType(Radio_P61_01_Si, RadioButton).Checked Then
+        If Radio_P61_01_Si.Checked Then
 
             'ORDEN   33-
 
-            If CType(Radio_P62_01_Si, RadioButton).Checked Then
+            If Radio_P62_01_Si.Checked Then
 
                 ' ORDEN 33 to 35 require Radio_P61_01_Si. ORDEN 36 to 39 write into the same
                 ' subsection 5_1_1_3_4 without that guard.
@@ -678,8 +678,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   34-
 
-            If CType(Radio_P62_02_Si, RadioButton).Checked And _
-                CType(Radio_P62_02_Si_01_Si, RadioButton).Checked Then
+            If Radio_P62_02_Si.Checked And _
+                Radio_P62_02_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -697,8 +697,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   35-
 
-            If CType(Radio_P62_03_Si, RadioButton).Checked And _
-                CType(Radio_P62_03_Si_01_Si, RadioButton).Checked Then
+            If Radio_P62_03_Si.Checked And _
+                Radio_P62_03_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -718,8 +718,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   36-
 
-        If CType(Radio_P63_01_Si, RadioButton).Checked And _
-            CType(Radio_P63_01_Si_01_Si, RadioButton).Checked Then
+        If Radio_P63_01_Si.Checked And _
+            Radio_P63_01_Si_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -737,7 +737,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   37-
 
-        If CType(Radio_P63_02_Si, RadioButton).Checked Then
+        If Radio_P63_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -755,7 +755,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   38-
 
-        If CType(Radio_P63_03_Si, RadioButton).Checked Then
+        If Radio_P63_03_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -773,7 +773,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   39-
 
-        If CType(Radio_P63_04_Si, RadioButton).Checked Then
+        If Radio_P63_04_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -791,7 +791,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   40-
 
-        If CType(Radio_P64_01_Si, RadioButton).Checked Then
+        If Radio_P64_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -809,8 +809,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   41-
 
-        If CType(Radio_P64_02_Si, RadioButton).Checked And _
-            CType(Radio_P64_02_Si_01_Si, RadioButton).Checked Then
+        If Radio_P64_02_Si.Checked And _
+            Radio_P64_02_Si_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -828,9 +828,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   42-
 
-        If CType(Radio_P65_01_Si, RadioButton).Checked Then
+        If Radio_P65_01_Si.Checked Then
 
-            If CType(Radio_P65_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P65_01_Si_01_Si.Checked Then
 
                 ' mostrarSubseccion11 is raised here as well. The 5_1_1_4 heading check sits
                 ' inside the 5_1_1 heading block, so without it the tank headings would be
@@ -851,7 +851,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   43-
 
-            If CType(Radio_P65_01_Si_02_Si, RadioButton).Checked Then
+            If Radio_P65_01_Si_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -869,8 +869,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   44-
 
-            If CType(Radio_P65_01_Si_03_Si, RadioButton).Checked And _
-                CType(Radio_P65_01_Si_03_Si_01_Si, RadioButton).Checked Then
+            If Radio_P65_01_Si_03_Si.Checked And _
+                Radio_P65_01_Si_03_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -890,7 +890,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   45-
 
-        If CType(Radio_P66_01_Si, RadioButton).Checked Then
+        If Radio_P66_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -908,9 +908,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   46-
 
-        If CType(Radio_P66_02_Si, RadioButton).Checked And _
-           CType(Radio_P66_02_Si_01_No, RadioButton).Checked And _
-           CType(Radio_P66_02_Si_01_No_01_Si, RadioButton).Checked Then
+        If Radio_P66_02_Si.Checked And _
+           Radio_P66_02_Si_01_No.Checked And _
+           Radio_P66_02_Si_01_No_01_Si.Checked Then
 
             ' Clause 4_2_02 needs the whole chain: yes, then No at the second level, then Si under
             ' that No. Only if the chain fails does the ElseIf give 4_2_03 when Radio_P66_02_No is
@@ -927,7 +927,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             resultado = resultado & "<db_hs_s4_5_1_1_4_2_02>" & leer_arquivo_resx("db_hs_s4_5_1_1_4_2_02", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_5_1_1_4_2_02>"
 
-        ElseIf CType(Radio_P66_02_No, RadioButton).Checked Then
+        ElseIf Radio_P66_02_No.Checked Then
 
             mostrarSeccion = True
 
@@ -945,7 +945,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   47-
 
-        If CType(Radio_P66_03_Si, RadioButton).Checked Then
+        If Radio_P66_03_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -963,7 +963,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   48-
 
-        If CType(Radio_P66_04_Si, RadioButton).Checked Then
+        If Radio_P66_04_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -981,7 +981,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   49-
 
-        If CType(Radio_P67_01_Si, RadioButton).Checked Then
+        If Radio_P67_01_Si.Checked Then
 
             ' 5_1_2 clauses raise mostrarSubseccion1 and mostrarSubseccion2 but not
             ' mostrarSubseccion11. The 5_1_1 heading appears only if some 5_1_1 clause also
@@ -1000,7 +1000,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   50-
 
-        If CType(Radio_P67_02_Si, RadioButton).Checked Then
+        If Radio_P67_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1016,7 +1016,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   51-
 
-        If CType(Radio_P67_03_Si, RadioButton).Checked Then
+        If Radio_P67_03_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1032,7 +1032,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   52-
 
-        If CType(Radio_P67_04_Si, RadioButton).Checked Then
+        If Radio_P67_04_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1048,7 +1048,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   53-
 
-        If CType(Radio_P68_01_Si, RadioButton).Checked Then
+        If Radio_P68_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1064,7 +1064,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   54-
 
-        If CType(Radio_P68_02_Si, RadioButton).Checked Then
+        If Radio_P68_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1080,9 +1080,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   55-
 
-        If CType(Radio_P69_01_Si, RadioButton).Checked Then
+        If Radio_P69_01_Si.Checked Then
 
-            If CType(Radio_P69_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P69_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1098,7 +1098,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   56-
 
-            If CType(Radio_P69_01_Si_02_Si, RadioButton).Checked Then
+            If Radio_P69_01_Si_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1116,10 +1116,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   57-
 
-        If CType(Radio_P70_01_Si, RadioButton).Checked Then
+        If Radio_P70_01_Si.Checked Then
 
             ' ORDEN 57 to 64 require Radio_P70_01_Si; the P71 and P72 answers count only then.
-            If CType(Radio_P71_01_Si, RadioButton).Checked Then
+            If Radio_P71_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1137,7 +1137,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   58-
 
-            If CType(Radio_P71_02_Si, RadioButton).Checked Then
+            If Radio_P71_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1155,7 +1155,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   59-
 
-            If CType(Radio_P71_03_Si, RadioButton).Checked Then
+            If Radio_P71_03_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1173,7 +1173,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   60-
 
-            If CType(Radio_P71_04_Si, RadioButton).Checked Then
+            If Radio_P71_04_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1191,8 +1191,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   61-
 
-            If CType(Radio_P72_01_Si, RadioButton).Checked And _
-                CType(Radio_P72_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P72_01_Si.Checked And _
+                Radio_P72_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1210,7 +1210,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   62-
 
-            If CType(Radio_P72_02_Si, RadioButton).Checked Then
+            If Radio_P72_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1228,7 +1228,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   63-
 
-            If CType(Radio_P72_03_Si, RadioButton).Checked Then
+            If Radio_P72_03_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1246,7 +1246,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   64-
 
-            If CType(Radio_P72_04_Si, RadioButton).Checked Then
+            If Radio_P72_04_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1266,10 +1266,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   65-
 
-        If CType(Radio_P73_01_Si, RadioButton).Checked Then
+        If Radio_P73_01_Si.Checked Then
 
             ' ORDEN 65 to 72 require Radio_P73_01_Si; the P74 and P75 answers count only then.
-            If CType(Radio_P74_01_Si, RadioButton).Checked Then
+            If Radio_P74_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1287,7 +1287,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   66-
 
-            If CType(Radio_P74_02_Si, RadioButton).Checked Then
+            If Radio_P74_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1305,7 +1305,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   67-
 
-            If CType(Radio_P74_03_Si, RadioButton).Checked Then
+            If Radio_P74_03_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1323,7 +1323,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   68-
 
-            If CType(Radio_P74_04_Si, RadioButton).Checked Then
+            If Radio_P74_04_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1341,7 +1341,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   69-
 
-            If CType(Radio_P75_01_Si, RadioButton).Checked Then
+            If Radio_P75_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1359,7 +1359,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   70-
 
-            If CType(Radio_P75_02_Si, RadioButton).Checked Then
+            If Radio_P75_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1377,7 +1377,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   71-
 
-            If CType(Radio_P75_03_Si, RadioButton).Checked Then
+            If Radio_P75_03_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1395,8 +1395,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   72-
 
-            If CType(Radio_P75_04_Si, RadioButton).Checked And _
-                CType(Radio_P75_04_Si_01_Si, RadioButton).Checked Then
+            If Radio_P75_04_Si.Checked And _
+                Radio_P75_04_Si_01_Si.Checked Then
 
                 ' Yes with follow-up Si gives 2_08, and yes with follow-up No gives 2_09. If both
                 ' follow-ups read as checked, only 2_08 is written. Yes with neither follow-up
@@ -1413,8 +1413,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
                 resultado = resultado & "<db_hs_s4_5_1_3_1_2_08>" & leer_arquivo_resx("db_hs_s4_5_1_3_1_2_08", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_5_1_3_1_2_08>"
 
-            ElseIf CType(Radio_P75_04_Si, RadioButton).Checked And _
-                CType(Radio_P75_04_Si_01_No, RadioButton).Checked Then
+            ElseIf Radio_P75_04_Si.Checked And _
+                Radio_P75_04_Si_01_No.Checked Then
 
                 mostrarSeccion = True
 
@@ -1434,10 +1434,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   73-
 
-        If CType(Radio_P76_01_Si, RadioButton).Checked Then
+        If Radio_P76_01_Si.Checked Then
 
             ' ORDEN 73 to 83 require Radio_P76_01_Si; the P77, P78 and P79 answers count only then.
-            If CType(Radio_P77_01_Si, RadioButton).Checked Then
+            If Radio_P77_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1455,7 +1455,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   74-
 
-            If CType(Radio_P77_02_Si, RadioButton).Checked Then
+            If Radio_P77_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1473,7 +1473,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   75-
 
-            If CType(Radio_P77_03_Si, RadioButton).Checked Then
+            If Radio_P77_03_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1495,7 +1495,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   76-
 
-            If CType(Radio_P77_04_Si, RadioButton).Checked Then
+            If Radio_P77_04_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1513,7 +1513,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   77-
 
-            If CType(Radio_P78_01_Si, RadioButton).Checked Then
+            If Radio_P78_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1531,7 +1531,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   78-
 
-            If CType(Radio_P78_02_Si, RadioButton).Checked Then
+            If Radio_P78_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1549,7 +1549,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   79-
 
-            If CType(Radio_P78_03_Si, RadioButton).Checked Then
+            If Radio_P78_03_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1567,7 +1567,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   80-
 
-            If CType(Radio_P78_04_Si, RadioButton).Checked Then
+            If Radio_P78_04_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1585,8 +1585,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   81-
 
-            If CType(Radio_P79_01_Si, RadioButton).Checked And _
-                CType(Radio_P79_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P79_01_Si.Checked And _
+                Radio_P79_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1604,8 +1604,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   82-
 
-            If CType(Radio_P79_02_Si, RadioButton).Checked And _
-                CType(Ckb_P79_01, CheckBox).Checked Then
+            If Radio_P79_02_Si.Checked And _
+                Ckb_P79_01.Checked Then
 
                 ' ORDEN 82 and 83 share Radio_P79_02_Si. Each ticked checkbox adds its own clause,
                 ' 3_09 before 3_10, and ticking neither adds nothing.
@@ -1625,8 +1625,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   83-
 
-            If CType(Radio_P79_02_Si, RadioButton).Checked And _
-                CType(Ckb_P79_02, CheckBox).Checked Then
+            If Radio_P79_02_Si.Checked And _
+                Ckb_P79_02.Checked Then
 
                 mostrarSeccion = True
 
@@ -1646,7 +1646,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   84-
 
-        If CType(Radio_P80_01_Si, RadioButton).Checked Then
+        If Radio_P80_01_Si.Checked Then
 
             ' mostrarSubseccion31 stays unset here, because heading 5_1_3_2 is checked directly
             ' under 5_1_3.
@@ -1663,13 +1663,13 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             ' Radio_P81_02_Si is tested before Radio_P81_01_Si, so 3_2_02 comes before 3_2_03. Neither
             ' P81 answer counts unless Radio_P80_01_Si is checked. Both clauses rely on the flags
             ' raised just above.
-            If CType(Radio_P81_02_Si, RadioButton).Checked Then
+            If Radio_P81_02_Si.Checked Then
 
                 resultado = resultado & "<db_hs_s4_5_1_3_2_02>" & leer_arquivo_resx("db_hs_s4_5_1_3_2_02", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_5_1_3_2_02>"
 
             End If
 
-            If CType(Radio_P81_01_Si, RadioButton).Checked Then
+            If Radio_P81_01_Si.Checked Then
 
                 resultado = resultado & "<db_hs_s4_5_1_3_2_03>" & leer_arquivo_resx("db_hs_s4_5_1_3_2_03", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_5_1_3_2_03>"
 
@@ -1679,7 +1679,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   85-
 
-        If CType(Radio_P80_02_Si, RadioButton).Checked Then
+        If Radio_P80_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1697,8 +1697,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   86-
 
-        If CType(Radio_P80_03_Si, RadioButton).Checked And _
-            CType(Radio_P80_03_Si_01_Si, RadioButton).Checked Then
+        If Radio_P80_03_Si.Checked And _
+            Radio_P80_03_Si_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1714,11 +1714,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   87-
 
-        If CType(Radio_P82_01_Si, RadioButton).Checked Then
+        If Radio_P82_01_Si.Checked Then
 
             ' ORDEN 87 to 91 require Radio_P82_01_Si. They write keys 3_3_03, 04, 05, 01 and 02, in
             ' that order.
-            If CType(Radio_P82_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P82_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1734,7 +1734,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   88-
 
-            If CType(Radio_P82_01_Si_02_Si, RadioButton).Checked Then
+            If Radio_P82_01_Si_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1750,8 +1750,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   89-
 
-            If CType(Radio_P83_01_Si, RadioButton).Checked And _
-                CType(Radio_P83_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P83_01_Si.Checked And _
+                Radio_P83_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1767,8 +1767,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   90-
 
-            If CType(Radio_P83_02_Si, RadioButton).Checked And _
-                CType(Radio_P83_02_Si_01_Si, RadioButton).Checked Then
+            If Radio_P83_02_Si.Checked And _
+                Radio_P83_02_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1784,8 +1784,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   91-
 
-            If CType(Radio_P83_02_Si, RadioButton).Checked And _
-                CType(Radio_P83_02_Si_02_Si, RadioButton).Checked Then
+            If Radio_P83_02_Si.Checked And _
+                Radio_P83_02_Si_02_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1803,7 +1803,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   92-
 
-        If CType(Radio_P84_01_Si, RadioButton).Checked Then
+        If Radio_P84_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1817,7 +1817,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   93-
 
-        If CType(Radio_P84_02_Si, RadioButton).Checked Then
+        If Radio_P84_02_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1831,7 +1831,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   94-
 
-        If CType(Radio_P84_03_Si, RadioButton).Checked Then
+        If Radio_P84_03_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -1845,8 +1845,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   95-
 
-        If CType(Radio_P84_04_Si, RadioButton).Checked And _
-            CType(Radio_P84_04_Si_01_Si, RadioButton).Checked Then
+        If Radio_P84_04_Si.Checked And _
+            Radio_P84_04_Si_01_Si.Checked Then
 
             ' Yes with follow-up Si gives 4_02, and yes with follow-up No gives 4_03. Either one
             ' lands after 4_01, 4_04 and 4_05, which ORDEN 92 to 94 have already written.
@@ -1858,8 +1858,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             resultado = resultado & "<db_hs_s4_5_1_4_02>" & leer_arquivo_resx("db_hs_s4_5_1_4_02", idiomaToInt, "Textos_xml_DB_HS4", True) & "</db_hs_s4_5_1_4_02>"
 
-        ElseIf CType(Radio_P84_04_Si, RadioButton).Checked And _
-            CType(Radio_P84_04_Si_01_No, RadioButton).Checked Then
+        ElseIf Radio_P84_04_Si.Checked And _
+            Radio_P84_04_Si_01_No.Checked Then
 
             mostrarSeccion = True
 
@@ -1873,9 +1873,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   96-
 
-        If CType(Radio_P85_01_Si, RadioButton).Checked Then
+        If Radio_P85_01_Si.Checked Then
 
-            If CType(Radio_P85_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P85_01_Si_01_Si.Checked Then
 
                 ' ORDEN 96 to 98 require Radio_P85_01_Si. The _02_B and _02_C answers each need
                 ' their own _01_Si to add text.
@@ -1893,8 +1893,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   97-
 
-            If CType(Radio_P85_01_Si_02_B, RadioButton).Checked And _
-                CType(Radio_P85_01_Si_02_B_01_Si, RadioButton).Checked Then
+            If Radio_P85_01_Si_02_B.Checked And _
+                Radio_P85_01_Si_02_B_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1910,8 +1910,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   98-
 
-            If CType(Radio_P85_01_Si_02_C, RadioButton).Checked And _
-              CType(Radio_P85_01_Si_02_C_01_Si, RadioButton).Checked Then
+            If Radio_P85_01_Si_02_C.Checked And _
+              Radio_P85_01_Si_02_C_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1929,9 +1929,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   99-
 
-        If CType(Radio_P86_01_Si, RadioButton).Checked Then
+        If Radio_P86_01_Si.Checked Then
 
-            If CType(Radio_P86_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P86_01_Si_01_Si.Checked Then
 
                 ' ORDEN 99 to 103 require Radio_P86_01_Si. That includes ORDEN 102 and 103, whose
                 ' P87 answers are ignored unless P86_01 is yes.
@@ -1949,8 +1949,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   100-
 
-            If CType(Radio_P86_01_Si_02_B, RadioButton).Checked And _
-                CType(Radio_P86_01_Si_02_B_01_Si, RadioButton).Checked Then
+            If Radio_P86_01_Si_02_B.Checked And _
+                Radio_P86_01_Si_02_B_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1966,8 +1966,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   101-
 
-            If CType(Radio_P86_01_Si_02_C, RadioButton).Checked And _
-                 CType(Radio_P86_01_Si_02_C_01_Si, RadioButton).Checked Then
+            If Radio_P86_01_Si_02_C.Checked And _
+                 Radio_P86_01_Si_02_C_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -1983,8 +1983,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   102-
 
-            If CType(Radio_P87_01_Si, RadioButton).Checked And _
-                   CType(Radio_P87_01_Si_01_Si, RadioButton).Checked Then
+            If Radio_P87_01_Si.Checked And _
+                   Radio_P87_01_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -2000,8 +2000,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
             'ORDEN   103-
 
-            If CType(Radio_P87_02_Si, RadioButton).Checked And _
-             CType(Radio_P87_02_Si_01_Si, RadioButton).Checked Then
+            If Radio_P87_02_Si.Checked And _
+             Radio_P87_02_Si_01_Si.Checked Then
 
                 mostrarSeccion = True
 
@@ -2019,7 +2019,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   104-
 
-        If CType(Radio_P88_01_Si, RadioButton).Checked Then
+        If Radio_P88_01_Si.Checked Then
 
             mostrarSeccion = True
 
@@ -2038,7 +2038,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
 
         'ORDEN   105-
 
-        If CType(Radio_P88_02_Si, RadioButton).Checked Then
+        If Radio_P88_02_Si.Checked Then
 
             mostrarSeccion = True
 
