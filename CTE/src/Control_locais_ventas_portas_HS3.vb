@@ -158,7 +158,7 @@ Public Class Control_locais_ventas_portas_HS3
         AddHandler _controis(_num_elementos).Evento_modificouse, AddressOf Handles_Cambiou_o_control_seleccionado
         AddHandler _controis(_num_elementos).Evento_elemento_seleccionado, AddressOf Handles_Cambiou_o_elemento_seleccionado
 
-        _controis(_num_elementos).Location = CType(sup, System.Drawing.Point)
+        _controis(_num_elementos).Location = sup
         _controis(_num_elementos).Seleccionado = True
         _controis(_num_elementos).Txt_01.Focus()
 

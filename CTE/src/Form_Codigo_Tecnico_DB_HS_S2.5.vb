@@ -124,7 +124,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S2
             Dim bmp As Bitmap
             Dim st_imaxe As System.IO.Stream = Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(sArquivo)
             bmp = New Bitmap(st_imaxe)
-            Formulario_para_imaxe.Imaxe = CType(bmp, System.Drawing.Image)
+            Formulario_para_imaxe.Imaxe = bmp
             Formulario_para_imaxe.TituloFormulario = ""
             Formulario_para_imaxe.TituloImaxe = sTexto_imaxe
             Formulario_para_imaxe.ShowDialog()
