@@ -235,9 +235,7 @@ Public Class form_tipo_cerr_particion_interior
             areas_ref = 4
         End If
 
-        Dim valor As Double = obter_valor_B(tipo, caso, areas_ref, "DB_HE_peches_Tabla_E7")
-
-        Return valor
+        Return obter_valor_B(tipo, caso, areas_ref, "DB_HE_peches_Tabla_E7")
 
     End Function
 
