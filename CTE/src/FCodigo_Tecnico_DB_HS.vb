@@ -398,14 +398,14 @@ Public Class FCodigo_Tecnico_DB_HS
         Dim fich_resultado As String
         Dim fich_resultado_original As String
         Dim fich_resultado_acentos As String
-        Dim purxativo_rtf As String
+        Dim texto_rtf As String
 
         Dim clase_xml As New funciones.clase_xml(Me._conexionP, Me._conexionCat, Me._ruta_proxecto, Me.idioma, Nothing)
         fich_resultado_original = Fichero
 
-        ' purxativo_rtf starts as Nothing. In VB string concatenation Nothing acts as an empty
+        ' texto_rtf starts as Nothing. In VB string concatenation Nothing acts as an empty
         ' string, so += works here.
-        purxativo_rtf += "<titulo_rtf>" & _
+        texto_rtf += "<titulo_rtf>" & _
             funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("titulo_DB_HS", False, MsgBoxStyle.Information, "")) _
             & "</titulo_rtf>"
 
@@ -413,7 +413,7 @@ Public Class FCodigo_Tecnico_DB_HS
         If Radio_P01_Si.Checked = True Then
             If Radio_01_asistencia.Checked = True Then
                 Fichero = "plantilla_DB_SI"
-                purxativo_rtf += "<texto_rtf>" & _
+                texto_rtf += "<texto_rtf>" & _
                     leer_arquivo_resx("introduccion_01", CType(Me.idiomaToInt, Idiomas.IdiomasUtilidades.Idiomas), "textos_xml_db_hs", True) _
                     & "</texto_rtf>"
             ElseIf Radio_01_texto.Checked = True Then
@@ -423,7 +423,7 @@ Public Class FCodigo_Tecnico_DB_HS
             End If
         ElseIf Radio_P01_No.Checked = True Then
             Fichero = "plantilla_DB_SI"
-            purxativo_rtf += "<texto_rtf>" & _
+            texto_rtf += "<texto_rtf>" & _
                 funciones.funciones.pasar_texto_a_texto_xml_rtf(mostrar_mensaje("texto_DB_HS_01", False, MsgBoxStyle.Information, "")) _
                 & "</texto_rtf>"
         End If
@@ -438,8 +438,8 @@ Public Class FCodigo_Tecnico_DB_HS
         sw_RTF.WriteLine("      <?xml-stylesheet href=""" & Fichero & ".xslt"" type=""text/xsl""?>")
         sw_RTF.WriteLine(" <informe> ")
         ' Accent conversion runs on the whole body once it is assembled, not on each fragment.
-        purxativo_rtf = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(purxativo_rtf)
-        sw_RTF.WriteLine(purxativo_rtf)
+        texto_rtf = funciones.funciones.pasar_texto_a_texto_xml_rtf_acentos(texto_rtf)
+        sw_RTF.WriteLine(texto_rtf)
         sw_RTF.WriteLine(" </informe> ")
 
         sw_RTF.Close()
