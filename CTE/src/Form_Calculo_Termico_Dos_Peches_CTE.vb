@@ -666,8 +666,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
             _peche.Kc = Me.Kc
             ' Showing U in WinLabel11 fires WinLabel11_TextChanged, which derives the R label from
             ' this text.
-            Dim s2 As String = Format(Me.Kc, "##,##0.00###")
-            Me.WinLabel11.Text = s2
+            Me.WinLabel11.Text = Format(Me.Kc, "##,##0.00###")
         End If
 
 
@@ -695,8 +694,7 @@ Partial Public Class Form_Calculo_Termico_Dos_Peches_CTE
     ''' </summary>
     Private Sub cargar_he_y_hi(ByVal val_he As Double, ByVal val_hi As Double)
         If Me.peche_Rse_Rsi_definidas = False Then
-            Dim val As Double = val_hi
-            Select Case val
+            Select Case val_hi
                 Case 0.13
                     Me.Control_radio_flat1.Checked = True
                 Case 0.1

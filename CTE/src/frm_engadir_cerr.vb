@@ -32,8 +32,7 @@ Public Class frm_engadir_cerr
         Call Global.funciones.funciones.compruebaExisteTabla("cerramiento_CTE", oConn_p, "(nombre text(255)NOT NULL,num_materiales int,Kc double,sRutaImaxe text NULL,he double,hi double,espesor text(50),densidad text(50),Decibelios text(50),Tipo text(50))")
         Dim ds As DataSet
         Dim sql As String
-        Dim oConn As OleDb.OleDbConnection = oConn_p
-        acceso_bd.conexion = oConn
+        acceso_bd.conexion = oConn_p
         sql = "Select * from cerramiento_CTE"
         ds = acceso_bd.ejecuta_consulta(sql, error_txt)
         ' On a query error the list stays empty.
