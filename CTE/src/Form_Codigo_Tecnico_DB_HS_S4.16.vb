@@ -69,7 +69,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Dim titulo_alt As String = ""
         Dim descripcion As String = ""
 
-        Control_informacion_P48_01.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P48_01.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P48_02
 
@@ -81,7 +81,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P48_02.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P48_02.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P48_03
 
@@ -91,7 +91,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P48_03.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P48_03.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P48_04
 
@@ -101,7 +101,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P48_04.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P48_04.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -363,7 +363,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Dim titulo_alt As String = ""
         Dim descripcion As String = ""
 
-        Control_informacion_P71_01.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P71_01.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     'P73_01. Dimensionado y trazado de las conducciones
@@ -552,7 +552,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Dim titulo_alt As String = ""
         Dim descripcion As String = ""
 
-        Control_informacion_P88_01.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P88_01.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P88_02
 
@@ -562,7 +562,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P88_02.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P88_02.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -581,7 +581,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Dim titulo_alt As String = ""
         Dim descripcion As String = ""
 
-        Control_informacion_P89_01.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P89_01.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P89_02
 
@@ -591,7 +591,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P89_02.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P89_02.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P89_03
 
@@ -601,7 +601,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P89_03.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P89_03.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P89_04
 
@@ -611,7 +611,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P89_04.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P89_04.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -629,7 +629,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Dim titulo_alt As String = ""
         Dim descripcion As String = ""
 
-        Control_informacion_P90_01.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P90_01.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
     ''' <summary>
@@ -646,7 +646,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         Dim titulo_alt As String = ""
         Dim descripcion As String = ""
 
-        Control_informacion_P91_01.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P91_01.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
         rutas_rtf_recurso = RTF_P91_02
 
@@ -656,7 +656,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
         titulo_alt = ""
         descripcion = ""
 
-        Control_informacion_P91_02.Cargar_RTF(stream, 0, titulo, titulo_alt, descripcion, 1)
+        Control_informacion_P91_02.Cargar_RTF(stream, System.Windows.Forms.RichTextBoxStreamType.RichText, titulo, titulo_alt, descripcion, controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
