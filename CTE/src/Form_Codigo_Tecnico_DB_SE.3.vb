@@ -270,14 +270,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     Private Sub Cargar_idioma_Panel_01(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
 
         ' Help text for this panel in the given language.
-        Control_informacion_P01_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
+        Control_informacion_P01_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01_01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
     Private Sub Cargar_idioma_Panel_DB_SE_01(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
-        Control_informacion_pnl01_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
-        Control_informacion_pnl01_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
-        Control_informacion_pnl01_03.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P03 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
+        Control_informacion_pnl01_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P01 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_pnl01_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P02 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_pnl01_03.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P03 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 
@@ -381,9 +381,9 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     End Sub
 
     Private Sub Cargar_idioma_Panel_DB_SE_02(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
-        Control_informacion_pnl02_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P04 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
-        Control_informacion_pnl02_03.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P05 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
-        Control_informacion_pnl02_04.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
+        Control_informacion_pnl02_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P04 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_pnl02_03.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P05 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_pnl02_04.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P06 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 
 #End Region
@@ -457,8 +457,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     End Sub
 
     Private Sub Cargar_idioma_Panel_DB_SE_03(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
-        Control_informacion_pnl03_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P07 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
-        Control_informacion_pnl03_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P08 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
+        Control_informacion_pnl03_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P07 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_pnl03_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P08 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
 
     End Sub
 #End Region
@@ -529,8 +529,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
     End Sub
 
     Private Sub Cargar_idioma_Panel_DB_SE_04(ByVal idioma As Idiomas.IdiomasUtilidades.Idiomas)
-        Control_informacion_pnl04_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P09 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
-        Control_informacion_pnl04_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P10 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", CType(1, controles.Form_Informacion_Rtf.visualizar_rtf))
+        Control_informacion_pnl04_01.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P09 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
+        Control_informacion_pnl04_02.Cargar_RTF(Idiomas.IdiomasUtilidades.Get_Stream_Recurso_Incrustado(RTF_P10 + Idiomas.IdiomasUtilidades.get_extenxion_rtf_del_idioma(idioma)), RichTextBoxStreamType.RichText, "", "", "", controles.Form_Informacion_Rtf.visualizar_rtf.ata_que_se_peche)
     End Sub
 #End Region
 
