@@ -98,7 +98,6 @@ Partial Public Class Form_DB_HE
 	
 	Private Function xml_estructuras_ficha1_tipos(ByVal carga As String, ByVal tipo As Tipo_Paramento_Peche) As String
 		
-		Dim estructura_informe As String = ""
 		Dim array_elegido As Tipos_de_datos.Estructuras.paramentos_peches()
 		Dim tag_tipo As String = ""
 		
@@ -212,8 +211,7 @@ Partial Public Class Form_DB_HE
 			Return Nothing
 		End If
 		
-		estructura_informe = xml_estructuras_ficha1_carga_tipo(carga, array_elegido, tag_tipo)
-		Return estructura_informe
+		Return xml_estructuras_ficha1_carga_tipo(carga, array_elegido, tag_tipo)
 	End Function
 	
 	''' <summary>

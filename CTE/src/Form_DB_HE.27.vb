@@ -70,7 +70,6 @@ Partial Public Class Form_DB_HE
     ''' <param name="oParamento">Tipo de peche</param>
     ''' <returns>estructura de datos</returns>
     Private Function cerramiento_suelo_contacto_terreno(ByRef oParamento As paramentos_peches) As peche
-        Dim cerramiento As peche
         Dim cerramiento_baixo_terreo_chan As peche
 
         Dim elemento As String = "exterior"
@@ -103,8 +102,7 @@ Partial Public Class Form_DB_HE
         End If
         ' If sTipo is non-empty but contains none of the three keywords, no branch assigns
         ' cerramiento_baixo_terreo_chan, and its default value is returned.
-        cerramiento = cerramiento_baixo_terreo_chan
-        Return cerramiento
+        Return cerramiento_baixo_terreo_chan
     End Function
 
     ''' <summary>
@@ -212,7 +210,6 @@ Partial Public Class Form_DB_HE
     ''' <param name="oParamento">Datos do cerramento</param>
     ''' <returns>Estructura de datos</returns>
     Private Function editar_cerramiento_suelo_contacto_terreno(ByRef oParamento As paramentos_peches) As peche
-        Dim cerramiento As peche
         Dim cerramiento_baixo_terreo_chan As peche
 
         Dim elemento As String = "exterior"
@@ -250,8 +247,7 @@ Partial Public Class Form_DB_HE
             Exit Function
         End If
         ' A type that matches no keyword returns the default peche.
-        cerramiento = cerramiento_baixo_terreo_chan
-        Return cerramiento
+        Return cerramiento_baixo_terreo_chan
     End Function
 
     ''' <summary>

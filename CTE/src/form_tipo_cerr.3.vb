@@ -81,7 +81,6 @@ Partial Public Class form_tipo_cerr
         Dim tipo, caso As Integer
         Dim areas As Double 'entre 0 e 3 pero almacena el perimetro a efectos de busqueda en la BBDD e caso de sair do rango ben debido a ter unha particion moi pequena ben debido a ser moi grande
         Dim relacion_areas As Double
-        Dim B As Double
 
         tipo = obter_tipo()
         caso = obter_caso()
@@ -108,8 +107,7 @@ Partial Public Class form_tipo_cerr
         ElseIf relacion_areas > 3.0 Then
             areas = 4.0  'Valor 4.0 para buscar en la BBDD con el valor 3
         End If
-        B = obter_valor_B(tipo, caso, areas, "DB_HE_peches_Tabla_E7")
-        Return B
+        Return obter_valor_B(tipo, caso, areas, "DB_HE_peches_Tabla_E7")
     End Function
     Private Function obter_tipo() As Integer
         Dim tipo As Integer = 0
@@ -460,7 +458,7 @@ Partial Public Class form_tipo_cerr
         Dim sql As String
 
 
-        Dim U11, U12, U22, U21, U As Double
+        Dim U11, U12, U22, U21 As Double
 
         ' Same comma-to-point conversion as in obter_valor_B. The optional otros text is
         ' appended unchanged as an extra SQL condition and is empty by default.
@@ -493,9 +491,7 @@ Partial Public Class form_tipo_cerr
                 U22 = data_tabla.Tables(0).Rows(0).Item("valor")
             End If
         End If
-        U = interpola_valores(valor_B, valor_Ra, U11, U12, U21, U22, valor_inf_B, valor_sup_B, valor_inf_Ra, valor_sup_Ra)
-
-        Return U
+        Return interpola_valores(valor_B, valor_Ra, U11, U12, U21, U22, valor_inf_B, valor_sup_B, valor_inf_Ra, valor_sup_Ra)
 
     End Function
 

@@ -166,7 +166,6 @@ Partial Public Class form_tipo_cerr
         Dim iCaso_camara_fechada As Integer
         Dim area_relacion As Double
         Dim areas As Double
-        Dim resultado As Double
 
         iTipo_camara = obter_tipo_camara_san_E131() 'devolve o tipo de espacio no habitable 1,2,3
         iCaso_camara_fechada = obter_caso_camara_san_E131() 'devolve o o caso para seleccionar os valores 1 ou 2
@@ -196,8 +195,7 @@ Partial Public Class form_tipo_cerr
         ' The lookup key is the space type (1-3), the airtightness case (1-2) and the rounded area
         ' column. Type is 0 when no radio is checked, and case is 0 when no airtightness level is
         ' chosen.
-        resultado = obter_valor_B(iTipo_camara, iCaso_camara_fechada, area_relacion, "DB_HE_peches_Tabla_E7")
-        Return resultado
+        Return obter_valor_B(iTipo_camara, iCaso_camara_fechada, area_relacion, "DB_HE_peches_Tabla_E7")
     End Function
 
     Private Function obter_tipo_camara_san_E131() As Integer
