@@ -311,17 +311,17 @@ Partial Public Class Form_DB_HE
         pnl_HE_Titulo_seccion5.Tag = 9
         paneles(10) = pnl_HE_Seccion5_1
 
-        Dim obt_imai As Integer
+        Dim i As Integer
 
         ' With no accept button, Enter does not trigger a default button on this form.
         Me.AcceptButton = Nothing
         ' Every slot is read here, so all eleven must be filled above or this loop dereferences
         ' Nothing. All panels are stacked at (20, 32) and hidden; only panel 0 is shown
         ' afterwards.
-        For obt_imai = 0 To paneles.Length - 1
-            paneles(obt_imai).Visible = False
-            paneles(obt_imai).Top = 32
-            paneles(obt_imai).Left = 20
+        For i = 0 To paneles.Length - 1
+            paneles(i).Visible = False
+            paneles(i).Top = 32
+            paneles(i).Left = 20
         Next
 
         paneles(0).Visible = True

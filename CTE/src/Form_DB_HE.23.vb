@@ -22,7 +22,7 @@ Partial Public Class Form_DB_HE
     ''' </summary>
     Private Sub cargar_peches_huecos_N(ByVal tabla As String, ByVal array_alta() As Tipos_de_datos.Estructuras.paramentos_peches, ByVal array_baja() As Tipos_de_datos.Estructuras.paramentos_peches)
 
-        Dim iowa As Integer
+        Dim i As Integer
         Dim k As Integer
         Dim ds As DataSet
         Dim sql As String
@@ -35,11 +35,11 @@ Partial Public Class Form_DB_HE
 
             ' Runs only when the query reported no error. An empty result leaves array_alta
             ' untouched.
-            For iowa = 0 To ds.Tables(0).Rows.Count - 1
+            For i = 0 To ds.Tables(0).Rows.Count - 1
 
                 ' The stored index is used as the slot directly. A row whose indice is past the
                 ' array's upper bound throws here.
-                k = ds.Tables(0).Rows(iowa).Item("indice")
+                k = ds.Tables(0).Rows(i).Item("indice")
 
                 With array_alta(k)
 
@@ -49,27 +49,27 @@ Partial Public Class Form_DB_HE
                     ReDim array_alta(k).peches_ocos.peches(1)
 
 
-                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche1")) <> "" Then
-                        array_alta(k).peches_ocos.peches(0) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche1"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(i).Item("nome_peche1")) <> "" Then
+                        array_alta(k).peches_ocos.peches(0) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(i).Item("nome_peche1"), oconn_P)
 
 
                     End If
 
-                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche2")) <> "" Then
-                        array_alta(k).peches_ocos.peches(1) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche2"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(i).Item("nome_peche2")) <> "" Then
+                        array_alta(k).peches_ocos.peches(1) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(i).Item("nome_peche2"), oconn_P)
 
                     End If
 
 
-                    array_alta(k).peches_ocos.nome = ds.Tables(0).Rows(iowa).Item("Nome")
+                    array_alta(k).peches_ocos.nome = ds.Tables(0).Rows(i).Item("Nome")
 
 
-                    array_alta(k).peches_ocos.FM = ds.Tables(0).Rows(iowa).Item("FM")
-                    array_alta(k).peches_ocos.Factor_sombra = ds.Tables(0).Rows(iowa).Item("factor_sombra")
-                    array_alta(k).peches_ocos.g = ds.Tables(0).Rows(iowa).Item("g")
-                    array_alta(k).peches_ocos.Absortividad = ds.Tables(0).Rows(iowa).Item("absortividad")
+                    array_alta(k).peches_ocos.FM = ds.Tables(0).Rows(i).Item("FM")
+                    array_alta(k).peches_ocos.Factor_sombra = ds.Tables(0).Rows(i).Item("factor_sombra")
+                    array_alta(k).peches_ocos.g = ds.Tables(0).Rows(i).Item("g")
+                    array_alta(k).peches_ocos.Absortividad = ds.Tables(0).Rows(i).Item("absortividad")
 
-                    array_alta(k).peches_ocos.creado = ds.Tables(0).Rows(iowa).Item("creado")
+                    array_alta(k).peches_ocos.creado = ds.Tables(0).Rows(i).Item("creado")
 
 
                 End With
@@ -85,34 +85,34 @@ Partial Public Class Form_DB_HE
 
         If error_txt = "" Then
 
-            For iowa = 0 To ds.Tables(0).Rows.Count - 1
+            For i = 0 To ds.Tables(0).Rows.Count - 1
 
-                k = ds.Tables(0).Rows(iowa).Item("indice")
+                k = ds.Tables(0).Rows(i).Item("indice")
 
                 With array_baja(k)
 
                     ReDim array_baja(k).peches_ocos.peches(1)
 
 
-                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche1")) <> "" Then
-                        array_baja(k).peches_ocos.peches(0) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche1"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(i).Item("nome_peche1")) <> "" Then
+                        array_baja(k).peches_ocos.peches(0) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(i).Item("nome_peche1"), oconn_P)
 
                     End If
 
-                    If funciones.funciones.FixNull(ds.Tables(0).Rows(iowa).Item("nome_peche2")) <> "" Then
-                        array_baja(k).peches_ocos.peches(1) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(iowa).Item("nome_peche2"), oconn_P)
+                    If funciones.funciones.FixNull(ds.Tables(0).Rows(i).Item("nome_peche2")) <> "" Then
+                        array_baja(k).peches_ocos.peches(1) = funciones.funciones.cargar_cerramiento_CTE(ds.Tables(0).Rows(i).Item("nome_peche2"), oconn_P)
 
                     End If
 
 
-                    array_baja(k).peches_ocos.nome = ds.Tables(0).Rows(iowa).Item("Nome")
+                    array_baja(k).peches_ocos.nome = ds.Tables(0).Rows(i).Item("Nome")
 
-                    array_baja(k).peches_ocos.FM = ds.Tables(0).Rows(iowa).Item("FM")
-                    array_baja(k).peches_ocos.Factor_sombra = ds.Tables(0).Rows(iowa).Item("factor_sombra")
-                    array_baja(k).peches_ocos.g = ds.Tables(0).Rows(iowa).Item("g")
-                    array_baja(k).peches_ocos.Absortividad = ds.Tables(0).Rows(iowa).Item("absortividad")
+                    array_baja(k).peches_ocos.FM = ds.Tables(0).Rows(i).Item("FM")
+                    array_baja(k).peches_ocos.Factor_sombra = ds.Tables(0).Rows(i).Item("factor_sombra")
+                    array_baja(k).peches_ocos.g = ds.Tables(0).Rows(i).Item("g")
+                    array_baja(k).peches_ocos.Absortividad = ds.Tables(0).Rows(i).Item("absortividad")
 
-                    array_baja(k).peches_ocos.creado = ds.Tables(0).Rows(iowa).Item("creado")
+                    array_baja(k).peches_ocos.creado = ds.Tables(0).Rows(i).Item("creado")
 
 
                 End With
