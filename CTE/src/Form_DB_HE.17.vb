@@ -23,8 +23,6 @@ Partial Public Class Form_DB_HE
             ByVal orientacion As String, _
             ByVal cargaTermica As Tipo_carga_Termica)
 
-        Dim ua, ub, uc, ud, ue, uf As Tipo_carga_Termica
-
         ' valores(0) is read unconditionally below, so an empty array must stop here. A
         ' non-numeric item makes CDbl throw; if only valores(1) fails, the first limit is already
         ' stored but the label is left unchanged.

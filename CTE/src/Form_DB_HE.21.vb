@@ -33,12 +33,6 @@ Inherits formulario_resx.form_resx
                 ck_ficha2_baixa3.Checked = ods.Tables(0).Rows(0).Item("ck4")
                 ck_ficha2_baixa4.Checked = ods.Tables(0).Rows(0).Item("ck5")
 
-                Dim aa As Boolean = ck_ficha2_baixa1.Checked
-                Dim ab As Boolean = ck_ficha2_baixa2.Checked
-                Dim ac As Boolean = ck_ficha2_baixa6.Checked
-                Dim ad As Boolean = ck_ficha2_baixa3.Checked
-                Dim ae As Boolean = ck_ficha2_baixa4.Checked
-
                 tb_ficha2_baixa5.Text = FixNull(ods.Tables(0).Rows(0).Item("valor6"))
             End If
         End If
