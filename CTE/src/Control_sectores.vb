@@ -22,7 +22,7 @@ Public Class Control_sectores
     Private Ckb_situacions(4) As CheckBox
     Private Ccf_resistencias(4) As controles.control_combo_flat
     ' The messages of the uses in the order of Enumerados.sector_usos_previstos, as the sectors table
-    ' reads them (Form_Codigo_Tecnico_DB_SI.8.vb); those of the five situations of Estructuras.Sector,
+    ' reads them (Form_Codigo_Tecnico_DB_SI.XML_sectores_portas_locais.vb); those of the five situations of Estructuras.Sector,
     ' each with the fire resistance of the walls and ceilings that bound the sector (DB SI 1, table 1.2).
     Private Shared ReadOnly Usos() As String = {"recinto_uso_5", "recinto_uso_4", "sector_uso_comercial_xeral", "sector_uso_comercial_establecemento", "recinto_uso_6", "recinto_uso_8", "recinto_uso_3", "recinto_uso_2", "sector_uso_sen_uso"}
     Private Shared ReadOnly Situacions() As String = {"sector_situacion_01", "sector_situacion_02", "sector_situacion_03", "sector_situacion_04", "sector_situacion_05"}
