@@ -236,7 +236,7 @@ Partial Public Class frm_certificacion_solidez
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
         ' Month runs 1 to 12 and meses is indexed from 0. For month 3 this picks meses(2),
         ' "Marzo", giving "<municipio>, a <day> de Marzo de <year>".
-        texto = texto & "<lugar_fecha>" & Me.oData_set_general.Tables(0).Rows(0)("municipio") & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & Me.meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"
+        texto = texto & "<lugar_fecha>" & If(Me.oData_set_general.Tables(0).Rows.Count > 0, Me.oData_set_general.Tables(0).Rows(0)("municipio"), "") & ", a " & Me.DateTimePicker1.Value.Day.ToString & " de " & Me.meses(Me.DateTimePicker1.Value.Month - 1) & " de " & Me.DateTimePicker1.Value.Year.ToString & "</lugar_fecha>"
         texto = texto & "<local_funcion>" & Global.funciones.clase_xml.pasar_texto_a_texto_xml(Me.tb_destino_local.Text) & "</local_funcion>"
 
 

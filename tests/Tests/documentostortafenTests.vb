@@ -411,6 +411,17 @@ Public Class documentostortafenTests
     End Sub
 
     <Fact>
+    Public Sub O_certificado_de_solidez_garda_e_escribe_o_documento_sen_datos_xerais_da_obra()
+        principal.Novo_proxecto("Obra sen datos")
+        BD_temporal.Executar(principal.P(), "DELETE FROM Datos_Proyecto")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_9")
+        Escribir(f, "tb_destino_local", "oficina")
+        ' Before: Grabar stopped on the missing row, after saving and before the document.
+        Premer(f, "btn_grabar")
+        Assert.Contains("Local destinado a: oficina\par", Xerado("certificacion_solidez"))
+    End Sub
+
+    <Fact>
     Public Sub Os_demais_escritos_gardan_o_seu_estado_e_o_seu_documento_nomea_a_obra()
         principal.Novo_proxecto("Obra rematada")
         ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
