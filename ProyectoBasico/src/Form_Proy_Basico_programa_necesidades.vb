@@ -1104,6 +1104,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
             For nl = 0 To plantas(np).array_loc.Length - 1
                 plantas(np).array_loc(nl).tb_nombre.Text = ""
                 plantas(np).array_loc(nl).tb_superficie.Text = ""
+                plantas(np).array_loc(nl).id_local = 0
             Next
         Next
     End Sub
