@@ -1163,6 +1163,7 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
             For j = 0 To plantas(i).array_loc.Length - 1
                 plantas(i).array_loc(j).tb_nombre.Text = ""
                 plantas(i).array_loc(j).tb_superficie.Text = ""
+                plantas(i).array_loc(j).id_local = 0
             Next
         Next
 

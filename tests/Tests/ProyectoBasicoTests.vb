@@ -134,6 +134,21 @@ Public Class ProyectoBasicoTests
     End Sub
 
     <Fact>
+    Public Sub O_programa_de_necesidades_do_estudo_previo_garda_outra_vez_o_local_que_sobe_ao_borrar_o_primeiro()
+        principal.Novo_proxecto("Obra previa de dous locais")
+        Dim f As Form = principal.Abrir("lb_estudio_previo", "LinkLabel14")
+        Assert.IsType(Of Proyecto_Basico.Form_Proyecto_Basico_programa_necesidades)(f)
+        Locais(f, 0)(0).Text = "Cociña"
+        Locais(f, 0)(2).Text = "Salón"
+        Premer(f, "btn_grabar_datos")
+        ' The first room's name cleared and saved: the second moves up, and a second Grabar keeps it (before: it deleted it).
+        Locais(f, 0)(0).Text = ""
+        Premer(f, "btn_grabar_datos")
+        Premer(f, "btn_grabar_datos")
+        Assert.Equal("Salón", Locais(principal.Volver_abrir("lb_estudio_previo", "LinkLabel14"), 0)(0).Text)
+    End Sub
+
+    <Fact>
     Public Sub A_finca_e_o_seu_contorno_recarga_as_suas_caixas_despois_dos_antecedentes()
         principal.Novo_proxecto("Obra da finca")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "Lkl_antecedentes")
