@@ -129,7 +129,7 @@ Partial Public Class Form_DB_HE
 
         ' The recalculation runs after both the data slot and the on-screen slot are empty, so the
         ' removed element adds nothing to the totals.
-        calcula_valores_baja(datos_peches, True, ParamentoActual.sNombreGrupoParamentos)
+        calcula_valores_alta(datos_peches, True, ParamentoActual.sNombreGrupoParamentos)
 
         ' Characteristics and warnings are refreshed only after the recalculation, once the
         ' cleared slot is in place.
