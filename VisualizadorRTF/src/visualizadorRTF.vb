@@ -22,7 +22,7 @@ Public Class visualizadorRTF
     Private Sub lanza_rtf()
         Try
             ' fichero must be set before the form loads; any exception from Navigate is ignored.
-            wb.Navigate(fichero)
+            Me.Invoke(New MethodInvoker(Sub() wb.Navigate(fichero)))
         Catch er As Exception
 
         End Try
