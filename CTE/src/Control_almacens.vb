@@ -24,7 +24,7 @@ Public Class Control_almacens
                 If _elementos.Almacens.Length > 0 Then
                     Dim I As Integer
                     For I = 0 To _elementos.Almacens.Length - 1
-                        Engadir_elemento(_elementos.Almacens(I))
+                        Engadir_elemento(value.Almacens(I))
                     Next 'For I = 0 To _elementos.Almacens.Length - 1
 
                 End If

@@ -592,4 +592,13 @@ Public Class CTE_SITests
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
+    <Fact>
+    Public Sub Os_almacens_gardados_asignados_ao_control_estan_todos()
+        Using c As New CTE.Control_almacens
+            Dim a As New Tipos_de_datos.Estructuras.Item_almacens
+            a.Almacens = {c.Get_elemento_valeiro("Almacén 1"), c.Get_elemento_valeiro("Almacén 2")}
+            c.Almacens = a
+            Assert.Equal({"Almacén 1", "Almacén 2"}, c.Almacens.Almacens.Select(Function(x) x.sNome_almacen).ToArray())
+        End Using
+    End Sub
 End Class
