@@ -33,8 +33,8 @@ Partial Public Class Control_listado_sectores
     ''' <remarks></remarks>
     Private Sub Cargar_sectores_na_lista(ByVal sectores As Estructuras.Sectores)
         Dim punto As Point
-        ' A missing array leaves the list empty and Vacio unchanged.
-        If sectores.sectores Is Nothing Then Exit Sub
+        ' A missing or empty array leaves the list empty and Vacio unchanged.
+        If sectores.sectores Is Nothing OrElse sectores.sectores.Length = 0 Then Exit Sub
         num_sectores = 0
         _vacio = False
         ' num_sectores holds the last index, not the count: 3 sectors give 2, so ReDim makes slots

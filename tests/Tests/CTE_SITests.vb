@@ -601,4 +601,12 @@ Public Class CTE_SITests
             Assert.Equal({"Almacén 1", "Almacén 2"}, c.Almacens.Almacens.Select(Function(x) x.sNome_almacen).ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Un_listado_de_sectores_sen_sectores_queda_baleiro()
+        Using c As New CTE.Control_listado_sectores
+            c.sectores = New Tipos_de_datos.Estructuras.Sectores With {.sectores = New Tipos_de_datos.Estructuras.Sector() {}}
+            Assert.True(c.Vacio)
+        End Using
+    End Sub
 End Class
