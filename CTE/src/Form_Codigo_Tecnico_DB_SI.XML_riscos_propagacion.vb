@@ -413,11 +413,11 @@ Partial Class Form_Codigo_Tecnico_DB_SI
         ' taken. If neither flag is set, no cumpre_riscos_propagacion_vertical element is written
         ' at all, unlike the horizontal sections.
         If Cumpre_forxado_fachada And Cumpre_forxado_fachada_saint Then
-            AuxTexto &= "<cumpre_riscos_propagacion_vertical>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("cumpre_forxado_fachada_riscos_propagacion_vertical", idiomaToInt()) & "</cumpre_riscos_propagacion_vertical>"
-        ElseIf Cumpre_forxado_fachada Then
-            AuxTexto &= "<cumpre_riscos_propagacion_vertical>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("cumpre_forxado_fachada_sainte_riscos_propagacion_vertical", idiomaToInt()) & "</cumpre_riscos_propagacion_vertical>"
-        ElseIf Cumpre_forxado_fachada_saint Then
             AuxTexto &= "<cumpre_riscos_propagacion_vertical>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("cumpre_os_dous_riscos_propagacion_vertical", idiomaToInt()) & "</cumpre_riscos_propagacion_vertical>"
+        ElseIf Cumpre_forxado_fachada Then
+            AuxTexto &= "<cumpre_riscos_propagacion_vertical>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("cumpre_forxado_fachada_riscos_propagacion_vertical", idiomaToInt()) & "</cumpre_riscos_propagacion_vertical>"
+        ElseIf Cumpre_forxado_fachada_saint Then
+            AuxTexto &= "<cumpre_riscos_propagacion_vertical>" & Idiomas.IdiomasUtilidades.leer_arquivo_resx("cumpre_forxado_fachada_sainte_riscos_propagacion_vertical", idiomaToInt()) & "</cumpre_riscos_propagacion_vertical>"
         End If
 
 

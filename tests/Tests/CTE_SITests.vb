@@ -609,4 +609,17 @@ Public Class CTE_SITests
             Assert.True(c.Vacio)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Se_so_cumpre_o_encontro_forxado_fachada_o_documento_dio()
+        principal.Novo_proxecto("Obra SI vertical")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
+        CType(Programa.Control(f, "Radio_P01_Si"), RadioButton).Checked = True
+        ' Figure 1.7 (the slab-facade junction) exists and meets its requirements; figure 1.8 (with a projection) does not exist
+        For Each caixa As String In {"Ckb_existe_situacion", "Ckb_cumpre_requisitos"}
+            CType(Programa.Control(Programa.Control(f, "Control_riscos_propagacion_vertical1"), caixa), CheckBox).Checked = True
+        Next
+        Gardar(f)
+        Assert.Contains("Se cumple mediante el encuentro forjado-fachada.", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf")))
+    End Sub
 End Class
