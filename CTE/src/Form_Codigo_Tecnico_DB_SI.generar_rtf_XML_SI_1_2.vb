@@ -42,8 +42,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
             Ctrl_locais.Posicion_local_seleccionado & ", " & _
             Ctrl_portas_de_evacuacion.Posicion_porta_de_evacuacion_seleccionada & ", " & _
             Ctrl_escaleiras.Posicion_escaleira_seleccionada & ", " & _
-            _numero_de_persoas & ", " & _
-            _posicion_recinto_seleccionado & ", " & Ctrl_dotacions.Hai_xeral & ")"
+            Ctrl_recintos.Posicion_recinto_seleccionado & ", " & _
+            Ctrl_saidas_recintos.Posicion_recinto_seleccionado & ", " & Ctrl_dotacions.Hai_xeral & ")"
 
         ' Both statements run in order; a returned message is shown and stops the ones after it.
         For Each con As String In consulta

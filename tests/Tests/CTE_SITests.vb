@@ -622,4 +622,17 @@ Public Class CTE_SITests
         Gardar(f)
         Assert.Contains("Se cumple mediante el encuentro forjado-fachada.", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SI_esp_gen.rtf")))
     End Sub
+
+    <Fact>
+    Public Sub O_estado_gardado_do_DB_SI_ten_o_recinto_escollido()
+        principal.Novo_proxecto("Obra SI estado")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
+        CType(Programa.Control(f, "Radio_P01_Si"), RadioButton).Checked = True
+        ' Two rooms: the one added last is the one selected, in the rooms' list and in the exits' one
+        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Salon", "Txt_recinto_superficie", "40")
+        Engadir(Programa.Control(f, "Ctrl_recintos"), "Lkl_engadir_recinto", "Txt_nome_recinto", "Cociña", "Txt_recinto_superficie", "12")
+        Gardar(f)
+        Dim fila As DataRow = BD_temporal.Ler(principal.P(), "SELECT Posicion_recinto_seleccionado, Posicion_recinto_seleccionado2 FROM Form_Codigo_Tecnico_DB_SI_datos").Rows(0)
+        Assert.Equal({1, 1}, {CInt(fila(0)), CInt(fila(1))})
+    End Sub
 End Class
