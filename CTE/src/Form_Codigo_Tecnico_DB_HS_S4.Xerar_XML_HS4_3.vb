@@ -190,7 +190,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
                 mostrarSeccion_3_2_1_2_5_Titulo = True
                 txt = txt & "<db_hs_s4_3_2_1_2_5_02>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_2_1_2_5_02", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_2_1_2_5_02>"
             End If
-            If Radio_P21_02_Si.Checked = True And Radio_P21_02_Si_01_Si.Checked = True Then
+            If Radio_P21_03_Si.Checked = True And Radio_P21_03_Si_01_Si.Checked = True Then
                 mostrarSeccion_3_2_1_2_Titulo = True
                 mostrarSeccion_3_2_1_2_5_Titulo = True
                 txt = txt & "<db_hs_s4_3_2_1_2_5_03>" & funciones.funciones.pasar_texto_a_texto_xml_rtf(Idiomas.IdiomasUtilidades.leer_arquivo_resx("db_hs_s4_3_2_1_2_5_03", idiomaToInt, "Textos_xml_DB_HS4", True)) & "</db_hs_s4_3_2_1_2_5_03>"

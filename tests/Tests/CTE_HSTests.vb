@@ -705,4 +705,19 @@ Public Class CTE_HSTests
         Dim xml As String = IO.File.ReadAllText(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "plantilla_B_T2.xml"))
         Assert.Equal(1, xml.Split({"<db_hs_2_4_2_titulo>"}, StringSplitOptions.None).Length - 1)
     End Sub
+
+    <Fact>
+    Public Sub O_HS4_escribe_o_distribuidor_en_anel_pola_sua_resposta()
+        principal.Novo_proxecto("Obra HS4 distribuidor")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
+        ' A recessed main distributor with registers (3.2.1.2.5.1), in a sanitary building with a ring distributor (3.2.1.2.5.2)
+        For Each r As String In {"Radio_P01_01_Si", "Radio_01_asistencia", "Radio_P14_01_Si", "Radio_P21_02_Si", "Radio_P21_02_Si_01_Si", "Radio_P21_03_Si", "Radio_P21_03_Si_01_Si"}
+            CType(Programa.Control(f, r), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "btn_visualizar"), Button).PerformClick()
+        CTE_HETests.Visualizado(principal, "DB_HS_S4")
+        Dim documento As String = Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S4_esp_gen.rtf"))
+        Assert.Equal(1, documento.Split({"fugas del Distribuidor principal"}, StringSplitOptions.None).Length - 1)
+        Assert.Contains("distribuidor en anillo", documento)
+    End Sub
 End Class
