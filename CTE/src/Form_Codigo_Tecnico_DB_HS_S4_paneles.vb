@@ -109,6 +109,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS_S4
             Sub_Radio_P76_01_Si()
             Sub_Radio_P80_01_Si()
             Sub_Radio_P82_01_Si()
+            Sub_Radio_P86_01_Si()
 
 
         ElseIf Radio_01_texto.Checked = True Then

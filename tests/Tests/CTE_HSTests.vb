@@ -720,4 +720,19 @@ Public Class CTE_HSTests
         Assert.Equal(1, documento.Split({"fugas del Distribuidor principal"}, StringSplitOptions.None).Length - 1)
         Assert.Contains("distribuidor en anillo", documento)
     End Sub
+
+    <Fact>
+    Public Sub O_HS4_volve_do_texto_coa_paxina_que_abre_a_accesibilidade()
+        principal.Novo_proxecto("Obra HS4 accesibilidade")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S4")
+        ' The accessibility's Si (P86_01) adds page 87; text mode and back to the assistance keep it
+        For Each r As String In {"Radio_P01_01_Si", "Radio_01_asistencia", "Radio_P86_01_Si"}
+            CType(Programa.Control(f, r), RadioButton).Checked = True
+        Next
+        Dim barra As Object = Programa.Control(f, "progressCaracteristicas")
+        Dim pasos As Integer = barra.PasosTotales
+        CType(Programa.Control(f, "Radio_01_texto"), RadioButton).Checked = True
+        CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
+        Assert.Equal(pasos, CInt(barra.PasosTotales))
+    End Sub
 End Class
