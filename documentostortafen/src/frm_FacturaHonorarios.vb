@@ -449,8 +449,8 @@ Public Class frm_FacturaHonorarios
         xml = xml & "<total_abonado_texto>" & f.NumerosEnPalabras(Replace(Me.lb_total.Text, ",", "."), "euros") & "</total_abonado_texto>"
 
         If idiomaToInt() = 1 Then meses = New String() {"Xaneiro", "Febreiro", "Marzo", "Abril", "Maio", "Xuño", "Xullo", "Agosto", "Setembro", "Outubro", "Novembro", "Decembro"}
-        ' Datos_Proyecto needs at least one row. Month runs 1..12 while meses is indexed 0..11.
-        xml = xml & "<lugar_fecha>" & ds_proyecto.Tables(0).Rows(0).Item("municipio") & ", a " & _
+        ' Month runs 1..12 while meses is indexed 0..11.
+        xml = xml & "<lugar_fecha>" & If(ds_proyecto.Tables(0).Rows.Count > 0, ds_proyecto.Tables(0).Rows(0).Item("municipio"), "") & ", a " & _
                             Me.DateTimePicker.Value.Day.ToString & " de " & Me.meses(Me.DateTimePicker.Value.Month - 1) & _
                             " de " & Me.DateTimePicker.Value.Year.ToString & _
                             "</lugar_fecha>"

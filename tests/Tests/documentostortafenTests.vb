@@ -422,6 +422,17 @@ Public Class documentostortafenTests
     End Sub
 
     <Fact>
+    Public Sub A_factura_de_honorarios_garda_e_escribe_o_documento_sen_datos_xerais_da_obra()
+        principal.Novo_proxecto("Obra sen datos")
+        BD_temporal.Executar(principal.P(), "DELETE FROM Datos_Proyecto")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_4")
+        Escribir(f, "tb_num_factura", "F-8")
+        ' Before: Grabar stopped on the missing row, after saving and before the document.
+        Premer(f, "Btn_grabar")
+        Assert.Contains("N\'famero de factura: F-8\par", Xerado("FacturaHonorarios"))
+    End Sub
+
+    <Fact>
     Public Sub Os_demais_escritos_gardan_o_seu_estado_e_o_seu_documento_nomea_a_obra()
         principal.Novo_proxecto("Obra rematada")
         ' Each writing's title, its labels and the agents of its lists, a row each where the list repeats
