@@ -70,6 +70,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             ) Then
                 existe_2_4_2 = True
 
+                ' The sub-heading goes ahead of its passages, so within a block the
+                ' heading-then-passages order already holds.
+                texto &=
+                    "<db_hs_2_4_2_titulo>" & leer_arquivo_resx("db_hs_2_4_2_titulo", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_2_4_2_titulo>"
+
                 ' These passages do not recheck Radio_P07_01_Si, because they run only inside that
                 ' outer yes branch.
                 If (Radio_P07_01_Si_01_Si.Checked) Then _

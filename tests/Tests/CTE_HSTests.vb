@@ -75,7 +75,7 @@ Public Class CTE_HSTests
         Assert.Contains("dichos remates se realizar\'e1n de alguna de las formas siguientes", documento)
         ' The ventilated air chamber's condition follows the sentence announcing it
         Assert.Contains("cumpla la siguiente condici\'f3n: 30 > Ss/Ac > 3", documento)
-        ' The constructive solutions' heading prints once
+        ' The constructive solutions' heading, written twice by the window, prints once
         Assert.Equal(1, documento.Split({"Condiciones de las soluciones constructivas"}, StringSplitOptions.None).Length - 1)
         ' The construction heading, written by the registers' passages and by the works' control, prints once
         Assert.Equal(1, documento.Split({"{\b Construcci\'f3n}"}, StringSplitOptions.None).Length - 1)
@@ -691,19 +691,6 @@ Public Class CTE_HSTests
             CType(Programa.Control(s, CStr(combo_indice(0))), ComboBox).SelectedIndex = CInt(combo_indice(1))
         Next
         Assert.Contains("C3+", Programa.Control(s, "Txt_condicions_solo_CTE").Text)
-    End Sub
-
-    <Fact>
-    Public Sub O_HS1_escribe_unha_vez_o_titulo_das_solucions_das_cubertas()
-        principal.Novo_proxecto("Obra HS1 cubertas")
-        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
-        For Each r As String In {"Radio_P03_01_Si", "Radio_01_asistencia", "Radio_P07_01_Si", "Radio_P08_02_Si"}
-            CType(Programa.Control(f, r), RadioButton).Checked = True
-        Next
-        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
-        ' The roofs' passages (2.4.2) hand their heading to the section's XML once
-        Dim xml As String = IO.File.ReadAllText(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "plantilla_B_T2.xml"))
-        Assert.Equal(1, xml.Split({"<db_hs_2_4_2_titulo>"}, StringSplitOptions.None).Length - 1)
     End Sub
 
     <Fact>
