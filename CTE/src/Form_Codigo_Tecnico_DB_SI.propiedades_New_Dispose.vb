@@ -62,11 +62,6 @@ Partial Public Class Form_Codigo_Tecnico_DB_SI
     ''' </summary>
     Dim _tipo_de_obra As Tipos_de_datos.Enumerados.Tipo_de_obras = Tipos_de_datos.Enumerados.Tipo_de_obras.obra_nueva
 
-    ''' <summary>
-    ''' -1 marks that no enclosure is selected, since it is outside any valid list index.
-    ''' </summary>
-    Dim _posicion_recinto_seleccionado As Integer = -1
-
     Dim _unico_sector As Boolean = False
     Dim _Mostrar_columna_seca As Boolean = False
     Dim _Mostrar_aproximacion As Boolean = False
