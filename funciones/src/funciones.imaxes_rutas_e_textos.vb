@@ -737,17 +737,17 @@ Partial Public Class funciones
         contador = 0
         acumulador = 1
         Dim x As Integer = 0
-        If acumulador <= num Then
+        While acumulador <= num
             contador = contador + 1
             acumulador = acumulador * 2
-        End If
+        End While
         contador = contador - 1
         While x <= 255 'Bucle para limpiar la cadena del resultado
             resultado(x) = "0"
             x = x + 1
         End While
         While contador >= 0
-            resultado(contador) = Char.Parse((num Mod (2 ^ contador)))
+            resultado(contador) = Char.Parse((num \ (2 ^ contador)) Mod 2)
             contador = contador - 1
         End While
         Return resultado

@@ -371,4 +371,10 @@ Public Class FuncionesTests
         Assert.False(Ler(conexion, "SELECT * FROM Pliego_generales_datos").Columns.Contains("numero_licencia"))
     End Sub
 
+    <Fact>
+    Public Sub PasarDecimalABinario_da_os_bits_do_numero()
+        ' 11 is 1011: bit i at position i, the rest zeros.
+        Assert.Equal("1101" & New String("0"c, 252), New String(funciones.funciones.PasarDecimalABinario(11)))
+    End Sub
+
 End Class
