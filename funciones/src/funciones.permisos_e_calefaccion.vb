@@ -153,10 +153,9 @@ Partial Public Class funciones
             Return str_actualizacion
         End Try
 
-        ' The document's first node must be its root element, and the root must hold only
-        ' element children. A leading XML declaration, comment or text node makes a cast
-        ' throw.
-        root = DirectCast(doc.FirstChild, XmlElement)
+        ' The root element is taken past any leading XML declaration or comment; it must hold
+        ' only element children.
+        root = doc.DocumentElement
         For Each xelemento As XmlElement In root
             If suma < 3 Then
                 str_actualizacion(suma) = xelemento.InnerText

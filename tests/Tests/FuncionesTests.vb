@@ -377,4 +377,22 @@ Public Class FuncionesTests
         Assert.Equal("1101" & New String("0"c, 252), New String(funciones.funciones.PasarDecimalABinario(11)))
     End Sub
 
+    <Fact>
+    Public Sub O_ficheiro_de_version_cunha_declaracion_XML_dase_enteiro()
+        Dim servidor As New Net.HttpListener
+        servidor.Prefixes.Add("http://127.0.0.1:18731/")
+        servidor.Start()
+        servidor.BeginGetContext(Sub(r)
+                                     Dim c As Net.HttpListenerContext = servidor.EndGetContext(r)
+                                     Dim xml() As Byte = Text.Encoding.UTF8.GetBytes("<?xml version=""1.0""?><!-- v --><version><a>2.0.41</a><b>x.zip</b><c>si</c></version>")
+                                     c.Response.OutputStream.Write(xml, 0, xml.Length)
+                                     c.Response.Close()
+                                 End Sub, Nothing)
+        Try
+            Assert.Equal({"2.0.41", "x.zip", "si"}, funciones.funciones.Comprobar_se_hai_unha_actualizacion_off_line("http://127.0.0.1:18731", "version.xml"))
+        Finally
+            servidor.Close()
+        End Try
+    End Sub
+
 End Class
