@@ -128,7 +128,7 @@ Partial Public Class funciones
     End Function
     Public Function cadena_vacia(ByVal dbvalue As Object) As Boolean
 
-        If dbvalue = "" Then
+        If IsDBNull(dbvalue) OrElse dbvalue = "" Then
             Return True
         Else
             Return False

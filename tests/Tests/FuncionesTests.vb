@@ -395,4 +395,9 @@ Public Class FuncionesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub cadena_vacia_toma_un_nulo_da_base_por_baleiro()
+        Assert.True(New funciones.funciones().cadena_vacia(DBNull.Value))
+    End Sub
+
 End Class
