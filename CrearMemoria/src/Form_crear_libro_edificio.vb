@@ -520,9 +520,11 @@ Partial Public Class Form_crear_libro_edificio
         TransPanel2.Visible = False
         lst_documentos_seccion.Items.Clear()
 
-        For x = 0 To Proxectos(pos).lista_seccions.Length - 1
-            Me.lst_seccions.Items.Add(Proxectos(pos).lista_seccions(x))
-        Next x
+        If Not Proxectos(pos).lista_seccions Is Nothing Then
+            For x = 0 To Proxectos(pos).lista_seccions.Length - 1
+                Me.lst_seccions.Items.Add(Proxectos(pos).lista_seccions(x))
+            Next x
+        End If
 
     End Sub
 

@@ -238,4 +238,28 @@ Public Class CrearMemoriaTests
             Assert.Contains("Descripci\'f3n: Reforma d\'92Ana \'94xa\'94\par", texto)
         End Using
     End Sub
+
+    ''' <summary>Runs proba on a new work, the program reading a copy of its catalog changed by sql.</summary>
+    Private Shared Sub Co_catalogo(ByVal sql As String, ByVal proba As Action(Of Programa))
+        Dim campo As FieldInfo = GetType(WindowsApplication3.frmPrincipal).Assembly.GetType("WindowsApplication3.var_global").GetField("oConexion_CAT")
+        Dim cat As Object = campo.GetValue(Nothing)
+        campo.SetValue(Nothing, BD_temporal.Copia("CAT.mdb", sql))
+        Try
+            Using programa As New Programa
+                programa.Novo_proxecto("Casa Lugo")
+                proba(programa)
+            End Using
+        Finally
+            campo.SetValue(Nothing, cat)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub O_libro_do_edificio_sen_documentos_para_o_colexio_abre_baleiro()
+        ' Every document of the book is for another college: the window opens with no section, and Crear tells there is nothing.
+        Co_catalogo("UPDATE Documentos_libro_del_edificio SET colexios = '99'", Sub(programa As Programa)
+                                                                                    Assert.Empty(CType(Programa.Control(programa.Abrir("lb_composicion_memorias", "Lkl_libro_edificio"), "lst_seccions"), ListView).Items)
+                                                                                    Assert.Single(Compor(programa, "Lkl_libro_edificio"))
+                                                                                End Sub)
+    End Sub
 End Class
