@@ -300,7 +300,6 @@ Public Class Form_crear_indice_planos
                                 End If
 
                                 If bTipo_obra_correcto = True Then
-                                    I_Documentos = I_Documentos + 1
                                     sSQL = "SELECT * FROM Documentos WHERE Id_form = " & Documentos.Tables(0).Rows(iContador_2).Item("Id_form") & " AND Id_Idioma = " & idiomaToInt()
                                     docs_g = obj_acceso_datos.ejecuta_consulta(sSQL, Error_pasa_datos)
 
@@ -308,6 +307,7 @@ Public Class Form_crear_indice_planos
 
                                         If docs_g.Tables(0).Rows.Count > 0 Then
 
+                                            I_Documentos = I_Documentos + 1
                                             crear_memoria_proxecto.seccions(I_num_menus).documentos(I_Documentos).Id = docs_g.Tables(0).Rows(0).Item("Id_form")
                                             crear_memoria_proxecto.seccions(I_num_menus).documentos(I_Documentos).nome_documento = _
                                                 docs_g.Tables(0).Rows(0).Item("titulo")

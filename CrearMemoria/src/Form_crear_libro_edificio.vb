@@ -228,7 +228,6 @@ Partial Public Class Form_crear_libro_edificio
 
                                 If switch_break Then
 
-                                    n_documentos = n_documentos + 1
                                     ' Titles and paths come from the catalog connection
                                     ' (oAccess). The status query below uses the project
                                     ' connection (oAccess2). Both are filtered by the current
@@ -238,6 +237,7 @@ Partial Public Class Form_crear_libro_edificio
                                     rs_estados = oAccess.ejecuta_consulta(sSql, mensaxe)
                                     If mensaxe = "" Then
                                         If rs_estados.Tables(0).Rows.Count > 0 Then
+                                            n_documentos = n_documentos + 1
                                             Crear_proxecto.seccions(k_seccions).documentos(n_documentos).Id = rs_estados.Tables(0).Rows(0).Item("Id_form")
                                             Crear_proxecto.seccions(k_seccions).documentos(n_documentos).nome_documento = rs_estados.Tables(0).Rows(0).Item("titulo")
                                             ' ruta_proxecto is joined directly to dir_archivo
@@ -322,7 +322,7 @@ Partial Public Class Form_crear_libro_edificio
 
                             Next
                             ' The arrays were sized to the full row count, so they are trimmed
-                            ' here to the documents that passed the filter. For example, with
+                            ' here to the documents that passed the filter and have a title in the language. For example, with
                             ' 5 rows and 3 matches, n_documentos is 2 and the arrays shrink to
                             ' 0..2.
                             If n_documentos >= 0 Then

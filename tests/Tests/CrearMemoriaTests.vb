@@ -262,4 +262,17 @@ Public Class CrearMemoriaTests
                                                                                     Assert.Single(Compor(programa, "Lkl_libro_edificio"))
                                                                                 End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Os_documentos_sen_titulo_no_idioma_quedan_fora_das_composicions()
+        ' The reception act (47) and the book's plans (124) have no Spanish title: the book, the plans and the other documents list the rest.
+        Co_catalogo("DELETE FROM Documentos WHERE Id_form IN (47, 124) AND Id_idioma = 0", Sub(programa As Programa)
+                                                                                                 Dim libro As Form = programa.Abrir("lb_composicion_memorias", "Lkl_libro_edificio")
+                                                                                                 CType(Programa.Control(libro, "lst_seccions"), ListView).Items(0).Selected = True
+                                                                                                 Assert.Equal(11, CType(Programa.Control(libro, "lst_documentos_seccion"), ListView).Items.Count)
+                                                                                                 Assert.Single(Compor(programa, "Lkl_libro_edificio"))
+                                                                                                 Assert.Equal(4, CType(Programa.Control(programa.Abrir("lb_composicion_memorias", "Lkl_planos"), "lst_documentos_seccion"), ListView).Items.Count)
+                                                                                                 Assert.Equal(18, CType(Programa.Control(programa.Abrir("lb_composicion_memorias", "Lkl_otros_doc"), "lst_documentos_seccion"), ListView).Items.Count)
+                                                                                             End Sub)
+    End Sub
 End Class
