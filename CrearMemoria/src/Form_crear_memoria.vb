@@ -222,13 +222,13 @@ Public Class Form_crear_memoria
                                 End If
                                 'debemos ver si este documento ha de ser iinsertado o no
                                 If Validar = True Then
-                                    u = u + 1
                                     'buscamos o id
                                     strSQL = "SELECT * FROM Documentos WHERE Id_form = " & ds_documentos.Tables(0).Rows(tope2).Item("Id_form") & " AND Id_Idioma = " & idiomaToInt()
                                     ds_estados = obx_acceso_datos.ejecuta_consulta(strSQL, error_double)
 
                                     If error_double = "" Then
                                         If ds_estados.Tables(0).Rows.Count > 0 Then
+                                            u = u + 1
                                             ' modificado para que en bbdd se garde a ruta entera, e non so a carpeta que contén o doc
                                             Proxecto.seccions(X).documentos(u).Id = ds_estados.Tables(0).Rows(0).Item("Id_form")
                                             Proxecto.seccions(X).documentos(u).nome_documento = ds_estados.Tables(0).Rows(0).Item("titulo")
@@ -315,7 +315,7 @@ Public Class Form_crear_memoria
                                     'e xa seguir o fio cargando docuemntos
                                 End If
                             Next
-                            ' Shrinks both arrays to the u+1 documents that passed the filters.
+                            ' Shrinks both arrays to the u+1 documents that passed the filters and have a title.
                             ' This keeps documentos(j) aligned with lista_documentos(j), which the
                             ' merge and the button check read in pairs.
                             If u >= 0 Then

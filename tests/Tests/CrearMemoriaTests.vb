@@ -275,4 +275,16 @@ Public Class CrearMemoriaTests
                                                                                                  Assert.Equal(18, CType(Programa.Control(programa.Abrir("lb_composicion_memorias", "Lkl_otros_doc"), "lst_documentos_seccion"), ListView).Items.Count)
                                                                                              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub A_memoria_sen_titulo_dun_documento_lista_os_demais()
+        ' The definition of the work (12) has no Spanish title: the basic project's section lists the rest, and Crear tells nothing is saved.
+        Co_catalogo("DELETE FROM Documentos WHERE Id_form = 12 AND Id_idioma = 0", Sub(programa As Programa)
+                                                                                        Dim memoria As Form = programa.Abrir("lb_composicion_memorias", "Lkl_memoria")
+                                                                                        CType(Programa.Control(memoria, "radio_proxecto_basico"), RadioButton).Checked = True
+                                                                                        CType(Programa.Control(memoria, "lst_seccions"), ListView).Items(0).Selected = True
+                                                                                        Assert.Equal(18, CType(Programa.Control(memoria, "lst_documentos_seccion"), ListView).Items.Count)
+                                                                                        Assert.Single(Compor(programa, "Lkl_memoria", "radio_proxecto_basico"))
+                                                                                    End Sub)
+    End Sub
 End Class
