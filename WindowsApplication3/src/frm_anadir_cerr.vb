@@ -56,8 +56,8 @@ Public Class frm_anadir_cerr
                 Catch ex As Exception
                     Kc = CInt(0)
                 End Try
+                Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
-            Me.DialogResult = Windows.Forms.DialogResult.OK
             Dim prsn As String
             ' Kc is given with five decimals: "0,45" becomes "0,45000".
             prsn = FormatNumber(Kc, 5)

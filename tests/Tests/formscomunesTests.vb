@@ -193,6 +193,22 @@ Public Class formscomunesTests
     End Sub
 
     <Fact>
+    Public Sub A_ficha_NBE_CT_79_non_engade_un_peche_que_non_esta_gardado()
+        BD_temporal.Executar(programa.xeral, "INSERT INTO cerramiento (nombre, Kc) VALUES (?, ?)", "Muro de ladrillo", 1.2)
+        programa.Novo_proxecto("Obra CT-79")
+        Dim ficha As Form = programa.Abrir("lb_proyecto_ejecucion", "LinkLabel17")
+        ' "Muro" alone names no stored closure: Aceptar leaves the dialog open, and closed, nothing is added.
+        Modais(Sub() Premer(ficha, "WinLinkLabel17"),
+            Sub(x)
+                Buscar(Of ComboBox)(x, "cmb_cerramientos").Text = "Muro"
+                Buscar(Of Button)(x, "WinButton1").PerformClick()
+                Assert.Equal(DialogResult.None, x.DialogResult)
+                x.Close()
+            End Sub)
+        Assert.Equal(0, Buscar(Of ListBox)(ficha, "WinListBox12").Items.Count)
+    End Sub
+
+    <Fact>
     Public Sub Cargar_material_amosa_os_datos_do_material_escollido()
         ' A name with "_" and another that the same name read as a pattern would match, stored first.
         BD_temporal.Executar(programa.xeral, "INSERT INTO material (nombre, conductividad) VALUES ('BloqueX1', 0.9)")
