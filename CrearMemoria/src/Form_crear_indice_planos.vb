@@ -689,12 +689,12 @@ Public Class Form_crear_indice_planos
         If Not oWORD Is Nothing Then
 
             ' The version of the running instance decides which interop library is used. "8.0"
-            ' through "12.0" map to 97, 2000, XP, 2003 and 2007. That instance is then quit and a
+            ' through "12.0" map to 97, 2000, XP, 2003 and 2007, a newer one to 2007. That instance is then quit and a
             ' fresh one of the same library is started.
             versionWord = CType(oWORD.version, String)
             oWORD = Nothing
             Me.pecha_word()
-            Select Case versionWord
+            Select Case If(Val(versionWord) > 12, "12.0", versionWord)
 
                 Case "8.0"
                     word_97 = New word97.ApplicationClass()

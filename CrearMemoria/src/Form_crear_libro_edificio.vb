@@ -620,11 +620,11 @@ Partial Public Class Form_crear_libro_edificio
         If Not oWORD Is Nothing Then
 
             ' The version string is read before pecha_word quits the instance. "8.0" maps to
-            ' 97, "9.0" to 2000, "10.0" to XP, "11.0" to 2003 and "12.0" to 2007.
+            ' 97, "9.0" to 2000, "10.0" to XP, "11.0" to 2003 and "12.0" or newer to 2007.
             des = oWORD.version
             oWORD = Nothing
             pecha_word()
-            Select Case des
+            Select Case If(Val(des) > 12, "12.0", des)
                 Case "8.0"
                     word_97 = New word97.ApplicationClass
                     version_word = "97"

@@ -759,13 +759,13 @@ Public Class Form_crear_memoria
 
         ' Asks the running instance for its version string, quits every instance, then starts a
         ' fresh one of the matching interop class. The mapping is "8.0" to 97, "9.0" to 2000,
-        ' "10.0" to XP, "11.0" to 2003 and "12.0" to 2007.
+        ' "10.0" to XP, "11.0" to 2003 and "12.0" or newer to 2007.
         If Not oWORD Is Nothing Then
             ' A late-bound call through Object, so it works whichever interop class was created.
             control = CStr(oWORD.version())
             oWORD = Nothing
             pecha_word()
-            Select Case control
+            Select Case If(Val(control) > 12, "12.0", control)
                 Case "8.0"
                     word_97 = New word97.ApplicationClass
                     version = "97"

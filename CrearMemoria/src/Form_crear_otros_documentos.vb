@@ -519,13 +519,13 @@ Public Class Form_crear_otros_documentos
         If Not oWORD Is Nothing Then
             ' The version of the running instance is read, that instance is quit, and a new
             ' instance of the matching interop is started. "8.0" maps to 97, "9.0" to 2000, "10.0"
-            ' to XP, "11.0" to 2003 and "12.0" to 2007. pecha_word also resets Version, so the
+            ' to XP, "11.0" to 2003 and "12.0" or newer to 2007. pecha_word also resets Version, so the
             ' next call to monta_otros_documentos detects Word again.
             versionAux = oWORD.version
             oWORD = Nothing
             pecha_word()
 
-            Select Case versionAux
+            Select Case If(Val(versionAux) > 12, "12.0", versionAux)
                 Case "8.0" 'Word 97
                     word_97 = New word97.Application
                     version_word = "97"
