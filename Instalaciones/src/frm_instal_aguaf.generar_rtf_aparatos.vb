@@ -370,7 +370,7 @@ Partial Public Class frm_instal_aguaf
         Me.acceso_bd.conexion = Me.oConn_Cat
 
 
-        sql = "SELECT id from " & tabla & "idioma WHERE Texto_xml=""" & nombre & """ and idioma = " & idioma
+        sql = "SELECT id from " & tabla & "idioma WHERE Texto_xml=""" & nombre & """ and idioma = " & idiomaToInt()
 
 
         ds = Me.acceso_bd.ejecuta_consulta(sql, Me.error_txt)
