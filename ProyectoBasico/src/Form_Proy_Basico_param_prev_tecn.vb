@@ -169,7 +169,8 @@ Partial Public Class Form_Proy_Basico_param_prev_tecn
 
         If System.IO.File.Exists(fich_fin) Then
             ' File.Move throws when the destination exists, so the earlier report is deleted
-            ' first; if the delete fails, the Move below also fails and the earlier report stays.
+            ' first; if the delete fails, the Move below also fails, its error is shown and the
+            ' earlier report stays.
             Try
                 System.IO.File.Delete(fich_fin)
             Catch ex As Exception
@@ -178,6 +179,7 @@ Partial Public Class Form_Proy_Basico_param_prev_tecn
         Try
             System.IO.File.Move(fich_tmp, fich_fin)
         Catch ex As Exception
+            mostrar_mensaje(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
         '--Fin renombrar

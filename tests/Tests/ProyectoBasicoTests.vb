@@ -662,6 +662,22 @@ Public Class ProyectoBasicoTests
         Assert.Equal(2, CInt(BD_temporal.Ler(principal.P(), "SELECT estado FROM estados WHERE id_form = 82").Rows(0)(0)))
     End Sub
 
+    ''' <summary>Grabar with the window's report in use (a folder holds its name, so it can be neither deleted nor replaced) says so.</summary>
+    Private Sub Informe_en_uso(ByVal ligazon As String)
+        principal.Novo_proxecto("Obra do informe en uso")
+        Dim f As Object = principal.Abrir("lb_proyecto_basico", ligazon)
+        Premer(f, "btn_grabar_datos")
+        Dim informe As String = (principal.ruta & f.directorio & "/" & f.fichero & "_gen.rtf").Replace("\", "/")
+        IO.File.Delete(informe)
+        IO.Directory.CreateDirectory(informe)
+        Assert.NotEmpty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
+    End Sub
+
+    <Fact>
+    Public Sub Os_parametros_de_prevision_tecnica_avisan_se_o_informe_non_se_pode_substituir()
+        Informe_en_uso("LinkLabel17")
+    End Sub
+
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
     ''' <summary>
     ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
