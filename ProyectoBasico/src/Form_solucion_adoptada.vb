@@ -164,8 +164,8 @@ Public Class Form_solucion_adoptada
         lista_texts(0) = "mem_texto_rtf_mem"
         textcontrol(0) = Me.TextControl_011
         funciones.funciones.Insertar_textos_TXTextControl(lista_texts, textcontrol, directorio_proc, Me.TextControl_invisible.TextControl, "_gen.rtf")
-        ' File.Move throws if the target exists, so an earlier output is deleted first. Failures
-        ' here and in the move are ignored, and the old file may remain.
+        ' File.Move throws if the target exists, so an earlier output is deleted first. If the
+        ' delete fails the move fails too; the move's error is shown and the old file remains.
         If System.IO.File.Exists(fich_proc) Then
             Try
                 System.IO.File.Delete(fich_proc)
@@ -178,6 +178,7 @@ Public Class Form_solucion_adoptada
         Try
             System.IO.File.Move(fich_proc_trabajo, fich_proc)
         Catch expt As Exception
+            mostrar_mensaje(expt.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OKOnly)
 
         End Try
 

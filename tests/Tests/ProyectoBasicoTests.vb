@@ -678,6 +678,11 @@ Public Class ProyectoBasicoTests
         Informe_en_uso("LinkLabel17")
     End Sub
 
+    <Fact>
+    Public Sub A_solucion_adoptada_avisa_se_o_informe_non_se_pode_substituir()
+        Informe_en_uso("LinkLabel15")
+    End Sub
+
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
     ''' <summary>
     ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
