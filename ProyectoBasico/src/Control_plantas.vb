@@ -192,10 +192,10 @@ Public Class Control_plantas
                 ReDim Preserve _elementos.vPlantas(_num_elementos)
 
 
-                ' The selected index does not change when index 0 is deleted, so this flag lets
-                ' the selection handler report the floor that moved into slot 0 as a new
-                ' selection.
-                If _posicion_elemento_seleccionado = 0 Then
+                ' The selected index does not change when a floor other than the last is deleted,
+                ' so this flag lets the selection handler report the floor that moved into its
+                ' slot as a new selection.
+                If _posicion_elemento_seleccionado <= _num_elementos Then
                     _eliminar = True
                 End If
 

@@ -683,6 +683,26 @@ Public Class ProyectoBasicoTests
         Informe_en_uso("LinkLabel15")
     End Sub
 
+    <Fact>
+    Public Sub Borrar_a_planta_do_medio_selecciona_a_que_sobe_ao_seu_sitio()
+        principal.Novo_proxecto("Obra de tres plantas")
+        Dim plantas As Proyecto_Basico.Control_plantas = CType(Caixa(principal.Abrir("lb_proyecto_basico", "LinkLabel14"), "Ctrl_plantas"), Proyecto_Basico.Control_plantas)
+        Dim ligar As Action(Of String) = Sub(nome) GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Caixa(plantas, nome), {New LinkLabelLinkClickedEventArgs(CType(Caixa(plantas, nome), LinkLabel).Links(0))})
+        For n As Integer = 1 To 3
+            ligar("Lkl_Engadir")
+            Application.DoEvents()
+        Next
+        Caixa(plantas, "pnl_elementos").Controls.Cast(Of Control)().OrderBy(Function(c) c.Top).ElementAt(1).Focus()
+        Application.DoEvents()
+        Dim seleccions As Integer = 0
+        AddHandler plantas.Evento_seleccionouse_un_control, Sub(c) seleccions += 1
+        ' The third floor moves up into the deleted second's slot and is the one selected now.
+        ligar("Lkl_Eliminar")
+        Application.DoEvents()
+        Assert.Equal(1, seleccions)
+        Assert.Equal(1, plantas.Posicion_elemento_seleccionado)
+    End Sub
+
 #Region "Shared with InstalacionesTests and documentostortafenTests until those move to the shipped working folder"
     ''' <summary>
     ''' A program folder holding the report template that CAT.mdb names for the document (dir\nom.rtf),
