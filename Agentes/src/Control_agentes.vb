@@ -505,6 +505,7 @@ Public Class Control_agentes
             Dim f As New Form_mensaxe(IdiomasUtilidades.cargar_mensaxe("eliminar_axente", _idioma), IdiomasUtilidades.cargar_mensaxe("22", _idioma), IdiomasUtilidades.cargar_mensaxe("23", _idioma), "Advertencia", MsgBoxStyle.DefaultButton2)
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Eliminar_elemento(_posicion_control_actual)
+                Modificado = True
             End If
         End If
     End Sub

@@ -360,6 +360,22 @@ Public Class AgentesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Borrar_un_axente_marca_a_lista_cambiada()
+        Dim p As OleDb.OleDbConnection = BD_temporal.Copia("P_000001.mdb", "INSERT INTO Agentes_LOE (Nombre) VALUES ('Xoan')")
+        Using f As New Agentes.Form_axentes_xestion_proxecto
+            f.ConexionPrincipal = p
+            f.Cargar_os_axentes_da_bd_na_lista()
+            f.Show()
+            Dim reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub() Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().ToList().ForEach(Sub(x) x.btn_aceptar.PerformClick())
+            reloxo.Start()
+            Premer_boton(f, "Btn_eliminar")
+            reloxo.Stop()
+            Assert.True(CType(f.Controls.Find("Control_agentes1", True)(0), Agentes.Control_agentes).Modificado)
+        End Using
+    End Sub
+
     Private Shared Sub Premer_boton(ByVal f As Form, ByVal nome As String)
         CType(f.Controls.Find(nome, True)(0), Button).PerformClick()
     End Sub
