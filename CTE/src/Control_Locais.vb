@@ -1107,9 +1107,8 @@ Public Class Control_Locais
             If ccf.SelectedIndex > -1 Then
                 Me.Txt_03.Text = Idiomas.IdiomasUtilidades.cargar_mensaxe(C_TIPOS_RISCOS(ccf.SelectedIndex + inicio), _idioma)
                 l.sClasificacion_local = Me.Txt_03.Text
-                ' eClasificacion_local keeps the plain combo index without inicio, while the text
-                ' above was looked up with inicio added.
-                l.eClasificacion_local = ccf.SelectedIndex
+                ' eClasificacion_local keeps the C_TIPOS_RISCOS index the text above was looked up with.
+                l.eClasificacion_local = ccf.SelectedIndex + inicio
             End If
         End If
     End Sub

@@ -603,6 +603,17 @@ Public Class CTE_SITests
     End Sub
 
     <Fact>
+    Public Sub Un_local_de_decorados_garda_a_clasificacion_que_mostra()
+        principal.Novo_proxecto("Obra SI locais")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
+        Dim locais As CTE.Control_Locais = CType(Programa.Control(f, "Ctrl_locais"), CTE.Control_Locais)
+        BD_temporal.Premer(locais, "Lkl_Engadir")
+        ' A stage-set workshop (locais_uso_22): its first size is of the second risk level, shown and stored
+        Escoller(locais, "ccf_01", 22)
+        Assert.Equal({"1", Idiomas.IdiomasUtilidades.cargar_mensaxe("221", locais.Idioma)}, {CInt(locais.Locais.Locais(0).eClasificacion_local).ToString(), Programa.Control(locais, "Txt_03").Text})
+    End Sub
+
+    <Fact>
     Public Sub Un_listado_de_sectores_sen_sectores_queda_baleiro()
         Using c As New CTE.Control_listado_sectores
             c.sectores = New Tipos_de_datos.Estructuras.Sectores With {.sectores = New Tipos_de_datos.Estructuras.Sector() {}}
