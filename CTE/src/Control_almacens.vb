@@ -248,6 +248,7 @@ Public Class Control_almacens
         _vacio = False
         _elementos.Posicion_almacen_seleccionado = _num_elementos
         _posicion_control_actual = _num_elementos
+        _posicion_elemento_seleccionado = _num_elementos
         _elementos.Almacens(_num_elementos).iPosicion = _num_elementos
         ' Each fraction records the index of the room that owns it. Cambiou_unha_fraccion keeps
         ' this in step when a fraction is edited.

@@ -599,6 +599,8 @@ Public Class CTE_SITests
             a.Almacens = {c.Get_elemento_valeiro("Almacén 1"), c.Get_elemento_valeiro("Almacén 2")}
             c.Almacens = a
             Assert.Equal({"Almacén 1", "Almacén 2"}, c.Almacens.Almacens.Select(Function(x) x.sNome_almacen).ToArray())
+            ' The room added last is the selected one
+            Assert.Equal({"1", "Almacén 2"}, {c.Posicion_elemento_seleccionado.ToString(), c.Elemento_seleccionado.sNome_almacen})
         End Using
     End Sub
 
