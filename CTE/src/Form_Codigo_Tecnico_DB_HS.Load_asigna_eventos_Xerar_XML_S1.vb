@@ -314,14 +314,14 @@ salta:
 
     Private Sub Sub_Rematando_datos()
         ' Steps run in order, so a failure while saving skips generation and the finished mark,
-        ' and the error is swallowed.
+        ' and the error is shown to the user.
         Try
 
             grabar_datos()
             xerar_rtf()
             grabar_estado_finalizar()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         If Not F Is Nothing Then
             F.Close()

@@ -457,8 +457,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
 
     ''' <summary>
     ''' The order is save data, then generate the RTF, then record the state. An exception at any
-    ''' step skips the rest and is swallowed, so state 1 is recorded only when the first two
-    ''' succeed. F is closed in every case.
+    ''' step skips the rest and is shown to the user, so state 1 is recorded only when the first
+    ''' two succeed. F is closed in every case.
     ''' </summary>
     Private Sub Sub_Grabando_datos()
         Try
@@ -466,6 +466,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             xerar_rtf()
             grabar_estado()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         If Not Me.F Is Nothing Then
             Me.F.Close()

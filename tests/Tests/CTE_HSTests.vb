@@ -722,4 +722,15 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "Radio_01_asistencia"), RadioButton).Checked = True
         Assert.Equal(pasos, CInt(barra.PasosTotales))
     End Sub
+
+    <Fact>
+    Public Sub Gardar_e_rematar_o_HS1_sen_poder_escribir_o_documento_avisan()
+        principal.Novo_proxecto("Obra HS1 erro")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' The documents' folder gone while the window is open: the document can't be written, and each button tells the user
+        IO.Directory.Delete(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa"), True)
+        For Each boton As String In {"btn_Grabar", "btn_Rematar"}
+            Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, boton), Button).PerformClick()))
+        Next
+    End Sub
 End Class
