@@ -63,6 +63,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' intact instead of mixing them with the new list. When ss.Solos is Nothing the delete has
         ' still run, so saving an empty list clears the table.
         If Not ss.Solos Is Nothing And resultado = "" Then
+            Dim erros As String = ""
             For Each calc As Tipos_de_datos.Estructuras.Item_solo In ss.Solos
                 ' Nome_solo is the primary key, so unnamed cases are skipped; a Nothing name also
                 ' compares equal to "" here. Of two cases with the same name only the first is
@@ -143,15 +144,17 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                             Replace(calc.sTipo_intervencion_no_terreo, "'", "''") & "', '" & _
                         Replace(calc.sVentilacion_camara_do_muro_V1, "'", "''") & "')"
                     ' A failing row does not stop the loop, whether the failure comes back in
-                    ' resultado or is thrown. The remaining cases are still written, and no error
-                    ' reaches the caller.
+                    ' resultado or is thrown. The remaining cases are still written, and the
+                    ' collected errors are shown to the user once all cases are tried.
                     Try
                         resultado = ac.ejecuta_actualizacion(sentenza)
                     Catch ex As Exception
-
+                        resultado = ex.Message
                     End Try
+                    If resultado <> "" Then erros &= calc.Nome_solo & ": " & resultado & vbCrLf
                 End If
             Next
+            If erros <> "" Then MsgBox(erros, MsgBoxStyle.Critical)
         End If
     End Sub
 

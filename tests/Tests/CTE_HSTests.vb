@@ -733,4 +733,16 @@ Public Class CTE_HSTests
             Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, boton), Button).PerformClick()))
         Next
     End Sub
+
+    <Fact>
+    Public Sub Un_solo_que_a_base_de_datos_non_garda_avisa()
+        principal.Novo_proxecto("Obra HS1 solo")
+        ' A work with no floors' table yet: saving makes it, keyed by the floor's name, which ignores case
+        BD_temporal.Executar(principal.P(), "DROP TABLE DB_HS_Solos")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' Two floors whose names differ only in case: the key takes the first only
+        Engadir(Programa.Control(f, "Control_solos"), "Solera")
+        Engadir(Programa.Control(f, "Control_solos"), "SOLERA")
+        Assert.Contains("SOLERA: ", String.Join("", CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())))
+    End Sub
 End Class
