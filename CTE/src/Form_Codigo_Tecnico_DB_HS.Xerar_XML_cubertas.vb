@@ -475,7 +475,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 Radio_P30_03_Si.Checked Or
                 Radio_P30_04_Si.Checked Or
                 Radio_P31_01_Si.Checked Or
-                Radio_P31_01_Si.Checked Or
+                Radio_P31_02_Si.Checked Or
                 Radio_P31_03_Si.Checked And Radio_P31_03_Si_01_Si.Checked Or
                 Radio_P32_01_Si.Checked And Radio_P32_01_Si_01_Si.Checked Or
                 Radio_P32_01_Si.Checked And Radio_P32_01_Si_02_Si.Checked And Radio_P32_01_Si_02_Si_01_Si.Checked

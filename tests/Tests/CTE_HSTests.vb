@@ -745,4 +745,17 @@ Public Class CTE_HSTests
         Engadir(Programa.Control(f, "Control_solos"), "SOLERA")
         Assert.Contains("SOLERA: ", String.Join("", CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())))
     End Sub
+
+    <Fact>
+    Public Sub O_HS1_escribe_o_sumidoiro_baixo_a_escorrentia_co_seu_so_si()
+        principal.Novo_proxecto("Obra HS1 sumidoiro")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' A flat roof with drains (P29_02) whose only Si among the follow-ups is the drain's top below the runoff level (P31_02)
+        For Each r As String In {"Radio_P03_01_Si", "Radio_01_asistencia", "Radio_P07_01_Si", "Radio_P29_02_Si", "Radio_P29_02_Si_01_No", "Radio_P30_01_No", "Radio_P30_02_No", "Radio_P30_03_No", "Radio_P30_04_No", "Radio_P31_01_No", "Radio_P31_02_Si"}
+            CType(Programa.Control(f, r), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.Contains("El borde superior del sumidero quedar\'e1 por debajo", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf")))
+    End Sub
 End Class
