@@ -63,7 +63,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         ' intact instead of mixing them with the new list. When ss.Solos is Nothing the delete has
         ' still run, so saving an empty list clears the table.
         If Not ss.Solos Is Nothing And resultado = "" Then
-            Dim erros As String = ""
+            Dim sErrores As String = ""
             For Each calc As Tipos_de_datos.Estructuras.Item_solo In ss.Solos
                 ' Nome_solo is the primary key, so unnamed cases are skipped; a Nothing name also
                 ' compares equal to "" here. Of two cases with the same name only the first is
@@ -151,10 +151,10 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                     Catch ex As Exception
                         resultado = ex.Message
                     End Try
-                    If resultado <> "" Then erros &= calc.Nome_solo & ": " & resultado & vbCrLf
+                    If resultado <> "" Then sErrores &= calc.Nome_solo & ": " & resultado & vbCrLf
                 End If
             Next
-            If erros <> "" Then MsgBox(erros, MsgBoxStyle.Critical)
+            If sErrores <> "" Then MsgBox(sErrores, MsgBoxStyle.Critical)
         End If
     End Sub
 

@@ -228,14 +228,13 @@ Public Class Form_crear_otros_documentos
                                 End If
 
                                 If aplicable Then
-                                    ' estado_subseccion counts applicable rows found in Documentos and is used as the
-                                    ' dense index into documentos and lista_documentos.
-
                                     Sql = "SELECT * FROM Documentos WHERE Id_form = " & dataSubseccions.Tables(0).Rows(j)("Id_form") & " AND Id_Idioma = " & idiomaToInt()
                                     dataDocumentos = wDatos.ejecuta_consulta(Sql, msgError)
 
                                     If msgError = "" Then
                                         If dataDocumentos.Tables(0).Rows.Count > 0 Then
+                                            ' estado_subseccion counts applicable rows found in Documentos and is used as the
+                                            ' dense index into documentos and lista_documentos.
                                             estado_subseccion += 1
                                             proxecto.seccions(k).documentos(estado_subseccion).Id = dataDocumentos.Tables(0).Rows(0)("Id_form")
                                             proxecto.seccions(k).documentos(estado_subseccion).nome_documento = dataDocumentos.Tables(0).Rows(0)("titulo")
