@@ -1026,8 +1026,8 @@ Public Class Form_crear_indice_planos
 
             If rs_datos.Tables(0).Rows.Count > 0 Then
 
-                str_descripcion = rs_datos.Tables(0).Rows(0).Item("descripcion")
-                str_direccion = rs_datos.Tables(0).Rows(0).Item("direccion")
+                str_descripcion = funciones.FixNull(rs_datos.Tables(0).Rows(0).Item("descripcion"))
+                str_direccion = funciones.FixNull(rs_datos.Tables(0).Rows(0).Item("direccion"))
             End If
         End If
 

@@ -904,8 +904,8 @@ Partial Public Class Form_crear_libro_edificio
         rs_datos_p = oAccess.ejecuta_consulta("select * from datos_proyecto", mensaxe)
         If mensaxe = "" Then
             If rs_datos_p.Tables(0).Rows.Count > 0 Then
-                d_p = rs_datos_p.Tables(0).Rows(0).Item("descripcion")
-                direccion = rs_datos_p.Tables(0).Rows(0).Item("direccion")
+                d_p = funciones.FixNull(rs_datos_p.Tables(0).Rows(0).Item("descripcion"))
+                direccion = funciones.FixNull(rs_datos_p.Tables(0).Rows(0).Item("direccion"))
             End If
         End If
 

@@ -1084,8 +1084,8 @@ Public Class Form_crear_memoria
         ds_datos_proyecto = obx_bd_proyecto.ejecuta_consulta("select * from datos_proyecto", error_double)
         If error_double = "" Then
             If ds_datos_proyecto.Tables(0).Rows.Count > 0 Then
-                descripcion = ds_datos_proyecto.Tables(0).Rows(0).Item("descripcion")
-                Localizacion = ds_datos_proyecto.Tables(0).Rows(0).Item("direccion")
+                descripcion = Global.funciones.funciones.FixNull(ds_datos_proyecto.Tables(0).Rows(0).Item("descripcion"))
+                Localizacion = Global.funciones.funciones.FixNull(ds_datos_proyecto.Tables(0).Rows(0).Item("direccion"))
             End If
         End If
 

@@ -760,8 +760,8 @@ Public Class Form_crear_otros_documentos
         data_datos_proyecto = wDatosP.ejecuta_consulta("select * from datos_proyecto", msgError)
         If msgError = "" Then
             If data_datos_proyecto.Tables(0).Rows.Count > 0 Then
-                descripcion = data_datos_proyecto.Tables(0).Rows(0).Item("descripcion")
-                direccion = data_datos_proyecto.Tables(0).Rows(0).Item("direccion")
+                descripcion = funciones.FixNull(data_datos_proyecto.Tables(0).Rows(0).Item("descripcion"))
+                direccion = funciones.FixNull(data_datos_proyecto.Tables(0).Rows(0).Item("direccion"))
             End If
         End If
 

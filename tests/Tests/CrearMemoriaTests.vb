@@ -155,6 +155,20 @@ Public Class CrearMemoriaTests
     End Sub
 
     <Fact>
+    Public Sub O_indice_de_planos_dunha_obra_sen_descricion_componse()
+        Using programa As New Programa
+            Dim ruta As String = programa.Novo_proxecto("Casa Lugo")
+            ' The work's description and address, never given, are null in the work's data.
+            BD_temporal.Executar(programa.P(), "UPDATE datos_proyecto SET descripcion = NULL, direccion = NULL")
+            Dim planos As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel9")
+            PlanosTests.Engadir_plano(planos, "Situacion")
+            CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()
+            Assert.Empty(Compor(programa, "Lkl_planos"))
+            Assert.Contains("Situacion\cell\row", Programa.Documento(ruta & "/01 Memoria/Doc_indice_planos_esp.rtf"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub O_libro_do_edificio_leva_os_seus_documentos_gardados()
         Using programa As New Programa
             Dim ruta As String = programa.Novo_proxecto("Casa d'Ana")
