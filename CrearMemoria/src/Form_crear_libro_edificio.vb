@@ -836,7 +836,7 @@ Partial Public Class Form_crear_libro_edificio
     Private Sub lst_seccions_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles lst_seccions.ItemCheck
         Dim pai As Integer
 
-        If lst_seccions.SelectedItems Is Nothing Then
+        If lst_seccions.SelectedItems.Count = 0 Then
             pai = -1
         Else
             pai = lst_seccions.SelectedIndices.Item(0)

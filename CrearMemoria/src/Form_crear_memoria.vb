@@ -1005,7 +1005,7 @@ Public Class Form_crear_memoria
 
     Private Sub lst_seccions_ItemCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles lst_seccions.ItemCheck
         Dim item_seleccionado As Integer
-        If lst_seccions.SelectedItems Is Nothing Then
+        If lst_seccions.SelectedItems.Count = 0 Then
             item_seleccionado = -1
         Else
             item_seleccionado = lst_seccions.SelectedIndices(0)
