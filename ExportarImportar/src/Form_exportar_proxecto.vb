@@ -210,14 +210,14 @@ Partial Public Class Form_exportar_proxecto
         ' zip.parar is already set.
         While True
             If form_barra.cancelar = True Then
-                If hilos(1).IsAlive = True Then hilos(1).Abort()
+                If hilos(2).IsAlive = True Then hilos(2).Abort()
                 form_barra.lbl_arquivo.Text = _
                 mostrar_mensaje(104, False, MsgBoxStyle.Information, "")
-                ' Keep asking the compressor to stop until it reports parado, and only then abort
-                ' its thread.
+                ' Keep asking the compressor to stop until it reports parado or has ended, and only
+                ' then abort its thread.
                 While True
                     zip.parar = True
-                    If zip.parado = True Then Exit While
+                    If zip.parado = True Or hilos(0).IsAlive = False Then Exit While
                 End While
                 If hilos(0).IsAlive = True Then hilos(0).Abort()
                 ' Partial output files are removed. Delete errors are ignored so the progress
@@ -240,7 +240,8 @@ Partial Public Class Form_exportar_proxecto
                 Exit While
             Else
                 If zip.parar = True Then
-                    form_barra.Close()
+                    ' While it runs, formularioZip closes the window once the compressor has stopped.
+                    If hilos(2).IsAlive = False Then form_barra.Close()
                     Exit While
                 End If
             End If
@@ -299,11 +300,15 @@ Partial Public Class Form_exportar_proxecto
             End If
             ' nome_arquivo is taken exactly as typed, as the existence check above reads it.
             nome_arquivo = txt_Arquivo.Text
-            ' hilos(1) is created here but is not started in this method.
+            ' hilos(1) watches the progress window's Cancelar and zip.parar, so a cancel left set by
+            ' an earlier export is cleared first.
+            zip.parar = False
+            form_barra.cancelar = False
             hilos(0) = New System.Threading.Thread(AddressOf comprimir)
             hilos(1) = New System.Threading.Thread(AddressOf cancelar)
             hilos(2) = New System.Threading.Thread(AddressOf formularioZip)
             hilos(0).Start()
+            hilos(1).Start()
             hilos(2).Start()
             form_barra.ProgressBar1.Minimum = 0
             form_barra.formulario_padre = Me

@@ -234,6 +234,41 @@ Public Class ExportarImportarTests
     End Sub
 
     <Fact>
+    Public Sub Cancelar_na_barra_de_progreso_para_a_exportacion()
+        Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim dir As String = Proxecto(raiz)
+        Dim saida As String = IO.Path.Combine(raiz, "exportados")
+        IO.Directory.CreateDirectory(saida)
+        ' The export waits on a file another program holds open: Cancelar is pressed in the progress window, then the file let go and read again.
+        Dim aberta As New IO.FileStream(IO.Path.Combine(dir, "01 Memoria", "aberta.rtf"), IO.FileMode.Create, IO.FileAccess.ReadWrite, IO.FileShare.None)
+        Using reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        Dim aviso As Idiomas.Form_mensaxe = Application.OpenForms.OfType(Of Idiomas.Form_mensaxe)().FirstOrDefault()
+                                        Dim barra As ExportarImportar.Form_Barra_de_Progreso = Application.OpenForms.OfType(Of ExportarImportar.Form_Barra_de_Progreso)().FirstOrDefault()
+                                        If aviso Is Nothing OrElse barra Is Nothing Then Return
+                                        If Not barra.cancelar Then
+                                            Programa.Clic(Control(Of Button)(barra, "btn_Cancelar"))
+                                        Else
+                                            aberta.Dispose()
+                                            aviso.Invoke(New Action(Sub() aviso.DialogResult = DialogResult.OK))
+                                        End If
+                                    End Sub
+            reloxo.Start()
+            Using f As New ExportarImportar.Form_exportar_proxecto(dir)
+                f.Show()
+                Control(Of TextBox)(f, "txt_Directorio").Text = saida
+                Control(Of Button)(f, "btn_Exportar").PerformClick()
+                ' No .mem is left (before: the export went on and wrote it).
+                Assert.False(IO.File.Exists(IO.Path.Combine(saida, "Casa.mem")))
+                reloxo.Stop()
+                ' Exportar again in the same window writes it.
+                Control(Of Button)(f, "btn_Exportar").PerformClick()
+                Assert.True(IO.File.Exists(IO.Path.Combine(saida, "Casa.mem")))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Importar_onde_xa_esta_o_proxecto_non_o_sobrescribe()
         Dim raiz As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Dim mem As String = Exportar(Proxecto(raiz), IO.Path.Combine(raiz, "exportados"))
