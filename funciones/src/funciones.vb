@@ -164,7 +164,7 @@ Partial Public Class funciones
                 IO.Directory.CreateDirectory(destino & IO.Path.DirectorySeparatorChar & dir.Name)
                 ' Called with arguments, the function name is a recursive call into the
                 ' subfolder, not the return value.
-                Copia_directorio = Copia_directorio(origen & IO.Path.DirectorySeparatorChar & dir.Name, destino & IO.Path.DirectorySeparatorChar & dir.Name, sobreescribir)
+                If Not Copia_directorio(origen & IO.Path.DirectorySeparatorChar & dir.Name, destino & IO.Path.DirectorySeparatorChar & dir.Name, sobreescribir) Then Copia_directorio = False
             Catch ex As Exception
                 Copia_directorio = False
             End Try

@@ -194,6 +194,21 @@ Public Class FuncionesTests
     End Sub
 
     <Fact>
+    Public Sub Copia_directorio_da_False_se_falla_un_subcartafol_e_outro_copiase_despois()
+        ' A file stands where one subfolder goes, so that subfolder fails; each in turn, so that in either listing order it comes before the other (before: True, the later one's result).
+        For Each mal As String In {"a", "b"}
+            Dim origen As String = Cartafol()
+            Dim destino As String = Cartafol()
+            For Each d As String In {"a", "b"}
+                IO.Directory.CreateDirectory(IO.Path.Combine(origen, d))
+                IO.File.WriteAllText(IO.Path.Combine(origen, d, "f.txt"), d)
+            Next
+            IO.File.WriteAllText(IO.Path.Combine(destino, mal), "")
+            Assert.False(funciones.funciones.Copia_directorio(origen, destino, False))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Verificar_ruta_Proxecto_recoñece_o_cartafol_dun_proxecto()
         Dim proxecto As String = Cartafol()
         IO.File.Copy("P_000001.mdb", IO.Path.Combine(proxecto, "P_000001.mdb"))
