@@ -176,9 +176,9 @@ Partial Public Class funciones
         ficheros = dir_car.GetFiles
         For Each fichero In ficheros
             Try
-                ' File.Copy without the overwrite flag throws when the target exists, so such
+                ' Unless sobreescribir is set, File.Copy throws when the target exists, so such
                 ' a file counts as a failure here.
-                IO.File.Copy(origen & IO.Path.DirectorySeparatorChar & fichero.Name, destino & IO.Path.DirectorySeparatorChar & fichero.Name)
+                IO.File.Copy(origen & IO.Path.DirectorySeparatorChar & fichero.Name, destino & IO.Path.DirectorySeparatorChar & fichero.Name, sobreescribir)
             Catch ex As Exception
                 Copia_directorio = False
             End Try

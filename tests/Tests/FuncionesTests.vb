@@ -209,6 +209,17 @@ Public Class FuncionesTests
     End Sub
 
     <Fact>
+    Public Sub Copia_directorio_sobreescribe_o_ficheiro_que_xa_esta_se_se_lle_pide()
+        Dim origen As String = Cartafol()
+        Dim destino As String = Cartafol()
+        IO.File.WriteAllText(IO.Path.Combine(origen, "f.txt"), "novo")
+        IO.File.WriteAllText(IO.Path.Combine(destino, "f.txt"), "vello")
+        ' Before: the old file stayed and the copy said False.
+        Assert.True(funciones.funciones.Copia_directorio(origen, destino, True))
+        Assert.Equal("novo", IO.File.ReadAllText(IO.Path.Combine(destino, "f.txt")))
+    End Sub
+
+    <Fact>
     Public Sub Verificar_ruta_Proxecto_recoñece_o_cartafol_dun_proxecto()
         Dim proxecto As String = Cartafol()
         IO.File.Copy("P_000001.mdb", IO.Path.Combine(proxecto, "P_000001.mdb"))
