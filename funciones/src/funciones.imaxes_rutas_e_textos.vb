@@ -36,7 +36,7 @@ Partial Public Class funciones
             imaxe = GetWindowCapture()
         Catch ex As Exception
             Dim mensaxe As String = ex.Message
-            Return True
+            Return False
         End Try
 
         b = imaxe

@@ -220,6 +220,14 @@ Public Class FuncionesTests
     End Sub
 
     <Fact>
+    Public Sub garda_imaxen_da_pantalla_da_False_sen_xanela_activa_que_capturar()
+        ' No window of the program is active, so the capture fails and nothing is saved (before: True).
+        Dim arquivo As String = IO.Path.Combine(Cartafol(), "imaxe.gif")
+        Assert.False(funciones.funciones.garda_imaxen_da_pantalla(arquivo, 0, 0, 10, 10))
+        Assert.False(IO.File.Exists(arquivo))
+    End Sub
+
+    <Fact>
     Public Sub Verificar_ruta_Proxecto_recoñece_o_cartafol_dun_proxecto()
         Dim proxecto As String = Cartafol()
         IO.File.Copy("P_000001.mdb", IO.Path.Combine(proxecto, "P_000001.mdb"))
