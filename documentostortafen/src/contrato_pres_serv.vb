@@ -380,13 +380,14 @@ Public Class contrato_pres_serv
 
     ''' <summary>
     ''' The order is: warn, save the lists and fields, rebuild the documents, then record state 1.
+    ''' A failed save of the fields is shown and records no state.
     ''' </summary>
     Private Sub btn_grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar.Click
 
 
         comprobar_as_listas_de_axentes()
         grabar_datos()
-        grabar_estado()
+        If error_txt = "" Then grabar_estado()
     End Sub
 
     Private Sub grabar_datos()
@@ -434,6 +435,10 @@ Public Class contrato_pres_serv
         Catch ex As Exception
 
         End Try
+        If error_txt <> "" Then
+            MsgBox(error_txt, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
 
         ' modificado is cleared before the documents are rebuilt, so a failure while generating
         ' still leaves the form marked as saved.
@@ -566,7 +571,7 @@ Public Class contrato_pres_serv
 
         comprobar_as_listas_de_axentes()
         grabar_datos()
-        grabar_estado_finalizar()
+        If error_txt = "" Then grabar_estado_finalizar()
 
 
     End Sub
@@ -674,7 +679,7 @@ Public Class contrato_pres_serv
     Private Sub frm_doc_loe6_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
             grabar_datos()
-            grabar_estado()
+            If error_txt = "" Then grabar_estado()
         End If
     End Sub
 

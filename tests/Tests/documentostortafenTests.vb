@@ -103,6 +103,19 @@ Public Class documentostortafenTests
     End Sub
 
     <Fact>
+    Public Sub O_contrato_que_a_base_de_datos_non_garda_non_queda_gardado()
+        principal.Novo_proxecto("Obra sen contrato")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_1")
+        ' The work's contract table, with the window open, left with its first column alone: the contract can't be stored.
+        BD_temporal.Executar(principal.P(), "DROP TABLE contrato_pres_serv")
+        BD_temporal.Executar(principal.P(), "CREATE TABLE contrato_pres_serv (importe_int_visado TEXT)")
+        Escribir(f, "tb_honorarios", "3000 euros")
+        ' Before: the failed save was recorded as the saved state.
+        Premer(f, "btn_grabar")
+        Assert.Empty(BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ?", CObj(f).Id_Form).Rows)
+    End Sub
+
+    <Fact>
     Public Sub A_ficha_estatistica_garda_e_volve_cargar_as_superficies_e_o_documento_as_leva()
         principal.Novo_proxecto("Obra estatistica")
         BD_temporal.Executar(principal.P(), "UPDATE Datos_Proyecto SET direccion = 'Rúa Nova & Sol'")
