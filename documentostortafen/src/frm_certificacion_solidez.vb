@@ -106,7 +106,7 @@ Partial Public Class frm_certificacion_solidez
         ' The check only shows a warning. Saving goes on even when lists are empty.
         comprobar_as_listas_de_axentes()
         grabar_datos()
-        grabar_estado()
+        If Me.error_txt = "" Then grabar_estado()
     End Sub
     Private Sub grabar_datos()
         ' Each list is saved under its control's Name and this form's Name.
@@ -125,8 +125,12 @@ Partial Public Class frm_certificacion_solidez
         Try : Me.acceso_bd.cerrar_conexion()
         Catch ex1 As Exception
         End Try
+        If Me.error_txt <> "" Then
+            MsgBox(Me.error_txt, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
 
-        ' The flag is cleared once the database write is done, before the files are generated.
+        ' The flag is cleared once the database write has succeeded, before the files are generated.
         Me.modificado = False
         ' fichero and directorio must be set before montar_xml and genera_rtf, because both build
         ' their paths from them. The XML must be written before genera_rtf loads it.
@@ -329,7 +333,7 @@ Partial Public Class frm_certificacion_solidez
     Private Sub btn_finalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_finalizar.Click
         comprobar_as_listas_de_axentes()
         grabar_datos()
-        grabar_estado_finalizar()
+        If Me.error_txt = "" Then grabar_estado_finalizar()
     End Sub
 
     ''' <summary>
@@ -411,7 +415,7 @@ Partial Public Class frm_certificacion_solidez
     Private Sub frm_certificacion_solidez_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
             grabar_datos()
-            grabar_estado()
+            If Me.error_txt = "" Then grabar_estado()
         End If
     End Sub
 End Class
