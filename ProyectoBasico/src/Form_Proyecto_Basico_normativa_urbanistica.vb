@@ -254,7 +254,7 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
     End Sub
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
         grabar_datos()
-        grabar_estado()
+        If error_txt = "" Then grabar_estado()
     End Sub
 
     Private Function Texto_sql(ByVal texto As String) As String
@@ -284,10 +284,15 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
                         ' Items 0 and 2 with an empty item 1 are stored as 0 and 2.
                         cadea_sql = "INSERT INTO Cumplimiento_Normativa_urb (posicion,Parametro,Normativa,Proyecto) VALUES (" & contador.ToString & ",""" & Texto_sql(cumplimiento.Parametro) & """,""" & Texto_sql(cumplimiento.Normativa) & """,""" & Texto_sql(cumplimiento.Proxecto) & """)"
                         error_txt = acceso_bd.ejecuta_actualizacion(cadea_sql)
+                        If error_txt <> "" Then Exit For
                     End If
                 Next
             End If
 
+        End If
+        If error_txt <> "" Then
+            mostrar_mensaje(error_txt, MsgBoxStyle.Exclamation)
+            Exit Sub
         End If
         Dim dataset As DataSet
         dataset = acceso_bd.ejecuta_consulta("SELECT * FROM cumplimiento_normativa_planeamiento", error_txt)
@@ -339,8 +344,10 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_rematar.Click
         grabar_datos()
-        grabar_estado_finalizar()
-        Me.modificado = False
+        If error_txt = "" Then
+            grabar_estado_finalizar()
+            Me.modificado = False
+        End If
     End Sub
 
 
@@ -523,7 +530,7 @@ Public Class Form_Proyecto_Basico_normativa_urbanistica
     Private Sub Form_Proyecto_Basico_normativa_urbanistica_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
             grabar_datos()
-            grabar_estado()
+            If error_txt = "" Then grabar_estado()
         End If
     End Sub
 End Class

@@ -560,6 +560,20 @@ Public Class ProyectoBasicoTests
         Assert.Matches("(?s)Municipio: Lugo.*PROYECTO.*6,5 m", Programa.Documento(principal.ruta & "/01 Memoria/Expositiva y descriptiva/Proy_Basi_normativa_urbanistica_valencia_esp_gen.rtf"))
     End Sub
 
+    <Fact>
+    Public Sub A_normativa_urbanistica_que_a_base_de_datos_non_garda_avisa_e_non_queda_gardada()
+        principal.Novo_proxecto("Obra da normativa sen taboa")
+        Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel20")
+        Premer(f, "btn_engadir")
+        f.Controls.Find("Txt_parametro", True)(0).Text = "Altura"
+        ' The work's parameters table, with the window open, left with its first column alone: the parameter can't be stored.
+        BD_temporal.Executar(principal.P(), "DROP TABLE Cumplimiento_Normativa_urb")
+        BD_temporal.Executar(principal.P(), "CREATE TABLE Cumplimiento_Normativa_urb (posicion INT)")
+        ' Before: no warning, and the failed save was recorded as the saved state.
+        Assert.NotEmpty(CTE_HETests.Avisos(Sub() Premer(f, "btn_grabar_datos")))
+        Assert.Empty(BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ?", CObj(f).Id_Form).Rows)
+    End Sub
+
     Private Shared Function Texto(ByVal f As Form, ByVal nome As String) As Control
         Return CType(Caixa(f, nome), controles.TextControl_01).TextControl
     End Function
