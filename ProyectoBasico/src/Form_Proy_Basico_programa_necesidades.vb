@@ -1229,6 +1229,9 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
                 End If
 
                 Me.plantas_construidas(n_planta).lb_construida.Text = Me.plantas(n_planta).tb_cons.Text
+            ElseIf sender Is Me.plantas(n_planta).tb_cons Then
+                ' The box just emptied empties its consolidated label too.
+                Me.plantas_construidas(n_planta).lb_construida.Text = ""
             End If
         Next
         ' situarse no primeiro error
@@ -1263,7 +1266,7 @@ Partial Public Class Form_Proy_Basico_programa_necesidades
             End If
 
             ' Copied for every level, empty or not, whereas construida_leave copies only non-empty
-            ' boxes.
+            ' boxes and the one just emptied.
             Me.plantas_construidas(n_planta).lb_comp.Text = Me.plantas(n_planta).tb_comp.Text
         Next
 

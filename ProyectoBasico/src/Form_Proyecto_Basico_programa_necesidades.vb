@@ -1331,6 +1331,9 @@ Partial Public Class Form_Proyecto_Basico_programa_necesidades
                     End If
                 End If
                 plantas_construidas(i).lb_construida.Text = plantas(i).tb_cons.Text
+            ElseIf sender Is plantas(i).tb_cons Then
+                ' The box just emptied empties its consolidated label too.
+                plantas_construidas(i).lb_construida.Text = ""
             End If
         Next
 

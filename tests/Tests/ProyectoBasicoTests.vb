@@ -119,6 +119,23 @@ Public Class ProyectoBasicoTests
     End Sub
 
     <Fact>
+    Public Sub Baleirar_a_superficie_construida_dunha_planta_non_garda_a_anterior()
+        principal.Novo_proxecto("Obra sen superficie")
+        ' In the prior study's programme and in the basic project's, the ground floor's built area typed and left, then emptied and left.
+        For Each etiqueta As String In {"lb_estudio_previo", "lb_proyecto_basico"}
+            Dim f As Form = principal.Volver_abrir(etiqueta, "LinkLabel14")
+            Dim construida As Control = Caixa(f, "Panel_0").Controls.OfType(Of controles.Textbox_num)().OrderBy(Function(c) c.Top).First()
+            For Each valor As String In {"30", ""}
+                construida.Text = valor
+                GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(construida, {EventArgs.Empty})
+            Next
+            Premer(f, "btn_grabar_datos")
+            ' Before: the emptied level's 30 stayed in its consolidated label and was saved.
+            Assert.Equal(0.0, CDbl(BD_temporal.Ler(principal.P(), "SELECT total FROM Est_Niv_Tab WHERE id_nivel = 0").Rows(0)(0)))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub O_programa_de_necesidades_garda_outra_vez_o_local_que_sobe_ao_borrar_o_primeiro()
         principal.Novo_proxecto("Obra de dous locais")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel14")
