@@ -3,6 +3,9 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Form_Proy_Ejecucion_sistema_estructural
     Inherits formulario_resx.form_resx
 
+    ' The errors of a save's writes, each kept before a later write overwrites error_txt.
+    Private errores_grabar As String = ""
+
     Private Shared Function texto_sql(ByVal valor As String) As String
         ' Wraps the value in double quotes and doubles any embedded double quote, so that ab"c
         ' becomes "ab""c". This is the quoted-literal form every text column in this file uses.
@@ -137,9 +140,10 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
                             sql = sql & texto_sql(ancho_aux) & "," & texto_sql(intereje_aux) & "," & numero_sql(peso_propio_aux) & "," & texto_sql(bloque_aux) & "," & texto_sql(bloque_aux_ret) & "," & numero_sql(tabiqueria_aux) & "," & numero_sql(index_forjado_aux) & "," & numero_sql(carga_muerta_aux) & ") "
                         End If
                     End If
-                    ' error_txt is overwritten on each pass, so after the loop it only reflects
-                    ' the last level written.
+                    ' error_txt is overwritten on each pass, so each level's error is kept in
+                    ' errores_grabar.
                     error_txt = acceso_bd.ejecuta_actualizacion(sql)
+                    If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
                 Next
 
         End Select
@@ -215,7 +219,8 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         Next
 
         ' The level rows are written after the panel values and before the structure choices.
-        ' modificado is only cleared once every step below has run.
+        ' modificado is only cleared once every step below has run without an error.
+        errores_grabar = ""
         Me.grabar_tabla("niveles", "Est_Niv_Tab")
         Me.grabar_estructura()
         Me.grabar_ExisteEstructuraComplementaria()
@@ -223,8 +228,9 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
         Me.grabar_otros_datos()
 
 
-        ' This runs without checking error_txt, so the form counts as unmodified even if a write
-        ' above reported an error.
+        ' A write above that reported an error is thrown to the caller, which shows it and records
+        ' no saved state; the form stays modified.
+        If errores_grabar <> "" Then Throw New Exception(errores_grabar)
         modificado = False
         Me.ValoresSegunCimentacion()
         generar_rtf()
@@ -249,6 +255,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             End If
 
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
         error_txt = acceso_bd.ejecuta_actualizacion("delete from Est_Hor_Durabilidad_Val")
         If error_txt = "" Then
             Dim ssql As String
@@ -263,6 +270,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             ssql = ssql & ")"
             error_txt = acceso_bd.ejecuta_actualizacion(ssql)
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
 
         Me.GrabarDatosHormigon_Cim()
 
@@ -315,6 +323,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
         ' Statement order does not matter, since each one only empties a table.
         error_txt = acceso_bd.ejecuta_multiples_actualizaciones(mi_array)
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub GrabarDatosMadera(ByVal tipo_calculo As Integer)
@@ -363,6 +372,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             miConsulta = miConsulta & ")"
             error_txt = acceso_bd.ejecuta_actualizacion(miConsulta)
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub GrabarDatosFabrica(ByVal tipo_calculo As Integer)
@@ -398,6 +408,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             miConsulta = miConsulta & ")"
             error_txt = acceso_bd.ejecuta_actualizacion(miConsulta)
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub GrabarDatosAcero(ByVal tipo_calculo As Integer)
@@ -414,6 +425,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             miConsulta = miConsulta & ")"
             error_txt = acceso_bd.ejecuta_actualizacion(miConsulta)
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub GrabarDatosHormigon(ByVal tipo_calculo As Integer)
@@ -454,6 +466,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             miConsulta = miConsulta & ")"
             error_txt = acceso_bd.ejecuta_actualizacion(miConsulta)
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub GrabarDatosHormigon_Cim()
@@ -485,6 +498,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             miConsulta = miConsulta & ")"
             error_txt = acceso_bd.ejecuta_actualizacion(miConsulta)
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub grabar_estructura()
@@ -514,6 +528,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             Next
 
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub grabar_ExisteEstructuraComplementaria()
@@ -530,6 +545,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
             End If
 
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub grabar_EstructuraComplementaria()
@@ -558,6 +574,7 @@ Partial Public Class Form_Proy_Ejecucion_sistema_estructural
 
             End If
         End If
+        If error_txt <> "" Then errores_grabar &= error_txt & vbCrLf
     End Sub
 
     Private Sub lb_cierra_form_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb_cierra_form.Click

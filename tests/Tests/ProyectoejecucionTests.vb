@@ -395,6 +395,15 @@ Public Class ProyectoejecucionTests
         Assert.Contains("{\b Tabicar\'eda (kN/m\'b2)}", Documento("Proy_Ejecucion_sistema_estructural", "gal"))
     End Sub
 
+    <Fact>
+    Public Sub O_sistema_estrutural_avisa_se_a_base_de_datos_non_garda_a_estrutura()
+        principal.Novo_proxecto("Obra estrutura erro")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_Sistema_estructural_derogado")
+        ' The structure's table gone with the window open: its write fails, and the writes after it do not hide that.
+        BD_temporal.Executar(principal.P(), "DROP TABLE Est_Est_Res_Val")
+        Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "Btn_grabar_datos"), Button).PerformClick()))
+    End Sub
+
     ''' <summary>Masonry walls with a glued laminated timber complementary structure: the masonry types, the brickwork's
     ''' design strength and the timber class's values come from CAT (Est_Fab_Tipo, Est_Fabrica_Datos, Est_Madera_Datos).</summary>
     <Fact>
