@@ -191,7 +191,7 @@ Partial Public Class Form_calculo_calefaccion_CT79
                     array_locales(indice_local).sNom_Emisor = funciones.funciones.FixNull(ds_Datos.Tables(0).Rows(i)("nombre_emisor"))
                     array_locales(indice_local).iNum_elementos = ds_Datos.Tables(0).Rows(i)("num_elementos")
                     array_locales(indice_local).iId_marca = ds_Datos.Tables(0).Rows(i)("id_marca")
-                    array_locales(indice_local).sNom_marca_emisor = ds_Datos.Tables(0).Rows(i)("nombre_marca_emisor")
+                    array_locales(indice_local).sNom_marca_emisor = funciones.funciones.FixNull(ds_Datos.Tables(0).Rows(i)("nombre_marca_emisor"))
                     ' The handler is already attached, so loading a checked room fires
                     ' CheckedChanged. That lays the loss rows out again and sets calefactado.
                     array_locales(indice_local).control_local.ck.Checked = ds_Datos.Tables(0).Rows(i)("modif")

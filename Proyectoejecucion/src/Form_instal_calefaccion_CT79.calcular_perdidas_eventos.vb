@@ -294,7 +294,7 @@ Partial Public Class Form_instal_calefaccion_CT79
                         .sNom_Emisor = FixNull(datos_Consulta.Tables(0).Rows(i).Item("nombre_emisor"))
                         .iNum_elementos = datos_Consulta.Tables(0).Rows(i).Item("num_elementos")
                         .iId_marca = datos_Consulta.Tables(0).Rows(i).Item("id_marca")
-                        .sNom_marca_emisor = datos_Consulta.Tables(0).Rows(i).Item("nombre_marca_emisor")
+                        .sNom_marca_emisor = FixNull(datos_Consulta.Tables(0).Rows(i).Item("nombre_marca_emisor"))
 
                         ' Setting Checked after the handler at the AddHandler line fires
                         ' CheckedChanged only on a change from False, so calefactado is set only

@@ -532,6 +532,24 @@ Public Class ProyectoejecucionTests
         Assert.Equal("4", salon.txt_num_elementos.Text)
     End Sub
 
+    <Fact>
+    Public Sub A_calefaccion_NBE_CT_79_carga_o_local_calefactado_sen_marca_de_emisor()
+        principal.Novo_proxecto("Obra marca CT-79")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim local As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        local.ck.Checked = True
+        local.tb_volumen.Text = "50"
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        f.Close()
+        ' The heated room's row with no emitter brand (a null): the room loads whole, with no message.
+        BD_temporal.Executar(principal.P(), "UPDATE Ins_Cal_Loc_Tab SET nombre_marca_emisor = NULL")
+        Assert.Empty(CTE_HETests.Avisos(Sub() f = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")))
+        local = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        Assert.True(local.ck.Checked)
+        Assert.Equal("50", local.tb_volumen.Text)
+    End Sub
+
     ''' <summary>The execution project's budget (its link answers Click): the rates typed are the work's, whichever language.</summary>
     <Fact>
     Public Sub O_orzamento_garda_as_porcentaxes_tecleadas_ao_cambiar_de_lingua()
