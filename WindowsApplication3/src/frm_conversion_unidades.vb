@@ -92,9 +92,9 @@ Public Class frm_conversion_unidades
         Dim conv1 As Double
         Dim conv2 As Double
         Dim medida As String
-        ' Both '.' and ',' become ','. Double.Parse reads the current culture, so this only gives
-        ' a decimal mark where ',' is that culture's decimal separator.
-        medida = TextBox1.Text.Replace(".", ",")
+        ' Both '.' and ',' become the current culture's decimal separator, which Double.Parse
+        ' reads.
+        medida = TextBox1.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         If medida = "" Then
             ' Assigning 0 to a String stores "0", so an empty box converts as zero.
             medida = 0
@@ -159,7 +159,7 @@ Public Class frm_conversion_unidades
         Dim consulta2 As String
         Dim ds As DataSet
 
-        Dim medida As String = TextBox1.Text.Replace(".", ",")
+        Dim medida As String = TextBox1.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         Dim medi As Double
 
         Dim oConexion As OleDb.OleDbConnection
@@ -293,7 +293,7 @@ Public Class frm_conversion_unidades
         Dim conv1 As Double
         Dim conv2 As Double
         Dim medida As String
-        medida = TextBox1.Text.Replace(".", ",")
+        medida = TextBox1.Text.Replace(".", ",").Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         If medida = "" Then
             medida = 0
             ' Writing "0.00" raises TextChanged. That conversion runs before this handler's own.

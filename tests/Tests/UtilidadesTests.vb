@@ -52,6 +52,26 @@ Public Class UtilidadesTests
     End Sub
 
     <Fact>
+    Public Sub A_conversion_de_unidades_le_o_punto_dunha_maquina_que_o_usa_como_decimal()
+        ' On a machine whose decimal mark is the point, 2.5 m are 250 cm.
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Dim resultado As String = Nothing
+        Using principal As New Programa
+            principal.Menu_modal("MenuItemUtilidadesConversionUnidades",
+                Sub(x As Form)
+                    If Not TypeOf x Is WindowsApplication3.frm_conversion_unidades Then Return
+                    CType(Programa.Control(x, "Control_combo_flat1"), ComboBox).SelectedItem = "Longitud"
+                    CType(Programa.Control(x, "Control_combo_flat2"), ComboBox).SelectedItem = "m"
+                    CType(Programa.Control(x, "Control_combo_flat3"), ComboBox).SelectedItem = "cm"
+                    Programa.Control(x, "TextBox1").Text = "2.5"
+                    resultado = Programa.Control(x, "Label5").Text
+                    x.Close()
+                End Sub)
+        End Using
+        Assert.Equal("250.00", resultado)
+    End Sub
+
+    <Fact>
     Public Sub Os_documentos_e_paxinas_das_utilidades_danse_ao_sistema()
         ' The search path holds no program here, so nothing is launched: each item tells what it couldn't open.
         Dim camino As String = Environment.GetEnvironmentVariable("PATH")
