@@ -465,6 +465,7 @@ Public Class Control_agentes
                                                 agentes(index1).axente.id = -1
                                                 Me.Engadir_elemento(agentes(index1))
                                             Next
+                                            Modificado = True
                                         End If
                                     End If
                                 End If
@@ -490,6 +491,7 @@ Public Class Control_agentes
                                     agentes(index1).axente.id = -1
                                     Me.Engadir_elemento(agentes(index1))
                                 Next
+                                Modificado = True
                             End If
                         End If
                     End If

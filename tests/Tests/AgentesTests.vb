@@ -376,6 +376,29 @@ Public Class AgentesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Importar_axentes_do_estudo_marca_a_lista_cambiada()
+        Using f As New Agentes.Form_axentes_xestion_proxecto
+            f.ConexionPrincipal = BD_temporal.Copia("P_000001.mdb")
+            f.ConexionSecundaria = BD_temporal.Copia("General.mdb", "INSERT INTO Agentes_LOE (Nombre) VALUES ('Ana')")
+            f.Show()
+            ' Importar: Ana ticked in the study's list and taken.
+            Dim reloxo As New Timer With {.Interval = 100}
+            AddHandler reloxo.Tick, Sub()
+                                        For Each x As Agentes.Form_importar_axentes_estudo In Application.OpenForms.OfType(Of Agentes.Form_importar_axentes_estudo)().Where(Function(v) v.Visible).ToArray()
+                                            CType(x.Controls.Find("Control_agentes_importar1", True)(0), Agentes.Control_agentes_importar).Elementos(0).checkeado = True
+                                            Premer_boton(x, "Btn_aceptar")
+                                        Next
+                                    End Sub
+            reloxo.Start()
+            Premer_boton(f, "Btn_importar")
+            reloxo.Stop()
+            Dim lista As Agentes.Control_agentes = CType(f.Controls.Find("Control_agentes1", True)(0), Agentes.Control_agentes)
+            Assert.Equal(1, lista.Elementos.Length)
+            Assert.True(lista.Modificado)
+        End Using
+    End Sub
+
     Private Shared Sub Premer_boton(ByVal f As Form, ByVal nome As String)
         CType(f.Controls.Find(nome, True)(0), Button).PerformClick()
     End Sub
