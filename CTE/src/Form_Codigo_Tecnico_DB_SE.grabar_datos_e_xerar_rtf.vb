@@ -480,8 +480,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
 
 
         ' The order matters. Answers are saved before the report is built, and progress is
-        ' recorded last. Any exception skips the later steps without a message, so progress is
-        ' only recorded when saving and generation both succeed.
+        ' recorded last. Any exception skips the later steps and is shown to the user, so
+        ' progress is only recorded when saving and generation both succeed.
         Try
 
             grabar_datos()
@@ -489,7 +489,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
             grabar_estado()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         ' The status window is closed whether or not the steps succeeded.
@@ -508,7 +508,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
             grabar_estado_finalizar()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         If Not F Is Nothing Then F.Close()

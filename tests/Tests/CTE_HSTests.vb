@@ -158,6 +158,17 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub Gardar_e_rematar_o_DB_SE_sen_poder_escribir_o_documento_avisan()
+        principal.Novo_proxecto("Obra SE erro")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SE")
+        ' The documents' folder gone while the window is open: the document can't be written, and each button tells the user
+        IO.Directory.Delete(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa"), True)
+        For Each boton As String In {"btn_Grabar", "btn_Rematar"}
+            Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, boton), Button).PerformClick()))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Unha_fachada_toma_a_exposicion_ao_vento_e_o_grao_minimo_do_seu_sitio()
         Using c As New CTE.Control_fachadas
             c.Fachadas = New Tipos_de_datos.Estructuras.Item_fachadas
