@@ -422,20 +422,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_SU
         ruta_documento_gen = _ruta_proxecto & ruta_documento & System.IO.Path.DirectorySeparatorChar & nome_documento_base & "_gen.rtf"
         ruta_documento_con_gen = _ruta_proxecto & ruta_documento & System.IO.Path.DirectorySeparatorChar & nome_documento & "_gen.rtf"
 
-        ' File.Move throws if the target exists, so the old output is deleted first. If the delete
-        ' fails, the move fails as well and the old file remains. Both errors are ignored.
+        ' File.Move throws if the target exists, so the old output is deleted first. An error of
+        ' either step is passed on, so the caller shows it and skips the steps after this one.
         If File.Exists(ruta_documento_gen) Then
             Try
                 File.Delete(ruta_documento_gen)
             Catch ex As Exception
-
+                Throw
             End Try
         End If
 
         Try
             File.Move(ruta_documento_con_gen, ruta_documento_gen)
         Catch ex As Exception
-
+            Throw
         End Try
 
         ' Restores the real document name after the template-named files have been handled.

@@ -592,6 +592,19 @@ Public Class CTE_SITests
                              Assert.DoesNotMatch("(\\par\s*){3}", documento)
                          End Sub)
     End Sub
+
+    <Fact>
+    Public Sub O_DB_SU_que_non_pode_substituir_o_seu_documento_avisa_e_non_se_da_por_gardado()
+        No_fio_principal(Sub(p)
+                             p.Novo_proxecto("Obra SU documento ocupado")
+                             Dim f As Form = p.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SU")
+                             CType(Programa.Control(f, "Radio_P01_No"), RadioButton).Checked = True
+                             ' A folder holds the document's name, so the new document can't take its place
+                             IO.Directory.CreateDirectory(IO.Path.Combine(p.ruta, "01 Memoria", "Justificativa", "DB_SU_esp_gen.rtf"))
+                             Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+                             Assert.Equal(0, BD_temporal.Ler(p.P(), "SELECT * FROM estados WHERE ID_FORM = 62 AND ESTADO = 1").Rows.Count)
+                         End Sub)
+    End Sub
     <Fact>
     Public Sub Os_almacens_gardados_asignados_ao_control_estan_todos()
         Using c As New CTE.Control_almacens
