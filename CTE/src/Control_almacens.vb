@@ -391,7 +391,7 @@ Public Class Control_almacens
                     ' holding text that does not parse.
                     Txt_SUt_P.Text = Format(_elementos.Almacens(_posicion_control_actual).dSUt_P, "############0.####")
                 End Try
-
+                Marcar_modificado()
             End If
         End If
         Comprobar_advertencias()

@@ -618,6 +618,17 @@ Public Class CTE_SITests
     End Sub
 
     <Fact>
+    Public Sub A_superficie_do_proxecto_dun_almacen_marca_o_control_modificado()
+        Using c As New CTE.Control_almacens
+            c.Almacens = New Tipos_de_datos.Estructuras.Item_almacens With {.Almacens = {c.Get_elemento_valeiro("Almacén 1")}}
+            c.Modificado = False
+            Programa.Control(c, "Txt_SUt_P").Text = "12"
+            Assert.Equal(12.0, c.Almacens.Almacens(0).dSUt_P)
+            Assert.True(c.Modificado)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Un_local_de_decorados_garda_a_clasificacion_que_mostra()
         principal.Novo_proxecto("Obra SI locais")
         Dim f As Form = principal.Abrir("lb_proyecto_basico", "LinkLabel3")
