@@ -344,8 +344,8 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
     End Function
 
     ''' <summary>
-    ''' The current Fichero is saved and replaced by a template name for generation, then restored.
-    ''' Any exit before the restore would leave Fichero pointing at the template.
+    ''' The current Fichero is saved and replaced by a template name for generation, then restored,
+    ''' also when a step throws, so Fichero never stays pointing at the template.
     ''' </summary>
     Public Sub xerar_rtf()
         Dim xml_tc As New funciones.clase_xml(_conexionP, _conexionCat, _ruta_proxecto, idioma, Nothing)
@@ -355,6 +355,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         f_memoria_temporal = Fichero
 
 
+        Try
         '########## Xeracion do XML que vai no mneu
         Fichero = "plantilla_B_T2"
         ' xml_documento starts as Nothing. VB string concatenation treats Nothing as an empty
@@ -430,9 +431,11 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Catch ex As Exception
         End Try
 
-        ' Restoring Fichero here makes the mark removal act on the renamed file, not the template
-        ' output.
-        Fichero = f_memoria_temporal
+        Finally
+            ' Restoring Fichero here makes the mark removal act on the renamed file, not the template
+            ' output, and after an error the next save still names its output after the form.
+            Fichero = f_memoria_temporal
+        End Try
 
 
         funciones.funciones.Quitar_marcas_en_RTF(_ruta_proxecto & Directorio & System.IO.Path.DirectorySeparatorChar & Fichero & "_gen.rtf")

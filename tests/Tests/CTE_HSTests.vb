@@ -769,4 +769,17 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.Contains("El borde superior del sumidero quedar\'e1 por debajo", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf")))
     End Sub
+
+    <Fact>
+    Public Sub Gardar_o_HS1_despois_dun_erro_fai_o_documento()
+        principal.Novo_proxecto("Obra HS1 de novo")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        Dim carpeta As String = IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa")
+        ' A save with the documents' folder away fails; once the folder is back, the next save makes the document
+        IO.Directory.Move(carpeta, carpeta & "_fora")
+        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
+        IO.Directory.Move(carpeta & "_fora", carpeta)
+        CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
+        Assert.True(IO.File.Exists(IO.Path.Combine(carpeta, "DB_HS_S1_esp_gen.rtf")))
+    End Sub
 End Class
