@@ -288,7 +288,7 @@ salta:
         Directorio = funciones.funciones.get_directorio_rtf(Id_Form, idiomaToInt, _conexionCat, "documentos")
         Try
             ' A failed load is ignored and the hidden control keeps whatever it held before.
-            TextControl_09_invisible.TextControl.Load(_ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "\07 BD\Textos\FCodigo_Tecnico_DB_HS\TextControl_011", TXTextControl.StreamType.InternalUnicodeFormat)
+            TextControl_09_invisible.TextControl.Load(_ruta_proxecto & System.IO.Path.DirectorySeparatorChar & "\07 BD\Textos\FCodigo_Tecnico_DB_HS\TextControl_011", TXTextControl.StreamType.RichTextFormat)
         Catch ex As Exception
 
         End Try
