@@ -578,16 +578,16 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
                 If (
                 Radio_P35_02_Si.Checked And (Ckb_P35_01.Checked Or Ckb_P35_02.Checked)
                 ) Then
-                    ' The guard tests Radio_P35_02_Si, while the passages test Radio_P35_01_Si. A
-                    ' passage is written only when both P35 yes answers are set.
+                    ' Each passage repeats the Radio_P35_02_Si check from the guard; at least one of
+                    ' the two is written whenever the heading is.
                     existe_2_4_4_1 = True
                     existe_2_4_4_1_4 = True
 
                     texto &= "<db_hs_2_4_4_1_7_titulo>" & leer_arquivo_resx("db_hs_2_4_4_1_7_titulo", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_2_4_4_1_7_titulo>"
-                    If (Radio_P35_01_Si.Checked And Ckb_P35_01.Checked) Then _
+                    If (Radio_P35_02_Si.Checked And Ckb_P35_01.Checked) Then _
                     texto &= "<db_hs_2_4_4_1_7_01>" & leer_arquivo_resx("db_hs_2_4_4_1_7_01", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_2_4_4_1_7_01>"
 
-                    If (Radio_P35_01_Si.Checked And Ckb_P35_02.Checked) Then _
+                    If (Radio_P35_02_Si.Checked And Ckb_P35_02.Checked) Then _
                     texto &= "<db_hs_2_4_4_1_7_02>" & leer_arquivo_resx("db_hs_2_4_4_1_7_02", idiomaToInt, "textos_xml_db_hs", True) & "</db_hs_2_4_4_1_7_02>"
 
                 End If

@@ -782,4 +782,18 @@ Public Class CTE_HSTests
         CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick())
         Assert.True(IO.File.Exists(IO.Path.Combine(carpeta, "DB_HS_S1_esp_gen.rtf")))
     End Sub
+
+    <Fact>
+    Public Sub O_HS1_escribe_a_ancoraxe_sobre_un_paramento_co_seu_so_si()
+        principal.Novo_proxecto("Obra HS1 ancoraxe")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' A flat roof whose elements are anchored (P35_02) on a vertical wall (Ckb_P35_01), P35_01 left at No
+        For Each r As String In {"Radio_P03_01_Si", "Radio_01_asistencia", "Radio_P07_01_Si", "Radio_P35_02_Si"}
+            CType(Programa.Control(f, r), RadioButton).Checked = True
+        Next
+        CType(Programa.Control(f, "Ckb_P12_01"), CheckBox).Checked = True
+        CType(Programa.Control(f, "Ckb_P35_01"), CheckBox).Checked = True
+        CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
+        Assert.Contains("Sobre un paramento vertical por encima del remate de la impermeabilizaci\'f3n", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf")))
+    End Sub
 End Class
