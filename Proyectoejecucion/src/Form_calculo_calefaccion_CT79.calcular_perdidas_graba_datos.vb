@@ -232,9 +232,8 @@ Partial Public Class Form_calculo_calefaccion_CT79
 
     Private Sub modifica_volumen(ByVal sender As Object, ByVal e As System.EventArgs)
         modificado = True
-        ' Empty text leaves dVolumen unchanged. Text that is not a number raises an exception from
-        ' the late-bound assignment.
-        If sender.text <> "" Then
+        ' Empty text, or text that is not a number yet (a lone comma), leaves dVolumen unchanged.
+        If IsNumeric(sender.text) Then
             array_locales(sender.parent.id).dVolumen = sender.text
         End If
     End Sub

@@ -338,9 +338,9 @@ Partial Public Class Form_instal_calefaccion_CT79
     End Sub
     Private Sub modifica_volumen(ByVal sender As Object, ByVal e As System.EventArgs)
         modificado = True
-        ' An empty text keeps the previous volume; any other text goes through late-bound
-        ' conversion to Double, and non-numeric input throws.
-        If sender.text <> "" Then
+        ' An empty text, or one that is not a number yet (a lone comma), keeps the previous volume;
+        ' a number goes through late-bound conversion to Double.
+        If IsNumeric(sender.text) Then
             array_locales(sender.parent.id).dVolumen = sender.text 'la posicion del array coincide con el tag del control
         End If
     End Sub

@@ -550,6 +550,25 @@ Public Class ProyectoejecucionTests
         Assert.Equal("50", local.tb_volumen.Text)
     End Sub
 
+    ''' <summary>A comma typed first in a heated room's volume box (as ",5" starts) is no number yet: the room keeps its volume, in the
+    ''' heating window and in its calculation window, which no menu opens (before: the box's handler threw an invalid cast).</summary>
+    <Fact>
+    Public Sub A_calefaccion_NBE_CT_79_conserva_o_volume_ao_teclear_unha_coma()
+        principal.Novo_proxecto("Obra coma CT-79")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
+        Dim f As Proyecto_ejecucion.Form_instal_calefaccion_CT79 = principal.Abrir("lb_proyecto_ejecucion", "Lkl_instal_calefaccion_CT79")
+        Dim local As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        local.ck.Checked = True
+        local.tb_volumen.Text = "50"
+        local.tb_volumen.Text = ","
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Equal(50.0, CDbl(BD_temporal.Ler(principal.P(), "SELECT Volumen FROM Ins_Cal_Loc_Tab").Rows(0)(0)))
+        Using calculo As New Proyecto_ejecucion.Form_calculo_calefaccion_CT79(f.id_proyecto, f.oConn_P, f.oConn_G, f.oConn_Cat)
+            calculo.Show()
+            CType(Programa.Control(calculo, "panel_locales").Controls(0), controles.control_locales_calefaccion).tb_volumen.Text = ","
+        End Using
+    End Sub
+
     ''' <summary>The execution project's budget (its link answers Click): the rates typed are the work's, whichever language.</summary>
     <Fact>
     Public Sub O_orzamento_garda_as_porcentaxes_tecleadas_ao_cambiar_de_lingua()
