@@ -11,8 +11,9 @@ Partial Public Class frm_instal_calefaccion_CTE
 
     Private Sub modifica_volumen(ByVal sender As Object, ByVal e As System.EventArgs)
         modificado = True
-        ' An empty box leaves the stored volume as it was, so clearing the field does not zero it.
-        If sender.text <> "" Then
+        ' An empty box, or one that is not a number yet (a lone comma), leaves the stored volume as it was,
+        ' so clearing the field does not zero it.
+        If IsNumeric(sender.text) Then
             ' The parent control's id is the room's index in array_locales.
             array_locales(sender.parent.id).dVolumen = sender.text
         End If

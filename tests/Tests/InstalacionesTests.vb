@@ -218,6 +218,21 @@ Public Class InstalacionesTests
         Assert.False(CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion).ck.Checked)
     End Sub
 
+    ''' <summary>A comma typed first in a heated room's volume box (as ",5" starts) is no number yet: the room keeps its volume
+    ''' (before: the box's handler threw an invalid cast).</summary>
+    <Fact>
+    Public Sub A_calefaccion_conserva_o_volume_ao_teclear_unha_coma()
+        principal.Novo_proxecto("Obra coma calefaccion")
+        BD_temporal.Executar(principal.P(), "INSERT INTO Pro_Nec_Niv_Loc_Tab (id_nivel, nombre_local, superficie_local) VALUES (0, ?, '20')", "Salon")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "LinkLabel10")
+        Dim local As controles.control_locales_calefaccion = CType(Programa.Control(f, "panel_locales").Controls(0), controles.control_locales_calefaccion)
+        local.ck.Checked = True
+        local.tb_volumen.Text = "50"
+        local.tb_volumen.Text = ","
+        CType(Programa.Control(f, "WinButton1"), Button).PerformClick()
+        Assert.Equal(50.0, CDbl(BD_temporal.Ler(principal.P(), "SELECT Volumen FROM Ins_Cal_Loc_Tab_CTE").Rows(0)(0)))
+    End Sub
+
     <Fact>
     Public Sub A_calefaccion_sen_locais_pide_definilos_na_lingua_da_obra()
         principal.Novo_proxecto("Obra sen locais")
