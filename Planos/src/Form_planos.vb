@@ -85,9 +85,10 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
     Private Sub grabar_tabla(ByVal tabla As String)
         ' The table is emptied and rebuilt from the whole list, fixed entries included, so
         ' the stored row order always follows the list order that carga_lista depends on.
-        ' An empty list (_controis Nothing) leaves the table empty.
+        ' An empty list (_controis Nothing) leaves the table empty. Rows are inserted only when
+        ' the delete succeeded.
         borra_lista_bd(tabla)
-        If Not (Control_lista_planos._controis Is Nothing) Then
+        If Me.error_txt = "" AndAlso Not (Control_lista_planos._controis Is Nothing) Then
             For n As Integer = 0 To Control_lista_planos._controis.Length - 1
                 Dim consulta As String
                 ' Values go into SQL string literals, so single quotes are doubled, e.g.
@@ -100,9 +101,9 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
                  "', '", desc_plano, "', '", enlac_plano, "')"}
                 consulta = String.Concat(texto)
 
-                ' error_txt is overwritten by each statement, so after the loop it holds only
-                ' the result of the last insert.
+                ' A failing insert ends the loop, its error left in error_txt for graba_datos.
                 almacena_lista_bd(consulta)
+                If Me.error_txt <> "" Then Exit For
             Next
         End If
     End Sub
@@ -162,13 +163,19 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
             Case "libro_edificio"
                 grabar_tabla("Planos_libro_edificio")
         End Select
+        If Me.error_txt <> "" Then
+            mostrar_mensaje(Me.error_txt, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         xeraRTF()
     End Sub
     Private Sub btn_grabar_datos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar_datos.Click
-        grabar_estado()
         graba_datos()
-        xeraRTF()
-        Me.Control_lista_planos.Modificado = False
+        If Me.error_txt = "" Then
+            grabar_estado()
+            xeraRTF()
+            Me.Control_lista_planos.Modificado = False
+        End If
     End Sub
 
     ''' <summary>
@@ -177,8 +184,8 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
     ''' </summary>
     Private Sub Form_planos_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If Me.Control_lista_planos.Modificado Then
-            grabar_estado()
             graba_datos()
+            If Me.error_txt = "" Then grabar_estado()
             Me.Control_lista_planos.Modificado = False
         End If
     End Sub
@@ -208,9 +215,11 @@ Public Class Form_planos : Inherits formulario_resx.form_resx
     ''' </summary>
     Private Sub btn_finalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_finalizar.Click
         graba_datos()
-        grabar_estado_finalizar()
-        xeraRTF()
-        Me.Control_lista_planos.Modificado = False
+        If Me.error_txt = "" Then
+            grabar_estado_finalizar()
+            xeraRTF()
+            Me.Control_lista_planos.Modificado = False
+        End If
     End Sub
 
     ''' <summary>

@@ -51,6 +51,21 @@ Public Class PlanosTests
     End Sub
 
     <Fact>
+    Public Sub Os_planos_que_a_base_de_datos_non_garda_avisan_e_non_quedan_gardados()
+        Using programa As New Programa
+            programa.Novo_proxecto("Casa Lugo")
+            Dim planos As Form = programa.Abrir("lb_proyecto_basico", "LinkLabel9")
+            ' The plans' table, with the window open, left with its first column alone: the stored rows are deleted and the plan can't be stored.
+            BD_temporal.Executar(programa.P(), "DROP TABLE Planos_Basico")
+            BD_temporal.Executar(programa.P(), "CREATE TABLE Planos_Basico (Codigo_plano TEXT)")
+            Engadir_plano(planos, "Situacion")
+            ' Before: no warning, and the failed save was recorded as the saved state.
+            Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(planos, "btn_grabar_datos"), Button).PerformClick()))
+            Assert.Empty(BD_temporal.Ler(programa.P(), "SELECT * FROM estados WHERE ID_FORM = ?", CObj(planos).Id_Form).Rows)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_axuda_dos_planos_do_estudo_previo_leva_o_seu_titulo()
         Using programa As New Programa
             programa.Novo_proxecto("Casa Lugo")
