@@ -392,10 +392,10 @@ Partial Public Class frm_solicitud_visado
     Private Sub btn_grabar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_grabar.Click
         comprobar_as_listas_de_axentes()
 
-        ' Data is saved before the state is recorded. Grabar records state 1 and Finalizar
-        ' records state 2.
+        ' Data is saved before the state is recorded, and the state only when the save
+        ' succeeded. Grabar records state 1 and Finalizar records state 2.
         grabar_datos()
-        grabar_estado()
+        If error_txt = "" Then grabar_estado()
     End Sub
     Private Function texto_sql(ByVal texto As String) As String
         ' Doubles every double quote so text can sit inside the double-quoted literals of the
@@ -422,7 +422,11 @@ Partial Public Class frm_solicitud_visado
         Catch ex As Exception
 
         End Try
-        ' Cleared once the database write is done, before the report is rebuilt.
+        If error_txt <> "" Then
+            MsgBox(error_txt, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        ' Cleared once the database write has succeeded, before the report is rebuilt.
         Me.modificado = False
         ' Recomputed here because montar_xml and genera_rtf depend on them, and Visualizar may
         ' not have been pressed.
@@ -450,7 +454,7 @@ Partial Public Class frm_solicitud_visado
     Private Sub btn_finalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_finalizar.Click
         comprobar_as_listas_de_axentes()
         grabar_datos()
-        grabar_estado_finalizar()
+        If error_txt = "" Then grabar_estado_finalizar()
     End Sub
 
     ''' <summary>
@@ -514,7 +518,7 @@ Partial Public Class frm_solicitud_visado
     Private Sub frm_solicitud_visado_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If modificado Then
             grabar_datos()
-            grabar_estado()
+            If error_txt = "" Then grabar_estado()
         End If
     End Sub
 

@@ -448,6 +448,19 @@ Public Class documentostortafenTests
     End Sub
 
     <Fact>
+    Public Sub A_solicitude_de_visado_que_a_base_de_datos_non_garda_non_queda_gardada()
+        principal.Novo_proxecto("Obra sen visado")
+        Dim f As Form = principal.Abrir("lb_documentacion", "LinkLb_doc_11")
+        ' The work's request table, with the window open, left with its first column alone: the old row is deleted and the new one can't be stored.
+        BD_temporal.Executar(principal.P(), "DROP TABLE tortafen_solicitud_visado")
+        BD_temporal.Executar(principal.P(), "CREATE TABLE tortafen_solicitud_visado (fecha TEXT)")
+        Escribir(f, "tb_expediente", "EXP-42")
+        ' Before: the failed save was recorded as the saved state.
+        Premer(f, "btn_grabar")
+        Assert.Empty(BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = ?", CObj(f).Id_Form).Rows)
+    End Sub
+
+    <Fact>
     Public Sub A_factura_de_honorarios_garda_e_escribe_o_documento_sen_datos_xerais_da_obra()
         principal.Novo_proxecto("Obra sen datos")
         BD_temporal.Executar(principal.P(), "DELETE FROM Datos_Proyecto")
