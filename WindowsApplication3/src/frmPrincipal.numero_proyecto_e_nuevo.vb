@@ -404,6 +404,8 @@ Partial Public Class frmPrincipal
                   tipo_obra, _
                   version_prox, _
                   ofrmtipo_obra.version_colexial)
+            ' The first failed insert's error is kept, as the next ones overwrite error_txt.
+            Dim errores As String = error_txt
 
             consulta = "INSERT INTO Coordenadas_Mapa (huso_utm, coordenada_x_utm, coordenada_y_utm, coordenada_x, coordenada_y) VALUES (?, ?, ?, ?, ?)"
 
@@ -413,6 +415,7 @@ Partial Public Class frmPrincipal
                  ofrmtipo_obra.form_mapa.txt_Y_UTM.Text, _
                  CStr(ofrmtipo_obra.form_mapa.x_mapa), _
                  CStr(ofrmtipo_obra.form_mapa.y_mapa))
+            If errores = "" Then errores = error_txt
 
             ' temp_minima and temp_terreno are both derived from sZonaTempMinMedia, not read from
             ' the map form directly.
@@ -432,11 +435,18 @@ Partial Public Class frmPrincipal
                   CStr(calcular_temperatura_terreo(ofrmtipo_obra.form_mapa.sZonaTempMinMedia)), _
                   ofrmtipo_obra.form_mapa.iValorZonaClimaticaCTE, _
                   ofrmtipo_obra.form_mapa.iValorZonaPluviometricaCTE)
+            If errores = "" Then errores = error_txt
 
             ' The new work keeps the language it is made in; Escoller idioma updates that row.
             error_txt = ejecuta_actualizacion_parametros(oConexion_Proyecto, "INSERT INTO Idioma_Proyecto (idioma) VALUES (?)", CStr(idioma))
+            If errores = "" Then errores = error_txt
 
             acceso_datos2.cerrar_conexion()
+            ' A work whose rows were not all written is not set up as made.
+            If errores <> "" Then
+                mostrar_mensaxe(errores, MsgBoxStyle.Exclamation, True)
+                Exit Sub
+            End If
 
         End If
 

@@ -462,6 +462,26 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub Unha_obra_nova_cuxos_datos_a_base_de_datos_non_garda_avisa()
+        ' The template each new work's database is copied from, its Datos_Proyecto left with one column, refuses the work's row.
+        Dim modelo As String = IO.Path.Combine(BD_temporal.Cartafol_de_traballo(), "P_000001.mdb")
+        Dim orixinal As String = IO.Path.GetTempFileName()
+        IO.File.Copy(modelo, orixinal, True)
+        Dim avisos As List(Of String)
+        Try
+            Dim m As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & modelo)
+            BD_temporal.Executar(m, "DROP TABLE Datos_Proyecto")
+            BD_temporal.Executar(m, "CREATE TABLE Datos_Proyecto (id_proyecto INT)")
+            avisos = CTE_HETests.Avisos(Sub() Novo_proxecto("Obra sen datos"))
+        Finally
+            IO.File.Copy(orixinal, modelo, True)
+        End Try
+        ' The user is told, and the work is not set up as made.
+        Assert.Single(avisos)
+        Assert.False(Elemento("MenuItemElementosObra").Visible)
+    End Sub
+
+    <Fact>
     Public Sub A_xanela_de_obra_nova_rexeita_un_numero_de_plantas_non_valido_coa_sua_mensaxe()
         Premer(f.ofrm_menu_inicio, "Linklb_nuevo")
         Dim tipo As Form = CType(Campo("ofrmtipo_obra"), Form)
