@@ -550,6 +550,7 @@ Partial Public Class funciones
             punt_ini_registro = codigo.IndexOf("+" + nombre_rel, punt_ini_rel + 1)
             punt_desde_fin_registro = codigo.IndexOf("~", punt_fin_rel + 1)
             punt_fin_reepl_rel = codigo.IndexOf("\row", 0)
+            punt_inic_reepl_row = punt_fin_reepl_rel
             punt_fin_reepl_row = codigo.IndexOf("\row", punt_fin_reepl_rel + 1)
         End If
         While punt_ini_rel > 0 And punt_ini_registro > 0
@@ -560,12 +561,11 @@ Partial Public Class funciones
                     punt_fin_reepl_rel = punt_inic_reepl_row
                     Exit While
                 Else
-                    punt_fin_reepl_rel = punt_fin_reepl_row
-                    punt_fin_reepl_row = codigo.IndexOf("\row", punt_fin_reepl_rel + 1)
-
                     If ((punt_fin_reepl_row < punt_ini_rel) And (punt_fin_reepl_rel < punt_ini_rel)) Then
                         punt_inic_reepl_row = punt_fin_reepl_row
                     End If
+                    punt_fin_reepl_rel = punt_fin_reepl_row
+                    punt_fin_reepl_row = codigo.IndexOf("\row", punt_fin_reepl_rel + 1)
                 End If
             End While
             reemplaza = codigo.Substring(punt_fin_reepl_rel + 6, punt_fin_reepl_row - punt_fin_reepl_rel)

@@ -434,4 +434,20 @@ Public Class FuncionesTests
         Assert.True(New funciones.funciones().cadena_vacia(DBNull.Value))
     End Sub
 
+    <Fact>
+    Public Sub O_segundo_nivel_repite_so_a_fila_marcada_cando_e_a_segunda_da_taboa()
+        ' segundo_nivel names each relation in a message box; it is closed.
+        Dim reloxo As New Timer With {.Interval = 100}
+        AddHandler reloxo.Tick, Sub()
+                                    For Each x As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                        If x.Modal AndAlso x.GetType().Name.Contains("MessageBox") Then x.Close()
+                                    Next
+                                End Sub
+        reloxo.Start()
+        Dim xslt As String = New funciones.funciones().segundo_nivel("{\rtf1\ansi{\trowd\cellx2000 Planta\cell\row }{\trowd\cellx2000 +planta~@nome!+planta~\cell\row }Fin\par}")
+        reloxo.Stop()
+        ' The heading row stays in its place; the marked row, without its marks, becomes the planta template.
+        Assert.Equal("{\rtf1\ansi{\trowd\cellx2000 Planta\cell\row }]]><xsl:apply-templates select=""planta""/><![CDATA[Fin\par}]]></xsl:template><xsl:template match=""planta""><![CDATA[{\trowd\cellx2000 @nome!\cell\row }", xslt)
+    End Sub
+
 End Class
