@@ -576,7 +576,7 @@ Partial Public Class funciones
             ds_D = acceso_P.ejecuta_consulta(consulta, Error_datos)
             If Error_datos = "" Then
                 If ds_D.Tables(0).Rows.Count > 0 Then
-                    nome_provincia = ds_D.Tables(0).Rows(0).Item("provincia")
+                    nome_provincia = FixNull(ds_D.Tables(0).Rows(0).Item("provincia"))
                     If Not conexion_cat Is Nothing Then
                         acceso_P.conexion = conexion_cat
                         consulta = "SELECT * FROM Provincias WHERE Provincia = '" & VB.Replace(nome_provincia, "'", "''") & "'"

@@ -450,4 +450,11 @@ Public Class FuncionesTests
         Assert.Equal("{\rtf1\ansi{\trowd\cellx2000 Planta\cell\row }]]><xsl:apply-templates select=""planta""/><![CDATA[Fin\par}]]></xsl:template><xsl:template match=""planta""><![CDATA[{\trowd\cellx2000 @nome!\cell\row }", xslt)
     End Sub
 
+    <Fact>
+    Public Sub ObtenIdProvinciaProxecto_da_0_a_unha_obra_sen_provincia()
+        Dim p As OleDbConnection = Base("CREATE TABLE Datos_Proyecto (provincia TEXT)", "INSERT INTO Datos_Proyecto VALUES (NULL)")
+        Dim cat As OleDbConnection = Base("CREATE TABLE Provincias (CodigoProvincia INT, Provincia TEXT)", "INSERT INTO Provincias VALUES (27, 'Lugo')")
+        Assert.Equal(0, funciones.funciones.ObtenIdProvinciaProxecto(p, cat))
+    End Sub
+
 End Class
