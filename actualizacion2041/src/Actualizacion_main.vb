@@ -839,7 +839,7 @@ Module Actualizacion_main
 
     ''' <summary>
     ''' The working directory is switched to the executable's folder while it runs, then restored.
-    ''' This call blocks until the program exits.
+    ''' This call blocks until the program exits; a non-zero exit code counts as failure.
     ''' </summary>
     Private Function executar_arquivo(ByVal arquivo As String) As Boolean
         Try
@@ -852,6 +852,7 @@ Module Actualizacion_main
                 proceso_exe.PriorityClass = ProcessPriorityClass.High
                 proceso_exe.WaitForExit()
                 Directory.SetCurrentDirectory(directorio_exeucion_orixinal)
+                If proceso_exe.ExitCode <> 0 Then Return False
             Else
                 Return False
             End If

@@ -1118,6 +1118,7 @@ Public Class Form_actualizacion
                 ' The update waits until the updater process exits, so step 12 can delete its exe.
                 procecso2.WaitForExit()
                 Directory.SetCurrentDirectory(dir_anterior)
+                If procecso2.ExitCode <> 0 Then Return False
             Else
                 Return False
             End If
