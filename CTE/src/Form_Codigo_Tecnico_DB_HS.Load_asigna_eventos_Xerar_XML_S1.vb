@@ -295,12 +295,12 @@ salta:
     End Sub
 
     Private Sub Sub_Visualizando_datos()
-        ' Any error while generating is swallowed; the status form is closed either way.
+        ' Any error while generating is shown to the user; the status form is closed either way.
         Try
 
             xerar_rtf()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         If Not F Is Nothing Then
             F.Close()

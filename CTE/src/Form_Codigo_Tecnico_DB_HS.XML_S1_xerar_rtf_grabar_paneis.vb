@@ -418,17 +418,19 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         End If
 
         ' File.Move throws if the destination exists, so any earlier output under the form's name
-        ' is deleted first. Failures in both steps are ignored, and the following steps use
-        ' whatever file is then at that path.
+        ' is deleted first. An error of either step is passed on, so the caller shows it and
+        ' skips the steps after this one.
         If System.IO.File.Exists(Ficheiro_docx_orixe_renombrado) = True Then
             Try
                 System.IO.File.Delete(Ficheiro_docx_orixe_renombrado)
             Catch ex As Exception
+                Throw
             End Try
         End If
         Try
             System.IO.File.Move(Ficheiro_docx_orixe, Ficheiro_docx_orixe_renombrado)
         Catch ex As Exception
+            Throw
         End Try
 
         Finally

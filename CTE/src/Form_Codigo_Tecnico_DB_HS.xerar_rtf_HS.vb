@@ -144,12 +144,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
             funciones.funciones.Insertar_textos_TXTextControl(campos, controles, directorio_normal, Me.TextControl_08_invisible.TextControl, "_gen.rtf")
         End If
 
-        ' File.Move throws when the target already exists, so the old file is deleted first.
+        ' File.Move throws when the target already exists, so the old file is deleted first. An
+        ' error of either step closes the connection and is passed on to the caller.
         If System.IO.File.Exists(nome_orixinal_gen) Then
             Try
                 System.IO.File.Delete(nome_orixinal_gen)
             Catch ex As Exception
-
+                acceso.cerrar_conexion()
+                Throw
             End Try
 
         End If
@@ -159,7 +161,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_HS
         Catch ex As Exception
             error_txt = ex.Message
             acceso.cerrar_conexion()
-            Exit Sub
+            Throw
         End Try
 
         ' From here on, the variable holds the form's final file name, not the template name.

@@ -796,4 +796,21 @@ Public Class CTE_HSTests
         CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()
         Assert.Contains("Sobre un paramento vertical por encima del remate de la impermeabilizaci\'f3n", Programa.Documento(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_HS_S1_esp_gen.rtf")))
     End Sub
+
+    <Fact>
+    Public Sub O_HS1_que_non_pode_substituir_os_seus_documentos_avisa_e_non_se_da_por_gardado()
+        principal.Novo_proxecto("Obra HS1 documento ocupado")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_HS_S1")
+        ' A folder holds the name of the section's document, then of the DB-HS document it makes again: the new one can't take its place
+        For Each documento As String In {"DB_HS_S1_esp_gen.rtf", "DB_HS_esp_gen.rtf"}
+            Dim ocupado As String = IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", documento)
+            IO.File.Delete(ocupado)
+            IO.Directory.CreateDirectory(ocupado)
+            For Each boton As String In {"btn_Grabar", "btn_Visualizar"}
+                Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, boton), Button).PerformClick()))
+            Next
+            IO.Directory.Delete(ocupado)
+        Next
+        Assert.Equal(0, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 88 AND ESTADO = 1").Rows.Count)
+    End Sub
 End Class
