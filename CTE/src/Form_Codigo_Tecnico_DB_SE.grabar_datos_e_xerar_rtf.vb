@@ -470,7 +470,7 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
             xerar_rtf()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         If Not F Is Nothing Then F.Close()

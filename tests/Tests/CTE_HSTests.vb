@@ -169,6 +169,15 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub Visualizar_o_DB_SE_sen_poder_escribir_o_documento_avisa()
+        principal.Novo_proxecto("Obra SE visualizar erro")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SE")
+        ' The documents' folder gone while the window is open: the document can't be made, and Visualizar tells the user
+        IO.Directory.Delete(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa"), True)
+        Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Visualizar"), Button).PerformClick()))
+    End Sub
+
+    <Fact>
     Public Sub Unha_fachada_toma_a_exposicion_ao_vento_e_o_grao_minimo_do_seu_sitio()
         Using c As New CTE.Control_fachadas
             c.Fachadas = New Tipos_de_datos.Estructuras.Item_fachadas
