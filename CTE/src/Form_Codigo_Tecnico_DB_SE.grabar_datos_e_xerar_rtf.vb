@@ -361,20 +361,20 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
             funciones.funciones.Insertar_textos_TXTextControl(vs, Vv, path_documentos, Me.TextControl_08_invisible.TextControl, "_gen.rtf")
 
             ' File.Move throws if the destination already exists, so the previous output is
-            ' deleted first. If the delete fails, it is ignored and the Move below fails silently
-            ' too, which leaves the old document in place.
+            ' deleted first. An error of either step is passed on, so the caller shows it and
+            ' skips the steps after this one.
             If System.IO.File.Exists(fichero_rtf_gen) Then
                 Try
                     System.IO.File.Delete(fichero_rtf_gen)
                 Catch ex As Exception
+                    Throw
                 End Try
 
             End If
             Try
-                ' A failed rename is swallowed, so the catalogue file name can keep an older
-                ' document with no error shown.
                 System.IO.File.Move(fichero_rtf_gen_norm, fichero_rtf_gen)
             Catch ex As Exception
+                Throw
             End Try
             rtfcat = rtfalternativo
         Else
@@ -385,12 +385,14 @@ Partial Public Class Form_Codigo_Tecnico_DB_SE
                 Try
                     System.IO.File.Delete(fichero_rtf_gen)
                 Catch ex As Exception
+                    Throw
                 End Try
 
             End If
             Try
                 System.IO.File.Move(fichero_rtf_gen_norm, fichero_rtf_gen)
             Catch ex As Exception
+                Throw
             End Try
             rtfcat = rtfalternativo
         End If

@@ -178,6 +178,17 @@ Public Class CTE_HSTests
     End Sub
 
     <Fact>
+    Public Sub O_DB_SE_que_non_pode_substituir_o_seu_documento_avisa_e_non_se_da_por_gardado()
+        principal.Novo_proxecto("Obra SE documento ocupado")
+        Dim f As Form = principal.Abrir("lb_proyecto_ejecucion", "Lkl_DB_SE")
+        CType(Programa.Control(f, "Radio_P01_No"), RadioButton).Checked = True
+        ' A folder holds the document's name, so the new document can't take its place
+        IO.Directory.CreateDirectory(IO.Path.Combine(principal.ruta, "01 Memoria", "Justificativa", "DB_SE_esp_gen.rtf"))
+        Assert.NotEmpty(CTE_HETests.Avisos(Sub() CType(Programa.Control(f, "btn_Grabar"), Button).PerformClick()))
+        Assert.Equal(0, BD_temporal.Ler(principal.P(), "SELECT * FROM estados WHERE ID_FORM = 89 AND ESTADO = 1").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub Unha_fachada_toma_a_exposicion_ao_vento_e_o_grao_minimo_do_seu_sitio()
         Using c As New CTE.Control_fachadas
             c.Fachadas = New Tipos_de_datos.Estructuras.Item_fachadas
